@@ -1,0 +1,6 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class CfgTelmeTo
+    Inherits PREFormTablaTipo.FrmTablaTipo
+
+    Friend WithEvents rbDatosSTI As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,377 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class EA_ImprimirEtiquetas_T_General
+    Inherits PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(EA_ImprimirEtiquetas_T_General))
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.NumPartida = New CLPTextBox.TextBoxEx()
+        Me.LabelEx4 = New CLPLabel.LabelEx()
+        Me.BtnNumPartida = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        CType(Me.TlbTabla, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TlbTabla.SuspendLayout()
+        CType(Me.GC, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GV, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LV, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.JTab, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.JTab.SuspendLayout()
+        Me.UiTabPage1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.dtFilasSeleccionadas, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox2.SuspendLayout()
+        CType(Me.BtnNumPartida, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TlbTabla
+        '
+        Me.TlbTabla.FormatStyle.BackColor = System.Drawing.Color.White
+        Me.TlbTabla.FormatStyle.BackColorAlphaMode = CType(1, Janus.Windows.UI.AlphaMode)
+        Me.TlbTabla.FormatStyle.BackColorGradient = System.Drawing.Color.Bisque
+        Me.TlbTabla.FormatStyle.BackgroundGradientMode = Janus.Windows.UI.BackgroundGradientMode.ForwardDiagonal
+        Me.TlbTabla.FormatStyle.ForeColor = System.Drawing.Color.Transparent
+        '
+        'btnVerTodos
+        '
+        Me.btnVerTodos.FlatAppearance.BorderSize = 0
+        Me.btnVerTodos.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.btnVerTodos.FlatAppearance.MouseOverBackColor = System.Drawing.Color.AliceBlue
+        '
+        'btnVerSeleccionados
+        '
+        Me.btnVerSeleccionados.FlatAppearance.BorderSize = 0
+        Me.btnVerSeleccionados.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.btnVerSeleccionados.FlatAppearance.MouseOverBackColor = System.Drawing.Color.AliceBlue
+        '
+        'btnDesMarcarTodos
+        '
+        Me.btnDesMarcarTodos.FlatAppearance.BorderSize = 0
+        Me.btnDesMarcarTodos.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.btnDesMarcarTodos.FlatAppearance.MouseOverBackColor = System.Drawing.Color.AliceBlue
+        '
+        'btnMarcarTodos
+        '
+        Me.btnMarcarTodos.FlatAppearance.BorderSize = 0
+        Me.btnMarcarTodos.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.btnMarcarTodos.FlatAppearance.MouseOverBackColor = System.Drawing.Color.AliceBlue
+        '
+        'btnEjecutarProceso
+        '
+        Me.btnEjecutarProceso.FlatAppearance.BorderSize = 0
+        Me.btnEjecutarProceso.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.btnEjecutarProceso.FlatAppearance.MouseOverBackColor = System.Drawing.Color.AliceBlue
+        '
+        'btnImprimir
+        '
+        Me.btnImprimir.FlatAppearance.BorderSize = 0
+        Me.btnImprimir.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.btnImprimir.FlatAppearance.MouseOverBackColor = System.Drawing.Color.AliceBlue
+        '
+        'btnHerramientas
+        '
+        Me.btnHerramientas.FlatAppearance.BorderSize = 0
+        Me.btnHerramientas.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.btnHerramientas.FlatAppearance.MouseOverBackColor = System.Drawing.Color.AliceBlue
+        '
+        'GC
+        '
+        Me.GC.EmbeddedNavigator.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.Style3D
+        Me.GC.EmbeddedNavigator.Name = ""
+        Me.GC.LookAndFeel.SkinName = "Coffee"
+        '
+        'GV
+        '
+        Me.GV.Appearance.ColumnFilterButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(221, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.GV.Appearance.ColumnFilterButton.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(171, Byte), Integer), CType(CType(228, Byte), Integer))
+        Me.GV.Appearance.ColumnFilterButton.BorderColor = System.Drawing.Color.FromArgb(CType(CType(221, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.GV.Appearance.ColumnFilterButton.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.ColumnFilterButton.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.GV.Appearance.ColumnFilterButton.Options.UseBackColor = True
+        Me.GV.Appearance.ColumnFilterButton.Options.UseBorderColor = True
+        Me.GV.Appearance.ColumnFilterButton.Options.UseForeColor = True
+        Me.GV.Appearance.ColumnFilterButtonActive.BackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(251, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.GV.Appearance.ColumnFilterButtonActive.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(154, Byte), Integer), CType(CType(190, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.GV.Appearance.ColumnFilterButtonActive.BorderColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(251, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.GV.Appearance.ColumnFilterButtonActive.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.ColumnFilterButtonActive.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.GV.Appearance.ColumnFilterButtonActive.Options.UseBackColor = True
+        Me.GV.Appearance.ColumnFilterButtonActive.Options.UseBorderColor = True
+        Me.GV.Appearance.ColumnFilterButtonActive.Options.UseForeColor = True
+        Me.GV.Appearance.Empty.BackColor = System.Drawing.Color.White
+        Me.GV.Appearance.Empty.Options.UseBackColor = True
+        Me.GV.Appearance.EvenRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.GV.Appearance.EvenRow.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.EvenRow.Options.UseBackColor = True
+        Me.GV.Appearance.EvenRow.Options.UseForeColor = True
+        Me.GV.Appearance.FilterCloseButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(221, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.GV.Appearance.FilterCloseButton.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(132, Byte), Integer), CType(CType(171, Byte), Integer), CType(CType(228, Byte), Integer))
+        Me.GV.Appearance.FilterCloseButton.BorderColor = System.Drawing.Color.FromArgb(CType(CType(221, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.GV.Appearance.FilterCloseButton.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.FilterCloseButton.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.GV.Appearance.FilterCloseButton.Options.UseBackColor = True
+        Me.GV.Appearance.FilterCloseButton.Options.UseBorderColor = True
+        Me.GV.Appearance.FilterCloseButton.Options.UseForeColor = True
+        Me.GV.Appearance.FilterPanel.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.GV.Appearance.FilterPanel.BackColor2 = System.Drawing.Color.White
+        Me.GV.Appearance.FilterPanel.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.FilterPanel.Options.UseBackColor = True
+        Me.GV.Appearance.FilterPanel.Options.UseForeColor = True
+        Me.GV.Appearance.FixedLine.BackColor = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(97, Byte), Integer), CType(CType(156, Byte), Integer))
+        Me.GV.Appearance.FixedLine.Options.UseBackColor = True
+        Me.GV.Appearance.FocusedCell.BackColor = System.Drawing.Color.White
+        Me.GV.Appearance.FocusedCell.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.FocusedCell.Options.UseBackColor = True
+        Me.GV.Appearance.FocusedCell.Options.UseForeColor = True
+        Me.GV.Appearance.FocusedRow.BackColor = System.Drawing.Color.NavajoWhite
+        Me.GV.Appearance.FocusedRow.BackColor2 = System.Drawing.Color.White
+        Me.GV.Appearance.FocusedRow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GV.Appearance.FocusedRow.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.FocusedRow.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.GV.Appearance.FocusedRow.Options.UseBackColor = True
+        Me.GV.Appearance.FocusedRow.Options.UseFont = True
+        Me.GV.Appearance.FocusedRow.Options.UseForeColor = True
+        Me.GV.Appearance.FooterPanel.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.GV.Appearance.FooterPanel.BackColor2 = System.Drawing.Color.White
+        Me.GV.Appearance.FooterPanel.BorderColor = System.Drawing.Color.FromArgb(CType(CType(221, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.GV.Appearance.FooterPanel.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.FooterPanel.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.GV.Appearance.FooterPanel.Options.UseBackColor = True
+        Me.GV.Appearance.FooterPanel.Options.UseBorderColor = True
+        Me.GV.Appearance.FooterPanel.Options.UseForeColor = True
+        Me.GV.Appearance.GroupButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(193, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(247, Byte), Integer))
+        Me.GV.Appearance.GroupButton.BorderColor = System.Drawing.Color.FromArgb(CType(CType(193, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(247, Byte), Integer))
+        Me.GV.Appearance.GroupButton.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.GroupButton.Options.UseBackColor = True
+        Me.GV.Appearance.GroupButton.Options.UseBorderColor = True
+        Me.GV.Appearance.GroupButton.Options.UseForeColor = True
+        Me.GV.Appearance.GroupFooter.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.GV.Appearance.GroupFooter.BackColor2 = System.Drawing.Color.White
+        Me.GV.Appearance.GroupFooter.BorderColor = System.Drawing.Color.FromArgb(CType(CType(193, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(247, Byte), Integer))
+        Me.GV.Appearance.GroupFooter.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.GroupFooter.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.GV.Appearance.GroupFooter.Options.UseBackColor = True
+        Me.GV.Appearance.GroupFooter.Options.UseBorderColor = True
+        Me.GV.Appearance.GroupFooter.Options.UseForeColor = True
+        Me.GV.Appearance.GroupPanel.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.GV.Appearance.GroupPanel.BackColor2 = System.Drawing.Color.White
+        Me.GV.Appearance.GroupPanel.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.GroupPanel.Options.UseBackColor = True
+        Me.GV.Appearance.GroupPanel.Options.UseForeColor = True
+        Me.GV.Appearance.GroupRow.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.GV.Appearance.GroupRow.BackColor2 = System.Drawing.Color.White
+        Me.GV.Appearance.GroupRow.BorderColor = System.Drawing.Color.FromArgb(CType(CType(193, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(247, Byte), Integer))
+        Me.GV.Appearance.GroupRow.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.GV.Appearance.GroupRow.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.GroupRow.Options.UseBackColor = True
+        Me.GV.Appearance.GroupRow.Options.UseBorderColor = True
+        Me.GV.Appearance.GroupRow.Options.UseFont = True
+        Me.GV.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GV.Appearance.HeaderPanel.BackColor = System.Drawing.Color.CornflowerBlue
+        Me.GV.Appearance.HeaderPanel.BackColor2 = System.Drawing.Color.White
+        Me.GV.Appearance.HeaderPanel.BorderColor = System.Drawing.Color.AliceBlue
+        Me.GV.Appearance.HeaderPanel.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.HeaderPanel.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.GV.Appearance.HeaderPanel.Options.UseBackColor = True
+        Me.GV.Appearance.HeaderPanel.Options.UseBorderColor = True
+        Me.GV.Appearance.HeaderPanel.Options.UseForeColor = True
+        Me.GV.Appearance.HideSelectionRow.BackColor = System.Drawing.Color.NavajoWhite
+        Me.GV.Appearance.HideSelectionRow.BackColor2 = System.Drawing.Color.White
+        Me.GV.Appearance.HideSelectionRow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GV.Appearance.HideSelectionRow.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.HideSelectionRow.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.GV.Appearance.HideSelectionRow.Options.UseBackColor = True
+        Me.GV.Appearance.HideSelectionRow.Options.UseFont = True
+        Me.GV.Appearance.HideSelectionRow.Options.UseForeColor = True
+        Me.GV.Appearance.HorzLine.BackColor = System.Drawing.Color.FromArgb(CType(CType(99, Byte), Integer), CType(CType(127, Byte), Integer), CType(CType(196, Byte), Integer))
+        Me.GV.Appearance.HorzLine.Options.UseBackColor = True
+        Me.GV.Appearance.OddRow.BackColor = System.Drawing.Color.White
+        Me.GV.Appearance.OddRow.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.OddRow.Options.UseBackColor = True
+        Me.GV.Appearance.OddRow.Options.UseForeColor = True
+        Me.GV.Appearance.Preview.BackColor = System.Drawing.Color.FromArgb(CType(CType(249, Byte), Integer), CType(CType(252, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.GV.Appearance.Preview.ForeColor = System.Drawing.Color.FromArgb(CType(CType(88, Byte), Integer), CType(CType(129, Byte), Integer), CType(CType(185, Byte), Integer))
+        Me.GV.Appearance.Preview.Options.UseBackColor = True
+        Me.GV.Appearance.Preview.Options.UseForeColor = True
+        Me.GV.Appearance.Row.BackColor = System.Drawing.Color.White
+        Me.GV.Appearance.Row.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.Row.Options.UseBackColor = True
+        Me.GV.Appearance.Row.Options.UseForeColor = True
+        Me.GV.Appearance.RowSeparator.BackColor = System.Drawing.Color.White
+        Me.GV.Appearance.RowSeparator.Options.UseBackColor = True
+        Me.GV.Appearance.SelectedRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(91, Byte), Integer))
+        Me.GV.Appearance.SelectedRow.BackColor2 = System.Drawing.Color.White
+        Me.GV.Appearance.SelectedRow.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GV.Appearance.SelectedRow.ForeColor = System.Drawing.Color.Black
+        Me.GV.Appearance.SelectedRow.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.GV.Appearance.SelectedRow.Options.UseBackColor = True
+        Me.GV.Appearance.SelectedRow.Options.UseFont = True
+        Me.GV.Appearance.SelectedRow.Options.UseForeColor = True
+        Me.GV.Appearance.VertLine.BackColor = System.Drawing.Color.FromArgb(CType(CType(99, Byte), Integer), CType(CType(127, Byte), Integer), CType(CType(196, Byte), Integer))
+        Me.GV.Appearance.VertLine.Options.UseBackColor = True
+        Me.GV.OptionsBehavior.AllowIncrementalSearch = True
+        Me.GV.OptionsCustomization.AllowRowSizing = True
+        Me.GV.OptionsNavigation.EnterMoveNextColumn = True
+        Me.GV.OptionsPrint.AutoWidth = False
+        Me.GV.OptionsPrint.ExpandAllGroups = False
+        Me.GV.OptionsPrint.PrintDetails = True
+        Me.GV.OptionsPrint.PrintFilterInfo = True
+        Me.GV.OptionsPrint.UsePrintStyles = True
+        Me.GV.OptionsSelection.EnableAppearanceFocusedCell = False
+        Me.GV.OptionsSelection.MultiSelect = True
+        Me.GV.OptionsView.ColumnAutoWidth = False
+        Me.GV.OptionsView.EnableAppearanceEvenRow = True
+        Me.GV.OptionsView.GroupDrawMode = DevExpress.XtraGrid.Views.Grid.GroupDrawMode.Standard
+        Me.GV.OptionsView.RowAutoHeight = True
+        Me.GV.OptionsView.ShowAutoFilterRow = True
+        Me.GV.OptionsView.ShowChildrenInGroupPanel = True
+        Me.GV.OptionsView.ShowFilterPanelMode = DevExpress.XtraGrid.Views.Base.ShowFilterPanelMode.ShowAlways
+        Me.GV.OptionsView.ShowFooter = True
+        Me.GV.OptionsView.ShowGroupedColumns = True
+        Me.GV.OptionsView.ShowGroupPanel = False
+        '
+        'JTab
+        '
+        Me.JTab.TabsStateStyles.HotFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.JTab.TabsStateStyles.PressedFormatStyle.BackColor = System.Drawing.Color.Yellow
+        Me.JTab.TabsStateStyles.PressedFormatStyle.BackColorGradient = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.JTab.TabsStateStyles.PressedFormatStyle.BackgroundGradientMode = Janus.Windows.UI.BackgroundGradientMode.WindowsXP
+        Me.JTab.TabsStateStyles.PressedFormatStyle.ForeColor = System.Drawing.Color.Black
+        Me.JTab.TabStripFormatStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.JTab.TabStripFormatStyle.BackColorGradient = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.JTab.TabStripFormatStyle.BackgroundGradientMode = Janus.Windows.UI.BackgroundGradientMode.ForwardDiagonal
+        '
+        'UiTabPage1
+        '
+        Me.UiTabPage1.Controls.Add(Me.GroupBox2)
+        Me.UiTabPage1.Text = "Imprimir Etiquetas"
+        Me.UiTabPage1.Controls.SetChildIndex(Me.GroupBox2, 0)
+        Me.UiTabPage1.Controls.SetChildIndex(Me.GroupBox1, 0)
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Location = New System.Drawing.Point(537, 18)
+        Me.GroupBox1.Visible = False
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.NumPartida)
+        Me.GroupBox2.Controls.Add(Me.LabelEx4)
+        Me.GroupBox2.Controls.Add(Me.BtnNumPartida)
+        Me.GroupBox2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox2.Location = New System.Drawing.Point(32, 3)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(158, 82)
+        Me.GroupBox2.TabIndex = 106
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "Buscar : "
+        '
+        'NumPartida
+        '
+        Me.NumPartida.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.NumPartida.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.NumPartida.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.NumPartida.CbBuscarEntidad = "matpartida"
+        Me.NumPartida.CbBuscarPosicion = 1
+        Me.NumPartida.CbDecimals = CType(2, Byte)
+        Me.NumPartida.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
+        Me.NumPartida.CbEsRequerido = False
+        Me.NumPartida.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.NumPartida.CbTipoTexto = CLPTextBox.TipTexto.Alfanumerico
+        Me.NumPartida.CbUserValues = Nothing
+        Me.NumPartida.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.NumPartida.ForeColor = System.Drawing.Color.Red
+        Me.NumPartida.ForeColorDisabled = System.Drawing.Color.Red
+        Me.NumPartida.Location = New System.Drawing.Point(45, 39)
+        Me.NumPartida.Name = "NumPartida"
+        Me.NumPartida.ReadOnly = True
+        Me.NumPartida.Size = New System.Drawing.Size(100, 20)
+        Me.NumPartida.TabIndex = 69
+        '
+        'LabelEx4
+        '
+        Me.LabelEx4.AutoSize = True
+        Me.LabelEx4.BackColor = System.Drawing.Color.Transparent
+        Me.LabelEx4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.LabelEx4.Location = New System.Drawing.Point(44, 23)
+        Me.LabelEx4.Name = "LabelEx4"
+        Me.LabelEx4.Size = New System.Drawing.Size(81, 13)
+        Me.LabelEx4.TabIndex = 68
+        Me.LabelEx4.Text = "Nº de Partida"
+        '
+        'BtnNumPartida
+        '
+        Me.BtnNumPartida.Location = New System.Drawing.Point(15, 39)
+        Me.BtnNumPartida.Name = "BtnNumPartida"
+        Me.BtnNumPartida.Size = New System.Drawing.Size(26, 21)
+        Me.BtnNumPartida.StateDisabled.Back.Image = CType(resources.GetObject("BtnNumPartida.StateDisabled.Back.Image"), System.Drawing.Image)
+        Me.BtnNumPartida.StateDisabled.Back.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.TileFlipXY
+        Me.BtnNumPartida.StateNormal.Back.Image = CType(resources.GetObject("BtnNumPartida.StateNormal.Back.Image"), System.Drawing.Image)
+        Me.BtnNumPartida.StateNormal.Back.ImageAlign = ComponentFactory.Krypton.Toolkit.PaletteRectangleAlign.Control
+        Me.BtnNumPartida.StateNormal.Back.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.TileFlipXY
+        Me.BtnNumPartida.StateNormal.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+            Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+            Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
+        Me.BtnNumPartida.StateNormal.Border.Image = CType(resources.GetObject("BtnNumPartida.StateNormal.Border.Image"), System.Drawing.Image)
+        Me.BtnNumPartida.StateNormal.Content.LongText.Image = CType(resources.GetObject("BtnNumPartida.StateNormal.Content.LongText.Image"), System.Drawing.Image)
+        Me.BtnNumPartida.StateNormal.Content.ShortText.Image = CType(resources.GetObject("BtnNumPartida.StateNormal.Content.ShortText.Image"), System.Drawing.Image)
+        Me.BtnNumPartida.StatePressed.Back.Image = CType(resources.GetObject("BtnNumPartida.StatePressed.Back.Image"), System.Drawing.Image)
+        Me.BtnNumPartida.StatePressed.Back.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.TileFlipXY
+        Me.BtnNumPartida.StatePressed.Content.LongText.Image = CType(resources.GetObject("BtnNumPartida.StatePressed.Content.LongText.Image"), System.Drawing.Image)
+        Me.BtnNumPartida.StatePressed.Content.ShortText.Image = CType(resources.GetObject("BtnNumPartida.StatePressed.Content.ShortText.Image"), System.Drawing.Image)
+        Me.BtnNumPartida.StateTracking.Back.Image = CType(resources.GetObject("BtnNumPartida.StateTracking.Back.Image"), System.Drawing.Image)
+        Me.BtnNumPartida.StateTracking.Back.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.TileFlipXY
+        Me.BtnNumPartida.StateTracking.Content.LongText.Image = CType(resources.GetObject("BtnNumPartida.StateTracking.Content.LongText.Image"), System.Drawing.Image)
+        Me.BtnNumPartida.StateTracking.Content.ShortText.Image = CType(resources.GetObject("BtnNumPartida.StateTracking.Content.ShortText.Image"), System.Drawing.Image)
+        Me.BtnNumPartida.TabIndex = 2
+        Me.BtnNumPartida.Tag = "matpartida"
+        '
+        'EA_ImprimirEtiquetas_T_General
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(933, 677)
+        Me.Name = "EA_ImprimirEtiquetas_T_General"
+        Me.Text = "EA_ImprimirEtiquetas_T_General"
+        CType(Me.TlbTabla, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TlbTabla.ResumeLayout(False)
+        CType(Me.GC, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GV, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LV, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.JTab, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.JTab.ResumeLayout(False)
+        Me.UiTabPage1.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.dtFilasSeleccionadas, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        CType(Me.BtnNumPartida, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents BtnNumPartida As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents NumPartida As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx4 As CLPLabel.LabelEx
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+End Class

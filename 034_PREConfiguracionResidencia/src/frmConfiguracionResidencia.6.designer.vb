@@ -1,0 +1,53 @@
+Partial Class frmConfiguracionResidencia
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents KrNavConfiguracion As ComponentFactory.Krypton.Navigator.KryptonNavigator
+    Friend WithEvents KrPageDatosGenerales As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents KrPageCfgHabitaciones As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents KrPageCfgComedores As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents TDBGridPlazas As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents TDBGridHabitaciones As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents SplitContainer4 As System.Windows.Forms.SplitContainer
+    Protected WithEvents JTab As Janus.Windows.UI.Tab.UITab
+    Friend WithEvents UiTabPage1 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents SplitContainer5 As System.Windows.Forms.SplitContainer
+    Protected WithEvents btnCancelar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents btnAceptar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents txtNumHabitaciones As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx1 As CLPLabel.LabelEx
+    Friend WithEvents txtDescripcion As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx2 As CLPLabel.LabelEx
+    Protected WithEvents KryptonPanelToolBarFicha As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Protected WithEvents TBtnEliminar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnEditar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnNuevo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents chkGenerarAutomaticamente As CLPCheckBox.CheckBoxEx
+    Protected WithEvents TBtnCerrar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnAceptar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents GrupoHabitaciones As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelEx5 As CLPLabel.LabelEx
+    Friend WithEvents cmbTipPlazaPredefinida As CLPComboBox.ComboBoxEx
+    Friend WithEvents LabelEx4 As CLPLabel.LabelEx
+    Friend WithEvents cmbTipHabitacionPredefinida As CLPComboBox.ComboBoxEx
+    Friend WithEvents txtNumPlazasPredefinidas As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx3 As CLPLabel.LabelEx
+    Friend WithEvents TrueDBDropdownTipHabitacion As C1.Win.C1TrueDBGrid.C1TrueDBDropdown
+    Friend WithEvents TrueDBDropdownTipPlaza As C1.Win.C1TrueDBGrid.C1TrueDBDropdown
+    Friend WithEvents TDBGridPlantas As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer3 As System.Windows.Forms.SplitContainer
+    Friend WithEvents TDBGridComedores As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Protected WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Protected WithEvents TBtnCancelarComedores As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnAceptarComedores As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnEliminarComedores As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnEditarComedores As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnNuevoComedores As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents JTabComedores As Janus.Windows.UI.Tab.UITab
+    Friend WithEvents UiTabPage2 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents GroupBoxComedores As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelEx32 As CLPLabel.LabelEx
+End Class

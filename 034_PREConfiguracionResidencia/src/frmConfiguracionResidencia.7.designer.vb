@@ -1,0 +1,66 @@
+Partial Class frmConfiguracionResidencia
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmbtipcomedor As CLPComboBox.ComboBoxEx
+    Friend WithEvents txtNumPuestosPredefinidos As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx33 As CLPLabel.LabelEx
+    Friend WithEvents chkGenerarComedores As CLPCheckBox.CheckBoxEx
+    Friend WithEvents txtNumeroMesas As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx34 As CLPLabel.LabelEx
+    Friend WithEvents txtDescripcionComedor As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx35 As CLPLabel.LabelEx
+    Protected WithEvents btnCancelarComedores As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents btnAceptarComedores As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents SplitContainer6 As System.Windows.Forms.SplitContainer
+    Friend WithEvents TrueDBDropdownTipEstadoMesaPuesto As C1.Win.C1TrueDBGrid.C1TrueDBDropdown
+    Friend WithEvents TDBGridMesas As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TDBGridPuestos As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx31 As CLPLabel.LabelEx
+    Friend WithEvents cmbPlanta As CLPComboBox.ComboBoxEx
+    Friend WithEvents SplitContainer7 As System.Windows.Forms.SplitContainer
+    Protected WithEvents KryptonPanel2 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Protected WithEvents TBtnCerrarDatGen As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnAceptarDatGen As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnEliminarDatGen As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnEditarDatGen As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnNuevoDatGen As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents text_25 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx26 As CLPLabel.LabelEx
+    Friend WithEvents text_24 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx27 As CLPLabel.LabelEx
+    Friend WithEvents text_23 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx28 As CLPLabel.LabelEx
+    Friend WithEvents text_21 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx29 As CLPLabel.LabelEx
+    Friend WithEvents text_22 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx30 As CLPLabel.LabelEx
+    Friend WithEvents text_20 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx16 As CLPLabel.LabelEx
+    Friend WithEvents text_19 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx17 As CLPLabel.LabelEx
+    Friend WithEvents text_17 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx24 As CLPLabel.LabelEx
+    Friend WithEvents text_18 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_3 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_0 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx18 As CLPLabel.LabelEx
+    Friend WithEvents text_12 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx19 As CLPLabel.LabelEx
+    Friend WithEvents text_13 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx20 As CLPLabel.LabelEx
+    Friend WithEvents text_14 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx21 As CLPLabel.LabelEx
+    Friend WithEvents text_15 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx22 As CLPLabel.LabelEx
+    Friend WithEvents text_16 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx23 As CLPLabel.LabelEx
+    Friend WithEvents text_11 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx25 As CLPLabel.LabelEx
+    Friend WithEvents text_10 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx15 As CLPLabel.LabelEx
+    Friend WithEvents text_9 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx14 As CLPLabel.LabelEx
+
+End Class

@@ -1,0 +1,113 @@
+Imports NEGFichas
+Partial Public Class OftRecibida_F_General
+    Inherits PREFormFichaFinanciero.FormFichaFinanciero
+
+    'Evento click en el botón que activa la búsqueda especial para rellanar el precio y costo
+    'en el caso de materiales tenemos que buscar también el proveedor
+    Private Sub BtnBusquedaEspecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBusquedaEspecial.Click
+        ' Starts empty so that when no lookup runs (no material or no supplier), the row count is
+        ' zero and price and cost are set to "0".
+        Dim dt = New DataTable()
+        Try
+            If (RadioButMaterial.Checked = True) Then
+                BusquedaRadioButton("Material", sender)
+            ElseIf (RadioButConceptosFacturables.Checked = True) Then
+                BusquedaRadioButton("CntFacturable", sender)
+            End If
+            Dim precio As Double
+
+
+            'En el caso de materiales
+            If RadioButMaterial.Checked = True Then
+                If txtoftlinea_3.Text <> "" Then
+                    If text_3.Text <> "" Then
+                        ' CInt throws on non-numeric supplier or material codes; the exception is
+                        ' caught below and shown as a message.
+                        dt = negFichaFinanciero.PrecioProveedor(CInt(text_3.Text), CInt(txtoftlinea_3.Text))
+                    Else
+                        MessageBox.Show("Debería haber seleccionado antes el proveedor", "Asignar Precio", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End If
+                End If
+
+                If dt.Rows.Count > 0 Then
+                    ' Column 0 is the price and column 1 the cost; 1234.5 shows as "1,234.50",
+                    ' with separators from the current culture.
+                    precio = CDbl(dt.Rows(0).Item(0))
+                    txtoftlinea_7.Text = Format(precio, "#,##0.00")
+                    txtoftlinea_9.Text = dt.Rows(0).Item(1).ToString
+                Else
+                    txtoftlinea_7.Text = "0"
+                    txtoftlinea_9.Text = "0"
+                End If
+                'En el caso de conceptos facturables
+            ElseIf RadioButConceptosFacturables.Checked = True Then
+                If txtoftlinea_4.Text <> "" Then
+                    ' The concept lookup still needs a supplier; without one dt stays empty and
+                    ' the price becomes "0".
+                    If text_3.Text <> "" Then
+                        dt = negFichaFinanciero.PrecioCntFacturable(CInt(txtoftlinea_4.Text))
+                    End If
+
+                    If dt.Rows.Count > 0 Then
+                        precio = CDbl(dt.Rows(0).Item(0))
+                        txtoftlinea_7.Text = Format(precio, "#,##0.00")
+                    Else
+                        txtoftlinea_7.Text = "0"
+                    End If
+                    ' Billable concepts never carry a cost, so it is always reset to zero.
+                    txtoftlinea_9.Text = "0"
+                End If
+            End If
+
+            'Calculamos los porcentajes y datos de margen de ganacia
+            CalcularDatosLinea()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnBusquedaEspecial_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    'Al aceptar en el formulario de coincidencias recalculamos los datos de la cabecera si estamos en las líneas
+    Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
+        Dim nombreTabla As String = tablaRel.ToString
+
+        ' Header totals are recalculated only when accepting from the lines tab.
+        Select Case nombreTabla
+            Case "oftlinea"
+                CalculoDatosCabecera()
+
+        End Select
+    End Sub
+
+
+    Private Sub Cabecera(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles text_5.KeyUp, text_10.KeyUp, _
+                                                                                                               text_12.KeyUp
+        'Cada ver que metemos datos en alguno de los campos de la cabecera tenemos que calcular algunos datos
+        'en el grid de datos
+        CalculoDatosCabecera()
+    End Sub
+
+    'Nada más quitar el foco a un campo calculamos los datos de la línea del grid de líneas
+    Private Sub Lineas(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _
+                        txtoftlinea_6.KeyUp, _
+                        txtoftlinea_7.KeyUp, _
+                        txtoftlinea_9.KeyUp
+        ' Runs on every key release, so it also sees partially typed figures.
+        CalcularDatosLinea()
+    End Sub
+
+
+    Private Sub TDBGridBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TDBGridBTN.Click
+        Try
+            'No tiene sentido emplear la herramienta de conincidencias en la pestación de nuevo
+            If CInt(JTab.TabPages(tablaRel.ToString).Tag) = -1 Then
+                SplitContainer3.Panel2Collapsed = True
+            Else
+                SplitContainer3.Panel2Collapsed = False
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "TDBGridBTN_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+
+End Class

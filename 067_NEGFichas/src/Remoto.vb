@@ -1,0 +1,50 @@
+Imports DATConSQLServer
+
+Public Class Remoto
+
+    Private Servidor As String
+    Private BDDatos As String
+    Private BDSeguridad As String
+
+
+    Private Conexion As ConexionSQLSERVER
+
+    Sub New(ByVal pServidor As String, ByVal pBDDatos As String, ByVal pBDSeguridad As String)
+        Servidor = pServidor
+        BDDatos = pBDDatos
+        BDSeguridad = pBDSeguridad
+
+        Conexion = New ConexionSQLSERVER(Servidor, BDDatos, BDSeguridad)
+
+    End Sub
+
+
+    Function EjecutarSQL(ByVal cadenaSQL As String, Optional ByVal tipAcceso As NEGGeneral.General.tipoAcceso = NEGGeneral.General.tipoAcceso.acsSegu) As Integer
+        Try
+            Conexion.EjecutarSQL(cadenaSQL, tipAcceso)
+        Catch ex As Exception
+
+            MessageBox.Show(ex.Message, "EjecutarSQL", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Error)
+        End Try
+
+
+    End Function
+    Function EjecutarSelect(ByVal cadenaSQL As String, Optional ByVal tipAcceso As NEGGeneral.General.tipoAcceso = NEGGeneral.General.tipoAcceso.acsSegu) As DataTable
+        Dim _Tab As DataTable
+        _Tab = Conexion.CargarDataTable(cadenaSQL, ConexionSQLSERVER.tipoConsulta.Texto, tipAcceso)
+        Return _Tab
+
+
+    End Function
+
+    Public Function CalcularIdMaximo(ByVal Tabla As String, Optional ByVal TipoAcceso As NEGGeneral.General.tipoAcceso = NEGGeneral.General.tipoAcceso.acsSegu) As Integer
+        Dim _Tabla As DataTable
+
+        _Tabla = EjecutarSelect("Select ISNULL(Max(id" & Tabla & "),0) + 1  From " & Tabla & "", TipoAcceso)
+        Return _Tabla.Rows(0).Item(0)
+
+    End Function
+
+
+
+End Class

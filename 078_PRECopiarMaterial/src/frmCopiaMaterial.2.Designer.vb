@@ -1,0 +1,67 @@
+Partial Class frmCopiaMaterial
+    Inherits System.Windows.Forms.Form
+
+    Protected WithEvents KryptonPanelToolBarFicha As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Protected WithEvents TBtnCerrar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnAceptar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+
+    Friend WithEvents NomMaterial As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx7 As CLPLabel.LabelEx
+    Friend WithEvents BtnSubFamilia As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnMtrFamilia As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnMtrTipo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents subfamilia_des As CLPTextBox.TextBoxEx
+    Friend WithEvents mtrfamilia_des As CLPTextBox.TextBoxEx
+    Friend WithEvents mtrtipo_des As CLPTextBox.TextBoxEx
+    Friend WithEvents mtrfamilia_id As CLPTextBox.TextBoxEx
+    Friend WithEvents subfamilia_id As CLPTextBox.TextBoxEx
+    Friend WithEvents mtrtipo_id As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx79 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx25 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx4 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx3 As CLPLabel.LabelEx
+    Friend WithEvents chkCodeBar As CLPCheckBox.CheckBoxEx
+    Friend WithEvents LabelEx75 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx74 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx72 As CLPLabel.LabelEx
+    Friend WithEvents PrecioCoste As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx71 As CLPLabel.LabelEx
+    Friend WithEvents VentaMasIva As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelIva As CLPLabel.LabelEx
+    Friend WithEvents LabelEx17 As CLPLabel.LabelEx
+    Friend WithEvents PrecioVenta As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx12 As CLPLabel.LabelEx
+    Friend WithEvents Iva As CLPComboBox.ComboBoxEx
+    Friend WithEvents LabelEx1 As CLPLabel.LabelEx
+    Friend WithEvents Almacen_Stock As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx32 As CLPLabel.LabelEx
+    Friend WithEvents Almacen_PtoPedido As CLPCheckBox.CheckBoxEx
+    Friend WithEvents LabelEx15 As CLPLabel.LabelEx
+    Friend WithEvents Almacen_StockNegativo As CLPCheckBox.CheckBoxEx
+    Friend WithEvents Almacen_GestionNSerie As CLPCheckBox.CheckBoxEx
+    Friend WithEvents Almacen_Inventariado As CLPCheckBox.CheckBoxEx
+    Friend WithEvents Almacen_Predetermiando As CLPCheckBox.CheckBoxEx
+    Friend WithEvents Almacen_Nombre As CLPTextBox.TextBoxEx
+    Friend WithEvents BtnBuscarAlmacen_Material As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents LabelEx77 As CLPLabel.LabelEx
+    Friend WithEvents Almacen_Id As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx98 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx35 As CLPLabel.LabelEx
+    Friend WithEvents Almacen_LoteMinimo As CLPTextBox.TextBoxEx
+    Friend WithEvents Almacen_StockSeguridad As CLPTextBox.TextBoxEx
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape3 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape4 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents nomColor As CLPTextBox.TextBoxEx
+    Friend WithEvents idColor As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx5 As CLPLabel.LabelEx
+    Friend WithEvents BtnColor As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents nomtalla As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx2 As CLPLabel.LabelEx
+    Friend WithEvents BtTalla As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents idtalla As CLPTextBox.TextBoxEx
+End Class

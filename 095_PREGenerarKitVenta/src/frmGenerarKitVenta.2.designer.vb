@@ -1,0 +1,67 @@
+Partial Class frmGenerarKitVenta
+    Inherits System.Windows.Forms.Form
+
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents BtnAñadir As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Public WithEvents GC As DevExpress.XtraGrid.GridControl
+    Public WithEvents GV As DevExpress.XtraGrid.Views.Grid.GridView
+    Public WithEvents LV As DevExpress.XtraGrid.Views.Layout.LayoutView
+    Protected WithEvents KryptonPanelToolBarFicha As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Protected WithEvents TBtnCerrar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnCrear As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnFabricar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents TxTCantidad_C As CLPTextBox.TextBoxEx
+    Friend WithEvents TxTmaterialnom_C As CLPTextBox.TextBoxEx
+    Friend WithEvents TxTmaterialid_C As CLPTextBox.TextBoxEx
+    Friend WithEvents BtnOpcionRB As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents LabelEx1 As CLPLabel.LabelEx
+    Friend WithEvents lblopcionbusqueda As CLPLabel.LabelEx
+    Friend WithEvents LabelEx75 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx74 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx72 As CLPLabel.LabelEx
+    Friend WithEvents txtpreciocoste As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx71 As CLPLabel.LabelEx
+    Friend WithEvents txtprecioconiva As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelIva As CLPLabel.LabelEx
+    Friend WithEvents LabelEx17 As CLPLabel.LabelEx
+    Friend WithEvents txtprecioventa As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx12 As CLPLabel.LabelEx
+    Friend WithEvents cmbiva As CLPComboBox.ComboBoxEx
+    Friend WithEvents BtnSubFamilia As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnMtrFamilia As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnMtrTipo As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents txtnomsubf As CLPTextBox.TextBoxEx
+    Friend WithEvents txtnomfam As CLPTextBox.TextBoxEx
+    Friend WithEvents txtnomtipo As CLPTextBox.TextBoxEx
+    Friend WithEvents txtidfam As CLPTextBox.TextBoxEx
+    Friend WithEvents txtidsubf As CLPTextBox.TextBoxEx
+    Friend WithEvents txtidtipo As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx25 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx4 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx3 As CLPLabel.LabelEx
+    Friend WithEvents TxTdesalmacen As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx11 As CLPLabel.LabelEx
+    Friend WithEvents TxTnomalmacen As CLPTextBox.TextBoxEx
+    Friend WithEvents BtnBuscarAlmacen_Material As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents TxTidalmacen As CLPTextBox.TextBoxEx
+    Friend WithEvents txtmatalmacen_1 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtmatalmacen_0 As CLPTextBox.TextBoxEx
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape2 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape3 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents LabelEx5 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx2 As CLPLabel.LabelEx
+    Friend WithEvents TxTCantidad_K As CLPTextBox.TextBoxEx
+    Friend WithEvents NombreKitVenta As CLPTextBox.TextBoxEx
+    Friend WithEvents TxTidmaterial_K As CLPTextBox.TextBoxEx
+    Friend WithEvents CMTbtnEliminar As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSMEliminar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BtnEliminar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents LabelEx6 As CLPLabel.LabelEx
+    Friend WithEvents RectangleShape5 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+End Class

@@ -1,0 +1,49 @@
+Partial Class AlVenta_F_TPV
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Public WithEvents GC As DevExpress.XtraGrid.GridControl
+    Public WithEvents GV As DevExpress.XtraGrid.Views.Grid.GridView
+    Public WithEvents LV As DevExpress.XtraGrid.Views.Layout.LayoutView
+    Friend WithEvents JTab As Janus.Windows.UI.Tab.UITab
+    Friend WithEvents UiTabPage1 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents SplitContainer3 As System.Windows.Forms.SplitContainer
+    Friend WithEvents GBSifth As System.Windows.Forms.GroupBox
+    Friend WithEvents BtnSifth_InicioDiaTurno As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnSifth_BorrarVenta As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnBorrarLinea As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnCobrar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnBuscarClientes As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnBuscarArticulos As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnControl As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnShift As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton3 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents txtTotal As CLPTextBox.TextBoxEx
+    Friend WithEvents GBControl As System.Windows.Forms.GroupBox
+    Friend WithEvents BtnControl_TraspasoTiendas As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnControl_RecepcionMercancias As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnControl_DiaroCaja As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnControl_ArqueoCierre As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnControl_DesgloseVenta As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtTotalPta As CLPTextBox.TextBoxEx
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Protected WithEvents KryptonPanelToolBarFicha As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Protected WithEvents TBtnConfiguracion As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnSalida As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Protected WithEvents TBtnEntrada As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents UiTabPage2 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents LabelEx2 As CLPLabel.LabelEx
+    Friend WithEvents txtRazonSocial As CLPTextBox.TextBoxEx
+    Friend WithEvents txtNombre As CLPTextBox.TextBoxEx
+    Friend WithEvents BtnBuscarCliente_AlVenta As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents txtContador As CLPTextBox.TextBoxEx
+    Friend WithEvents BtnBuscarCfgContador As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents LabelEx46 As CLPLabel.LabelEx
+    Friend WithEvents cmbTipIva As CLPComboBox.ComboBoxEx
+    Friend WithEvents LabelEx16 As CLPLabel.LabelEx
+    Friend WithEvents btnAceptar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnCancelar As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents txtCaducidad As CLPTextBox.TextBoxEx
+End Class

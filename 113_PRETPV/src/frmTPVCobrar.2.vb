@@ -1,0 +1,74 @@
+Imports PRECobrar.Cobrar3
+Imports NEGTPV.Tablas
+Imports NEGFichas
+Imports NEGGeneral.General
+Imports System.Data.OleDb
+Imports NEGFinanciero
+Imports NEGPrilaLin
+
+''' <summary>
+''' Clase PRETPV.frmTPVCobrar
+''' </summary>
+''' <remarks></remarks>
+Partial Class frmTPVCobrar
+    Private ngFicha As New NEGFichas.General
+    Private ngTPV As New NEGTPV.General
+    Private emitirVale As Boolean = False
+    Private Origen As String = "COBRAR"
+    Private Cambio As Double = 0
+    '#CliWeb
+    Private Tienda As String = "LOCAL"
+
+    Private Property _Total() As Double
+        Get
+            Return Total
+        End Get
+        Set(ByVal value As Double)
+            Total = value
+        End Set
+    End Property
+
+#Region "Destructor y Constructor"
+    Public Sub New(ByVal pTotal As Double, ByVal pfrmAlventaTPV As AlVenta_F_TPV _
+                   , ByVal idvendedor As Integer, ByVal impdevolucion As Double _
+                   , ByVal pidAlVenta As Integer)
+        Try
+            InitializeComponent()
+            Me.Total = pTotal
+            txtTotal.Text = String.Format("{0:F2}", Total)
+            frmAlventaTPV = pfrmAlventaTPV
+
+            ' Cash starts as the full total, so an exact cash sale needs no typing. For example,
+            ' 12.5 shows as "12.50" with the current culture's separator.
+            Me.txtEfectivo.Text = String.Format("{0:F2}", Total)
+            Me.emitirVale = False
+            Me.Origen = "COBRAR"
+            Me.txt_idVendedor.Text = idvendedor
+            'Cargar Nombre Vendedor
+            Dim sNomPer As String
+            Dim dtlPer As DataTable
+
+            dtlPer = ngFicha.EjecutarSelect("SELECT * FROM PERSONAL WHERE IDPERSONAL=" & idvendedor, tipoAcceso.Local)
+            ' Rows(0) needs at least one PERSONAL row for this id. Any failure here jumps to the
+            ' Catch, so the refund, gift box and idAV are never set.
+            sNomPer = dtlPer.Rows(0)("Nombre") & " " & dtlPer.Rows(0)("Apellido1") & " " & dtlPer.Rows(0)("Apellido2")
+
+            Me.txt_desVendedor.Text = sNomPer
+
+            ' A zero refund leaves the field at its designer value.
+            If impdevolucion <> 0 Then
+                Me.txtDevolucion.Text = impdevolucion
+            End If
+            Me.ChkRegalo.Visible = True
+
+            'Mismo acceso que el Alventa
+            Me.idAV = pidAlVenta
+
+        Catch ex As Exception
+            ' Nothing is rethrown, so the form is still built after an error.
+            MessageBox.Show(ex.Message, "CONSTRUCTOR 1", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+#End Region
+End Class
