@@ -21,24 +21,24 @@ Partial Class CfgParametro_F_General
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CfgParametro_F_General))
-        Me.Text_0 = New BRIMERATextBox.TextBoxEx()
-        Me.Text_1 = New BRIMERATextBox.TextBoxEx()
-        Me.Text_4 = New BRIMERATextBox.TextBoxEx()
-        Me.Text_5 = New BRIMERATextBox.TextBoxEx()
-        Me.Text_2 = New BRIMERATextBox.TextBoxEx()
+        Me.Text_0 = New CLPTextBox.TextBoxEx()
+        Me.Text_1 = New CLPTextBox.TextBoxEx()
+        Me.Text_4 = New CLPTextBox.TextBoxEx()
+        Me.Text_5 = New CLPTextBox.TextBoxEx()
+        Me.Text_2 = New CLPTextBox.TextBoxEx()
         Me.BtnBuscarCfgCampo = New ComponentFactory.Krypton.Toolkit.KryptonButton()
-        Me.text_3 = New BRIMERAComboBox.ComboBoxEx()
+        Me.text_3 = New CLPComboBox.ComboBoxEx()
         Me.CMCombo = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.NuevoMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LabelEx1 = New BRIMERALabel.LabelEx()
-        Me.LabelEx2 = New BRIMERALabel.LabelEx()
-        Me.LabelEx3 = New BRIMERALabel.LabelEx()
-        Me.LabelEx4 = New BRIMERALabel.LabelEx()
-        Me.Text_6 = New BRIMERATextBox.TextBoxEx()
+        Me.LabelEx1 = New CLPLabel.LabelEx()
+        Me.LabelEx2 = New CLPLabel.LabelEx()
+        Me.LabelEx3 = New CLPLabel.LabelEx()
+        Me.LabelEx4 = New CLPLabel.LabelEx()
+        Me.Text_6 = New CLPTextBox.TextBoxEx()
         Me.GBBoolean = New System.Windows.Forms.GroupBox()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
         Me.RadioButton2 = New System.Windows.Forms.RadioButton()
-        Me.LabelEx5 = New BRIMERALabel.LabelEx()
+        Me.LabelEx5 = New CLPLabel.LabelEx()
         Me.SplitContainer1.Panel1.SuspendLayout()
         Me.SplitContainer1.Panel2.SuspendLayout()
         Me.SplitContainer1.SuspendLayout()
@@ -150,8 +150,8 @@ Partial Class CfgParametro_F_General
         Me.Text_0.CbDecimals = CType(2, Byte)
         Me.Text_0.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.Text_0.CbEsRequerido = False
-        Me.Text_0.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.Text_0.CbTipoTexto = BRIMERATextBox.TipTexto.Entero
+        Me.Text_0.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.Text_0.CbTipoTexto = CLPTextBox.TipTexto.Entero
         Me.Text_0.CbUserValues = Nothing
         Me.Text_0.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.Text_0.ForeColor = System.Drawing.Color.Black
@@ -172,8 +172,8 @@ Partial Class CfgParametro_F_General
         Me.Text_1.CbDecimals = CType(2, Byte)
         Me.Text_1.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.Text_1.CbEsRequerido = False
-        Me.Text_1.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.Text_1.CbTipoTexto = BRIMERATextBox.TipTexto.Entero
+        Me.Text_1.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.Text_1.CbTipoTexto = CLPTextBox.TipTexto.Entero
         Me.Text_1.CbUserValues = Nothing
         Me.Text_1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.Text_1.ForeColor = System.Drawing.Color.Black
@@ -194,8 +194,8 @@ Partial Class CfgParametro_F_General
         Me.Text_4.CbDecimals = CType(2, Byte)
         Me.Text_4.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.Text_4.CbEsRequerido = False
-        Me.Text_4.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.Text_4.CbTipoTexto = BRIMERATextBox.TipTexto.Entero
+        Me.Text_4.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.Text_4.CbTipoTexto = CLPTextBox.TipTexto.Entero
         Me.Text_4.CbUserValues = Nothing
         Me.Text_4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.Text_4.ForeColor = System.Drawing.Color.Black
@@ -216,8 +216,8 @@ Partial Class CfgParametro_F_General
         Me.Text_5.CbDecimals = CType(2, Byte)
         Me.Text_5.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.Text_5.CbEsRequerido = False
-        Me.Text_5.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.Text_5.CbTipoTexto = BRIMERATextBox.TipTexto.Entero
+        Me.Text_5.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.Text_5.CbTipoTexto = CLPTextBox.TipTexto.Entero
         Me.Text_5.CbUserValues = Nothing
         Me.Text_5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.Text_5.ForeColor = System.Drawing.Color.Black
@@ -238,8 +238,8 @@ Partial Class CfgParametro_F_General
         Me.Text_2.CbDecimals = CType(2, Byte)
         Me.Text_2.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.Text_2.CbEsRequerido = False
-        Me.Text_2.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.Text_2.CbTipoTexto = BRIMERATextBox.TipTexto.Texto
+        Me.Text_2.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.Text_2.CbTipoTexto = CLPTextBox.TipTexto.Texto
         Me.Text_2.CbUserValues = Nothing
         Me.Text_2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.Text_2.ForeColor = System.Drawing.Color.Red
@@ -287,7 +287,7 @@ Partial Class CfgParametro_F_General
         Me.text_3.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.text_3.CbBuscarEntidad = "tipparametro"
         Me.text_3.CbBuscarPosicion = CType(0, Byte)
-        Me.text_3.CbTipoTexto = BRIMERAComboBox.ComboBoxEx.TipTexto.Texto
+        Me.text_3.CbTipoTexto = CLPComboBox.ComboBoxEx.TipTexto.Texto
         Me.text_3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.text_3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_3.ForeColor = System.Drawing.Color.Black
@@ -363,8 +363,8 @@ Partial Class CfgParametro_F_General
         Me.Text_6.CbDecimals = CType(2, Byte)
         Me.Text_6.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.Text_6.CbEsRequerido = False
-        Me.Text_6.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.Text_6.CbTipoTexto = BRIMERATextBox.TipTexto.Entero
+        Me.Text_6.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.Text_6.CbTipoTexto = CLPTextBox.TipTexto.Entero
         Me.Text_6.CbUserValues = Nothing
         Me.Text_6.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.Text_6.ForeColor = System.Drawing.Color.Black
@@ -449,21 +449,21 @@ Partial Class CfgParametro_F_General
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Text_0 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents Text_5 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents Text_4 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents Text_1 As BRIMERATextBox.TextBoxEx
+    Friend WithEvents Text_0 As CLPTextBox.TextBoxEx
+    Friend WithEvents Text_5 As CLPTextBox.TextBoxEx
+    Friend WithEvents Text_4 As CLPTextBox.TextBoxEx
+    Friend WithEvents Text_1 As CLPTextBox.TextBoxEx
     Friend WithEvents BtnBuscarCfgCampo As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents Text_2 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents text_3 As BRIMERAComboBox.ComboBoxEx
+    Friend WithEvents Text_2 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_3 As CLPComboBox.ComboBoxEx
     Friend WithEvents CMCombo As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents NuevoMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LabelEx4 As BRIMERALabel.LabelEx
-    Friend WithEvents LabelEx3 As BRIMERALabel.LabelEx
-    Friend WithEvents LabelEx2 As BRIMERALabel.LabelEx
-    Friend WithEvents LabelEx1 As BRIMERALabel.LabelEx
-    Friend WithEvents Text_6 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents LabelEx5 As BRIMERALabel.LabelEx
+    Friend WithEvents LabelEx4 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx3 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx2 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx1 As CLPLabel.LabelEx
+    Friend WithEvents Text_6 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx5 As CLPLabel.LabelEx
     Friend WithEvents GBBoolean As System.Windows.Forms.GroupBox
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton

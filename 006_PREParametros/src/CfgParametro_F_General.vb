@@ -34,7 +34,7 @@ Public Class CfgParametro_F_General
 
         Dim BuscarEntidad As String
         Dim cadena As String
-        Dim arg3 As New BRIMERAComboBox.ComboBoxEx
+        Dim arg3 As New CLPComboBox.ComboBoxEx
         Dim strDescripcion As String
         Dim sqlw As String
         Dim front As PREFormTablaTipo.FormTablaTipo
@@ -43,10 +43,10 @@ Public Class CfgParametro_F_General
             ' The combo that opened the menu names the table, and the column names come from it.
             ' For example, "tipparametro" gives "idtipparametro" and "destipparametro". If the
             ' menu opens on another control, the cast throws and the message box shows the error.
-            BuscarEntidad = CType(CType(sender, ContextMenuStrip).SourceControl, BRIMERAComboBox.ComboBoxEx).CbBuscarEntidad
+            BuscarEntidad = CType(CType(sender, ContextMenuStrip).SourceControl, CLPComboBox.ComboBoxEx).CbBuscarEntidad
             sqlw = "id" & BuscarEntidad
             strDescripcion = "des" & BuscarEntidad
-            arg3 = CType(CType(sender, ContextMenuStrip).SourceControl, BRIMERAComboBox.ComboBoxEx)
+            arg3 = CType(CType(sender, ContextMenuStrip).SourceControl, CLPComboBox.ComboBoxEx)
             cadena = "SELECT *  FROM " & BuscarEntidad & ""
             Dim s As String = e.ClickedItem.Name
             Select Case s

@@ -23,25 +23,25 @@ Partial Class EA_PedVentaCompra_T_General
     <System.Diagnostics.DebuggerStepThrough()> _
    Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(EA_PedVentaCompra_T_General))
-        Me.dtFechaPedido = New BRIMERADateTimePicker.DateTimePickerEx
-        Me.LabelEx51 = New BRIMERALabel.LabelEx
-        Me.text_29 = New BRIMERATextBox.TextBoxEx
-        Me.text_5 = New BRIMERATextBox.TextBoxEx
-        Me.LabelEx1 = New BRIMERALabel.LabelEx
-        Me.text_4 = New BRIMERATextBox.TextBoxEx
+        Me.dtFechaPedido = New CLPDateTimePicker.DateTimePickerEx
+        Me.LabelEx51 = New CLPLabel.LabelEx
+        Me.text_29 = New CLPTextBox.TextBoxEx
+        Me.text_5 = New CLPTextBox.TextBoxEx
+        Me.LabelEx1 = New CLPLabel.LabelEx
+        Me.text_4 = New CLPTextBox.TextBoxEx
         Me.BtnBuscarProveedor = New ComponentFactory.Krypton.Toolkit.KryptonButton
-        Me.text_3 = New BRIMERATextBox.TextBoxEx
-        Me.text_1 = New BRIMERATextBox.TextBoxEx
-        Me.text_11 = New BRIMERATextBox.TextBoxEx
+        Me.text_3 = New CLPTextBox.TextBoxEx
+        Me.text_1 = New CLPTextBox.TextBoxEx
+        Me.text_11 = New CLPTextBox.TextBoxEx
         Me.BtnBuscarCfgContador = New ComponentFactory.Krypton.Toolkit.KryptonButton
-        Me.LabelEx46 = New BRIMERALabel.LabelEx
+        Me.LabelEx46 = New CLPLabel.LabelEx
         Me.btnRecargar = New System.Windows.Forms.Button
-        Me.TxtObservaciones = New BRIMERATextBox.TextBoxEx
-        Me.LabelEx2 = New BRIMERALabel.LabelEx
-        Me.DTSuPedido = New BRIMERADateTimePicker.DateTimePickerEx
-        Me.LabelEx3 = New BRIMERALabel.LabelEx
-        Me.TxtSuPedido = New BRIMERATextBox.TextBoxEx
-        Me.LabelEx4 = New BRIMERALabel.LabelEx
+        Me.TxtObservaciones = New CLPTextBox.TextBoxEx
+        Me.LabelEx2 = New CLPLabel.LabelEx
+        Me.DTSuPedido = New CLPDateTimePicker.DateTimePickerEx
+        Me.LabelEx3 = New CLPLabel.LabelEx
+        Me.TxtSuPedido = New CLPTextBox.TextBoxEx
+        Me.LabelEx4 = New CLPLabel.LabelEx
         CType(Me.TlbTabla, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TlbTabla.SuspendLayout()
         CType(Me.JTab, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -206,8 +206,8 @@ Partial Class EA_PedVentaCompra_T_General
         Me.text_29.CbDecimals = CType(2, Byte)
         Me.text_29.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_29.CbEsRequerido = False
-        Me.text_29.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.text_29.CbTipoTexto = BRIMERATextBox.TipTexto.AlfaNumerico
+        Me.text_29.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.text_29.CbTipoTexto = CLPTextBox.TipTexto.AlfaNumerico
         Me.text_29.CbUserValues = Nothing
         Me.text_29.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_29.ForeColor = System.Drawing.Color.Red
@@ -228,8 +228,8 @@ Partial Class EA_PedVentaCompra_T_General
         Me.text_5.CbDecimals = CType(2, Byte)
         Me.text_5.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_5.CbEsRequerido = False
-        Me.text_5.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.text_5.CbTipoTexto = BRIMERATextBox.TipTexto.AlfaNumerico
+        Me.text_5.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.text_5.CbTipoTexto = CLPTextBox.TipTexto.AlfaNumerico
         Me.text_5.CbUserValues = Nothing
         Me.text_5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_5.ForeColor = System.Drawing.Color.Red
@@ -262,8 +262,8 @@ Partial Class EA_PedVentaCompra_T_General
         Me.text_4.CbDecimals = CType(2, Byte)
         Me.text_4.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_4.CbEsRequerido = False
-        Me.text_4.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.text_4.CbTipoTexto = BRIMERATextBox.TipTexto.AlfaNumerico
+        Me.text_4.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.text_4.CbTipoTexto = CLPTextBox.TipTexto.AlfaNumerico
         Me.text_4.CbUserValues = Nothing
         Me.text_4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_4.ForeColor = System.Drawing.Color.Red
@@ -313,8 +313,8 @@ Partial Class EA_PedVentaCompra_T_General
         Me.text_3.CbDecimals = CType(2, Byte)
         Me.text_3.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_3.CbEsRequerido = False
-        Me.text_3.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.text_3.CbTipoTexto = BRIMERATextBox.TipTexto.AlfaNumerico
+        Me.text_3.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.text_3.CbTipoTexto = CLPTextBox.TipTexto.AlfaNumerico
         Me.text_3.CbUserValues = Nothing
         Me.text_3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_3.ForeColor = System.Drawing.Color.Red
@@ -336,8 +336,8 @@ Partial Class EA_PedVentaCompra_T_General
         Me.text_1.CbDecimals = CType(2, Byte)
         Me.text_1.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_1.CbEsRequerido = False
-        Me.text_1.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.text_1.CbTipoTexto = BRIMERATextBox.TipTexto.Fecha
+        Me.text_1.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.text_1.CbTipoTexto = CLPTextBox.TipTexto.Fecha
         Me.text_1.CbUserValues = Nothing
         Me.text_1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_1.ForeColor = System.Drawing.Color.Black
@@ -359,8 +359,8 @@ Partial Class EA_PedVentaCompra_T_General
         Me.text_11.CbDecimals = CType(2, Byte)
         Me.text_11.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_11.CbEsRequerido = False
-        Me.text_11.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.text_11.CbTipoTexto = BRIMERATextBox.TipTexto.AlfaNumerico
+        Me.text_11.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.text_11.CbTipoTexto = CLPTextBox.TipTexto.AlfaNumerico
         Me.text_11.CbUserValues = Nothing
         Me.text_11.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_11.ForeColor = System.Drawing.Color.Red
@@ -439,8 +439,8 @@ Partial Class EA_PedVentaCompra_T_General
         Me.TxtObservaciones.CbDecimals = CType(2, Byte)
         Me.TxtObservaciones.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.TxtObservaciones.CbEsRequerido = False
-        Me.TxtObservaciones.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.TxtObservaciones.CbTipoTexto = BRIMERATextBox.TipTexto.Fecha
+        Me.TxtObservaciones.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.TxtObservaciones.CbTipoTexto = CLPTextBox.TipTexto.Fecha
         Me.TxtObservaciones.CbUserValues = Nothing
         Me.TxtObservaciones.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.TxtObservaciones.ForeColor = System.Drawing.Color.Black
@@ -496,8 +496,8 @@ Partial Class EA_PedVentaCompra_T_General
         Me.TxtSuPedido.CbDecimals = CType(2, Byte)
         Me.TxtSuPedido.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.TxtSuPedido.CbEsRequerido = False
-        Me.TxtSuPedido.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.TxtSuPedido.CbTipoTexto = BRIMERATextBox.TipTexto.Fecha
+        Me.TxtSuPedido.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.TxtSuPedido.CbTipoTexto = CLPTextBox.TipTexto.Fecha
         Me.TxtSuPedido.CbUserValues = Nothing
         Me.TxtSuPedido.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.TxtSuPedido.ForeColor = System.Drawing.Color.Black
@@ -539,23 +539,23 @@ Partial Class EA_PedVentaCompra_T_General
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dtFechaPedido As BRIMERADateTimePicker.DateTimePickerEx
-    Friend WithEvents LabelEx51 As BRIMERALabel.LabelEx
-    Friend WithEvents text_29 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents text_5 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents LabelEx1 As BRIMERALabel.LabelEx
-    Friend WithEvents text_4 As BRIMERATextBox.TextBoxEx
+    Friend WithEvents dtFechaPedido As CLPDateTimePicker.DateTimePickerEx
+    Friend WithEvents LabelEx51 As CLPLabel.LabelEx
+    Friend WithEvents text_29 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_5 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx1 As CLPLabel.LabelEx
+    Friend WithEvents text_4 As CLPTextBox.TextBoxEx
     Friend WithEvents BtnBuscarProveedor As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents text_3 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents text_1 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents text_11 As BRIMERATextBox.TextBoxEx
+    Friend WithEvents text_3 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_1 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_11 As CLPTextBox.TextBoxEx
     Friend WithEvents BtnBuscarCfgContador As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents LabelEx46 As BRIMERALabel.LabelEx
+    Friend WithEvents LabelEx46 As CLPLabel.LabelEx
     Friend WithEvents btnRecargar As System.Windows.Forms.Button
-    Friend WithEvents TxtObservaciones As BRIMERATextBox.TextBoxEx
-    Friend WithEvents LabelEx2 As BRIMERALabel.LabelEx
-    Friend WithEvents TxtSuPedido As BRIMERATextBox.TextBoxEx
-    Friend WithEvents DTSuPedido As BRIMERADateTimePicker.DateTimePickerEx
-    Friend WithEvents LabelEx3 As BRIMERALabel.LabelEx
-    Friend WithEvents LabelEx4 As BRIMERALabel.LabelEx
+    Friend WithEvents TxtObservaciones As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx2 As CLPLabel.LabelEx
+    Friend WithEvents TxtSuPedido As CLPTextBox.TextBoxEx
+    Friend WithEvents DTSuPedido As CLPDateTimePicker.DateTimePickerEx
+    Friend WithEvents LabelEx3 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx4 As CLPLabel.LabelEx
 End Class

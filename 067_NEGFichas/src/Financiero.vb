@@ -22,6 +22,11 @@ Public Class Financiero
     Enum Entidad
         VENTAS = 0
         COMPRAS = 1
+        Cliente = 0
+        Proveedor = 1
+        FaVenta = 0
+        Presupuesto = 0
+        Pedido = 0
     End Enum
 
     Sub New()
@@ -65,26 +70,26 @@ Public Class Financiero
 
             For Each objeto In splitCabecera.Panel2.Controls
 
-                If TypeOf objeto Is BRIMERATextBox.TextBoxEx Then
+                If TypeOf objeto Is CLPTextBox.TextBoxEx Then
                     If CType(objeto, Control).Tag <> "" Then
-                        CType(objeto, BRIMERATextBox.TextBoxEx).validar()
-                        If UCase(Left(objeto.Name, objeto.Name.Length - ((CType(objeto, BRIMERATextBox.TextBoxEx)).Tag.length + 1))) = UCase(NombreControl) Then
+                        CType(objeto, CLPTextBox.TextBoxEx).validar()
+                        If UCase(Left(objeto.Name, objeto.Name.Length - ((CType(objeto, CLPTextBox.TextBoxEx)).Tag.length + 1))) = UCase(NombreControl) Then
                             If negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos) <> "Pendiente" Then
                                 cadena &= negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos)
                             End If
                         End If
                     End If
-                ElseIf TypeOf objeto Is BRIMERACheckBox.CheckBoxEx Then
+                ElseIf TypeOf objeto Is CLPCheckBox.CheckBoxEx Then
                     If CType(objeto, Control).Tag <> "" Then
-                        If UCase(Left(objeto.Name, objeto.Name.Length - ((CType(objeto, BRIMERACheckBox.CheckBoxEx)).Tag.length + 1))) = UCase(NombreControl) Then
+                        If UCase(Left(objeto.Name, objeto.Name.Length - ((CType(objeto, CLPCheckBox.CheckBoxEx)).Tag.length + 1))) = UCase(NombreControl) Then
                             If negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos) <> "Pendiente" Then
                                 cadena &= negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos)
                             End If
                         End If
                     End If
 
-                ElseIf TypeOf objeto Is BRIMERAComboBox.ComboBoxEx Then
-                    If CType(objeto, BRIMERAComboBox.ComboBoxEx).CbBuscarEntidad <> "" Then
+                ElseIf TypeOf objeto Is CLPComboBox.ComboBoxEx Then
+                    If CType(objeto, CLPComboBox.ComboBoxEx).CbBuscarEntidad <> "" Then
                         campo = objeto.Name
                         If negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos) <> "Pendiente" Then
                             cadena &= negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos)
@@ -105,18 +110,18 @@ Public Class Financiero
             '*** BUSCAR EN PANEL DE DATOS FINANCIEROS
             For Each objeto In panelCamposFinancieros.Controls
 
-                If TypeOf objeto Is BRIMERATextBox.TextBoxEx Then
+                If TypeOf objeto Is CLPTextBox.TextBoxEx Then
                     If CType(objeto, Control).Tag <> "" Then
-                        CType(objeto, BRIMERATextBox.TextBoxEx).validar()
-                        If UCase(Left(objeto.Name, objeto.Name.Length - ((CType(objeto, BRIMERATextBox.TextBoxEx)).Tag.length + 1))) = UCase(NombreControl) Then
+                        CType(objeto, CLPTextBox.TextBoxEx).validar()
+                        If UCase(Left(objeto.Name, objeto.Name.Length - ((CType(objeto, CLPTextBox.TextBoxEx)).Tag.length + 1))) = UCase(NombreControl) Then
                             If negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos) <> "Pendiente" Then
                                 cadena &= negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos)
                             End If
                         End If
                     End If
-                ElseIf TypeOf objeto Is BRIMERACheckBox.CheckBoxEx Then
+                ElseIf TypeOf objeto Is CLPCheckBox.CheckBoxEx Then
                     If CType(objeto, Control).Tag <> "" Then
-                        If UCase(Left(objeto.Name, objeto.Name.Length - ((CType(objeto, BRIMERACheckBox.CheckBoxEx)).Tag.length + 1))) = UCase(NombreControl) Then
+                        If UCase(Left(objeto.Name, objeto.Name.Length - ((CType(objeto, CLPCheckBox.CheckBoxEx)).Tag.length + 1))) = UCase(NombreControl) Then
 
                             If negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos) <> "Pendiente" Then
                                 cadena &= negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos)
@@ -124,8 +129,8 @@ Public Class Financiero
 
                         End If
                     End If
-                ElseIf TypeOf objeto Is BRIMERAComboBox.ComboBoxEx Then
-                    If CType(objeto, BRIMERAComboBox.ComboBoxEx).CbBuscarEntidad <> "" Then
+                ElseIf TypeOf objeto Is CLPComboBox.ComboBoxEx Then
+                    If CType(objeto, CLPComboBox.ComboBoxEx).CbBuscarEntidad <> "" Then
                         campo = objeto.Name
                         If negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos) <> "Pendiente" Then
                             cadena &= negocioFichas.RellenarAdodc(DtblCampos, objeto, nombreForm, TablaACargar, CampoPadre, IdDatos)
@@ -179,10 +184,10 @@ Public Class Financiero
                         If sp3.Name = "SplitContainer4" Then
 
                             For Each fila In sp3.Panel2.Controls
-                                If TypeOf fila Is BRIMERATextBox.TextBoxEx Then
-                                    If (CType(fila, BRIMERATextBox.TextBoxEx).CbBuscarEntidad <> "") And CType(fila, Control).Tag = "" Then
-                                        idCombo = CType(fila, BRIMERATextBox.TextBoxEx).CbBuscarPosicion + 1
-                                        Nombres(2) = CType(fila, BRIMERATextBox.TextBoxEx).CbBuscarEntidad.ToString
+                                If TypeOf fila Is CLPTextBox.TextBoxEx Then
+                                    If (CType(fila, CLPTextBox.TextBoxEx).CbBuscarEntidad <> "") And CType(fila, Control).Tag = "" Then
+                                        idCombo = CType(fila, CLPTextBox.TextBoxEx).CbBuscarPosicion + 1
+                                        Nombres(2) = CType(fila, CLPTextBox.TextBoxEx).CbBuscarEntidad.ToString
                                         Me.CadenaSQL = " SELECT name " & _
                                                "  FROM SYSCOLUMNS " & _
                                                " WHERE COLID= " & idCombo & _
@@ -208,7 +213,7 @@ Public Class Financiero
                                                         "  WHERE id" & Tabla & "=" & id & ") "
 
                                         If Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Texto, tipoAcceso.SoloLectura).Rows.Count > 0 Then
-                                            CType(fila, BRIMERATextBox.TextBoxEx).Text = Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Texto, tipoAcceso.SoloLectura)(0)(0).ToString
+                                            CType(fila, CLPTextBox.TextBoxEx).Text = Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Texto, tipoAcceso.SoloLectura)(0)(0).ToString
                                         End If
                                     ElseIf CType(fila, Control).Tag <> "" Then
                                         idCombo = CInt(CType(fila, Control).Tag + 1)
@@ -222,10 +227,10 @@ Public Class Financiero
                                                      "  FROM " & Tabla & _
                                                      "  WHERE id" & Tabla & "=" & id & " "
 
-                                        CType(fila, BRIMERATextBox.TextBoxEx).Text = Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Texto, tipoAcceso.SoloLectura)(0)(0).ToString
+                                        CType(fila, CLPTextBox.TextBoxEx).Text = Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Texto, tipoAcceso.SoloLectura)(0)(0).ToString
                                     End If
 
-                                ElseIf TypeOf fila Is BRIMERAComboBox.ComboBoxEx Then
+                                ElseIf TypeOf fila Is CLPComboBox.ComboBoxEx Then
                                     idCombo = CInt(CType(fila, Control).Tag + 1)
 
                                     Me.CadenaSQL = "SELECT name  FROM SYSCOLUMNS WHERE COLID= " & idCombo & " AND id = " & _
@@ -243,7 +248,7 @@ Public Class Financiero
                                         colum = CInt(CType(fila, ComboBox).Text)
                                     End If
 
-                                    negocioFichas.CargarCombo(CType(fila, BRIMERAComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "id" & CType(fila, BRIMERAComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "des" & CType(fila, BRIMERAComboBox.ComboBoxEx).CbBuscarEntidad.ToString, colum, CType(fila, BRIMERAComboBox.ComboBoxEx), NEGGeneral.General.tipoConsulta.Texto, NEGGeneral.General.tipoAcceso.SoloLectura)
+                                    negocioFichas.CargarCombo(CType(fila, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "id" & CType(fila, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "des" & CType(fila, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, colum, CType(fila, CLPComboBox.ComboBoxEx), NEGGeneral.General.tipoConsulta.Texto, NEGGeneral.General.tipoAcceso.SoloLectura)
 
                                 ElseIf TypeOf fila Is DateTimePicker Then
 
@@ -266,7 +271,7 @@ Public Class Financiero
                                             CType(fila, DateTimePicker).Checked = True
                                         End If
                                     End If
-                                ElseIf TypeOf fila Is BRIMERACheckBox.CheckBoxEx Then
+                                ElseIf TypeOf fila Is CLPCheckBox.CheckBoxEx Then
                                     idCombo = CInt(CType(fila, Control).Tag + 1)
 
                                     Me.CadenaSQL = "SELECT name  FROM SYSCOLUMNS WHERE COLID= " & idCombo & " AND id = " & _
@@ -295,10 +300,10 @@ Public Class Financiero
             For Each p In splitPanelFinanciero.Panel2.Controls
                 If p.Name = "Panel1" Then
                     For Each fila In p.Controls
-                        If TypeOf fila Is BRIMERATextBox.TextBoxEx Then
-                            If (CType(fila, BRIMERATextBox.TextBoxEx).CbBuscarEntidad <> "") And CType(fila, Control).Tag = "" Then
-                                idCombo = CType(fila, BRIMERATextBox.TextBoxEx).CbBuscarPosicion + 1
-                                Nombres(2) = CType(fila, BRIMERATextBox.TextBoxEx).CbBuscarEntidad.ToString
+                        If TypeOf fila Is CLPTextBox.TextBoxEx Then
+                            If (CType(fila, CLPTextBox.TextBoxEx).CbBuscarEntidad <> "") And CType(fila, Control).Tag = "" Then
+                                idCombo = CType(fila, CLPTextBox.TextBoxEx).CbBuscarPosicion + 1
+                                Nombres(2) = CType(fila, CLPTextBox.TextBoxEx).CbBuscarEntidad.ToString
                                 Me.CadenaSQL = " SELECT name " & _
                                        "  FROM SYSCOLUMNS " & _
                                        " WHERE COLID= " & idCombo & _
@@ -317,7 +322,7 @@ Public Class Financiero
                                                 "  WHERE id" & Tabla & "=" & id & ") "
 
                                 If Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Texto, tipoAcceso.SoloLectura).Rows.Count > 0 Then
-                                    CType(fila, BRIMERATextBox.TextBoxEx).Text = Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Texto, tipoAcceso.SoloLectura)(0)(0).ToString
+                                    CType(fila, CLPTextBox.TextBoxEx).Text = Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Texto, tipoAcceso.SoloLectura)(0)(0).ToString
                                 End If
                             Else
                                 idCombo = CInt(CType(fila, Control).Tag + 1)
@@ -331,10 +336,10 @@ Public Class Financiero
                                              "  FROM " & Tabla & _
                                              "  WHERE id" & Tabla & "=" & id & " "
 
-                                CType(fila, BRIMERATextBox.TextBoxEx).Text = Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Texto, tipoAcceso.SoloLectura)(0)(0).ToString
+                                CType(fila, CLPTextBox.TextBoxEx).Text = Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Texto, tipoAcceso.SoloLectura)(0)(0).ToString
                             End If
 
-                        ElseIf TypeOf fila Is BRIMERAComboBox.ComboBoxEx Then
+                        ElseIf TypeOf fila Is CLPComboBox.ComboBoxEx Then
                             idCombo = CInt(CType(fila, Control).Tag + 1)
 
                             Me.CadenaSQL = "SELECT name  FROM SYSCOLUMNS WHERE COLID= " & idCombo & " AND id = " & _
@@ -352,7 +357,7 @@ Public Class Financiero
                                 colum = CInt(CType(fila, ComboBox).Text)
                             End If
 
-                            negocioFichas.CargarCombo(CType(fila, BRIMERAComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "id" & CType(fila, BRIMERAComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "des" & CType(fila, BRIMERAComboBox.ComboBoxEx).CbBuscarEntidad.ToString, colum, CType(fila, BRIMERAComboBox.ComboBoxEx), NEGGeneral.General.tipoConsulta.Texto, NEGGeneral.General.tipoAcceso.SoloLectura)
+                            negocioFichas.CargarCombo(CType(fila, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "id" & CType(fila, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, "des" & CType(fila, CLPComboBox.ComboBoxEx).CbBuscarEntidad.ToString, colum, CType(fila, CLPComboBox.ComboBoxEx), NEGGeneral.General.tipoConsulta.Texto, NEGGeneral.General.tipoAcceso.SoloLectura)
 
                         ElseIf TypeOf fila Is DateTimePicker Then
 
@@ -371,7 +376,7 @@ Public Class Financiero
                                 CType(fila, DateTimePicker).Value = CDate(Conexion.CargarDataTable(CadenaSQL, tipoConsulta.Texto, tipoAcceso.SoloLectura)(0)(0).ToString)
                             End If
 
-                        ElseIf TypeOf fila Is BRIMERACheckBox.CheckBoxEx Then
+                        ElseIf TypeOf fila Is CLPCheckBox.CheckBoxEx Then
                             idCombo = CInt(CType(fila, Control).Tag + 1)
 
                             Me.CadenaSQL = "SELECT name  FROM SYSCOLUMNS WHERE COLID= " & idCombo & " AND id = " & _

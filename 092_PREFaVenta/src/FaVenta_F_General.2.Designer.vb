@@ -504,8 +504,8 @@ Partial Class FaVenta_F_General
         Me.txtfaventalin_21.CbDecimals = CType(2, Byte)
         Me.txtfaventalin_21.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtfaventalin_21.CbEsRequerido = False
-        Me.txtfaventalin_21.CbFormat = BRIMERATextBox.tbFormats.Moneda
-        Me.txtfaventalin_21.CbTipoTexto = BRIMERATextBox.TipTexto.Numerico
+        Me.txtfaventalin_21.CbFormat = CLPTextBox.tbFormats.Moneda
+        Me.txtfaventalin_21.CbTipoTexto = CLPTextBox.TipTexto.Numerico
         Me.txtfaventalin_21.CbUserValues = Nothing
         Me.txtfaventalin_21.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtfaventalin_21.ForeColor = System.Drawing.Color.Black
@@ -537,7 +537,7 @@ Partial Class FaVenta_F_General
         Me.cmbfaventalin_19.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.cmbfaventalin_19.CbBuscarEntidad = "tipcolor"
         Me.cmbfaventalin_19.CbBuscarPosicion = 0
-        Me.cmbfaventalin_19.CbTipoTexto = BRIMERAComboBox.ComboBoxEx.TipTexto.Alfanumérico
+        Me.cmbfaventalin_19.CbTipoTexto = CLPComboBox.ComboBoxEx.TipTexto.Alfanumérico
         Me.cmbfaventalin_19.ContextMenuStrip = Me.CMCombo
         Me.cmbfaventalin_19.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.cmbfaventalin_19.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
@@ -571,8 +571,8 @@ Partial Class FaVenta_F_General
         Me.Talla_3.CbDecimals = CType(2, Byte)
         Me.Talla_3.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.Talla_3.CbEsRequerido = False
-        Me.Talla_3.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.Talla_3.CbTipoTexto = BRIMERATextBox.TipTexto.Alfanumérico
+        Me.Talla_3.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.Talla_3.CbTipoTexto = CLPTextBox.TipTexto.Alfanumérico
         Me.Talla_3.CbUserValues = Nothing
         Me.Talla_3.ContextMenuStrip = Me.CMTalla
         Me.Talla_3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
@@ -620,8 +620,8 @@ Partial Class FaVenta_F_General
         Me.txtfaventalin_20.CbDecimals = CType(2, Byte)
         Me.txtfaventalin_20.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtfaventalin_20.CbEsRequerido = False
-        Me.txtfaventalin_20.CbFormat = BRIMERATextBox.tbFormats.Normal
-        Me.txtfaventalin_20.CbTipoTexto = BRIMERATextBox.TipTexto.Numerico
+        Me.txtfaventalin_20.CbFormat = CLPTextBox.tbFormats.Normal
+        Me.txtfaventalin_20.CbTipoTexto = CLPTextBox.TipTexto.Numerico
         Me.txtfaventalin_20.CbUserValues = Nothing
         Me.txtfaventalin_20.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtfaventalin_20.ForeColor = System.Drawing.Color.Black

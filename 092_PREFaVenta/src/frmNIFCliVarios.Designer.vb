@@ -22,8 +22,8 @@ Partial Class frmNIFCliVarios
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmNIFCliVarios))
         Me.TBtnCerrar = New ComponentFactory.Krypton.Toolkit.KryptonButton
         Me.PanelControl = New DevExpress.XtraEditors.PanelControl
-        Me.txtNIFCliVarios = New BRIMERATextBox.TextBoxEx
-        Me.LabelEx1 = New BRIMERALabel.LabelEx
+        Me.txtNIFCliVarios = New CLPTextBox.TextBoxEx
+        Me.LabelEx1 = New CLPLabel.LabelEx
         Me.KryptonPanelToolBarFicha = New ComponentFactory.Krypton.Toolkit.KryptonPanel
         Me.TBtnAceptar = New ComponentFactory.Krypton.Toolkit.KryptonButton
         CType(Me.TBtnCerrar, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -99,8 +99,8 @@ Partial Class frmNIFCliVarios
         Me.txtNIFCliVarios.CbDecimals = CType(2, Byte)
         Me.txtNIFCliVarios.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtNIFCliVarios.CbEsRequerido = False
-        Me.txtNIFCliVarios.CbFormat = BRIMERATextBox.tbFormats.Numeric
-        Me.txtNIFCliVarios.CbTipoTexto = BRIMERATextBox.TipTexto.Chars
+        Me.txtNIFCliVarios.CbFormat = CLPTextBox.tbFormats.Numeric
+        Me.txtNIFCliVarios.CbTipoTexto = CLPTextBox.TipTexto.Chars
         Me.txtNIFCliVarios.CbUserValues = Nothing
         Me.txtNIFCliVarios.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtNIFCliVarios.ForeColor = System.Drawing.Color.Black
@@ -202,8 +202,8 @@ Partial Class frmNIFCliVarios
     End Sub
     Protected WithEvents TBtnCerrar As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents PanelControl As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents txtNIFCliVarios As BRIMERATextBox.TextBoxEx
-    Friend WithEvents LabelEx1 As BRIMERALabel.LabelEx
+    Friend WithEvents txtNIFCliVarios As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx1 As CLPLabel.LabelEx
     Protected WithEvents KryptonPanelToolBarFicha As ComponentFactory.Krypton.Toolkit.KryptonPanel
     Protected WithEvents TBtnAceptar As ComponentFactory.Krypton.Toolkit.KryptonButton
 End Class

@@ -26,13 +26,13 @@ Partial Public Class frmGenerarKitVenta
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents RectangleShape4 As Microsoft.VisualBasic.PowerPacks.RectangleShape
-    Friend WithEvents LabelEx7 As BRIMERALabel.LabelEx
-    Friend WithEvents TxtPosibles As BRIMERATextBox.TextBoxEx
-    Friend WithEvents LabelEx8 As BRIMERALabel.LabelEx
-    Friend WithEvents TxtStock As BRIMERATextBox.TextBoxEx
+    Friend WithEvents LabelEx7 As CLPLabel.LabelEx
+    Friend WithEvents TxtPosibles As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx8 As CLPLabel.LabelEx
+    Friend WithEvents TxtStock As CLPTextBox.TextBoxEx
     Friend WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape
-    Friend WithEvents LabelEx9 As BRIMERALabel.LabelEx
-    Friend WithEvents TxtRefKit As BRIMERATextBox.TextBoxEx
+    Friend WithEvents LabelEx9 As CLPLabel.LabelEx
+    Friend WithEvents TxtRefKit As CLPTextBox.TextBoxEx
 
     Dim Origen As String
     Dim FRMBuscar As PREHerramientaBuscarAG.frmBuscar

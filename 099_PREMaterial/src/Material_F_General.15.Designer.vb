@@ -1,28 +1,28 @@
 Partial Class Material_F_General
     Inherits PREFormFicha.FormFicha
 
-    Friend WithEvents ChkNoPlanchar As BRIMERACheckBox.CheckBoxEx
-    Friend WithEvents ChkNoLavarSeco As BRIMERACheckBox.CheckBoxEx
-    Friend WithEvents ChkNoLejia As BRIMERACheckBox.CheckBoxEx
+    Friend WithEvents ChkNoPlanchar As CLPCheckBox.CheckBoxEx
+    Friend WithEvents ChkNoLavarSeco As CLPCheckBox.CheckBoxEx
+    Friend WithEvents ChkNoLejia As CLPCheckBox.CheckBoxEx
     Friend WithEvents BtnMtrGrupoTalla As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents txtmattalcol_8 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents talla_3 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents LabelEx62 As BRIMERALabel.LabelEx
+    Friend WithEvents txtmattalcol_8 As CLPTextBox.TextBoxEx
+    Friend WithEvents talla_3 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx62 As CLPLabel.LabelEx
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents cmbmattalcol_4 As BRIMERAComboBox.ComboBoxEx
-    Friend WithEvents cmbmattalcol_5 As BRIMERAComboBox.ComboBoxEx
+    Friend WithEvents cmbmattalcol_4 As CLPComboBox.ComboBoxEx
+    Friend WithEvents cmbmattalcol_5 As CLPComboBox.ComboBoxEx
     Friend WithEvents UiTabPage18 As Janus.Windows.UI.Tab.UITabPage
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents BtnGenEti As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents TxtFinEti As BRIMERATextBox.TextBoxEx
-    Friend WithEvents TxtIniEti As BRIMERATextBox.TextBoxEx
+    Friend WithEvents TxtFinEti As CLPTextBox.TextBoxEx
+    Friend WithEvents TxtIniEti As CLPTextBox.TextBoxEx
     Friend WithEvents RBFinEti As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents LabelEx60 As BRIMERALabel.LabelEx
-    Friend WithEvents LabelEx59 As BRIMERALabel.LabelEx
-    Friend WithEvents txtmatetiquetas_3 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents txtmatetiquetas_2 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents LabelEx58 As BRIMERALabel.LabelEx
+    Friend WithEvents LabelEx60 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx59 As CLPLabel.LabelEx
+    Friend WithEvents txtmatetiquetas_3 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtmatetiquetas_2 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx58 As CLPLabel.LabelEx
     Friend WithEvents btnEt73 As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents btnEt72 As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents btnEt71 As ComponentFactory.Krypton.Toolkit.KryptonButton
@@ -46,13 +46,13 @@ Partial Class Material_F_General
     Friend WithEvents btnEt11 As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
     Friend WithEvents RectangleShape9 As Microsoft.VisualBasic.PowerPacks.RectangleShape
-    Friend WithEvents cmbmatpartida_5 As BRIMERAComboBox.ComboBoxEx
-    Friend WithEvents LabelEx63 As BRIMERALabel.LabelEx
+    Friend WithEvents cmbmatpartida_5 As CLPComboBox.ComboBoxEx
+    Friend WithEvents LabelEx63 As CLPLabel.LabelEx
     Friend WithEvents UiTabPage17 As Janus.Windows.UI.Tab.UITabPage
-    Friend WithEvents txtmatcodrelacional_2 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents LabelEx64 As BRIMERALabel.LabelEx
-    Friend WithEvents txtmatcodrelacional_1 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents txtmatcodrelacional_0 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents txtmatetiquetas_0 As BRIMERATextBox.TextBoxEx
-    Friend WithEvents txtmatetiquetas_1 As BRIMERATextBox.TextBoxEx
+    Friend WithEvents txtmatcodrelacional_2 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx64 As CLPLabel.LabelEx
+    Friend WithEvents txtmatcodrelacional_1 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtmatcodrelacional_0 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtmatetiquetas_0 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtmatetiquetas_1 As CLPTextBox.TextBoxEx
 End Class

@@ -7,7 +7,7 @@ Partial Class Material_F_General
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Material_F_General))
-        Me.proveedor_1.CbTipoTexto = CType(0, BRIMERATextBox.TipTexto)
+        Me.proveedor_1.CbTipoTexto = CType(0, CLPTextBox.TipTexto)
         Me.proveedor_1.CbUserValues = Nothing
         Me.proveedor_1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.proveedor_1.ForeColor = System.Drawing.Color.Red
@@ -29,8 +29,8 @@ Partial Class Material_F_General
         Me.txtrlmatpro_2.CbDecimals = CType(2, Byte)
         Me.txtrlmatpro_2.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtrlmatpro_2.CbEsRequerido = False
-        Me.txtrlmatpro_2.CbFormat = CType(0, BRIMERATextBox.tbFormats)
-        Me.txtrlmatpro_2.CbTipoTexto = CType(0, BRIMERATextBox.TipTexto)
+        Me.txtrlmatpro_2.CbFormat = CType(0, CLPTextBox.tbFormats)
+        Me.txtrlmatpro_2.CbTipoTexto = CType(0, CLPTextBox.TipTexto)
         Me.txtrlmatpro_2.CbUserValues = Nothing
         Me.txtrlmatpro_2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtrlmatpro_2.ForeColor = System.Drawing.Color.Red
@@ -52,8 +52,8 @@ Partial Class Material_F_General
         Me.txtrlmatpro_5.CbDecimals = CType(2, Byte)
         Me.txtrlmatpro_5.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtrlmatpro_5.CbEsRequerido = False
-        Me.txtrlmatpro_5.CbFormat = CType(0, BRIMERATextBox.tbFormats)
-        Me.txtrlmatpro_5.CbTipoTexto = CType(2, BRIMERATextBox.TipTexto)
+        Me.txtrlmatpro_5.CbFormat = CType(0, CLPTextBox.tbFormats)
+        Me.txtrlmatpro_5.CbTipoTexto = CType(2, CLPTextBox.TipTexto)
         Me.txtrlmatpro_5.CbUserValues = Nothing
         Me.txtrlmatpro_5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtrlmatpro_5.ForeColor = System.Drawing.Color.Black
@@ -96,8 +96,8 @@ Partial Class Material_F_General
         Me.txtrlmatpro_4.CbDecimals = CType(2, Byte)
         Me.txtrlmatpro_4.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtrlmatpro_4.CbEsRequerido = False
-        Me.txtrlmatpro_4.CbFormat = CType(0, BRIMERATextBox.tbFormats)
-        Me.txtrlmatpro_4.CbTipoTexto = CType(0, BRIMERATextBox.TipTexto)
+        Me.txtrlmatpro_4.CbFormat = CType(0, CLPTextBox.tbFormats)
+        Me.txtrlmatpro_4.CbTipoTexto = CType(0, CLPTextBox.TipTexto)
         Me.txtrlmatpro_4.CbUserValues = Nothing
         Me.txtrlmatpro_4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtrlmatpro_4.ForeColor = System.Drawing.Color.Red
@@ -121,8 +121,8 @@ Partial Class Material_F_General
         Me.txtrlmatpro_1.CbDecimals = CType(2, Byte)
         Me.txtrlmatpro_1.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtrlmatpro_1.CbEsRequerido = False
-        Me.txtrlmatpro_1.CbFormat = CType(0, BRIMERATextBox.tbFormats)
-        Me.txtrlmatpro_1.CbTipoTexto = CType(0, BRIMERATextBox.TipTexto)
+        Me.txtrlmatpro_1.CbFormat = CType(0, CLPTextBox.tbFormats)
+        Me.txtrlmatpro_1.CbTipoTexto = CType(0, CLPTextBox.TipTexto)
         Me.txtrlmatpro_1.CbUserValues = Nothing
         Me.txtrlmatpro_1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtrlmatpro_1.ForeColor = System.Drawing.Color.Red
@@ -144,8 +144,8 @@ Partial Class Material_F_General
         Me.txtrlmatpro_0.CbDecimals = CType(2, Byte)
         Me.txtrlmatpro_0.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtrlmatpro_0.CbEsRequerido = False
-        Me.txtrlmatpro_0.CbFormat = CType(0, BRIMERATextBox.tbFormats)
-        Me.txtrlmatpro_0.CbTipoTexto = CType(0, BRIMERATextBox.TipTexto)
+        Me.txtrlmatpro_0.CbFormat = CType(0, CLPTextBox.tbFormats)
+        Me.txtrlmatpro_0.CbTipoTexto = CType(0, CLPTextBox.TipTexto)
         Me.txtrlmatpro_0.CbUserValues = Nothing
         Me.txtrlmatpro_0.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtrlmatpro_0.ForeColor = System.Drawing.Color.Red
@@ -198,8 +198,8 @@ Partial Class Material_F_General
         Me.txtmatalmacen_10.CbDecimals = CType(2, Byte)
         Me.txtmatalmacen_10.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtmatalmacen_10.CbEsRequerido = False
-        Me.txtmatalmacen_10.CbFormat = CType(7, BRIMERATextBox.tbFormats)
-        Me.txtmatalmacen_10.CbTipoTexto = CType(0, BRIMERATextBox.TipTexto)
+        Me.txtmatalmacen_10.CbFormat = CType(7, CLPTextBox.tbFormats)
+        Me.txtmatalmacen_10.CbTipoTexto = CType(0, CLPTextBox.TipTexto)
         Me.txtmatalmacen_10.CbUserValues = Nothing
         Me.txtmatalmacen_10.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtmatalmacen_10.ForeColor = System.Drawing.Color.Red
@@ -257,8 +257,8 @@ Partial Class Material_F_General
         Me.Almacen_2.CbDecimals = CType(2, Byte)
         Me.Almacen_2.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.Almacen_2.CbEsRequerido = False
-        Me.Almacen_2.CbFormat = CType(0, BRIMERATextBox.tbFormats)
-        Me.Almacen_2.CbTipoTexto = CType(0, BRIMERATextBox.TipTexto)
+        Me.Almacen_2.CbFormat = CType(0, CLPTextBox.tbFormats)
+        Me.Almacen_2.CbTipoTexto = CType(0, CLPTextBox.TipTexto)
         Me.Almacen_2.CbUserValues = Nothing
         Me.Almacen_2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.Almacen_2.ForeColor = System.Drawing.Color.Red
@@ -339,8 +339,8 @@ Partial Class Material_F_General
         Me.almacen_1.CbDecimals = CType(2, Byte)
         Me.almacen_1.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.almacen_1.CbEsRequerido = False
-        Me.almacen_1.CbFormat = CType(0, BRIMERATextBox.tbFormats)
-        Me.almacen_1.CbTipoTexto = CType(0, BRIMERATextBox.TipTexto)
+        Me.almacen_1.CbFormat = CType(0, CLPTextBox.tbFormats)
+        Me.almacen_1.CbTipoTexto = CType(0, CLPTextBox.TipTexto)
         Me.almacen_1.CbUserValues = Nothing
         Me.almacen_1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.almacen_1.ForeColor = System.Drawing.Color.Red
@@ -400,8 +400,8 @@ Partial Class Material_F_General
         Me.txtmatalmacen_2.CbDecimals = CType(2, Byte)
         Me.txtmatalmacen_2.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtmatalmacen_2.CbEsRequerido = False
-        Me.txtmatalmacen_2.CbFormat = CType(0, BRIMERATextBox.tbFormats)
-        Me.txtmatalmacen_2.CbTipoTexto = CType(0, BRIMERATextBox.TipTexto)
+        Me.txtmatalmacen_2.CbFormat = CType(0, CLPTextBox.tbFormats)
+        Me.txtmatalmacen_2.CbTipoTexto = CType(0, CLPTextBox.TipTexto)
         Me.txtmatalmacen_2.CbUserValues = Nothing
         Me.txtmatalmacen_2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtmatalmacen_2.ForeColor = System.Drawing.Color.Red
@@ -445,8 +445,8 @@ Partial Class Material_F_General
         Me.txtmatalmacen_4.CbDecimals = CType(2, Byte)
         Me.txtmatalmacen_4.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtmatalmacen_4.CbEsRequerido = False
-        Me.txtmatalmacen_4.CbFormat = CType(7, BRIMERATextBox.tbFormats)
-        Me.txtmatalmacen_4.CbTipoTexto = CType(2, BRIMERATextBox.TipTexto)
+        Me.txtmatalmacen_4.CbFormat = CType(7, CLPTextBox.tbFormats)
+        Me.txtmatalmacen_4.CbTipoTexto = CType(2, CLPTextBox.TipTexto)
         Me.txtmatalmacen_4.CbUserValues = Nothing
         Me.txtmatalmacen_4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtmatalmacen_4.ForeColor = System.Drawing.Color.Black
@@ -469,8 +469,8 @@ Partial Class Material_F_General
         Me.txtmatalmacen_3.CbDecimals = CType(2, Byte)
         Me.txtmatalmacen_3.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtmatalmacen_3.CbEsRequerido = False
-        Me.txtmatalmacen_3.CbFormat = CType(7, BRIMERATextBox.tbFormats)
-        Me.txtmatalmacen_3.CbTipoTexto = CType(2, BRIMERATextBox.TipTexto)
+        Me.txtmatalmacen_3.CbFormat = CType(7, CLPTextBox.tbFormats)
+        Me.txtmatalmacen_3.CbTipoTexto = CType(2, CLPTextBox.TipTexto)
         Me.txtmatalmacen_3.CbUserValues = Nothing
         Me.txtmatalmacen_3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtmatalmacen_3.ForeColor = System.Drawing.Color.Black
@@ -493,8 +493,8 @@ Partial Class Material_F_General
         Me.txtmatalmacen_1.CbDecimals = CType(2, Byte)
         Me.txtmatalmacen_1.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtmatalmacen_1.CbEsRequerido = False
-        Me.txtmatalmacen_1.CbFormat = CType(0, BRIMERATextBox.tbFormats)
-        Me.txtmatalmacen_1.CbTipoTexto = CType(0, BRIMERATextBox.TipTexto)
+        Me.txtmatalmacen_1.CbFormat = CType(0, CLPTextBox.tbFormats)
+        Me.txtmatalmacen_1.CbTipoTexto = CType(0, CLPTextBox.TipTexto)
         Me.txtmatalmacen_1.CbUserValues = Nothing
         Me.txtmatalmacen_1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtmatalmacen_1.ForeColor = System.Drawing.Color.Red
@@ -516,8 +516,8 @@ Partial Class Material_F_General
         Me.txtmatalmacen_0.CbDecimals = CType(2, Byte)
         Me.txtmatalmacen_0.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtmatalmacen_0.CbEsRequerido = False
-        Me.txtmatalmacen_0.CbFormat = CType(0, BRIMERATextBox.tbFormats)
-        Me.txtmatalmacen_0.CbTipoTexto = CType(0, BRIMERATextBox.TipTexto)
+        Me.txtmatalmacen_0.CbFormat = CType(0, CLPTextBox.tbFormats)
+        Me.txtmatalmacen_0.CbTipoTexto = CType(0, CLPTextBox.TipTexto)
         Me.txtmatalmacen_0.CbUserValues = Nothing
         Me.txtmatalmacen_0.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtmatalmacen_0.ForeColor = System.Drawing.Color.Red

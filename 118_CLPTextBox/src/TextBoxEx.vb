@@ -1,0 +1,353 @@
+Imports System.ComponentModel
+Imports System.Globalization
+Imports System.Text
+
+''' <summary>
+''' Caja de texto de las fichas: admite al escribir lo que dice CbTipoTexto, muestra el valor al salir
+''' con el formato de CbFormat (CbDecimals decimales, CbDecSeparator) y pinta con BackColorDisabled y
+''' ForeColorDisabled cuando está deshabilitada. CbBuscarEntidad/CbBuscarPosicion dicen qué columna de
+''' qué entidad rellena la caja al buscar (NEGFichas); -1 en CbBuscarPosicion es ninguna.
+''' </summary>
+Public Class TextBoxEx
+    Inherits System.Windows.Forms.TextBox
+
+    Private mBuscarEntidad As String
+    Private mBuscarPosicion As Integer = 0
+    Private mTipoTexto As TipTexto = TipTexto.Normal
+    Private mFormat As tbFormats = tbFormats.Ninguno
+    Private mDecimals As Byte = 2
+    Private mDecSeparator As Char = ","c
+    Private mEsRequerido As Boolean = False
+    Private mUserValues As String
+    Private mBackColor As Color = SystemColors.Window
+    Private mForeColor As Color = SystemColors.WindowText
+    Private mBackColorDisabled As Color = Color.Empty
+    Private mForeColorDisabled As Color = Color.Empty
+
+#Region "Propiedades"
+    <DefaultValue(CStr(Nothing))> _
+    Public Property CbBuscarEntidad() As String
+        Get
+            Return mBuscarEntidad
+        End Get
+        Set(ByVal value As String)
+            mBuscarEntidad = value
+        End Set
+    End Property
+
+    <DefaultValue(0)> _
+    Public Property CbBuscarPosicion() As Integer
+        Get
+            Return mBuscarPosicion
+        End Get
+        Set(ByVal value As Integer)
+            mBuscarPosicion = value
+        End Set
+    End Property
+
+    Public Property CbTipoTexto() As TipTexto
+        Get
+            Return mTipoTexto
+        End Get
+        Set(ByVal value As TipTexto)
+            mTipoTexto = value
+        End Set
+    End Property
+
+    Public Property CbFormat() As tbFormats
+        Get
+            Return mFormat
+        End Get
+        Set(ByVal value As tbFormats)
+            mFormat = value
+        End Set
+    End Property
+
+    Public Property CbDecimals() As Byte
+        Get
+            Return mDecimals
+        End Get
+        Set(ByVal value As Byte)
+            mDecimals = value
+        End Set
+    End Property
+
+    Public Property CbDecSeparator() As Char
+        Get
+            Return mDecSeparator
+        End Get
+        Set(ByVal value As Char)
+            mDecSeparator = value
+        End Set
+    End Property
+
+    Public Property CbEsRequerido() As Boolean
+        Get
+            Return mEsRequerido
+        End Get
+        Set(ByVal value As Boolean)
+            mEsRequerido = value
+        End Set
+    End Property
+
+    Public Property CbUserValues() As String
+        Get
+            Return mUserValues
+        End Get
+        Set(ByVal value As String)
+            mUserValues = value
+        End Set
+    End Property
+
+    Public Overrides Property BackColor() As Color
+        Get
+            Return MyBase.BackColor
+        End Get
+        Set(ByVal value As Color)
+            mBackColor = value
+            AplicarColores()
+        End Set
+    End Property
+
+    Public Overrides Property ForeColor() As Color
+        Get
+            Return MyBase.ForeColor
+        End Get
+        Set(ByVal value As Color)
+            mForeColor = value
+            AplicarColores()
+        End Set
+    End Property
+
+    Public Property BackColorDisabled() As Color
+        Get
+            Return mBackColorDisabled
+        End Get
+        Set(ByVal value As Color)
+            mBackColorDisabled = value
+            AplicarColores()
+        End Set
+    End Property
+
+    Public Property ForeColorDisabled() As Color
+        Get
+            Return mForeColorDisabled
+        End Get
+        Set(ByVal value As Color)
+            mForeColorDisabled = value
+            AplicarColores()
+        End Set
+    End Property
+#End Region
+
+#Region "Colores"
+    Private Sub AplicarColores()
+        If Me.Enabled OrElse mBackColorDisabled.IsEmpty Then
+            MyBase.BackColor = mBackColor
+        Else
+            MyBase.BackColor = mBackColorDisabled
+        End If
+        If Me.Enabled OrElse mForeColorDisabled.IsEmpty Then
+            MyBase.ForeColor = mForeColor
+        Else
+            MyBase.ForeColor = mForeColorDisabled
+        End If
+    End Sub
+
+    Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
+        AplicarColores()
+        MyBase.OnEnabledChanged(e)
+    End Sub
+#End Region
+
+#Region "Escritura"
+    ''' <summary>
+    ''' Filtra cada tecla según CbTipoTexto; las teclas de control (borrar, copiar, pegar) pasan siempre.
+    ''' </summary>
+    Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+        If Not Char.IsControl(e.KeyChar) Then
+            Dim c As Char = e.KeyChar
+            Select Case CInt(mTipoTexto)
+                Case TipTexto.Mayusculas
+                    e.KeyChar = Char.ToUpper(c)
+                Case TipTexto.Minusculas
+                    e.KeyChar = Char.ToLower(c)
+                Case TipTexto.MayusculaPrimeraLetra
+                    If Me.SelectionStart = 0 OrElse Char.IsWhiteSpace(Me.Text.Chars(Me.SelectionStart - 1)) Then e.KeyChar = Char.ToUpper(c)
+                Case TipTexto.Numerico, TipTexto.NumeroPositivo
+                    If c = "."c OrElse c = ","c Then
+                        If Me.Text.IndexOf(mDecSeparator) >= 0 AndAlso Me.SelectedText.IndexOf(mDecSeparator) < 0 Then
+                            e.Handled = True
+                        Else
+                            e.KeyChar = mDecSeparator
+                        End If
+                    ElseIf c = "-"c AndAlso mTipoTexto = TipTexto.Numerico Then
+                        e.Handled = Not PuedeSigno()
+                    Else
+                        e.Handled = Not Char.IsDigit(c)
+                    End If
+                Case TipTexto.Entero
+                    If c = "-"c Then
+                        e.Handled = Not PuedeSigno()
+                    Else
+                        e.Handled = Not Char.IsDigit(c)
+                    End If
+                Case TipTexto.SoloNumeros
+                    e.Handled = Not Char.IsDigit(c)
+                Case TipTexto.Letras
+                    e.Handled = Not (Char.IsLetter(c) OrElse c = " "c)
+                Case TipTexto.Alfanumerico
+                    e.Handled = Not (Char.IsLetterOrDigit(c) OrElse c = " "c)
+                Case TipTexto.AlfaNumericoMayusculas
+                    e.Handled = Not (Char.IsLetterOrDigit(c) OrElse c = " "c)
+                    e.KeyChar = Char.ToUpper(c)
+                Case TipTexto.Fecha
+                    e.Handled = Not (Char.IsDigit(c) OrElse "/-: ".IndexOf(c) >= 0)
+                Case TipTexto.Telefono
+                    e.Handled = Not (Char.IsDigit(c) OrElse " +-().".IndexOf(c) >= 0)
+                Case TipTexto.NormalSinComillas
+                    e.Handled = (c = "'"c OrElse c = """"c)
+                Case TipTexto.sinAcentos
+                    e.KeyChar = QuitarAcentos(c.ToString).Chars(0)
+                Case TipTexto.SoloLectura
+                    e.Handled = True
+                Case TipTexto.NoLetrasNiNumeros
+                    e.Handled = Char.IsLetterOrDigit(c)
+                Case TipTexto.Dirección_WEB
+                    e.Handled = Char.IsWhiteSpace(c)
+                Case TipTexto.NoNumeros
+                    e.Handled = Char.IsDigit(c)
+            End Select
+        End If
+        MyBase.OnKeyPress(e)
+    End Sub
+
+    ''' <summary>El signo menos solo va al principio y una vez.</summary>
+    Private Function PuedeSigno() As Boolean
+        Return Me.SelectionStart = 0 AndAlso (Me.Text.IndexOf("-"c) < 0 OrElse Me.SelectedText.IndexOf("-"c) >= 0)
+    End Function
+
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        Formatear()
+        MyBase.OnLeave(e)
+    End Sub
+#End Region
+
+#Region "Formato"
+    ''' <summary>
+    ''' Da al texto el formato de CbFormat y el caso de CbTipoTexto (lo pegado no pasa por OnKeyPress).
+    ''' Un texto que no se puede leer como el formato pide se deja como está.
+    ''' </summary>
+    Private Sub Formatear()
+        Dim texto As String = Me.Text
+        If texto.Trim = "" Then Exit Sub
+
+        Select Case CInt(mTipoTexto)
+            Case TipTexto.Mayusculas, TipTexto.AlfaNumericoMayusculas
+                texto = texto.ToUpper
+            Case TipTexto.Minusculas
+                texto = texto.ToLower
+            Case TipTexto.MayusculaPrimeraLetra
+                texto = CultureInfo.CurrentCulture.TextInfo.ToTitleCase(texto.ToLower)
+            Case TipTexto.sinAcentos
+                texto = QuitarAcentos(texto)
+        End Select
+
+        Dim numero As Double
+        Dim fecha As Date
+        Select Case CInt(mFormat)
+            Case tbFormats.Entero
+                If LeerNumero(texto, numero) Then texto = Math.Round(numero).ToString("0", FormatoNumero)
+            Case tbFormats.Numeric_Sin_Puntos
+                If LeerNumero(texto, numero) Then texto = numero.ToString("F" & mDecimals, FormatoNumero)
+            Case tbFormats.Decimal, tbFormats.Porcentaje, tbFormats.Importe, tbFormats.Moneda
+                If LeerNumero(texto, numero) Then texto = numero.ToString("N" & mDecimals, FormatoNumero)
+            Case tbFormats.Decimal2, tbFormats.Decimal4, tbFormats.XPer_5Dec
+                If LeerNumero(texto, numero) Then texto = numero.ToString("N" & (CInt(mFormat) - 100), FormatoNumero)
+            Case tbFormats.Fecha
+                If LeerFecha(texto, fecha) Then texto = fecha.ToString("dd/MM/yyyy")
+            Case tbFormats.Fecha_Larga
+                If LeerFecha(texto, fecha) Then texto = fecha.ToLongDateString
+            Case tbFormats.YearFormat
+                If LeerFecha(texto, fecha) Then texto = fecha.ToString("yyyy")
+            Case tbFormats.EnMayusculas
+                texto = texto.ToUpper
+            Case tbFormats.CadenaSinTildes
+                texto = QuitarAcentos(texto)
+            Case tbFormats.CodigoPostal
+                If texto.Trim.Length < 5 AndAlso IsNumeric(texto.Trim) Then texto = texto.Trim.PadLeft(5, "0"c)
+        End Select
+
+        If texto <> Me.Text Then Me.Text = texto
+    End Sub
+
+    ''' <summary>
+    ''' Formatea y comprueba la caja antes de grabar. Devuelve True cuando la caja tiene un error
+    ''' (requerida y vacía, o un valor que no es del tipo o formato pedido) y False cuando se puede grabar,
+    ''' que es como lo lee NEGFichas.GrabarDatos.
+    ''' </summary>
+    Public Function validar() As Boolean
+        Formatear()
+        Dim texto As String = Me.Text.Trim
+        If texto = "" Then Return mEsRequerido
+
+        Dim numero As Double
+        Dim fecha As Date
+        Select Case CInt(mTipoTexto)
+            Case TipTexto.Numerico, TipTexto.Entero, TipTexto.SoloNumeros, TipTexto.NumeroPositivo
+                If Not LeerNumero(texto, numero) Then Return True
+            Case TipTexto.Fecha
+                If Not LeerFecha(texto, fecha) Then Return True
+        End Select
+        Select Case CInt(mFormat)
+            Case tbFormats.Entero, tbFormats.Numeric_Sin_Puntos, tbFormats.Decimal, tbFormats.Porcentaje, _
+                 tbFormats.Importe, tbFormats.Moneda, tbFormats.Decimal2, tbFormats.Decimal4, tbFormats.XPer_5Dec
+                If Not LeerNumero(texto, numero) Then Return True
+            Case tbFormats.Fecha, tbFormats.Fecha_Larga
+                If Not LeerFecha(texto, fecha) Then Return True
+            Case tbFormats.Email
+                If Not System.Text.RegularExpressions.Regex.IsMatch(texto, "^[^@\s]+@[^@\s]+\.[^@\s]+$") Then Return True
+        End Select
+        Return False
+    End Function
+
+    ''' <summary>Números con CbDecSeparator como separador decimal y el otro signo como separador de miles.</summary>
+    Private Function FormatoNumero() As NumberFormatInfo
+        Dim nfi As NumberFormatInfo = CType(CultureInfo.InvariantCulture.NumberFormat.Clone, NumberFormatInfo)
+        nfi.NumberDecimalSeparator = mDecSeparator.ToString
+        nfi.NumberGroupSeparator = IIf(mDecSeparator = "."c, ",", ".")
+        Return nfi
+    End Function
+
+    Private Function LeerNumero(ByVal texto As String, ByRef numero As Double) As Boolean
+        Return Double.TryParse(texto.Trim, NumberStyles.Number, FormatoNumero, numero)
+    End Function
+
+    ''' <summary>Fechas como dd/MM/yyyy, o 8 cifras seguidas ddMMyyyy.</summary>
+    Private Function LeerFecha(ByVal texto As String, ByRef fecha As Date) As Boolean
+        texto = texto.Trim
+        If texto.Length = 8 AndAlso IsNumeric(texto) Then
+            Return Date.TryParseExact(texto, "ddMMyyyy", CultureInfo.InvariantCulture, DateTimeStyles.None, fecha)
+        End If
+        Return Date.TryParseExact(texto, New String() {"d/M/yyyy", "d/M/yy", "d-M-yyyy", "d/M/yyyy H:mm", "d/M/yyyy H:mm:ss"}, _
+                                  CultureInfo.InvariantCulture, DateTimeStyles.None, fecha) _
+            OrElse Date.TryParse(texto, CultureInfo.CurrentCulture, DateTimeStyles.None, fecha)
+    End Function
+
+    Private Shared Function QuitarAcentos(ByVal texto As String) As String
+        ' la ñ no es una letra acentuada y se queda
+        Dim sb As New StringBuilder
+        For Each letra As Char In texto
+            If letra = "ñ"c OrElse letra = "Ñ"c Then
+                sb.Append(letra)
+            Else
+                For Each c As Char In letra.ToString.Normalize(NormalizationForm.FormD)
+                    If CharUnicodeInfo.GetUnicodeCategory(c) <> UnicodeCategory.NonSpacingMark Then sb.Append(c)
+                Next
+            End If
+        Next
+        Return sb.ToString
+    End Function
+#End Region
+
+End Class

@@ -1,0 +1,201 @@
+' Stand-in for Janus.Windows.UI.Tab.UITab: a WinForms TabControl whose UITabPages are found by key and can be hidden
+' (TabVisible) and shown again in their place.
+Imports Janus.Windows.UI
+
+Namespace Janus.Windows.UI.Tab
+
+    Public Class UITab
+        Inherits System.Windows.Forms.TabControl
+        Implements ISupportInitialize
+
+        ' Every page the tab holds, hidden ones too, in their order.
+        Private ReadOnly mPaginas As New List(Of UITabPage)
+        Private ReadOnly mTabPages As UITabPageCollection
+        Private mShowTabs As Boolean = True
+
+        Public Event SelectedTabChanged(ByVal sender As Object, ByVal e As TabEventArgs)
+
+        Public Sub New()
+            mTabPages = New UITabPageCollection(Me)
+        End Sub
+
+        Public Shadows ReadOnly Property TabPages As UITabPageCollection
+            Get
+                Return mTabPages
+            End Get
+        End Property
+
+        Public Shadows Property SelectedTab As UITabPage
+            Get
+                Return TryCast(MyBase.SelectedTab, UITabPage)
+            End Get
+            Set(ByVal value As UITabPage)
+                MyBase.SelectedTab = value
+            End Set
+        End Property
+
+        ''' <summary>False hides the tab strip; the selected page fills the control.</summary>
+        Public Property ShowTabs As Boolean
+            Get
+                Return mShowTabs
+            End Get
+            Set(ByVal value As Boolean)
+                mShowTabs = value
+                If value Then
+                    Appearance = TabAppearance.Normal
+                    SizeMode = TabSizeMode.Normal
+                Else
+                    Appearance = TabAppearance.FlatButtons
+                    ItemSize = New Size(0, 1)
+                    SizeMode = TabSizeMode.Fixed
+                End If
+            End Set
+        End Property
+
+        ''' <summary>The control's inner padding (TabControl's own Padding is the tab caption's).</summary>
+        Public Shadows Property Padding As System.Windows.Forms.Padding
+            Get
+                Return DirectCast(Me, Control).Padding
+            End Get
+            Set(ByVal value As System.Windows.Forms.Padding)
+                DirectCast(Me, Control).Padding = value
+            End Set
+        End Property
+
+        Public Property FlatBorderColor As Color = Color.Empty
+        Public Property PageBorder As PageBorder = PageBorder.None
+        Public Property ShowFocusRectangle As Boolean = True
+        Public Property TabDisplay As TabDisplay = TabDisplay.Text
+        Public Property VisualStyle As TabVisualStyle = TabVisualStyle.Office2003
+        Public ReadOnly Property TabsStateStyles As New TabStateStyles()
+        Public ReadOnly Property TabStripFormatStyle As New JanusFormatStyle()
+
+        Friend ReadOnly Property Paginas As List(Of UITabPage)
+            Get
+                Return mPaginas
+            End Get
+        End Property
+
+        ''' <summary>Takes a page into the tab; a page with TabVisible False is kept but not shown.</summary>
+        Friend Sub Registrar(ByVal pagina As UITabPage)
+            If Not mPaginas.Contains(pagina) Then
+                mPaginas.Add(pagina)
+                pagina.Propietario = Me
+            End If
+            MostrarPagina(pagina, pagina.TabVisible)
+        End Sub
+
+        Friend Sub MostrarPagina(ByVal pagina As UITabPage, ByVal visible As Boolean)
+            Dim mostrada As Boolean = MyBase.TabPages.Contains(pagina)
+            If visible AndAlso Not mostrada Then
+                ' Back in its place: after the shown pages that come before it.
+                Dim posicion As Integer = 0
+                For Each otra As UITabPage In mPaginas
+                    If otra Is pagina Then Exit For
+                    If MyBase.TabPages.Contains(otra) Then posicion += 1
+                Next
+                MyBase.TabPages.Insert(posicion, pagina)
+            ElseIf Not visible AndAlso mostrada Then
+                MyBase.TabPages.Remove(pagina)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnControlAdded(ByVal e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            Dim pagina As UITabPage = TryCast(e.Control, UITabPage)
+            If pagina IsNot Nothing AndAlso Not mPaginas.Contains(pagina) Then
+                ' Added through Controls: it is shown already, so only a hidden one is taken out.
+                mPaginas.Add(pagina)
+                pagina.Propietario = Me
+                If Not pagina.TabVisible Then MostrarPagina(pagina, False)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+            MyBase.OnSelectedIndexChanged(e)
+            RaiseEvent SelectedTabChanged(Me, New TabEventArgs(SelectedTab))
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+    ''' <summary>All the pages of a UITab (hidden ones too), by position or by Key.</summary>
+    Public Class UITabPageCollection
+        Implements IEnumerable(Of UITabPage)
+
+        Private ReadOnly mOwner As UITab
+
+        Public Sub New(ByVal owner As UITab)
+            mOwner = owner
+        End Sub
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As UITabPage
+            Get
+                Return mOwner.Paginas(index)
+            End Get
+        End Property
+
+        ''' <summary>The page whose Key (else Name) is this text; Nothing when there is none.</summary>
+        Default Public ReadOnly Property Item(ByVal key As String) As UITabPage
+            Get
+                For Each pagina As UITabPage In mOwner.Paginas
+                    If String.Equals(pagina.Key, key, StringComparison.OrdinalIgnoreCase) Then Return pagina
+                Next
+                For Each pagina As UITabPage In mOwner.Paginas
+                    If String.Equals(pagina.Name, key, StringComparison.OrdinalIgnoreCase) Then Return pagina
+                Next
+                Return Nothing
+            End Get
+        End Property
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return mOwner.Paginas.Count
+            End Get
+        End Property
+
+        Public Sub Add(ByVal page As UITabPage)
+            mOwner.Registrar(page)
+        End Sub
+
+        Public Sub AddRange(ByVal pages() As UITabPage)
+            For Each page As UITabPage In pages
+                Add(page)
+            Next
+        End Sub
+
+        Public Function GetEnumerator() As IEnumerator(Of UITabPage) Implements IEnumerable(Of UITabPage).GetEnumerator
+            Return mOwner.Paginas.ToList().GetEnumerator()
+        End Function
+
+        Private Function GetEnumeratorNoGenerico() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return GetEnumerator()
+        End Function
+    End Class
+
+    Public Class TabStateStyles
+        Public ReadOnly Property HotFormatStyle As New JanusFormatStyle()
+        Public ReadOnly Property PressedFormatStyle As New JanusFormatStyle()
+    End Class
+
+    Public Class TabEventArgs
+        Inherits EventArgs
+
+        Private ReadOnly mPage As UITabPage
+
+        Public Sub New(ByVal page As UITabPage)
+            mPage = page
+        End Sub
+
+        Public ReadOnly Property Page As UITabPage
+            Get
+                Return mPage
+            End Get
+        End Property
+    End Class
+
+End Namespace

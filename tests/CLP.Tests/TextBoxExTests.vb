@@ -1,0 +1,94 @@
+' The record forms' text boxes (CLPTextBox.TextBoxEx) on a shown form: what each CbTipoTexto lets the user
+' type, how CbFormat shows the value once the box is left, and what validar() reports to NEGFichas.GrabarDatos.
+Public Class TextBoxExTests
+
+    ' Typing goes to the box as WM_CHAR messages, as the keyboard delivers them.
+    Private Class CajaTexto
+        Inherits CLPTextBox.TextBoxEx
+
+        Public Sub Escribir(ByVal texto As String)
+            For Each c As Char In texto
+                Dim m As Message = Message.Create(Me.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)
+                Me.WndProc(m)
+            Next
+        End Sub
+    End Class
+
+    Private Shared Function Ficha(ByVal ParamArray controles() As Control) As Form
+        Dim f As New Form
+        f.Controls.AddRange(controles)
+        f.Show()
+        controles(0).Focus()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    <Theory>
+    <InlineData(CLPTextBox.TipTexto.Numerico, "12a,5b", "12,5")>
+    <InlineData(CLPTextBox.TipTexto.Numerico, "-3.7.5", "-3,75")>
+    <InlineData(CLPTextBox.TipTexto.Entero, "-1a2,3", "-123")>
+    <InlineData(CLPTextBox.TipTexto.SoloNumeros, "-12x", "12")>
+    <InlineData(CLPTextBox.TipTexto.Mayusculas, "pérez 1", "PÉREZ 1")>
+    <InlineData(CLPTextBox.TipTexto.Letras, "ab1 c", "ab c")>
+    <InlineData(CLPTextBox.TipTexto.Normal, "a1,'x", "a1,'x")>
+    Public Sub LaCajaAdmiteLoQueDiceSuTipo(ByVal tipo As CLPTextBox.TipTexto, ByVal tecleado As String, ByVal esperado As String)
+        Dim caja As New CajaTexto With {.CbTipoTexto = tipo, .CbDecSeparator = ","c}
+        Using f As Form = Ficha(caja)
+            caja.Escribir(tecleado)
+            Assert.Equal(esperado, caja.Text)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(CLPTextBox.tbFormats.Moneda, 2, "1234,5", "1.234,50")>
+    <InlineData(CLPTextBox.tbFormats.Decimales, 4, "-0,5", "-0,5000")>
+    <InlineData(CLPTextBox.tbFormats.Numeric_Sin_Puntos, 2, "1234,5", "1234,50")>
+    <InlineData(CLPTextBox.tbFormats.Entero, 2, "1.234", "1234")>
+    <InlineData(CLPTextBox.tbFormats.Fecha, 2, "15122026", "15/12/2026")>
+    <InlineData(CLPTextBox.tbFormats.CodigoPostal, 2, "8001", "08001")>
+    <InlineData(CLPTextBox.tbFormats.Ninguno, 2, "1234,5", "1234,5")>
+    Public Sub AlSalirLaCajaMuestraElValorConSuFormato(ByVal formato As CLPTextBox.tbFormats, ByVal decimales As Byte, ByVal tecleado As String, ByVal esperado As String)
+        Dim caja As New CajaTexto With {.CbFormat = formato, .CbDecimals = decimales, .CbDecSeparator = ","c}
+        Dim siguiente As New CLPTextBox.TextBoxEx With {.Top = 30}
+        Using f As Form = Ficha(caja, siguiente)
+            caja.Escribir(tecleado)
+            siguiente.Focus()
+            Application.DoEvents()
+            Assert.Same(siguiente, f.ActiveControl)
+            Assert.Equal(esperado, caja.Text)
+        End Using
+    End Sub
+
+    ' validar() is what GrabarDatos asks before it writes the box: False lets the field be saved (formatted), True stops it.
+    <Theory>
+    <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, False, "99,9", False, "99,90")>
+    <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, False, "9x9", True, "9x9")>
+    <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Fecha, False, "31/02/2026", True, "31/02/2026")>
+    <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Email, False, "ventas.empresa.es", True, "ventas.empresa.es")>
+    <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Ninguno, True, "  ", True, "  ")>
+    <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Ninguno, False, "", False, "")>
+    Public Sub ValidarDiceSiElValorSePuedeGrabar(ByVal tipo As CLPTextBox.TipTexto, ByVal formato As CLPTextBox.tbFormats, ByVal requerido As Boolean, _
+                                                 ByVal valor As String, ByVal hayError As Boolean, ByVal textoFinal As String)
+        Dim caja As New CLPTextBox.TextBoxEx With {.CbTipoTexto = tipo, .CbFormat = formato, .CbDecimals = 2, .CbDecSeparator = ","c, .CbEsRequerido = requerido}
+        Using f As Form = Ficha(caja)
+            caja.Text = valor
+            Assert.Equal(hayError, caja.validar())
+            Assert.Equal(textoFinal, caja.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeshabilitadaPintaConSusColores()
+        Dim caja As New CLPTextBox.TextBoxEx With {.BackColor = Color.White, .ForeColor = Color.Black, _
+                                                   .BackColorDisabled = Color.FromArgb(223, 228, 244), .ForeColorDisabled = Color.Red}
+        Using f As Form = Ficha(caja)
+            caja.Enabled = False
+            Assert.Equal(Color.FromArgb(223, 228, 244).ToArgb, caja.BackColor.ToArgb)
+            Assert.Equal(Color.Red.ToArgb, caja.ForeColor.ToArgb)
+            caja.Enabled = True
+            Assert.Equal(Color.White.ToArgb, caja.BackColor.ToArgb)
+            Assert.Equal(Color.Black.ToArgb, caja.ForeColor.ToArgb)
+        End Using
+    End Sub
+
+End Class
