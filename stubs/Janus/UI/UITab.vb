@@ -12,6 +12,7 @@ Namespace Janus.Windows.UI.Tab
         Private ReadOnly mPaginas As New List(Of UITabPage)
         Private ReadOnly mTabPages As UITabPageCollection
         Private mShowTabs As Boolean = True
+        Private mMoviendo As Boolean
 
         Public Event SelectedTabChanged(ByVal sender As Object, ByVal e As TabEventArgs)
 
@@ -87,7 +88,11 @@ Namespace Janus.Windows.UI.Tab
 
         Friend Sub MostrarPagina(ByVal pagina As UITabPage, ByVal visible As Boolean)
             Dim mostrada As Boolean = MyBase.TabPages.Contains(pagina)
-            If visible AndAlso Not mostrada Then
+            If visible = mostrada Then Return
+            ' The selected page stays selected when another tab comes or goes; the event tells only a real change.
+            Dim seleccionada As TabPage = MyBase.SelectedTab
+            mMoviendo = True
+            If visible Then
                 ' Back in its place: after the shown pages that come before it.
                 Dim posicion As Integer = 0
                 For Each otra As UITabPage In mPaginas
@@ -95,9 +100,12 @@ Namespace Janus.Windows.UI.Tab
                     If MyBase.TabPages.Contains(otra) Then posicion += 1
                 Next
                 MyBase.TabPages.Insert(posicion, pagina)
-            ElseIf Not visible AndAlso mostrada Then
+            Else
                 MyBase.TabPages.Remove(pagina)
             End If
+            If seleccionada IsNot Nothing AndAlso MyBase.TabPages.Contains(seleccionada) Then MyBase.SelectedTab = seleccionada
+            mMoviendo = False
+            If MyBase.SelectedTab IsNot seleccionada Then OnSelectedIndexChanged(EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub OnControlAdded(ByVal e As ControlEventArgs)
@@ -113,13 +121,18 @@ Namespace Janus.Windows.UI.Tab
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            RaiseEvent SelectedTabChanged(Me, New TabEventArgs(SelectedTab))
+            If Not mIniciando AndAlso Not mMoviendo Then RaiseEvent SelectedTabChanged(Me, New TabEventArgs(SelectedTab))
         End Sub
 
+        ' Between BeginInit and EndInit (the designer building the form) no selection event is raised.
+        Private mIniciando As Boolean
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            mIniciando = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            mIniciando = False
         End Sub
     End Class
 
