@@ -76,7 +76,7 @@ Public Class General
         End Try
     End Function
 
-    Public Function DevolverDatosTabla(ByVal pNomTabla As String, ByVal pConClausulaWhere As Boolean, ByVal pNomTablaWhere As String, ByVal pidTabla As Integer) As DataTable
+    Public Function DevolverDatosTabla(ByVal pNomTabla As String, Optional ByVal pConClausulaWhere As Boolean = False, Optional ByVal pNomTablaWhere As String = "", Optional ByVal pidTabla As Integer = 0) As DataTable
         Dim dtTablaMaterial As New DataTable                                                    'Creamos una tabla
         Try
             Select Case pConClausulaWhere                                                       'Si se trata de recuperar los datos de un registro , con la clausula

@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 ''' in the constructor; the source stock update goes through NGSQL.
 ''' </summary>
 Public Class UnaDireccion
-    Inherits NEGGeneral.General
+    Inherits General
 
     Dim NGSQL As New NEGGeneralAdvGrid.SQL
     Dim NGFicha As New NEGFichas.General

@@ -9,7 +9,6 @@ Imports System.Math
 ''' </summary>
 Public Class General
     Dim ngFicha As New NEGFichas.General
-    Dim NGEN As New NEGGeneral.frmTipos
     '----------------------------------------------------------------------
     '----------------------------------------------------------------------
     '----------------------------------------------------------------------

@@ -1090,7 +1090,7 @@ Public Class General
     ''' <summary>
     ''' Ejecuta consultas sql con select
     ''' </summary>
-    Public Function EjecutarSelect(ByVal cadenaSQL As String, Optional ByVal tipAcceso As NEGGeneral.General.tipoAcceso = NEGGeneral.General.tipoAcceso.SEGURIDAD) As DataTable
+    Public Function EjecutarSelect(ByVal cadenaSQL As String, Optional ByVal tipAcceso As NEGGeneral.General.tipoAcceso = NEGGeneral.General.tipoAcceso.SEGURIDAD) As DATConSQLServer.TablaDatos
         Try
             Return Conexion.CargarDataTable(cadenaSQL, tipoConsulta.TABLAENDATATABLE, tipAcceso)
         Catch ex As Exception
@@ -1539,7 +1539,7 @@ Public Class General
     ''' </summary>
     ''' <param name="pidBuscar">Id a buscar</param>
     ''' <param name="pTabla">Si es True pas un tipocontador  si es false lo pasamos un idcfgcontador</param>
-    Public Function ContadorTipoDescripcion(ByVal pidBuscar As Integer, ByVal pTabla As Boolean) As String
+    Public Function ContadorTipoDescripcion(ByVal pidBuscar As Integer, Optional ByVal pTabla As Boolean = False) As String
         Dim dtContador As New DataTable
         Try
             Select Case pTabla

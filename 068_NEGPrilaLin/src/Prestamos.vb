@@ -528,7 +528,7 @@ Public Class Prestamos
             PreUni = filaSeleccionada(0)("PreUni")
             ' Amounts are computed from the loaned quantity, the unit price and the DescPor1
             ' percentage. They are rounded to two decimals by the format before FormatoSql.
-            dtCantidadesPre = NEGFinanciero.CalcularLineaFinanciero(cantidadPteServir, PreUni, impdescLin)
+            dtCantidadesPre = NEGFinanciero.CalcularLineaFinanciero(cantidadPteServir, PreUni, impdescLin, Financiero.Entidad.VENTAS)
             cantPrestamo = cantidadPteServir
 
 

@@ -11,6 +11,7 @@ Public Class Ventas
     ''' updates must run after a header has been inserted.
     ''' </summary>
     Private idCliente As Integer
+    Private fecha As Date
 
     ''' <summary>
     ''' This overload does not set tipoAgrupacion; the other one does.

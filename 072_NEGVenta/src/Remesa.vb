@@ -1,7 +1,7 @@
 Imports NEGGeneral.General
 
 Public Class Remesa
-    Inherits NEGGeneral.General
+    Inherits General
     Public Function ObtenerNumRemesa() As Integer
         Dim NumRemesa As Integer
         Try
