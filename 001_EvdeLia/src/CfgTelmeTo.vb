@@ -1,7 +1,7 @@
 ''' <summary>
-''' Adds only the rbDatosSTI radio button, declared in the designer part, to FrmTablaTipo.
+''' Adds only the rbDatosSTI radio button, declared in the designer part, to FormTablaTipo.
 ''' </summary>
 Public Class CfgTelmeTo
-    Inherits PREFormTablaTipo.FrmTablaTipo
+    Inherits PREFormTablaTipo.FormTablaTipo
 
 End Class

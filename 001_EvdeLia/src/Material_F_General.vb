@@ -2,7 +2,6 @@
 Imports NEGFichas
 Imports NEGGeneral
 Imports System.Windows.Forms
-Imports Interop.Word
 Imports PREMenuMDI
 Imports System.Math
 Imports PREFormTablaAdvGrid.TablaTipo

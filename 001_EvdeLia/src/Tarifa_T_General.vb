@@ -42,7 +42,7 @@ Public Class Tarifa_T_General
     End Sub
 
 
-    Private Sub Tarifa_T_General_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.Closing
+    Private Sub Tarifa_T_General_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If My.Application.OpenForms.Count = 2 Then
         End If
 

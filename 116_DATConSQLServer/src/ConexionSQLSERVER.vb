@@ -102,6 +102,8 @@ Public Class ConexionSQLSERVER
 #Region "Metodos"
     Public Sub AgregarParametro(ByVal nombre As String, ByVal valor As Object)
         If valor Is Nothing Then valor = DBNull.Value
+        ' Un parámetro con el mismo nombre sustituye al anterior.
+        _Parametros.RemoveAll(Function(p) String.Equals(p.ParameterName, "@" & nombre, StringComparison.OrdinalIgnoreCase))
         _Parametros.Add(New SqlParameter("@" & nombre, valor))
     End Sub
 

@@ -1,0 +1,58 @@
+-- Data database (<base>_CD): the rows the start and the main window read (the login reads the servers
+-- and databases here, through the access kind Usuario).
+CREATE TABLE CfgServidor (
+    idCfgServidor INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(100) NULL,
+    Host NVARCHAR(100) NULL,
+    Puerto INT NULL,
+    UsarPuerto BIT NULL,
+    ConectarAuto BIT NULL
+)
+GO
+CREATE TABLE CfgBBDD (
+    idCfgBBDD INT NOT NULL PRIMARY KEY,
+    idCfgServidor INT NULL,
+    BaseDatos NVARCHAR(100) NULL,
+    Descripcion NVARCHAR(100) NULL,
+    Predeterminada BIT NULL
+)
+GO
+CREATE TABLE Personal (
+    idPersonal INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(100) NULL,
+    Apellido1 NVARCHAR(100) NULL,
+    Apellido2 NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE EmpAnexo (
+    idEmpAnexo INT NOT NULL PRIMARY KEY,
+    BorrarVentasCascada BIT NULL,
+    BorrarComprasCascada BIT NULL,
+    EAN NVARCHAR(50) NULL,
+    DecimalesCompra INT NULL,
+    Periodo INT NULL
+)
+GO
+CREATE TABLE UpdateFTP (
+    idUpdateFTP INT NOT NULL PRIMARY KEY,
+    RutaUpdaterServidor NVARCHAR(400) NULL,
+    UltimaUpdate INT NULL,
+    VersionUpdater NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE Consulta (
+    idConsulta INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    NombreForm NVARCHAR(200) NULL,
+    NombreConsulta NVARCHAR(200) NULL,
+    Predefinida BIT NULL
+)
+GO
+INSERT INTO Personal VALUES (1, 'Administrador', 'del', 'Sistema')
+GO
+INSERT INTO EmpAnexo VALUES (1, 0, 0, NULL, 2, NULL)
+GO
+INSERT INTO CfgServidor VALUES (1, 'LOCAL', '127.0.0.1', 14330, 1, 1)
+GO
+INSERT INTO CfgBBDD VALUES (1, 1, 'CODE_DESARROLLO', 'Desarrollo', 1)
+GO
