@@ -81,9 +81,9 @@ BEGIN
     DECLARE @sql NVARCHAR(4000)
     SET @sql = N'SELECT c.idCfgCampo, c.NombreInterno, c.NombreExterno, c.Icono, c.idCfgTipoCampo, '
         + N'ISNULL(c.idCfgCampoPadre, 0) AS idCfgCampoPadre, c.Orden, c.Nivel, '
-        + N'ISNULL(u.Ver, ISNULL(g.Ver, 0)) AS Ver, ISNULL(u.Crear, ISNULL(g.Crear, 0)) AS Crear, '
-        + N'ISNULL(u.Modificar, ISNULL(g.Modificar, 0)) AS Modificar, ISNULL(u.Eliminar, ISNULL(g.Eliminar, 0)) AS Eliminar, '
-        + N'ISNULL(u.Imprimir, ISNULL(g.Imprimir, 0)) AS Imprimir, ISNULL(u.Exportar, ISNULL(g.Exportar, 0)) AS Exportar, '
+        + N'CAST(ISNULL(u.Ver, ISNULL(g.Ver, 0)) AS INT) AS Ver, CAST(ISNULL(u.Crear, ISNULL(g.Crear, 0)) AS INT) AS Crear, '
+        + N'CAST(ISNULL(u.Modificar, ISNULL(g.Modificar, 0)) AS INT) AS Modificar, CAST(ISNULL(u.Eliminar, ISNULL(g.Eliminar, 0)) AS INT) AS Eliminar, '
+        + N'CAST(ISNULL(u.Imprimir, ISNULL(g.Imprimir, 0)) AS INT) AS Imprimir, CAST(ISNULL(u.Exportar, ISNULL(g.Exportar, 0)) AS INT) AS Exportar, '
         + N'c.NombreEnsamblado, ISNULL(c.idCfgTipoFicha, 1) AS idCfgTipoFicha, ISNULL(c.CargaTabla, 0) AS CargaTabla '
         + N'INTO ' + @pTabla + N' FROM CfgCampo c '
         + N'LEFT JOIN CfgRUsuCam u ON u.idCfgCampo = c.idCfgCampo AND u.idCfgUsuario = @id '
