@@ -12,7 +12,7 @@ Namespace C1.Win.C1TrueDBGrid
         Implements ISupportInitialize, IColumnHost
 
         Private ReadOnly _dgv As New C1GridView
-        Private ReadOnly _filterBar As New DataGridView
+        Private ReadOnly _filterBar As New C1GridView
         Private ReadOnly _captionLabel As New Label
         Private ReadOnly _columns As C1DataColumnCollection
         Private ReadOnly _splits As New SplitCollection
@@ -38,7 +38,8 @@ Namespace C1.Win.C1TrueDBGrid
         Private _allowDelete As Boolean
         Private _marquee As MarqueeEnum = MarqueeEnum.DottedCellBorder
         Private _multiSelect As MultiSelectEnum = MultiSelectEnum.Simple
-        Private _insertApproved As Boolean
+        Private _addedRow As DataRowView
+        Private ReadOnly _newRowBar As New LinkLabel
         Private _rowDirty As Boolean
         Private _rowWasNew As Boolean
         Private _editOld As Object
@@ -89,13 +90,22 @@ Namespace C1.Win.C1TrueDBGrid
             _filterBar.RowHeadersWidth = 22
             _filterBar.BackgroundColor = SystemColors.Info
             _filterBar.EditMode = DataGridViewEditMode.EditOnEnter
+            _filterBar.TabStop = False
             _filterBar.Visible = False
             _captionLabel.Dock = DockStyle.Top
             _captionLabel.Height = 18
             _captionLabel.TextAlign = ContentAlignment.MiddleCenter
             _captionLabel.Visible = False
             _captionLabel.Font = New Font(Font, FontStyle.Bold)
+            _newRowBar.Dock = DockStyle.Bottom
+            _newRowBar.Height = 20
+            _newRowBar.Text = "Haga clic aquí para añadir una fila"
+            _newRowBar.TextAlign = ContentAlignment.MiddleLeft
+            _newRowBar.Visible = False
+            _newRowBar.TabStop = False
+            AddHandler _newRowBar.LinkClicked, Sub(s, e) RequestInsert()
             Controls.Add(_dgv)
+            Controls.Add(_newRowBar)
             Controls.Add(_filterBar)
             Controls.Add(_captionLabel)
             Size = New Size(300, 150)
@@ -106,12 +116,11 @@ Namespace C1.Win.C1TrueDBGrid
             AddHandler _dgv.CellValueChanged, AddressOf Dgv_CellValueChanged
             AddHandler _dgv.CurrentCellDirtyStateChanged, AddressOf Dgv_CurrentCellDirtyStateChanged
             AddHandler _dgv.RowLeaving, AddressOf Dgv_RowLeaving
-            AddHandler _dgv.UserDeletingRow, AddressOf Dgv_UserDeletingRow
             AddHandler _dgv.DataError, AddressOf Dgv_DataError
             AddHandler _dgv.CellFormatting, AddressOf Dgv_CellFormatting
             AddHandler _dgv.CellPainting, AddressOf Dgv_CellPainting
             AddHandler _dgv.CellClick, AddressOf Dgv_CellClick
-            AddHandler _dgv.RowHeaderMouseClick, AddressOf Dgv_RowHeaderMouseClick
+            AddHandler _dgv.MouseDown, AddressOf Dgv_RecordSelectorClick
             AddHandler _dgv.EditingControlShowing, AddressOf Dgv_EditingControlShowing
             AddHandler _dgv.Leave, AddressOf Dgv_Leave
             AddHandler _dgv.ColumnWidthChanged, Sub(s, e) LayoutFilterBar()
@@ -119,7 +128,7 @@ Namespace C1.Win.C1TrueDBGrid
             AddHandler _dgv.Scroll, Sub(s, e) LayoutFilterBar()
             AddHandler _dgv.Click, Sub(s, e) OnClick(e)
             AddHandler _dgv.DoubleClick, Sub(s, e) OnDoubleClick(e)
-            AddHandler _dgv.KeyDown, Sub(s, e) OnKeyDown(e)
+            AddHandler _dgv.KeyDown, AddressOf Dgv_KeyDown
             AddHandler _dgv.KeyUp, Sub(s, e) OnKeyUp(e)
             AddHandler _dgv.KeyPress, Sub(s, e) OnKeyPress(e)
             AddHandler _dgv.MouseDown, Sub(s, e) OnMouseDown(e)
@@ -719,8 +728,10 @@ Namespace C1.Win.C1TrueDBGrid
 
         Private Sub ApplyBehavior()
             _dgv.ReadOnly = Not _allowUpdate
-            _dgv.AllowUserToAddRows = _allowAddNew AndAlso _view IsNot Nothing AndAlso _view.AllowNew
-            _dgv.AllowUserToDeleteRows = _allowDelete
+            _dgv.AllowUserToAddRows = False
+            _newRowBar.Visible = _allowAddNew AndAlso _view IsNot Nothing AndAlso _view.AllowNew
+            ' Rows are deleted by the stand-in (Delete key) so BeforeDelete can cancel on every runtime.
+            _dgv.AllowUserToDeleteRows = False
             _dgv.SelectionMode = If(_marquee = MarqueeEnum.HighlightRow OrElse _marquee = MarqueeEnum.HighlightRowRaiseCell,
                                     DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.CellSelect)
         End Sub
@@ -885,25 +896,44 @@ Namespace C1.Win.C1TrueDBGrid
 
         Private Sub Dgv_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
             _editOld = _dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-            If Not _dgv.Rows(e.RowIndex).IsNewRow OrElse _insertApproved Then Return
-            ' Typing in the add-new row: BeforeInsert decides, after this event, whether the row is added.
-            e.Cancel = True
-            Dim colIndex As Integer = e.ColumnIndex
-            BeginInvoke(New MethodInvoker(Sub() RequestInsert(colIndex)))
         End Sub
 
-        Private Sub RequestInsert(ByVal colIndex As Integer)
+        ''' <summary>
+        ''' The add-new row (the bar under the rows, or Down on the last row): BeforeInsert may
+        ''' cancel; otherwise a new row is started and focused. Left untouched, it is dropped.
+        ''' </summary>
+        Private Sub RequestInsert()
+            If Not _allowAddNew OrElse _view Is Nothing OrElse Not _view.AllowNew Then Return
             Dim args As New CancelEventArgs
             RaiseEvent BeforeInsert(Me, args)
             If args.Cancel Then Return
             Try
-                _insertApproved = True
-                If _dgv.NewRowIndex >= 0 Then
-                    _dgv.CurrentCell = _dgv.Rows(_dgv.NewRowIndex).Cells(colIndex)
-                    _dgv.BeginEdit(True)
+                If _dgv.IsCurrentCellInEditMode Then _dgv.EndEdit()
+                If _cm IsNot Nothing Then _cm.AddNew() Else _view.AddNew()
+                Dim last As Integer = _view.Count - 1
+                If last >= 0 AndAlso _view(last).IsNew Then
+                    _addedRow = _view(last)
+                    MoveToRow(last, Col)
+                    If _dgv.CanFocus Then _dgv.Focus()
                 End If
-            Finally
-                _insertApproved = False
+            Catch ex As Exception
+                Trace.WriteLine("C1TrueDBGrid stand-in: " & ex.Message)
+            End Try
+        End Sub
+
+        ''' <summary>Drops the row RequestInsert started when the user left it without typing.</summary>
+        Private Sub DropUntouchedNewRow()
+            Dim rv As DataRowView = _addedRow
+            _addedRow = Nothing
+            If rv Is Nothing Then Return
+            Try
+                If rv.IsNew Then
+                    rv.CancelEdit()
+                ElseIf rv.Row.RowState = DataRowState.Added Then
+                    rv.Row.Delete()
+                End If
+            Catch ex As Exception
+                Trace.WriteLine("C1TrueDBGrid stand-in: " & ex.Message)
             End Try
         End Sub
 
@@ -936,9 +966,29 @@ Namespace C1.Win.C1TrueDBGrid
         End Sub
 
         ''' <summary>After a changed row is left it is saved to the DataTable, then AfterUpdate (and AfterInsert) fire.</summary>
+        Private Sub Dgv_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+            OnKeyDown(e)
+            If e.Handled Then Return
+            If e.KeyCode = Keys.Delete AndAlso e.Modifiers = Keys.None AndAlso _allowDelete AndAlso Not _dgv.IsCurrentCellInEditMode Then
+                e.Handled = True
+                Dim rows As List(Of DataRowView) = RowsToDelete()
+                If rows.Count > 0 AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() RequestDelete(rows)))
+                Return
+            End If
+            If e.KeyCode = Keys.Down AndAlso e.Modifiers = Keys.None AndAlso _allowAddNew AndAlso _addedRow Is Nothing AndAlso RowCount > 0 AndAlso Row = RowCount - 1 Then
+                e.Handled = True
+                If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf RequestInsert))
+            End If
+        End Sub
+
         Private Sub Dgv_RowLeaving(ByVal sender As Object, ByVal e As EventArgs)
             If _dgv.IsCurrentCellInEditMode Then _dgv.EndEdit()
+            If _addedRow IsNot Nothing AndAlso Not _rowDirty Then
+                If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf DropUntouchedNewRow)) Else DropUntouchedNewRow()
+                Return
+            End If
             If Not _rowDirty Then Return
+            _addedRow = Nothing
             Dim wasNew As Boolean = _rowWasNew
             _rowDirty = False
             _rowWasNew = False
@@ -973,20 +1023,19 @@ Namespace C1.Win.C1TrueDBGrid
             CommitRow(wasNew)
         End Sub
 
-        ''' <summary>Delete key: BeforeDelete decides, after this event, whether the selected rows go.</summary>
-        Private Sub Dgv_UserDeletingRow(ByVal sender As Object, ByVal e As DataGridViewRowCancelEventArgs)
-            e.Cancel = True
+        ''' <summary>The rows the Delete key removes: the selected rows, else the current one.</summary>
+        Private Function RowsToDelete() As List(Of DataRowView)
             Dim rows As New List(Of DataRowView)
-            For Each r As DataGridViewRow In _dgv.SelectedRows
-                Dim rv As DataRowView = RowView(r.Index)
+            For Each i As Integer In _selectedRows
+                Dim rv As DataRowView = RowView(i)
                 If rv IsNot Nothing Then rows.Add(rv)
             Next
             If rows.Count = 0 Then
-                Dim rv As DataRowView = RowView(e.Row.Index)
+                Dim rv As DataRowView = RowView(Row)
                 If rv IsNot Nothing Then rows.Add(rv)
             End If
-            If IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() RequestDelete(rows)))
-        End Sub
+            Return rows
+        End Function
 
         Private Sub RequestDelete(ByVal rows As List(Of DataRowView))
             Dim args As New CancelEventArgs
@@ -995,6 +1044,7 @@ Namespace C1.Win.C1TrueDBGrid
             For Each rv As DataRowView In rows
                 If rv.Row.RowState <> DataRowState.Deleted AndAlso rv.Row.RowState <> DataRowState.Detached Then rv.Delete()
             Next
+            _selectedRows.Clear()
             RaiseEvent AfterDelete(Me, EventArgs.Empty)
         End Sub
 
@@ -1055,6 +1105,13 @@ Namespace C1.Win.C1TrueDBGrid
                     e.FormattingApplied = True
                 End If
             End If
+            If c.DropDown IsNot Nothing AndAlso c.DropDown.ValueTranslate AndAlso TypeOf _dgv.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then
+                Dim shown As String = c.DropDown.TranslateValue(e.Value)
+                If shown IsNot Nothing Then
+                    e.Value = shown
+                    e.FormattingApplied = True
+                End If
+            End If
             If _selectedRows.Contains(e.RowIndex) Then
                 Dim sel As Style = _splits(0).SelectedStyleValue
                 e.CellStyle.BackColor = If(sel.BackColor.IsEmpty, SystemColors.Highlight, sel.BackColor)
@@ -1090,13 +1147,18 @@ Namespace C1.Win.C1TrueDBGrid
         End Sub
 
         ''' <summary>Clicking a record selector adds or removes the row from SelectedRows.</summary>
-        Private Sub Dgv_RowHeaderMouseClick(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs)
-            If _multiSelect = MultiSelectEnum.None OrElse e.RowIndex < 0 OrElse e.RowIndex >= RowCount Then Return
+        Private Sub Dgv_RecordSelectorClick(ByVal sender As Object, ByVal e As MouseEventArgs)
+            If e.Button <> MouseButtons.Left Then Return
+            Dim hit As DataGridView.HitTestInfo = _dgv.HitTest(e.X, e.Y)
+            If hit.Type <> DataGridViewHitTestType.RowHeader OrElse hit.RowIndex < 0 OrElse hit.RowIndex >= RowCount Then Return
+            Dim r As Integer = hit.RowIndex
+            If r <> Row Then MoveToRow(r, -1)
+            If _multiSelect = MultiSelectEnum.None Then Return
             If _multiSelect = MultiSelectEnum.Extended AndAlso (ModifierKeys And Keys.Control) = 0 Then _selectedRows.Clear()
-            If _selectedRows.Contains(e.RowIndex) Then
-                _selectedRows.Remove(e.RowIndex)
+            If _selectedRows.Contains(r) Then
+                _selectedRows.Remove(r)
             Else
-                _selectedRows.Add(e.RowIndex)
+                _selectedRows.Add(r)
             End If
         End Sub
 
@@ -1115,6 +1177,12 @@ Namespace C1.Win.C1TrueDBGrid
 
         Public Sub New()
             DoubleBuffered = True
+        End Sub
+
+        ''' <summary>Takes the focus when clicked (Mono leaves it where it was).</summary>
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If Not ContainsFocus AndAlso CanFocus Then Focus()
+            MyBase.OnMouseDown(e)
         End Sub
 
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean,
@@ -1249,6 +1317,16 @@ Namespace C1.Win.C1TrueDBGrid
                 Return _rowDivider
             End Get
         End Property
+
+        ''' <summary>The ListField text of the row whose DataField holds a value, or Nothing.</summary>
+        Friend Function TranslateValue(ByVal value As Object) As String
+            If _view Is Nothing OrElse value Is Nothing OrElse IsDBNull(value) OrElse DataField = "" OrElse ListField = "" Then Return Nothing
+            If Not _view.Table.Columns.Contains(DataField) OrElse Not _view.Table.Columns.Contains(ListField) Then Return Nothing
+            For Each rv As DataRowView In _view
+                If Object.Equals(rv(DataField), value) OrElse Convert.ToString(rv(DataField)) = Convert.ToString(value) Then Return Convert.ToString(rv(ListField))
+            Next
+            Return Nothing
+        End Function
 
         ''' <summary>Raises SelChange; True when a handler cancelled the pick.</summary>
         Friend Function RaiseSelChange() As Boolean

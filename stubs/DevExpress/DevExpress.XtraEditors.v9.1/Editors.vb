@@ -118,7 +118,7 @@ Namespace DevExpress.XtraEditors
 
         Private _properties As RepositoryItemButtonEdit
         Private ReadOnly _text As New TextBox
-        Private ReadOnly _buttonPanel As New FlowLayoutPanel
+        Private ReadOnly _buttons As New List(Of Button)
         Private ReadOnly _tips As New ToolTip
 
         Public Event EditValueChanged As EventHandler
@@ -130,17 +130,9 @@ Namespace DevExpress.XtraEditors
         Public Sub New(ByVal properties As RepositoryItemButtonEdit)
             _properties = properties
             _text.BorderStyle = System.Windows.Forms.BorderStyle.None
-            _text.Dock = DockStyle.Fill
-            _buttonPanel.Dock = DockStyle.Right
-            _buttonPanel.AutoSize = True
-            _buttonPanel.AutoSizeMode = AutoSizeMode.GrowAndShrink
-            _buttonPanel.WrapContents = False
-            _buttonPanel.Margin = Padding.Empty
-            _buttonPanel.Padding = Padding.Empty
             Controls.Add(_text)
-            Controls.Add(_buttonPanel)
             BackColor = SystemColors.Window
-            Height = 20
+            Size = New Size(120, 20)
             AddHandler _text.TextChanged, AddressOf TextChangedInner
             AddHandler _text.KeyDown, Sub(s, e) OnKeyDown(e)
             BuildButtons()
@@ -176,7 +168,11 @@ Namespace DevExpress.XtraEditors
 
         ''' <summary>Rebuilds the buttons from Properties.Buttons.</summary>
         Public Sub BuildButtons()
-            _buttonPanel.Controls.Clear()
+            For Each b As Button In _buttons
+                Controls.Remove(b)
+                b.Dispose()
+            Next
+            _buttons.Clear()
             _text.ReadOnly = _properties.TextEditStyle <> TextEditStyles.Standard
             For Each b As EditorButton In _properties.Buttons
                 If Not b.Visible Then Continue For
@@ -184,15 +180,28 @@ Namespace DevExpress.XtraEditors
                 btn.Text = b.DisplayText()
                 btn.Image = b.Image
                 btn.Enabled = b.Enabled
-                btn.Margin = Padding.Empty
                 btn.FlatStyle = FlatStyle.Flat
-                btn.Width = 22
-                btn.Height = 18
                 btn.Tag = b
+                btn.TabStop = False
                 If b.ToolTip <> "" Then _tips.SetToolTip(btn, b.ToolTip)
                 AddHandler btn.Click, AddressOf ButtonPressedInner
-                _buttonPanel.Controls.Add(btn)
+                _buttons.Add(btn)
+                Controls.Add(btn)
             Next
+            PerformLayout()
+        End Sub
+
+        ''' <summary>Buttons at the right edge, the text box in the rest.</summary>
+        Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            Dim w As Integer = ClientSize.Width
+            Dim h As Integer = ClientSize.Height
+            Dim x As Integer = w
+            For i As Integer = _buttons.Count - 1 To 0 Step -1
+                x -= 22
+                _buttons(i).SetBounds(x, 0, 22, h)
+            Next
+            _text.SetBounds(2, Math.Max(0, (h - _text.PreferredHeight) \ 2), Math.Max(10, x - 4), _text.PreferredHeight)
         End Sub
 
         ''' <summary>Presses a button as the user would.</summary>

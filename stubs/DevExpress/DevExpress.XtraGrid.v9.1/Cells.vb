@@ -137,9 +137,12 @@ Namespace DevExpress.XtraGrid
         End Sub
     End Class
 
-    ''' <summary>A column edited through a combo box filled from a RepositoryItemComboBox.</summary>
+    ''' <summary>
+    ''' A column edited through a combo box listing a RepositoryItemComboBox's items; picking
+    ''' one raises the item's SelectedIndexChanged with the combo box as sender.
+    ''' </summary>
     Public Class ComboEditColumn
-        Inherits DataGridViewColumn
+        Inherits DataGridViewComboBoxColumn
 
         Private ReadOnly _item As RepositoryItemComboBox
 
@@ -148,8 +151,11 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Public Sub New(ByVal item As RepositoryItemComboBox)
-            MyBase.New(New ComboEditCell)
             _item = item
+            DisplayStyle = DataGridViewComboBoxDisplayStyle.ComboBox
+            DisplayStyleForCurrentCellOnly = True
+            LoadItems()
+            AddHandler item.Items.Changed, Sub(s, e) LoadItems()
         End Sub
 
         Public ReadOnly Property Item() As RepositoryItemComboBox
@@ -157,145 +163,34 @@ Namespace DevExpress.XtraGrid
                 Return _item
             End Get
         End Property
-    End Class
 
-    Public Class ComboEditCell
-        Inherits DataGridViewTextBoxCell
-
-        Public Overrides ReadOnly Property EditType() As Type
-            Get
-                Return GetType(ComboEditingControl)
-            End Get
-        End Property
-
-        Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
-            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
-            Dim ctl As ComboEditingControl = TryCast(DataGridView.EditingControl, ComboEditingControl)
-            Dim col As ComboEditColumn = TryCast(OwningColumn, ComboEditColumn)
-            If ctl Is Nothing OrElse col Is Nothing Then Return
-            ctl.Load(col.Item, If(initialFormattedValue Is Nothing, "", initialFormattedValue.ToString()))
-        End Sub
-    End Class
-
-    ''' <summary>The combo box shown while a combo cell is edited; raises the item's SelectedIndexChanged.</summary>
-    Public Class ComboEditingControl
-        Inherits ComboBox
-        Implements IDataGridViewEditingControl
-
-        Private _grid As DataGridView
-        Private _changed As Boolean
-        Private _rowIndex As Integer
-        Private _item As RepositoryItemComboBox
-        Private _loading As Boolean
-
-        Friend Sub Load(ByVal item As RepositoryItemComboBox, ByVal text As String)
-            _loading = True
-            Try
-                _item = item
-                Items.Clear()
-                For Each o As Object In item.Items
-                    Items.Add(o)
-                Next
-                DropDownStyle = If(item.TextEditStyle = TextEditStyles.Standard, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
-                Dim i As Integer = -1
-                For k As Integer = 0 To Items.Count - 1
-                    If String.Equals(Items(k).ToString(), text, StringComparison.Ordinal) Then i = k : Exit For
-                Next
-                If i >= 0 Then
-                    SelectedIndex = i
-                ElseIf DropDownStyle = ComboBoxStyle.DropDown Then
-                    Me.Text = text
-                End If
-            Finally
-                _loading = False
-            End Try
+        Private Sub LoadItems()
+            Items.Clear()
+            For Each o As Object In _item.Items
+                If o IsNot Nothing AndAlso Not IsDBNull(o) Then Items.Add(o.ToString())
+            Next
         End Sub
 
-        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
-            MyBase.OnSelectedIndexChanged(e)
-            If _loading Then Return
-            NotifyChange()
-            If _item IsNot Nothing Then _item.RaiseSelectedIndexChanged(Me, e)
-        End Sub
-
-        Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-            MyBase.OnTextChanged(e)
-            If Not _loading Then NotifyChange()
-        End Sub
-
-        Private Sub NotifyChange()
-            _changed = True
-            If _grid IsNot Nothing Then _grid.NotifyCurrentCellDirty(True)
-        End Sub
-
-        Public Property EditingControlDataGridView() As DataGridView Implements IDataGridViewEditingControl.EditingControlDataGridView
-            Get
-                Return _grid
-            End Get
-            Set(ByVal value As DataGridView)
-                _grid = value
-            End Set
-        End Property
-
-        Public Property EditingControlFormattedValue() As Object Implements IDataGridViewEditingControl.EditingControlFormattedValue
-            Get
-                Return Text
-            End Get
-            Set(ByVal value As Object)
-                Text = If(value Is Nothing, "", value.ToString())
-            End Set
-        End Property
-
-        Public Property EditingControlRowIndex() As Integer Implements IDataGridViewEditingControl.EditingControlRowIndex
-            Get
-                Return _rowIndex
-            End Get
-            Set(ByVal value As Integer)
-                _rowIndex = value
-            End Set
-        End Property
-
-        Public Property EditingControlValueChanged() As Boolean Implements IDataGridViewEditingControl.EditingControlValueChanged
-            Get
-                Return _changed
-            End Get
-            Set(ByVal value As Boolean)
-                _changed = value
-            End Set
-        End Property
-
-        Public ReadOnly Property EditingPanelCursor() As Cursor Implements IDataGridViewEditingControl.EditingPanelCursor
-            Get
-                Return MyBase.Cursor
-            End Get
-        End Property
-
-        Public ReadOnly Property RepositionEditingControlOnValueChange() As Boolean Implements IDataGridViewEditingControl.RepositionEditingControlOnValueChange
-            Get
-                Return False
-            End Get
-        End Property
-
-        Public Sub ApplyCellStyleToEditingControl(ByVal dataGridViewCellStyle As DataGridViewCellStyle) Implements IDataGridViewEditingControl.ApplyCellStyleToEditingControl
-            Font = dataGridViewCellStyle.Font
-        End Sub
-
-        Public Function EditingControlWantsInputKey(ByVal keyData As Keys, ByVal dataGridViewWantsInputKey As Boolean) As Boolean Implements IDataGridViewEditingControl.EditingControlWantsInputKey
-            Select Case keyData And Keys.KeyCode
-                Case Keys.Up, Keys.Down, Keys.PageUp, Keys.PageDown, Keys.F4
-                    Return True
-                Case Keys.Left, Keys.Right, Keys.Home, Keys.End
-                    Return DropDownStyle = ComboBoxStyle.DropDown
-                Case Else
-                    Return Not dataGridViewWantsInputKey
-            End Select
+        Public Overrides Function Clone() As Object
+            Return New ComboEditColumn(_item)
         End Function
 
-        Public Function GetEditingControlFormattedValue(ByVal context As DataGridViewDataErrorContexts) As Object Implements IDataGridViewEditingControl.GetEditingControlFormattedValue
-            Return Text
-        End Function
+        ''' <summary>Hooks the editing combo box of a cell of this column (called when it is shown).</summary>
+        Friend Sub Attach(ByVal combo As ComboBox)
+            RemoveHandler combo.SelectionChangeCommitted, AddressOf Combo_SelectionChangeCommitted
+            AddHandler combo.SelectionChangeCommitted, AddressOf Combo_SelectionChangeCommitted
+            combo.Tag = Me
+        End Sub
 
-        Public Sub PrepareEditingControlForEdit(ByVal selectAll As Boolean) Implements IDataGridViewEditingControl.PrepareEditingControlForEdit
+        Friend Sub Detach(ByVal combo As ComboBox)
+            RemoveHandler combo.SelectionChangeCommitted, AddressOf Combo_SelectionChangeCommitted
+        End Sub
+
+        Private Sub Combo_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs)
+            Dim combo As ComboBox = CType(sender, ComboBox)
+            If combo.Tag IsNot Me Then Return
+            If DataGridView IsNot Nothing Then DataGridView.NotifyCurrentCellDirty(True)
+            _item.RaiseSelectedIndexChanged(combo, e)
         End Sub
     End Class
 

@@ -367,7 +367,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If Not c.AppearanceCell.UsedForeColor().IsEmpty Then dc.DefaultCellStyle.ForeColor = c.AppearanceCell.UsedForeColor()
                 If c.AppearanceCell.UsedFont() IsNot Nothing Then dc.DefaultCellStyle.Font = c.AppearanceCell.UsedFont()
                 dc.ToolTipText = c.ToolTip
-                If TypeOf dc Is ComboEditColumn Then dc.ReadOnly = dc.ReadOnly OrElse False
             Catch ex As Exception
                 Trace.WriteLine("XtraGrid stand-in: " & ex.Message)
             End Try
@@ -1159,8 +1158,19 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _dgv Is Nothing Then Return
             _dgv.ReadOnly = Not _editable
             _dgv.MultiSelect = _multiSelect
-            _dgv.AllowUserToAddRows = _editable AndAlso AllowInlineNewRow() AndAlso _view IsNot Nothing AndAlso _view.AllowNew
+            ' The new item row is the stand-in's own (a bar under the rows and Down on the last
+            ' row), not the DataGridView's, so InitNewRow fires once the row exists.
+            _dgv.AllowUserToAddRows = False
+            If GridControl IsNot Nothing Then GridControl.ShowNewRowBar(CanAddInline(), NewItemRowCaption())
         End Sub
+
+        Private Function CanAddInline() As Boolean
+            Return _editable AndAlso AllowInlineNewRow() AndAlso _view IsNot Nothing AndAlso _view.AllowNew
+        End Function
+
+        Protected Overridable Function NewItemRowCaption() As String
+            Return ""
+        End Function
 
         Protected Overridable Function AllowInlineNewRow() As Boolean
             Return False
@@ -1255,7 +1265,13 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Dgv_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
             If _editingControl IsNot Nothing Then RemoveHandler _editingControl.TextChanged, AddressOf EditingControl_TextChanged
+            If TypeOf _editingControl Is ComboBox AndAlso TypeOf CType(_editingControl, ComboBox).Tag Is ComboEditColumn Then
+                CType(CType(_editingControl, ComboBox).Tag, ComboEditColumn).Detach(CType(_editingControl, ComboBox))
+            End If
             _editingControl = e.Control
+            If TypeOf e.Control Is ComboBox AndAlso _dgv.CurrentCell IsNot Nothing AndAlso TypeOf _dgv.Columns(_dgv.CurrentCell.ColumnIndex) Is ComboEditColumn Then
+                CType(_dgv.Columns(_dgv.CurrentCell.ColumnIndex), ComboEditColumn).Attach(CType(e.Control, ComboBox))
+            End If
             If _editingControl IsNot Nothing Then AddHandler _editingControl.TextChanged, AddressOf EditingControl_TextChanged
         End Sub
 
@@ -1317,6 +1333,13 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Dgv_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
             RaiseEvent KeyDown(Me, e)
+            If e.Handled Then Return
+            ' Down on the last row opens the new item row, as in the view being stood in for.
+            If e.KeyCode = Keys.Down AndAlso e.Modifiers = Keys.None AndAlso CanAddInline() AndAlso
+               FocusedRowHandle = RowCount - 1 AndAlso PendingIndex() < 0 Then
+                AddNewRow()
+                e.Handled = True
+            End If
         End Sub
 
         Private Sub Dgv_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)

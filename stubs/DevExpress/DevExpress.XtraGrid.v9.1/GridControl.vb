@@ -136,7 +136,8 @@ Namespace DevExpress.XtraGrid
 
         Private ReadOnly _grid As New GridDataGridView
         Private ReadOnly _footer As New Panel
-        Private ReadOnly _filterRow As New DataGridView
+        Private ReadOnly _newRowBar As New LinkLabel
+        Private ReadOnly _filterRow As New FocusingDataGridView
         Private ReadOnly _views As New ViewRepositoryCollection
         Private ReadOnly _navigator As New ControlNavigator
         Private ReadOnly _lookAndFeel As New UserLookAndFeel
@@ -172,8 +173,16 @@ Namespace DevExpress.XtraGrid
             _filterRow.Visible = False
             _filterRow.BackgroundColor = SystemColors.Info
             _filterRow.EditMode = DataGridViewEditMode.EditOnEnter
+            _filterRow.TabStop = False
+            _newRowBar.Dock = DockStyle.Bottom
+            _newRowBar.Height = 20
+            _newRowBar.TextAlign = ContentAlignment.MiddleLeft
+            _newRowBar.Visible = False
+            _newRowBar.TabStop = False
+            AddHandler _newRowBar.LinkClicked, AddressOf NewRowBar_Clicked
             Controls.Add(_grid)
             Controls.Add(_filterRow)
+            Controls.Add(_newRowBar)
             Controls.Add(_footer)
             Size = New Size(400, 200)
             AddHandler _grid.Click, Sub(s, e) OnClick(e)
@@ -344,6 +353,19 @@ Namespace DevExpress.XtraGrid
             _footer.ResumeLayout()
         End Sub
 
+        ''' <summary>Shows the "new row" bar under the rows (the view's new item row).</summary>
+        Friend Sub ShowNewRowBar(ByVal visible As Boolean, ByVal text As String)
+            _newRowBar.Visible = visible
+            _newRowBar.Text = If(String.IsNullOrEmpty(text), "Haga clic aquí para añadir una fila", text)
+        End Sub
+
+        Private Sub NewRowBar_Clicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+            Dim view As ColumnView = TryCast(_mainView, ColumnView)
+            If view Is Nothing Then Return
+            If _grid.CanFocus Then _grid.Focus()
+            view.AddNewRow()
+        End Sub
+
         Friend Sub ShowFilterRow(ByVal visible As Boolean)
             _filterRow.Visible = visible
             LayoutFilterRow()
@@ -403,12 +425,22 @@ Namespace DevExpress.XtraGrid
 
     End Class
 
+    ''' <summary>A DataGridView that takes the focus when clicked (Mono leaves it where it was).</summary>
+    Public Class FocusingDataGridView
+        Inherits DataGridView
+
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If Not ContainsFocus AndAlso CanFocus Then Focus()
+            MyBase.OnMouseDown(e)
+        End Sub
+    End Class
+
     ''' <summary>
     ''' The DataGridView inside a grid control. RowLeaving is raised (cancelable) before the
     ''' current cell moves to another row, on every runtime (Mono raises no RowValidating).
     ''' </summary>
     Public Class GridDataGridView
-        Inherits DataGridView
+        Inherits FocusingDataGridView
 
         Public Event RowLeaving As CancelEventHandler
 

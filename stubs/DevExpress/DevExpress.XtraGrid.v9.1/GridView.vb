@@ -440,6 +440,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return _optionsView.NewItemRowPosition <> NewItemRowPosition.None
         End Function
 
+        Protected Overrides Function NewItemRowCaption() As String
+            Return NewItemRowText
+        End Function
+
         Friend Overrides Sub Attach(ByVal grid As GridControl)
             MyBase.Attach(grid)
             ApplyOptions()
