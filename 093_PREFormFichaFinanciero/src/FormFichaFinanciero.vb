@@ -1,0 +1,58 @@
+''' <summary>
+''' Base de los documentos financieros (pedidos, albaranes, facturas, presupuestos...): la ficha de
+''' FormFicha con la cabecera en SplitContainer4.Panel2 y los totales en Panel1, leídos y grabados
+''' con NEGFichas.Financiero, y el número oficial del contador del documento.
+''' </summary>
+Public Class FormFichaFinanciero
+
+    ''' <summary>Estado del documento tal como lo comparan las fichas (valores de tipestadoPrincipal).</summary>
+    Public Enum EstadoFicha As Integer
+        InsercionL = 1
+    End Enum
+
+    Public Enum ModoFichaEnum As Integer
+        Insertar = 1
+    End Enum
+
+    Protected NegGeneral As New Global.NEGGeneral.General
+    Private mFinanciero As NEGFichas.Financiero
+
+    Public NumOficial As String = ""
+    Public idCfgContador As Integer = -1
+    Public FormularioCargado As Boolean = False
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        tipoFormularioFicha = "financiero"
+    End Sub
+
+    Public Overrides Sub CargaFormulario(ByVal dtSeguridadUsuario As DataTable, ByVal idUsuarioActual As Integer)
+        FormularioCargado = False
+        MyBase.CargaFormulario(dtSeguridadUsuario, idUsuarioActual)
+        FormularioCargado = True
+    End Sub
+
+    Private ReadOnly Property Financiero() As NEGFichas.Financiero
+        Get
+            If mFinanciero Is Nothing Then mFinanciero = New NEGFichas.Financiero
+            Return mFinanciero
+        End Get
+    End Property
+
+    ''' <summary>La cabecera del documento está en SplitContainer4.Panel2 y sus totales en Panel1.</summary>
+    Protected Overrides Sub RellenarCabecera()
+        Financiero.RellenarText(Me, idTabla, SplitContainer4)
+    End Sub
+
+    Protected Overrides Sub GrabarCabecera()
+        Financiero.GrabarDatos(idTabla, "text", tabla, "campopadre", SplitContainer4, Name, Panel1)
+    End Sub
+
+    ''' <summary>Trazabilidad del documento: de dónde viene y adónde ha ido.</summary>
+    Private Sub TBtnTrazabilidad_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnTrazabilidad.Click
+        Dim traza As New frmTrazabilidadCompra(tabla, idTabla, tablaRel)
+        traza.ShowDialog(Me)
+    End Sub
+
+End Class
