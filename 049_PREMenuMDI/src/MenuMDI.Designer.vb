@@ -63,6 +63,15 @@ Partial Class MenuMDI
         Me.RepositoryItemTextEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
         Me.PopupMenuBuscar = New DevExpress.XtraBars.PopupMenu(Me.components)
         Me.BarDockControl1 = New DevExpress.XtraBars.BarDockControl
+        Me.krHorizontal = New ComponentFactory.Krypton.Navigator.KryptonNavigator
+        Me.krBotonesMDI = New ComponentFactory.Krypton.Navigator.KryptonNavigator
+        Me.PCerrar = New ComponentFactory.Krypton.Navigator.KryptonPage
+        Me.PNuevo = New ComponentFactory.Krypton.Navigator.KryptonPage
+        Me.PModificar = New ComponentFactory.Krypton.Navigator.KryptonPage
+        Me.PEliminar = New ComponentFactory.Krypton.Navigator.KryptonPage
+        Me.PMisDoc = New ComponentFactory.Krypton.Navigator.KryptonPage
+        Me.PCambiarUsuario = New ComponentFactory.Krypton.Navigator.KryptonPage
+        Me.S = New ComponentFactory.Krypton.Navigator.KryptonPage
         CType(Me.NavBar, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.CMVentana.SuspendLayout()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -305,7 +314,6 @@ Partial Class MenuMDI
         Me.btnFavoritos.Id = 45
         Me.btnFavoritos.Name = "btnFavoritos"
         Me.btnFavoritos.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
-        Me.btnFavoritos.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         '
         'PopupMenuFavoritos
         '
@@ -484,12 +492,41 @@ Partial Class MenuMDI
         Me.BarDockControl1.Appearance.Options.UseForeColor = True
         Me.BarDockControl1.Appearance.Options.UseTextOptions = True
         '
+        'krHorizontal
+        '
+        Me.krHorizontal.Dock = System.Windows.Forms.DockStyle.Top
+        Me.krHorizontal.Name = "krHorizontal"
+        Me.krHorizontal.Size = New System.Drawing.Size(1021, 24)
+        '
+        'krBotonesMDI
+        '
+        Me.krBotonesMDI.Dock = System.Windows.Forms.DockStyle.Top
+        Me.krBotonesMDI.Name = "krBotonesMDI"
+        Me.krBotonesMDI.Pages.AddRange(New ComponentFactory.Krypton.Navigator.KryptonPage() {Me.PCerrar, Me.PNuevo, Me.PModificar, Me.PEliminar, Me.PMisDoc, Me.PCambiarUsuario, Me.S})
+        Me.krBotonesMDI.Size = New System.Drawing.Size(1021, 24)
+        Me.PCerrar.Name = "PCerrar"
+        Me.PCerrar.Text = "Cerrar"
+        Me.PNuevo.Name = "PNuevo"
+        Me.PNuevo.Text = "Nuevo"
+        Me.PModificar.Name = "PModificar"
+        Me.PModificar.Text = "Modificar"
+        Me.PEliminar.Name = "PEliminar"
+        Me.PEliminar.Text = "Eliminar"
+        Me.PMisDoc.Name = "PMisDoc"
+        Me.PMisDoc.Text = "Mis Documentos"
+        Me.PCambiarUsuario.Name = "PCambiarUsuario"
+        Me.PCambiarUsuario.Text = "Cambiar usuario"
+        Me.S.Name = "S"
+        Me.S.Text = " "
+        '
         'MenuMDI
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1021, 608)
         Me.Controls.Add(Me.NavBar)
+        Me.Controls.Add(Me.krBotonesMDI)
+        Me.Controls.Add(Me.krHorizontal)
         Me.Controls.Add(Me.BarDockControl1)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
@@ -552,4 +589,13 @@ Partial Class MenuMDI
     Friend WithEvents BarLargeButtonItem1 As DevExpress.XtraBars.BarLargeButtonItem
     Friend WithEvents BarLargeButtonItem2 As DevExpress.XtraBars.BarLargeButtonItem
     Friend WithEvents BarLargeButtonItem3 As DevExpress.XtraBars.BarLargeButtonItem
+    Public WithEvents krHorizontal As ComponentFactory.Krypton.Navigator.KryptonNavigator
+    Public WithEvents krBotonesMDI As ComponentFactory.Krypton.Navigator.KryptonNavigator
+    Protected WithEvents PCerrar As ComponentFactory.Krypton.Navigator.KryptonPage
+    Protected WithEvents PNuevo As ComponentFactory.Krypton.Navigator.KryptonPage
+    Protected WithEvents PModificar As ComponentFactory.Krypton.Navigator.KryptonPage
+    Protected WithEvents PEliminar As ComponentFactory.Krypton.Navigator.KryptonPage
+    Protected WithEvents PMisDoc As ComponentFactory.Krypton.Navigator.KryptonPage
+    Protected WithEvents PCambiarUsuario As ComponentFactory.Krypton.Navigator.KryptonPage
+    Protected WithEvents S As ComponentFactory.Krypton.Navigator.KryptonPage
 End Class

@@ -33,6 +33,9 @@ Partial Public Class MenuMDI
     Public Sub New()
         InitializeComponent()
         AddHandler BarManager1.ItemClick, AddressOf BarManager1_ItemClick
+        For Each c As Control In Me.Controls
+            If TypeOf c Is MdiClient Then AddHandler c.MouseUp, AddressOf MdiClient_MouseUp
+        Next
     End Sub
 
     '********************************************************************
@@ -63,9 +66,13 @@ Partial Public Class MenuMDI
             CargarIconoBarraTareas()
             habilitarBarraAccion(True)
             cargarParametrosEmpresa()
-            ' BarMenus must already hold at least one link when Load runs. Otherwise ItemLinks(0)
-            ' throws and the message box below is shown.
-            BarMenus.ItemLinks(0).Item.PerformClick(BarMenus.ItemLinks(0))
+            ' The first top menu opens: on BarMenus, or on krHorizontal when a derived shell
+            ' loaded its menus there.
+            If BarMenus.ItemLinks.Count > 0 Then
+                BarMenus.ItemLinks(0).Item.PerformClick(BarMenus.ItemLinks(0))
+            ElseIf krHorizontal.Pages.Count > 0 Then
+                mostrarGrupos(krHorizontal.Pages(0).Tag)
+            End If
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "MenuMDI_Load", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -117,8 +124,8 @@ Partial Public Class MenuMDI
     End Sub
 
 
-    Private Sub krHorizontal_Selected(ByVal sender As Object, ByVal e As ComponentFactory.Krypton.Navigator.KryptonPageEventArgs)
-
+    Private Sub krHorizontal_Selected(ByVal sender As Object, ByVal e As ComponentFactory.Krypton.Navigator.KryptonPageEventArgs) Handles krHorizontal.Selected
+        If e.Item IsNot Nothing Then mostrarGrupos(e.Item.Tag)
     End Sub
 
     Private Sub NavBar_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavBar.LinkClicked
@@ -376,20 +383,20 @@ Partial Public Class MenuMDI
             i = System.Windows.Forms.Application.OpenForms.Count
             i = i - 1
             Try
-                ' Item(0) is taken to be this shell, so every other form is closed one at a time
-                ' from index 1. Each Close removes that form from OpenForms, which shrinks the
-                ' count.
-                While System.Windows.Forms.Application.OpenForms.Count > 1
+                ' Item(0) is the main form: this shell, or the login when one opened it. Every
+                ' other form but this shell is closed, from the last one back.
+                For i = System.Windows.Forms.Application.OpenForms.Count - 1 To 1 Step -1
                     Try
-                        System.Windows.Forms.Application.OpenForms.Item(1).Close()
+                        If i < System.Windows.Forms.Application.OpenForms.Count AndAlso System.Windows.Forms.Application.OpenForms.Item(i) IsNot Me Then System.Windows.Forms.Application.OpenForms.Item(i).Close()
                     Catch ex As Exception
                     End Try
-
-                End While
-                ' After all child windows close, the shell is hidden and its menu bar emptied
-                ' until the menus are loaded again.
+                Next
+                ' After all child windows close, the shell is hidden and its menus emptied
+                ' until the menus are loaded again; a login that opened it shows again.
                 Me.Visible = False
                 BarMenus.ClearLinks()
+                krHorizontal.Pages.Clear()
+                If System.Windows.Forms.Application.OpenForms.Item(0) IsNot Me Then System.Windows.Forms.Application.OpenForms.Item(0).Show()
                 Me.NEGMenuMDI.EliminarTablaTemporal(TablaTemporal)
                 ' Marks the temporary table as gone so that the Closing handler does not try to
                 ' delete it a second time.
@@ -982,5 +989,141 @@ Partial Public Class MenuMDI
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CMFavoritos_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try
+    End Sub
+
+    '********************************************************************
+    ' FUNCION: Pulsación en una barra: menú superior, barra de acción, favoritos
+    '          o resultado de la búsqueda de pantallas.
+    ' RECIBE: el elemento pulsado
+    ' DEVUELVE: -
+    '********************************************************************
+    Private Sub BarManager1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+        Try
+            ' Menú superior: Tag "tipo|idCfgCampo"
+            If TypeOf e.Item Is BarCheckItem Then
+                mostrarGrupos(e.Item.Tag)
+                Exit Sub
+            End If
+            Select Case e.Item.Name
+                Case btnCerrar.Name
+                    cerrarVentana()
+                Case btnNuevo.Name, btnModificar.Name
+                    abrirFicha(e.Item Is btnNuevo)
+                Case btnEliminar.Name
+                    eliminarRegistro()
+                Case btnMisDocumentos.Name
+                    CrearEnsamblado("PREGestionDocumental.FRMDocumento", 2)
+                Case btnCambiarUsuario.Name
+                    CambiarUsurio_Click(sender, e)
+                Case BarLargeButtonItem1.Name 'Ver favoritos: los del usuario guardados en FAVORITOS
+                    Dim con As New DATConSQLServer.ConexionSQLSERVER
+                    con.AgregarParametro("idCfgUsuario", idUsuario)
+                    For Each fila As DataRow In con.CargarDataTable("SELECT idCfgCampo FROM FAVORITOS WHERE idCfgUsuario=@idCfgUsuario", DATConSQLServer.ConexionSQLSERVER.tipoConsulta.Texto, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.Produccion).Rows
+                        If Not IsNothing(buscarLinkNavBar(fila(0))) Then enlazarFavorito(buscarLinkNavBar(fila(0)).Item, True)
+                    Next
+                    mostrarGrupos("|-1")
+                Case BarLargeButtonItem2.Name 'Añadir a favoritos
+                    CMFavoritos_ItemClicked(sender, Nothing)
+                    If Not IsNothing(NavBar.SelectedLink) Then enlazarFavorito(NavBar.SelectedLink.Item, True)
+                Case BarLargeButtonItem3.Name 'Eliminar de favoritos: la pantalla seleccionada en el NavBar
+                    If IsNothing(NavBar.SelectedLink) Then Exit Sub
+                    Dim con As New DATConSQLServer.ConexionSQLSERVER
+                    con.AgregarParametro("idCfgUsuario", idUsuario)
+                    con.AgregarParametro("idCfgCampo", CInt(NavBar.SelectedLink.Item.Tag))
+                    con.EjecutarSQL("DELETE FROM FAVORITOS WHERE idCfgUsuario=@idCfgUsuario AND idCfgCampo=@idCfgCampo", DATConSQLServer.ConexionSQLSERVER.tipoAcceso.Produccion)
+                    enlazarFavorito(NavBar.SelectedLink.Item, False)
+                Case Else
+                    ' Pantalla encontrada por buscarPantallas: Tag = idCfgCampo. Se abre como su enlace del menú.
+                    If IsNumeric(e.Item.Tag) Then
+                        seleccionarGrupoNavBar(e.Item.Tag)
+                        NavBar.PerformLinkClick(buscarLinkNavBar(e.Item.Tag))
+                    End If
+            End Select
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BarManager1_ItemClick", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        End Try
+    End Sub
+
+    ' Muestra los grupos del NavBar de un menú superior ("tipo|idCfgCampo"): su grupo y sus grupos secundarios.
+    Private Sub mostrarGrupos(ByVal pTag As String)
+        Dim id As String = pTag.Substring(pTag.IndexOf("|") + 1)
+        For Each grupo As DevExpress.XtraNavBar.NavBarGroup In NavBar.Groups
+            grupo.Visible = grupo.Tag = id OrElse (dtSeguridadUsuario.Columns.Contains("idCfgCampoPadre") AndAlso _
+                            dtSeguridadUsuario.Select("idCfgCampo=" & grupo.Tag & " AND idCfgCampoPadre=" & id).Length > 0)
+            grupo.Expanded = grupo.Visible
+        Next
+    End Sub
+
+    Private Function buscarLinkNavBar(ByVal pidCfgCampo As Integer) As DevExpress.XtraNavBar.NavBarItemLink
+        For Each grupo As DevExpress.XtraNavBar.NavBarGroup In NavBar.Groups
+            For Each link As DevExpress.XtraNavBar.NavBarItemLink In grupo.ItemLinks
+                If link.Item.Tag = pidCfgCampo Then Return link
+            Next
+        Next
+        Return Nothing
+    End Function
+
+    ' Cerrar: la ventana activa, o la aplicación tras preguntar cuando no queda ninguna.
+    Private Sub cerrarVentana()
+        If Not IsNothing(Me.ActiveMdiChild) Then
+            negFichas.EliminarVentanaAbierta("op" & Me.ActiveMdiChild.Name, idUsuario, False)
+            Me.ActiveMdiChild.Close()
+        ElseIf MessageBox.Show("Se va a cerrar la aplicación, ¿ Desea continuar ? ", "Cerrar aplicación", MessageBoxButtons.YesNo, _
+                               MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            negFichas.EliminarVentanaAbierta("", idUsuario, True)
+            ' The main form ends the program: this shell, or the login that opened it.
+            Dim principal As Form = Application.OpenForms(0)
+            Me.Close()
+            If principal IsNot Me Then principal.Close()
+        End If
+    End Sub
+
+    ' Nuevo / Modificar: la lista activa abre su ficha, con el estado que pide el botón.
+    Private Sub abrirFicha(ByVal pNuevo As Boolean)
+        Dim lista As PREFormTablaAdvGrid.frmTabla = TryCast(Me.ActiveMdiChild, PREFormTablaAdvGrid.frmTabla)
+        If IsNothing(lista) Then Exit Sub
+        pInfo = lista.GetType.GetProperty("estadoFicha")
+        mi2 = lista.GetType.GetMethod("GC_DoubleClick")
+        If Not IsNothing(pInfo) Then pInfo.SetValue(lista, IIf(pNuevo, "NUEVO", "MODIFICAR"), Nothing)
+        mi2.Invoke(lista, New Object() {lista, EventArgs.Empty})
+    End Sub
+
+    ' Eliminar: el registro seleccionado de la lista activa, con las comprobaciones del circuito.
+    Private Sub eliminarRegistro()
+        Dim lista As PREFormTablaAdvGrid.frmTabla = TryCast(Me.ActiveMdiChild, PREFormTablaAdvGrid.frmTabla)
+        If IsNothing(lista) OrElse lista.DevolveridTablaSeleccionada() < 0 Then Exit Sub
+        If Me.NEGMenuMDI.eliminarRelacion(Me.NEGGeneral.DameNombres(lista.Name, Global.NEGGeneral.General.tipNombre.Tabla), _
+                                         lista.DevolveridTablaSeleccionada(), borrarVentasCascada, borrarComprasCascada) Then
+            lista.RefrescarGrid()
+        End If
+    End Sub
+
+    ' Añade o quita una pantalla del grupo Favoritos del NavBar.
+    Private Sub enlazarFavorito(ByVal item As DevExpress.XtraNavBar.NavBarItem, ByVal pAñadir As Boolean)
+        If IsNothing(NavBar.Groups.Item("Favoritos")) Then
+            Dim Grupo As New DevExpress.XtraNavBar.NavBarGroup
+            Grupo.Tag = "-1"
+            Grupo.Name = "Favoritos"
+            Grupo.Caption = "Favoritos"
+            Grupo.Visible = False
+            NavBar.Groups.Add(Grupo)
+        End If
+        Dim enlaces As DevExpress.XtraNavBar.NavLinkCollection = NavBar.Groups.Item("Favoritos").ItemLinks
+        For Each link As DevExpress.XtraNavBar.NavBarItemLink In enlaces
+            If link.Item Is item Then
+                If Not pAñadir Then enlaces.Remove(link)
+                Exit Sub
+            End If
+        Next
+        If pAñadir Then enlaces.Add(item)
+    End Sub
+
+    Private Sub MenuMDI_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MdiChildActivate
+        ventanaActiva()
+    End Sub
+
+    ' Botón derecho sobre el área de ventanas: menú de ventanas abiertas y recientes.
+    Private Sub MdiClient_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = Windows.Forms.MouseButtons.Right Then menuVentanasAbiertas(Control.MousePosition)
     End Sub
 End Class

@@ -264,7 +264,9 @@ Public Class frmLogin
         Try
 
             'borramos el fichero y creamos con texto del oculto
-            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath + "\gest_bd.cfg", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            ' The one-argument DeleteFile also deletes permanently; Mono's runtime sends the
+            ' three-argument one to DeleteDirectory, which fails on a file.
+            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath + "\gest_bd.cfg")
             Dim texto As String = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath + "\$gest_bd.cfg")
             ' The file was just deleted, so AppendText creates it again holding exactly the text
             ' of $gest_bd.cfg.
