@@ -1,6 +1,7 @@
 Imports C1.Win.C1TrueDBGrid
 Imports NEGFichas
 Imports NEGGeneral
+Imports General = NEGGeneral.General
 Imports ComponentFactory.Krypton.Toolkit
 
 Partial Public Class frmConfiguracionResidencia

@@ -37,7 +37,7 @@ Partial Public Class FRMAccesos
     ''' InitializeComponent.
     ''' </summary>
     Private NegFichas As New Global.NEGFichas.General
-    Private NegGeneral As New Global.NEGGeneral.General
+    Private NegocioGeneral As New Global.NEGGeneral.General
     Private NGGrid As New Global.NEGGeneralAdvGrid.Grid
     Private NGSql As New Global.NEGGeneralAdvGrid.SQL
 

@@ -624,6 +624,16 @@ Public Class Financiero
 
 #Region "FACTURA COMPRA"
 
+    ''' <summary>
+    ''' Para el actualizador de líneas: la cabecera se calcula como en CalcularCabeceraFinancieroFacCompra sobre el
+    ''' total de las líneas (con su IVA); el subtotal de la cabecera es la suma de los subtotales de las líneas.
+    ''' </summary>
+    Function CalcularCabeceraFinancieroFacCompraActualizadorLineas(ByVal ptotalIVALineas As Double, ByVal pSubTotal As Double, ByVal pTotalLineas As Double, ByVal pDescPorcen As Double, ByVal pIvaPorcen As Double, ByVal pREPorcen As Double, ByVal pRFPorcen As Double, ByVal pProntoPagoPorcen As Double, ByVal pIRPFPorcen As Double) As DataTable
+        Dim dtb As DataTable = CalcularCabeceraFinancieroFacCompra(ptotalIVALineas, pTotalLineas, pDescPorcen, pIvaPorcen, pREPorcen, pRFPorcen, pProntoPagoPorcen, pIRPFPorcen)
+        If dtb.Rows.Count > 0 Then dtb.Rows(0)("SUBTOTAL") = pSubTotal.ToString("#,##0.00")
+        Return dtb
+    End Function
+
     Function CalcularCabeceraFinancieroFacCompra(ByVal ptotalIVALineas As Double, ByVal pSubTotal As Double, ByVal pDescPorcen As Double, ByVal pIvaPorcen As Double, ByVal pREPorcen As Double, ByVal pRFPorcen As Double, ByVal pProntoPagoPorcen As Double, ByVal pIRPFPorcen As Double) As DataTable
 
         'esta funcion se diferencnia de la de venta en que la base imponible solo es calcula con el neto y no se le suma la suma de lineas.

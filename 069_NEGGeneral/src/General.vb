@@ -185,6 +185,18 @@ Public Class General
         Normal = 0
         Busqueda = 1
         NormalModal = 2
+        ftablagestor = 0
+        Modal = 1
+        Buscar = 1
+        Buscador = 1
+        kBusqueda = 1
+        Dialogo = 1
+        Formulario = 1
+        Ficha = 1
+        FormularioFicha = 1
+        fichaNoDock = 1
+        VentanasAdicionales = 1
+        FichasNoNavegacionHijas = 1
     End Enum
     Private _NombreFormActual As String
     ''' <summary>
@@ -1163,7 +1175,7 @@ Public Class General
     ''' Busqueda and NormalModal block until the form closes. Normal opens an MDI child, so
     ''' formDueño must be an MDI container or WinForms throws.
     ''' </summary>
-    Public Sub AbrirVentana(ByVal formAbrir As Form, ByVal formDueño As Form, ByVal tipo As tipoFormulario)
+    Public Sub AbrirVentana(ByVal formAbrir As Form, ByVal formDueño As Form, Optional ByVal tipo As tipoFormulario = tipoFormulario.Busqueda)
         Select Case tipo
             Case tipoFormulario.Busqueda
                 formAbrir.Owner = formDueño

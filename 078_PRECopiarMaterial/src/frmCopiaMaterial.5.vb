@@ -303,7 +303,7 @@ Partial Public Class frmCopiaMaterial
     End Sub
 
     Private Sub BtTalla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtTalla.Click
-        Dim ventana As New frmBuscar(frmBuscar.TipoCarga.Tabla, "mtrTalla", ".:: Talla / Calibre ::.", "material")
+        Dim ventana As New frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Tabla, "mtrTalla", ".:: Talla / Calibre ::.", "material")
 
         ventana.ShowDialog(Me)
         ' FilaADevolver is Nothing when the search is closed without a choice, and the fields then
@@ -318,7 +318,7 @@ Partial Public Class frmCopiaMaterial
     End Sub
 
     Private Sub BtnColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnColor.Click
-        Dim ventana As New frmBuscar(frmBuscar.TipoCarga.Tabla, "tipColor", ".:: Color / Tono ::.", "material")
+        Dim ventana As New frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Tabla, "tipColor", ".:: Color / Tono ::.", "material")
 
         ventana.ShowDialog(Me)
         If Not IsNothing(ventana.FilaADevolver) Then
@@ -329,7 +329,7 @@ Partial Public Class frmCopiaMaterial
     End Sub
 
     Private Sub BtnMtrTipo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMtrTipo.Click
-        Dim ventana As New frmBuscar(frmBuscar.TipoCarga.Tabla, "MtrTipo", ".:: Tipo de material ::.", "material")
+        Dim ventana As New frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Tabla, "MtrTipo", ".:: Tipo de material ::.", "material")
 
         ventana.ShowDialog(Me)
         If Not IsNothing(ventana.FilaADevolver) Then
@@ -346,7 +346,7 @@ Partial Public Class frmCopiaMaterial
             ' Val and CLng reduce the id text to a number, with 0 for text that is not numeric,
             ' before it goes into the query.
             Dim consultasql As String = "SELECT * FROM MTRFAMILIA WHERE IDMTRTIPO=" & CLng(Val(mtrtipo_id.Text))
-            Dim ventana As New frmBuscar(frmBuscar.TipoCarga.Sql, consultasql, ".:: Familia de material ::.", "material")
+            Dim ventana As New frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Sql, consultasql, ".:: Familia de material ::.", "material")
 
             ventana.ShowDialog(Me)
             If Not IsNothing(ventana.FilaADevolver) Then
@@ -363,7 +363,7 @@ Partial Public Class frmCopiaMaterial
             MessageBox.Show("Seleccione una familia, para poder elegir entre una de sus subfamilias.", "SubFamilia Material", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             Dim consultasql As String = "SELECT * FROM SUBFAMILIA WHERE IDMTRFAMILIA=" & CLng(Val(mtrfamilia_id.Text))
-            Dim ventana As New frmBuscar(frmBuscar.TipoCarga.Sql, consultasql, ".:: SubFamilia de material ::.", "material")
+            Dim ventana As New frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Sql, consultasql, ".:: SubFamilia de material ::.", "material")
 
             ventana.ShowDialog(Me)
             If Not IsNothing(ventana.FilaADevolver) Then
@@ -378,7 +378,7 @@ Partial Public Class frmCopiaMaterial
     Private Sub BtnBuscarAlmacen_Material_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarAlmacen_Material.Click
         ' Only active warehouses are listed.
         Dim consultasql As String = "SELECT IDALMACEN, NOMALMACEN AS 'ALMACÉN' FROM ALMACEN WHERE ACTIVO=1"
-        Dim ventana As New frmBuscar(frmBuscar.TipoCarga.Sql, consultasql, ".:: Almacén ::.", "material")
+        Dim ventana As New frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Sql, consultasql, ".:: Almacén ::.", "material")
 
         ventana.ShowDialog(Me)
         If Not IsNothing(ventana.FilaADevolver) Then

@@ -1,4 +1,5 @@
 Imports NEGFichas.General
+Imports NEGGeneral.General
 Imports System.Data.SqlClient
 
 Partial Public Class frmGenerarMaterial

@@ -5,6 +5,7 @@ Imports NEGGeneralAdvGrid.NEGGeneralAdvGrid
 Imports System.Drawing.Printing
 Imports System.Drawing.Text
 Imports PREHerramientaBuscarAG.frmBuscar
+Imports PREHerramientaBuscarAG
 Imports System.Math
 
 Partial Public Class frmGenerarMaterial
