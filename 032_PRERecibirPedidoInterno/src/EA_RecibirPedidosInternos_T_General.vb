@@ -111,7 +111,7 @@ Public Class EA_RecibirPedidosInternos_T_General
         Dim IP, BBDDDatos, BBDDSeguridad As String
         Dim DS As DataTable
         Try
-            Select Case Caso
+            Select Case Caso.ToLower
                 Case "cambiarestado"
                     If dtFilasSeleccionadas.Rows.Count > 0 Then
                         For Each fila As DataRow In dtFilasSeleccionadas.Rows

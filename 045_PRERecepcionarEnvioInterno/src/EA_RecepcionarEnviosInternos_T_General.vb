@@ -47,7 +47,7 @@ Public Class EA_RecepcionarEnviosInternos_T_General
     ''' stock and marks the line received. Lines with no warehouse are only listed in a message at
     ''' the end.
     ''' </summary>
-    Public Overloads Overrides Sub EjecutarProceso(Optional ByVal Caso As String = "")
+    Public Overloads Overrides Sub EjecutarProceso(ByVal Caso As String)
         Dim DT As New DataTable, errores As String, advertencias As String
         Try
             Dim fi As DataRow, FilaError As DataRow, dtStock As DataTable, IdMat As Integer, idAux As Integer

@@ -127,9 +127,7 @@ Public Class PRERecibirPedidosInternos
     End Sub
 
     Public Overrides Sub EjecutarProceso(ByVal Caso As String)
-        Select Case Caso
-            ' The Case labels are lower-case while the menu item names are mixed-case, so matching
-            ' depends on the form Caso is passed in.
+        Select Case Caso.ToLower
             Case "cambiarestado"
 
                 If dtFilasSeleccionadas.Rows.Count > 0 Then

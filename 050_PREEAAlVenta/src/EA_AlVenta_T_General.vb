@@ -81,7 +81,7 @@ Public Class EA_AlVenta_T_General
                                                         "AlVentaLin", _
                                                         "AlVentaAnexo", "FaVenta", "FaVentaLin", "FaVentaAnexo", _
                                                         "TipAgruparAlbCli", _
-                                                        Me.dtFilasSeleccionadas, Me.idCfgCampoDest, -1, False)
+                                                        Me.dtFilasSeleccionadas, Me.idCfgCampoDest, -1, False, idUsuario, Today.Date)
 
             ElseIf rbFinanciero.Checked = True Then
 
@@ -89,14 +89,14 @@ Public Class EA_AlVenta_T_General
                        "AlVentaLin", _
                        "AlVentaAnexo", "FaVenta", "FaVentaLin", "FaVentaAnexo", _
                        "TipAgruparAlbCli", _
-                       Me.dtFilasSeleccionadas, Me.idCfgCampoDest, 0, False)
+                       Me.dtFilasSeleccionadas, Me.idCfgCampoDest, 0, False, idUsuario, Today.Date)
 
             ElseIf rbCliente.Checked = True Then
                 negFinanciero = New NEGPrilaLin.Ventas("AlVenta", _
                        "AlVentaLin", _
                        "AlVentaAnexo", "FaVenta", "FaVentaLin", "FaVentaAnexo", _
                        "TipAgruparAlbCli", _
-                       Me.dtFilasSeleccionadas, Me.idCfgCampoDest, 1, False)
+                       Me.dtFilasSeleccionadas, Me.idCfgCampoDest, 1, False, idUsuario, Today.Date)
             End If
 
 
