@@ -46,7 +46,7 @@ Public Class EA_RecepcionarEnviosInternos_T_General
     ''' <summary>
     ''' Receives every selected line, then lists in one message the lines that had no warehouse.
     ''' </summary>
-    Public Overrides Sub EjecutarProceso(Optional ByVal Caso As String = "")
+    Public Overrides Sub EjecutarProceso(ByVal Caso As String)
         'Procesado de datos.
         Dim dt As New DataTable
         dt.Columns.Add(New DataColumn("Error", GetType(System.String)))

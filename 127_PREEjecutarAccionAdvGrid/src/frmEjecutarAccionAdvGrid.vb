@@ -277,6 +277,7 @@ Public Class frmEjecutarAccionAdvGrid
 
     Private Sub CmBtnEjecutarProceso_ItemClickedBase(ByVal sender As Object, ByVal e As ToolStripItemClickedEventArgs) Handles CmBtnEjecutarProceso.ItemClicked
         CmBtnEjecutarProceso.Close()
+        CargarFilasSeleccionadas()
         EjecutarProceso(e.ClickedItem.Name)
     End Sub
 
