@@ -318,7 +318,7 @@ Public Class EA_PedCompra_T_General
     ''' </summary>
     Private Sub EstadoLineasPedido()
         Try
-            If Not negFinanciero.cadenaidLineasInsertadas() = "" Then
+            If Not negFinanciero.cadenaidLineasInsertadas = "" Then
                 cadenaSQL = " UPDATE PedCompraLinea " & _
                             " SET idTipEstadoPedCompraLinea = 1 " & _
                             " WHERE (idPedcompraLinea IN( " & negFinanciero.cadenaidLineasInsertadas & " ) )"
