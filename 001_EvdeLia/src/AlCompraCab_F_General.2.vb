@@ -64,7 +64,7 @@ Partial Public Class AlCompraCab_F_General
         Try
             ' An instance of the caller's table form is built by name only to read tipoFormulario.
             ' The name must resolve as assembly name plus type name, or CreateInstance throws.
-            frmTabla = CType(Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & NegGeneral.DameNombres(NomFormularioLlamador, General.tipNombre.frmTabla)).Unwrap(), PREFormTabla.frmTabla)
+            frmTabla = CType(Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & NegGeneral.DameNombres(NomFormularioLlamador, Global.NEGGeneral.General.tipNombre.frmTabla)).Unwrap(), PREFormTabla.frmTabla)
 
             ' The open caller is cast to the form type that matches tipoFormulario. An unknown
             ' value leaves the flag unset, and a caller that is no longer open makes Item return
@@ -104,7 +104,7 @@ Partial Public Class AlCompraCab_F_General
                 strSQL = "SELECT Descripcion,RecargoFinanciero,DtoProntoPago FROM CnPago WHERE (idCnPago = " & CInt(text_9.Text) & ")"
 
                 'Establezco la conexion
-                dts = NegFicha.EjecutarSelect(strSQL, General.tipoAcceso.FichaGeneral)
+                dts = NegFicha.EjecutarSelect(strSQL, Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
 
                 ' When idCnPago has no row, the three boxes keep whatever they held before.
                 If (dts.Rows.Count > 0) Then
@@ -140,7 +140,7 @@ Partial Public Class AlCompraCab_F_General
                          " FROM  ProAnexo  INNER JOIN  CnPago ON ProAnexo.idCnPago = CnPago.idCnPago " & _
                          " WHERE     (idProveedor = " & CInt(text_3.Text) & ")"
 
-                dtsCondiciones = NegFicha.EjecutarSelect(strSQL, General.tipoAcceso.FichaGeneral)
+                dtsCondiciones = NegFicha.EjecutarSelect(strSQL, Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
 
                 ' These fields are zeroed before the result is checked, so a supplier with no
                 ' terms does not keep the values of the previously selected one.
@@ -188,7 +188,7 @@ Partial Public Class AlCompraCab_F_General
                      " FROM Proveedor " & _
                      " WHERE     (Proveedor.idProveedor = " & idProveedor & ")"
 
-            dtsTipoProveedor = NegFicha.EjecutarSelect(strSQL, General.tipoAcceso.FichaGeneral)
+            dtsTipoProveedor = NegFicha.EjecutarSelect(strSQL, Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
 
             text_6.SelectedValue = dtsTipoProveedor.Rows(0).Item(0)
 
@@ -241,7 +241,7 @@ Partial Public Class AlCompraCab_F_General
             If estadoRelacion = FormFichaFinanciero.tipestadoRelacion.Insertar Then
 
                 NegFicha.EjecutarSQL(" DELETE FROM MATALMACEN " & _
-                                      " WHERE (IDMATALMACEN = " & idMatAlmacen & ")", General.tipoAcceso.FichaGeneral)
+                                      " WHERE (IDMATALMACEN = " & idMatAlmacen & ")", Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
 
             End If
         Catch ex As Exception
@@ -269,7 +269,7 @@ Partial Public Class AlCompraCab_F_General
 
             ' ValorInicialDatosLinea has already replaced empty boxes with 0, which keeps CDbl
             ' from throwing on a blank quantity, price or discount.
-            dts = negFichaFinanciero.CalcularLineaFinanciero(CDbl(txtalcompralin_6.Text), CDbl(txtalcompralin_7.Text), CDbl(txtalcompralin_9.Text))
+            dts = negFichaFinanciero.CalcularLineaFinanciero(CDbl(txtalcompralin_6.Text), CDbl(txtalcompralin_7.Text), CDbl(txtalcompralin_9.Text), NEGFichas.Financiero.Entidad.COMPRAS)
 
             txtalcompralin_8.Text = dts.Rows(0).Item("SUBTOTAL")
             txtalcompralin_10.Text = dts.Rows(0).Item("DESCEUROS")
@@ -362,7 +362,7 @@ Partial Public Class AlCompraCab_F_General
 
 
             'Cerrar la ficha actual y establecer el focus en la tabla que llama
-            CType(My.Application.OpenForms.Item(NegGeneral.DameNombres(Name, General.tipNombre.frmTabla)), PREFormTablaAdvGrid.frmTabla).RefrescarGridDesdeFicha()
+            CType(My.Application.OpenForms.Item(NegGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.frmTabla)), PREFormTablaAdvGrid.frmTabla).RefrescarGridDesdeFicha()
 
 
         Else
@@ -373,6 +373,7 @@ Partial Public Class AlCompraCab_F_General
         End If
 
 
+        Dim Continuar As Boolean = True
         ' Continuar is read after the caller has been refreshed or notified. The form only closes
         ' when it is True.
         If Continuar = True Then
@@ -430,7 +431,7 @@ Partial Public Class AlCompraCab_F_General
                 ' closed, and entries added there then appear in the list.
                 frmTablaTipo.ShowDialog()
 
-                NegFicha.CargarCombo(tabla, campoID, campoDes, 0, cmbCombo, General.tipoConsulta.General, General.tipoAcceso.FichaGeneral)
+                NegFicha.CargarCombo(tabla, campoID, campoDes, 0, cmbCombo, Global.NEGGeneral.General.tipoConsulta.General, Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
 
         End Select
 

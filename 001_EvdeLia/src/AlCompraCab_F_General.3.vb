@@ -82,7 +82,7 @@ Partial Public Class AlCompraCab_F_General
         Else
             FrmBusqueda = Nothing
         End If
-        NegGeneral.AbrirVentana(FrmBusqueda, Me, NEGGeneral.General.tipoFormulario.Buscar) '----Abre Un Buscar Delante de Cualquier Otra Ventana
+        NegGeneral.AbrirVentana(FrmBusqueda, Me, Global.NEGGeneral.General.tipoFormulario.Buscar) '----Abre Un Buscar Delante de Cualquier Otra Ventana
     End Sub
 
 
@@ -96,7 +96,7 @@ Partial Public Class AlCompraCab_F_General
 
             FrmBusqueda = New PREHerramientaBuscar.FRMBuscar(strNomTablaRel, Me.SplitContainer4, strNomTablaRel, Me.dtSeguridadUsuarioFicha, CInt(idUsuario), False, idCfgCampo, Nothing)
 
-            NegGeneral.AbrirVentana(FrmBusqueda, Me, NEGGeneral.General.tipoFormulario.Buscar)  '----Abre Un Buscar Delante de Cualquier Otra Ventana
+            NegGeneral.AbrirVentana(FrmBusqueda, Me, Global.NEGGeneral.General.tipoFormulario.Buscar)  '----Abre Un Buscar Delante de Cualquier Otra Ventana
 
             '----Actualizamos el cajón de texto del número oficial
             text_1.Text = NegFicha.Contador(CInt(text_22.Text), tabla)
@@ -246,7 +246,7 @@ Partial Public Class AlCompraCab_F_General
     End Sub
 
     Private Sub CmTBtnImprimir_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMTBtnImprimir.ItemClicked
-        Dim frmRep As New frmReport("cob")
+        Dim frmRep As New PREFormTablaAdvGrid.frmReport("cob")
         Dim dt As New DataTable
         Dim nombre As String = e.ClickedItem.Name
         Dim empresa As String
@@ -262,7 +262,7 @@ Partial Public Class AlCompraCab_F_General
                 ' Single quotes in the id are doubled so the value cannot close the SQL literal.
                 empresa = "Exec AlbaranCompra_RPT '" & Replace(CStr(idTabla), "'", "''") & "'"
                 Try
-                    dt = NegFicha.EjecutarSelect(empresa, NEGGeneral.General.tipoAcceso.SqlServer)
+                    dt = NegFicha.EjecutarSelect(empresa, Global.NEGGeneral.General.tipoAcceso.SqlServer)
                     ' A UNC path in the item's Tag is used as it is. Any other path is appended to
                     ' the application folder, so it must begin with a separator. For example,
                     ' "\Informes\" gives <app folder>\Informes\AlbaranCompra.rpt.
@@ -291,7 +291,7 @@ Partial Public Class AlCompraCab_F_General
     Private Function comprobarIdiomaDoc(ByVal generico As String)
         Dim direProveedor As String = text_3.Text
         Dim sql As String = "SELECT idIdiomaAlb FROM proIdioma WHERE idProveedor =" & CInt(direProveedor)
-        Dim dtIdiomaAlb As DataTable = NegFicha.EjecutarSelect(sql, NEGGeneral.General.tipoAcceso.SqlServer)
+        Dim dtIdiomaAlb As DataTable = NegFicha.EjecutarSelect(sql, Global.NEGGeneral.General.tipoAcceso.SqlServer)
         Dim idIdComprobar As Integer
         Dim dtIdioma As DataTable
         ' A supplier with no proIdioma row gets the report name that was clicked.
@@ -299,7 +299,7 @@ Partial Public Class AlCompraCab_F_General
             Return generico
         Else
             idIdComprobar = dtIdiomaAlb.Rows(0)(0)
-            dtIdioma = NegFicha.EjecutarSelect("SELECT desTipIdioma, SufInformes FROM tipIdioma WHERE idTipIdioma=" & CStr(idIdComprobar), NEGGeneral.General.tipoAcceso.SqlServer)
+            dtIdioma = NegFicha.EjecutarSelect("SELECT desTipIdioma, SufInformes FROM tipIdioma WHERE idTipIdioma=" & CStr(idIdComprobar), Global.NEGGeneral.General.tipoAcceso.SqlServer)
             ' The match is exact and case sensitive. For any language other than "ESPAÑOL", the
             ' name is always AlbaranCompra plus the language suffix, whichever of the two items
             ' was clicked.

@@ -29,15 +29,15 @@ Public Class AlCompraCab_T_General
     Public Overrides Sub GC_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GC.DoubleClick
         ' -1 means no detail form of this kind is open; otherwise the double click does nothing,
         ' so only one is open at a time.
-        If MenuMdi.EstaAbierto(negGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.Ficha)) = -1 Then
+        If MenuMdi.EstaAbierto(negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.Ficha)) = -1 Then
             Dim frmFicha As New PREFormFichaFinanciero.FormFichaFinanciero
 
             If negFichas.ComprobarSeguridad(DtSeguridad, "op" & Me.Name.ToString) Then
                 Try
                     ' The detail form is built by name from this assembly, so that class must
                     ' exist here, have a parameterless constructor and be a FormFichaFinanciero.
-                    frmFicha = Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & negGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.Ficha)).Unwrap
-                    frmFicha.idTabla = GV.GetRowCellValue(GV.FocusedRowHandle, "id" & negGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.Tabla))
+                    frmFicha = Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.Ficha)).Unwrap
+                    frmFicha.idTabla = GV.GetRowCellValue(GV.FocusedRowHandle, "id" & negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.Tabla))
                     frmFicha.CargaFormulario(DtSeguridad, MenuMdi.idUsuario)
                     frmFicha.MdiParent = MenuMdi
                     frmFicha.Dock = DockStyle.Fill
@@ -56,7 +56,7 @@ Public Class AlCompraCab_T_General
     End Sub
 
     Public Sub CmBtnImprimir_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CmBtnImprimir.ItemClicked
-        Dim frmReport As New frmReport("cob")
+        Dim frmReport As New PREFormTablaAdvGrid.frmReport("cob")
         Dim ds As New DataTable
         Dim dtReports As New DataTable
         Dim Generico As String = e.ClickedItem.Name
@@ -68,7 +68,7 @@ Public Class AlCompraCab_T_General
         frmReport.CrystalReportViewer1.Dock = DockStyle.Fill
 
 
-        dtReports = negFichas.EjecutarSelect("SELECT * FROM CFGINFORME WHERE NombreInterno='" & Replace(Generico, "'", "''") & "' AND idCfgcampo=" & idCfgCampo & "", NEGGeneral.General.tipoAcceso.Normal)
+        dtReports = negFichas.EjecutarSelect("SELECT * FROM CFGINFORME WHERE NombreInterno='" & Replace(Generico, "'", "''") & "' AND idCfgcampo=" & idCfgCampo & "", Global.NEGGeneral.General.tipoAcceso.Normal)
 
         ' Reports not configured for this screen, or not of type 2, do nothing.
         If dtReports.Rows.Count > 0 Then
@@ -85,7 +85,7 @@ Public Class AlCompraCab_T_General
                         Dim ConsultaAnterior As String = "Exec AlbaranCompra_RPT '" & Replace(CStr(DevolveridTablaSeleccionada()), "'", "''") & "'"
 
                         Try
-                            ds = negFichas.EjecutarSelect(ConsultaAnterior, NEGGeneral.General.tipoAcceso.Normal)
+                            ds = negFichas.EjecutarSelect(ConsultaAnterior, Global.NEGGeneral.General.tipoAcceso.Normal)
 
                             ' A Tag starting with "\\" is a network share path and is used as is;
                             ' otherwise it is appended to the program folder, so it must begin
@@ -117,7 +117,7 @@ Public Class AlCompraCab_T_General
     Private Function comprobarIdiomaDoc(ByVal generico As String)
         ' The language follows the supplier of the focused row, the same row whose id is printed.
         Dim idProveedor As String = GV.GetRowCellValue(GV.FocusedRowHandle, "idProveedor")
-        Dim dtDatos As DataTable = negFichas.EjecutarSelect("SELECT idIdiomaAlb FROM proIdioma WHERE idProveedor ='" & Replace(idProveedor, "'", "''") & "'", NEGGeneral.General.tipoAcceso.Normal)
+        Dim dtDatos As DataTable = negFichas.EjecutarSelect("SELECT idIdiomaAlb FROM proIdioma WHERE idProveedor ='" & Replace(idProveedor, "'", "''") & "'", Global.NEGGeneral.General.tipoAcceso.Normal)
 
         ' A supplier with no language row keeps the clicked report.
         If dtDatos.Rows.Count < 1 Then
@@ -128,7 +128,7 @@ Public Class AlCompraCab_T_General
         ' 0 is read without checking the count.
         Dim idTipIdioma As Integer = CInt(dtDatos.Rows(0)(0))
 
-        Dim dtDatosIdioma As DataTable = negFichas.EjecutarSelect("SELECT desTipIdioma, SufInformes FROM tipIdioma WHERE idTipIdioma=" & idTipIdioma, NEGGeneral.General.tipoAcceso.Normal)
+        Dim dtDatosIdioma As DataTable = negFichas.EjecutarSelect("SELECT desTipIdioma, SufInformes FROM tipIdioma WHERE idTipIdioma=" & idTipIdioma, Global.NEGGeneral.General.tipoAcceso.Normal)
 
         'Si el idioma es español generaremos el documento específico de dicho idioma
         If dtDatosIdioma.Rows(0)(0) = "ESPAÑOL" Then

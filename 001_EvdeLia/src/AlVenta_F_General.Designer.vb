@@ -735,4 +735,6 @@ Partial Class AlVenta_F_General
         Me.InitializeComponentPart6()
 
     End Sub
+    Friend WithEvents BtnCliBanco As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents Btn_Pry As ComponentFactory.Krypton.Toolkit.KryptonButton
 End Class

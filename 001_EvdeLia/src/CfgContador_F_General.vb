@@ -10,7 +10,7 @@ Public Class CfgContador_F_General
         'Este tipo de ordenación permite saber si el formulario fue abierto desde una busqueda
         If Not Me.abiertoDesdeBusqueda Then
             'Dentro de un Adimensional
-            Dim formularioReferencia As PREFormTablaAdvGrid.frmTabla = DirectCast(My.Application.OpenForms.Item(negGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.Tabla)), PREFormTablaAdvGrid.frmTabla)
+            Dim formularioReferencia As PREFormTablaAdvGrid.frmTabla = DirectCast(My.Application.OpenForms.Item(negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.Tabla)), PREFormTablaAdvGrid.frmTabla)
             formularioReferencia.RefrescarGridDesdeFicha()
         ElseIf Me.abiertoDesdeBusqueda = True Then
             'Fuera de un Adimensional (es abierto desde una tabla externa)
@@ -60,7 +60,7 @@ Public Class CfgContador_F_General
         End If
 
 
-        negGeneral.AbrirVentana(formularioBusqueda, Me, NEGGeneral.General.tipoFormulario.FichasNoNavegacionHijas)
+        negGeneral.AbrirVentana(formularioBusqueda, Me, Global.NEGGeneral.General.tipoFormulario.FichasNoNavegacionHijas)
 
     End Sub
 
@@ -71,7 +71,7 @@ Public Class CfgContador_F_General
 
         ' The caller's table form is created only to read tipoFormulario, which decides the cast
         ' below. Any other value changes nothing.
-        formularioReferencia = DirectCast(Activator.CreateInstance(Nothing, nombreEnsamblado & "." & negGeneral.DameNombres(NomFormularioLlamador, NEGGeneral.General.tipNombre.Tabla)).Unwrap, PREFormTabla.frmTabla)
+        formularioReferencia = DirectCast(Activator.CreateInstance(Nothing, nombreEnsamblado & "." & negGeneral.DameNombres(NomFormularioLlamador, Global.NEGGeneral.General.tipNombre.Tabla)).Unwrap, PREFormTabla.frmTabla)
         Select Case formularioReferencia.tipoFormulario
             Case "normal"
                 ' The caller must still be open under NomFormularioLlamador.
@@ -111,7 +111,7 @@ Public Class CfgContador_F_General
                 formulario.ShowDialog()
                 ' The combo is reloaded after the dialog closes so entries added there appear in
                 ' the list.
-                negFicha.CargarCombo(tablaFK, campoClave, campoDescripcion, 0, comboEx, NEGGeneral.General.tipoConsulta.Tabla, NEGGeneral.General.tipoAcceso.Normal)
+                negFicha.CargarCombo(tablaFK, campoClave, campoDescripcion, 0, comboEx, Global.NEGGeneral.General.tipoConsulta.Tabla, Global.NEGGeneral.General.tipoAcceso.Normal)
         End Select
     End Sub
 
@@ -136,7 +136,7 @@ Public Class CfgContador_F_General
             Dim consulta As String = " SELECT COUNT(*)  FROM  CfgContCampo  WHERE (idCfgCampo = " & idCfgCampo & ") AND  (Predefinido = 1)"
             ' The count covers every counter of this table, including the one being edited. So a
             ' saved default that is re-checked also prompts.
-            If negFicha.EjecutarSelect(consulta, NEGGeneral.General.tipoAcceso.Normal).Rows(0).Item(0) >= 1 Then
+            If negFicha.EjecutarSelect(consulta, Global.NEGGeneral.General.tipoAcceso.Normal).Rows(0).Item(0) >= 1 Then
                 'si ya tiene uno mas el actual debe ser 1
 
                 txtcfgcontcampo_4.Checked = False
@@ -145,7 +145,7 @@ Public Class CfgContador_F_General
                 ' non-default. That change raises CheckedChanged, but the handler ignores it
                 ' because Checked is False.
                 If Windows.Forms.MessageBox.Show("La tabla " & tabla & " ya tiene un contador predefinido asignado.¿Aún así deseas asignar este contador para la tabla  " & tabla & " como predefinido?", "Contador Predefinido", Windows.Forms.MessageBoxButtons.YesNo, Windows.Forms.MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                    negFicha.EjecutarSQL(" UPDATE CfgContCampo SET    Predefinido=0  WHERE (idCfgCampo = " & idCfgCampo & ")", NEGGeneral.General.tipoAcceso.Normal)
+                    negFicha.EjecutarSQL(" UPDATE CfgContCampo SET    Predefinido=0  WHERE (idCfgCampo = " & idCfgCampo & ")", Global.NEGGeneral.General.tipoAcceso.Normal)
                     ' Re-checking raises CheckedChanged again and re-enters here. The UPDATE above
                     ' has zeroed the count, so no second prompt appears.
                     txtcfgcontcampo_4.Checked = True

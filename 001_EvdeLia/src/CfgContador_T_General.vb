@@ -34,7 +34,7 @@ Public Class CfgContador_T_General
 
     Public Overrides Sub GC_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GC.DoubleClick
         ' Any result other than -1 counts as already open, so no second copy is created.
-        If MenuMdi.EstaAbierto(negGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.ClaseFormBD)) <> -1 Then
+        If MenuMdi.EstaAbierto(negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.ClaseFormBD)) <> -1 Then
             Exit Sub
         End If
 
@@ -47,9 +47,9 @@ Public Class CfgContador_T_General
                 ' A Nothing assembly name resolves the type in the executing assembly. The type
                 ' name is this assembly's name plus the class name from DameNombres.
                 _Ficha = Activator.CreateInstance(Nothing, _
-                                 My.Application.Info.AssemblyName.ToString & "." & negGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.ClaseFormBD)).Unwrap
+                                 My.Application.Info.AssemblyName.ToString & "." & negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.ClaseFormBD)).Unwrap
                 ' The key column is "id" plus the table name, read from the focused row.
-                _Ficha.idTabla = GV.GetRowCellValue(GV.FocusedRowHandle, "id" & negGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.NombreFormTablaBD))
+                _Ficha.idTabla = GV.GetRowCellValue(GV.FocusedRowHandle, "id" & negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.NombreFormTablaBD))
                 _Ficha.CargaFormulario(DtSeguridad, MenuMdi.idUsuario)
                 _Ficha.MdiParent = MenuMdi
                 _Ficha.Dock = DockStyle.Fill

@@ -113,7 +113,7 @@ Public Class DiarioCajaTPV
         If nidAlVent = -1 Then
             MsgBox("Ha seleccionado un movimiento manual. Los movimientos manuales no tienen ticket, solo las ventas.", MsgBoxStyle.Information, "ERROR AL MOSTRAR TICKET")
         Else
-            Dim frmreporte As New frmReport("cob")
+            Dim frmreporte As New PREFormTablaAdvGrid.frmReport("cob")
 
             Dim ntabla As DataTable = New DataTable
             Dim negficha As NEGFichas.Financiero = New NEGFichas.Financiero
@@ -284,7 +284,7 @@ Public Class DiarioCajaTPV
 
     Private Sub imprimirInformeCierre()
 
-        Dim frmreporte As New frmReport("cob")
+        Dim frmreporte As New PREFormTablaAdvGrid.frmReport("cob")
 
         Dim ntabla As DataTable = New DataTable
         Dim negficha As NEGFichas.Financiero = New NEGFichas.Financiero

@@ -268,11 +268,11 @@ Partial Public Class EA_Tarifa_T_General
         Select Case nombre
             Case "RBCREAR"
                 TDBGrid.ClearFields()
-                CargarTarifasActivas()
+                CargarTarifasActivas(0, 0, 0, 0, 0, 0, "TARIFA")
                 GBAplicarSobre.Text = ("Tarifa Nueva Sobre:")
                 TxTestadoFicha.Text = "NUEVO"
             Case "RBMODIFICAR"
-                CargarTarifasActivas()
+                CargarTarifasActivas(0, 0, 0, 0, 0, 0, "TARIFA")
                 GBAplicarSobre.Text = ("Filtrar Por:")
                 TxTestadoFicha.Text = "MODIFICAR"
             Case "RBCOMPRAPROVEEDOR", "RBVENTAFIJO", "RBCOMPRAGENERICO", "RBMEDIOCOMPRAFECHA"

@@ -229,7 +229,7 @@ Partial Public Class EA_Tarifa_T_General
                                  "PrecioOpcion=" & Replace(PrecioOpcion, ",", ".") & ", " & _
                                  "  IncrementoOpcion=" & Replace(FormatNumber(IncrementoOpcion, 2, , , True), ",", ".") & ", " & _
                                  "  DescuentoProveedor= " & Replace(FormatNumber(DescuentoProveedor, 2, , , True), ",", ".") & " WHERE idTarLineas=" & idTarLineas & "", _
-                                 NEGGeneral.General.tipoAcceso.ContextoReal)
+                                 Global.NEGGeneral.General.tipoAcceso.ContextoReal)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -326,7 +326,7 @@ Partial Public Class EA_Tarifa_T_General
             ' date is written in the short date format of the current culture.
             negFicha.EjecutarSelect("INSERT INTO Tarifa VALUES(  " &
                                     " " & idTarifa & ", '" & Replace(NombreTarifa, "'", "''") & "', " &
-                                    "  1,0,0,0,'','" & DateTime.Now.ToShortDateString & "' )", NEGGeneral.General.tipoAcceso.ContextoReal)
+                                    "  1,0,0,0,'','" & DateTime.Now.ToShortDateString & "' )", Global.NEGGeneral.General.tipoAcceso.ContextoReal)
 
             ' Every new tariff is linked to every customer. If the Tarifa insert throws, control
             ' jumps to the Catch and no customer links are made.
@@ -359,7 +359,7 @@ Partial Public Class EA_Tarifa_T_General
             If DescuentoProveedor.ToString = "" Then DescuentoProveedor = 0
 
             ' The value from CalcularIdMaximo is used directly as the new TarLineas key.
-            idMaximo = negFicha.CalcularIdMaximo("TARLINEAS", NEGGeneral.General.tipoAcceso.ContextoReal)
+            idMaximo = negFicha.CalcularIdMaximo("TARLINEAS", Global.NEGGeneral.General.tipoAcceso.ContextoReal)
 
             ' This is also positional: id, tariff, material, description, price, discount,
             ' concept, three fixed zeros, supplier, option, option price, increment, date,
@@ -371,7 +371,7 @@ Partial Public Class EA_Tarifa_T_General
                                     idProveedor & ",'" & Replace(opcion, "'", "''") & "'," & _
                                     Replace(PrecioOpcion, ",", ".") & "," & Replace(IncrementoOpcion, ",", ".") & ",'" & _
                                     DateTime.Now.ToShortDateString & "'," & _
-                                    Replace(DescuentoProveedor, ",", ".") & ")", NEGGeneral.General.tipoAcceso.ContextoReal)
+                                    Replace(DescuentoProveedor, ",", ".") & ")", Global.NEGGeneral.General.tipoAcceso.ContextoReal)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InsertTarLineas_Sql", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -390,7 +390,7 @@ Partial Public Class EA_Tarifa_T_General
 
         Try
 
-            dtCliente = negFicha.EjecutarSelect("SELECT IDCLIENTE,NOMBRE,RAZONSOCIAL FROM CLIENTE", NEGGeneral.General.tipoAcceso.ContextoReal)
+            dtCliente = negFicha.EjecutarSelect("SELECT IDCLIENTE,NOMBRE,RAZONSOCIAL FROM CLIENTE", Global.NEGGeneral.General.tipoAcceso.ContextoReal)
 
             ' A failure part way through leaves the links already inserted in place and skips the
             ' remaining customers.
@@ -398,12 +398,12 @@ Partial Public Class EA_Tarifa_T_General
 
                 ' The id is asked for again for every customer, because each insert adds a row to
                 ' TARCLIENTES.
-                idMaximo = negFicha.CalcularIdMaximo("TARCLIENTES", NEGGeneral.General.tipoAcceso.ContextoReal)
+                idMaximo = negFicha.CalcularIdMaximo("TARCLIENTES", Global.NEGGeneral.General.tipoAcceso.ContextoReal)
                 negFicha.EjecutarSQL("INSERT INTO TARCLIENTES VALUES ( " & idMaximo & "," & _
                                      " " & idTarifa & "," & _
                                      " " & dtCliente.Rows(fila).Item("IDCLIENTE") & ", " & _
                                      " '" & Replace(dtCliente.Rows(fila).Item("NOMBRE").ToString, "'", "''") & "'," & _
-                                     "0)", NEGGeneral.General.tipoAcceso.ContextoReal)
+                                     "0)", Global.NEGGeneral.General.tipoAcceso.ContextoReal)
             Next
 
         Catch ex As Exception
@@ -423,7 +423,7 @@ Partial Public Class EA_Tarifa_T_General
 
             dtPro = negFicha.EjecutarSelect(" SELECT *  FROM RLMATPRO " & _
                                             " WHERE (IDMATERIAL = " & idMaterial & ") " & _
-                                            "  AND (IDPROVEEDOR=" & idProveedor & ")", NEGGeneral.General.tipoAcceso.ContextoReal)
+                                            "  AND (IDPROVEEDOR=" & idProveedor & ")", Global.NEGGeneral.General.tipoAcceso.ContextoReal)
 
             If dtPro.Rows.Count > 0 Then Return True
 

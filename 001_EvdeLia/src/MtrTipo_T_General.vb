@@ -40,7 +40,7 @@ Public Class MtrTipo_T_General
         Dim frm As PREFormFicha.FormFicha
         Dim masDe1 As Boolean
 
-        If MenuMdi.EstaAbierto(NEGGeneral.DameNombres(Name, General.tipNombre.menu)) = True Then        'Si ya esta el mismo form abierto
+        If MenuMdi.EstaAbierto(NEGGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.menu)) = True Then        'Si ya esta el mismo form abierto
             masDe1 = True
             frm = New PREFormFicha.FormFicha
             ' The permission key is "op" plus this form's name.
@@ -49,10 +49,10 @@ Public Class MtrTipo_T_General
                     ' The detail form type is this form's menu name inside this application's
                     ' assembly. It must derive from FormFicha, or the assignment throws and the
                     ' message below is shown.
-                    frm = Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & NEGGeneral.DameNombres(Name, General.tipNombre.menu)).Unwrap
+                    frm = Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & NEGGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.menu)).Unwrap
                     ' The key column is "id" followed by the table name, and its value is read
                     ' from the focused row.
-                    frm.idTabla = GV.GetRowCellValue(GV.FocusedRowHandle, "id" & NEGGeneral.DameNombres(Name, General.tipNombre.tabla))
+                    frm.idTabla = GV.GetRowCellValue(GV.FocusedRowHandle, "id" & NEGGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.tabla))
                     frm.CargaFormulario(DtSeguridad, MenuMdi.idUsuario)
 
                     frm.MdiParent = MenuMdi   'Carga el formulario en el MDI

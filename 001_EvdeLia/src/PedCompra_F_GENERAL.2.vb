@@ -172,7 +172,7 @@ Partial Public Class PedCompra_F_General
 
 #Region "Métodos de Impresión"
     Private Sub CmTBtnImprimir_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMTBtnImprimir.ItemClicked
-        Dim frmNavegador As New frmReport("cob")
+        Dim frmNavegador As New PREFormTablaAdvGrid.frmReport("cob")
         Dim consulta As String
         Dim myds As New DataTable
         Dim NombreInforme = e.ClickedItem.Name

@@ -72,7 +72,7 @@ Partial Public Class PedCompra_T_General
 
     Public Sub CmBtnImprimir_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CmBtnImprimir.ItemClicked
 
-        Dim frmNavegador As New frmReport("cob")
+        Dim frmNavegador As New PREFormTablaAdvGrid.frmReport("cob")
         Dim dtSegOficial As New DataTable
         Dim consulta As String
         Dim myds As New DataTable

@@ -31,6 +31,7 @@ Partial Class Prestamo_F_General
     Friend WithEvents personal_3 As CLPTextBox.TextBoxEx
     Friend WithEvents personal_1 As CLPTextBox.TextBoxEx
     Friend WithEvents txtprepersonal_2 As CLPTextBox.TextBoxEx
+    Friend WithEvents personal_2 As CLPTextBox.TextBoxEx
     Friend WithEvents LabelEx14 As CLPLabel.LabelEx
     Friend WithEvents txtprslinea_5 As CLPTextBox.TextBoxEx
     Friend WithEvents lblBusqEsp As CLPLabel.LabelEx

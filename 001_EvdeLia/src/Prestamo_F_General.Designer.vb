@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Prestamo_F_General
     Inherits PREFormFichaFinanciero.FormFichaFinanciero
 

@@ -100,7 +100,7 @@ Partial Public Class Prestamo_F_General
             ' The caller's form class is instantiated by name only to read its tipoFormulario. The
             ' flag is then set on the already open instance looked up by NomFormularioLlamador.
             frmFicha = CType(Activator.CreateInstance(Nothing, _
-                My.Application.Info.AssemblyName.ToString & "." & NegGeneral.DameNombres(NomFormularioLlamador, NEGGeneral.General.tipNombre.ClaseForm)).Unwrap, _
+                My.Application.Info.AssemblyName.ToString & "." & NegGeneral.DameNombres(NomFormularioLlamador, Global.NEGGeneral.General.tipNombre.ClaseForm)).Unwrap, _
                 PREFormTabla.frmTabla)
 
             ' A tipoFormulario other than these three values sets no flag.
@@ -147,7 +147,7 @@ Partial Public Class Prestamo_F_General
                       "FROM CliDomicilio " & _
                       "LEFT OUTER JOIN  TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia " & _
                       " WHERE (CliDomicilio.idCliente = " & CInt(text_2.Text) & ")  AND (CliDomicilio.Predeterminado = 1)"
-                dt = NegFicha.EjecutarSelect(sql, NEGGeneral.General.tipoAcceso.Texto)
+                dt = NegFicha.EjecutarSelect(sql, Global.NEGGeneral.General.tipoAcceso.Texto)
 
                 ' The boxes are emptied before filling, so a client without a default address
                 ' leaves them blank instead of keeping the previous client's data.
@@ -196,7 +196,7 @@ Partial Public Class Prestamo_F_General
         Else
             formbuscaraobjetoficha = Nothing
         End If
-        NegGeneral.AbrirVentana(formbuscaraobjetoficha, Me, NEGGeneral.General.tipoFormulario.Busqueda)
+        NegGeneral.AbrirVentana(formbuscaraobjetoficha, Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
     End Sub
 #End Region
 
@@ -214,7 +214,7 @@ Partial Public Class Prestamo_F_General
                     dt_Datos = NegFicha.EjecutarSelect(" SELECT IDPRSLINEA  " & _
                     " FROM PRSLINEA  " & _
                     " WHERE (IDPRESTAMO = " & idCaso & ")", _
-                    NEGGeneral.General.tipoAcceso.Texto)
+                    Global.NEGGeneral.General.tipoAcceso.Texto)
 
             End Select
 
@@ -243,7 +243,7 @@ Partial Public Class Prestamo_F_General
                 For i = 0 To dt_LineaID.Rows.Count - 1
                     dt_SegLinea = NegFicha.EjecutarSelect(" SELECT DESTINO,IDPRSLINEA " & _
                                                           " FROM PRSSEGUIMIENTO " & _
-                                                          " WHERE (IDPRSLINEA = " & dt_LineaID.Rows(i)("IDPRSLINEA") & ")", NEGGeneral.General.tipoAcceso.Texto)
+                                                          " WHERE (IDPRSLINEA = " & dt_LineaID.Rows(i)("IDPRSLINEA") & ")", Global.NEGGeneral.General.tipoAcceso.Texto)
                     If dt_SegLinea.Rows.Count > 0 Then
 
                         ' Only the first tracking row of each line decides the destination and the
@@ -268,7 +268,7 @@ Partial Public Class Prestamo_F_General
                                 "	Prestamo ON PrsLinea.idPrestamo = Prestamo.idPrestamo ON " & _
                                 "AlVentaLin.idAlVentaLin = PrsSeguimiento.idAlVentaLin" & _
                                 " WHERE      " & _
-                                "	(PrsSeguimiento.idPrsLinea = " & CInt(dt_SegLinea.Rows(0)("IDPRSLINEA")) & ") ", NEGGeneral.General.tipoAcceso.Texto)
+                                "	(PrsSeguimiento.idPrsLinea = " & CInt(dt_SegLinea.Rows(0)("IDPRSLINEA")) & ") ", Global.NEGGeneral.General.tipoAcceso.Texto)
 
                             Case "ALBARAN"
                                 dt_Destino = NegFicha.EjecutarSelect("SELECT      " & _
@@ -288,7 +288,7 @@ Partial Public Class Prestamo_F_General
                                 "	Prestamo ON PrsLinea.idPrestamo = Prestamo.idPrestamo ON " & _
                                 "PrsLinea_1.idPrsLinea = PrsSeguimiento.idPrsLineaGen" & _
                                 " WHERE      " & _
-                                "	(PrsSeguimiento.idPrsLinea = " & CInt(dt_SegLinea.Rows(0)("IDPRSLINEA")) & ") ", NEGGeneral.General.tipoAcceso.Texto)
+                                "	(PrsSeguimiento.idPrsLinea = " & CInt(dt_SegLinea.Rows(0)("IDPRSLINEA")) & ") ", Global.NEGGeneral.General.tipoAcceso.Texto)
 
                             Case "DEVUELTO"
                                 dt_Destino = NegFicha.EjecutarSelect("SELECT      " & _
@@ -303,7 +303,7 @@ Partial Public Class Prestamo_F_General
                                                                          "	PrsLinea ON PrsSeguimiento.idPrsLinea = PrsLinea.idPrsLinea INNER JOIN " & _
                                                                          "	Prestamo ON PrsLinea.idPrestamo = Prestamo.idPrestamo " & _
                                                                          "WHERE      " & _
-                                                                         "	(PrsSeguimiento.idPrsLinea = " & CInt(dt_SegLinea.Rows(0)("IDPRSLINEA")) & ") ", NEGGeneral.General.tipoAcceso.Texto)
+                                                                         "	(PrsSeguimiento.idPrsLinea = " & CInt(dt_SegLinea.Rows(0)("IDPRSLINEA")) & ") ", Global.NEGGeneral.General.tipoAcceso.Texto)
 
 
                         End Select

@@ -65,7 +65,7 @@ Partial Public Class Prestamo_T_General
     Public Overrides Sub GC_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GC.DoubleClick
         ' A result other than -1 means a window with this menu name is already open, so no second
         ' record opens.
-        If MenuMdi.EstaAbierto(NEGGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.Menu)) <> -1 Then
+        If MenuMdi.EstaAbierto(NEGGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.Menu)) <> -1 Then
             Exit Sub
         End If
 
@@ -82,13 +82,13 @@ Partial Public Class Prestamo_T_General
                 ' The record form is created by type name, built from the assembly name and this
                 ' form's derived record name. If it is missing or not a FormFichaFinanciero, the
                 ' catch below reports it.
-                oFicha = CType(System.Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & NEGGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.Ficha)).Unwrap, PREFormFichaFinanciero.FormFichaFinanciero)
+                oFicha = CType(System.Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & NEGGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.Ficha)).Unwrap, PREFormFichaFinanciero.FormFichaFinanciero)
 
                 '*************************************************
                 'Cargamos los datos necesarios a la ficha a abrir
                 '*************************************************
                 'Generica (esta linea no se puede borrar)
-                oFicha.idTabla = GV.GetRowCellValue(GV.FocusedRowHandle, String.Concat("id", NEGGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.Tabla)))
+                oFicha.idTabla = GV.GetRowCellValue(GV.FocusedRowHandle, String.Concat("id", NEGGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.Tabla)))
 
                 'Propias del formulario
                 oFicha.CargaFormulario(Me.DtSeguridad, MenuMdi.idUsuario)

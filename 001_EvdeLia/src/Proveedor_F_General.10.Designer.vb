@@ -74,4 +74,24 @@ Partial Class Proveedor_F_General
     Friend WithEvents txtproanexo_12 As CLPTextBox.TextBoxEx
     Friend WithEvents LabelEx35 As CLPLabel.LabelEx
 #End Region
+    Friend WithEvents KryptonButton1 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton3 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents LabelEx45 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx51 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx58 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx59 As CLPLabel.LabelEx
+    Friend WithEvents UiTabPage18 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents cnpago_2 As CLPTextBox.TextBoxEx
+    Friend WithEvents cnpago_3 As CLPTextBox.TextBoxEx
+    Friend WithEvents idioma_0 As CLPTextBox.TextBoxEx
+    Friend WithEvents idioma_1 As CLPTextBox.TextBoxEx
+    Friend WithEvents idioma_2 As CLPTextBox.TextBoxEx
+    Friend WithEvents personal_2 As CLPTextBox.TextBoxEx
+    Friend WithEvents personal_3 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtproidioma_0 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtproidioma_1 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtproidioma_2 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtproidioma_3 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtproidioma_4 As CLPTextBox.TextBoxEx
 End Class

@@ -99,7 +99,7 @@ Partial Class Proveedor_F_General
         Me.BtnBuscarMaterial.TabIndex = 10194
         Me.BtnBuscarMaterial.Tag = "MatPro"
         Me.ToolTip1.SetToolTip(Me.BtnBuscarMaterial, "Buscar material")
-        Me.BtnBuscarMaterial.Values.Text = Global.EvdeLia.My.Resources.Resources.cadena
+        Me.BtnBuscarMaterial.Values.Text = My.Resources.Resources.cadena
         '
         'KryptonButton1
         '
@@ -128,7 +128,7 @@ Partial Class Proveedor_F_General
         Me.KryptonButton1.TabIndex = 10181
         Me.KryptonButton1.Tag = "tipidioma"
         Me.ToolTip1.SetToolTip(Me.KryptonButton1, "Buscar Idioma Pedido")
-        Me.KryptonButton1.Values.Text = Global.EvdeLia.My.Resources.Resources.cadena
+        Me.KryptonButton1.Values.Text = My.Resources.Resources.cadena
         '
         'KryptonButton2
         '
@@ -157,7 +157,7 @@ Partial Class Proveedor_F_General
         Me.KryptonButton2.TabIndex = 10185
         Me.KryptonButton2.Tag = "tipidioma"
         Me.ToolTip1.SetToolTip(Me.KryptonButton2, "Buscar Idioma Pedido")
-        Me.KryptonButton2.Values.Text = Global.EvdeLia.My.Resources.Resources.cadena
+        Me.KryptonButton2.Values.Text = My.Resources.Resources.cadena
         '
         'KryptonButton3
         '
@@ -186,7 +186,7 @@ Partial Class Proveedor_F_General
         Me.KryptonButton3.TabIndex = 10189
         Me.KryptonButton3.Tag = "tipidioma"
         Me.ToolTip1.SetToolTip(Me.KryptonButton3, "Buscar Idioma Pedido")
-        Me.KryptonButton3.Values.Text = Global.EvdeLia.My.Resources.Resources.cadena
+        Me.KryptonButton3.Values.Text = My.Resources.Resources.cadena
         '
         'UiTabPage13
         '

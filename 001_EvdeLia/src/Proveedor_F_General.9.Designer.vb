@@ -43,7 +43,6 @@ Partial Class Proveedor_F_General
     Friend WithEvents noconformidad_1 As CLPTextBox.TextBoxEx
     Friend WithEvents LabelEx38 As CLPLabel.LabelEx
     Friend WithEvents noconformidad_2 As CLPTextBox.TextBoxEx
-    Friend WithEvents LabelEx39 As CLPLabel.LabelEx
     Friend WithEvents personal_1 As CLPTextBox.TextBoxEx
     Friend WithEvents BtnBuscarPersonal As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents TBDGRIDCRIT As C1.Win.C1TrueDBGrid.C1TrueDBGrid

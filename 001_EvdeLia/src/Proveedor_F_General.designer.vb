@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Proveedor_F_General
     Inherits PREFormFicha.FormFicha
 

@@ -61,15 +61,15 @@ Public Class Tarifa_T_General
     ''' Nothing opens if the detail form is already open or security denies "op" + form name.
     ''' </summary>
     Public Overrides Sub GC_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles GC.DoubleClick
-        If MenuMdi.EstaAbierto(NEGGeneral.DameNombres(Me.Name, General.tipNombre.ObjetoForm)) <> -1 Then Exit Sub
+        If MenuMdi.EstaAbierto(NEGGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.ObjetoForm)) <> -1 Then Exit Sub
         Dim abrirEnModal As Boolean = True
         Dim f As New PREFormFicha.FormFicha
         If negFichas.ComprobarSeguridad(DtSeguridad, "op" + Me.Name.ToString) = True Then
             Try
                 ' The detail form class is found by name in this assembly's root namespace. Its
                 ' record id comes from the focused row's "id" + table column.
-                f = Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString + "." + NEGGeneral.DameNombres(Me.Name, General.tipNombre.ObjetoForm)).Unwrap()
-                f.idTabla = GV.GetRowCellValue(GV.FocusedRowHandle, "id" + NEGGeneral.DameNombres(Me.Name, General.tipNombre.Tabla))
+                f = Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString + "." + NEGGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.ObjetoForm)).Unwrap()
+                f.idTabla = GV.GetRowCellValue(GV.FocusedRowHandle, "id" + NEGGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.Tabla))
                 f.CargaFormulario(Me.DtSeguridad, MenuMdi.idUsuario)
                 f.MdiParent = MenuMdi
                 f.Dock = DockStyle.Fill

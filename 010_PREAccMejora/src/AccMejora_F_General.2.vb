@@ -209,7 +209,7 @@ Partial Public Class AccMejora_F_General
             buscar = Nothing
         End If
 
-        NegGeneral.AbrirVentana(buscar, Me)
+        NegGeneral.AbrirVentana(buscar, Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
 
     End Sub
     Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click, btnCancelar.Click, btnNuevaRela.Click
@@ -252,7 +252,7 @@ Partial Public Class AccMejora_F_General
                     sql = "SELECT persimplicado.* " _
                           & "FROM persimplicado  " _
                           & "WHERE (idpersimplicado <> " & CLng(txtaccanexo_6.Text) & ")"
-                    NegFicha.CargarGrid(TDBGDistribucionCopias, sql)
+                    NegGeneral.CargarGrid(TDBGDistribucionCopias, sql, Global.NEGGeneral.General.tipoConsulta.S, Global.NEGGeneral.General.tipoAcceso.D)
 
 
                 Catch ex As Exception

@@ -66,4 +66,34 @@ Partial Class PryGestion_F_General
     Friend WithEvents txtprypersonal_2 As CLPTextBox.TextBoxEx
     Friend WithEvents txtprypersonal_1 As CLPTextBox.TextBoxEx
     Friend WithEvents LabelEx41 As CLPLabel.LabelEx
+    Friend WithEvents BtnCerrarEstadistica As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnMostarEstadistica As System.Windows.Forms.Button
+    Friend WithEvents BtnPresupuesto As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents GBPresupuesto As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelEx10 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx13 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx19 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx20 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx21 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx23 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx42 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx43 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx46 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx7 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx8 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx9 As CLPLabel.LabelEx
+    Friend WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape2 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents RectangleShape6 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents ShapeContainer4 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents UiTabPage19 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiTabPage20 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiTabPage21 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiTabPage22 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents chkprypersonal_3 As CLPCheckBox.CheckBoxEx
+    Friend WithEvents text_0 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_10 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_9 As CLPTextBox.TextBoxEx
 End Class

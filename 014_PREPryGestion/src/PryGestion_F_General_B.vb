@@ -295,4 +295,22 @@ Partial Public Class PryGestion_F_General
             MessageBox.Show(ex.Message, "BtnCliente_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
+    Private NGFicha As New NEGFichas.General
+    Private NGGeneral As New NEGGeneral.General
+    Private preformFichaFin As New PREFormFichaFinanciero.FormFichaFinanciero
+
+    Sub LanzarVentanaBusqueda(ByVal nombretabla As String, ByVal boton As ComponentFactory.Krypton.Toolkit.KryptonButton)
+        casoBusqueda = nombretabla
+        Dim frm As PREHerramientaBuscar.FRMBuscar
+        ' The search window is attached to the container that holds the button, the split panel or
+        ' the tab control.
+        If TypeOf boton.Parent Is SplitterPanel Then
+            frm = New PREHerramientaBuscar.FRMBuscar(nombretabla, SplitContainer2, tablaRel, dtSeguridadUsuarioFicha, idUsuario, True, 0, Nothing)
+        ElseIf TypeOf boton.Parent Is Janus.Windows.UI.Tab.UITabPage Then
+            frm = New PREHerramientaBuscar.FRMBuscar(nombretabla, JTab, tablaRel, dtSeguridadUsuarioFicha, idUsuario, 0, Nothing)
+        Else
+            frm = Nothing
+        End If
+        NGGeneral.AbrirVentana(frm, Me, NEGGeneral.General.tipoFormulario.Ficha)
+    End Sub
 End Class

@@ -11,7 +11,7 @@ Imports CLPComboBox
 Public Class GstCobro_F_General
     Inherits FormFichaSimple
 
-    Private negGeneral As New NEGGeneral.General(), ultimoBoton As New ComponentFactory.Krypton.Toolkit.KryptonButton()
+    Private negocioGeneral As New NEGGeneral.General(), ultimoBoton As New ComponentFactory.Krypton.Toolkit.KryptonButton()
     Private NegFicha As New NEGFichas.General()
 
     Private Sub BancoPredeterminadoCliente()

@@ -12,9 +12,9 @@ Partial Public Class Cliente_F_General : Inherits PREFormFicha.FormFicha
             If predeterminado = True Then
                 'si esta checkeado queremos poner a  0 campo predeterminado de  los demas campos
                 If esDomicilio = True Then
-                    NGSQL.EjecutarSQL(" UPDATE " & TablaRelacionada & "  SET  " & TablaRelacionada & ".Predeterminado = 0  WHERE        (idCliente =" & idTabla & " ) AND NOT        (id" & TablaRelacionada & " = " & idTablaRelacionada & ") AND        (idTipDomicilioCliente = " & idTipDomicilio & " )", tipoAcceso.Normal)
+                    NGSQL.EjecutarSQL(" UPDATE " & TablaRelacionada & "  SET  " & TablaRelacionada & ".Predeterminado = 0  WHERE        (idCliente =" & idTabla & " ) AND NOT        (id" & TablaRelacionada & " = " & idTablaRelacionada & ") AND        (idTipDomicilioCliente = " & idTipDomicilio & " )", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
                 ElseIf esDomicilio = False Then
-                    NGSQL.EjecutarSQL(" UPDATE " & TablaRelacionada & "  SET  " & TablaRelacionada & ".Predeterminado = 0  WHERE        (idCliente =" & idTabla & " ) AND NOT        (id" & TablaRelacionada & " = " & idTablaRelacionada & ")", tipoAcceso.Normal)
+                    NGSQL.EjecutarSQL(" UPDATE " & TablaRelacionada & "  SET  " & TablaRelacionada & ".Predeterminado = 0  WHERE        (idCliente =" & idTabla & " ) AND NOT        (id" & TablaRelacionada & " = " & idTablaRelacionada & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
                 End If
                 RefrescarGrid()
             End If
@@ -207,7 +207,7 @@ Partial Public Class Cliente_F_General : Inherits PREFormFicha.FormFicha
             Dim CONTROL As Object
             If (idTablaRel <> "") Then
                 dtGeneral = NGSQL.EjecutarSelect(" SELECT OPCION, PRECIOOPCION, INCREMENTOOPCION,DESCUENTOPROVEEDOR FROM RLMATCLI " & _
-                                                " WHERE RLMATCLI.IDRLMATCLI= " & idTablaRel & "", tipoAcceso.Normal)
+                                                " WHERE RLMATCLI.IDRLMATCLI= " & idTablaRel & "", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
                 If dtGeneral.Rows.Count > 0 Then
                     txtrlmatcli_11.Text = dtGeneral.Rows(0).Item(1).ToString
                     txtrlmatcli_12.Text = dtGeneral.Rows(0).Item(2).ToString

@@ -479,7 +479,7 @@ Partial Public Class Cliente_F_General
                     ' closes and picks up any new entries.
                     vFrmTabla.ShowDialog()
                     'carga de combos
-                    Me.NGFicha.CargarCombo(cb, vr, vc, , cbo)
+                    Me.NGFicha.CargarCombo(cb, vr, vc, 0, cbo)
             End Select
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CMCombo_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)

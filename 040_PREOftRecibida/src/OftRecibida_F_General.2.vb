@@ -110,4 +110,55 @@ Partial Public Class OftRecibida_F_General
     End Sub
 
 
+    ' The line is reset and the search for the chosen catalogue (materials for purchase, or billable
+    ' concepts) fills it, as in the other purchase documents.
+    Private Sub BusquedaRadioButton(ByVal NombraTabla As String, ByVal sender As Object)
+        txtoftlinea_6.Text = "1"
+        txtoftlinea_4.Text = "-1"
+        txtoftlinea_3.Text = "-1"
+        If NombraTabla = "Material" Then NombraTabla &= "Compra"
+        BtnBusquedaEspecial.Tag = NombraTabla
+        txtoftlinea_5.CbBuscarEntidad = NombraTabla
+        casoBusqueda = NombraTabla
+        ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+        NegGeneral.AbrirVentana(New PREHerramientaBuscar.FRMBuscar(NombraTabla, JTab, tablaRel, dtSeguridadUsuarioFicha, idUsuario), Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
+    End Sub
+
+    ' Line: quantity _6, unit price _7 and discount % _9 give subtotal _8, discount _10 and total _13.
+    Private Sub CalcularDatosLinea()
+        Try
+            For Each caja As Control In New Control() {txtoftlinea_6, txtoftlinea_7, txtoftlinea_9}
+                If caja.Text = "" Then caja.Text = "0"
+            Next
+            Dim dts As DataTable = negFichaFinanciero.CalcularLineaFinanciero(CDbl(txtoftlinea_6.Text), CDbl(txtoftlinea_7.Text), CDbl(txtoftlinea_9.Text), NEGFichas.Financiero.Entidad.COMPRAS)
+            txtoftlinea_8.Text = dts.Rows(0).Item("SUBTOTAL").ToString
+            txtoftlinea_10.Text = dts.Rows(0).Item("DESCEUROS").ToString
+            txtoftlinea_13.Text = dts.Rows(0).Item("TOTALLINEA").ToString
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "CalcularDatosLinea", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    ' Header totals from the sum of the lines and the percentages: discount _5, VAT type _8, R.E. _10,
+    ' R.F. _12 and prompt payment _15.
+    Private Sub CalculoDatosCabecera()
+        If Not FormularioCargado Then Exit Sub
+        Try
+            For Each caja As Control In New Control() {text_5, text_10, text_12, text_15}
+                If caja.Text = "" Then caja.Text = "0"
+            Next
+            Dim dts As DataTable = negFichaFinanciero.CalcularCabeceraFinanciero(negFichaFinanciero.CalcularSubTotalFactura("OftRecibida", "OftLinea", idTabla), CDbl(text_5.Text), CDbl(text_8.SelectedItem(2)), CDbl(text_10.Text), CDbl(text_12.Text), CDbl(text_15.Text))
+            text_4.Text = dts.Rows(0).Item("SUBTOTAL").ToString
+            text_6.Text = dts.Rows(0).Item("DESCEUROS").ToString
+            text_16.Text = dts.Rows(0).Item("PROPAGOEUROS").ToString
+            text_7.Text = dts.Rows(0).Item("BASEIMPONIBLE").ToString
+            text_9.Text = dts.Rows(0).Item("IVAEUROS").ToString
+            text_11.Text = dts.Rows(0).Item("REEUROS").ToString
+            text_13.Text = dts.Rows(0).Item("RFEUROS").ToString
+            text_14.Text = dts.Rows(0).Item("TOTALCAB").ToString
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "CalculoDatosCabecera", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
 End Class

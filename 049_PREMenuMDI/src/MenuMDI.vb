@@ -217,6 +217,12 @@ Partial Public Class MenuMDI
     End Sub
 
     Public Sub Restaurar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon1.DoubleClick
+        ' While the login that opened this shell is shown again (a user switch), it stays hidden.
+        If Application.OpenForms.Item(0) Is Me OrElse Not Application.OpenForms.Item(0).Visible Then
+            Me.Show()
+            Me.WindowState = FormWindowState.Maximized
+            Me.Activate()
+        End If
     End Sub
 
     Private Sub AcercaDe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

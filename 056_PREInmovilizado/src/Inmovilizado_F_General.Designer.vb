@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Inmovilizado_F_General
   Inherits PREFormFicha.FormFicha
 

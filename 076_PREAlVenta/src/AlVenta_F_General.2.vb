@@ -21,7 +21,7 @@ Partial Public Class AlVenta_F_General
     Friend WithEvents txtalventaanexo_13 As CLPTextBox.TextBoxEx
     Friend WithEvents LabelEx46 As CLPLabel.LabelEx
     Friend WithEvents text_8 As CLPTextBox.TextBoxEx
-    Friend WithEvents text_32 As CLPDateTimePicker.DateTimePickerEx
+    Friend WithEvents text_32 As CLPTextBox.TextBoxEx
     Friend WithEvents LabelEx18 As CLPLabel.LabelEx
     Friend WithEvents GBFactor As System.Windows.Forms.GroupBox
     Friend WithEvents LabelEx90 As CLPLabel.LabelEx
@@ -58,7 +58,7 @@ Partial Public Class AlVenta_F_General
                 ' Only the client's default address of type 5 is read, and only the first row is
                 ' used if several match. A non-numeric client id makes CLng throw, which ends in
                 ' the message below.
-                dtDomicilio = NegFicha.EjecutarSelect(" SELECT        CliDomicilio.idCliDomicilio,        CliDomicilio.Direccion,       CliDomicilio.Poblacion,        TipProvincia.DesTipProvincia,        CliDomicilio.CP FROM        CliDomicilio LEFT OUTER JOIN        TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia        LEFT OUTER JOIN TIPDOMICILIOCLIENTE ON CLIDOMICILIO.IDTIPDOMICILIOCLIENTE = TIPDOMICILIOCLIENTE.IDTIPDOMICILIOCLIENTE  WHERE        (CliDomicilio.idCliente = " & CStr(CLng(text_4.Text)) & ") AND       (CliDomicilio.Predeterminado = 1) AND        (TIPDOMICILIOCLIENTE.IDTIPDOMICILIOCLIENTE=5) ", General.tipoAcceso.Normal)
+                dtDomicilio = NegFicha.EjecutarSelect(" SELECT        CliDomicilio.idCliDomicilio,        CliDomicilio.Direccion,       CliDomicilio.Poblacion,        TipProvincia.DesTipProvincia,        CliDomicilio.CP FROM        CliDomicilio LEFT OUTER JOIN        TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia        LEFT OUTER JOIN TIPDOMICILIOCLIENTE ON CLIDOMICILIO.IDTIPDOMICILIOCLIENTE = TIPDOMICILIOCLIENTE.IDTIPDOMICILIOCLIENTE  WHERE        (CliDomicilio.idCliente = " & CStr(CLng(text_4.Text)) & ") AND       (CliDomicilio.Predeterminado = 1) AND        (TIPDOMICILIOCLIENTE.IDTIPDOMICILIOCLIENTE=5) ", Global.NEGGeneral.General.tipoAcceso.Normal)
                 ' The boxes are cleared before the result is checked, so a client with no default
                 ' address does not keep the previous client's address.
                 text_26.Text = ""
@@ -168,11 +168,12 @@ Partial Public Class AlVenta_F_General
         End Try
     End Sub
 
+    Private idMatAlmacen As Integer
     Private Sub BorrarRelaccionAlmacenMaterial()
         Try
             ' The warehouse link row is deleted only while the relation is in the new state.
             If estadoRelacion = FormFichaFinanciero.tipestadoRelacion.Nuevo Then
-                NegFicha.EjecutarSQL(" DELETE FROM MATALMACEN  WHERE (IDMATALMACEN = " & CStr(idMatAlmacen) & ")", General.tipoAcceso.Normal)
+                NegFicha.EjecutarSQL(" DELETE FROM MATALMACEN  WHERE (IDMATALMACEN = " & CStr(idMatAlmacen) & ")", Global.NEGGeneral.General.tipoAcceso.Normal)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BorrarRelaccionAlmacenMaterial", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)

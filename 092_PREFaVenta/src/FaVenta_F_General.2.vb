@@ -64,7 +64,7 @@ Partial Public Class FaVenta_F_General
         Try
             ' CLng makes sure only a number is placed in the SQL text; a non-numeric idTabla
             ' throws here and ends in the Catch.
-            dt = NegFicha.EjecutarSelect("SELECT CONTABILIZADO FROM FAVENTA WHERE (IDFAVENTA = " & CLng(idTabla) & ")", NEGGeneral.General.tipoAcceso.Aplicacion)
+            dt = NegFicha.EjecutarSelect("SELECT CONTABILIZADO FROM FAVENTA WHERE (IDFAVENTA = " & CLng(idTabla) & ")", Global.NEGGeneral.General.tipoAcceso.Aplicacion)
             Return dt
         Catch ex As Exception
             ' On failure the table is the new, empty one with no rows or columns, so callers must
@@ -140,7 +140,7 @@ Partial Public Class FaVenta_F_General
 
             ' Only a new invoice gets the default counter filled in; an existing one keeps the
             ' counter it has.
-            If estadoPrincipal = PREFaVenta.OpcionesPanelPrincipal.Nuevo Then 'Rellena los datos de la factura NumOficial ne
+            If estadoPrincipal = tipestadoPrincipal.Nuevo Then 'Rellena los datos de la factura NumOficial ne
                 NegFicha.ComprobarContadorPredefinido(text_1, text_11, text_37, idCfgCampo, tabla)
             End If
 

@@ -17,6 +17,7 @@ Partial Public Class FaVenta_F_General
     Dim ultimoBoton As New ComponentFactory.Krypton.Toolkit.KryptonButton
     Dim dterror As New DataTable
     Dim ngSQL As New NEGGeneralAdvGrid.SQL
+    Dim idMatCom As Integer
 
     Public Sub New()
         InitializeComponent()

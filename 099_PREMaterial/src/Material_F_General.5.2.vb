@@ -11,6 +11,7 @@ Imports PREGenerarPartida
 
 Partial Public Class Material_F_General
     Inherits PREFormFicha.FormFicha
+#If False Then ' older copies of members of Material_F_General.5.vb, which is built
     ''' <summary>
     ''' Despite its name, this handler runs on DoubleClick, the same event TDBGrid1_DoubleClick_1
     ''' handles.
@@ -257,6 +258,7 @@ Partial Public Class Material_F_General
             MessageBox.Show(ex.Message, "BtnGenerarCodeBar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
+#End If
     ''' <summary>
     ''' Computes the EAN-13 check digit from the first 12 characters; any later characters are
     ''' ignored. Odd positions weigh 1 and even positions weigh 3. Example: 123456789012 gives 26 +

@@ -33,7 +33,7 @@ Partial Public Class Material_F_General
             ' A path starting with \\ is a network share and is used as it is. Any other path is
             ' joined to the executable's folder, so the report must sit under RECURSOS\RPT next to
             ' the program.
-            If Left(RutaServidor, 2) = "\\" Then
+            If Strings.Left(RutaServidor, 2) = "\\" Then
                 rp.reportDocument1.FileName = RutaServidor & reporte
             Else
                 RutaLocal = My.Application.Info.DirectoryPath
@@ -85,7 +85,7 @@ Partial Public Class Material_F_General
         Try
             TablaEmpresa = NegFichas.EjecutarSelect(ConsultaCabecera, NEGGeneral.General.tipoAcceso.SELECT)
 
-            If Left(RutaServidor, 2) = "\\" Then
+            If Strings.Left(RutaServidor, 2) = "\\" Then
                 rp.reportDocument1.FileName = RutaServidor & reporte
             Else
                 RutaLocal = My.Application.Info.DirectoryPath

@@ -162,6 +162,7 @@ Partial Public Class Material_F_General
         End If
     End Sub
 
+#If False Then ' older copies of members of Material_F_General.6.vb, which is built
     ''' <summary>
     ''' Runs PETIQUETAS_RPT for this material with the chosen start and end positions. The result is
     ''' shown in a Crystal Reports viewer opened under the same MDI parent as this form.
@@ -224,7 +225,9 @@ Partial Public Class Material_F_General
         Me.imprimirEtiquetas(PosEdi, PosFin)
     End Sub
 
+#End If
 #End Region
+#If False Then
 
 #Region "Identioma español"
     'Comprueba el idioma español antes de actualizar
@@ -305,4 +308,5 @@ Partial Public Class Material_F_General
             MessageBox.Show(ex.Message, "cmbmattalcol_4_SelectedIndexChanged", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try
     End Sub
+#End If
 End Class

@@ -271,7 +271,7 @@ Partial Public Class OrdenTrabajo_F_General
                     ' is recalculated from them, and only then is the record saved.
                     Me.crearLineas(CInt(frmB.FilaADevolver(0)))
                     CalculoDatosCabecera()
-                    MetodoBotonGuardar()
+                    MetodoBotonAceptar()
                 End If
             End If
         Catch ex As Exception

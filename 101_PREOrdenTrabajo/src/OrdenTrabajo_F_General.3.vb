@@ -104,7 +104,7 @@ Partial Public Class OrdenTrabajo_F_General
         Dim sql As String = ""
         Dim n As Integer = 1
         dt = New DataTable
-        dt = NegFicha.EjecutarSelect("SELECT idPedVentaLinea FROM PedVentaLinea WHERE IDPedVenta=" & pidPedVenta & "", NEGGeneral.General.tipoAcceso.Select)
+        dt = NegFicha.EjecutarSelect("SELECT idPedVentaLinea FROM PedVentaLinea WHERE IDPedVenta=" & pidPedVenta & "", Global.NEGGeneral.General.tipoAcceso.Select)
         Dim row As DataRow
         Try
             For Each row In dt.Rows
@@ -137,7 +137,7 @@ Partial Public Class OrdenTrabajo_F_General
                     "FROM  PedVentaLinea " & _
                     "WHERE idPedVentaLinea = " & _
                     row(0)
-                NegFicha.EjecutarSQL(sql, NEGGeneral.General.tipoAcceso.Select)
+                NegFicha.EjecutarSQL(sql, Global.NEGGeneral.General.tipoAcceso.Select)
                 n = n + 1
             Next
             ' Each status update has its own Try, so if one fails the other still runs and the
@@ -145,7 +145,7 @@ Partial Public Class OrdenTrabajo_F_General
             ' outer Catch reports it.
             Try
                 sql = "UPDATE PEDVENTA SET idTipEstadoPedVenta=5 WHERE idPedVenta=" & pidPedVenta
-                NegFicha.EjecutarSQL(sql, NEGGeneral.General.tipoAcceso.Select)
+                NegFicha.EjecutarSQL(sql, Global.NEGGeneral.General.tipoAcceso.Select)
 
             Catch ex As Exception
                 MessageBox.Show("Error al actualizar el estado del pedido de venta", "Actualzar estado pedido", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -153,7 +153,7 @@ Partial Public Class OrdenTrabajo_F_General
             End Try
             Try
                 sql = "UPDATE PEDVENTALINEA SET idTipEstadoPedVentaLinea=4 WHERE idPedVenta=" & pidPedVenta
-                NegFicha.EjecutarSQL(sql, NEGGeneral.General.tipoAcceso.Select)
+                NegFicha.EjecutarSQL(sql, Global.NEGGeneral.General.tipoAcceso.Select)
 
             Catch ex As Exception
                 MessageBox.Show("Error al actualizar el estado del pedido de venta", "Actualzar estado pedido linea", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -179,7 +179,7 @@ Partial Public Class OrdenTrabajo_F_General
                         Dim idMaterial As Integer = txtOrdenTrabajoLin_5.Text
                         Dim idAlm As Integer = txtOrdenTrabajoLin_22.Text
                         Dim dt As New DataTable
-                        dt = NegFicha.EjecutarSelect("SELECT * FROM MatAlmacen WHERE idMaterial=" & idMaterial & " AND idAlmacen=" & idAlm & " AND GestionNumSerie=1", NEGGeneral.General.tipoAcceso.Select)
+                        dt = NegFicha.EjecutarSelect("SELECT * FROM MatAlmacen WHERE idMaterial=" & idMaterial & " AND idAlmacen=" & idAlm & " AND GestionNumSerie=1", Global.NEGGeneral.General.tipoAcceso.Select)
                         If dt.Rows.Count > 0 Then
                             'Tiene el material gestión de stock por numserie
                             Dim dtAlmNserie As New DataTable
@@ -190,7 +190,7 @@ Partial Public Class OrdenTrabajo_F_General
                             ' Only rows with Cantidad=1 are read, so cant is simply the number of
                             ' assigned serials. For example, quantity 5 with 3 rows leaves 2 to
                             ' assign.
-                            dtAlmNserie = NegFicha.EjecutarSelect("SELECT * FROM AlVentaLinNSerie WHERE idOrdenTrabajoLin=" & idTablaRel & " AND Cantidad=1", NEGGeneral.General.tipoAcceso.Select)
+                            dtAlmNserie = NegFicha.EjecutarSelect("SELECT * FROM AlVentaLinNSerie WHERE idOrdenTrabajoLin=" & idTablaRel & " AND Cantidad=1", Global.NEGGeneral.General.tipoAcceso.Select)
                             If dtAlmNserie.Rows.Count > 0 Then
                                 For i As Integer = 0 To dtAlmNserie.Rows.Count - 1
                                     If Not IsDBNull(dtAlmNserie.Rows(i)("Cantidad")) Then
@@ -236,7 +236,7 @@ Partial Public Class OrdenTrabajo_F_General
                 If txtOrdenTrabajoLin_5.Text <> 0 And txtOrdenTrabajoLin_5.Text <> -1 Then 'o -1...hay materiales en la cabera, no cambiar
                     Dim idMaterial As Integer = txtOrdenTrabajoLin_5.Text
                     Dim dt As New DataTable
-                    dt = NegFicha.EjecutarSelect("SELECT * FROM Material WHERE idMaterial=" & idMaterial & " AND GestionStock=1", NEGGeneral.General.tipoAcceso.Select) 'Tendrá gestion
+                    dt = NegFicha.EjecutarSelect("SELECT * FROM Material WHERE idMaterial=" & idMaterial & " AND GestionStock=1", Global.NEGGeneral.General.tipoAcceso.Select) 'Tendrá gestion
                     If dt.Rows.Count > 0 Then
                         Dim dt2 As New DataTable
                         Dim cantNuevLin As Double = txtOrdenTrabajoLin_8.Text
@@ -255,7 +255,7 @@ Partial Public Class OrdenTrabajo_F_General
                                                       vbTab & "AlVentaLinNSerie " & _
                                                       "ON MatNSerie.idMatNSerie = AlVentaLinNSerie.idMatNSerie " & _
                                                    "WHERE " & _
-                                                      vbTab & "(AlVentaLinNSerie.idOrdenTrabajoLin =" & idTablaRel & ") AND (AlVentaLinNSerie.STOCKADO=0) ", NEGGeneral.General.tipoAcceso.Select)
+                                                      vbTab & "(AlVentaLinNSerie.idOrdenTrabajoLin =" & idTablaRel & ") AND (AlVentaLinNSerie.STOCKADO=0) ", Global.NEGGeneral.General.tipoAcceso.Select)
                         End If
                         Dim canttotal As Integer
                         Dim idAlm As Integer
@@ -273,11 +273,11 @@ Partial Public Class OrdenTrabajo_F_General
                                     ' Each serial row deducts its own Cantidad from its own
                                     ' warehouse. Rows with no warehouse are skipped, and a null
                                     ' quantity deducts 0.
-                                    NegFicha.EjecutarSQL("UPDATE MatAlmacen SET Stock=Stock-" & canttotal & "WHERE idAlmacen=" & idAlm & " AND idMaterial=" & idMaterial, NEGGeneral.General.tipoAcceso.Select)
+                                    NegFicha.EjecutarSQL("UPDATE MatAlmacen SET Stock=Stock-" & canttotal & "WHERE idAlmacen=" & idAlm & " AND idMaterial=" & idMaterial, Global.NEGGeneral.General.tipoAcceso.Select)
                                     ' Marking the row Stockado=1 right after its deduction keeps
                                     ' the query above from picking it up again, so a later save
                                     ' does not deduct the same serial twice.
-                                    NegFicha.EjecutarSQL("UPDATE AlVentaLinNSerie SET Stockado=1 WHERE idAlVentaLinNSerie=" & id, NEGGeneral.General.tipoAcceso.Select)
+                                    NegFicha.EjecutarSQL("UPDATE AlVentaLinNSerie SET Stockado=1 WHERE idAlVentaLinNSerie=" & id, Global.NEGGeneral.General.tipoAcceso.Select)
 
                                 End If
                             Next
@@ -290,7 +290,7 @@ Partial Public Class OrdenTrabajo_F_General
                                 Dim dtAlm As New DataTable
                                 ' TOP 1 takes whichever default row the query returns first if
                                 ' more than one is marked Predeterminado.
-                                dtAlm = NegFicha.EjecutarSelect("SELECT TOP 1 * FROM MatAlmacen WHERE idMaterial=" & idMaterial & " AND Predeterminado=1", NEGGeneral.General.tipoAcceso.Select)
+                                dtAlm = NegFicha.EjecutarSelect("SELECT TOP 1 * FROM MatAlmacen WHERE idMaterial=" & idMaterial & " AND Predeterminado=1", Global.NEGGeneral.General.tipoAcceso.Select)
                                 If dtAlm.Rows.Count > 0 Then
                                     idAlm = dtAlm.Rows(0)("idAlmacen")
                                     actualizarStock(idMaterial, idAlm)
@@ -321,10 +321,10 @@ Partial Public Class OrdenTrabajo_F_General
             Dim gestNeg As Boolean = gestionStockNegativo(idMaterial, idAlm)
             cantNuevLin = cantNuevLin - CantInicial
             If gestNeg = True Then
-                NegFicha.EjecutarSQL("UPDATE MatAlmacen SET Stock=Stock-" & cantNuevLin & "WHERE idAlmacen=" & idAlm & " AND idMaterial=" & idMaterial, NEGGeneral.General.tipoAcceso.Select)
+                NegFicha.EjecutarSQL("UPDATE MatAlmacen SET Stock=Stock-" & cantNuevLin & "WHERE idAlmacen=" & idAlm & " AND idMaterial=" & idMaterial, Global.NEGGeneral.General.tipoAcceso.Select)
             Else
                 Dim dt As New DataTable
-                dt = NegFicha.EjecutarSelect("SELECT * FROM MatAlmacen LEFT OUTER JOIN Almacen ON MatAlmacen.idAlmacen=Almacen.idAlmacen WHERE MatAlmacen.idAlmacen=" & idAlm & " AND MatAlmacen.idMaterial=" & idMaterial, NEGGeneral.General.tipoAcceso.Select)
+                dt = NegFicha.EjecutarSelect("SELECT * FROM MatAlmacen LEFT OUTER JOIN Almacen ON MatAlmacen.idAlmacen=Almacen.idAlmacen WHERE MatAlmacen.idAlmacen=" & idAlm & " AND MatAlmacen.idMaterial=" & idMaterial, Global.NEGGeneral.General.tipoAcceso.Select)
                 Dim stockAnterior As Double
                 Dim nAlm As String
                 If dt.Rows.Count > 0 Then
@@ -342,7 +342,7 @@ Partial Public Class OrdenTrabajo_F_General
                 If stockAnterior - cantNuevLin < 0 Then
                     MessageBox.Show("El resultado de la operación del movimiento de stock sería negativa, pero el material: " & Chr(13) & Chr(10) & txtOrdenTrabajoLin_7.Text & Chr(13) & Chr(10) & "en el almacén: " & nAlm & ", no tiene marcada la opción 'Permitir stock negativo'.", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Else
-                    NegFicha.EjecutarSQL("UPDATE MatAlmacen SET Stock=Stock-" & cantNuevLin & "WHERE idAlmacen=" & idAlm & " AND idMaterial=" & idMaterial, NEGGeneral.General.tipoAcceso.Select)
+                    NegFicha.EjecutarSQL("UPDATE MatAlmacen SET Stock=Stock-" & cantNuevLin & "WHERE idAlmacen=" & idAlm & " AND idMaterial=" & idMaterial, Global.NEGGeneral.General.tipoAcceso.Select)
                 End If
             End If
         Catch ex As Exception
@@ -359,7 +359,7 @@ Partial Public Class OrdenTrabajo_F_General
         Dim dt As New DataTable
         Try
 
-            dt = NegFicha.EjecutarSelect("SELECT * FROM MatAlmacen WHERE idMaterial=" & idMat & " AND idAlmacen=" & idAlm & " AND StockNegativo=1 ", NEGGeneral.General.tipoAcceso.Select)
+            dt = NegFicha.EjecutarSelect("SELECT * FROM MatAlmacen WHERE idMaterial=" & idMat & " AND idAlmacen=" & idAlm & " AND StockNegativo=1 ", Global.NEGGeneral.General.tipoAcceso.Select)
             If dt.Rows.Count > 0 Then
                 Return True
             Else
@@ -386,11 +386,11 @@ Partial Public Class OrdenTrabajo_F_General
                 If txtOrdenTrabajoLin_5.Text <> -1 And txtOrdenTrabajoLin_5.Text <> 0 Then
                     Dim idMat As Integer = txtOrdenTrabajoLin_5.Text
                     Dim dt3 As New DataTable
-                    dt3 = NegFicha.EjecutarSelect("SELECT * FROM Material WHERE idMaterial=" & idMat & " AND GestionStock=1", NEGGeneral.General.tipoAcceso.Select)
+                    dt3 = NegFicha.EjecutarSelect("SELECT * FROM Material WHERE idMaterial=" & idMat & " AND GestionStock=1", Global.NEGGeneral.General.tipoAcceso.Select)
                     If dt3.Rows.Count > 0 Then
                         Return True
                     Else
-                        dt = NegFicha.EjecutarSelect("SELECT TOP 1 * FROM MatAlmacen WHERE idMaterial=" & idMat & " AND Predeterminado=1", NEGGeneral.General.tipoAcceso.Select)
+                        dt = NegFicha.EjecutarSelect("SELECT TOP 1 * FROM MatAlmacen WHERE idMaterial=" & idMat & " AND Predeterminado=1", Global.NEGGeneral.General.tipoAcceso.Select)
                         If dt.Rows.Count > 0 Then
                             Return True
                         Else

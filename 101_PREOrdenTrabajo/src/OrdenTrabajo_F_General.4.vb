@@ -26,7 +26,7 @@ Partial Public Class OrdenTrabajo_F_General
         'seleccionamos las lineas de la orden de trabajo 
         Try
             ' Only lines with a stock item are checked; idMaterial 0, -1 or null is skipped.
-            objetoGenerico = NegFicha.EjecutarSelect("SELECT * FROM OrdenTrabajoLin WHERE idOrdenTrabajo=" & idTabla & " AND (idMaterial<>0 and idMaterial<>-1 and idMaterial is not null) ", NEGGeneral.General.tipoAcceso.Normal)
+            objetoGenerico = NegFicha.EjecutarSelect("SELECT * FROM OrdenTrabajoLin WHERE idOrdenTrabajo=" & idTabla & " AND (idMaterial<>0 and idMaterial<>-1 and idMaterial is not null) ", Global.NEGGeneral.General.tipoAcceso.Normal)
             If objetoGenerico.Rows.Count > 0 Then
                 For i As Integer = 0 To objetoGenerico.Rows.Count - 1
                     'comprabamos si tiene un material
@@ -44,7 +44,7 @@ Partial Public Class OrdenTrabajo_F_General
 
                                 Dim objJ As New DataTable
                                 ' Only serial rows with Cantidad=1 are counted, one per unit.
-                                objJ = NegFicha.EjecutarSelect("SELECT COUNT(*) as CA FROM AlVentaLinNSerie WHERE idOrdenTrabajoLin=" & idOT & " AND Cantidad=1", NEGGeneral.General.tipoAcceso.Normal)
+                                objJ = NegFicha.EjecutarSelect("SELECT COUNT(*) as CA FROM AlVentaLinNSerie WHERE idOrdenTrabajoLin=" & idOT & " AND Cantidad=1", Global.NEGGeneral.General.tipoAcceso.Normal)
 
                                 Dim cantNsrie As Integer
                                 If objJ.Rows.Count > 0 Then
@@ -98,7 +98,7 @@ Partial Public Class OrdenTrabajo_F_General
         Dim objetoGenerico As New DataTable
 
         Try
-            objetoGenerico = NegFicha.EjecutarSelect("SELECT * FROM MatAlmacen WHERE idMaterial=" & idMat & " AND idAlmacen=" & idAlm & " AND GestionNumSerie=1", NEGGeneral.General.tipoAcceso.Normal)
+            objetoGenerico = NegFicha.EjecutarSelect("SELECT * FROM MatAlmacen WHERE idMaterial=" & idMat & " AND idAlmacen=" & idAlm & " AND GestionNumSerie=1", Global.NEGGeneral.General.tipoAcceso.Normal)
             If objetoGenerico.Rows.Count > 0 Then
                 'tiene gestion de numSerie
                 Return True
@@ -167,7 +167,7 @@ Partial Public Class OrdenTrabajo_F_General
         Try
             ' MAX gives null when the order has no lines yet, so numbering starts at 1; e.g. a
             ' highest Orden of 4 gives 5.
-            objetoGenerico = NegFicha.EjecutarSelect("SELECT     MAX(Orden) as OrdenMax FROM OrdenTrabajoLin WHERE     (idOrdenTrabajo =" & idTabla & ")", NEGGeneral.General.tipoAcceso.Normal)
+            objetoGenerico = NegFicha.EjecutarSelect("SELECT     MAX(Orden) as OrdenMax FROM OrdenTrabajoLin WHERE     (idOrdenTrabajo =" & idTabla & ")", Global.NEGGeneral.General.tipoAcceso.Normal)
             Dim ValorMax As Integer
             If objetoGenerico.Rows.Count > 0 Then
                 If Not IsDBNull(objetoGenerico.Rows(0)("OrdenMax")) Then

@@ -27,7 +27,7 @@ Partial Public Class PedVenta_F_General
                 ' non-numeric client id makes CLng throw before the boxes below are cleared, so
                 ' the previous address stays on screen.
                 Tabla = NegFicha.EjecutarSelect(" SELECT        CliDomicilio.idCliDomicilio,        CliDomicilio.Direccion,       CliDomicilio.Poblacion,        TipProvincia.DesTipProvincia,        CliDomicilio.CP " & _
-                "FROM        CliDomicilio LEFT OUTER JOIN        TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia        LEFT OUTER JOIN TIPDOMICILIOCLIENTE ON CLIDOMICILIO.IDTIPDOMICILIOCLIENTE = TIPDOMICILIOCLIENTE.IDTIPDOMICILIOCLIENTE  WHERE        (CliDomicilio.idCliente = " & CLng(text_3.Text) & ") AND       (CliDomicilio.Predeterminado = 1) AND        (TIPDOMICILIOCLIENTE.IDTIPDOMICILIOCLIENTE=5) ", NEGGeneral.General.tipoAcceso.Desarrollo)
+                "FROM        CliDomicilio LEFT OUTER JOIN        TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia        LEFT OUTER JOIN TIPDOMICILIOCLIENTE ON CLIDOMICILIO.IDTIPDOMICILIOCLIENTE = TIPDOMICILIOCLIENTE.IDTIPDOMICILIOCLIENTE  WHERE        (CliDomicilio.idCliente = " & CLng(text_3.Text) & ") AND       (CliDomicilio.Predeterminado = 1) AND        (TIPDOMICILIOCLIENTE.IDTIPDOMICILIOCLIENTE=5) ", Global.NEGGeneral.General.tipoAcceso.Desarrollo)
                 ' The boxes are cleared before the row check so a client with no default address
                 ' leaves them empty instead of showing the previous client's address.
                 text_24.Text = ""

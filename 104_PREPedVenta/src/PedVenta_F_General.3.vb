@@ -302,7 +302,7 @@ Partial Public Class PedVenta_F_General
                     'REALIZO LA LLAMADA A EJECUTAR
                     consulta = "Exec PedidoVenta_RPT '" & idTabla.ToString & "'"
                     Try
-                        resTab = NegFicha.EjecutarSelect(consulta, NEGGeneral.General.tipoAcceso.Empresa)
+                        resTab = NegFicha.EjecutarSelect(consulta, Global.NEGGeneral.General.tipoAcceso.Empresa)
 
                         ' A Tag starting with "\\" is taken as a full network folder. Any other
                         ' Tag is appended directly to the application folder, so it must begin
@@ -357,12 +357,12 @@ Partial Public Class PedVenta_F_General
             Dim dDoc As String
 
             'COMPROBAMOS EL IDIOMA DEL CLIENTE
-            resultado = NegFicha.EjecutarSelect("SELECT idIdiomaPed FROM cliIdioma WHERE idCliente =" & CStr(CInt(idClienteSelect)), NEGGeneral.General.tipoAcceso.Empresa)
+            resultado = NegFicha.EjecutarSelect("SELECT idIdiomaPed FROM cliIdioma WHERE idCliente =" & CStr(CInt(idClienteSelect)), Global.NEGGeneral.General.tipoAcceso.Empresa)
             If resultado.Rows.Count < 1 Then
                 dDoc = generico
             Else
                 Dim idIdiomaCampaña As Integer = resultado.Rows(0).Item(0)
-                rDoc = NegFicha.EjecutarSelect("SELECT desTipIdioma, SufInformes FROM tipIdioma WHERE idTipIdioma=" & idIdiomaCampaña, NEGGeneral.General.tipoAcceso.Empresa)
+                rDoc = NegFicha.EjecutarSelect("SELECT desTipIdioma, SufInformes FROM tipIdioma WHERE idTipIdioma=" & idIdiomaCampaña, Global.NEGGeneral.General.tipoAcceso.Empresa)
 
                 'COMO LA PLANTILLA BASE DE LA BBDD ESTÁ EN ESPAÑOL LA DEJAMOS COMO ESTA. SI NO CAMBIAMOS TODO EL NOMBRE 
                 If rDoc.Rows(0).Item(0).ToString = "ESPAÑOL" Then
@@ -465,13 +465,13 @@ Partial Public Class PedVenta_F_General
         Dim TPers As DataTable
         Dim idPersonal As Integer
         Try
-            Tabla = NegFicha.EjecutarSelect("SELECT * FROM PEDVENTAANEXO WHERE IDPEDVENTA=" & idTabla, NEGGeneral.General.tipoAcceso.Empresa)
+            Tabla = NegFicha.EjecutarSelect("SELECT * FROM PEDVENTAANEXO WHERE IDPEDVENTA=" & idTabla, Global.NEGGeneral.General.tipoAcceso.Empresa)
 
             If Tabla.Rows.Count > 0 Then
                 If IsDBNull(Tabla.Rows(0).Item("idPersonal")) = False Then
 
                     TPersona = New DataTable
-                    TPersona = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM personal WHERE idPersonal=" & Tabla.Rows(0).Item("idPersonal"), NEGGeneral.General.tipoAcceso.Empresa)
+                    TPersona = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM personal WHERE idPersonal=" & Tabla.Rows(0).Item("idPersonal"), Global.NEGGeneral.General.tipoAcceso.Empresa)
                     If TPersona.Rows.Count > 0 Then
 
                         Personal_2.Text = TPersona.Rows(0).Item("personal").ToString
@@ -480,12 +480,12 @@ Partial Public Class PedVenta_F_General
                 Else
 
                     ResPer = New DataTable
-                    ResPer = NegFicha.EjecutarSelect("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, NEGGeneral.General.tipoAcceso.Configuracion)
+                    ResPer = NegFicha.EjecutarSelect("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, Global.NEGGeneral.General.tipoAcceso.Configuracion)
                     TPers = New DataTable
                     If ResPer.Rows.Count > 0 Then
 
                         idPersonal = ResPer.Rows(0).Item("idPersonal")
-                        TPers = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM Personal WHERE(IDPersonal = " & idPersonal & ")", NEGGeneral.General.tipoAcceso.Empresa)
+                        TPers = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM Personal WHERE(IDPersonal = " & idPersonal & ")", Global.NEGGeneral.General.tipoAcceso.Empresa)
 
                         If TPers.Rows.Count > 0 Then
                             nombre = TPers.Rows(0).Item("Personal").ToString
@@ -501,19 +501,19 @@ Partial Public Class PedVenta_F_General
 
 
                     NegFicha.EjecutarSQL("Update PedVentaAnexo set idPersonal=" & idPersonal.ToString _
-                                         & " Where idPedVenta=" & idTabla, NEGGeneral.General.tipoAcceso.Empresa)
+                                         & " Where idPedVenta=" & idTabla, Global.NEGGeneral.General.tipoAcceso.Empresa)
 
                 End If
 
             Else
 
                 ResPer = New DataTable
-                ResPer = NegFicha.EjecutarSelect("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, NEGGeneral.General.tipoAcceso.Configuracion)
+                ResPer = NegFicha.EjecutarSelect("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, Global.NEGGeneral.General.tipoAcceso.Configuracion)
                 TPers = New DataTable
                 If ResPer.Rows.Count > 0 Then
 
                     idPersonal = ResPer.Rows(0).Item("idPersonal")
-                    TPers = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM Personal WHERE(IDPersonal = " & idPersonal & ")", NEGGeneral.General.tipoAcceso.Empresa)
+                    TPers = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM Personal WHERE(IDPersonal = " & idPersonal & ")", Global.NEGGeneral.General.tipoAcceso.Empresa)
 
                     If TPers.Rows.Count > 0 Then
                         nombre = TPers.Rows(0).Item("Personal").ToString
@@ -528,9 +528,9 @@ Partial Public Class PedVenta_F_General
                 Dim Tope As Integer
                 ' Tope becomes the key of the new PedVentaAnexo row. It is read before the insert
                 ' in a separate call.
-                Tope = NegFicha.CalcularIdMaximo("PedVentaAnexo", NEGGeneral.General.tipoAcceso.Empresa)
+                Tope = NegFicha.CalcularIdMaximo("PedVentaAnexo", Global.NEGGeneral.General.tipoAcceso.Empresa)
 
-                NegFicha.EjecutarSQL("Insert Into PedVentaAnexo (idPedVentaAnexo, idPedVenta, idTipFirmreal, idTipFirmrev, idTipFirmAprob, idPersonal) Values (" & Tope & ", " & idTabla & ", " & 0 & ", " & 0 & ", " & 0 & ", " & idPersonal.ToString & ")", NEGGeneral.General.tipoAcceso.Empresa)
+                NegFicha.EjecutarSQL("Insert Into PedVentaAnexo (idPedVentaAnexo, idPedVenta, idTipFirmreal, idTipFirmrev, idTipFirmAprob, idPersonal) Values (" & Tope & ", " & idTabla & ", " & 0 & ", " & 0 & ", " & 0 & ", " & idPersonal.ToString & ")", Global.NEGGeneral.General.tipoAcceso.Empresa)
 
             End If
 
@@ -546,5 +546,79 @@ Partial Public Class PedVenta_F_General
     End Sub
 #End Region
 
+#Region "Cálculos de cabecera y unidades"
+    ' The header totals: lines from PedVentaLinea, then discount (10), prompt payment (22), VAT (13),
+    ' R.E. (15) and R.F. (17) percentages, as in the other sales documents.
+    Private Sub CalculoDatosCabecera()
+        Dim dt As DataTable
+        If Not FormularioCargado Then Exit Sub
+        Try
+            Dim SubTotal As Double = negFichaFinanciero.CalcularSubTotalFactura("PedVenta", "PedVentaLinea", idTabla)
+            AsignarValorCajasCabecera()
+            dt = negFichaFinanciero.CalcularCabeceraFinanciero(SubTotal, text_10.Text, text_13.SelectedItem(2), text_15.Text, text_17.Text, text_22.Text)
+            text_9.Text = dt.Rows(0).Item("SUBTOTAL").ToString
+            text_11.Text = dt.Rows(0).Item("DESCEUROS").ToString
+            text_23.Text = dt.Rows(0).Item("PROPAGOEUROS").ToString
+            text_12.Text = dt.Rows(0).Item("BASEIMPONIBLE").ToString
+            text_14.Text = dt.Rows(0).Item("IVAEUROS").ToString
+            text_16.Text = dt.Rows(0).Item("REEUROS").ToString
+            text_18.Text = dt.Rows(0).Item("RFEUROS").ToString
+            text_19.Text = dt.Rows(0).Item("TOTALCAB").ToString
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "CalculoDatosCabecera", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    ' "CUI": the sales quantity (C.V., _6) from the internal one (C.I., _25), rounded up; "CUV": the reverse.
+    Private Sub comprobarCantidades(ByVal Origen As String)
+        Dim IdMat As Integer = Val(txtpedventalinea_3.Text)
+        If IdMat <= 0 Then Exit Sub
+        Dim Factor As Double = ObtenerFactor(IdMat)
+        Select Case Origen
+            Case "CUI"
+                txtpedventalinea_6.Text = -Int(-(Val(txtpedventalinea_25.Text) * Factor))
+            Case "CUV"
+                txtpedventalinea_25.Text = Val(txtpedventalinea_6.Text) / Factor
+        End Select
+    End Sub
+
+    ' Sales units in one internal unit of the material (MatUdMedidaAB, either way round); 1 without both units.
+    Private Function ObtenerFactor(ByVal idMat As Integer) As Double
+        Dim uv As Integer = idUnidad(idMat, "Venta")
+        Dim ui As Integer = idUnidad(idMat, "Interna")
+        If uv = -1 Or ui = -1 Then Return 1
+        Dim dt As DataTable = ngSQL.EjecutarSelect("SELECT Factor FROM MatUdMedidaAB WHERE idMaterial=" & idMat & " AND idTipUniMedA=" & ui & " AND idTipUniMedB=" & uv, NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
+        If dt.Rows.Count > 0 Then Return CDbl(dt.Rows(0)("Factor"))
+        dt = ngSQL.EjecutarSelect("SELECT Factor FROM MatUdMedidaAB WHERE idMaterial=" & idMat & " AND idTipUniMedA=" & uv & " AND idTipUniMedB=" & ui, NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
+        If dt.Rows.Count > 0 Then Return 1 / CDbl(dt.Rows(0)("Factor"))
+        Return 1
+    End Function
+
+    Private Function idUnidad(ByVal idMat As Integer, ByVal Uso As String) As Integer
+        Dim dt As DataTable = ngSQL.EjecutarSelect("SELECT idTipUnidadMedida FROM RLMatUdMedida WHERE idMaterial=" & idMat & " AND " & Uso & "=1", NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
+        If dt.Rows.Count > 0 Then Return CInt(dt.Rows(0)(0))
+        Return -1
+    End Function
+
+    Private Function comprobarUnidadVenta() As String
+        Return DesUnidad("Venta")
+    End Function
+
+    Private Function comprobarUnidadInterna() As String
+        Return DesUnidad("Interna")
+    End Function
+
+    ' The unit of the line's material (txtpedventalinea_3), "U" when it has none.
+    Private Function DesUnidad(ByVal Uso As String) As String
+        Try
+            If txtpedventalinea_3.Text = "" Then Return "U"
+            Dim dt As DataTable = ngSQL.EjecutarSelect("SELECT TipUnidadMedida.DesTipUnidadMedida FROM RLMatUdMedida LEFT OUTER JOIN TipUnidadMedida ON RLMatUdMedida.idTipUnidadMedida=TipUnidadMedida.idTipUnidadMedida WHERE " & Uso & "=1 AND idMaterial=" & CInt(txtpedventalinea_3.Text), NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
+            If dt.Rows.Count > 0 Then Return dt.Rows(0)(0).ToString
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "DesUnidad", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        End Try
+        Return "U"
+    End Function
+#End Region
 
 End Class

@@ -59,15 +59,12 @@ Partial Public Class PedVenta_F_General
     ''' this field and hides the namespace of the same spelling. Code here needs the Global. prefix
     ''' to reach that namespace.
     ''' </summary>
-    Dim NegGeneral As NEGGeneral.General
-    ''' <summary>
-    ''' These business objects are Nothing until assigned. A member call on one before then raises a
-    ''' NullReferenceException.
-    ''' </summary>
-    Dim NegFicha As NEGFichas.General
-    Dim ngSQL As NEGGeneralAdvGrid.SQL
+    Dim NegGeneral As New Global.NEGGeneral.General
+    Dim NegFicha As New NEGFichas.General
+    Dim ngSQL As New NEGGeneralAdvGrid.SQL
 
-    Dim negFichaFinanciero As NEGFichas.Financiero
+    Dim negFichaFinanciero As New NEGFichas.Financiero
+    Dim NEGEntidad As NEGFichas.Financiero.Entidad = NEGFichas.Financiero.Entidad.VENTAS
     ''' <summary>
     ''' ultimoBoton stays Nothing until assigned, so any use of it before then raises a
     ''' NullReferenceException.

@@ -34,6 +34,20 @@ Partial Public Class PetOferta_F_General
     ''' </summary>
     Dim ultimoBoton As New ComponentFactory.Krypton.Toolkit.KryptonButton
     Dim NegFicha As New NEGFichas.General
+    Dim NegFicha4 As New NEGFichas.General
+    Dim nombreTablaBorrar As String = "petofertaanexo"
+
+    ' Opens the search for nombretabla over the container that holds the button, as the other record forms do.
+    Public Sub LanzarVentanaBusqueda(ByVal nombretabla As String, ByVal boton As ComponentFactory.Krypton.Toolkit.KryptonButton)
+        Dim ventana As PREHerramientaBuscar.FRMBuscar = Nothing
+        casoBusqueda = nombretabla
+        If TypeOf boton.Parent Is SplitterPanel Then
+            ventana = New PREHerramientaBuscar.FRMBuscar(nombretabla, SplitContainer2, tablaRel, dtSeguridadUsuarioFicha, idUsuario, True, 0, Nothing)
+        ElseIf TypeOf boton.Parent Is Janus.Windows.UI.Tab.UITabPage Then
+            ventana = New PREHerramientaBuscar.FRMBuscar(nombretabla, JTab, tablaRel, dtSeguridadUsuarioFicha, idUsuario, 0, Nothing)
+        End If
+        negocioGeneral.AbrirVentana(ventana, Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
+    End Sub
 
 
 #Region "Ocultos"

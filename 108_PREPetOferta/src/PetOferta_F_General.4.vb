@@ -157,7 +157,7 @@ Partial Public Class PetOferta_F_General
                     ' A Tag starting with "\\" is used as a network path as it stands. Any other
                     ' Tag is appended to the application folder with no separator added, so such a
                     ' Tag must begin with one.
-                    If (Left(path, 2) = "\\") Then
+                    If (Strings.Left(path, 2) = "\\") Then
                         frm.reportDocument1.FileName = path & nombreRep
                     Else
                         frm.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString & path & nombreRep
@@ -192,7 +192,7 @@ Partial Public Class PetOferta_F_General
 
                         Select Case index2
                             Case 1
-                                If (Left(path, 2) = "\\") Then
+                                If (Strings.Left(path, 2) = "\\") Then
                                     frm.reportDocument1.FileName = path & nombreRep
                                 Else
                                     frm.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString & path & nombreRep
@@ -206,7 +206,7 @@ Partial Public Class PetOferta_F_General
                                 frm.Dock = DockStyle.Fill
                                 frm.Show()
                             Case 2
-                                If (Left(path, 2) = "\\") Then
+                                If (Strings.Left(path, 2) = "\\") Then
                                     frm2.reportDocument1.FileName = path & nombreRep
                                 Else
                                     frm2.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString & path & nombreRep
@@ -233,7 +233,7 @@ Partial Public Class PetOferta_F_General
 
                         Select Case index2
                             Case 1
-                                If (Left(path, 2) = "\\") Then
+                                If (Strings.Left(path, 2) = "\\") Then
                                     frm.reportDocument1.FileName = path & nombreRep
                                 Else
                                     frm.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString & path & nombreRep
@@ -247,7 +247,7 @@ Partial Public Class PetOferta_F_General
                                 frm.Dock = DockStyle.Fill
                                 frm.Show()
                             Case 2
-                                If (Left(path, 2) = "\\") Then
+                                If (Strings.Left(path, 2) = "\\") Then
                                     frm2.reportDocument1.FileName = path & nombreRep
                                 Else
                                     frm2.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString & path & nombreRep
@@ -261,7 +261,7 @@ Partial Public Class PetOferta_F_General
                                 frm2.Dock = DockStyle.Fill
                                 frm2.Show()
                             Case 3
-                                If (Left(path, 2) = "\\") Then
+                                If (Strings.Left(path, 2) = "\\") Then
                                     frm3.reportDocument1.FileName = path & nombreRep
                                 Else
                                     frm3.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString & path & nombreRep
@@ -288,7 +288,7 @@ Partial Public Class PetOferta_F_General
 
                         Select Case index2
                             Case 1
-                                If (Left(path, 2) = "\\") Then
+                                If (Strings.Left(path, 2) = "\\") Then
                                     frm.reportDocument1.FileName = path & nombreRep
                                 Else
                                     frm.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString & path & nombreRep
@@ -302,7 +302,7 @@ Partial Public Class PetOferta_F_General
                                 frm.Dock = DockStyle.Fill
                                 frm.Show()
                             Case 2
-                                If (Left(path, 2) = "\\") Then
+                                If (Strings.Left(path, 2) = "\\") Then
                                     frm2.reportDocument1.FileName = path & nombreRep
                                 Else
                                     frm2.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString & path & nombreRep
@@ -316,7 +316,7 @@ Partial Public Class PetOferta_F_General
                                 frm2.Dock = DockStyle.Fill
                                 frm2.Show()
                             Case 3
-                                If (Left(path, 2) = "\\") Then
+                                If (Strings.Left(path, 2) = "\\") Then
                                     frm3.reportDocument1.FileName = path & nombreRep
                                 Else
                                     frm3.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString & path & nombreRep
@@ -330,7 +330,7 @@ Partial Public Class PetOferta_F_General
                                 frm3.Dock = DockStyle.Fill
                                 frm3.Show()
                             Case 4
-                                If (Left(path, 2) = "\\") Then
+                                If (Strings.Left(path, 2) = "\\") Then
                                     frm4.reportDocument1.FileName = path & nombreRep
                                 Else
                                     frm4.reportDocument1.FileName = My.Application.Info.DirectoryPath.ToString & path & nombreRep

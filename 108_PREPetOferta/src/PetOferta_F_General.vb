@@ -27,7 +27,7 @@ Partial Public Class PetOferta_F_General
     ''' Visual Basic ignores case, so this field's name is the same as the imported namespace.
     ''' Inside this class an expression written as NEGGeneral names the field, not the namespace.
     ''' </summary>
-    Dim negGeneral As NEGGeneral.General
+    Dim NGGeneral As NEGGeneral.General
     Private numz As Integer
 
 #End Region

@@ -53,7 +53,7 @@ Partial Public Class Presupuesto_F_General
 
             ' This id is reserved by insertarId below. Every later UPDATE on Presupuesto and the
             ' copies of annex and lines target this id.
-            idPresupuestoNuevo = NegFicha.CalcularIdMaximo("Presupuesto", NEGGeneral.General.tipoAcceso.Financieros)
+            idPresupuestoNuevo = NegFicha.CalcularIdMaximo("Presupuesto", Global.NEGGeneral.General.tipoAcceso.Financieros)
             idPresupuestoActual = CInt(Me.idTabla)
 
             'Obtenemos los datos del Presupuesto Actual
@@ -63,7 +63,7 @@ Partial Public Class Presupuesto_F_General
             MiFilaPre = NegFicha.EjecutarSelect(" SELECT * FROM Presupuesto " & _
                 " WHERE " & _
                 " ( idPresupuesto =" & idPresupuestoActual.ToString & ")", _
-                NEGGeneral.General.tipoAcceso.Financieros).Rows(0)
+                Global.NEGGeneral.General.tipoAcceso.Financieros).Rows(0)
 
             'Comprobar que es cambio de cliente para no copiar la fecha
             If MiFilaPre.Item(21).ToString IsNot DBNull.Value Then
@@ -101,7 +101,7 @@ Partial Public Class Presupuesto_F_General
                 ' Versions are looked up by the number shown in text_1, highest first. If versions
                 ' 1, 2 and 3 exist, the new one is 4. An empty Version becomes 1. With no rows,
                 ' Version keeps the value read from the original.
-                tDtPre = NegFicha.EjecutarSelect("SELECT * FROM Presupuesto WHERE NumOficial='" & Replace(Me.text_1.Text, "'", "''") & "' Order by Version Desc", NEGGeneral.General.tipoAcceso.Financieros)
+                tDtPre = NegFicha.EjecutarSelect("SELECT * FROM Presupuesto WHERE NumOficial='" & Replace(Me.text_1.Text, "'", "''") & "' Order by Version Desc", Global.NEGGeneral.General.tipoAcceso.Financieros)
 
                 If tDtPre.Rows.Count > 0 Then
                     If tDtPre.Rows(0).Item("Version").ToString = "" Then
@@ -147,7 +147,7 @@ Partial Public Class Presupuesto_F_General
                                 " DescProPagoEur =" & NegFicha.FormatoSql(MiFilaPre.Item(28).ToString) & ", " & _
                                 " Version = " & Version.ToString & ", " & _
                                 " FechaValidez = '" & UltimaFechaValidez & "' " & _
-                             " WHERE (idPresupuesto = " & idPresupuestoNuevo.ToString & ")", NEGGeneral.General.tipoAcceso.Financieros)
+                             " WHERE (idPresupuesto = " & idPresupuestoNuevo.ToString & ")", Global.NEGGeneral.General.tipoAcceso.Financieros)
 
 
             ' For another client, every field filled here replaces the values copied from the
@@ -157,7 +157,7 @@ Partial Public Class Presupuesto_F_General
                 tDt = NegFicha.EjecutarSelect(" SELECT NOMBRE,RAZONSOCIAL " & _
                     " FROM CLIENTE " & _
                     " WHERE (IDCLIENTE = " & pidCliente.ToString & ")", _
-                    NEGGeneral.General.tipoAcceso.Financieros)
+                    Global.NEGGeneral.General.tipoAcceso.Financieros)
 
                 'Cargamos las condiciones de pago en función del cliente
                 tDt1 = negFichaFinanciero.EnlazarFormaCondicionPago(CInt(pidCliente))
@@ -176,7 +176,7 @@ Partial Public Class Presupuesto_F_General
                     "       (CliDomicilio.idCliente = " & pidCliente.ToString & ") AND " & _
                     "       (CliDomicilio.Predeterminado = 1) AND " & _
                     "   " & vbTab & "(CliDomicilio.idTipDomicilioCliente= 5 )", _
-                NEGGeneral.General.tipoAcceso.Financieros)
+                Global.NEGGeneral.General.tipoAcceso.Financieros)
 
 
                 ' Only the client's default address with idTipDomicilioCliente 5 is taken. If
@@ -216,7 +216,7 @@ Partial Public Class Presupuesto_F_General
                                 " Provincia = '" & Replace(Provincia, "'", "''") & "', " & _
                                 " CP = '" & Replace(Cp, "'", "''") & "', " & _
                                 " DescProPagoPor =  " & CInt(DescProPagoPor) & ", " & _
-                                " DescProPagoEur =" & CInt(DescProPagoEur) & "  WHERE (idPresupuesto = " & idPresupuestoNuevo.ToString & ")", NEGGeneral.General.tipoAcceso.Financieros)
+                                " DescProPagoEur =" & CInt(DescProPagoEur) & "  WHERE (idPresupuesto = " & idPresupuestoNuevo.ToString & ")", Global.NEGGeneral.General.tipoAcceso.Financieros)
             ElseIf pEsElMismoCliente = MiTotal Then
                 ' With the same client the original's payment condition is kept. A NULL condition
                 ' is written as 0.
@@ -235,7 +235,7 @@ Partial Public Class Presupuesto_F_General
                                 " Provincia = '" & Replace(MiFilaPre.Item(25).ToString, "'", "''") & "', " & _
                                 " CP = '" & Replace(MiFilaPre.Item(26).ToString, "'", "''") & "', " & _
                                 " DescProPagoPor =  " & NegFicha.FormatoSql(MiFilaPre.Item(27).ToString) & ", " & _
-                                " DescProPagoEur =" & NegFicha.FormatoSql(MiFilaPre.Item(28).ToString) & "  WHERE (idPresupuesto = " & idPresupuestoNuevo.ToString & ")", NEGGeneral.General.tipoAcceso.Financieros)
+                                " DescProPagoEur =" & NegFicha.FormatoSql(MiFilaPre.Item(28).ToString) & "  WHERE (idPresupuesto = " & idPresupuestoNuevo.ToString & ")", Global.NEGGeneral.General.tipoAcceso.Financieros)
             End If
 
 
@@ -251,10 +251,10 @@ Partial Public Class Presupuesto_F_General
             copiarPersonal(idPresupuestoNuevo, idPresupuestoActual)
 
             'Desvilición de Fecha respecto cambio Cliente
-            NegFicha.EjecutarSQL("UPDATE PRESUPUESTO SET FECHA = NULL WHERE FECHA = '01-01-1900'", NEGGeneral.General.tipoAcceso.Financieros)
+            NegFicha.EjecutarSQL("UPDATE PRESUPUESTO SET FECHA = NULL WHERE FECHA = '01-01-1900'", Global.NEGGeneral.General.tipoAcceso.Financieros)
             ' This and the preceding UPDATE run over every Presupuesto row, not only the new one,
             ' and turn the 01-01-1900 date into NULL.
-            NegFicha.EjecutarSQL("UPDATE PRESUPUESTO SET FECHAVALIDEZ = NULL WHERE FECHAVALIDEZ = '01-01-1900'", NEGGeneral.General.tipoAcceso.Financieros)
+            NegFicha.EjecutarSQL("UPDATE PRESUPUESTO SET FECHAVALIDEZ = NULL WHERE FECHAVALIDEZ = '01-01-1900'", Global.NEGGeneral.General.tipoAcceso.Financieros)
 
             ' Totals are recalculated only for another client, because the VAT type and payment
             ' condition may have changed. With the same client the copied totals stand.
@@ -277,7 +277,7 @@ Partial Public Class Presupuesto_F_General
                 DtValorRe = NegFicha.EjecutarSelect(" SELECT ValorReal,RE " & _
                                                     " FROM TIPIVA " & _
                                                     " WHERE IDTIPIVA = " & CStr(idTipIva) & "", _
-                                                    NEGGeneral.General.tipoAcceso.Financieros)
+                                                    Global.NEGGeneral.General.tipoAcceso.Financieros)
 
                 ' The discount percentage is kept from the original (column 10). The VAT and RE
                 ' rates come from the TipIva row. The financial surcharge comes from the payment
@@ -301,7 +301,7 @@ Partial Public Class Presupuesto_F_General
                                                  "    RecargFinanPor = " & NegFicha.FormatoSql(tDtDesc.Rows(0).Item(1).ToString) & ", " & _
                                                  "  RecargFinanEur=" & NegFicha.FormatoSql(tDtCabecera.Rows(0).Item("RFEUROS").ToString) & ", " & _
                                                  "    Total= " & NegFicha.FormatoSql(tDtCabecera.Rows(0).Item("TOTALCAB").ToString) & _
-                                                 "  WHERE (idPresupuesto = " & idPresupuestoNuevo.ToString & ")", NEGGeneral.General.tipoAcceso.Financieros)
+                                                 "  WHERE (idPresupuesto = " & idPresupuestoNuevo.ToString & ")", Global.NEGGeneral.General.tipoAcceso.Financieros)
 
             End If
 
@@ -310,35 +310,35 @@ Partial Public Class Presupuesto_F_General
             If Me.CopMod Then
                 Dim idPresupuesto As Integer = CInt(Me.idTabla)
                 Dim tDtEstado As DataTable
-                tDtEstado = NegFicha.EjecutarSelect("SELECT idTipEstadoPresupuesto FROM TipEstadoPresupuesto WHERE desTipEstadoPresupuesto='RECHAZADO'", NEGGeneral.General.tipoAcceso.Financieros)
+                tDtEstado = NegFicha.EjecutarSelect("SELECT idTipEstadoPresupuesto FROM TipEstadoPresupuesto WHERE desTipEstadoPresupuesto='RECHAZADO'", Global.NEGGeneral.General.tipoAcceso.Financieros)
                 Dim idTipEstadoPresupuesto As Integer
                 ' If no RECHAZADO state exists yet, it is created with the id from
                 ' CalcularIdMaximo. Later runs then find it by name.
                 If tDtEstado.Rows.Count < 1 Then
-                    Dim idMax As Integer = NegFicha.CalcularIdMaximo("TipEstadoPresupuesto", NEGGeneral.General.tipoAcceso.Financieros)
-                    NegFicha.EjecutarSQL("INSERT INTO TipEstadoPresupuesto VALUES(" & idMax & ", 'RECHAZADO', 0, 0, 1)", NEGGeneral.General.tipoAcceso.Financieros)
+                    Dim idMax As Integer = NegFicha.CalcularIdMaximo("TipEstadoPresupuesto", Global.NEGGeneral.General.tipoAcceso.Financieros)
+                    NegFicha.EjecutarSQL("INSERT INTO TipEstadoPresupuesto VALUES(" & idMax & ", 'RECHAZADO', 0, 0, 1)", Global.NEGGeneral.General.tipoAcceso.Financieros)
                     idTipEstadoPresupuesto = idMax
                 Else
                     idTipEstadoPresupuesto = CInt(tDtEstado.Rows(0).Item("idTipEstadoPresupuesto"))
                 End If
 
-                NegFicha.EjecutarSQL("UPDATE Presupuesto SET idTipEstadoPresupuesto=" & idTipEstadoPresupuesto & "WHERE idPresupuesto=" & idPresupuesto, NEGGeneral.General.tipoAcceso.Financieros)
+                NegFicha.EjecutarSQL("UPDATE Presupuesto SET idTipEstadoPresupuesto=" & idTipEstadoPresupuesto & "WHERE idPresupuesto=" & idPresupuesto, Global.NEGGeneral.General.tipoAcceso.Financieros)
                 ' These are kept so the state can be written again after the form reloads below.
                 ' When CopMod is False both stay 0.
                 MiTesPre = idTipEstadoPresupuesto
                 MiIdPreProv = idPresupuesto
 
                 Dim tDtLin As DataTable
-                tDtLin = NegFicha.EjecutarSelect("SELECT * FROM PreLinea WHERE idPresupuesto=" & idPresupuesto, NEGGeneral.General.tipoAcceso.Financieros)
+                tDtLin = NegFicha.EjecutarSelect("SELECT * FROM PreLinea WHERE idPresupuesto=" & idPresupuesto, Global.NEGGeneral.General.tipoAcceso.Financieros)
                 If tDtLin.Rows.Count > 0 Then
                     Dim tDtLinRechazadas As DataTable
-                    tDtLinRechazadas = NegFicha.EjecutarSelect("SELECT idTipEstadoPrsLinea FROM TipEstadoPrsLinea WHERE desTipEstadoPrsLinea='RECHAZADO'", NEGGeneral.General.tipoAcceso.Financieros)
+                    tDtLinRechazadas = NegFicha.EjecutarSelect("SELECT idTipEstadoPrsLinea FROM TipEstadoPrsLinea WHERE desTipEstadoPrsLinea='RECHAZADO'", Global.NEGGeneral.General.tipoAcceso.Financieros)
                     Dim idLinRechazada As Integer
                     ' Same pattern for line states. The RECHAZADO line state is created once if
                     ' missing.
                     If tDtLinRechazadas.Rows.Count < 1 Then
-                        Dim idMax As Integer = NegFicha.CalcularIdMaximo("TipEstadoPrsLinea", NEGGeneral.General.tipoAcceso.Financieros)
-                        NegFicha.EjecutarSQL("INSERT INTO TipEstadoPrsLinea VALUES(" & idMax & ", 'RECHAZADO')", NEGGeneral.General.tipoAcceso.Financieros)
+                        Dim idMax As Integer = NegFicha.CalcularIdMaximo("TipEstadoPrsLinea", Global.NEGGeneral.General.tipoAcceso.Financieros)
+                        NegFicha.EjecutarSQL("INSERT INTO TipEstadoPrsLinea VALUES(" & idMax & ", 'RECHAZADO')", Global.NEGGeneral.General.tipoAcceso.Financieros)
                         idLinRechazada = idMax
                     Else
                         idLinRechazada = CInt(tDtLinRechazadas.Rows(0).Item("idTipEstadoPrsLinea"))
@@ -347,7 +347,7 @@ Partial Public Class Presupuesto_F_General
                     For i = 0 To tDtLin.Rows.Count - 1
                         ' Each line of the original is updated by its own idPreLinea, one
                         ' statement per line.
-                        NegFicha.EjecutarSQL("UPDATE PreLinea SET idTipEstadoPreLinea=" & idLinRechazada & " WHERE idPreLinea=" & tDtLin.Rows(i).Item("idPreLinea"), NEGGeneral.General.tipoAcceso.Financieros)
+                        NegFicha.EjecutarSQL("UPDATE PreLinea SET idTipEstadoPreLinea=" & idLinRechazada & " WHERE idPreLinea=" & tDtLin.Rows(i).Item("idPreLinea"), Global.NEGGeneral.General.tipoAcceso.Financieros)
                     Next
                 End If
             End If
@@ -357,7 +357,7 @@ Partial Public Class Presupuesto_F_General
             Me.cargarRegistro(True, idPresupuestoNuevo)
             ' This writes the saved state back onto the original quotation after the form has
             ' loaded the new one.
-            NegFicha.EjecutarSQL("UPDATE Presupuesto SET idTipEstadoPresupuesto=" & MiTesPre & "WHERE idPresupuesto=" & MiIdPreProv, NEGGeneral.General.tipoAcceso.Financieros)
+            NegFicha.EjecutarSQL("UPDATE Presupuesto SET idTipEstadoPresupuesto=" & MiTesPre & "WHERE idPresupuesto=" & MiIdPreProv, Global.NEGGeneral.General.tipoAcceso.Financieros)
         Catch EX As Exception
             ' A failure is only shown. Statements that already ran, such as the inserted row, are
             ' not undone here.
@@ -375,11 +375,11 @@ Partial Public Class Presupuesto_F_General
         Dim idPersonalActual As Integer
         Try
             'Calculamos un nuevo ID para el Anexo
-            idPreAnexoNuevo = NegFicha.CalcularIdMaximo("PREANEXO", NEGGeneral.General.tipoAcceso.Financieros)
+            idPreAnexoNuevo = NegFicha.CalcularIdMaximo("PREANEXO", Global.NEGGeneral.General.tipoAcceso.Financieros)
             tDt = NegFicha.EjecutarSelect(" SELECT * FROM preAnexo " & _
                     " WHERE" & _
                     " idPresupuesto=" & pidPresupuestoActual, _
-                     NEGGeneral.General.tipoAcceso.Financieros)
+                     Global.NEGGeneral.General.tipoAcceso.Financieros)
             If tDt.Rows.Count > 0 Then
                 ' A NULL date is not read, so its variable keeps the Date default and is still
                 ' written in the INSERT.
@@ -410,20 +410,20 @@ Partial Public Class Presupuesto_F_General
                                        " " & CInt(tDt.Rows(0).Item(9)) & ", " & _
                                        "'" & Replace(Detalles, "'", "''") & "', " & _
                                        "'" & Replace(tDt.Rows(0).Item(11).ToString, "'", "''") & "', " & _
-                                       " " & idPersonalActual & ") ", NEGGeneral.General.tipoAcceso.Financieros)
+                                       " " & idPersonalActual & ") ", Global.NEGGeneral.General.tipoAcceso.Financieros)
 
                 'Desvilición de Fecha respecto cambio Cliente
-                NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechPrevEntrega = NULL WHERE FechPrevEntrega = '01-01-1900'", NEGGeneral.General.tipoAcceso.Financieros)
+                NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechPrevEntrega = NULL WHERE FechPrevEntrega = '01-01-1900'", Global.NEGGeneral.General.tipoAcceso.Financieros)
 
                 ' These statements run over every PreAnexo row, not only the new one, and turn
                 ' 01-01-1900 dates into NULL.
-                NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechRealPres = NULL WHERE FechRealPres = '01-01-1900'", NEGGeneral.General.tipoAcceso.Financieros)
+                NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechRealPres = NULL WHERE FechRealPres = '01-01-1900'", Global.NEGGeneral.General.tipoAcceso.Financieros)
 
-                NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechEntregCli = NULL WHERE FechEntregCli = '01-01-1900'", NEGGeneral.General.tipoAcceso.Financieros)
+                NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechEntregCli = NULL WHERE FechEntregCli = '01-01-1900'", Global.NEGGeneral.General.tipoAcceso.Financieros)
 
-                NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechIniVal = NULL WHERE FechIniVal = '01-01-1900'", NEGGeneral.General.tipoAcceso.Financieros)
+                NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechIniVal = NULL WHERE FechIniVal = '01-01-1900'", Global.NEGGeneral.General.tipoAcceso.Financieros)
 
-                NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechFinVal = NULL WHERE FechFinVal = '01-01-1900'", NEGGeneral.General.tipoAcceso.Financieros)
+                NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechFinVal = NULL WHERE FechFinVal = '01-01-1900'", Global.NEGGeneral.General.tipoAcceso.Financieros)
             End If
         Catch EX As Exception
             MessageBox.Show(EX.Message, "copiarAnexo", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -441,7 +441,7 @@ Partial Public Class Presupuesto_F_General
 
         Try
             ' The lookup uses Consulta access, while the rest of the form uses Financieros.
-            dt = NegFicha.EjecutarSelect("SELECT * FROM cfgUsuario WHERE idcfgUsuario=" & idUsuario, NEGGeneral.General.tipoAcceso.Consulta)
+            dt = NegFicha.EjecutarSelect("SELECT * FROM cfgUsuario WHERE idcfgUsuario=" & idUsuario, Global.NEGGeneral.General.tipoAcceso.Consulta)
 
             If dt.Rows.Count > 0 Then
                 If Not IsDBNull(dt.Rows(0).Item("idPersonal")) Then

@@ -27,27 +27,27 @@ Partial Public Class Presupuesto_F_General
     Private Sub UsuarioAutomatico()
         Try
             Dim dtUsuario As New DataTable
-            dtUsuario = NegFicha.EjecutarSelect("SELECT * FROM PreAnexo WHERE IDPresupuesto=" & idTabla, NEGGeneral.General.tipoAcceso.Empresa)
+            dtUsuario = NegFicha.EjecutarSelect("SELECT * FROM PreAnexo WHERE IDPresupuesto=" & idTabla, Global.NEGGeneral.General.tipoAcceso.Empresa)
             If dtUsuario.Rows.Count > 0 Then
                 If IsDBNull(dtUsuario.Rows(0)("idPersonal")) = False Then
                     Dim dt As New DataTable
                     ' Each name part goes through isnull before concatenating, so a missing
                     ' surname gives a blank instead of making the whole SQL Server concatenation
                     ' NULL.
-                    dt = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM personal WHERE idPersonal=" & dtUsuario.Rows(0)("idPersonal"), NEGGeneral.General.tipoAcceso.Empresa)
+                    dt = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM personal WHERE idPersonal=" & dtUsuario.Rows(0)("idPersonal"), Global.NEGGeneral.General.tipoAcceso.Empresa)
                     If dt.Rows.Count > 0 Then
                         Me.PersonalRea_2.Text = dt.Rows(0)("personal").ToString
                         Me.idPersonalRelizador = dtUsuario.Rows(0)("idPersonal")
                     End If
                 Else
                     Dim dt1 As New DataTable
-                    dt1 = NegFicha.EjecutarSelect("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, NEGGeneral.General.tipoAcceso.Configuracion)
+                    dt1 = NegFicha.EjecutarSelect("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, Global.NEGGeneral.General.tipoAcceso.Configuracion)
                     Dim PersonalDev As Integer
                     Dim NomPresup As String
                     Dim dtNom As New DataTable
                     If dt1.Rows.Count > 0 Then
                         PersonalDev = dt1.Rows(0)("idPersonal")
-                        dtNom = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM Personal WHERE(IDPersonal = " & PersonalDev & ")", NEGGeneral.General.tipoAcceso.Empresa)
+                        dtNom = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM Personal WHERE(IDPersonal = " & PersonalDev & ")", Global.NEGGeneral.General.tipoAcceso.Empresa)
                         If dtNom.Rows.Count > 0 Then
                             NomPresup = dtNom.Rows(0)("Personal").ToString
                         Else
@@ -60,17 +60,17 @@ Partial Public Class Presupuesto_F_General
                     Me.PersonalRea_2.Text = NomPresup.ToString
                     ' The existing PreAnexo row is updated in place here; a new row is inserted
                     ' only in the no-row branch below.
-                    NegFicha.EjecutarSQL("Update PreAnexo set idPersonal=" & PersonalDev.ToString & "Where idPresupuesto=" & idTabla, NEGGeneral.General.tipoAcceso.Empresa)
+                    NegFicha.EjecutarSQL("Update PreAnexo set idPersonal=" & PersonalDev.ToString & "Where idPresupuesto=" & idTabla, Global.NEGGeneral.General.tipoAcceso.Empresa)
                 End If
             Else
                 Dim dt1 As New DataTable
-                dt1 = NegFicha.EjecutarSelect("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, NEGGeneral.General.tipoAcceso.Configuracion)
+                dt1 = NegFicha.EjecutarSelect("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, Global.NEGGeneral.General.tipoAcceso.Configuracion)
                 Dim PersonalDev As Integer
                 Dim NomPresup As String
                 Dim dtNom As New DataTable
                 If dt1.Rows.Count > 0 Then
                     PersonalDev = dt1.Rows(0)("idPersonal")
-                    dtNom = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM Personal WHERE(IDPersonal = " & PersonalDev & ")", NEGGeneral.General.tipoAcceso.Empresa)
+                    dtNom = NegFicha.EjecutarSelect("SELECT (isnull(Personal.Nombre, ' ') + ' ' + isnull(Personal.Apellido1, ' ' ) + ' ' + isnull(Personal.Apellido2, ' ')) as Personal FROM Personal WHERE(IDPersonal = " & PersonalDev & ")", Global.NEGGeneral.General.tipoAcceso.Empresa)
                     If dtNom.Rows.Count > 0 Then
                         NomPresup = dtNom.Rows(0)("Personal").ToString
                     Else
@@ -84,8 +84,8 @@ Partial Public Class Presupuesto_F_General
                 Dim ultimoid As Integer
                 ' The new PreAnexo key is passed explicitly and comes from CalcularIdMaximo. The
                 ' three signature types start at 0.
-                ultimoid = NegFicha.CalcularIdMaximo("PreAnexo", NEGGeneral.General.tipoAcceso.Empresa)
-                NegFicha.EjecutarSQL("Insert Into PreAnexo (idPreAnexo, idPresupuesto, idTipFirmreal, idTipFirmrev, idTipFirmAprob, idPersonal) Values (" & ultimoid & ", " & idTabla & ", 0, 0, 0, " & PersonalDev.ToString & ")", NEGGeneral.General.tipoAcceso.Empresa)
+                ultimoid = NegFicha.CalcularIdMaximo("PreAnexo", Global.NEGGeneral.General.tipoAcceso.Empresa)
+                NegFicha.EjecutarSQL("Insert Into PreAnexo (idPreAnexo, idPresupuesto, idTipFirmreal, idTipFirmrev, idTipFirmAprob, idPersonal) Values (" & ultimoid & ", " & idTabla & ", 0, 0, 0, " & PersonalDev.ToString & ")", Global.NEGGeneral.General.tipoAcceso.Empresa)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "UsuarioAutomatico", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -119,11 +119,11 @@ Partial Public Class Presupuesto_F_General
             Formulario.ShowDialog()
             ' frmUnidades returns its result through TMPCantVenta. Only the first row is used, and
             ' the table is emptied afterwards so a later opening does not reuse a stale quantity.
-            dthunidades = NegFicha.EjecutarSelect("SELECT * FROM TMPCantVenta ", NEGGeneral.General.tipoAcceso.Empresa)
+            dthunidades = NegFicha.EjecutarSelect("SELECT * FROM TMPCantVenta ", Global.NEGGeneral.General.tipoAcceso.Empresa)
             If dthunidades.Rows.Count > 0 Then
                 Me.txtprelinea_6.Text = CDbl(dthunidades.Rows(0)("Cantidad"))
                 CalcularDatosLinea()
-                NegFicha.EjecutarSQL("DELETE FROM TMPCantVenta ", NEGGeneral.General.tipoAcceso.Empresa)
+                NegFicha.EjecutarSQL("DELETE FROM TMPCantVenta ", Global.NEGGeneral.General.tipoAcceso.Empresa)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnUnidades_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
@@ -484,9 +484,9 @@ Partial Public Class Presupuesto_F_General
             Dim CantSer As Double
             Dim CantPteAlb As Double
 
-            ' When estRelacion is 1, pending is simply set to the total and no delivered quantity
+            ' When estadoRelacion is 1 (a new line), pending is simply set to the total and no delivered quantity
             ' is taken into account.
-            If Me.estRelacion = 1 Then
+            If Me.estadoRelacion = 1 Then
                 Me.txtprelinea_18.Text = Me.txtprelinea_6.Text
                 Exit Sub
             End If

@@ -10,6 +10,8 @@ Partial Public Class Presupuesto_F_General
     Dim NegFicha As New NEGFichas.General
     Dim negFichaFinanciero As New NEGFichas.Financiero
     Dim ultimoBoton As New ComponentFactory.Krypton.Toolkit.KryptonButton
+    Dim ContadorActivo, EstadoGBFactor As Boolean
+    Dim idPersonalRelizador As String
 #End Region
 
 #Region "Load Form"
@@ -99,7 +101,7 @@ Partial Public Class Presupuesto_F_General
                 ' CLng makes non-numeric client text throw before the query is built. Only the
                 ' client's default address of type 5 is read. Column order matters below: index 3
                 ' is the province description and index 4 is the postcode.
-                dt = NegFicha.EjecutarSelect(" SELECT        CliDomicilio.idCliDomicilio,        CliDomicilio.Direccion,        CliDomicilio.Poblacion,        TipProvincia.DesTipProvincia,        CliDomicilio.CP FROM        CliDomicilio LEFT OUTER JOIN        TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia  WHERE        (CliDomicilio.idCliente = " & CLng(text_2.Text).ToString & ") AND        (CliDomicilio.Predeterminado = 1) AND    " & vbTab & "(CliDomicilio.idTipDomicilioCliente= 5 )", NEGGeneral.General.tipoAcceso.Normal)
+                dt = NegFicha.EjecutarSelect(" SELECT        CliDomicilio.idCliDomicilio,        CliDomicilio.Direccion,        CliDomicilio.Poblacion,        TipProvincia.DesTipProvincia,        CliDomicilio.CP FROM        CliDomicilio LEFT OUTER JOIN        TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia  WHERE        (CliDomicilio.idCliente = " & CLng(text_2.Text).ToString & ") AND        (CliDomicilio.Predeterminado = 1) AND    " & vbTab & "(CliDomicilio.idTipDomicilioCliente= 5 )", Global.NEGGeneral.General.tipoAcceso.Normal)
                 ' Clearing happens after the query succeeds, so a failed query leaves the old
                 ' address showing.
                 LimpiarCajasDomicilioPredeterminado(True)

@@ -81,7 +81,7 @@ Partial Public Class Proveedor_F_General
         pasVentana = "EXEC PBuscar_matpro " & idTabla & ",''"
         vtBuscar = New FRMBuscar(pasVentana, BtnBuscarMaterial.Tag.ToString, JTab, tablaRel, Nothing)
 
-        negGeneral.AbrirVentana(CType(vtBuscar, System.Windows.Forms.Form), Me)
+        Call New Global.NEGGeneral.General().AbrirVentana(CType(vtBuscar, System.Windows.Forms.Form), Me)
         Select Case tablaRel.ToUpper
             Case "RLMATPRO"
                 ' These lines run after AbrirVentana returns. The material id in txtrlmatpro_1 is
@@ -119,7 +119,7 @@ Partial Public Class Proveedor_F_General
         End If
 
 
-        negGeneral.AbrirVentana(CType(vtBuscar, System.Windows.Forms.Form), Me)
+        Call New Global.NEGGeneral.General().AbrirVentana(CType(vtBuscar, System.Windows.Forms.Form), Me)
 
     End Sub
 

@@ -20,6 +20,7 @@ Partial Public Class Proveedor_F_General
     Inherits PREFormFicha.FormFicha
 
     Friend WithEvents LabelEx39 As CLPLabel.LabelEx
+    Private recorrerDt, TbdGridCritDt As DataTable
 
     ''' <summary>
     ''' Filters on the column named ID plus the main table name, so "ProDomicilio" and "Proveedor"
@@ -307,7 +308,7 @@ Partial Public Class Proveedor_F_General
             TbdGridCritDt = NegFicha.EjecutarSelect(Sql)
 
 
-            NegFicha.CargarGrid(TBDGRIDCRIT, Sql)
+            Call New Global.NEGGeneral.General().CargarGrid(TBDGRIDCRIT, Sql, Global.NEGGeneral.General.tipoConsulta.S, Global.NEGGeneral.General.tipoAcceso.D)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CargarTbdCrit", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

@@ -10,7 +10,6 @@ Imports NEGTPV
 Partial Public Class AlVenta_F_TPV
     Inherits System.Windows.Forms.Form
 
-    Dim ButtonEdit As New RepositoryItemButtonEdit
 
     Public Sub New(ByVal idPer As Integer, ByVal perso As String)
         Try

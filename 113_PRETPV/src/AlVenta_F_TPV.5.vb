@@ -260,7 +260,7 @@ Partial Public Class AlVenta_F_TPV
 
     Private Sub BtnControl_TraspasoTiendas_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnControl_TraspasoTiendas.Click
         Try
-            Dim f As New PRETraspasoAlmacen.EA_TraspasoAlmacen_T_General
+            Dim f As Form = CType(System.Reflection.Assembly.GetEntryAssembly().CreateInstance("EvdeLia.EA_TraspasoAlmacen_T_General"), Form)
             f.MdiParent = Me.MdiParent
             f.Dock = DockStyle.Fill
             f.Show()

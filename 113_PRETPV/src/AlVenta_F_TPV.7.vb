@@ -15,9 +15,6 @@ Partial Public Class AlVenta_F_TPV
 
 #Region " Declaración de la llamada a la API para activar teclas  "
     'activar teclas 
-    Private Declare Sub keybd_event Lib "user32" _
-    (ByVal bVk As Byte, ByVal bScan As Byte, _
-    ByVal dwFlags As Long, ByVal dwExtraInfo As Long)
 
 
 #End Region

@@ -311,7 +311,7 @@ Partial Public Class frmTPVCobrar
     End Sub
 
     Private Sub ImprimirTicket()
-        Dim report As New frmReport("cob")
+        Dim report As New PREFormTablaAdvGrid.frmReport("cob")
         Dim tablatemp As New DataTable
         Dim nombreReport As String
         Dim cadenaSQL As String
@@ -348,7 +348,7 @@ Partial Public Class frmTPVCobrar
     End Sub
 
     Private Sub ImprimirVale()
-        Dim report As New frmReport("cob")
+        Dim report As New PREFormTablaAdvGrid.frmReport("cob")
         Dim tablatemp As New DataTable
         Try
             Dim nombreReport As String = "Vale_TPV.rpt"

@@ -1,6 +1,6 @@
 Imports System.Reflection.Missing
 Imports NEGFichas.General
-Imports NEGGeneral.General.tipoAcceso
+Imports NEGGeneral.General
 Imports PREFormTablaAdvGrid.frmReport
 Imports Microsoft.Office.Interop.Excel
 Imports PREFormTablaTipo.frmTabla

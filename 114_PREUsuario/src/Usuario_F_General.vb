@@ -245,7 +245,6 @@ Partial Public Class Usuario_F_General
     ''' the other, and the two may refer to different instances.
     ''' </summary>
     Private NGFicha As NEGFichas.General
-    Private NGUsuario As NEGUsuario.General
 
     ''' <summary>
     ''' These strings start as Nothing, not as an empty string. The Visual Basic = operator treats

@@ -128,7 +128,7 @@ Public Class Usuario_T_General
             Dim dt As New Data.DataTable
             '1.1.-- Rellenar datos generales de hoja
             ' DATOS DE EMPRESA
-            DTDatos = negocioFichas.EjecutarSelect("SELECT desTipAccion FROM tipaccion", Tipo:=NEGGeneral.General.tipoAcceso.ALUMNOS)
+            DTDatos = negocioFichas.EjecutarSelect("SELECT desTipAccion FROM tipaccion", NEGGeneral.General.tipoAcceso.ALUMNOS)
 
             ' One sheet is built for each tipaccion row, in the order the query returns them.
             For Each unRegistro As Data.DataRow In DTDatos.Rows
@@ -214,7 +214,7 @@ Public Class Usuario_T_General
             '2.1.--Obtene datos de usuarios
             Dim DTUSuarios As New Data.DataTable
             ' The procedure takes no date arguments, so this report ignores the date panel.
-            DTUSuarios = negocioFichas.EjecutarSelect("XLT_AREA_INTEGRACION_SOCIAL", Tipo:=NEGGeneral.General.tipoAcceso.ALUMNOS)
+            DTUSuarios = negocioFichas.EjecutarSelect("XLT_AREA_INTEGRACION_SOCIAL", NEGGeneral.General.tipoAcceso.ALUMNOS)
 
             '2.2.- para cada usuario creamos una nueva linea y la rellenamos
             Dim nombre As String = ""
@@ -629,7 +629,7 @@ Public Class Usuario_T_General
             Dim dr As Data.DataTable
             ' The dates are passed as text in the current culture's short date format, inside
             ' quotes in the command string. The procedure receives whatever that format produces.
-            dr = negocioFichas.EjecutarSelect(consltSQL:="XLT_DOC1A '" & txtFeIni.Value.ToShortDateString & "','" & txtFeFin.Value.ToShortDateString & "'", Tipo:=NEGGeneral.General.tipoAcceso.ALUMNOS)
+            dr = negocioFichas.EjecutarSelect("XLT_DOC1A '" & txtFeIni.Value.ToShortDateString & "','" & txtFeFin.Value.ToShortDateString & "'", NEGGeneral.General.tipoAcceso.ALUMNOS)
 
             For Each unRegistro As Data.DataRow In dr.Rows
                 ' The guarded fields below are declared outside the loop. A null in one of them
@@ -1062,7 +1062,7 @@ Public Class Usuario_T_General
             Dim NumTipoEnsenyanza As String
             'Obtenemos los datos genres de usuarios del periodo:
             Dim dr As Data.DataTable
-            dr = negocioFichas.EjecutarSelect(consltSQL:="XLT_DOC1B", Tipo:=NEGGeneral.General.tipoAcceso.ALUMNOS)
+            dr = negocioFichas.EjecutarSelect("XLT_DOC1B", NEGGeneral.General.tipoAcceso.ALUMNOS)
             For Each unRegistro As Data.DataRow In dr.Rows()
                 If unRegistro.Item("Usuario") IsNot DBNull.Value Then Usuario = unRegistro.Item("Usuario")
                 If unRegistro.Item("Nº Expediente") IsNot DBNull.Value Then NumExpediente = unRegistro.Item("Nº Expediente")

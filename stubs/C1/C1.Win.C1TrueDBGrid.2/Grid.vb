@@ -269,6 +269,13 @@ Namespace C1.Win.C1TrueDBGrid
             _dgv.InvalidateRow(Math.Min(row, Math.Max(0, _dgv.Rows.Count - 1)))
         End Sub
 
+        ''' <summary>The bound row (a DataRowView) at a row index, e.g. grid(grid.Bookmark).</summary>
+        Default Public ReadOnly Property Item(ByVal row As Integer) As Object
+            Get
+                Return RowView(row)
+            End Get
+        End Property
+
         ''' <summary>The value at a row and column (index or name); settable.</summary>
         Default Public Property Item(ByVal row As Integer, ByVal col As Object) As Object
             Get

@@ -1,0 +1,66 @@
+' Code-behind of PeticionOf_F_General: the part held only its designer. The controls the designer builds,
+' and (DesignerGenerated) the constructor that calls InitializeComponent.
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class PeticionOf_F_General
+    Friend WithEvents text_0 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_1 As CLPDateTimePicker.DateTimePickerEx
+    Friend WithEvents text_2 As CLPDateTimePicker.DateTimePickerEx
+    Friend WithEvents text_3 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_4 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_5 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_6 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_7 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_8 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_9 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_10 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_11 As CLPTextBox.TextBoxEx
+    Friend WithEvents BtnProveedor1 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnProveedor2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnProveedor3 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnProveedor4 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents LabelEx1 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx2 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx3 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx4 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx5 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx6 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx7 As CLPLabel.LabelEx
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents BtnProveedorG As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnBuscarCfgContador As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents BtnEspecial As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents UiTabPage1 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents RadioButConceptosFacturables As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButMaterial As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelEx16 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx15 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx14 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx13 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx12 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx11 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx10 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx9 As CLPLabel.LabelEx
+    Friend WithEvents LabelEx8 As CLPLabel.LabelEx
+    Friend WithEvents txtpeticionoflin_11 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtpeticionoflin_10 As CLPTextBox.TextBoxEx
+    Friend WithEvents cmbpeticionoflin_9 As CLPComboBox.ComboBoxEx
+    Friend WithEvents CMCombo As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents NuevoMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txtpeticionoflin_8 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtpeticionoflin_7 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtpeticionoflin_6 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtpeticionoflin_5 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtpeticionoflin_4 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtpeticionoflin_2 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtpeticionoflin_1 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtpeticionoflin_0 As CLPTextBox.TextBoxEx
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents txtpeticionoflin_3 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtpeticionoflin_13 As CLPTextBox.TextBoxEx
+    Friend WithEvents txtpeticionoflin_12 As CLPTextBox.TextBoxEx
+    Friend WithEvents Contador1 As CLPTextBox.TextBoxEx
+    Friend WithEvents text_12 As CLPTextBox.TextBoxEx
+    Friend WithEvents LabelEx46 As CLPLabel.LabelEx
+    Friend WithEvents txtpeticionoflin_14 As CLPTextBox.TextBoxEx
+End Class
