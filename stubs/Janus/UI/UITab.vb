@@ -124,6 +124,36 @@ Namespace Janus.Windows.UI.Tab
             If Not mIniciando AndAlso Not mMoviendo Then RaiseEvent SelectedTabChanged(Me, New TabEventArgs(SelectedTab))
         End Sub
 
+        ' Janus lets other controls (buttons) sit on the tab; a TabControl takes only pages, so those go to the
+        ' tab's parent, in front of it.
+        Private ReadOnly mSuperpuestos As New List(Of Control)
+
+        Protected Overrides Function CreateControlsInstance() As Control.ControlCollection
+            Return New UITabControles(Me)
+        End Function
+
+        Friend Sub Superponer(ByVal c As Control)
+            If Not mSuperpuestos.Contains(c) Then mSuperpuestos.Add(c)
+            ColocarSuperpuestos()
+        End Sub
+
+        Friend Function EsSuperpuesto(ByVal c As Control) As Boolean
+            Return mSuperpuestos.Contains(c)
+        End Function
+
+        Private Sub ColocarSuperpuestos()
+            If Parent Is Nothing Then Exit Sub
+            For Each c As Control In mSuperpuestos
+                If c.Parent IsNot Parent Then Parent.Controls.Add(c)
+                c.BringToFront()
+            Next
+        End Sub
+
+        Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+            MyBase.OnParentChanged(e)
+            ColocarSuperpuestos()
+        End Sub
+
         ' Between BeginInit and EndInit (the designer building the form) no selection event is raised.
         Private mIniciando As Boolean
 
@@ -133,6 +163,26 @@ Namespace Janus.Windows.UI.Tab
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             mIniciando = False
+        End Sub
+    End Class
+
+    ' The controls of a UITab: pages as in a TabControl, anything else laid over the tab.
+    Friend Class UITabControles
+        Inherits TabControl.ControlCollection
+
+        Private ReadOnly mTab As UITab
+
+        Public Sub New(ByVal owner As UITab)
+            MyBase.New(owner)
+            mTab = owner
+        End Sub
+
+        Public Overrides Sub Add(ByVal value As Control)
+            If TypeOf value Is TabPage Then MyBase.Add(value) Else mTab.Superponer(value)
+        End Sub
+
+        Public Overrides Sub SetChildIndex(ByVal child As Control, ByVal newIndex As Integer)
+            If mTab.EsSuperpuesto(child) Then child.BringToFront() Else MyBase.SetChildIndex(child, newIndex)
         End Sub
     End Class
 

@@ -1,0 +1,143 @@
+' The record cycle of a normal ficha (PREFormFicha.FormFicha) through a real one, 016's condiciones de
+' pago (CnPago_F_General), as the main window drives it: estadoPrincipal, idTabla, CargaFormulario(dt, user).
+Imports System.Threading
+
+Public Class FichaTests
+    Implements IClassFixture(Of BaseDatosFicha)
+
+    Private ReadOnly mBD As BaseDatosFicha
+
+    Public Sub New(ByVal bd As BaseDatosFicha)
+        mBD = bd
+    End Sub
+
+    ''' <summary>Runs the body on its own STA thread; message boxes it leaves open are closed and fail the test.</summary>
+    Friend Shared Sub EnHiloUI(ByVal cuerpo As Action)
+        Dim fallo As Exception = Nothing
+        Dim mensajes As New List(Of String)
+        Dim hilo As New Thread(Sub()
+                                   Dim vigia As New System.Windows.Forms.Timer With {.Interval = 200}
+                                   AddHandler vigia.Tick, Sub()
+                                                              For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                                  If f.GetType.Name.Contains("MessageBox") Then
+                                                                      mensajes.Add(f.Text & ": " & String.Join(" ", f.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) CStr(c.GetValue(f)))))
+                                                                      f.Close()
+                                                                  End If
+                                                              Next
+                                                          End Sub
+                                   vigia.Start()
+                                   Try
+                                       cuerpo()
+                                   Catch ex As Exception
+                                       fallo = ex
+                                   Finally
+                                       vigia.Stop()
+                                   End Try
+                               End Sub)
+        hilo.SetApartmentState(ApartmentState.STA)
+        hilo.Start()
+        hilo.Join()
+        If fallo IsNot Nothing Then Throw New Exception(fallo.Message & " Mensajes: " & String.Join(" | ", mensajes), fallo)
+        Assert.True(mensajes.Count = 0, "Mensajes: " & String.Join(" | ", mensajes))
+    End Sub
+
+    Private Shared Function Caja(ByVal ficha As Form, ByVal nombre As String) As Control
+        Return ficha.Controls.Find(nombre, True).Single()
+    End Function
+
+    Private Function AbrirFicha(ByVal estado As PREFormFicha.FormFicha.tipestadoPrincipal, ByVal id As Integer, Optional ByVal crearPeriodos As Boolean = True) As PRECnPago.CnPago_F_General
+        Dim ficha As New PRECnPago.CnPago_F_General
+        ficha.estadoPrincipal = estado
+        ficha.idTabla = id
+        ficha.CargaFormulario(mBD.Seguridad(crearPeriodos), 1)
+        ficha.Show()
+        Application.DoEvents()
+        Return ficha
+    End Function
+
+    <Fact>
+    Public Sub FichaNuevaSeGrabaYSeVuelveALeer()
+        EnHiloUI(Sub()
+                     Dim nueva = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
+                     Dim id As Integer = nueva.idTabla
+                     Assert.Equal(1, mBD.Consultar("SELECT idCnPago FROM CnPago WHERE idCnPago = " & id).Rows.Count)
+                     Caja(nueva, "text_1").Text = "Treinta dias"
+                     Caja(nueva, "text_2").Text = "2"
+                     Caja(nueva, "text_3").Text = "3"
+                     nueva.MetodoBotonAceptar()
+                     nueva.Close()
+
+                     Dim fila As DataRow = mBD.Consultar("SELECT Descripcion, DtoProntoPago, RecargoFinanciero FROM CnPago WHERE idCnPago = " & id).Rows(0)
+                     Assert.Equal("TREINTA DIAS", fila("Descripcion").ToString.ToUpper)
+                     Assert.Equal(2.0, CDbl(fila("DtoProntoPago")))
+                     Assert.Equal(3.0, CDbl(fila("RecargoFinanciero")))
+
+                     Dim otra = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, id)
+                     Assert.Equal("TREINTA DIAS", Caja(otra, "text_1").Text.ToUpper)
+                     Assert.Equal(id.ToString, Caja(otra, "text_0").Text)
+                     otra.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FilaRelacionadaSeCreaGrabaYBorra()
+        EnHiloUI(Sub()
+                     Dim ficha = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
+                     Dim id As Integer = ficha.idTabla
+                     Assert.Equal("cnpperiodo", ficha.tablaRel)
+
+                     ficha.NuevaRelacion()
+                     Dim idPeriodo As Integer = CInt(ficha.idTablaRel)
+                     Assert.Equal(id.ToString, Caja(ficha, "txtcnpperiodo_1").Text)
+                     Caja(ficha, "txtcnpperiodo_2").Text = "15/01/2027"
+                     Caja(ficha, "txtcnpperiodo_4").Text = "40"
+                     ficha.GrabarRelacion()
+
+                     Dim fila As DataRow = mBD.Consultar("SELECT idCnPago, Fecha, Porcentaje FROM CnPPeriodo WHERE idCnPPeriodo = " & idPeriodo).Rows(0)
+                     Assert.Equal(id, CInt(fila("idCnPago")))
+                     Assert.Equal(New Date(2027, 1, 15), CDate(fila("Fecha")))
+                     Assert.Equal(40.0, CDbl(fila("Porcentaje")))
+
+                     ficha.idTablaRel = idPeriodo
+                     ficha.eliminarRelacion(False)
+                     Assert.Equal(0, mBD.Consultar("SELECT idCnPPeriodo FROM CnPPeriodo WHERE idCnPPeriodo = " & idPeriodo).Rows.Count)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CancelarUnaFilaNuevaLaQuita()
+        EnHiloUI(Sub()
+                     Dim ficha = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
+                     ficha.NuevaRelacion()
+                     Dim idPeriodo As Integer = CInt(ficha.idTablaRel)
+                     Assert.Equal(1, mBD.Consultar("SELECT idCnPPeriodo FROM CnPPeriodo WHERE idCnPPeriodo = " & idPeriodo).Rows.Count)
+                     ficha.CancelarRelacion()
+                     Assert.Equal(0, mBD.Consultar("SELECT idCnPPeriodo FROM CnPPeriodo WHERE idCnPPeriodo = " & idPeriodo).Rows.Count)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SinPermisoDeCrearNoSePuedeAnadirFila()
+        EnHiloUI(Sub()
+                     Dim ficha = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0, False)
+                     Assert.False(Caja(ficha, "TBtnNuevo").Enabled)
+                     Assert.False(Caja(ficha, "btnNuevaRela").Enabled)
+                     Assert.True(Caja(ficha, "TBtnEditar").Enabled)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EliminarLaFichaBorraSuRegistro()
+        EnHiloUI(Sub()
+                     Dim ficha = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
+                     Dim id As Integer = ficha.idTabla
+                     ficha.eliminarRelacion(True)
+                     Assert.Equal(0, mBD.Consultar("SELECT idCnPago FROM CnPago WHERE idCnPago = " & id).Rows.Count)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+End Class
