@@ -32,7 +32,10 @@ Public Class frmLogin
 
             MenuMdi.idUsuario = CInt(dtUsuario.Rows(0)("idCfgUsuario"))
             MenuMdi.TablaTemporal = "TMPSeguridad_" & MenuMdi.idUsuario & "_" & Guid.NewGuid.ToString("N")
+            MenuMdi.NavBar.Groups.Clear()
             MenuMdi.CargarDatosMenus(MenuMdi.idUsuario, MenuMdi.TablaTemporal)
+            ' MenuMdi keeps its own copy of the permission table; the base's menu reads its own.
+            CType(MenuMdi, PREMenuMDI.MenuMDI).dtSeguridadUsuario = MenuMdi.dtSeguridadUsuario
             TextBoxEx2.Text = ""
             MenuMdi.Show()
             MenuMdi.WindowState = FormWindowState.Maximized

@@ -177,7 +177,7 @@ Public Class General
         frmTabla = 3
         kBusq = 3
         mantenerCaracteresIniciales = 3
-        sinCaracteresIniciales = 3
+        sinCaracteresIniciales = 2
         ObjetoAcciones = 3
         porClase = 3
     End Enum

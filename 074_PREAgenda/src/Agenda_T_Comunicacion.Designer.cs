@@ -228,13 +228,10 @@ namespace PREAgenda
                     dataview.RowFilter = "";
                     return;
                 }
-                var frm = new Agenda_F_Comunicacion(dataview, IdPersonalAgenda, Conversions.ToBoolean(GVCitas.GetRowCellValue(GVCitas.FocusedRowHandle, "Propietario")), aplicacion, DiaActual)
-                {
-                    Nuevo = false,
-                    WindowState = FormWindowState.Normal,
-                    StartPosition = FormStartPosition.CenterScreen
-                };
-                frm.ocultarGrupos(aplicacion);
+                // La ficha de la cita es la del programa que carga esta DLL; recibe la cita y el personal.
+                var frm = (Form)Activator.CreateInstance(Type.GetType("EvdeLia.Agenda_F_Comunicacion, EvdeLia", true), dataview, IdPersonalAgenda);
+                frm.WindowState = FormWindowState.Normal;
+                frm.StartPosition = FormStartPosition.CenterScreen;
                 frm.ShowDialog();
                 CargarCitasDiaActual();
                 ColoreaCitas(GVCitas);

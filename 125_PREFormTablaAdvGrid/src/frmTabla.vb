@@ -50,7 +50,7 @@ Public Class frmTabla
     ''' <summary>Double-click on a row: opens its record form.</summary>
     Public Overridable Sub GC_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
         Dim id As Integer = DevolveridTablaSeleccionada()
-        If id >= 0 Then AbrirFicha(id)
+        If id >= 0 OrElse estadoFicha.ToUpper = "NUEVO" Then AbrirFicha(id)
     End Sub
 
     Protected Overrides ReadOnly Property TablaMostrada() As DataTable

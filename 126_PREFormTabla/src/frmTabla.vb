@@ -115,6 +115,9 @@ Public Class frmTabla
     ''' Opens this list's record form (X_F_... for the list X_T_...) on the record idTabla, as a
     ''' sibling MDI child. Raises Event_Ficha_Abierta, and Event_Ficha_Cerrada when it closes.
     ''' </summary>
+    ''' <summary>"NUEVO" (the main window's Nuevo) opens the record form on a new record; otherwise the selected one.</summary>
+    Public Property estadoFicha As String = ""
+
     Protected Sub AbrirFicha(ByVal idTabla As Integer)
         Try
             If Not ComprobarPermiso() Then Exit Sub
@@ -124,8 +127,9 @@ Public Class frmTabla
                 Exit Sub
             End If
             Dim ficha As Object = Activator.CreateInstance(tipo)
-            ' 0 = modificar in the three ficha bases.
-            ficha.estadoPrincipal = 0
+            ' 0 = modificar, 1 = nuevo in the three ficha bases.
+            ficha.estadoPrincipal = If(estadoFicha.ToUpper = "NUEVO", 1, 0)
+            estadoFicha = ""
             ficha.idTabla = idTabla
             ficha.MdiParent = Me.MdiParent
             ficha.Dock = DockStyle.Fill

@@ -710,6 +710,8 @@ Namespace DevExpress.XtraBars
         End Function
 
         Public Overloads Function Add(ByVal item As BarItem, ByVal beginGroup As Boolean) As BarItemLink
+            ' An item with no manager takes the popup's, as DevExpress does, so its clicks reach ItemClick.
+            If item.Manager Is Nothing AndAlso TypeOf _owner Is PopupMenu Then item.Manager = CType(_owner, PopupMenu).Manager
             Dim link As BarItemLink = item.CreateLink(_owner)
             link.BeginGroup = beginGroup
             MyBase.Add(link)
