@@ -73,7 +73,7 @@ namespace PREFormFichaAdvGrid {
                 idTablaRel = negFichas.CalcularIdMaximo(tablaRel);
 
                 //Para cargar la relación en la tabla intermedia de las claves ajenas
-                negFichas.insertarId(tablaRel, negGeneral.DameNombres(Name, NEGGeneral.General.tipNombre.tabla), idTabla, Convert.ToInt32(idTablaRel));
+                negFichas.insertarId(tablaRel, negGeneral.DameNombres(Name, NEGGeneral.General.tipNombre.Tabla), idTabla, Convert.ToInt32(idTablaRel));
                 //------------------------------------------------------------------
                 //cargar el grid
                 RefrescarGrid();
@@ -129,9 +129,9 @@ namespace PREFormFichaAdvGrid {
                 {
                     // Deleting the main record does not refresh the related grid or touch agenda
                     // entries.
-                    negGeneral.EliminarRelacion(negGeneral.DameNombres(Name, NEGGeneral.General.tipNombre.tabla), idTabla, -1);
+                    negGeneral.EliminarRelacion(negGeneral.DameNombres(Name, NEGGeneral.General.tipNombre.Tabla), idTabla, -1);
                 }
-                negFichas.TabVisible((JTab), dt, TDBGrid1, tablaRel, true);
+                negFichas.TabVisible((JTab), dt, TDBGrid1, tablaRel, true, false);
             }
             catch (Exception ex)
             {
@@ -156,7 +156,7 @@ namespace PREFormFichaAdvGrid {
                     //--------------------------------------------------------
                     negFichas.TabVisible((JTab), dt, TDBGrid1, tablaRel, false, false);
                     //--------------------------------
-                    negFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, NEGFichas.General.estadoBotones.Editar);
+                    negFichas.ManejoBotonesFicha(btnAceptar, btnCancelar, btnNuevaRela, NEGFichas.General.estadoBotones.Enabled);
                     deshabilitarControles(false);
                 }
             }
@@ -376,7 +376,7 @@ namespace PREFormFichaAdvGrid {
                 if (TDBGrid1.RowCount > 0)
                 {
                     idTablaRel = dt.Rows[TDBGrid1.Row][0];
-                    negFichas.TabVisible((JTab), dt, TDBGrid1, tablaRel, true);
+                    negFichas.TabVisible((JTab), dt, TDBGrid1, tablaRel, true, false);
                 }
             }
             catch (Exception ex)
@@ -405,8 +405,8 @@ namespace PREFormFichaAdvGrid {
                 {
                     // A new main record gets its id and an empty row immediately, so related rows
                     // created later can link to an existing key.
-                    idTabla = negFichas.CalcularIdMaximo(negGeneral.DameNombres(Name, NEGGeneral.General.tipNombre.tabla));
-                    negFichas.insertarId(negGeneral.DameNombres(Name.ToString(), NEGGeneral.General.tipNombre.tabla), idTabla);
+                    idTabla = negFichas.CalcularIdMaximo(negGeneral.DameNombres(Name, NEGGeneral.General.tipNombre.Tabla));
+                    negFichas.insertarId(negGeneral.DameNombres(Name.ToString(), NEGGeneral.General.tipNombre.Tabla), idTabla);
                 }
 
                 //------------------------------------------------------------------------
@@ -415,10 +415,10 @@ namespace PREFormFichaAdvGrid {
                 //------------------------------------------------------------------------
 
                 //Rellenar Grid de botones
-                negFichas.CargarGridBTN(TDBGridBTN, "", "op" + negGeneral.DameNombres(this.Name.ToString(), NEGGeneral.General.tipNombre.tabla), dtSeguridadUsuarioFicha);
+                negFichas.CargarGridBTN(TDBGridBTN, "", "op" + negGeneral.DameNombres(this.Name.ToString(), NEGGeneral.General.tipNombre.Tabla), dtSeguridadUsuarioFicha);
 
                 //obtiene el nombre(referencia) de la tabla principal del formulario
-                tabla = negGeneral.DameNombres(Name, NEGGeneral.General.tipNombre.tabla);
+                tabla = negGeneral.DameNombres(Name, NEGGeneral.General.tipNombre.Tabla);
 
                 //Rellenar Grid con los datos de la Tabla relacionada
                 TDBGridBTN.Splits[0].FetchRowStyles = true;
@@ -457,7 +457,7 @@ namespace PREFormFichaAdvGrid {
             {
                 // Only a SqlException is caught here. An empty result throws an index exception,
                 // which reaches the catch in CargaFormulario and leaves idCfgCampo unchanged.
-                idCfgCampo = Convert.ToInt32(negFichas.EjecutarSelect(" Select idCfgCampo FROM CfgCampo  WHERE NombreInterno='op" + EscaparSql(negGeneral.DameNombres(this.Name, NEGGeneral.General.tipNombre.grid)) + "' ",
+                idCfgCampo = Convert.ToInt32(negFichas.EjecutarSelect(" Select idCfgCampo FROM CfgCampo  WHERE NombreInterno='op" + EscaparSql(negGeneral.DameNombres(this.Name, NEGGeneral.General.tipNombre.GRID)) + "' ",
                     NEGGeneral.General.tipoAcceso.Form).Rows[0][0]);
             }
             catch (System.Data.SqlClient.SqlException ex)
@@ -507,7 +507,7 @@ namespace PREFormFichaAdvGrid {
                 try
                 {
                     //Para insertar varios registros en la BBDD en la que por porgramacion se implemente
-                    estadoRelacion = tipestadoPrincipal.Nuevo;
+                    estadoRelacion = tipestadoRelacion.Nuevo;
                     //Oculta el jtab padre para que no se de repinton al ir cargnado los distintos tabpages
                     JTab.Visible = false;
                     //Ajusta los anchos del tab padre en función de un valor que esta en el Tag de este
@@ -529,7 +529,7 @@ namespace PREFormFichaAdvGrid {
                         JTab.TabPages[tablaRel].Selected = true;
                         // Visibility is set before MostrarVistaPrevia, which needs the grid
                         // already reloaded into dt.
-                        negFichas.TabVisible((JTab), dt, TDBGrid1, tablaRel, true);
+                        negFichas.TabVisible((JTab), dt, TDBGrid1, tablaRel, true, false);
 
                         //Mostrar un tabpage vacio cuando se cargue la aplicación por primera vez y no exista dato
                         MostrarVistaPrevia();
@@ -572,7 +572,7 @@ namespace PREFormFichaAdvGrid {
                 try
                 {
                     //Para insertar varios registros en la BBDD en la que por porgramacion se implemente
-                    estadoRelacion = tipestadoPrincipal.Nuevo;
+                    estadoRelacion = tipestadoRelacion.Nuevo;
                     //Oculta el jtab padre para que no se de repinton al ir cargnado los distintos tabpages
                     JTab.Visible = false;
                     //Ajusta los anchos del tab padre en función de un valor que esta en el Tag de este
@@ -590,7 +590,7 @@ namespace PREFormFichaAdvGrid {
                         //Ocultar las tabPages que no interesen y mostrar la visibles
                         JTab.TabPages[tablaRel].TabVisible = true;
                         JTab.TabPages[tablaRel].Selected = true;
-                        negFichas.TabVisible((JTab), dt, TDBGrid1, tablaRel, true);
+                        negFichas.TabVisible((JTab), dt, TDBGrid1, tablaRel, true, false);
 
                         //Mostrar un tabpage vacio cuando se cargue la aplicación por primera vez y no exista dato
                         MostrarVistaPrevia();
@@ -669,7 +669,7 @@ namespace PREFormFichaAdvGrid {
             estadoPrincipal = tipestadoPrincipal.Editar;
             //Aqui obliga a actualizar la tabla padre----------------------------
 
-            negFichas.GrabarDatos(idTabla, "text", negGeneral.DameNombres(Name, NEGGeneral.General.tipNombre.tabla), "campopadre", SplitContainer2, Name.ToString());
+            negFichas.GrabarDatos(idTabla, "text", negGeneral.DameNombres(Name, NEGGeneral.General.tipNombre.Tabla), "campopadre", SplitContainer2, Name.ToString());
         }
 
         private void DesabilitarNuevo(string pNombreTablaRelSel)
