@@ -12,6 +12,7 @@ Public Enum TipTexto
     Chars = 0
     Codigo = 0
     Consulta = 0
+    Direccion = 0
     Cualquiera = 0
     Defecto = 0
     Derecha = 0

@@ -175,6 +175,14 @@ Public Class FormFicha
         End Try
     End Sub
 
+    ''' <summary>La ficha pasa a enseñar el registro pId (con sus relaciones si pRelaciones).</summary>
+    Public Sub cargarRegistro(ByVal pRelaciones As Boolean, ByVal pId As Integer)
+        idTabla = pId
+        estadoPrincipal = tipestadoPrincipal.Editar
+        RellenarCabecera()
+        If pRelaciones Then RefrescarGrid()
+    End Sub
+
     ''' <summary>Rellena las cajas de la cabecera con el registro idTabla.</summary>
     Protected Overridable Sub RellenarCabecera()
         mNegFichas.RellenarText(Me, idTabla)
