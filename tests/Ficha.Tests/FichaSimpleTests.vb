@@ -25,7 +25,7 @@ Public Class FichaSimpleTests
 
     <Fact>
     Public Sub ParametroNuevoSeGrabaYSeVuelveALeer()
-        FichaTests.EnHiloUI(Sub()
+        EnHiloUI(Sub()
                                 Dim nuevo = Abrir(PREFormFichaSimple.FormFichaSimple.tipestadoPrincipal.Nuevo, 0)
                                 Dim id As Integer = nuevo.idTabla
                                 Assert.Equal(1, mBD.Consultar("SELECT idCfgParametro FROM CfgParametro WHERE idCfgParametro = " & id).Rows.Count)

@@ -1,6 +1,5 @@
 ' The record cycle of a normal ficha (PREFormFicha.FormFicha) through a real one, 016's condiciones de
 ' pago (CnPago_F_General), as the main window drives it: estadoPrincipal, idTabla, CargaFormulario(dt, user).
-Imports System.Threading
 
 Public Class FichaTests
     Implements IClassFixture(Of BaseDatosFicha)
@@ -9,36 +8,6 @@ Public Class FichaTests
 
     Public Sub New(ByVal bd As BaseDatosFicha)
         mBD = bd
-    End Sub
-
-    ''' <summary>Runs the body on its own STA thread; message boxes it leaves open are closed and fail the test.</summary>
-    Friend Shared Sub EnHiloUI(ByVal cuerpo As Action)
-        Dim fallo As Exception = Nothing
-        Dim mensajes As New List(Of String)
-        Dim hilo As New Thread(Sub()
-                                   Dim vigia As New System.Windows.Forms.Timer With {.Interval = 200}
-                                   AddHandler vigia.Tick, Sub()
-                                                              For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                                  If f.GetType.Name.Contains("MessageBox") Then
-                                                                      mensajes.Add(f.Text & ": " & String.Join(" ", f.GetType.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) CStr(c.GetValue(f)))))
-                                                                      f.Close()
-                                                                  End If
-                                                              Next
-                                                          End Sub
-                                   vigia.Start()
-                                   Try
-                                       cuerpo()
-                                   Catch ex As Exception
-                                       fallo = ex
-                                   Finally
-                                       vigia.Stop()
-                                   End Try
-                               End Sub)
-        hilo.SetApartmentState(ApartmentState.STA)
-        hilo.Start()
-        hilo.Join()
-        If fallo IsNot Nothing Then Throw New Exception(fallo.Message & " Mensajes: " & String.Join(" | ", mensajes), fallo)
-        Assert.True(mensajes.Count = 0, "Mensajes: " & String.Join(" | ", mensajes))
     End Sub
 
     Private Shared Function Caja(ByVal ficha As Form, ByVal nombre As String) As Control

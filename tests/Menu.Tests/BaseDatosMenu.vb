@@ -1,46 +1,25 @@
-' Databases MENUTEST_CD / MENUTEST_CS on the SQL Server stand-in (stubs/SqlServer/up.sh): the security
-' database loaded from the program's own scripts (database/CODE_DESARROLLO_CS: CfgCampo, the permission
-' tables and pControlUsuario), plus a test user with its menu entries; gest_bd.cfg beside the assemblies
-' points at them. The previous gest_bd.cfg is put back when the tests end.
+' Databases MENUTEST_CD / MENUTEST_CS (../Comun/BaseDatos.vb): the security database loaded from the program's
+' own scripts (database/CODE_DESARROLLO_CS: CfgCampo, the permission tables and pControlUsuario), plus a test
+' user with its menu entries and their icon.
 Public Class BaseDatosMenu
-    Implements IDisposable
+    Inherits BaseDatosPruebas
 
-    Public Const Servidor As String = "127.0.0.1,14330"
-    Public Const BDDatos As String = "MENUTEST_CD"
-    Public Const BDSeguridad As String = "MENUTEST_CS"
     Public Const Usuario As Integer = 901
     ' "/" and not "\": Mono hands the path to GDI+ as it is, and GDI+ takes no "\" on Linux.
     Public Const Icono As String = "/RECURSOS/IMG/MenuTest.png"
-
-    Private ReadOnly mRutaCfg As String
-    Private ReadOnly mCfgAnterior As String
-    Private ReadOnly mRutaIcono As String
+    Private Shared ReadOnly RutaIcono As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RECURSOS", "IMG", "MenuTest.png")
 
     Public Sub New()
-        Dim dirApp As String = AppDomain.CurrentDomain.BaseDirectory
-        mRutaCfg = Path.Combine(dirApp, "gest_bd.cfg")
-        mCfgAnterior = If(File.Exists(mRutaCfg), File.ReadAllText(mRutaCfg), Nothing)
-        File.WriteAllLines(mRutaCfg, {Servidor, BDDatos, BDSeguridad})
-        mRutaIcono = Path.Combine(dirApp, "RECURSOS", "IMG", "MenuTest.png")
-        Directory.CreateDirectory(Path.GetDirectoryName(mRutaIcono))
-        Using bmp As New Bitmap(16, 16)
-            bmp.Save(mRutaIcono, Imaging.ImageFormat.Png)
-        End Using
+        MyBase.New("MENUTEST_CD", "MENUTEST_CS")
+    End Sub
 
-        Dim master As New DATConSQLServer.ConexionSQLSERVER(Servidor, "master", "master")
-        For Each bd As String In {BDDatos, BDSeguridad}
-            Try
-                master.EjecutarSQL("DROP DATABASE " & bd)
-            Catch ex As SqlClient.SqlException When ex.Number = 3701 ' it did not exist
-            End Try
-            master.EjecutarSQL("CREATE DATABASE " & bd)
-        Next
-        Dim seg As New DATConSQLServer.ConexionSQLSERVER(Servidor, BDSeguridad, BDSeguridad)
-        Dim scripts As String = Path.GetFullPath(Path.Combine(dirApp, "..", "database", "CODE_DESARROLLO_CS"))
-        For Each script As String In Directory.GetFiles(scripts, "*.sql").OrderBy(Function(f) f)
-            For Each lote As String In Text.RegularExpressions.Regex.Split(File.ReadAllText(script), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline Or Text.RegularExpressions.RegexOptions.IgnoreCase)
-                If lote.Trim <> "" Then seg.EjecutarSQL(lote)
-            Next
+    Protected Overrides Sub Preparar()
+        Directory.CreateDirectory(Path.GetDirectoryName(RutaIcono))
+        Using bmp As New Bitmap(16, 16)
+            bmp.Save(RutaIcono, Imaging.ImageFormat.Png)
+        End Using
+        For Each script As String In Directory.GetFiles(Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "database", "CODE_DESARROLLO_CS")), "*.sql").OrderBy(Function(f) f)
+            EjecutarScript(BDSeguridad, File.ReadAllText(script))
         Next
         ' The test user belongs to two groups; its menu: two top groups and their screens, a group of
         ' secondary groups (type 8/9) and an entry no one may see.
@@ -77,9 +56,8 @@ Public Class BaseDatosMenu
             quien & ", " & campo & ", " & crear & ", " & modificar & ", " & eliminar & ", " & ver & ", 1, 1)")
     End Sub
 
-    Public Sub SQL(ByVal sentencia As String)
-        Dim seg As New DATConSQLServer.ConexionSQLSERVER(Servidor, BDDatos, BDSeguridad)
-        seg.EjecutarSQL(sentencia, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.Produccion)
+    Private Sub SQL(ByVal sentencia As String)
+        Ejecutar(BDSeguridad, sentencia)
     End Sub
 
     Private Sub Campo(ByVal id As Integer, ByVal interno As String, ByVal externo As String, ByVal tipo As Integer, ByVal padre As Integer, ByVal orden As Integer, ByVal nivel As Integer)
@@ -87,8 +65,8 @@ Public Class BaseDatosMenu
             "VALUES (" & id & ", '" & interno & "', '" & externo & "', '" & Icono & "', " & tipo & ", " & padre & ", " & orden & ", " & nivel & ", 'PREMenuTest', 1, 0)")
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If mCfgAnterior Is Nothing Then File.Delete(mRutaCfg) Else File.WriteAllText(mRutaCfg, mCfgAnterior)
-        File.Delete(mRutaIcono)
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
+        If File.Exists(RutaIcono) Then File.Delete(RutaIcono)
     End Sub
 End Class

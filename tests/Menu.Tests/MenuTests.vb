@@ -1,6 +1,5 @@
 ' The user's menu as the main window loads it after the login (NEGMenuMDI.CargarSeguridad): the permission
 ' table that pControlUsuario builds from CfgCampo and the grants, the top menu pages and the NavBar groups.
-Imports System.Threading
 Imports DevExpress.XtraNavBar
 
 Public Class MenuTests
@@ -10,36 +9,6 @@ Public Class MenuTests
 
     Public Sub New(ByVal bd As BaseDatosMenu)
         mBD = bd
-    End Sub
-
-    ''' <summary>Runs the body on its own STA thread; message boxes it leaves open are closed and fail the test.</summary>
-    Private Shared Sub EnHiloUI(ByVal cuerpo As Action)
-        Dim fallo As Exception = Nothing
-        Dim mensajes As New List(Of String)
-        Dim hilo As New Thread(Sub()
-                                   Dim vigia As New System.Windows.Forms.Timer With {.Interval = 200}
-                                   AddHandler vigia.Tick, Sub()
-                                                              For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                                  If f.GetType.Name.Contains("MessageBox") Then
-                                                                      mensajes.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
-                                                                      f.Close()
-                                                                  End If
-                                                              Next
-                                                          End Sub
-                                   vigia.Start()
-                                   Try
-                                       cuerpo()
-                                   Catch ex As Exception
-                                       fallo = ex
-                                   Finally
-                                       vigia.Stop()
-                                   End Try
-                               End Sub)
-        hilo.SetApartmentState(ApartmentState.STA)
-        hilo.Start()
-        hilo.Join()
-        If fallo IsNot Nothing Then Throw New Exception(fallo.Message, fallo)
-        Assert.True(mensajes.Count = 0, "Mensajes: " & String.Join(" | ", mensajes))
     End Sub
 
     Private Shared Function Cargar(ByRef navegador As ComponentFactory.Krypton.Navigator.KryptonNavigator, ByRef navBar As NavBarControl) As DataTable
