@@ -55,7 +55,13 @@ CREATE TABLE Material (
     Compra BIT NULL,
     KitVenta BIT NULL,
     GestionStock BIT NULL,
-    SubProducto BIT NULL
+    SubProducto BIT NULL,
+    idMtrTipo INT NULL
+)
+GO
+CREATE TABLE MtrTipo (
+    idMtrTipo INT NOT NULL PRIMARY KEY,
+    Tipo NVARCHAR(100) NULL
 )
 GO
 -- P<form>: the rows of each related table (@caso) of the record.
@@ -72,9 +78,10 @@ GO
 CREATE PROCEDURE CfgParametro_T_General_Todos AS
 SELECT idCfgParametro, nomParametro, Valor, RefParametro FROM CfgParametro ORDER BY idCfgParametro
 GO
-CREATE PROCEDURE PEA_EA_EliminacionArticulosMasivamente_T_General @id INT, @tabla NVARCHAR(50) AS
+-- The articles, all of them or those of the type (@tabla mtrtipo) picked in the search.
+CREATE PROCEDURE PEA_EA_EliminacionArticulosMasivamente_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
 SELECT CAST(0 AS BIT) AS Seleccion, idMaterial, Descripcion, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto
-FROM Material ORDER BY idMaterial
+FROM Material WHERE @tabla <> 'mtrtipo' OR idMtrTipo = @id ORDER BY idMaterial
 GO
 INSERT INTO Consulta VALUES (1, 1, 'CnPago_T_General', 'Todos', 1)
 GO
@@ -94,7 +101,13 @@ INSERT INTO CnPago VALUES (2, 'Giro a 30 dias', 2, 0)
 GO
 INSERT INTO CfgParametro VALUES (1, 0, '', 1, 'STOCKNEGATIVO', '0', 'SNEGCV')
 GO
-INSERT INTO Material VALUES (1, 'Tuerca M8', 1, 1, 1, 0, 1, 0)
+INSERT INTO MtrTipo VALUES (1, 'Tornilleria')
 GO
-INSERT INTO Material VALUES (2, 'Tornillo M8', 1, 1, 1, 0, 1, 0)
+INSERT INTO MtrTipo VALUES (2, 'Herramienta')
+GO
+INSERT INTO Material VALUES (1, 'Tuerca M8', 1, 1, 1, 0, 1, 0, 1)
+GO
+INSERT INTO Material VALUES (2, 'Tornillo M8', 1, 1, 1, 0, 1, 0, 1)
+GO
+INSERT INTO Material VALUES (3, 'Llave inglesa', 1, 1, 1, 0, 1, 0, 2)
 GO
