@@ -59,7 +59,7 @@ Partial Public Class PedVenta_F_General
     ''' this field and hides the namespace of the same spelling. Code here needs the Global. prefix
     ''' to reach that namespace.
     ''' </summary>
-    Dim NegGeneral As New Global.NEGGeneral.General
+    Dim NegGeneral As New NEGGeneral.General
     Dim NegFicha As New NEGFichas.General
     Dim ngSQL As New NEGGeneralAdvGrid.SQL
 
