@@ -58,3 +58,38 @@ INSERT INTO CfgBBDD VALUES (1, 1, 'CODE_DESARROLLO', 'Desarrollo', 1)
 GO
 INSERT INTO UpdateFTP VALUES (1, 'ACTUALIZACIONES/', 0, '1')
 GO
+CREATE TABLE CfgEmpresa (
+    idCfgEmpresa INT NOT NULL PRIMARY KEY,
+    [Nombre Empresa] NVARCHAR(200) NULL,
+    [Razon Social] NVARCHAR(200) NULL,
+    CIF NVARCHAR(20) NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    CP NVARCHAR(10) NULL,
+    idTipProvincia INT NULL,
+    Tlfno1 NVARCHAR(20) NULL,
+    Tlfno2 NVARCHAR(20) NULL,
+    Fax NVARCHAR(20) NULL,
+    Email NVARCHAR(100) NULL,
+    Web NVARCHAR(100) NULL,
+    LogoEmpresa NVARCHAR(200) NULL,
+    DatosReg NVARCHAR(200) NULL,
+    EAN NVARCHAR(20) NULL,
+    Entidad NVARCHAR(10) NULL,
+    Oficina NVARCHAR(10) NULL,
+    DigitoControl NVARCHAR(5) NULL,
+    NCuenta NVARCHAR(20) NULL,
+    img NVARCHAR(200) NULL,
+    DirRutaConta NVARCHAR(200) NULL,
+    CCVentas NVARCHAR(20) NULL,
+    DesCCVentas NVARCHAR(100) NULL,
+    CCCompras NVARCHAR(20) NULL,
+    DesCCCompras NVARCHAR(100) NULL,
+    ApdoCorreos NVARCHAR(20) NULL,
+    RutaDesarrolloActual NVARCHAR(200) NULL,
+    DecimalesVenta INT NULL,
+    DecimalesCompra INT NULL
+)
+GO
+INSERT INTO CfgEmpresa (idCfgEmpresa, [Nombre Empresa], [Razon Social], DecimalesVenta, DecimalesCompra) VALUES (1, 'Empresa de desarrollo', 'Empresa de desarrollo', 2, 2)
+GO
