@@ -30,6 +30,12 @@ Namespace Janus.Windows.ButtonBar
                 Return mSelectedItem
             End Get
             Set(ByVal value As ButtonBarItem)
+                ' Selecting an item, by a click or by code, raises SelectingItem first, which may cancel it.
+                If value IsNot Nothing AndAlso value IsNot mSelectedItem Then
+                    Dim e As New ItemCancelEventArgs(value)
+                    RaiseEvent SelectingItem(Me, e)
+                    If e.Cancel Then Return
+                End If
                 mSelectedItem = value
                 Cambiado()
             End Set
@@ -135,9 +141,7 @@ Namespace Janus.Windows.ButtonBar
         End Function
 
         Private Sub Seleccionar(ByVal item As ButtonBarItem)
-            Dim e As New ItemCancelEventArgs(item)
-            RaiseEvent SelectingItem(Me, e)
-            If Not e.Cancel Then SelectedItem = item
+            SelectedItem = item
         End Sub
 
         Private Shared Function Primero(ByVal a As Color, ByVal b As Color, ByVal c As Color) As Color
