@@ -40,9 +40,9 @@ Public Class FormFichaFinanciero
         End Get
     End Property
 
-    ''' <summary>La cabecera del documento está en SplitContainer4.Panel2 y sus totales en Panel1.</summary>
+    ''' <summary>La cabecera del documento está en SplitContainer4.Panel2 y sus totales en Panel1 (SplitContainer3.Panel2).</summary>
     Protected Overrides Sub RellenarCabecera()
-        Financiero.RellenarText(Me, idTabla, SplitContainer4)
+        Financiero.RellenarText(Me, idTabla, SplitContainer3)
     End Sub
 
     Protected Overrides Sub GrabarCabecera()

@@ -1,0 +1,50 @@
+' The record cycle of a financial ficha (PREFormFichaFinanciero.FormFichaFinanciero) through a real one, 040's
+' ofertas recibidas (OftRecibida_F_General): new record, header saved through NEGFichas.Financiero, read back.
+Public Class FichaFinancieroTests
+    Implements IClassFixture(Of BaseDatosFinanciero)
+
+    Private ReadOnly mBD As BaseDatosFinanciero
+
+    Public Sub New(ByVal bd As BaseDatosFinanciero)
+        mBD = bd
+    End Sub
+
+    Private Function Abrir(ByVal estado As PREFormFicha.FormFicha.tipestadoPrincipal, ByVal id As Integer) As PREOftRecibida.OftRecibida_F_General
+        Dim ficha As New PREOftRecibida.OftRecibida_F_General
+        ficha.estadoPrincipal = estado
+        ficha.idTabla = id
+        ficha.CargaFormulario(mBD.Seguridad(), 1)
+        ficha.Show()
+        Application.DoEvents()
+        Return ficha
+    End Function
+
+    Private Shared Function Caja(ByVal ficha As Form, ByVal nombre As String) As Control
+        Return ficha.Controls.Find(nombre, True).Single()
+    End Function
+
+    <Fact>
+    Public Sub OfertaNuevaSeGrabaYSeVuelveALeer()
+        EnHiloUI(Sub()
+                     Dim nueva = Abrir(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
+                     Dim id As Integer = nueva.idTabla
+                     Assert.Equal(1, mBD.Consultar("SELECT idOftRecibida FROM OftRecibida WHERE idOftRecibida = " & id).Rows.Count)
+                     Caja(nueva, "text_1").Text = "15"
+                     CType(Caja(nueva, "text_2"), DateTimePicker).Value = New Date(2027, 1, 15)
+                     Caja(nueva, "text_5").Text = "5"
+                     nueva.MetodoBotonAceptar()
+                     nueva.Close()
+
+                     Dim fila As DataRow = mBD.Consultar("SELECT NumOficial, Fecha, DescPorcen FROM OftRecibida WHERE idOftRecibida = " & id).Rows(0)
+                     Assert.StartsWith("15", fila("NumOficial").ToString)
+                     Assert.Equal(New Date(2027, 1, 15), CDate(fila("Fecha")))
+                     Assert.Equal(5.0, CDbl(fila("DescPorcen")))
+
+                     Dim otra = Abrir(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, id)
+                     Assert.Equal(fila("NumOficial").ToString, Caja(otra, "text_1").Text)
+                     Assert.Equal(New Date(2027, 1, 15), CType(Caja(otra, "text_2"), DateTimePicker).Value.Date)
+                     otra.Close()
+                 End Sub)
+    End Sub
+
+End Class
