@@ -89,7 +89,7 @@ Partial Class FormFichaSimple
         Me.KeyPreview = True
         Me.Name = "FormFichaSimple"
         Me.Text = "FormFichaSimple"
-        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.WindowState = System.Windows.Forms.FormWindowState.Normal
         Me.SplitContainer1.Panel1.ResumeLayout(False)
         Me.SplitContainer1.Panel2.ResumeLayout(False)
         Me.SplitContainer1.ResumeLayout(False)
