@@ -267,4 +267,55 @@ Partial Public Class PedCompra_F_General
 
     End Sub
 
+#Region "Eventos del formulario"
+
+    ' A new order takes the predefined counter (text_1 number, text_22 counter id, text_27 its name).
+    Private Sub ComprobarContador()
+        Try
+            If estadoPrincipal = tipestadoPrincipal.Nuevo Then
+                NegFicha.ComprobarContadorPredefinido(text_1, text_22, text_27, idCfgCampo, tabla)
+            End If
+            NumOficial = text_1.Text
+            idCfgContador = CInt(text_22.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Comprobar Contador", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        End Try
+    End Sub
+
+    Private Sub PedCompra_F_General_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ComprobarContador()
+    End Sub
+
+    Private Sub PedCompra_F_General_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        'Comprobamos si el formulario se ha abierto desde búsqueda
+        MenuMdi.krBotonesMDI.Enabled = False
+        If abiertoDesdeBusqueda = True And ultimoBoton.Name <> "" Then
+            LanzarVentanaBusqueda(casoBusqueda, ultimoBoton)
+            abiertoDesdeBusqueda = False
+        End If
+    End Sub
+
+    Private Sub CMCombo_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMCombo.ItemClicked
+        Dim tabla As String
+        Dim campoID As String
+        Dim campoDes As String
+        Dim cmbCombo As CLPComboBox.ComboBoxEx
+        ' The combo that opened the menu names the type table; its columns are id<tabla> and des<tabla>.
+        cmbCombo = CType(CType(sender, ContextMenuStrip).SourceControl, CLPComboBox.ComboBoxEx)
+        tabla = cmbCombo.CbBuscarEntidad
+        campoID = "id" & tabla
+        campoDes = "des" & tabla
+        Select Case e.ClickedItem.Name
+            Case "NuevoMenuItem"
+                Dim frmTablaTipo As New PREFormTablaTipo.FormTablaTipo(tabla, Me.Width, Me.Height, Me.Top)
+                frmTablaTipo.ShowInTaskbar = False
+                frmTablaTipo.Dock = DockStyle.Fill
+                frmTablaTipo.Owner = Me
+                frmTablaTipo.ShowDialog()
+                NegFicha.CargarCombo(tabla, campoID, campoDes, 0, cmbCombo, Global.NEGGeneral.General.tipoConsulta.General, Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
+        End Select
+    End Sub
+
+#End Region
+
 End Class

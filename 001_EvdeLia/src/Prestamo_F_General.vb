@@ -347,4 +347,127 @@ Partial Public Class Prestamo_F_General
 
 #End Region
 
+#Region "Eventos"
+
+    ' Header boxes: text_1 number, text_20 counter id, text_2 client id, text_7 payment condition,
+    ' text_9 lines total, text_10/_11 discount % and €, text_27/_28 prompt payment % and €, text_12 taxable
+    ' base, text_13 VAT type, text_14 VAT €, text_15/_16 R.E. % and €, text_17/_18 R.F. % and €, text_19
+    ' total. Line boxes: txtprslinea_6 quantity, _7 price, _8 subtotal, _9 discount %, _10 discount, _13 total.
+    Private negFichaFinanciero As New NEGFichas.Financiero
+
+    Private Sub CalcularDatosLinea()
+        For Each caja As CLPTextBox.TextBoxEx In New CLPTextBox.TextBoxEx() {txtprslinea_6, txtprslinea_7, txtprslinea_8, txtprslinea_9, txtprslinea_10, txtprslinea_13}
+            If caja.Text = "" Then caja.Text = "0"
+        Next
+        Try
+            Dim dts As DataTable = negFichaFinanciero.CalcularLineaFinanciero(CDbl(txtprslinea_6.Text), CDbl(txtprslinea_7.Text), CDbl(txtprslinea_9.Text), NEGFichas.Financiero.Entidad.VENTAS)
+            txtprslinea_8.Text = dts.Rows(0).Item("SUBTOTAL").ToString
+            txtprslinea_10.Text = dts.Rows(0).Item("DESCEUROS").ToString
+            txtprslinea_13.Text = dts.Rows(0).Item("TOTALLINEA").ToString
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "CalcularDatosLinea", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub CalculoDatosCabecera()
+        ' Skipped while the form loads, so events raised while it is filled do not total half-loaded data.
+        If FormularioCargado Then
+            For Each caja As CLPTextBox.TextBoxEx In New CLPTextBox.TextBoxEx() {text_10, text_15, text_17, text_27}
+                If caja.Text = "" Then caja.Text = "0"
+            Next
+            Try
+                Dim dts As DataTable = negFichaFinanciero.CalcularCabeceraFinanciero(negFichaFinanciero.CalcularSubTotalFactura("Prestamo", "PrsLinea", idTabla), CDbl(text_10.Text), CDbl(text_13.SelectedItem(2)), CDbl(text_15.Text), CDbl(text_17.Text), CDbl(text_27.Text))
+                text_9.Text = dts.Rows(0).Item("SUBTOTAL").ToString
+                text_11.Text = dts.Rows(0).Item("DESCEUROS").ToString
+                text_28.Text = dts.Rows(0).Item("PROPAGOEUROS").ToString
+                text_12.Text = dts.Rows(0).Item("BASEIMPONIBLE").ToString
+                text_14.Text = dts.Rows(0).Item("IVAEUROS").ToString
+                text_16.Text = dts.Rows(0).Item("REEUROS").ToString
+                text_18.Text = dts.Rows(0).Item("RFEUROS").ToString
+                text_19.Text = dts.Rows(0).Item("TOTALCAB").ToString
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "CalculoDatosCabecera", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End Try
+        End If
+    End Sub
+
+    ' The search buttons: the button's Tag names the table searched, the search fills the linked boxes.
+    Private Sub Busqueda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarCliDomicilio.Click, BtnPersonal.Click, BtnProveedor.Click, BtnAlmacen.Click
+        ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+        LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
+    End Sub
+
+    Private Sub BtnBuscarCliente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarCliente.Click
+        LimpiarCajasCabecera()
+        ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+        LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
+        EnlazarDomicilioPredeterminado()
+    End Sub
+
+    Private Sub BtnCnPago_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCnPago.Click
+        ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+        LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
+        CalculoDatosCabecera()
+    End Sub
+
+    Private Sub BtnMaterial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMaterial.Click
+        ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+        LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
+        CalcularDatosLinea()
+    End Sub
+
+    Private Sub BtnBuscarCfgContador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarCfgContador.Click
+        Dim nombretabla As String = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Tag.ToString
+        Try
+            Dim frmbusc As New PREHerramientaBuscar.FRMBuscar(nombretabla, SplitContainer4, nombretabla, dtSeguridadUsuarioFicha, idUsuario, False, idCfgCampo, Nothing)
+            NegGeneral.AbrirVentana(frmbusc, Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
+            text_1.Text = NegFicha.Contador(CInt(text_20.Text), tabla)
+            NumOficial = text_1.Text
+            idCfgContador = CInt(text_20.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub text_1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles text_1.KeyUp
+        NumOficial = text_1.Text
+    End Sub
+
+    Private Sub Lineas_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtprslinea_6.KeyUp, txtprslinea_7.KeyUp, txtprslinea_8.KeyUp, txtprslinea_9.KeyUp, txtprslinea_10.KeyUp, txtprslinea_13.KeyUp
+        CalcularDatosLinea()
+    End Sub
+
+    Private Sub Cabecera_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles text_10.KeyUp, text_15.KeyUp, text_16.KeyUp, text_17.KeyUp, text_27.KeyUp
+        CalculoDatosCabecera()
+    End Sub
+
+    ' The VAT type brings its R.E. % (column 3); the header totals are recalculated.
+    Private Sub text_13_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_13.SelectedIndexChanged
+        If FormularioCargado = True Then
+            If text_13.SelectedItem(0) > 0 Then
+                text_15.Text = text_13.SelectedItem(3)
+            End If
+            CalculoDatosCabecera()
+        End If
+    End Sub
+
+    Private Sub CMCombo_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMCombo.ItemClicked
+        Dim tablaTipo As String
+        Dim cmbCombo As CLPComboBox.ComboBoxEx
+        ' The combo that opened the menu names the type table; its columns are id<tabla> and des<tabla>.
+        cmbCombo = CType(CType(sender, ContextMenuStrip).SourceControl, CLPComboBox.ComboBoxEx)
+        tablaTipo = cmbCombo.CbBuscarEntidad
+        Select Case e.ClickedItem.Name
+            Case "NuevoMenuItem"
+                Dim frmTablaTipo As New PREFormTablaTipo.FormTablaTipo(tablaTipo, Me.Width, Me.Height, Me.Top)
+                frmTablaTipo.ShowInTaskbar = False
+                frmTablaTipo.Dock = DockStyle.Fill
+                frmTablaTipo.Owner = Me
+                frmTablaTipo.ShowDialog()
+                NegFicha.CargarCombo(tablaTipo, "id" & tablaTipo, "des" & tablaTipo, 0, cmbCombo, Global.NEGGeneral.General.tipoConsulta.General, Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
+        End Select
+    End Sub
+
+#End Region
+
 End Class

@@ -242,12 +242,12 @@ Partial Public Class PryGestion_F_General
         End Try
     End Function
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMostarEstadistica.Click
         GBEstEco.Visible = True
         GBEconomico()
     End Sub
 
-    Private Sub BtnCerrarEstadistica_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BtnCerrarEstadistica_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCerrarEstadistica.Click
         GBEstEco.Visible = False
     End Sub
 
@@ -255,7 +255,7 @@ Partial Public Class PryGestion_F_General
     ''' Recomputes from the values GBEconomico already wrote into txtHorasImputadas and txtTotFL.
     ''' This only reruns the totals over all projects, so those boxes must be filled first.
     ''' </summary>
-    Private Sub txtPrecioHora_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtPrecioHora_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPrecioHora.LostFocus
         Try
             Me.txtTotHoras.Text = Me.txtPrecioHora.Text() * Me.txtHorasImputadas.Text
             Me.txtTotalEuros.Text = CDbl(Me.txtTotFL.Text) + CDbl(Me.txtTotHoras.Text)
@@ -279,7 +279,7 @@ Partial Public Class PryGestion_F_General
         End Try
     End Sub
 
-    Private Sub BtnCliente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnCliente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCliente.Click
         Try
             Dim TablaTipo As String = "CLIENTE"
             Dim claveBusqueda As String = "RAZONSOCIAL"
@@ -298,6 +298,15 @@ Partial Public Class PryGestion_F_General
     Private NGFicha As New NEGFichas.General
     Private NGGeneral As New NEGGeneral.General
     Private preformFichaFin As New PREFormFichaFinanciero.FormFichaFinanciero
+
+    Private Sub Busqueda_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnPryGestion.Click, BtnBuscarPersonal1.Click, BtnBuscarProveedor.Click, BtnBuscarCliente.Click, BtnBuscarCliente_Mantenimiento.Click
+        ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+        LanzarVentanaBusqueda(CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Tag.ToString, CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton))
+    End Sub
+
+    Private Sub txtprycontratomantenimiento_4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtprycontratomantenimiento_4.LostFocus, txtprycontratomantenimiento_3.LostFocus
+        CalculoHoras()
+    End Sub
 
     Sub LanzarVentanaBusqueda(ByVal nombretabla As String, ByVal boton As ComponentFactory.Krypton.Toolkit.KryptonButton)
         casoBusqueda = nombretabla

@@ -161,4 +161,36 @@ Partial Public Class OftRecibida_F_General
         End Try
     End Sub
 
+    Private Sub BtnBuscarProveedor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarProveedor.Click
+        ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+        casoBusqueda = ultimoBoton.Tag.ToString
+        NegGeneral.AbrirVentana(New PREHerramientaBuscar.FRMBuscar(casoBusqueda, SplitContainer4, tablaRel, dtSeguridadUsuarioFicha, idUsuario), Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
+        If text_3.Text <> "" Then
+            text_5.Text = negFichaFinanciero.DescuentoProveedor(CInt(text_3.Text))
+            CalculoDatosCabecera()
+        End If
+    End Sub
+
+    ' Back from a record opened from the search window, the search is opened again.
+    Private Sub OftRecibida_F_General_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        If abiertoDesdeBusqueda = True And ultimoBoton.Name <> "" Then
+            If ultimoBoton Is BtnBusquedaEspecial Then
+                NegGeneral.AbrirVentana(New PREHerramientaBuscar.FRMBuscar(casoBusqueda, JTab, tablaRel, dtSeguridadUsuarioFicha, idUsuario), Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
+            Else
+                NegGeneral.AbrirVentana(New PREHerramientaBuscar.FRMBuscar(casoBusqueda, SplitContainer4, tablaRel, dtSeguridadUsuarioFicha, idUsuario), Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
+            End If
+            abiertoDesdeBusqueda = False
+        End If
+    End Sub
+
+    ' The VAT type brings its R.E. % (column 3) and the header totals are recalculated.
+    Private Sub text_8_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_8.SelectedIndexChanged
+        If FormularioCargado = True Then
+            If text_8.SelectedItem(0) > 0 Then
+                text_10.Text = text_8.SelectedItem(3)
+            End If
+            CalculoDatosCabecera()
+        End If
+    End Sub
+
 End Class

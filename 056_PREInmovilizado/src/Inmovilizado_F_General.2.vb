@@ -450,4 +450,68 @@ Partial Public Class Inmovilizado_F_General
             MessageBox.Show(ex.Message, "Planificación Mantenimiento - Busqueda Proveedor", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
+
+    Private Sub BtnBuscarPersonal_InmReal_Click(sender As System.Object, e As System.EventArgs) Handles BtnBuscarPersonal_InmReal.Click
+        Try
+            Dim bPersonal As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.consulta, "PBuscar_PersonalActivo 0,'GENERAL'", ".:: Personal Interno ::.", "personal")
+            With bPersonal
+                .ShowDialog()
+
+                If IsNothing(.FilaADevolver) = False Then
+                    LimpiarCajasAnexo()
+                    Me.txtinmrealmantenimiento_5.Text = .FilaADevolver.Item(0).ToString
+                    Me.personal_2.Text = .FilaADevolver.Item(1).ToString
+                End If
+            End With
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Mantenimiento Realizado - Busqueda Personal", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub BtnBuscarProveedor_InmReal_Click(sender As System.Object, e As System.EventArgs) Handles BtnBuscarProveedor_InmReal.Click
+        Try
+            Dim bProveedor As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.consulta, "PBuscar_proveedor 0,'GENERAL'", ".:: Proveedor ::.", "proveedor")
+            With bProveedor
+                .ShowDialog()
+
+                If IsNothing(.FilaADevolver) = False Then
+                    LimpiarCajasAnexo()
+                    Me.txtinmrealmantenimiento_6.Text = .FilaADevolver.Item(0).ToString
+                    Me.proveedor_2.Text = .FilaADevolver.Item(1).ToString
+                End If
+            End With
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Mantenimiento Realizado - Busqueda Proveedor", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub BtnBuscarInmMantenimiento_Click(sender As System.Object, e As System.EventArgs) Handles BtnBuscarInmMantenimiento.Click
+        Try
+            Dim bMantenimiento As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Tabla, BtnBuscarInmMantenimiento.Tag.ToString, ".:: Planificación Mantenimiento ::.", "inmmantenimiento")
+            With bMantenimiento
+                .ShowDialog()
+
+                If IsNothing(.FilaADevolver) = False Then
+                    Me.txtinmrealmantenimiento_3.Text = .FilaADevolver.Item(0).ToString
+                    Me.inmmantenimiento_1.Text = .FilaADevolver.Item(1).ToString
+                End If
+            End With
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Mantenimiento Realizado - Busqueda Mantenimiento", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    'TOTAL
+    Private Sub cmbinmanexo_8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbinmanexo_8.SelectedIndexChanged
+        Select Case tablaRel
+            Case "inmanexo"
+                If cmbinmanexo_8.SelectedItem Is Nothing Then Exit Sub
+                Dim tipiva As String = cmbinmanexo_8.SelectedItem(2).ToString
+                If txtinmanexo_7.Text <> "" Then
+                    ' Amount 100 with a rate of 21 gives 100 + 100 * 21 / 100 = 121.
+                    Dim tot As Double = CDbl(txtinmanexo_7.Text) + CDbl(txtinmanexo_7.Text) * CDbl(tipiva) / 100
+                    txtinmanexo_10.Text = String.Format("{0}", tot)
+                End If
+        End Select
+    End Sub
 End Class

@@ -144,7 +144,7 @@ Partial Public Class AlVenta_F_General
             ' Only a new document is given its default counter. Otherwise the values already in
             ' the boxes are read.
             If estadoPrincipal = FormFichaFinanciero.tipestadoPrincipal.Nuevo Then
-                NegFicha.ComprobarContadorPredefinido(text_1, text_22, text_33, idCfgCampo, tabla)
+                NegFicha.ComprobarContadorPredefinido(text_1, text_22, text_31, idCfgCampo, tabla)
             End If
             NumOficial = text_1.Text
             ' An empty or non-numeric text_22 throws here after NumOficial has already been set.
@@ -208,6 +208,236 @@ Partial Public Class AlVenta_F_General
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ValorInicialDatosLinea", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try
+    End Sub
+
+#End Region
+
+#Region "Eventos"
+
+    ' Header boxes: text_1 number, text_22 counter id, text_4 client id, text_10 payment condition,
+    ' text_11 lines total, text_12/_13 discount % and €, text_24/_25 prompt payment % and €, text_14 taxable
+    ' base, text_15 VAT type, text_16 VAT €, text_17/_18 R.E. % and €, text_19/_20 R.F. % and €, text_21
+    ' total. Line boxes: txtalventalin_6 quantity, _7 price, _8 subtotal, _9 discount %, _10 discount,
+    ' _13 total, _3 material, _4 billable concept, _17 rate, _18 price trace, _19 store.
+
+    Public Sub LanzarVentanaBusqueda(ByVal nombretabla As String, ByVal boton As ComponentFactory.Krypton.Toolkit.KryptonButton)
+        casoBusqueda = nombretabla
+        Dim FrmBusqueda As PREHerramientaBuscar.FRMBuscar
+        If TypeOf (boton.Parent) Is SplitterPanel Then
+            FrmBusqueda = New PREHerramientaBuscar.FRMBuscar(nombretabla, Me.SplitContainer4, tablaRel, Me.dtSeguridadUsuarioFicha, idUsuario, False, 0, Nothing)
+        ElseIf TypeOf (boton.Parent) Is Janus.Windows.UI.Tab.UITabPage Then
+            FrmBusqueda = New PREHerramientaBuscar.FRMBuscar(nombretabla, Me.JTab, tablaRel, Me.dtSeguridadUsuarioFicha, idUsuario, 0, Nothing)
+        Else
+            FrmBusqueda = Nothing
+        End If
+        NegGeneral.AbrirVentana(FrmBusqueda, Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
+    End Sub
+
+    Private Sub CalcularDatosLinea()
+        ValorInicialDatosLinea()
+        Try
+            Dim dts As DataTable = negFichaFinanciero.CalcularLineaFinanciero(CDbl(txtalventalin_6.Text), CDbl(txtalventalin_7.Text), CDbl(txtalventalin_9.Text), NEGFichas.Financiero.Entidad.VENTAS)
+            txtalventalin_8.Text = dts.Rows(0).Item("SUBTOTAL").ToString
+            txtalventalin_10.Text = dts.Rows(0).Item("DESCEUROS").ToString
+            txtalventalin_13.Text = dts.Rows(0).Item("TOTALLINEA").ToString
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "CalcularDatosLinea", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub CalculoDatosCabecera()
+        ' Skipped while the form loads, so events raised while it is filled do not total half-loaded data.
+        If FormularioCargado Then
+            For Each caja As CLPTextBox.TextBoxEx In New CLPTextBox.TextBoxEx() {text_12, text_17, text_19, text_24}
+                If caja.Text = "" Then caja.Text = "0"
+            Next
+            Try
+                Dim dts As DataTable = negFichaFinanciero.CalcularCabeceraFinanciero(negFichaFinanciero.CalcularSubTotalFactura("AlVenta", "AlVentaLin", idTabla), CDbl(text_12.Text), CDbl(text_15.SelectedItem(2)), CDbl(text_17.Text), CDbl(text_19.Text), CDbl(text_24.Text))
+                text_11.Text = dts.Rows(0).Item("SUBTOTAL").ToString
+                text_13.Text = dts.Rows(0).Item("DESCEUROS").ToString
+                text_25.Text = dts.Rows(0).Item("PROPAGOEUROS").ToString
+                text_14.Text = dts.Rows(0).Item("BASEIMPONIBLE").ToString
+                text_16.Text = dts.Rows(0).Item("IVAEUROS").ToString
+                text_18.Text = dts.Rows(0).Item("REEUROS").ToString
+                text_20.Text = dts.Rows(0).Item("RFEUROS").ToString
+                text_21.Text = dts.Rows(0).Item("TOTALCAB").ToString
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "CalculoDatosCabecera", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End Try
+        End If
+    End Sub
+
+    Private Sub AlVenta_F_General_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The stock menu items are added once per load, before the numbering is checked.
+        AddItemContextMenuStreep()
+        ComprobarContador()
+    End Sub
+
+    ' The search buttons: the button's Tag names the table searched, the search fills the linked boxes.
+    Private Sub Busqueda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarPedVentaLinea.Click, BtnCliBanco.Click, BtnBuscarCliBanco.Click, BtnBuscarclidomiciliofact.Click, BtnBuscarPry.Click, btnbuscarpersonal.Click
+        ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+        LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
+    End Sub
+
+    Private Sub BtnBuscarCliente_AlVenta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarCliente_AlVenta.Click
+        LimpiarCajasCabecera()
+        ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+        LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
+        EnlazarDomicilioPredeterminado()
+    End Sub
+
+    Private Sub BtnCnPago_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCnPago.Click
+        ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+        LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
+        CalculoDatosCabecera()
+    End Sub
+
+    Private Sub BtnBuscarCfgContador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarCfgContador.Click
+        Dim nombretabla As String = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Tag.ToString
+        Try
+            Dim FrmBusqueda As New PREHerramientaBuscar.FRMBuscar(nombretabla, Me.SplitContainer4, nombretabla, Me.dtSeguridadUsuarioFicha, idUsuario, False, idCfgCampo, Nothing)
+            NegGeneral.AbrirVentana(FrmBusqueda, Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
+            text_1.Text = NegFicha.Contador(CInt(text_22.Text), tabla)
+            NumOficial = text_1.Text
+            idCfgContador = CInt(text_22.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    ' The store can be chosen only for a material with stock management; the material-store link is
+    ' then checked (and made) as the STOCKNEGATIVO parameter allows.
+    Private Sub BtnBuscarAlmacen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarAlmacen.Click
+        Dim oAlmacen As New NEGFichas.Almacen
+        If txtalventalin_3.Text <> "" AndAlso txtalventalin_3.Text <> "-1" Then
+            If oAlmacen.GestionStock(CInt(txtalventalin_3.Text)) Then
+                ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+                LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
+                Dim datoParametro() As DataRow = dtParametro.Select("NomParametro='STOCKNEGATIVO'")
+                If datoParametro.Length <> 0 Then
+                    If txtalventalin_19.Text <> "" And txtalventalin_19.Text <> "NULL" Then
+                        idMatAlmacen = oAlmacen.ComprobarAlmacenMaterial(CInt(txtalventalin_19.Text), CInt(txtalventalin_3.Text), CBool(datoParametro(0)("VALOR").ToString))
+                    End If
+                Else
+                    MessageBox.Show("El parametrom STOCKNEGATIVO no esta configurado", "BuscarAlmacen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                End If
+            Else
+                MessageBox.Show(" No puedes seleccionar ningún almacén ya que el material seleccionado no tiene gestión de stock", " Busqueda Almacén", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                txtalventalin_19.Text = "NULL"
+            End If
+        Else
+            MessageBox.Show("Antes de escoger un Almacén,debes escoger el Material", "Busqueda Almacén", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    ' Material or billable concept for the line, with the client's price, discount, rate and price
+    ' trace, and the material's default store.
+    Private Sub BtnBusquedaEspecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBusquedaEspecial.Click
+        Dim dtPrecio As New DataTable
+        Dim dtAlmacen As New DataTable
+        Dim oAlmacen As New NEGFichas.Almacen
+        Try
+            txtalventalin_19.Text = "NULL"
+            almacen_1.Text = ""
+            If RadioButMaterial.Checked = True Then
+                BusquedaRadioButton("Material", sender)
+                If txtalventalin_3.Text <> "" AndAlso txtalventalin_3.Text <> "-1" Then
+                    If text_4.Text <> "" Then
+                        dtPrecio = negFichaFinanciero.PrecioCliente(CInt(text_4.Text), CInt(txtalventalin_3.Text), tabla)
+                    Else
+                        MessageBox.Show("Debería haber seleccionado antes el cliente", "Asignar Precio", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End If
+                    dtAlmacen = oAlmacen.AlmacenPredeterminado(CInt(txtalventalin_3.Text))
+                End If
+            ElseIf RadioButConceptosFacturables.Checked = True Then
+                BusquedaRadioButton("CntFacturable", sender)
+                If txtalventalin_4.Text <> "" AndAlso txtalventalin_4.Text <> "-1" Then
+                    dtPrecio = negFichaFinanciero.PrecioCntFacturable(CInt(txtalventalin_4.Text))
+                End If
+            End If
+            If dtPrecio.Rows.Count > 0 Then
+                txtalventalin_7.Text = Format(CDbl(dtPrecio.Rows(0)(0)), "#,##0.00")
+                txtalventalin_9.Text = If(dtPrecio.Columns.Count > 1, dtPrecio.Rows(0)(1).ToString, "0")
+                txtalventalin_17.Text = If(dtPrecio.Columns.Count > 2, dtPrecio.Rows(0)(2).ToString, "")
+                txtalventalin_18.Text = If(dtPrecio.Columns.Count > 3, dtPrecio.Rows(0)(3).ToString, "")
+            Else
+                txtalventalin_7.Text = "0"
+                txtalventalin_9.Text = "0"
+                txtalventalin_17.Text = ""
+                txtalventalin_18.Text = ""
+            End If
+            If dtAlmacen.Rows.Count > 0 Then
+                txtalventalin_19.Text = dtAlmacen.Rows(0)(0).ToString
+                almacen_1.Text = dtAlmacen.Rows(0)(1).ToString
+            End If
+            CalcularDatosLinea()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnBusquedaEspecial_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub text_1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles text_1.KeyUp
+        NumOficial = text_1.Text
+    End Sub
+
+    Private Sub Lineas_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtalventalin_6.KeyUp, txtalventalin_7.KeyUp, txtalventalin_8.KeyUp, txtalventalin_9.KeyUp, txtalventalin_10.KeyUp, txtalventalin_13.KeyUp
+        CalcularDatosLinea()
+    End Sub
+
+    Private Sub Cabecera_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles text_12.KeyUp, text_17.KeyUp, text_18.KeyUp, text_19.KeyUp, text_24.KeyUp
+        CalculoDatosCabecera()
+    End Sub
+
+    ' The VAT type brings its R.E. % (column 3); the header totals are recalculated.
+    Private Sub text_15_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_15.SelectedIndexChanged
+        If FormularioCargado = True Then
+            If text_15.SelectedItem(0) > 0 Then
+                text_17.Text = text_15.SelectedItem(3)
+            End If
+            CalculoDatosCabecera()
+        End If
+    End Sub
+
+    Private Sub CMCombo_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMCombo.ItemClicked
+        Dim tablaTipo As String
+        Dim cmbCombo As CLPComboBox.ComboBoxEx
+        ' The combo that opened the menu names the type table; its columns are id<tabla> and des<tabla>.
+        cmbCombo = CType(CType(sender, ContextMenuStrip).SourceControl, CLPComboBox.ComboBoxEx)
+        tablaTipo = cmbCombo.CbBuscarEntidad
+        Select Case e.ClickedItem.Name
+            Case "NuevoMenuItem"
+                Dim frmTablaTipo As New PREFormTablaTipo.FormTablaTipo(tablaTipo, Me.Width, Me.Height, Me.Top)
+                frmTablaTipo.ShowInTaskbar = False
+                frmTablaTipo.Dock = DockStyle.Fill
+                frmTablaTipo.Owner = Me
+                frmTablaTipo.ShowDialog()
+                NegFicha.CargarCombo(tablaTipo, "id" & tablaTipo, "des" & tablaTipo, 0, cmbCombo, Global.NEGGeneral.General.tipoConsulta.General, Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
+        End Select
+    End Sub
+
+    Private Sub BtnNIFCliVarios_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNIFCliVarios.Click
+        Try
+            Dim frm As New frmNIFCliVarios(CInt(idTabla))
+            frm.ShowDialog(Me)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnNIFCliVarios_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub BtnMasUtilidades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMasUtilidades.Click
+        CMSMasUtilidades.Show(Cursor.Position)
+    End Sub
+
+    ' As in the quotation form: while the billing address box takes a typed address, a click on the
+    ' province box picks the province from TipProvincia.
+    Private Sub text_29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_29.Click
+        If text_26.CbTipoTexto = CLPTextBox.TipTexto.Numerico Then
+            Dim frm As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Tabla, "TipProvincia", "Seleccione una provincia", tabla.ToString)
+            frm.ShowDialog(Me)
+            If Not IsNothing(frm.FilaADevolver) Then
+                text_29.Text = frm.FilaADevolver(1).ToString
+            End If
+        End If
     End Sub
 
 #End Region

@@ -311,4 +311,125 @@ Partial Public Class frmGenerarKitVenta
 
     End Sub
 
+    ''' <summary>
+    ''' FABRICACION shows the kit's own VAT type; loading the VAT list recalculates the price with
+    ''' VAT, so the kit's stored prices are read again afterwards.
+    ''' </summary>
+    Private Sub frmGenerarKitVenta_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Call CargarComboIVA()
+        TBtnCrear.Enabled = (Origen = "CREACION")
+        TBtnFabricar.Enabled = (Origen = "FABRICACION")
+        If Origen = "FABRICACION" Then
+            Try
+                Dim con As New DATConSQLServer.ConexionSQLSERVER
+                con.AgregarParametro("idMaterial", idMat)
+                Dim dt As DataTable = con.CargarDataTable("SELECT idTipIva FROM MatAnexo WHERE idMaterial = @idMaterial")
+                If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0)("idTipIva")) Then cmbiva.SelectedValue = dt.Rows(0)("idTipIva")
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "frmGenerarKitVenta_Load", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End Try
+            Call cargarDatos()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The kit takes its material id with its first component; the next components are recorded
+    ''' under the same id. The component's internal unit comes from its own MatAnexo row.
+    ''' </summary>
+    Private Sub BtnAñadir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnAñadir.Click
+        Try
+            If TxTmaterialid_C.Text = "" Then
+                MessageBox.Show("Seleccione el material que forma parte del kit.", "Añadir Componente", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+            If Not IsNumeric(TxTCantidad_C.Text) OrElse CDbl(TxTCantidad_C.Text) <= 0 Then
+                MessageBox.Show("Indique la cantidad del componente.", "Añadir Componente", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+
+            Dim idKit As Integer = idMat
+            If idKit = 0 Then idKit = NGFicha.CalcularIdMaximo("MATERIAL", NEGGeneral.General.tipoAcceso.TAReadUncommited)
+
+            Dim con As New DATConSQLServer.ConexionSQLSERVER
+            con.AgregarParametro("idMaterial", CInt(TxTmaterialid_C.Text))
+            Dim dt As DataTable = con.CargarDataTable("SELECT idTipUniMedInt FROM MatAnexo WHERE idMaterial = @idMaterial")
+            Dim idUniMed As Integer = 0
+            If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0)(0)) Then idUniMed = CInt(dt.Rows(0)(0))
+
+            Insert_MatEstructura(idKit, CInt(TxTmaterialid_C.Text), idUniMed, TxTmaterialnom_C.Text, CDbl(TxTCantidad_C.Text))
+            If idMat <> 0 Then TxTidmaterial_K.Text = idMat
+            CargarAdvancedGrid(idMat)
+
+            TxTmaterialid_C.Text = ""
+            TxTmaterialnom_C.Text = ""
+            TxTCantidad_C.Text = ""
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnAñadir_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub BtnEliminar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnEliminar.Click
+        Try
+            Dim fila As DataRow = GV.GetDataRow(GV.FocusedRowHandle)
+            If fila Is Nothing Then Exit Sub
+            If MessageBox.Show("¿Desea eliminar la línea seleccionada del kit?", "Eliminar Línea", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                ' Column 0 is the line's own id (idMatEstructura).
+                Delete_DatosTabla(CInt(fila(0)), "MatEstructura")
+                CargarAdvancedGrid(idMat)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnEliminar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Closing a kit that was not created drops the components already recorded under its id, so
+    ''' the next material that takes that id does not inherit them.
+    ''' </summary>
+    Private Sub TBtnCerrar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
+        Try
+            If Origen = "CREACION" AndAlso idMat <> 0 Then
+                Dim con As New DATConSQLServer.ConexionSQLSERVER
+                con.AgregarParametro("idMaterial", idMat)
+                con.EjecutarSQL("DELETE FROM MatEstructura WHERE idMaterial = @idMaterial")
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "TBtnCerrar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Creates the kit as a sale, stock-managed material (state 1) with its prices, VAT, family
+    ''' and default warehouse; its components were recorded as they were added.
+    ''' </summary>
+    Private Sub TBtnCrear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnCrear.Click
+        Try
+            Dim falta As String = ""
+            If idMat = 0 Then falta &= " - Añada al menos un componente al kit." & vbCrLf
+            If NombreKitVenta.Text.Trim = "" Then falta &= " - Escriba el nombre del kit." & vbCrLf
+            If txtidtipo.Text = "" OrElse txtidfam.Text = "" Then falta &= " - Seleccione el tipo y la familia del kit." & vbCrLf
+            If TxTidalmacen.Text = "" Then falta &= " - Seleccione el almacén del kit." & vbCrLf
+            If cmbiva.SelectedIndex = -1 Then falta &= " - Seleccione el IVA del kit." & vbCrLf
+            If falta <> "" Then
+                MessageBox.Show("Para crear el kit:" & vbCrLf & vbCrLf & falta, "Crear Kit Venta", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+
+            Dim idSubFamilia As Integer = 0
+            If txtidsubf.Text <> "" Then idSubFamilia = CInt(txtidsubf.Text)
+            Dim precioVenta As Double = If(IsNumeric(txtprecioventa.Text), CDbl(txtprecioventa.Text), 0)
+            Dim precioIva As Double = If(IsNumeric(txtprecioconiva.Text), CDbl(txtprecioconiva.Text), 0)
+            Dim precioCoste As Double = If(IsNumeric(txtpreciocoste.Text), CDbl(txtpreciocoste.Text), 0)
+
+            Insert_Material(idMat, NombreKitVenta.Text, "", Format(Now.Date, "dd/MM/yyyy"), 1, 1, 0, 1, 1, 0, TxtRefKit.Text)
+            Insert_MatAnexo(idMat, CInt(txtidtipo.Text), CInt(txtidfam.Text), 0, 0, 0, 0, 0, 0, precioVenta, CInt(cmbiva.SelectedValue), "", 0, 0, 0, "", "", idSubFamilia, "", precioIva, precioCoste, 0, CInt(cmbiva.SelectedItem(2)))
+            Insert_MatAlmacen(idMat, CInt(TxTidalmacen.Text), 0, 0, 1, 0, 0, 0, 0, 0)
+
+            MessageBox.Show("Se ha creado el kit de venta " & NombreKitVenta.Text & ".", "Crear Kit Venta", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Me.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "TBtnCrear_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
 End Class

@@ -35,4 +35,90 @@ Partial Public Class frmGenerarKitVenta
         Next
     End Sub
 
+    ''' <summary>
+    ''' Builds TxTCantidad_K kits: each component's stock is taken from the warehouses chosen in
+    ''' FrmSeleccionarStock (kits x component quantity), then the kits enter the chosen warehouse.
+    ''' A component whose stock was not taken stops the build before the kits are added.
+    ''' </summary>
+    Private Sub TBtnFabricar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnFabricar.Click
+        Try
+            If Not IsNumeric(TxTCantidad_K.Text) OrElse CDbl(TxTCantidad_K.Text) <= 0 Then
+                MessageBox.Show("Indique cuántos kits quiere fabricar.", "Fabricar Kits", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+            If TxTidalmacen.Text = "" Then
+                MessageBox.Show("Seleccione el almacén en el que entran los kits fabricados.", "Fabricar Kits", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+            Dim componentes As DataTable = TryCast(GC.DataSource, DataTable)
+            If componentes Is Nothing OrElse componentes.Rows.Count = 0 Then
+                MessageBox.Show("El kit no tiene componentes.", "Fabricar Kits", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+
+            Dim cantKits As Double = CDbl(TxTCantidad_K.Text)
+            ' MatEstructura columns: 2 the component, 4 its name, 5 its quantity per kit.
+            For Each linea As DataRow In componentes.Rows
+                Dim idComponente As Integer = CInt(linea(2))
+                Dim cantComponente As Double = CDbl(linea(5))
+                Dim stockAntes As Double = StockMaterial(idComponente)
+                Dim frm As New FrmSeleccionarStock(idMat, idComponente, linea(4).ToString, cantKits, cantComponente, TxtRefKit.Text)
+                frm.idUsuario = idUsuario
+                frm.ShowDialog(Me)
+                If Math.Abs(stockAntes - cantKits * cantComponente - StockMaterial(idComponente)) > 0.0001 Then
+                    MessageBox.Show("No se ha asignado el stock del componente " & linea(4).ToString & ". Fabricación cancelada.", "Fabricar Kits", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Exit Sub
+                End If
+            Next
+
+            Dim idAlmacen As Integer = CInt(TxTidalmacen.Text)
+            Dim con As New DATConSQLServer.ConexionSQLSERVER
+            con.AgregarParametro("idMaterial", idMat)
+            con.AgregarParametro("idAlmacen", idAlmacen)
+            Dim dtAlm As DataTable = con.CargarDataTable("SELECT idMatAlmacen, Stock FROM MatAlmacen WHERE idMaterial = @idMaterial AND idAlmacen = @idAlmacen")
+            Dim stockAnterior As Double = 0
+            If dtAlm.Rows.Count > 0 Then
+                If Not IsDBNull(dtAlm.Rows(0)("Stock")) Then stockAnterior = CDbl(dtAlm.Rows(0)("Stock"))
+                con.AgregarParametro("idMatAlmacen", dtAlm.Rows(0)("idMatAlmacen"))
+                con.AgregarParametro("Stock", stockAnterior + cantKits)
+                con.EjecutarSQL("UPDATE MatAlmacen SET Stock = @Stock WHERE idMatAlmacen = @idMatAlmacen")
+            Else
+                Insert_MatAlmacen(idMat, idAlmacen, 0, 0, 0, 0, 0, 0, 0, cantKits)
+            End If
+            con.EjecutarSQL("UPDATE MatAnexo SET StockActual = (SELECT SUM(Stock) FROM MatAlmacen WHERE idMaterial = @idMaterial) WHERE idMaterial = @idMaterial")
+
+            ' Movement history of the kit, as FrmSeleccionarStock writes it for each component.
+            Dim idHis As Integer = NGFicha.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.usuario)
+            Dim idHisLin As Integer = NGFicha.CalcularIdMaximo("HisMovMatLinea", NEGGeneral.General.tipoAcceso.usuario)
+            Dim obs As String = "KIT DE VENTA " & TxtRefKit.Text & " - FABRICACION"
+            Dim his As New DATConSQLServer.ConexionSQLSERVER
+            his.AgregarParametro("idHisMovMat", idHis)
+            his.AgregarParametro("Fecha", Format(Now.Date, "dd/MM/yyyy"))
+            his.AgregarParametro("Hora", FormatDateTime(Now, DateFormat.ShortTime))
+            his.AgregarParametro("idPersonal", idUsuario)
+            his.AgregarParametro("Observaciones", obs)
+            his.EjecutarSQL("INSERT INTO HisMovMat (idHisMovMat, Fecha, Hora, idTipRegulacion, idAlVenta, idAlCompra, idPersonal, Observaciones, NumOficial) " & _
+                            "VALUES (@idHisMovMat, @Fecha, @Hora, 0, -1, -1, @idPersonal, @Observaciones, '')")
+            his.AgregarParametro("idHisMovMatLinea", idHisLin)
+            his.AgregarParametro("idMaterial", idMat)
+            his.AgregarParametro("idAlmacen", idAlmacen)
+            his.AgregarParametro("StockAnterior", stockAnterior)
+            his.AgregarParametro("StockActual", stockAnterior + cantKits)
+            his.AgregarParametro("CantidadDesviacion", cantKits)
+            his.EjecutarSQL("INSERT INTO HisMovMatLinea (idHisMovMatLinea, idHisMovMat, idMaterial, idAlmacen, StockAnterior, StockActual, CantidadDesviacion, Observaciones) " & _
+                            "VALUES (@idHisMovMatLinea, @idHisMovMat, @idMaterial, @idAlmacen, @StockAnterior, @StockActual, @CantidadDesviacion, @Observaciones)")
+
+            MessageBox.Show("Se han fabricado " & cantKits & " kits de " & NombreKitVenta.Text & ".", "Fabricar Kits", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Me.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "TBtnFabricar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Function StockMaterial(ByVal idMaterial As Integer) As Double
+        Dim con As New DATConSQLServer.ConexionSQLSERVER
+        con.AgregarParametro("idMaterial", idMaterial)
+        Dim dt As DataTable = con.CargarDataTable("SELECT ISNULL(SUM(Stock), 0) FROM MatAlmacen WHERE idMaterial = @idMaterial")
+        Return CDbl(dt.Rows(0)(0))
+    End Function
 End Class

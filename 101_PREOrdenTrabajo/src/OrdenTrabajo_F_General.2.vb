@@ -465,4 +465,45 @@ Partial Public Class OrdenTrabajo_F_General
 
 #End Region
 
+    Private Sub BtnBuscarCfgContador_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnBuscarCfgContador.Click
+        Try
+            Dim frm As New frmBuscar(frmBuscar.TipoCarga.consulta, "PBuscar_cfgcontador_especifico " & idCfgCampo & ", 'Contador'", "Buscar Contador", tabla.ToString)
+            frm.ShowDialog(Me)
+
+            If Not IsNothing(frm.FilaADevolver) Then
+                text_24.Text = frm.FilaADevolver.Item(0).ToString
+                text_28.Text = frm.FilaADevolver.Item(1).ToString
+                text_1.Text = NegFicha.Contador(CInt(text_24.Text), tabla)
+
+                NumOficial = text_1.Text
+                idCfgContador = CInt(text_24.Text)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the counter's name (text_28) over the official number (text_1), or the number again.
+    ''' </summary>
+    Private Sub BtnVerContador_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnVerContador.Click
+        If ContadorActivo = False Then
+            text_28.BringToFront()
+            ContadorActivo = True
+            LabelEx1.Text = "Contador"
+        Else
+            text_28.SendToBack()
+            ContadorActivo = False
+            LabelEx1.Text = "Nº Oficial"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' An external solution is done by a supplier, so the supplier search shows only while checked.
+    ''' </summary>
+    Private Sub txtOrdenTrabajoLin_16_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOrdenTrabajoLin_16.CheckedChanged
+        lblProveedor.Visible = txtOrdenTrabajoLin_16.Checked
+        Proveedor_1.Visible = txtOrdenTrabajoLin_16.Checked
+        BtnBuscarProveedor.Visible = txtOrdenTrabajoLin_16.Checked
+    End Sub
 End Class

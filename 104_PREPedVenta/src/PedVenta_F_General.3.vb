@@ -621,4 +621,234 @@ Partial Public Class PedVenta_F_General
     End Function
 #End Region
 
+#Region "Carga y búsquedas de cabecera"
+    Private Sub PedVenta_F_General_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            ComprobarContador()
+            ' text_33 shows the description of the payment condition in text_7.
+            If text_7.Text = "" Then
+                text_33.Text = ""
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Name, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub PedVenta_F_General_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        Try
+            If abiertoDesdeBusqueda And Not IsNothing(ultimoBoton) Then
+                abiertoDesdeBusqueda = False
+            End If
+            UsuarioAutomatico()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "PedVenta_F_General_Activated", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub EnlazarDatosCliente()
+        Dim dtFormaCondPago As DataTable
+        If text_3.Text = "" Then Exit Sub
+        dtFormaCondPago = negFichaFinanciero.EnlazarFormaCondicionPago(CInt(text_3.Text))
+        If dtFormaCondPago.Rows.Count > 0 Then
+            text_8.SelectedValue = dtFormaCondPago.Rows(0).Item(0)
+            text_33.Text = dtFormaCondPago.Rows(0).Item(1).ToString
+            text_17.Text = dtFormaCondPago.Rows(0).Item(2).ToString
+            text_22.Text = dtFormaCondPago.Rows(0).Item(3).ToString
+            text_7.Text = "0"
+            If dtFormaCondPago.Rows(0).Item(5) IsNot DBNull.Value Then
+                text_7.Text = dtFormaCondPago.Rows(0).Item(5).ToString
+            End If
+            text_13.SelectedValue = dtFormaCondPago.Rows(0).Item(4).ToString
+        End If
+        EnlazarDomicilioPredeterminado()
+        CalculoDatosCabecera()
+    End Sub
+
+    ' Opens the search for nombretabla over the container that holds the button, as the other record forms do.
+    Public Sub LanzarVentanaBusqueda(ByVal nombretabla As String, ByVal boton As ComponentFactory.Krypton.Toolkit.KryptonButton)
+        Dim frm As PREHerramientaBuscar.FRMBuscar = Nothing
+        casoBusqueda = nombretabla
+        If TypeOf boton.Parent Is System.Windows.Forms.SplitterPanel Then
+            frm = New PREHerramientaBuscar.FRMBuscar(nombretabla, SplitContainer4, tablaRel, dtSeguridadUsuarioFicha, idUsuario)
+        ElseIf TypeOf boton.Parent Is Janus.Windows.UI.Tab.UITabPage Then
+            frm = New PREHerramientaBuscar.FRMBuscar(nombretabla, Me.JTab, tablaRel, dtSeguridadUsuarioFicha, idUsuario)
+        End If
+        NegGeneral.AbrirVentana(frm, Me, 1)
+    End Sub
+
+    Private Sub Busqueda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarCliente.Click, BtnCnPago.Click, BtnBuscarclidomiciliofact.Click, BtnBuscarPry.Click
+        Try
+            ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+            If ultimoBoton Is BtnBuscarCliente Then LimpiarCajasCabecera()
+            If ultimoBoton Is BtnBuscarclidomiciliofact And text_3.Text = "" Then
+                MessageBox.Show("Ha de seleccionar un cliente antes de escoger un domicilio.", "Selección Domicilio", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+            LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
+            ' The search window is modal: the boxes it filled are followed up here. A new client
+            ' brings its payment data and default address.
+            Select Case ultimoBoton.Name
+                Case "BtnBuscarCliente"
+                    EnlazarDatosCliente()
+                Case "BtnCnPago"
+                    CalculoDatosCabecera()
+            End Select
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Busqueda_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    ' The line boxes bound to "prelinea" and "mtrtalla" are filled by the search window.
+    Private Sub BusquedaLinea_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarPreLinea.Click, BtnBuscarTalla.Click
+        Try
+            ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+            If ultimoBoton Is BtnBuscarTalla Then
+                LanzarVentanaBusqueda("mtrtalla", ultimoBoton)
+            Else
+                LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BusquedaLinea_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub CMTalla_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMTalla.ItemClicked
+        If e.ClickedItem.Name = "AddCalibreItem" Then
+            Dim frm As New PREFaVenta.frmCalibre()
+            frm.ShowDialog(Me)
+        End If
+    End Sub
+
+    Private Sub BtnBuscarCfgContador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarCfgContador.Click
+        Try
+            Dim frm As New PREHerramientaBuscarAG.frmBuscar(1, "PBuscar_cfgcontador_especifico " & idCfgCampo & ", 'Contador'", "Buscar Contador", tabla.ToString)
+            frm.ShowDialog(Me)
+            If Not IsNothing(frm.FilaADevolver) Then
+                text_20.Text = frm.FilaADevolver.Item(0).ToString
+                text_32.Text = frm.FilaADevolver.Item(1).ToString
+                text_1.Text = NegFicha.Contador(CInt(text_20.Text), tabla)
+                'Esto lo hacemos para generar informe
+                NumOficial = text_1.Text
+                idCfgContador = CInt(text_20.Text)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    ' Serial numbers tied to the current order line.
+    Private Sub Btn_VerNSeries_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_VerNSeries.Click
+        Try
+            Dim frm As New PRENSerie.FrmNSerieTrazabilidad("PedVentaLinea", CInt(idTablaRel), txtpedventalinea_5.Text)
+            frm.ShowDialog(Me)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Btn_VerNSeries_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub text_1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles text_1.KeyUp
+        'Esto lo hacemos para generar informe
+        NumOficial = text_1.Text
+    End Sub
+
+    Private Sub BtnVerContador_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnVerContador.Click
+        If ContadorActivo = False Then
+            text_32.BringToFront()
+            ContadorActivo = True
+        Else
+            text_32.SendToBack()
+            ContadorActivo = False
+        End If
+    End Sub
+
+    Private Sub text_27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_27.Click
+        If text_25.CbTipoTexto = CLPTextBox.TipTexto.Numerico Then
+            Dim frm As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Tabla, "TipProvincia", "Seleccione una provincia", tabla.ToString)
+            frm.ShowDialog(Me)
+            If Not IsNothing(frm.FilaADevolver) Then
+                text_27.Text = frm.FilaADevolver(1).ToString
+            End If
+        End If
+    End Sub
+
+    Private Sub BtnFactor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnFactor.Click
+        If EstadoGBFactor = True Then
+            EstadoGBFactor = False
+            GBFactor.SendToBack()
+            GBFactor.Visible = False
+        Else
+            EstadoGBFactor = True
+            GBFactor.BringToFront()
+            GBFactor.Visible = True
+            Dim Factor As Double = ObtenerFactor(CInt(Val(txtpedventalinea_3.Text)))
+            FactorA_1.Text = 1
+            FactorB_1.Text = Factor
+            FactorA_2.Text = 1
+            FactorB_2.Text = 1 / Factor
+        End If
+    End Sub
+
+    Private Sub BtnUnidades_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnUnidades.Click
+        Try
+            Dim dthunidades As DataTable
+            Dim IdMat As Integer = -1
+            Dim CantPte As Double = 0
+            If txtpedventalinea_3.Text <> "" Then IdMat = CInt(txtpedventalinea_3.Text)
+            If txtpedventalinea_6.Text <> "" Then CantPte = CDbl(txtpedventalinea_6.Text)
+            Dim Formulario As New PREFaVenta.frmUnidades(IdMat, CantPte)
+            Formulario.ShowDialog()
+            ' frmUnidades hands its result back through TMPCantVenta, emptied once read.
+            dthunidades = NegFicha.EjecutarSelect("SELECT * FROM TMPCantVenta ", Global.NEGGeneral.General.tipoAcceso.Empresa)
+            If dthunidades.Rows.Count > 0 Then
+                txtpedventalinea_6.Text = CDbl(dthunidades.Rows(0)("Cantidad"))
+                CalcularDatosLinea()
+                NegFicha.EjecutarSQL("DELETE FROM TMPCantVenta ", Global.NEGGeneral.General.tipoAcceso.Empresa)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnUnidades_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        End Try
+    End Sub
+
+    Private Sub BtnMasUtilidades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMasUtilidades.Click
+        CMSMasUtilidades.Show(Cursor.Position)
+    End Sub
+
+    Private Sub CMSMasUtilidades_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMSMasUtilidades.ItemClicked
+        Try
+            Select Case e.ClickedItem.Name.ToUpper
+                Case "IENVIAREMAIL"
+                    If text_3.Text = "" Then
+                        MessageBox.Show("El Pedido ha de tener cliente poder utilizar estas herramientas.", "Comprobar Cliente", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    ElseIf MessageBox.Show("¿Desea enviar un email con el pedido al cliente?", "Enviar email", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.Yes Then
+                        Dim enviText As New PREEnviarEmail.PREEnviarEmail(CInt(idTabla), "PedVenta", CInt(text_3.Text))
+                    End If
+                Case "IASIGNARALLPRY"
+                    Dim frm As New PREAsignacionProyectos.frmAllToPry(CInt(idTabla), "PedVenta", "PedVentaLinea")
+                    frm.ShowDialog(Me)
+            End Select
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "CMSMasUtilidades_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    'cuando se cliquea en el menu contextual desde los combobox de la ficha,se carga ventana de mantenimiento de la tabla y se recarga el combo
+    Private Sub CMCombo_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMCombo.ItemClicked
+        Try
+            Dim combo As CLPComboBox.ComboBoxEx = CType(CType(sender, System.Windows.Forms.ContextMenuStrip).SourceControl, CLPComboBox.ComboBoxEx)
+            Dim nombretabla As String = combo.CbBuscarEntidad
+            Select Case e.ClickedItem.Name
+                Case "NuevoMenuItem"
+                    Dim frm As New PREFormTablaTipo.FormTablaTipo(nombretabla, Me.Width, Me.Height, Me.Top)
+                    frm.ShowInTaskbar = False
+                    frm.Dock = DockStyle.Fill
+                    frm.Owner = Me
+                    frm.ShowDialog()
+                    NegFicha.CargarCombo(nombretabla, "id" & nombretabla, "des" & nombretabla, 0, combo, Global.NEGGeneral.General.tipoConsulta.Normal)
+            End Select
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "CMCombo_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+#End Region
+
 End Class

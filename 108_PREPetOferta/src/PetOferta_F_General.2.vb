@@ -465,7 +465,7 @@ Partial Public Class PetOferta_F_General
         End Try
     End Sub
 
-    Private Sub BtnBuscarProv1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnBuscarProv1.Click
+    Private Sub BtnBuscarProv1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnBuscarProv1.Click, BtnBuscarProv2.Click, BtnBuscarProv3.Click, BtnBuscarProv4.Click
         Try
             ' Recorded before the search window opens, because the Activated handler checks its
             ' Name.
@@ -474,6 +474,42 @@ Partial Public Class PetOferta_F_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarProv1_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    ' Busca el material o el concepto facturable de la línea según el botón de opción marcado.
+    Private Sub BtnBusquedaEspecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBusquedaEspecial.Click
+        Try
+            If RadioButMaterial.Checked = True Then
+                OpcionBusqueda("Material")
+            ElseIf RadioButConceptosFacturables.Checked = True Then
+                OpcionBusqueda("CntFacturable")
+            End If
+            ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+            LanzarVentanaBusqueda(BtnBusquedaEspecial.Tag.ToString, ultimoBoton)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnBusquedaEspecial_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    'cuando se cliquea en el menu contextual desde los combobox de la ficha,se carga ventana de mantenimiento de la tabla y se recarga el combo
+    Private Sub CMCombo_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMCombo.ItemClicked
+        Dim combo As ComboBoxEx
+        Dim buscador As PREFormTablaTipo.FormTablaTipo
+        Try
+            combo = CType(CType(sender, ContextMenuStrip).SourceControl, ComboBoxEx)
+            Dim nombretabla As String = combo.CbBuscarEntidad
+            Select Case e.ClickedItem.Name
+                Case "NuevoMenuItem"
+                    buscador = New PREFormTablaTipo.FormTablaTipo(nombretabla, Me.Width, Me.Height, Me.Top)
+                    buscador.ShowInTaskbar = False
+                    buscador.Dock = DockStyle.Fill
+                    buscador.Owner = Me
+                    buscador.ShowDialog()
+                    NegFicha.CargarCombo(nombretabla, "id" & nombretabla, "des" & nombretabla, 0, combo, NEGGeneral.General.tipoConsulta.Normal)
+            End Select
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "CMCombo_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 

@@ -531,5 +531,143 @@ Partial Public Class Presupuesto_F_General
         End Try
     End Sub
 
+#Region "Eventos cabecera y lineas"
+    Private Sub text_10_keyup(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles text_10.KeyUp, text_15.KeyUp, text_17.KeyUp, text_27.KeyUp
+        CalculoDatosCabecera()
+    End Sub
+
+    Private Sub text_13_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles text_13.SelectedIndexChanged
+        CalculoDatosCabecera()
+    End Sub
+
+    Private Sub txtprelinea_5_keyup(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtprelinea_6.KeyUp, txtprelinea_7.KeyUp, txtprelinea_8.KeyUp, txtprelinea_9.KeyUp, txtprelinea_10.KeyUp, txtprelinea_13.KeyUp
+        CalcularDatosLinea()
+    End Sub
+
+    Private Sub BtnCnPago_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCnPago.Click
+        Try
+            ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
+            LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
+            CalculoDatosCabecera()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnCnPago_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    ' Busca el material o el concepto facturable de la línea y le pone el precio del cliente.
+    Private Sub BtnBusquedaEspecial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBusquedaEspecial.Click
+        Dim Tabla As New DataTable
+        Try
+            If RadioButMaterial.Checked = True Then
+                BusquedaRadioButton("Material", sender)
+                If txtprelinea_3.Text <> "-1" Then
+                    If text_2.Text <> "" Then
+                        Tabla = negFichaFinanciero.PrecioCliente(text_2.Text, txtprelinea_3.Text, "MATERIAL", -1)
+                    Else
+                        MessageBox.Show("Debería haber seleccionado antes el cliente", "Asignar Precio", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End If
+                    Dim desUnidad As String = comprobarUnidadVenta()
+                    LabelEx53.Text = desUnidad
+                    LabelEx86.Text = desUnidad
+                    LabelEx87.Text = desUnidad
+                    Dim desUnidadInt As String = comprobarUnidadInterna()
+                    LabelEx89.Text = desUnidadInt
+                    LabelEx90.Text = desUnidadInt
+                    LabelEx91.Text = desUnidadInt
+                End If
+            ElseIf RadioButConceptosFacturables.Checked = True Then
+                BusquedaRadioButton("CntFacturable", sender)
+                If txtprelinea_4.Text <> "-1" Then Tabla = negFichaFinanciero.PrecioCntFacturable(txtprelinea_4.Text)
+            End If
+
+            If Tabla.Rows.Count > 0 Then
+                txtprelinea_7.Text = Format(CDbl(Tabla.Rows(0).Item(0)), "#,##0.00")
+                If RadioButMaterial.Checked = True Then txtprelinea_9.Text = Tabla.Rows(0).Item(1).ToString Else txtprelinea_9.Text = "0"
+            Else
+                txtprelinea_7.Text = "0"
+                txtprelinea_9.Text = "0"
+            End If
+            CalcularDatosLinea()
+            txtprelinea_6.Focus()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnBusquedaEspecial_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub BtnNIFCliVarios_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNIFCliVarios.Click
+        Try
+            Dim frm As New frmNIFCliVarios(CInt(idTabla))
+            frm.ShowDialog(Me)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnNIFCliVarios_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub BtnMasUtilidades_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMasUtilidades.Click
+        CMSMasUtilidades.Show(Cursor.Position)
+    End Sub
+
+    Private Sub CMSMasUtilidades_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMSMasUtilidades.ItemClicked
+        Try
+            If text_2.Text = "" Then
+                MessageBox.Show("El presupuesto ha de tener cliente poder utilizar estas herramientas.", "Comprobar Cliente", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End If
+            Dim idCliente As Integer = CInt(text_2.Text)
+            Select Case e.ClickedItem.Name.ToUpper
+                Case "ICOPIARPRESUPUESTO"
+                    CopMod = False
+                    If MessageBox.Show("Se va realizar una copia exacta del Presupuesto ¿Deseas que se realize sobre el mismo Cliente?", "Copia Presupuesto", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.Yes Then
+                        ReplicarPresupuesto(True, True, idCliente)
+                    Else
+                        Dim PBuscarCliente As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.desdeConsulta, "PBuscar_clienteActivo 0, 'General'", "Seleccione un cliente para el nuevo presupuesto", "Cliente")
+                        PBuscarCliente.ShowDialog(Me)
+                        If Not IsNothing(PBuscarCliente.FilaADevolver) Then
+                            If PBuscarCliente.FilaADevolver(0).ToString = "" Then
+                                MessageBox.Show("Operacion Cancelada", "Copia Presupuesto", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            Else
+                                ReplicarPresupuesto(True, False, CInt(PBuscarCliente.FilaADevolver(0)))
+                            End If
+                        End If
+                    End If
+                Case "INUEVAVERSION"
+                    CopMod = True
+                    If MessageBox.Show("Se va crear una copia exacta del presupuesto ¿Deseas continuar?", "Información Presupuestos", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.Yes Then
+                        ReplicarPresupuesto(False, True, idCliente)
+                    End If
+                Case "IENVIAREMAIL"
+                    If MessageBox.Show("¿Desea enviar un email con el presupuesto al cliente?", "Enviar email", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.Yes Then
+                        comprobarEmail()
+                        enviarEmail()
+                    End If
+                Case "IASIGNARALLPRY"
+                    Dim frm As New PREAsignacionProyectos.frmAllToPry(CInt(idTabla), "Presupuesto", "PreLinea")
+                    frm.ShowDialog(Me)
+            End Select
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "CMSMasUtilidades_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    'cuando se cliquea en el menu contextual desde los combobox de la ficha,se carga ventana de mantenimiento de la tabla y se recarga el combo
+    Private Sub CMCombo_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMCombo.ItemClicked
+        Try
+            Dim combo As CLPComboBox.ComboBoxEx = CType(CType(sender, System.Windows.Forms.ContextMenuStrip).SourceControl, CLPComboBox.ComboBoxEx)
+            Dim nombretabla As String = combo.CbBuscarEntidad
+            Select Case e.ClickedItem.Name
+                Case "NuevoMenuItem"
+                    Dim frm As New PREFormTablaTipo.FormTablaTipo(nombretabla, Me.Width, Me.Height, Me.Top)
+                    frm.ShowInTaskbar = False
+                    frm.Dock = DockStyle.Fill
+                    frm.Owner = Me
+                    frm.ShowDialog()
+                    NegFicha.CargarCombo(nombretabla, "id" & nombretabla, "des" & nombretabla, 0, combo, Global.NEGGeneral.General.tipoConsulta.Normal)
+            End Select
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "CMCombo_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+#End Region
+
 End Class
 End Namespace

@@ -57,7 +57,7 @@ Partial Public Class Proveedor_F_General
 #Region "Personal"
 
 
-    Private Sub Busqueda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarPersonal.Click, BtnBuscarcritevalprov.Click, BtnCnPago.Click, BtnDiaPago.Click
+    Private Sub Busqueda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarPersonal.Click, BtnBuscarcritevalprov.Click, BtnCnPago.Click, BtnDiaPago.Click, BtnBuscarProyecto.Click
         Dim tblTablaPadre As New DataTable
 
         ' The pressed button is kept in ultimoBoton; its Tag holds the table name passed on to the

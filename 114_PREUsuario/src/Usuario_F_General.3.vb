@@ -244,4 +244,14 @@ Partial Public Class Usuario_F_General
 
 
 #End Region
+
+    Private Sub BtnUsuario_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnUsuario.Click
+        Dim d As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Tabla, BtnUsuario.Tag.ToString, "Buscar Usuario Relacionado", tabla.ToString)
+        d.ShowDialog(Me)
+        ' The related user's id and name; closing the dialog without a choice keeps the boxes.
+        If Not IsNothing(d.FilaADevolver) Then
+            txtusurelausuario_3.Text = d.FilaADevolver(0).ToString
+            txtusurelausuario_4.Text = d.FilaADevolver(1).ToString
+        End If
+    End Sub
 End Class

@@ -53,8 +53,17 @@ Public Class FRMBuscar
 
     ''' <summary>Fills the boxes of contenedor that search entidad with the rows of PBuscar_entidad.</summary>
     Public Sub New(ByVal entidad As String, ByVal contenedor As Control, ByVal tablaRel As String, ByVal pdtSeguridad As DataTable, ByVal pidUsuario As Integer, Optional ByVal idTabla As Integer = 0, Optional ByVal datos As DataTable = Nothing)
-        Me.New(entidad, contenedor, tablaRel, pdtSeguridad, pidUsuario, True, idTabla, datos)
+        Me.New(entidad, contenedor, tablaRel, pdtSeguridad, pidUsuario, EnPanel1(contenedor, entidad), idTabla, datos)
     End Sub
+
+    ' Without the flag: the panel of a SplitContainer that holds the entity's boxes, Panel1 in the record forms,
+    ' Panel2 in the financial documents' header.
+    Private Shared Function EnPanel1(ByVal contenedor As Control, ByVal entidad As String) As Boolean
+        Dim sc As SplitContainer = TryCast(contenedor, SplitContainer)
+        If sc Is Nothing Then Return True
+        Return Not sc.Panel2.Controls.OfType(Of CLPTextBox.TextBoxEx)().Any(Function(t) t.CbBuscarEntidad = entidad) OrElse
+            sc.Panel1.Controls.OfType(Of CLPTextBox.TextBoxEx)().Any(Function(t) t.CbBuscarEntidad = entidad)
+    End Function
 
     ''' <param name="esFichaEstandar">For a SplitContainer: True fills its Panel1, False its Panel2.</param>
     Public Sub New(ByVal entidad As String, ByVal contenedor As Control, ByVal tablaRel As String, ByVal pdtSeguridad As DataTable, ByVal pidUsuario As Integer, ByVal esFichaEstandar As Boolean, ByVal idTabla As Integer, Optional ByVal datos As DataTable = Nothing)

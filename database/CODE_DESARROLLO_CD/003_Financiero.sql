@@ -75,3 +75,15 @@ INSERT INTO TipIva VALUES (2, 'Reducido 10%', 10)
 GO
 INSERT INTO Proveedor VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.')
 GO
+CREATE TABLE ProAnexo (
+    idProAnexo INT NOT NULL PRIMARY KEY,
+    idProveedor INT NULL,
+    Descuento FLOAT NULL
+)
+GO
+INSERT INTO ProAnexo VALUES (1, 1, 3)
+GO
+-- PBuscar_<entity>: the rows a search window offers (@opcional = the record, @caso = the related table).
+CREATE PROCEDURE PBuscar_Proveedor @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idProveedor, Nombre, RazonSocial FROM Proveedor ORDER BY RazonSocial
+GO
