@@ -111,3 +111,9 @@ INSERT INTO Material VALUES (2, 'Tornillo M8', 1, 1, 1, 0, 1, 0, 1)
 GO
 INSERT INTO Material VALUES (3, 'Llave inglesa', 1, 1, 1, 0, 1, 0, 2)
 GO
+-- PBuscar_CfgCampo: the menu entries (CfgCampo of the security database @bd) a parameter can belong to.
+CREATE PROCEDURE PBuscar_CfgCampo @bd NVARCHAR(128) AS
+DECLARE @sql NVARCHAR(4000)
+SET @sql = N'SELECT idCfgCampo, NombreExterno, NombreInterno FROM ' + @bd + N'.dbo.CfgCampo ORDER BY idCfgCampo'
+EXEC sp_executesql @sql
+GO
