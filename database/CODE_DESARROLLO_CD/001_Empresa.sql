@@ -17,13 +17,6 @@ CREATE TABLE CfgBBDD (
     Predeterminada BIT NULL
 )
 GO
-CREATE TABLE Personal (
-    idPersonal INT NOT NULL PRIMARY KEY,
-    Nombre NVARCHAR(100) NULL,
-    Apellido1 NVARCHAR(100) NULL,
-    Apellido2 NVARCHAR(100) NULL
-)
-GO
 CREATE TABLE EmpAnexo (
     idEmpAnexo INT NOT NULL PRIMARY KEY,
     BorrarVentasCascada BIT NULL,
@@ -47,8 +40,6 @@ CREATE TABLE Consulta (
     NombreConsulta NVARCHAR(200) NULL,
     Predefinida BIT NULL
 )
-GO
-INSERT INTO Personal VALUES (1, 'Administrador', 'del', 'Sistema')
 GO
 INSERT INTO EmpAnexo VALUES (1, 0, 0, NULL, 2, NULL)
 GO

@@ -47,23 +47,6 @@ CREATE TABLE CfgInforme (
     idCfgTipInforme INT NULL
 )
 GO
-CREATE TABLE Material (
-    idMaterial INT NOT NULL PRIMARY KEY,
-    Descripcion NVARCHAR(100) NULL,
-    idTipEstadoMaterial INT NULL,
-    Venta BIT NULL,
-    Compra BIT NULL,
-    KitVenta BIT NULL,
-    GestionStock BIT NULL,
-    SubProducto BIT NULL,
-    idMtrTipo INT NULL
-)
-GO
-CREATE TABLE MtrTipo (
-    idMtrTipo INT NOT NULL PRIMARY KEY,
-    Tipo NVARCHAR(100) NULL
-)
-GO
 -- P<form>: the rows of each related table (@caso) of the record.
 CREATE PROCEDURE PCnPago_F_General @CnPago INT, @caso NVARCHAR(50) AS
 IF @caso = 'cnpperiodo'
@@ -100,16 +83,6 @@ GO
 INSERT INTO CnPago VALUES (2, 'Giro a 30 dias', 2, 0)
 GO
 INSERT INTO CfgParametro VALUES (1, 0, '', 1, 'STOCKNEGATIVO', '0', 'SNEGCV')
-GO
-INSERT INTO MtrTipo VALUES (1, 'Tornilleria')
-GO
-INSERT INTO MtrTipo VALUES (2, 'Herramienta')
-GO
-INSERT INTO Material VALUES (1, 'Tuerca M8', 1, 1, 1, 0, 1, 0, 1)
-GO
-INSERT INTO Material VALUES (2, 'Tornillo M8', 1, 1, 1, 0, 1, 0, 1)
-GO
-INSERT INTO Material VALUES (3, 'Llave inglesa', 1, 1, 1, 0, 1, 0, 2)
 GO
 -- PBuscar_CfgCampo: the menu entries (CfgCampo of the security database @bd) a parameter can belong to.
 CREATE PROCEDURE PBuscar_CfgCampo @bd NVARCHAR(128) AS

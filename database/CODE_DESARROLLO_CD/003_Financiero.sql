@@ -39,18 +39,6 @@ CREATE TABLE OftLinea (
     Observaciones NVARCHAR(400) NULL
 )
 GO
-CREATE TABLE Proveedor (
-    idProveedor INT NOT NULL PRIMARY KEY,
-    Nombre NVARCHAR(100) NULL,
-    RazonSocial NVARCHAR(200) NULL
-)
-GO
-CREATE TABLE TipIva (
-    idTipIva INT NOT NULL PRIMARY KEY,
-    DesTipIva NVARCHAR(50) NULL,
-    ValorReal FLOAT NULL
-)
-GO
 -- P<form>: the rows of each related table (@caso) of the record.
 CREATE PROCEDURE POftRecibida_F_General @OftRecibida INT, @caso NVARCHAR(50) AS
 IF @caso = 'oftlinea'
@@ -66,22 +54,6 @@ FROM OftRecibida LEFT OUTER JOIN Proveedor ON OftRecibida.idProveedor = Proveedo
 ORDER BY OftRecibida.idOftRecibida
 GO
 INSERT INTO Consulta VALUES (40, 1, 'OftRecibida_T_General', 'Todos', 1)
-GO
-INSERT INTO TipIva VALUES (0, '', 0)
-GO
-INSERT INTO TipIva VALUES (1, 'General 21%', 21)
-GO
-INSERT INTO TipIva VALUES (2, 'Reducido 10%', 10)
-GO
-INSERT INTO Proveedor VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.')
-GO
-CREATE TABLE ProAnexo (
-    idProAnexo INT NOT NULL PRIMARY KEY,
-    idProveedor INT NULL,
-    Descuento FLOAT NULL
-)
-GO
-INSERT INTO ProAnexo VALUES (1, 1, 3)
 GO
 -- PBuscar_<entity>: the rows a search window offers (@opcional = the record, @caso = the related table).
 CREATE PROCEDURE PBuscar_Proveedor @opcional INT = 0, @caso NVARCHAR(50) = '' AS
