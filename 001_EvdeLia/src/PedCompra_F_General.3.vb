@@ -24,7 +24,9 @@ Partial Public Class PedCompra_F_General
         'Pone la descripcion de la condicion de pago en la caja correspondiente
         Try
             If Not text_9.Text = "" Then
-                Dim dts As DataTable = NegFicha.EjecutarSelect("SELECT Descripcion,RecargoFinanciero,DtoProntoPago FROM CnPago WHERE (idCnPago = " & CInt(text_9.Text) & ")", Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
+                Dim con As New DATConSQLServer.ConexionSQLSERVER
+                con.AgregarParametro("idCnPago", CInt(text_9.Text))
+                Dim dts As DataTable = con.CargarDataTable("SELECT Descripcion,RecargoFinanciero,DtoProntoPago FROM CnPago WHERE (idCnPago = @idCnPago)", , Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
                 If dts.Rows.Count > 0 Then
                     text_28.Text = dts.Rows(0).Item(0).ToString
                     text_19.Text = dts.Rows(0).Item(1).ToString
@@ -40,9 +42,11 @@ Partial Public Class PedCompra_F_General
         'Busca la condición de pago y la forma de pago del proveedor
         Try
             If Not text_4.Text = "" Then
-                Dim dtsCondiciones As DataTable = NegFicha.EjecutarSelect(" SELECT  ProAnexo.idTipFormaPago, CnPago.Descripcion, CnPago.DtoProntoPago, CnPago.RecargoFinanciero, " & _
+                Dim con As New DATConSQLServer.ConexionSQLSERVER
+                con.AgregarParametro("idProveedor", CInt(text_4.Text))
+                Dim dtsCondiciones As DataTable = con.CargarDataTable(" SELECT  ProAnexo.idTipFormaPago, CnPago.Descripcion, CnPago.DtoProntoPago, CnPago.RecargoFinanciero, " & _
                          " ProAnexo.idCnPago, ProAnexo.idTipIva FROM ProAnexo INNER JOIN CnPago ON ProAnexo.idCnPago = CnPago.idCnPago " & _
-                         " WHERE (idProveedor = " & CInt(text_4.Text) & ")", Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
+                         " WHERE (idProveedor = @idProveedor)", , Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
                 ' The payment fields are reset first, so a supplier with no terms keeps none of the previous one's.
                 text_9.Text = "0"
                 text_10.SelectedValue = 0
@@ -57,7 +61,7 @@ Partial Public Class PedCompra_F_General
                     text_23.Text = dtsCondiciones.Rows(0).Item(3).ToString
                     text_9.Text = dtsCondiciones.Rows(0).Item(4).ToString
                     text_15.SelectedValue = dtsCondiciones.Rows(0).Item(5).ToString
-                    Dim dtsTipo As DataTable = NegFicha.EjecutarSelect(" SELECT idTipProveedor FROM Proveedor WHERE (idProveedor = " & CInt(text_4.Text) & ")", Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
+                    Dim dtsTipo As DataTable = con.CargarDataTable(" SELECT idTipProveedor FROM Proveedor WHERE (idProveedor = @idProveedor)", , Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
                     If dtsTipo.Rows.Count > 0 Then text_7.SelectedValue = dtsTipo.Rows(0).Item(0)
                 Else
                     MessageBox.Show("El Proveedor " & text_5.Text & " " & vbCrLf & _

@@ -307,8 +307,10 @@ Public Class General
     ''' </summary>
     Public Sub EliminarTablaTemporal(ByVal pNombreTabla As String)
         Try
-            Dim SQL As String = "IF EXISTS (SELECT * FROM DBO.SYSOBJECTS WHERE ID = OBJECT_ID(N'[DBO].[" & pNombreTabla & "]') AND OBJECTPROPERTY(ID, N'ISUSERTABLE') = 1) DROP TABLE [" & pNombreTabla & "]"
-            conexion.EjecutarSQL(SQL, ConexionSQLSERVER.tipoAcceso.Normal)
+            Dim con As New ConexionSQLSERVER
+            con.AgregarParametro("tabla", "[DBO].[" & pNombreTabla & "]")
+            Dim SQL As String = "IF EXISTS (SELECT * FROM DBO.SYSOBJECTS WHERE ID = OBJECT_ID(@tabla) AND OBJECTPROPERTY(ID, N'ISUSERTABLE') = 1) DROP TABLE [" & pNombreTabla & "]"
+            con.EjecutarSQL(SQL, ConexionSQLSERVER.tipoAcceso.Normal)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EliminarTablaTemporal", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

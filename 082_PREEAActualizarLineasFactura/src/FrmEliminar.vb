@@ -88,7 +88,8 @@ Public Class FrmEliminar
         conexion.AgregarParametro("Stock", stock + desviacion)
         conexion.EjecutarSQL("UPDATE MatAlmacen SET Stock = @Stock WHERE idMaterial = @idMat AND idAlmacen = @idAlm")
         conexion.EjecutarSQL("UPDATE MatAnexo SET StockActual = (SELECT SUM(Stock) FROM MatAlmacen WHERE idMaterial = @idMat) WHERE idMaterial = @idMat")
-        Dim dtUsu As DataTable = negficha.EjecutarSelect("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, NEGGeneral.General.tipoAcceso.LecturaLocal)
+        conexion.AgregarParametro("idUsu", idUsuario)
+        Dim dtUsu As DataTable = conexion.CargarDataTable("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=@idUsu", , NEGGeneral.General.tipoAcceso.LecturaLocal)
         conexion.AgregarParametro("idHis", negficha.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.LecturaRemoto))
         conexion.AgregarParametro("Fecha", Now.ToShortDateString)
         conexion.AgregarParametro("Hora", Now.ToShortTimeString)
@@ -126,12 +127,14 @@ Public Class FrmEliminar
         Else
             dt1 = negFinan.CalcularCabeceraFinanciero(total, p(0), p(1), p(2), p(3), p(4))
         End If
-        Dim sql As String = "UPDATE " & Tabla & " SET SubTotal=" & negficha.FormatoSql(dt1.Rows(0).Item("subtotal")) & ", DescEur=" & negficha.FormatoSql(dt1.Rows(0).Item("DescEuros")) & _
-            ", BaseImponible=" & negficha.FormatoSql(dt1.Rows(0).Item("BaseImponible")) & ", IVAEuros=" & negficha.FormatoSql(dt1.Rows(0).Item("IVAEuros")) & _
-            ", RecargEquivEur=" & negficha.FormatoSql(dt1.Rows(0).Item("REEuros")) & ", RecargFinanEur=" & negficha.FormatoSql(dt1.Rows(0).Item("RFEuros")) & _
-            ", DescProPagoEur=" & negficha.FormatoSql(dt1.Rows(0).Item("ProPagoEuros")) & ", Total=" & negficha.FormatoSql(dt1.Rows(0).Item("TotalCab"))
-        If Tabla = "FaCompra" Then sql &= ", IRPFEur=" & negficha.FormatoSql(dt1.Rows(0).Item("IRPFEuros")) & ", TotalSinRetencion=" & negficha.FormatoSql(dt1.Rows(0).Item("TotalSinRetencion"))
-        conexion.EjecutarSQL(sql & " WHERE id" & Tabla & " = @idFact")
+        ' Header column = result column of the calculation, each written through a parameter of its name.
+        Dim campos As New List(Of String()) From {({"SubTotal", "subtotal"}), ({"DescEur", "DescEuros"}), ({"BaseImponible", "BaseImponible"}), ({"IVAEuros", "IVAEuros"}), _
+            ({"RecargEquivEur", "REEuros"}), ({"RecargFinanEur", "RFEuros"}), ({"DescProPagoEur", "ProPagoEuros"}), ({"Total", "TotalCab"})}
+        If Tabla = "FaCompra" Then campos.AddRange({({"IRPFEur", "IRPFEuros"}), ({"TotalSinRetencion", "TotalSinRetencion"})})
+        For Each c As String() In campos
+            conexion.AgregarParametro(c(0), CDbl(dt1.Rows(0).Item(c(1))))
+        Next
+        conexion.EjecutarSQL("UPDATE " & Tabla & " SET " & String.Join(", ", campos.Select(Function(c) c(0) & "=@" & c(0))) & " WHERE id" & Tabla & " = @idFact")
     End Sub
 
 End Class

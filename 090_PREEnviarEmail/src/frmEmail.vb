@@ -44,7 +44,9 @@ Public Class frmEmail
         End If
         Try
             Dim Email As String = txtEmail.Text.Trim
-            If negficha.EjecutarSelect("SELECT * FROM dbo.sysobjects where name = '" & TablaTMP & "' ", tipoAcceso.SQLServer).Rows.Count < 1 Then
+            Dim con As New DATConSQLServer.ConexionSQLSERVER
+            con.AgregarParametro("nombre", TablaTMP)
+            If con.CargarDataTable("SELECT * FROM dbo.sysobjects where name = @nombre", , tipoAcceso.SQLServer).Rows.Count < 1 Then
                 negficha.EjecutarSelect("CREATE TABLE [dbo].[" & TablaTMP & "] ([id" & TablaTMP & "] [int] NOT NULL , [Email] [nvarchar] (350) NULL ) ON [PRIMARY]", tipoAcceso.SQLServer)
             End If
             Guardar("INSERT INTO " & TablaTMP & " VALUES(@id, @Email)", TablaTMP, Email)

@@ -23,7 +23,9 @@ Partial Public Class FaVenta_F_General
     'llamadas a ventana de búsqueda: el Tag del botón da el procedimiento PBuscar_<Tag>
     Private Function LanzarVentanaBusquedaAG(ByVal pNameBoton As ComponentFactory.Krypton.Toolkit.KryptonButton, ByVal pidCaso As Integer, ByVal pCaso As String, ByVal pTitulo As String) As Boolean
         Try
-            Dim formuBusqueda As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Procedimiento, "PBuscar_" & pNameBoton.Tag.ToString & " " & pidCaso.ToString & ",'" & pCaso & "'", pTitulo, tabla)
+            Dim formuBusqueda As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Procedimiento, "PBuscar_" & pNameBoton.Tag.ToString & " @idCaso, @Caso", pTitulo, tabla)
+            formuBusqueda.Parametros("idCaso") = pidCaso
+            formuBusqueda.Parametros("Caso") = pCaso
             formuBusqueda.ShowDialog(Me)
             If formuBusqueda.FilaADevolver IsNot Nothing Then
                 RellenarCajasBusqueda(Me, pNameBoton.Tag.ToString, formuBusqueda.FilaADevolver)

@@ -587,15 +587,21 @@ Partial Public Class PedVenta_F_General
         Dim uv As Integer = idUnidad(idMat, "Venta")
         Dim ui As Integer = idUnidad(idMat, "Interna")
         If uv = -1 Or ui = -1 Then Return 1
-        Dim dt As DataTable = ngSQL.EjecutarSelect("SELECT Factor FROM MatUdMedidaAB WHERE idMaterial=" & idMat & " AND idTipUniMedA=" & ui & " AND idTipUniMedB=" & uv, NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
+        Dim con As New DATConSQLServer.ConexionSQLSERVER
+        con.AgregarParametro("idMat", idMat)
+        con.AgregarParametro("uv", uv)
+        con.AgregarParametro("ui", ui)
+        Dim dt As DataTable = con.CargarDataTable("SELECT Factor FROM MatUdMedidaAB WHERE idMaterial=@idMat AND idTipUniMedA=@ui AND idTipUniMedB=@uv", , NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
         If dt.Rows.Count > 0 Then Return CDbl(dt.Rows(0)("Factor"))
-        dt = ngSQL.EjecutarSelect("SELECT Factor FROM MatUdMedidaAB WHERE idMaterial=" & idMat & " AND idTipUniMedA=" & uv & " AND idTipUniMedB=" & ui, NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
+        dt = con.CargarDataTable("SELECT Factor FROM MatUdMedidaAB WHERE idMaterial=@idMat AND idTipUniMedA=@uv AND idTipUniMedB=@ui", , NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
         If dt.Rows.Count > 0 Then Return 1 / CDbl(dt.Rows(0)("Factor"))
         Return 1
     End Function
 
     Private Function idUnidad(ByVal idMat As Integer, ByVal Uso As String) As Integer
-        Dim dt As DataTable = ngSQL.EjecutarSelect("SELECT idTipUnidadMedida FROM RLMatUdMedida WHERE idMaterial=" & idMat & " AND " & Uso & "=1", NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
+        Dim con As New DATConSQLServer.ConexionSQLSERVER
+        con.AgregarParametro("idMat", idMat)
+        Dim dt As DataTable = con.CargarDataTable("SELECT idTipUnidadMedida FROM RLMatUdMedida WHERE idMaterial=@idMat AND " & Uso & "=1", , NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
         If dt.Rows.Count > 0 Then Return CInt(dt.Rows(0)(0))
         Return -1
     End Function
@@ -612,7 +618,9 @@ Partial Public Class PedVenta_F_General
     Private Function DesUnidad(ByVal Uso As String) As String
         Try
             If txtpedventalinea_3.Text = "" Then Return "U"
-            Dim dt As DataTable = ngSQL.EjecutarSelect("SELECT TipUnidadMedida.DesTipUnidadMedida FROM RLMatUdMedida LEFT OUTER JOIN TipUnidadMedida ON RLMatUdMedida.idTipUnidadMedida=TipUnidadMedida.idTipUnidadMedida WHERE " & Uso & "=1 AND idMaterial=" & CInt(txtpedventalinea_3.Text), NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
+            Dim con As New DATConSQLServer.ConexionSQLSERVER
+            con.AgregarParametro("idMat", CInt(txtpedventalinea_3.Text))
+            Dim dt As DataTable = con.CargarDataTable("SELECT TipUnidadMedida.DesTipUnidadMedida FROM RLMatUdMedida LEFT OUTER JOIN TipUnidadMedida ON RLMatUdMedida.idTipUnidadMedida=TipUnidadMedida.idTipUnidadMedida WHERE " & Uso & "=1 AND idMaterial=@idMat", , NEGGeneralAdvGrid.Grid.tipoAcceso.Empresa)
             If dt.Rows.Count > 0 Then Return dt.Rows(0)(0).ToString
         Catch ex As Exception
             MessageBox.Show(ex.Message, "DesUnidad", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)

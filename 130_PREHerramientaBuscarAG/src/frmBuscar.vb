@@ -66,6 +66,9 @@ Public Class frmBuscar
     ''' <summary>Table the caller searches for (its own name for the search).</summary>
     Public ReadOnly Tabla As String
 
+    ''' <summary>The values of the @names that the statement uses, sent as parameters.</summary>
+    Public ReadOnly Parametros As New Dictionary(Of String, Object)
+
     ''' <param name="pTipo">How pTexto is read.</param>
     ''' <param name="pTexto">Table name, procedure call or query.</param>
     ''' <param name="pTitulo">Caption of the dialog.</param>
@@ -101,6 +104,9 @@ Public Class frmBuscar
     Private Sub frmBuscar_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             Dim con As New DATConSQLServer.ConexionSQLSERVER
+            For Each p As KeyValuePair(Of String, Object) In Parametros
+                con.AgregarParametro(p.Key, p.Value)
+            Next
             Dim dt As DataTable = con.CargarDataTable(SentenciaCarga(), DATConSQLServer.ConexionSQLSERVER.tipoConsulta.Texto, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.Normal)
             GC.DataSource = dt
             GV.BestFitColumns()

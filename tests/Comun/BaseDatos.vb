@@ -48,15 +48,17 @@ Public Class BaseDatosPruebas
         Next
     End Sub
 
-    Public Shared Sub Ejecutar(ByVal bd As String, ByVal sql As String)
+    Public Shared Sub Ejecutar(ByVal bd As String, ByVal sql As String, ByVal ParamArray valores() As Object)
         Using cn As New SqlConnection(CadenaConexion(bd)), cmd As New SqlCommand(sql, cn)
+            Parametros(cmd, valores)
             cn.Open()
             cmd.ExecuteNonQuery()
         End Using
     End Sub
 
-    Public Shared Function Valor(ByVal bd As String, ByVal sql As String) As Object
+    Public Shared Function Valor(ByVal bd As String, ByVal sql As String, ByVal ParamArray valores() As Object) As Object
         Using cn As New SqlConnection(CadenaConexion(bd)), cmd As New SqlCommand(sql, cn)
+            Parametros(cmd, valores)
             cn.Open()
             Return cmd.ExecuteScalar()
         End Using
@@ -68,13 +70,21 @@ Public Class BaseDatosPruebas
     End Sub
 
     ''' <summary>The rows a query reads from the data database.</summary>
-    Public Function Consultar(ByVal sql As String) As DataTable
+    Public Function Consultar(ByVal sql As String, ByVal ParamArray valores() As Object) As DataTable
         Dim dt As New DataTable
         Using da As New SqlDataAdapter(sql, CadenaConexion(BDDatos))
+            Parametros(da.SelectCommand, valores)
             da.Fill(dt)
         End Using
         Return dt
     End Function
+
+    ''' <summary>The values of @p0, @p1 ... of a statement, as parameters.</summary>
+    Private Shared Sub Parametros(ByVal cmd As SqlCommand, ByVal valores() As Object)
+        For i As Integer = 0 To valores.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, valores(i))
+        Next
+    End Sub
 
     Private Shared Function CadenaConexion(ByVal bd As String) As String
         Return "Data Source=" & Servidor & ";Initial Catalog=" & bd & ";User ID=sa;Password=desarrollo"

@@ -8,8 +8,8 @@ Public Class BaseDatosEA
         MyBase.New(BaseDatos, "EAPRUEBA_CS", "EA.Tests.Esquema.sql")
     End Sub
 
-    Public Shared Overloads Function Valor(ByVal sql As String) As Object
-        Return Valor(BaseDatos, sql)
+    Public Shared Overloads Function Valor(ByVal sql As String, ByVal ParamArray valores() As Object) As Object
+        Return Valor(BaseDatos, sql, valores)
     End Function
 End Class
 

@@ -8,7 +8,7 @@ Imports PREEliminacionMasivaArticulos
 Public Class EliminacionArticulosTests
 
     Private Shared Function Estado(ByVal idMaterial As Integer) As Integer
-        Return CInt(BaseDatosEA.Valor("SELECT idTipEstadoMaterial FROM Material WHERE idMaterial=" & idMaterial))
+        Return CInt(BaseDatosEA.Valor("SELECT idTipEstadoMaterial FROM Material WHERE idMaterial=@p0", idMaterial))
     End Function
 
     Private Shared Function Vista(ByVal f As Form) As DevExpress.XtraGrid.Views.Grid.GridView

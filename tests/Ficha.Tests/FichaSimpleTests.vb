@@ -28,14 +28,14 @@ Public Class FichaSimpleTests
         EnHiloUI(Sub()
                                 Dim nuevo = Abrir(PREFormFichaSimple.FormFichaSimple.tipestadoPrincipal.Nuevo, 0)
                                 Dim id As Integer = nuevo.idTabla
-                                Assert.Equal(1, mBD.Consultar("SELECT idCfgParametro FROM CfgParametro WHERE idCfgParametro = " & id).Rows.Count)
+                                Assert.Equal(1, mBD.Consultar("SELECT idCfgParametro FROM CfgParametro WHERE idCfgParametro = @p0", id).Rows.Count)
                                 Caja(nuevo, "Text_1").Text = "10"
                                 Caja(nuevo, "Text_4").Text = "7"
                                 Caja(nuevo, "Text_5").Text = "25"
                                 nuevo.MetodoBotonAceptar()
                                 nuevo.Close()
 
-                                Dim fila As DataRow = mBD.Consultar("SELECT idCfgCampo, nomParametro, Valor FROM CfgParametro WHERE idCfgParametro = " & id).Rows(0)
+                                Dim fila As DataRow = mBD.Consultar("SELECT idCfgCampo, nomParametro, Valor FROM CfgParametro WHERE idCfgParametro = @p0", id).Rows(0)
                                 Assert.Equal(10, CInt(fila("idCfgCampo")))
                                 Assert.Equal("7", fila("nomParametro").ToString)
                                 Assert.Equal("25", fila("Valor").ToString)

@@ -29,14 +29,14 @@ Public Class FichaTests
         EnHiloUI(Sub()
                      Dim nueva = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
                      Dim id As Integer = nueva.idTabla
-                     Assert.Equal(1, mBD.Consultar("SELECT idCnPago FROM CnPago WHERE idCnPago = " & id).Rows.Count)
+                     Assert.Equal(1, mBD.Consultar("SELECT idCnPago FROM CnPago WHERE idCnPago = @p0", id).Rows.Count)
                      Caja(nueva, "text_1").Text = "Treinta dias"
                      Caja(nueva, "text_2").Text = "2"
                      Caja(nueva, "text_3").Text = "3"
                      nueva.MetodoBotonAceptar()
                      nueva.Close()
 
-                     Dim fila As DataRow = mBD.Consultar("SELECT Descripcion, DtoProntoPago, RecargoFinanciero FROM CnPago WHERE idCnPago = " & id).Rows(0)
+                     Dim fila As DataRow = mBD.Consultar("SELECT Descripcion, DtoProntoPago, RecargoFinanciero FROM CnPago WHERE idCnPago = @p0", id).Rows(0)
                      Assert.Equal("TREINTA DIAS", fila("Descripcion").ToString.ToUpper)
                      Assert.Equal(2.0, CDbl(fila("DtoProntoPago")))
                      Assert.Equal(3.0, CDbl(fila("RecargoFinanciero")))
@@ -62,14 +62,14 @@ Public Class FichaTests
                      Caja(ficha, "txtcnpperiodo_4").Text = "40"
                      ficha.GrabarRelacion()
 
-                     Dim fila As DataRow = mBD.Consultar("SELECT idCnPago, Fecha, Porcentaje FROM CnPPeriodo WHERE idCnPPeriodo = " & idPeriodo).Rows(0)
+                     Dim fila As DataRow = mBD.Consultar("SELECT idCnPago, Fecha, Porcentaje FROM CnPPeriodo WHERE idCnPPeriodo = @p0", idPeriodo).Rows(0)
                      Assert.Equal(id, CInt(fila("idCnPago")))
                      Assert.Equal(New Date(2027, 1, 15), CDate(fila("Fecha")))
                      Assert.Equal(40.0, CDbl(fila("Porcentaje")))
 
                      ficha.idTablaRel = idPeriodo
                      ficha.eliminarRelacion(False)
-                     Assert.Equal(0, mBD.Consultar("SELECT idCnPPeriodo FROM CnPPeriodo WHERE idCnPPeriodo = " & idPeriodo).Rows.Count)
+                     Assert.Equal(0, mBD.Consultar("SELECT idCnPPeriodo FROM CnPPeriodo WHERE idCnPPeriodo = @p0", idPeriodo).Rows.Count)
                      ficha.Close()
                  End Sub)
     End Sub
@@ -80,9 +80,9 @@ Public Class FichaTests
                      Dim ficha = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
                      ficha.NuevaRelacion()
                      Dim idPeriodo As Integer = CInt(ficha.idTablaRel)
-                     Assert.Equal(1, mBD.Consultar("SELECT idCnPPeriodo FROM CnPPeriodo WHERE idCnPPeriodo = " & idPeriodo).Rows.Count)
+                     Assert.Equal(1, mBD.Consultar("SELECT idCnPPeriodo FROM CnPPeriodo WHERE idCnPPeriodo = @p0", idPeriodo).Rows.Count)
                      ficha.CancelarRelacion()
-                     Assert.Equal(0, mBD.Consultar("SELECT idCnPPeriodo FROM CnPPeriodo WHERE idCnPPeriodo = " & idPeriodo).Rows.Count)
+                     Assert.Equal(0, mBD.Consultar("SELECT idCnPPeriodo FROM CnPPeriodo WHERE idCnPPeriodo = @p0", idPeriodo).Rows.Count)
                      ficha.Close()
                  End Sub)
     End Sub
@@ -104,7 +104,7 @@ Public Class FichaTests
                      Dim ficha = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
                      Dim id As Integer = ficha.idTabla
                      ficha.eliminarRelacion(True)
-                     Assert.Equal(0, mBD.Consultar("SELECT idCnPago FROM CnPago WHERE idCnPago = " & id).Rows.Count)
+                     Assert.Equal(0, mBD.Consultar("SELECT idCnPago FROM CnPago WHERE idCnPago = @p0", id).Rows.Count)
                      ficha.Close()
                  End Sub)
     End Sub

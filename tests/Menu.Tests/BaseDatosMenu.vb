@@ -52,17 +52,17 @@ Public Class BaseDatosMenu
     End Sub
 
     Private Sub Permiso(ByVal tabla As String, ByVal quien As Integer, ByVal campo As Integer, ByVal crear As Integer, ByVal modificar As Integer, ByVal eliminar As Integer, ByVal ver As Integer)
-        SQL("INSERT INTO " & tabla & ", idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar) VALUES (" &
-            quien & ", " & campo & ", " & crear & ", " & modificar & ", " & eliminar & ", " & ver & ", 1, 1)")
+        SQL("INSERT INTO " & tabla & ", idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1, 1)",
+            quien, campo, crear, modificar, eliminar, ver)
     End Sub
 
-    Private Sub SQL(ByVal sentencia As String)
-        Ejecutar(BDSeguridad, sentencia)
+    Private Sub SQL(ByVal sentencia As String, ByVal ParamArray valores() As Object)
+        Ejecutar(BDSeguridad, sentencia, valores)
     End Sub
 
     Private Sub Campo(ByVal id As Integer, ByVal interno As String, ByVal externo As String, ByVal tipo As Integer, ByVal padre As Integer, ByVal orden As Integer, ByVal nivel As Integer)
         SQL("INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) " &
-            "VALUES (" & id & ", '" & interno & "', '" & externo & "', '" & Icono & "', " & tipo & ", " & padre & ", " & orden & ", " & nivel & ", 'PREMenuTest', 1, 0)")
+            "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, 'PREMenuTest', 1, 0)", id, interno, externo, Icono, tipo, padre, orden, nivel)
     End Sub
 
     Public Overrides Sub Dispose()
