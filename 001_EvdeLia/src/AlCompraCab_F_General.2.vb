@@ -373,7 +373,6 @@ Partial Public Class AlCompraCab_F_General
         End If
 
 
-        Dim Continuar As Boolean = True
         ' Continuar is read after the caller has been refreshed or notified. The form only closes
         ' when it is True.
         If Continuar = True Then

@@ -52,7 +52,7 @@ Public Class Financiero
         End Try
     End Sub
 
-    Sub GrabarDatos(ByVal IdDatos As Long, ByVal NombreControl As String, ByVal TablaACargar As String, ByVal CampoPadre As String, ByVal splitCabecera As SplitContainer, ByVal nombreForm As String, ByVal panelCamposFinancieros As Panel)
+    Function GrabarDatos(ByVal IdDatos As Long, ByVal NombreControl As String, ByVal TablaACargar As String, ByVal CampoPadre As String, ByVal splitCabecera As SplitContainer, ByVal nombreForm As String, ByVal panelCamposFinancieros As Panel) As Boolean
         'anexo
         Dim objeto As New Object
         Dim Tabla, cadena, campo, nombreCampo As String
@@ -150,12 +150,12 @@ Public Class Financiero
             cadena = Left(cadena, cadena.Length - 1)
             cadena &= " WHERE " & DtblCampos.Columns(0).Caption.ToString & " = " & CStr(IdDatos)
             Conexion.EjecutarSQL(cadena, tipoAcceso.SoloLectura)
-
+            Return True
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Grabar datos", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Information)
         End Try
-    End Sub
+    End Function
 
     Function RellenarText(ByVal NomForm As Form, ByVal id As Long, ByVal splitPanelFinanciero As SplitContainer) As Boolean
 

@@ -20,6 +20,8 @@ Public Class FormFichaFinanciero
     Public NumOficial As String = ""
     Public idCfgContador As Integer = -1
     Public FormularioCargado As Boolean = False
+    ''' <summary>Lo deja el paso de grabar: False cuando la validación o la grabación de la cabecera se detiene; la ficha sólo se cierra con True.</summary>
+    Public Continuar As Boolean = True
 
     Public Sub New()
         MyBase.New()
@@ -45,8 +47,20 @@ Public Class FormFichaFinanciero
         Financiero.RellenarText(Me, idTabla, SplitContainer3)
     End Sub
 
+    Public Overrides Sub MetodoBotonAceptar()
+        Continuar = False
+        MyBase.MetodoBotonAceptar()
+    End Sub
+
     Protected Overrides Sub GrabarCabecera()
-        Financiero.GrabarDatos(idTabla, "text", tabla, "campopadre", SplitContainer4, Name, Panel1)
+        Continuar = Financiero.GrabarDatos(idTabla, "text", tabla, "campopadre", SplitContainer4, Name, Panel1)
+    End Sub
+
+    ''' <summary>Graba la cabecera y cierra la ficha, salvo que la grabación se haya detenido.</summary>
+    Public Overrides Sub TBtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Continuar = True
+        If TBtnGuardar.Enabled Then MetodoBotonAceptar()
+        If Continuar Then Me.Close()
     End Sub
 
     ''' <summary>Trazabilidad del documento: de dónde viene y adónde ha ido.</summary>

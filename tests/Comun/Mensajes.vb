@@ -48,8 +48,11 @@ Public Class SinMensajes
 End Class
 
 Public Module HiloUI
-    ''' <summary>Runs the body on its own STA thread; message boxes it leaves open are closed and fail the test.</summary>
-    Public Sub EnHiloUI(ByVal cuerpo As Action)
+    ''' <summary>
+    ''' Runs the body on its own STA thread; message boxes it leaves open are closed and fail the test, or, given
+    ''' avisos, are handed back there for the test to check.
+    ''' </summary>
+    Public Sub EnHiloUI(ByVal cuerpo As Action, Optional ByVal avisos As List(Of String) = Nothing)
         Dim fallo As Exception = Nothing
         Dim textos As List(Of String) = Nothing
         Dim hilo As New Thread(Sub()
@@ -66,6 +69,7 @@ Public Module HiloUI
         hilo.Start()
         hilo.Join()
         If fallo IsNot Nothing Then Throw New Exception(fallo.Message & " Mensajes: " & String.Join(" | ", textos), fallo)
+        If avisos IsNot Nothing Then avisos.AddRange(textos) : Return
         Assert.True(textos.Count = 0, "Mensajes: " & String.Join(" | ", textos))
     End Sub
 End Module

@@ -1,6 +1,6 @@
 ' Databases FINANCIEROTEST_CD / FINANCIEROTEST_CS (../Comun/BaseDatos.vb) with what the ofertas recibidas ficha
 ' (040 OftRecibida_F_General, on 093's FormFichaFinanciero) reads and writes: the program's own script
-' database/CODE_DESARROLLO_CD/003_Financiero.sql, and the company row and permission table it starts from.
+' database/CODE_DESARROLLO_CD/005_Maestros.sql and 003_Financiero.sql, and the company row and permission table it starts from.
 Public Class BaseDatosFinanciero
     Inherits BaseDatosPruebas
 
@@ -15,9 +15,11 @@ Public Class BaseDatosFinanciero
         Ejecutar("CREATE TABLE CfgEmpresa (idCfgEmpresa int NOT NULL PRIMARY KEY, DecimalesVenta int NULL, DecimalesCompra int NULL)")
         Ejecutar("INSERT INTO CfgEmpresa VALUES (1, 2, 2)")
         Ejecutar("CREATE TABLE CfgInforme (idCfgInforme int, idCfgCampo int, NombreInterno nvarchar(100), NombreExterno nvarchar(100), RutaInforme nvarchar(200))")
-        Using s As Stream = GetType(BaseDatosFinanciero).Assembly.GetManifestResourceStream("003_Financiero.sql")
-            EjecutarScript(BDDatos, New StreamReader(s).ReadToEnd)
-        End Using
+        For Each guion As String In {"005_Maestros.sql", "003_Financiero.sql"}
+            Using s As Stream = GetType(BaseDatosFinanciero).Assembly.GetManifestResourceStream(guion)
+                EjecutarScript(BDDatos, New StreamReader(s).ReadToEnd)
+            End Using
+        Next
         ' The user's permission table: the list's menu entry and, under it, the lines (type 4).
         Ejecutar("CREATE TABLE " & TablaSeguridad & " (idCfgCampo int, NombreInterno nvarchar(100), NombreExterno nvarchar(100), idCfgCampoPadre int, idCfgTipoCampo int, Orden int, Ver bit, Crear bit, Modificar bit, Eliminar bit, Imprimir bit, Exportar bit)")
         Ejecutar("INSERT INTO " & TablaSeguridad & " VALUES (40, 'opOftRecibida_T_General', 'Ofertas recibidas', 0, 5, 4, 1, 1, 1, 1, 1, 1)")

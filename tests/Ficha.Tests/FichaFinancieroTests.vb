@@ -28,14 +28,14 @@ Public Class FichaFinancieroTests
         EnHiloUI(Sub()
                      Dim nueva = Abrir(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
                      Dim id As Integer = nueva.idTabla
-                     Assert.Equal(1, mBD.Consultar("SELECT idOftRecibida FROM OftRecibida WHERE idOftRecibida = " & id).Rows.Count)
+                     Assert.Equal(1, mBD.Consultar("SELECT idOftRecibida FROM OftRecibida WHERE idOftRecibida = @p0", id).Rows.Count)
                      Caja(nueva, "text_1").Text = "15"
                      CType(Caja(nueva, "text_2"), DateTimePicker).Value = New Date(2027, 1, 15)
                      Caja(nueva, "text_5").Text = "5"
                      nueva.MetodoBotonAceptar()
                      nueva.Close()
 
-                     Dim fila As DataRow = mBD.Consultar("SELECT NumOficial, Fecha, DescPorcen FROM OftRecibida WHERE idOftRecibida = " & id).Rows(0)
+                     Dim fila As DataRow = mBD.Consultar("SELECT NumOficial, Fecha, DescPorcen FROM OftRecibida WHERE idOftRecibida = @p0", id).Rows(0)
                      Assert.StartsWith("15", fila("NumOficial").ToString)
                      Assert.Equal(New Date(2027, 1, 15), CDate(fila("Fecha")))
                      Assert.Equal(5.0, CDbl(fila("DescPorcen")))
@@ -45,6 +45,25 @@ Public Class FichaFinancieroTests
                      Assert.Equal(New Date(2027, 1, 15), CType(Caja(otra, "text_2"), DateTimePicker).Value.Date)
                      otra.Close()
                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnaOfertaQueLaBaseNoGrabaSeQuedaAbierta()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
+                     ' NumOficial is NVARCHAR(50): the UPDATE of the header is refused, Aceptar leaves the form open.
+                     Caja(ficha, "text_1").Text = New String("9"c, 60)
+                     ficha.TBtnAceptar.PerformClick()
+                     Assert.False(ficha.Continuar)
+                     Assert.False(ficha.IsDisposed)
+                     Caja(ficha, "text_1").Text = "16"
+                     ficha.TBtnAceptar.PerformClick()
+                     Assert.True(ficha.IsDisposed)
+                     Assert.StartsWith("16", mBD.Consultar("SELECT NumOficial FROM OftRecibida WHERE idOftRecibida = @p0", ficha.idTabla).Rows(0)(0).ToString)
+                 End Sub, avisos)
+        Assert.Single(avisos)
+        Assert.StartsWith("Grabar datos", avisos(0))
     End Sub
 
 End Class
