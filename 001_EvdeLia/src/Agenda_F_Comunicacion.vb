@@ -114,6 +114,14 @@ Public Class Agenda_F_Comunicacion
         End Try
     End Sub
     ''' <summary>
+    ''' As the agenda (074 Agenda_T_Comunicacion) opens a selected entry: also whether the agenda's person owns it,
+    ''' the program that shows the agenda and the day it shows (the entry's own dates come from its row).
+    ''' </summary>
+    Public Sub New(ByVal dtCitaSeleccionada As DataView, ByVal IdUsuarioAgenda As Integer, ByVal pPropietario As Boolean, ByVal aplicacion As String, ByVal DiaActual As String)
+        Me.New(dtCitaSeleccionada, IdUsuarioAgenda)
+        Propietario = pPropietario
+    End Sub
+    ''' <summary>
     ''' Creates the entry in the database at once, linked to IdUsuarioAgenda. Fecha is kept as text
     ''' and written back unchanged by Aceptar.
     ''' </summary>
@@ -461,6 +469,14 @@ Public Class Agenda_F_Comunicacion
         Catch ex As Exception
             MessageBox.Show(ex.Message, "NuevaCita", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
+    End Sub
+    ''' <summary>
+    ''' Clients and projects are EvdeLia's relations (as the agenda's PegarCita copies them only there); another
+    ''' program that shows the agenda does not see those groups.
+    ''' </summary>
+    Public Sub ocultarGrupos(ByVal aplicacion As String)
+        BntRelaciones.Groups("Cliente").Visible = aplicacion.ToUpper = "EVDELIA"
+        BntRelaciones.Groups("PryGestion").Visible = aplicacion.ToUpper = "EVDELIA"
     End Sub
     ''' <summary>
     ''' Clears and refills one group. Each item's Key is the entity id and its text is the name.

@@ -228,10 +228,13 @@ namespace PREAgenda
                     dataview.RowFilter = "";
                     return;
                 }
-                // La ficha de la cita es la del programa que carga esta DLL; recibe la cita y el personal.
-                var frm = (Form)Activator.CreateInstance(Type.GetType("EvdeLia.Agenda_F_Comunicacion, EvdeLia", true), dataview, IdPersonalAgenda);
-                frm.WindowState = FormWindowState.Normal;
-                frm.StartPosition = FormStartPosition.CenterScreen;
+                var frm = new Agenda_F_Comunicacion(dataview, IdPersonalAgenda, Conversions.ToBoolean(GVCitas.GetRowCellValue(GVCitas.FocusedRowHandle, "Propietario")), aplicacion, DiaActual)
+                {
+                    Nuevo = false,
+                    WindowState = FormWindowState.Normal,
+                    StartPosition = FormStartPosition.CenterScreen
+                };
+                frm.ocultarGrupos(aplicacion);
                 frm.ShowDialog();
                 CargarCitasDiaActual();
                 ColoreaCitas(GVCitas);
