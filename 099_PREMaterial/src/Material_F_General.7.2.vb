@@ -227,7 +227,7 @@ Partial Public Class Material_F_General
 
 #End If
 #End Region
-#If False Then
+#If False Then ' older copies of comprobarIdioma and cmbmattalcol_4_SelectedIndexChanged of Material_F_General.6.vb, which is built
 
 #Region "Identioma español"
     'Comprueba el idioma español antes de actualizar

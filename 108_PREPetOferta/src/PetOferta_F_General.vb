@@ -23,10 +23,6 @@ Partial Public Class PetOferta_F_General
 
 #Region "Declaraciones genéricas"
 
-    ''' <summary>
-    ''' Visual Basic ignores case, so this field's name is the same as the imported namespace.
-    ''' Inside this class an expression written as NEGGeneral names the field, not the namespace.
-    ''' </summary>
     Dim NGGeneral As NEGGeneral.General
     Private numz As Integer
 
