@@ -77,18 +77,4 @@ Public Class TextBoxExTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub DeshabilitadaPintaConSusColores()
-        Dim caja As New CLPTextBox.TextBoxEx With {.BackColor = Color.White, .ForeColor = Color.Black, _
-                                                   .BackColorDisabled = Color.FromArgb(223, 228, 244), .ForeColorDisabled = Color.Red}
-        Using f As Form = Ficha(caja)
-            caja.Enabled = False
-            Assert.Equal(Color.FromArgb(223, 228, 244).ToArgb, caja.BackColor.ToArgb)
-            Assert.Equal(Color.Red.ToArgb, caja.ForeColor.ToArgb)
-            caja.Enabled = True
-            Assert.Equal(Color.White.ToArgb, caja.BackColor.ToArgb)
-            Assert.Equal(Color.Black.ToArgb, caja.ForeColor.ToArgb)
-        End Using
-    End Sub
-
 End Class

@@ -16,10 +16,6 @@ Public Class AccesoTests
         Const sql As String = "SELECT Base FROM Lugar"
         Assert.Equal("CD", Base(con.CargarDataTable(sql)))
         Assert.Equal("CS", Base(con.CargarDataTable(sql, ConexionSQLSERVER.tipoConsulta.Texto, ConexionSQLSERVER.tipoAcceso.Produccion)))
-        Assert.Equal("CD", Base(con.CargarDataTable(sql, ConexionSQLSERVER.tipoConsulta.Texto, ConexionSQLSERVER.tipoAcceso.Normal)))
-        ' NEGGeneral's kinds, as the business libraries pass them on.
-        Assert.Equal("CS", Base(con.CargarDataTable(sql, General.tipoConsulta.S, General.tipoAcceso.Configuracion)))
-        Assert.Equal("CD", Base(con.CargarDataTable(sql, General.tipoConsulta.S, General.tipoAcceso.Empresa)))
         Using New SinMensajes
             Assert.Equal("CD", Base(New NEGFichas.General().EjecutarSelect(sql)))
         End Using

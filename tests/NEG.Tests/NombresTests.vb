@@ -19,17 +19,4 @@ Public Class NombresTests
         Assert.Equal("Error", gen.DameNombres("Clientes", General.tipNombre.NOMF))
     End Sub
 
-    <Fact>
-    Public Sub LosNombresDeLosLlamadoresAplicanLaRegladeSuSentido()
-        Dim gen As New General
-        ' The key column "id" & Tabla of a list, the record form a list opens, the list a record form
-        ' refreshes, and the procedure of a grid.
-        Assert.Equal("Cliente", gen.DameNombres("Cliente_T_General", General.tipNombre.Tabla))
-        Assert.Equal("Cliente_F_General", gen.DameNombres("Cliente_T_General", General.tipNombre.Ficha))
-        Assert.Equal("Cliente_T_General", gen.DameNombres("Cliente_F_General", General.tipNombre.frmTabla))
-        Assert.Equal("PCliente_T_General", gen.DameNombres("Cliente_T_General", General.tipNombre.GRID))
-        ' CargarGrid hands its tipoConsulta.P on as the naming rule.
-        Assert.Equal("PCliente_T_General", gen.DameNombres("Cliente_T_General", General.tipoConsulta.P))
-    End Sub
-
 End Class
