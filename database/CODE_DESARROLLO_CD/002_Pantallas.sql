@@ -9,7 +9,9 @@ CREATE TABLE CnPago (
 GO
 CREATE TABLE TipPeriodo (
     idTipPeriodo INT NOT NULL PRIMARY KEY,
-    desTipPeriodo NVARCHAR(50) NULL
+    desTipPeriodo NVARCHAR(50) NULL,
+    ConversionDias INT NULL,
+    Codigo NVARCHAR(1) NULL
 )
 GO
 CREATE TABLE CnPPeriodo (
@@ -17,7 +19,8 @@ CREATE TABLE CnPPeriodo (
     idCnPago INT NULL,
     Fecha DATETIME NULL,
     idTipPeriodo INT NULL,
-    Porcentaje FLOAT NULL
+    Porcentaje FLOAT NULL,
+    Periodo FLOAT NULL
 )
 GO
 CREATE TABLE TipParametro (
@@ -70,9 +73,9 @@ INSERT INTO Consulta VALUES (1, 1, 'CnPago_T_General', 'Todos', 1)
 GO
 INSERT INTO Consulta VALUES (2, 1, 'CfgParametro_T_General', 'Todos', 1)
 GO
-INSERT INTO TipPeriodo VALUES (0, '')
+INSERT INTO TipPeriodo (idTipPeriodo, desTipPeriodo) VALUES (0, '')
 GO
-INSERT INTO TipPeriodo VALUES (1, 'Dias')
+INSERT INTO TipPeriodo (idTipPeriodo, desTipPeriodo, ConversionDias, Codigo) VALUES (1, 'Dias', 1, 'D')
 GO
 INSERT INTO TipParametro VALUES (0, '')
 GO

@@ -1,0 +1,516 @@
+-- Customers and collections (area 030): the customer's related tables (record form 037, Cliente_F_General), the
+-- collections (GstCobro, 029) and the jobs on them (059 invoices to collections, 017 collect, 001 Cuaderno 19, 080 its
+-- folder), billable concepts, catalogues (036), the shops' sales (035, 115, 001) and the statistics (085).
+-- Related tables: columns in the order the record forms bind them (txt<table>_<n>: n = column index).
+CREATE TABLE TipIdentificacion (idTipIdentificacion INT NOT NULL PRIMARY KEY, desTipIdentificacion NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoCliente (idTipEstadoCliente INT NOT NULL PRIMARY KEY, desTipEstadoCliente NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipFormaPago (idTipFormaPago INT NOT NULL PRIMARY KEY, desTipFormaPago NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipAgruparPreCli (idTipAgruparPreCli INT NOT NULL PRIMARY KEY, desTipAgruparPreCli NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipAgruparPedCli (idTipAgruparPedCli INT NOT NULL PRIMARY KEY, desTipAgruparPedCli NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipAgruparAlbCli (idTipAgruparAlbCli INT NOT NULL PRIMARY KEY, desTipAgruparAlbCli NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipDiaPago (idTipDiaPago INT NOT NULL PRIMARY KEY, desTipDiaPago NVARCHAR(50) NULL, Dia1 INT NULL, Dia2 INT NULL, Dia3 INT NULL)
+GO
+CREATE TABLE TipIdioma (idTipIdioma INT NOT NULL PRIMARY KEY, desTipIdioma NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEntidadAseguradora (idTipEntidadAseguradora INT NOT NULL PRIMARY KEY, desTipEntidadAseguradora NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipProvincia (idTipProvincia INT NOT NULL PRIMARY KEY, desTipProvincia NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipDomicilioCliente (idTipDomicilioCliente INT NOT NULL PRIMARY KEY, desTipDomicilioCliente NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipContacto (idTipContacto INT NOT NULL PRIMARY KEY, desTipContacto NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipBanco (idTipBanco INT NOT NULL PRIMARY KEY, desTipBanco NVARCHAR(50) NULL, Entidad NVARCHAR(4) NULL)
+GO
+CREATE TABLE TipEspecialidad (idTipEspecialidad INT NOT NULL PRIMARY KEY, desTipEspecialidad NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipSituacionCobro (idTipSituacionCobro INT NOT NULL PRIMARY KEY, desTipSituacionCobro NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstanteria (idTipEstanteria INT NOT NULL PRIMARY KEY, desTipEstanteria NVARCHAR(50) NULL)
+GO
+CREATE TABLE CliAnexo (
+    idCliAnexo INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idTipIdentificacion INT NULL,
+    Identificacion NVARCHAR(50) NULL,
+    Riesgo BIT NULL,
+    CantidadRiesgo FLOAT NULL,
+    Notas NVARCHAR(500) NULL,
+    idTipEstadoCliente INT NULL,
+    idTipIva INT NULL,
+    idTipFormaPago INT NULL,
+    idCnPago INT NULL,
+    idTipAgruparPreCli INT NULL,
+    idTipAgruparPedCli INT NULL,
+    idTipAgruparAlbCli INT NULL,
+    CCCliente NVARCHAR(50) NULL,
+    CCVentas NVARCHAR(50) NULL,
+    idTipDiaPago INT NULL,
+    idTipIdioma INT NULL,
+    NumCopiasFactura INT NULL,
+    DuracionMaxima INT NULL,
+    idTipEntidadAseguradora INT NULL
+)
+GO
+CREATE TABLE CliDomicilio (
+    idCliDomicilio INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    idTipProvincia INT NULL,
+    CP NVARCHAR(10) NULL,
+    idTipDomicilioCliente INT NULL,
+    Predeterminado BIT NULL,
+    Nombre NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE CliContacto (
+    idCliContacto INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idTipContacto INT NULL,
+    Opcion NVARCHAR(100) NULL,
+    Observaciones NVARCHAR(400) NULL
+)
+GO
+CREATE TABLE CliBanco (
+    idCliBanco INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    Entidad NVARCHAR(4) NULL,
+    Sucursal NVARCHAR(4) NULL,
+    DC NVARCHAR(2) NULL,
+    Cuenta NVARCHAR(10) NULL,
+    idTipBanco INT NULL,
+    Predeterminado BIT NULL,
+    Observaciones NVARCHAR(400) NULL
+)
+GO
+CREATE TABLE RlPerCli (
+    idRlPerCli INT NOT NULL PRIMARY KEY,
+    idPersonal INT NULL,
+    idCliente INT NULL
+)
+GO
+CREATE TABLE RlMatCli (
+    idRlMatCli INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idCliente INT NULL,
+    Descripcion NVARCHAR(200) NULL,
+    Referencia NVARCHAR(50) NULL,
+    Descuento NVARCHAR(20) NULL,
+    Precio FLOAT NULL,
+    NumContrato NVARCHAR(50) NULL,
+    FechaActualizacion DATETIME NULL,
+    idProveedor INT NULL,
+    Opcion NVARCHAR(20) NULL,
+    PrecioOpcion FLOAT NULL,
+    IncrementoOpcion FLOAT NULL,
+    DescuentoProveedor NVARCHAR(20) NULL
+)
+GO
+CREATE TABLE CntFacturable (
+    idCntFacturable INT NOT NULL PRIMARY KEY,
+    Descripcion NVARCHAR(200) NULL,
+    Precio FLOAT NULL,
+    idTipIva INT NULL
+)
+GO
+CREATE TABLE RlCntCli (
+    idRlCntCli INT NOT NULL PRIMARY KEY,
+    idCntFacturable INT NULL,
+    idCliente INT NULL,
+    NumRefInterna NVARCHAR(50) NULL,
+    NumReferencia NVARCHAR(50) NULL,
+    Precio FLOAT NULL,
+    NumContrato NVARCHAR(50) NULL,
+    Descuento NVARCHAR(20) NULL
+)
+GO
+CREATE TABLE CliEspecialidad (
+    idCliEspecialidad INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    idTipEspecialidad INT NULL
+)
+GO
+CREATE TABLE CliIdioma (
+    idCliIdioma INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idIdiomaPed INT NULL,
+    idIdiomaAlb INT NULL,
+    idIdiomaFac INT NULL,
+    idIdiomaPres INT NULL
+)
+GO
+CREATE TABLE Catalogo (
+    idCatalogo INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(100) NULL,
+    Fecha DATETIME NULL
+)
+GO
+CREATE TABLE CatAnexo (
+    idCatAnexo INT NOT NULL PRIMARY KEY,
+    idCatalogo INT NULL,
+    idTipEstanteria INT NULL,
+    Notas NVARCHAR(400) NULL
+)
+GO
+CREATE TABLE RlCatCli (
+    idRlCatCli INT NOT NULL PRIMARY KEY,
+    idCatalogo INT NULL,
+    idCliente INT NULL
+)
+GO
+-- The company's banks and the collections.
+CREATE TABLE CfgBanco (
+    idCfgBanco INT NOT NULL PRIMARY KEY,
+    idTipBanco INT NULL,
+    Entidad NVARCHAR(4) NULL,
+    Sucursal NVARCHAR(4) NULL,
+    DC NVARCHAR(2) NULL,
+    Cuenta NVARCHAR(10) NULL,
+    Predeterminado BIT NULL
+)
+GO
+CREATE TABLE GstCobro (
+    idGstCobro INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    FechaFactura DATETIME NULL,
+    FechaVencimiento DATETIME NULL,
+    Fecha DATETIME NULL,
+    idTipFormaPago INT NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idCliBanco INT NULL,
+    BancoCliente NVARCHAR(100) NULL,
+    idCfgBanco INT NULL,
+    idTipSituacionCobro INT NULL,
+    Importe FLOAT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    NumFactura NVARCHAR(50) NULL,
+    ImporteFactura FLOAT NULL,
+    idBancoPropio INT NULL,
+    Automatico BIT NULL
+)
+GO
+CREATE TABLE FaVentaRetencion (
+    idFaVentaRetencion INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    RetencionEur FLOAT NULL,
+    Fecha DATETIME NULL
+)
+GO
+-- The company (its tax id and remittance suffix for the C19 file) and its accounting folders (080 PRERutaC19).
+CREATE TABLE Empresa (
+    idEmpresa INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(200) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    CIF NVARCHAR(20) NULL,
+    SufijoRemesas NVARCHAR(3) NULL
+)
+GO
+CREATE TABLE EmpContabilidad (
+    idEmpContabilidad INT NOT NULL PRIMARY KEY,
+    DirRutaConta NVARCHAR(400) NULL,
+    CCCliente NVARCHAR(50) NULL,
+    CCProveedor NVARCHAR(50) NULL,
+    idEmpresa INT NULL,
+    DirRutaCuaderno19 NVARCHAR(400) NULL,
+    cccompras NVARCHAR(50) NULL,
+    ccventas NVARCHAR(50) NULL
+)
+GO
+-- PCliente_F_General: the rows of each related table (@caso) of one customer: the table's columns first (their
+-- index is the box's), then the descriptions the boxes and combos show (des<lookup>).
+CREATE PROCEDURE PCliente_F_General @Cliente INT, @caso NVARCHAR(50) AS
+IF @caso = 'clianexo'
+    SELECT CliAnexo.*, TipDiaPago.desTipDiaPago, TipDiaPago.Dia1, TipDiaPago.Dia2, TipDiaPago.Dia3,
+        CnPago.Descripcion AS CnPago, CnPago.DtoProntoPago, CnPago.RecargoFinanciero,
+        TipIdentificacion.desTipIdentificacion, TipEstadoCliente.desTipEstadoCliente, TipIva.DesTipIva, TipFormaPago.desTipFormaPago,
+        TipAgruparPreCli.desTipAgruparPreCli, TipAgruparPedCli.desTipAgruparPedCli, TipAgruparAlbCli.desTipAgruparAlbCli,
+        TipEntidadAseguradora.desTipEntidadAseguradora
+    FROM CliAnexo LEFT OUTER JOIN TipDiaPago ON CliAnexo.idTipDiaPago = TipDiaPago.idTipDiaPago
+        LEFT OUTER JOIN CnPago ON CliAnexo.idCnPago = CnPago.idCnPago
+        LEFT OUTER JOIN TipIdentificacion ON CliAnexo.idTipIdentificacion = TipIdentificacion.idTipIdentificacion
+        LEFT OUTER JOIN TipEstadoCliente ON CliAnexo.idTipEstadoCliente = TipEstadoCliente.idTipEstadoCliente
+        LEFT OUTER JOIN TipIva ON CliAnexo.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN TipFormaPago ON CliAnexo.idTipFormaPago = TipFormaPago.idTipFormaPago
+        LEFT OUTER JOIN TipAgruparPreCli ON CliAnexo.idTipAgruparPreCli = TipAgruparPreCli.idTipAgruparPreCli
+        LEFT OUTER JOIN TipAgruparPedCli ON CliAnexo.idTipAgruparPedCli = TipAgruparPedCli.idTipAgruparPedCli
+        LEFT OUTER JOIN TipAgruparAlbCli ON CliAnexo.idTipAgruparAlbCli = TipAgruparAlbCli.idTipAgruparAlbCli
+        LEFT OUTER JOIN TipEntidadAseguradora ON CliAnexo.idTipEntidadAseguradora = TipEntidadAseguradora.idTipEntidadAseguradora
+    WHERE CliAnexo.idCliente = @Cliente ORDER BY CliAnexo.idCliAnexo
+IF @caso = 'clidomicilio'
+    SELECT CliDomicilio.*, TipProvincia.desTipProvincia, TipDomicilioCliente.desTipDomicilioCliente
+    FROM CliDomicilio LEFT OUTER JOIN TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia
+        LEFT OUTER JOIN TipDomicilioCliente ON CliDomicilio.idTipDomicilioCliente = TipDomicilioCliente.idTipDomicilioCliente
+    WHERE CliDomicilio.idCliente = @Cliente ORDER BY CliDomicilio.idCliDomicilio
+IF @caso = 'clicontacto'
+    SELECT CliContacto.*, TipContacto.desTipContacto
+    FROM CliContacto LEFT OUTER JOIN TipContacto ON CliContacto.idTipContacto = TipContacto.idTipContacto
+    WHERE CliContacto.idCliente = @Cliente ORDER BY CliContacto.idCliContacto
+IF @caso = 'clibanco'
+    SELECT CliBanco.*, TipBanco.desTipBanco
+    FROM CliBanco LEFT OUTER JOIN TipBanco ON CliBanco.idTipBanco = TipBanco.idTipBanco
+    WHERE CliBanco.idCliente = @Cliente ORDER BY CliBanco.idCliBanco
+IF @caso = 'rlpercli'
+    SELECT RlPerCli.*, Personal.Nombre, Personal.Apellido1, Personal.Apellido2
+    FROM RlPerCli LEFT OUTER JOIN Personal ON RlPerCli.idPersonal = Personal.idPersonal
+    WHERE RlPerCli.idCliente = @Cliente ORDER BY RlPerCli.idRlPerCli
+IF @caso = 'rlmatcli'
+    SELECT RlMatCli.*, Material.Descripcion AS Material, Proveedor.RazonSocial AS Proveedor
+    FROM RlMatCli LEFT OUTER JOIN Material ON RlMatCli.idMaterial = Material.idMaterial
+        LEFT OUTER JOIN Proveedor ON RlMatCli.idProveedor = Proveedor.idProveedor
+    WHERE RlMatCli.idCliente = @Cliente ORDER BY RlMatCli.idRlMatCli
+IF @caso = 'rlcntcli'
+    SELECT RlCntCli.*, CntFacturable.Descripcion AS CntFacturable
+    FROM RlCntCli LEFT OUTER JOIN CntFacturable ON RlCntCli.idCntFacturable = CntFacturable.idCntFacturable
+    WHERE RlCntCli.idCliente = @Cliente ORDER BY RlCntCli.idRlCntCli
+IF @caso = 'cliespecialidad'
+    SELECT CliEspecialidad.*, TipEspecialidad.desTipEspecialidad
+    FROM CliEspecialidad LEFT OUTER JOIN TipEspecialidad ON CliEspecialidad.idTipEspecialidad = TipEspecialidad.idTipEspecialidad
+    WHERE CliEspecialidad.idCliente = @Cliente ORDER BY CliEspecialidad.idCliEspecialidad
+IF @caso = 'cliidioma'
+    SELECT CliIdioma.*, Ped.desTipIdioma AS IdiomaPedido, Alb.desTipIdioma AS IdiomaAlbaran, Fac.desTipIdioma AS IdiomaFactura, Pres.desTipIdioma AS IdiomaPresupuesto
+    FROM CliIdioma LEFT OUTER JOIN TipIdioma Ped ON CliIdioma.idIdiomaPed = Ped.idTipIdioma
+        LEFT OUTER JOIN TipIdioma Alb ON CliIdioma.idIdiomaAlb = Alb.idTipIdioma
+        LEFT OUTER JOIN TipIdioma Fac ON CliIdioma.idIdiomaFac = Fac.idTipIdioma
+        LEFT OUTER JOIN TipIdioma Pres ON CliIdioma.idIdiomaPres = Pres.idTipIdioma
+    WHERE CliIdioma.idCliente = @Cliente ORDER BY CliIdioma.idCliIdioma
+IF @caso = 'rlcatcli'
+    SELECT RlCatCli.idRlCatCli, Catalogo.idCatalogo, Catalogo.Nombre, Catalogo.Fecha
+    FROM RlCatCli INNER JOIN Catalogo ON RlCatCli.idCatalogo = Catalogo.idCatalogo
+    WHERE RlCatCli.idCliente = @Cliente ORDER BY Catalogo.Nombre
+IF @caso = 'norlcatcli'
+    SELECT Catalogo.idCatalogo, Catalogo.Nombre, Catalogo.Fecha FROM Catalogo
+    WHERE Catalogo.idCatalogo NOT IN (SELECT idCatalogo FROM RlCatCli WHERE idCliente = @Cliente) ORDER BY Catalogo.Nombre
+GO
+-- PCatalogo_F_General: shelf notes of one catalogue, the customers who have it and those who do not.
+CREATE PROCEDURE PCatalogo_F_General @Catalogo INT, @caso NVARCHAR(50) AS
+IF @caso = 'catanexo'
+    SELECT CatAnexo.*, TipEstanteria.desTipEstanteria
+    FROM CatAnexo LEFT OUTER JOIN TipEstanteria ON CatAnexo.idTipEstanteria = TipEstanteria.idTipEstanteria
+    WHERE CatAnexo.idCatalogo = @Catalogo ORDER BY CatAnexo.idCatAnexo
+IF @caso = 'rlcatcli'
+    SELECT RlCatCli.*, Cliente.Nombre
+    FROM RlCatCli LEFT OUTER JOIN Cliente ON RlCatCli.idCliente = Cliente.idCliente
+    WHERE RlCatCli.idCatalogo = @Catalogo ORDER BY Cliente.Nombre
+IF @caso = 'norlcatclli'
+    SELECT Cliente.idCliente, Cliente.Nombre, Cliente.RazonSocial FROM Cliente
+    WHERE Cliente.idCliente NOT IN (SELECT idCliente FROM RlCatCli WHERE idCatalogo = @Catalogo) ORDER BY Cliente.Nombre
+GO
+-- The lists' saved queries.
+CREATE PROCEDURE Cliente_T_General_Todos AS
+SELECT Cliente.idCliente, Cliente.Nombre, Cliente.RazonSocial, TipCliente.DesTipCliente, Cliente.Activo
+FROM Cliente LEFT OUTER JOIN TipCliente ON Cliente.idTipCliente = TipCliente.idTipCliente ORDER BY Cliente.idCliente
+GO
+CREATE PROCEDURE GstCobro_T_General_Todos AS
+SELECT GstCobro.idGstCobro, GstCobro.NumFactura, GstCobro.RazonSocial, GstCobro.FechaVencimiento, GstCobro.Importe,
+    TipSituacionCobro.desTipSituacionCobro AS Situacion
+FROM GstCobro LEFT OUTER JOIN TipSituacionCobro ON GstCobro.idTipSituacionCobro = TipSituacionCobro.idTipSituacionCobro
+ORDER BY GstCobro.idGstCobro
+GO
+CREATE PROCEDURE CntFacturable_T_General_Todos AS
+SELECT CntFacturable.idCntFacturable, CntFacturable.Descripcion, CntFacturable.Precio, TipIva.DesTipIva
+FROM CntFacturable LEFT OUTER JOIN TipIva ON CntFacturable.idTipIva = TipIva.idTipIva ORDER BY CntFacturable.idCntFacturable
+GO
+CREATE PROCEDURE Catalogo_T_General_Todos AS
+SELECT idCatalogo, Nombre, Fecha FROM Catalogo ORDER BY idCatalogo
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (3000, 1, 'Cliente_T_General', 'Todos', 1)
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (3001, 1, 'GstCobro_T_General', 'Todos', 1)
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (3002, 1, 'CntFacturable_T_General', 'Todos', 1)
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (3003, 1, 'Catalogo_T_General', 'Todos', 1)
+GO
+-- 059: the invoices that have no collections yet (state 0), each with its first line.
+CREATE PROCEDURE PEA_EA_FaVenta_T_General AS
+SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.idCliente, FaVenta.RazonSocial, FaVenta.idCfgContador,
+    FaVenta.idTipEstadoFaVenta, FaVenta.idTipFormaPago, FaVenta.idCnPago, FaVenta.SubTotal, FaVenta.DescPor, FaVenta.DescEur,
+    FaVenta.idTipIva, FaVenta.IvaEuros, FaVenta.RecargEquivPor, FaVenta.RecargEquivEur, FaVenta.RecargFinanPor, FaVenta.RecargFinanEur,
+    FaVenta.Total, FaVentaLin.idFaVentaLin, FaVentaLin.idFaVenta, FaVentaLin.Orden, FaVentaLin.idMaterial, FaVentaLin.idCntFacturable,
+    FaVentaLin.DesLinea, FaVentaLin.SubTotal, FaVentaLin.DescPor, FaVentaLin.DescEur, FaVentaLin.idTipIva, FaVentaLin.IVAEuros,
+    FaVentaLin.Total, FaVentaLin.idTipEstadoFaVentaLin, FaVentaLin.idAlVentaLin
+FROM FaVenta LEFT OUTER JOIN FaVentaLin ON FaVentaLin.idFaVentaLin =
+    (SELECT MIN(l.idFaVentaLin) FROM FaVentaLin l WHERE l.idFaVenta = FaVenta.idFaVenta)
+WHERE ISNULL(FaVenta.idTipEstadoFaVenta, 0) = 0 ORDER BY FaVenta.idFaVenta
+GO
+-- 017: the collections not yet collected.
+CREATE PROCEDURE PEA_EA_CobrarCobros_T_General AS
+SELECT GstCobro.idGstCobro, GstCobro.NumFactura, GstCobro.RazonSocial, GstCobro.FechaFactura, GstCobro.FechaVencimiento, GstCobro.Importe,
+    GstCobro.ImporteFactura, TipSituacionCobro.desTipSituacionCobro AS [Situación Cobro], GstCobro.idFaVenta, GstCobro.idCliente,
+    GstCobro.idCliBanco, GstCobro.idTipFormaPago, GstCobro.idBancoPropio, GstCobro.idTipSituacionCobro
+FROM GstCobro LEFT OUTER JOIN TipSituacionCobro ON GstCobro.idTipSituacionCobro = TipSituacionCobro.idTipSituacionCobro
+WHERE ISNULL(TipSituacionCobro.desTipSituacionCobro, '') <> 'COBRADO' ORDER BY GstCobro.FechaVencimiento, GstCobro.idGstCobro
+GO
+-- Cuaderno 19: the pending collections by direct debit with the company's and the customer's banks; @opcion 'ZZ' all
+-- of them, 'FV' those of invoices dated from @fechaFactura and due by @fechaVencimiento.
+CREATE PROCEDURE PEA_EA_CUADERNO19_T_General @fechaFactura DATETIME, @fechaVencimiento DATETIME, @opcion NVARCHAR(2) AS
+SELECT GstCobro.idGstCobro, GstCobro.NumFactura AS NumOficial, GstCobro.FechaFactura, GstCobro.FechaVencimiento, GstCobro.Importe AS total,
+    GstCobro.idCliente, Cliente.RazonSocial AS RS_Cliente, CliBanco.Entidad AS Entidad_Cliente, CliBanco.Sucursal AS Sucursal_Cliente,
+    CliBanco.DC AS DC_Cliente, CliBanco.Cuenta AS Cuenta_Cliente, CliDomicilio.Direccion, CliDomicilio.Poblacion, CliDomicilio.CP,
+    Empresa.RazonSocial, Empresa.CIF, Empresa.SufijoRemesas, CfgBanco.Entidad AS Entidad_Propia, CfgBanco.Sucursal AS Sucursal_Propia,
+    CfgBanco.DC AS DC_Propia, CfgBanco.Cuenta AS Cuenta_Propia, TipBanco.DesTipBanco, CfgBanco.Predeterminado,
+    GstCobro.idTipFormaPago, GstCobro.idFaVenta, GstCobro.idTipSituacionCobro
+FROM GstCobro INNER JOIN Cliente ON GstCobro.idCliente = Cliente.idCliente
+    INNER JOIN CliBanco ON CliBanco.idCliBanco = GstCobro.idCliBanco
+    LEFT OUTER JOIN CliDomicilio ON CliDomicilio.idCliente = GstCobro.idCliente AND CliDomicilio.Predeterminado = 1
+    INNER JOIN CfgBanco ON CfgBanco.Predeterminado = 1
+    LEFT OUTER JOIN TipBanco ON CfgBanco.idTipBanco = TipBanco.idTipBanco
+    INNER JOIN Empresa ON Empresa.idEmpresa = 1
+WHERE GstCobro.idTipSituacionCobro = 0 AND GstCobro.idTipFormaPago = 2
+    AND (@opcion = 'ZZ' OR (GstCobro.FechaFactura >= @fechaFactura AND GstCobro.FechaVencimiento <= @fechaVencimiento))
+ORDER BY GstCobro.FechaVencimiento, GstCobro.idGstCobro
+GO
+-- Lookup rows and a few customers' related rows.
+INSERT INTO TipIdentificacion VALUES (0, '')
+GO
+INSERT INTO TipIdentificacion VALUES (1, 'NIF')
+GO
+INSERT INTO TipIdentificacion VALUES (2, 'CIF')
+GO
+INSERT INTO TipEstadoCliente VALUES (0, '')
+GO
+INSERT INTO TipEstadoCliente VALUES (1, 'Activo')
+GO
+INSERT INTO TipEstadoCliente VALUES (2, 'Bloqueado')
+GO
+INSERT INTO TipFormaPago VALUES (0, '')
+GO
+INSERT INTO TipFormaPago VALUES (1, 'Contado')
+GO
+INSERT INTO TipFormaPago VALUES (2, 'Domiciliacion bancaria')
+GO
+INSERT INTO TipFormaPago VALUES (3, 'Transferencia')
+GO
+INSERT INTO TipAgruparPreCli VALUES (0, '')
+GO
+INSERT INTO TipAgruparPreCli VALUES (1, 'Por cliente')
+GO
+INSERT INTO TipAgruparPedCli VALUES (0, '')
+GO
+INSERT INTO TipAgruparPedCli VALUES (1, 'Por cliente')
+GO
+INSERT INTO TipAgruparAlbCli VALUES (0, '')
+GO
+INSERT INTO TipAgruparAlbCli VALUES (1, 'Por cliente')
+GO
+INSERT INTO TipDiaPago VALUES (0, 'Cualquier dia', 0, 0, 0)
+GO
+INSERT INTO TipDiaPago VALUES (1, 'Dias 10 y 25', 10, 25, 0)
+GO
+INSERT INTO TipIdioma VALUES (0, '')
+GO
+INSERT INTO TipIdioma VALUES (1, 'ESPAÑOL')
+GO
+INSERT INTO TipIdioma VALUES (2, 'INGLES')
+GO
+INSERT INTO TipEntidadAseguradora VALUES (0, '')
+GO
+INSERT INTO TipEntidadAseguradora VALUES (1, 'Credito y Caucion')
+GO
+INSERT INTO TipProvincia VALUES (0, '')
+GO
+INSERT INTO TipProvincia VALUES (1, 'A Coruña')
+GO
+INSERT INTO TipProvincia VALUES (2, 'Madrid')
+GO
+INSERT INTO TipDomicilioCliente VALUES (0, '')
+GO
+INSERT INTO TipDomicilioCliente VALUES (1, 'Facturacion')
+GO
+INSERT INTO TipDomicilioCliente VALUES (2, 'Envio')
+GO
+INSERT INTO TipContacto VALUES (0, 'NO DEFINIDO')
+GO
+INSERT INTO TipContacto VALUES (1, 'Telefono')
+GO
+INSERT INTO TipContacto VALUES (2, 'Email')
+GO
+INSERT INTO TipBanco VALUES (0, '', '')
+GO
+INSERT INTO TipBanco VALUES (1, 'Banco Norte', '2100')
+GO
+INSERT INTO TipBanco VALUES (2, 'Caja Sur', '0049')
+GO
+INSERT INTO TipEspecialidad VALUES (0, '')
+GO
+INSERT INTO TipEspecialidad VALUES (1, 'Construccion')
+GO
+INSERT INTO TipEspecialidad VALUES (2, 'Reformas')
+GO
+INSERT INTO TipSituacionCobro VALUES (0, 'PENDIENTE')
+GO
+INSERT INTO TipSituacionCobro VALUES (1, 'REMESADO')
+GO
+INSERT INTO TipSituacionCobro VALUES (2, 'COBRADO')
+GO
+INSERT INTO TipEstanteria VALUES (0, '')
+GO
+INSERT INTO TipEstanteria VALUES (1, 'Estanteria A')
+GO
+INSERT INTO TipEstanteria VALUES (2, 'Estanteria B')
+GO
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIdentificacion, Identificacion, Riesgo, CantidadRiesgo, idTipEstadoCliente, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, NumCopiasFactura) VALUES (1, 1, 2, 'B15000001', 1, 5000, 1, 1, 2, 2, 1, 1)
+GO
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIdentificacion, Identificacion, Riesgo, CantidadRiesgo, idTipEstadoCliente, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, NumCopiasFactura) VALUES (2, 2, 1, '32000002X', 0, 0, 1, 1, 1, 1, 0, 1)
+GO
+INSERT INTO CliDomicilio VALUES (1, 1, 'Rua Nova 12', 'A Coruña', 1, '15001', 1, 1, 'Oficina')
+GO
+INSERT INTO CliDomicilio VALUES (2, 2, 'Calle Mayor 3', 'Madrid', 2, '28013', 1, 1, 'Casa')
+GO
+INSERT INTO CliContacto VALUES (1, 1, 1, '981000001', 'Administracion')
+GO
+INSERT INTO CliContacto VALUES (2, 2, 2, 'ana@example.com', '')
+GO
+INSERT INTO CliBanco VALUES (1, 1, '2100', '0418', '45', '0200051332', 1, 1, '')
+GO
+INSERT INTO CliBanco VALUES (2, 2, '0049', '1500', '05', '1234567890', 2, 1, '')
+GO
+INSERT INTO CntFacturable VALUES (1, 'Mano de obra', 30, 1)
+GO
+INSERT INTO CntFacturable VALUES (2, 'Desplazamiento', 15, 1)
+GO
+INSERT INTO RlCntCli VALUES (1, 1, 1, 'MO-1', 'REF-1', 28, 'C-2026', '0')
+GO
+INSERT INTO RlMatCli (idRlMatCli, idMaterial, idCliente, Descripcion, Referencia, Descuento, Precio, idProveedor) VALUES (1, 1, 1, 'Tuerca M8', 'T8', '0', 0.45, 1)
+GO
+INSERT INTO RlPerCli VALUES (1, 1, 1)
+GO
+INSERT INTO CliEspecialidad VALUES (1, 1, '', 1)
+GO
+INSERT INTO CliIdioma VALUES (1, 1, 1, 1, 1, 1)
+GO
+INSERT INTO Catalogo VALUES (1, 'Catalogo general 2026', '01/01/2026')
+GO
+INSERT INTO Catalogo VALUES (2, 'Catalogo herramienta', '01/03/2026')
+GO
+INSERT INTO CatAnexo VALUES (1, 1, 1, 'Primera balda')
+GO
+INSERT INTO RlCatCli VALUES (1, 1, 1)
+GO
+INSERT INTO CfgBanco VALUES (1, 1, '2080', '0001', '12', '0000123456', 1)
+GO
+INSERT INTO Empresa VALUES (1, 'Desarrollo', 'Desarrollo S.L.', 'B15999999', '000')
+GO
+INSERT INTO EmpContabilidad (idEmpContabilidad, idEmpresa, DirRutaCuaderno19) VALUES (1, 1, '/tmp')
+GO
+-- Payment terms the invoices use: cash at once, and 50% at 30 and 60 days (the collections' due dates).
+INSERT INTO TipPeriodo (idTipPeriodo, desTipPeriodo, ConversionDias, Codigo) VALUES (3000, 'Meses', 30, 'M')
+GO
+INSERT INTO CnPago (idCnPago, Descripcion, DtoProntoPago, RecargoFinanciero) VALUES (3000, '50% a 30 y 60 dias', 0, 0)
+GO
+INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Periodo) VALUES (3000, 1, 1, 100, 0)
+GO
+INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Periodo) VALUES (3001, 3000, 1, 50, 30)
+GO
+INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Periodo) VALUES (3002, 3000, 1, 50, 60)
+GO
