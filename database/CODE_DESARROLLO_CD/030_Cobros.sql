@@ -39,7 +39,7 @@ CREATE TABLE CliAnexo (
     idCliente INT NULL,
     idTipIdentificacion INT NULL,
     Identificacion NVARCHAR(50) NULL,
-    Riesgo BIT NULL,
+    Riesgo BIT NULL DEFAULT 0,
     CantidadRiesgo FLOAT NULL,
     Notas NVARCHAR(500) NULL,
     idTipEstadoCliente INT NULL,
@@ -66,7 +66,7 @@ CREATE TABLE CliDomicilio (
     idTipProvincia INT NULL,
     CP NVARCHAR(10) NULL,
     idTipDomicilioCliente INT NULL,
-    Predeterminado BIT NULL,
+    Predeterminado BIT NULL DEFAULT 0,
     Nombre NVARCHAR(100) NULL
 )
 GO
@@ -86,7 +86,7 @@ CREATE TABLE CliBanco (
     DC NVARCHAR(2) NULL,
     Cuenta NVARCHAR(10) NULL,
     idTipBanco INT NULL,
-    Predeterminado BIT NULL,
+    Predeterminado BIT NULL DEFAULT 0,
     Observaciones NVARCHAR(400) NULL
 )
 GO
