@@ -9,13 +9,17 @@ Public Class EA_FaVenta_T_General
     Dim cadenaSQL As String
 	Dim negFinanciero As NEGPrilaLin.Cobros
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Private Sub EA_FaVenta_T_General_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.tipoPantalla = PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid.enumTipoPantalla.Normal
         ControlAlmacen = False
         CmBtnEjecutarProceso.Items.Add("Generar Cobros")
         CmBtnEjecutarProceso.Items.Item(0).Name = "ActualizarDatos"
         ' Load needs at least one CfgCampo row with this NombreInterno; with none, Rows(0) throws.
-        idCfgCampoDest = CInt(negocioFichas.EjecutarSelect("SELECT idCfgCampo  FROM  CfgCampo  WHERE NombreInterno='opFaVenta_T_General'", tipoAcceso.Lectura).Rows(0)(0))
+        idCfgCampoDest = CInt(negocioFichas.EjecutarSelect("SELECT idCfgCampo  FROM  CfgCampo  WHERE NombreInterno='opFaVenta_T_General'", tipoAcceso.S).Rows(0)(0))
         ' The procedure name follows the form's Name, giving "EXEC PEA_EA_FaVenta_T_General", so
         ' renaming the form changes it.
         NombreProc = "EXEC PEA_" & Me.Name

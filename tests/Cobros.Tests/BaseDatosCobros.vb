@@ -32,6 +32,15 @@ Public Class BaseDatosCobros
         Return dt
     End Function
 
+    ''' <summary>The rows a query reads from the data database.</summary>
+    Public Shared Function Tabla(ByVal sql As String) As DataTable
+        Dim dt As New DataTable
+        Using da As New SqlClient.SqlDataAdapter(sql, "Data Source=" & Servidor & ";Initial Catalog=" & BaseDatos & ";User ID=sa;Password=desarrollo")
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
     Public Shared Overloads Function Valor(ByVal sql As String) As Object
         Return Valor(BaseDatos, sql)
     End Function

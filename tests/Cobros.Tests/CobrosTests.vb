@@ -1,0 +1,59 @@
+Imports PREEAFaVenta
+Imports PREEACobrarCobros
+
+''' <summary>
+''' Collections: invoices to collections (059 EA_FaVenta_T_General, NEGPrilaLin.Cobros) and collecting one
+''' (017 FrmCobrar).
+''' </summary>
+<Collection("BaseDatosCobros")>
+Public Class CobrosTests
+
+    Private Shared Function Vista(ByVal f As Form) As DevExpress.XtraGrid.Views.Grid.GridView
+        Return CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+    End Function
+
+    Private Shared Sub Marcar(ByVal f As Form, ByVal columna As String, ByVal ParamArray ids() As Integer)
+        Dim grid = Vista(f)
+        For h As Integer = 0 To grid.RowCount - 1
+            If ids.Contains(CInt(grid.GetRowCellValue(h, columna))) Then grid.SetRowCellValue(h, "Seleccion", True)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub GenerarCobrosCreaUnCobroPorPlazoConSuVencimiento()
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "UPDATE FaVenta SET idTipEstadoFaVenta = 0")
+        Using avisos As New Mensajes
+            Using f As New EA_FaVenta_T_General
+                f.Show()
+                Marcar(f, "idFaVenta", 1, 2)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+        Dim cobros As DataTable = BaseDatosCobros.Tabla("SELECT idFaVenta, FechaVencimiento, Importe, idTipSituacionCobro, idCliBanco FROM GstCobro ORDER BY idFaVenta, FechaVencimiento")
+        Assert.Equal(3, cobros.Rows.Count)
+        Assert.Equal(New Date(2026, 12, 10), CDate(cobros.Rows(0)("FechaVencimiento")))
+        Assert.Equal(New Date(2027, 1, 10), CDate(cobros.Rows(1)("FechaVencimiento")))
+        Assert.Equal(605.0, CDbl(cobros.Rows(0)("Importe")))
+        Assert.Equal(242.0, CDbl(cobros.Rows(2)("Importe")))
+        Assert.Equal(1, CInt(cobros.Rows(0)("idCliBanco")))
+        Assert.Equal(1, CInt(BaseDatosCobros.Valor("SELECT idTipEstadoFaVenta FROM FaVenta WHERE idFaVenta = 1")))
+        Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT idTipEstadoFaVenta FROM FaVenta WHERE idFaVenta = 3")))
+    End Sub
+
+    <Fact>
+    Public Sub FacturaSinCondicionDePagoAvisaYNoCreaCobros()
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "UPDATE FaVenta SET idTipEstadoFaVenta = 0")
+        Using avisos As New Mensajes
+            Using f As New EA_FaVenta_T_General
+                f.Show()
+                Marcar(f, "idFaVenta", 3)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.Contains("FV-0003"))
+        End Using
+        Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro")))
+    End Sub
+End Class
