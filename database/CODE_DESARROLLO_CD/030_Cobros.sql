@@ -189,13 +189,13 @@ CREATE TABLE GstCobro (
     RazonSocial NVARCHAR(200) NULL,
     idCliBanco INT NULL,
     BancoCliente NVARCHAR(100) NULL,
-    idCfgBanco INT NULL,
+    idBancoPropio INT NULL,
     idTipSituacionCobro INT NULL,
     Importe FLOAT NULL,
     Observaciones NVARCHAR(400) NULL,
     NumFactura NVARCHAR(50) NULL,
     ImporteFactura FLOAT NULL,
-    idBancoPropio INT NULL,
+    idCfgBanco INT NULL,
     Automatico BIT NULL
 )
 GO
