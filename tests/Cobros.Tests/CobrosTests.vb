@@ -56,4 +56,27 @@ Public Class CobrosTests
         End Using
         Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro")))
     End Sub
+
+    <Fact>
+    Public Sub CobrarPorMenosDejaCobradoElImporteYCreaOtroCobroPorElResto()
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, Nombre, RazonSocial, idCliBanco, BancoCliente, idBancoPropio, idTipSituacionCobro, Importe, NumFactura, ImporteFactura) VALUES (1, 1, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 1, 'Banco Norte', 1, 0, 605, 'FV-0001', 1210)")
+        EnHiloUI(Sub()
+                     Using f As New FrmCobrar(1)
+                         f.Show()
+                         Application.DoEvents()
+                         Dim importe = f.Controls.Find("TxtImporteACobrar", True).Single()
+                         importe.Text = "400"
+                         f.GetType.GetMethod("TxtImporteACobrar_Validated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {importe, EventArgs.Empty})
+                         CType(f.Controls.Find("cmbFormaPago", True).Single(), ComboBox).SelectedValue = 3
+                         CType(f.Controls.Find("TBtnCobrar", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                     End Using
+                 End Sub)
+        Dim cobros As DataTable = BaseDatosCobros.Tabla("SELECT Importe, idTipSituacionCobro, idTipFormaPago FROM GstCobro ORDER BY idGstCobro")
+        Assert.Equal(2, cobros.Rows.Count)
+        Assert.Equal(400.0, CDbl(cobros.Rows(0)("Importe")))
+        Assert.Equal(2, CInt(cobros.Rows(0)("idTipSituacionCobro")))
+        Assert.Equal(205.0, CDbl(cobros.Rows(1)("Importe")))
+        Assert.Equal(3, CInt(cobros.Rows(1)("idTipFormaPago")))
+    End Sub
 End Class
