@@ -7,7 +7,8 @@ cd "$(dirname "$0")"
 dotnet build EvdeLia.sln -nologo -v q -clp:ErrorsOnly
 stubs/SqlServer/up.sh
 trap 'stubs/SqlServer/down.sh || true' EXIT
-mkdir -p bin/RECURSOS/XLS bin/RECURSOS/DOC bin/RECURSOS/PDF
+# "C:" is where Mono puts what the program writes to C:\ (the direct-debit files of Cuaderno 19).
+mkdir -p bin/RECURSOS/XLS bin/RECURSOS/DOC bin/RECURSOS/PDF "bin/C:"
 cd bin
 export MONO_IOMAP=all LANG=es_ES.UTF-8
 if [ -n "${DISPLAY:-}" ]; then

@@ -84,7 +84,7 @@ Public Class EA_CUADERNO19_T_General
                         RegObligatorios = CargarIndividualObligatorio(dtFilasSeleccionadas, cont)
                         'En el caso de devolver cobros que sean devueltos por el banco (por impago, por falta de fondos, o por otra causa), hay  que actualizar
                         'en el módulo de financiero la situación del exportador, para dejarla como "Aceptada"
-                        negFicha.EjecutarSelect("update GstCobro set idTipSituacionCobro=" & 1 & " where idFaVenta='" & Replace(dtFilasSeleccionadas.Rows(cont).Item("idFaVenta") & "", "'", "''") & "' and " & "FechaVencimiento='" & TxtEA_Cuaderno19_0.Value & "'", tipoAcceso.Normal)
+                        negFicha.EjecutarSelect("update GstCobro set idTipSituacionCobro=" & 1 & " where idFaVenta='" & Replace(dtFilasSeleccionadas.Rows(cont).Item("idFaVenta") & "", "'", "''") & "' and " & "FechaVencimiento='" & TxtEA_Cuaderno19_0.Value.Date & "'", tipoAcceso.Normal)
                         'ahora le toca el campo recorredor por el campo Optional de los registros tipo 56
                         Opcionales = CargarOpcional(dtFilasSeleccionadas, cont)
                         InforLinea = InformeLinea(dtFilasSeleccionadas, cont)

@@ -352,22 +352,23 @@ FROM GstCobro LEFT OUTER JOIN TipSituacionCobro ON GstCobro.idTipSituacionCobro 
 WHERE ISNULL(TipSituacionCobro.desTipSituacionCobro, '') <> 'COBRADO' ORDER BY GstCobro.FechaVencimiento, GstCobro.idGstCobro
 GO
 -- Cuaderno 19: the pending collections by direct debit with the company's and the customer's banks; @opcion 'ZZ' all
--- of them, 'FV' those of invoices dated from @fechaFactura and due by @fechaVencimiento.
+-- of them, 'FV' those due on the issue date picked (@fechaFactura; @fechaVencimiento is the charge date).
 CREATE PROCEDURE PEA_EA_CUADERNO19_T_General @fechaFactura DATETIME, @fechaVencimiento DATETIME, @opcion NVARCHAR(2) AS
 SELECT GstCobro.idGstCobro, GstCobro.NumFactura AS NumOficial, GstCobro.FechaFactura, GstCobro.FechaVencimiento, GstCobro.Importe AS total,
     GstCobro.idCliente, Cliente.RazonSocial AS RS_Cliente, CliBanco.Entidad AS Entidad_Cliente, CliBanco.Sucursal AS Sucursal_Cliente,
     CliBanco.DC AS DC_Cliente, CliBanco.Cuenta AS Cuenta_Cliente, CliDomicilio.Direccion, CliDomicilio.Poblacion, CliDomicilio.CP,
     Empresa.RazonSocial, Empresa.CIF, Empresa.SufijoRemesas, CfgBanco.Entidad AS Entidad_Propia, CfgBanco.Sucursal AS Sucursal_Propia,
     CfgBanco.DC AS DC_Propia, CfgBanco.Cuenta AS Cuenta_Propia, TipBanco.DesTipBanco, CfgBanco.Predeterminado,
-    GstCobro.idTipFormaPago, GstCobro.idFaVenta, GstCobro.idTipSituacionCobro
+    GstCobro.idTipFormaPago, GstCobro.idFaVenta, FaVenta.NumOficial, GstCobro.idTipSituacionCobro
 FROM GstCobro INNER JOIN Cliente ON GstCobro.idCliente = Cliente.idCliente
+    INNER JOIN FaVenta ON FaVenta.idFaVenta = GstCobro.idFaVenta
     INNER JOIN CliBanco ON CliBanco.idCliBanco = GstCobro.idCliBanco
     LEFT OUTER JOIN CliDomicilio ON CliDomicilio.idCliente = GstCobro.idCliente AND CliDomicilio.Predeterminado = 1
     INNER JOIN CfgBanco ON CfgBanco.Predeterminado = 1
     LEFT OUTER JOIN TipBanco ON CfgBanco.idTipBanco = TipBanco.idTipBanco
     INNER JOIN Empresa ON Empresa.idEmpresa = 1
 WHERE GstCobro.idTipSituacionCobro = 0 AND GstCobro.idTipFormaPago = 2
-    AND (@opcion = 'ZZ' OR (GstCobro.FechaFactura >= @fechaFactura AND GstCobro.FechaVencimiento <= @fechaVencimiento))
+    AND (@opcion = 'ZZ' OR GstCobro.FechaVencimiento = @fechaFactura)
 ORDER BY GstCobro.FechaVencimiento, GstCobro.idGstCobro
 GO
 -- Lookup rows and a few customers' related rows.

@@ -80,3 +80,33 @@ Public Class CobrosTests
         Assert.Equal(3, CInt(cobros.Rows(1)("idTipFormaPago")))
     End Sub
 End Class
+
+''' <summary>The bank direct-debit file (001 EA_CUADERNO19_T_General, "Generar Cuaderno 19").</summary>
+<Collection("BaseDatosCobros")>
+Public Class Cuaderno19Tests
+
+    <Fact>
+    Public Sub GenerarCuaderno19EscribeLosRegistrosYRemesaLosCobros()
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, idTipSituacionCobro, Importe, NumFactura) VALUES (1, 1, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema S.L.', 1, 0, 605, 'FV-0001')")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, idTipSituacionCobro, Importe, NumFactura) VALUES (2, 2, '20/11/2026', '10/12/2026', 2, 2, 'Ana Torres Gil', 2, 0, 242, 'FV-0002')")
+        Directory.CreateDirectory("C:")
+        File.Delete("C:/Cuaderno19.txt")
+        Using avisos As New Mensajes
+            Using f As New EvdeLia.EA_CUADERNO19_T_General
+                f.Show()
+                CType(f.Controls.Find("TxtEA_Cuaderno19_0", True).Single(), DateTimePicker).Value = New Date(2026, 12, 10, 9, 30, 0)
+                CType(f.Controls.Find("Btn_0", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                Dim grid As Object = f.Controls.Find("TDBGrid", True).Single()
+                For Each fila As DataRow In CType(grid.DataSource, DataTable).Rows
+                    fila("Seleccion") = True
+                Next
+                f.EjecutarProceso("GenerarCuaderno19")
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.Contains("generado con éxito"))
+        End Using
+        Dim registros = File.ReadAllLines("C:/Cuaderno19.txt").Select(Function(l) Left(l, 2)).Where(Function(r) r <> "").ToArray()
+        Assert.Equal({"51", "53", "56", "56", "56", "56", "58", "59"}, registros)
+        Assert.Equal(2, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro WHERE idTipSituacionCobro = 1")))
+    End Sub
+End Class
