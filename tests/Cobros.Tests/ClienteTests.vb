@@ -34,3 +34,29 @@ Public Class ClienteTests
                  End Sub)
     End Sub
 End Class
+
+''' <summary>A billable concept's record form (001 CntFacturable_F_General), as its list opens it.</summary>
+<Collection("BaseDatosCobros")>
+Public Class CntFacturableTests
+    Private ReadOnly mBD As BaseDatosCobros
+
+    Public Sub New(ByVal bd As BaseDatosCobros)
+        mBD = bd
+    End Sub
+
+    <Fact>
+    Public Sub FichaGrabaElPrecioDelConcepto()
+        EnHiloUI(Sub()
+                     Dim ficha As New EvdeLia.CntFacturable_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+                     ficha.idTabla = 2
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Assert.Equal("Desplazamiento", ficha.Controls.Find("text_1", True).Single().Text)
+                     ficha.Controls.Find("text_2", True).Single().Text = "18"
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(18.0, CDbl(BaseDatosCobros.Valor("SELECT Precio FROM CntFacturable WHERE idCntFacturable = 2")))
+    End Sub
+End Class
