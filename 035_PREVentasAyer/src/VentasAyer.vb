@@ -71,9 +71,9 @@ Public Class VentasAyer
         Dim SedeTPV As DataTable
         Dim Sede As DataTable
         Dim lFecha As String
-        ' The branch is looked up by the combo's list position, and the click shows nothing at all
+        ' The branch is looked up by the id chosen in the combo, and the click shows nothing at all
         ' when no row matches.
-        SedeTodos = NGSQL.EjecutarSelect("SELECT Nombre FROM CfgEmpSede WHERE idCfgEmpSede=" & cmbDestinos.SelectedIndex, Grid.tipoAcceso.Consulta)
+        SedeTodos = NGSQL.EjecutarSelect("SELECT Nombre FROM CfgEmpSede WHERE idCfgEmpSede=" & cmbDestinos.SelectedValue, Grid.tipoAcceso.Consulta)
 
         If SedeTodos.Rows.Count > 0 Then
             ' Only a branch named exactly "CENTRAL" gets the general summary procedure; every

@@ -515,3 +515,37 @@ INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Period
 GO
 INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Periodo) VALUES (3002, 3000, 1, 50, 60)
 GO
+-- The shops: the central one answers as CENTRAL (035 VentasAyer reads its sales from PEA_EA_VentasAyer_T_General),
+-- the second shop's databases on this machine's stand-in (database/CODE_TIENDA2_*, at 127.0.0.1 and the
+-- stand-in's port, that of stubs/SqlServer/standin.settings) and its closed sales copied here as TPV<shop> (035).
+UPDATE CfgEmpSede SET Nombre = 'CENTRAL' WHERE idCfgEmpSede = 1
+GO
+INSERT INTO CfgEmpSede (idCfgEmpSede, Nombre, Central, BBDDDatos, BBDDSeguridad, IP, BBDDLocal) VALUES (3000, 'TIENDA2', 0, 'CODE_TIENDA2_CD', 'CODE_TIENDA2_CS', '127.0.0.1,14330', 0)
+GO
+CREATE TABLE TPVTIENDA2 (
+    Fecha DATETIME NULL,
+    DesLinea NVARCHAR(400) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    Total FLOAT NULL
+)
+GO
+INSERT INTO TPVTIENDA2 (Fecha, DesLinea, Cantidad, PreUni, Total) VALUES ('14/12/2026', 'Tornillo M8', 20, 0.3, 7.26)
+GO
+INSERT INTO TPVTIENDA2 (Fecha, DesLinea, Cantidad, PreUni, Total) VALUES ('14/12/2026', 'Llave inglesa', 2, 12, 29.04)
+GO
+-- 035: the central shop's sales lines of one day.
+CREATE PROCEDURE PEA_EA_VentasAyer_T_General @fecha DATETIME AS
+SELECT AlVentaLin.DesLinea AS [Descripción Linea], AlVentaLin.Cantidad, AlVentaLin.PreUni AS [Precio Unitario], AlVentaLin.Total
+FROM AlVenta INNER JOIN AlVentaLin ON AlVenta.idAlVenta = AlVentaLin.idAlVenta
+WHERE AlVenta.Fecha = @fecha ORDER BY AlVenta.idAlVenta, AlVentaLin.idAlVentaLin
+GO
+-- 001 EA_VentasTiendas: the sales between two dates per warehouse (shop) and day.
+CREATE PROCEDURE PEA_EA_VENTASTIENDAS_T_GENERAL @fechaInicio DATETIME, @fechaFin DATETIME AS
+SELECT Almacen.NomAlmacen AS Tienda, AlVenta.Fecha, COUNT(DISTINCT AlVenta.idAlVenta) AS Ventas, SUM(AlVentaLin.Cantidad) AS Unidades,
+    SUM(AlVentaLin.Total) AS Total
+FROM AlVenta INNER JOIN AlVentaLin ON AlVenta.idAlVenta = AlVentaLin.idAlVenta
+    LEFT OUTER JOIN Almacen ON AlVentaLin.idAlmacen = Almacen.idAlmacen
+WHERE AlVenta.Fecha BETWEEN @fechaInicio AND @fechaFin
+GROUP BY Almacen.NomAlmacen, AlVenta.Fecha ORDER BY AlVenta.Fecha, Almacen.NomAlmacen
+GO
