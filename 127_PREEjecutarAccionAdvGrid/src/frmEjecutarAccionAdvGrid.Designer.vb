@@ -79,6 +79,7 @@ Partial Class frmEjecutarAccionAdvGrid
         Me.btnImprimir.TabIndex = 0
         Me.btnImprimir.Text = "Imprimir"
         Me.btnImprimir.UseVisualStyleBackColor = False
+        Me.btnImprimir.ContextMenuStrip = Me.CmBtnImprimir
         '
         'btnHerramientas
         '

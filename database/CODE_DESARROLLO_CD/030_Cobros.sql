@@ -576,3 +576,89 @@ GO
 CREATE PROCEDURE PBuscar_TipEstanteria @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idTipEstanteria, desTipEstanteria FROM TipEstanteria WHERE idTipEstanteria <> 0 ORDER BY desTipEstanteria
 GO
+-- 085 statistics: the sales of the invoices between two dates (@caso says which filters hold; -1 is "all"), the
+-- salesperson being the customer's staff (RlPerCli), the factory the supplier of the article (MatAnexo), the province
+-- that of the customer's default address; and the purchases per supplier. The prints read the same procedures.
+CREATE PROCEDURE PEA_EA_EstadisticasVentasCompras_T_General @caso INT, @fechaIni DATETIME, @fechaFin DATETIME, @idComercial INT, @idContador INT AS
+SELECT RlPerCli.idPersonal, Personal.Nombre AS Comercial, FaVenta.idCliente, Cliente.RazonSocial AS Cliente,
+    COUNT(*) AS Facturas, SUM(FaVenta.BaseImponible) AS BaseImponible, SUM(FaVenta.Total) AS Total
+FROM FaVenta INNER JOIN Cliente ON FaVenta.idCliente = Cliente.idCliente
+    LEFT OUTER JOIN RlPerCli ON RlPerCli.idCliente = FaVenta.idCliente LEFT OUTER JOIN Personal ON RlPerCli.idPersonal = Personal.idPersonal
+WHERE FaVenta.Fecha BETWEEN @fechaIni AND @fechaFin AND (@caso IN (1, 2) OR RlPerCli.idPersonal = @idComercial)
+    AND (@caso IN (1, 3) OR FaVenta.idCfgContador = @idContador)
+GROUP BY RlPerCli.idPersonal, Personal.Nombre, FaVenta.idCliente, Cliente.RazonSocial ORDER BY Personal.Nombre, Cliente.RazonSocial
+GO
+CREATE PROCEDURE PEV_Tipo_Cliente @caso INT, @fechaIni DATETIME, @fechaFin DATETIME, @idComercial INT, @idContador INT AS
+SELECT RlPerCli.idPersonal, Personal.Nombre AS Comercial, Cliente.idTipCliente, TipCliente.DesTipCliente AS TipoCliente, FaVenta.idCfgContador,
+    COUNT(*) AS Facturas, SUM(FaVenta.Total) AS Total
+FROM FaVenta INNER JOIN Cliente ON FaVenta.idCliente = Cliente.idCliente LEFT OUTER JOIN TipCliente ON Cliente.idTipCliente = TipCliente.idTipCliente
+    LEFT OUTER JOIN RlPerCli ON RlPerCli.idCliente = FaVenta.idCliente LEFT OUTER JOIN Personal ON RlPerCli.idPersonal = Personal.idPersonal
+WHERE FaVenta.Fecha BETWEEN @fechaIni AND @fechaFin AND (@caso IN (1, 2) OR RlPerCli.idPersonal = @idComercial)
+    AND (@caso IN (1, 3) OR FaVenta.idCfgContador = @idContador)
+GROUP BY RlPerCli.idPersonal, Personal.Nombre, Cliente.idTipCliente, TipCliente.DesTipCliente, FaVenta.idCfgContador ORDER BY TipCliente.DesTipCliente
+GO
+CREATE PROCEDURE PEV_Cliente_Fabrica @caso INT, @fechaIni DATETIME, @fechaFin DATETIME, @idProveedor INT, @idCliente INT AS
+SELECT RlPerCli.idPersonal, MatAnexo.idProveedor, Proveedor.RazonSocial AS Fabrica, Cliente.RazonSocial AS Cliente,
+    SUM(FaVentaLin.Cantidad) AS Cantidad, SUM(FaVentaLin.Total) AS Total
+FROM FaVenta INNER JOIN FaVentaLin ON FaVenta.idFaVenta = FaVentaLin.idFaVenta INNER JOIN Cliente ON FaVenta.idCliente = Cliente.idCliente
+    LEFT OUTER JOIN MatAnexo ON FaVentaLin.idMaterial = MatAnexo.idMaterial LEFT OUTER JOIN Proveedor ON MatAnexo.idProveedor = Proveedor.idProveedor
+    LEFT OUTER JOIN RlPerCli ON RlPerCli.idCliente = FaVenta.idCliente
+WHERE FaVenta.Fecha BETWEEN @fechaIni AND @fechaFin AND (@caso IN (1, 2) OR MatAnexo.idProveedor = @idProveedor)
+    AND (@caso IN (1, 3) OR FaVenta.idCliente = @idCliente)
+GROUP BY RlPerCli.idPersonal, MatAnexo.idProveedor, Proveedor.RazonSocial, Cliente.RazonSocial ORDER BY Proveedor.RazonSocial, Cliente.RazonSocial
+GO
+CREATE PROCEDURE PEV_Fabrica @caso INT, @fechaIni DATETIME, @fechaFin DATETIME, @idComercial INT, @idContador INT AS
+SELECT RlPerCli.idPersonal, MatAnexo.idProveedor, Proveedor.RazonSocial AS Fabrica, SUM(FaVentaLin.Cantidad) AS Cantidad, SUM(FaVentaLin.Total) AS Total
+FROM FaVenta INNER JOIN FaVentaLin ON FaVenta.idFaVenta = FaVentaLin.idFaVenta
+    LEFT OUTER JOIN MatAnexo ON FaVentaLin.idMaterial = MatAnexo.idMaterial LEFT OUTER JOIN Proveedor ON MatAnexo.idProveedor = Proveedor.idProveedor
+    LEFT OUTER JOIN RlPerCli ON RlPerCli.idCliente = FaVenta.idCliente
+WHERE FaVenta.Fecha BETWEEN @fechaIni AND @fechaFin AND (@caso IN (1, 2) OR RlPerCli.idPersonal = @idComercial)
+    AND (@caso IN (1, 3) OR FaVenta.idCfgContador = @idContador)
+GROUP BY RlPerCli.idPersonal, MatAnexo.idProveedor, Proveedor.RazonSocial ORDER BY Proveedor.RazonSocial
+GO
+CREATE PROCEDURE PEV_Cliente_Fabrica_Provincia @caso INT, @fechaIni DATETIME, @fechaFin DATETIME, @idComercial INT, @idProvincia INT AS
+SELECT RlPerCli.idPersonal, MatAnexo.idProveedor, CliDomicilio.idTipProvincia, TipProvincia.desTipProvincia AS Provincia,
+    Proveedor.RazonSocial AS Fabrica, Cliente.RazonSocial AS Cliente, SUM(FaVentaLin.Total) AS Total
+FROM FaVenta INNER JOIN FaVentaLin ON FaVenta.idFaVenta = FaVentaLin.idFaVenta INNER JOIN Cliente ON FaVenta.idCliente = Cliente.idCliente
+    LEFT OUTER JOIN MatAnexo ON FaVentaLin.idMaterial = MatAnexo.idMaterial LEFT OUTER JOIN Proveedor ON MatAnexo.idProveedor = Proveedor.idProveedor
+    LEFT OUTER JOIN RlPerCli ON RlPerCli.idCliente = FaVenta.idCliente
+    LEFT OUTER JOIN CliDomicilio ON CliDomicilio.idCliente = FaVenta.idCliente AND CliDomicilio.Predeterminado = 1
+    LEFT OUTER JOIN TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia
+WHERE FaVenta.Fecha BETWEEN @fechaIni AND @fechaFin AND (@caso IN (1, 2) OR RlPerCli.idPersonal = @idComercial)
+    AND (@caso IN (1, 3) OR CliDomicilio.idTipProvincia = @idProvincia)
+GROUP BY RlPerCli.idPersonal, MatAnexo.idProveedor, CliDomicilio.idTipProvincia, TipProvincia.desTipProvincia, Proveedor.RazonSocial, Cliente.RazonSocial
+ORDER BY TipProvincia.desTipProvincia, Proveedor.RazonSocial
+GO
+CREATE PROCEDURE PEV_Ventas_Material_Proveedor @caso INT, @fechaIni DATETIME, @fechaFin DATETIME, @idProveedor INT AS
+SELECT Proveedor.RazonSocial AS Proveedor, Material.Descripcion AS Material, SUM(FaVentaLin.Cantidad) AS Cantidad, SUM(FaVentaLin.Total) AS Total
+FROM FaVenta INNER JOIN FaVentaLin ON FaVenta.idFaVenta = FaVentaLin.idFaVenta INNER JOIN Material ON FaVentaLin.idMaterial = Material.idMaterial
+    LEFT OUTER JOIN MatAnexo ON FaVentaLin.idMaterial = MatAnexo.idMaterial LEFT OUTER JOIN Proveedor ON MatAnexo.idProveedor = Proveedor.idProveedor
+WHERE FaVenta.Fecha BETWEEN @fechaIni AND @fechaFin AND (@caso = 1 OR MatAnexo.idProveedor = @idProveedor)
+GROUP BY Proveedor.RazonSocial, Material.Descripcion ORDER BY Proveedor.RazonSocial, Material.Descripcion
+GO
+CREATE PROCEDURE PEC_Fabrica @caso INT, @fechaIni DATETIME, @fechaFin DATETIME, @idContador INT AS
+SELECT FaCompra.idProveedor, Proveedor.RazonSocial AS Fabrica, COUNT(*) AS Facturas, SUM(FaCompra.BaseImponible) AS BaseImponible, SUM(FaCompra.Total) AS Total
+FROM FaCompra LEFT OUTER JOIN Proveedor ON FaCompra.idProveedor = Proveedor.idProveedor
+WHERE FaCompra.Fecha BETWEEN @fechaIni AND @fechaFin AND (@caso = 1 OR FaCompra.idCfgContador = @idContador)
+GROUP BY FaCompra.idProveedor, Proveedor.RazonSocial ORDER BY Proveedor.RazonSocial
+GO
+CREATE PROCEDURE PBuscar_Provincia AS
+SELECT idTipProvincia, desTipProvincia FROM TipProvincia WHERE idTipProvincia <> 0 ORDER BY desTipProvincia
+GO
+-- The statistics' prints (085): the menu item's name, the layout under RECURSOS\RPT and its procedure.
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (3000, 3025, 'VentasClienteComercial.rpt', 'IVCC', '\RECURSOS\RPT\', 'PEA_EA_EstadisticasVentasCompras_T_General', 1, 1, 0)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (3001, 3025, 'VentasTipoCliente.rpt', 'IVTC', '\RECURSOS\RPT\', 'PEV_Tipo_Cliente', 1, 1, 0)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (3002, 3025, 'VentasClienteFabrica.rpt', 'IVCF', '\RECURSOS\RPT\', 'PEV_Cliente_Fabrica', 1, 1, 0)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (3003, 3025, 'VentasFabrica.rpt', 'IVF', '\RECURSOS\RPT\', 'PEV_Fabrica', 1, 1, 0)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (3004, 3025, 'VentasClienteFabricaProvincia.rpt', 'IVCFP', '\RECURSOS\RPT\', 'PEV_Cliente_Fabrica_Provincia', 1, 1, 0)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (3005, 3025, 'VentasMaterialProveedor.rpt', 'IVMP', '\RECURSOS\RPT\', 'PEV_Ventas_Material_Proveedor', 1, 1, 0)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (3006, 3025, 'ComprasFabrica.rpt', 'ICF', '\RECURSOS\RPT\', 'PEC_Fabrica', 1, 1, 0)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (3007, 3025, 'ComprasInformeGeneral.rpt', 'IG', '\RECURSOS\RPT\', 'PEC_Fabrica', 1, 1, 0)
+GO
