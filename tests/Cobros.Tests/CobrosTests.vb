@@ -8,7 +8,7 @@ Imports PREEACobrarCobros
 <Collection("BaseDatosCobros")>
 Public Class CobrosTests
 
-    Private Shared Function Vista(ByVal f As Form) As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend Shared Function Vista(ByVal f As Form) As DevExpress.XtraGrid.Views.Grid.GridView
         Return CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
     End Function
 
@@ -108,5 +108,30 @@ Public Class Cuaderno19Tests
         Dim registros = File.ReadAllLines("C:/Cuaderno19.txt").Select(Function(l) Left(l, 2)).Where(Function(r) r <> "").ToArray()
         Assert.Equal({"51", "53", "56", "56", "56", "56", "58", "59"}, registros)
         Assert.Equal(2, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro WHERE idTipSituacionCobro = 1")))
+    End Sub
+End Class
+
+''' <summary>The sales and purchase statistics (085 EA_EstadisticasVentasCompras_T_General).</summary>
+<Collection("BaseDatosCobros")>
+Public Class EstadisticasTests
+
+    <Fact>
+    Public Sub CadaInformeDeVentasMuestraLasFacturasEntreFechas()
+        Using avisos As New Mensajes
+            Using f As New PREEAEstadisticasVentasCompras.EA_EstadisticasVentasCompras_T_General
+                f.Show()
+                CType(f.Controls.Find("FechaInicio", True).Single(), DateTimePicker).Value = New Date(2026, 11, 1)
+                CType(f.Controls.Find("FechaFin", True).Single(), DateTimePicker).Value = New Date(2026, 12, 31)
+                Dim informe = CType(f.Controls.Find("CmbInforme", True).Single(), ComboBox)
+                Dim filas As New List(Of Integer)
+                For i As Integer = 0 To 5
+                    informe.SelectedIndex = i
+                    CType(f.Controls.Find("BtnBuscar", True).Single(), Button).PerformClick()
+                    filas.Add(CobrosTests.Vista(f).RowCount)
+                Next
+                Assert.Equal("2 2 3 3 3 2", String.Join(" ", filas))
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
     End Sub
 End Class

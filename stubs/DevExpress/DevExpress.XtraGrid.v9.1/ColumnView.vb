@@ -210,7 +210,8 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>
         ''' Creates a visible column per data field when the view has none, or when none of its
-        ''' columns matches the new data (a different query); columns the code made stay.
+        ''' columns matches the new data, or when all its columns were made here for other fields
+        ''' (a different query); columns the code made stay.
         ''' </summary>
         Private Sub PopulateColumns()
             If _table Is Nothing Then Return
@@ -218,7 +219,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             For Each c As GridColumn In _columns
                 If c.FieldName <> "" AndAlso _table.Columns.Contains(c.FieldName) Then anyMatch = True : Exit For
             Next
-            If _columns.Count > 0 AndAlso anyMatch Then Return
+            Dim otrosCampos As Boolean = _columns.Cast(Of GridColumn).All(Function(c) c.AutoCreated) AndAlso
+                (_columns.Count <> _table.Columns.Count OrElse Not _columns.Cast(Of GridColumn).All(Function(c) _table.Columns.Contains(c.FieldName)))
+            If _columns.Count > 0 AndAlso anyMatch AndAlso Not otrosCampos Then Return
             _quiet += 1
             _populating = True
             Try
