@@ -8,6 +8,7 @@ Public Class BaseDatosCobros
 
     Public Const BaseDatos As String = "COBROSPRUEBA_CD"
     Public Const TablaSeguridad As String = "SegCobros"
+    Public Const BaseDatosTienda As String = "COBROSPRUEBA_TIENDA2_CD"
 
     Public Sub New()
         MyBase.New(BaseDatos, "COBROSPRUEBA_CS")
@@ -20,6 +21,13 @@ Public Class BaseDatosCobros
                 EjecutarScript(par(1), File.ReadAllText(f))
             Next
         Next
+        ' The second shop: its database from database/CODE_TIENDA2_CD, its CfgEmpSede row pointing at it here.
+        Ejecutar("master", "IF DB_ID('" & BaseDatosTienda & "') IS NOT NULL DROP DATABASE " & BaseDatosTienda)
+        Ejecutar("master", "CREATE DATABASE " & BaseDatosTienda)
+        For Each f As String In Directory.GetFiles(Path.Combine(raiz, "CODE_TIENDA2_CD"), "*.sql")
+            EjecutarScript(BaseDatosTienda, File.ReadAllText(f))
+        Next
+        Ejecutar("UPDATE CfgEmpSede SET IP = '" & Servidor & "', BBDDDatos = CASE idCfgEmpSede WHEN 1 THEN '" & BDDatos & "' ELSE '" & BaseDatosTienda & "' END")
         Ejecutar("SELECT CfgCampo.idCfgCampo, NombreInterno, NombreExterno, idCfgCampoPadre, idCfgTipoCampo, Orden, idCfgTipoFicha, " &
                  "Ver, Crear, Modificar, Eliminar, Imprimir, Exportar INTO " & TablaSeguridad & " FROM " & BDSeguridad & ".dbo.CfgCampo CfgCampo " &
                  "INNER JOIN " & BDSeguridad & ".dbo.CfgRGruCam CfgRGruCam ON CfgCampo.idCfgCampo = CfgRGruCam.idCfgCampo WHERE CfgRGruCam.idCfgGrupo = 1")

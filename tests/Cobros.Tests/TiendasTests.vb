@@ -1,0 +1,55 @@
+''' <summary>
+''' The shops' sales: yesterday's per shop (035 VentasAyer), all shops between dates (115 PREVentasEntreTiendas, each
+''' CfgEmpSede's database) and the older per-warehouse screen (001 EA_VentasTiendas_T_General).
+''' </summary>
+<Collection("BaseDatosCobros")>
+Public Class TiendasTests
+
+    Private Shared Function Caja(Of T As Control)(ByVal f As Form, ByVal nombre As String) As T
+        Return CType(f.Controls.Find(nombre, True).Single(), T)
+    End Function
+
+    <Fact>
+    Public Sub VentasAyerDeOtraTiendaSaleDeSuTablaTPV()
+        Using avisos As New Mensajes
+            Using f As New PREVentasAyer.VentasAyer
+                f.Show()
+                Caja(Of ComboBox)(f, "cmbDestinos").SelectedValue = 3000
+                Caja(Of DateTimePicker)(f, "Txt_Fecha_Venta").Value = New Date(2026, 12, 14)
+                Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnCargarDatos").PerformClick()
+                Assert.Equal(2, CobrosTests.Vista(f).RowCount)
+                Assert.Equal("Tornillo M8", CobrosTests.Vista(f).GetRowCellValue(0, "Descripción Linea").ToString)
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VentasEntreTiendasJuntaLasVentasDeCadaSede()
+        Using avisos As New Mensajes
+            Using f As New PREVentasEntreTiendas.PREVentasEntreTiendas
+                f.Show()
+                Caja(Of DateTimePicker)(f, "FechaIni").Value = New Date(2026, 12, 14)
+                Caja(Of DateTimePicker)(f, "FechaFin").Value = New Date(2026, 12, 15)
+                Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnCargarDatos").PerformClick()
+                Dim tiendas = Enumerable.Range(0, CobrosTests.Vista(f).RowCount).Select(Function(h) CobrosTests.Vista(f).GetRowCellValue(h, "TIENDA").ToString)
+                Assert.Equal("CENTRAL CENTRAL TIENDA2 TIENDA2", String.Join(" ", tiendas))
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VentasTiendasAgrupaPorAlmacenYDia()
+        Using avisos As New Mensajes
+            Using f As New EvdeLia.EA_VentasTiendas_T_General
+                f.Show()
+                Caja(Of DateTimePicker)(f, "txt_EA_VentasTiendas_0").Value = New Date(2026, 12, 13)
+                f.GetType.GetMethod("CargarAdvacedGrid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {"13/12/2026", "15/12/2026"})
+                Assert.Equal(2, CobrosTests.Vista(f).RowCount)
+                Assert.Equal("Central", CobrosTests.Vista(f).GetRowCellValue(0, "Tienda").ToString)
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+    End Sub
+End Class
