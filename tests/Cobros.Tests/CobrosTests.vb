@@ -19,18 +19,23 @@ Public Class CobrosTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub GenerarCobrosCreaUnCobroPorPlazoConSuVencimiento()
+    ''' <summary>"Generar Cobros" on the invoices ticked, none with collections yet; the messages it shows.</summary>
+    Private Shared Function GenerarCobros(ByVal ParamArray idsFaVenta() As Integer) As List(Of String)
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "UPDATE FaVenta SET idTipEstadoFaVenta = 0")
         Using avisos As New Mensajes
             Using f As New EA_FaVenta_T_General
                 f.Show()
-                Marcar(f, "idFaVenta", 1, 2)
+                Marcar(f, "idFaVenta", idsFaVenta)
                 f.EjecutarProceso("ActualizarDatos")
             End Using
-            Assert.Empty(avisos.Textos)
+            Return avisos.Textos
         End Using
+    End Function
+
+    <Fact>
+    Public Sub GenerarCobrosCreaUnCobroPorPlazoConSuVencimiento()
+        Assert.Empty(GenerarCobros(1, 2))
         Dim cobros As DataTable = BaseDatosCobros.Tabla("SELECT idFaVenta, FechaVencimiento, Importe, idTipSituacionCobro, idCliBanco FROM GstCobro ORDER BY idFaVenta, FechaVencimiento")
         Assert.Equal(3, cobros.Rows.Count)
         Assert.Equal(New Date(2026, 12, 10), CDate(cobros.Rows(0)("FechaVencimiento")))
@@ -44,16 +49,7 @@ Public Class CobrosTests
 
     <Fact>
     Public Sub FacturaSinCondicionDePagoAvisaYNoCreaCobros()
-        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
-        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "UPDATE FaVenta SET idTipEstadoFaVenta = 0")
-        Using avisos As New Mensajes
-            Using f As New EA_FaVenta_T_General
-                f.Show()
-                Marcar(f, "idFaVenta", 3)
-                f.EjecutarProceso("ActualizarDatos")
-            End Using
-            Assert.Contains(avisos.Textos, Function(t) t.Contains("FV-0003"))
-        End Using
+        Assert.Contains(GenerarCobros(3), Function(t) t.Contains("FV-0003"))
         Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro")))
     End Sub
 

@@ -1,0 +1,96 @@
+''' <summary>
+''' The record forms as the main window opens them from their lists (estado modificar, idTabla, CargaFormulario): the
+''' customer (037 Cliente_F_General), the billable concept (001 CntFacturable_F_General), the collection (029
+''' GstCobro_F_General), the catalogue (036 Catalogo_F_General); and the C19 folder (080 PRERutaC19).
+''' </summary>
+<Collection("BaseDatosCobros")>
+Public Class FichasTests
+    Private ReadOnly mBD As BaseDatosCobros
+
+    Public Sub New(ByVal bd As BaseDatosCobros)
+        mBD = bd
+    End Sub
+
+    Private Function Abrir(Of T As Form)(ByVal ficha As T, ByVal id As Integer) As T
+        Dim f As Object = ficha
+        f.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+        f.idTabla = id
+        f.CargaFormulario(mBD.Seguridad(), 1)
+        ficha.Show()
+        Application.DoEvents()
+        Return ficha
+    End Function
+
+    Private Shared Function Caja(ByVal ficha As Form, ByVal nombre As String) As Control
+        Return ficha.Controls.Find(nombre, True).Single()
+    End Function
+
+    ''' <summary>A click on row fila of the related tables' list, as the user picks one.</summary>
+    Private Shared Sub MostrarRelacion(ByVal ficha As PREFormFicha.FormFicha, ByVal fila As Integer)
+        ficha.TDBGridBTN.Row = fila
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha.TDBGridBTN, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub FichaMuestraCabeceraYBancosDelCliente()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PRECliente.Cliente_F_General, 1)
+                     Assert.Equal("Construcciones Lema", Caja(ficha, "text_1").Text)
+                     Assert.Equal("clianexo", ficha.tablaRel)
+                     Assert.Equal("B15000001", Caja(ficha, "txtclianexo_3").Text)
+                     MostrarRelacion(ficha, 3)
+                     Assert.Equal("clibanco", ficha.tablaRel)
+                     Assert.Equal("0200051332", Caja(ficha, "txtclibanco_5").Text)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FichaGrabaElPrecioDelConcepto()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New EvdeLia.CntFacturable_F_General, 2)
+                     Assert.Equal("Desplazamiento", Caja(ficha, "text_1").Text)
+                     Caja(ficha, "text_2").Text = "18"
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(18.0, CDbl(BaseDatosCobros.Valor("SELECT Precio FROM CntFacturable WHERE idCntFacturable = 2")))
+    End Sub
+
+    <Fact>
+    Public Sub CobroMuestraSuFacturaYElBancoDeGestion()
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, BancoCliente, idBancoPropio, idTipSituacionCobro, Importe, NumFactura, ImporteFactura) VALUES (1, 1, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema S.L.', 1, 'Banco Norte', 1, 0, 605, 'FV-0001', 1210)")
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREGstCobro.GstCobro_F_General, 1)
+                     Assert.Equal("FV-0001", Caja(ficha, "text_15").Text)
+                     Assert.Equal("1.210,00", Caja(ficha, "text_16").Text)
+                     Assert.Equal("Banco Norte", Caja(ficha, "text_17").Text)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CatalogoListaLosClientesSinElCatalogo()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PRECatalogo.Catalogo_F_General, 1)
+                     Assert.Equal("catanexo", ficha.tablaRel)
+                     MostrarRelacion(ficha, 2)
+                     Assert.Equal("norlcatclli", ficha.tablaRel)
+                     Assert.Equal("Ana Torres", ficha.TDBGrid1.Columns("Nombre").CellText(0))
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RutaCuaderno19SeGuardaEnLaContabilidadDeLaEmpresa()
+        EnHiloUI(Sub()
+                     Using f As New PRECuadernillo19.PRERutaC19
+                         f.Show()
+                         f.Controls.Find("TxtRutaC19", True).Single().Text = "/srv/remesas"
+                         CType(f.Controls.Find("TBtnGuardar", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                     End Using
+                 End Sub)
+        Assert.Equal("/srv/remesas", BaseDatosCobros.Valor("SELECT DirRutaCuaderno19 FROM EmpContabilidad WHERE idEmpContabilidad = 1").ToString)
+    End Sub
+End Class
