@@ -550,11 +550,11 @@ WHERE AlVenta.Fecha BETWEEN @fechaInicio AND @fechaFin
 GROUP BY Almacen.NomAlmacen, AlVenta.Fecha ORDER BY AlVenta.Fecha, Almacen.NomAlmacen
 GO
 -- PBuscar_<entity>: the rows the searches of the customer's and the catalogue's record forms offer (@opcional = the
--- record, @caso = the related table); the boxes take the columns at their CbBuscarPosicion.
+-- record, @caso = the related table); the boxes take the columns at their CbBuscarPosicion, the code the ones it reads.
 CREATE PROCEDURE PBuscar_Cliente @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idCliente, Nombre, RazonSocial FROM Cliente ORDER BY Nombre
 GO
-CREATE PROCEDURE PBuscar_Personal @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+CREATE PROCEDURE PBuscar_PersonalActivo @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idPersonal, Nombre, Apellido1, Apellido2 FROM Personal ORDER BY Nombre
 GO
 CREATE PROCEDURE PBuscar_CntCli @opcional INT = 0, @caso NVARCHAR(50) = '' AS
@@ -564,7 +564,7 @@ CREATE PROCEDURE PBuscar_MatCli @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT MtrTipo.Tipo, Material.idMaterial, Material.Descripcion
 FROM Material LEFT OUTER JOIN MtrTipo ON Material.idMtrTipo = MtrTipo.idMtrTipo WHERE Material.Venta = 1 ORDER BY Material.Descripcion
 GO
-CREATE PROCEDURE PBuscar_TipIdioma @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+CREATE PROCEDURE PBuscar_Idioma @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idTipIdioma, desTipIdioma FROM TipIdioma WHERE idTipIdioma <> 0 ORDER BY desTipIdioma
 GO
 CREATE PROCEDURE PBuscar_CnPago @opcional INT = 0, @caso NVARCHAR(50) = '' AS
@@ -573,7 +573,7 @@ GO
 CREATE PROCEDURE PBuscar_TipDiaPago @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idTipDiaPago, desTipDiaPago, Dia1, Dia2, Dia3 FROM TipDiaPago ORDER BY idTipDiaPago
 GO
-CREATE PROCEDURE PBuscar_TipEstanteria @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+CREATE PROCEDURE PBuscar_Estanteria @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idTipEstanteria, desTipEstanteria FROM TipEstanteria WHERE idTipEstanteria <> 0 ORDER BY desTipEstanteria
 GO
 -- 085 statistics: the sales of the invoices between two dates (@caso says which filters hold; -1 is "all"), the
