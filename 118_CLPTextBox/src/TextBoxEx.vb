@@ -293,7 +293,8 @@ Public Class TextBoxEx
 
         Dim numero As Double
         Dim fecha As Date
-        Select Case CInt(mTipoTexto)
+        ' The type rules what is typed; a box that a search fills (CbBuscarEntidad) holds the search's column.
+        Select Case If(String.IsNullOrEmpty(mBuscarEntidad), CInt(mTipoTexto), CInt(TipTexto.Normal))
             Case TipTexto.Numerico, TipTexto.Entero, TipTexto.SoloNumeros, TipTexto.NumeroPositivo
                 If Not LeerNumero(texto, numero) Then Return True
             Case TipTexto.Fecha

@@ -78,8 +78,16 @@ Public Class FichasTests
                      MostrarRelacion(ficha, 2)
                      Assert.Equal("norlcatclli", ficha.tablaRel)
                      Assert.Equal("Ana Torres", ficha.TDBGrid1.Columns("Nombre").CellText(0))
+
+                     ' Ana Torres takes the catalogue: a new row of its clients, the client picked in the search.
+                     MostrarRelacion(ficha, 1)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "TxtRlCatCli_2").Text = "2"
+                     Caja(ficha, "Cliente_1").Text = "Ana Torres"
+                     ficha.GrabarRelacion()
                      ficha.Close()
                  End Sub)
+        Assert.Equal(1, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM RlCatCli WHERE idCatalogo = 1 AND idCliente = 2")))
     End Sub
 
     <Fact>
