@@ -1,0 +1,133 @@
+Imports PREEAFaVenta
+Imports PREEACobrarCobros
+
+''' <summary>
+''' Collections: invoices to collections (059 EA_FaVenta_T_General, NEGPrilaLin.Cobros) and collecting one
+''' (017 FrmCobrar).
+''' </summary>
+<Collection("BaseDatosCobros")>
+Public Class CobrosTests
+
+    Friend Shared Function Vista(ByVal f As Form) As DevExpress.XtraGrid.Views.Grid.GridView
+        Return CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+    End Function
+
+    Private Shared Sub Marcar(ByVal f As Form, ByVal columna As String, ByVal ParamArray ids() As Integer)
+        Dim grid = Vista(f)
+        For h As Integer = 0 To grid.RowCount - 1
+            If ids.Contains(CInt(grid.GetRowCellValue(h, columna))) Then grid.SetRowCellValue(h, "Seleccion", True)
+        Next
+    End Sub
+
+    ''' <summary>"Generar Cobros" on the invoices ticked, none with collections yet; the messages it shows.</summary>
+    Private Shared Function GenerarCobros(ByVal ParamArray idsFaVenta() As Integer) As List(Of String)
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "UPDATE FaVenta SET idTipEstadoFaVenta = 0")
+        Using avisos As New Mensajes
+            Using f As New EA_FaVenta_T_General
+                f.Show()
+                Marcar(f, "idFaVenta", idsFaVenta)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Return avisos.Textos
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub GenerarCobrosCreaUnCobroPorPlazoConSuVencimiento()
+        Assert.Empty(GenerarCobros(1, 2))
+        Dim cobros As DataTable = BaseDatosCobros.Tabla("SELECT idFaVenta, FechaVencimiento, Importe, idTipSituacionCobro, idCliBanco FROM GstCobro ORDER BY idFaVenta, FechaVencimiento")
+        Assert.Equal(3, cobros.Rows.Count)
+        Assert.Equal(New Date(2026, 12, 10), CDate(cobros.Rows(0)("FechaVencimiento")))
+        Assert.Equal(New Date(2027, 1, 10), CDate(cobros.Rows(1)("FechaVencimiento")))
+        Assert.Equal(605.0, CDbl(cobros.Rows(0)("Importe")))
+        Assert.Equal(242.0, CDbl(cobros.Rows(2)("Importe")))
+        Assert.Equal(1, CInt(cobros.Rows(0)("idCliBanco")))
+        Assert.Equal(1, CInt(BaseDatosCobros.Valor("SELECT idTipEstadoFaVenta FROM FaVenta WHERE idFaVenta = 1")))
+        Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT idTipEstadoFaVenta FROM FaVenta WHERE idFaVenta = 3")))
+    End Sub
+
+    <Fact>
+    Public Sub FacturaSinCondicionDePagoAvisaYNoCreaCobros()
+        Assert.Contains(GenerarCobros(3), Function(t) t.Contains("FV-0003"))
+        Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro")))
+    End Sub
+
+    <Fact>
+    Public Sub CobrarPorMenosDejaCobradoElImporteYCreaOtroCobroPorElResto()
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, Nombre, RazonSocial, idCliBanco, BancoCliente, idBancoPropio, idTipSituacionCobro, Importe, NumFactura, ImporteFactura) VALUES (1, 1, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 1, 'Banco Norte', 1, 0, 605, 'FV-0001', 1210)")
+        EnHiloUI(Sub()
+                     Using f As New FrmCobrar(1)
+                         f.Show()
+                         Application.DoEvents()
+                         Dim importe = f.Controls.Find("TxtImporteACobrar", True).Single()
+                         importe.Text = "400"
+                         f.GetType.GetMethod("TxtImporteACobrar_Validated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {importe, EventArgs.Empty})
+                         CType(f.Controls.Find("cmbFormaPago", True).Single(), ComboBox).SelectedValue = 3
+                         CType(f.Controls.Find("TBtnCobrar", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                     End Using
+                 End Sub)
+        Dim cobros As DataTable = BaseDatosCobros.Tabla("SELECT Importe, idTipSituacionCobro, idTipFormaPago FROM GstCobro ORDER BY idGstCobro")
+        Assert.Equal(2, cobros.Rows.Count)
+        Assert.Equal(400.0, CDbl(cobros.Rows(0)("Importe")))
+        Assert.Equal(2, CInt(cobros.Rows(0)("idTipSituacionCobro")))
+        Assert.Equal(205.0, CDbl(cobros.Rows(1)("Importe")))
+        Assert.Equal(3, CInt(cobros.Rows(1)("idTipFormaPago")))
+    End Sub
+End Class
+
+''' <summary>The bank direct-debit file (001 EA_CUADERNO19_T_General, "Generar Cuaderno 19").</summary>
+<Collection("BaseDatosCobros")>
+Public Class Cuaderno19Tests
+
+    <Fact>
+    Public Sub GenerarCuaderno19EscribeLosRegistrosYRemesaLosCobros()
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, idTipSituacionCobro, Importe, NumFactura) VALUES (1, 1, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema S.L.', 1, 0, 605, 'FV-0001')")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, idTipSituacionCobro, Importe, NumFactura) VALUES (2, 2, '20/11/2026', '10/12/2026', 2, 2, 'Ana Torres Gil', 2, 0, 242, 'FV-0002')")
+        Directory.CreateDirectory("C:")
+        File.Delete("C:/Cuaderno19.txt")
+        Using avisos As New Mensajes
+            Using f As New EvdeLia.EA_CUADERNO19_T_General
+                f.Show()
+                CType(f.Controls.Find("TxtEA_Cuaderno19_0", True).Single(), DateTimePicker).Value = New Date(2026, 12, 10, 9, 30, 0)
+                CType(f.Controls.Find("Btn_0", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                Dim grid As Object = f.Controls.Find("TDBGrid", True).Single()
+                For Each fila As DataRow In CType(grid.DataSource, DataTable).Rows
+                    fila("Seleccion") = True
+                Next
+                f.EjecutarProceso("GenerarCuaderno19")
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.Contains("generado con éxito"))
+        End Using
+        Dim registros = File.ReadAllLines("C:/Cuaderno19.txt").Select(Function(l) Left(l, 2)).Where(Function(r) r <> "").ToArray()
+        Assert.Equal({"51", "53", "56", "56", "56", "56", "58", "59"}, registros)
+        Assert.Equal(2, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro WHERE idTipSituacionCobro = 1")))
+    End Sub
+End Class
+
+''' <summary>The sales and purchase statistics (085 EA_EstadisticasVentasCompras_T_General).</summary>
+<Collection("BaseDatosCobros")>
+Public Class EstadisticasTests
+
+    <Fact>
+    Public Sub CadaInformeDeVentasMuestraLasFacturasEntreFechas()
+        Using avisos As New Mensajes
+            Using f As New PREEAEstadisticasVentasCompras.EA_EstadisticasVentasCompras_T_General
+                f.Show()
+                CType(f.Controls.Find("FechaInicio", True).Single(), DateTimePicker).Value = New Date(2026, 11, 1)
+                CType(f.Controls.Find("FechaFin", True).Single(), DateTimePicker).Value = New Date(2026, 12, 31)
+                Dim informe = CType(f.Controls.Find("CmbInforme", True).Single(), ComboBox)
+                Dim filas As New List(Of Integer)
+                For i As Integer = 0 To 5
+                    informe.SelectedIndex = i
+                    CType(f.Controls.Find("BtnBuscar", True).Single(), Button).PerformClick()
+                    filas.Add(CobrosTests.Vista(f).RowCount)
+                Next
+                Assert.Equal("2 2 3 3 3 2", String.Join(" ", filas))
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+    End Sub
+End Class
