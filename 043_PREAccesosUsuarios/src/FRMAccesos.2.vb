@@ -3,9 +3,9 @@ Partial Public Class FRMAccesos
 
     Private Sub cmbUsuariosGrupoAccesos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbUsuariosGrupoAccesos.SelectedIndexChanged
         Try
-            Dim Dato As DataRowView = CType(cmbGruposAccesos.SelectedItem, DataRowView)
-            IDGrupoActualAccesos = Dato.Item(0).ToString
-            cargarComboUsuarios(cmbUsuariosGrupoAccesos)
+            If Not rbUsuario.Checked Then Exit Sub
+            Dim Dato As DataRowView = CType(cmbUsuariosGrupoAccesos.SelectedItem, DataRowView)
+            IDGrupoActualAccesos = Dato.Item("idCfgUsuario").ToString
             TDBGPermisos.Splits(0).Caption = "Permisos para el Usuario : " & cmbUsuariosGrupoAccesos.Text
             If Not IsNothing(TRProgramas.SelectedNode) Then
                 CargarHijosTree(TRProgramas.SelectedNode.Tag)
@@ -27,6 +27,7 @@ Partial Public Class FRMAccesos
                 TDBGPermisos.Splits(0).Caption = "Permisos para el Usuario : " & cmbUsuariosGrupoAccesos.Text
                 TablaGrupoUsuario = "CfgRUsuCam"
                 TablaPrin = "CfgUsuario"
+                cmbUsuariosGrupoAccesos_SelectedIndexChanged(sender, e)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "rbUsuario_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Error)

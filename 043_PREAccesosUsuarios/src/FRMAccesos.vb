@@ -200,10 +200,11 @@ Partial Public Class FRMAccesos
                 .Columns("Crear").ValueItems.AnnotatePicture = False
                 .Columns("Crear").ValueItems.Translate = True
                 ' Translate shows 0 and 1 as icons read from RECURSOS\IMG under the application
-                ' folder. If a file is missing, Image.FromFile throws, the catch below shows the
+                ' folder. If a file is missing, reading it throws (read as a stream: libgdiplus opens a
+                ' file name itself and takes no backslashes), the catch below shows the
                 ' message, and the rest of the formatting is skipped.
-                .Columns("Crear").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Crear").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Crear").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico"))))
+                .Columns("Crear").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico"))))
                 .Columns("Crear").ValueItems.CycleOnClick = True
 
                 .Columns("Modificar").ValueItems.Presentation = PresentationEnum.Normal
@@ -211,40 +212,40 @@ Partial Public Class FRMAccesos
                 .Splits(0).DisplayColumns("Modificar").HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center
                 .Columns("Modificar").ValueItems.AnnotatePicture = False
                 .Columns("Modificar").ValueItems.Translate = True
-                .Columns("Modificar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Modificar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Modificar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico"))))
+                .Columns("Modificar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico"))))
 
                 .Columns("Eliminar").ValueItems.Presentation = PresentationEnum.Normal
                 .Splits(0).DisplayColumns("Eliminar").Style.HorizontalAlignment = AlignHorzEnum.Center
                 .Splits(0).DisplayColumns("Eliminar").HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center
                 .Columns("Eliminar").ValueItems.AnnotatePicture = False
                 .Columns("Eliminar").ValueItems.Translate = True
-                .Columns("Eliminar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Eliminar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Eliminar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico"))))
+                .Columns("Eliminar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico"))))
 
                 .Columns("Ver").ValueItems.Presentation = PresentationEnum.Normal
                 .Splits(0).DisplayColumns("Ver").Style.HorizontalAlignment = AlignHorzEnum.Center
                 .Splits(0).DisplayColumns("Ver").HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center
                 .Columns("Ver").ValueItems.AnnotatePicture = False
                 .Columns("Ver").ValueItems.Translate = True
-                .Columns("Ver").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Ver").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Ver").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico"))))
+                .Columns("Ver").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico"))))
 
                 .Columns("Imprimir").ValueItems.Presentation = PresentationEnum.Normal
                 .Splits(0).DisplayColumns("Imprimir").Style.HorizontalAlignment = AlignHorzEnum.Center
                 .Splits(0).DisplayColumns("Imprimir").HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center
                 .Columns("Imprimir").ValueItems.AnnotatePicture = False
                 .Columns("Imprimir").ValueItems.Translate = True
-                .Columns("Imprimir").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Imprimir").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Imprimir").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico"))))
+                .Columns("Imprimir").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico"))))
 
                 .Columns("Exportar").ValueItems.Presentation = PresentationEnum.Normal
                 .Splits(0).DisplayColumns("Exportar").Style.HorizontalAlignment = AlignHorzEnum.Center
                 .Splits(0).DisplayColumns("Exportar").HeadingStyle.HorizontalAlignment = AlignHorzEnum.Center
                 .Columns("Exportar").ValueItems.AnnotatePicture = False
                 .Columns("Exportar").ValueItems.Translate = True
-                .Columns("Exportar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico").ToString)))
-                .Columns("Exportar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromFile((My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico").ToString)))
+                .Columns("Exportar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("0", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\SinPermiso.ico"))))
+                .Columns("Exportar").ValueItems.Values.Add(New C1.Win.C1TrueDBGrid.ValueItem("1", Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ConPermiso.ico"))))
 
                 .Splits(0).DisplayColumns("NombreExterno").Width = 205
                 .Splits(0).DisplayColumns("Orden").Visible = False
@@ -307,10 +308,10 @@ Partial Public Class FRMAccesos
                 rbTodoElGrupo.ForeColor = Color.Black
                 rbUsuario.ForeColor = Color.Gray
                 TDBGPermisos.Splits(0).Caption = "Permisos para el Grupo : " & cmbGruposAccesos.Text
-                ' Group mode again: the next grid load reads CfgRGruCam filtered by idCfgGrupo.
-                ' The grid is not reloaded here.
+                ' Group mode again: the grid is reloaded from CfgRGruCam for the selected group.
                 TablaGrupoUsuario = "CfgRGruCam"
                 TablaPrin = "CfgGrupo"
+                If cmbGruposAccesos.SelectedIndex >= 0 Then cmbGruposAccesos_SelectedIndexChanged(sender, e)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "rbTodoElGrupo_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Error)

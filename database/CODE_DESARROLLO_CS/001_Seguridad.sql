@@ -37,24 +37,24 @@ CREATE TABLE CfgRGruCam (
     idCfgRGruCam INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
     idCfgGrupo INT NULL,
     idCfgCampo INT NULL,
-    Crear BIT NULL,
-    Modificar BIT NULL,
-    Eliminar BIT NULL,
-    Ver BIT NULL,
-    Imprimir BIT NULL,
-    Exportar BIT NULL
+    Crear INT NULL,
+    Modificar INT NULL,
+    Eliminar INT NULL,
+    Ver INT NULL,
+    Imprimir INT NULL,
+    Exportar INT NULL
 )
 GO
 CREATE TABLE CfgRUsuCam (
     idCfgRUsuCam INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
     idCfgUsuario INT NULL,
     idCfgCampo INT NULL,
-    Crear BIT NULL,
-    Modificar BIT NULL,
-    Eliminar BIT NULL,
-    Ver BIT NULL,
-    Imprimir BIT NULL,
-    Exportar BIT NULL
+    Crear INT NULL,
+    Modificar INT NULL,
+    Eliminar INT NULL,
+    Ver INT NULL,
+    Imprimir INT NULL,
+    Exportar INT NULL
 )
 GO
 CREATE TABLE Favoritos (

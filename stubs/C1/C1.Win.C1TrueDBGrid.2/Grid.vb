@@ -616,6 +616,8 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(ByVal value As Integer)
                 If value <= 0 Then Return
+                ' Mono's DataGridView draws no text in a row lower than the font and its padding.
+                value = Math.Max(value, _dgv.Font.Height + 5)
                 _dgv.RowTemplate.Height = value
                 For Each r As DataGridViewRow In _dgv.Rows
                     r.Height = value

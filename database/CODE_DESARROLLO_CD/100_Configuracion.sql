@@ -1,0 +1,50 @@
+-- Configuration and tools (area 100): users' agenda visibility and departments (043), counter types and the
+-- counters' list and tables (001 CfgContador), with their saved queries, procedures and first rows.
+CREATE TABLE TipDepartamento (
+    idTipDepartamento INT NOT NULL PRIMARY KEY,
+    desTipDepartamento NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE PerAgeSeg (
+    idPerAgeSeg INT NOT NULL PRIMARY KEY,
+    idPersonal INT NULL,
+    idPersonalSeguridad INT NULL
+)
+GO
+CREATE TABLE TipContador (
+    idTipContador INT NOT NULL PRIMARY KEY,
+    desTipContador NVARCHAR(100) NULL
+)
+GO
+CREATE PROCEDURE CfgContador_T_General_Todos AS
+SELECT CfgContador.idCfgContador, CfgContador.Descripcion, CfgContador.Prefijo, CfgContador.Sufijo, CfgContador.Longitud,
+       CfgContador.Inicio, CfgContador.Activo, TipContador.desTipContador
+FROM CfgContador LEFT OUTER JOIN TipContador ON CfgContador.idTipContador = TipContador.idTipContador ORDER BY CfgContador.idCfgContador
+GO
+CREATE PROCEDURE PCfgContador_F_General @CfgContador INT, @caso NVARCHAR(50) AS
+IF @caso = 'cfgcontcampo'
+    SELECT idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido FROM CfgContCampo
+    WHERE idCfgContador = @CfgContador ORDER BY idCfgContCampo
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (10000, 1, 'CfgContador_T_General', 'Todos', 1)
+GO
+INSERT INTO TipDepartamento VALUES (0, '')
+GO
+INSERT INTO TipDepartamento VALUES (1, 'Administracion')
+GO
+INSERT INTO TipDepartamento VALUES (2, 'Comercial')
+GO
+INSERT INTO PerAgeSeg VALUES (1, 1, 1)
+GO
+INSERT INTO TipContador VALUES (0, '')
+GO
+INSERT INTO TipContador VALUES (1, 'Ventas')
+GO
+INSERT INTO TipContador VALUES (2, 'Compras')
+GO
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (10000, 'Presupuestos por año', 'P-YYYY-', '', 5, 1, 1, 1)
+GO
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (10001, 'Pedidos de compra', 'PC', '/YY', 4, 100, 1, 2)
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (10000, 10000, 10001, 'Contadores', 0)
+GO

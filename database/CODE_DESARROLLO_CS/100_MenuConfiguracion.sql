@@ -1,0 +1,14 @@
+-- Configuration and tools (area 100): the entries under the group Configuración (13), the root row of the menu tree
+-- that the users and permissions screen (043) starts from (its groups hang from id 0), and the administrators'
+-- permissions on the entries.
+INSERT INTO CfgCampo VALUES (0, 'menuhorizontal', 'Menú', '/RECURSOS/IMAGENES/cabecera.png', 0, NULL, 0, 0, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (10000, 'PREAccesosUsuarios.FRMAccesos', 'Usuarios, grupos y permisos', '/RECURSOS/IMAGENES/cabecera.png', 5, 13, 1, 2, 'PREAccesosUsuarios', 3, 0)
+GO
+INSERT INTO CfgCampo VALUES (10001, 'opCfgContador_T_General', 'Contadores', '/RECURSOS/IMAGENES/cabecera.png', 7, 13, 2, 2, NULL, 1, 0)
+GO
+INSERT INTO CfgCampo VALUES (10002, 'cfgcontcampo', 'Tablas', '/RECURSOS/IMAGENES/cabecera.png', 4, 10001, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
+SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 10000 AND 10099
+GO
