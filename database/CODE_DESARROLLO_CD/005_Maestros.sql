@@ -192,7 +192,7 @@ CREATE TABLE CfgContCampo (
     idCfgContador INT NULL,
     idCfgCampo INT NULL,
     NombreCampo NVARCHAR(100) NULL,
-    Predefinido BIT NULL
+    Predefinido BIT NULL DEFAULT 0
 )
 GO
 -- The shops: this one (BBDDLocal) and a second shop's databases on the same stand-in (database/CODE_TIENDA2_*).

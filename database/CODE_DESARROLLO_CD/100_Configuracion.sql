@@ -48,3 +48,15 @@ INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, 
 GO
 INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (10000, 10000, 10001, 'Contadores', 0)
 GO
+-- A second saved query of the counters' list: the active ones.
+CREATE PROCEDURE CfgContador_T_General_Activos AS
+SELECT CfgContador.idCfgContador, CfgContador.Descripcion, CfgContador.Prefijo, CfgContador.Sufijo, CfgContador.Longitud,
+       CfgContador.Inicio, CfgContador.Activo, TipContador.desTipContador
+FROM CfgContador LEFT OUTER JOIN TipContador ON CfgContador.idTipContador = TipContador.idTipContador
+WHERE CfgContador.Activo = 1 ORDER BY CfgContador.idCfgContador
+GO
+-- The lookup tables (Tip*) that the lookup-table screen (094) lists: those with a description (sysproperties type 3).
+EXEC sp_addextendedproperty 'MS_Description', 'Tipos de contador', 'user', 'dbo', 'table', 'TipContador'
+GO
+EXEC sp_addextendedproperty 'MS_Description', 'Departamentos', 'user', 'dbo', 'table', 'TipDepartamento'
+GO

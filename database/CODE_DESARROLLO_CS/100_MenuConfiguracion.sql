@@ -12,3 +12,8 @@ GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 10000 AND 10099
 GO
+-- Company data (015, an action form of DLLEXTERNAS).
+INSERT INTO CfgCampo VALUES (10003, 'PREEmpresa.PREEmpresa', 'Empresa', '/RECURSOS/IMAGENES/cabecera.png', 10, 13, 3, 2, 'PREEmpresa', NULL, 0)
+GO
+INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar) VALUES (1, 10003, 1, 1, 1, 1, 1, 1)
+GO
