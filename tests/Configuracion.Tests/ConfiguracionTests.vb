@@ -1,0 +1,85 @@
+' The configuration jobs through the program's own classes: users, groups and permissions (043) and the menu a
+' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131).
+Imports System.Reflection
+
+Public Class ConfiguracionTests
+    Implements IClassFixture(Of BaseDatosConfiguracion)
+
+    Private ReadOnly mBD As BaseDatosConfiguracion
+
+    Public Sub New(ByVal bd As BaseDatosConfiguracion)
+        mBD = bd
+    End Sub
+
+    Private Shared Function Campo(ByVal f As Object, ByVal nombre As String) As Object
+        ' A WithEvents control is a property; a plain field is a field.
+        Dim propiedad As PropertyInfo = f.GetType.GetProperty(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+        If propiedad IsNot Nothing Then Return propiedad.GetValue(f)
+        Return f.GetType.GetField(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
+    End Function
+
+    ''' <summary>
+    ''' Ver granted to the group COMERCIAL on Configuración cascades to its entries (what a double click on the
+    ''' permission grid does); the group's user then gets those entries, and nothing else, on his menu.
+    ''' </summary>
+    <Fact>
+    Public Sub UnPermisoDeGrupoBajaEnCascadaYDaElMenuDelUsuario()
+        EnHiloUI(Sub()
+                     Using f As New PREAccesosUsuarios.FRMAccesos
+                         f.Show()
+                         CType(Campo(f, "cmbGruposAccesos"), ComboBox).SelectedValue = 2
+                         f.GetType.GetMethod("InsertarSeguridad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {"Ver", 1, 13})
+                         f.GetType.GetMethod("Actualizar_Permisos_En_Cascada", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {1, 13, "Ver"})
+                         f.Close()
+                     End Using
+                     Dim navegador As New ComponentFactory.Krypton.Navigator.KryptonNavigator
+                     Dim dt As DataTable = New NEGMenuMDI.General().CargarSeguridad(navegador, "TMPConfigTest_2", New DevExpress.XtraNavBar.NavBarControl, 2)
+                     Dim ids = dt.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idCfgCampo"))).ToList()
+                     Assert.True({13, 10000, 10001, 10002}.All(Function(i) ids.Contains(i)), String.Join(",", ids))
+                     Assert.DoesNotContain(10, ids)
+                     Assert.Equal({"Configuracion"}, navegador.Pages.Select(Function(p) p.Name).ToArray())
+                 End Sub)
+    End Sub
+
+    ''' <summary>In user mode the permission grid reads the chosen user's own rows (CfgRUsuCam), not his group's id.</summary>
+    <Fact>
+    Public Sub EnModoUsuarioLosPermisosSonLosDelUsuarioElegido()
+        EnHiloUI(Sub()
+                     Using f As New PREAccesosUsuarios.FRMAccesos
+                         f.Show()
+                         CType(Campo(f, "cmbGruposAccesos"), ComboBox).SelectedValue = 2
+                         CType(Campo(f, "rbUsuario"), RadioButton).Checked = True
+                         Assert.Equal(2, CInt(Campo(f, "IDGrupoActualAccesos")))
+                         Assert.Equal("CfgRUsuCam", Campo(f, "TablaGrupoUsuario"))
+                         CType(Campo(f, "rbTodoElGrupo"), RadioButton).Checked = True
+                         Assert.Equal("CfgRGruCam", Campo(f, "TablaGrupoUsuario"))
+                         f.Close()
+                     End Using
+                 End Sub)
+    End Sub
+
+    ''' <summary>A new document's number: the counter's prefix with the year (YYYY, YY), the next number padded to its length.</summary>
+    <Fact>
+    Public Sub ElContadorDaElSiguienteNumeroConElAnio()
+        Dim neg As New NEGFichas.General
+        Dim anio As String = Date.Now.Year.ToString
+        Dim primero As String = neg.Contador(10000, "DocPrueba")
+        Assert.Equal("P-" & anio & "-00001", primero)
+        mBD.Ejecutar("INSERT INTO DocPrueba VALUES (1, '" & primero & "', 10000)")
+        Assert.Equal("P-" & anio & "-00002", neg.Contador(10000, "DocPrueba"))
+        Assert.Equal("PC0100/" & anio.Substring(2), neg.Contador(10001, "DocPrueba"))
+    End Sub
+
+    ''' <summary>The list's queries are its procedures; the one chosen becomes the user's predefined Consulta.</summary>
+    <Fact>
+    Public Sub LaConsultaElegidaQuedaPredefinidaParaElUsuario()
+        EnHiloUI(Sub()
+                     Using f As New PREGestionConsultasAdvGrid.PREConsultasAdvGrid("CfgContador_T_General", False, 2, "TMP", Nothing, 0)
+                         Assert.Equal({"Activos", "Todos"}, f.ConsultasDisponibles().OrderBy(Function(n) n).ToArray())
+                         Dim id As Integer = f.ElegirConsulta("Activos")
+                         Assert.Equal(id, f.ElegirConsulta("Activos"))
+                         Assert.Equal("Activos", mBD.Consultar("SELECT NombreConsulta FROM Consulta WHERE idUsuario=2 AND NombreForm='CfgContador_T_General' AND Predefinida=1").Rows(0)(0))
+                     End Using
+                 End Sub)
+    End Sub
+End Class
