@@ -1,5 +1,5 @@
 ' The configuration jobs through the program's own classes: users, groups and permissions (043) and the menu a
-' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131).
+' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094).
 Imports System.Reflection
 
 Public Class ConfiguracionTests
@@ -81,5 +81,21 @@ Public Class ConfiguracionTests
                          Assert.Equal("Activos", mBD.Consultar("SELECT NombreConsulta FROM Consulta WHERE idUsuario=2 AND NombreForm='CfgContador_T_General' AND Predefinida=1").Rows(0)(0))
                      End Using
                  End Sub)
+    End Sub
+    ''' <summary>A lookup table (094, "Configurar Lista"): a row added and a row changed in its grid reach the table.</summary>
+    <Fact>
+    Public Sub LaTablaTipoGuardaLasFilasNuevasYCambiadas()
+        EnHiloUI(Sub()
+                     Using f As New PREFormTablaTipo.FormTablaTipo("TipContador", 800, 600, 0)
+                         f.Show()
+                         Dim t As DataTable = CType(Campo(f, "ds"), DataSet).Tables("TipContador")
+                         t.Rows.Add(7, "Obras")
+                         t.Rows.Find(2)("desTipContador") = "Compras y gastos"
+                         f.actualizar()
+                         f.Close()
+                     End Using
+                 End Sub)
+        Assert.Equal("Obras", mBD.Consultar("SELECT desTipContador FROM TipContador WHERE idTipContador = 7").Rows(0)(0))
+        Assert.Equal("Compras y gastos", mBD.Consultar("SELECT desTipContador FROM TipContador WHERE idTipContador = 2").Rows(0)(0))
     End Sub
 End Class

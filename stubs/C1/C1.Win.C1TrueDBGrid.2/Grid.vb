@@ -1197,7 +1197,13 @@ Namespace C1.Win.C1TrueDBGrid
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean,
                                                                ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
             If CurrentCellAddress.Y >= 0 AndAlso rowIndex <> CurrentCellAddress.Y Then RaiseEvent RowLeaving(Me, EventArgs.Empty)
-            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            ' A row its table refuses (a repeated key) stays in edit with the grid's message, as C1 does.
+            Try
+                Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Catch ex As DataException
+                MessageBox.Show(ex.Message, "C1TrueDBGrid", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return False
+            End Try
         End Function
     End Class
 
