@@ -82,5 +82,6 @@ CREATE TABLE CfgEmpresa (
     DecimalesCompra INT NULL
 )
 GO
-INSERT INTO CfgEmpresa (idCfgEmpresa, [Nombre Empresa], [Razon Social], DecimalesVenta, DecimalesCompra) VALUES (1, 'Empresa de desarrollo', 'Empresa de desarrollo', 2, 2)
+INSERT INTO CfgEmpresa (idCfgEmpresa, [Nombre Empresa], [Razon Social], CIF, Direccion, Poblacion, CP, idTipProvincia, Tlfno1, Tlfno2, Fax, Email, Web, LogoEmpresa, DatosReg, EAN, Entidad, Oficina, DigitoControl, NCuenta, img, DirRutaConta, CCVentas, DesCCVentas, CCCompras, DesCCCompras, ApdoCorreos, RutaDesarrolloActual, DecimalesVenta, DecimalesCompra)
+VALUES (1, 'Empresa de desarrollo', 'Empresa de desarrollo', 'B00000000', 'Calle Mayor 1', 'Madrid', '28001', 1, '910000000', '---', '---', 'info@empresa.example', '---', '---', '---', '---', '0000', '0000', '00', '0000000000', '---', 'CONTA/', '700', 'Ventas', '600', 'Compras', '---', '---', 2, 2)
 GO

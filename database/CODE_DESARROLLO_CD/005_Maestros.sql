@@ -208,3 +208,15 @@ CREATE TABLE CfgEmpSede (
 GO
 INSERT INTO CfgEmpSede VALUES (1, 'Central', 1, 'CODE_DESARROLLO_CD', 'CODE_DESARROLLO_CS', '127.0.0.1,14330', 1)
 GO
+-- Provinces (company data 015, clients' and suppliers' addresses); the first row is the empty choice.
+CREATE TABLE TipProvincia (
+    idTipProvincia INT NOT NULL PRIMARY KEY,
+    desTipProvincia NVARCHAR(100) NULL
+)
+GO
+INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (0, '')
+GO
+INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (1, 'Madrid')
+GO
+INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (2, 'Valencia')
+GO

@@ -1,5 +1,5 @@
 ' The configuration jobs through the program's own classes: users, groups and permissions (043) and the menu a
-' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094).
+' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094), company data (015).
 Imports System.Reflection
 
 Public Class ConfiguracionTests
@@ -97,5 +97,21 @@ Public Class ConfiguracionTests
                  End Sub)
         Assert.Equal("Obras", mBD.Consultar("SELECT desTipContador FROM TipContador WHERE idTipContador = 7").Rows(0)(0))
         Assert.Equal("Compras y gastos", mBD.Consultar("SELECT desTipContador FROM TipContador WHERE idTipContador = 2").Rows(0)(0))
+    End Sub
+    ''' <summary>Company data (015): Modificar loads the company into its fields, Aceptar writes them back, DirRutaConta included.</summary>
+    <Fact>
+    Public Sub LaEmpresaGuardaSusDatosYLaRutaDeContabilidad()
+        EnHiloUI(Sub()
+                     Using f As New PREEmpresa.PREEmpresa
+                         f.Show()
+                         Dim pulsar = Sub(boton As String) f.GetType.GetMethod(boton & "_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+                         pulsar("Btn_PartesMod")
+                         Assert.Equal("Calle Mayor 1", CType(Campo(f, "Txt_Empresa_4"), Control).Text)
+                         CType(Campo(f, "Txt_Empresa_21"), Control).Text = "CONTA/2026/"
+                         pulsar("Btn_Aceptar")
+                         f.Close()
+                     End Using
+                 End Sub)
+        Assert.Equal("CONTA/2026/", mBD.Consultar("SELECT DirRutaConta FROM cfgEmpresa WHERE idCfgEmpresa = 1").Rows(0)(0))
     End Sub
 End Class
