@@ -1,5 +1,5 @@
 ' The configuration jobs through the program's own classes: users, groups and permissions (043) and the menu a
-' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094), company data (015).
+' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094), company data (015), "Mis documentos" (134).
 Imports System.Reflection
 
 Public Class ConfiguracionTests
@@ -113,5 +113,25 @@ Public Class ConfiguracionTests
                      End Using
                  End Sub)
         Assert.Equal("CONTA/2026/", mBD.Consultar("SELECT DirRutaConta FROM cfgEmpresa WHERE idCfgEmpresa = 1").Rows(0)(0))
+    End Sub
+    ''' <summary>"Mis documentos": the documents the program wrote beside it (RECURSOS\DOC, XLS, PDF), newest first.</summary>
+    <Fact>
+    Public Sub MisDocumentosListaLoQueElProgramaEscribio()
+        Dim pdf As String = Path.Combine(Application.StartupPath, "RECURSOS", "PDF", "PruebaConfig.pdf")
+        Dim xls As String = Path.Combine(Application.StartupPath, "RECURSOS", "XLS", "PruebaConfig.xls")
+        Try
+            For Each f As String In {pdf, xls}
+                Directory.CreateDirectory(Path.GetDirectoryName(f))
+                File.WriteAllText(f, "x")
+            Next
+            File.SetLastWriteTime(pdf, Date.Now.AddDays(-1))
+            Using f As New PREGestionDocumental.FRMDocumento(1)
+                Dim lista = f.Documentos()
+                Assert.True(lista.IndexOf(xls) >= 0 AndAlso lista.IndexOf(xls) < lista.IndexOf(pdf), String.Join(",", lista))
+            End Using
+        Finally
+            File.Delete(pdf)
+            File.Delete(xls)
+        End Try
     End Sub
 End Class
