@@ -60,3 +60,52 @@ EXEC sp_addextendedproperty 'MS_Description', 'Tipos de contador', 'user', 'dbo'
 GO
 EXEC sp_addextendedproperty 'MS_Description', 'Departamentos', 'user', 'dbo', 'table', 'TipDepartamento'
 GO
+-- Report header and footer images (008): the image files' paths and sizes (the record form's fields 0-7), the
+-- images themselves (UPLOADCABECERA / UPLOADPIE), and the reports (CfgInforme) that print them.
+CREATE TABLE CabeceraPieInforme (
+    idCabeceraPieInforme INT NOT NULL PRIMARY KEY,
+    Descripcion NVARCHAR(100) NULL,
+    RutaCabecera NVARCHAR(400) NULL,
+    AltoCabecera INT NULL,
+    AnchoCabecera INT NULL,
+    RutaPie NVARCHAR(400) NULL,
+    AltoPie INT NULL,
+    AnchoPie INT NULL,
+    ImagenCabecera VARBINARY(MAX) NULL,
+    ImagenPie VARBINARY(MAX) NULL
+)
+GO
+CREATE TABLE CabeceraPieInformeInf (
+    idCabeceraPieInformeInf INT NOT NULL PRIMARY KEY,
+    idCabeceraPieInforme INT NULL,
+    idCfgInforme INT NULL
+)
+GO
+CREATE PROCEDURE CabeceraPieInforme_T_General_Todos AS
+SELECT idCabeceraPieInforme, Descripcion, RutaCabecera, RutaPie FROM CabeceraPieInforme ORDER BY idCabeceraPieInforme
+GO
+CREATE PROCEDURE PCabeceraPieInforme_F_General @CabeceraPieInforme INT, @caso NVARCHAR(50) AS
+IF @caso = 'CabeceraPieInformeInf'
+    SELECT CabeceraPieInformeInf.idCabeceraPieInformeInf, CabeceraPieInformeInf.idCabeceraPieInforme, CabeceraPieInformeInf.idCfgInforme, CfgInforme.NombreExterno
+    FROM CabeceraPieInformeInf LEFT OUTER JOIN CfgInforme ON CabeceraPieInformeInf.idCfgInforme = CfgInforme.idCfgInforme
+    WHERE CabeceraPieInformeInf.idCabeceraPieInforme = @CabeceraPieInforme ORDER BY CabeceraPieInformeInf.idCabeceraPieInformeInf
+GO
+CREATE PROCEDURE PBuscar_CfgInforme @id INT = 0, @texto NVARCHAR(100) = '' AS
+SELECT idCfgInforme, NombreExterno, NombreInterno FROM CfgInforme ORDER BY idCfgInforme
+GO
+CREATE PROCEDURE UPLOADCABECERA @opcional VARBINARY(MAX), @caso INT AS
+UPDATE CabeceraPieInforme SET ImagenCabecera = @opcional WHERE idCabeceraPieInforme = @caso
+GO
+CREATE PROCEDURE UPLOADPIE @opcional VARBINARY(MAX), @caso INT AS
+UPDATE CabeceraPieInforme SET ImagenPie = @opcional WHERE idCabeceraPieInforme = @caso
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (10001, 1, 'CabeceraPieInforme_T_General', 'Todos', 1)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, NCopias, VistaPrevia) VALUES (10000, 10001, 'CfgContador_RPT', 'Listado de contadores', '\RECURSOS\RPT\CfgContador.rpt', 1, 1)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, NCopias, VistaPrevia) VALUES (10001, 10003, 'Empresa_RPT', 'Ficha de empresa', '\RECURSOS\RPT\Empresa.rpt', 1, 1)
+GO
+INSERT INTO CabeceraPieInforme (idCabeceraPieInforme, Descripcion, RutaCabecera, AltoCabecera, AnchoCabecera, RutaPie, AltoPie, AnchoPie) VALUES (10000, 'General', '', 80, 600, '', 40, 600)
+GO
+INSERT INTO CabeceraPieInformeInf (idCabeceraPieInformeInf, idCabeceraPieInforme, idCfgInforme) VALUES (10000, 10000, 10000)
+GO

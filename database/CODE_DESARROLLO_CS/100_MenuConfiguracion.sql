@@ -17,3 +17,11 @@ INSERT INTO CfgCampo VALUES (10003, 'PREEmpresa.PREEmpresa', 'Empresa', '/RECURS
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar) VALUES (1, 10003, 1, 1, 1, 1, 1, 1)
 GO
+-- Report header and footer images (008, a record form of DLLEXTERNAS from its stock list) with the reports they go to.
+INSERT INTO CfgCampo VALUES (10004, 'opCabeceraPieInforme_T_General', 'Cabecera y pie de informes', '/RECURSOS/IMAGENES/cabecera.png', 5, 13, 4, 2, 'PRECabeceraPieInforme', 1, 0)
+GO
+INSERT INTO CfgCampo VALUES (10005, 'CabeceraPieInformeInf', 'Informes', '/RECURSOS/IMAGENES/cabecera.png', 4, 10004, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
+SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo IN (10004, 10005)
+GO

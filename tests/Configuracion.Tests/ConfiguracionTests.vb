@@ -1,5 +1,5 @@
 ' The configuration jobs through the program's own classes: users, groups and permissions (043) and the menu a
-' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094), company data (015), "Mis documentos" (134).
+' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094), company data (015), "Mis documentos" (134), report header and footer (008).
 Imports System.Reflection
 
 Public Class ConfiguracionTests
@@ -133,5 +133,21 @@ Public Class ConfiguracionTests
             File.Delete(pdf)
             File.Delete(xls)
         End Try
+    End Sub
+    ''' <summary>Report header and footer (008): the footer image chosen is stored with its record (UPLOADPIE).</summary>
+    <Fact>
+    Public Sub LaImagenDelPieSeGuardaConSuRegistro()
+        Dim ruta As String = Path.Combine(Path.GetTempPath(), "PiePruebaConfig.png")
+        Using bmp As New Drawing.Bitmap(20, 10)
+            bmp.Save(ruta, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        EnHiloUI(Sub()
+                     Using f As New PRECabeceraPieInforme.CabeceraPieInforme_F_General
+                         f.idTabla = 10000
+                         f.ConversionImagen(ruta, "PIE")
+                     End Using
+                 End Sub)
+        Assert.Equal(File.ReadAllBytes(ruta), CType(mBD.Consultar("SELECT ImagenPie FROM CabeceraPieInforme WHERE idCabeceraPieInforme = 10000").Rows(0)(0), Byte()))
+        File.Delete(ruta)
     End Sub
 End Class
