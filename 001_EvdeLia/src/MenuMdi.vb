@@ -181,9 +181,9 @@ Public Class MenuMdi
                         krBotonesMDI.SelectedIndex = 6
                     End If
                 Case "PCerrar"
-                    ' Counts every open form in the application, this window included. When only
-                    ' this window is counted, the press becomes an exit confirmation.
-                    Dim f = My.Application.OpenForms.Count
+                    ' Counts this window and its open children (the hidden login is no window of
+                    ' it). When only this window is counted, the press becomes an exit confirmation.
+                    Dim f = Me.MdiChildren.Length + 1
                     If f - 1 > 0 Then
                         negFichas.EliminarVentanaAbierta("op" & Me.ActiveMdiChild.Name, idUsuario, False)
                         'quitar el submen
@@ -194,17 +194,17 @@ Public Class MenuMdi
                         Me.PEliminar.Refresh()
                         Me.PModificar.Refresh()
                         Me.PNuevo.Refresh()
-                        ' The count is read again after Close. Above 1, the bar comes back and the
-                        ' permissions of the newly active child apply. At exactly 1, only Close
+                        ' The children are counted again after Close. With some left, the bar comes back and the
+                        ' permissions of the newly active child apply. With none, only Close
                         ' stays enabled.
-                        If My.Application.OpenForms.Count > 1 Then
+                        If Me.MdiChildren.Length > 0 Then
                             Me.krBotonesMDI.Enabled = True
                             ' Permission buttons are recomputed only for type 5 entries. Other
                             ' children keep whatever state the bar already had.
                             If dtSeguridadUsuario.Select("NombreInterno='op" & Me.ActiveMdiChild.Name & "'").Length <> 0 Then
                                 If CInt(dtSeguridadUsuario.Select("NombreInterno='op" & Me.ActiveMdiChild.Name & "'")(0)("idCfgTipoCampo")) = 5 Then ComprobarSeguridadNEM(dtSeguridadUsuario.Select("NombreInterno='op" & Me.ActiveMdiChild.Name & "'")(0)("idCfgCampo"))
                             End If
-                        ElseIf My.Application.OpenForms.Count = 1 Then
+                        ElseIf Me.MdiChildren.Length = 0 Then
                             ActivarBotonesMdi(True, False, False, False)
                         End If
 
