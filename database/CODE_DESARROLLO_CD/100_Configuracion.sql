@@ -109,3 +109,28 @@ INSERT INTO CabeceraPieInforme (idCabeceraPieInforme, Descripcion, RutaCabecera,
 GO
 INSERT INTO CabeceraPieInformeInf (idCabeceraPieInformeInf, idCabeceraPieInforme, idCfgInforme) VALUES (10000, 10000, 10000)
 GO
+-- Conditional grid styles of a saved query (097): the column, the condition and its values, the colours and font size.
+CREATE TABLE CfgTipCondicionEstilo (
+    idCfgTipCondicionEstilo INT NOT NULL PRIMARY KEY,
+    DesCfgTipCondicionEstilo NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE ConEstilo (
+    IdConEstilo INT NOT NULL PRIMARY KEY,
+    IdConsulta INT NULL,
+    NombreColumna NVARCHAR(100) NULL,
+    IdCfgTipCondicionEstilo INT NULL,
+    Valor1 NVARCHAR(50) NULL,
+    Valor2 NVARCHAR(50) NULL,
+    ColorFondo NVARCHAR(20) NULL,
+    ColorFondo2 NVARCHAR(20) NULL,
+    TipoDegradado INT NULL,
+    TamañoFuente NVARCHAR(10) NULL
+)
+GO
+INSERT INTO CfgTipCondicionEstilo VALUES (1, 'Igual a')
+GO
+INSERT INTO CfgTipCondicionEstilo VALUES (2, 'Mayor que')
+GO
+INSERT INTO CfgTipCondicionEstilo VALUES (3, 'Entre')
+GO

@@ -1,5 +1,5 @@
 ' The configuration jobs through the program's own classes: users, groups and permissions (043) and the menu a
-' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094), company data (015), "Mis documentos" (134), report header and footer (008).
+' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094), company data (015), "Mis documentos" (134), report header and footer (008), grid styles (097).
 Imports System.Reflection
 
 Public Class ConfiguracionTests
@@ -149,5 +149,31 @@ Public Class ConfiguracionTests
                  End Sub)
         Assert.Equal(File.ReadAllBytes(ruta), CType(mBD.Consultar("SELECT ImagenPie FROM CabeceraPieInforme WHERE idCabeceraPieInforme = 10000").Rows(0)(0), Byte()))
         File.Delete(ruta)
+    End Sub
+    ''' <summary>
+    ''' Conditional grid styles (097; no list's tool opens it, so it is called as a list would): a new style of the
+    ''' user's query is saved with its column, condition, value and font size.
+    ''' </summary>
+    <Fact>
+    Public Sub UnEstiloDeLaConsultaSeGuardaConSuColumnaYCondicion()
+        EnHiloUI(Sub()
+                     Dim gv As New DevExpress.XtraGrid.Views.Grid.GridView
+                     For Each campo As String In {"Descripcion", "Longitud"}
+                         gv.Columns.AddField(campo).Caption = campo
+                     Next
+                     Using f As New PREHerramientaEstilosGrid.frmEstilosGrid(10000, gv, "CfgContador_T_General", 1)
+                         f.Show()
+                         Dim pulsar = Sub(boton As String) f.GetType.GetMethod(boton & "_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+                         pulsar("TBtnNuevo")
+                         CType(Campo(f, "cmbColumnas"), ComboBox).SelectedIndex = 1
+                         CType(Campo(f, "cmbCondiciones"), ComboBox).SelectedValue = 2
+                         CType(Campo(f, "txtVal1"), Control).Text = "4"
+                         CType(Campo(f, "txtTamañoFuente"), Control).Text = "12"
+                         pulsar("btnAceptar")
+                         f.Close()
+                     End Using
+                 End Sub)
+        Dim fila As DataRow = mBD.Consultar("SELECT NombreColumna, IdCfgTipCondicionEstilo, Valor1, TamañoFuente FROM ConEstilo WHERE IdConsulta = 10000").Rows(0)
+        Assert.Equal({"Longitud", "2", "4", "12"}, fila.ItemArray.Select(Function(v) v.ToString).ToArray())
     End Sub
 End Class
