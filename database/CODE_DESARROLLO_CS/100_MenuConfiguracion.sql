@@ -25,3 +25,8 @@ GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo IN (10004, 10005)
 GO
+-- The lookup tables (094) from the menu: the program's own tipos_t_general list entry.
+INSERT INTO CfgCampo VALUES (10006, 'optipos_t_general', 'Tablas tipo', '/RECURSOS/IMAGENES/cabecera.png', 2, 13, 5, 2, NULL, NULL, 0)
+GO
+INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar) VALUES (1, 10006, 1, 1, 1, 1, 1, 1)
+GO
