@@ -314,7 +314,7 @@ Public Class MenuMdi
 
                 Case 10 'Creación de ensamblado externo
                     NombreForm = e.Link.ItemName
-                    EsAbierto = EstaAbierto(NombreForm)
+                    EsAbierto = EstaAbierto(Mid(NombreForm, InStr(NombreForm, ".") + 1)) ' the form is named after its class
                     If EsAbierto >= 0 Then
                         ' activamos la ventana 
                         AbrirFormulario(EsAbierto)

@@ -200,7 +200,7 @@ Partial Public Class MenuMDI
 
                 Case 10 'Crear por medio de acciones externas, atomos o llamadas a procesos
                     NombreForm = plinItemName
-                    NumFormularioAbrir = EstaAbierto(NombreForm)
+                    NumFormularioAbrir = EstaAbierto(Mid(NombreForm, InStr(NombreForm, ".") + 1)) ' the form is named after its class
                     If NumFormularioAbrir >= 0 Then 'si está abierto, lo activamos
                         AbrirFormulario(NumFormularioAbrir)
                     Else 'si no, lo creamos
