@@ -20,8 +20,6 @@ CREATE TABLE TipIdioma (idTipIdioma INT NOT NULL PRIMARY KEY, desTipIdioma NVARC
 GO
 CREATE TABLE TipEntidadAseguradora (idTipEntidadAseguradora INT NOT NULL PRIMARY KEY, desTipEntidadAseguradora NVARCHAR(50) NULL)
 GO
-CREATE TABLE TipProvincia (idTipProvincia INT NOT NULL PRIMARY KEY, desTipProvincia NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipDomicilioCliente (idTipDomicilioCliente INT NOT NULL PRIMARY KEY, desTipDomicilioCliente NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipContacto (idTipContacto INT NOT NULL PRIMARY KEY, desTipContacto NVARCHAR(50) NULL)
@@ -417,12 +415,6 @@ GO
 INSERT INTO TipEntidadAseguradora VALUES (0, '')
 GO
 INSERT INTO TipEntidadAseguradora VALUES (1, 'Credito y Caucion')
-GO
-INSERT INTO TipProvincia VALUES (0, '')
-GO
-INSERT INTO TipProvincia VALUES (1, 'A Coruña')
-GO
-INSERT INTO TipProvincia VALUES (2, 'Madrid')
 GO
 INSERT INTO TipDomicilioCliente VALUES (0, '')
 GO
