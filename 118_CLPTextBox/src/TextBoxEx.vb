@@ -51,6 +51,8 @@ Public Class TextBoxEx
         End Get
         Set(ByVal value As TipTexto)
             mTipoTexto = value
+            ' Las fichas bloquean y desbloquean sus cajas cambiando el tipo (Blanco_Lectura / Normal).
+            Me.ReadOnly = (value = TipTexto.SoloLectura)
         End Set
     End Property
 

@@ -616,6 +616,8 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(ByVal value As Integer)
                 If value <= 0 Then Return
+                ' Mono's text cells draw nothing in a row lower than their font's line (C1 draws it clipped).
+                value = Math.Max(value, _dgv.Font.Height + 6)
                 _dgv.RowTemplate.Height = value
                 For Each r As DataGridViewRow In _dgv.Rows
                     r.Height = value

@@ -1,0 +1,39 @@
+Imports System.Reflection
+Imports PREConfiguracionResidencia
+
+''' <summary>
+''' The residence configuration (034 frmConfiguracionResidencia): a new floor with automatic generation makes its
+''' rooms and each room's places; the general data are saved from their boxes.
+''' </summary>
+<Collection("BaseDatosResidencia")>
+Public Class ConfiguracionResidenciaTests
+
+    Private Shared Function Control(Of T As System.Windows.Forms.Control)(ByVal f As Form, ByVal nombre As String) As T
+        Return CType(f.Controls.Find(nombre, True)(0), T)
+    End Function
+
+    Private Shared Sub Pulsar(ByVal f As Form, ByVal manejador As String)
+        f.GetType.GetMethod(manejador, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub NuevaPlantaGeneraSusHabitacionesYPlazas()
+        Using avisos As New Mensajes
+            Using f As New frmConfiguracionResidencia
+                f.Show()
+                Pulsar(f, "TBtnNuevo_Click")
+                Control(Of CLPTextBox.TextBoxEx)(f, "txtDescripcion").Text = "Planta primera"
+                Control(Of CLPTextBox.TextBoxEx)(f, "txtNumHabitaciones").Text = "3"
+                Control(Of ComboBox)(f, "cmbTipHabitacionPredefinida").SelectedValue = 2
+                Control(Of CLPTextBox.TextBoxEx)(f, "txtNumPlazasPredefinidas").Text = "2"
+                Pulsar(f, "btnAceptar_Click")
+
+                Dim planta As Object = BaseDatosResidencia.Leer("SELECT idCfgPlanta FROM CfgPlanta WHERE Descripcion=@p0", "Planta primera")
+                Assert.Equal(3, CInt(BaseDatosResidencia.Leer("SELECT COUNT(*) FROM CfgPlaHabitacion WHERE idCfgPlanta=@p0 AND idTipHabitacion=2", planta)))
+                Assert.Equal(6, CInt(BaseDatosResidencia.Leer("SELECT COUNT(*) FROM CfgPlaHabitacionPlaza p JOIN CfgPlaHabitacion h ON p.idCfgPlaHabitacion=h.idCfgPlaHabitacion WHERE h.idCfgPlanta=@p0", planta)))
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+    End Sub
+
+End Class
