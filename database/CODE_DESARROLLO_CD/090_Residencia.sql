@@ -130,3 +130,69 @@ INSERT INTO CfgPlaHabitacionPlaza (idCfgPlaHabitacionPlaza, idCfgPlaHabitacion, 
 GO
 INSERT INTO CfgPlaHabitacionPlaza (idCfgPlaHabitacionPlaza, idCfgPlaHabitacion, Descripcion, idTipPlaza, idTipEstadoPlaza, idResidente) VALUES (2, 1, 'Planta baja, Habitacion 1, Plaza 2', 2, 0, 2)
 GO
+-- Medical equipment (001 EquiMedic_T_General / EquiMedic_F_General): the equipment (column 6 keeps the fixed
+-- asset's name that text_6 shows) and its checks (tab equcomprobacion), the fixed assets and staff it searches.
+CREATE TABLE TipVerificacion (
+    idTipVerificacion INT NOT NULL PRIMARY KEY,
+    desTipVerificacion NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE Inmovilizado (
+    idInmovilizado INT NOT NULL PRIMARY KEY,
+    NumSerie NVARCHAR(50) NULL,
+    Nombre NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE EquiMedic (
+    idEquiMedic INT NOT NULL PRIMARY KEY,
+    idInmovilizado INT NULL,
+    Caracteristicas NVARCHAR(200) NULL,
+    idTipVerificacion INT NULL,
+    CriterioAceptacion NVARCHAR(200) NULL,
+    FrecuenciaVerificacion NVARCHAR(100) NULL,
+    NomInmovilizado NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE EquComprobacion (
+    idEquComprobacion INT NOT NULL PRIMARY KEY,
+    idEquiMedic INT NULL,
+    Fecha DATETIME NULL,
+    Aceptado BIT NULL DEFAULT 0,
+    ResultadoMedicion NVARCHAR(100) NULL,
+    idPersonal INT NULL,
+    Observaciones NVARCHAR(200) NULL
+)
+GO
+CREATE PROCEDURE EquiMedic_T_General_Todos AS
+SELECT EquiMedic.idEquiMedic, EquiMedic.NomInmovilizado, EquiMedic.Caracteristicas, TipVerificacion.desTipVerificacion, EquiMedic.FrecuenciaVerificacion
+FROM EquiMedic LEFT OUTER JOIN TipVerificacion ON EquiMedic.idTipVerificacion = TipVerificacion.idTipVerificacion ORDER BY EquiMedic.idEquiMedic
+GO
+CREATE PROCEDURE PEquiMedic_F_General @EquiMedic INT, @caso NVARCHAR(50) AS
+IF @caso = 'equcomprobacion'
+    SELECT EquComprobacion.idEquComprobacion, EquComprobacion.idEquiMedic, EquComprobacion.Fecha, EquComprobacion.Aceptado, EquComprobacion.ResultadoMedicion,
+        EquComprobacion.idPersonal, EquComprobacion.Observaciones, Personal.Nombre
+    FROM EquComprobacion LEFT OUTER JOIN Personal ON EquComprobacion.idPersonal = Personal.idPersonal
+    WHERE EquComprobacion.idEquiMedic = @EquiMedic ORDER BY EquComprobacion.idEquComprobacion
+GO
+CREATE PROCEDURE PBuscar_Inmovilizado @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idInmovilizado, NumSerie, Nombre FROM Inmovilizado ORDER BY idInmovilizado
+GO
+CREATE PROCEDURE PBuscar_Personal @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idPersonal, Nombre, Apellido1, Apellido2 FROM Personal ORDER BY idPersonal
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (9000, 1, 'EquiMedic_T_General', 'Todos', 1)
+GO
+INSERT INTO TipVerificacion (idTipVerificacion, desTipVerificacion) VALUES (0, '')
+GO
+INSERT INTO TipVerificacion (idTipVerificacion, desTipVerificacion) VALUES (1, 'Verificación')
+GO
+INSERT INTO TipVerificacion (idTipVerificacion, desTipVerificacion) VALUES (2, 'Calibración')
+GO
+INSERT INTO Inmovilizado (idInmovilizado, NumSerie, Nombre) VALUES (1, 'TS-1001', 'Tensiómetro digital')
+GO
+INSERT INTO Inmovilizado (idInmovilizado, NumSerie, Nombre) VALUES (2, 'BA-2002', 'Báscula de silla')
+GO
+INSERT INTO EquiMedic (idEquiMedic, idInmovilizado, Caracteristicas, idTipVerificacion, CriterioAceptacion, FrecuenciaVerificacion, NomInmovilizado) VALUES (1, 1, 'Brazo, 40-260 mmHg', 2, '+-3 mmHg', 'Anual', 'Tensiómetro digital')
+GO
+INSERT INTO EquComprobacion (idEquComprobacion, idEquiMedic, Fecha, Aceptado, ResultadoMedicion, idPersonal, Observaciones) VALUES (1, 1, '10/01/2026', 1, '+1 mmHg', 1, 'Sin incidencias')
+GO

@@ -1,6 +1,10 @@
 -- The residence area's menu entries (group Residencia, 12; ids 9000-9099) and the administrators' permissions.
 INSERT INTO CfgCampo VALUES (9000, 'PREConfiguracionResidencia.frmConfiguracionResidencia', 'Configuración residencia', '/RECURSOS/IMAGENES/cabecera.png', 5, 12, 1, 2, 'PREConfiguracionResidencia', 3, 0)
 GO
+INSERT INTO CfgCampo VALUES (9010, 'opEquiMedic_T_General', 'Equipos médicos', '/RECURSOS/IMAGENES/cabecera.png', 2, 12, 2, 2, NULL, 1, 0)
+GO
+INSERT INTO CfgCampo VALUES (9011, 'equcomprobacion', 'Comprobación equipo', '/RECURSOS/IMAGENES/cabecera.png', 4, 9010, 1, 3, NULL, NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 9000 AND 9099
 GO

@@ -1,9 +1,11 @@
 ' Databases RESIDENCIATEST_CD / RESIDENCIATEST_CS (../Comun/BaseDatos.vb) with the program's own scripts
-' database/CODE_DESARROLLO_CD/005_Maestros.sql and 090_Residencia.sql, and the tables of 001_Empresa.sql they read.
+' database/CODE_DESARROLLO_CD/005_Maestros.sql and 090_Residencia.sql, the tables of 001_Empresa.sql they read, and
+' the user's permission table with this area's menu entries.
 Public Class BaseDatosResidencia
     Inherits BaseDatosPruebas
 
     Public Const BaseDatos As String = "RESIDENCIATEST_CD"
+    Public Const TablaSeguridad As String = "SegResidenciaTest"
 
     Public Sub New()
         MyBase.New(BaseDatos, "RESIDENCIATEST_CS")
@@ -17,7 +19,17 @@ Public Class BaseDatosResidencia
                 EjecutarScript(BDDatos, New StreamReader(s).ReadToEnd)
             End Using
         Next
+        Ejecutar("CREATE TABLE " & TablaSeguridad & " (idCfgCampo int, NombreInterno nvarchar(100), NombreExterno nvarchar(100), idCfgCampoPadre int, idCfgTipoCampo int, Orden int, Ver bit, Crear bit, Modificar bit, Eliminar bit, Imprimir bit, Exportar bit)")
+        Ejecutar("INSERT INTO " & TablaSeguridad & " VALUES (9010, 'opEquiMedic_T_General', 'Equipos médicos', 12, 2, 2, 1, 1, 1, 1, 1, 1)")
+        Ejecutar("INSERT INTO " & TablaSeguridad & " VALUES (9011, 'equcomprobacion', 'Comprobación equipo', 9010, 4, 1, 1, 1, 1, 1, 1, 1)")
     End Sub
+
+    ''' <summary>The permission table as the main window hands it to CargaFormulario.</summary>
+    Public Function Seguridad() As DataTable
+        Dim dt As DataTable = Consultar("SELECT * FROM " & TablaSeguridad)
+        dt.TableName = TablaSeguridad
+        Return dt
+    End Function
 
     Public Shared Function Leer(ByVal sql As String, ByVal ParamArray valores() As Object) As Object
         Return Valor(BaseDatos, sql, valores)

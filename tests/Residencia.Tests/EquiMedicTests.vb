@@ -1,0 +1,32 @@
+''' <summary>
+''' Medical equipment (001 EquiMedic_F_General on FormFicha), opened from its list as the main window opens it: the
+''' header shows the equipment with its fixed asset's name, the tab its checks, and a new check row belongs to it.
+''' </summary>
+<Collection("BaseDatosResidencia")>
+Public Class EquiMedicTests
+
+    Private ReadOnly mBD As BaseDatosResidencia
+
+    Public Sub New(ByVal bd As BaseDatosResidencia)
+        mBD = bd
+    End Sub
+
+    <Fact>
+    Public Sub FichaEnsenaElEquipoYAnadeUnaComprobacion()
+        EnHiloUI(Sub()
+                     Dim ficha As New EvdeLia.EquiMedic_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+                     ficha.idTabla = 1
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     Assert.Equal("Tensiómetro digital", ficha.Controls.Find("text_6", True).Single().Text)
+                     Assert.Equal("equcomprobacion", ficha.tablaRel)
+
+                     ficha.NuevaRelacion()
+                     Assert.Equal(2, mBD.Consultar("SELECT idEquComprobacion FROM EquComprobacion WHERE idEquiMedic = @p0", 1).Rows.Count)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+End Class
