@@ -196,3 +196,102 @@ INSERT INTO EquiMedic (idEquiMedic, idInmovilizado, Caracteristicas, idTipVerifi
 GO
 INSERT INTO EquComprobacion (idEquComprobacion, idEquiMedic, Fecha, Aceptado, ResultadoMedicion, idPersonal, Observaciones) VALUES (1, 1, '10/01/2026', 1, '+1 mmHg', 1, 'Sin incidencias')
 GO
+-- Residents, their contact persons (051 PREPersonasContacto: RlResFam links a resident with a family member,
+-- FamContacto holds the member's phones) and the resident data of the clinical history (009 NEGHistoriaClinica).
+CREATE TABLE Residente (
+    idResidente INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(100) NULL,
+    Apellido1 NVARCHAR(100) NULL,
+    Apellido2 NVARCHAR(100) NULL,
+    EstadoResidente INT NULL
+)
+GO
+CREATE TABLE TipSexo (
+    idTipSexo INT NOT NULL PRIMARY KEY,
+    desTipSexo NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE ResAnexo (
+    idResAnexo INT NOT NULL PRIMARY KEY,
+    idResidente INT NULL,
+    NumSegSocial NVARCHAR(20) NULL,
+    NumIdentificacion NVARCHAR(20) NULL,
+    LetraIdentificacion NVARCHAR(1) NULL,
+    idTipSexo INT NULL,
+    Fecha DATETIME NULL
+)
+GO
+CREATE TABLE ResNacimiento (
+    idResNacimiento INT NOT NULL PRIMARY KEY,
+    idResidente INT NULL,
+    Fecha DATETIME NULL
+)
+GO
+CREATE TABLE TipParentesco (
+    idTipParentesco INT NOT NULL PRIMARY KEY,
+    desTipParentesco NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE TipIdentificacion (
+    idTipIdentificacion INT NOT NULL PRIMARY KEY,
+    desTipIdentificacion NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE Familiar (
+    idFamiliar INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(100) NULL,
+    Apellido1 NVARCHAR(100) NULL,
+    Apellido2 NVARCHAR(100) NULL,
+    idTipIdentificacion INT NULL
+)
+GO
+CREATE TABLE FamContacto (
+    idFamContacto INT NOT NULL PRIMARY KEY,
+    idFamiliar INT NULL,
+    NumTelefono NVARCHAR(20) NULL
+)
+GO
+CREATE TABLE RlResFam (
+    idRlResFam INT NOT NULL PRIMARY KEY,
+    idResidente INT NULL,
+    idFamiliar INT NULL,
+    idTipParentesco INT NULL,
+    Responsable BIT NULL,
+    Tutor BIT NULL,
+    Defensor BIT NULL
+)
+GO
+INSERT INTO Residente (idResidente, Nombre, Apellido1, Apellido2, EstadoResidente) VALUES (1, 'Carmen', 'López', 'Gil', 1)
+GO
+INSERT INTO Residente (idResidente, Nombre, Apellido1, Apellido2, EstadoResidente) VALUES (2, 'José', 'Martín', 'Sanz', 1)
+GO
+INSERT INTO TipSexo (idTipSexo, desTipSexo) VALUES (1, 'HOMBRE')
+GO
+INSERT INTO TipSexo (idTipSexo, desTipSexo) VALUES (2, 'MUJER')
+GO
+INSERT INTO ResAnexo (idResAnexo, idResidente, NumSegSocial, NumIdentificacion, LetraIdentificacion, idTipSexo, Fecha) VALUES (1, 1, '281234567890', '12345678', 'Z', 2, '01/03/2024')
+GO
+INSERT INTO ResAnexo (idResAnexo, idResidente, NumSegSocial, NumIdentificacion, LetraIdentificacion, idTipSexo, Fecha) VALUES (2, 2, '289876543210', '87654321', 'X', 1, '15/06/2025')
+GO
+INSERT INTO ResNacimiento (idResNacimiento, idResidente, Fecha) VALUES (1, 1, '20/05/1938')
+GO
+INSERT INTO ResNacimiento (idResNacimiento, idResidente, Fecha) VALUES (2, 2, '02/11/1941')
+GO
+INSERT INTO TipParentesco (idTipParentesco, desTipParentesco) VALUES (1, 'Hijo/a')
+GO
+INSERT INTO TipParentesco (idTipParentesco, desTipParentesco) VALUES (2, 'Sobrino/a')
+GO
+INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (1, 'DNI')
+GO
+INSERT INTO Familiar (idFamiliar, Nombre, Apellido1, Apellido2, idTipIdentificacion) VALUES (1, 'Lucía', 'Pérez', 'López', 1)
+GO
+INSERT INTO Familiar (idFamiliar, Nombre, Apellido1, Apellido2, idTipIdentificacion) VALUES (2, 'Pablo', 'Martín', 'Ruiz', 1)
+GO
+INSERT INTO FamContacto (idFamContacto, idFamiliar, NumTelefono) VALUES (1, 1, '600111222')
+GO
+INSERT INTO FamContacto (idFamContacto, idFamiliar, NumTelefono) VALUES (2, 2, '600333444')
+GO
+INSERT INTO RlResFam (idRlResFam, idResidente, idFamiliar, idTipParentesco, Responsable, Tutor, Defensor) VALUES (1, 1, 1, 1, 1, 0, 0)
+GO
+INSERT INTO RlResFam (idRlResFam, idResidente, idFamiliar, idTipParentesco, Responsable, Tutor, Defensor) VALUES (2, 2, 2, 2, 0, 1, 0)
+GO

@@ -5,6 +5,8 @@ INSERT INTO CfgCampo VALUES (9010, 'opEquiMedic_T_General', 'Equipos médicos', 
 GO
 INSERT INTO CfgCampo VALUES (9011, 'equcomprobacion', 'Comprobación equipo', '/RECURSOS/IMAGENES/cabecera.png', 4, 9010, 1, 3, NULL, NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (9020, 'PREPersonasContacto.PREPersonasContacto', 'Personas de contacto', '/RECURSOS/IMAGENES/cabecera.png', 10, 12, 3, 2, 'PREPersonasContacto', NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 9000 AND 9099
 GO
