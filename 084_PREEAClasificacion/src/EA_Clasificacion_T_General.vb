@@ -267,6 +267,8 @@ Public Class EA_Clasificacion_T_General
         ' The procedure receives the listing type, then the competition, then the matchday, in
         ' that order. The numeric check above keeps the matchday text from being pasted into the
         ' call as anything but a number.
+        ' The standings print (Clasificacion_RPT) reads the matchday shown.
+        idJornada = CInt(cbJornada.Text)
         NombreProc = "PEA_EA_Clasificacion_T_General " & cbTipListado.SelectedValue & "," & idCompeticion & ", " & cbJornada.Text
         ' Set back to True so the grid's button column opens the pitch search again.
         asignarCampos = True

@@ -302,10 +302,29 @@ Public Class frmEjecutarAccionAdvGrid
         dt.DefaultView.RowFilter = ""
     End Sub
 
+    ''' <summary>
+    ''' Without a menu of its own, Imprimir offers the screen's reports (CfgInforme of idCfgCampo): Name =
+    ''' NombreInterno, Text = NombreExterno, Tag = RutaInforme; the subclass prints the one clicked.
+    ''' </summary>
     Private Sub btnImprimir_ClickBase(ByVal sender As Object, ByVal e As EventArgs) Handles btnImprimir.Click
         If btnImprimir.ContextMenuStrip IsNot Nothing Then
             btnImprimir.ContextMenuStrip.Show(btnImprimir, New Point(0, btnImprimir.Height))
+            Exit Sub
         End If
+        Try
+            If CmBtnImprimir.Items.Count = 0 Then
+                Dim con As New DATConSQLServer.ConexionSQLSERVER
+                con.AgregarParametro("idCfgCampo", idCfgCampo)
+                For Each fila As DataRow In con.CargarDataTable("SELECT NombreInterno, NombreExterno, RutaInforme FROM CfgInforme WHERE idCfgCampo=@idCfgCampo", DATConSQLServer.ConexionSQLSERVER.tipoConsulta.Texto, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.Normal).Rows
+                    Dim item As ToolStripItem = CmBtnImprimir.Items.Add(fila("NombreExterno").ToString)
+                    item.Name = fila("NombreInterno").ToString
+                    item.Tag = fila("RutaInforme").ToString
+                Next
+            End If
+            If CmBtnImprimir.Items.Count > 0 Then CmBtnImprimir.Show(btnImprimir, New Point(0, btnImprimir.Height))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Imprimir", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
     End Sub
 
     Private Sub btnHerramientas_ClickBase(ByVal sender As Object, ByVal e As EventArgs) Handles btnHerramientas.Click

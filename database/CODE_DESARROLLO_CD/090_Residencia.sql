@@ -295,3 +295,232 @@ INSERT INTO RlResFam (idRlResFam, idResidente, idFamiliar, idTipParentesco, Resp
 GO
 INSERT INTO RlResFam (idRlResFam, idResidente, idFamiliar, idTipParentesco, Responsable, Tutor, Defensor) VALUES (2, 2, 2, 2, 0, 1, 0)
 GO
+-- Sports: seasons, competitions with their configuration, teams and their members (020 player cards), matchdays,
+-- matches, fields and referees (084 standings and NEGPartido).
+CREATE TABLE Temporada (
+    idTemporada INT NOT NULL PRIMARY KEY,
+    Temporada NVARCHAR(50) NULL,
+    Actual BIT NULL
+)
+GO
+CREATE TABLE Competicion (
+    idCompeticion INT NOT NULL PRIMARY KEY,
+    Competicion NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE CategoriaCompeticion (
+    idCategoriaCompeticion INT NOT NULL PRIMARY KEY,
+    CategoriaCompeticion NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE TipDivision (
+    idTipDivision INT NOT NULL PRIMARY KEY,
+    DesTipDivision NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE TipNivel (
+    idTipNivel INT NOT NULL PRIMARY KEY,
+    DesTipNivel NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE ComConfiguracion (
+    idComConfiguracion INT NOT NULL PRIMARY KEY,
+    idCompeticion INT NULL,
+    idTemporada INT NULL,
+    idCategoriaCompeticion INT NULL,
+    idTipDivision INT NULL,
+    idTipNivel INT NULL
+)
+GO
+CREATE TABLE Equipo (
+    idEquipo INT NOT NULL PRIMARY KEY,
+    Equipo NVARCHAR(100) NULL,
+    NumOficial NVARCHAR(20) NULL,
+    Ciudad NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE ComEquipo (
+    idComEquipo INT NOT NULL PRIMARY KEY,
+    idCompeticion INT NULL,
+    idEquipo INT NULL,
+    Equipo NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE EquCompeticion (
+    idEquCompeticion INT NOT NULL PRIMARY KEY,
+    idEquipo INT NULL,
+    idTemporada INT NULL,
+    idCategoriaCompeticion INT NULL,
+    idTipDivision INT NULL,
+    idTipNivel INT NULL
+)
+GO
+CREATE TABLE EquComponente (
+    idEquComponente INT NOT NULL PRIMARY KEY,
+    idEquipo INT NULL,
+    idPersonal INT NULL,
+    idTemporada INT NULL,
+    NIF NVARCHAR(20) NULL,
+    Foto NVARCHAR(250) NULL,
+    Fecha DATETIME NULL,
+    PagaMutua BIT NULL
+)
+GO
+CREATE TABLE ComJornada (
+    idComJornada INT NOT NULL PRIMARY KEY,
+    idCompeticion INT NULL,
+    NumJornada INT NULL,
+    Fecha DATETIME NULL
+)
+GO
+CREATE TABLE Campo (
+    idCampo INT NOT NULL PRIMARY KEY,
+    Codigo NVARCHAR(20) NULL,
+    Campo NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE Arbitro (
+    idArbitro INT NOT NULL PRIMARY KEY,
+    Licencia NVARCHAR(20) NULL,
+    Nombre NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE TipEstadoPartido (
+    idTipEstadoPartido INT NOT NULL PRIMARY KEY,
+    DesTipEstadoPartido NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE TipListado (
+    idTipListado INT NOT NULL PRIMARY KEY,
+    DesTipListado NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE ComPartido (
+    idComPartido INT NOT NULL PRIMARY KEY,
+    idCompeticion INT NULL,
+    NumJornada INT NULL,
+    idEquipoLocal INT NULL,
+    idEquipoVisitante INT NULL,
+    GolesLocal INT NULL,
+    GolesVisitante INT NULL,
+    idCampo INT NULL,
+    Fecha NVARCHAR(10) NULL,
+    Hora NVARCHAR(8) NULL
+)
+GO
+CREATE TABLE ComPartidoArbitraje (
+    idComPartidoArbitraje INT NOT NULL PRIMARY KEY,
+    idComPartido INT NULL,
+    idArbitro1 INT NULL,
+    idArbitro2 INT NULL,
+    idCrono INT NULL
+)
+GO
+CREATE TABLE ComPartidoAsistencia (
+    idComPartidoAsistencia INT NOT NULL PRIMARY KEY,
+    idComPartido INT NULL,
+    idEquComponente INT NULL
+)
+GO
+CREATE PROCEDURE PBuscar_Competicion @opcional INT = -1, @caso INT = -1 AS
+SELECT idCompeticion, Competicion FROM Competicion ORDER BY idCompeticion
+GO
+CREATE PROCEDURE PBuscar_Campo @opcional INT = -1, @caso INT = -1 AS
+SELECT idCampo, Codigo, Campo FROM Campo ORDER BY idCampo
+GO
+CREATE PROCEDURE PBuscar_Arbitro @opcional INT = -1, @caso INT = -1 AS
+SELECT idArbitro, Licencia, Nombre FROM Arbitro ORDER BY idArbitro
+GO
+-- The matches of a matchday (@tipListado 1) or the standings up to it (2), with their field and referees.
+CREATE PROCEDURE PEA_EA_Clasificacion_T_General @tipListado INT, @idCompeticion INT, @jornada INT AS
+IF @tipListado = 2
+    EXEC Clasificacion_RPT 0, @idCompeticion, @jornada
+ELSE
+    SELECT ComPartido.idComPartido, ComPartido.NumJornada AS Jornada, Local.Equipo AS Local, ComPartido.GolesLocal, ComPartido.GolesVisitante,
+        Visitante.Equipo AS Visitante, ComPartido.Fecha, ComPartido.Hora, ComPartido.idCampo, Campo.Campo,
+        ComPartidoArbitraje.idArbitro1, A1.Nombre AS Arbitro1, ComPartidoArbitraje.idArbitro2, A2.Nombre AS Arbitro2,
+        ComPartidoArbitraje.idCrono, A3.Nombre AS Crono
+    FROM ComPartido LEFT OUTER JOIN Equipo Local ON ComPartido.idEquipoLocal = Local.idEquipo
+        LEFT OUTER JOIN Equipo Visitante ON ComPartido.idEquipoVisitante = Visitante.idEquipo
+        LEFT OUTER JOIN Campo ON ComPartido.idCampo = Campo.idCampo
+        LEFT OUTER JOIN ComPartidoArbitraje ON ComPartido.idComPartido = ComPartidoArbitraje.idComPartido
+        LEFT OUTER JOIN Arbitro A1 ON ComPartidoArbitraje.idArbitro1 = A1.idArbitro
+        LEFT OUTER JOIN Arbitro A2 ON ComPartidoArbitraje.idArbitro2 = A2.idArbitro
+        LEFT OUTER JOIN Arbitro A3 ON ComPartidoArbitraje.idCrono = A3.idArbitro
+    WHERE ComPartido.idCompeticion = @idCompeticion AND ComPartido.NumJornada = @jornada
+    ORDER BY ComPartido.idComPartido
+GO
+-- Clasificacion.rpt's data: each team's played, won, drawn and lost matches, goals and points (3 a win, 1 a draw)
+-- over the played matches of the competition up to @jornada (0: all of them).
+CREATE PROCEDURE Clasificacion_RPT @opcional INT, @idCompeticion INT, @jornada INT AS
+SELECT Equipo.Equipo, COUNT(*) AS Jugados,
+    SUM(CASE WHEN P.GF > P.GC THEN 1 ELSE 0 END) AS Ganados,
+    SUM(CASE WHEN P.GF = P.GC THEN 1 ELSE 0 END) AS Empatados,
+    SUM(CASE WHEN P.GF < P.GC THEN 1 ELSE 0 END) AS Perdidos,
+    SUM(P.GF) AS GolesFavor, SUM(P.GC) AS GolesContra,
+    SUM(CASE WHEN P.GF > P.GC THEN 3 WHEN P.GF = P.GC THEN 1 ELSE 0 END) AS Puntos
+FROM (SELECT idEquipoLocal AS idEquipo, GolesLocal AS GF, GolesVisitante AS GC FROM ComPartido
+        WHERE idCompeticion = @idCompeticion AND (@jornada = 0 OR NumJornada <= @jornada) AND GolesLocal IS NOT NULL
+      UNION ALL
+      SELECT idEquipoVisitante, GolesVisitante, GolesLocal FROM ComPartido
+        WHERE idCompeticion = @idCompeticion AND (@jornada = 0 OR NumJornada <= @jornada) AND GolesLocal IS NOT NULL) P
+    INNER JOIN Equipo ON P.idEquipo = Equipo.idEquipo
+GROUP BY Equipo.Equipo
+ORDER BY Puntos DESC, GolesFavor DESC
+GO
+INSERT INTO Temporada (idTemporada, Temporada, Actual) VALUES (1, '2026/2027', 1)
+GO
+INSERT INTO Competicion (idCompeticion, Competicion) VALUES (1, 'Liga Senior')
+GO
+INSERT INTO Competicion (idCompeticion, Competicion) VALUES (2, 'Copa Veteranos')
+GO
+INSERT INTO CategoriaCompeticion (idCategoriaCompeticion, CategoriaCompeticion) VALUES (1, 'Senior')
+GO
+INSERT INTO TipDivision (idTipDivision, DesTipDivision) VALUES (1, 'Primera')
+GO
+INSERT INTO TipNivel (idTipNivel, DesTipNivel) VALUES (1, 'Regional')
+GO
+INSERT INTO ComConfiguracion (idComConfiguracion, idCompeticion, idTemporada, idCategoriaCompeticion, idTipDivision, idTipNivel) VALUES (1, 1, 1, 1, 1, 1)
+GO
+INSERT INTO ComConfiguracion (idComConfiguracion, idCompeticion, idTemporada, idCategoriaCompeticion, idTipDivision, idTipNivel) VALUES (2, 2, 1, 1, 1, 1)
+GO
+INSERT INTO Equipo (idEquipo, Equipo, NumOficial, Ciudad) VALUES (1, 'Atlético Olmos', 'Z-101', 'Zaragoza')
+GO
+INSERT INTO Equipo (idEquipo, Equipo, NumOficial, Ciudad) VALUES (2, 'Deportivo Ebro', 'Z-102', 'Zaragoza')
+GO
+INSERT INTO Equipo (idEquipo, Equipo, NumOficial, Ciudad) VALUES (3, 'Unión Moncayo', 'Z-103', 'Tarazona')
+GO
+INSERT INTO ComEquipo (idComEquipo, idCompeticion, idEquipo, Equipo) VALUES (1, 1, 1, 'Atlético Olmos')
+GO
+INSERT INTO ComEquipo (idComEquipo, idCompeticion, idEquipo, Equipo) VALUES (2, 1, 2, 'Deportivo Ebro')
+GO
+INSERT INTO ComEquipo (idComEquipo, idCompeticion, idEquipo, Equipo) VALUES (3, 1, 3, 'Unión Moncayo')
+GO
+INSERT INTO EquCompeticion (idEquCompeticion, idEquipo, idTemporada, idCategoriaCompeticion, idTipDivision, idTipNivel) VALUES (1, 1, 1, 1, 1, 1)
+GO
+INSERT INTO ComJornada (idComJornada, idCompeticion, NumJornada, Fecha) VALUES (1, 1, 1, '05/12/2026')
+GO
+INSERT INTO ComJornada (idComJornada, idCompeticion, NumJornada, Fecha) VALUES (2, 1, 2, '12/12/2026')
+GO
+INSERT INTO Campo (idCampo, Codigo, Campo) VALUES (1, 'C1', 'Campo Municipal')
+GO
+INSERT INTO Campo (idCampo, Codigo, Campo) VALUES (2, 'C2', 'Polideportivo Norte')
+GO
+INSERT INTO Arbitro (idArbitro, Licencia, Nombre) VALUES (1, 'AR-11', 'Marta Soler')
+GO
+INSERT INTO Arbitro (idArbitro, Licencia, Nombre) VALUES (2, 'AR-12', 'Jorge Vidal')
+GO
+INSERT INTO TipEstadoPartido (idTipEstadoPartido, DesTipEstadoPartido) VALUES (1, 'Jugado')
+GO
+INSERT INTO TipListado (idTipListado, DesTipListado) VALUES (1, 'Resultados')
+GO
+INSERT INTO TipListado (idTipListado, DesTipListado) VALUES (2, 'Clasificación')
+GO
+INSERT INTO ComPartido (idComPartido, idCompeticion, NumJornada, idEquipoLocal, idEquipoVisitante, GolesLocal, GolesVisitante, idCampo, Fecha, Hora) VALUES (1, 1, 1, 1, 2, 2, 1, 1, '05/12/2026', '17:00')
+GO
+INSERT INTO ComPartido (idComPartido, idCompeticion, NumJornada, idEquipoLocal, idEquipoVisitante, GolesLocal, GolesVisitante, idCampo, Fecha, Hora) VALUES (2, 1, 2, 3, 1, 0, 0, 2, '12/12/2026', '18:00')
+GO
+INSERT INTO ComPartido (idComPartido, idCompeticion, NumJornada, idEquipoLocal, idEquipoVisitante, GolesLocal, GolesVisitante, idCampo, Fecha, Hora) VALUES (3, 1, 2, 2, 3, 3, 1, NULL, '12/12/2026', '19:30')
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (9030, 9030, 'Clasificacion.rpt', 'Clasificación', '\RECURSOS\RPT\', NULL, 1, 1, 2)
+GO
