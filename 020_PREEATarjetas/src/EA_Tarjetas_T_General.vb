@@ -715,7 +715,10 @@ Public Class EA_Tarjetas_T_General
             ' Every person's image is written to this one file, which is overwritten each time.
             ' The RECURSOS\TMP folder under the application directory must exist or Save throws.
             RutaTmp = My.Application.Info.DirectoryPath.ToString & "\RECURSOS\TMP\FOTO.png"
-            bmp.Save(RutaTmp, ImageFormat.Png)
+            ' Saved through a stream: GDI+ under Mono takes the path's backslashes as part of the file name.
+            Using fsFoto As New FileStream(RutaTmp, FileMode.Create)
+                bmp.Save(fsFoto, ImageFormat.Png)
+            End Using
             fs = New FileStream(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\TMP\FOTO.png", FileMode.OpenOrCreate, FileAccess.Read)
             ReDim btImagen(fs.Length)
             fs.Read(btImagen, 0, fs.Length)

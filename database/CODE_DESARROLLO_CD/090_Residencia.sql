@@ -524,3 +524,37 @@ INSERT INTO ComPartido (idComPartido, idCompeticion, NumJornada, idEquipoLocal, 
 GO
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (9030, 9030, 'Clasificacion.rpt', 'Clasificación', '\RECURSOS\RPT\', NULL, 1, 1, 2)
 GO
+-- Player cards (020 EA_Tarjetas_T_General): the team's members in the season with their card data; the cards
+-- table TMPTarjetas is made by the screen, the photo goes in with UPLOADTMPTARJETASPER and PTarjetas_RPT reads one.
+CREATE PROCEDURE PEA_EA_Tarjetas_T_General @idEquipo INT, @Equipo NVARCHAR(100), @NumOficial NVARCHAR(20), @idCompeticion INT,
+    @Competicion NVARCHAR(100), @idCategoria INT, @Categoria NVARCHAR(50), @idDivision INT, @Division NVARCHAR(50),
+    @idNivel INT, @Nivel NVARCHAR(50) AS
+SELECT CAST(0 AS BIT) AS Seleccion, Personal.idPersonal, Personal.Nombre + ' ' + Personal.Apellido1 + ' ' + Personal.Apellido2 AS Personal,
+    EquComponente.NIF, EquComponente.Foto, EquComponente.Fecha, Temporada.idTemporada, Temporada.Temporada, EquComponente.PagaMutua,
+    @idEquipo AS idEquipo, @Equipo AS Equipo, @NumOficial AS NumOficial, Equipo.Ciudad AS CiudadEquipo, @idCompeticion AS idCompeticion,
+    @Competicion AS Competicion, @idCategoria AS idCategoria, @Categoria AS Categoria, @idDivision AS idDivision, @Division AS Division,
+    @idNivel AS idNivel, @Nivel AS Nivel
+FROM EquComponente INNER JOIN Personal ON EquComponente.idPersonal = Personal.idPersonal
+    INNER JOIN Temporada ON EquComponente.idTemporada = Temporada.idTemporada
+    INNER JOIN Equipo ON EquComponente.idEquipo = Equipo.idEquipo
+WHERE EquComponente.idEquipo = @idEquipo AND Temporada.Actual = 1
+ORDER BY Personal.idPersonal
+GO
+CREATE PROCEDURE UPLOADTMPTARJETASPER @opcional IMAGE, @caso INT AS
+UPDATE TMPTarjetas SET FotoImg = @opcional WHERE idPersonal = @caso
+GO
+CREATE PROCEDURE PTarjetas_RPT @idPersonal NVARCHAR(10) AS
+SELECT * FROM TMPTarjetas WHERE idPersonal = CAST(@idPersonal AS INT)
+GO
+INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (9000, 'Sergio', 'Lahoz', 'Gracia')
+GO
+INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (9001, 'Iván', 'Royo', 'Pardo')
+GO
+INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (9002, 'Raúl', 'Tena', 'Bueno')
+GO
+INSERT INTO EquComponente (idEquComponente, idEquipo, idPersonal, idTemporada, NIF, Foto, Fecha, PagaMutua) VALUES (1, 1, 9000, 1, '11111111H', 'RECURSOS/IMAGENES/cabecera.png', '01/09/2026', 1)
+GO
+INSERT INTO EquComponente (idEquComponente, idEquipo, idPersonal, idTemporada, NIF, Foto, Fecha, PagaMutua) VALUES (2, 1, 9001, 1, '22222222J', 'RECURSOS/IMAGENES/cabecera.png', '01/09/2026', 0)
+GO
+INSERT INTO EquComponente (idEquComponente, idEquipo, idPersonal, idTemporada, NIF, Foto, Fecha, PagaMutua) VALUES (3, 1, 9002, 1, '', 'RECURSOS/IMAGENES/cabecera.png', '01/09/2026', 0)
+GO

@@ -9,6 +9,8 @@ INSERT INTO CfgCampo VALUES (9020, 'PREPersonasContacto.PREPersonasContacto', 'P
 GO
 INSERT INTO CfgCampo VALUES (9030, 'PREEAClasificacion.EA_Clasificacion_T_General', 'Clasificación por jornada', '/RECURSOS/IMAGENES/cabecera.png', 10, 12, 4, 2, 'PREEAClasificacion', NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (9040, 'PREEATarjetas.EA_Tarjetas_T_General', 'Imprimir Tarjetas', '/RECURSOS/IMAGENES/cabecera.png', 10, 12, 5, 2, 'PREEATarjetas', NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 9000 AND 9099
 GO
