@@ -103,10 +103,9 @@ Public Class frmImprimirCitas
         dt = NGSQL.EjecutarSelect("SELECT * FROM CFGINFORME WHERE NombreInterno='InformeCitasDiarias.rpt' AND idCfgcampo=" & idCfgCampo & "", NEGGeneral.General.tipoAcceso.TEXT)
 
         If dt.Rows.Count > 0 Then
-            ' Columns are read by position: 4 is the folder and 1 is the file name. Reordering
-            ' CFGINFORME columns breaks this.
+            ' Column 4 is the folder (RutaInforme); the file name is NombreInterno, the name searched for.
             path = CStr(dt.Rows(0).Item(4))
-            rptFileName = CStr(dt.Rows(0).Item(1))
+            rptFileName = CStr(dt.Rows(0).Item("NombreInterno"))
 
             If chkTodosPersonal.Checked Then
                 '@Profesional=-1,@Fecha='18/10/2010',@Todos='TODOS',@identidad=-1

@@ -558,3 +558,133 @@ INSERT INTO EquComponente (idEquComponente, idEquipo, idPersonal, idTemporada, N
 GO
 INSERT INTO EquComponente (idEquComponente, idEquipo, idPersonal, idTemporada, NIF, Foto, Fecha, PagaMutua) VALUES (3, 1, 9002, 1, '', 'RECURSOS/IMAGENES/cabecera.png', '01/09/2026', 0)
 GO
+-- Medical appointments (038 frmCita, frmNuevoReg, frmNuevoTratamiento, frmImprimirCitas): billing entities, their
+-- patients and billable concepts, treatments, the appointments (the screen inserts by position) and the day's print.
+CREATE TABLE TipAgeCita (
+    idTipAgeCita INT NOT NULL PRIMARY KEY,
+    DesTipAgeCita NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE TipRegistro (
+    idTipRegistro INT NOT NULL PRIMARY KEY,
+    DesTipRegistro NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE TipSala (
+    idTipSala INT NOT NULL PRIMARY KEY,
+    DesTipSala NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE EntFacturable (
+    idEntFacturable INT NOT NULL PRIMARY KEY,
+    RazonSocial NVARCHAR(200) NULL
+)
+GO
+CREATE TABLE Paciente (
+    idPaciente INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(100) NULL,
+    Apellido1 NVARCHAR(100) NULL,
+    Apellido2 NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE RlEntPac (
+    idRlEntPac INT NOT NULL PRIMARY KEY,
+    idEntFacturable INT NULL,
+    idPaciente INT NULL
+)
+GO
+CREATE TABLE CntFacturable (
+    idCntFacturable INT NOT NULL PRIMARY KEY,
+    Descripcion NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE RlEntCnt (
+    idRlEntCnt INT NOT NULL PRIMARY KEY,
+    idEntFacturable INT NULL,
+    idCntFacturable INT NULL,
+    Precio FLOAT NULL,
+    NumSesiones INT NULL
+)
+GO
+CREATE TABLE AgeTratamiento (
+    idAgeTratamiento INT NOT NULL PRIMARY KEY,
+    idPaciente INT NULL,
+    Tratamiento NVARCHAR(200) NULL
+)
+GO
+CREATE TABLE AgeCita (
+    idAgeCita INT NOT NULL PRIMARY KEY,
+    idTipAgeCita INT NULL,
+    Fecha DATETIME NULL,
+    HoraInicio NVARCHAR(8) NULL,
+    HoraFin NVARCHAR(8) NULL,
+    idEntFacturable INT NULL,
+    idPaciente INT NULL,
+    idPersonal INT NULL,
+    idRlEntCnt INT NULL,
+    idTipSala INT NULL,
+    idTipRegistro INT NULL,
+    Observaciones NVARCHAR(500) NULL,
+    Documentacion NVARCHAR(500) NULL,
+    Recepcionada INT NULL,
+    Confirmar INT NULL,
+    idAgeDiario INT NULL,
+    idFaVenta INT NULL,
+    idAgeTratamiento INT NULL
+)
+GO
+-- The appointments of @Fecha, of one professional (@Todos 'PERSONAL') or all, of one billing entity or all (-1),
+-- received / confirmed or not (1 / 0; -1 either).
+CREATE PROCEDURE PAgendaMedico_CitasDiarias_RPT @Profesional INT, @Fecha DATETIME, @Todos NVARCHAR(10), @identidad INT,
+    @Recepcionada INT, @Confirmada INT AS
+SELECT AgeCita.idAgeCita, AgeCita.Fecha, AgeCita.HoraInicio, AgeCita.HoraFin,
+    Paciente.Nombre + ' ' + Paciente.Apellido1 + ' ' + Paciente.Apellido2 AS Paciente, EntFacturable.RazonSocial,
+    Personal.Nombre + ' ' + Personal.Apellido1 AS Profesional, TipAgeCita.DesTipAgeCita, TipSala.DesTipSala,
+    AgeTratamiento.Tratamiento, AgeCita.Observaciones, AgeCita.Recepcionada, AgeCita.Confirmar
+FROM AgeCita LEFT OUTER JOIN Paciente ON AgeCita.idPaciente = Paciente.idPaciente
+    LEFT OUTER JOIN EntFacturable ON AgeCita.idEntFacturable = EntFacturable.idEntFacturable
+    LEFT OUTER JOIN Personal ON AgeCita.idPersonal = Personal.idPersonal
+    LEFT OUTER JOIN TipAgeCita ON AgeCita.idTipAgeCita = TipAgeCita.idTipAgeCita
+    LEFT OUTER JOIN TipSala ON AgeCita.idTipSala = TipSala.idTipSala
+    LEFT OUTER JOIN AgeTratamiento ON AgeCita.idAgeTratamiento = AgeTratamiento.idAgeTratamiento
+WHERE AgeCita.Fecha = @Fecha AND (@Todos = 'TODOS' OR AgeCita.idPersonal = @Profesional)
+    AND (@identidad = -1 OR AgeCita.idEntFacturable = @identidad)
+    AND (@Recepcionada = -1 OR AgeCita.Recepcionada = @Recepcionada) AND (@Confirmada = -1 OR AgeCita.Confirmar = @Confirmada)
+ORDER BY AgeCita.HoraInicio
+GO
+INSERT INTO TipAgeCita (idTipAgeCita, DesTipAgeCita) VALUES (1, 'Consulta')
+GO
+INSERT INTO TipAgeCita (idTipAgeCita, DesTipAgeCita) VALUES (2, 'Revisión')
+GO
+INSERT INTO TipRegistro (idTipRegistro, DesTipRegistro) VALUES (1, 'Presencial')
+GO
+INSERT INTO TipRegistro (idTipRegistro, DesTipRegistro) VALUES (2, 'Telefónica')
+GO
+INSERT INTO TipSala (idTipSala, DesTipSala) VALUES (1, 'Sala 1')
+GO
+INSERT INTO TipSala (idTipSala, DesTipSala) VALUES (2, 'Fisioterapia')
+GO
+INSERT INTO EntFacturable (idEntFacturable, RazonSocial) VALUES (1, 'Mutua Aragonesa')
+GO
+INSERT INTO EntFacturable (idEntFacturable, RazonSocial) VALUES (2, 'Particular')
+GO
+INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2) VALUES (1, 'Ana', 'Sanz', 'Ruiz')
+GO
+INSERT INTO Paciente (idPaciente, Nombre, Apellido1, Apellido2) VALUES (2, 'Luis', 'Gil', 'Mora')
+GO
+INSERT INTO RlEntPac (idRlEntPac, idEntFacturable, idPaciente) VALUES (1, 1, 1)
+GO
+INSERT INTO RlEntPac (idRlEntPac, idEntFacturable, idPaciente) VALUES (2, 2, 2)
+GO
+INSERT INTO CntFacturable (idCntFacturable, Descripcion) VALUES (1, 'Sesión de fisioterapia')
+GO
+INSERT INTO RlEntCnt (idRlEntCnt, idEntFacturable, idCntFacturable, Precio, NumSesiones) VALUES (1, 1, 1, 30, 10)
+GO
+INSERT INTO AgeTratamiento (idAgeTratamiento, idPaciente, Tratamiento) VALUES (1, 1, 'Rehabilitación de rodilla')
+GO
+INSERT INTO AgeCita VALUES (1, 1, '15/12/2026', '09:00', '09:30', 1, 1, 1, 1, 2, 1, 'Primera sesión', '', 1, 1, NULL, NULL, 1)
+GO
+INSERT INTO AgeCita VALUES (2, 2, '15/12/2026', '10:00', '10:20', 2, 2, 1, NULL, 1, 1, '', '', 0, 1, NULL, NULL, NULL)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (9050, 9050, 'InformeCitasDiarias.rpt', 'Citas del día', '\RECURSOS\RPT\', NULL, 1, 1, 2)
+GO
