@@ -13,10 +13,6 @@ Public Class AgendaMedicoTests
         mBD = bd
     End Sub
 
-    Private Shared Sub Pulsar(ByVal f As Form, ByVal manejador As String)
-        f.GetType.GetMethod(manejador, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub CitaNuevaSeGuardaConPacienteYEntidad()
         Dim avisos As New List(Of String)

@@ -40,3 +40,10 @@ End Class
 Public Class ColeccionBaseDatosResidencia
     Implements ICollectionFixture(Of BaseDatosResidencia)
 End Class
+
+Public Module Pantallas
+    ''' <summary>Runs a screen's event handler as the click on its button does.</summary>
+    Public Sub Pulsar(ByVal f As Form, ByVal manejador As String)
+        f.GetType.GetMethod(manejador, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+End Module

@@ -12,10 +12,6 @@ Public Class ConfiguracionResidenciaTests
         Return CType(f.Controls.Find(nombre, True)(0), T)
     End Function
 
-    Private Shared Sub Pulsar(ByVal f As Form, ByVal manejador As String)
-        f.GetType.GetMethod(manejador, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub NuevaPlantaGeneraSusHabitacionesYPlazas()
         Using avisos As New Mensajes
