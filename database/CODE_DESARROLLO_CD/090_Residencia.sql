@@ -688,3 +688,90 @@ INSERT INTO AgeCita VALUES (2, 2, '15/12/2026', '10:00', '10:20', 2, 2, 1, NULL,
 GO
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (9050, 9050, 'InformeCitasDiarias.rpt', 'Citas del día', '\RECURSOS\RPT\', NULL, 1, 1, 2)
 GO
+-- Agenda and communications (074 Agenda_T_Comunicacion, 001 Agenda_F_Comunicacion, 064 NEGAgenda): the entries,
+-- their links to staff, residents, clients, suppliers and projects, the staff's computers for the network notice,
+-- and the days of warning per menu entry.
+CREATE TABLE AgeDiario (
+    idAgeDiario INT NOT NULL PRIMARY KEY,
+    Descripcion NVARCHAR(500) NULL,
+    Fecha DATETIME NULL,
+    HoraInicio NVARCHAR(8) NULL,
+    HoraFinal NVARCHAR(8) NULL,
+    idClasificacionAgeDiario INT NULL,
+    idTipEstadoDia INT NULL,
+    Asunto NVARCHAR(200) NULL,
+    FecInicio DATETIME NULL,
+    FecFin DATETIME NULL,
+    idTablaRel INT NULL,
+    NomTablaRel NVARCHAR(100) NULL,
+    NomFormulario NVARCHAR(100) NULL,
+    DiasAntelacion INT NULL DEFAULT 0,
+    idTipCita INT NULL,
+    Ubicacion NVARCHAR(200) NULL
+)
+GO
+CREATE TABLE RLAgePer (
+    idRlAgePer INT NOT NULL PRIMARY KEY,
+    idAgeDiario INT NULL,
+    idPersonal INT NULL,
+    Propietario BIT NULL,
+    Leido BIT NULL,
+    Confirmado BIT NULL,
+    idPerLeyenda INT NULL
+)
+GO
+CREATE TABLE RLAgeRes (
+    idRlAgeRes INT NOT NULL PRIMARY KEY,
+    idAgeDiario INT NULL,
+    idResidente INT NULL
+)
+GO
+CREATE TABLE RLAgeCli (
+    IdRLAgeCli INT NOT NULL PRIMARY KEY,
+    idAgeDiario INT NULL,
+    idCliente INT NULL
+)
+GO
+CREATE TABLE RLAgePro (
+    IdRLAgePro INT NOT NULL PRIMARY KEY,
+    idAgeDiario INT NULL,
+    idProveedor INT NULL
+)
+GO
+CREATE TABLE RLAgePry (
+    IdRLAgePry INT NOT NULL PRIMARY KEY,
+    idAgeDiario INT NULL,
+    idPryGestion INT NULL
+)
+GO
+CREATE TABLE UpdateEquipoRed (
+    idUpdateEquipoRed INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(100) NULL,
+    idPersonal INT NULL
+)
+GO
+CREATE TABLE CfgConfigAvisoAgenda (
+    idCfgConfigAvisoAgenda INT NOT NULL PRIMARY KEY,
+    idCfgCampo INT NULL,
+    DiasAviso INT NULL
+)
+GO
+-- The network notice (net send to the named computer) has no network to go to here: the call is answered and
+-- nothing is sent.
+CREATE PROCEDURE ENVIOMENSAJE @mensaje NVARCHAR(500), @equipo NVARCHAR(100) AS
+RETURN 0
+GO
+INSERT INTO UpdateEquipoRed (idUpdateEquipoRed, Nombre, idPersonal) VALUES (1, 'PC-RECEPCION', 9000)
+GO
+INSERT INTO CfgConfigAvisoAgenda (idCfgConfigAvisoAgenda, idCfgCampo, DiasAviso) VALUES (1, 9050, 2)
+GO
+INSERT INTO AgeDiario (idAgeDiario, Descripcion, Fecha, HoraInicio, HoraFinal, idClasificacionAgeDiario, idTipEstadoDia, Asunto, FecInicio, FecFin, DiasAntelacion, idTipCita) VALUES (1, 'Revisar la medicación de la planta baja', '15/12/2026', '09:00', '10:00', 0, 0, 'Medicación', '15/12/2026', '15/12/2026', 0, 1)
+GO
+INSERT INTO AgeDiario (idAgeDiario, Descripcion, Fecha, HoraInicio, HoraFinal, idClasificacionAgeDiario, idTipEstadoDia, Asunto, FecInicio, FecFin, DiasAntelacion, idTipCita) VALUES (2, 'Reunión con las familias', '17/12/2026', '17:00', '18:00', 0, 0, 'Familias', '17/12/2026', '17/12/2026', 3, 1)
+GO
+INSERT INTO RLAgePer (idRlAgePer, idAgeDiario, idPersonal, Propietario, Leido, Confirmado, idPerLeyenda) VALUES (1, 1, 1, 1, 1, 0, 3)
+GO
+INSERT INTO RLAgePer (idRlAgePer, idAgeDiario, idPersonal, Propietario, Leido, Confirmado, idPerLeyenda) VALUES (2, 2, 1, 1, 0, 0, 3)
+GO
+INSERT INTO RLAgeRes (idRlAgeRes, idAgeDiario, idResidente) VALUES (1, 1, 1)
+GO

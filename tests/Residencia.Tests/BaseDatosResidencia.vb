@@ -14,9 +14,9 @@ Public Class BaseDatosResidencia
     Protected Overrides Sub Preparar()
         Ejecutar("CREATE TABLE Consulta (idConsulta int NOT NULL PRIMARY KEY, idUsuario int NULL, NombreForm nvarchar(200) NULL, NombreConsulta nvarchar(200) NULL, Predefinida bit NULL)")
         Ejecutar("CREATE TABLE CfgInforme (idCfgInforme int NOT NULL PRIMARY KEY, idCfgCampo int NULL, NombreInterno nvarchar(100) NULL, NombreExterno nvarchar(100) NULL, RutaInforme nvarchar(200) NULL, SQLValido nvarchar(200) NULL, NCopias int NULL, VistaPrevia bit NULL, idCfgTipInforme int NULL)")
-        For Each guion As String In {"005_Maestros.sql", "090_Residencia.sql"}
+        For Each guion As String In {"005_Maestros.sql", "090_Residencia.sql", "001_Seguridad.sql", "090_MenuResidencia.sql"}
             Using s As Stream = GetType(BaseDatosResidencia).Assembly.GetManifestResourceStream(guion)
-                EjecutarScript(BDDatos, New StreamReader(s).ReadToEnd)
+                EjecutarScript(If(guion.Contains("Menu") OrElse guion.Contains("Seguridad"), BDSeguridad, BDDatos), New StreamReader(s).ReadToEnd)
             End Using
         Next
         Ejecutar("CREATE TABLE " & TablaSeguridad & " (idCfgCampo int, NombreInterno nvarchar(100), NombreExterno nvarchar(100), idCfgCampoPadre int, idCfgTipoCampo int, Orden int, Ver bit, Crear bit, Modificar bit, Eliminar bit, Imprimir bit, Exportar bit)")
