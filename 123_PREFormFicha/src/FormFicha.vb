@@ -240,7 +240,8 @@ Public Class FormFicha
             idCfgCampoRel = -1
         End Try
         Try
-            estadoRelacion = tipestadoRelacion.Nuevo
+            ' Showing a relation leaves it browsed (Editar), so another one can be chosen in TDBGridBTN.
+            estadoRelacion = tipestadoRelacion.Editar
             JTab.Visible = False
             RedimensionarTabPage()
             For i As Integer = 0 To JTab.TabPages.Count - 1

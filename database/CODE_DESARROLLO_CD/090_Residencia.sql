@@ -775,3 +775,103 @@ INSERT INTO RLAgePer (idRlAgePer, idAgeDiario, idPersonal, Propietario, Leido, C
 GO
 INSERT INTO RLAgeRes (idRlAgeRes, idAgeDiario, idResidente) VALUES (1, 1, 1)
 GO
+-- Social-services beneficiaries (114 Usuario_T_General / Usuario_F_General): the beneficiary (header boxes text_0..10)
+-- and the tabs joined so far: reception (usuacogida), resources (usuaccion) and courses (usucurso).
+CREATE TABLE TipAñoFotocopiadoDNI (
+    idTipAñoFotocopiadoDNI INT NOT NULL PRIMARY KEY,
+    desTipAñoFotocopiadoDNI NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE TipAccion (
+    idTipAccion INT NOT NULL PRIMARY KEY,
+    desTipAccion NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE TipCurso (
+    idTipCurso INT NOT NULL PRIMARY KEY,
+    desTipCurso NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE Usuario (
+    idUsuario INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(100) NULL,
+    Apellidos NVARCHAR(200) NULL,
+    NumExpediente NVARCHAR(20) NULL,
+    NumVisitas INT NULL,
+    PrimeraVisita NVARCHAR(10) NULL,
+    UltimaVisita NVARCHAR(10) NULL,
+    Sancion BIT NULL DEFAULT 0,
+    InfoSancion NVARCHAR(200) NULL,
+    FotocopiaDNI BIT NULL DEFAULT 0,
+    idTipAñoFotocopiadoDNI INT NULL DEFAULT 0
+)
+GO
+CREATE TABLE UsuAcogida (
+    idUsuAcogida INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Fecha DATETIME NULL,
+    Acogida NVARCHAR(100) NULL,
+    Observaciones NVARCHAR(500) NULL,
+    IMI NVARCHAR(20) NULL,
+    NumLotes INT NULL,
+    NumCarnet NVARCHAR(20) NULL
+)
+GO
+CREATE TABLE UsuAccion (
+    idUsuAccion INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Fecha DATETIME NULL,
+    idTipAccion INT NULL DEFAULT 0,
+    Cantidad FLOAT NULL,
+    Importe FLOAT NULL
+)
+GO
+CREATE TABLE UsuCurso (
+    idUsuCurso INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    idTipCurso INT NULL DEFAULT 0,
+    Fecha DATETIME NULL,
+    Descripcion NVARCHAR(200) NULL,
+    Lugar NVARCHAR(100) NULL,
+    Observaciones NVARCHAR(500) NULL
+)
+GO
+CREATE PROCEDURE Usuario_T_General_Todos AS
+SELECT idUsuario, NumExpediente, Nombre, Apellidos, NumVisitas, PrimeraVisita, UltimaVisita FROM Usuario ORDER BY idUsuario
+GO
+CREATE PROCEDURE PUsuario_F_General @Usuario INT, @caso NVARCHAR(50) AS
+IF @caso = 'usuacogida'
+    SELECT idUsuAcogida, idUsuario, Fecha, Acogida, Observaciones, IMI, NumLotes, NumCarnet FROM UsuAcogida WHERE idUsuario = @Usuario ORDER BY idUsuAcogida
+IF @caso = 'usuaccion'
+    SELECT UsuAccion.idUsuAccion, UsuAccion.idUsuario, UsuAccion.Fecha, UsuAccion.idTipAccion, UsuAccion.Cantidad, UsuAccion.Importe, TipAccion.desTipAccion
+    FROM UsuAccion LEFT OUTER JOIN TipAccion ON UsuAccion.idTipAccion = TipAccion.idTipAccion WHERE UsuAccion.idUsuario = @Usuario ORDER BY UsuAccion.idUsuAccion
+IF @caso = 'usucurso'
+    SELECT UsuCurso.idUsuCurso, UsuCurso.idUsuario, UsuCurso.idTipCurso, UsuCurso.Fecha, UsuCurso.Descripcion, UsuCurso.Lugar, UsuCurso.Observaciones, TipCurso.desTipCurso
+    FROM UsuCurso LEFT OUTER JOIN TipCurso ON UsuCurso.idTipCurso = TipCurso.idTipCurso WHERE UsuCurso.idUsuario = @Usuario ORDER BY UsuCurso.idUsuCurso
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (9001, 1, 'Usuario_T_General', 'Todos', 1)
+GO
+INSERT INTO TipAñoFotocopiadoDNI (idTipAñoFotocopiadoDNI, desTipAñoFotocopiadoDNI) VALUES (0, '')
+GO
+INSERT INTO TipAñoFotocopiadoDNI (idTipAñoFotocopiadoDNI, desTipAñoFotocopiadoDNI) VALUES (1, '2026')
+GO
+INSERT INTO TipAccion (idTipAccion, desTipAccion) VALUES (0, '')
+GO
+INSERT INTO TipAccion (idTipAccion, desTipAccion) VALUES (1, 'Ropero')
+GO
+INSERT INTO TipAccion (idTipAccion, desTipAccion) VALUES (2, 'Alimentos')
+GO
+INSERT INTO TipCurso (idTipCurso, desTipCurso) VALUES (0, '')
+GO
+INSERT INTO TipCurso (idTipCurso, desTipCurso) VALUES (1, 'Español para extranjeros')
+GO
+INSERT INTO Usuario (idUsuario, Nombre, Apellidos, NumExpediente, NumVisitas, PrimeraVisita, UltimaVisita, Sancion, InfoSancion, FotocopiaDNI, idTipAñoFotocopiadoDNI) VALUES (1, 'Amina', 'El Idrissi', 'EXP-001', 3, '10/09/2026', '01/12/2026', 0, '', 1, 1)
+GO
+INSERT INTO Usuario (idUsuario, Nombre, Apellidos, NumExpediente, NumVisitas, PrimeraVisita, UltimaVisita, Sancion, InfoSancion, FotocopiaDNI, idTipAñoFotocopiadoDNI) VALUES (2, 'Iulian', 'Popescu', 'EXP-002', 1, '20/11/2026', '20/11/2026', 0, '', 0, 0)
+GO
+INSERT INTO UsuAcogida (idUsuAcogida, idUsuario, Fecha, Acogida, Observaciones, IMI, NumLotes, NumCarnet) VALUES (1, 1, '10/09/2026', 'Primera acogida', 'Derivada por los servicios sociales', 'NO', 2, 'C-0101')
+GO
+INSERT INTO UsuAccion (idUsuAccion, idUsuario, Fecha, idTipAccion, Cantidad, Importe) VALUES (1, 1, '01/12/2026', 2, 1, 0)
+GO
+INSERT INTO UsuCurso (idUsuCurso, idUsuario, idTipCurso, Fecha, Descripcion, Lugar, Observaciones) VALUES (1, 1, 1, '15/10/2026', 'Nivel A2', 'Centro cívico', '')
+GO

@@ -11,6 +11,14 @@ INSERT INTO CfgCampo VALUES (9030, 'PREEAClasificacion.EA_Clasificacion_T_Genera
 GO
 INSERT INTO CfgCampo VALUES (9040, 'PREEATarjetas.EA_Tarjetas_T_General', 'Imprimir Tarjetas', '/RECURSOS/IMAGENES/cabecera.png', 10, 12, 5, 2, 'PREEATarjetas', NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (9060, 'opUsuario_T_General', 'Usuarios servicios sociales', '/RECURSOS/IMAGENES/cabecera.png', 5, 12, 6, 2, 'PREUsuario', 1, 1)
+GO
+INSERT INTO CfgCampo VALUES (9061, 'usuacogida', 'Acogida', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9062, 'usuaccion', 'Recursos', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 2, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9063, 'usucurso', 'Cursos', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 3, 3, NULL, NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 9000 AND 9099
 GO

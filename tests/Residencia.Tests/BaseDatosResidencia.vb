@@ -22,6 +22,9 @@ Public Class BaseDatosResidencia
         Ejecutar("CREATE TABLE " & TablaSeguridad & " (idCfgCampo int, NombreInterno nvarchar(100), NombreExterno nvarchar(100), idCfgCampoPadre int, idCfgTipoCampo int, Orden int, Ver bit, Crear bit, Modificar bit, Eliminar bit, Imprimir bit, Exportar bit)")
         Ejecutar("INSERT INTO " & TablaSeguridad & " VALUES (9010, 'opEquiMedic_T_General', 'Equipos médicos', 12, 2, 2, 1, 1, 1, 1, 1, 1)")
         Ejecutar("INSERT INTO " & TablaSeguridad & " VALUES (9011, 'equcomprobacion', 'Comprobación equipo', 9010, 4, 1, 1, 1, 1, 1, 1, 1)")
+        Ejecutar("INSERT INTO " & TablaSeguridad & " VALUES (9060, 'opUsuario_T_General', 'Usuarios servicios sociales', 12, 5, 6, 1, 1, 1, 1, 1, 1)")
+        Ejecutar("INSERT INTO " & TablaSeguridad & " VALUES (9061, 'usuacogida', 'Acogida', 9060, 4, 1, 1, 1, 1, 1, 1, 1)")
+        Ejecutar("INSERT INTO " & TablaSeguridad & " VALUES (9063, 'usucurso', 'Cursos', 9060, 4, 3, 1, 1, 1, 1, 1, 1)")
     End Sub
 
     ''' <summary>The permission table as the main window hands it to CargaFormulario.</summary>
