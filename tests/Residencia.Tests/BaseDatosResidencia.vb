@@ -50,3 +50,15 @@ Public Module Pantallas
         f.GetType.GetMethod(manejador, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
     End Sub
 End Module
+
+Public Module Fichas
+    ''' <summary>Opens record id of a record form as the main window does from its list (Modificar).</summary>
+    Public Function AbrirFicha(Of T As PREFormFicha.FormFicha)(ByVal ficha As T, ByVal bd As BaseDatosResidencia, ByVal id As Integer) As T
+        ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+        ficha.idTabla = id
+        ficha.CargaFormulario(bd.Seguridad(), 1)
+        ficha.Show()
+        Application.DoEvents()
+        Return ficha
+    End Function
+End Module

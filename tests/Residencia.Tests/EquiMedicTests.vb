@@ -14,12 +14,7 @@ Public Class EquiMedicTests
     <Fact>
     Public Sub FichaEnsenaElEquipoYAnadeUnaComprobacion()
         EnHiloUI(Sub()
-                     Dim ficha As New EvdeLia.EquiMedic_F_General
-                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
-                     ficha.idTabla = 1
-                     ficha.CargaFormulario(mBD.Seguridad(), 1)
-                     ficha.Show()
-                     Application.DoEvents()
+                     Dim ficha = AbrirFicha(New EvdeLia.EquiMedic_F_General, mBD, 1)
                      Assert.Equal("Tensiómetro digital", ficha.Controls.Find("text_6", True).Single().Text)
                      Assert.Equal("equcomprobacion", ficha.tablaRel)
 

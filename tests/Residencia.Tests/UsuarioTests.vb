@@ -16,12 +16,7 @@ Public Class UsuarioTests
     <Fact>
     Public Sub CambiaDePestanaYAnadeUnCurso()
         EnHiloUI(Sub()
-                     Dim ficha As New PREUsuario.Usuario_F_General
-                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
-                     ficha.idTabla = 1
-                     ficha.CargaFormulario(mBD.Seguridad(), 1)
-                     ficha.Show()
-                     Application.DoEvents()
+                     Dim ficha = AbrirFicha(New PREUsuario.Usuario_F_General, mBD, 1)
                      Assert.Equal("usuacogida", ficha.tablaRel)
 
                      ficha.TDBGridBTN.Row = 1
