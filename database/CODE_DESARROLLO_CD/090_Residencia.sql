@@ -875,3 +875,21 @@ INSERT INTO UsuAccion (idUsuAccion, idUsuario, Fecha, idTipAccion, Cantidad, Imp
 GO
 INSERT INTO UsuCurso (idUsuCurso, idUsuario, idTipCurso, Fecha, Descripcion, Lugar, Observaciones) VALUES (1, 1, 1, '15/10/2026', 'Nivel A2', 'Centro cívico', '')
 GO
+-- The beneficiaries' reports (Imprimir of the list): the Excel ones from their templates and the Word one, whose
+-- header is the centre's data (the residence's general data).
+CREATE PROCEDURE DOC_ObtenerDatosEmpresa AS
+SELECT TOP 1 Nombre AS Empresa, Domicilio, Poblacion, CP, Provincia FROM CfgResidencia ORDER BY idCfgResidencia
+GO
+CREATE PROCEDURE DOC_ObtenerDatosUsuario AS
+SELECT idUsuario, NumExpediente, Nombre, Apellidos FROM Usuario ORDER BY idUsuario
+GO
+INSERT INTO CfgResidencia (idCfgResidencia, Nombre, Domicilio, Poblacion, Provincia, CP) VALUES (1, 'Residencia Los Olmos', 'Calle Mayor 1', 'Zaragoza', 'Zaragoza', '50001')
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (9060, 9060, 'AISL', 'Area de integración social y laboral', '\RECURSOS\XLT\', NULL, 1, 1, 3)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (9061, 9060, 'DOC.1A', 'DOC.1A', '\RECURSOS\XLT\', NULL, 1, 1, 3)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (9062, 9060, 'DOC.1B', 'DOC.1B', '\RECURSOS\XLT\', NULL, 1, 1, 3)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (9063, 9060, 'IntegracionSocualLaboral', 'Área de integración social y laboral', '\RECURSOS\DOT\', NULL, 1, 1, 4)
+GO

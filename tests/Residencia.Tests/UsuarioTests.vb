@@ -29,3 +29,28 @@ Public Class UsuarioTests
     End Sub
 
 End Class
+
+''' <summary>
+''' The beneficiaries' Word report (114 Usuario_T_General, Imprimir "Área de integración social y laboral"): the
+''' template's markers take the centre's data and the document is written to RECURSOS\DOC.
+''' </summary>
+<Collection("BaseDatosResidencia")>
+Public Class UsuarioInformesTests
+
+    <Fact>
+    Public Sub InformeWordLlevaLosDatosDelCentro()
+        Dim destino As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RECURSOS", "DOC", "IntegracionSocualLaboral_" & Date.Now.ToShortDateString.Replace("/", "_") & ".doc")
+        If File.Exists(destino) Then File.Delete(destino)
+        EnHiloUI(Sub()
+                     Using lista As New PREUsuario.Usuario_T_General
+                         Dim item As New ToolStripMenuItem("Área de integración social y laboral") With {.Name = "IntegracionSocualLaboral"}
+                         lista.CmBtnImprimir_ItemClicked(Nothing, New ToolStripItemClickedEventArgs(item))
+                     End Using
+                 End Sub)
+        Dim texto As String = File.ReadAllText(destino)
+        Assert.Contains("Empresa: Residencia Los Olmos", texto)
+        Assert.Contains("Código postal: 50001", texto)
+        Assert.DoesNotContain("xPoblacion", texto)
+    End Sub
+
+End Class
