@@ -32,3 +32,36 @@ Public Class AgendaTests
     End Sub
 
 End Class
+
+''' <summary>
+''' An agenda entry's record form (001 Agenda_F_Comunicacion, opened by the agenda): a new entry of a day is made at
+''' once with its owner, and Aceptar keeps its description, date, times and classification.
+''' </summary>
+<Collection("BaseDatosResidencia")>
+Public Class AgendaEntradaTests
+
+    Private ReadOnly mBD As BaseDatosResidencia
+
+    Public Sub New(ByVal bd As BaseDatosResidencia)
+        mBD = bd
+    End Sub
+
+    <Fact>
+    Public Sub EntradaNuevaSeGuardaConSuPropietario()
+        Dim id As Integer
+        EnHiloUI(Sub()
+                     Dim entrada As New EvdeLia.Agenda_F_Comunicacion("18/12/2026", 1)
+                     id = CInt(entrada.Controls.Find("text_0", True)(0).Text)
+                     entrada.Controls.Find("text_1", True)(0).Text = "Llamar a la familia de Carmen"
+                     entrada.Controls.Find("text_5", True)(0).Text = "0"
+                     Pulsar(entrada, "TBtnAceptar_Click")
+                 End Sub)
+        Dim fila As DataRow = mBD.Consultar("SELECT Descripcion, Fecha FROM AgeDiario WHERE idAgeDiario = @p0", id).Rows(0)
+        Assert.Equal("Llamar a la familia de Carmen", fila("Descripcion"))
+        Assert.Equal(New Date(2026, 12, 18), CDate(fila("Fecha")))
+        Dim propietario As DataRow = mBD.Consultar("SELECT TOP 1 idAgeDiario, idPersonal, Propietario FROM RLAgePer ORDER BY idRlAgePer DESC").Rows(0)
+        Assert.Equal({id, 1}, {CInt(propietario("idAgeDiario")), CInt(propietario("idPersonal"))})
+        Assert.True(CBool(propietario("Propietario")))
+    End Sub
+
+End Class
