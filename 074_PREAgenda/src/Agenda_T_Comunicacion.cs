@@ -37,6 +37,30 @@ namespace PREAgenda
             InitializeComponent();
         }
 
+        // Como la abre el menú (CrearEnsamblado, con el usuario): la agenda es la del personal del usuario.
+        public Agenda_T_Comunicacion(int idUsuario) : this()
+        {
+            DATConSQLServer.ConexionSQLSERVER conexion = new DATConSQLServer.ConexionSQLSERVER();
+            conexion.AgregarParametro("idUsuario", idUsuario);
+            DataTable dt = conexion.CargarDataTable("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario = @idUsuario", DATConSQLServer.ConexionSQLSERVER.tipoConsulta.Texto, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.S);
+            if (dt.Rows.Count > 0 && dt.Rows[0][0] != DBNull.Value) IdPersonalAgenda = Convert.ToInt32(dt.Rows[0][0]);
+        }
+
+        // Al abrirse, las citas del día; un doble clic en una cita abre su ficha.
+        private void Agenda_T_Comunicacion_Load(object sender, EventArgs e)
+        {
+            CargarCitasDiaActual();
+            ColoreaCitas(GVCitas);
+            ColoreaCitas(GVCitasAnt);
+        }
+
+        private void GCCitas_DoubleClick(object sender, EventArgs e)
+        {
+            if (GVCitas.FocusedRowHandle < 0) return;
+            IdCitaActual = Convert.ToInt32(GVCitas.GetRowCellValue(GVCitas.FocusedRowHandle, "idAgeDiario"));
+            EditarCita(false);
+        }
+
         // Citas del día de IdPersonalAgenda (DTCitas) y las de días siguientes cuyo aviso
         // (DiasAntelacion) ya ha llegado (dtGridCitasAnt). Las 7 primeras columnas son las de AgeDiario,
         // en el orden en que las lee la ficha de la cita.
@@ -164,6 +188,8 @@ namespace PREAgenda
             this.Controls.Add(this.SplitContainer1);
             this.Name = "Agenda_T_Comunicacion";
             this.Text = "Agenda";
+            this.Load += new EventHandler(this.Agenda_T_Comunicacion_Load);
+            this.GCCitas.DoubleClick += new EventHandler(this.GCCitas_DoubleClick);
             this.SplitContainer1.ResumeLayout(false);
             this.SplitContainer2.ResumeLayout(false);
             this.ResumeLayout(false);

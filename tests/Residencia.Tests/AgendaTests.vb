@@ -65,3 +65,25 @@ Public Class AgendaEntradaTests
     End Sub
 
 End Class
+
+''' <summary>
+''' The agenda (074 Agenda_T_Comunicacion, a plain form on the menu, opened with the user): the day's entries of the
+''' user's staff member, and those of later days whose warning has come.
+''' </summary>
+<Collection("BaseDatosResidencia")>
+Public Class AgendaPantallaTests
+
+    <Fact>
+    Public Sub MuestraLasCitasDelDiaYLasAvisadas()
+        EnHiloUI(Sub()
+                     Using agenda As New PREAgenda.Agenda_T_Comunicacion(1)
+                         agenda.DiaActual = "15/12/2026"
+                         agenda.Show()
+                         Dim citas = Function(nombre As String) CType(CType(agenda.Controls.Find(nombre, True)(0), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idAgeDiario"))).ToArray()
+                         Assert.Equal({1}, citas("GCCitas"))
+                         Assert.Equal({2}, citas("GCCitasAnt"))
+                     End Using
+                 End Sub)
+    End Sub
+
+End Class
