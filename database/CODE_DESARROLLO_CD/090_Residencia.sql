@@ -277,6 +277,8 @@ INSERT INTO ResNacimiento (idResNacimiento, idResidente, Fecha) VALUES (1, 1, '2
 GO
 INSERT INTO ResNacimiento (idResNacimiento, idResidente, Fecha) VALUES (2, 2, '02/11/1941')
 GO
+INSERT INTO TipParentesco (idTipParentesco, desTipParentesco) VALUES (0, '')
+GO
 INSERT INTO TipParentesco (idTipParentesco, desTipParentesco) VALUES (1, 'Hijo/a')
 GO
 INSERT INTO TipParentesco (idTipParentesco, desTipParentesco) VALUES (2, 'Sobrino/a')
@@ -776,7 +778,8 @@ GO
 INSERT INTO RLAgeRes (idRlAgeRes, idAgeDiario, idResidente) VALUES (1, 1, 1)
 GO
 -- Social-services beneficiaries (114 Usuario_T_General / Usuario_F_General): the beneficiary (header boxes text_0..10)
--- and the tabs joined so far: reception (usuacogida), resources (usuaccion) and courses (usucurso).
+-- and the tabs joined so far: reception (usuacogida), resources (usuaccion), courses (usucurso) and related
+-- beneficiaries (usurelausuario, BtnUsuario).
 CREATE TABLE TipAñoFotocopiadoDNI (
     idTipAñoFotocopiadoDNI INT NOT NULL PRIMARY KEY,
     desTipAñoFotocopiadoDNI NVARCHAR(50) NULL
@@ -836,6 +839,14 @@ CREATE TABLE UsuCurso (
     Observaciones NVARCHAR(500) NULL
 )
 GO
+CREATE TABLE UsuRelaUsuario (
+    idUsuRelaUsuario INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    idTipParentesco INT NULL DEFAULT 0,
+    idUsuarioRel INT NULL,
+    NomUsuarioRel NVARCHAR(100) NULL
+)
+GO
 CREATE PROCEDURE Usuario_T_General_Todos AS
 SELECT idUsuario, NumExpediente, Nombre, Apellidos, NumVisitas, PrimeraVisita, UltimaVisita FROM Usuario ORDER BY idUsuario
 GO
@@ -845,6 +856,9 @@ IF @caso = 'usuacogida'
 IF @caso = 'usuaccion'
     SELECT UsuAccion.idUsuAccion, UsuAccion.idUsuario, UsuAccion.Fecha, UsuAccion.idTipAccion, UsuAccion.Cantidad, UsuAccion.Importe, TipAccion.desTipAccion
     FROM UsuAccion LEFT OUTER JOIN TipAccion ON UsuAccion.idTipAccion = TipAccion.idTipAccion WHERE UsuAccion.idUsuario = @Usuario ORDER BY UsuAccion.idUsuAccion
+IF @caso = 'usurelausuario'
+    SELECT UsuRelaUsuario.idUsuRelaUsuario, UsuRelaUsuario.idUsuario, UsuRelaUsuario.idTipParentesco, UsuRelaUsuario.idUsuarioRel, UsuRelaUsuario.NomUsuarioRel, TipParentesco.desTipParentesco
+    FROM UsuRelaUsuario LEFT OUTER JOIN TipParentesco ON UsuRelaUsuario.idTipParentesco = TipParentesco.idTipParentesco WHERE UsuRelaUsuario.idUsuario = @Usuario ORDER BY UsuRelaUsuario.idUsuRelaUsuario
 IF @caso = 'usucurso'
     SELECT UsuCurso.idUsuCurso, UsuCurso.idUsuario, UsuCurso.idTipCurso, UsuCurso.Fecha, UsuCurso.Descripcion, UsuCurso.Lugar, UsuCurso.Observaciones, TipCurso.desTipCurso
     FROM UsuCurso LEFT OUTER JOIN TipCurso ON UsuCurso.idTipCurso = TipCurso.idTipCurso WHERE UsuCurso.idUsuario = @Usuario ORDER BY UsuCurso.idUsuCurso

@@ -19,6 +19,8 @@ INSERT INTO CfgCampo VALUES (9062, 'usuaccion', 'Recursos', '/RECURSOS/IMAGENES/
 GO
 INSERT INTO CfgCampo VALUES (9063, 'usucurso', 'Cursos', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 3, 3, NULL, NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (9064, 'usurelausuario', 'Relación usuarios', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 4, 3, NULL, NULL, 0)
+GO
 INSERT INTO CfgCampo VALUES (9070, 'PREAgenda.Agenda_T_Comunicacion', 'Agenda', '/RECURSOS/IMAGENES/cabecera.png', 5, 12, 7, 2, 'PREAgenda', 3, 0)
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
