@@ -240,6 +240,7 @@ Public Class FormFicha
             idCfgCampoRel = -1
         End Try
         Try
+            ' Showing a relation leaves it browsed (Editar), so another one can be chosen in TDBGridBTN.
             estadoRelacion = tipestadoRelacion.Editar
             JTab.Visible = False
             RedimensionarTabPage()
