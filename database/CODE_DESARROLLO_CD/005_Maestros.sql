@@ -220,3 +220,22 @@ INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (1, 'Madrid')
 GO
 INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (2, 'Valencia')
 GO
+-- Tables that several areas read and write, each created once here.
+CREATE TABLE CntFacturable (
+    idCntFacturable INT NOT NULL PRIMARY KEY,
+    Descripcion NVARCHAR(200) NULL,
+    Precio FLOAT NULL,
+    idTipIva INT NULL
+)
+GO
+CREATE TABLE TipIdentificacion (
+    idTipIdentificacion INT NOT NULL PRIMARY KEY,
+    desTipIdentificacion NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (0, '')
+GO
+INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (1, 'NIF')
+GO
+INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (2, 'CIF')
+GO

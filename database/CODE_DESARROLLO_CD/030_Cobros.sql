@@ -2,8 +2,6 @@
 -- collections (GstCobro, 029) and the jobs on them (059 invoices to collections, 017 collect, 001 Cuaderno 19, 080 its
 -- folder), billable concepts, catalogues (036), the shops' sales (035, 115, 001) and the statistics (085).
 -- Related tables: columns in the order the record forms bind them (txt<table>_<n>: n = column index).
-CREATE TABLE TipIdentificacion (idTipIdentificacion INT NOT NULL PRIMARY KEY, desTipIdentificacion NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipEstadoCliente (idTipEstadoCliente INT NOT NULL PRIMARY KEY, desTipEstadoCliente NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipFormaPago (idTipFormaPago INT NOT NULL PRIMARY KEY, desTipFormaPago NVARCHAR(50) NULL)
@@ -109,13 +107,6 @@ CREATE TABLE RlMatCli (
     PrecioOpcion FLOAT NULL,
     IncrementoOpcion FLOAT NULL,
     DescuentoProveedor NVARCHAR(20) NULL
-)
-GO
-CREATE TABLE CntFacturable (
-    idCntFacturable INT NOT NULL PRIMARY KEY,
-    Descripcion NVARCHAR(200) NULL,
-    Precio FLOAT NULL,
-    idTipIva INT NULL
 )
 GO
 CREATE TABLE RlCntCli (
@@ -369,13 +360,6 @@ WHERE GstCobro.idTipSituacionCobro = 0 AND GstCobro.idTipFormaPago = 2
     AND (@opcion = 'ZZ' OR GstCobro.FechaVencimiento = @fechaFactura)
 ORDER BY GstCobro.FechaVencimiento, GstCobro.idGstCobro
 GO
--- Lookup rows and a few customers' related rows.
-INSERT INTO TipIdentificacion VALUES (0, '')
-GO
-INSERT INTO TipIdentificacion VALUES (1, 'NIF')
-GO
-INSERT INTO TipIdentificacion VALUES (2, 'CIF')
-GO
 INSERT INTO TipEstadoCliente VALUES (0, '')
 GO
 INSERT INTO TipEstadoCliente VALUES (1, 'Activo')
@@ -468,9 +452,9 @@ INSERT INTO CliBanco VALUES (1, 1, '2100', '0418', '45', '0200051332', 1, 1, '')
 GO
 INSERT INTO CliBanco VALUES (2, 2, '0049', '1500', '05', '1234567890', 2, 1, '')
 GO
-INSERT INTO CntFacturable VALUES (1, 'Mano de obra', 30, 1)
+INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio, idTipIva) VALUES (1, 'Mano de obra', 30, 1)
 GO
-INSERT INTO CntFacturable VALUES (2, 'Desplazamiento', 15, 1)
+INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio, idTipIva) VALUES (2, 'Desplazamiento', 15, 1)
 GO
 INSERT INTO RlCntCli VALUES (1, 1, 1, 'MO-1', 'REF-1', 28, 'C-2026', '0')
 GO

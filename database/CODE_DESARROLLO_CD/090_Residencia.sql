@@ -232,11 +232,6 @@ CREATE TABLE TipParentesco (
     desTipParentesco NVARCHAR(50) NULL
 )
 GO
-CREATE TABLE TipIdentificacion (
-    idTipIdentificacion INT NOT NULL PRIMARY KEY,
-    desTipIdentificacion NVARCHAR(50) NULL
-)
-GO
 CREATE TABLE Familiar (
     idFamiliar INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(100) NULL,
@@ -282,8 +277,6 @@ GO
 INSERT INTO TipParentesco (idTipParentesco, desTipParentesco) VALUES (1, 'Hijo/a')
 GO
 INSERT INTO TipParentesco (idTipParentesco, desTipParentesco) VALUES (2, 'Sobrino/a')
-GO
-INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (1, 'DNI')
 GO
 INSERT INTO Familiar (idFamiliar, Nombre, Apellido1, Apellido2, idTipIdentificacion) VALUES (1, 'Lucía', 'Pérez', 'López', 1)
 GO
@@ -595,11 +588,6 @@ CREATE TABLE RlEntPac (
     idPaciente INT NULL
 )
 GO
-CREATE TABLE CntFacturable (
-    idCntFacturable INT NOT NULL PRIMARY KEY,
-    Descripcion NVARCHAR(100) NULL
-)
-GO
 CREATE TABLE RlEntCnt (
     idRlEntCnt INT NOT NULL PRIMARY KEY,
     idEntFacturable INT NULL,
@@ -677,8 +665,6 @@ GO
 INSERT INTO RlEntPac (idRlEntPac, idEntFacturable, idPaciente) VALUES (1, 1, 1)
 GO
 INSERT INTO RlEntPac (idRlEntPac, idEntFacturable, idPaciente) VALUES (2, 2, 2)
-GO
-INSERT INTO CntFacturable (idCntFacturable, Descripcion) VALUES (1, 'Sesión de fisioterapia')
 GO
 INSERT INTO RlEntCnt (idRlEntCnt, idEntFacturable, idCntFacturable, Precio, NumSesiones) VALUES (1, 1, 1, 30, 10)
 GO
