@@ -8,6 +8,7 @@ if [ -x stubs/SqlServer/up.sh ] && grep -q 'stubs\\SqlServer' EvdeLia.sln; then
   trap 'stubs/SqlServer/down.sh || true' EXIT
 fi
 cp -f "$HOME"/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* bin/
+mkdir -p bin/RECURSOS/XLS bin/RECURSOS/DOC bin/RECURSOS/PDF   # the folders the program writes its documents to, as start.sh makes them
 mapfile -t dlls < <(grep -oP '"tests\\[^"\\]+\\\K[^"\\]+(?=\.vbproj")' EvdeLia.sln)
 : > .test.out
 status=0
