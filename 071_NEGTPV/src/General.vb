@@ -5,6 +5,8 @@ Public Class General
     Public Enum tipMovimiento
         Entrada = 1
         Salida = 2
+        ingreso = 1
+        desembolso = 2
     End Enum
 
 #Region "Funciones Generales"
@@ -13,7 +15,7 @@ Public Class General
     Dim ngFicha As New NEGFichas.General
     Dim ngGeneral As New NEGGeneral.General
 
-    Sub MovimientoCaja(ByVal pCantidad As Double, ByVal pMotivo As String, ByVal idCfgUsuario As Integer, ByVal ptipMovimiento As tipMovimiento, ByVal ptipFormaPago As Integer, ByVal ptipConceptoCobro As Integer, ByVal ptipConceptoPago As Integer, ByVal pCambio As Boolean)
+    Sub MovimientoCaja(ByVal pCantidad As Double, ByVal pMotivo As String, ByVal idCfgUsuario As Integer, ByVal ptipMovimiento As tipMovimiento, ByVal ptipFormaPago As Integer, Optional ByVal ptipConceptoCobro As Integer = -1, Optional ByVal ptipConceptoPago As Integer = -1, Optional ByVal pCambio As Boolean = True)
         Try
             Dim strCantidad, strEfectivo, strCredito, strCheque, strVale, strTarjeta, strTipo As String
             Dim intCodMovimiento As Integer

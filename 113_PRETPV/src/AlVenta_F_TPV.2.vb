@@ -50,7 +50,7 @@ Partial Public Class AlVenta_F_TPV
             idCfgCampo = ngficha.EjecutarSelect("SELECT IDCFGCAMPO " & _
                                                 " FROM CFGCAMPO " & _
                                                 " WHERE NOMBREINTERNO='PRETPV.AlVenta_F_TPV'", _
-                                                Global.NEGGeneral.General.tipoAcceso.escritura).Rows(0).Item(0)
+                                                Global.NEGGeneral.General.tipoAcceso.S).Rows(0).Item(0)
 
             Me.JTab.TabPages.Item("CONFIGURACION").TabVisible = False
             ' The filter on idAlventa = -1 is there so the query returns the grid's column layout

@@ -4,18 +4,22 @@ Imports System.Windows.Forms.MessageBox
 Imports System.Data
 Imports NEGPrilaLin
 Imports CrystalDecisions.CrystalReports.Engine
-Public Class DiarioCajaTPV
+Partial Public Class DiarioCajaTPV
 
-    Private ngficha As New NEGFichas.General
-    Dim origenb As String
+    ''' <summary>Sin origen, desde otra pantalla (Ver Caja Tiendas): el diario, sin cierre.</summary>
+    Sub New()
+        Me.New("DIARIO", 0, "")
+    End Sub
 
-
-    Sub New(ByVal origen As String)
+    Sub New(ByVal origen As String, ByVal idper As Integer, ByVal perso As String)
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        ngficha = New NEGFichas.General
         Me.origenb = origen
+        Me.idperb = idper
+        Me.persob = perso
 
     End Sub
 
@@ -158,9 +162,6 @@ Public Class DiarioCajaTPV
                 frmreporte.CrystalReportViewer1.ReportSource = frmreporte.reportDocument1
                 frmreporte.CrystalReportViewer1.Visible = True
 
-                frmreporte.MdiParent = MenuMdi
-                frmreporte.Dock = DockStyle.Fill
-                MenuMdi.krBotonesMDI.Enabled = True
                 frmreporte.Show()
 
             Catch ex As Exception
@@ -316,9 +317,6 @@ Public Class DiarioCajaTPV
         frmreporte.CrystalReportViewer1.ReportSource = frmreporte.reportDocument1
         frmreporte.CrystalReportViewer1.Visible = True
 
-        frmreporte.MdiParent = MenuMdi
-        frmreporte.Dock = DockStyle.Fill
-        MenuMdi.krBotonesMDI.Enabled = True
         frmreporte.Show()
 
     End Sub
