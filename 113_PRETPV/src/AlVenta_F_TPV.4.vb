@@ -486,6 +486,8 @@ Partial Public Class AlVenta_F_TPV
                             iddia & ", '" & Format(Today.Date, "dd/MM/yyyy") & "', '" & hora & "', " & _
                             CInt(idPersonal.Text) & ", 0,0,0,0,0,0,0, " & "'ENTRADA DE APERTURA', " & cantiEntrada & " , -1, 1, " & idMaximo & ")")
 
+            ' The day's till (TPVCaja), which the payments then move.
+            ngTPV.AperturaCaja()
             TxtEstadoTurno.BackColor = Color.Green
             LblEstadoCerrada.Visible = False
             LblEstadoAbierta.Visible = True

@@ -207,6 +207,8 @@ Partial Public Class DiarioCajaTPV
             ncantcaja = ntablaserial.Rows(0).Item("CantidadCaja")
             ngficha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA) VALUES(" & nserial & ", '" & ndiaActu & "', '" & nhoraActu & "', 1, 0, 0, 0, 0, 0, 0, 0, 'CIERRE DE CAJA', " & ngficha.FormatoSql(ncantcaja) & ", -1)")
 
+            ' The shift that was open ends with the close.
+            ngficha.EjecutarSQL("UPDATE TPVApeCie SET ApeCie = 0 WHERE ApeCie = 1")
             ntablaitem = ngficha.EjecutarSelect("SELECT * FROM TPVDIARIO WHERE IDTPVDIARIO=" & nserial)
             If ntablaitem.Rows.Count > 0 Then
                 MsgBox("CIERRE DE CAJA REALIZADO CON EXITO.", MsgBoxStyle.Information, "OPERACION REALIZADA")

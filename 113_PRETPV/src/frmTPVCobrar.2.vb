@@ -48,7 +48,7 @@ Partial Class frmTPVCobrar
             Dim sNomPer As String
             Dim dtlPer As DataTable
 
-            dtlPer = ngFicha.EjecutarSelect("SELECT * FROM PERSONAL WHERE IDPERSONAL=" & idvendedor, tipoAcceso.Local)
+            dtlPer = ngFicha.EjecutarSelect("SELECT * FROM PERSONAL WHERE IDPERSONAL=" & idvendedor, tipoAcceso.D)
             ' Rows(0) needs at least one PERSONAL row for this id. Any failure here jumps to the
             ' Catch, so the refund, gift box and idAV are never set.
             sNomPer = dtlPer.Rows(0)("Nombre") & " " & dtlPer.Rows(0)("Apellido1") & " " & dtlPer.Rows(0)("Apellido2")

@@ -4,10 +4,11 @@ CREATE TABLE Personal (
     idPersonal INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(100) NULL,
     Apellido1 NVARCHAR(100) NULL,
-    Apellido2 NVARCHAR(100) NULL
+    Apellido2 NVARCHAR(100) NULL,
+    PredeterminadoTPV BIT NULL
 )
 GO
-INSERT INTO Personal VALUES (1, 'Administrador', 'del', 'Sistema')
+INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (1, 'Administrador', 'del', 'Sistema')
 GO
 CREATE TABLE Material (
     idMaterial INT NOT NULL PRIMARY KEY,
@@ -18,7 +19,8 @@ CREATE TABLE Material (
     KitVenta BIT NULL,
     GestionStock BIT NULL,
     SubProducto BIT NULL,
-    idMtrTipo INT NULL
+    idMtrTipo INT NULL,
+    CodigoBarra NVARCHAR(50) NULL
 )
 GO
 CREATE TABLE MtrTipo (
@@ -30,11 +32,11 @@ INSERT INTO MtrTipo VALUES (1, 'Tornilleria')
 GO
 INSERT INTO MtrTipo VALUES (2, 'Herramienta')
 GO
-INSERT INTO Material VALUES (1, 'Tuerca M8', 1, 1, 1, 0, 1, 0, 1)
+INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, idMtrTipo) VALUES (1, 'Tuerca M8', 1, 1, 1, 0, 1, 0, 1)
 GO
-INSERT INTO Material VALUES (2, 'Tornillo M8', 1, 1, 1, 0, 1, 0, 1)
+INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, idMtrTipo) VALUES (2, 'Tornillo M8', 1, 1, 1, 0, 1, 0, 1)
 GO
-INSERT INTO Material VALUES (3, 'Llave inglesa', 1, 1, 1, 0, 1, 0, 2)
+INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, idMtrTipo) VALUES (3, 'Llave inglesa', 1, 1, 1, 0, 1, 0, 2)
 GO
 CREATE TABLE Proveedor (
     idProveedor INT NOT NULL PRIMARY KEY,
@@ -53,6 +55,8 @@ GO
 INSERT INTO TipIva VALUES (1, 'General 21%', 21)
 GO
 INSERT INTO TipIva VALUES (2, 'Reducido 10%', 10)
+GO
+INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal) VALUES (3, 'Superreducido 4%', 4)
 GO
 INSERT INTO Proveedor VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.')
 GO

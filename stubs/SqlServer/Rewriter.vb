@@ -442,6 +442,11 @@ Class Rewriter
 
     Public Overrides Sub ExplicitVisit(node As InsertStatement)
         MyBase.ExplicitVisit(node)
+        ' INSERT t (t.col, ...): SQL Server takes the table's name before a column; PostgreSQL only the column
+        For Each c In node.InsertSpecification.Columns
+            Dim ids = c.MultiPartIdentifier.Identifiers
+            If ids.Count > 1 Then Replace(c, Emit(ids(ids.Count - 1)))
+        Next
         ' INSERT t (...) VALUES: PostgreSQL needs INTO
         If _t(node.FirstTokenIndex).TokenType = TSqlTokenType.Insert Then
             Dim nx = node.FirstTokenIndex + 1
