@@ -25,6 +25,9 @@ Partial Public Class DiarioCajaTPV
 
 
     Private Sub DiarioCajaTPV_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The seller who opens the journal, as the POS hands it over.
+        idPersonal.Text = idperb
+        personal.Text = persob
         cargarGrid()
         'Desde el menú Diario de caja no habrá mas acciones
 
@@ -93,10 +96,10 @@ Partial Public Class DiarioCajaTPV
         txtTotal.Text = ntablaitem.Rows(filaacum).Item("CantidadCaja")
 
         'Si existe apertura, restamos su importe al total de ventas
-        If ntablaitem.Rows(0).Item("Motivo") = "APERTURA" Then
+        If ntablaitem.Rows(0).Item("Motivo").ToString.EndsWith("APERTURA") Then
             txtCajaApertura.Text = ntablaitem.Rows(0).Item("CantidadCaja")
             txtTotalVentas.Text = ntablaitem.Rows(filaacum).Item("CantidadCaja") - ntablaitem.Rows(0).Item("CantidadCaja")
-        ElseIf ntablaitem.Rows.Count > 1 AndAlso ntablaitem.Rows(1).Item("Motivo") = "APERTURA" Then
+        ElseIf ntablaitem.Rows.Count > 1 AndAlso ntablaitem.Rows(1).Item("Motivo").ToString.EndsWith("APERTURA") Then
             txtCajaApertura.Text = ntablaitem.Rows(1).Item("CantidadCaja")
             txtTotalVentas.Text = ntablaitem.Rows(filaacum).Item("CantidadCaja") - ntablaitem.Rows(1).Item("CantidadCaja")
         End If

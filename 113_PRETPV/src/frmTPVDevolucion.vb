@@ -41,9 +41,11 @@ Public Class frmTPVDevolucion
         Me.GC.Size = New System.Drawing.Size(584, 280)
         Me.lblTotal.Location = New System.Drawing.Point(8, 300)
         Me.lblTotal.Size = New System.Drawing.Size(300, 24)
+        Me.btnAceptar.Name = "btnAceptar"
         Me.btnAceptar.Text = "Aceptar"
         Me.btnAceptar.Location = New System.Drawing.Point(384, 296)
         Me.btnAceptar.Size = New System.Drawing.Size(100, 32)
+        Me.btnCancelar.Name = "btnCancelar"
         Me.btnCancelar.Text = "Cancelar"
         Me.btnCancelar.Location = New System.Drawing.Point(490, 296)
         Me.btnCancelar.Size = New System.Drawing.Size(100, 32)

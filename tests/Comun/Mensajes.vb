@@ -49,7 +49,8 @@ End Class
 
 Public Module HiloUI
     ''' <summary>Runs the body on its own STA thread; message boxes it leaves open are closed and fail the test.</summary>
-    Public Sub EnHiloUI(ByVal cuerpo As Action)
+    ''' <param name="admitidos">Captions of the messages the body is expected to show (they do not fail it).</param>
+    Public Sub EnHiloUI(ByVal cuerpo As Action, ParamArray admitidos() As String)
         Dim fallo As Exception = Nothing
         Dim textos As List(Of String) = Nothing
         Dim hilo As New Thread(Sub()
@@ -66,6 +67,6 @@ Public Module HiloUI
         hilo.Start()
         hilo.Join()
         If fallo IsNot Nothing Then Throw New Exception(fallo.Message & " Mensajes: " & String.Join(" | ", textos), fallo)
-        Assert.True(textos.Count = 0, "Mensajes: " & String.Join(" | ", textos))
+        Assert.True(textos.All(Function(t) admitidos.Any(Function(a) t.StartsWith(a & ":"))), "Mensajes: " & String.Join(" | ", textos))
     End Sub
 End Module

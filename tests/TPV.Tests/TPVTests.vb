@@ -1,0 +1,130 @@
+' The point of sale (113 PRETPV) as the menu opens it: a sale written as a delivery note, its payment into the till
+' and the cash journal, a voucher with its customer, a return, and the journal's close of the day.
+Public Class TPVTests
+    Implements IClassFixture(Of BaseDatosTPV)
+
+    Private ReadOnly mBD As BaseDatosTPV
+
+    Public Sub New(ByVal bd As BaseDatosTPV)
+        mBD = bd
+    End Sub
+
+    ''' <summary>The POS opened as the menu opens it, with one ticket line: the article's code typed in the new line.</summary>
+    Private Shared Function TPVConLinea(ByVal idMaterial As Integer, ByVal cantidad As Double) As PRETPV.AlVenta_F_TPV
+        Dim tpv As New PRETPV.AlVenta_F_TPV
+        tpv.Show()
+        Application.DoEvents()
+        tpv.GV.SetRowCellValue(tpv.GV.FocusedRowHandle, "idMaterial", idMaterial)
+        tpv.GV.SetRowCellValue(tpv.GV.FocusedRowHandle, "Cantidad", cantidad)
+        tpv.GV.UpdateCurrentRow()
+        Return tpv
+    End Function
+
+    Private Shared Function Control(ByVal f As Form, ByVal nombre As String) As Control
+        Return f.Controls.Find(nombre, True).Single()
+    End Function
+
+    <Fact>
+    Public Sub VentaEscribeElAlbaranConSusLineasYDescuentaElStock()
+        Dim stock As Double = mBD.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial = 11000")
+        EnHiloUI(Sub()
+                     Dim tpv = TPVConLinea(11000, 2)
+                     Dim numero As String = tpv.CrearAlbaran()
+                     Dim albaran As DataRow = mBD.Consultar("SELECT idAlVenta, idCliente, BaseImponible, Total FROM AlVenta WHERE NumOficial = '" & numero & "'").Rows(0)
+                     Assert.StartsWith("TPV-", numero)
+                     Assert.Equal(2, CInt(albaran("idCliente")))
+                     Assert.Equal(24.2, CDbl(albaran("BaseImponible")), 2)
+                     Assert.Equal(29.28, CDbl(albaran("Total")), 2)
+                     Assert.Equal(2.0, mBD.Numero("SELECT Cantidad FROM AlVentaLin WHERE idMaterial = 11000 AND idAlVenta = " & albaran("idAlVenta").ToString))
+                     tpv.Close()
+                 End Sub, "crearBoton")
+        Assert.Equal(stock - 2, mBD.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial = 11000"))
+    End Sub
+
+    <Fact>
+    Public Sub CobroEnEfectivoEntraEnLaCajaYEnElDiario()
+        Dim caja As Double = mBD.Numero("SELECT Cantidad FROM TPVCaja WHERE idTPVCaja = 11001")
+        EnHiloUI(Sub()
+                     Dim tpv = TPVConLinea(11001, 1)
+                     Dim cobro As New PRETPV.frmTPVCobrar(7.32, tpv, 11000, 0, tpv.idAlventa)
+                     cobro.Show()
+                     CType(Control(cobro, "btnAceptar"), Button).PerformClick()
+                     tpv.Close()
+                 End Sub, "crearBoton", "ImprimirTicket", "GV_FocusedColumnChanged")
+        Assert.Equal(caja + 7.32, mBD.Numero("SELECT Cantidad FROM TPVCaja WHERE idTPVCaja = 11001"), 2)
+        Dim diario As DataRow = mBD.Consultar("SELECT TOP 1 Efectivo, Motivo, CantidadCaja, idAlVenta FROM TPVDiario ORDER BY idTPVDiario DESC").Rows(0)
+        Assert.Equal("VENTA", diario("Motivo").ToString)
+        Assert.Equal(7.32, CDbl(diario("Efectivo")), 2)
+        Assert.Equal(7.32, mBD.Numero("SELECT Efectivo FROM AlVentaTPV WHERE idAlVenta = " & diario("idAlVenta").ToString), 2)
+    End Sub
+
+    <Fact>
+    Public Sub ValeConLosDatosDelClienteYSinElSiElDNINoEsValido()
+        Dim vales As Double = mBD.Numero("SELECT COUNT(*) FROM AlVentaTPVVale")
+        EnHiloUI(Sub()
+                     Dim tpv = TPVConLinea(11001, 2)
+                     Control(tpv, "txtTotal").Text = "14,64"
+                     For Each dni As String In {"445566778899", "44556677C"}
+                         Dim vale As New PRETPV.frmTPVCobrar(tpv, 11000, tpv.idAlventa)
+                         vale.Show()
+                         CType(Control(vale, "btnAceptar"), Button).PerformClick()
+                         Control(vale, "txt_nomape").Text = "CARMEN VIDAL"
+                         Control(vale, "txt_dni").Text = dni
+                         CType(Control(vale, "BtnContinuar"), Button).PerformClick()
+                         vale.Close()
+                     Next
+                     tpv.Close()
+                 End Sub, "crearBoton", "ERROR EN DNI", "ImprimirVale", "GV_FocusedColumnChanged")
+        Dim fila As DataRow = mBD.Consultar("SELECT NumOficial, Importe, ImportePendiente, Cliente, DNI, FechaCaduca FROM AlVentaTPVVale ORDER BY idAlVentaTPVVale DESC").Rows(0)
+        Assert.Equal(vales + 1, mBD.Numero("SELECT COUNT(*) FROM AlVentaTPVVale"))
+        Assert.StartsWith("VAL-", fila("NumOficial").ToString)
+        Assert.Equal(14.64, CDbl(fila("ImportePendiente")), 2)
+        Assert.Equal("CARMEN VIDAL", fila("Cliente").ToString)
+        Assert.Equal(Today.AddDays(30), CDate(fila("FechaCaduca")))
+    End Sub
+
+    <Fact>
+    Public Sub DevolucionDevuelveLasUnidadesYSacaElImporteDeLaCaja()
+        Dim stock As Double = mBD.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial = 11001")
+        Dim lineas As New DataTable
+        For Each c As String In {"idMaterial", "desLinea", "PrecioUni", "DescPor", "Cantidad", "Total", "idAlmacen"}
+            lineas.Columns.Add(c)
+        Next
+        EnHiloUI(Sub()
+                     Dim vacia As New PRETPV.frmTPVDevolucion(0, 11000, lineas.Clone, 2, 11000)
+                     vacia.Show()
+                     CType(Control(vacia, "btnAceptar"), Button).PerformClick()
+                     Assert.True(vacia.Visible)
+                     vacia.Close()
+                 End Sub, "Devolución")
+        lineas.Rows.Add(11001, "Destornillador", 7.32, 0, 1, 7.32, 1)
+        Dim devolucion As New PRETPV.frmTPVDevolucion(7.32, 11000, lineas, 2, 11000)
+        devolucion.Devolver()
+        Assert.Equal(stock + 1, mBD.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial = 11001"))
+        Dim diario As DataRow = mBD.Consultar("SELECT TOP 1 Efectivo, Motivo FROM TPVDiario ORDER BY idTPVDiario DESC").Rows(0)
+        Assert.Equal("DEVOLUCION", diario("Motivo").ToString)
+        Assert.Equal(-7.32, CDbl(diario("Efectivo")), 2)
+    End Sub
+
+    <Fact>
+    Public Sub DiarioDeCajaYCierreDelDia()
+        EnHiloUI(Sub()
+                     Dim diario As New PRETPV.DiarioCajaTPV("CIERRE", 11000, "Marta Ruiz Sanz")
+                     diario.Show()
+                     Application.DoEvents()
+                     Assert.Equal("300", Control(diario, "txtCajaApertura").Text)
+                     Assert.Equal("Marta Ruiz Sanz", Control(diario, "personal").Text)
+                     CType(Control(diario, "TBtnCierre"), Button).PerformClick()
+                     CType(Control(diario, "btnContinuar"), Button).PerformClick()
+                     diario.Close()
+                 End Sub, "PRETPV", "OPERACION REALIZADA")
+        Dim filas As DataTable = mBD.Consultar("SELECT TOP 2 Motivo, CantidadCaja FROM TPVDiario ORDER BY idTPVDiario DESC")
+        Assert.Equal("CIERRE DE CAJA", filas.Rows(0)("Motivo").ToString)
+        Assert.Equal("SALIDA DE CIERRE", filas.Rows(1)("Motivo").ToString)
+        Assert.Equal(300.0, CDbl(filas.Rows(1)("CantidadCaja")))
+        Assert.Equal(0.0, mBD.Numero("SELECT COUNT(*) FROM TPVApeCie WHERE ApeCie = 1"))
+        Assert.NotEqual(0, mBD.Consultar("EXEC PInformeCierre '" & Format(Today, "dd/MM/yyyy") & "'").Rows.Count)
+        mBD.Ejecutar("UPDATE TPVApeCie SET ApeCie = 1 WHERE idTPVApeCie = 11001")
+    End Sub
+
+End Class
