@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Devolución de las líneas de la venta (BtnDevolucion): las muestra con su total y, al aceptar, devuelve las unidades
-''' a su almacén y el importe en efectivo al cliente (salida de caja en TPVCaja y movimiento DEVOLUCION en TPVDIARIO).
+''' a su almacén (el predeterminado del artículo cuando la línea no trae ninguno) y el importe en efectivo al cliente (salida de caja en TPVCaja y movimiento DEVOLUCION en TPVDIARIO).
 ''' </summary>
 Public Class frmTPVDevolucion
     Inherits System.Windows.Forms.Form
@@ -79,7 +79,7 @@ Public Class frmTPVDevolucion
             con.AgregarParametro("Cantidad", fila("Cantidad"))
             con.AgregarParametro("idMaterial", fila("idMaterial"))
             con.AgregarParametro("idAlmacen", fila("idAlmacen"))
-            con.EjecutarSQL("UPDATE MatAlmacen SET Stock = ISNULL(Stock, 0) + @Cantidad WHERE idMaterial = @idMaterial AND idAlmacen = @idAlmacen")
+            con.EjecutarSQL("UPDATE MatAlmacen SET Stock = ISNULL(Stock, 0) + @Cantidad WHERE idMaterial = @idMaterial AND (idAlmacen = @idAlmacen OR (@idAlmacen = 0 AND Predeterminado = 1))")
         Next
         Dim dtUltimo As DataTable = ngFicha.EjecutarSelect("SELECT TOP 1 CantidadCaja FROM TPVDIARIO ORDER BY IDTPVDIARIO DESC", 0)
         Dim dtTurno As DataTable = ngFicha.EjecutarSelect("SELECT idTPVApeCie FROM TPVApeCie WHERE ApeCie = 1", 0)

@@ -97,7 +97,7 @@ Public Class TPVTests
                      Assert.True(vacia.Visible)
                      vacia.Close()
                  End Sub, "Devolución")
-        lineas.Rows.Add(11001, "Destornillador", 7.32, 0, 1, 7.32, 1)
+        lineas.Rows.Add(11001, "Destornillador", 7.32, 0, 1, 7.32, 0)
         Dim devolucion As New PRETPV.frmTPVDevolucion(7.32, 11000, lineas, 2, 11000)
         devolucion.Devolver()
         Assert.Equal(stock + 1, mBD.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial = 11001"))

@@ -101,6 +101,8 @@ Namespace Janus.Windows.UI.Tab
                 Next
                 MyBase.TabPages.Insert(posicion, pagina)
             Else
+                ' The focus leaves the page first: Mono moves it into the tab, which may have no page left.
+                If pagina.ContainsFocus Then Me.Focus()
                 MyBase.TabPages.Remove(pagina)
             End If
             If seleccionada IsNot Nothing AndAlso MyBase.TabPages.Contains(seleccionada) Then MyBase.SelectedTab = seleccionada
