@@ -106,6 +106,9 @@ Namespace Janus.Windows.UI.Tab
                 MyBase.TabPages.Remove(pagina)
             End If
             If seleccionada IsNot Nothing AndAlso MyBase.TabPages.Contains(seleccionada) Then MyBase.SelectedTab = seleccionada
+            ' Mono leaves hidden the page it selects in place of a removed one.
+            Dim indice As Integer = MyBase.SelectedIndex
+            If indice >= 0 AndAlso Not MyBase.TabPages(indice).Visible Then MyBase.SelectedIndex = -1 : MyBase.SelectedIndex = indice
             mMoviendo = False
             If MyBase.SelectedTab IsNot seleccionada Then OnSelectedIndexChanged(EventArgs.Empty)
         End Sub
