@@ -49,10 +49,17 @@ End Class
 
 Public Module HiloUI
     ''' <summary>
-    ''' Runs the body on its own STA thread; message boxes it leaves open are closed and fail the test, or, given
-    ''' avisos, are handed back there for the test to check.
+    ''' Runs the body on its own STA thread; message boxes it leaves open are closed and fail the test, but for those
+    ''' whose caption is among admitidos.
     ''' </summary>
-    Public Sub EnHiloUI(ByVal cuerpo As Action, Optional ByVal avisos As List(Of String) = Nothing)
+    Public Sub EnHiloUI(ByVal cuerpo As Action, ParamArray admitidos() As String)
+        Dim textos As New List(Of String)
+        EnHiloUI(cuerpo, textos)
+        Assert.True(textos.All(Function(t) admitidos.Any(Function(a) t.StartsWith(a & ":"))), "Mensajes: " & String.Join(" | ", textos))
+    End Sub
+
+    ''' <summary>Runs the body on its own STA thread; the message boxes it leaves open are closed and handed back in avisos.</summary>
+    Public Sub EnHiloUI(ByVal cuerpo As Action, ByVal avisos As List(Of String))
         Dim fallo As Exception = Nothing
         Dim textos As List(Of String) = Nothing
         Dim hilo As New Thread(Sub()
@@ -69,7 +76,6 @@ Public Module HiloUI
         hilo.Start()
         hilo.Join()
         If fallo IsNot Nothing Then Throw New Exception(fallo.Message & " Mensajes: " & String.Join(" | ", textos), fallo)
-        If avisos IsNot Nothing Then avisos.AddRange(textos) : Return
-        Assert.True(textos.Count = 0, "Mensajes: " & String.Join(" | ", textos))
+        avisos.AddRange(textos)
     End Sub
 End Module

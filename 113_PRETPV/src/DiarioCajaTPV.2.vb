@@ -4,23 +4,30 @@ Imports System.Windows.Forms.MessageBox
 Imports System.Data
 Imports NEGPrilaLin
 Imports CrystalDecisions.CrystalReports.Engine
-Public Class DiarioCajaTPV
+Partial Public Class DiarioCajaTPV
 
-    Private ngficha As New NEGFichas.General
-    Dim origenb As String
+    ''' <summary>Sin origen, desde otra pantalla (Ver Caja Tiendas): el diario, sin cierre.</summary>
+    Sub New()
+        Me.New("DIARIO", 0, "")
+    End Sub
 
-
-    Sub New(ByVal origen As String)
+    Sub New(ByVal origen As String, ByVal idper As Integer, ByVal perso As String)
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        ngficha = New NEGFichas.General
         Me.origenb = origen
+        Me.idperb = idper
+        Me.persob = perso
 
     End Sub
 
 
     Private Sub DiarioCajaTPV_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The seller who opens the journal, as the POS hands it over.
+        idPersonal.Text = idperb
+        personal.Text = persob
         cargarGrid()
         'Desde el menú Diario de caja no habrá mas acciones
 
@@ -89,10 +96,10 @@ Public Class DiarioCajaTPV
         txtTotal.Text = ntablaitem.Rows(filaacum).Item("CantidadCaja")
 
         'Si existe apertura, restamos su importe al total de ventas
-        If ntablaitem.Rows(0).Item("Motivo") = "APERTURA" Then
+        If ntablaitem.Rows(0).Item("Motivo").ToString.EndsWith("APERTURA") Then
             txtCajaApertura.Text = ntablaitem.Rows(0).Item("CantidadCaja")
             txtTotalVentas.Text = ntablaitem.Rows(filaacum).Item("CantidadCaja") - ntablaitem.Rows(0).Item("CantidadCaja")
-        ElseIf ntablaitem.Rows.Count > 1 AndAlso ntablaitem.Rows(1).Item("Motivo") = "APERTURA" Then
+        ElseIf ntablaitem.Rows.Count > 1 AndAlso ntablaitem.Rows(1).Item("Motivo").ToString.EndsWith("APERTURA") Then
             txtCajaApertura.Text = ntablaitem.Rows(1).Item("CantidadCaja")
             txtTotalVentas.Text = ntablaitem.Rows(filaacum).Item("CantidadCaja") - ntablaitem.Rows(1).Item("CantidadCaja")
         End If
@@ -158,9 +165,6 @@ Public Class DiarioCajaTPV
                 frmreporte.CrystalReportViewer1.ReportSource = frmreporte.reportDocument1
                 frmreporte.CrystalReportViewer1.Visible = True
 
-                frmreporte.MdiParent = MenuMdi
-                frmreporte.Dock = DockStyle.Fill
-                MenuMdi.krBotonesMDI.Enabled = True
                 frmreporte.Show()
 
             Catch ex As Exception
@@ -206,6 +210,8 @@ Public Class DiarioCajaTPV
             ncantcaja = ntablaserial.Rows(0).Item("CantidadCaja")
             ngficha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA) VALUES(" & nserial & ", '" & ndiaActu & "', '" & nhoraActu & "', 1, 0, 0, 0, 0, 0, 0, 0, 'CIERRE DE CAJA', " & ngficha.FormatoSql(ncantcaja) & ", -1)")
 
+            ' The shift that was open ends with the close.
+            ngficha.EjecutarSQL("UPDATE TPVApeCie SET ApeCie = 0 WHERE ApeCie = 1")
             ntablaitem = ngficha.EjecutarSelect("SELECT * FROM TPVDIARIO WHERE IDTPVDIARIO=" & nserial)
             If ntablaitem.Rows.Count > 0 Then
                 MsgBox("CIERRE DE CAJA REALIZADO CON EXITO.", MsgBoxStyle.Information, "OPERACION REALIZADA")
@@ -316,9 +322,6 @@ Public Class DiarioCajaTPV
         frmreporte.CrystalReportViewer1.ReportSource = frmreporte.reportDocument1
         frmreporte.CrystalReportViewer1.Visible = True
 
-        frmreporte.MdiParent = MenuMdi
-        frmreporte.Dock = DockStyle.Fill
-        MenuMdi.krBotonesMDI.Enabled = True
         frmreporte.Show()
 
     End Sub
