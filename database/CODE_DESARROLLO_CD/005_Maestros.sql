@@ -243,3 +243,73 @@ INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES
 GO
 INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (2, 'CIF')
 GO
+CREATE TABLE AlVenta (
+    idAlVenta INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    FecFin DATETIME NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(200) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipEstadoAlVenta INT NULL,
+    Observaciones NTEXT NULL,
+    idTipFormaPago INT NULL,
+    idCnPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    idCliBanco INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    Hora NVARCHAR(8) NULL
+)
+GO
+CREATE TABLE AlVentaLin (
+    idAlVentaLin INT NOT NULL PRIMARY KEY,
+    idAlVenta INT NULL,
+    Orden NVARCHAR(100) NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NTEXT NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    Subtotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NTEXT NULL,
+    idPedVentaLinea INT NULL,
+    idTipEstadoAlVentaLin INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
+    idAlmacen INT NULL,
+    idTipEstadoStock INT NULL,
+    EtiquetaGenerada BIT NULL
+)
+GO
+CREATE TABLE TipContador (
+    idTipContador INT NOT NULL PRIMARY KEY,
+    desTipContador NVARCHAR(100) NULL
+)
+GO
+INSERT INTO TipContador (idTipContador, desTipContador) VALUES (0, '')
+GO
+INSERT INTO TipContador (idTipContador, desTipContador) VALUES (1, 'Ventas')
+GO
+INSERT INTO TipContador (idTipContador, desTipContador) VALUES (2, 'Compras')
+GO
+INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11000, 'TICKET')
+GO
+INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11001, 'VALE')
+GO

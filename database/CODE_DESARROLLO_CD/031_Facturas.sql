@@ -65,27 +65,6 @@ GO
 INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, IVAEuros, Total, idTipEstadoFaVentaLin) VALUES (3, 3, 1, 1, 'Tuerca M8', 100, 0.5, 50, 1, 10.5, 60.5, 0)
 GO
 -- Delivery notes (sales) as the shops' sales screens read them (area 020 owns AlVenta and AlVentaLin too).
-CREATE TABLE AlVenta (
-    idAlVenta INT NOT NULL PRIMARY KEY,
-    NumOficial NVARCHAR(50) NULL,
-    Fecha DATETIME NULL,
-    idCliente INT NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    Total FLOAT NULL,
-    Hora NVARCHAR(8) NULL
-)
-GO
-CREATE TABLE AlVentaLin (
-    idAlVentaLin INT NOT NULL PRIMARY KEY,
-    idAlVenta INT NULL,
-    idMaterial INT NULL,
-    DesLinea NVARCHAR(400) NULL,
-    Cantidad FLOAT NULL,
-    PreUni FLOAT NULL,
-    Total FLOAT NULL,
-    idAlmacen INT NULL
-)
-GO
 INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, RazonSocial, Total, Hora) VALUES (1, 'AV-0001', '14/12/2026', 1, 'Construcciones Lema S.L.', 14.52, '10:15:00')
 GO
 INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, RazonSocial, Total, Hora) VALUES (2, 'AV-0002', '14/12/2026', 2, 'Ana Torres Gil', 6.05, '12:40:00')

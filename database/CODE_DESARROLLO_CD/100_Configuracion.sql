@@ -11,11 +11,6 @@ CREATE TABLE PerAgeSeg (
     idPersonalSeguridad INT NULL
 )
 GO
-CREATE TABLE TipContador (
-    idTipContador INT NOT NULL PRIMARY KEY,
-    desTipContador NVARCHAR(100) NULL
-)
-GO
 CREATE PROCEDURE CfgContador_T_General_Todos AS
 SELECT CfgContador.idCfgContador, CfgContador.Descripcion, CfgContador.Prefijo, CfgContador.Sufijo, CfgContador.Longitud,
        CfgContador.Inicio, CfgContador.Activo, TipContador.desTipContador
@@ -35,12 +30,6 @@ GO
 INSERT INTO TipDepartamento VALUES (2, 'Comercial')
 GO
 INSERT INTO PerAgeSeg VALUES (1, 1, 1)
-GO
-INSERT INTO TipContador VALUES (0, '')
-GO
-INSERT INTO TipContador VALUES (1, 'Ventas')
-GO
-INSERT INTO TipContador VALUES (2, 'Compras')
 GO
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (10000, 'Presupuestos por año', 'P-YYYY-', '', 5, 1, 1, 1)
 GO

@@ -126,11 +126,6 @@ CREATE TABLE TipFormaPagoTPV (
     DesTipFormaPagoTPV NVARCHAR(100) NULL
 )
 GO
-CREATE TABLE TipContador (
-    idTipContador INT NOT NULL PRIMARY KEY,
-    DesTipContador NVARCHAR(100) NULL
-)
-GO
 -- The stock history a sale writes (AddHisMovMat).
 CREATE TABLE HisMovMat (
     idHisMovMat INT NOT NULL PRIMARY KEY,
@@ -192,10 +187,6 @@ GO
 INSERT INTO TipFormaPagoTPV VALUES (2, 'Efectivo')
 GO
 INSERT INTO TipFormaPagoTPV VALUES (3, 'Tarjeta')
-GO
-INSERT INTO TipContador VALUES (11000, 'TICKET')
-GO
-INSERT INTO TipContador VALUES (11001, 'VALE')
 GO
 -- The tickets' and the vouchers' counters, offered to the POS's menu entry (idCfgCampo 11000).
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (11000, 'Tickets TPV', 'TPV-', '', 5, 1, 1, 11000)
