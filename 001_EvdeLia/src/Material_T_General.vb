@@ -53,9 +53,9 @@ Public Class Material_T_General
         ' message.
         If negFichas.ComprobarSeguridad(DtSeguridad, "op" & Name.ToString) = True Then
             Try
-                ' The type name is the assembly name plus the class name from DameNombres; if this
-                ' assembly has no such class, the catch below shows the error.
-                frmNuevo = Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & NEGGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.clase)).Unwrap
+                ' The type name is the record form's part (099 PREMaterial) plus the class name from
+                ' DameNombres; without such a class, the catch below shows the error.
+                frmNuevo = Activator.CreateInstance("PREMaterial", "PREMaterial." & NEGGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.clase)).Unwrap
                 ' The id column is "id" plus the table name from DameNombres, read from the
                 ' focused row, so the grid must contain that column.
                 frmNuevo.idTabla = CInt(GV.GetRowCellValue(GV.FocusedRowHandle, "id" & NEGGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.tabla)))

@@ -46,10 +46,10 @@ Public Class MtrTipo_T_General
             ' The permission key is "op" plus this form's name.
             If negFichas.ComprobarSeguridad(DtSeguridad, "op" & Name.ToString) Then
                 Try
-                    ' The detail form type is this form's menu name inside this application's
-                    ' assembly. It must derive from FormFicha, or the assignment throws and the
-                    ' message below is shown.
-                    frm = Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & NEGGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.menu)).Unwrap
+                    ' The detail form type is this form's menu name inside its part (025 PREMtrTipo).
+                    ' It must derive from FormFicha, or the assignment throws and the message below
+                    ' is shown.
+                    frm = Activator.CreateInstance("PREMtrTipo", "PREMtrTipo." & NEGGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.menu)).Unwrap
                     ' The key column is "id" followed by the table name, and its value is read
                     ' from the focused row.
                     frm.idTabla = GV.GetRowCellValue(GV.FocusedRowHandle, "id" & NEGGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.tabla))

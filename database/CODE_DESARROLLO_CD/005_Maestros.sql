@@ -9,32 +9,41 @@ CREATE TABLE Personal (
 GO
 INSERT INTO Personal VALUES (1, 'Administrador', 'del', 'Sistema')
 GO
+-- Material and MtrTipo in the order their record forms bind them (099 text_N, 025 text_N: N = column ordinal).
 CREATE TABLE Material (
     idMaterial INT NOT NULL PRIMARY KEY,
     Descripcion NVARCHAR(100) NULL,
+    CodigoBarra NVARCHAR(50) NULL,
+    FechaAlta DATETIME NULL,
     idTipEstadoMaterial INT NULL,
     Venta BIT NULL,
     Compra BIT NULL,
     KitVenta BIT NULL,
     GestionStock BIT NULL,
     SubProducto BIT NULL,
+    Referencia NVARCHAR(50) NULL,
     idMtrTipo INT NULL
 )
 GO
 CREATE TABLE MtrTipo (
     idMtrTipo INT NOT NULL PRIMARY KEY,
-    Tipo NVARCHAR(100) NULL
+    Tipo NVARCHAR(100) NULL,
+    Venta BIT NULL,
+    Compra BIT NULL,
+    KitVenta BIT NULL,
+    GestionStock BIT NULL,
+    SubProducto BIT NULL
 )
 GO
-INSERT INTO MtrTipo VALUES (1, 'Tornilleria')
+INSERT INTO MtrTipo (idMtrTipo, Tipo, Venta, Compra, KitVenta, GestionStock, SubProducto) VALUES (1, 'Tornilleria', 1, 1, 0, 1, 0)
 GO
-INSERT INTO MtrTipo VALUES (2, 'Herramienta')
+INSERT INTO MtrTipo (idMtrTipo, Tipo, Venta, Compra, KitVenta, GestionStock, SubProducto) VALUES (2, 'Herramienta', 1, 1, 0, 1, 0)
 GO
-INSERT INTO Material VALUES (1, 'Tuerca M8', 1, 1, 1, 0, 1, 0, 1)
+INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, Referencia, idMtrTipo) VALUES (1, 'Tuerca M8', '8400000000011', '01/01/2026', 1, 1, 1, 0, 1, 0, 'TU-M8', 1)
 GO
-INSERT INTO Material VALUES (2, 'Tornillo M8', 1, 1, 1, 0, 1, 0, 1)
+INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, Referencia, idMtrTipo) VALUES (2, 'Tornillo M8', '8400000000028', '01/01/2026', 1, 1, 1, 0, 1, 0, 'TO-M8', 1)
 GO
-INSERT INTO Material VALUES (3, 'Llave inglesa', 1, 1, 1, 0, 1, 0, 2)
+INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, Referencia, idMtrTipo) VALUES (3, 'Llave inglesa', '8400000000035', '01/01/2026', 1, 1, 1, 0, 1, 0, 'LL-01', 2)
 GO
 CREATE TABLE Proveedor (
     idProveedor INT NOT NULL PRIMARY KEY,
@@ -124,20 +133,18 @@ CREATE TABLE MatAlmacen (
     Stock FLOAT NULL
 )
 GO
-INSERT INTO MatAlmacen VALUES (1, 1, 1, 10, 0, 1, 0, 0, 0, 0, 50)
+INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (1, 1, 1, 10, 0, 1, 0, 0, 0, 0, 50)
 GO
-INSERT INTO MatAlmacen VALUES (2, 2, 1, 10, 0, 1, 0, 0, 0, 0, 5)
+INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (2, 2, 1, 10, 0, 1, 0, 0, 0, 0, 5)
 GO
-INSERT INTO MatAlmacen VALUES (3, 3, 1, 1, 0, 1, 0, 0, 0, 0, 4)
+INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (3, 3, 1, 1, 0, 1, 0, 0, 0, 0, 4)
 GO
+-- MatAnexo in the order of the record form's annex tab (099 txtmatanexo_N) and of the copy's INSERT (078).
 CREATE TABLE MatAnexo (
     idMatAnexo INT NOT NULL PRIMARY KEY,
     idMaterial INT NULL,
     idMtrTipo INT NULL,
     idMtrFamilia INT NULL,
-    idTipUniMedInt INT NULL,
-    idTipUniMedCom INT NULL,
-    idTipUniMedVen INT NULL,
     StockActual FLOAT NULL,
     PesoBruto FLOAT NULL,
     PesoNeto FLOAT NULL,
@@ -154,7 +161,11 @@ CREATE TABLE MatAnexo (
     PrecioVentaIva FLOAT NULL,
     PrecioCoste FLOAT NULL,
     GenerarCaracteristicas BIT NULL,
-    Iva BIT NULL
+    Iva BIT NULL,
+    EnAlmacen BIT NULL,
+    idTipUniMedInt INT NULL,
+    idTipUniMedCom INT NULL,
+    idTipUniMedVen INT NULL
 )
 GO
 INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, StockActual, PrecioVenta, idTipIva, PrecMedComp, idProveedor, PrecUltComp, PrecioVentaIva, PrecioCoste) VALUES (1, 1, 1, 50, 0.5, 1, 0.2, 1, 0.2, 0.605, 0.2)
