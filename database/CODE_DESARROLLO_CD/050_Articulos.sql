@@ -206,9 +206,11 @@ IF @caso = 'matanexo'
         MatAnexo.PesoBruto, MatAnexo.PesoNeto, MatAnexo.PrecioVenta, MatAnexo.idTipIva, MatAnexo.CuentaContableVenta,
         MatAnexo.PrecMedComp, MatAnexo.idProveedor, MatAnexo.PrecUltComp, MatAnexo.FechaUltComp, MatAnexo.CuentaContableComp,
         MatAnexo.idSubFamilia, MatAnexo.Observaciones, MatAnexo.PrecioVentaIva, MatAnexo.PrecioCoste,
-        MatAnexo.GenerarCaracteristicas, MatAnexo.Iva, MatAnexo.EnAlmacen, Proveedor.RazonSocial, MtrTipo.Tipo,
-        MtrFamilia.Nombre AS Familia, SubFamilia.Nombre AS NombreSubFamilia
+        CAST(ISNULL(MatAnexo.GenerarCaracteristicas, 0) AS BIT) AS GenerarCaracteristicas, CAST(ISNULL(MatAnexo.Iva, 0) AS BIT) AS Iva,
+        CAST(ISNULL(MatAnexo.EnAlmacen, 0) AS BIT) AS EnAlmacen, Proveedor.RazonSocial, MtrTipo.Tipo,
+        MtrFamilia.Nombre AS Familia, SubFamilia.Nombre AS NombreSubFamilia, TipIva.DesTipIva
     FROM MatAnexo LEFT OUTER JOIN Proveedor ON MatAnexo.idProveedor = Proveedor.idProveedor
+        LEFT OUTER JOIN TipIva ON MatAnexo.idTipIva = TipIva.idTipIva
         LEFT OUTER JOIN MtrTipo ON MatAnexo.idMtrTipo = MtrTipo.idMtrTipo
         LEFT OUTER JOIN MtrFamilia ON MatAnexo.idMtrFamilia = MtrFamilia.idMtrFamilia
         LEFT OUTER JOIN SubFamilia ON MatAnexo.idSubFamilia = SubFamilia.idSubFamilia
@@ -220,8 +222,9 @@ IF @caso = 'rlmatpro'
     WHERE RlMatPro.idMaterial = @Material ORDER BY RlMatPro.idRlMatPro
 IF @caso = 'matalmacen'
     SELECT MatAlmacen.idMatAlmacen, MatAlmacen.idMaterial, MatAlmacen.idAlmacen, MatAlmacen.StockSeguridad, MatAlmacen.LoteMin,
-        MatAlmacen.Predeterminado, MatAlmacen.Inventariado, MatAlmacen.GestionNumSerie, MatAlmacen.StockNegativo,
-        MatAlmacen.GestionPtoPedido, MatAlmacen.Stock, Almacen.NomAlmacen, Almacen.Descripcion
+        CAST(ISNULL(MatAlmacen.Predeterminado, 0) AS BIT) AS Predeterminado, CAST(ISNULL(MatAlmacen.Inventariado, 0) AS BIT) AS Inventariado,
+        CAST(ISNULL(MatAlmacen.GestionNumSerie, 0) AS BIT) AS GestionNumSerie, CAST(ISNULL(MatAlmacen.StockNegativo, 0) AS BIT) AS StockNegativo,
+        CAST(ISNULL(MatAlmacen.GestionPtoPedido, 0) AS BIT) AS GestionPtoPedido, MatAlmacen.Stock, Almacen.NomAlmacen, Almacen.Descripcion
     FROM MatAlmacen LEFT OUTER JOIN Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen
     WHERE MatAlmacen.idMaterial = @Material ORDER BY MatAlmacen.idMatAlmacen
 IF @caso = 'rlmatcli'
@@ -254,16 +257,19 @@ IF @caso = 'matestructura'
 IF @caso = 'mattalcol'
     SELECT MatTalCol.idMatTalCol, MatTalCol.idMaterial, MatTalCol.idMtrTalla, MatTalCol.idTipColor, MatTalCol.idTipComposicion,
         MatTalCol.idTipTejido, MatTalCol.Modelo, MatTalCol.Orden, MatTalCol.idMtrGrupoTalla, MtrGrupoTalla.Nombre AS Grupo,
-        MtrTalla.Nombre AS Talla, MtrTalla.Abreviatura, TipColor.desTipColor
+        MtrTalla.Nombre AS Talla, MtrTalla.Abreviatura, TipColor.desTipColor, TipComposicion.desTipComposicion, TipTejido.desTipTejido
     FROM MatTalCol LEFT OUTER JOIN MtrTalla ON MatTalCol.idMtrTalla = MtrTalla.idMtrTalla
         LEFT OUTER JOIN MtrGrupoTalla ON MatTalCol.idMtrGrupoTalla = MtrGrupoTalla.idMtrGrupoTalla
         LEFT OUTER JOIN TipColor ON MatTalCol.idTipColor = TipColor.idTipColor
+        LEFT OUTER JOIN TipComposicion ON MatTalCol.idTipComposicion = TipComposicion.idTipComposicion
+        LEFT OUTER JOIN TipTejido ON MatTalCol.idTipTejido = TipTejido.idTipTejido
     WHERE MatTalCol.idMaterial = @Material ORDER BY MatTalCol.Orden, MatTalCol.idMatTalCol
 IF @caso = 'matpartida'
     SELECT MatPartida.idMatPartida, MatPartida.idMaterial, MatPartida.NumPartida, MatPartida.Fecha, MatPartida.idProveedor,
         MatPartida.idTipTejido, MatPartida.idTipComposicion, MatPartida.Modelo, MatPartida.Cantidad, MatPartida.idMtrTipo,
-        MtrTipo.Tipo, Proveedor.RazonSocial
+        MtrTipo.Tipo, Proveedor.RazonSocial, TipTejido.desTipTejido
     FROM MatPartida LEFT OUTER JOIN MtrTipo ON MatPartida.idMtrTipo = MtrTipo.idMtrTipo
+        LEFT OUTER JOIN TipTejido ON MatPartida.idTipTejido = TipTejido.idTipTejido
         LEFT OUTER JOIN Proveedor ON MatPartida.idProveedor = Proveedor.idProveedor
     WHERE MatPartida.idMaterial = @Material ORDER BY MatPartida.idMatPartida
 IF @caso = 'matcodrelacional'
@@ -271,8 +277,9 @@ IF @caso = 'matcodrelacional'
 IF @caso = 'matetiquetas'
     SELECT idMatEtiquetas, idMaterial, CodigoBarra, PVP FROM MatEtiquetas WHERE idMaterial = @Material
 IF @caso = 'rlmatudmedida'
-    SELECT RlMatUdMedida.idRlMatUdMedida, RlMatUdMedida.idMaterial, RlMatUdMedida.idTipUnidadMedida, RlMatUdMedida.Compra,
-        RlMatUdMedida.Interna, RlMatUdMedida.Venta, TipUnidadMedida.desTipUnidadMedida
+    SELECT RlMatUdMedida.idRlMatUdMedida, RlMatUdMedida.idMaterial, RlMatUdMedida.idTipUnidadMedida,
+        CAST(ISNULL(RlMatUdMedida.Compra, 0) AS BIT) AS Compra, CAST(ISNULL(RlMatUdMedida.Interna, 0) AS BIT) AS Interna,
+        CAST(ISNULL(RlMatUdMedida.Venta, 0) AS BIT) AS Venta, TipUnidadMedida.desTipUnidadMedida
     FROM RlMatUdMedida LEFT OUTER JOIN TipUnidadMedida ON RlMatUdMedida.idTipUnidadMedida = TipUnidadMedida.idTipUnidadMedida
     WHERE RlMatUdMedida.idMaterial = @Material ORDER BY RlMatUdMedida.idRlMatUdMedida
 IF @caso = 'matudmedidaab'

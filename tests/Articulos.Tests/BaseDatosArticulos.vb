@@ -1,0 +1,42 @@
+' Databases ARTICULOSTEST_CD / ARTICULOSTEST_CS (../Comun/BaseDatos.vb) loaded from the program's own scripts: the
+' company (001), the shared masters (005) and the articles area (050), with its menu rows (050_MenuArticulos) and
+' the administrators' permission table the main window hands to the forms. The purchase invoices the article form
+' reads for the last purchase belong to the purchases area; a bare copy of their columns stands here.
+Public Class BaseDatosArticulos
+    Inherits BaseDatosPruebas
+
+    Public Const TablaSeguridad As String = "SegArticulosTest"
+
+    Public Sub New()
+        MyBase.New("ARTICULOSTEST_CD", "ARTICULOSTEST_CS")
+    End Sub
+
+    Private Function Script(ByVal nombre As String) As String
+        Using s As Stream = GetType(BaseDatosArticulos).Assembly.GetManifestResourceStream(nombre)
+            Return New StreamReader(s).ReadToEnd
+        End Using
+    End Function
+
+    Protected Overrides Sub Preparar()
+        For Each nombre As String In {"001_Empresa.sql", "005_Maestros.sql", "050_Articulos.sql"}
+            EjecutarScript(BDDatos, Script(nombre))
+        Next
+        Ejecutar("CREATE TABLE FaCompra (idFaCompra int NOT NULL PRIMARY KEY, Fecha datetime NULL, idProveedor int NULL, Nombre nvarchar(100) NULL)")
+        Ejecutar("CREATE TABLE FaCompraLin (idFaCompraLin int NOT NULL PRIMARY KEY, idFaCompra int NULL, idMaterial int NULL, PreUni float NULL)")
+        Ejecutar("CREATE TABLE CfgCampo (idCfgCampo int NOT NULL PRIMARY KEY, NombreInterno nvarchar(200), NombreExterno nvarchar(200), Icono nvarchar(200), idCfgTipoCampo int, idCfgCampoPadre int, Orden int, Nivel int, NombreEnsamblado nvarchar(200), idCfgTipoFicha int, CargaTabla bit)")
+        Ejecutar("CREATE TABLE CfgRGruCam (idCfgGrupo int, idCfgCampo int, Crear bit, Modificar bit, Eliminar bit, Ver bit, Imprimir bit, Exportar bit)")
+        EjecutarScript(BDDatos, Script("050_MenuArticulos.sql"))
+        Ejecutar("SELECT CfgCampo.idCfgCampo, NombreInterno, NombreExterno, idCfgCampoPadre, idCfgTipoCampo, Orden, NombreEnsamblado, Ver, Crear, Modificar, Eliminar, Imprimir, Exportar INTO " & TablaSeguridad & " FROM CfgCampo INNER JOIN CfgRGruCam ON CfgCampo.idCfgCampo = CfgRGruCam.idCfgCampo")
+    End Sub
+
+    ''' <summary>The permission table as the main window hands it to CargaFormulario.</summary>
+    Public Function Seguridad() As DataTable
+        Dim dt As DataTable = Consultar("SELECT * FROM " & TablaSeguridad)
+        dt.TableName = TablaSeguridad
+        Return dt
+    End Function
+
+    Public Overloads Function Valor(ByVal sql As String) As Object
+        Return BaseDatosPruebas.Valor(BDDatos, sql)
+    End Function
+End Class
