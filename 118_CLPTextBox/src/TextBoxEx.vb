@@ -299,10 +299,9 @@ Public Class TextBoxEx
             Case TipTexto.Fecha
                 If Not LeerFecha(texto, fecha) Then Return True
         End Select
+        ' A numeric CbFormat only shows a number formatted: the boxes that must hold one say so by CbTipoTexto
+        ' (099's and 025's names and notes carry a numeric format over text).
         Select Case CInt(mFormat)
-            Case tbFormats.Entero, tbFormats.Numeric_Sin_Puntos, tbFormats.Decimal, tbFormats.Porcentaje, _
-                 tbFormats.Importe, tbFormats.Moneda, tbFormats.Decimal2, tbFormats.Decimal4, tbFormats.XPer_5Dec
-                If Not LeerNumero(texto, numero) Then Return True
             Case tbFormats.Fecha, tbFormats.Fecha_Larga
                 If Not LeerFecha(texto, fecha) Then Return True
             Case tbFormats.Email

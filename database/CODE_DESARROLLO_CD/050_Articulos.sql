@@ -95,12 +95,19 @@ CREATE TABLE TipColor (
 GO
 CREATE TABLE TipComposicion (
     idTipComposicion INT NOT NULL PRIMARY KEY,
-    desTipComposicion NVARCHAR(100) NULL
+    desTipComposicion NVARCHAR(100) NULL,
+    Lavar30 BIT NULL,
+    NoLejia BIT NULL,
+    NoLavarSeco BIT NULL,
+    NoPlanchar BIT NULL,
+    PlancharCalorSuave BIT NULL,
+    NoSecadora BIT NULL
 )
 GO
 CREATE TABLE TipTejido (
     idTipTejido INT NOT NULL PRIMARY KEY,
-    desTipTejido NVARCHAR(100) NULL
+    desTipTejido NVARCHAR(100) NULL,
+    idTipComposicion INT NULL
 )
 GO
 CREATE TABLE RlTejCom (
@@ -138,7 +145,7 @@ CREATE TABLE MatPartida (
     idMatPartida INT NOT NULL PRIMARY KEY,
     idMaterial INT NULL,
     NumPartida NVARCHAR(50) NULL,
-    Fecha DATETIME NULL,
+    Fecha NVARCHAR(20) NULL,
     idProveedor INT NULL,
     idTipTejido INT NULL,
     idTipComposicion INT NULL,
@@ -291,6 +298,12 @@ CREATE PROCEDURE PMtrTipo_F_General @MtrTipo INT, @caso NVARCHAR(50) AS
 IF @caso = 'mtrfamilia'
     SELECT idMtrFamilia, idMtrTipo, Nombre FROM MtrFamilia WHERE idMtrTipo = @MtrTipo ORDER BY idMtrFamilia
 GO
+-- The characteristic's values (001 CaracteristicaMaterial_F_General).
+CREATE PROCEDURE PCaracteristicaMaterial_F_General @CaracteristicaMaterial INT, @caso NVARCHAR(50) AS
+IF @caso = 'carvalor'
+    SELECT idCarValor, idCaracteristicaMaterial, Descripcion, Valor FROM CarValor
+    WHERE idCaracteristicaMaterial = @CaracteristicaMaterial ORDER BY idCarValor
+GO
 -- <list>_<query>: the saved queries (Consulta) the lists load.
 CREATE PROCEDURE Material_T_General_Todos AS
 SELECT Material.idMaterial, Material.Referencia, Material.Descripcion, Material.CodigoBarra, MtrTipo.Tipo,
@@ -389,13 +402,17 @@ INSERT INTO TipColor (idTipColor, desTipColor) VALUES (1, 'Negro')
 GO
 INSERT INTO TipColor (idTipColor, desTipColor) VALUES (2, 'Blanco')
 GO
-INSERT INTO TipComposicion (idTipComposicion, desTipComposicion) VALUES (0, '')
+INSERT INTO TipComposicion (idTipComposicion, desTipComposicion, Lavar30, NoLejia, NoLavarSeco, NoPlanchar, PlancharCalorSuave, NoSecadora) VALUES (0, '', 0, 0, 0, 0, 0, 0)
 GO
-INSERT INTO TipComposicion (idTipComposicion, desTipComposicion) VALUES (1, '100% Algodon')
+INSERT INTO TipComposicion (idTipComposicion, desTipComposicion, Lavar30, NoLejia, NoLavarSeco, NoPlanchar, PlancharCalorSuave, NoSecadora) VALUES (1, '100% Algodon', 1, 1, 0, 0, 1, 1)
 GO
-INSERT INTO TipTejido (idTipTejido, desTipTejido) VALUES (0, '')
+INSERT INTO TipComposicion (idTipComposicion, desTipComposicion, Lavar30, NoLejia, NoLavarSeco, NoPlanchar, PlancharCalorSuave, NoSecadora) VALUES (2, '50% Lana 50% Poliester', 1, 1, 1, 0, 1, 1)
 GO
-INSERT INTO TipTejido (idTipTejido, desTipTejido) VALUES (1, 'Punto')
+INSERT INTO TipTejido (idTipTejido, desTipTejido, idTipComposicion) VALUES (0, '', 0)
+GO
+INSERT INTO TipTejido (idTipTejido, desTipTejido, idTipComposicion) VALUES (1, 'Punto', 1)
+GO
+INSERT INTO TipTejido (idTipTejido, desTipTejido, idTipComposicion) VALUES (2, 'Sarga', 2)
 GO
 INSERT INTO RlTejCom (idRlTejCom, idTipTejido, idTipComposicion) VALUES (1, 1, 1)
 GO
@@ -419,8 +436,10 @@ INSERT INTO CaracteristicaMaterial (idCaracteristicaMaterial, idMtrTipo, Caracte
 GO
 INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripcion, Valor) VALUES (5000, 5000, 'Diametro', '8 mm')
 GO
+INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripcion, Valor) VALUES (5001, 5000, 'Diametro', '6 mm')
+GO
 -- The batches dialog (002 frmGenerarPartida): its procedure is named after the form; @caso MATPARTIDA lists the
--- articles added to the batch being made (no number yet), MATERIAL / PROVEEDORTALLER / MTRTIPO feed its searches,
+-- articles added to the batch being made (no number nor date yet: Fecha holds the dialog's date text), MATERIAL / PROVEEDORTALLER / MTRTIPO feed its searches,
 -- DATOS_MATERIAL the fabric, composition and model of an article (its first size and colour).
 CREATE PROCEDURE frmGenerarPartida @id INT, @caso NVARCHAR(50) AS
 IF @caso = 'MATPARTIDA'
@@ -450,4 +469,77 @@ GO
 INSERT INTO MatPartida (idMatPartida, idMaterial, NumPartida, Fecha, idProveedor, idTipTejido, idTipComposicion, Modelo, Cantidad, idMtrTipo) VALUES (1, 1, '100', '01/12/2026', 1, 1, 1, 'Hexagonal', 500, 1)
 GO
 INSERT INTO MatPartida (idMatPartida, idMaterial, NumPartida, Fecha, idProveedor, idTipTejido, idTipComposicion, Modelo, Cantidad, idMtrTipo) VALUES (2, 2, '101', '02/12/2026', 1, 1, 1, 'Allen', 300, 1)
+GO
+-- Batch labels (023 EA_ImprimirEtiquetas_T_General): the articles in force that belong to a batch.
+CREATE PROCEDURE PEA_EA_ImprimirEtiquetas_T_General AS
+SELECT CAST(0 AS BIT) AS Seleccion, '' AS Cantidad, Material.*, MatPartida.*
+FROM Material INNER JOIN MatPartida ON Material.idMaterial = MatPartida.idMaterial
+WHERE Material.idTipEstadoMaterial = 1 ORDER BY MatPartida.NumPartida, Material.idMaterial
+GO
+-- Care and composition labels (086): the queue the screen prints from, its history, the article search of the add
+-- dialog, the print's data (one call per copy) and its CfgInforme row.
+CREATE TABLE TMPTirillas (
+    idTMPTirillas INT NOT NULL PRIMARY KEY,
+    idTipTejido INT NULL,
+    idTipComposicion INT NULL,
+    idMtrGrupoTalla INT NULL,
+    idMtrTalla INT NULL,
+    Modelo NVARCHAR(50) NULL,
+    idPartida INT NULL,
+    Cantidad INT NULL,
+    idMaterial INT NULL,
+    idMtrTipo INT NULL,
+    idMtrFamilia INT NULL,
+    Fecha DATETIME NULL,
+    Hora NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE HisTirillas (
+    idHisTirillas INT NOT NULL PRIMARY KEY,
+    Fecha DATETIME NULL,
+    Hora NVARCHAR(50) NULL,
+    idTipTejido INT NULL,
+    idTipComposicion INT NULL,
+    idMtrGrupoTalla INT NULL,
+    idMtrTalla INT NULL,
+    Modelo NVARCHAR(50) NULL,
+    idPartida INT NULL,
+    Cantidad INT NULL,
+    idMaterial INT NULL,
+    idMtrTipo INT NULL,
+    idMtrFamilia INT NULL
+)
+GO
+CREATE PROCEDURE PEA_EA_ImprimirTirillas_T_General AS
+SELECT CAST(0 AS BIT) AS Seleccion, TMPTirillas.idTMPTirillas, Material.Descripcion, TMPTirillas.Modelo, TipTejido.desTipTejido AS Tejido,
+    TipComposicion.desTipComposicion AS Composicion, MtrGrupoTalla.Nombre AS Grupo, MtrTalla.Abreviatura AS Talla,
+    MatPartida.NumPartida, TMPTirillas.Cantidad, TMPTirillas.Fecha, TMPTirillas.Hora
+FROM TMPTirillas LEFT OUTER JOIN Material ON TMPTirillas.idMaterial = Material.idMaterial
+    LEFT OUTER JOIN TipTejido ON TMPTirillas.idTipTejido = TipTejido.idTipTejido
+    LEFT OUTER JOIN TipComposicion ON TMPTirillas.idTipComposicion = TipComposicion.idTipComposicion
+    LEFT OUTER JOIN MtrGrupoTalla ON TMPTirillas.idMtrGrupoTalla = MtrGrupoTalla.idMtrGrupoTalla
+    LEFT OUTER JOIN MtrTalla ON TMPTirillas.idMtrTalla = MtrTalla.idMtrTalla
+    LEFT OUTER JOIN MatPartida ON TMPTirillas.idPartida = MatPartida.idMatPartida
+ORDER BY TMPTirillas.idTMPTirillas
+GO
+CREATE PROCEDURE PBuscar_material @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT Material.idMaterial, Material.Descripcion, Material.Referencia, MatAnexo.idMtrTipo, MatAnexo.idMtrFamilia
+FROM Material LEFT OUTER JOIN MatAnexo ON Material.idMaterial = MatAnexo.idMaterial
+WHERE Material.idTipEstadoMaterial = 1 ORDER BY Material.Descripcion
+GO
+CREATE PROCEDURE Imprimir_Tirillas_RPT @idTMPTirillas INT, @copia INT AS
+SELECT TMPTirillas.idTMPTirillas, @copia AS Copia, Material.Descripcion, TMPTirillas.Modelo, TipTejido.desTipTejido AS Tejido,
+    TipComposicion.desTipComposicion AS Composicion, TipComposicion.Lavar30, TipComposicion.NoLejia, TipComposicion.NoLavarSeco,
+    TipComposicion.NoPlanchar, TipComposicion.PlancharCalorSuave, TipComposicion.NoSecadora, MtrTalla.Abreviatura AS Talla
+FROM TMPTirillas LEFT OUTER JOIN Material ON TMPTirillas.idMaterial = Material.idMaterial
+    LEFT OUTER JOIN TipTejido ON TMPTirillas.idTipTejido = TipTejido.idTipTejido
+    LEFT OUTER JOIN TipComposicion ON TMPTirillas.idTipComposicion = TipComposicion.idTipComposicion
+    LEFT OUTER JOIN MtrTalla ON TMPTirillas.idMtrTalla = MtrTalla.idMtrTalla
+WHERE TMPTirillas.idTMPTirillas = @idTMPTirillas
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (5000, 5050, 'Imprimir_Tirillas.rpt', 'Etiquetas de composición', '\RECURSOS\RPT\', NULL, 1, 0, 1)
+GO
+INSERT INTO TMPTirillas (idTMPTirillas, idTipTejido, idTipComposicion, idMtrGrupoTalla, idMtrTalla, Modelo, idPartida, Cantidad, idMaterial, idMtrTipo, idMtrFamilia, Fecha, Hora) VALUES (1, 1, 1, 1, 2, 'Hexagonal', 1, 2, 1, 1, 1, '10/12/2026', '10:00')
+GO
+INSERT INTO TMPTirillas (idTMPTirillas, idTipTejido, idTipComposicion, idMtrGrupoTalla, idMtrTalla, Modelo, idPartida, Cantidad, idMaterial, idMtrTipo, idMtrFamilia, Fecha, Hora) VALUES (2, 2, 2, 1, 1, 'Allen', 2, 1, 2, 1, 1, '10/12/2026', '10:05')
 GO

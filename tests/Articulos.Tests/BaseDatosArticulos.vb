@@ -18,7 +18,7 @@ Public Class BaseDatosArticulos
     End Function
 
     Protected Overrides Sub Preparar()
-        For Each nombre As String In {"001_Empresa.sql", "005_Maestros.sql", "050_Articulos.sql"}
+        For Each nombre As String In {"001_Empresa.sql", "002_Pantallas.sql", "005_Maestros.sql", "050_Articulos.sql"}
             EjecutarScript(BDDatos, Script(nombre))
         Next
         Ejecutar("CREATE TABLE FaCompra (idFaCompra int NOT NULL PRIMARY KEY, Fecha datetime NULL, idProveedor int NULL, Nombre nvarchar(100) NULL)")

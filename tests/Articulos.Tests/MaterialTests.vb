@@ -1,5 +1,7 @@
-' The article record form (099 Material_F_General) as its list opens it: the header bound to Material by column
-' ordinal, the annex tab bound to PMaterial_F_General's columns, a tab row edited and saved.
+' The record forms of the articles' lists, as the lists open them: the article (099 Material_F_General) with its
+' header bound to Material by column ordinal and its annex tab bound to PMaterial_F_General's columns; the material
+' type (025 MtrTipo_F_General) with a family added on its tab; the characteristic (001 CaracteristicaMaterial_F_General)
+' with a value added on its carvalor tab.
 Public Class MaterialTests
     Implements IClassFixture(Of BaseDatosArticulos)
 
@@ -39,6 +41,47 @@ Public Class MaterialTests
                      ficha.GrabarRelacion()
                      ficha.Close()
                      Assert.Equal(0.35, CDbl(mBD.Valor("SELECT PrecioVenta FROM MatAnexo WHERE idMaterial = 2")))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnaFamiliaNuevaSeGrabaEnSuTipo()
+        EnHiloUI(Sub()
+                     Dim ficha As New PREMtrTipo.MtrTipo_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+                     ficha.idTabla = 2
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     Assert.Equal("Herramienta", ficha.Controls.Find("text_1", True).Single().Text)
+                     Assert.False(CType(ficha.Controls.Find("text_4", True).Single(), CheckBox).Checked)
+
+                     ficha.NuevaRelacion()
+                     ficha.Controls.Find("txtmtrfamilia_2", True).Single().Text = "Electrica"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                     Assert.Equal(2, CInt(mBD.Valor("SELECT idMtrTipo FROM MtrFamilia WHERE Nombre = 'Electrica'")))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LaCaracteristicaSeEditaYGanaUnValor()
+        EnHiloUI(Sub()
+                     Dim ficha = CType(Activator.CreateInstance("EvdeLia", "EvdeLia.CaracteristicaMaterial_F_General").Unwrap, PREFormFicha.FormFicha)
+                     ficha.idTabla = 5001
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     Assert.Equal("Paso de rosca", ficha.Controls.Find("text_2", True).Single().Text)
+                     ficha.Controls.Find("text_4", True).Single().Text = "5"
+                     ficha.MetodoBotonAceptar()
+
+                     ficha.NuevaRelacion()
+                     ficha.Controls.Find("txtcarvalor_3", True).Single().Text = "1,25 mm"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                     Assert.Equal(5, CInt(mBD.Valor("SELECT Orden FROM CaracteristicaMaterial WHERE idCaracteristicaMaterial = 5001")))
+                     Assert.Equal("1,25 mm", mBD.Valor("SELECT Valor FROM CarValor WHERE idCaracteristicaMaterial = 5001").ToString)
                  End Sub)
     End Sub
 End Class
