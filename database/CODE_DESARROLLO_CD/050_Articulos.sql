@@ -543,3 +543,14 @@ INSERT INTO TMPTirillas (idTMPTirillas, idTipTejido, idTipComposicion, idMtrGrup
 GO
 INSERT INTO TMPTirillas (idTMPTirillas, idTipTejido, idTipComposicion, idMtrGrupoTalla, idMtrTalla, Modelo, idPartida, Cantidad, idMaterial, idMtrTipo, idMtrFamilia, Fecha, Hora) VALUES (2, 2, 2, 1, 1, 'Allen', 2, 1, 2, 1, 1, '10/12/2026', '10:05')
 GO
+-- The shops (CfgEmpSede) the new-colour dialog (024) and the copies write into: this one and a second shop whose
+-- databases stand on the same server (database/CODE_TIENDA2_CD).
+INSERT INTO CfgEmpSede (idCfgEmpSede, Nombre, Central, BBDDDatos, BBDDSeguridad, IP, BBDDLocal) VALUES (5000, 'Tienda 2', 0, 'CODE_TIENDA2_CD', 'CODE_TIENDA2_CS', '127.0.0.1,14330', 0)
+GO
+CREATE PROCEDURE PBuscar_Sede AS
+SELECT CAST(0 AS BIT) AS Seleccion, CfgEmpSede.idCfgEmpSede AS idEmpSede, CfgEmpresa.idCfgEmpresa AS idEmpresa, CfgEmpSede.Nombre,
+    CfgEmpresa.[Nombre Empresa] AS Nombre1, CfgEmpSede.IP, CfgEmpSede.BBDDDatos, CfgEmpSede.BBDDSeguridad, CfgEmpSede.Central,
+    CfgEmpSede.BBDDLocal
+FROM CfgEmpSede CROSS JOIN CfgEmpresa
+ORDER BY CfgEmpSede.idCfgEmpSede
+GO

@@ -7,8 +7,16 @@ Public Class BaseDatosArticulos
 
     Public Const TablaSeguridad As String = "SegArticulosTest"
 
+    ''' <summary>The second shop's data database (database/CODE_TIENDA2_CD), where CfgEmpSede 5000 points.</summary>
+    Public Const Tienda2 As String = "ARTICULOSTEST2_CD"
+
     Public Sub New()
         MyBase.New("ARTICULOSTEST_CD", "ARTICULOSTEST_CS")
+    End Sub
+
+    Public Overrides Sub Dispose()
+        Ejecutar("master", "IF DB_ID('" & Tienda2 & "') IS NOT NULL DROP DATABASE " & Tienda2)
+        MyBase.Dispose()
     End Sub
 
     Private Function Script(ByVal nombre As String) As String
@@ -26,6 +34,10 @@ Public Class BaseDatosArticulos
         Ejecutar("CREATE TABLE CfgCampo (idCfgCampo int NOT NULL PRIMARY KEY, NombreInterno nvarchar(200), NombreExterno nvarchar(200), Icono nvarchar(200), idCfgTipoCampo int, idCfgCampoPadre int, Orden int, Nivel int, NombreEnsamblado nvarchar(200), idCfgTipoFicha int, CargaTabla bit)")
         Ejecutar("CREATE TABLE CfgRGruCam (idCfgGrupo int, idCfgCampo int, Crear bit, Modificar bit, Eliminar bit, Ver bit, Imprimir bit, Exportar bit)")
         EjecutarScript(BDDatos, Script("050_MenuArticulos.sql"))
+        Ejecutar("master", "IF DB_ID('" & Tienda2 & "') IS NOT NULL DROP DATABASE " & Tienda2)
+        Ejecutar("master", "CREATE DATABASE " & Tienda2)
+        EjecutarScript(Tienda2, Script("050_Tienda2.sql"))
+        Ejecutar("UPDATE CfgEmpSede SET BBDDDatos = '" & Tienda2 & "', IP = '" & Servidor & "' WHERE idCfgEmpSede = 5000")
         Ejecutar("SELECT CfgCampo.idCfgCampo, NombreInterno, NombreExterno, idCfgCampoPadre, idCfgTipoCampo, Orden, NombreEnsamblado, Ver, Crear, Modificar, Eliminar, Imprimir, Exportar INTO " & TablaSeguridad & " FROM CfgCampo INNER JOIN CfgRGruCam ON CfgCampo.idCfgCampo = CfgRGruCam.idCfgCampo")
     End Sub
 
