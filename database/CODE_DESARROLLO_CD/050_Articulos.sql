@@ -554,3 +554,7 @@ SELECT CAST(0 AS BIT) AS Seleccion, CfgEmpSede.idCfgEmpSede AS idEmpSede, CfgEmp
 FROM CfgEmpSede CROSS JOIN CfgEmpresa
 ORDER BY CfgEmpSede.idCfgEmpSede
 GO
+-- The shops as the copy (078) and variants (096) dialogs read them: EmpSede, the same rows as CfgEmpSede.
+CREATE VIEW EmpSede AS
+SELECT idCfgEmpSede AS idEmpSede, Nombre, Central, BBDDDatos, BBDDSeguridad, IP, BBDDLocal FROM CfgEmpSede
+GO

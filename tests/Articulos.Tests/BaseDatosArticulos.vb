@@ -1,7 +1,7 @@
 ' Databases ARTICULOSTEST_CD / ARTICULOSTEST_CS (../Comun/BaseDatos.vb) loaded from the program's own scripts: the
 ' company (001), the shared masters (005) and the articles area (050), with its menu rows (050_MenuArticulos) and
-' the administrators' permission table the main window hands to the forms. The purchase invoices the article form
-' reads for the last purchase belong to the purchases area; a bare copy of their columns stands here.
+' the administrators' permission table the main window hands to the forms. The sales and purchase documents whose
+' lines name articles belong to other areas; a bare copy of the columns read here stands in Documentos.sql.
 Public Class BaseDatosArticulos
     Inherits BaseDatosPruebas
 
@@ -29,8 +29,7 @@ Public Class BaseDatosArticulos
         For Each nombre As String In {"001_Empresa.sql", "002_Pantallas.sql", "005_Maestros.sql", "050_Articulos.sql"}
             EjecutarScript(BDDatos, Script(nombre))
         Next
-        Ejecutar("CREATE TABLE FaCompra (idFaCompra int NOT NULL PRIMARY KEY, Fecha datetime NULL, idProveedor int NULL, Nombre nvarchar(100) NULL)")
-        Ejecutar("CREATE TABLE FaCompraLin (idFaCompraLin int NOT NULL PRIMARY KEY, idFaCompra int NULL, idMaterial int NULL, PreUni float NULL)")
+        EjecutarScript(BDDatos, Script("Articulos.Tests.Documentos.sql"))
         Ejecutar("CREATE TABLE CfgCampo (idCfgCampo int NOT NULL PRIMARY KEY, NombreInterno nvarchar(200), NombreExterno nvarchar(200), Icono nvarchar(200), idCfgTipoCampo int, idCfgCampoPadre int, Orden int, Nivel int, NombreEnsamblado nvarchar(200), idCfgTipoFicha int, CargaTabla bit)")
         Ejecutar("CREATE TABLE CfgRGruCam (idCfgGrupo int, idCfgCampo int, Crear bit, Modificar bit, Eliminar bit, Ver bit, Imprimir bit, Exportar bit)")
         EjecutarScript(BDDatos, Script("050_MenuArticulos.sql"))
