@@ -306,4 +306,24 @@ Public Class ComboBoxEx
         End Try
     End Sub
 
+    ''' <summary>
+    ''' As on .NET Framework, a value of another type than the list's key (the text "1" for the key 1) still finds its
+    ''' row: Mono's ComboBox compares the two with Equals.
+    ''' </summary>
+    Public Shadows Property SelectedValue() As Object
+        Get
+            Return MyBase.SelectedValue
+        End Get
+        Set(ByVal value As Object)
+            Dim tabla As DataTable = If(TypeOf DataSource Is DataView, CType(DataSource, DataView).Table, TryCast(DataSource, DataTable))
+            If tabla IsNot Nothing AndAlso value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso tabla.Columns.Contains(ValueMember) Then
+                Try
+                    value = Convert.ChangeType(value, tabla.Columns(ValueMember).DataType)
+                Catch ex As Exception
+                End Try
+            End If
+            MyBase.SelectedValue = value
+        End Set
+    End Property
+
 End Class

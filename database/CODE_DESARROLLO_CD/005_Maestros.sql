@@ -139,7 +139,8 @@ INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, Lot
 GO
 INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (3, 3, 1, 1, 0, 1, 0, 0, 0, 0, 4)
 GO
--- MatAnexo in the order of the record form's annex tab (099 txtmatanexo_N) and of the copy's INSERT (078).
+-- MatAnexo in the order of the record form's annex tab (099 txtmatanexo_N) and of the copy's INSERT (078); the last
+-- purchase's date is kept as the text the form and the copy write ('' before any purchase).
 CREATE TABLE MatAnexo (
     idMatAnexo INT NOT NULL PRIMARY KEY,
     idMaterial INT NULL,
@@ -154,7 +155,7 @@ CREATE TABLE MatAnexo (
     PrecMedComp FLOAT NULL,
     idProveedor INT NULL,
     PrecUltComp FLOAT NULL,
-    FechaUltComp DATETIME NULL,
+    FechaUltComp NVARCHAR(20) NULL,
     CuentaContableComp NVARCHAR(50) NULL,
     idSubFamilia INT NULL,
     Observaciones NVARCHAR(500) NULL,
@@ -172,7 +173,7 @@ INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActu
 GO
 INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES (2, 2, 1, 1, 5, 0.012, 0.011, 0.3, 1, NULL, 0.1, 1, 0.1, '01/12/2026', NULL, 1, NULL, 0.363, 0.1, 0, 1, 1)
 GO
-INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES (3, 3, 2, 2, 4, 0.4, 0.38, 12, 1, NULL, 7, 2, 7, '02/12/2026', NULL, NULL, NULL, 14.52, 7, 0, 1, 1)
+INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES (3, 3, 2, 2, 4, 0.4, 0.38, 12, 1, NULL, 7, 2, 7, '02/12/2026', NULL, 3, NULL, 14.52, 7, 0, 1, 1)
 GO
 CREATE TABLE PryGestion (
     idPryGestion INT NOT NULL PRIMARY KEY,

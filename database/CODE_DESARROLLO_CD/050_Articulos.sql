@@ -382,6 +382,8 @@ INSERT INTO SubFamilia (idSubFamilia, idMtrFamilia, Nombre) VALUES (1, 1, 'Acero
 GO
 INSERT INTO SubFamilia (idSubFamilia, idMtrFamilia, Nombre) VALUES (2, 1, 'Inoxidable')
 GO
+INSERT INTO SubFamilia (idSubFamilia, idMtrFamilia, Nombre) VALUES (3, 2, 'Ajustable')
+GO
 INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (0, '')
 GO
 INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (1, 'ESPAÑOL')

@@ -7,3 +7,106 @@ CREATE TABLE TipColor (
 GO
 INSERT INTO TipColor (idTipColor, desTipColor) VALUES (1, 'Negro')
 GO
+-- An article copied into this shop (078 frmCopiaMaterial): the article, its annex, warehouse, sizes and colours,
+-- batches, languages, structure, specifications, alternatives, units and suppliers; the warehouses it offers.
+CREATE TABLE Almacen (
+    idAlmacen INT NOT NULL PRIMARY KEY,
+    NomAlmacen NVARCHAR(100) NULL,
+    Descripcion NVARCHAR(200) NULL,
+    Activo BIT NULL
+)
+GO
+INSERT INTO Almacen (idAlmacen, NomAlmacen, Descripcion, Activo) VALUES (1, 'Tienda', 'Almacen de la tienda 2', 1)
+GO
+CREATE TABLE Material (
+    idMaterial INT NOT NULL PRIMARY KEY,
+    Descripcion NVARCHAR(100) NULL,
+    CodigoBarra NVARCHAR(50) NULL,
+    FechaAlta DATETIME NULL,
+    idTipEstadoMaterial INT NULL,
+    Venta BIT NULL,
+    Compra BIT NULL,
+    KitVenta BIT NULL,
+    GestionStock BIT NULL,
+    SubProducto BIT NULL,
+    Referencia NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE MatAnexo (
+    idMatAnexo INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idMtrTipo INT NULL,
+    idMtrFamilia INT NULL,
+    StockActual FLOAT NULL,
+    PesoBruto FLOAT NULL,
+    PesoNeto FLOAT NULL,
+    PrecioVenta FLOAT NULL,
+    idTipIva INT NULL,
+    CuentaContableVenta NVARCHAR(50) NULL,
+    PrecMedComp FLOAT NULL,
+    idProveedor INT NULL,
+    PrecUltComp FLOAT NULL,
+    FechaUltComp NVARCHAR(20) NULL,
+    CuentaContableComp NVARCHAR(50) NULL,
+    idSubFamilia INT NULL,
+    Observaciones NVARCHAR(500) NULL,
+    PrecioVentaIva FLOAT NULL,
+    PrecioCoste FLOAT NULL,
+    GenerarCaracteristicas BIT NULL,
+    Iva BIT NULL,
+    EnAlmacen BIT NULL
+)
+GO
+CREATE TABLE MatAlmacen (
+    idMatAlmacen INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idAlmacen INT NULL,
+    StockSeguridad FLOAT NULL,
+    LoteMin FLOAT NULL,
+    Predeterminado BIT NULL,
+    Inventariado BIT NULL,
+    GestionNumSerie BIT NULL,
+    StockNegativo BIT NULL,
+    GestionPtoPedido BIT NULL,
+    Stock FLOAT NULL
+)
+GO
+CREATE TABLE MatTalCol (
+    idMatTalCol INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idMtrTalla INT NULL,
+    idTipColor INT NULL,
+    idTipComposicion INT NULL,
+    idTipTejido INT NULL,
+    Modelo NVARCHAR(50) NULL,
+    Orden INT NULL,
+    idMtrGrupoTalla INT NULL
+)
+GO
+CREATE TABLE MatPartida (
+    idMatPartida INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    NumPartida NVARCHAR(50) NULL,
+    Fecha NVARCHAR(20) NULL,
+    idProveedor INT NULL,
+    idTipTejido INT NULL,
+    idTipComposicion INT NULL,
+    Modelo NVARCHAR(50) NULL,
+    Cantidad FLOAT NULL,
+    idMtrTipo INT NULL
+)
+GO
+CREATE TABLE MatIdioma (idMatIdioma INT NOT NULL PRIMARY KEY, idMaterial INT NULL, idTipIdioma INT NULL, NombreMaterial NVARCHAR(100) NULL)
+GO
+CREATE TABLE MatEstructura (idMatEstructura INT NOT NULL PRIMARY KEY, idMaterial INT NULL, idKitVenta INT NULL, idTipUniMedInt INT NULL, NombreKitVenta NVARCHAR(100) NULL, Cantidad FLOAT NULL)
+GO
+CREATE TABLE MatEspecificacion (idMatEspecificacion INT NOT NULL PRIMARY KEY, idMaterial INT NULL, Orden INT NULL, Descripcion NVARCHAR(400) NULL)
+GO
+CREATE TABLE MatAlternativo (idMatAlternativo INT NOT NULL PRIMARY KEY, idMaterial INT NULL, idMaterialSimilar INT NULL, MaterialAlternativo NVARCHAR(100) NULL, Observaciones NVARCHAR(400) NULL)
+GO
+CREATE TABLE RlMatUdMedida (idRlMatUdMedida INT NOT NULL PRIMARY KEY, idMaterial INT NULL, idTipUnidadMedida INT NULL, Compra BIT NULL, Interna BIT NULL, Venta BIT NULL)
+GO
+CREATE TABLE MatUdMedidaAB (idMatUdMedidaAB INT NOT NULL PRIMARY KEY, idMaterial INT NULL, idTipUniMedA INT NULL, UnidadA NVARCHAR(50) NULL, idTipUniMedB INT NULL, UnidadB NVARCHAR(50) NULL, Factor FLOAT NULL)
+GO
+CREATE TABLE RlMatPro (idRlMatPro INT NOT NULL PRIMARY KEY, idMaterial INT NULL, idProveedor INT NULL, Precio FLOAT NULL, Observaciones NVARCHAR(200) NULL, ReferenciaProveedor NVARCHAR(50) NULL, Descuento FLOAT NULL)
+GO

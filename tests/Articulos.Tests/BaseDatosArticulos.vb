@@ -30,14 +30,14 @@ Public Class BaseDatosArticulos
             EjecutarScript(BDDatos, Script(nombre))
         Next
         EjecutarScript(BDDatos, Script("Articulos.Tests.Documentos.sql"))
-        Ejecutar("CREATE TABLE CfgCampo (idCfgCampo int NOT NULL PRIMARY KEY, NombreInterno nvarchar(200), NombreExterno nvarchar(200), Icono nvarchar(200), idCfgTipoCampo int, idCfgCampoPadre int, Orden int, Nivel int, NombreEnsamblado nvarchar(200), idCfgTipoFicha int, CargaTabla bit)")
-        Ejecutar("CREATE TABLE CfgRGruCam (idCfgGrupo int, idCfgCampo int, Crear bit, Modificar bit, Eliminar bit, Ver bit, Imprimir bit, Exportar bit)")
-        EjecutarScript(BDDatos, Script("050_MenuArticulos.sql"))
+        Ejecutar(BDSeguridad, "CREATE TABLE CfgCampo (idCfgCampo int NOT NULL PRIMARY KEY, NombreInterno nvarchar(200), NombreExterno nvarchar(200), Icono nvarchar(200), idCfgTipoCampo int, idCfgCampoPadre int, Orden int, Nivel int, NombreEnsamblado nvarchar(200), idCfgTipoFicha int, CargaTabla bit)")
+        Ejecutar(BDSeguridad, "CREATE TABLE CfgRGruCam (idCfgGrupo int, idCfgCampo int, Crear bit, Modificar bit, Eliminar bit, Ver bit, Imprimir bit, Exportar bit)")
+        EjecutarScript(BDSeguridad, Script("050_MenuArticulos.sql"))
         Ejecutar("master", "IF DB_ID('" & Tienda2 & "') IS NOT NULL DROP DATABASE " & Tienda2)
         Ejecutar("master", "CREATE DATABASE " & Tienda2)
         EjecutarScript(Tienda2, Script("050_Tienda2.sql"))
         Ejecutar("UPDATE CfgEmpSede SET BBDDDatos = '" & Tienda2 & "', IP = '" & Servidor & "' WHERE idCfgEmpSede = 5000")
-        Ejecutar("SELECT CfgCampo.idCfgCampo, NombreInterno, NombreExterno, idCfgCampoPadre, idCfgTipoCampo, Orden, NombreEnsamblado, Ver, Crear, Modificar, Eliminar, Imprimir, Exportar INTO " & TablaSeguridad & " FROM CfgCampo INNER JOIN CfgRGruCam ON CfgCampo.idCfgCampo = CfgRGruCam.idCfgCampo")
+        Ejecutar("SELECT CfgCampo.idCfgCampo, NombreInterno, NombreExterno, idCfgCampoPadre, idCfgTipoCampo, Orden, NombreEnsamblado, Ver, Crear, Modificar, Eliminar, Imprimir, Exportar INTO " & TablaSeguridad & " FROM " & BDSeguridad & ".dbo.CfgCampo CfgCampo INNER JOIN " & BDSeguridad & ".dbo.CfgRGruCam CfgRGruCam ON CfgCampo.idCfgCampo = CfgRGruCam.idCfgCampo")
     End Sub
 
     ''' <summary>The permission table as the main window hands it to CargaFormulario.</summary>

@@ -26,18 +26,21 @@ Public Class EtiquetasTests
         End Using
     End Sub
 
-    ''' <summary>Runs accion answering each message box it opens with respuesta.</summary>
-    Public Shared Sub Responder(ByVal respuesta As DialogResult, ByVal accion As Action)
+    ''' <summary>Runs accion answering each message box it opens with respuesta; the titles of the boxes answered.</summary>
+    Public Shared Function Responder(ByVal respuesta As DialogResult, ByVal accion As Action) As List(Of String)
+        Dim titulos As New List(Of String)
         Using reloj As New Timer With {.Interval = 100}
             AddHandler reloj.Tick, Sub()
-                                       For Each caja As Form In Application.OpenForms.Cast(Of Form).Where(Function(c) c.GetType.Name.Contains("MessageBox")).ToList()
+                                       For Each caja As Form In Application.OpenForms.Cast(Of Form).Where(Function(c) c.GetType.Name.Contains("MessageBox") AndAlso c.DialogResult <> respuesta).ToList()
+                                           titulos.Add(caja.Text)
                                            caja.DialogResult = respuesta
                                        Next
                                    End Sub
             reloj.Start()
             accion()
         End Using
-    End Sub
+        Return titulos
+    End Function
 
     <Fact>
     Public Sub LaEtiquetaMarcadaPasaAlHistorico()
@@ -48,7 +51,7 @@ Public Class EtiquetasTests
             For h As Integer = 0 To grid.RowCount - 1
                 If CInt(grid.GetRowCellValue(h, "idTMPTirillas")) = 2 Then grid.SetRowCellValue(h, "Seleccion", True)
             Next
-            Responder(DialogResult.Yes, Sub() f.EjecutarProceso("addHistorico"))
+            Assert.Equal({"Guardar Etiquetas en Histórico"}, Responder(DialogResult.Yes, Sub() f.EjecutarProceso("addHistorico")))
             Assert.Equal(1, Vista(f).RowCount)
         End Using
         Assert.Equal("Allen", mBD.Valor("SELECT Modelo FROM HisTirillas").ToString)
