@@ -560,3 +560,19 @@ GO
 CREATE VIEW EmpSede AS
 SELECT idCfgEmpSede AS idEmpSede, Nombre, Central, BBDDDatos, BBDDSeguridad, IP, BBDDLocal FROM CfgEmpSede
 GO
+-- Sales kits (095 frmGenerarKitVenta): the searches of the kit dialog (@caso: ALMACEN, MTRTIPO, MTRFAMILIA of the type
+-- @id, SUBFAMILIA of the family @id, MATERIAL for a component).
+CREATE PROCEDURE PBUSCAR_GENERACIONKITVENTA @id INT, @caso NVARCHAR(50) AS
+IF @caso = 'ALMACEN'
+    SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen WHERE Activo = 1 ORDER BY NomAlmacen
+IF @caso = 'MTRTIPO'
+    SELECT idMtrTipo, Tipo FROM MtrTipo ORDER BY Tipo
+IF @caso = 'MTRFAMILIA'
+    SELECT idMtrFamilia, Nombre FROM MtrFamilia WHERE idMtrTipo = @id ORDER BY Nombre
+IF @caso = 'SUBFAMILIA'
+    SELECT idSubFamilia, Nombre FROM SubFamilia WHERE idMtrFamilia = @id ORDER BY Nombre
+IF @caso = 'MATERIAL'
+    SELECT Material.idMaterial, Material.Descripcion, Material.Referencia, MatAnexo.StockActual
+    FROM Material LEFT OUTER JOIN MatAnexo ON Material.idMaterial = MatAnexo.idMaterial
+    WHERE Material.idTipEstadoMaterial = 1 AND ISNULL(Material.KitVenta, 0) = 0 ORDER BY Material.Descripcion
+GO

@@ -26,7 +26,7 @@ Public Class BaseDatosArticulos
     End Function
 
     Protected Overrides Sub Preparar()
-        For Each nombre As String In {"001_Empresa.sql", "002_Pantallas.sql", "005_Maestros.sql", "050_Articulos.sql"}
+        For Each nombre As String In {"001_Empresa.sql", "002_Pantallas.sql", "005_Maestros.sql", "050_Articulos.sql", "051_Movimientos.sql"}
             EjecutarScript(BDDatos, Script(nombre))
         Next
         EjecutarScript(BDDatos, Script("Articulos.Tests.Documentos.sql"))
