@@ -241,7 +241,7 @@ Public Class FormFicha
             idCfgCampoRel = -1
         End Try
         Try
-            estadoRelacion = tipestadoRelacion.Nuevo
+            estadoRelacion = tipestadoRelacion.Editar
             JTab.Visible = False
             RedimensionarTabPage()
             For i As Integer = 0 To JTab.TabPages.Count - 1

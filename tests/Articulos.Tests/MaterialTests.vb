@@ -34,11 +34,22 @@ Public Class MaterialTests
                      Assert.Equal("TO-M8", Caja(ficha, "text_10").Text)
                      Assert.True(CType(Caja(ficha, "text_5"), CheckBox).Checked)
 
+                     ' Another tab of the list on the left shows its own rows; then back to the annex.
+                     Dim pestana = Sub(fila As Integer)
+                                       ficha.TDBGridBTN.Row = fila
+                                       GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha, {ficha.TDBGridBTN, EventArgs.Empty})
+                                   End Sub
+                     pestana(2)
+                     Assert.Equal("matalmacen", ficha.tablaRel)
+                     Assert.Equal("Central", Caja(ficha, "almacen_1").Text)
+                     pestana(0)
+
                      ficha.editarRelacion()
                      Assert.Equal("Tornilleria", Caja(ficha, "mtrtipo_1").Text)
                      Assert.Equal("Metrica", Caja(ficha, "mtrfamilia_1").Text)
                      Caja(ficha, "txtmatanexo_7").Text = "0,35"
                      ficha.GrabarRelacion()
+
                      ficha.Close()
                      Assert.Equal(0.35, CDbl(mBD.Valor("SELECT PrecioVenta FROM MatAnexo WHERE idMaterial = 2")))
                  End Sub)
