@@ -576,3 +576,48 @@ IF @caso = 'MATERIAL'
     FROM Material LEFT OUTER JOIN MatAnexo ON Material.idMaterial = MatAnexo.idMaterial
     WHERE Material.idTipEstadoMaterial = 1 AND ISNULL(Material.KitVenta, 0) = 0 ORDER BY Material.Descripcion
 GO
+-- Serial numbers (100 FrmNSerie, opened by the stock regularisation, delivery notes, orders and work orders): the
+-- serials of each article and warehouse with their state, and the document lines they went out or came in with.
+CREATE TABLE TipEstadoNSerie (
+    idTipEstadoNSerie INT NOT NULL PRIMARY KEY,
+    desTipEstadoNSerie NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE MatNSerie (
+    idMatNSerie INT NOT NULL PRIMARY KEY,
+    idMatAlmacen INT NULL,
+    NSerie NVARCHAR(50) NULL,
+    idTipEstadoNSerie INT NULL,
+    idAlCompraLin INT NULL,
+    idMaterial INT NULL,
+    idAlmacen INT NULL
+)
+GO
+CREATE TABLE AlVentaLinNSerie (
+    idAlVentaLinNSerie INT NOT NULL PRIMARY KEY,
+    idAlVentaLin INT NULL,
+    idMatNSerie INT NULL,
+    Cantidad FLOAT NULL,
+    idPedVentaLin INT NULL,
+    idOrdenTrabajoLin INT NULL,
+    Stockado FLOAT NULL
+)
+GO
+CREATE TABLE AlCompraLinNSerie (
+    idAlCompraLinNSerie INT NOT NULL PRIMARY KEY,
+    idAlCompraLin INT NULL,
+    idMatNSerie INT NULL,
+    Cantidad FLOAT NULL,
+    idPedCompraLin INT NULL
+)
+GO
+INSERT INTO TipEstadoNSerie (idTipEstadoNSerie, desTipEstadoNSerie) VALUES (0, 'En almacen')
+GO
+INSERT INTO TipEstadoNSerie (idTipEstadoNSerie, desTipEstadoNSerie) VALUES (1, 'Vendido')
+GO
+INSERT INTO TipEstadoNSerie (idTipEstadoNSerie, desTipEstadoNSerie) VALUES (2, 'De baja')
+GO
+INSERT INTO MatNSerie (idMatNSerie, idMatAlmacen, NSerie, idTipEstadoNSerie, idMaterial, idAlmacen) VALUES (1, 3, 'LL-0001', 0, 3, 1)
+GO
+INSERT INTO MatNSerie (idMatNSerie, idMatAlmacen, NSerie, idTipEstadoNSerie, idMaterial, idAlmacen) VALUES (2, 3, 'LL-0002', 0, 3, 1)
+GO
