@@ -295,12 +295,15 @@ Public Class TextBoxEx
 
         Dim numero As Double
         Dim fecha As Date
-        ' CbTipoTexto only filters the keys typed (OnKeyPress): a box can show a text the code put there (a name
-        ' beside its id) whatever its type; the value saved is checked by its format.
+        ' A box must hold a number only where its type (CbTipoTexto) and its format (CbFormat) both say so: forms put
+        ' a numeric type or format on boxes that hold text (names, descriptions, notes), and a search (CbBuscarEntidad)
+        ' fills a box with its column's text.
+        Dim esNumerica As Boolean = String.IsNullOrEmpty(mBuscarEntidad) AndAlso _
+            Array.IndexOf(New Integer() {TipTexto.Numerico, TipTexto.Entero, TipTexto.SoloNumeros, TipTexto.NumeroPositivo}, CInt(mTipoTexto)) >= 0 AndAlso _
+            Array.IndexOf(New Integer() {tbFormats.Entero, tbFormats.Numeric_Sin_Puntos, tbFormats.Decimal, tbFormats.Porcentaje, _
+                tbFormats.Importe, tbFormats.Moneda, tbFormats.Decimal2, tbFormats.Decimal4, tbFormats.XPer_5Dec}, CInt(mFormat)) >= 0
+        If esNumerica AndAlso Not LeerNumero(texto, numero) Then Return True
         Select Case CInt(mFormat)
-            Case tbFormats.Entero, tbFormats.Numeric_Sin_Puntos, tbFormats.Decimal, tbFormats.Porcentaje, _
-                 tbFormats.Importe, tbFormats.Moneda, tbFormats.Decimal2, tbFormats.Decimal4, tbFormats.XPer_5Dec
-                If Not LeerNumero(texto, numero) Then Return True
             Case tbFormats.Fecha, tbFormats.Fecha_Larga
                 If Not LeerFecha(texto, fecha) Then Return True
             Case tbFormats.Email

@@ -10,33 +10,41 @@ CREATE TABLE Personal (
 GO
 INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (1, 'Administrador', 'del', 'Sistema')
 GO
+-- Material and MtrTipo in the order their record forms bind them (099 text_N, 025 text_N: N = column ordinal).
 CREATE TABLE Material (
     idMaterial INT NOT NULL PRIMARY KEY,
     Descripcion NVARCHAR(100) NULL,
+    CodigoBarra NVARCHAR(50) NULL,
+    FechaAlta DATETIME NULL,
     idTipEstadoMaterial INT NULL,
     Venta BIT NULL,
     Compra BIT NULL,
     KitVenta BIT NULL,
     GestionStock BIT NULL,
     SubProducto BIT NULL,
-    idMtrTipo INT NULL,
-    CodigoBarra NVARCHAR(50) NULL
+    Referencia NVARCHAR(50) NULL,
+    idMtrTipo INT NULL
 )
 GO
 CREATE TABLE MtrTipo (
     idMtrTipo INT NOT NULL PRIMARY KEY,
-    Tipo NVARCHAR(100) NULL
+    Tipo NVARCHAR(100) NULL,
+    Venta BIT NULL,
+    Compra BIT NULL,
+    KitVenta BIT NULL,
+    GestionStock BIT NULL,
+    SubProducto BIT NULL
 )
 GO
-INSERT INTO MtrTipo VALUES (1, 'Tornilleria')
+INSERT INTO MtrTipo (idMtrTipo, Tipo, Venta, Compra, KitVenta, GestionStock, SubProducto) VALUES (1, 'Tornilleria', 1, 1, 0, 1, 0)
 GO
-INSERT INTO MtrTipo VALUES (2, 'Herramienta')
+INSERT INTO MtrTipo (idMtrTipo, Tipo, Venta, Compra, KitVenta, GestionStock, SubProducto) VALUES (2, 'Herramienta', 1, 1, 0, 1, 0)
 GO
-INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, idMtrTipo) VALUES (1, 'Tuerca M8', 1, 1, 1, 0, 1, 0, 1)
+INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, Referencia, idMtrTipo) VALUES (1, 'Tuerca M8', '8400000000011', '01/01/2026', 1, 1, 1, 0, 1, 0, 'TU-M8', 1)
 GO
-INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, idMtrTipo) VALUES (2, 'Tornillo M8', 1, 1, 1, 0, 1, 0, 1)
+INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, Referencia, idMtrTipo) VALUES (2, 'Tornillo M8', '8400000000028', '01/01/2026', 1, 1, 1, 0, 1, 0, 'TO-M8', 1)
 GO
-INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, idMtrTipo) VALUES (3, 'Llave inglesa', 1, 1, 1, 0, 1, 0, 2)
+INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, Referencia, idMtrTipo) VALUES (3, 'Llave inglesa', '8400000000035', '01/01/2026', 1, 1, 1, 0, 1, 0, 'LL-01', 2)
 GO
 CREATE TABLE Proveedor (
     idProveedor INT NOT NULL PRIMARY KEY,
@@ -128,20 +136,19 @@ CREATE TABLE MatAlmacen (
     Stock FLOAT NULL
 )
 GO
-INSERT INTO MatAlmacen VALUES (1, 1, 1, 10, 0, 1, 0, 0, 0, 0, 50)
+INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (1, 1, 1, 10, 0, 1, 0, 0, 0, 0, 50)
 GO
-INSERT INTO MatAlmacen VALUES (2, 2, 1, 10, 0, 1, 0, 0, 0, 0, 5)
+INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (2, 2, 1, 10, 0, 1, 0, 0, 0, 0, 5)
 GO
-INSERT INTO MatAlmacen VALUES (3, 3, 1, 1, 0, 1, 0, 0, 0, 0, 4)
+INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (3, 3, 1, 1, 0, 1, 0, 0, 0, 0, 4)
 GO
+-- MatAnexo in the order of the record form's annex tab (099 txtmatanexo_N) and of the copy's INSERT (078); the last
+-- purchase's date is kept as the text the form and the copy write ('' before any purchase).
 CREATE TABLE MatAnexo (
     idMatAnexo INT NOT NULL PRIMARY KEY,
     idMaterial INT NULL,
     idMtrTipo INT NULL,
     idMtrFamilia INT NULL,
-    idTipUniMedInt INT NULL,
-    idTipUniMedCom INT NULL,
-    idTipUniMedVen INT NULL,
     StockActual FLOAT NULL,
     PesoBruto FLOAT NULL,
     PesoNeto FLOAT NULL,
@@ -151,21 +158,25 @@ CREATE TABLE MatAnexo (
     PrecMedComp FLOAT NULL,
     idProveedor INT NULL,
     PrecUltComp FLOAT NULL,
-    FechaUltComp DATETIME NULL,
+    FechaUltComp NVARCHAR(20) NULL,
     CuentaContableComp NVARCHAR(50) NULL,
     idSubFamilia INT NULL,
     Observaciones NVARCHAR(500) NULL,
     PrecioVentaIva FLOAT NULL,
     PrecioCoste FLOAT NULL,
     GenerarCaracteristicas BIT NULL,
-    Iva BIT NULL
+    Iva BIT NULL,
+    EnAlmacen BIT NULL,
+    idTipUniMedInt INT NULL,
+    idTipUniMedCom INT NULL,
+    idTipUniMedVen INT NULL
 )
 GO
-INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, StockActual, PrecioVenta, idTipIva, PrecMedComp, idProveedor, PrecUltComp, PrecioVentaIva, PrecioCoste) VALUES (1, 1, 1, 50, 0.5, 1, 0.2, 1, 0.2, 0.605, 0.2)
+INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES (1, 1, 1, 1, 50, 0.01, 0.009, 0.5, 1, NULL, 0.2, 1, 0.2, '01/12/2026', NULL, 1, NULL, 0.605, 0.2, 0, 1, 1)
 GO
-INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, StockActual, PrecioVenta, idTipIva, PrecMedComp, idProveedor, PrecUltComp, PrecioVentaIva, PrecioCoste) VALUES (2, 2, 1, 5, 0.3, 1, 0.1, 1, 0.1, 0.363, 0.1)
+INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES (2, 2, 1, 1, 5, 0.012, 0.011, 0.3, 1, NULL, 0.1, 1, 0.1, '01/12/2026', NULL, 1, NULL, 0.363, 0.1, 0, 1, 1)
 GO
-INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, StockActual, PrecioVenta, idTipIva, PrecMedComp, idProveedor, PrecUltComp, PrecioVentaIva, PrecioCoste) VALUES (3, 3, 2, 4, 12, 1, 7, 2, 7, 14.52, 7)
+INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES (3, 3, 2, 2, 4, 0.4, 0.38, 12, 1, NULL, 7, 2, 7, '02/12/2026', NULL, 3, NULL, 14.52, 7, 0, 1, 1)
 GO
 CREATE TABLE PryGestion (
     idPryGestion INT NOT NULL PRIMARY KEY,

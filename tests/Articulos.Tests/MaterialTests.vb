@@ -1,0 +1,98 @@
+' The record forms of the articles' lists, as the lists open them: the article (099 Material_F_General) with its
+' header bound to Material by column ordinal and its annex tab bound to PMaterial_F_General's columns; the material
+' type (025 MtrTipo_F_General) with a family added on its tab; the characteristic (001 CaracteristicaMaterial_F_General)
+' with a value added on its carvalor tab.
+Public Class MaterialTests
+    Implements IClassFixture(Of BaseDatosArticulos)
+
+    Private ReadOnly mBD As BaseDatosArticulos
+
+    Public Sub New(ByVal bd As BaseDatosArticulos)
+        mBD = bd
+    End Sub
+
+    Private Function Abrir(ByVal id As Integer) As PREMaterial.Material_F_General
+        Dim ficha As New PREMaterial.Material_F_General
+        ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+        ficha.idTabla = id
+        ficha.CargaFormulario(mBD.Seguridad(), 1)
+        ficha.Show()
+        Application.DoEvents()
+        Return ficha
+    End Function
+
+    Private Shared Function Caja(ByVal ficha As Form, ByVal nombre As String) As Control
+        Return ficha.Controls.Find(nombre, True).Single()
+    End Function
+
+    <Fact>
+    Public Sub ElAnexoDelArticuloSeEditaYSeGraba()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(2)
+                     Assert.Equal("Tornillo M8", Caja(ficha, "text_1").Text)
+                     Assert.Equal("8400000000028", Caja(ficha, "text_2").Text)
+                     Assert.Equal("TO-M8", Caja(ficha, "text_10").Text)
+                     Assert.True(CType(Caja(ficha, "text_5"), CheckBox).Checked)
+
+                     ' Another tab of the list on the left shows its own rows; then back to the annex.
+                     Dim pestana = Sub(fila As Integer)
+                                       ficha.TDBGridBTN.Row = fila
+                                       GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha, {ficha.TDBGridBTN, EventArgs.Empty})
+                                   End Sub
+                     pestana(2)
+                     Assert.Equal("matalmacen", ficha.tablaRel)
+                     Assert.Equal("Central", Caja(ficha, "almacen_1").Text)
+                     pestana(0)
+
+                     ficha.editarRelacion()
+                     Assert.Equal("Tornilleria", Caja(ficha, "mtrtipo_1").Text)
+                     Assert.Equal("Metrica", Caja(ficha, "mtrfamilia_1").Text)
+                     Caja(ficha, "txtmatanexo_7").Text = "0,35"
+                     ficha.GrabarRelacion()
+
+                     ficha.Close()
+                     Assert.Equal(0.35, CDbl(mBD.Valor("SELECT PrecioVenta FROM MatAnexo WHERE idMaterial = 2")))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnaFamiliaNuevaSeGrabaEnSuTipo()
+        EnHiloUI(Sub()
+                     Dim ficha As New PREMtrTipo.MtrTipo_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+                     ficha.idTabla = 2
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     Assert.Equal("Herramienta", ficha.Controls.Find("text_1", True).Single().Text)
+                     Assert.False(CType(ficha.Controls.Find("text_4", True).Single(), CheckBox).Checked)
+
+                     ficha.NuevaRelacion()
+                     ficha.Controls.Find("txtmtrfamilia_2", True).Single().Text = "Electrica"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                     Assert.Equal(2, CInt(mBD.Valor("SELECT idMtrTipo FROM MtrFamilia WHERE Nombre = 'Electrica'")))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LaCaracteristicaSeEditaYGanaUnValor()
+        EnHiloUI(Sub()
+                     Dim ficha = CType(Activator.CreateInstance("EvdeLia", "EvdeLia.CaracteristicaMaterial_F_General").Unwrap, PREFormFicha.FormFicha)
+                     ficha.idTabla = 5001
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     Assert.Equal("Paso de rosca", ficha.Controls.Find("text_2", True).Single().Text)
+                     ficha.Controls.Find("text_4", True).Single().Text = "5"
+                     ficha.MetodoBotonAceptar()
+
+                     ficha.NuevaRelacion()
+                     ficha.Controls.Find("txtcarvalor_3", True).Single().Text = "1,25 mm"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                     Assert.Equal(5, CInt(mBD.Valor("SELECT Orden FROM CaracteristicaMaterial WHERE idCaracteristicaMaterial = 5001")))
+                     Assert.Equal("1,25 mm", mBD.Valor("SELECT Valor FROM CarValor WHERE idCaracteristicaMaterial = 5001").ToString)
+                 End Sub)
+    End Sub
+End Class
