@@ -221,7 +221,9 @@ CREATE TABLE CfgEmpSede (
     BBDDLocal BIT NULL
 )
 GO
-INSERT INTO CfgEmpSede VALUES (1, 'Central', 1, 'CODE_DESARROLLO_CD', 'CODE_DESARROLLO_CS', '127.0.0.1,14330', 1)
+INSERT INTO CfgEmpSede VALUES (1, 'CENTRAL', 1, 'CODE_DESARROLLO_CD', 'CODE_DESARROLLO_CS', '127.0.0.1,14330', 1)
+GO
+INSERT INTO CfgEmpSede VALUES (2, 'TIENDA2', 0, 'CODE_TIENDA2_CD', 'CODE_TIENDA2_CS', '127.0.0.1,14330', 0)
 GO
 -- Provinces (company data 015, clients' and suppliers' addresses); the first row is the empty choice.
 CREATE TABLE TipProvincia (
@@ -323,4 +325,56 @@ GO
 INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11000, 'TICKET')
 GO
 INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11001, 'VALE')
+GO
+CREATE TABLE HisMovMat (
+    idHisMovMat INT NOT NULL PRIMARY KEY,
+    Fecha DATETIME NULL,
+    Hora NVARCHAR(8) NULL,
+    idTipRegulacion INT NULL,
+    idAlVenta INT NULL,
+    idAlCompra INT NULL,
+    idPersonal INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    NumOficial NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE HisMovMatLinea (
+    idHisMovMatLinea INT NOT NULL PRIMARY KEY,
+    idHisMovMat INT NULL,
+    idMaterial INT NULL,
+    idAlmacen INT NULL,
+    StockAnterior FLOAT NULL,
+    StockActual FLOAT NULL,
+    CantidadDesviacion FLOAT NULL,
+    Observaciones NVARCHAR(4000) NULL
+)
+GO
+CREATE TABLE RlMatCli (
+    idRlMatCli INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idCliente INT NULL,
+    Descripcion NVARCHAR(200) NULL,
+    Referencia NVARCHAR(50) NULL,
+    Descuento NVARCHAR(20) NULL,
+    Precio FLOAT NULL,
+    NumContrato NVARCHAR(50) NULL,
+    FechaActualizacion DATETIME NULL,
+    idProveedor INT NULL,
+    Opcion NVARCHAR(20) NULL,
+    PrecioOpcion FLOAT NULL,
+    IncrementoOpcion FLOAT NULL,
+    DescuentoProveedor NVARCHAR(20) NULL,
+    Observaciones NVARCHAR(200) NULL
+)
+GO
+CREATE TABLE TipIdioma (
+    idTipIdioma INT NOT NULL PRIMARY KEY,
+    desTipIdioma NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (0, '')
+GO
+INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (1, 'ESPAÑOL')
+GO
+INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (2, 'INGLES')
 GO

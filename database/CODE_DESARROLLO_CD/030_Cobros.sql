@@ -14,8 +14,6 @@ CREATE TABLE TipAgruparAlbCli (idTipAgruparAlbCli INT NOT NULL PRIMARY KEY, desT
 GO
 CREATE TABLE TipDiaPago (idTipDiaPago INT NOT NULL PRIMARY KEY, desTipDiaPago NVARCHAR(50) NULL, Dia1 INT NULL, Dia2 INT NULL, Dia3 INT NULL)
 GO
-CREATE TABLE TipIdioma (idTipIdioma INT NOT NULL PRIMARY KEY, desTipIdioma NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipEntidadAseguradora (idTipEntidadAseguradora INT NOT NULL PRIMARY KEY, desTipEntidadAseguradora NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipDomicilioCliente (idTipDomicilioCliente INT NOT NULL PRIMARY KEY, desTipDomicilioCliente NVARCHAR(50) NULL)
@@ -90,23 +88,6 @@ CREATE TABLE RlPerCli (
     idRlPerCli INT NOT NULL PRIMARY KEY,
     idPersonal INT NULL,
     idCliente INT NULL
-)
-GO
-CREATE TABLE RlMatCli (
-    idRlMatCli INT NOT NULL PRIMARY KEY,
-    idMaterial INT NULL,
-    idCliente INT NULL,
-    Descripcion NVARCHAR(200) NULL,
-    Referencia NVARCHAR(50) NULL,
-    Descuento NVARCHAR(20) NULL,
-    Precio FLOAT NULL,
-    NumContrato NVARCHAR(50) NULL,
-    FechaActualizacion DATETIME NULL,
-    idProveedor INT NULL,
-    Opcion NVARCHAR(20) NULL,
-    PrecioOpcion FLOAT NULL,
-    IncrementoOpcion FLOAT NULL,
-    DescuentoProveedor NVARCHAR(20) NULL
 )
 GO
 CREATE TABLE RlCntCli (
@@ -390,12 +371,6 @@ INSERT INTO TipDiaPago VALUES (0, 'Cualquier dia', 0, 0, 0)
 GO
 INSERT INTO TipDiaPago VALUES (1, 'Dias 10 y 25', 10, 25, 0)
 GO
-INSERT INTO TipIdioma VALUES (0, '')
-GO
-INSERT INTO TipIdioma VALUES (1, 'ESPAÑOL')
-GO
-INSERT INTO TipIdioma VALUES (2, 'INGLES')
-GO
 INSERT INTO TipEntidadAseguradora VALUES (0, '')
 GO
 INSERT INTO TipEntidadAseguradora VALUES (1, 'Credito y Caucion')
@@ -491,13 +466,8 @@ INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Period
 GO
 INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Periodo) VALUES (3002, 3000, 1, 50, 60)
 GO
--- The shops: the central one answers as CENTRAL (035 VentasAyer reads its sales from PEA_EA_VentasAyer_T_General),
--- the second shop's databases on this machine's stand-in (database/CODE_TIENDA2_*, at 127.0.0.1 and the
--- stand-in's port, that of stubs/SqlServer/standin.settings) and its closed sales copied here as TPV<shop> (035).
-UPDATE CfgEmpSede SET Nombre = 'CENTRAL' WHERE idCfgEmpSede = 1
-GO
-INSERT INTO CfgEmpSede (idCfgEmpSede, Nombre, Central, BBDDDatos, BBDDSeguridad, IP, BBDDLocal) VALUES (3000, 'TIENDA2', 0, 'CODE_TIENDA2_CD', 'CODE_TIENDA2_CS', '127.0.0.1,14330', 0)
-GO
+-- The shops (CfgEmpSede, 005_Maestros.sql): the central one's sales come from PEA_EA_VentasAyer_T_General (035), the
+-- second shop's closed sales are copied here as TPV<shop> (035).
 CREATE TABLE TPVTIENDA2 (
     Fecha DATETIME NULL,
     DesLinea NVARCHAR(400) NULL,

@@ -30,34 +30,12 @@ CREATE TABLE RlMatPro (
     Descuento FLOAT NULL
 )
 GO
-CREATE TABLE RlMatCli (
-    idRlMatCli INT NOT NULL PRIMARY KEY,
-    idMaterial INT NULL,
-    idCliente INT NULL,
-    Observaciones NVARCHAR(200) NULL,
-    Referencia NVARCHAR(50) NULL,
-    Descuento FLOAT NULL,
-    Precio FLOAT NULL,
-    NumContrato NVARCHAR(50) NULL,
-    FechaActualizacion DATETIME NULL,
-    idProveedor INT NULL,
-    Opcion NVARCHAR(50) NULL,
-    PrecioOpcion FLOAT NULL,
-    IncrementoOpcion FLOAT NULL,
-    DescuentoProveedor FLOAT NULL
-)
-GO
 CREATE TABLE MatAlternativo (
     idMatAlternativo INT NOT NULL PRIMARY KEY,
     idMaterial INT NULL,
     idMaterialSimilar INT NULL,
     MaterialAlternativo NVARCHAR(100) NULL,
     Observaciones NVARCHAR(400) NULL
-)
-GO
-CREATE TABLE TipIdioma (
-    idTipIdioma INT NOT NULL PRIMARY KEY,
-    desTipIdioma NVARCHAR(50) NULL
 )
 GO
 CREATE TABLE MatIdioma (
@@ -384,12 +362,6 @@ INSERT INTO SubFamilia (idSubFamilia, idMtrFamilia, Nombre) VALUES (2, 1, 'Inoxi
 GO
 INSERT INTO SubFamilia (idSubFamilia, idMtrFamilia, Nombre) VALUES (3, 2, 'Ajustable')
 GO
-INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (0, '')
-GO
-INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (1, 'ESPAÑOL')
-GO
-INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (2, 'INGLES')
-GO
 INSERT INTO TipUniMedInt (idTipUniMedInt, desTipUniMedInt) VALUES (0, '')
 GO
 INSERT INTO TipUniMedInt (idTipUniMedInt, desTipUniMedInt) VALUES (1, 'Unidad')
@@ -545,10 +517,8 @@ INSERT INTO TMPTirillas (idTMPTirillas, idTipTejido, idTipComposicion, idMtrGrup
 GO
 INSERT INTO TMPTirillas (idTMPTirillas, idTipTejido, idTipComposicion, idMtrGrupoTalla, idMtrTalla, Modelo, idPartida, Cantidad, idMaterial, idMtrTipo, idMtrFamilia, Fecha, Hora) VALUES (2, 2, 2, 1, 1, 'Allen', 2, 1, 2, 1, 1, '10/12/2026', '10:05')
 GO
--- The shops (CfgEmpSede) the new-colour dialog (024) and the copies write into: this one and a second shop whose
--- databases stand on the same server (database/CODE_TIENDA2_CD).
-INSERT INTO CfgEmpSede (idCfgEmpSede, Nombre, Central, BBDDDatos, BBDDSeguridad, IP, BBDDLocal) VALUES (5000, 'Tienda 2', 0, 'CODE_TIENDA2_CD', 'CODE_TIENDA2_CS', '127.0.0.1,14330', 0)
-GO
+-- The shops (CfgEmpSede, 005_Maestros.sql) the new-colour dialog (024) and the copies write into: this one and a
+-- second shop whose databases stand on the same server (database/CODE_TIENDA2_CD).
 CREATE PROCEDURE PBuscar_Sede AS
 SELECT CAST(0 AS BIT) AS Seleccion, CfgEmpSede.idCfgEmpSede AS idEmpSede, CfgEmpresa.idCfgEmpresa AS idEmpresa, CfgEmpSede.Nombre,
     CfgEmpresa.[Nombre Empresa] AS Nombre1, CfgEmpSede.IP, CfgEmpSede.BBDDDatos, CfgEmpSede.BBDDSeguridad, CfgEmpSede.Central,

@@ -127,29 +127,6 @@ CREATE TABLE TipFormaPagoTPV (
 )
 GO
 -- The stock history a sale writes (AddHisMovMat).
-CREATE TABLE HisMovMat (
-    idHisMovMat INT NOT NULL PRIMARY KEY,
-    Fecha DATETIME NULL,
-    Hora NVARCHAR(8) NULL,
-    idTipRegulacion INT NULL,
-    idAlVenta INT NULL,
-    idAlCompra INT NULL,
-    idPersonal INT NULL,
-    Observaciones NVARCHAR(4000) NULL,
-    NumOficial NVARCHAR(50) NULL
-)
-GO
-CREATE TABLE HisMovMatLinea (
-    idHisMovMatLinea INT NOT NULL PRIMARY KEY,
-    idHisMovMat INT NULL,
-    idMaterial INT NULL,
-    idAlmacen INT NULL,
-    StockAnterior FLOAT NULL,
-    StockActual FLOAT NULL,
-    CantidadDesviacion FLOAT NULL,
-    Observaciones NVARCHAR(500) NULL
-)
-GO
 -- The ticket: the sale's header and lines with how it was paid (Ticket_TPV.rpt, Ticket_R_TPV.rpt).
 CREATE PROCEDURE PTICKET_RPT @idAlVenta INT, @FormaPago NVARCHAR(200) = '', @FormaDevolucion NVARCHAR(200) = '' AS
 SELECT AlVenta.idAlVenta, AlVenta.NumOficial, AlVenta.Fecha, AlVenta.Hora, AlVenta.RazonSocial, AlVentaLin.DesLinea, AlVentaLin.Cantidad,

@@ -7,7 +7,7 @@ Public Class BaseDatosArticulos
 
     Public Const TablaSeguridad As String = "SegArticulosTest"
 
-    ''' <summary>The second shop's data database (database/CODE_TIENDA2_CD), where CfgEmpSede 5000 points.</summary>
+    ''' <summary>The second shop's data database (database/CODE_TIENDA2_CD), where CfgEmpSede 2 points.</summary>
     Public Const Tienda2 As String = "ARTICULOSTEST2_CD"
 
     Public Sub New()
@@ -36,7 +36,7 @@ Public Class BaseDatosArticulos
         Ejecutar("master", "IF DB_ID('" & Tienda2 & "') IS NOT NULL DROP DATABASE " & Tienda2)
         Ejecutar("master", "CREATE DATABASE " & Tienda2)
         EjecutarScript(Tienda2, Script("050_Tienda2.sql"))
-        Ejecutar("UPDATE CfgEmpSede SET BBDDDatos = '" & Tienda2 & "', IP = '" & Servidor & "' WHERE idCfgEmpSede = 5000")
+        Ejecutar("UPDATE CfgEmpSede SET BBDDDatos = '" & Tienda2 & "', IP = '" & Servidor & "' WHERE idCfgEmpSede = 2")
         Ejecutar("SELECT CfgCampo.idCfgCampo, NombreInterno, NombreExterno, idCfgCampoPadre, idCfgTipoCampo, Orden, NombreEnsamblado, Ver, Crear, Modificar, Eliminar, Imprimir, Exportar INTO " & TablaSeguridad & " FROM " & BDSeguridad & ".dbo.CfgCampo CfgCampo INNER JOIN " & BDSeguridad & ".dbo.CfgRGruCam CfgRGruCam ON CfgCampo.idCfgCampo = CfgRGruCam.idCfgCampo")
     End Sub
 

@@ -21,7 +21,7 @@ Public Class TiendasTests
                 Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Sedes no seleccionadas"))
 
                 Dim sedes = CType(CType(f.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
-                sedes.Select("idEmpSede = 5000")(0)("Seleccion") = True
+                sedes.Select("idEmpSede = 2")(0)("Seleccion") = True
                 boton.PerformClick()
             End Using
         End Using
@@ -31,7 +31,7 @@ Public Class TiendasTests
 
     <Fact>
     Public Sub ElArticuloSeCopiaAquiYEnLaOtraTienda()
-        Using f As New PRECopiarMaterial.frmCopiaMaterial(3, 5000)
+        Using f As New PRECopiarMaterial.frmCopiaMaterial(3, 2)
             f.Show()
             f.Controls.Find("NomMaterial", True).Single().Text = "Llave inglesa grande"
             Dim sedes = CType(CType(f.Controls.Find("GCSedes", True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable)

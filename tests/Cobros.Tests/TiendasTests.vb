@@ -14,7 +14,7 @@ Public Class TiendasTests
         Using avisos As New Mensajes
             Using f As New PREVentasAyer.VentasAyer
                 f.Show()
-                Caja(Of ComboBox)(f, "cmbDestinos").SelectedValue = 3000
+                Caja(Of ComboBox)(f, "cmbDestinos").SelectedValue = 2
                 Caja(Of DateTimePicker)(f, "Txt_Fecha_Venta").Value = New Date(2026, 12, 14)
                 Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnCargarDatos").PerformClick()
                 Assert.Equal(2, CobrosTests.Vista(f).RowCount)
