@@ -136,7 +136,7 @@ Partial Public Class Presupuesto_F_General
                 Case "prelinea"
                     ' Units are only looked up for a line that already has an id. A new line keeps
                     ' whatever the labels showed before.
-                    If idTablaRel <> 0 Then
+                    If CStr(idTablaRel) <> "" AndAlso idTablaRel <> 0 Then
                         Dim desUnidad, desUnidadInt As String
                         desUnidad = comprobarUnidadVenta()
                         LabelEx53.Text = desUnidad

@@ -45,14 +45,15 @@ GO
 CREATE TABLE TipIva (
     idTipIva INT NOT NULL PRIMARY KEY,
     DesTipIva NVARCHAR(50) NULL,
-    ValorReal FLOAT NULL
+    ValorReal FLOAT NULL,
+    RE FLOAT NULL
 )
 GO
-INSERT INTO TipIva VALUES (0, '', 0)
+INSERT INTO TipIva VALUES (0, '', 0, 0)
 GO
-INSERT INTO TipIva VALUES (1, 'General 21%', 21)
+INSERT INTO TipIva VALUES (1, 'General 21%', 21, 5.2)
 GO
-INSERT INTO TipIva VALUES (2, 'Reducido 10%', 10)
+INSERT INTO TipIva VALUES (2, 'Reducido 10%', 10, 1.4)
 GO
 INSERT INTO Proveedor VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.')
 GO
