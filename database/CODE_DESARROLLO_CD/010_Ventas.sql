@@ -338,7 +338,13 @@ INSERT INTO TipEstadoPreLinea VALUES (0, 'PENDIENTE')
 GO
 INSERT INTO TipEstadoPreLinea VALUES (1, 'PEDIDO')
 GO
+INSERT INTO TipEstadoPreLinea VALUES (2, 'RECHAZADO')
+GO
 INSERT INTO TipEstadoPrsLinea VALUES (0, 'PENDIENTE')
+GO
+INSERT INTO TipEstadoPrsLinea VALUES (1, 'PEDIDO')
+GO
+INSERT INTO TipEstadoPrsLinea VALUES (2, 'RECHAZADO')
 GO
 INSERT INTO TipEstadoPedVenta VALUES (0, 'PENDIENTE')
 GO
@@ -362,11 +368,11 @@ INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo
 GO
 INSERT INTO CfgInforme VALUES (1000, 1000, 'PRESUPUESTO.RPT', 'Presupuesto', '\RECURSOS\RPT\', '', 1, 0, 2)
 GO
-INSERT INTO CfgInforme VALUES (1001, 1000, 'PRESUPUESTOSINOBSERVACIONES', 'Presupuesto sin observaciones', '\RECURSOS\RPT\', '', 1, 1, 2)
+INSERT INTO CfgInforme VALUES (1001, 1000, 'PresupuestoSinObservaciones', 'Presupuesto sin observaciones', '\RECURSOS\RPT\', '', 1, 1, 2)
 GO
 INSERT INTO CfgInforme VALUES (1002, 1000, 'PRESUPUESTOPDF.RPT', 'Presupuesto PDF', '\RECURSOS\RPT\', '', 1, 1, 2)
 GO
-INSERT INTO CfgInforme VALUES (1003, 1000, 'PresupuestoEmail.rpt', 'Presupuesto por email', '\RECURSOS\RPT\', '', 1, 1, 2)
+INSERT INTO CfgInforme VALUES (1003, NULL, 'PresupuestoEmail.rpt', 'Presupuesto por email', '\RECURSOS\RPT\', '', 1, 1, 2)
 GO
 INSERT INTO Presupuesto VALUES (1, 'PRE-0001', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 0, 1, 2, 'Reforma de la nave', 12.5, 0, 0, 12.5, 1, 2.63, 0, 0, 0, 0, 15.13, 1000, '10/12/2026', 1, 'Rua Nova 4', 'Lugo', 'Lugo', '27001', 2, 0.25, 1, '10/01/2027', '10:00')
 GO
@@ -396,4 +402,26 @@ CREATE PROCEDURE PBuscar_prelinea @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT PreLinea.idPreLinea, Presupuesto.NumOficial, PreLinea.DesLinea, PreLinea.Cantidad, PreLinea.CantPtePedir
 FROM PreLinea INNER JOIN Presupuesto ON PreLinea.idPresupuesto = Presupuesto.idPresupuesto
 ORDER BY PreLinea.idPreLinea
+GO
+CREATE PROCEDURE PedidoVenta_RPT @idPedVenta INT AS
+SELECT PedVenta.idPedVenta, PedVenta.NumOficial, PedVenta.Fecha, PedVenta.RazonSocial, PedVenta.Direccion, PedVenta.Poblacion,
+    PedVenta.CP, PedVenta.BaseImponible, PedVenta.IvaEuros, PedVenta.Total,
+    PedVentaLinea.Orden, PedVentaLinea.DesLinea, PedVentaLinea.Cantidad, PedVentaLinea.PreUni, PedVentaLinea.DescPor, PedVentaLinea.Total AS TotalLinea
+FROM PedVenta LEFT OUTER JOIN PedVentaLinea ON PedVenta.idPedVenta = PedVentaLinea.idPedVenta
+WHERE PedVenta.idPedVenta = @idPedVenta ORDER BY PedVentaLinea.Orden
+GO
+CREATE PROCEDURE PedidosPtesPorCliente_RPT @idCliente INT AS
+SELECT PedVenta.NumOficial, PedVenta.Fecha, PedVenta.RazonSocial, PedVentaLinea.DesLinea, PedVentaLinea.Cantidad, PedVentaLinea.CantPteServir
+FROM PedVenta INNER JOIN PedVentaLinea ON PedVenta.idPedVenta = PedVentaLinea.idPedVenta
+WHERE PedVenta.idCliente = @idCliente AND PedVentaLinea.CantPteServir > 0 ORDER BY PedVenta.idPedVenta, PedVentaLinea.Orden
+GO
+INSERT INTO CfgInforme VALUES (1004, NULL, 'PreEmail.rpt', 'Presupuesto por email', '\RECURSOS\RPT\', '', 1, 1, 2)
+GO
+INSERT INTO CfgInforme VALUES (1010, 1010, 'PEDIDOVENTA.RPT', 'Pedido de venta', '\RECURSOS\RPT\', '', 1, 1, 2)
+GO
+INSERT INTO CfgInforme VALUES (1011, 1010, 'PEDIDOVENTANOVALORADO.RPT', 'Pedido de venta no valorado', '\RECURSOS\RPT\', '', 1, 1, 2)
+GO
+INSERT INTO CfgInforme VALUES (1012, 1010, 'PEDIDOSPTESPORCLIENTES.RPT', 'Pedidos pendientes del cliente', '\RECURSOS\RPT\', '', 1, 1, 2)
+GO
+INSERT INTO CfgInforme VALUES (1013, NULL, 'PVEmail.rpt', 'Pedido por email', '\RECURSOS\RPT\', '', 1, 1, 2)
 GO

@@ -204,3 +204,7 @@ GO
 -- The record forms read Cliente.TextoEditable as a flag (occasional customers with editable names).
 UPDATE Cliente SET TextoEditable = 0 WHERE TextoEditable IS NULL
 GO
+-- The company's name as the mails of documents read it (090 PREEnviarEmail: SELECT * FROM Empresa).
+CREATE VIEW Empresa AS
+SELECT idCfgEmpresa AS idEmpresa, [Razon Social] AS RazonSocial FROM CfgEmpresa
+GO

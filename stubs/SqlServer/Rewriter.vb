@@ -74,7 +74,8 @@ Class Rewriter
         While i <= last
             Dim r As (Last As Integer, Text As String) = Nothing
             If _replace.TryGetValue(i, r) AndAlso r.Last <= last Then
-                sb.Append(r.Text)
+                ' A space after the rewritten text, as after a number: "SET x=1WHERE" must reach PostgreSQL as "x = 1 WHERE".
+                sb.Append(r.Text).Append(" ")
                 Dim a As String = Nothing
                 If _append.TryGetValue(r.Last, a) Then sb.Append(a)
                 i = r.Last + 1
@@ -96,6 +97,9 @@ Class Rewriter
                     If i <> last Then sb.Append(";")
                 Case TSqlTokenType.DoubleColon
                     ' ::fn_listextendedproperty(...)
+                Case TSqlTokenType.Integer, TSqlTokenType.Numeric, TSqlTokenType.Real, TSqlTokenType.Money
+                    ' T-SQL reads "2WHERE" as "2 WHERE"; PostgreSQL wants the space.
+                    sb.Append(tok.Text).Append(" ")
                 Case Else
                     sb.Append(tok.Text)
             End Select
