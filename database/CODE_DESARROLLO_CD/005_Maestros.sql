@@ -168,9 +168,15 @@ CREATE TABLE PryGestion (
     idPryGestion INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(200) NULL,
     idCliente INT NULL,
-    NumOficial NVARCHAR(50) NULL,
     idPresupuesto INT NULL,
-    EstadoProyecto BIT NULL
+    EstadoProyecto BIT NULL,
+    FechaInicio DATETIME NULL,
+    FechaFinPrevista DATETIME NULL,
+    FechaFin DATETIME NULL,
+    idTipPryGestion INT NULL,
+    RutaServidor NVARCHAR(200) NULL,
+    Libre BIT NULL,
+    NumOficial NVARCHAR(50) NULL
 )
 GO
 INSERT INTO PryGestion (idPryGestion, Nombre, idCliente, NumOficial, EstadoProyecto) VALUES (1, 'Reforma nave', 1, 'PRY-0001', 0)

@@ -1,7 +1,8 @@
 -- Sales: quotes (109, Presupuesto_F_General) and sales orders (104, PedVenta_F_General), their lines, annex,
 -- transport and staff; the states of both; the lists' saved queries, the record forms' related rows (P<form>),
 -- the searches their buttons open, the prints' data and the rows the jobs start from.
--- Columns in the order the forms bind them (text_<n>, txt<table>_<n>: n = column index) and the lists copy them.
+-- Columns in the order the forms bind them (text_<n>, txt<table>_<n>: n = column index) and the lists copy them;
+-- the flags a new related row shows in a check box start at 0.
 CREATE TABLE TipEstadoPresupuesto (
     idTipEstadoPresupuesto INT NOT NULL PRIMARY KEY,
     desTipEstadoPresupuesto NVARCHAR(50) NULL,
@@ -115,7 +116,7 @@ CREATE TABLE PrePersonal (
     idPrePersonal INT NOT NULL PRIMARY KEY,
     idPresupuesto INT NULL,
     idPersonal INT NULL,
-    Responsable BIT NULL
+    Responsable BIT NULL DEFAULT 0
 )
 GO
 CREATE TABLE PreSeguimiento (
@@ -186,7 +187,7 @@ CREATE TABLE PedVentaLinea (
     Observaciones NVARCHAR(1000) NULL,
     idPreLinea INT NULL,
     idTipEstadoPedVentaLinea INT NULL,
-    GeneradoCompra BIT NULL,
+    GeneradoCompra BIT NULL DEFAULT 0,
     NombreTarifa NVARCHAR(100) NULL,
     SeguimientoPrecio NVARCHAR(100) NULL,
     CantPteServir FLOAT NULL,
@@ -206,9 +207,9 @@ CREATE TABLE PedVentaAnexo (
     Observaciones NVARCHAR(1000) NULL,
     idPersonal INT NULL,
     UbicacionPedido NVARCHAR(200) NULL,
-    EnviadoComercial BIT NULL,
+    EnviadoComercial BIT NULL DEFAULT 0,
     idPersonalAlmacen INT NULL,
-    EnviadoCliente BIT NULL
+    EnviadoCliente BIT NULL DEFAULT 0
 )
 GO
 CREATE TABLE PedVentaTransporte (
@@ -273,8 +274,9 @@ IF @caso = 'pedventalinea'
     SELECT PedVentaLinea.*, CAST(NULL AS NVARCHAR(50)) AS C26, CAST(NULL AS NVARCHAR(50)) AS C27, CAST(NULL AS NVARCHAR(50)) AS C28,
         CAST(NULL AS NVARCHAR(50)) AS C29, CAST(NULL AS NVARCHAR(50)) AS C30, CAST(NULL AS NVARCHAR(50)) AS Talla,
         CAST(PedVentaLinea.idPedCompra AS NVARCHAR(50)) AS PedidoCompra,
-        TipIva.DesTipIva, TipEstadoPedVentaLinea.desTipEstadoPedVentaLinea, CAST(NULL AS NVARCHAR(50)) AS desTipColor
+        TipIva.DesTipIva, TipEstadoPedVentaLinea.desTipEstadoPedVentaLinea, TipColor.desTipColor
     FROM PedVentaLinea LEFT OUTER JOIN TipIva ON PedVentaLinea.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN TipColor ON PedVentaLinea.idTipColor = TipColor.idTipColor
         LEFT OUTER JOIN TipEstadoPedVentaLinea ON PedVentaLinea.idTipEstadoPedVentaLinea = TipEstadoPedVentaLinea.idTipEstadoPedVentaLinea
     WHERE PedVentaLinea.idPedVenta = @PedVenta ORDER BY PedVentaLinea.Orden, PedVentaLinea.idPedVentaLinea
 IF @caso = 'pedventaanexo'
@@ -313,6 +315,9 @@ CREATE PROCEDURE PBuscar_MaterialVenta @opcional INT = 0, @caso NVARCHAR(50) = '
 SELECT Material.idMaterial, MatAnexo.PrecioVenta, Material.Descripcion
 FROM Material LEFT OUTER JOIN MatAnexo ON Material.idMaterial = MatAnexo.idMaterial
 WHERE ISNULL(Material.Venta, 1) = 1 ORDER BY Material.idMaterial
+GO
+CREATE PROCEDURE PBuscar_MaterialVenta_PV @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+EXEC PBuscar_MaterialVenta @opcional, @caso
 GO
 CREATE PROCEDURE PBuscar_CntFacturable @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idCntFacturable, Precio, Descripcion FROM CntFacturable ORDER BY idCntFacturable

@@ -208,3 +208,12 @@ GO
 CREATE VIEW Empresa AS
 SELECT idCfgEmpresa AS idEmpresa, [Razon Social] AS RazonSocial FROM CfgEmpresa
 GO
+CREATE TABLE TipColor (
+    idTipColor INT NOT NULL PRIMARY KEY,
+    desTipColor NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipColor VALUES (0, '')
+GO
+INSERT INTO TipColor VALUES (1, 'Natural')
+GO
