@@ -389,7 +389,7 @@ INSERT INTO PreLinea VALUES (2, 1, 2, 2, -1, 'Tornillo M8', 25, 0.3, 7.5, 0, 0, 
 GO
 INSERT INTO PreLinea VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 2, 12, 24, 0, 0, 1, 5.04, 24, '', 0, '', 'PRECIO MATERIAL GENERICO', 2, 0, 2)
 GO
-INSERT INTO PreAnexo VALUES (1, 1, NULL, NULL, NULL, '10/12/2026', '10/01/2027', 0, 0, 0, '', 'Sr. Lema', 1)
+INSERT INTO PreAnexo VALUES (1, 1, '20/12/2026', '10/12/2026', '11/12/2026', '10/12/2026', '10/01/2027', 0, 0, 0, '', 'Sr. Lema', 1)
 GO
 INSERT INTO PedVenta VALUES (1, 'PV-0001', '12/12/2026', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 0, 2, 1, 12.5, 0, 0, 12.5, 1, 2.63, 0, 0, 0, 0, 15.13, 1001, NULL, 0, 0, 1, 'Rua Nova 4', 'Lugo', 'Lugo', '27001', 1, '09:00')
 GO

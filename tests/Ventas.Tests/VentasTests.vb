@@ -1,0 +1,135 @@
+' The sales screens as the main window joins them: the quotes list (109 Presupuesto_T_General) and record form
+' (Presupuesto_F_General), the sales orders list (104 PedVenta_T_General) and record form (PedVenta_F_General),
+' and the mail of a document (090 PREEnviarEmail), on the program's own scripts (BaseDatosVentas).
+Imports System.Reflection
+
+<Collection("BaseDatosVentas")>
+Public Class VentasTests
+
+    Private ReadOnly mBD As BaseDatosVentas
+
+    Public Sub New(ByVal bd As BaseDatosVentas)
+        mBD = bd
+    End Sub
+
+    ''' <summary>A list of a part as the main window opens it (001 MenuMdi.CrearEnsambladoCopia, CargaTabla set).</summary>
+    Private Function AbrirLista(Of T As PREFormTablaAdvGrid.frmTabla)(ByVal nombre As String, ByVal idConsulta As Integer, ByVal idCfgCampo As Integer) As T
+        Dim lista As T = Activator.CreateInstance(Of T)()
+        lista.NombreForm = nombre
+        lista.idConsulta = idConsulta
+        lista.DtSeguridad = mBD.Seguridad()
+        lista.idUsuario = 1
+        lista.idCfgCampo = idCfgCampo
+        lista.RefrescarGrid()
+        lista.Show()
+        Return lista
+    End Function
+
+    Private Shared Sub Enfocar(ByVal lista As PREFormTablaAdvGrid.frmTabla, ByVal columna As String, ByVal valor As Integer)
+        Dim vista = CType(lista.GC.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        For h As Integer = 0 To vista.RowCount - 1
+            If CInt(vista.GetRowCellValue(h, columna)) = valor Then vista.FocusedRowHandle = h
+        Next
+    End Sub
+
+    Private Shared Function Llamar(ByVal objeto As Object, ByVal metodo As String, ByVal ParamArray args() As Object) As Object
+        Return objeto.GetType.GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(objeto, args)
+    End Function
+
+    Private Function Abrir(Of T As PREFormFicha.FormFicha)(ByVal estado As PREFormFicha.FormFicha.tipestadoPrincipal, ByVal id As Integer) As T
+        Dim ficha As T = Activator.CreateInstance(Of T)()
+        ficha.estadoPrincipal = estado
+        ficha.idTabla = id
+        ficha.CargaFormulario(mBD.Seguridad(), 1)
+        ficha.Show()
+        Application.DoEvents()
+        Return ficha
+    End Function
+
+    Private Shared Function Caja(ByVal ficha As Form, ByVal nombre As String) As Control
+        Return ficha.Controls.Find(nombre, True).Single()
+    End Function
+
+    <Fact>
+    Public Sub PresupuestoNuevoTomaElContadorYGrabaElCliente()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(Of PREPresupuesto.Presupuesto_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
+                     Dim id As Integer = ficha.idTabla
+                     Assert.True(Caja(ficha, "text_1").Text.StartsWith("PRE-"), "[" & Caja(ficha, "text_1").Text & "][" & Caja(ficha, "text_20").Text & "][" & Caja(ficha, "text_33").Text & "][" & ficha.idCfgCampo & "][" & CInt(ficha.estadoPrincipal) & "]")
+                     Caja(ficha, "text_2").Text = "2"
+                     Caja(ficha, "text_3").Text = "Ana Torres"
+                     Caja(ficha, "text_4").Text = "Ana Torres Gil"
+                     Caja(ficha, "text_7").Text = "1"
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                     Dim fila As DataRow = mBD.Consultar("SELECT NumOficial, idCliente, RazonSocial, idCfgContador FROM Presupuesto WHERE idPresupuesto = " & id).Rows(0)
+                     Assert.StartsWith("PRE-", fila("NumOficial").ToString)
+                     Assert.Equal(2, CInt(fila("idCliente")))
+                     Assert.Equal("Ana Torres Gil", fila("RazonSocial").ToString)
+                     Assert.Equal(1000, CInt(fila("idCfgContador")))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NuevaVersionCopiaLasLineasYRechazaLaAnterior()
+        EnHiloUI(Sub()
+                     Dim lista = AbrirLista(Of PREPresupuesto.Presupuesto_T_General)("Presupuesto_T_General", 1000, 1000)
+                     Enfocar(lista, "idPresupuesto", 1)
+                     lista.GetType.GetField("CopMod", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(lista, True)
+                     Llamar(lista, "ReplicarPresupuesto", False, True, 1)
+                     lista.Close()
+                     Dim nueva As DataRow = mBD.Consultar("SELECT idPresupuesto, NumOficial, Version FROM Presupuesto WHERE idPresupuesto = (SELECT MAX(idPresupuesto) FROM Presupuesto)").Rows(0)
+                     Assert.Equal("PRE-0001", nueva("NumOficial").ToString)
+                     Assert.Equal(2, CInt(nueva("Version")))
+                     Assert.Equal(2, CInt(mBD.Valor("SELECT COUNT(*) FROM PreLinea WHERE idPresupuesto = " & nueva("idPresupuesto").ToString)))
+                     Assert.Equal("RECHAZADO", mBD.Valor("SELECT desTipEstadoPresupuesto FROM Presupuesto INNER JOIN TipEstadoPresupuesto ON Presupuesto.idTipEstadoPresupuesto = TipEstadoPresupuesto.idTipEstadoPresupuesto WHERE idPresupuesto = 1").ToString)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LaFichaDelPedidoMuestraCabeceraYLineas()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(Of PREPedVenta.PedVenta_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 2)
+                     Assert.Equal("PV-0002", Caja(ficha, "text_1").Text)
+                     Assert.Equal("Ana Torres Gil", Caja(ficha, "text_5").Text)
+                     Assert.Equal("PRY-0002", Caja(ficha, "text_34").Text)
+                     Assert.Equal(1, CType(Caja(ficha, "TDBGrid1"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).RowCount)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicarPedidoCopiaCabeceraYLineas()
+        Dim avisos As New List(Of String)
+        Dim hilo As New Threading.Thread(Sub()
+                                             Using vigia As New Mensajes
+                                                 Dim lista = AbrirLista(Of PREPedVenta.PedVenta_T_General)("PedVenta_T_General", 1001, 1010)
+                                                 Llamar(lista, "duplicarPedido", 1)
+                                                 lista.Close()
+                                                 avisos.AddRange(vigia.Textos)
+                                             End Using
+                                         End Sub)
+        hilo.SetApartmentState(Threading.ApartmentState.STA)
+        hilo.Start()
+        hilo.Join()
+        ' The order has no bank: the copy says so and goes on.
+        Assert.Contains(avisos, Function(t) t.Contains("Banco"))
+        Dim nuevo As Integer = CInt(mBD.Valor("SELECT MAX(idPedVenta) FROM PedVenta"))
+        Assert.Equal("Construcciones Lema S.L.", mBD.Valor("SELECT RazonSocial FROM PedVenta WHERE idPedVenta = " & nuevo).ToString)
+        Assert.Equal(2, CInt(mBD.Valor("SELECT COUNT(*) FROM PedVentaLinea WHERE idPedVenta = " & nuevo)))
+    End Sub
+
+    <Fact>
+    Public Sub ElEmailDelPresupuestoLlevaElPdfALaDireccionDelCliente()
+        Dim carpeta As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Outbox")
+        Dim antes As Integer = If(Directory.Exists(carpeta), Directory.GetFiles(carpeta).Length, 0)
+        EnHiloUI(Sub()
+                     Dim email As New PREEnviarEmail.PREEnviarEmail(1, "Presupuesto", 1)
+                 End Sub)
+        Dim correo As String = File.ReadAllText(Directory.GetFiles(carpeta).OrderBy(Function(f) File.GetLastWriteTime(f)).Last())
+        Assert.Equal(antes + 1, Directory.GetFiles(carpeta).Length)
+        Assert.Contains("To: compras@lema.example", correo)
+        Assert.Contains("PRE-0001-Construcciones Lema S.L..pdf", correo)
+    End Sub
+
+End Class
