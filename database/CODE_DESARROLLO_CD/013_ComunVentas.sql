@@ -217,3 +217,9 @@ INSERT INTO TipColor VALUES (0, '')
 GO
 INSERT INTO TipColor VALUES (1, 'Natural')
 GO
+-- The name of a table as the messages of the documents' generation (068 PrilaLin.Contador) show it.
+CREATE FUNCTION TABLA_DESC (@tabla NVARCHAR(128)) RETURNS NVARCHAR(128) AS
+BEGIN
+    RETURN @tabla
+END
+GO

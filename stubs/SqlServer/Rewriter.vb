@@ -263,7 +263,9 @@ Class Rewriter
         Dim a = Args(node)
         Dim j = Function() String.Join(", ", a)
         Dim repl As String = Nothing
-        Select Case name
+        ' dbo.F(...): a function the database's scripts created (CREATE FUNCTION), found in its schema.
+        If node.CallTarget IsNot Nothing Then repl = node.FunctionName.Value.ToLowerInvariant() & "(" & j() & ")"
+        Select Case If(repl Is Nothing, name, "")
             Case "GETDATE", "SYSDATETIME", "CURRENT_TIMESTAMP" : repl = "tsql.getdate()"
             Case "GETUTCDATE", "SYSUTCDATETIME" : repl = "tsql.getutcdate()"
             Case "ISNULL"
