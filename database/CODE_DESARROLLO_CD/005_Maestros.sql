@@ -155,7 +155,8 @@ CREATE TABLE MatAnexo (
     PrecioVentaIva FLOAT NULL,
     PrecioCoste FLOAT NULL,
     GenerarCaracteristicas BIT NULL,
-    Iva BIT NULL
+    Iva BIT NULL,
+    EnAlmacen BIT NULL
 )
 GO
 INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, StockActual, PrecioVenta, idTipIva, PrecMedComp, idProveedor, PrecUltComp, PrecioVentaIva, PrecioCoste) VALUES (1, 1, 1, 50, 0.5, 1, 0.2, 1, 0.2, 0.605, 0.2)

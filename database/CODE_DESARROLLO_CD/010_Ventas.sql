@@ -367,6 +367,10 @@ INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, 
 GO
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (1001, 'Pedidos de venta', 'PV-', '', 4, 1, 1, 1)
 GO
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (1002, 'PEDIDO EN NO ALMACEN', 'PVNA-', '', 4, 1, 1, 2)
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (1002, 1002, 1010, 'NumOficial', 0)
+GO
 INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (1000, 1000, 1000, 'NumOficial', 1)
 GO
 INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (1001, 1001, 1010, 'NumOficial', 1)
@@ -429,4 +433,11 @@ GO
 INSERT INTO CfgInforme VALUES (1012, 1010, 'PEDIDOSPTESPORCLIENTES.RPT', 'Pedidos pendientes del cliente', '\RECURSOS\RPT\', '', 1, 1, 2)
 GO
 INSERT INTO CfgInforme VALUES (1013, NULL, 'PVEmail.rpt', 'Pedido por email', '\RECURSOS\RPT\', '', 1, 1, 2)
+GO
+-- DGPMA 1: a quote becomes two orders, the lines of articles in the warehouse (MatAnexo.EnAlmacen) and the others.
+INSERT INTO CfgParametro (idCfgParametro, idCfgCampo, desCfgCampo, idTipParametro, nomParametro, Valor, RefParametro) VALUES (1000, 1000, 'Presupuestos', 1, 'DIVIDIR PEDIDOS POR MARCA DE ALMACEN', '1', 'DGPMA')
+GO
+UPDATE MatAnexo SET EnAlmacen = 1 WHERE idMaterial IN (1, 3)
+GO
+UPDATE MatAnexo SET EnAlmacen = 0 WHERE idMaterial = 2
 GO

@@ -223,3 +223,21 @@ BEGIN
     RETURN @tabla
 END
 GO
+CREATE TABLE TipBanco (
+    idTipBanco INT NOT NULL PRIMARY KEY,
+    DesTipBanco NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE CliBanco (
+    idCliBanco INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idTipBanco INT NULL,
+    Predeterminado BIT NULL,
+    idPEDVENTA INT NULL,
+    idAlVenta INT NULL
+)
+GO
+INSERT INTO TipBanco VALUES (1, 'Banco del Norte')
+GO
+INSERT INTO CliBanco VALUES (1, 1, 1, 1, NULL, NULL)
+GO

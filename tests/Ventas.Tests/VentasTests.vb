@@ -132,4 +132,32 @@ Public Class VentasTests
         Assert.Contains("PRE-0001-Construcciones Lema S.L..pdf", correo)
     End Sub
 
+    ''' <summary>068 PresupuestoPedido has no screen that calls it: called as its callers would, with the ticked quotes.</summary>
+    <Fact>
+    Public Sub ElPresupuestoPasaAPedidosSeparandoLoQueEstaEnAlmacen()
+        Dim seleccion As New DataTable
+        seleccion.Columns.Add("idPresupuesto", GetType(Integer))
+        seleccion.Columns.Add("idCliente", GetType(Integer))
+        seleccion.Rows.Add(1, 1)
+        Dim antes As Integer = CInt(mBD.Valor("SELECT MAX(idPedVenta) FROM PedVenta"))
+        Dim avisos As New List(Of String)
+        Dim hilo As New Threading.Thread(Sub()
+                                             Using vigia As New Mensajes
+                                                 Dim proceso As New NEGPrilaLin.PresupuestoPedido("Presupuesto", "PreLinea", "PedVenta", "PedVentaLinea", seleccion, 1010, "15/12/2026", 1, "PreAnexo", "PedVentaAnexo")
+                                                 proceso.EjecutarProceso()
+                                                 avisos.AddRange(vigia.Textos)
+                                             End Using
+                                         End Sub)
+        hilo.SetApartmentState(Threading.ApartmentState.STA)
+        hilo.Start()
+        hilo.Join()
+        Assert.Contains("Generar PedVenta: OK Acción Realizada Correctamente", avisos.Last())
+        ' DGPMA is 1: the nuts (in the warehouse) and the screws (not) go to two orders of the client, each linked to the quote.
+        Dim pedidos As DataTable = mBD.Consultar("SELECT PedVenta.idPedVenta, PedVenta.NumOficial, PedVentaLinea.DesLinea FROM PedVenta INNER JOIN PedVentaLinea ON PedVenta.idPedVenta = PedVentaLinea.idPedVenta WHERE PedVenta.idPedVenta > " & antes & " ORDER BY PedVenta.idPedVenta")
+        Assert.Equal({"Tuerca M8", "Tornillo M8"}, pedidos.Rows.Cast(Of DataRow).Select(Function(r) r("DesLinea").ToString).ToArray())
+        Assert.NotEqual(pedidos.Rows(0)("idPedVenta"), pedidos.Rows(1)("idPedVenta"))
+        Assert.StartsWith("PVNA-", pedidos.Rows(1)("NumOficial").ToString)
+        Assert.Equal(2, CInt(mBD.Valor("SELECT COUNT(*) FROM PreSeguimiento WHERE idPresupuesto = 1")))
+    End Sub
+
 End Class
