@@ -51,7 +51,7 @@ Public Class EA_PedVenta_T_General
             RefrescarGrid()
             GV.BestFitColumns()
             'Recogemos el código del campo destino
-            idCfgCampoDest = negocioFichas.EjecutarSelect("SELECT idCfgCampo  FROM  CfgCampo  WHERE NombreInterno='opAlVenta_T_General'", NEGGeneral.General.tipoAcceso.Sistema).Rows(0).Item(0)
+            idCfgCampoDest = negocioFichas.EjecutarSelect("SELECT idCfgCampo  FROM  CfgCampo  WHERE NombreInterno='opAlVenta_T_General'", NEGGeneral.General.tipoAcceso.Configuracion).Rows(0).Item(0)
             ' Valor is converted implicitly, so it must be a Boolean or a numeric string.
             tipStock = negocioFichas.EjecutarSelect("SELECT Valor  FROM  CfgParametro  WHERE RefParametro='SNEGCV'", NEGGeneral.General.tipoAcceso.Empresa).Rows(0).Item(0)
         Catch ex As Exception
@@ -456,7 +456,7 @@ Public Class EA_PedVenta_T_General
         Dim idPers As Integer = idUsuario
         Dim idPersonal As Integer
         Try
-            dtpers = negocioFichas.EjecutarSelect("SELECT * FROM cfgUsuario WHERE idCfgUsuario=" & idPers, NEGGeneral.General.tipoAcceso.Sistema)
+            dtpers = negocioFichas.EjecutarSelect("SELECT * FROM cfgUsuario WHERE idCfgUsuario=" & idPers, NEGGeneral.General.tipoAcceso.Configuracion)
             If dtpers.Rows.Count > 0 Then
                 idPersonal = CInt(dtpers.Rows(0).Item("idPersonal"))
             Else

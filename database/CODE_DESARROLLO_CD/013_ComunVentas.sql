@@ -241,3 +241,10 @@ INSERT INTO TipBanco VALUES (1, 'Banco del Norte')
 GO
 INSERT INTO CliBanco VALUES (1, 1, 1, 1, NULL, NULL)
 GO
+CREATE TABLE TipDomicilioCliente (
+    idTipDomicilioCliente INT NOT NULL PRIMARY KEY,
+    desTipDomicilioCliente NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipDomicilioCliente VALUES (5, 'Envio')
+GO
