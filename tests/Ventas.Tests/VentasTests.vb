@@ -160,4 +160,37 @@ Public Class VentasTests
         Assert.Equal(2, CInt(mBD.Valor("SELECT COUNT(*) FROM PreSeguimiento WHERE idPresupuesto = 1")))
     End Sub
 
+    <Fact>
+    Public Sub LaLineaPendienteDelPedidoPasaAAlbaranYSaleDelStock()
+        Dim avisos As New List(Of String)
+        Dim hilo As New Threading.Thread(Sub()
+                                             Using vigia As New Mensajes
+                                                 Dim accion As New PREEAPedVenta.EA_PedVenta_T_General
+                                                 accion.idUsuario = 1
+                                                 accion.Show()
+                                                 Dim vista = CType(CType(accion.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                 accion.EjecutarProceso("ActualizarDatos")
+                                                 For h As Integer = 0 To vista.RowCount - 1
+                                                     If CInt(vista.GetRowCellValue(h, "idPedVentaLinea")) = 3 Then vista.SetRowCellValue(h, "Seleccion", True)
+                                                 Next
+                                                 accion.EjecutarProceso("ActualizarDatos")
+                                                 accion.Close()
+                                                 avisos.AddRange(vigia.Textos)
+                                             End Using
+                                         End Sub)
+        hilo.SetApartmentState(Threading.ApartmentState.STA)
+        hilo.Start()
+        hilo.Join()
+        ' Nothing ticked: the action asks for a line and does nothing.
+        Assert.Contains("Debe seleccionar alguna línea", avisos.First())
+        Assert.Equal(1, avisos.Count)
+        Dim linea As DataRow = mBD.Consultar("SELECT AlVentaLin.idAlVenta, AlVentaLin.Cantidad, AlVenta.idCliente, AlVenta.NumOficial FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta WHERE AlVentaLin.idPedVentaLinea = 3").Rows(0)
+        Assert.Equal(3.0, CDbl(linea("Cantidad")))
+        Assert.Equal(2, CInt(linea("idCliente")))
+        Assert.StartsWith("AV-", linea("NumOficial").ToString)
+        Assert.Equal(0.0, CDbl(mBD.Valor("SELECT CantPteServir FROM PedVentaLinea WHERE idPedVentaLinea = 3")))
+        Assert.Equal(2, CInt(mBD.Valor("SELECT idTipEstadoPedVenta FROM PedVenta WHERE idPedVenta = 2")))
+        Assert.Equal(1.0, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 1")))
+    End Sub
+
 End Class
