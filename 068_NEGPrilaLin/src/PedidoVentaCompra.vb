@@ -157,8 +157,8 @@ Public Class PedidoVentaCompra
                  "  SELECT  " & idCabeceraNuevo & ", '" & NumOficial & "', '" & fechaPedido.ToShortDateString() & "', " & idProveedor & ", '" & Replace(nombrePro, "'", "''") & "', '" & Replace(razonSocPro, "'", "''") & "', 0, " &
                      " SubTotal, " & NegFichas.FormatoSql(desCuentoPro.ToString("#,##0.00")) & ", 0, " &
                      " BaseImponible, " &
-                     " " & dtIvaProveedor.Rows(0).Item(0).ToString() & ", " & dtIvaProveedor.Rows(0).Item(1).ToString() & ", " &
-                     "  " & dtIvaProveedor.Rows(0).Item(2).ToString() & ", RecargEquivEur, RecargFinanPor, " &
+                     " " & dtIvaProveedor.Rows(0).Item(0).ToString() & ", " & NegFichas.FormatoSql(dtIvaProveedor.Rows(0).Item(1).ToString()) & ", " &
+                     "  " & NegFichas.FormatoSql(dtIvaProveedor.Rows(0).Item(2).ToString()) & ", RecargEquivEur, RecargFinanPor, " &
                      " RecargFinanEur, Total," & idCfgContadorPedCompra & ", '" & Replace(SuPedido, "'", "''") & "', '" & SuFechaPedido.ToShortDateString() & "'" &
                      " FROM " & ptablaCabOri & "  " &
                      " WHERE id" & ptablaCabOri & "= " & pidCabOri & " "

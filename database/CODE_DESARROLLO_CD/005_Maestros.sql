@@ -39,7 +39,8 @@ GO
 CREATE TABLE Proveedor (
     idProveedor INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(100) NULL,
-    RazonSocial NVARCHAR(200) NULL
+    RazonSocial NVARCHAR(200) NULL,
+    idTipProveedor INT NULL
 )
 GO
 CREATE TABLE TipIva (
@@ -55,15 +56,19 @@ INSERT INTO TipIva VALUES (1, 'General 21%', 21, 5.2)
 GO
 INSERT INTO TipIva VALUES (2, 'Reducido 10%', 10, 1.4)
 GO
-INSERT INTO Proveedor VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.')
+INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial) VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.')
 GO
 CREATE TABLE ProAnexo (
     idProAnexo INT NOT NULL PRIMARY KEY,
     idProveedor INT NULL,
-    Descuento FLOAT NULL
+    Descuento FLOAT NULL,
+    idTipIva INT NULL,
+    idCnPago INT NULL,
+    idTipFormaPago INT NULL,
+    idTipDiaPago INT NULL
 )
 GO
-INSERT INTO ProAnexo VALUES (1, 1, 3)
+INSERT INTO ProAnexo (idProAnexo, idProveedor, Descuento) VALUES (1, 1, 3)
 GO
 CREATE TABLE TipProveedor (
     idTipProveedor INT NOT NULL PRIMARY KEY,
@@ -74,7 +79,7 @@ INSERT INTO TipProveedor VALUES (0, '')
 GO
 INSERT INTO TipProveedor VALUES (1, 'Nacional')
 GO
-INSERT INTO Proveedor VALUES (2, 'Ferreteria Sur', 'Ferreteria Sur S.A.')
+INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial) VALUES (2, 'Ferreteria Sur', 'Ferreteria Sur S.A.')
 GO
 CREATE TABLE TipCliente (
     idTipCliente INT NOT NULL PRIMARY KEY,

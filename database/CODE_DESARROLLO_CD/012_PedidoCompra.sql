@@ -1,0 +1,100 @@
+-- Purchase orders as the sales orders to purchase orders action (041 EA_PedVentaCompra_T_General, through 068
+-- NEGPrilaLin.PedidoVentaCompra) writes them: header, lines, annex and the link to the sales order lines; the
+-- supplier's VAT, payment terms and form; the purchase orders' counter and the action's grid (PEA_). The area of
+-- purchases (040) holds the record form's column order; this is what the generation from sales orders needs.
+CREATE TABLE PedCompra (
+    idPedCompra INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    FechaPedido DATETIME NULL,
+    idProveedor INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipEstadoPedCompra INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    SuPedido NVARCHAR(50) NULL,
+    SuFechaPedido DATETIME NULL,
+    idCnPago INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    idTipFormaPago INT NULL,
+    idTipProveedor INT NULL
+)
+GO
+CREATE TABLE PedCompraLinea (
+    idPedCompraLinea INT NOT NULL PRIMARY KEY,
+    idPedCompra INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(400) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    Subtotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(1000) NULL,
+    idTipEstadoPedCompraLinea INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
+    CantPteServir FLOAT NULL,
+    CantServida FLOAT NULL,
+    idPedVentaLinea INT NULL,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL
+)
+GO
+CREATE TABLE PedCompraAnexo (
+    idPedCompraAnexo INT NOT NULL PRIMARY KEY,
+    idPedCompra INT NULL,
+    Observaciones NVARCHAR(1000) NULL
+)
+GO
+CREATE TABLE PedCompraSeguimiento (
+    idPedCompraSeguimiento INT NOT NULL PRIMARY KEY,
+    idPedCompra INT NULL,
+    idPedVenta INT NULL,
+    idPedVentaLinea INT NULL,
+    idPetOferta INT NULL
+)
+GO
+CREATE TABLE RlMatPro (
+    idRlMatPro INT NOT NULL PRIMARY KEY,
+    idProveedor INT NULL,
+    idMaterial INT NULL,
+    Precio FLOAT NULL,
+    Descuento FLOAT NULL
+)
+GO
+-- The sales order lines not yet ordered to a supplier.
+CREATE PROCEDURE PEA_EA_PedVentaCompra_T_General AS
+SELECT CAST(0 AS BIT) AS Seleccion, PedVenta.idPedVenta, PedVentaLinea.idPedVentaLinea, PedVenta.NumOficial, PedVenta.RazonSocial,
+    PedVentaLinea.idMaterial, PedVentaLinea.DesLinea, PedVentaLinea.Cantidad, PedVentaLinea.PreUni
+FROM PedVentaLinea INNER JOIN PedVenta ON PedVentaLinea.idPedVenta = PedVenta.idPedVenta
+WHERE ISNULL(PedVentaLinea.GeneradoCompra, 0) = 0 AND PedVentaLinea.idMaterial > 0
+ORDER BY PedVenta.idPedVenta, PedVentaLinea.Orden
+GO
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (1004, 'Pedidos de compra', 'PC-', '', 4, 1, 1, 1)
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (1004, 1004, 1050, 'NumOficial', 1)
+GO
+INSERT INTO RlMatPro VALUES (1, 1, 3, 6.5, 0)
+GO
+UPDATE ProAnexo SET idTipIva = 1, idCnPago = 2, idTipFormaPago = 1 WHERE idProveedor = 1
+GO
+UPDATE Proveedor SET idTipProveedor = 1
+GO
