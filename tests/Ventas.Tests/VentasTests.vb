@@ -193,4 +193,38 @@ Public Class VentasTests
         Assert.Equal(1.0, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 1")))
     End Sub
 
+    <Fact>
+    Public Sub LaLineaDelPedidoDeVentaSePideAlProveedor()
+        Dim avisos As New List(Of String)
+        Dim hilo As New Threading.Thread(Sub()
+                                             Using vigia As New Mensajes
+                                                 Dim accion As New PREPedVentaCompra.EA_PedVentaCompra_T_General
+                                                 accion.idUsuario = 1
+                                                 accion.Show()
+                                                 Dim vista = CType(CType(accion.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                 For h As Integer = 0 To vista.RowCount - 1
+                                                     If CInt(vista.GetRowCellValue(h, "idPedVentaLinea")) = 1 Then vista.SetRowCellValue(h, "Seleccion", True)
+                                                 Next
+                                                 ' No supplier chosen: the action asks for one.
+                                                 accion.EjecutarProceso("ActualizarDatos")
+                                                 Caja(accion, "text_3").Text = "1"
+                                                 Caja(accion, "text_4").Text = "Suministros Norte"
+                                                 Caja(accion, "text_5").Text = "Suministros Norte S.L."
+                                                 accion.EjecutarProceso("ActualizarDatos")
+                                                 accion.Close()
+                                                 avisos.AddRange(vigia.Textos)
+                                             End Using
+                                         End Sub)
+        hilo.SetApartmentState(Threading.ApartmentState.STA)
+        hilo.Start()
+        hilo.Join()
+        Assert.Equal(1, avisos.Count)
+        Assert.Contains("Debe seleccionar al proveedor", avisos(0))
+        Dim linea As DataRow = mBD.Consultar("SELECT PedCompra.idProveedor, PedCompra.NumOficial, PedCompraLinea.Cantidad FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra WHERE PedCompraLinea.idPedVentaLinea = 1").Rows(0)
+        Assert.Equal(1, CInt(linea("idProveedor")))
+        Assert.StartsWith("PC-", linea("NumOficial").ToString)
+        Assert.Equal(10.0, CDbl(linea("Cantidad")))
+        Assert.True(CBool(mBD.Valor("SELECT GeneradoCompra FROM PedVentaLinea WHERE idPedVentaLinea = 1")))
+    End Sub
+
 End Class
