@@ -50,6 +50,21 @@ Public Class VentasTests
         Return ficha.Controls.Find(nombre, True).Single()
     End Function
 
+    ''' <summary>Runs the body on its own STA thread and returns the messages it showed (closed as they open).</summary>
+    Private Shared Function ConAvisos(ByVal cuerpo As Action) As List(Of String)
+        Dim avisos As New List(Of String)
+        Dim hilo As New Threading.Thread(Sub()
+                                             Using vigia As New Mensajes
+                                                 cuerpo()
+                                                 avisos.AddRange(vigia.Textos)
+                                             End Using
+                                         End Sub)
+        hilo.SetApartmentState(Threading.ApartmentState.STA)
+        hilo.Start()
+        hilo.Join()
+        Return avisos
+    End Function
+
     <Fact>
     Public Sub PresupuestoNuevoTomaElContadorYGrabaElCliente()
         EnHiloUI(Sub()
@@ -100,18 +115,11 @@ Public Class VentasTests
 
     <Fact>
     Public Sub DuplicarPedidoCopiaCabeceraYLineas()
-        Dim avisos As New List(Of String)
-        Dim hilo As New Threading.Thread(Sub()
-                                             Using vigia As New Mensajes
-                                                 Dim lista = AbrirLista(Of PREPedVenta.PedVenta_T_General)("PedVenta_T_General", 1001, 1010)
-                                                 Llamar(lista, "duplicarPedido", 1)
-                                                 lista.Close()
-                                                 avisos.AddRange(vigia.Textos)
-                                             End Using
-                                         End Sub)
-        hilo.SetApartmentState(Threading.ApartmentState.STA)
-        hilo.Start()
-        hilo.Join()
+        Dim avisos As List(Of String) = ConAvisos(Sub()
+                                     Dim lista = AbrirLista(Of PREPedVenta.PedVenta_T_General)("PedVenta_T_General", 1001, 1010)
+                                     Llamar(lista, "duplicarPedido", 1)
+                                     lista.Close()
+                                     End Sub)
         ' The order has no bank: the copy says so and goes on.
         Assert.Contains(avisos, Function(t) t.Contains("Banco"))
         Dim nuevo As Integer = CInt(mBD.Valor("SELECT MAX(idPedVenta) FROM PedVenta"))
@@ -140,17 +148,10 @@ Public Class VentasTests
         seleccion.Columns.Add("idCliente", GetType(Integer))
         seleccion.Rows.Add(1, 1)
         Dim antes As Integer = CInt(mBD.Valor("SELECT MAX(idPedVenta) FROM PedVenta"))
-        Dim avisos As New List(Of String)
-        Dim hilo As New Threading.Thread(Sub()
-                                             Using vigia As New Mensajes
-                                                 Dim proceso As New NEGPrilaLin.PresupuestoPedido("Presupuesto", "PreLinea", "PedVenta", "PedVentaLinea", seleccion, 1010, "15/12/2026", 1, "PreAnexo", "PedVentaAnexo")
-                                                 proceso.EjecutarProceso()
-                                                 avisos.AddRange(vigia.Textos)
-                                             End Using
-                                         End Sub)
-        hilo.SetApartmentState(Threading.ApartmentState.STA)
-        hilo.Start()
-        hilo.Join()
+        Dim avisos As List(Of String) = ConAvisos(Sub()
+                                     Dim proceso As New NEGPrilaLin.PresupuestoPedido("Presupuesto", "PreLinea", "PedVenta", "PedVentaLinea", seleccion, 1010, "15/12/2026", 1, "PreAnexo", "PedVentaAnexo")
+                                     proceso.EjecutarProceso()
+                                     End Sub)
         Assert.Contains("Generar PedVenta: OK Acción Realizada Correctamente", avisos.Last())
         ' DGPMA is 1: the nuts (in the warehouse) and the screws (not) go to two orders of the client, each linked to the quote.
         Dim pedidos As DataTable = mBD.Consultar("SELECT PedVenta.idPedVenta, PedVenta.NumOficial, PedVentaLinea.DesLinea FROM PedVenta INNER JOIN PedVentaLinea ON PedVenta.idPedVenta = PedVentaLinea.idPedVenta WHERE PedVenta.idPedVenta > " & antes & " ORDER BY PedVenta.idPedVenta")
@@ -162,25 +163,18 @@ Public Class VentasTests
 
     <Fact>
     Public Sub LaLineaPendienteDelPedidoPasaAAlbaranYSaleDelStock()
-        Dim avisos As New List(Of String)
-        Dim hilo As New Threading.Thread(Sub()
-                                             Using vigia As New Mensajes
-                                                 Dim accion As New PREEAPedVenta.EA_PedVenta_T_General
-                                                 accion.idUsuario = 1
-                                                 accion.Show()
-                                                 Dim vista = CType(CType(accion.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                                 accion.EjecutarProceso("ActualizarDatos")
-                                                 For h As Integer = 0 To vista.RowCount - 1
-                                                     If CInt(vista.GetRowCellValue(h, "idPedVentaLinea")) = 3 Then vista.SetRowCellValue(h, "Seleccion", True)
-                                                 Next
-                                                 accion.EjecutarProceso("ActualizarDatos")
-                                                 accion.Close()
-                                                 avisos.AddRange(vigia.Textos)
-                                             End Using
-                                         End Sub)
-        hilo.SetApartmentState(Threading.ApartmentState.STA)
-        hilo.Start()
-        hilo.Join()
+        Dim avisos As List(Of String) = ConAvisos(Sub()
+                                     Dim accion As New PREEAPedVenta.EA_PedVenta_T_General
+                                     accion.idUsuario = 1
+                                     accion.Show()
+                                     Dim vista = CType(CType(accion.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                     accion.EjecutarProceso("ActualizarDatos")
+                                     For h As Integer = 0 To vista.RowCount - 1
+                                         If CInt(vista.GetRowCellValue(h, "idPedVentaLinea")) = 3 Then vista.SetRowCellValue(h, "Seleccion", True)
+                                     Next
+                                     accion.EjecutarProceso("ActualizarDatos")
+                                     accion.Close()
+                                     End Sub)
         ' Nothing ticked: the action asks for a line and does nothing.
         Assert.Contains("Debe seleccionar alguna línea", avisos.First())
         Assert.Equal(1, avisos.Count)
@@ -195,29 +189,22 @@ Public Class VentasTests
 
     <Fact>
     Public Sub LaLineaDelPedidoDeVentaSePideAlProveedor()
-        Dim avisos As New List(Of String)
-        Dim hilo As New Threading.Thread(Sub()
-                                             Using vigia As New Mensajes
-                                                 Dim accion As New PREPedVentaCompra.EA_PedVentaCompra_T_General
-                                                 accion.idUsuario = 1
-                                                 accion.Show()
-                                                 Dim vista = CType(CType(accion.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                                 For h As Integer = 0 To vista.RowCount - 1
-                                                     If CInt(vista.GetRowCellValue(h, "idPedVentaLinea")) = 1 Then vista.SetRowCellValue(h, "Seleccion", True)
-                                                 Next
-                                                 ' No supplier chosen: the action asks for one.
-                                                 accion.EjecutarProceso("ActualizarDatos")
-                                                 Caja(accion, "text_3").Text = "1"
-                                                 Caja(accion, "text_4").Text = "Suministros Norte"
-                                                 Caja(accion, "text_5").Text = "Suministros Norte S.L."
-                                                 accion.EjecutarProceso("ActualizarDatos")
-                                                 accion.Close()
-                                                 avisos.AddRange(vigia.Textos)
-                                             End Using
-                                         End Sub)
-        hilo.SetApartmentState(Threading.ApartmentState.STA)
-        hilo.Start()
-        hilo.Join()
+        Dim avisos As List(Of String) = ConAvisos(Sub()
+                                     Dim accion As New PREPedVentaCompra.EA_PedVentaCompra_T_General
+                                     accion.idUsuario = 1
+                                     accion.Show()
+                                     Dim vista = CType(CType(accion.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                     For h As Integer = 0 To vista.RowCount - 1
+                                         If CInt(vista.GetRowCellValue(h, "idPedVentaLinea")) = 1 Then vista.SetRowCellValue(h, "Seleccion", True)
+                                     Next
+                                     ' No supplier chosen: the action asks for one.
+                                     accion.EjecutarProceso("ActualizarDatos")
+                                     Caja(accion, "text_3").Text = "1"
+                                     Caja(accion, "text_4").Text = "Suministros Norte"
+                                     Caja(accion, "text_5").Text = "Suministros Norte S.L."
+                                     accion.EjecutarProceso("ActualizarDatos")
+                                     accion.Close()
+                                     End Sub)
         Assert.Equal(1, avisos.Count)
         Assert.Contains("Debe seleccionar al proveedor", avisos(0))
         Dim linea As DataRow = mBD.Consultar("SELECT PedCompra.idProveedor, PedCompra.NumOficial, PedCompraLinea.Cantidad FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra WHERE PedCompraLinea.idPedVentaLinea = 1").Rows(0)
