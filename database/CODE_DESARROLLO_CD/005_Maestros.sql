@@ -49,32 +49,38 @@ GO
 CREATE TABLE Proveedor (
     idProveedor INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(100) NULL,
-    RazonSocial NVARCHAR(200) NULL
+    RazonSocial NVARCHAR(200) NULL,
+    idTipProveedor INT NULL
 )
 GO
 CREATE TABLE TipIva (
     idTipIva INT NOT NULL PRIMARY KEY,
     DesTipIva NVARCHAR(50) NULL,
-    ValorReal FLOAT NULL
+    ValorReal FLOAT NULL,
+    RE FLOAT NULL
 )
 GO
-INSERT INTO TipIva VALUES (0, '', 0)
+INSERT INTO TipIva VALUES (0, '', 0, 0)
 GO
-INSERT INTO TipIva VALUES (1, 'General 21%', 21)
+INSERT INTO TipIva VALUES (1, 'General 21%', 21, 5.2)
 GO
-INSERT INTO TipIva VALUES (2, 'Reducido 10%', 10)
+INSERT INTO TipIva VALUES (2, 'Reducido 10%', 10, 1.4)
 GO
 INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal) VALUES (3, 'Superreducido 4%', 4)
 GO
-INSERT INTO Proveedor VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.')
+INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial) VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.')
 GO
 CREATE TABLE ProAnexo (
     idProAnexo INT NOT NULL PRIMARY KEY,
     idProveedor INT NULL,
-    Descuento FLOAT NULL
+    Descuento FLOAT NULL,
+    idTipIva INT NULL,
+    idCnPago INT NULL,
+    idTipFormaPago INT NULL,
+    idTipDiaPago INT NULL
 )
 GO
-INSERT INTO ProAnexo VALUES (1, 1, 3)
+INSERT INTO ProAnexo (idProAnexo, idProveedor, Descuento) VALUES (1, 1, 3)
 GO
 CREATE TABLE TipProveedor (
     idTipProveedor INT NOT NULL PRIMARY KEY,
@@ -85,7 +91,7 @@ INSERT INTO TipProveedor VALUES (0, '')
 GO
 INSERT INTO TipProveedor VALUES (1, 'Nacional')
 GO
-INSERT INTO Proveedor VALUES (2, 'Ferreteria Sur', 'Ferreteria Sur S.A.')
+INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial) VALUES (2, 'Ferreteria Sur', 'Ferreteria Sur S.A.')
 GO
 CREATE TABLE TipCliente (
     idTipCliente INT NOT NULL PRIMARY KEY,
@@ -182,9 +188,15 @@ CREATE TABLE PryGestion (
     idPryGestion INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(200) NULL,
     idCliente INT NULL,
-    NumOficial NVARCHAR(50) NULL,
     idPresupuesto INT NULL,
-    EstadoProyecto BIT NULL
+    EstadoProyecto BIT NULL,
+    FechaInicio DATETIME NULL,
+    FechaFinPrevista DATETIME NULL,
+    FechaFin DATETIME NULL,
+    idTipPryGestion INT NULL,
+    RutaServidor NVARCHAR(200) NULL,
+    Libre BIT NULL,
+    NumOficial NVARCHAR(50) NULL
 )
 GO
 INSERT INTO PryGestion (idPryGestion, Nombre, idCliente, NumOficial, EstadoProyecto) VALUES (1, 'Reforma nave', 1, 'PRY-0001', 0)
