@@ -237,24 +237,14 @@ INSERT INTO CfgEmpSede VALUES (1, 'CENTRAL', 1, 'CODE_DESARROLLO_CD', 'CODE_DESA
 GO
 INSERT INTO CfgEmpSede VALUES (2, 'TIENDA2', 0, 'CODE_TIENDA2_CD', 'CODE_TIENDA2_CS', '127.0.0.1,14330', 0)
 GO
--- Provinces (company data 015, clients' and suppliers' addresses); the first row is the empty choice.
-CREATE TABLE TipProvincia (
-    idTipProvincia INT NOT NULL PRIMARY KEY,
-    desTipProvincia NVARCHAR(100) NULL
-)
-GO
-INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (0, '')
-GO
-INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (1, 'Madrid')
-GO
-INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (2, 'Valencia')
-GO
 -- Tables that several areas read and write, each created once here.
-CREATE TABLE CntFacturable (
-    idCntFacturable INT NOT NULL PRIMARY KEY,
-    Descripcion NVARCHAR(200) NULL,
-    Precio FLOAT NULL,
-    idTipIva INT NULL
+-- The company: its names (090's mails), tax id and remittance suffix (the C19 file).
+CREATE TABLE Empresa (
+    idEmpresa INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(200) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    CIF NVARCHAR(20) NULL,
+    SufijoRemesas NVARCHAR(3) NULL
 )
 GO
 CREATE TABLE TipIdentificacion (
@@ -267,61 +257,6 @@ GO
 INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (1, 'NIF')
 GO
 INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (2, 'CIF')
-GO
-CREATE TABLE AlVenta (
-    idAlVenta INT NOT NULL PRIMARY KEY,
-    NumOficial NVARCHAR(50) NULL,
-    Fecha DATETIME NULL,
-    FecFin DATETIME NULL,
-    idCliente INT NULL,
-    Nombre NVARCHAR(200) NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    idTipEstadoAlVenta INT NULL,
-    Observaciones NTEXT NULL,
-    idTipFormaPago INT NULL,
-    idCnPago INT NULL,
-    SubTotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    BaseImponible FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    RecargEquivPor FLOAT NULL,
-    RecargEquivEur FLOAT NULL,
-    RecargFinanPor FLOAT NULL,
-    RecargFinanEur FLOAT NULL,
-    Total FLOAT NULL,
-    idCfgContador INT NULL,
-    idCliBanco INT NULL,
-    DescProPagoPor FLOAT NULL,
-    DescProPagoEur FLOAT NULL,
-    Hora NVARCHAR(8) NULL
-)
-GO
-CREATE TABLE AlVentaLin (
-    idAlVentaLin INT NOT NULL PRIMARY KEY,
-    idAlVenta INT NULL,
-    Orden NVARCHAR(100) NULL,
-    idMaterial INT NULL,
-    idCntFacturable INT NULL,
-    DesLinea NTEXT NULL,
-    Cantidad FLOAT NULL,
-    PreUni FLOAT NULL,
-    Subtotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    Total FLOAT NULL,
-    Observaciones NTEXT NULL,
-    idPedVentaLinea INT NULL,
-    idTipEstadoAlVentaLin INT NULL,
-    NombreTarifa NVARCHAR(100) NULL,
-    SeguimientoPrecio NVARCHAR(100) NULL,
-    idAlmacen INT NULL,
-    idTipEstadoStock INT NULL,
-    EtiquetaGenerada BIT NULL
-)
 GO
 CREATE TABLE TipContador (
     idTipContador INT NOT NULL PRIMARY KEY,
@@ -338,6 +273,154 @@ INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11000, 'TICKET')
 GO
 INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11001, 'VALE')
 GO
+CREATE TABLE AlVenta (
+    idAlVenta INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipEstadoAlVenta INT NULL,
+    idCnPago INT NULL,
+    idTipFormaPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    idCliBanco INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    idCliDomicilio INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    Provincia NVARCHAR(100) NULL,
+    CP NVARCHAR(10) NULL,
+    idPryGestion INT NULL,
+    Hora NVARCHAR(8) NULL,
+    FecFin DATETIME NULL,
+    Observaciones NTEXT NULL
+)
+GO
+CREATE TABLE AlVentaLin (
+    idAlVentaLin INT NOT NULL PRIMARY KEY,
+    idAlVenta INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(400) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    Subtotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(1000) NULL,
+    idPedVentaLinea INT NULL,
+    idTipEstadoAlVentaLin INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
+    idAlmacen INT NULL,
+    idTipEstadoStock INT NULL,
+    EtiquetaGenerada BIT NULL DEFAULT 0,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL
+)
+GO
+CREATE TABLE AlVentaLinNSerie (
+    idAlVentaLinNSerie INT NOT NULL PRIMARY KEY,
+    Cantidad FLOAT NULL,
+    idAlVentaLin INT NULL,
+    idMatNSerie INT NULL,
+    idOrdenTrabajoLin INT NULL,
+    idPedVentaLin INT NULL,
+    Stockado FLOAT NULL
+)
+GO
+CREATE TABLE CliAnexo (
+    idCliAnexo INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idTipIdentificacion INT NULL,
+    Identificacion NVARCHAR(50) NULL,
+    Riesgo BIT NULL DEFAULT 0,
+    CantidadRiesgo FLOAT NULL,
+    Notas NVARCHAR(500) NULL,
+    idTipEstadoCliente INT NULL,
+    idTipIva INT NULL,
+    idTipFormaPago INT NULL,
+    idCnPago INT NULL,
+    idTipAgruparPreCli INT NULL,
+    idTipAgruparPedCli INT NULL,
+    idTipAgruparAlbCli INT NULL,
+    CCCliente NVARCHAR(50) NULL,
+    CCVentas NVARCHAR(50) NULL,
+    idTipDiaPago INT NULL,
+    idTipIdioma INT NULL,
+    NumCopiasFactura INT NULL,
+    DuracionMaxima INT NULL,
+    idTipEntidadAseguradora INT NULL
+)
+GO
+CREATE TABLE CliBanco (
+    idCliBanco INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    Entidad NVARCHAR(4) NULL,
+    Sucursal NVARCHAR(4) NULL,
+    DC NVARCHAR(2) NULL,
+    Cuenta NVARCHAR(10) NULL,
+    idTipBanco INT NULL,
+    Predeterminado BIT NULL DEFAULT 0,
+    Observaciones NVARCHAR(400) NULL,
+    idPEDVENTA INT NULL,
+    idAlVenta INT NULL
+)
+GO
+CREATE TABLE CliContacto (
+    idCliContacto INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idTipContacto INT NULL,
+    Opcion NVARCHAR(100) NULL,
+    Observaciones NVARCHAR(400) NULL
+)
+GO
+CREATE TABLE CliDomicilio (
+    idCliDomicilio INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    idTipProvincia INT NULL,
+    CP NVARCHAR(10) NULL,
+    idTipDomicilioCliente INT NULL,
+    Predeterminado BIT NULL DEFAULT 0,
+    Nombre NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE cliIdioma (
+    idcliidioma INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idIdiomaPed INT NULL,
+    idIdiomaAlb INT NULL,
+    idIdiomaFac INT NULL,
+    idIdiomaPres INT NULL
+)
+GO
+CREATE TABLE CntFacturable (
+    idCntFacturable INT NOT NULL PRIMARY KEY,
+    Descripcion NVARCHAR(200) NULL,
+    Precio FLOAT NULL,
+    idTipIva INT NULL
+)
+GO
 CREATE TABLE HisMovMat (
     idHisMovMat INT NOT NULL PRIMARY KEY,
     Fecha DATETIME NULL,
@@ -347,7 +430,8 @@ CREATE TABLE HisMovMat (
     idAlCompra INT NULL,
     idPersonal INT NULL,
     Observaciones NVARCHAR(4000) NULL,
-    NumOficial NVARCHAR(50) NULL
+    NumOficial NVARCHAR(50) NULL,
+    Documento NVARCHAR(50) NULL
 )
 GO
 CREATE TABLE HisMovMatLinea (
@@ -359,6 +443,27 @@ CREATE TABLE HisMovMatLinea (
     StockActual FLOAT NULL,
     CantidadDesviacion FLOAT NULL,
     Observaciones NVARCHAR(4000) NULL
+)
+GO
+CREATE TABLE MatUdMedidaAB (
+    idMatUdMedidaAB INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idTipUniMedA INT NULL,
+    UnidadA NVARCHAR(50) NULL,
+    idTipUniMedB INT NULL,
+    UnidadB NVARCHAR(50) NULL,
+    Factor FLOAT NULL
+)
+GO
+CREATE TABLE RlCntCli (
+    idRlCntCli INT NOT NULL PRIMARY KEY,
+    idCntFacturable INT NULL,
+    idCliente INT NULL,
+    NumRefInterna NVARCHAR(50) NULL,
+    NumReferencia NVARCHAR(50) NULL,
+    Precio FLOAT NULL,
+    NumContrato NVARCHAR(50) NULL,
+    Descuento NVARCHAR(20) NULL
 )
 GO
 CREATE TABLE RlMatCli (
@@ -379,9 +484,78 @@ CREATE TABLE RlMatCli (
     Observaciones NVARCHAR(200) NULL
 )
 GO
+CREATE TABLE RlMatPro (
+    idRlMatPro INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idProveedor INT NULL,
+    Precio FLOAT NULL,
+    Observaciones NVARCHAR(200) NULL,
+    ReferenciaProveedor NVARCHAR(50) NULL,
+    Descuento FLOAT NULL
+)
+GO
+CREATE TABLE RLMatUdMedida (
+    idRLMatUdMedida INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idTipUnidadMedida INT NULL,
+    Venta BIT NULL,
+    Compra BIT NULL,
+    Interna BIT NULL
+)
+GO
+CREATE TABLE TipBanco (
+    idTipBanco INT NOT NULL PRIMARY KEY,
+    desTipBanco NVARCHAR(50) NULL,
+    Entidad NVARCHAR(4) NULL
+)
+GO
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (0, '', '')
+GO
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (1, 'Banco Norte', '2100')
+GO
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (2, 'Caja Sur', '0049')
+GO
+CREATE TABLE TipColor (
+    idTipColor INT NOT NULL PRIMARY KEY,
+    desTipColor NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipColor (idTipColor, desTipColor) VALUES (0, '')
+GO
+INSERT INTO TipColor (idTipColor, desTipColor) VALUES (1, 'Natural')
+GO
+INSERT INTO TipColor (idTipColor, desTipColor) VALUES (2, 'Blanco')
+GO
+CREATE TABLE TipDomicilioCliente (
+    idTipDomicilioCliente INT NOT NULL PRIMARY KEY,
+    desTipDomicilioCliente NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipDomicilioCliente (idTipDomicilioCliente, desTipDomicilioCliente) VALUES (5, 'Envio')
+GO
+INSERT INTO TipDomicilioCliente (idTipDomicilioCliente, desTipDomicilioCliente) VALUES (0, '')
+GO
+INSERT INTO TipDomicilioCliente (idTipDomicilioCliente, desTipDomicilioCliente) VALUES (1, 'Facturacion')
+GO
+INSERT INTO TipDomicilioCliente (idTipDomicilioCliente, desTipDomicilioCliente) VALUES (2, 'Envio')
+GO
+CREATE TABLE TipFormaPago (
+    idTipFormaPago INT NOT NULL PRIMARY KEY,
+    desTipFormaPago NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipFormaPago (idTipFormaPago, desTipFormaPago) VALUES (0, '')
+GO
+INSERT INTO TipFormaPago (idTipFormaPago, desTipFormaPago) VALUES (1, 'Transferencia')
+GO
+INSERT INTO TipFormaPago (idTipFormaPago, desTipFormaPago) VALUES (2, 'Recibo')
+GO
+INSERT INTO TipFormaPago (idTipFormaPago, desTipFormaPago) VALUES (3, 'Transferencia')
+GO
 CREATE TABLE TipIdioma (
     idTipIdioma INT NOT NULL PRIMARY KEY,
-    desTipIdioma NVARCHAR(50) NULL
+    desTipIdioma NVARCHAR(50) NULL,
+    SufInformes NVARCHAR(10) NULL
 )
 GO
 INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (0, '')
@@ -389,4 +563,24 @@ GO
 INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (1, 'ESPAÑOL')
 GO
 INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (2, 'INGLES')
+GO
+CREATE TABLE TipProvincia (
+    idTipProvincia INT NOT NULL PRIMARY KEY,
+    desTipProvincia NVARCHAR(100) NULL
+)
+GO
+INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (0, '')
+GO
+INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (1, 'Madrid')
+GO
+INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (2, 'Valencia')
+GO
+CREATE TABLE TipUnidadMedida (
+    idTipUnidadMedida INT NOT NULL PRIMARY KEY,
+    DesTipUnidadMedida NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipUnidadMedida (idTipUnidadMedida, DesTipUnidadMedida) VALUES (1, 'U')
+GO
+INSERT INTO TipUnidadMedida (idTipUnidadMedida, DesTipUnidadMedida) VALUES (2, 'CAJA')
 GO

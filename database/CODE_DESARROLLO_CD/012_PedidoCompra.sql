@@ -72,14 +72,6 @@ CREATE TABLE PedCompraSeguimiento (
     idPetOferta INT NULL
 )
 GO
-CREATE TABLE RlMatPro (
-    idRlMatPro INT NOT NULL PRIMARY KEY,
-    idProveedor INT NULL,
-    idMaterial INT NULL,
-    Precio FLOAT NULL,
-    Descuento FLOAT NULL
-)
-GO
 -- The sales order lines not yet ordered to a supplier.
 CREATE PROCEDURE PEA_EA_PedVentaCompra_T_General AS
 SELECT CAST(0 AS BIT) AS Seleccion, PedVenta.idPedVenta, PedVentaLinea.idPedVentaLinea, PedVenta.NumOficial, PedVenta.RazonSocial,
@@ -92,7 +84,7 @@ INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, 
 GO
 INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (1004, 1004, 1050, 'NumOficial', 1)
 GO
-INSERT INTO RlMatPro VALUES (1, 1, 3, 6.5, 0)
+INSERT INTO RlMatPro (idRlMatPro, idProveedor, idMaterial, Precio, Descuento) VALUES (1, 1, 3, 6.5, 0)
 GO
 UPDATE ProAnexo SET idTipIva = 1, idCnPago = 2, idTipFormaPago = 1 WHERE idProveedor = 1
 GO

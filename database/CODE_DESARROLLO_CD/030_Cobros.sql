@@ -4,8 +4,6 @@
 -- Related tables: columns in the order the record forms bind them (txt<table>_<n>: n = column index).
 CREATE TABLE TipEstadoCliente (idTipEstadoCliente INT NOT NULL PRIMARY KEY, desTipEstadoCliente NVARCHAR(50) NULL)
 GO
-CREATE TABLE TipFormaPago (idTipFormaPago INT NOT NULL PRIMARY KEY, desTipFormaPago NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipAgruparPreCli (idTipAgruparPreCli INT NOT NULL PRIMARY KEY, desTipAgruparPreCli NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipAgruparPedCli (idTipAgruparPedCli INT NOT NULL PRIMARY KEY, desTipAgruparPedCli NVARCHAR(50) NULL)
@@ -16,11 +14,7 @@ CREATE TABLE TipDiaPago (idTipDiaPago INT NOT NULL PRIMARY KEY, desTipDiaPago NV
 GO
 CREATE TABLE TipEntidadAseguradora (idTipEntidadAseguradora INT NOT NULL PRIMARY KEY, desTipEntidadAseguradora NVARCHAR(50) NULL)
 GO
-CREATE TABLE TipDomicilioCliente (idTipDomicilioCliente INT NOT NULL PRIMARY KEY, desTipDomicilioCliente NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipContacto (idTipContacto INT NOT NULL PRIMARY KEY, desTipContacto NVARCHAR(50) NULL)
-GO
-CREATE TABLE TipBanco (idTipBanco INT NOT NULL PRIMARY KEY, desTipBanco NVARCHAR(50) NULL, Entidad NVARCHAR(4) NULL)
 GO
 CREATE TABLE TipEspecialidad (idTipEspecialidad INT NOT NULL PRIMARY KEY, desTipEspecialidad NVARCHAR(50) NULL)
 GO
@@ -28,77 +22,10 @@ CREATE TABLE TipSituacionCobro (idTipSituacionCobro INT NOT NULL PRIMARY KEY, de
 GO
 CREATE TABLE TipEstanteria (idTipEstanteria INT NOT NULL PRIMARY KEY, desTipEstanteria NVARCHAR(50) NULL)
 GO
-CREATE TABLE CliAnexo (
-    idCliAnexo INT NOT NULL PRIMARY KEY,
-    idCliente INT NULL,
-    idTipIdentificacion INT NULL,
-    Identificacion NVARCHAR(50) NULL,
-    Riesgo BIT NULL DEFAULT 0,
-    CantidadRiesgo FLOAT NULL,
-    Notas NVARCHAR(500) NULL,
-    idTipEstadoCliente INT NULL,
-    idTipIva INT NULL,
-    idTipFormaPago INT NULL,
-    idCnPago INT NULL,
-    idTipAgruparPreCli INT NULL,
-    idTipAgruparPedCli INT NULL,
-    idTipAgruparAlbCli INT NULL,
-    CCCliente NVARCHAR(50) NULL,
-    CCVentas NVARCHAR(50) NULL,
-    idTipDiaPago INT NULL,
-    idTipIdioma INT NULL,
-    NumCopiasFactura INT NULL,
-    DuracionMaxima INT NULL,
-    idTipEntidadAseguradora INT NULL
-)
-GO
-CREATE TABLE CliDomicilio (
-    idCliDomicilio INT NOT NULL PRIMARY KEY,
-    idCliente INT NULL,
-    Direccion NVARCHAR(200) NULL,
-    Poblacion NVARCHAR(100) NULL,
-    idTipProvincia INT NULL,
-    CP NVARCHAR(10) NULL,
-    idTipDomicilioCliente INT NULL,
-    Predeterminado BIT NULL DEFAULT 0,
-    Nombre NVARCHAR(100) NULL
-)
-GO
-CREATE TABLE CliContacto (
-    idCliContacto INT NOT NULL PRIMARY KEY,
-    idCliente INT NULL,
-    idTipContacto INT NULL,
-    Opcion NVARCHAR(100) NULL,
-    Observaciones NVARCHAR(400) NULL
-)
-GO
-CREATE TABLE CliBanco (
-    idCliBanco INT NOT NULL PRIMARY KEY,
-    idCliente INT NULL,
-    Entidad NVARCHAR(4) NULL,
-    Sucursal NVARCHAR(4) NULL,
-    DC NVARCHAR(2) NULL,
-    Cuenta NVARCHAR(10) NULL,
-    idTipBanco INT NULL,
-    Predeterminado BIT NULL DEFAULT 0,
-    Observaciones NVARCHAR(400) NULL
-)
-GO
 CREATE TABLE RlPerCli (
     idRlPerCli INT NOT NULL PRIMARY KEY,
     idPersonal INT NULL,
     idCliente INT NULL
-)
-GO
-CREATE TABLE RlCntCli (
-    idRlCntCli INT NOT NULL PRIMARY KEY,
-    idCntFacturable INT NULL,
-    idCliente INT NULL,
-    NumRefInterna NVARCHAR(50) NULL,
-    NumReferencia NVARCHAR(50) NULL,
-    Precio FLOAT NULL,
-    NumContrato NVARCHAR(50) NULL,
-    Descuento NVARCHAR(20) NULL
 )
 GO
 CREATE TABLE CliEspecialidad (
@@ -106,15 +33,6 @@ CREATE TABLE CliEspecialidad (
     idCliente INT NULL,
     Observaciones NVARCHAR(400) NULL,
     idTipEspecialidad INT NULL
-)
-GO
-CREATE TABLE CliIdioma (
-    idCliIdioma INT NOT NULL PRIMARY KEY,
-    idCliente INT NULL,
-    idIdiomaPed INT NULL,
-    idIdiomaAlb INT NULL,
-    idIdiomaFac INT NULL,
-    idIdiomaPres INT NULL
 )
 GO
 CREATE TABLE Catalogo (
@@ -174,15 +92,6 @@ CREATE TABLE FaVentaRetencion (
     idFaVenta INT NULL,
     RetencionEur FLOAT NULL,
     Fecha DATETIME NULL
-)
-GO
--- The company (its tax id and remittance suffix for the C19 file) and its accounting folders (080 PRERutaC19).
-CREATE TABLE Empresa (
-    idEmpresa INT NOT NULL PRIMARY KEY,
-    Nombre NVARCHAR(200) NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    CIF NVARCHAR(20) NULL,
-    SufijoRemesas NVARCHAR(3) NULL
 )
 GO
 CREATE TABLE EmpContabilidad (
@@ -347,14 +256,6 @@ INSERT INTO TipEstadoCliente VALUES (1, 'Activo')
 GO
 INSERT INTO TipEstadoCliente VALUES (2, 'Bloqueado')
 GO
-INSERT INTO TipFormaPago VALUES (0, '')
-GO
-INSERT INTO TipFormaPago VALUES (1, 'Contado')
-GO
-INSERT INTO TipFormaPago VALUES (2, 'Domiciliacion bancaria')
-GO
-INSERT INTO TipFormaPago VALUES (3, 'Transferencia')
-GO
 INSERT INTO TipAgruparPreCli VALUES (0, '')
 GO
 INSERT INTO TipAgruparPreCli VALUES (1, 'Por cliente')
@@ -375,23 +276,11 @@ INSERT INTO TipEntidadAseguradora VALUES (0, '')
 GO
 INSERT INTO TipEntidadAseguradora VALUES (1, 'Credito y Caucion')
 GO
-INSERT INTO TipDomicilioCliente VALUES (0, '')
-GO
-INSERT INTO TipDomicilioCliente VALUES (1, 'Facturacion')
-GO
-INSERT INTO TipDomicilioCliente VALUES (2, 'Envio')
-GO
 INSERT INTO TipContacto VALUES (0, 'NO DEFINIDO')
 GO
 INSERT INTO TipContacto VALUES (1, 'Telefono')
 GO
 INSERT INTO TipContacto VALUES (2, 'Email')
-GO
-INSERT INTO TipBanco VALUES (0, '', '')
-GO
-INSERT INTO TipBanco VALUES (1, 'Banco Norte', '2100')
-GO
-INSERT INTO TipBanco VALUES (2, 'Caja Sur', '0049')
 GO
 INSERT INTO TipEspecialidad VALUES (0, '')
 GO
@@ -415,31 +304,25 @@ INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIdentificacion, Identificacion
 GO
 INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIdentificacion, Identificacion, Riesgo, CantidadRiesgo, idTipEstadoCliente, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, NumCopiasFactura) VALUES (2, 2, 1, '32000002X', 0, 0, 1, 1, 1, 1, 0, 1)
 GO
-INSERT INTO CliDomicilio VALUES (1, 1, 'Rua Nova 12', 'A Coruña', 1, '15001', 1, 1, 'Oficina')
+INSERT INTO CliDomicilio (idCliDomicilio, idCliente, Direccion, Poblacion, idTipProvincia, CP, idTipDomicilioCliente, Predeterminado, Nombre) VALUES (1, 1, 'Rua Nova 12', 'A Coruña', 1, '15001', 1, 1, 'Oficina')
 GO
-INSERT INTO CliDomicilio VALUES (2, 2, 'Calle Mayor 3', 'Madrid', 2, '28013', 1, 1, 'Casa')
+INSERT INTO CliDomicilio (idCliDomicilio, idCliente, Direccion, Poblacion, idTipProvincia, CP, idTipDomicilioCliente, Predeterminado, Nombre) VALUES (2, 2, 'Calle Mayor 3', 'Madrid', 2, '28013', 1, 1, 'Casa')
 GO
-INSERT INTO CliContacto VALUES (1, 1, 1, '981000001', 'Administracion')
+INSERT INTO CliContacto (idCliContacto, idCliente, idTipContacto, Opcion, Observaciones) VALUES (1, 1, 1, '981000001', 'Administracion')
 GO
-INSERT INTO CliContacto VALUES (2, 2, 2, 'ana@example.com', '')
+INSERT INTO CliContacto (idCliContacto, idCliente, idTipContacto, Opcion, Observaciones) VALUES (2, 2, 2, 'ana@example.com', '')
 GO
-INSERT INTO CliBanco VALUES (1, 1, '2100', '0418', '45', '0200051332', 1, 1, '')
+INSERT INTO CliBanco (idCliBanco, idCliente, Entidad, Sucursal, DC, Cuenta, idTipBanco, Predeterminado, Observaciones) VALUES (1, 1, '2100', '0418', '45', '0200051332', 1, 1, '')
 GO
-INSERT INTO CliBanco VALUES (2, 2, '0049', '1500', '05', '1234567890', 2, 1, '')
+INSERT INTO CliBanco (idCliBanco, idCliente, Entidad, Sucursal, DC, Cuenta, idTipBanco, Predeterminado, Observaciones) VALUES (2, 2, '0049', '1500', '05', '1234567890', 2, 1, '')
 GO
-INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio, idTipIva) VALUES (1, 'Mano de obra', 30, 1)
-GO
-INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio, idTipIva) VALUES (2, 'Desplazamiento', 15, 1)
-GO
-INSERT INTO RlCntCli VALUES (1, 1, 1, 'MO-1', 'REF-1', 28, 'C-2026', '0')
-GO
-INSERT INTO RlMatCli (idRlMatCli, idMaterial, idCliente, Descripcion, Referencia, Descuento, Precio, idProveedor) VALUES (1, 1, 1, 'Tuerca M8', 'T8', '0', 0.45, 1)
+INSERT INTO RlCntCli (idRlCntCli, idCntFacturable, idCliente, NumRefInterna, NumReferencia, Precio, NumContrato, Descuento) VALUES (1, 1, 1, 'MO-1', 'REF-1', 28, 'C-2026', '0')
 GO
 INSERT INTO RlPerCli VALUES (1, 1, 1)
 GO
 INSERT INTO CliEspecialidad VALUES (1, 1, '', 1)
 GO
-INSERT INTO CliIdioma VALUES (1, 1, 1, 1, 1, 1)
+INSERT INTO CliIdioma (idCliIdioma, idCliente, idIdiomaPed, idIdiomaAlb, idIdiomaFac, idIdiomaPres) VALUES (1, 1, 1, 1, 1, 1)
 GO
 INSERT INTO Catalogo VALUES (1, 'Catalogo general 2026', '01/01/2026')
 GO
@@ -497,12 +380,6 @@ GROUP BY Almacen.NomAlmacen, AlVenta.Fecha ORDER BY AlVenta.Fecha, Almacen.NomAl
 GO
 -- PBuscar_<entity>: the rows the searches of the customer's and the catalogue's record forms offer (@opcional = the
 -- record, @caso = the related table); the boxes take the columns at their CbBuscarPosicion, the code the ones it reads.
-CREATE PROCEDURE PBuscar_Cliente @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT idCliente, Nombre, RazonSocial FROM Cliente ORDER BY Nombre
-GO
-CREATE PROCEDURE PBuscar_PersonalActivo @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT idPersonal, Nombre, Apellido1, Apellido2 FROM Personal ORDER BY Nombre
-GO
 CREATE PROCEDURE PBuscar_CntCli @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idCntFacturable, Descripcion, Precio FROM CntFacturable ORDER BY Descripcion
 GO
@@ -512,9 +389,6 @@ FROM Material LEFT OUTER JOIN MtrTipo ON Material.idMtrTipo = MtrTipo.idMtrTipo 
 GO
 CREATE PROCEDURE PBuscar_Idioma @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idTipIdioma, desTipIdioma FROM TipIdioma WHERE idTipIdioma <> 0 ORDER BY desTipIdioma
-GO
-CREATE PROCEDURE PBuscar_CnPago @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT idCnPago, Descripcion, DtoProntoPago, RecargoFinanciero FROM CnPago ORDER BY Descripcion
 GO
 CREATE PROCEDURE PBuscar_TipDiaPago @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idTipDiaPago, desTipDiaPago, Dia1, Dia2, Dia3 FROM TipDiaPago ORDER BY idTipDiaPago

@@ -20,16 +20,6 @@ CREATE TABLE SubFamilia (
     Nombre NVARCHAR(100) NULL
 )
 GO
-CREATE TABLE RlMatPro (
-    idRlMatPro INT NOT NULL PRIMARY KEY,
-    idMaterial INT NULL,
-    idProveedor INT NULL,
-    Precio FLOAT NULL,
-    Observaciones NVARCHAR(200) NULL,
-    ReferenciaProveedor NVARCHAR(50) NULL,
-    Descuento FLOAT NULL
-)
-GO
 CREATE TABLE MatAlternativo (
     idMatAlternativo INT NOT NULL PRIMARY KEY,
     idMaterial INT NULL,
@@ -64,11 +54,6 @@ CREATE TABLE MatEstructura (
     idTipUniMedInt INT NULL,
     NombreKitVenta NVARCHAR(100) NULL,
     Cantidad FLOAT NULL
-)
-GO
-CREATE TABLE TipColor (
-    idTipColor INT NOT NULL PRIMARY KEY,
-    desTipColor NVARCHAR(50) NULL
 )
 GO
 CREATE TABLE TipComposicion (
@@ -143,30 +128,6 @@ CREATE TABLE MatEtiquetas (
     idMaterial INT NULL,
     CodigoBarra NVARCHAR(50) NULL,
     PVP FLOAT NULL
-)
-GO
-CREATE TABLE TipUnidadMedida (
-    idTipUnidadMedida INT NOT NULL PRIMARY KEY,
-    desTipUnidadMedida NVARCHAR(50) NULL
-)
-GO
-CREATE TABLE RlMatUdMedida (
-    idRlMatUdMedida INT NOT NULL PRIMARY KEY,
-    idMaterial INT NULL,
-    idTipUnidadMedida INT NULL,
-    Compra BIT NULL,
-    Interna BIT NULL,
-    Venta BIT NULL
-)
-GO
-CREATE TABLE MatUdMedidaAB (
-    idMatUdMedidaAB INT NOT NULL PRIMARY KEY,
-    idMaterial INT NULL,
-    idTipUniMedA INT NULL,
-    UnidadA NVARCHAR(50) NULL,
-    idTipUniMedB INT NULL,
-    UnidadB NVARCHAR(50) NULL,
-    Factor FLOAT NULL
 )
 GO
 CREATE TABLE CaracteristicaMaterial (
@@ -366,16 +327,6 @@ INSERT INTO TipUniMedInt (idTipUniMedInt, desTipUniMedInt) VALUES (0, '')
 GO
 INSERT INTO TipUniMedInt (idTipUniMedInt, desTipUniMedInt) VALUES (1, 'Unidad')
 GO
-INSERT INTO TipUnidadMedida (idTipUnidadMedida, desTipUnidadMedida) VALUES (1, 'Unidad')
-GO
-INSERT INTO TipUnidadMedida (idTipUnidadMedida, desTipUnidadMedida) VALUES (2, 'Caja')
-GO
-INSERT INTO TipColor (idTipColor, desTipColor) VALUES (0, '')
-GO
-INSERT INTO TipColor (idTipColor, desTipColor) VALUES (1, 'Negro')
-GO
-INSERT INTO TipColor (idTipColor, desTipColor) VALUES (2, 'Blanco')
-GO
 INSERT INTO TipComposicion (idTipComposicion, desTipComposicion, Lavar30, NoLejia, NoLavarSeco, NoPlanchar, PlancharCalorSuave, NoSecadora) VALUES (0, '', 0, 0, 0, 0, 0, 0)
 GO
 INSERT INTO TipComposicion (idTipComposicion, desTipComposicion, Lavar30, NoLejia, NoLavarSeco, NoPlanchar, PlancharCalorSuave, NoSecadora) VALUES (1, '100% Algodon', 1, 1, 0, 0, 1, 1)
@@ -561,16 +512,6 @@ CREATE TABLE MatNSerie (
     idAlCompraLin INT NULL,
     idMaterial INT NULL,
     idAlmacen INT NULL
-)
-GO
-CREATE TABLE AlVentaLinNSerie (
-    idAlVentaLinNSerie INT NOT NULL PRIMARY KEY,
-    idAlVentaLin INT NULL,
-    idMatNSerie INT NULL,
-    Cantidad FLOAT NULL,
-    idPedVentaLin INT NULL,
-    idOrdenTrabajoLin INT NULL,
-    Stockado FLOAT NULL
 )
 GO
 CREATE TABLE AlCompraLinNSerie (
