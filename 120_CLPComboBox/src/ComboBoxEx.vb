@@ -224,23 +224,6 @@ Public Class ComboBoxEx
         End If
     End Sub
 
-    ''' <summary>
-    ''' Como en .NET, el valor se busca convertido al tipo de la columna ValueMember de la tabla ("1" elige el id 1);
-    ''' el ComboBox de Mono compara sin convertir.
-    ''' </summary>
-    Public Shadows Property SelectedValue() As Object
-        Get
-            Return MyBase.SelectedValue
-        End Get
-        Set(ByVal value As Object)
-            Dim tabla As DataTable = TryCast(DataSource, DataTable)
-            If tabla IsNot Nothing AndAlso tabla.Columns.Contains(ValueMember) AndAlso value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso CStr(value) <> "" Then
-                value = Convert.ChangeType(value, tabla.Columns(ValueMember).DataType, CultureInfo.CurrentCulture)
-            End If
-            MyBase.SelectedValue = value
-        End Set
-    End Property
-
     Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
         AplicarColores()
         MyBase.OnEnabledChanged(e)
