@@ -155,7 +155,13 @@ Public Class MenuMdi
                                 End If
 
                             Case "FINANCIERO"
-                                CrearFormularioFicha(e.Item.Name, "F")
+                                ' A record form built in its part (not in this program) opens from the part named by
+                                ' the list's menu entry.
+                                If GetType(MenuMdi).Assembly.GetType(My.Application.Info.AssemblyName & "." & NEGGeneral.DameNombres(frmTabla.Name, Global.NEGGeneral.General.tipNombre.objeto)) Is Nothing Then
+                                    CrearFormularioFichaDLL(e.Item.Name, "N")
+                                Else
+                                    CrearFormularioFicha(e.Item.Name, "F")
+                                End If
                             Case "SIMPLE"
                                 CrearFormularioFicha(e.Item.Name, "S")
 

@@ -168,6 +168,30 @@ Partial Public Class AlVenta_F_General
         End Try
     End Sub
 
+    ' The two stock items AddItemContextMenuStreep puts in the menu: the stock of every line of the note, or of the
+    ' line shown, goes out of its warehouse once (NEGFichas.Almacen marks the line as applied).
+    Private Sub CMTbtnImprimirCuadricula_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMTbtnImprimirCuadricula.ItemClicked
+        Dim negAlmacen As New NEGFichas.Almacen
+        If tablaRel.ToUpper <> "ALVENTALIN" Then Exit Sub
+        Dim lineas As New List(Of Integer)
+        Select Case e.ClickedItem.Name.ToUpper
+            Case "STOCKTSTRIPMITEM"
+                For i As Integer = 0 To TDBGrid1.RowCount - 1
+                    lineas.Add(CInt(TDBGrid1.Item(i, "idAlVentaLin")))
+                Next
+            Case "STOCKLINEATSTRIPMITEM"
+                lineas.Add(CInt(idTablaRel))
+        End Select
+        For Each idLinea As Integer In lineas
+            If negAlmacen.EstadoStockLinea(idLinea, tablaRel) = False Then
+                negAlmacen.ActualizarStockVentaLinea(idLinea)
+            Else
+                MessageBox.Show(" El Stock de esta línea ya esta actualizado", "Actualizar Stock Línea", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        Next
+        If lineas.Count > 0 Then RefrescarGrid()
+    End Sub
+
     Private idMatAlmacen As Integer
     Private Sub BorrarRelaccionAlmacenMaterial()
         Try

@@ -374,6 +374,9 @@ Class Engine
             Case TypeOf st Is ProcedureStatementBody AndAlso (TypeOf st Is CreateProcedureStatement OrElse TypeOf st Is AlterProcedureStatement OrElse TypeOf st Is CreateOrAlterProcedureStatement)
                 StoreProc(DirectCast(st, ProcedureStatementBody), ps, TypeOf st Is CreateProcedureStatement)
                 DoneOk(ctx, 0, 0, False)
+            Case TypeOf st Is CreateFunctionStatement AndAlso TypeOf DirectCast(st, CreateFunctionStatement).ReturnType Is ScalarFunctionReturnType
+                CreateScalarFunction(DirectCast(st, CreateFunctionStatement), rw, ctx)
+                DoneOk(ctx, 0, 0, False)
             Case TypeOf st Is DropProcedureStatement
                 Dim s = DirectCast(st, DropProcedureStatement)
                 For Each o In s.Objects
@@ -901,6 +904,21 @@ Class Engine
                db, lname, name.BaseIdentifier.Value, def)
         Dim d As ProcDef = Nothing
         ProcCache.TryRemove(db & "." & lname, d)
+    End Sub
+
+    ''' <summary>A scalar function whose body returns one expression (BEGIN RETURN expr END) becomes a PostgreSQL SQL
+    ''' function of the database's schema; its parameters @x are named p_x.</summary>
+    Sub CreateScalarFunction(f As CreateFunctionStatement, rw As Rewriter, ctx As Ctx)
+        Dim sts = f.StatementList.Statements
+        If sts.Count = 1 AndAlso TypeOf sts(0) Is BeginEndBlockStatement Then sts = DirectCast(sts(0), BeginEndBlockStatement).StatementList.Statements
+        Dim body = rw.Emit(DirectCast(sts.Last(), ReturnStatement).Expression)
+        Dim pars As New List(Of String)()
+        For Each p In f.Parameters
+            Dim pn = "p_" & p.VariableName.Value.Substring(1).ToLowerInvariant()
+            body = body.Replace(Rewriter.VarOpen & p.VariableName.Value.ToLowerInvariant() & Rewriter.VarClose, pn)
+            pars.Add(pn & " " & Rewriter.PgType(p.DataType))
+        Next
+        RunSql($"CREATE OR REPLACE FUNCTION {Idents.Q(f.Name.BaseIdentifier.Value.ToLowerInvariant())}({String.Join(", ", pars)}) RETURNS {Rewriter.PgType(DirectCast(f.ReturnType, ScalarFunctionReturnType).DataType)} LANGUAGE sql AS $f$ SELECT {body} $f$", ctx, StmtMode.Silent, Nothing, 0)
     End Sub
 
     Sub DropProc(name As SchemaObjectName, ifExists As Boolean)

@@ -1,0 +1,429 @@
+-- Sales delivery notes and invoices (076 AlVenta_F_General, 092 FaVenta_T_General / FaVenta_F_General), notes to
+-- invoices (050), stock from notes (012), invoice lines updated (082), note lines added to an invoice (083), the
+-- stock movements (HisMovMat) and the rows they start from. Columns in the order the record forms bind them
+-- (text_<n>, txt<table>_<n>: n = column index); the columns only the code's SQL reads follow.
+CREATE TABLE AlVenta (
+    idAlVenta INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    FecFin DATETIME NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(200) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipEstadoAlVenta INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    idTipFormaPago INT NULL,
+    idCnPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    idCliBanco INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    idCliDomicilio INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    Provincia NVARCHAR(100) NULL,
+    CP NVARCHAR(10) NULL,
+    Hora NVARCHAR(8) NULL,
+    idPryGestion INT NULL
+)
+GO
+CREATE TABLE AlVentaLin (
+    idAlVentaLin INT NOT NULL PRIMARY KEY,
+    idAlVenta INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(4000) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    idPedVentaLinea INT NULL,
+    idTipEstadoAlVentaLin INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
+    idAlmacen INT NULL,
+    idTipEstadoStock INT NULL,
+    EtiquetaGenerada BIT NULL DEFAULT 0,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL
+)
+GO
+CREATE TABLE AlVentaLinNSerie (
+    idAlVentaLinNSerie INT NOT NULL PRIMARY KEY,
+    Cantidad FLOAT NULL,
+    idAlVentaLin INT NULL,
+    idMatNSerie INT NULL,
+    idOrdenTrabajoLin INT NULL,
+    idPedVentaLin INT NULL,
+    Stockado FLOAT NULL
+)
+GO
+CREATE TABLE AlVentaTransporte (
+    idAlVentaTransporte INT NOT NULL PRIMARY KEY,
+    idAlVenta INT NULL,
+    idTipAgenciaTrans INT NULL,
+    CIFTransportista NVARCHAR(20) NULL,
+    Nombre NVARCHAR(100) NULL,
+    Matricula NVARCHAR(20) NULL,
+    PesoBruto FLOAT NULL,
+    PesoNeto FLOAT NULL,
+    NumBultos INT NULL,
+    NumContenedores INT NULL,
+    TotPortes FLOAT NULL
+)
+GO
+CREATE TABLE AlVentaAnexo (
+    idAlVentaAnexo INT NOT NULL PRIMARY KEY,
+    idAlVenta INT NULL,
+    idPersonal INT NULL,
+    NumPedCliente NVARCHAR(50) NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    FechaEntrega DATETIME NULL,
+    Recibido NVARCHAR(100) NULL,
+    idTipEstado INT NULL,
+    idTipFirmReal INT NULL,
+    idTipFirmRev INT NULL,
+    idTipFirmAprob INT NULL
+)
+GO
+CREATE TABLE FaVenta (
+    idFaVenta INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(200) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idCliDomicilio INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    Provincia NVARCHAR(100) NULL,
+    CP NVARCHAR(10) NULL,
+    idCfgContador INT NULL,
+    idTipEstadoFaVenta INT NULL,
+    idTipFormaPago INT NULL,
+    idCnPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idTipDiaPago INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    idCliBanco INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    idTipIRPF INT NULL,
+    IRPFEur FLOAT NULL,
+    TotalSinRetencion FLOAT NULL,
+    Contabilizado BIT NULL,
+    idPryGestion INT NULL,
+    Hora NVARCHAR(8) NULL,
+    numremesa NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE FaVentaLin (
+    idFaVentaLin INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(4000) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    idAlVentaLin INT NULL,
+    idTipEstadoFaVentaLin INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL,
+    CCVenta NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE FaVentaTransporte (
+    idFaVentaTransporte INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    IDTipAgenciaTrans INT NULL,
+    CIFTransportista NVARCHAR(20) NULL,
+    Nombre NVARCHAR(100) NULL,
+    Matricula NVARCHAR(20) NULL,
+    PesoBruto FLOAT NULL,
+    PesoNeto FLOAT NULL,
+    NumBultos INT NULL,
+    NumContenedores INT NULL,
+    TotPortes FLOAT NULL
+)
+GO
+CREATE TABLE FaVentaAnexo (
+    idFaVentaAnexo INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    idTipFirmReal INT NULL,
+    idTipFirmRev INT NULL,
+    idTipFirmAprob INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    NumPedCliente NVARCHAR(50) NULL,
+    idPersonal INT NULL
+)
+GO
+CREATE TABLE FaVentaRetencion (
+    idFaVentaRetencion INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    idTipRetencion INT NULL,
+    RetencionPor FLOAT NULL,
+    RetencionEur FLOAT NULL,
+    Fecha DATETIME NULL
+)
+GO
+CREATE TABLE FaVentaLinActualizada (
+    idFaVentaLinActualizada INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    idFaVentaLin INT NULL,
+    CantAnterior float NULL,
+    Cantidad FLOAT NULL,
+    CantNueva FLOAT NULL,
+    PreUni FLOAT NULL,
+    PreUniAnterior FLOAT NULL,
+    PreUniNuevo FLOAT NULL,
+    Stock FLOAT NULL
+)
+GO
+CREATE TABLE CliVariosNIF (
+    idCliVariosNIF INT NOT NULL PRIMARY KEY,
+    NIF NVARCHAR(20) NULL,
+    idPresupuesto INT NULL,
+    idPedVenta INT NULL,
+    idAlVenta INT NULL,
+    idFaVenta INT NULL
+)
+GO
+CREATE TABLE PerComisionFaVenta (
+    idPerComisionFaVenta INT NOT NULL PRIMARY KEY,
+    idFaVentaLinea INT NULL,
+    idPersonal INT NULL,
+    desPersonal NVARCHAR(200) NULL,
+    ComisionPor FLOAT NULL,
+    ComisionEur FLOAT NULL
+)
+GO
+-- Stock movements (also written by stock regularisation, kits and purchases): the columns of the code's own
+-- CREATE TABLE (068 Ventas.crearHisMovMat), with the document number the later inserts add.
+CREATE TABLE HisMovMat (
+    idHisMovMat INT NOT NULL PRIMARY KEY,
+    Fecha DATETIME NULL,
+    Hora NVARCHAR(8) NULL,
+    idTipRegulacion INT NULL,
+    idAlVenta INT NULL,
+    idAlCompra INT NULL,
+    idPersonal INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    NumOficial NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE HisMovMatLinea (
+    idHisMovMatLinea INT NOT NULL PRIMARY KEY,
+    idHisMovMat INT NULL,
+    idMaterial INT NULL,
+    idAlmacen INT NULL,
+    StockAnterior FLOAT NULL,
+    StockActual FLOAT NULL,
+    CantidadDesviacion FLOAT NULL,
+    Observaciones NVARCHAR(4000) NULL
+)
+GO
+-- The states and lookups the forms' combos and the document chain read.
+CREATE TABLE TipEstadoAlVenta (idTipEstadoAlVenta INT NOT NULL PRIMARY KEY, DesTipEstadoAlVenta NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoAlVentaLin (idTipEstadoAlVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoAlVentaLin NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoStock (idTipEstadoStock INT NOT NULL PRIMARY KEY, DesTipEstadoStock NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoFaVenta (idTipEstadoFaVenta INT NOT NULL PRIMARY KEY, DesTipEstadoFaVenta NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoFaVentaLin (idTipEstadoFaVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoFaVentaLin NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipFormaPago (idTipFormaPago INT NOT NULL PRIMARY KEY, DesTipFormaPago NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipIRPF (idTipIRPF INT NOT NULL PRIMARY KEY, DesTipIRPF NVARCHAR(50) NULL, ValorReal FLOAT NULL)
+GO
+CREATE TABLE TipAgruparAlbCli (idTipAgruparAlbCli INT NOT NULL PRIMARY KEY, DesTipAgruparAlbCli NVARCHAR(50) NULL)
+GO
+INSERT INTO TipEstadoAlVenta VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipEstadoAlVenta VALUES (1, 'Facturado parcial')
+GO
+INSERT INTO TipEstadoAlVenta VALUES (2, 'Facturado')
+GO
+INSERT INTO TipEstadoAlVentaLin VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipEstadoAlVentaLin VALUES (1, 'Facturada')
+GO
+INSERT INTO TipEstadoStock VALUES (0, 'Sin actualizar')
+GO
+INSERT INTO TipEstadoStock VALUES (1, 'Actualizado')
+GO
+INSERT INTO TipEstadoFaVenta VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipEstadoFaVenta VALUES (1, 'Cobrada')
+GO
+INSERT INTO TipEstadoFaVentaLin VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipFormaPago VALUES (0, '')
+GO
+INSERT INTO TipFormaPago VALUES (1, 'Transferencia')
+GO
+INSERT INTO TipFormaPago VALUES (2, 'Recibo')
+GO
+INSERT INTO TipIRPF VALUES (0, '', 0)
+GO
+INSERT INTO TipIRPF VALUES (1, 'IRPF 15%', 15)
+GO
+INSERT INTO TipAgruparAlbCli VALUES (0, 'Por albaran')
+GO
+INSERT INTO TipAgruparAlbCli VALUES (1, 'Por cliente')
+GO
+-- What the chain reads of a client (issue 16's area owns the client tables: these go with theirs when merged).
+CREATE TABLE CliAnexo (
+    idCliAnexo INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idTipAgruparAlbCli INT NULL,
+    idTipDiaPago INT NULL
+)
+GO
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli) VALUES (2000, 1, 1)
+GO
+CREATE TABLE CliBanco (
+    idCliBanco INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idTipBanco INT NULL,
+    Predeterminado BIT NULL
+)
+GO
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli) VALUES (2001, 2, 0)
+GO
+-- The counters of the two documents, linked to their menu entries (predefined).
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (2000, 'Albaranes de venta', 'AV', '', 5, 1, 1, 1)
+GO
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (2001, 'Facturas de venta', 'FV', '', 5, 1, 1, 1)
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (2000, 2000, 2000, 'AlVenta', 1)
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (2001, 2001, 2010, 'FaVenta', 1)
+GO
+-- Seed documents: two delivery notes (one per client) with their lines, one invoice of the first client.
+INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoAlVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, Hora)
+VALUES (1, 'AV00001', '2026-12-01', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 0, 1, 1, 20, 0, 0, 20, 1, 4.2, 0, 0, 0, 0, 24.2, 2000, 0, 0, '10:00:00')
+GO
+INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoAlVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, Hora)
+VALUES (2, 'AV00002', '2026-12-02', 2, 'Ana Torres', 'Ana Torres Gil', 0, 2, 1, 24, 0, 0, 24, 1, 5.04, 0, 0, 0, 0, 29.04, 2000, 0, 0, '11:00:00')
+GO
+INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna)
+VALUES (1, 1, 1, 1, -1, 'Tuerca M8', 20, 0.5, 10, 0, 0, 1, 2.1, 12.1, 0, 1, 0, 20)
+GO
+INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna)
+VALUES (2, 1, 2, 2, -1, 'Tornillo M8', 2, 5, 10, 0, 0, 1, 2.1, 12.1, 0, 1, 0, 2)
+GO
+INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna)
+VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 2, 12, 24, 0, 0, 1, 5.04, 29.04, 0, 1, 0, 2)
+GO
+INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, Hora)
+VALUES (1, 'FV00001', '2026-11-20', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 2001, 0, 1, 1, 12, 0, 0, 12, 1, 2.52, 0, 0, 0, 0, 14.52, 0, 0, 0, 0, 14.52, 0, '09:30:00')
+GO
+INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna)
+VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 1, 12, 12, 0, 0, 1, 2.52, 14.52, -1, 0, 1)
+GO
+-- The lists' saved queries.
+CREATE PROCEDURE AlVenta_T_General_Todos AS
+SELECT AlVenta.idAlVenta, AlVenta.NumOficial, AlVenta.Fecha, AlVenta.RazonSocial, TipEstadoAlVenta.DesTipEstadoAlVenta, AlVenta.BaseImponible, AlVenta.Total
+FROM AlVenta LEFT OUTER JOIN TipEstadoAlVenta ON AlVenta.idTipEstadoAlVenta = TipEstadoAlVenta.idTipEstadoAlVenta
+ORDER BY AlVenta.idAlVenta
+GO
+CREATE PROCEDURE FaVenta_T_General_Todos AS
+SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial, TipEstadoFaVenta.DesTipEstadoFaVenta, FaVenta.BaseImponible, FaVenta.Total
+FROM FaVenta LEFT OUTER JOIN TipEstadoFaVenta ON FaVenta.idTipEstadoFaVenta = TipEstadoFaVenta.idTipEstadoFaVenta
+ORDER BY FaVenta.idFaVenta
+GO
+INSERT INTO Consulta VALUES (2000, 1, 'AlVenta_T_General', 'Todos', 1)
+GO
+INSERT INTO Consulta VALUES (2010, 1, 'FaVenta_T_General', 'Todos', 1)
+GO
+-- P<form>: the rows of each related table (@caso) of the record, the table's columns first.
+CREATE PROCEDURE PAlVenta_F_General @AlVenta INT, @caso NVARCHAR(50) AS
+IF @caso = 'alventalin'
+    SELECT AlVentaLin.*, Almacen.NomAlmacen, TipIva.DesTipIva, TipEstadoAlVentaLin.DesTipEstadoAlVentaLin, TipEstadoStock.DesTipEstadoStock
+    FROM AlVentaLin LEFT OUTER JOIN Almacen ON AlVentaLin.idAlmacen = Almacen.idAlmacen
+        LEFT OUTER JOIN TipIva ON AlVentaLin.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN TipEstadoAlVentaLin ON AlVentaLin.idTipEstadoAlVentaLin = TipEstadoAlVentaLin.idTipEstadoAlVentaLin
+        LEFT OUTER JOIN TipEstadoStock ON AlVentaLin.idTipEstadoStock = TipEstadoStock.idTipEstadoStock
+    WHERE AlVentaLin.idAlVenta = @AlVenta ORDER BY AlVentaLin.Orden, AlVentaLin.idAlVentaLin
+IF @caso = 'alventatransporte'
+    SELECT * FROM AlVentaTransporte WHERE idAlVenta = @AlVenta ORDER BY idAlVentaTransporte
+IF @caso = 'alventaanexo'
+    SELECT * FROM AlVentaAnexo WHERE idAlVenta = @AlVenta ORDER BY idAlVentaAnexo
+GO
+CREATE PROCEDURE PFaVenta_F_General @FaVenta INT, @caso NVARCHAR(50) AS
+IF @caso = 'faventalin'
+    SELECT FaVentaLin.*, TipIva.DesTipIva, TipEstadoFaVentaLin.DesTipEstadoFaVentaLin, CAST(NULL AS NVARCHAR(50)) AS DesTipColor
+    FROM FaVentaLin LEFT OUTER JOIN TipIva ON FaVentaLin.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN TipEstadoFaVentaLin ON FaVentaLin.idTipEstadoFaVentaLin = TipEstadoFaVentaLin.idTipEstadoFaVentaLin
+    WHERE FaVentaLin.idFaVenta = @FaVenta ORDER BY FaVentaLin.Orden, FaVentaLin.idFaVentaLin
+IF @caso = 'faventatransporte'
+    SELECT * FROM FaVentaTransporte WHERE idFaVenta = @FaVenta ORDER BY idFaVentaTransporte
+IF @caso = 'faventaanexo'
+    SELECT * FROM FaVentaAnexo WHERE idFaVenta = @FaVenta ORDER BY idFaVentaAnexo
+GO
+-- PEA_<form>: the action forms' grids. Notes to invoices: the note lines not yet invoiced, with their note's
+-- header (totals, VAT and discounts the invoice is calculated from).
+CREATE PROCEDURE PEA_EA_AlVenta_T_General AS
+SELECT CAST(0 AS BIT) AS Seleccion, AlVentaLin.idAlVentaLin, AlVenta.idAlVenta, AlVenta.NumOficial, AlVenta.Fecha, AlVenta.idCliente,
+    AlVenta.RazonSocial, AlVentaLin.DesLinea, AlVentaLin.Cantidad, AlVentaLin.PreUni, AlVentaLin.SubTotal AS SubTotalLinea,
+    AlVenta.idTipIva, AlVenta.DescPor, AlVenta.RecargEquivPor, AlVenta.RecargFinanPor, AlVenta.DescProPagoPor, AlVenta.Total
+FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta
+WHERE ISNULL(AlVentaLin.idTipEstadoAlVentaLin, 0) = 0
+ORDER BY AlVenta.Fecha, AlVentaLin.idAlVentaLin
+GO
+-- Stock from notes: the note lines of a stock-managed article with a warehouse whose stock is not applied yet.
+CREATE PROCEDURE PEA_EA_ActualizarAlVenta_T_General AS
+SELECT CAST(0 AS BIT) AS Seleccion, AlVentaLin.idAlVentaLin, AlVenta.idAlVenta, AlVenta.NumOficial, AlVenta.Fecha, AlVenta.RazonSocial,
+    AlVentaLin.idMaterial, AlVentaLin.DesLinea, AlVentaLin.idAlmacen, Almacen.NomAlmacen, AlVentaLin.Cantidad
+FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta
+    INNER JOIN Almacen ON AlVentaLin.idAlmacen = Almacen.idAlmacen
+WHERE ISNULL(AlVentaLin.idTipEstadoStock, 0) = 0
+ORDER BY AlVenta.Fecha, AlVentaLin.idAlVentaLin
+GO
+-- TABLA_DESC: the name a document table is told by in the document chain's messages (068 PrilaLin.Contador).
+CREATE FUNCTION dbo.TABLA_DESC (@Tabla NVARCHAR(128)) RETURNS NVARCHAR(128) AS
+BEGIN
+    RETURN @Tabla
+END
+GO
