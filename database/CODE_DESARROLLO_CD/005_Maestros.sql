@@ -169,7 +169,13 @@ CREATE TABLE PryGestion (
     idCliente INT NULL,
     NumOficial NVARCHAR(50) NULL,
     idPresupuesto INT NULL,
-    EstadoProyecto BIT NULL
+    EstadoProyecto BIT NULL,
+    FechaInicio DATETIME NULL,
+    FechaFinPrevista DATETIME NULL,
+    FechaFin DATETIME NULL,
+    idTipPryGestion INT NULL,
+    DesarrolloBase BIT NULL,
+    RutaServidor NVARCHAR(200) NULL
 )
 GO
 INSERT INTO PryGestion (idPryGestion, Nombre, idCliente, NumOficial, EstadoProyecto) VALUES (1, 'Reforma nave', 1, 'PRY-0001', 0)

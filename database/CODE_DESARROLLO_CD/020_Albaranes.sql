@@ -276,6 +276,15 @@ CREATE TABLE TipFormaPago (idTipFormaPago INT NOT NULL PRIMARY KEY, DesTipFormaP
 GO
 CREATE TABLE TipIRPF (idTipIRPF INT NOT NULL PRIMARY KEY, DesTipIRPF NVARCHAR(50) NULL, ValorReal FLOAT NULL)
 GO
+CREATE TABLE TipColor (idTipColor INT NOT NULL PRIMARY KEY, DesTipColor NVARCHAR(50) NULL)
+GO
+INSERT INTO TipColor VALUES (0, '')
+GO
+CREATE TABLE TipDiaPago (idTipDiaPago INT NOT NULL PRIMARY KEY, DesTipDiaPago NVARCHAR(50) NULL)
+GO
+-- The menu entries (idCfgCampo) whose record form shows the size and tone of a line.
+CREATE TABLE EmpEspecifico (idEmpEspecifico INT NOT NULL PRIMARY KEY, idCfgCampo INT NULL)
+GO
 CREATE TABLE TipAgruparAlbCli (idTipAgruparAlbCli INT NOT NULL PRIMARY KEY, DesTipAgruparAlbCli NVARCHAR(50) NULL)
 GO
 INSERT INTO TipEstadoAlVenta VALUES (0, 'Pendiente')
@@ -308,11 +317,31 @@ INSERT INTO TipIRPF VALUES (0, '', 0)
 GO
 INSERT INTO TipIRPF VALUES (1, 'IRPF 15%', 15)
 GO
+INSERT INTO TipDiaPago VALUES (0, '')
+GO
+INSERT INTO TipDiaPago VALUES (1, 'Dia 10')
+GO
 INSERT INTO TipAgruparAlbCli VALUES (0, 'Por albaran')
 GO
 INSERT INTO TipAgruparAlbCli VALUES (1, 'Por cliente')
 GO
 -- What the chain reads of a client (issue 16's area owns the client tables: these go with theirs when merged).
+-- The project links of document lines (projects area: goes with its tables when merged).
+CREATE TABLE RlPryPre (
+    idRlPryPre INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    Cantidad FLOAT NULL,
+    idFaVentaLin INT NULL,
+    idFaCompraLin INT NULL,
+    idPreLinea INT NULL,
+    idAlVentaLin INT NULL,
+    idAlCompraLin INT NULL,
+    idPedCompraLinea INT NULL,
+    idPedVentaLinea INT NULL
+)
+GO
+INSERT INTO RlPryPre (idRlPryPre, idPryGestion, Cantidad, idAlVentaLin) VALUES (2000, 1, 2, 3)
+GO
 CREATE TABLE CliAnexo (
     idCliAnexo INT NOT NULL PRIMARY KEY,
     idCliente INT NULL,
@@ -320,7 +349,7 @@ CREATE TABLE CliAnexo (
     idTipDiaPago INT NULL
 )
 GO
-INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli) VALUES (2000, 1, 1)
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli, idTipDiaPago) VALUES (2000, 2000, 1, 1)
 GO
 CREATE TABLE CliBanco (
     idCliBanco INT NOT NULL PRIMARY KEY,
@@ -329,7 +358,12 @@ CREATE TABLE CliBanco (
     Predeterminado BIT NULL
 )
 GO
-INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli) VALUES (2001, 2, 0)
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli) VALUES (2001, 2001, 0)
+GO
+-- Two clients of this area's documents; their invoices take the address written on the note (TextoEditable).
+INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, TextoEditable, Activo) VALUES (2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 1, 1, 1)
+GO
+INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, TextoEditable, Activo) VALUES (2001, 'Bar Central', 'Bar Central C.B.', 1, 1, 1)
 GO
 -- The counters of the two documents, linked to their menu entries (predefined).
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (2000, 'Albaranes de venta', 'AV', '', 5, 1, 1, 1)
@@ -341,26 +375,26 @@ GO
 INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (2001, 2001, 2010, 'FaVenta', 1)
 GO
 -- Seed documents: two delivery notes (one per client) with their lines, one invoice of the first client.
-INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoAlVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, Hora)
-VALUES (1, 'AV00001', '2026-12-01', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 0, 1, 1, 20, 0, 0, 20, 1, 4.2, 0, 0, 0, 0, 24.2, 2000, 0, 0, '10:00:00')
+INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoAlVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, Hora, Direccion, Poblacion)
+VALUES (1, 'AV00001', '2026-12-01', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 0, 1, 1, 20, 0, 0, 20, 1, 4.2, 0, 0, 0, 0, 24.2, 2000, 0, 0, '10:00:00', 'Calle Mayor 3', 'Lugo')
 GO
-INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoAlVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, Hora)
-VALUES (2, 'AV00002', '2026-12-02', 2, 'Ana Torres', 'Ana Torres Gil', 0, 2, 1, 24, 0, 0, 24, 1, 5.04, 0, 0, 0, 0, 29.04, 2000, 0, 0, '11:00:00')
-GO
-INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna)
-VALUES (1, 1, 1, 1, -1, 'Tuerca M8', 20, 0.5, 10, 0, 0, 1, 2.1, 12.1, 0, 1, 0, 20)
+INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoAlVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, Hora, Direccion, Poblacion)
+VALUES (2, 'AV00002', '2026-12-02', 2001, 'Bar Central', 'Bar Central C.B.', 0, 2, 1, 24, 0, 0, 24, 1, 5.04, 0, 0, 0, 0, 29.04, 2000, 0, 0, '11:00:00', 'Plaza Real 1', 'Ourense')
 GO
 INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna)
-VALUES (2, 1, 2, 2, -1, 'Tornillo M8', 2, 5, 10, 0, 0, 1, 2.1, 12.1, 0, 1, 0, 2)
+VALUES (1, 1, 1, 1, -1, 'Tuerca M8', 20, 0.5, 10, 0, 0, 1, 2.1, 10, 0, 1, 0, 20)
 GO
 INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna)
-VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 2, 12, 24, 0, 0, 1, 5.04, 29.04, 0, 1, 0, 2)
+VALUES (2, 1, 2, 2, -1, 'Tornillo M8', 2, 5, 10, 0, 0, 1, 2.1, 10, 0, 1, 0, 2)
+GO
+INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna)
+VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 2, 12, 24, 0, 0, 1, 5.04, 24, 0, 1, 0, 2)
 GO
 INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, Hora)
-VALUES (1, 'FV00001', '2026-11-20', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 2001, 0, 1, 1, 12, 0, 0, 12, 1, 2.52, 0, 0, 0, 0, 14.52, 0, 0, 0, 0, 14.52, 0, '09:30:00')
+VALUES (1, 'FV00001', '2026-11-20', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 1, 1, 12, 0, 0, 12, 1, 2.52, 0, 0, 0, 0, 14.52, 0, 0, 0, 0, 14.52, 0, '09:30:00')
 GO
 INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna)
-VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 1, 12, 12, 0, 0, 1, 2.52, 14.52, -1, 0, 1)
+VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 1, 12, 12, 0, 0, 1, 2.52, 12, -1, 0, 1)
 GO
 -- The lists' saved queries.
 CREATE PROCEDURE AlVenta_T_General_Todos AS
@@ -393,7 +427,8 @@ IF @caso = 'alventaanexo'
 GO
 CREATE PROCEDURE PFaVenta_F_General @FaVenta INT, @caso NVARCHAR(50) AS
 IF @caso = 'faventalin'
-    SELECT FaVentaLin.*, TipIva.DesTipIva, TipEstadoFaVentaLin.DesTipEstadoFaVentaLin, CAST(NULL AS NVARCHAR(50)) AS DesTipColor
+    SELECT FaVentaLin.*, TipIva.DesTipIva, TipEstadoFaVentaLin.DesTipEstadoFaVentaLin, CAST(NULL AS NVARCHAR(50)) AS DesTipColor,
+        CAST(NULL AS NVARCHAR(50)) AS GrupoTalla, CAST(NULL AS NVARCHAR(50)) AS Talla
     FROM FaVentaLin LEFT OUTER JOIN TipIva ON FaVentaLin.idTipIva = TipIva.idTipIva
         LEFT OUTER JOIN TipEstadoFaVentaLin ON FaVentaLin.idTipEstadoFaVentaLin = TipEstadoFaVentaLin.idTipEstadoFaVentaLin
     WHERE FaVentaLin.idFaVenta = @FaVenta ORDER BY FaVentaLin.Orden, FaVentaLin.idFaVentaLin

@@ -1,0 +1,39 @@
+' Delivery notes to invoices (050 EA_AlVenta_T_General, "Generar Facturas" through NEGPrilaLin.Ventas): the ticked
+' note lines become invoice lines, one invoice per note or per client as CliAnexo groups them, the note lines are
+' marked invoiced and their project links point at the invoice lines; with nothing ticked nothing is made.
+<Collection("BaseDatosAlbaranes")>
+Public Class FacturarAlbaranesTests
+
+    Private Shared Function Vista(ByVal f As Form) As DevExpress.XtraGrid.Views.Grid.GridView
+        Return CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+    End Function
+
+    Private Shared Function Facturas() As Double
+        Return BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVenta")
+    End Function
+
+    <Fact>
+    Public Sub GenerarFacturasAgrupaPorClienteYMarcaLasLineas()
+        Dim antes = Facturas()
+        Using avisos As New Mensajes
+            Using f As New PREEAAlVenta.EA_AlVenta_T_General
+                f.Show()
+                f.EjecutarProceso("ActualizarDatos")
+                Assert.Equal(antes, Facturas())
+                Dim grid = Vista(f)
+                For h As Integer = 0 To grid.RowCount - 1
+                    grid.SetRowCellValue(h, "Seleccion", True)
+                Next
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Equal(1, avisos.Textos.Count)
+            Assert.Contains("Debe seleccionar alguna línea", avisos.Textos(0))
+        End Using
+        Assert.Equal(antes + 2, Facturas())
+        Assert.Equal(2.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin INNER JOIN FaVenta ON FaVentaLin.idFaVenta = FaVenta.idFaVenta WHERE FaVenta.idCliente = 2000 AND FaVentaLin.idAlVentaLin IN (1, 2)"))
+        Assert.Equal(20.0, BaseDatosAlbaranes.Numero("SELECT SubTotal FROM FaVenta WHERE idCliente = 2000 AND idFaVenta > 1"))
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM AlVentaLin WHERE idTipEstadoAlVentaLin = 0"))
+        Assert.Equal(BaseDatosAlbaranes.Numero("SELECT idFaVentaLin FROM FaVentaLin WHERE idAlVentaLin = 3"), BaseDatosAlbaranes.Numero("SELECT idFaVentaLin FROM RlPryPre WHERE idRlPryPre = 2000"))
+    End Sub
+
+End Class
