@@ -326,6 +326,24 @@ GO
 INSERT INTO TipAgruparAlbCli VALUES (1, 'Por cliente')
 GO
 -- What the chain reads of a client (issue 16's area owns the client tables: these go with theirs when merged).
+-- The units an article is sold, bought and kept in and their factors (articles area: goes with its tables when merged).
+CREATE TABLE RlMatUdMedida (
+    idRlMatUdMedida INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idTipUnidadMedida INT NULL,
+    Venta BIT NULL,
+    Compra BIT NULL,
+    Interna BIT NULL
+)
+GO
+CREATE TABLE MatUdMedidaAB (
+    idMatUdMedidaAB INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idTipUniMedA INT NULL,
+    idTipUniMedB INT NULL,
+    Factor FLOAT NULL
+)
+GO
 -- The project links of document lines (projects area: goes with its tables when merged).
 CREATE TABLE RlPryPre (
     idRlPryPre INT NOT NULL PRIMARY KEY,
@@ -391,10 +409,13 @@ INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFactura
 VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 2, 12, 24, 0, 0, 1, 5.04, 24, 0, 1, 0, 2)
 GO
 INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, Hora)
-VALUES (1, 'FV00001', '2026-11-20', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 1, 1, 12, 0, 0, 12, 1, 2.52, 0, 0, 0, 0, 14.52, 0, 0, 0, 0, 14.52, 0, '09:30:00')
+VALUES (1, 'FV00001', '2026-11-20', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 0, 0, 0, 0, 16.94, 0, '09:30:00')
 GO
 INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna)
 VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 1, 12, 12, 0, 0, 1, 2.52, 12, -1, 0, 1)
+GO
+INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna)
+VALUES (2, 1, 2, 1, -1, 'Tuerca M8', 4, 0.5, 2, 0, 0, 1, 0.42, 2, -1, 0, 4)
 GO
 -- The lists' saved queries.
 CREATE PROCEDURE AlVenta_T_General_Todos AS
@@ -461,4 +482,22 @@ CREATE FUNCTION dbo.TABLA_DESC (@Tabla NVARCHAR(128)) RETURNS NVARCHAR(128) AS
 BEGIN
     RETURN @Tabla
 END
+GO
+-- Invoice lines between two dates (082), sales or purchases (@tipo), with the new quantity and price the user types
+-- and whether the stock follows the change.
+CREATE PROCEDURE PEA_EA_ActualizarLineasFactura_T_General @tipo NVARCHAR(20), @fini DATETIME, @ffin DATETIME AS
+IF @tipo = 'VENTAS'
+    SELECT CAST(0 AS BIT) AS Seleccion, FaVenta.idFaVenta, FaVentaLin.idFaVentaLin, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial,
+        FaVentaLin.idMaterial, FaVentaLin.idCntFacturable, FaVentaLin.DesLinea, AlVentaLin.idAlmacen, FaVentaLin.Cantidad,
+        CAST(NULL AS FLOAT) AS [Cantidad Nueva], FaVentaLin.PreUni, CAST(NULL AS FLOAT) AS [PreUni Nuevo], CAST(1 AS BIT) AS [Re-Actualizar Stock]
+    FROM FaVentaLin INNER JOIN FaVenta ON FaVentaLin.idFaVenta = FaVenta.idFaVenta
+        LEFT OUTER JOIN AlVentaLin ON FaVentaLin.idAlVentaLin = AlVentaLin.idAlVentaLin
+    WHERE FaVenta.Fecha BETWEEN @fini AND @ffin ORDER BY FaVenta.Fecha, FaVentaLin.idFaVentaLin
+IF @tipo = 'COMPRAS'
+    SELECT CAST(0 AS BIT) AS Seleccion, FaCompra.idFaCompra, FaCompraLin.idFaCompraLin, FaCompra.NumOficial, FaCompra.Fecha,
+        FaCompraLin.idMaterial, FaCompraLin.idCntFacturable, FaCompraLin.DesLinea, AlCompraLin.idAlmacen, FaCompraLin.Cantidad,
+        CAST(NULL AS FLOAT) AS [Cantidad Nueva], FaCompraLin.PreUni, CAST(NULL AS FLOAT) AS [PreUni Nuevo], CAST(1 AS BIT) AS [Re-Actualizar Stock]
+    FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra
+        LEFT OUTER JOIN AlCompraLin ON FaCompraLin.idAlCompraLin = AlCompraLin.idAlCompraLin
+    WHERE FaCompra.Fecha BETWEEN @fini AND @ffin ORDER BY FaCompra.Fecha, FaCompraLin.idFaCompraLin
 GO

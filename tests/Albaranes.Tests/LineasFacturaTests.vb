@@ -1,0 +1,47 @@
+' Invoice lines updated (082 EA_ActualizarLineasFactura_T_General, "Actualizar Facturas"): the sales invoice lines
+' between two dates; a new quantity moves the stock and the movement, a new price recalculates the line and the
+' invoice, both are recorded in FaVentaLinActualizada; a quantity the stock can't give is refused and told.
+<Collection("BaseDatosAlbaranes")>
+Public Class LineasFacturaTests
+
+    Private Shared Function Abrir() As PREEAActualizarLineasFactura.EA_ActualizarLineasFactura_T_General
+        Dim f As New PREEAActualizarLineasFactura.EA_ActualizarLineasFactura_T_General
+        f.Show()
+        CType(f.Controls.Find("FIni", True)(0), DateTimePicker).Value = New Date(2026, 11, 1)
+        CType(f.Controls.Find("FFin", True)(0), DateTimePicker).Value = New Date(2026, 11, 30)
+        CType(f.Controls.Find("RB_FV", True)(0), RadioButton).PerformClick()
+        Return f
+    End Function
+
+    Private Shared Sub Cambiar(ByVal f As Form, ByVal idLinea As Integer, ByVal columna As String, ByVal valor As Double)
+        Dim grid = CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        For h As Integer = 0 To grid.RowCount - 1
+            If CInt(grid.GetRowCellValue(h, "idFaVentaLin")) = idLinea Then
+                grid.SetRowCellValue(h, columna, valor)
+                grid.SetRowCellValue(h, "Seleccion", True)
+            End If
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub NuevaCantidadYPrecioSeGrabanYLaCantidadSinStockSeRechaza()
+        Dim stock = BaseDatosAlbaranes.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial=1 AND idAlmacen=1")
+        Using avisos As New Mensajes
+            Using f = Abrir()
+                Cambiar(f, 2, "Cantidad Nueva", 6)
+                Cambiar(f, 2, "PreUni Nuevo", 1)
+                Cambiar(f, 1, "Cantidad Nueva", 1000)
+                f.EjecutarProceso("ActualizarFacturas")
+            End Using
+            Assert.Single(avisos.Textos)
+            Assert.Contains("Llave inglesa", avisos.Textos(0))
+        End Using
+        Assert.Equal(6.0, BaseDatosAlbaranes.Numero("SELECT Cantidad FROM FaVentaLin WHERE idFaVentaLin=2"))
+        Assert.Equal(6.0, BaseDatosAlbaranes.Numero("SELECT SubTotal FROM FaVentaLin WHERE idFaVentaLin=2"))
+        Assert.Equal(1.0, BaseDatosAlbaranes.Numero("SELECT Cantidad FROM FaVentaLin WHERE idFaVentaLin=1"))
+        Assert.Equal(stock - 2, BaseDatosAlbaranes.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial=1 AND idAlmacen=1"))
+        Assert.Equal(6.0, BaseDatosAlbaranes.Numero("SELECT CantNueva FROM FaVentaLinActualizada WHERE idFaVentaLin=2"))
+        Assert.Equal(18.0, BaseDatosAlbaranes.Numero("SELECT SubTotal FROM FaVenta WHERE idFaVenta=1"))
+    End Sub
+
+End Class
