@@ -287,9 +287,9 @@ CREATE TABLE EmpEspecifico (idEmpEspecifico INT NOT NULL PRIMARY KEY, idCfgCampo
 GO
 CREATE TABLE TipAgruparAlbCli (idTipAgruparAlbCli INT NOT NULL PRIMARY KEY, DesTipAgruparAlbCli NVARCHAR(50) NULL)
 GO
-INSERT INTO TipEstadoAlVenta VALUES (0, 'Pendiente')
+INSERT INTO TipEstadoAlVenta VALUES (0, 'No facturado')
 GO
-INSERT INTO TipEstadoAlVenta VALUES (1, 'Facturado parcial')
+INSERT INTO TipEstadoAlVenta VALUES (1, 'Parcialmente facturado')
 GO
 INSERT INTO TipEstadoAlVenta VALUES (2, 'Facturado')
 GO
@@ -405,8 +405,8 @@ GO
 INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna)
 VALUES (2, 1, 2, 2, -1, 'Tornillo M8', 2, 5, 10, 0, 0, 1, 2.1, 10, 0, 1, 0, 2)
 GO
-INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna)
-VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 2, 12, 24, 0, 0, 1, 5.04, 24, 0, 1, 0, 2)
+INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna, idPedVentaLinea)
+VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 2, 12, 24, 0, 0, 1, 5.04, 24, 0, 1, 0, 2, 2000)
 GO
 INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, Hora)
 VALUES (1, 'FV00001', '2026-11-20', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 0, 0, 0, 0, 16.94, 0, '09:30:00')

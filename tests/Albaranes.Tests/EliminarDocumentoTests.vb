@@ -1,0 +1,31 @@
+' Deleting a sales document (the main window's Eliminar: 070 NEGMenuMDI.General.eliminarRelacion, with the company's
+' cascade flag, through 065 NEGCircuitoVentasEstados.General.borrado and 069 NEGGeneral.General.EliminarRelacion):
+' an invoice deleted gives its delivery note back to "not invoiced" and its lines to pending.
+<Collection("BaseDatosAlbaranes")>
+Public Class EliminarDocumentoTests
+
+    Private ReadOnly mBD As BaseDatosAlbaranes
+
+    Public Sub New(ByVal bd As BaseDatosAlbaranes)
+        mBD = bd
+    End Sub
+
+    <Fact>
+    Public Sub BorrarUnaFacturaDevuelveSuAlbaranAPendiente()
+        mBD.Ejecutar("INSERT INTO AlVenta (idAlVenta, NumOficial, idCliente, idTipEstadoAlVenta) VALUES (2100, 'AV02100', 2000, 2)")
+        mBD.Ejecutar("INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, DesLinea, Cantidad, idTipEstadoAlVentaLin) VALUES (2100, 2100, 'Tuerca M8', 1, 1)")
+        mBD.Ejecutar("INSERT INTO FaVenta (idFaVenta, NumOficial, idCliente) VALUES (2100, 'FV02100', 2000)")
+        mBD.Ejecutar("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, idAlVentaLin, Cantidad) VALUES (2100, 2100, 2100, 1)")
+        Using avisos As New Mensajes
+            Dim circuito As New NEGCircuitoVentasEstados.General
+            circuito.borrado(2100, "FaVenta")
+            Dim general As New NEGGeneral.General
+            general.EliminarRelacion("FaVenta", 2100, -1)
+            Assert.Empty(avisos.Textos)
+        End Using
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVenta WHERE idFaVenta = 2100"))
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT idTipEstadoAlVenta FROM AlVenta WHERE idAlVenta = 2100"))
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT idTipEstadoAlVentaLin FROM AlVentaLin WHERE idAlVentaLin = 2100"))
+    End Sub
+
+End Class
