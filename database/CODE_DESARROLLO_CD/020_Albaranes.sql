@@ -369,6 +369,35 @@ CREATE TABLE CliAnexo (
 GO
 INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli, idTipDiaPago) VALUES (2000, 2000, 1, 1)
 GO
+CREATE TABLE TipProvincia (idTipProvincia INT NOT NULL PRIMARY KEY, DesTipProvincia NVARCHAR(50) NULL)
+GO
+INSERT INTO TipProvincia VALUES (27, 'Lugo')
+GO
+INSERT INTO TipProvincia VALUES (32, 'Ourense')
+GO
+CREATE TABLE TipDomicilioCliente (idTipDomicilioCliente INT NOT NULL PRIMARY KEY, DesTipDomicilioCliente NVARCHAR(50) NULL)
+GO
+INSERT INTO TipDomicilioCliente VALUES (4, 'Facturacion')
+GO
+INSERT INTO TipDomicilioCliente VALUES (5, 'Envio')
+GO
+CREATE TABLE CliDomicilio (
+    idCliDomicilio INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idTipDomicilioCliente INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    idTipProvincia INT NULL,
+    CP NVARCHAR(10) NULL,
+    Predeterminado BIT NULL
+)
+GO
+INSERT INTO CliDomicilio VALUES (2000, 2000, 5, 'Calle Mayor 3', 'Lugo', 27, '27001', 1)
+GO
+INSERT INTO CliDomicilio VALUES (2001, 2000, 4, 'Rua Nova 10', 'Lugo', 27, '27002', 1)
+GO
+INSERT INTO CliDomicilio VALUES (2002, 2001, 5, 'Plaza Real 1', 'Ourense', 32, '32001', 1)
+GO
 CREATE TABLE CliBanco (
     idCliBanco INT NOT NULL PRIMARY KEY,
     idCliente INT NULL,
@@ -500,4 +529,31 @@ IF @tipo = 'COMPRAS'
     FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra
         LEFT OUTER JOIN AlCompraLin ON FaCompraLin.idAlCompraLin = AlCompraLin.idAlCompraLin
     WHERE FaCompra.Fecha BETWEEN @fini AND @ffin ORDER BY FaCompra.Fecha, FaCompraLin.idFaCompraLin
+GO
+-- PBuscar_<entity>: the rows the record forms' search buttons offer (@opcional = the record or, for the counters,
+-- the menu entry; @caso = the related table), in the order of the boxes they fill.
+CREATE PROCEDURE PBuscar_Cliente @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idCliente, Nombre, RazonSocial FROM Cliente WHERE ISNULL(Activo, 1) = 1 ORDER BY RazonSocial
+GO
+CREATE PROCEDURE PBuscar_CfgContador @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT CfgContador.idCfgContador, CfgContador.Descripcion, CfgContador.Prefijo
+FROM CfgContador INNER JOIN CfgContCampo ON CfgContador.idCfgContador = CfgContCampo.idCfgContador
+WHERE CfgContCampo.idCfgCampo = @opcional AND CfgContador.Activo = 1 ORDER BY CfgContador.Descripcion
+GO
+CREATE PROCEDURE PBuscar_CnPago @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idCnPago, Descripcion, DtoProntoPago, RecargoFinanciero FROM CnPago ORDER BY Descripcion
+GO
+CREATE PROCEDURE PBuscar_Almacen @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen WHERE ISNULL(Activo, 1) = 1 ORDER BY NomAlmacen
+GO
+CREATE PROCEDURE PBuscar_MaterialVenta @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idMaterial, idMtrTipo, Descripcion FROM Material WHERE Venta = 1 ORDER BY Descripcion
+GO
+-- The client's addresses for the record's address boxes: of the note's client, or of the invoice's (@caso faventa...).
+CREATE PROCEDURE PBuscar_CliDomicilioFact @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT CliDomicilio.idCliDomicilio, CliDomicilio.Direccion, CliDomicilio.Poblacion, TipProvincia.DesTipProvincia, CliDomicilio.CP
+FROM CliDomicilio LEFT OUTER JOIN TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia
+WHERE CliDomicilio.idCliente = (SELECT idCliente FROM AlVenta WHERE idAlVenta = @opcional AND @caso NOT LIKE 'faventa%')
+    OR CliDomicilio.idCliente = (SELECT idCliente FROM FaVenta WHERE idFaVenta = @opcional AND @caso LIKE 'faventa%')
+ORDER BY CliDomicilio.idCliDomicilio
 GO

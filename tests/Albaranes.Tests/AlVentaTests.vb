@@ -1,5 +1,6 @@
-' The delivery note record form (076 AlVenta_F_General on 093's FormFichaFinanciero): header read back, and the
-' "Actualizar Stock" item of its menu taking the note's lines out of their warehouse once (NEGFichas.Almacen).
+' The delivery note record form (076 AlVenta_F_General on 093's FormFichaFinanciero): a new note takes its counter's
+' number and is saved with its line; a note is read back and the "Actualizar Stock" item of its menu takes its lines
+' out of their warehouse once (NEGFichas.Almacen).
 <Collection("BaseDatosAlbaranes")>
 Public Class AlVentaTests
 
@@ -34,6 +35,35 @@ Public Class AlVentaTests
                      Assert.Equal(antes2 - 2, Stock(2))
                      Assert.Equal(2.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM AlVentaLin WHERE idAlVenta=1 AND idTipEstadoStock=1"))
                      ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AlbaranNuevoGrabaCabeceraYLinea()
+        EnHiloUI(Sub()
+                     Dim ficha As New PREAlVenta.AlVenta_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     Dim id As Integer = ficha.idTabla
+                     For Each caja In {("text_4", "2001"), ("text_5", "Bar Central"), ("text_6", "Bar Central C.B.")}
+                         ficha.Controls.Find(caja.Item1, True).Single().Text = caja.Item2
+                     Next
+                     ficha.NuevaRelacion()
+                     For Each caja In {("txtalventalin_3", "1"), ("txtalventalin_5", "Tuerca M8"), ("txtalventalin_6", "10"), ("txtalventalin_7", "0,5"), ("txtalventalin_8", "5"), ("txtalventalin_13", "5"), ("txtalventalin_19", "1")}
+                         ficha.JTab.TabPages("alventalin").Controls(caja.Item1).Text = caja.Item2
+                     Next
+                     ficha.GrabarRelacion()
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                     Dim cabecera As DataRow = mBD.Consultar("SELECT NumOficial, idCliente, idCfgContador FROM AlVenta WHERE idAlVenta = " & id).Rows(0)
+                     Assert.StartsWith("AV", cabecera("NumOficial").ToString)
+                     Assert.Equal(2001, CInt(cabecera("idCliente")))
+                     Dim linea As DataRow = mBD.Consultar("SELECT DesLinea, Cantidad, idAlmacen FROM AlVentaLin WHERE idAlVenta = " & id).Rows(0)
+                     Assert.Equal("Tuerca M8", linea("DesLinea").ToString)
+                     Assert.Equal(10.0, CDbl(linea("Cantidad")))
+                     Assert.Equal(1, CInt(linea("idAlmacen")))
                  End Sub)
     End Sub
 
