@@ -431,18 +431,18 @@ Public Class FaVenta_T_General
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("DescPor").ToString) & "', '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("DescEur").ToString) & "', '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("BaseImponible").ToString) & "',  " & _
-                        dtModelo.Rows(0)("idTipIva").ToString & ", '" & _
+                        IdTipIva & ", '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("IvaEuros").ToString) & "', '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("RecargEquivPor").ToString) & "', '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("RecargEquivEur").ToString) & "', '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("RecargFinanPor").ToString) & "', '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("RecargFinanEur").ToString) & "', '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("Total").ToString) & "',  " & _
-                        dtModelo.Rows(0)("idTipDiaPago").ToString & ", '" & _
+                        idTipDiaspago & ", '" & _
                         dtModelo.Rows(0)("Observaciones").ToString.Replace("'", "''") & "',  " & idTipBanco & ", '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("DescProPagoPor").ToString) & "', '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("DescProPagoEur").ToString) & "',  " & _
-                        dtModelo.Rows(0)("idTipIRPF").ToString & ", '" & _
+                        IdTipIRPF & ", '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("IRPFEur").ToString) & "', '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("TotalSinRetencion").ToString) & "',  0, 0, '" & Now.ToShortTimeString & "') ", tipoAcceso.SELECT1)
                     Else

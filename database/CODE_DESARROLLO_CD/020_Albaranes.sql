@@ -453,7 +453,7 @@ FROM AlVenta LEFT OUTER JOIN TipEstadoAlVenta ON AlVenta.idTipEstadoAlVenta = Ti
 ORDER BY AlVenta.idAlVenta
 GO
 CREATE PROCEDURE FaVenta_T_General_Todos AS
-SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial, TipEstadoFaVenta.DesTipEstadoFaVenta, FaVenta.BaseImponible, FaVenta.Total
+SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.idCliente, FaVenta.RazonSocial, TipEstadoFaVenta.DesTipEstadoFaVenta, FaVenta.BaseImponible, FaVenta.Total
 FROM FaVenta LEFT OUTER JOIN TipEstadoFaVenta ON FaVenta.idTipEstadoFaVenta = TipEstadoFaVenta.idTipEstadoFaVenta
 ORDER BY FaVenta.idFaVenta
 GO
@@ -556,4 +556,7 @@ FROM CliDomicilio LEFT OUTER JOIN TipProvincia ON CliDomicilio.idTipProvincia = 
 WHERE CliDomicilio.idCliente = (SELECT idCliente FROM AlVenta WHERE idAlVenta = @opcional AND @caso NOT LIKE 'faventa%')
     OR CliDomicilio.idCliente = (SELECT idCliente FROM FaVenta WHERE idFaVenta = @opcional AND @caso LIKE 'faventa%')
 ORDER BY CliDomicilio.idCliDomicilio
+GO
+CREATE PROCEDURE PBuscar_ClienteActivo @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idCliente, Nombre, RazonSocial FROM Cliente WHERE ISNULL(Activo, 1) = 1 ORDER BY RazonSocial
 GO
