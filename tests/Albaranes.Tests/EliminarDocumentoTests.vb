@@ -16,12 +16,9 @@ Public Class EliminarDocumentoTests
         mBD.Ejecutar("INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, DesLinea, Cantidad, idTipEstadoAlVentaLin) VALUES (2100, 2100, 'Tuerca M8', 1, 1)")
         mBD.Ejecutar("INSERT INTO FaVenta (idFaVenta, NumOficial, idCliente) VALUES (2100, 'FV02100', 2000)")
         mBD.Ejecutar("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, idAlVentaLin, Cantidad) VALUES (2100, 2100, 2100, 1)")
-        Using avisos As New Mensajes
-            Dim circuito As New NEGCircuitoVentasEstados.General
-            circuito.borrado(2100, "FaVenta")
-            Dim general As New NEGGeneral.General
-            general.EliminarRelacion("FaVenta", 2100, -1)
-            Assert.Empty(avisos.Textos)
+        Using respuestas As New Respuestas
+            Assert.True(New NEGMenuMDI.General().eliminarRelacion("FaVenta", 2100, True, False))
+            Assert.Equal("Eliminar registro", respuestas.Textos(0))
         End Using
         Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVenta WHERE idFaVenta = 2100"))
         Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT idTipEstadoAlVenta FROM AlVenta WHERE idAlVenta = 2100"))
