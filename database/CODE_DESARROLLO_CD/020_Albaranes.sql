@@ -560,3 +560,12 @@ GO
 CREATE PROCEDURE PBuscar_ClienteActivo @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idCliente, Nombre, RazonSocial FROM Cliente WHERE ISNULL(Activo, 1) = 1 ORDER BY RazonSocial
 GO
+-- The invoices still open (no collection or payment generated: state 0) that note lines can be added to (083).
+CREATE PROCEDURE PEA_EA_AddAlbaranAFactura_T_General @tipo NVARCHAR(20), @fini NVARCHAR(20) = '', @ffin NVARCHAR(20) = '' AS
+IF @tipo = 'FACTURA_VENTAS'
+    SELECT idFaVenta AS idFactura, NumOficial, Fecha, idCliente, RazonSocial, Total FROM FaVenta
+    WHERE ISNULL(idTipEstadoFaVenta, 0) = 0 ORDER BY Fecha, idFaVenta
+IF @tipo = 'FACTURA_COMPRAS'
+    SELECT idFaCompra AS idFactura, NumOficial, Fecha, idProveedor, Total FROM FaCompra
+    WHERE ISNULL(idTipEstadoFaCompra, 0) = 0 ORDER BY Fecha, idFaCompra
+GO

@@ -97,6 +97,8 @@ Class Rewriter
                 Case TSqlTokenType.DoubleColon
                     ' ::fn_listextendedproperty(...)
                 Case Else
+                    ' a number run into a keyword (SET x=2WHERE ...): SQL Server reads two tokens, PostgreSQL needs the space
+                    If sb.Length > 0 AndAlso Char.IsDigit(sb(sb.Length - 1)) AndAlso tok.Text <> "" AndAlso Char.IsLetter(tok.Text(0)) Then sb.Append(" ")
                     sb.Append(tok.Text)
             End Select
             Dim a2 As String = Nothing

@@ -31,7 +31,7 @@ Public Class FacturarAlbaranesTests
         End Using
         Assert.Equal(antes + 2, Facturas())
         Assert.Equal(2.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin INNER JOIN FaVenta ON FaVentaLin.idFaVenta = FaVenta.idFaVenta WHERE FaVenta.idCliente = 2000 AND FaVentaLin.idAlVentaLin IN (1, 2)"))
-        Assert.Equal(20.0, BaseDatosAlbaranes.Numero("SELECT SubTotal FROM FaVenta WHERE idCliente = 2000 AND idFaVenta > 1"))
+        Assert.Equal(20.0, BaseDatosAlbaranes.Numero("SELECT SubTotal FROM FaVenta WHERE idFaVenta = (SELECT idFaVenta FROM FaVentaLin WHERE idAlVentaLin = 1)"))
         Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM AlVentaLin WHERE idTipEstadoAlVentaLin = 0 AND idAlVentaLin <= 3"))
         Assert.Equal(BaseDatosAlbaranes.Numero("SELECT idFaVentaLin FROM FaVentaLin WHERE idAlVentaLin = 3"), BaseDatosAlbaranes.Numero("SELECT idFaVentaLin FROM RlPryPre WHERE idRlPryPre = 2000"))
     End Sub
