@@ -142,7 +142,7 @@ CREATE TABLE FaVenta (
     Contabilizado BIT NULL,
     idPryGestion INT NULL,
     Hora NVARCHAR(8) NULL,
-    numremesa NVARCHAR(50) NULL
+    numremesa INT NULL
 )
 GO
 CREATE TABLE FaVentaLin (

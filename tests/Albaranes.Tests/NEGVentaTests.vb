@@ -1,0 +1,25 @@
+' The sales library's calls with no screen (072 NEGVenta): the next remittance number follows the last invoice that
+' has one (the first is 1), and the invoices a collection was generated for are marked in that state.
+<Collection("BaseDatosAlbaranes")>
+Public Class NEGVentaTests
+
+    Private ReadOnly mBD As BaseDatosAlbaranes
+
+    Public Sub New(ByVal bd As BaseDatosAlbaranes)
+        mBD = bd
+    End Sub
+
+    <Fact>
+    Public Sub RemesaSiguienteYEstadoDeLasFacturasGeneradas()
+        mBD.Ejecutar("UPDATE FaVenta SET numremesa = NULL")
+        Assert.Equal(1, New NEGVenta.Remesa().ObtenerNumRemesa())
+        mBD.Ejecutar("UPDATE FaVenta SET numremesa = 7 WHERE idFaVenta = 1")
+        Assert.Equal(8, New NEGVenta.Remesa().ObtenerNumRemesa())
+
+        mBD.Ejecutar("INSERT INTO FaVenta (idFaVenta, NumOficial, idCliente, idTipEstadoFaVenta) VALUES (2300, 'FV02300', 2001, 0)")
+        mBD.Ejecutar("INSERT INTO FaVenta (idFaVenta, NumOficial, idCliente, idTipEstadoFaVenta) VALUES (2301, 'FV02301', 2001, 0)")
+        Call New NEGVenta.GenerarFacturas().EstadoCabeceraFactura("2300, 2301")
+        Assert.Equal(2.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVenta WHERE idFaVenta IN (2300, 2301) AND idTipEstadoFaVenta = 1"))
+    End Sub
+
+End Class
