@@ -16,7 +16,8 @@ CREATE TABLE PedVentaLinea (
     Cantidad FLOAT NULL,
     CantServida FLOAT NULL,
     CantPteServir FLOAT NULL,
-    idTipEstadoPedVentaLinea INT NULL
+    idTipEstadoPedVentaLinea INT NULL,
+    idPreLinea INT NULL
 )
 GO
 CREATE TABLE TipEstadoPedVenta (idTipEstadoPedVenta INT NOT NULL PRIMARY KEY, DesTipEstadoPedVenta NVARCHAR(50) NULL)
@@ -36,5 +37,12 @@ GO
 -- One order of the client 2001 served by the note AV00002 (its line 3).
 INSERT INTO PedVenta (idPedVenta, NumOficial, Fecha, idCliente, idTipEstadoPedVenta) VALUES (2000, 'PV02000', '2026-11-28', 2001, 2)
 GO
-INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, idMaterial, DesLinea, Cantidad, CantServida, CantPteServir, idTipEstadoPedVentaLinea) VALUES (2000, 2000, 3, 'Llave inglesa', 2, 2, 0, 1)
+INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, idMaterial, DesLinea, Cantidad, CantServida, CantPteServir, idTipEstadoPedVentaLinea, idPreLinea) VALUES (2000, 2000, 3, 'Llave inglesa', 2, 2, 0, 1, -1)
+GO
+-- The quote lines an order line comes from (none for this order: -1).
+CREATE TABLE PreLinea (
+    idPreLinea INT NOT NULL PRIMARY KEY,
+    idPresupuesto INT NULL,
+    DesLinea NVARCHAR(4000) NULL
+)
 GO

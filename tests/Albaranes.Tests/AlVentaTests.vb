@@ -67,4 +67,18 @@ Public Class AlVentaTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ElNIFDelClienteVariosPasaAlPedidoDelAlbaran()
+        For Each nif In {"11111111H", "22222222J"}
+            Using avisos As New Mensajes, f As New PREAlVenta.frmNIFCliVarios(2)
+                f.Show()
+                f.Controls.Find("txtNIFCliVarios", True).Single().Text = nif
+                CType(f.Controls.Find("TBtnAceptar", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                Assert.Empty(avisos.Textos)
+            End Using
+        Next
+        Assert.Equal("22222222J", BaseDatosAlbaranes.Valor(BaseDatosAlbaranes.Datos, "SELECT NIF FROM CliVariosNIF WHERE idAlVenta = 2"))
+        Assert.Equal("22222222J", BaseDatosAlbaranes.Valor(BaseDatosAlbaranes.Datos, "SELECT NIF FROM CliVariosNIF WHERE idPedVenta = 2000"))
+    End Sub
+
 End Class
