@@ -344,6 +344,24 @@ CREATE TABLE MatUdMedidaAB (
     Factor FLOAT NULL
 )
 GO
+-- The salespeople's commissions by article type and client and the client's salesperson (staff area), the units
+-- of measure and the sizes (articles area), as the invoice line's dialogs read them: they go with those areas' tables.
+CREATE TABLE PerComision (idPerComision INT NOT NULL PRIMARY KEY, idMtrTipo INT NULL, idCliente INT NULL, idPersonal INT NULL, ComisionPor FLOAT NULL)
+GO
+CREATE TABLE RlPerCli (idRlPerCli INT NOT NULL PRIMARY KEY, idCliente INT NULL, idPersonal INT NULL)
+GO
+INSERT INTO RlPerCli VALUES (2000, 2000, 1)
+GO
+CREATE TABLE TipUnidadMedida (idTipUnidadMedida INT NOT NULL PRIMARY KEY, DesTipUnidadMedida NVARCHAR(50) NULL)
+GO
+INSERT INTO TipUnidadMedida VALUES (1, 'Unidad')
+GO
+INSERT INTO TipUnidadMedida VALUES (2, 'Caja')
+GO
+CREATE TABLE MtrGrupoTalla (idMtrGrupoTalla INT NOT NULL PRIMARY KEY, DesMtrGrupoTalla NVARCHAR(50) NULL)
+GO
+CREATE TABLE MtrTalla (idMtrTalla INT NOT NULL PRIMARY KEY, idMtrGrupoTalla INT NULL, DesMtrTalla NVARCHAR(50) NULL)
+GO
 -- The project links of document lines (projects area: goes with its tables when merged).
 CREATE TABLE RlPryPre (
     idRlPryPre INT NOT NULL PRIMARY KEY,
