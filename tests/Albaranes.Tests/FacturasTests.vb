@@ -1,6 +1,7 @@
-' Sales invoices (092): the record form (FaVenta_F_General) reads an invoice with its lines, and the list's
-' "+ Utilidades / Copiar Factura" (FaVenta_T_General) copies an invoice with its lines for the same client, as the
-' user answers Yes to its question.
+' Sales invoices (092): the record form (FaVenta_F_General) reads an invoice with its lines, a line's salesperson
+' commission dialog (frmComercialComision) offers the client's salesperson and saves the percentage and euros, and the
+' list's "+ Utilidades / Copiar Factura" (FaVenta_T_General) copies an invoice with its lines for the same client, as
+' the user answers Yes to its question.
 <Collection("BaseDatosAlbaranes")>
 Public Class FacturasTests
 
@@ -50,6 +51,19 @@ Public Class FacturasTests
         Assert.Equal(antes + 1, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVenta"))
         Assert.Equal(2000.0, BaseDatosAlbaranes.Numero("SELECT idCliente FROM FaVenta WHERE idFaVenta = " & copia))
         Assert.Equal(2.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin WHERE idFaVenta = " & copia))
+    End Sub
+
+    <Fact>
+    Public Sub ComisionDelComercialDelCliente()
+        Using avisos As New Mensajes, f As New PREFaVenta.frmComercialComision(2, 2, 1, 2000)
+            f.Show()
+            Assert.Equal("1", f.Controls.Find("TxtidPersonal", True).Single().Text)
+            f.Controls.Find("txtComisionPor", True).Single().Text = "10"
+            f.GetType.GetMethod("TBtnAceptar_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+            Assert.Empty(avisos.Textos)
+        End Using
+        Assert.Equal(10.0, BaseDatosAlbaranes.Numero("SELECT ComisionPor FROM PerComisionFaVenta WHERE idFaVentaLinea = 2"))
+        Assert.Equal(0.2, BaseDatosAlbaranes.Numero("SELECT ComisionEur FROM PerComisionFaVenta WHERE idFaVentaLinea = 2"), 6)
     End Sub
 
 End Class
