@@ -587,3 +587,15 @@ IF @tipo = 'FACTURA_COMPRAS'
     SELECT idFaCompra AS idFactura, NumOficial, Fecha, idProveedor, Total FROM FaCompra
     WHERE ISNULL(idTipEstadoFaCompra, 0) = 0 ORDER BY Fecha, idFaCompra
 GO
+-- The invoice print (FaVenta_T_General, Imprimir): the invoices chosen (@id, comma separated) with their lines, the
+-- due dates and the notes' remarks the list works out; the due dates' sub-report reads TMPImpVencimiento.
+CREATE PROCEDURE FaVenta_RPT @id NVARCHAR(4000), @vencimientos NVARCHAR(4000) = '', @observaciones NVARCHAR(4000) = '' AS
+SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial, FaVenta.Direccion, FaVenta.Poblacion, FaVenta.CP,
+    FaVenta.SubTotal, FaVenta.BaseImponible, FaVenta.IvaEuros, FaVenta.Total, FaVentaLin.Orden, FaVentaLin.DesLinea, FaVentaLin.Cantidad,
+    FaVentaLin.PreUni, FaVentaLin.SubTotal AS SubTotalLinea, @vencimientos AS Vencimientos, @observaciones AS ObservacionesAlbaranes
+FROM FaVenta INNER JOIN FaVentaLin ON FaVenta.idFaVenta = FaVentaLin.idFaVenta
+WHERE ',' + REPLACE(@id, ' ', '') + ',' LIKE '%,' + CAST(FaVenta.idFaVenta AS NVARCHAR(20)) + ',%'
+ORDER BY FaVenta.idFaVenta, FaVentaLin.Orden
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (2000, 2010, 'Factura.rpt', 'Factura', '\RECURSOS\RPT\', 'FaVenta_RPT', 1, 1, 2)
+GO
