@@ -416,6 +416,11 @@ INSERT INTO CliDomicilio VALUES (2001, 2000, 4, 'Rua Nova 10', 'Lugo', 27, '2700
 GO
 INSERT INTO CliDomicilio VALUES (2002, 2001, 5, 'Plaza Real 1', 'Ourense', 32, '32001', 1)
 GO
+-- The client's email contact (idTipContacto 3) an invoice is emailed to.
+CREATE TABLE CliContacto (idCliContacto INT NOT NULL PRIMARY KEY, idCliente INT NULL, idTipContacto INT NULL, Opcion NVARCHAR(350) NULL)
+GO
+INSERT INTO CliContacto VALUES (2000, 2000, 3, 'compras@talleresruiz.example')
+GO
 CREATE TABLE CliBanco (
     idCliBanco INT NOT NULL PRIMARY KEY,
     idCliente INT NULL,
@@ -598,4 +603,12 @@ WHERE ',' + REPLACE(@id, ' ', '') + ',' LIKE '%,' + CAST(FaVenta.idFaVenta AS NV
 ORDER BY FaVenta.idFaVenta, FaVentaLin.Orden
 GO
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (2000, 2010, 'Factura.rpt', 'Factura', '\RECURSOS\RPT\', 'FaVenta_RPT', 1, 1, 2)
+GO
+-- The invoice emailed from the list (+ Utilidades, Enviar Email): the same data as its print, as a PDF attachment;
+-- the company's name for the subject.
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (2001, NULL, 'FVEmail.rpt', 'Factura por email', '\RECURSOS\RPT\', 'FaVenta_RPT', 1, 0, 2)
+GO
+CREATE TABLE Empresa (idEmpresa INT NOT NULL PRIMARY KEY, RazonSocial NVARCHAR(200) NULL)
+GO
+INSERT INTO Empresa VALUES (1, 'Empresa de desarrollo S.L.')
 GO
