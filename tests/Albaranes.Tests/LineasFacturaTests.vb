@@ -1,8 +1,15 @@
 ' Invoice lines updated (082 EA_ActualizarLineasFactura_T_General, "Actualizar Facturas"): the sales invoice lines
 ' between two dates; a new quantity moves the stock and the movement, a new price recalculates the line and the
 ' invoice, both are recorded in FaVentaLinActualizada; a quantity the stock can't give is refused and told.
+' "Eliminar Líneas Facturas" (FrmEliminar) deletes the chosen lines, gives their stock back and recalculates the invoice.
 <Collection("BaseDatosAlbaranes")>
 Public Class LineasFacturaTests
+
+    Private ReadOnly mBD As BaseDatosAlbaranes
+
+    Public Sub New(ByVal bd As BaseDatosAlbaranes)
+        mBD = bd
+    End Sub
 
     Private Shared Function Abrir() As PREEAActualizarLineasFactura.EA_ActualizarLineasFactura_T_General
         Dim f As New PREEAActualizarLineasFactura.EA_ActualizarLineasFactura_T_General
@@ -42,6 +49,23 @@ Public Class LineasFacturaTests
         Assert.Equal(stock - 2, BaseDatosAlbaranes.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial=1 AND idAlmacen=1"))
         Assert.Equal(6.0, BaseDatosAlbaranes.Numero("SELECT CantNueva FROM FaVentaLinActualizada WHERE idFaVentaLin=2"))
         Assert.Equal(18.0, BaseDatosAlbaranes.Numero("SELECT SubTotal FROM FaVenta WHERE idFaVenta=1"))
+    End Sub
+
+    <Fact>
+    Public Sub EliminarLineasDevuelveElStockYRecalculaLaFactura()
+        mBD.Ejecutar("INSERT INTO FaVenta (idFaVenta, NumOficial, idCliente, idTipIva, DescPor, RecargEquivPor, RecargFinanPor, DescProPagoPor, SubTotal, Total) VALUES (2400, 'FV02400', 2000, 1, 0, 0, 0, 0, 9, 10.89)")
+        mBD.Ejecutar("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, idMaterial, DesLinea, Cantidad, PreUni, SubTotal, Total, IvaEuros) VALUES (2400, 2400, 2, 'Tornillo M8', 3, 1, 3, 3, 0.63)")
+        mBD.Ejecutar("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, idMaterial, DesLinea, Cantidad, PreUni, SubTotal, Total, IvaEuros) VALUES (2401, 2400, 3, 'Llave inglesa', 1, 6, 6, 6, 1.26)")
+        Dim stock = BaseDatosAlbaranes.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial=2 AND idAlmacen=1")
+        Dim lineas = mBD.Consultar("SELECT FaVentaLin.idFaVentaLin, FaVenta.idFaVenta, FaVenta.NumOficial, FaVentaLin.idMaterial, FaVentaLin.DesLinea, FaVentaLin.Cantidad, CAST(1 AS BIT) AS [Re-Actualizar Stock] FROM FaVentaLin INNER JOIN FaVenta ON FaVentaLin.idFaVenta = FaVenta.idFaVenta WHERE FaVentaLin.idFaVentaLin = 2400")
+        Using respuestas As New Respuestas, f As New PREEAActualizarLineasFactura.FrmEliminar(lineas, "VENTAS", 1)
+            f.Show()
+            f.GetType.GetMethod("TbtnAceptar_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+            Assert.Equal({"Eliminar líneas", "Eliminar líneas"}, respuestas.Textos)
+        End Using
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin WHERE idFaVentaLin = 2400"))
+        Assert.Equal(stock + 3, BaseDatosAlbaranes.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial=2 AND idAlmacen=1"))
+        Assert.Equal(6.0, BaseDatosAlbaranes.Numero("SELECT SubTotal FROM FaVenta WHERE idFaVenta = 2400"))
     End Sub
 
 End Class
