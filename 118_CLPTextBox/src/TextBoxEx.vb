@@ -283,7 +283,7 @@ Public Class TextBoxEx
 
     ''' <summary>
     ''' Formatea y comprueba la caja antes de grabar. Devuelve True cuando la caja tiene un error
-    ''' (requerida y vacía, o un valor que no es del tipo o formato pedido) y False cuando se puede grabar,
+    ''' (requerida y vacía, o un valor que no es del formato pedido) y False cuando se puede grabar,
     ''' que es como lo lee NEGFichas.GrabarDatos.
     ''' </summary>
     Public Function validar() As Boolean
@@ -293,12 +293,8 @@ Public Class TextBoxEx
 
         Dim numero As Double
         Dim fecha As Date
-        Select Case CInt(mTipoTexto)
-            Case TipTexto.Numerico, TipTexto.Entero, TipTexto.SoloNumeros, TipTexto.NumeroPositivo
-                If Not LeerNumero(texto, numero) Then Return True
-            Case TipTexto.Fecha
-                If Not LeerFecha(texto, fecha) Then Return True
-        End Select
+        ' What is typed is filtered by the type as it is keyed; the value saved is checked by its format (the
+        ' forms give a numeric type to free-text boxes too, such as the invoice lines' descriptions).
         Select Case CInt(mFormat)
             Case tbFormats.Entero, tbFormats.Numeric_Sin_Puntos, tbFormats.Decimal, tbFormats.Porcentaje, _
                  tbFormats.Importe, tbFormats.Moneda, tbFormats.Decimal2, tbFormats.Decimal4, tbFormats.XPer_5Dec

@@ -3,8 +3,6 @@ Public Enum TipTexto
     ' cualquier texto
     AcceptaTodo = 0
     AjustadoDerecha = 0
-    ' the delivery note's line boxes: its description as its quantities (their format checks the numbers)
-    Entero_Positivo = 0
     All = 0
     AyudaEscritura = 0
     Buscar = 0
@@ -133,6 +131,7 @@ Public Enum TipTexto
     ' ni letras ni numeros
     NoLetrasNiNumeros = 13
     ' solo cifras
+    Entero_Positivo = 14
     SoloNumeros = 14
     ' numero positivo con decimales
     NumeroPositivo = 15

@@ -360,7 +360,16 @@ INSERT INTO TipUnidadMedida VALUES (2, 'Caja')
 GO
 CREATE TABLE MtrGrupoTalla (idMtrGrupoTalla INT NOT NULL PRIMARY KEY, DesMtrGrupoTalla NVARCHAR(50) NULL)
 GO
-CREATE TABLE MtrTalla (idMtrTalla INT NOT NULL PRIMARY KEY, idMtrGrupoTalla INT NULL, DesMtrTalla NVARCHAR(50) NULL)
+CREATE TABLE MtrTalla (idMtrTalla INT NOT NULL PRIMARY KEY, idMtrGrupoTalla INT NULL, Nombre NVARCHAR(50) NULL, Abreviatura NVARCHAR(10) NULL, Orden INT NULL)
+GO
+INSERT INTO MtrGrupoTalla VALUES (2000, 'Calibres de tornilleria')
+GO
+INSERT INTO MtrTalla VALUES (2000, 2000, 'Metrica 8', 'M8', 1)
+GO
+INSERT INTO MtrTalla VALUES (2001, 2000, 'Metrica 10', 'M10', 2)
+GO
+-- The invoices' record form shows the size and tone of a line.
+INSERT INTO EmpEspecifico VALUES (2000, 2010)
 GO
 -- The project links of document lines (projects area: goes with its tables when merged).
 CREATE TABLE RlPryPre (
@@ -500,9 +509,11 @@ IF @caso = 'alventaanexo'
 GO
 CREATE PROCEDURE PFaVenta_F_General @FaVenta INT, @caso NVARCHAR(50) AS
 IF @caso = 'faventalin'
-    SELECT FaVentaLin.*, TipIva.DesTipIva, TipEstadoFaVentaLin.DesTipEstadoFaVentaLin, CAST(NULL AS NVARCHAR(50)) AS DesTipColor,
-        CAST(NULL AS NVARCHAR(50)) AS GrupoTalla, CAST(NULL AS NVARCHAR(50)) AS Talla
+    SELECT FaVentaLin.*, TipIva.DesTipIva, TipEstadoFaVentaLin.DesTipEstadoFaVentaLin, TipColor.DesTipColor,
+        MtrTalla.idMtrGrupoTalla AS GrupoTalla, MtrTalla.Abreviatura AS Talla
     FROM FaVentaLin LEFT OUTER JOIN TipIva ON FaVentaLin.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN TipColor ON FaVentaLin.idTipColor = TipColor.idTipColor
+        LEFT OUTER JOIN MtrTalla ON FaVentaLin.idMtrTalla = MtrTalla.idMtrTalla
         LEFT OUTER JOIN TipEstadoFaVentaLin ON FaVentaLin.idTipEstadoFaVentaLin = TipEstadoFaVentaLin.idTipEstadoFaVentaLin
     WHERE FaVentaLin.idFaVenta = @FaVenta ORDER BY FaVentaLin.Orden, FaVentaLin.idFaVentaLin
 IF @caso = 'faventatransporte'
