@@ -196,7 +196,8 @@ CREATE TABLE PryGestion (
     idTipPryGestion INT NULL,
     RutaServidor NVARCHAR(200) NULL,
     Libre BIT NULL,
-    NumOficial NVARCHAR(50) NULL
+    NumOficial NVARCHAR(50) NULL,
+    DesarrolloBase BIT NULL
 )
 GO
 INSERT INTO PryGestion (idPryGestion, Nombre, idCliente, NumOficial, EstadoProyecto) VALUES (1, 'Reforma nave', 1, 'PRY-0001', 0)

@@ -1,0 +1,625 @@
+-- Sales delivery notes and invoices (076 AlVenta_F_General, 092 FaVenta_T_General / FaVenta_F_General), notes to
+-- invoices (050), stock from notes (012), invoice lines updated (082), note lines added to an invoice (083), the
+-- stock movements (HisMovMat) and the rows they start from. Columns in the order the record forms bind them
+-- (text_<n>, txt<table>_<n>: n = column index); the columns only the code's SQL reads follow.
+CREATE TABLE AlVenta (
+    idAlVenta INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    FecFin DATETIME NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(200) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipEstadoAlVenta INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    idTipFormaPago INT NULL,
+    idCnPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    idCliBanco INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    idCliDomicilio INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    Provincia NVARCHAR(100) NULL,
+    CP NVARCHAR(10) NULL,
+    Hora NVARCHAR(8) NULL,
+    idPryGestion INT NULL
+)
+GO
+CREATE TABLE AlVentaLin (
+    idAlVentaLin INT NOT NULL PRIMARY KEY,
+    idAlVenta INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(4000) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    idPedVentaLinea INT NULL,
+    idTipEstadoAlVentaLin INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
+    idAlmacen INT NULL,
+    idTipEstadoStock INT NULL,
+    EtiquetaGenerada BIT NULL DEFAULT 0,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL
+)
+GO
+CREATE TABLE AlVentaLinNSerie (
+    idAlVentaLinNSerie INT NOT NULL PRIMARY KEY,
+    Cantidad FLOAT NULL,
+    idAlVentaLin INT NULL,
+    idMatNSerie INT NULL,
+    idOrdenTrabajoLin INT NULL,
+    idPedVentaLin INT NULL,
+    Stockado FLOAT NULL
+)
+GO
+CREATE TABLE AlVentaTransporte (
+    idAlVentaTransporte INT NOT NULL PRIMARY KEY,
+    idAlVenta INT NULL,
+    idTipAgenciaTrans INT NULL,
+    CIFTransportista NVARCHAR(20) NULL,
+    Nombre NVARCHAR(100) NULL,
+    Matricula NVARCHAR(20) NULL,
+    PesoBruto FLOAT NULL,
+    PesoNeto FLOAT NULL,
+    NumBultos INT NULL,
+    NumContenedores INT NULL,
+    TotPortes FLOAT NULL
+)
+GO
+CREATE TABLE AlVentaAnexo (
+    idAlVentaAnexo INT NOT NULL PRIMARY KEY,
+    idAlVenta INT NULL,
+    idPersonal INT NULL,
+    NumPedCliente NVARCHAR(50) NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    FechaEntrega DATETIME NULL,
+    Recibido NVARCHAR(100) NULL,
+    idTipEstado INT NULL,
+    idTipFirmReal INT NULL,
+    idTipFirmRev INT NULL,
+    idTipFirmAprob INT NULL
+)
+GO
+CREATE TABLE FaVenta (
+    idFaVenta INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(200) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idCliDomicilio INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    Provincia NVARCHAR(100) NULL,
+    CP NVARCHAR(10) NULL,
+    idCfgContador INT NULL,
+    idTipEstadoFaVenta INT NULL,
+    idTipFormaPago INT NULL,
+    idCnPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idTipDiaPago INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    idCliBanco INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    idTipIRPF INT NULL,
+    IRPFEur FLOAT NULL,
+    TotalSinRetencion FLOAT NULL,
+    Contabilizado BIT NULL,
+    idPryGestion INT NULL,
+    Hora NVARCHAR(8) NULL,
+    numremesa INT NULL
+)
+GO
+CREATE TABLE FaVentaLin (
+    idFaVentaLin INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(4000) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    idAlVentaLin INT NULL,
+    idTipEstadoFaVentaLin INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL,
+    CCVenta NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE FaVentaTransporte (
+    idFaVentaTransporte INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    IDTipAgenciaTrans INT NULL,
+    CIFTransportista NVARCHAR(20) NULL,
+    Nombre NVARCHAR(100) NULL,
+    Matricula NVARCHAR(20) NULL,
+    PesoBruto FLOAT NULL,
+    PesoNeto FLOAT NULL,
+    NumBultos INT NULL,
+    NumContenedores INT NULL,
+    TotPortes FLOAT NULL
+)
+GO
+CREATE TABLE FaVentaAnexo (
+    idFaVentaAnexo INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    idTipFirmReal INT NULL,
+    idTipFirmRev INT NULL,
+    idTipFirmAprob INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    NumPedCliente NVARCHAR(50) NULL,
+    idPersonal INT NULL
+)
+GO
+CREATE TABLE FaVentaRetencion (
+    idFaVentaRetencion INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    idTipRetencion INT NULL,
+    RetencionPor FLOAT NULL,
+    RetencionEur FLOAT NULL,
+    Fecha DATETIME NULL
+)
+GO
+CREATE TABLE FaVentaLinActualizada (
+    idFaVentaLinActualizada INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    idFaVentaLin INT NULL,
+    CantAnterior float NULL,
+    Cantidad FLOAT NULL,
+    CantNueva FLOAT NULL,
+    PreUni FLOAT NULL,
+    PreUniAnterior FLOAT NULL,
+    PreUniNuevo FLOAT NULL,
+    Stock FLOAT NULL
+)
+GO
+CREATE TABLE CliVariosNIF (
+    idCliVariosNIF INT NOT NULL PRIMARY KEY,
+    NIF NVARCHAR(20) NULL,
+    idPresupuesto INT NULL,
+    idPedVenta INT NULL,
+    idAlVenta INT NULL,
+    idFaVenta INT NULL
+)
+GO
+CREATE TABLE PerComisionFaVenta (
+    idPerComisionFaVenta INT NOT NULL PRIMARY KEY,
+    idFaVentaLinea INT NULL,
+    idPersonal INT NULL,
+    desPersonal NVARCHAR(200) NULL,
+    ComisionPor FLOAT NULL,
+    ComisionEur FLOAT NULL
+)
+GO
+-- Stock movements (also written by stock regularisation, kits and purchases): the columns of the code's own
+-- CREATE TABLE (068 Ventas.crearHisMovMat), with the document number the later inserts add.
+CREATE TABLE HisMovMat (
+    idHisMovMat INT NOT NULL PRIMARY KEY,
+    Fecha DATETIME NULL,
+    Hora NVARCHAR(8) NULL,
+    idTipRegulacion INT NULL,
+    idAlVenta INT NULL,
+    idAlCompra INT NULL,
+    idPersonal INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    NumOficial NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE HisMovMatLinea (
+    idHisMovMatLinea INT NOT NULL PRIMARY KEY,
+    idHisMovMat INT NULL,
+    idMaterial INT NULL,
+    idAlmacen INT NULL,
+    StockAnterior FLOAT NULL,
+    StockActual FLOAT NULL,
+    CantidadDesviacion FLOAT NULL,
+    Observaciones NVARCHAR(4000) NULL
+)
+GO
+-- The states and lookups the forms' combos and the document chain read.
+CREATE TABLE TipEstadoAlVenta (idTipEstadoAlVenta INT NOT NULL PRIMARY KEY, DesTipEstadoAlVenta NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoAlVentaLin (idTipEstadoAlVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoAlVentaLin NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoStock (idTipEstadoStock INT NOT NULL PRIMARY KEY, DesTipEstadoStock NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoFaVenta (idTipEstadoFaVenta INT NOT NULL PRIMARY KEY, DesTipEstadoFaVenta NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoFaVentaLin (idTipEstadoFaVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoFaVentaLin NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipFormaPago (idTipFormaPago INT NOT NULL PRIMARY KEY, DesTipFormaPago NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipIRPF (idTipIRPF INT NOT NULL PRIMARY KEY, DesTipIRPF NVARCHAR(50) NULL, ValorReal FLOAT NULL)
+GO
+CREATE TABLE TipColor (idTipColor INT NOT NULL PRIMARY KEY, DesTipColor NVARCHAR(50) NULL)
+GO
+INSERT INTO TipColor VALUES (0, '')
+GO
+CREATE TABLE TipDiaPago (idTipDiaPago INT NOT NULL PRIMARY KEY, DesTipDiaPago NVARCHAR(50) NULL)
+GO
+-- The menu entries (idCfgCampo) whose record form shows the size and tone of a line.
+CREATE TABLE EmpEspecifico (idEmpEspecifico INT NOT NULL PRIMARY KEY, idCfgCampo INT NULL)
+GO
+CREATE TABLE TipAgruparAlbCli (idTipAgruparAlbCli INT NOT NULL PRIMARY KEY, DesTipAgruparAlbCli NVARCHAR(50) NULL)
+GO
+INSERT INTO TipEstadoAlVenta VALUES (0, 'No facturado')
+GO
+INSERT INTO TipEstadoAlVenta VALUES (1, 'Parcialmente facturado')
+GO
+INSERT INTO TipEstadoAlVenta VALUES (2, 'Facturado')
+GO
+INSERT INTO TipEstadoAlVentaLin VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipEstadoAlVentaLin VALUES (1, 'Facturada')
+GO
+INSERT INTO TipEstadoStock VALUES (0, 'Sin actualizar')
+GO
+INSERT INTO TipEstadoStock VALUES (1, 'Actualizado')
+GO
+INSERT INTO TipEstadoFaVenta VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipEstadoFaVenta VALUES (1, 'Cobrada')
+GO
+INSERT INTO TipEstadoFaVentaLin VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipFormaPago VALUES (0, '')
+GO
+INSERT INTO TipFormaPago VALUES (1, 'Transferencia')
+GO
+INSERT INTO TipFormaPago VALUES (2, 'Recibo')
+GO
+INSERT INTO TipIRPF VALUES (0, '', 0)
+GO
+INSERT INTO TipIRPF VALUES (1, 'IRPF 15%', 15)
+GO
+INSERT INTO TipDiaPago VALUES (0, '')
+GO
+INSERT INTO TipDiaPago VALUES (1, 'Dia 10')
+GO
+INSERT INTO TipAgruparAlbCli VALUES (0, 'Por albaran')
+GO
+INSERT INTO TipAgruparAlbCli VALUES (1, 'Por cliente')
+GO
+-- What the chain reads of a client (issue 16's area owns the client tables: these go with theirs when merged).
+-- The units an article is sold, bought and kept in and their factors (articles area: goes with its tables when merged).
+CREATE TABLE RlMatUdMedida (
+    idRlMatUdMedida INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idTipUnidadMedida INT NULL,
+    Venta BIT NULL,
+    Compra BIT NULL,
+    Interna BIT NULL
+)
+GO
+CREATE TABLE MatUdMedidaAB (
+    idMatUdMedidaAB INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idTipUniMedA INT NULL,
+    idTipUniMedB INT NULL,
+    Factor FLOAT NULL
+)
+GO
+-- The salespeople's commissions by article type and client and the client's salesperson (staff area), the units
+-- of measure and the sizes (articles area), as the invoice line's dialogs read them: they go with those areas' tables.
+CREATE TABLE PerComision (idPerComision INT NOT NULL PRIMARY KEY, idMtrTipo INT NULL, idCliente INT NULL, idPersonal INT NULL, ComisionPor FLOAT NULL)
+GO
+CREATE TABLE RlPerCli (idRlPerCli INT NOT NULL PRIMARY KEY, idCliente INT NULL, idPersonal INT NULL)
+GO
+INSERT INTO RlPerCli VALUES (2000, 2000, 1)
+GO
+CREATE TABLE TipUnidadMedida (idTipUnidadMedida INT NOT NULL PRIMARY KEY, DesTipUnidadMedida NVARCHAR(50) NULL)
+GO
+INSERT INTO TipUnidadMedida VALUES (1, 'Unidad')
+GO
+INSERT INTO TipUnidadMedida VALUES (2, 'Caja')
+GO
+CREATE TABLE MtrGrupoTalla (idMtrGrupoTalla INT NOT NULL PRIMARY KEY, DesMtrGrupoTalla NVARCHAR(50) NULL)
+GO
+CREATE TABLE MtrTalla (idMtrTalla INT NOT NULL PRIMARY KEY, idMtrGrupoTalla INT NULL, Nombre NVARCHAR(50) NULL, Abreviatura NVARCHAR(10) NULL, Orden INT NULL)
+GO
+INSERT INTO MtrGrupoTalla VALUES (2000, 'Calibres de tornilleria')
+GO
+INSERT INTO MtrTalla VALUES (2000, 2000, 'Metrica 8', 'M8', 1)
+GO
+INSERT INTO MtrTalla VALUES (2001, 2000, 'Metrica 10', 'M10', 2)
+GO
+-- The invoices' record form shows the size and tone of a line.
+INSERT INTO EmpEspecifico VALUES (2000, 2010)
+GO
+-- The project links of document lines (projects area: goes with its tables when merged).
+CREATE TABLE RlPryPre (
+    idRlPryPre INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    Cantidad FLOAT NULL,
+    idFaVentaLin INT NULL,
+    idFaCompraLin INT NULL,
+    idPreLinea INT NULL,
+    idAlVentaLin INT NULL,
+    idAlCompraLin INT NULL,
+    idPedCompraLinea INT NULL,
+    idPedVentaLinea INT NULL
+)
+GO
+INSERT INTO RlPryPre (idRlPryPre, idPryGestion, Cantidad, idAlVentaLin) VALUES (2000, 1, 2, 3)
+GO
+CREATE TABLE CliAnexo (
+    idCliAnexo INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idTipAgruparAlbCli INT NULL,
+    idTipDiaPago INT NULL
+)
+GO
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli, idTipDiaPago) VALUES (2000, 2000, 1, 1)
+GO
+CREATE TABLE TipProvincia (idTipProvincia INT NOT NULL PRIMARY KEY, DesTipProvincia NVARCHAR(50) NULL)
+GO
+INSERT INTO TipProvincia VALUES (27, 'Lugo')
+GO
+INSERT INTO TipProvincia VALUES (32, 'Ourense')
+GO
+CREATE TABLE TipDomicilioCliente (idTipDomicilioCliente INT NOT NULL PRIMARY KEY, DesTipDomicilioCliente NVARCHAR(50) NULL)
+GO
+INSERT INTO TipDomicilioCliente VALUES (4, 'Facturacion')
+GO
+INSERT INTO TipDomicilioCliente VALUES (5, 'Envio')
+GO
+CREATE TABLE CliDomicilio (
+    idCliDomicilio INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idTipDomicilioCliente INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    idTipProvincia INT NULL,
+    CP NVARCHAR(10) NULL,
+    Predeterminado BIT NULL
+)
+GO
+INSERT INTO CliDomicilio VALUES (2000, 2000, 5, 'Calle Mayor 3', 'Lugo', 27, '27001', 1)
+GO
+INSERT INTO CliDomicilio VALUES (2001, 2000, 4, 'Rua Nova 10', 'Lugo', 27, '27002', 1)
+GO
+INSERT INTO CliDomicilio VALUES (2002, 2001, 5, 'Plaza Real 1', 'Ourense', 32, '32001', 1)
+GO
+-- The client's email contact (idTipContacto 3) an invoice is emailed to.
+CREATE TABLE CliContacto (idCliContacto INT NOT NULL PRIMARY KEY, idCliente INT NULL, idTipContacto INT NULL, Opcion NVARCHAR(350) NULL)
+GO
+INSERT INTO CliContacto VALUES (2000, 2000, 3, 'compras@talleresruiz.example')
+GO
+CREATE TABLE CliBanco (
+    idCliBanco INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idTipBanco INT NULL,
+    Predeterminado BIT NULL
+)
+GO
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli) VALUES (2001, 2001, 0)
+GO
+-- Two clients of this area's documents; their invoices take the address written on the note (TextoEditable).
+INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, TextoEditable, Activo) VALUES (2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 1, 1, 1)
+GO
+INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, TextoEditable, Activo) VALUES (2001, 'Bar Central', 'Bar Central C.B.', 1, 1, 1)
+GO
+-- The counters of the two documents, linked to their menu entries (predefined).
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (2000, 'Albaranes de venta', 'AV', '', 5, 1, 1, 1)
+GO
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (2001, 'Facturas de venta', 'FV', '', 5, 1, 1, 1)
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (2000, 2000, 2000, 'AlVenta', 1)
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (2001, 2001, 2010, 'FaVenta', 1)
+GO
+-- Seed documents: two delivery notes (one per client) with their lines, one invoice of the first client.
+INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoAlVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, Hora, Direccion, Poblacion)
+VALUES (1, 'AV00001', '2026-12-01', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 0, 1, 1, 20, 0, 0, 20, 1, 4.2, 0, 0, 0, 0, 24.2, 2000, 0, 0, '10:00:00', 'Calle Mayor 3', 'Lugo')
+GO
+INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoAlVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, Hora, Direccion, Poblacion)
+VALUES (2, 'AV00002', '2026-12-02', 2001, 'Bar Central', 'Bar Central C.B.', 0, 2, 1, 24, 0, 0, 24, 1, 5.04, 0, 0, 0, 0, 29.04, 2000, 0, 0, '11:00:00', 'Plaza Real 1', 'Ourense')
+GO
+INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna)
+VALUES (1, 1, 1, 1, -1, 'Tuerca M8', 20, 0.5, 10, 0, 0, 1, 2.1, 10, 0, 1, 0, 20)
+GO
+INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna)
+VALUES (2, 1, 2, 2, -1, 'Tornillo M8', 2, 5, 10, 0, 0, 1, 2.1, 10, 0, 1, 0, 2)
+GO
+INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna, idPedVentaLinea)
+VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 2, 12, 24, 0, 0, 1, 5.04, 24, 0, 1, 0, 2, 2000)
+GO
+INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, Hora)
+VALUES (1, 'FV00001', '2026-11-20', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 0, 0, 0, 0, 16.94, 0, '09:30:00')
+GO
+INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna)
+VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 1, 12, 12, 0, 0, 1, 2.52, 12, -1, 0, 1)
+GO
+INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna)
+VALUES (2, 1, 2, 1, -1, 'Tuerca M8', 4, 0.5, 2, 0, 0, 1, 0.42, 2, -1, 0, 4)
+GO
+-- The lists' saved queries.
+CREATE PROCEDURE AlVenta_T_General_Todos AS
+SELECT AlVenta.idAlVenta, AlVenta.NumOficial, AlVenta.Fecha, AlVenta.RazonSocial, TipEstadoAlVenta.DesTipEstadoAlVenta, AlVenta.BaseImponible, AlVenta.Total
+FROM AlVenta LEFT OUTER JOIN TipEstadoAlVenta ON AlVenta.idTipEstadoAlVenta = TipEstadoAlVenta.idTipEstadoAlVenta
+ORDER BY AlVenta.idAlVenta
+GO
+CREATE PROCEDURE FaVenta_T_General_Todos AS
+SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.idCliente, FaVenta.RazonSocial, TipEstadoFaVenta.DesTipEstadoFaVenta, FaVenta.BaseImponible, FaVenta.Total
+FROM FaVenta LEFT OUTER JOIN TipEstadoFaVenta ON FaVenta.idTipEstadoFaVenta = TipEstadoFaVenta.idTipEstadoFaVenta
+ORDER BY FaVenta.idFaVenta
+GO
+INSERT INTO Consulta VALUES (2000, 1, 'AlVenta_T_General', 'Todos', 1)
+GO
+INSERT INTO Consulta VALUES (2010, 1, 'FaVenta_T_General', 'Todos', 1)
+GO
+-- P<form>: the rows of each related table (@caso) of the record, the table's columns first.
+CREATE PROCEDURE PAlVenta_F_General @AlVenta INT, @caso NVARCHAR(50) AS
+IF @caso = 'alventalin'
+    SELECT AlVentaLin.*, Almacen.NomAlmacen, TipIva.DesTipIva, TipEstadoAlVentaLin.DesTipEstadoAlVentaLin, TipEstadoStock.DesTipEstadoStock
+    FROM AlVentaLin LEFT OUTER JOIN Almacen ON AlVentaLin.idAlmacen = Almacen.idAlmacen
+        LEFT OUTER JOIN TipIva ON AlVentaLin.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN TipEstadoAlVentaLin ON AlVentaLin.idTipEstadoAlVentaLin = TipEstadoAlVentaLin.idTipEstadoAlVentaLin
+        LEFT OUTER JOIN TipEstadoStock ON AlVentaLin.idTipEstadoStock = TipEstadoStock.idTipEstadoStock
+    WHERE AlVentaLin.idAlVenta = @AlVenta ORDER BY AlVentaLin.Orden, AlVentaLin.idAlVentaLin
+IF @caso = 'alventatransporte'
+    SELECT * FROM AlVentaTransporte WHERE idAlVenta = @AlVenta ORDER BY idAlVentaTransporte
+IF @caso = 'alventaanexo'
+    SELECT * FROM AlVentaAnexo WHERE idAlVenta = @AlVenta ORDER BY idAlVentaAnexo
+GO
+CREATE PROCEDURE PFaVenta_F_General @FaVenta INT, @caso NVARCHAR(50) AS
+IF @caso = 'faventalin'
+    SELECT FaVentaLin.*, TipIva.DesTipIva, TipEstadoFaVentaLin.DesTipEstadoFaVentaLin, TipColor.DesTipColor,
+        MtrTalla.idMtrGrupoTalla AS GrupoTalla, MtrTalla.Abreviatura AS Talla
+    FROM FaVentaLin LEFT OUTER JOIN TipIva ON FaVentaLin.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN TipColor ON FaVentaLin.idTipColor = TipColor.idTipColor
+        LEFT OUTER JOIN MtrTalla ON FaVentaLin.idMtrTalla = MtrTalla.idMtrTalla
+        LEFT OUTER JOIN TipEstadoFaVentaLin ON FaVentaLin.idTipEstadoFaVentaLin = TipEstadoFaVentaLin.idTipEstadoFaVentaLin
+    WHERE FaVentaLin.idFaVenta = @FaVenta ORDER BY FaVentaLin.Orden, FaVentaLin.idFaVentaLin
+IF @caso = 'faventatransporte'
+    SELECT * FROM FaVentaTransporte WHERE idFaVenta = @FaVenta ORDER BY idFaVentaTransporte
+IF @caso = 'faventaanexo'
+    SELECT * FROM FaVentaAnexo WHERE idFaVenta = @FaVenta ORDER BY idFaVentaAnexo
+GO
+-- PEA_<form>: the action forms' grids. Notes to invoices: the note lines not yet invoiced, with their note's
+-- header (totals, VAT and discounts the invoice is calculated from).
+CREATE PROCEDURE PEA_EA_AlVenta_T_General AS
+SELECT CAST(0 AS BIT) AS Seleccion, AlVentaLin.idAlVentaLin, AlVenta.idAlVenta, AlVenta.NumOficial, AlVenta.Fecha, AlVenta.idCliente,
+    AlVenta.RazonSocial, AlVentaLin.DesLinea, AlVentaLin.Cantidad, AlVentaLin.PreUni, AlVentaLin.SubTotal AS SubTotalLinea,
+    AlVenta.idTipIva, AlVenta.DescPor, AlVenta.RecargEquivPor, AlVenta.RecargFinanPor, AlVenta.DescProPagoPor, AlVenta.Total
+FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta
+WHERE ISNULL(AlVentaLin.idTipEstadoAlVentaLin, 0) = 0
+ORDER BY AlVenta.Fecha, AlVentaLin.idAlVentaLin
+GO
+-- Stock from notes: the note lines of a stock-managed article with a warehouse whose stock is not applied yet.
+CREATE PROCEDURE PEA_EA_ActualizarAlVenta_T_General AS
+SELECT CAST(0 AS BIT) AS Seleccion, AlVentaLin.idAlVentaLin, AlVenta.idAlVenta, AlVenta.NumOficial, AlVenta.Fecha, AlVenta.RazonSocial,
+    AlVentaLin.idMaterial, AlVentaLin.DesLinea, AlVentaLin.idAlmacen, Almacen.NomAlmacen, AlVentaLin.Cantidad
+FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta
+    INNER JOIN Almacen ON AlVentaLin.idAlmacen = Almacen.idAlmacen
+WHERE ISNULL(AlVentaLin.idTipEstadoStock, 0) = 0
+ORDER BY AlVenta.Fecha, AlVentaLin.idAlVentaLin
+GO
+-- TABLA_DESC: the name a document table is told by in the document chain's messages (068 PrilaLin.Contador).
+CREATE FUNCTION dbo.TABLA_DESC (@Tabla NVARCHAR(128)) RETURNS NVARCHAR(128) AS
+BEGIN
+    RETURN @Tabla
+END
+GO
+-- Invoice lines between two dates (082), sales or purchases (@tipo), with the new quantity and price the user types
+-- and whether the stock follows the change.
+CREATE PROCEDURE PEA_EA_ActualizarLineasFactura_T_General @tipo NVARCHAR(20), @fini DATETIME, @ffin DATETIME AS
+IF @tipo = 'VENTAS'
+    SELECT CAST(0 AS BIT) AS Seleccion, FaVenta.idFaVenta, FaVentaLin.idFaVentaLin, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial,
+        FaVentaLin.idMaterial, FaVentaLin.idCntFacturable, FaVentaLin.DesLinea, AlVentaLin.idAlmacen, FaVentaLin.Cantidad,
+        CAST(NULL AS FLOAT) AS [Cantidad Nueva], FaVentaLin.PreUni, CAST(NULL AS FLOAT) AS [PreUni Nuevo], CAST(1 AS BIT) AS [Re-Actualizar Stock]
+    FROM FaVentaLin INNER JOIN FaVenta ON FaVentaLin.idFaVenta = FaVenta.idFaVenta
+        LEFT OUTER JOIN AlVentaLin ON FaVentaLin.idAlVentaLin = AlVentaLin.idAlVentaLin
+    WHERE FaVenta.Fecha BETWEEN @fini AND @ffin ORDER BY FaVenta.Fecha, FaVentaLin.idFaVentaLin
+IF @tipo = 'COMPRAS'
+    SELECT CAST(0 AS BIT) AS Seleccion, FaCompra.idFaCompra, FaCompraLin.idFaCompraLin, FaCompra.NumOficial, FaCompra.Fecha,
+        FaCompraLin.idMaterial, FaCompraLin.idCntFacturable, FaCompraLin.DesLinea, AlCompraLin.idAlmacen, FaCompraLin.Cantidad,
+        CAST(NULL AS FLOAT) AS [Cantidad Nueva], FaCompraLin.PreUni, CAST(NULL AS FLOAT) AS [PreUni Nuevo], CAST(1 AS BIT) AS [Re-Actualizar Stock]
+    FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra
+        LEFT OUTER JOIN AlCompraLin ON FaCompraLin.idAlCompraLin = AlCompraLin.idAlCompraLin
+    WHERE FaCompra.Fecha BETWEEN @fini AND @ffin ORDER BY FaCompra.Fecha, FaCompraLin.idFaCompraLin
+GO
+-- PBuscar_<entity>: the rows the record forms' search buttons offer (@opcional = the record or, for the counters,
+-- the menu entry; @caso = the related table), in the order of the boxes they fill.
+CREATE PROCEDURE PBuscar_Cliente @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idCliente, Nombre, RazonSocial FROM Cliente WHERE ISNULL(Activo, 1) = 1 ORDER BY RazonSocial
+GO
+CREATE PROCEDURE PBuscar_CfgContador @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT CfgContador.idCfgContador, CfgContador.Descripcion, CfgContador.Prefijo
+FROM CfgContador INNER JOIN CfgContCampo ON CfgContador.idCfgContador = CfgContCampo.idCfgContador
+WHERE CfgContCampo.idCfgCampo = @opcional AND CfgContador.Activo = 1 ORDER BY CfgContador.Descripcion
+GO
+CREATE PROCEDURE PBuscar_CnPago @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idCnPago, Descripcion, DtoProntoPago, RecargoFinanciero FROM CnPago ORDER BY Descripcion
+GO
+CREATE PROCEDURE PBuscar_Almacen @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen WHERE ISNULL(Activo, 1) = 1 ORDER BY NomAlmacen
+GO
+CREATE PROCEDURE PBuscar_MaterialVenta @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idMaterial, idMtrTipo, Descripcion FROM Material WHERE Venta = 1 ORDER BY Descripcion
+GO
+-- The client's addresses for the record's address boxes: of the note's client, or of the invoice's (@caso faventa...).
+CREATE PROCEDURE PBuscar_CliDomicilioFact @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT CliDomicilio.idCliDomicilio, CliDomicilio.Direccion, CliDomicilio.Poblacion, TipProvincia.DesTipProvincia, CliDomicilio.CP
+FROM CliDomicilio LEFT OUTER JOIN TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia
+WHERE CliDomicilio.idCliente = (SELECT idCliente FROM AlVenta WHERE idAlVenta = @opcional AND @caso NOT LIKE 'faventa%')
+    OR CliDomicilio.idCliente = (SELECT idCliente FROM FaVenta WHERE idFaVenta = @opcional AND @caso LIKE 'faventa%')
+ORDER BY CliDomicilio.idCliDomicilio
+GO
+CREATE PROCEDURE PBuscar_ClienteActivo @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idCliente, Nombre, RazonSocial FROM Cliente WHERE ISNULL(Activo, 1) = 1 ORDER BY RazonSocial
+GO
+-- The invoices still open (no collection or payment generated: state 0) that note lines can be added to (083).
+CREATE PROCEDURE PEA_EA_AddAlbaranAFactura_T_General @tipo NVARCHAR(20), @fini NVARCHAR(20) = '', @ffin NVARCHAR(20) = '' AS
+IF @tipo = 'FACTURA_VENTAS'
+    SELECT idFaVenta AS idFactura, NumOficial, Fecha, idCliente, RazonSocial, Total FROM FaVenta
+    WHERE ISNULL(idTipEstadoFaVenta, 0) = 0 ORDER BY Fecha, idFaVenta
+IF @tipo = 'FACTURA_COMPRAS'
+    SELECT idFaCompra AS idFactura, NumOficial, Fecha, idProveedor, Total FROM FaCompra
+    WHERE ISNULL(idTipEstadoFaCompra, 0) = 0 ORDER BY Fecha, idFaCompra
+GO
+-- The invoice print (FaVenta_T_General, Imprimir): the invoices chosen (@id, comma separated) with their lines, the
+-- due dates and the notes' remarks the list works out; the due dates' sub-report reads TMPImpVencimiento.
+CREATE PROCEDURE FaVenta_RPT @id NVARCHAR(4000), @vencimientos NVARCHAR(4000) = '', @observaciones NVARCHAR(4000) = '' AS
+SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial, FaVenta.Direccion, FaVenta.Poblacion, FaVenta.CP,
+    FaVenta.SubTotal, FaVenta.BaseImponible, FaVenta.IvaEuros, FaVenta.Total, FaVentaLin.Orden, FaVentaLin.DesLinea, FaVentaLin.Cantidad,
+    FaVentaLin.PreUni, FaVentaLin.SubTotal AS SubTotalLinea, @vencimientos AS Vencimientos, @observaciones AS ObservacionesAlbaranes
+FROM FaVenta INNER JOIN FaVentaLin ON FaVenta.idFaVenta = FaVentaLin.idFaVenta
+WHERE ',' + REPLACE(@id, ' ', '') + ',' LIKE '%,' + CAST(FaVenta.idFaVenta AS NVARCHAR(20)) + ',%'
+ORDER BY FaVenta.idFaVenta, FaVentaLin.Orden
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (2000, 2010, 'Factura.rpt', 'Factura', '\RECURSOS\RPT\', 'FaVenta_RPT', 1, 1, 2)
+GO
+-- The invoice emailed from the list (+ Utilidades, Enviar Email): the same data as its print, as a PDF attachment;
+-- the company's name for the subject.
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (2001, NULL, 'FVEmail.rpt', 'Factura por email', '\RECURSOS\RPT\', 'FaVenta_RPT', 1, 0, 2)
+GO
+CREATE TABLE Empresa (idEmpresa INT NOT NULL PRIMARY KEY, RazonSocial NVARCHAR(200) NULL)
+GO
+INSERT INTO Empresa VALUES (1, 'Empresa de desarrollo S.L.')
+GO

@@ -1,0 +1,84 @@
+' The delivery note record form (076 AlVenta_F_General on 093's FormFichaFinanciero): a new note takes its counter's
+' number and is saved with its line; a note is read back and the "Actualizar Stock" item of its menu takes its lines
+' out of their warehouse once (NEGFichas.Almacen).
+<Collection("BaseDatosAlbaranes")>
+Public Class AlVentaTests
+
+    Private ReadOnly mBD As BaseDatosAlbaranes
+
+    Public Sub New(ByVal bd As BaseDatosAlbaranes)
+        mBD = bd
+    End Sub
+
+    Private Shared Function Stock(ByVal idMaterial As Integer) As Double
+        Return BaseDatosAlbaranes.Numero("SELECT Stock FROM MatAlmacen WHERE idAlmacen=1 AND idMaterial=" & idMaterial)
+    End Function
+
+    ''' <summary>The menu's ItemClicked, as a click on the item raises it.</summary>
+    Public Shared Sub Pulsar(ByVal menu As ToolStrip, ByVal item As String)
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, {New ToolStripItemClickedEventArgs(menu.Items(item))})
+    End Sub
+
+    <Fact>
+    Public Sub ActualizarStockDescuentaLasLineasUnaSolaVez()
+        EnHiloUI(Sub()
+                     Dim antes1 = Stock(1), antes2 = Stock(2)
+                     Dim ficha As New PREAlVenta.AlVenta_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+                     ficha.idTabla = 1
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     Assert.Equal("AV00001", ficha.Controls.Find("text_1", True).Single().Text)
+                     Pulsar(ficha.CMTbtnImprimirCuadricula, "StockTStripMItem")
+                     Assert.Equal(antes1 - 20, Stock(1))
+                     Assert.Equal(antes2 - 2, Stock(2))
+                     Assert.Equal(2.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM AlVentaLin WHERE idAlVenta=1 AND idTipEstadoStock=1"))
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AlbaranNuevoGrabaCabeceraYLinea()
+        EnHiloUI(Sub()
+                     Dim ficha As New PREAlVenta.AlVenta_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     Dim id As Integer = ficha.idTabla
+                     For Each caja In {("text_4", "2001"), ("text_5", "Bar Central"), ("text_6", "Bar Central C.B.")}
+                         ficha.Controls.Find(caja.Item1, True).Single().Text = caja.Item2
+                     Next
+                     ficha.NuevaRelacion()
+                     For Each caja In {("txtalventalin_3", "1"), ("txtalventalin_5", "Tuerca M8"), ("txtalventalin_6", "10"), ("txtalventalin_7", "0,5"), ("txtalventalin_8", "5"), ("txtalventalin_13", "5"), ("txtalventalin_19", "1")}
+                         ficha.JTab.TabPages("alventalin").Controls(caja.Item1).Text = caja.Item2
+                     Next
+                     ficha.GrabarRelacion()
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                     Dim cabecera As DataRow = mBD.Consultar("SELECT NumOficial, idCliente, idCfgContador FROM AlVenta WHERE idAlVenta = " & id).Rows(0)
+                     Assert.StartsWith("AV", cabecera("NumOficial").ToString)
+                     Assert.Equal(2001, CInt(cabecera("idCliente")))
+                     Dim linea As DataRow = mBD.Consultar("SELECT DesLinea, Cantidad, idAlmacen FROM AlVentaLin WHERE idAlVenta = " & id).Rows(0)
+                     Assert.Equal("Tuerca M8", linea("DesLinea").ToString)
+                     Assert.Equal(10.0, CDbl(linea("Cantidad")))
+                     Assert.Equal(1, CInt(linea("idAlmacen")))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ElNIFDelClienteVariosPasaAlPedidoDelAlbaran()
+        For Each nif In {"11111111H", "22222222J"}
+            Using avisos As New Mensajes, f As New PREAlVenta.frmNIFCliVarios(2)
+                f.Show()
+                f.Controls.Find("txtNIFCliVarios", True).Single().Text = nif
+                CType(f.Controls.Find("TBtnAceptar", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                Assert.Empty(avisos.Textos)
+            End Using
+        Next
+        Assert.Equal("22222222J", BaseDatosAlbaranes.Valor(BaseDatosAlbaranes.Datos, "SELECT NIF FROM CliVariosNIF WHERE idAlVenta = 2"))
+        Assert.Equal("22222222J", BaseDatosAlbaranes.Valor(BaseDatosAlbaranes.Datos, "SELECT NIF FROM CliVariosNIF WHERE idPedVenta = 2000"))
+    End Sub
+
+End Class
