@@ -238,16 +238,6 @@ INSERT INTO CfgEmpSede VALUES (1, 'CENTRAL', 1, 'CODE_DESARROLLO_CD', 'CODE_DESA
 GO
 INSERT INTO CfgEmpSede VALUES (2, 'TIENDA2', 0, 'CODE_TIENDA2_CD', 'CODE_TIENDA2_CS', '127.0.0.1,14330', 0)
 GO
--- Tables that several areas read and write, each created once here.
--- The company: its names (090's mails), tax id and remittance suffix (the C19 file).
-CREATE TABLE Empresa (
-    idEmpresa INT NOT NULL PRIMARY KEY,
-    Nombre NVARCHAR(200) NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    CIF NVARCHAR(20) NULL,
-    SufijoRemesas NVARCHAR(3) NULL
-)
-GO
 CREATE TABLE TipIdentificacion (
     idTipIdentificacion INT NOT NULL PRIMARY KEY,
     desTipIdentificacion NVARCHAR(50) NULL
@@ -274,16 +264,98 @@ INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11000, 'TICKET')
 GO
 INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11001, 'VALE')
 GO
+CREATE TABLE cliIdioma (
+    idcliidioma INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idIdiomaPed INT NULL,
+    idIdiomaAlb INT NULL,
+    idIdiomaFac INT NULL,
+    idIdiomaPres INT NULL
+)
+GO
+CREATE TABLE CntFacturable (
+    idCntFacturable INT NOT NULL PRIMARY KEY,
+    Descripcion NVARCHAR(200) NULL,
+    Precio FLOAT NULL,
+    idTipIva INT NULL
+)
+GO
+CREATE TABLE RlCntCli (
+    idRlCntCli INT NOT NULL PRIMARY KEY,
+    idCntFacturable INT NULL,
+    idCliente INT NULL,
+    NumRefInterna NVARCHAR(50) NULL,
+    NumReferencia NVARCHAR(50) NULL,
+    Precio FLOAT NULL,
+    NumContrato NVARCHAR(50) NULL,
+    Descuento NVARCHAR(20) NULL
+)
+GO
+CREATE TABLE RlMatCli (
+    idRlMatCli INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idCliente INT NULL,
+    Descripcion NVARCHAR(200) NULL,
+    Referencia NVARCHAR(50) NULL,
+    Descuento NVARCHAR(20) NULL,
+    Precio FLOAT NULL,
+    NumContrato NVARCHAR(50) NULL,
+    FechaActualizacion DATETIME NULL,
+    idProveedor INT NULL,
+    Opcion NVARCHAR(20) NULL,
+    PrecioOpcion FLOAT NULL,
+    IncrementoOpcion FLOAT NULL,
+    DescuentoProveedor NVARCHAR(20) NULL,
+    Observaciones NVARCHAR(200) NULL
+)
+GO
+CREATE TABLE RlMatPro (
+    idRlMatPro INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idProveedor INT NULL,
+    Precio FLOAT NULL,
+    Observaciones NVARCHAR(200) NULL,
+    ReferenciaProveedor NVARCHAR(50) NULL,
+    Descuento FLOAT NULL
+)
+GO
+CREATE TABLE TipBanco (
+    idTipBanco INT NOT NULL PRIMARY KEY,
+    desTipBanco NVARCHAR(50) NULL,
+    Entidad NVARCHAR(4) NULL
+)
+GO
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (0, '', '')
+GO
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (1, 'Banco Norte', '2100')
+GO
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (2, 'Caja Sur', '0049')
+GO
+CREATE TABLE TipIdioma (
+    idTipIdioma INT NOT NULL PRIMARY KEY,
+    desTipIdioma NVARCHAR(50) NULL,
+    SufInformes NVARCHAR(10) NULL
+)
+GO
+INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (0, '')
+GO
+INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (1, 'ESPAÑOL')
+GO
+INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (2, 'INGLES')
+GO
+-- Tables that several areas read and write, each created once here.
 CREATE TABLE AlVenta (
     idAlVenta INT NOT NULL PRIMARY KEY,
     NumOficial NVARCHAR(50) NULL,
     Fecha DATETIME NULL,
+    FecFin DATETIME NULL,
     idCliente INT NULL,
-    Nombre NVARCHAR(100) NULL,
+    Nombre NVARCHAR(200) NULL,
     RazonSocial NVARCHAR(200) NULL,
     idTipEstadoAlVenta INT NULL,
-    idCnPago INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
     idTipFormaPago INT NULL,
+    idCnPago INT NULL,
     SubTotal FLOAT NULL,
     DescPor FLOAT NULL,
     DescEur FLOAT NULL,
@@ -304,10 +376,22 @@ CREATE TABLE AlVenta (
     Poblacion NVARCHAR(100) NULL,
     Provincia NVARCHAR(100) NULL,
     CP NVARCHAR(10) NULL,
-    idPryGestion INT NULL,
     Hora NVARCHAR(8) NULL,
-    FecFin DATETIME NULL,
-    Observaciones NTEXT NULL
+    idPryGestion INT NULL
+)
+GO
+CREATE TABLE AlVentaAnexo (
+    idAlVentaAnexo INT NOT NULL PRIMARY KEY,
+    idAlVenta INT NULL,
+    idPersonal INT NULL,
+    NumPedCliente NVARCHAR(50) NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    FechaEntrega DATETIME NULL,
+    Recibido NVARCHAR(100) NULL,
+    idTipEstado INT NULL,
+    idTipFirmReal INT NULL,
+    idTipFirmRev INT NULL,
+    idTipFirmAprob INT NULL
 )
 GO
 CREATE TABLE AlVentaLin (
@@ -316,16 +400,16 @@ CREATE TABLE AlVentaLin (
     Orden INT NULL,
     idMaterial INT NULL,
     idCntFacturable INT NULL,
-    DesLinea NVARCHAR(400) NULL,
+    DesLinea NVARCHAR(4000) NULL,
     Cantidad FLOAT NULL,
     PreUni FLOAT NULL,
-    Subtotal FLOAT NULL,
+    SubTotal FLOAT NULL,
     DescPor FLOAT NULL,
     DescEur FLOAT NULL,
     idTipIva INT NULL,
     IvaEuros FLOAT NULL,
     Total FLOAT NULL,
-    Observaciones NVARCHAR(1000) NULL,
+    Observaciones NVARCHAR(4000) NULL,
     idPedVentaLinea INT NULL,
     idTipEstadoAlVentaLin INT NULL,
     NombreTarifa NVARCHAR(100) NULL,
@@ -406,20 +490,97 @@ CREATE TABLE CliDomicilio (
     Nombre NVARCHAR(100) NULL
 )
 GO
-CREATE TABLE cliIdioma (
-    idcliidioma INT NOT NULL PRIMARY KEY,
-    idCliente INT NULL,
-    idIdiomaPed INT NULL,
-    idIdiomaAlb INT NULL,
-    idIdiomaFac INT NULL,
-    idIdiomaPres INT NULL
+CREATE TABLE CliVariosNIF (
+    idCliVariosNIF INT NOT NULL PRIMARY KEY,
+    NIF NVARCHAR(20) NULL,
+    idPresupuesto INT NULL,
+    idPedVenta INT NULL,
+    idAlVenta INT NULL,
+    idFaVenta INT NULL
 )
 GO
-CREATE TABLE CntFacturable (
-    idCntFacturable INT NOT NULL PRIMARY KEY,
-    Descripcion NVARCHAR(200) NULL,
-    Precio FLOAT NULL,
-    idTipIva INT NULL
+CREATE TABLE Empresa (
+    idEmpresa INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(200) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    CIF NVARCHAR(20) NULL,
+    SufijoRemesas NVARCHAR(3) NULL
+)
+GO
+CREATE TABLE FaVenta (
+    idFaVenta INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(200) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idCliDomicilio INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    Provincia NVARCHAR(100) NULL,
+    CP NVARCHAR(10) NULL,
+    idCfgContador INT NULL,
+    idTipEstadoFaVenta INT NULL,
+    idTipFormaPago INT NULL,
+    idCnPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idTipDiaPago INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    idCliBanco INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    idTipIRPF INT NULL,
+    IRPFEur FLOAT NULL,
+    TotalSinRetencion FLOAT NULL,
+    Contabilizado BIT NULL,
+    idPryGestion INT NULL,
+    Hora NVARCHAR(8) NULL,
+    numremesa INT NULL
+)
+GO
+CREATE TABLE FaVentaLin (
+    idFaVentaLin INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(4000) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    idAlVentaLin INT NULL,
+    idTipEstadoFaVentaLin INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL,
+    CCVenta NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE FaVentaRetencion (
+    idFaVentaRetencion INT NOT NULL PRIMARY KEY,
+    idFaVenta INT NULL,
+    idTipRetencion INT NULL,
+    RetencionPor FLOAT NULL,
+    RetencionEur FLOAT NULL,
+    Fecha DATETIME NULL
 )
 GO
 CREATE TABLE HisMovMat (
@@ -456,43 +617,105 @@ CREATE TABLE MatUdMedidaAB (
     Factor FLOAT NULL
 )
 GO
-CREATE TABLE RlCntCli (
-    idRlCntCli INT NOT NULL PRIMARY KEY,
+CREATE TABLE MtrGrupoTalla (
+    idMtrGrupoTalla INT NOT NULL PRIMARY KEY,
+    DesMtrGrupoTalla NVARCHAR(50) NULL,
+    Nombre NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE MtrTalla (
+    idMtrTalla INT NOT NULL PRIMARY KEY,
+    idMtrGrupoTalla INT NULL,
+    Nombre NVARCHAR(50) NULL,
+    Abreviatura NVARCHAR(10) NULL,
+    Orden INT NULL
+)
+GO
+CREATE TABLE PedVenta (
+    idPedVenta INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipEstadoPedVenta INT NULL,
+    idCnPago INT NULL,
+    idTipFormaPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    idCliBanco INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    idCliDomicilio INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    Provincia NVARCHAR(100) NULL,
+    CP NVARCHAR(10) NULL,
+    idPryGestion INT NULL,
+    Hora NVARCHAR(8) NULL
+)
+GO
+CREATE TABLE PedVentaLinea (
+    idPedVentaLinea INT NOT NULL PRIMARY KEY,
+    idPedVenta INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
     idCntFacturable INT NULL,
-    idCliente INT NULL,
-    NumRefInterna NVARCHAR(50) NULL,
-    NumReferencia NVARCHAR(50) NULL,
-    Precio FLOAT NULL,
-    NumContrato NVARCHAR(50) NULL,
-    Descuento NVARCHAR(20) NULL
+    DesLinea NVARCHAR(400) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    Subtotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(1000) NULL,
+    idPreLinea INT NULL,
+    idTipEstadoPedVentaLinea INT NULL,
+    GeneradoCompra BIT NULL DEFAULT 0,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
+    CantPteServir FLOAT NULL,
+    CantServida FLOAT NULL,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    idPedCompra INT NULL,
+    CantidadInterna FLOAT NULL
 )
 GO
-CREATE TABLE RlMatCli (
-    idRlMatCli INT NOT NULL PRIMARY KEY,
+CREATE TABLE PreLinea (
+    idPreLinea INT NOT NULL PRIMARY KEY,
+    idPresupuesto INT NULL,
+    Orden INT NULL,
     idMaterial INT NULL,
-    idCliente INT NULL,
-    Descripcion NVARCHAR(200) NULL,
-    Referencia NVARCHAR(50) NULL,
-    Descuento NVARCHAR(20) NULL,
-    Precio FLOAT NULL,
-    NumContrato NVARCHAR(50) NULL,
-    FechaActualizacion DATETIME NULL,
-    idProveedor INT NULL,
-    Opcion NVARCHAR(20) NULL,
-    PrecioOpcion FLOAT NULL,
-    IncrementoOpcion FLOAT NULL,
-    DescuentoProveedor NVARCHAR(20) NULL,
-    Observaciones NVARCHAR(200) NULL
-)
-GO
-CREATE TABLE RlMatPro (
-    idRlMatPro INT NOT NULL PRIMARY KEY,
-    idMaterial INT NULL,
-    idProveedor INT NULL,
-    Precio FLOAT NULL,
-    Observaciones NVARCHAR(200) NULL,
-    ReferenciaProveedor NVARCHAR(50) NULL,
-    Descuento FLOAT NULL
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(400) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    Subtotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(1000) NULL,
+    idTipEstadoPreLinea INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
+    CantPtePedir FLOAT NULL,
+    CantPedida FLOAT NULL,
+    CantidadInterna FLOAT NULL
 )
 GO
 CREATE TABLE RLMatUdMedida (
@@ -504,17 +727,33 @@ CREATE TABLE RLMatUdMedida (
     Interna BIT NULL
 )
 GO
-CREATE TABLE TipBanco (
-    idTipBanco INT NOT NULL PRIMARY KEY,
-    desTipBanco NVARCHAR(50) NULL,
-    Entidad NVARCHAR(4) NULL
+CREATE TABLE RlPerCli (
+    idRlPerCli INT NOT NULL PRIMARY KEY,
+    idCliente INT NULL,
+    idPersonal INT NULL
 )
 GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (0, '', '')
+CREATE TABLE RlPryPre (
+    idRlPryPre INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    Cantidad FLOAT NULL,
+    idFaVentaLin INT NULL,
+    idFaCompraLin INT NULL,
+    idPreLinea INT NULL,
+    idAlVentaLin INT NULL,
+    idAlCompraLin INT NULL,
+    idPedCompraLinea INT NULL,
+    idPedVentaLinea INT NULL
+)
 GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (1, 'Banco Norte', '2100')
+CREATE TABLE TipAgruparAlbCli (
+    idTipAgruparAlbCli INT NOT NULL PRIMARY KEY,
+    DesTipAgruparAlbCli NVARCHAR(50) NULL
+)
 GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (2, 'Caja Sur', '0049')
+INSERT INTO TipAgruparAlbCli (idTipAgruparAlbCli, DesTipAgruparAlbCli) VALUES (0, 'Por albaran')
+GO
+INSERT INTO TipAgruparAlbCli (idTipAgruparAlbCli, DesTipAgruparAlbCli) VALUES (1, 'Por cliente')
 GO
 CREATE TABLE TipColor (
     idTipColor INT NOT NULL PRIMARY KEY,
@@ -526,6 +765,18 @@ GO
 INSERT INTO TipColor (idTipColor, desTipColor) VALUES (1, 'Natural')
 GO
 INSERT INTO TipColor (idTipColor, desTipColor) VALUES (2, 'Blanco')
+GO
+CREATE TABLE TipDiaPago (
+    idTipDiaPago INT NOT NULL PRIMARY KEY,
+    desTipDiaPago NVARCHAR(50) NULL,
+    Dia1 INT NULL,
+    Dia2 INT NULL,
+    Dia3 INT NULL
+)
+GO
+INSERT INTO TipDiaPago (idTipDiaPago, desTipDiaPago, Dia1, Dia2, Dia3) VALUES (0, 'Cualquier dia', 0, 0, 0)
+GO
+INSERT INTO TipDiaPago (idTipDiaPago, desTipDiaPago, Dia1, Dia2, Dia3) VALUES (1, 'Dias 10 y 25', 10, 25, 0)
 GO
 CREATE TABLE TipDomicilioCliente (
     idTipDomicilioCliente INT NOT NULL PRIMARY KEY,
@@ -540,6 +791,30 @@ INSERT INTO TipDomicilioCliente (idTipDomicilioCliente, desTipDomicilioCliente) 
 GO
 INSERT INTO TipDomicilioCliente (idTipDomicilioCliente, desTipDomicilioCliente) VALUES (2, 'Envio')
 GO
+INSERT INTO TipDomicilioCliente (idTipDomicilioCliente, DesTipDomicilioCliente) VALUES (4, 'Facturacion')
+GO
+CREATE TABLE TipEstadoPedVenta (
+    idTipEstadoPedVenta INT NOT NULL PRIMARY KEY,
+    desTipEstadoPedVenta NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoPedVenta (idTipEstadoPedVenta, desTipEstadoPedVenta) VALUES (0, 'PENDIENTE')
+GO
+INSERT INTO TipEstadoPedVenta (idTipEstadoPedVenta, desTipEstadoPedVenta) VALUES (1, 'SERVIDO PARCIAL')
+GO
+INSERT INTO TipEstadoPedVenta (idTipEstadoPedVenta, desTipEstadoPedVenta) VALUES (2, 'SERVIDO')
+GO
+CREATE TABLE TipEstadoPedVentaLinea (
+    idTipEstadoPedVentaLinea INT NOT NULL PRIMARY KEY,
+    desTipEstadoPedVentaLinea NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoPedVentaLinea (idTipEstadoPedVentaLinea, desTipEstadoPedVentaLinea) VALUES (0, 'PENDIENTE')
+GO
+INSERT INTO TipEstadoPedVentaLinea (idTipEstadoPedVentaLinea, desTipEstadoPedVentaLinea) VALUES (1, 'SERVIDO PARCIAL')
+GO
+INSERT INTO TipEstadoPedVentaLinea (idTipEstadoPedVentaLinea, desTipEstadoPedVentaLinea) VALUES (2, 'SERVIDO')
+GO
 CREATE TABLE TipFormaPago (
     idTipFormaPago INT NOT NULL PRIMARY KEY,
     desTipFormaPago NVARCHAR(50) NULL
@@ -553,18 +828,6 @@ INSERT INTO TipFormaPago (idTipFormaPago, desTipFormaPago) VALUES (2, 'Recibo')
 GO
 INSERT INTO TipFormaPago (idTipFormaPago, desTipFormaPago) VALUES (3, 'Transferencia')
 GO
-CREATE TABLE TipIdioma (
-    idTipIdioma INT NOT NULL PRIMARY KEY,
-    desTipIdioma NVARCHAR(50) NULL,
-    SufInformes NVARCHAR(10) NULL
-)
-GO
-INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (0, '')
-GO
-INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (1, 'ESPAÑOL')
-GO
-INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (2, 'INGLES')
-GO
 CREATE TABLE TipProvincia (
     idTipProvincia INT NOT NULL PRIMARY KEY,
     desTipProvincia NVARCHAR(100) NULL
@@ -575,6 +838,10 @@ GO
 INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (1, 'Madrid')
 GO
 INSERT INTO TipProvincia (idTipProvincia, desTipProvincia) VALUES (2, 'Valencia')
+GO
+INSERT INTO TipProvincia (idTipProvincia, DesTipProvincia) VALUES (27, 'Lugo')
+GO
+INSERT INTO TipProvincia (idTipProvincia, DesTipProvincia) VALUES (32, 'Ourense')
 GO
 CREATE TABLE TipUnidadMedida (
     idTipUnidadMedida INT NOT NULL PRIMARY KEY,

@@ -56,30 +56,6 @@ CREATE TABLE Presupuesto (
     Hora NVARCHAR(8) NULL
 )
 GO
-CREATE TABLE PreLinea (
-    idPreLinea INT NOT NULL PRIMARY KEY,
-    idPresupuesto INT NULL,
-    Orden INT NULL,
-    idMaterial INT NULL,
-    idCntFacturable INT NULL,
-    DesLinea NVARCHAR(400) NULL,
-    Cantidad FLOAT NULL,
-    PreUni FLOAT NULL,
-    Subtotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    Total FLOAT NULL,
-    Observaciones NVARCHAR(1000) NULL,
-    idTipEstadoPreLinea INT NULL,
-    NombreTarifa NVARCHAR(100) NULL,
-    SeguimientoPrecio NVARCHAR(100) NULL,
-    CantPtePedir FLOAT NULL,
-    CantPedida FLOAT NULL,
-    CantidadInterna FLOAT NULL
-)
-GO
 CREATE TABLE PreAnexo (
     idPreAnexo INT NOT NULL PRIMARY KEY,
     idPresupuesto INT NULL,
@@ -123,79 +99,6 @@ CREATE TABLE PreSeguimiento (
     idPreSeguimiento INT NOT NULL PRIMARY KEY,
     idPedVenta INT NULL,
     idPresupuesto INT NULL
-)
-GO
-CREATE TABLE TipEstadoPedVenta (
-    idTipEstadoPedVenta INT NOT NULL PRIMARY KEY,
-    desTipEstadoPedVenta NVARCHAR(50) NULL
-)
-GO
-CREATE TABLE TipEstadoPedVentaLinea (
-    idTipEstadoPedVentaLinea INT NOT NULL PRIMARY KEY,
-    desTipEstadoPedVentaLinea NVARCHAR(50) NULL
-)
-GO
-CREATE TABLE PedVenta (
-    idPedVenta INT NOT NULL PRIMARY KEY,
-    NumOficial NVARCHAR(50) NULL,
-    Fecha DATETIME NULL,
-    idCliente INT NULL,
-    Nombre NVARCHAR(100) NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    idTipEstadoPedVenta INT NULL,
-    idCnPago INT NULL,
-    idTipFormaPago INT NULL,
-    SubTotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    BaseImponible FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    RecargEquivPor FLOAT NULL,
-    RecargEquivEur FLOAT NULL,
-    RecargFinanPor FLOAT NULL,
-    RecargFinanEur FLOAT NULL,
-    Total FLOAT NULL,
-    idCfgContador INT NULL,
-    idCliBanco INT NULL,
-    DescProPagoPor FLOAT NULL,
-    DescProPagoEur FLOAT NULL,
-    idCliDomicilio INT NULL,
-    Direccion NVARCHAR(200) NULL,
-    Poblacion NVARCHAR(100) NULL,
-    Provincia NVARCHAR(100) NULL,
-    CP NVARCHAR(10) NULL,
-    idPryGestion INT NULL,
-    Hora NVARCHAR(8) NULL
-)
-GO
-CREATE TABLE PedVentaLinea (
-    idPedVentaLinea INT NOT NULL PRIMARY KEY,
-    idPedVenta INT NULL,
-    Orden INT NULL,
-    idMaterial INT NULL,
-    idCntFacturable INT NULL,
-    DesLinea NVARCHAR(400) NULL,
-    Cantidad FLOAT NULL,
-    PreUni FLOAT NULL,
-    Subtotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    Total FLOAT NULL,
-    Observaciones NVARCHAR(1000) NULL,
-    idPreLinea INT NULL,
-    idTipEstadoPedVentaLinea INT NULL,
-    GeneradoCompra BIT NULL DEFAULT 0,
-    NombreTarifa NVARCHAR(100) NULL,
-    SeguimientoPrecio NVARCHAR(100) NULL,
-    CantPteServir FLOAT NULL,
-    CantServida FLOAT NULL,
-    idTipColor INT NULL,
-    idMtrTalla INT NULL,
-    idPedCompra INT NULL,
-    CantidadInterna FLOAT NULL
 )
 GO
 CREATE TABLE PedVentaAnexo (
@@ -351,18 +254,6 @@ INSERT INTO TipEstadoPrsLinea VALUES (1, 'PEDIDO')
 GO
 INSERT INTO TipEstadoPrsLinea VALUES (2, 'RECHAZADO')
 GO
-INSERT INTO TipEstadoPedVenta VALUES (0, 'PENDIENTE')
-GO
-INSERT INTO TipEstadoPedVenta VALUES (1, 'SERVIDO PARCIAL')
-GO
-INSERT INTO TipEstadoPedVenta VALUES (2, 'SERVIDO')
-GO
-INSERT INTO TipEstadoPedVentaLinea VALUES (0, 'PENDIENTE')
-GO
-INSERT INTO TipEstadoPedVentaLinea VALUES (1, 'SERVIDO PARCIAL')
-GO
-INSERT INTO TipEstadoPedVentaLinea VALUES (2, 'SERVIDO')
-GO
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (1000, 'Presupuestos', 'PRE-', '', 4, 1, 1, 1)
 GO
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (1001, 'Pedidos de venta', 'PV-', '', 4, 1, 1, 1)
@@ -387,23 +278,23 @@ INSERT INTO Presupuesto VALUES (1, 'PRE-0001', 1, 'Construcciones Lema', 'Constr
 GO
 INSERT INTO Presupuesto VALUES (2, 'PRE-0002', 2, 'Ana Torres', 'Ana Torres Gil', 0, 1, 1, '', 24, 0, 0, 24, 1, 5.04, 0, 0, 0, 0, 29.04, 1000, '11/12/2026', 3, 'Calle Mayor 1', 'Madrid', 'Madrid', '28001', 0, 0, 1, '11/01/2027', '11:30')
 GO
-INSERT INTO PreLinea VALUES (1, 1, 1, 1, -1, 'Tuerca M8', 10, 0.5, 5, 0, 0, 1, 1.05, 5, '', 0, '', 'PRECIO MATERIAL GENERICO', 10, 0, 10)
+INSERT INTO PreLinea (idPreLinea, idPresupuesto, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPreLinea, NombreTarifa, SeguimientoPrecio, CantPtePedir, CantPedida, CantidadInterna) VALUES (1, 1, 1, 1, -1, 'Tuerca M8', 10, 0.5, 5, 0, 0, 1, 1.05, 5, '', 0, '', 'PRECIO MATERIAL GENERICO', 10, 0, 10)
 GO
-INSERT INTO PreLinea VALUES (2, 1, 2, 2, -1, 'Tornillo M8', 25, 0.3, 7.5, 0, 0, 1, 1.58, 7.5, '', 0, '', 'PRECIO MATERIAL GENERICO', 25, 0, 25)
+INSERT INTO PreLinea (idPreLinea, idPresupuesto, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPreLinea, NombreTarifa, SeguimientoPrecio, CantPtePedir, CantPedida, CantidadInterna) VALUES (2, 1, 2, 2, -1, 'Tornillo M8', 25, 0.3, 7.5, 0, 0, 1, 1.58, 7.5, '', 0, '', 'PRECIO MATERIAL GENERICO', 25, 0, 25)
 GO
-INSERT INTO PreLinea VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 2, 12, 24, 0, 0, 1, 5.04, 24, '', 0, '', 'PRECIO MATERIAL GENERICO', 2, 0, 2)
+INSERT INTO PreLinea (idPreLinea, idPresupuesto, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPreLinea, NombreTarifa, SeguimientoPrecio, CantPtePedir, CantPedida, CantidadInterna) VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 2, 12, 24, 0, 0, 1, 5.04, 24, '', 0, '', 'PRECIO MATERIAL GENERICO', 2, 0, 2)
 GO
 INSERT INTO PreAnexo VALUES (1, 1, '20/12/2026', '10/12/2026', '11/12/2026', '10/12/2026', '10/01/2027', 0, 0, 0, '', 'Sr. Lema', 1)
 GO
-INSERT INTO PedVenta VALUES (1, 'PV-0001', '12/12/2026', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 0, 2, 1, 12.5, 0, 0, 12.5, 1, 2.63, 0, 0, 0, 0, 15.13, 1001, NULL, 0, 0, 1, 'Rua Nova 4', 'Lugo', 'Lugo', '27001', 1, '09:00')
+INSERT INTO PedVenta (idPedVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoPedVenta, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, idCliBanco, DescProPagoPor, DescProPagoEur, idCliDomicilio, Direccion, Poblacion, Provincia, CP, idPryGestion, Hora) VALUES (1, 'PV-0001', '12/12/2026', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 0, 2, 1, 12.5, 0, 0, 12.5, 1, 2.63, 0, 0, 0, 0, 15.13, 1001, NULL, 0, 0, 1, 'Rua Nova 4', 'Lugo', 'Lugo', '27001', 1, '09:00')
 GO
-INSERT INTO PedVenta VALUES (2, 'PV-0002', '13/12/2026', 2, 'Ana Torres', 'Ana Torres Gil', 0, 1, 1, 36, 0, 0, 36, 1, 7.56, 0, 0, 0, 0, 43.56, 1001, NULL, 0, 0, 3, 'Calle Mayor 1', 'Madrid', 'Madrid', '28001', 2, '12:00')
+INSERT INTO PedVenta (idPedVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoPedVenta, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, idCliBanco, DescProPagoPor, DescProPagoEur, idCliDomicilio, Direccion, Poblacion, Provincia, CP, idPryGestion, Hora) VALUES (2, 'PV-0002', '13/12/2026', 2, 'Ana Torres', 'Ana Torres Gil', 0, 1, 1, 36, 0, 0, 36, 1, 7.56, 0, 0, 0, 0, 43.56, 1001, NULL, 0, 0, 3, 'Calle Mayor 1', 'Madrid', 'Madrid', '28001', 2, '12:00')
 GO
-INSERT INTO PedVentaLinea VALUES (1, 1, 1, 1, -1, 'Tuerca M8', 10, 0.5, 5, 0, 0, 1, 1.05, 5, '', -1, 0, 0, '', 'PRECIO MATERIAL GENERICO', 10, 0, 0, 0, NULL, 10)
+INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idPreLinea, idTipEstadoPedVentaLinea, GeneradoCompra, NombreTarifa, SeguimientoPrecio, CantPteServir, CantServida, idTipColor, idMtrTalla, idPedCompra, CantidadInterna) VALUES (1, 1, 1, 1, -1, 'Tuerca M8', 10, 0.5, 5, 0, 0, 1, 1.05, 5, '', -1, 0, 0, '', 'PRECIO MATERIAL GENERICO', 10, 0, 0, 0, NULL, 10)
 GO
-INSERT INTO PedVentaLinea VALUES (2, 1, 2, 2, -1, 'Tornillo M8', 25, 0.3, 7.5, 0, 0, 1, 1.58, 7.5, '', -1, 0, 0, '', 'PRECIO MATERIAL GENERICO', 25, 0, 0, 0, NULL, 25)
+INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idPreLinea, idTipEstadoPedVentaLinea, GeneradoCompra, NombreTarifa, SeguimientoPrecio, CantPteServir, CantServida, idTipColor, idMtrTalla, idPedCompra, CantidadInterna) VALUES (2, 1, 2, 2, -1, 'Tornillo M8', 25, 0.3, 7.5, 0, 0, 1, 1.58, 7.5, '', -1, 0, 0, '', 'PRECIO MATERIAL GENERICO', 25, 0, 0, 0, NULL, 25)
 GO
-INSERT INTO PedVentaLinea VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 3, 12, 36, 0, 0, 1, 7.56, 36, '', -1, 0, 0, '', 'PRECIO MATERIAL GENERICO', 3, 0, 0, 0, NULL, 3)
+INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idPreLinea, idTipEstadoPedVentaLinea, GeneradoCompra, NombreTarifa, SeguimientoPrecio, CantPteServir, CantServida, idTipColor, idMtrTalla, idPedCompra, CantidadInterna) VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 3, 12, 36, 0, 0, 1, 7.56, 36, '', -1, 0, 0, '', 'PRECIO MATERIAL GENERICO', 3, 0, 0, 0, NULL, 3)
 GO
 INSERT INTO PedVentaAnexo VALUES (1, 1, 0, 0, 0, '', 1, 'Estanteria A', 0, 1, 0)
 GO

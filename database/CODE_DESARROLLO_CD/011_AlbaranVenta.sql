@@ -2,12 +2,6 @@
 -- NEGPrilaLin.Ventas) writes them: header, lines, annex, the lines' serial numbers, and the stock movements' history;
 -- the delivery notes' counter, the action's grid (PEA_) and the list's saved query. The area of delivery notes and
 -- invoices (020) holds the record form's column order; this is what the orders' generation needs.
-CREATE TABLE AlVentaAnexo (
-    idAlVentaAnexo INT NOT NULL PRIMARY KEY,
-    idAlVenta INT NULL,
-    idPersonal INT NULL
-)
-GO
 -- The pending lines of the sales orders; CantidadValida is what the user sends now (all that is pending); the
 -- warehouse as text, as the action compares it with "" when the material keeps stock.
 CREATE PROCEDURE PEA_EA_PedVenta_T_General AS
@@ -20,12 +14,6 @@ FROM PedVentaLinea INNER JOIN PedVenta ON PedVentaLinea.idPedVenta = PedVenta.id
     LEFT OUTER JOIN Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen
 WHERE PedVentaLinea.CantPteServir > 0
 ORDER BY PedVenta.idPedVenta, PedVentaLinea.Orden
-GO
-CREATE PROCEDURE AlVenta_T_General_Todos AS
-SELECT AlVenta.idAlVenta, AlVenta.NumOficial, AlVenta.Fecha, AlVenta.idCliente, AlVenta.RazonSocial, AlVenta.BaseImponible, AlVenta.Total
-FROM AlVenta ORDER BY AlVenta.idAlVenta
-GO
-INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (1002, 1, 'AlVenta_T_General', 'Todos', 1)
 GO
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (1003, 'Albaranes de venta', 'AV-', '', 4, 1, 1, 1)
 GO

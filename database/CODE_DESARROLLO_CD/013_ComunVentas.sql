@@ -1,15 +1,6 @@
 -- Tables of other areas that the quotes and sales orders read (customers' addresses, annex, contacts and
 -- languages, payment forms, signatures, billable concepts, units of measure, project links), in their plainest
 -- form, until their own areas' scripts hold them; with the rows the sales jobs start from.
-CREATE TABLE CliVariosNIF (
-    idCliVariosNIF INT NOT NULL PRIMARY KEY,
-    NIF NVARCHAR(20) NULL,
-    idPresupuesto INT NULL,
-    idPedVenta INT NULL,
-    idAlVenta INT NULL,
-    idFaVenta INT NULL
-)
-GO
 CREATE TABLE TipFirmReal (
     idTipFirmReal INT NOT NULL PRIMARY KEY,
     desTipFirmReal NVARCHAR(50) NULL
@@ -23,19 +14,6 @@ GO
 CREATE TABLE TipFirmAprob (
     idTipFirmAprob INT NOT NULL PRIMARY KEY,
     desTipFirmAprob NVARCHAR(50) NULL
-)
-GO
-CREATE TABLE RlPryPre (
-    idRlPryPre INT NOT NULL PRIMARY KEY,
-    idPryGestion INT NULL,
-    Cantidad FLOAT NULL,
-    idFaVentaLin INT NULL,
-    idFaCompraLin INT NULL,
-    idPreLinea INT NULL,
-    idAlVentaLin INT NULL,
-    idAlCompraLin INT NULL,
-    idPedCompraLinea INT NULL,
-    idPedVentaLinea INT NULL
 )
 GO
 INSERT INTO CliDomicilio (idCliDomicilio, idCliente, Direccion, Poblacion, idTipProvincia, CP, Predeterminado, idTipDomicilioCliente) VALUES (3, 2, 'Calle Mayor 1', 'Madrid', 2, '28001', 1, 5)

@@ -2,80 +2,6 @@
 -- invoices (050), stock from notes (012), invoice lines updated (082), note lines added to an invoice (083), the
 -- stock movements (HisMovMat) and the rows they start from. Columns in the order the record forms bind them
 -- (text_<n>, txt<table>_<n>: n = column index); the columns only the code's SQL reads follow.
-CREATE TABLE AlVenta (
-    idAlVenta INT NOT NULL PRIMARY KEY,
-    NumOficial NVARCHAR(50) NULL,
-    Fecha DATETIME NULL,
-    FecFin DATETIME NULL,
-    idCliente INT NULL,
-    Nombre NVARCHAR(200) NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    idTipEstadoAlVenta INT NULL,
-    Observaciones NVARCHAR(4000) NULL,
-    idTipFormaPago INT NULL,
-    idCnPago INT NULL,
-    SubTotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    BaseImponible FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    RecargEquivPor FLOAT NULL,
-    RecargEquivEur FLOAT NULL,
-    RecargFinanPor FLOAT NULL,
-    RecargFinanEur FLOAT NULL,
-    Total FLOAT NULL,
-    idCfgContador INT NULL,
-    idCliBanco INT NULL,
-    DescProPagoPor FLOAT NULL,
-    DescProPagoEur FLOAT NULL,
-    idCliDomicilio INT NULL,
-    Direccion NVARCHAR(200) NULL,
-    Poblacion NVARCHAR(100) NULL,
-    Provincia NVARCHAR(100) NULL,
-    CP NVARCHAR(10) NULL,
-    Hora NVARCHAR(8) NULL,
-    idPryGestion INT NULL
-)
-GO
-CREATE TABLE AlVentaLin (
-    idAlVentaLin INT NOT NULL PRIMARY KEY,
-    idAlVenta INT NULL,
-    Orden INT NULL,
-    idMaterial INT NULL,
-    idCntFacturable INT NULL,
-    DesLinea NVARCHAR(4000) NULL,
-    Cantidad FLOAT NULL,
-    PreUni FLOAT NULL,
-    SubTotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    Total FLOAT NULL,
-    Observaciones NVARCHAR(4000) NULL,
-    idPedVentaLinea INT NULL,
-    idTipEstadoAlVentaLin INT NULL,
-    NombreTarifa NVARCHAR(100) NULL,
-    SeguimientoPrecio NVARCHAR(100) NULL,
-    idAlmacen INT NULL,
-    idTipEstadoStock INT NULL,
-    EtiquetaGenerada BIT NULL DEFAULT 0,
-    idTipColor INT NULL,
-    idMtrTalla INT NULL,
-    CantidadInterna FLOAT NULL
-)
-GO
-CREATE TABLE AlVentaLinNSerie (
-    idAlVentaLinNSerie INT NOT NULL PRIMARY KEY,
-    Cantidad FLOAT NULL,
-    idAlVentaLin INT NULL,
-    idMatNSerie INT NULL,
-    idOrdenTrabajoLin INT NULL,
-    idPedVentaLin INT NULL,
-    Stockado FLOAT NULL
-)
-GO
 CREATE TABLE AlVentaTransporte (
     idAlVentaTransporte INT NOT NULL PRIMARY KEY,
     idAlVenta INT NULL,
@@ -88,87 +14,6 @@ CREATE TABLE AlVentaTransporte (
     NumBultos INT NULL,
     NumContenedores INT NULL,
     TotPortes FLOAT NULL
-)
-GO
-CREATE TABLE AlVentaAnexo (
-    idAlVentaAnexo INT NOT NULL PRIMARY KEY,
-    idAlVenta INT NULL,
-    idPersonal INT NULL,
-    NumPedCliente NVARCHAR(50) NULL,
-    Observaciones NVARCHAR(4000) NULL,
-    FechaEntrega DATETIME NULL,
-    Recibido NVARCHAR(100) NULL,
-    idTipEstado INT NULL,
-    idTipFirmReal INT NULL,
-    idTipFirmRev INT NULL,
-    idTipFirmAprob INT NULL
-)
-GO
-CREATE TABLE FaVenta (
-    idFaVenta INT NOT NULL PRIMARY KEY,
-    NumOficial NVARCHAR(50) NULL,
-    Fecha DATETIME NULL,
-    idCliente INT NULL,
-    Nombre NVARCHAR(200) NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    idCliDomicilio INT NULL,
-    Direccion NVARCHAR(200) NULL,
-    Poblacion NVARCHAR(100) NULL,
-    Provincia NVARCHAR(100) NULL,
-    CP NVARCHAR(10) NULL,
-    idCfgContador INT NULL,
-    idTipEstadoFaVenta INT NULL,
-    idTipFormaPago INT NULL,
-    idCnPago INT NULL,
-    SubTotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    BaseImponible FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    RecargEquivPor FLOAT NULL,
-    RecargEquivEur FLOAT NULL,
-    RecargFinanPor FLOAT NULL,
-    RecargFinanEur FLOAT NULL,
-    Total FLOAT NULL,
-    idTipDiaPago INT NULL,
-    Observaciones NVARCHAR(4000) NULL,
-    idCliBanco INT NULL,
-    DescProPagoPor FLOAT NULL,
-    DescProPagoEur FLOAT NULL,
-    idTipIRPF INT NULL,
-    IRPFEur FLOAT NULL,
-    TotalSinRetencion FLOAT NULL,
-    Contabilizado BIT NULL,
-    idPryGestion INT NULL,
-    Hora NVARCHAR(8) NULL,
-    numremesa INT NULL
-)
-GO
-CREATE TABLE FaVentaLin (
-    idFaVentaLin INT NOT NULL PRIMARY KEY,
-    idFaVenta INT NULL,
-    Orden INT NULL,
-    idMaterial INT NULL,
-    idCntFacturable INT NULL,
-    DesLinea NVARCHAR(4000) NULL,
-    Cantidad FLOAT NULL,
-    PreUni FLOAT NULL,
-    SubTotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    Total FLOAT NULL,
-    Observaciones NVARCHAR(4000) NULL,
-    idAlVentaLin INT NULL,
-    idTipEstadoFaVentaLin INT NULL,
-    NombreTarifa NVARCHAR(100) NULL,
-    SeguimientoPrecio NVARCHAR(100) NULL,
-    idTipColor INT NULL,
-    idMtrTalla INT NULL,
-    CantidadInterna FLOAT NULL,
-    CCVenta NVARCHAR(50) NULL
 )
 GO
 CREATE TABLE FaVentaTransporte (
@@ -196,15 +41,6 @@ CREATE TABLE FaVentaAnexo (
     idPersonal INT NULL
 )
 GO
-CREATE TABLE FaVentaRetencion (
-    idFaVentaRetencion INT NOT NULL PRIMARY KEY,
-    idFaVenta INT NULL,
-    idTipRetencion INT NULL,
-    RetencionPor FLOAT NULL,
-    RetencionEur FLOAT NULL,
-    Fecha DATETIME NULL
-)
-GO
 CREATE TABLE FaVentaLinActualizada (
     idFaVentaLinActualizada INT NOT NULL PRIMARY KEY,
     idFaVenta INT NULL,
@@ -218,15 +54,6 @@ CREATE TABLE FaVentaLinActualizada (
     Stock FLOAT NULL
 )
 GO
-CREATE TABLE CliVariosNIF (
-    idCliVariosNIF INT NOT NULL PRIMARY KEY,
-    NIF NVARCHAR(20) NULL,
-    idPresupuesto INT NULL,
-    idPedVenta INT NULL,
-    idAlVenta INT NULL,
-    idFaVenta INT NULL
-)
-GO
 CREATE TABLE PerComisionFaVenta (
     idPerComisionFaVenta INT NOT NULL PRIMARY KEY,
     idFaVentaLinea INT NULL,
@@ -238,29 +65,6 @@ CREATE TABLE PerComisionFaVenta (
 GO
 -- Stock movements (also written by stock regularisation, kits and purchases): the columns of the code's own
 -- CREATE TABLE (068 Ventas.crearHisMovMat), with the document number the later inserts add.
-CREATE TABLE HisMovMat (
-    idHisMovMat INT NOT NULL PRIMARY KEY,
-    Fecha DATETIME NULL,
-    Hora NVARCHAR(8) NULL,
-    idTipRegulacion INT NULL,
-    idAlVenta INT NULL,
-    idAlCompra INT NULL,
-    idPersonal INT NULL,
-    Observaciones NVARCHAR(4000) NULL,
-    NumOficial NVARCHAR(50) NULL
-)
-GO
-CREATE TABLE HisMovMatLinea (
-    idHisMovMatLinea INT NOT NULL PRIMARY KEY,
-    idHisMovMat INT NULL,
-    idMaterial INT NULL,
-    idAlmacen INT NULL,
-    StockAnterior FLOAT NULL,
-    StockActual FLOAT NULL,
-    CantidadDesviacion FLOAT NULL,
-    Observaciones NVARCHAR(4000) NULL
-)
-GO
 -- The states and lookups the forms' combos and the document chain read.
 CREATE TABLE TipEstadoAlVenta (idTipEstadoAlVenta INT NOT NULL PRIMARY KEY, DesTipEstadoAlVenta NVARCHAR(50) NULL)
 GO
@@ -272,20 +76,10 @@ CREATE TABLE TipEstadoFaVenta (idTipEstadoFaVenta INT NOT NULL PRIMARY KEY, DesT
 GO
 CREATE TABLE TipEstadoFaVentaLin (idTipEstadoFaVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoFaVentaLin NVARCHAR(50) NULL)
 GO
-CREATE TABLE TipFormaPago (idTipFormaPago INT NOT NULL PRIMARY KEY, DesTipFormaPago NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipIRPF (idTipIRPF INT NOT NULL PRIMARY KEY, DesTipIRPF NVARCHAR(50) NULL, ValorReal FLOAT NULL)
-GO
-CREATE TABLE TipColor (idTipColor INT NOT NULL PRIMARY KEY, DesTipColor NVARCHAR(50) NULL)
-GO
-INSERT INTO TipColor VALUES (0, '')
-GO
-CREATE TABLE TipDiaPago (idTipDiaPago INT NOT NULL PRIMARY KEY, DesTipDiaPago NVARCHAR(50) NULL)
 GO
 -- The menu entries (idCfgCampo) whose record form shows the size and tone of a line.
 CREATE TABLE EmpEspecifico (idEmpEspecifico INT NOT NULL PRIMARY KEY, idCfgCampo INT NULL)
-GO
-CREATE TABLE TipAgruparAlbCli (idTipAgruparAlbCli INT NOT NULL PRIMARY KEY, DesTipAgruparAlbCli NVARCHAR(50) NULL)
 GO
 INSERT INTO TipEstadoAlVenta VALUES (0, 'No facturado')
 GO
@@ -307,135 +101,40 @@ INSERT INTO TipEstadoFaVenta VALUES (1, 'Cobrada')
 GO
 INSERT INTO TipEstadoFaVentaLin VALUES (0, 'Pendiente')
 GO
-INSERT INTO TipFormaPago VALUES (0, '')
-GO
-INSERT INTO TipFormaPago VALUES (1, 'Transferencia')
-GO
-INSERT INTO TipFormaPago VALUES (2, 'Recibo')
-GO
 INSERT INTO TipIRPF VALUES (0, '', 0)
 GO
 INSERT INTO TipIRPF VALUES (1, 'IRPF 15%', 15)
 GO
-INSERT INTO TipDiaPago VALUES (0, '')
-GO
-INSERT INTO TipDiaPago VALUES (1, 'Dia 10')
-GO
-INSERT INTO TipAgruparAlbCli VALUES (0, 'Por albaran')
-GO
-INSERT INTO TipAgruparAlbCli VALUES (1, 'Por cliente')
-GO
 -- What the chain reads of a client (issue 16's area owns the client tables: these go with theirs when merged).
 -- The units an article is sold, bought and kept in and their factors (articles area: goes with its tables when merged).
-CREATE TABLE RlMatUdMedida (
-    idRlMatUdMedida INT NOT NULL PRIMARY KEY,
-    idMaterial INT NULL,
-    idTipUnidadMedida INT NULL,
-    Venta BIT NULL,
-    Compra BIT NULL,
-    Interna BIT NULL
-)
-GO
-CREATE TABLE MatUdMedidaAB (
-    idMatUdMedidaAB INT NOT NULL PRIMARY KEY,
-    idMaterial INT NULL,
-    idTipUniMedA INT NULL,
-    idTipUniMedB INT NULL,
-    Factor FLOAT NULL
-)
-GO
 -- The salespeople's commissions by article type and client and the client's salesperson (staff area), the units
 -- of measure and the sizes (articles area), as the invoice line's dialogs read them: they go with those areas' tables.
 CREATE TABLE PerComision (idPerComision INT NOT NULL PRIMARY KEY, idMtrTipo INT NULL, idCliente INT NULL, idPersonal INT NULL, ComisionPor FLOAT NULL)
 GO
-CREATE TABLE RlPerCli (idRlPerCli INT NOT NULL PRIMARY KEY, idCliente INT NULL, idPersonal INT NULL)
+INSERT INTO RlPerCli (idRlPerCli, idCliente, idPersonal) VALUES (2000, 2000, 1)
 GO
-INSERT INTO RlPerCli VALUES (2000, 2000, 1)
+INSERT INTO MtrGrupoTalla (idMtrGrupoTalla, DesMtrGrupoTalla) VALUES (2000, 'Calibres de tornilleria')
 GO
-CREATE TABLE TipUnidadMedida (idTipUnidadMedida INT NOT NULL PRIMARY KEY, DesTipUnidadMedida NVARCHAR(50) NULL)
+INSERT INTO MtrTalla (idMtrTalla, idMtrGrupoTalla, Nombre, Abreviatura, Orden) VALUES (2000, 2000, 'Metrica 8', 'M8', 1)
 GO
-INSERT INTO TipUnidadMedida VALUES (1, 'Unidad')
-GO
-INSERT INTO TipUnidadMedida VALUES (2, 'Caja')
-GO
-CREATE TABLE MtrGrupoTalla (idMtrGrupoTalla INT NOT NULL PRIMARY KEY, DesMtrGrupoTalla NVARCHAR(50) NULL)
-GO
-CREATE TABLE MtrTalla (idMtrTalla INT NOT NULL PRIMARY KEY, idMtrGrupoTalla INT NULL, Nombre NVARCHAR(50) NULL, Abreviatura NVARCHAR(10) NULL, Orden INT NULL)
-GO
-INSERT INTO MtrGrupoTalla VALUES (2000, 'Calibres de tornilleria')
-GO
-INSERT INTO MtrTalla VALUES (2000, 2000, 'Metrica 8', 'M8', 1)
-GO
-INSERT INTO MtrTalla VALUES (2001, 2000, 'Metrica 10', 'M10', 2)
+INSERT INTO MtrTalla (idMtrTalla, idMtrGrupoTalla, Nombre, Abreviatura, Orden) VALUES (2001, 2000, 'Metrica 10', 'M10', 2)
 GO
 -- The invoices' record form shows the size and tone of a line.
 INSERT INTO EmpEspecifico VALUES (2000, 2010)
 GO
 -- The project links of document lines (projects area: goes with its tables when merged).
-CREATE TABLE RlPryPre (
-    idRlPryPre INT NOT NULL PRIMARY KEY,
-    idPryGestion INT NULL,
-    Cantidad FLOAT NULL,
-    idFaVentaLin INT NULL,
-    idFaCompraLin INT NULL,
-    idPreLinea INT NULL,
-    idAlVentaLin INT NULL,
-    idAlCompraLin INT NULL,
-    idPedCompraLinea INT NULL,
-    idPedVentaLinea INT NULL
-)
-GO
 INSERT INTO RlPryPre (idRlPryPre, idPryGestion, Cantidad, idAlVentaLin) VALUES (2000, 1, 2, 3)
-GO
-CREATE TABLE CliAnexo (
-    idCliAnexo INT NOT NULL PRIMARY KEY,
-    idCliente INT NULL,
-    idTipAgruparAlbCli INT NULL,
-    idTipDiaPago INT NULL
-)
 GO
 INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli, idTipDiaPago) VALUES (2000, 2000, 1, 1)
 GO
-CREATE TABLE TipProvincia (idTipProvincia INT NOT NULL PRIMARY KEY, DesTipProvincia NVARCHAR(50) NULL)
+INSERT INTO CliDomicilio (idCliDomicilio, idCliente, idTipDomicilioCliente, Direccion, Poblacion, idTipProvincia, CP, Predeterminado) VALUES (2000, 2000, 5, 'Calle Mayor 3', 'Lugo', 27, '27001', 1)
 GO
-INSERT INTO TipProvincia VALUES (27, 'Lugo')
+INSERT INTO CliDomicilio (idCliDomicilio, idCliente, idTipDomicilioCliente, Direccion, Poblacion, idTipProvincia, CP, Predeterminado) VALUES (2001, 2000, 4, 'Rua Nova 10', 'Lugo', 27, '27002', 1)
 GO
-INSERT INTO TipProvincia VALUES (32, 'Ourense')
-GO
-CREATE TABLE TipDomicilioCliente (idTipDomicilioCliente INT NOT NULL PRIMARY KEY, DesTipDomicilioCliente NVARCHAR(50) NULL)
-GO
-INSERT INTO TipDomicilioCliente VALUES (4, 'Facturacion')
-GO
-INSERT INTO TipDomicilioCliente VALUES (5, 'Envio')
-GO
-CREATE TABLE CliDomicilio (
-    idCliDomicilio INT NOT NULL PRIMARY KEY,
-    idCliente INT NULL,
-    idTipDomicilioCliente INT NULL,
-    Direccion NVARCHAR(200) NULL,
-    Poblacion NVARCHAR(100) NULL,
-    idTipProvincia INT NULL,
-    CP NVARCHAR(10) NULL,
-    Predeterminado BIT NULL
-)
-GO
-INSERT INTO CliDomicilio VALUES (2000, 2000, 5, 'Calle Mayor 3', 'Lugo', 27, '27001', 1)
-GO
-INSERT INTO CliDomicilio VALUES (2001, 2000, 4, 'Rua Nova 10', 'Lugo', 27, '27002', 1)
-GO
-INSERT INTO CliDomicilio VALUES (2002, 2001, 5, 'Plaza Real 1', 'Ourense', 32, '32001', 1)
+INSERT INTO CliDomicilio (idCliDomicilio, idCliente, idTipDomicilioCliente, Direccion, Poblacion, idTipProvincia, CP, Predeterminado) VALUES (2002, 2001, 5, 'Plaza Real 1', 'Ourense', 32, '32001', 1)
 GO
 -- The client's email contact (idTipContacto 3) an invoice is emailed to.
-CREATE TABLE CliContacto (idCliContacto INT NOT NULL PRIMARY KEY, idCliente INT NULL, idTipContacto INT NULL, Opcion NVARCHAR(350) NULL)
-GO
-INSERT INTO CliContacto VALUES (2000, 2000, 3, 'compras@talleresruiz.example')
-GO
-CREATE TABLE CliBanco (
-    idCliBanco INT NOT NULL PRIMARY KEY,
-    idCliente INT NULL,
-    idTipBanco INT NULL,
-    Predeterminado BIT NULL
-)
+INSERT INTO CliContacto (idCliContacto, idCliente, idTipContacto, Opcion) VALUES (2000, 2000, 3, 'compras@talleresruiz.example')
 GO
 INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli) VALUES (2001, 2001, 0)
 GO
@@ -566,34 +265,15 @@ IF @tipo = 'COMPRAS'
 GO
 -- PBuscar_<entity>: the rows the record forms' search buttons offer (@opcional = the record or, for the counters,
 -- the menu entry; @caso = the related table), in the order of the boxes they fill.
-CREATE PROCEDURE PBuscar_Cliente @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT idCliente, Nombre, RazonSocial FROM Cliente WHERE ISNULL(Activo, 1) = 1 ORDER BY RazonSocial
-GO
 CREATE PROCEDURE PBuscar_CfgContador @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT CfgContador.idCfgContador, CfgContador.Descripcion, CfgContador.Prefijo
 FROM CfgContador INNER JOIN CfgContCampo ON CfgContador.idCfgContador = CfgContCampo.idCfgContador
 WHERE CfgContCampo.idCfgCampo = @opcional AND CfgContador.Activo = 1 ORDER BY CfgContador.Descripcion
 GO
-CREATE PROCEDURE PBuscar_CnPago @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT idCnPago, Descripcion, DtoProntoPago, RecargoFinanciero FROM CnPago ORDER BY Descripcion
-GO
 CREATE PROCEDURE PBuscar_Almacen @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen WHERE ISNULL(Activo, 1) = 1 ORDER BY NomAlmacen
 GO
-CREATE PROCEDURE PBuscar_MaterialVenta @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT idMaterial, idMtrTipo, Descripcion FROM Material WHERE Venta = 1 ORDER BY Descripcion
-GO
 -- The client's addresses for the record's address boxes: of the note's client, or of the invoice's (@caso faventa...).
-CREATE PROCEDURE PBuscar_CliDomicilioFact @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT CliDomicilio.idCliDomicilio, CliDomicilio.Direccion, CliDomicilio.Poblacion, TipProvincia.DesTipProvincia, CliDomicilio.CP
-FROM CliDomicilio LEFT OUTER JOIN TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia
-WHERE CliDomicilio.idCliente = (SELECT idCliente FROM AlVenta WHERE idAlVenta = @opcional AND @caso NOT LIKE 'faventa%')
-    OR CliDomicilio.idCliente = (SELECT idCliente FROM FaVenta WHERE idFaVenta = @opcional AND @caso LIKE 'faventa%')
-ORDER BY CliDomicilio.idCliDomicilio
-GO
-CREATE PROCEDURE PBuscar_ClienteActivo @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT idCliente, Nombre, RazonSocial FROM Cliente WHERE ISNULL(Activo, 1) = 1 ORDER BY RazonSocial
-GO
 -- The invoices still open (no collection or payment generated: state 0) that note lines can be added to (083).
 CREATE PROCEDURE PEA_EA_AddAlbaranAFactura_T_General @tipo NVARCHAR(20), @fini NVARCHAR(20) = '', @ffin NVARCHAR(20) = '' AS
 IF @tipo = 'FACTURA_VENTAS'
@@ -619,7 +299,5 @@ GO
 -- the company's name for the subject.
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (2001, NULL, 'FVEmail.rpt', 'Factura por email', '\RECURSOS\RPT\', 'FaVenta_RPT', 1, 0, 2)
 GO
-CREATE TABLE Empresa (idEmpresa INT NOT NULL PRIMARY KEY, RazonSocial NVARCHAR(200) NULL)
-GO
-INSERT INTO Empresa VALUES (1, 'Empresa de desarrollo S.L.')
+INSERT INTO Empresa (idEmpresa, RazonSocial) VALUES (1, 'Empresa de desarrollo S.L.')
 GO

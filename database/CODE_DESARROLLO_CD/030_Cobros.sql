@@ -8,10 +8,6 @@ CREATE TABLE TipAgruparPreCli (idTipAgruparPreCli INT NOT NULL PRIMARY KEY, desT
 GO
 CREATE TABLE TipAgruparPedCli (idTipAgruparPedCli INT NOT NULL PRIMARY KEY, desTipAgruparPedCli NVARCHAR(50) NULL)
 GO
-CREATE TABLE TipAgruparAlbCli (idTipAgruparAlbCli INT NOT NULL PRIMARY KEY, desTipAgruparAlbCli NVARCHAR(50) NULL)
-GO
-CREATE TABLE TipDiaPago (idTipDiaPago INT NOT NULL PRIMARY KEY, desTipDiaPago NVARCHAR(50) NULL, Dia1 INT NULL, Dia2 INT NULL, Dia3 INT NULL)
-GO
 CREATE TABLE TipEntidadAseguradora (idTipEntidadAseguradora INT NOT NULL PRIMARY KEY, desTipEntidadAseguradora NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipContacto (idTipContacto INT NOT NULL PRIMARY KEY, desTipContacto NVARCHAR(50) NULL)
@@ -21,12 +17,6 @@ GO
 CREATE TABLE TipSituacionCobro (idTipSituacionCobro INT NOT NULL PRIMARY KEY, desTipSituacionCobro NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipEstanteria (idTipEstanteria INT NOT NULL PRIMARY KEY, desTipEstanteria NVARCHAR(50) NULL)
-GO
-CREATE TABLE RlPerCli (
-    idRlPerCli INT NOT NULL PRIMARY KEY,
-    idPersonal INT NULL,
-    idCliente INT NULL
-)
 GO
 CREATE TABLE CliEspecialidad (
     idCliEspecialidad INT NOT NULL PRIMARY KEY,
@@ -85,13 +75,6 @@ CREATE TABLE GstCobro (
     ImporteFactura FLOAT NULL,
     idCfgBanco INT NULL,
     Automatico BIT NULL
-)
-GO
-CREATE TABLE FaVentaRetencion (
-    idFaVentaRetencion INT NOT NULL PRIMARY KEY,
-    idFaVenta INT NULL,
-    RetencionEur FLOAT NULL,
-    Fecha DATETIME NULL
 )
 GO
 CREATE TABLE EmpContabilidad (
@@ -264,14 +247,6 @@ INSERT INTO TipAgruparPedCli VALUES (0, '')
 GO
 INSERT INTO TipAgruparPedCli VALUES (1, 'Por cliente')
 GO
-INSERT INTO TipAgruparAlbCli VALUES (0, '')
-GO
-INSERT INTO TipAgruparAlbCli VALUES (1, 'Por cliente')
-GO
-INSERT INTO TipDiaPago VALUES (0, 'Cualquier dia', 0, 0, 0)
-GO
-INSERT INTO TipDiaPago VALUES (1, 'Dias 10 y 25', 10, 25, 0)
-GO
 INSERT INTO TipEntidadAseguradora VALUES (0, '')
 GO
 INSERT INTO TipEntidadAseguradora VALUES (1, 'Credito y Caucion')
@@ -318,7 +293,7 @@ INSERT INTO CliBanco (idCliBanco, idCliente, Entidad, Sucursal, DC, Cuenta, idTi
 GO
 INSERT INTO RlCntCli (idRlCntCli, idCntFacturable, idCliente, NumRefInterna, NumReferencia, Precio, NumContrato, Descuento) VALUES (1, 1, 1, 'MO-1', 'REF-1', 28, 'C-2026', '0')
 GO
-INSERT INTO RlPerCli VALUES (1, 1, 1)
+INSERT INTO RlPerCli (idRlPerCli, idPersonal, idCliente) VALUES (1, 1, 1)
 GO
 INSERT INTO CliEspecialidad VALUES (1, 1, '', 1)
 GO
@@ -333,8 +308,6 @@ GO
 INSERT INTO RlCatCli VALUES (1, 1, 1)
 GO
 INSERT INTO CfgBanco VALUES (1, 1, '2080', '0001', '12', '0000123456', 1)
-GO
-INSERT INTO Empresa VALUES (1, 'Desarrollo', 'Desarrollo S.L.', 'B15999999', '000')
 GO
 INSERT INTO EmpContabilidad (idEmpContabilidad, idEmpresa, DirRutaCuaderno19) VALUES (1, 1, '/tmp')
 GO

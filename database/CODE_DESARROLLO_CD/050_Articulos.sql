@@ -79,19 +79,6 @@ CREATE TABLE RlTejCom (
     idTipComposicion INT NULL
 )
 GO
-CREATE TABLE MtrGrupoTalla (
-    idMtrGrupoTalla INT NOT NULL PRIMARY KEY,
-    Nombre NVARCHAR(50) NULL
-)
-GO
-CREATE TABLE MtrTalla (
-    idMtrTalla INT NOT NULL PRIMARY KEY,
-    idMtrGrupoTalla INT NULL,
-    Nombre NVARCHAR(50) NULL,
-    Abreviatura NVARCHAR(10) NULL,
-    Orden INT NULL
-)
-GO
 CREATE TABLE MatTalCol (
     idMatTalCol INT NOT NULL PRIMARY KEY,
     idMaterial INT NULL,

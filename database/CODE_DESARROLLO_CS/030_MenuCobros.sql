@@ -1,6 +1,6 @@
 -- Area 030 (customers and collections) on the menu: customers (037) and catalogues (036) with their related tables,
 -- collections (029) and the actions on them, statistics (085), the shops' sales (035, 115, 001), billable concepts (001).
--- opFaVenta_T_General: the invoices' list, whose id the invoices-to-collections screen (059) reads; area 020 holds it too.
+-- The invoices-to-collections screen (059) reads the id of the invoices' list, opFaVenta_T_General (area 020).
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (3000, 'opCliente_T_General', 'Clientes', '/RECURSOS/IMAGENES/cabecera.png', 5, 2, 1, 2, 'PRECliente', 1, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (3001, 'clianexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 3000, 1, 3, NULL, NULL, 0)
@@ -52,8 +52,6 @@ GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (3032, 'norlcatclli', 'Clientes sin catalogo', '/RECURSOS/IMAGENES/cabecera.png', 4, 3029, 3, 3, NULL, NULL, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (3033, 'opCntFacturable_T_General', 'Conceptos facturables', '/RECURSOS/IMAGENES/cabecera.png', 7, 2, 7, 2, NULL, NULL, 0)
-GO
-INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (3034, 'opFaVenta_T_General', 'Facturas de venta', '/RECURSOS/IMAGENES/cabecera.png', 5, 2, 8, 2, 'PREFaVenta', 2, 0)
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 3000 AND 3099
