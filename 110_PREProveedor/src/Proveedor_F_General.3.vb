@@ -6,7 +6,7 @@ Partial Public Class Proveedor_F_General
 
 #Region "Atributos"
 
-    Private NegFicha As NEGFichas.General
+    Private NegFicha As New NEGFichas.General
 
     Private id As Integer
 

@@ -36,33 +36,49 @@ INSERT INTO Material VALUES (2, 'Tornillo M8', 1, 1, 1, 0, 1, 0, 1)
 GO
 INSERT INTO Material VALUES (3, 'Llave inglesa', 1, 1, 1, 0, 1, 0, 2)
 GO
+-- Proveedor in the order its record form (110 Proveedor_F_General) binds it: text_<n> = column n.
 CREATE TABLE Proveedor (
     idProveedor INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(100) NULL,
-    RazonSocial NVARCHAR(200) NULL
+    RazonSocial NVARCHAR(200) NULL,
+    idTipProveedor INT NULL,
+    EstadoHomologacion NVARCHAR(100) NULL
 )
 GO
 CREATE TABLE TipIva (
     idTipIva INT NOT NULL PRIMARY KEY,
     DesTipIva NVARCHAR(50) NULL,
-    ValorReal FLOAT NULL
+    ValorReal FLOAT NULL,
+    RE FLOAT NULL
 )
 GO
-INSERT INTO TipIva VALUES (0, '', 0)
+INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal, RE) VALUES (0, '', 0, 0)
 GO
-INSERT INTO TipIva VALUES (1, 'General 21%', 21)
+INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal, RE) VALUES (1, 'General 21%', 21, 5.2)
 GO
-INSERT INTO TipIva VALUES (2, 'Reducido 10%', 10)
+INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal, RE) VALUES (2, 'Reducido 10%', 10, 1.4)
 GO
-INSERT INTO Proveedor VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.')
+INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial, idTipProveedor, EstadoHomologacion) VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 'Homologado')
 GO
+-- ProAnexo in the order the supplier's record form binds it (txtproanexo_<n>, cmbproanexo_<n>).
 CREATE TABLE ProAnexo (
     idProAnexo INT NOT NULL PRIMARY KEY,
     idProveedor INT NULL,
-    Descuento FLOAT NULL
+    idTipIdentificacion INT NULL,
+    OpcionIdentificacion NVARCHAR(50) NULL,
+    Notas NVARCHAR(400) NULL,
+    idTipIva INT NULL,
+    idTipFormaPago INT NULL,
+    idCnPago INT NULL,
+    idTipAgruparPedPro INT NULL,
+    idTipAgruparAlbPro INT NULL,
+    idTipDiaPago INT NULL,
+    Descuento FLOAT NULL,
+    CCProveedor NVARCHAR(50) NULL,
+    CCCompras NVARCHAR(50) NULL
 )
 GO
-INSERT INTO ProAnexo VALUES (1, 1, 3)
+INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, Descuento) VALUES (1, 1, 1, 1, 1, 0, 3)
 GO
 CREATE TABLE TipProveedor (
     idTipProveedor INT NOT NULL PRIMARY KEY,
@@ -73,7 +89,7 @@ INSERT INTO TipProveedor VALUES (0, '')
 GO
 INSERT INTO TipProveedor VALUES (1, 'Nacional')
 GO
-INSERT INTO Proveedor VALUES (2, 'Ferreteria Sur', 'Ferreteria Sur S.A.')
+INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial, idTipProveedor, EstadoHomologacion) VALUES (2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 'Homologado')
 GO
 CREATE TABLE TipCliente (
     idTipCliente INT NOT NULL PRIMARY KEY,

@@ -1,0 +1,611 @@
+-- Purchases (040): purchase orders (001 PedCompra_F_General), goods receipts (001 AlCompraCab_F_General), purchase
+-- invoices (091 FaCompra_F_General), payments (004 GstPago_F_General), the action forms that pass one into the next,
+-- their lookups, the lists' saved queries, the lines' procedures and the first rows.
+-- Headers and lines in the order the record forms bind them (text_<n>, txt<table>_<n>: n = column index).
+CREATE TABLE TipEstadoPedCompra (
+    idTipEstadoPedCompra INT NOT NULL PRIMARY KEY,
+    desTipEstadoPedCompra NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoPedCompra VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipEstadoPedCompra VALUES (1, 'Servido parcialmente')
+GO
+INSERT INTO TipEstadoPedCompra VALUES (2, 'Servido')
+GO
+CREATE TABLE TipEstadoPedCompraLinea (
+    idTipEstadoPedCompraLinea INT NOT NULL PRIMARY KEY,
+    desTipEstadoPedCompraLinea NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoPedCompraLinea VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipEstadoPedCompraLinea VALUES (1, 'Servida parcialmente')
+GO
+INSERT INTO TipEstadoPedCompraLinea VALUES (2, 'Servida')
+GO
+CREATE TABLE TipEstadoAlCompraCab (
+    idTipEstadoAlCompraCab INT NOT NULL PRIMARY KEY,
+    desTipEstadoAlCompraCab NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoAlCompraCab VALUES (0, 'Pendiente de facturar')
+GO
+INSERT INTO TipEstadoAlCompraCab VALUES (1, 'Facturado parcialmente')
+GO
+INSERT INTO TipEstadoAlCompraCab VALUES (2, 'Facturado')
+GO
+CREATE TABLE TipEstadoAlCompraLin (
+    idTipEstadoAlCompraLin INT NOT NULL PRIMARY KEY,
+    desTipEstadoAlCompraLin NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoAlCompraLin VALUES (0, 'Pendiente de facturar')
+GO
+INSERT INTO TipEstadoAlCompraLin VALUES (2, 'Facturada')
+GO
+CREATE TABLE TipEstadoFaCompra (
+    idTipEstadoFaCompra INT NOT NULL PRIMARY KEY,
+    desTipEstadoFaCompra NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoFaCompra VALUES (0, 'Pendiente de pago')
+GO
+INSERT INTO TipEstadoFaCompra VALUES (1, 'Pagada')
+GO
+CREATE TABLE TipEstadoFaCompraLin (
+    idTipEstadoFaCompraLin INT NOT NULL PRIMARY KEY,
+    desTipEstadoFaCompraLin NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoFaCompraLin VALUES (0, 'Pendiente')
+GO
+CREATE TABLE TipEstadoStock (
+    idTipEstadoStock INT NOT NULL PRIMARY KEY,
+    desTipEstadoStock NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoStock VALUES (0, 'Sin actualizar')
+GO
+INSERT INTO TipEstadoStock VALUES (1, 'Actualizado')
+GO
+CREATE TABLE TipFormaPago (
+    idTipFormaPago INT NOT NULL PRIMARY KEY,
+    desTipFormaPago NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipFormaPago VALUES (0, '')
+GO
+INSERT INTO TipFormaPago VALUES (1, 'Transferencia')
+GO
+INSERT INTO TipFormaPago VALUES (2, 'Recibo domiciliado')
+GO
+CREATE TABLE TipFactura (
+    idTipFactura INT NOT NULL PRIMARY KEY,
+    desTipFactura NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipFactura VALUES (0, 'Ordinaria')
+GO
+INSERT INTO TipFactura VALUES (1, 'Rectificativa')
+GO
+CREATE TABLE TipDiaPago (
+    idTipDiaPago INT NOT NULL PRIMARY KEY,
+    desTipDiaPago NVARCHAR(50) NULL,
+    Dia1 INT NULL,
+    Dia2 INT NULL,
+    Dia3 INT NULL
+)
+GO
+INSERT INTO TipDiaPago VALUES (0, '', NULL, NULL, NULL)
+GO
+INSERT INTO TipDiaPago VALUES (1, 'Dias 5 y 20', 5, 20, NULL)
+GO
+CREATE TABLE TipIRPF (
+    idTipIRPF INT NOT NULL PRIMARY KEY,
+    desTipIRPF NVARCHAR(50) NULL,
+    ValorReal FLOAT NULL
+)
+GO
+INSERT INTO TipIRPF VALUES (0, '', 0)
+GO
+INSERT INTO TipIRPF VALUES (1, 'Profesionales 15%', 15)
+GO
+CREATE TABLE TipSituacionPago (
+    idTipSituacionPago INT NOT NULL PRIMARY KEY,
+    desTipSituacionPago NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipSituacionPago VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipSituacionPago VALUES (1, 'Pagado')
+GO
+CREATE TABLE TipBanco (
+    idTipBanco INT NOT NULL PRIMARY KEY,
+    desTipBanco NVARCHAR(100) NULL
+)
+GO
+INSERT INTO TipBanco VALUES (1, 'Banco Atlantico')
+GO
+INSERT INTO TipBanco VALUES (2, 'Caja Rural')
+GO
+CREATE TABLE CfgBanco (
+    idCfgBanco INT NOT NULL PRIMARY KEY,
+    idTipBanco INT NULL,
+    NumCuenta NVARCHAR(50) NULL
+)
+GO
+INSERT INTO CfgBanco VALUES (1, 1, '0001-0001-11-0000000001')
+GO
+CREATE TABLE ProBanco (
+    idProBanco INT NOT NULL PRIMARY KEY,
+    idProveedor INT NULL,
+    Entidad NVARCHAR(10) NULL,
+    Oficina NVARCHAR(10) NULL,
+    DC NVARCHAR(5) NULL,
+    Cuenta NVARCHAR(20) NULL,
+    idTipBanco INT NULL,
+    Predeterminado BIT NULL,
+    Observaciones NVARCHAR(400) NULL
+)
+GO
+INSERT INTO ProBanco VALUES (1, 1, '2000', '0001', '11', '0000000002', 2, 1, NULL)
+GO
+-- The supplier's record form (110): its related tables and their lookups.
+INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, Descuento) VALUES (4000, 2, 1, 2, 2, 1, 0)
+GO
+CREATE TABLE TipIdentificacion (
+    idTipIdentificacion INT NOT NULL PRIMARY KEY,
+    desTipIdentificacion NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipIdentificacion VALUES (0, '')
+GO
+INSERT INTO TipIdentificacion VALUES (1, 'CIF')
+GO
+CREATE TABLE TipAgruparPedPro (
+    idTipAgruparPedPro INT NOT NULL PRIMARY KEY,
+    desTipAgruparPedPro NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipAgruparPedPro VALUES (0, '')
+GO
+INSERT INTO TipAgruparPedPro VALUES (1, 'Un albaran por pedido')
+GO
+CREATE TABLE TipAgruparAlbPro (
+    idTipAgruparAlbPro INT NOT NULL PRIMARY KEY,
+    desTipAgruparAlbPro NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipAgruparAlbPro VALUES (0, '')
+GO
+INSERT INTO TipAgruparAlbPro VALUES (1, 'Una factura por albaran')
+GO
+INSERT INTO TipAgruparAlbPro VALUES (2, 'Una factura por proveedor')
+GO
+CREATE TABLE TipDomicilioProveedor (
+    idTipDomicilioProveedor INT NOT NULL PRIMARY KEY,
+    desTipDomicilioProveedor NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipDomicilioProveedor VALUES (0, '')
+GO
+INSERT INTO TipDomicilioProveedor VALUES (1, 'Fiscal')
+GO
+INSERT INTO TipDomicilioProveedor VALUES (2, 'Almacen')
+GO
+CREATE TABLE TipProvincia (
+    idTipProvincia INT NOT NULL PRIMARY KEY,
+    desTipProvincia NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipProvincia VALUES (0, '')
+GO
+INSERT INTO TipProvincia VALUES (1, 'Asturias')
+GO
+INSERT INTO TipProvincia VALUES (2, 'Sevilla')
+GO
+CREATE TABLE ProDomicilio (
+    idProDomicilio INT NOT NULL PRIMARY KEY,
+    idProveedor INT NULL,
+    Domicilio NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    idTipProvincia INT NULL,
+    CP NVARCHAR(10) NULL,
+    idTipDomicilioProveedor INT NULL,
+    Predeterminado BIT NULL
+)
+GO
+INSERT INTO ProDomicilio VALUES (1, 1, 'Calle Mayor 1', 'Oviedo', 1, '33001', 1, 1)
+GO
+CREATE TABLE TipContacto (
+    idTipContacto INT NOT NULL PRIMARY KEY,
+    desTipContacto NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipContacto VALUES (0, 'NO DEFINIDO')
+GO
+INSERT INTO TipContacto VALUES (1, 'Telefono')
+GO
+INSERT INTO TipContacto VALUES (2, 'Email')
+GO
+CREATE TABLE ProContacto (
+    idProContacto INT NOT NULL PRIMARY KEY,
+    idProveedor INT NULL,
+    idTipContacto INT NULL,
+    Opcion NVARCHAR(100) NULL,
+    Observaciones NVARCHAR(400) NULL
+)
+GO
+INSERT INTO ProContacto VALUES (1, 1, 1, '985000001', NULL)
+GO
+CREATE TABLE TipIdioma (
+    idTipIdioma INT NOT NULL PRIMARY KEY,
+    desTipIdioma NVARCHAR(50) NULL,
+    SufInformes NVARCHAR(10) NULL
+)
+GO
+INSERT INTO TipIdioma VALUES (1, 'ESPAÑOL', '')
+GO
+INSERT INTO TipIdioma VALUES (2, 'INGLES', 'EN')
+GO
+CREATE TABLE ProIdioma (
+    idProIdioma INT NOT NULL PRIMARY KEY,
+    idProveedor INT NULL,
+    idIdiomaPed INT NULL,
+    idIdiomaAlb INT NULL,
+    idIdiomaFac INT NULL
+)
+GO
+INSERT INTO ProIdioma VALUES (1, 1, 1, 1, 1)
+GO
+CREATE TABLE RlMatPro (
+    idRlMatPro INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idProveedor INT NULL,
+    Precio FLOAT NULL,
+    PrecioAnterior FLOAT NULL,
+    ReferenciaProveedor NVARCHAR(50) NULL,
+    Descuento FLOAT NULL
+)
+GO
+INSERT INTO RlMatPro VALUES (1, 2, 1, 0.2, 0, 'TOR-M8', 0)
+GO
+INSERT INTO RlMatPro VALUES (2, 3, 2, 7, 0, 'LL-10', 5)
+GO
+CREATE TABLE PedCompra (
+    idPedCompra INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    FechaPedido DATETIME NULL,
+    FechaEntrega DATETIME NULL,
+    idProveedor INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipProveedor INT NULL,
+    idTipEstadoPedCompra INT NULL,
+    idCnPago INT NULL,
+    idTipFormaPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    SuPedido NVARCHAR(50) NULL,
+    SuFechaPedido DATETIME NULL
+)
+GO
+CREATE TABLE PedCompraLinea (
+    idPedCompraLinea INT NOT NULL PRIMARY KEY,
+    idPedCompra INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(200) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    Subtotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    idTipEstadoPedCompraLinea INT NULL,
+    idPedVentaLinea INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(200) NULL,
+    CantPteServir FLOAT NULL,
+    CantServida FLOAT NULL
+)
+GO
+CREATE TABLE AlCompraCab (
+    idAlCompraCab INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    idProveedor INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipProveedor INT NULL,
+    idTipEstadoAlCompraCab INT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    idCnPago INT NULL,
+    idTipFormaPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    SuAlbaran NVARCHAR(50) NULL,
+    SuFechaAlbaran DATETIME NULL
+)
+GO
+CREATE TABLE AlCompraLin (
+    idAlCompraLin INT NOT NULL PRIMARY KEY,
+    idAlCompraCab INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(200) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IVAEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    idPedCompraLinea INT NULL,
+    idTipEstadoAlCompraLin INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(200) NULL,
+    idAlmacen INT NULL,
+    idTipEstadoStock INT NULL,
+    EtiquetaGenerada BIT NULL,
+    CantidadInterna FLOAT NULL,
+    idMtrTalla INT NULL,
+    idTipColor INT NULL
+)
+GO
+CREATE TABLE AlCompraLinNSerie (
+    idALCompraLinNSerie INT NOT NULL PRIMARY KEY,
+    idAlCompraLin INT NULL,
+    idMatNSerie INT NULL,
+    Cantidad FLOAT NULL,
+    idPedCompraLin INT NULL
+)
+GO
+CREATE TABLE RlAlCompraLinPry (
+    idRlAlCompraLinPry INT NOT NULL PRIMARY KEY,
+    idAlCompraLin INT NULL,
+    idPryGestion INT NULL,
+    cantidad FLOAT NULL
+)
+GO
+CREATE TABLE FaCompra (
+    idFaCompra INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    idProveedor INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipEstadoFaCompra INT NULL,
+    idTipProveedor INT NULL,
+    idTipFactura INT NULL,
+    idCnPago INT NULL,
+    idTipFormaPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IVAEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    idTipDiaPago INT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    idTipIRPF INT NULL,
+    IRPFEur FLOAT NULL,
+    TotalSinRetencion FLOAT NULL,
+    Contabilizado BIT NULL,
+    SuFactura NVARCHAR(50) NULL,
+    SuFechaFactura DATETIME NULL
+)
+GO
+CREATE TABLE FaCompraLin (
+    idFaCompraLin INT NOT NULL PRIMARY KEY,
+    idFaCompra INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(200) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    idAlCompraLin INT NULL,
+    idTipEstadoFaCompraLin INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(200) NULL,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL
+)
+GO
+CREATE TABLE GstPago (
+    idGstPago INT NOT NULL PRIMARY KEY,
+    idFaCompra INT NULL,
+    FechaFactura NVARCHAR(50) NULL,
+    FechaVencimiento DATETIME NULL,
+    FechaPago DATETIME NULL,
+    idTipFormaPago INT NULL,
+    idProveedor INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idProBanco INT NULL,
+    DesProBanco NVARCHAR(100) NULL,
+    idCfgBanco INT NULL,
+    idTipSituacionPago INT NULL,
+    Importe FLOAT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    NumFactura NVARCHAR(50) NULL,
+    ImporteFactura FLOAT NULL
+)
+GO
+-- The documents' counters (CfgContador) and the menu entries that take each one by default (CfgContCampo).
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (4000, 'Pedidos de compra', 'PC', '', 5, 1, 1, 1)
+GO
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (4001, 'Albaranes de compra', 'AC', '', 5, 1, 1, 1)
+GO
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (4002, 'Facturas de compra', 'FC', '', 5, 1, 1, 1)
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (4000, 4000, 4010, 'NumOficial', 1)
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (4001, 4001, 4020, 'NumOficial', 1)
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (4002, 4002, 4030, 'NumOficial', 1)
+GO
+-- First documents: two orders of supplier 1 (one already received), a receipt and its invoice, a payment.
+INSERT INTO PedCompra VALUES (1, 'PC00001', '2026-12-01', '2026-12-10', 1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 0, 0, 1, 10, 0, 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4000, 0, 0, NULL, NULL)
+GO
+INSERT INTO PedCompraLinea VALUES (1, 1, 1, 2, -1, 'Tornillo M8', 50, 0.2, 10, 0, 0, 1, 2.1, 12.1, NULL, 0, -1, '', '', 50, 0)
+GO
+INSERT INTO PedCompra VALUES (2, 'PC00002', '2026-12-02', '2026-12-12', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 2, 0, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4000, 0, 0, NULL, NULL)
+GO
+INSERT INTO PedCompraLinea VALUES (2, 2, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 16.94, NULL, 2, -1, '', '', 0, 2)
+GO
+INSERT INTO AlCompraCab VALUES (1, 'AC00001', '2026-12-05', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 0, NULL, 0, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4001, 0, 0, 'ALB-77', '2026-12-05')
+GO
+INSERT INTO AlCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 16.94, NULL, 2, 0, '', '', 1, 1, 0, 2, NULL, NULL)
+GO
+INSERT INTO FaCompra VALUES (1, 'FC00001', '2026-12-06', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 0, 1, 0, 0, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4002, 0, NULL, 0, 0, 0, 0, 16.94, 0, 'F-2026-881', '2026-12-06')
+GO
+INSERT INTO FaCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 16.94, NULL, 1, 0, '', '', NULL, NULL, 2)
+GO
+INSERT INTO GstPago VALUES (1, 1, '06/12/2026', '2027-01-05', NULL, 1, 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', NULL, NULL, 1, 0, 16.94, NULL, 'FC00001', 16.94)
+GO
+-- P<form>: the rows of each related table (@caso) of the record: the table's columns in order, then descriptions.
+CREATE PROCEDURE PProveedor_F_General @Proveedor INT, @caso NVARCHAR(50) AS
+IF @caso = 'proanexo'
+    SELECT ProAnexo.*, CnPago.Descripcion, TipDiaPago.desTipDiaPago, TipDiaPago.Dia1, TipDiaPago.Dia2, TipDiaPago.Dia3,
+        TipIdentificacion.desTipIdentificacion, TipIva.DesTipIva, TipFormaPago.desTipFormaPago, TipAgruparPedPro.desTipAgruparPedPro,
+        TipAgruparAlbPro.desTipAgruparAlbPro
+    FROM ProAnexo LEFT OUTER JOIN TipIva ON ProAnexo.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN CnPago ON ProAnexo.idCnPago = CnPago.idCnPago
+        LEFT OUTER JOIN TipDiaPago ON ProAnexo.idTipDiaPago = TipDiaPago.idTipDiaPago
+        LEFT OUTER JOIN TipIdentificacion ON ProAnexo.idTipIdentificacion = TipIdentificacion.idTipIdentificacion
+        LEFT OUTER JOIN TipFormaPago ON ProAnexo.idTipFormaPago = TipFormaPago.idTipFormaPago
+        LEFT OUTER JOIN TipAgruparPedPro ON ProAnexo.idTipAgruparPedPro = TipAgruparPedPro.idTipAgruparPedPro
+        LEFT OUTER JOIN TipAgruparAlbPro ON ProAnexo.idTipAgruparAlbPro = TipAgruparAlbPro.idTipAgruparAlbPro
+    WHERE ProAnexo.idProveedor = @Proveedor ORDER BY ProAnexo.idProAnexo
+IF @caso = 'prodomicilio'
+    SELECT ProDomicilio.*, TipProvincia.desTipProvincia, TipDomicilioProveedor.desTipDomicilioProveedor
+    FROM ProDomicilio LEFT OUTER JOIN TipProvincia ON ProDomicilio.idTipProvincia = TipProvincia.idTipProvincia
+        LEFT OUTER JOIN TipDomicilioProveedor ON ProDomicilio.idTipDomicilioProveedor = TipDomicilioProveedor.idTipDomicilioProveedor
+    WHERE ProDomicilio.idProveedor = @Proveedor ORDER BY ProDomicilio.idProDomicilio
+IF @caso = 'procontacto'
+    SELECT ProContacto.*, TipContacto.desTipContacto FROM ProContacto LEFT OUTER JOIN TipContacto ON ProContacto.idTipContacto = TipContacto.idTipContacto
+    WHERE ProContacto.idProveedor = @Proveedor ORDER BY ProContacto.idProContacto
+IF @caso = 'probanco'
+    SELECT ProBanco.*, TipBanco.desTipBanco FROM ProBanco LEFT OUTER JOIN TipBanco ON ProBanco.idTipBanco = TipBanco.idTipBanco
+    WHERE ProBanco.idProveedor = @Proveedor ORDER BY ProBanco.idProBanco
+IF @caso = 'proidioma'
+    SELECT ProIdioma.*, Ped.desTipIdioma AS IdiomaPedido, Alb.desTipIdioma AS IdiomaAlbaran, Fac.desTipIdioma AS IdiomaFactura
+    FROM ProIdioma LEFT OUTER JOIN TipIdioma Ped ON ProIdioma.idIdiomaPed = Ped.idTipIdioma
+        LEFT OUTER JOIN TipIdioma Alb ON ProIdioma.idIdiomaAlb = Alb.idTipIdioma LEFT OUTER JOIN TipIdioma Fac ON ProIdioma.idIdiomaFac = Fac.idTipIdioma
+    WHERE ProIdioma.idProveedor = @Proveedor ORDER BY ProIdioma.idProIdioma
+IF @caso = 'rlmatpro'
+    SELECT RlMatPro.idRlMatPro, RlMatPro.idMaterial, RlMatPro.idProveedor, RlMatPro.Precio, RlMatPro.PrecioAnterior,
+        RlMatPro.ReferenciaProveedor, RlMatPro.Descuento, Material.Descripcion
+    FROM RlMatPro LEFT OUTER JOIN Material ON RlMatPro.idMaterial = Material.idMaterial
+    WHERE RlMatPro.idProveedor = @Proveedor ORDER BY RlMatPro.idRlMatPro
+GO
+CREATE PROCEDURE PPedCompra_F_General @PedCompra INT, @caso NVARCHAR(50) AS
+IF @caso = 'pedcompralinea'
+    SELECT PedCompraLinea.*, TipIva.DesTipIva, TipEstadoPedCompraLinea.desTipEstadoPedCompraLinea
+    FROM PedCompraLinea LEFT OUTER JOIN TipIva ON PedCompraLinea.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN TipEstadoPedCompraLinea ON PedCompraLinea.idTipEstadoPedCompraLinea = TipEstadoPedCompraLinea.idTipEstadoPedCompraLinea
+    WHERE PedCompraLinea.idPedCompra = @PedCompra ORDER BY PedCompraLinea.Orden, PedCompraLinea.idPedCompraLinea
+GO
+CREATE PROCEDURE PAlCompraCab_F_General @AlCompraCab INT, @caso NVARCHAR(50) AS
+IF @caso = 'alcompralin'
+    SELECT AlCompraLin.*, TipIva.DesTipIva, Almacen.NomAlmacen
+    FROM AlCompraLin LEFT OUTER JOIN TipIva ON AlCompraLin.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN Almacen ON AlCompraLin.idAlmacen = Almacen.idAlmacen
+    WHERE AlCompraLin.idAlCompraCab = @AlCompraCab ORDER BY AlCompraLin.Orden, AlCompraLin.idAlCompraLin
+GO
+CREATE PROCEDURE PFaCompra_F_General @FaCompra INT, @caso NVARCHAR(50) AS
+IF @caso = 'facompralin'
+    SELECT FaCompraLin.*, TipIva.DesTipIva
+    FROM FaCompraLin LEFT OUTER JOIN TipIva ON FaCompraLin.idTipIva = TipIva.idTipIva
+    WHERE FaCompraLin.idFaCompra = @FaCompra ORDER BY FaCompraLin.Orden, FaCompraLin.idFaCompraLin
+GO
+-- <list>_<query>: the lists' saved queries (Consulta).
+CREATE PROCEDURE Proveedor_T_General_Todos AS
+SELECT Proveedor.idProveedor, Proveedor.Nombre, Proveedor.RazonSocial, TipProveedor.DesTipProveedor, Proveedor.EstadoHomologacion
+FROM Proveedor LEFT OUTER JOIN TipProveedor ON Proveedor.idTipProveedor = TipProveedor.idTipProveedor
+ORDER BY Proveedor.idProveedor
+GO
+CREATE PROCEDURE PedCompra_T_General_Todos AS
+SELECT PedCompra.idPedCompra, PedCompra.NumOficial, PedCompra.FechaPedido, PedCompra.FechaEntrega, PedCompra.idProveedor,
+    PedCompra.RazonSocial, TipEstadoPedCompra.desTipEstadoPedCompra, PedCompra.Total
+FROM PedCompra LEFT OUTER JOIN TipEstadoPedCompra ON PedCompra.idTipEstadoPedCompra = TipEstadoPedCompra.idTipEstadoPedCompra
+ORDER BY PedCompra.idPedCompra
+GO
+CREATE PROCEDURE AlCompraCab_T_General_Todos AS
+SELECT AlCompraCab.idAlCompraCab, AlCompraCab.NumOficial, AlCompraCab.Fecha, AlCompraCab.idProveedor, AlCompraCab.RazonSocial,
+    AlCompraCab.SuAlbaran, TipEstadoAlCompraCab.desTipEstadoAlCompraCab, AlCompraCab.Total
+FROM AlCompraCab LEFT OUTER JOIN TipEstadoAlCompraCab ON AlCompraCab.idTipEstadoAlCompraCab = TipEstadoAlCompraCab.idTipEstadoAlCompraCab
+ORDER BY AlCompraCab.idAlCompraCab
+GO
+CREATE PROCEDURE FaCompra_T_General_Todos AS
+SELECT FaCompra.idFaCompra, FaCompra.NumOficial, FaCompra.Fecha, FaCompra.idProveedor, FaCompra.RazonSocial, FaCompra.SuFactura,
+    TipEstadoFaCompra.desTipEstadoFaCompra, FaCompra.Total
+FROM FaCompra LEFT OUTER JOIN TipEstadoFaCompra ON FaCompra.idTipEstadoFaCompra = TipEstadoFaCompra.idTipEstadoFaCompra
+ORDER BY FaCompra.idFaCompra
+GO
+CREATE PROCEDURE GstPago_T_General_Todos AS
+SELECT GstPago.idGstPago, GstPago.NumFactura, GstPago.RazonSocial, GstPago.FechaVencimiento, GstPago.Importe,
+    TipSituacionPago.desTipSituacionPago
+FROM GstPago LEFT OUTER JOIN TipSituacionPago ON GstPago.idTipSituacionPago = TipSituacionPago.idTipSituacionPago
+ORDER BY GstPago.idGstPago
+GO
+INSERT INTO Consulta VALUES (4000, 1, 'Proveedor_T_General', 'Todos', 1)
+GO
+INSERT INTO Consulta VALUES (4010, 1, 'PedCompra_T_General', 'Todos', 1)
+GO
+INSERT INTO Consulta VALUES (4020, 1, 'AlCompraCab_T_General', 'Todos', 1)
+GO
+INSERT INTO Consulta VALUES (4030, 1, 'FaCompra_T_General', 'Todos', 1)
+GO
+INSERT INTO Consulta VALUES (4040, 1, 'GstPago_T_General', 'Todos', 1)
+GO

@@ -1,0 +1,33 @@
+-- The purchases' menu entries (group Compras, 3): suppliers, purchase orders, goods receipts, purchase invoices and
+-- payments with the related tables their record forms show (type 4), and the administrators' permissions on them.
+INSERT INTO CfgCampo VALUES (4000, 'opProveedor_T_General', 'Proveedores', '/RECURSOS/IMAGENES/cabecera.png', 5, 3, 1, 2, 'PREProveedor', 1, 0)
+GO
+INSERT INTO CfgCampo VALUES (4001, 'proanexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 4000, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4002, 'prodomicilio', 'Domicilios', '/RECURSOS/IMAGENES/cabecera.png', 4, 4000, 2, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4003, 'procontacto', 'Contactos', '/RECURSOS/IMAGENES/cabecera.png', 4, 4000, 3, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4004, 'probanco', 'Bancos', '/RECURSOS/IMAGENES/cabecera.png', 4, 4000, 4, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4005, 'proidioma', 'Idiomas', '/RECURSOS/IMAGENES/cabecera.png', 4, 4000, 5, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4006, 'rlmatpro', 'Materiales', '/RECURSOS/IMAGENES/cabecera.png', 4, 4000, 6, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4010, 'opPedCompra_T_General', 'Pedidos de compra', '/RECURSOS/IMAGENES/cabecera.png', 7, 3, 2, 2, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4011, 'pedcompralinea', 'Lineas', '/RECURSOS/IMAGENES/cabecera.png', 4, 4010, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4020, 'opAlCompraCab_T_General', 'Albaranes de compra', '/RECURSOS/IMAGENES/cabecera.png', 7, 3, 3, 2, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4021, 'alcompralin', 'Lineas', '/RECURSOS/IMAGENES/cabecera.png', 4, 4020, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4030, 'opFaCompra_T_General', 'Facturas de compra', '/RECURSOS/IMAGENES/cabecera.png', 5, 3, 4, 2, 'PREFaCompra', 2, 1)
+GO
+INSERT INTO CfgCampo VALUES (4031, 'facompralin', 'Lineas', '/RECURSOS/IMAGENES/cabecera.png', 4, 4030, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4040, 'opGstPago_T_General', 'Pagos', '/RECURSOS/IMAGENES/cabecera.png', 5, 3, 5, 2, 'PREGstPago', 0, 0)
+GO
+INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
+SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 4000 AND 4099
+GO
