@@ -495,19 +495,19 @@ GO
 INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (4002, 4002, 4030, 'NumOficial', 1)
 GO
 -- First documents: two orders of supplier 1 (one already received), a receipt and its invoice, a payment.
-INSERT INTO PedCompra VALUES (1, 'PC00001', '2026-12-01', '2026-12-10', 1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 0, 0, 1, 10, 0, 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4000, 0, 0, NULL, NULL)
+INSERT INTO PedCompra VALUES (1, 'PC00001', '2026-12-01', '2026-12-10', 1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 0, 1, 1, 10, 0, 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4000, 0, 0, NULL, NULL)
 GO
 INSERT INTO PedCompraLinea VALUES (1, 1, 1, 2, -1, 'Tornillo M8', 50, 0.2, 10, 0, 0, 1, 2.1, 12.1, NULL, 0, -1, '', '', 50, 0)
 GO
-INSERT INTO PedCompra VALUES (2, 'PC00002', '2026-12-02', '2026-12-12', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 2, 0, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4000, 0, 0, NULL, NULL)
+INSERT INTO PedCompra VALUES (2, 'PC00002', '2026-12-02', '2026-12-12', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 2, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4000, 0, 0, NULL, NULL)
 GO
 INSERT INTO PedCompraLinea VALUES (2, 2, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 16.94, NULL, 2, -1, '', '', 0, 2)
 GO
-INSERT INTO AlCompraCab VALUES (1, 'AC00001', '2026-12-05', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 0, NULL, 0, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4001, 0, 0, 'ALB-77', '2026-12-05')
+INSERT INTO AlCompraCab VALUES (1, 'AC00001', '2026-12-05', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 0, NULL, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4001, 0, 0, 'ALB-77', '2026-12-05')
 GO
 INSERT INTO AlCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 16.94, NULL, 2, 0, '', '', 1, 1, 0, 2, NULL, NULL)
 GO
-INSERT INTO FaCompra VALUES (1, 'FC00001', '2026-12-06', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 0, 1, 0, 0, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4002, 0, NULL, 0, 0, 0, 0, 16.94, 0, 'F-2026-881', '2026-12-06')
+INSERT INTO FaCompra VALUES (1, 'FC00001', '2026-12-06', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 0, 1, 0, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4002, 0, NULL, 0, 0, 0, 0, 16.94, 0, 'F-2026-881', '2026-12-06')
 GO
 INSERT INTO FaCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 16.94, NULL, 1, 0, '', '', NULL, NULL, 2)
 GO
@@ -568,6 +568,12 @@ IF @caso = 'facompralin'
     SELECT FaCompraLin.*, TipIva.DesTipIva
     FROM FaCompraLin LEFT OUTER JOIN TipIva ON FaCompraLin.idTipIva = TipIva.idTipIva
     WHERE FaCompraLin.idFaCompra = @FaCompra ORDER BY FaCompraLin.Orden, FaCompraLin.idFaCompraLin
+GO
+-- PBuscar_<entity>: the rows a search window offers (@opcional = the record, @caso = the related table).
+CREATE PROCEDURE PBuscar_MaterialCompra @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT Material.idMaterial, MtrTipo.Tipo, Material.Descripcion
+FROM Material LEFT OUTER JOIN MtrTipo ON Material.idMtrTipo = MtrTipo.idMtrTipo
+WHERE Material.Compra = 1 ORDER BY Material.Descripcion
 GO
 -- <list>_<query>: the lists' saved queries (Consulta).
 CREATE PROCEDURE Proveedor_T_General_Todos AS
