@@ -111,6 +111,14 @@ INSERT INTO TipIRPF VALUES (0, '', 0)
 GO
 INSERT INTO TipIRPF VALUES (1, 'Profesionales 15%', 15)
 GO
+-- The shade of a purchase invoice line (FaCompraLin.idTipColor, the lines' combo).
+CREATE TABLE TipColor (
+    idTipColor INT NOT NULL PRIMARY KEY,
+    desTipColor NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipColor VALUES (0, '')
+GO
 CREATE TABLE TipSituacionPago (
     idTipSituacionPago INT NOT NULL PRIMARY KEY,
     desTipSituacionPago NVARCHAR(50) NULL
@@ -558,15 +566,24 @@ IF @caso = 'pedcompralinea'
 GO
 CREATE PROCEDURE PAlCompraCab_F_General @AlCompraCab INT, @caso NVARCHAR(50) AS
 IF @caso = 'alcompralin'
-    SELECT AlCompraLin.*, TipIva.DesTipIva, Almacen.NomAlmacen
+    SELECT AlCompraLin.idAlCompraLin, AlCompraLin.idAlCompraCab, AlCompraLin.Orden, AlCompraLin.idMaterial, AlCompraLin.idCntFacturable,
+        AlCompraLin.DesLinea, AlCompraLin.Cantidad, AlCompraLin.PreUni, AlCompraLin.SubTotal, AlCompraLin.DescPor, AlCompraLin.DescEur,
+        AlCompraLin.idTipIva, AlCompraLin.IVAEuros, AlCompraLin.Total, AlCompraLin.Observaciones, AlCompraLin.idPedCompraLinea,
+        AlCompraLin.idTipEstadoAlCompraLin, AlCompraLin.NombreTarifa, AlCompraLin.SeguimientoPrecio, AlCompraLin.idAlmacen,
+        AlCompraLin.idTipEstadoStock, AlCompraLin.EtiquetaGenerada, Almacen.NomAlmacen, AlCompraLin.CantidadInterna, TipIva.DesTipIva, TipEstadoAlCompraLin.desTipEstadoAlCompraLin, TipEstadoStock.desTipEstadoStock
     FROM AlCompraLin LEFT OUTER JOIN TipIva ON AlCompraLin.idTipIva = TipIva.idTipIva
         LEFT OUTER JOIN Almacen ON AlCompraLin.idAlmacen = Almacen.idAlmacen
+        LEFT OUTER JOIN TipEstadoAlCompraLin ON AlCompraLin.idTipEstadoAlCompraLin = TipEstadoAlCompraLin.idTipEstadoAlCompraLin
+        LEFT OUTER JOIN TipEstadoStock ON AlCompraLin.idTipEstadoStock = TipEstadoStock.idTipEstadoStock
     WHERE AlCompraLin.idAlCompraCab = @AlCompraCab ORDER BY AlCompraLin.Orden, AlCompraLin.idAlCompraLin
 GO
 CREATE PROCEDURE PFaCompra_F_General @FaCompra INT, @caso NVARCHAR(50) AS
 IF @caso = 'facompralin'
-    SELECT FaCompraLin.*, TipIva.DesTipIva
+    SELECT FaCompraLin.*, TipIva.DesTipIva, TipEstadoFaCompraLin.desTipEstadoFaCompraLin, TipColor.desTipColor,
+        CAST(NULL AS NVARCHAR(50)) AS CodigoTalla, CAST(NULL AS NVARCHAR(50)) AS DescripcionTalla
     FROM FaCompraLin LEFT OUTER JOIN TipIva ON FaCompraLin.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN TipEstadoFaCompraLin ON FaCompraLin.idTipEstadoFaCompraLin = TipEstadoFaCompraLin.idTipEstadoFaCompraLin
+        LEFT OUTER JOIN TipColor ON FaCompraLin.idTipColor = TipColor.idTipColor
     WHERE FaCompraLin.idFaCompra = @FaCompra ORDER BY FaCompraLin.Orden, FaCompraLin.idFaCompraLin
 GO
 -- PBuscar_<entity>: the rows a search window offers (@opcional = the record, @caso = the related table).
