@@ -78,7 +78,7 @@ CREATE TABLE ProAnexo (
     CCCompras NVARCHAR(50) NULL
 )
 GO
-INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, Descuento) VALUES (1, 1, 1, 1, 1, 0, 3)
+INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipIva, idTipFormaPago, idCnPago, idTipAgruparPedPro, idTipAgruparAlbPro, idTipDiaPago, Descuento) VALUES (1, 1, 1, 1, 1, 0, 0, 0, 3)
 GO
 CREATE TABLE TipProveedor (
     idTipProveedor INT NOT NULL PRIMARY KEY,

@@ -160,7 +160,7 @@ GO
 INSERT INTO ProBanco VALUES (1, 1, '2000', '0001', '11', '0000000002', 2, 1, NULL)
 GO
 -- The supplier's record form (110): its related tables and their lookups.
-INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, Descuento) VALUES (4000, 2, 1, 2, 2, 1, 0)
+INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipIva, idTipFormaPago, idCnPago, idTipAgruparPedPro, idTipAgruparAlbPro, idTipDiaPago, Descuento) VALUES (4000, 2, 1, 2, 2, 1, 1, 1, 0)
 GO
 CREATE TABLE TipIdentificacion (
     idTipIdentificacion INT NOT NULL PRIMARY KEY,
@@ -176,20 +176,18 @@ CREATE TABLE TipAgruparPedPro (
     desTipAgruparPedPro NVARCHAR(50) NULL
 )
 GO
-INSERT INTO TipAgruparPedPro VALUES (0, '')
+INSERT INTO TipAgruparPedPro VALUES (0, 'Un albaran por pedido')
 GO
-INSERT INTO TipAgruparPedPro VALUES (1, 'Un albaran por pedido')
+INSERT INTO TipAgruparPedPro VALUES (1, 'Un albaran por proveedor')
 GO
 CREATE TABLE TipAgruparAlbPro (
     idTipAgruparAlbPro INT NOT NULL PRIMARY KEY,
     desTipAgruparAlbPro NVARCHAR(50) NULL
 )
 GO
-INSERT INTO TipAgruparAlbPro VALUES (0, '')
+INSERT INTO TipAgruparAlbPro VALUES (0, 'Una factura por albaran')
 GO
-INSERT INTO TipAgruparAlbPro VALUES (1, 'Una factura por albaran')
-GO
-INSERT INTO TipAgruparAlbPro VALUES (2, 'Una factura por proveedor')
+INSERT INTO TipAgruparAlbPro VALUES (1, 'Una factura por proveedor')
 GO
 CREATE TABLE TipDomicilioProveedor (
     idTipDomicilioProveedor INT NOT NULL PRIMARY KEY,
@@ -332,7 +330,10 @@ CREATE TABLE PedCompraLinea (
     NombreTarifa NVARCHAR(100) NULL,
     SeguimientoPrecio NVARCHAR(200) NULL,
     CantPteServir FLOAT NULL,
-    CantServida FLOAT NULL
+    CantServida FLOAT NULL,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL
 )
 GO
 CREATE TABLE AlCompraCab (
@@ -406,6 +407,20 @@ CREATE TABLE RlAlCompraLinPry (
     idAlCompraLin INT NULL,
     idPryGestion INT NULL,
     cantidad FLOAT NULL
+)
+GO
+-- The project a document line is for (077 PREAsignacionProyectos, HerenciaPry passes it from order to receipt to invoice).
+CREATE TABLE RlPryPre (
+    idRlPryPre INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    Cantidad FLOAT NULL,
+    idFaVentaLin INT NULL,
+    idFaCompraLin INT NULL,
+    idPreLinea INT NULL,
+    idAlVentaLin INT NULL,
+    idAlCompraLin INT NULL,
+    idPedCompraLinea INT NULL,
+    idPedVentaLinea INT NULL
 )
 GO
 CREATE TABLE FaCompra (
@@ -505,11 +520,15 @@ GO
 -- First documents: two orders of supplier 1 (one already received), a receipt and its invoice, a payment.
 INSERT INTO PedCompra VALUES (1, 'PC00001', '2026-12-01', '2026-12-10', 1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 0, 1, 1, 10, 0, 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4000, 0, 0, NULL, NULL)
 GO
-INSERT INTO PedCompraLinea VALUES (1, 1, 1, 2, -1, 'Tornillo M8', 50, 0.2, 10, 0, 0, 1, 2.1, 12.1, NULL, 0, -1, '', '', 50, 0)
+INSERT INTO PedCompraLinea VALUES (1, 1, 1, 2, -1, 'Tornillo M8', 50, 0.2, 10, 0, 0, 1, 2.1, 12.1, NULL, 0, -1, '', '', 50, 0, NULL, NULL, 50)
 GO
 INSERT INTO PedCompra VALUES (2, 'PC00002', '2026-12-02', '2026-12-12', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 2, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4000, 0, 0, NULL, NULL)
 GO
-INSERT INTO PedCompraLinea VALUES (2, 2, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 16.94, NULL, 2, -1, '', '', 0, 2)
+INSERT INTO PedCompraLinea VALUES (2, 2, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 16.94, NULL, 2, -1, '', '', 0, 2, NULL, NULL, 2)
+GO
+INSERT INTO PedCompra VALUES (3, 'PC00003', '2026-12-03', '2026-12-15', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 0, 1, 1, 21, 0, 0, 21, 1, 4.41, 0, 0, 0, 0, 25.41, 4000, 0, 0, NULL, NULL)
+GO
+INSERT INTO PedCompraLinea VALUES (4, 3, 1, 3, -1, 'Llave inglesa', 3, 7, 21, 0, 0, 1, 4.41, 25.41, NULL, 0, -1, '', '', 3, 0, NULL, NULL, 3)
 GO
 INSERT INTO AlCompraCab VALUES (1, 'AC00001', '2026-12-05', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 0, NULL, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4001, 0, 0, 'ALB-77', '2026-12-05')
 GO
@@ -591,6 +610,36 @@ CREATE PROCEDURE PBuscar_MaterialCompra @opcional INT = 0, @caso NVARCHAR(50) = 
 SELECT Material.idMaterial, MtrTipo.Tipo, Material.Descripcion
 FROM Material LEFT OUTER JOIN MtrTipo ON Material.idMtrTipo = MtrTipo.idMtrTipo
 WHERE Material.Compra = 1 ORDER BY Material.Descripcion
+GO
+-- The name a document table shows in the messages of the passes between documents (NEGPrilaLin): its description
+-- (extended property MS_Description), else the table's own name.
+CREATE FUNCTION TABLA_DESC (@tabla NVARCHAR(128)) RETURNS NVARCHAR(200) AS
+BEGIN
+    RETURN (ISNULL((SELECT TOP 1 CAST(value AS NVARCHAR(200)) FROM fn_listextendedproperty('MS_Description', 'user', 'dbo', 'table', @tabla, NULL, NULL)), @tabla))
+END
+GO
+-- PEA_<form>: the action forms' grids. Orders to receipts (087): the order lines still to be served, the quantity to
+-- receive (CantidadValida, editable) and the material's default warehouse (as text: '' when it has none).
+CREATE PROCEDURE PEA_EA_PedCompra_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
+SELECT CAST(0 AS BIT) AS Seleccion, PedCompra.idPedCompra, PedCompra.NumOficial, PedCompra.FechaPedido, PedCompra.idProveedor,
+    PedCompra.RazonSocial, PedCompraLinea.idPedCompraLinea, PedCompraLinea.idMaterial, PedCompraLinea.idCntFacturable,
+    PedCompraLinea.DesLinea, PedCompraLinea.Cantidad, PedCompraLinea.CantServida, PedCompraLinea.CantPteServir,
+    PedCompraLinea.CantPteServir AS CantidadValida, PedCompraLinea.PreUni, PedCompra.DescPor, PedCompraLinea.DescPor AS DescPor1,
+    ISNULL(CAST(MatAlmacen.idAlmacen AS NVARCHAR(10)), '') AS idAlmacen, Almacen.NomAlmacen
+FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra
+    LEFT OUTER JOIN MatAlmacen ON PedCompraLinea.idMaterial = MatAlmacen.idMaterial AND MatAlmacen.Predeterminado = 1
+    LEFT OUTER JOIN Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen
+WHERE PedCompraLinea.CantPteServir > 0
+ORDER BY PedCompra.idPedCompra, PedCompraLinea.Orden
+GO
+-- The temporary table the grouping by supplier fills with the ticked lines (087 and 003).
+CREATE PROCEDURE PEA_EA_PedCompra_CrearTablaAuxiliar AS
+IF EXISTS (SELECT * FROM sysobjects WHERE name = 'TablaLineasSeleccionadas') DROP TABLE TablaLineasSeleccionadas
+CREATE TABLE TablaLineasSeleccionadas (idPedCompra INT NULL, idPedCompraLinea INT NULL, idAlCompraCab INT NULL, idAlCompraLin INT NULL,
+    descPor FLOAT NULL, descPorLin FLOAT NULL, idProveedor INT NULL)
+GO
+-- Whether a goods receipt may leave the stock negative (SNEGCC, read by 087).
+INSERT INTO CfgParametro (idCfgParametro, idCfgCampo, desCfgCampo, idTipParametro, nomParametro, Valor, RefParametro) VALUES (4000, 4020, 'Albaranes de compra', NULL, 'Stock negativo en compras', '0', 'SNEGCC')
 GO
 -- <list>_<query>: the lists' saved queries (Consulta).
 CREATE PROCEDURE Proveedor_T_General_Todos AS

@@ -28,6 +28,8 @@ INSERT INTO CfgCampo VALUES (4031, 'facompralin', 'Lineas', '/RECURSOS/IMAGENES/
 GO
 INSERT INTO CfgCampo VALUES (4040, 'opGstPago_T_General', 'Pagos', '/RECURSOS/IMAGENES/cabecera.png', 5, 3, 5, 2, 'PREGstPago', 0, 0)
 GO
+INSERT INTO CfgCampo VALUES (4050, 'PREEAPedCompra.EA_PedCompra_T_General', 'Pedidos a albaranes', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 6, 2, 'PREEAPedCompra', NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 4000 AND 4099
 GO

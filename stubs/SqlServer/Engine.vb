@@ -374,6 +374,19 @@ Class Engine
             Case TypeOf st Is ProcedureStatementBody AndAlso (TypeOf st Is CreateProcedureStatement OrElse TypeOf st Is AlterProcedureStatement OrElse TypeOf st Is CreateOrAlterProcedureStatement)
                 StoreProc(DirectCast(st, ProcedureStatementBody), ps, TypeOf st Is CreateProcedureStatement)
                 DoneOk(ctx, 0, 0, False)
+            Case TypeOf st Is CreateFunctionStatement AndAlso TypeOf DirectCast(st, CreateFunctionStatement).ReturnType Is ScalarFunctionReturnType
+                ' a scalar function whose body is RETURN (expression): a PostgreSQL SQL function of the database's schema
+                Dim f = DirectCast(st, CreateFunctionStatement)
+                Dim body = f.StatementList.Statements
+                If body.Count = 1 AndAlso TypeOf body(0) Is BeginEndBlockStatement Then body = DirectCast(body(0), BeginEndBlockStatement).StatementList.Statements
+                Dim ret = body.OfType(Of ReturnStatement)().First()
+                Dim expr = rw.Emit(ret.Expression)
+                For Each p In f.Parameters
+                    expr = expr.Replace(Rewriter.VarOpen & p.VariableName.Value.ToLowerInvariant() & Rewriter.VarClose, "p_" & p.VariableName.Value.Substring(1).ToLowerInvariant())
+                Next
+                Dim pars = String.Join(", ", f.Parameters.Select(Function(p) "p_" & p.VariableName.Value.Substring(1).ToLowerInvariant() & " " & Rewriter.PgType(p.DataType)))
+                RunSql($"CREATE OR REPLACE FUNCTION {Rewriter.ObjectName(f.Name)}({pars}) RETURNS {Rewriter.PgType(DirectCast(f.ReturnType, ScalarFunctionReturnType).DataType)} LANGUAGE sql STABLE AS $fn$ SELECT {expr} $fn$", ctx, StmtMode.Silent, Nothing, 0)
+                DoneOk(ctx, 0, 0, False)
             Case TypeOf st Is DropProcedureStatement
                 Dim s = DirectCast(st, DropProcedureStatement)
                 For Each o In s.Objects

@@ -321,7 +321,8 @@ Class Rewriter
         Else
             ' other built-ins keep their name (UPPER, LOWER, REPLACE, ABS, ...), unquoted
             _replace(node.FunctionName.FirstTokenIndex) = (node.FunctionName.LastTokenIndex, node.FunctionName.Value.ToLowerInvariant())
-            If node.CallTarget IsNot Nothing Then Replace(node.CallTarget, "")
+            ' dbo.f(...): the schema goes with its dot, a user function resolves on the search path
+            If node.CallTarget IsNot Nothing Then _replace(node.CallTarget.FirstTokenIndex) = (node.FunctionName.FirstTokenIndex - 1, "")
         End If
     End Sub
 
