@@ -520,23 +520,31 @@ GO
 -- First documents: two orders of supplier 1 (one already received), a receipt and its invoice, a payment.
 INSERT INTO PedCompra VALUES (1, 'PC00001', '2026-12-01', '2026-12-10', 1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 0, 1, 1, 10, 0, 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4000, 0, 0, NULL, NULL)
 GO
-INSERT INTO PedCompraLinea VALUES (1, 1, 1, 2, -1, 'Tornillo M8', 50, 0.2, 10, 0, 0, 1, 2.1, 12.1, NULL, 0, -1, '', '', 50, 0, NULL, NULL, 50)
+INSERT INTO PedCompraLinea VALUES (1, 1, 1, 2, -1, 'Tornillo M8', 50, 0.2, 10, 0, 0, 1, 2.1, 10, NULL, 0, -1, '', '', 50, 0, NULL, NULL, 50)
 GO
 INSERT INTO PedCompra VALUES (2, 'PC00002', '2026-12-02', '2026-12-12', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 2, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4000, 0, 0, NULL, NULL)
 GO
-INSERT INTO PedCompraLinea VALUES (2, 2, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 16.94, NULL, 2, -1, '', '', 0, 2, NULL, NULL, 2)
+INSERT INTO PedCompraLinea VALUES (2, 2, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 2, -1, '', '', 0, 2, NULL, NULL, 2)
 GO
 INSERT INTO PedCompra VALUES (3, 'PC00003', '2026-12-03', '2026-12-15', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 0, 1, 1, 21, 0, 0, 21, 1, 4.41, 0, 0, 0, 0, 25.41, 4000, 0, 0, NULL, NULL)
 GO
-INSERT INTO PedCompraLinea VALUES (4, 3, 1, 3, -1, 'Llave inglesa', 3, 7, 21, 0, 0, 1, 4.41, 25.41, NULL, 0, -1, '', '', 3, 0, NULL, NULL, 3)
+INSERT INTO PedCompraLinea VALUES (4, 3, 1, 3, -1, 'Llave inglesa', 3, 7, 21, 0, 0, 1, 4.41, 21, NULL, 0, -1, '', '', 3, 0, NULL, NULL, 3)
 GO
-INSERT INTO AlCompraCab VALUES (1, 'AC00001', '2026-12-05', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 0, NULL, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4001, 0, 0, 'ALB-77', '2026-12-05')
+INSERT INTO AlCompraCab VALUES (1, 'AC00001', '2026-12-05', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 2, NULL, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4001, 0, 0, 'ALB-77', '2026-12-05')
 GO
-INSERT INTO AlCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 16.94, NULL, 2, 0, '', '', 1, 1, 0, 2, NULL, NULL)
+INSERT INTO AlCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 2, 2, '', '', 1, 1, 0, 2, NULL, NULL)
+GO
+INSERT INTO AlCompraCab VALUES (2, 'AC00002', '2026-12-07', 1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 0, NULL, 1, 1, 2, 0, 0, 2, 1, 0.42, 0, 0, 0, 0, 2.42, 4001, 0, 0, 'N-15', '2026-12-07')
+GO
+INSERT INTO AlCompraLin VALUES (2, 2, 1, 1, -1, 'Tuerca M8', 10, 0.2, 2, 0, 0, 1, 0.42, 2, NULL, NULL, 0, '', '', 1, 1, 0, 10, NULL, NULL)
+GO
+INSERT INTO AlCompraCab VALUES (3, 'AC00003', '2026-12-08', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 0, NULL, 1, 1, 7, 0, 0, 7, 1, 1.47, 0, 0, 0, 0, 8.47, 4001, 0, 0, 'ALB-80', '2026-12-08')
+GO
+INSERT INTO AlCompraLin VALUES (3, 3, 1, 3, -1, 'Llave inglesa', 1, 7, 7, 0, 0, 1, 1.47, 7, NULL, NULL, 0, '', '', 1, 1, 0, 1, NULL, NULL)
 GO
 INSERT INTO FaCompra VALUES (1, 'FC00001', '2026-12-06', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 0, 1, 0, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4002, 0, NULL, 0, 0, 0, 0, 16.94, 0, 'F-2026-881', '2026-12-06')
 GO
-INSERT INTO FaCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 16.94, NULL, 1, 0, '', '', NULL, NULL, 2)
+INSERT INTO FaCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 1, 0, '', '', NULL, NULL, 2)
 GO
 INSERT INTO GstPago VALUES (1, 1, '06/12/2026', '2027-01-05', NULL, 1, 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', NULL, NULL, 1, 0, 16.94, NULL, 'FC00001', 16.94)
 GO
@@ -637,6 +645,28 @@ CREATE PROCEDURE PEA_EA_PedCompra_CrearTablaAuxiliar AS
 IF EXISTS (SELECT * FROM sysobjects WHERE name = 'TablaLineasSeleccionadas') DROP TABLE TablaLineasSeleccionadas
 CREATE TABLE TablaLineasSeleccionadas (idPedCompra INT NULL, idPedCompraLinea INT NULL, idAlCompraCab INT NULL, idAlCompraLin INT NULL,
     descPor FLOAT NULL, descPorLin FLOAT NULL, idProveedor INT NULL)
+GO
+-- Receipts to invoices (003): the receipt lines not yet invoiced, with the supplier's invoice number to give (SuFactura).
+CREATE PROCEDURE PEA_EA_AlCompraCab_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
+SELECT CAST(0 AS BIT) AS Seleccion, AlCompraCab.idAlCompraCab, AlCompraCab.NumOficial, AlCompraCab.Fecha, AlCompraCab.idProveedor,
+    AlCompraCab.RazonSocial, AlCompraCab.SuAlbaran, CAST('' AS NVARCHAR(50)) AS SuFactura, AlCompraLin.idAlCompraLin, AlCompraLin.idMaterial,
+    AlCompraLin.DesLinea, AlCompraLin.Cantidad, AlCompraLin.PreUni, AlCompraLin.Total, AlCompraCab.DescPor, AlCompraLin.DescPor AS DescPor1
+FROM AlCompraLin INNER JOIN AlCompraCab ON AlCompraLin.idAlCompraCab = AlCompraCab.idAlCompraCab
+WHERE ISNULL(AlCompraLin.idTipEstadoAlCompraLin, 0) = 0
+ORDER BY AlCompraCab.idAlCompraCab, AlCompraLin.Orden
+GO
+CREATE PROCEDURE PEA_EA_AlCompra_CrearTablaAuxiliar AS
+EXEC PEA_EA_PedCompra_CrearTablaAuxiliar
+GO
+-- The counters' types; the receipts to invoices check looks for the invoices' counter under idCfgCampo 13.
+CREATE TABLE TipContador (
+    idTipContador INT NOT NULL PRIMARY KEY,
+    desTipContador NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipContador VALUES (1, 'Anual')
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (4003, 4002, 13, 'NumOficial', 0)
 GO
 -- Whether a goods receipt may leave the stock negative (SNEGCC, read by 087).
 INSERT INTO CfgParametro (idCfgParametro, idCfgCampo, desCfgCampo, idTipParametro, nomParametro, Valor, RefParametro) VALUES (4000, 4020, 'Albaranes de compra', NULL, 'Stock negativo en compras', '0', 'SNEGCC')

@@ -30,6 +30,8 @@ INSERT INTO CfgCampo VALUES (4040, 'opGstPago_T_General', 'Pagos', '/RECURSOS/IM
 GO
 INSERT INTO CfgCampo VALUES (4050, 'PREEAPedCompra.EA_PedCompra_T_General', 'Pedidos a albaranes', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 6, 2, 'PREEAPedCompra', NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (4051, 'PREEAAlCompraCab.EA_AlCompraCab_T_General', 'Albaranes a facturas', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 7, 2, 'PREEAAlCompraCab', NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 4000 AND 4099
 GO
