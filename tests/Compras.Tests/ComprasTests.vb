@@ -1,0 +1,125 @@
+' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
+' (110), the purchase invoice (091) and payment (004) record forms, and the passes orders -> goods receipts (087)
+' and goods receipts -> purchase invoices (003).
+<Collection("BaseDatosCompras")>
+Public Class ComprasTests
+
+    Private ReadOnly mBD As BaseDatosCompras
+
+    Public Sub New(ByVal bd As BaseDatosCompras)
+        mBD = bd
+    End Sub
+
+    Private Shared Function Caja(ByVal f As Form, ByVal nombre As String) As Control
+        Return f.Controls.Find(nombre, True).Single()
+    End Function
+
+    Private Function Ficha(Of T As {Form, New})(ByVal id As Integer) As T
+        Dim f As Object = New T
+        f.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+        f.idTabla = id
+        f.CargaFormulario(mBD.Seguridad(), 1)
+        f.Show()
+        Application.DoEvents()
+        Return CType(f, T)
+    End Function
+
+    Private Shared Function Vista(ByVal f As Form) As DevExpress.XtraGrid.Views.Grid.GridView
+        Return CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+    End Function
+
+    ''' <summary>Ticks the grid rows whose column has one of the values.</summary>
+    Private Shared Sub Marcar(ByVal grid As DevExpress.XtraGrid.Views.Grid.GridView, ByVal columna As String, ParamArray valores() As Integer)
+        For h As Integer = 0 To grid.RowCount - 1
+            If valores.Contains(CInt(grid.GetRowCellValue(h, columna))) Then grid.SetRowCellValue(h, "Seleccion", True)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ProveedorSeModificaYSeVuelveALeer()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREProveedor.Proveedor_F_General)(2)
+                     Assert.Equal("Ferreteria Sur", Caja(f, "text_1").Text)
+                     Caja(f, "text_4").Text = "En revision"
+                     f.MetodoBotonAceptar()
+                     f.Close()
+                     Assert.Equal("EN REVISION", mBD.Consultar("SELECT EstadoHomologacion FROM Proveedor WHERE idProveedor = 2").Rows(0)(0).ToString.ToUpper)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FacturaDeCompraMuestraCabeceraYTotales()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREFaCompra.FaCompra_F_General)(1)
+                     Assert.Equal("FC00001", Caja(f, "text_1").Text)
+                     Assert.Equal("F-2026-881", Caja(f, "text_31").Text)
+                     Assert.Equal(16.94, CDbl(Caja(f, "text_21").Text))
+                     f.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PagoLeeSuFacturaYElBancoDeGestion()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREGstPago.GstPago_F_General)(1)
+                     Assert.Equal("FC00001", Caja(f, "text_15").Text)
+                     Assert.Equal("Banco Atlantico", Caja(f, "text_17").Text)
+                     f.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PedidosMarcadosPasanAAlbaranesConStock()
+        Dim stockAntes As Double = CDbl(mBD.Consultar("SELECT Stock FROM MatAlmacen WHERE idMaterial = 2 AND idAlmacen = 1").Rows(0)(0))
+        Using avisos As New Mensajes
+            Using f As New PREEAPedCompra.EA_PedCompra_T_General
+                f.Show()
+                Dim grid = Vista(f)
+                Assert.Equal(2, grid.RowCount)
+                Marcar(grid, "idPedCompraLinea", 1)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+        Dim lin As DataRow = mBD.Consultar("SELECT AlCompraLin.Cantidad, AlCompraCab.idProveedor FROM AlCompraLin INNER JOIN AlCompraCab ON AlCompraLin.idAlCompraCab = AlCompraCab.idAlCompraCab WHERE AlCompraLin.idPedCompraLinea = 1").Rows(0)
+        Assert.Equal(50.0, CDbl(lin("Cantidad")))
+        Assert.Equal(1, CInt(lin("idProveedor")))
+        Assert.Equal(0.0, CDbl(mBD.Consultar("SELECT CantPteServir FROM PedCompraLinea WHERE idPedCompraLinea = 1").Rows(0)(0)))
+        Assert.Equal(stockAntes + 50, CDbl(mBD.Consultar("SELECT Stock FROM MatAlmacen WHERE idMaterial = 2 AND idAlmacen = 1").Rows(0)(0)))
+        Assert.Equal(3.0, CDbl(mBD.Consultar("SELECT CantPteServir FROM PedCompraLinea WHERE idPedCompraLinea = 4").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub SinLineasMarcadasNoSeGeneraNingunAlbaran()
+        Dim antes As Integer = mBD.Consultar("SELECT idAlCompraCab FROM AlCompraCab").Rows.Count
+        Using avisos As New Mensajes
+            Using f As New PREEAPedCompra.EA_PedCompra_T_General
+                f.Show()
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Ejecutar Proceso"))
+        End Using
+        Assert.Equal(antes, mBD.Consultar("SELECT idAlCompraCab FROM AlCompraCab").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AlbaranMarcadoPasaAFacturaConSuFactura()
+        Using avisos As New Mensajes
+            Using f As New PREEAAlCompraCab.EA_AlCompraCab_T_General
+                f.Show()
+                Dim grid = Vista(f)
+                For h As Integer = 0 To grid.RowCount - 1
+                    If CInt(grid.GetRowCellValue(h, "idAlCompraLin")) = 2 Then grid.SetRowCellValue(h, "SuFactura", "F-900")
+                Next
+                Marcar(grid, "idAlCompraLin", 2)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+        Dim fac As DataRow = mBD.Consultar("SELECT FaCompra.SuFactura, FaCompra.idProveedor, FaCompra.Total FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra WHERE FaCompraLin.idAlCompraLin = 2").Rows(0)
+        Assert.Equal("F-900", fac("SuFactura").ToString)
+        Assert.Equal(1, CInt(fac("idProveedor")))
+        Assert.Equal(2.42, CDbl(fac("Total")), 2)
+    End Sub
+
+End Class
