@@ -221,7 +221,7 @@ Public Class EA_ControlStockSeguridad_T_General
                  ProId.Text & ",'" & Replace(DtInformacion(ProId.Text, "PROVEEDOR").Rows(0)(0).ToString, "'", "''") & "','" & Replace(ProNom.Text, "'", "''") & "'," & _
                CInt(DtInformacion(ProId.Text, "TIPO").Rows(0)(0)) & ",0," & dt.Rows(0).Item("idCnPago").ToString _
                  & "," & dt.Rows(0).Item("idTipFormaPago").ToString & ",0," & Replace(DescuentoCn, ",", ".") & ",0,0," & dt.Rows(0).Item("idTipIva").ToString & ",0," & _
-                     dt.Rows(0).Item("RE").ToString & ",0," & Replace(dt.Rows(0).Item("RecargoFinanciero"), ",", ".") & ",0,0," & CfgId.Text & "," & Replace(dt.Rows(0).Item("DtoProntoPago"), ",", ".") & ",0, 0, '" & Now.Date & "') ", NEGGeneralAdvGrid.SQL.tipoAcceso.Privilegiado)
+                     Replace(dt.Rows(0).Item("RE").ToString, ",", ".") & ",0," & Replace(dt.Rows(0).Item("RecargoFinanciero"), ",", ".") & ",0,0," & CfgId.Text & "," & Replace(dt.Rows(0).Item("DtoProntoPago"), ",", ".") & ",0, 0, '" & Now.Date & "') ", NEGGeneralAdvGrid.SQL.tipoAcceso.Privilegiado)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CrearPedCompra", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -517,6 +517,9 @@ INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo
 GO
 INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (4002, 4002, 4030, 'NumOficial', 1)
 GO
+-- The wrench also kept in the workshop, under its safety stock there.
+INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (4000, 3, 2, 5, 0, 0, 0, 0, 0, 0, 1)
+GO
 -- First documents: two orders of supplier 1 (one already received), a receipt and its invoice, a payment.
 INSERT INTO PedCompra VALUES (1, 'PC00001', '2026-12-01', '2026-12-10', 1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 0, 1, 1, 10, 0, 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4000, 0, 0, NULL, NULL)
 GO
@@ -645,6 +648,23 @@ CREATE PROCEDURE PEA_EA_PedCompra_CrearTablaAuxiliar AS
 IF EXISTS (SELECT * FROM sysobjects WHERE name = 'TablaLineasSeleccionadas') DROP TABLE TablaLineasSeleccionadas
 CREATE TABLE TablaLineasSeleccionadas (idPedCompra INT NULL, idPedCompraLinea INT NULL, idAlCompraCab INT NULL, idAlCompraLin INT NULL,
     descPor FLOAT NULL, descPorLin FLOAT NULL, idProveedor INT NULL)
+GO
+-- Safety stock (011): the materials of each warehouse under their safety stock and the quantity that brings them back.
+CREATE PROCEDURE PEA_EA_ControlStockSeguridad_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
+SELECT CAST(0 AS BIT) AS Seleccion, MatAlmacen.idMatAlmacen, MatAlmacen.idMaterial, MatAlmacen.idAlmacen, Material.Descripcion AS Material,
+    Almacen.NomAlmacen AS Almacen, MatAlmacen.Stock, MatAlmacen.StockSeguridad, MatAlmacen.StockSeguridad - MatAlmacen.Stock AS [Cantidad a Pedir],
+    MatAlmacen.LoteMin, MatAlmacen.Predeterminado, MatAlmacen.Inventariado, MatAlmacen.GestionNumSerie, MatAlmacen.StockNegativo,
+    MatAlmacen.GestionPtoPedido
+FROM MatAlmacen INNER JOIN Material ON MatAlmacen.idMaterial = Material.idMaterial
+    LEFT OUTER JOIN Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen
+WHERE MatAlmacen.Stock < MatAlmacen.StockSeguridad
+ORDER BY Material.Descripcion
+GO
+-- The counters a menu entry may number its documents with (the counter searches of the documents' screens).
+CREATE PROCEDURE PBuscar_cfgcontador_especifico @idCfgCampo INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT CfgContador.idCfgContador, CfgContador.Descripcion, CfgContador.Prefijo
+FROM CfgContador INNER JOIN CfgContCampo ON CfgContador.idCfgContador = CfgContCampo.idCfgContador
+WHERE CfgContCampo.idCfgCampo = @idCfgCampo ORDER BY CfgContador.idCfgContador
 GO
 -- Receipts to invoices (003): the receipt lines not yet invoiced, with the supplier's invoice number to give (SuFactura).
 CREATE PROCEDURE PEA_EA_AlCompraCab_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS

@@ -14,7 +14,7 @@ INSERT INTO CfgCampo VALUES (4005, 'proidioma', 'Idiomas', '/RECURSOS/IMAGENES/c
 GO
 INSERT INTO CfgCampo VALUES (4006, 'rlmatpro', 'Materiales', '/RECURSOS/IMAGENES/cabecera.png', 4, 4000, 6, 3, NULL, NULL, 0)
 GO
-INSERT INTO CfgCampo VALUES (4010, 'opPedCompra_T_General', 'Pedidos de compra', '/RECURSOS/IMAGENES/cabecera.png', 7, 3, 2, 2, NULL, NULL, 0)
+INSERT INTO CfgCampo VALUES (4010, 'opPedCompra_T_General', 'Pedidos de compra', '/RECURSOS/IMAGENES/cabecera.png', 7, 3, 2, 2, 'PREPedCompra', NULL, 0)
 GO
 INSERT INTO CfgCampo VALUES (4011, 'pedcompralinea', 'Lineas', '/RECURSOS/IMAGENES/cabecera.png', 4, 4010, 1, 3, NULL, NULL, 0)
 GO
@@ -31,6 +31,8 @@ GO
 INSERT INTO CfgCampo VALUES (4050, 'PREEAPedCompra.EA_PedCompra_T_General', 'Pedidos a albaranes', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 6, 2, 'PREEAPedCompra', NULL, 0)
 GO
 INSERT INTO CfgCampo VALUES (4051, 'PREEAAlCompraCab.EA_AlCompraCab_T_General', 'Albaranes a facturas', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 7, 2, 'PREEAAlCompraCab', NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4052, 'PREControlStockSeguridad.EA_ControlStockSeguridad_T_General', 'Stock de seguridad', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 8, 2, 'PREControlStockSeguridad', NULL, 0)
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 4000 AND 4099

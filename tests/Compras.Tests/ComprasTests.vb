@@ -1,6 +1,6 @@
 ' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
-' (110), the purchase invoice (091) and payment (004) record forms, and the passes orders -> goods receipts (087)
-' and goods receipts -> purchase invoices (003).
+' (110), the purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
+' (011), orders -> goods receipts (087) and goods receipts -> purchase invoices (003).
 <Collection("BaseDatosCompras")>
 Public Class ComprasTests
 
@@ -120,6 +120,29 @@ Public Class ComprasTests
         Assert.Equal("F-900", fac("SuFactura").ToString)
         Assert.Equal(1, CInt(fac("idProveedor")))
         Assert.Equal(2.42, CDbl(fac("Total")), 2)
+    End Sub
+
+    <Fact>
+    Public Sub StockBajoMinimosPasaAUnPedidoDelProveedor()
+        mBD.Ejecutar("UPDATE MatAlmacen SET Stock = 5 WHERE idMatAlmacen = 2")
+        Using avisos As New Mensajes
+            Using f As New PREControlStockSeguridad.EA_ControlStockSeguridad_T_General
+                f.Show()
+                Dim grid = Vista(f)
+                Assert.Equal(2, grid.RowCount)
+                Caja(f, "CfgId").Text = "4000"
+                Caja(f, "ProId").Text = "1"
+                Caja(f, "ProNom").Text = "Suministros Norte"
+                Marcar(grid, "idMatAlmacen", 2, 4000)
+                f.EjecutarProceso("CrearPedido")
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Pedido generado"))
+        End Using
+        Dim lineas As DataTable = mBD.Consultar("SELECT PedCompraLinea.idMaterial, PedCompraLinea.Cantidad, PedCompra.NumOficial FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra WHERE PedCompra.idProveedor = 1 AND PedCompra.idPedCompra > 3 ORDER BY PedCompraLinea.idMaterial")
+        Assert.Equal(2, lineas.Rows.Count)
+        Assert.Equal(5.0, CDbl(lineas.Rows(0)("Cantidad")))
+        Assert.Equal(4.0, CDbl(lineas.Rows(1)("Cantidad")))
+        Assert.StartsWith("PC", lineas.Rows(0)("NumOficial").ToString)
     End Sub
 
 End Class
