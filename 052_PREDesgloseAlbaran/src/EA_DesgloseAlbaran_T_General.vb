@@ -32,6 +32,7 @@ Public Class EA_DesgloseAlbaran_T_General
             ' this call executes.
             NombreProc = "EXEC PEA_" & Me.Name & " "
             RefrescarGrid()
+            crearBoton()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "DesgloseAlbaran_Load", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

@@ -666,6 +666,15 @@ SELECT CfgContador.idCfgContador, CfgContador.Descripcion, CfgContador.Prefijo
 FROM CfgContador INNER JOIN CfgContCampo ON CfgContador.idCfgContador = CfgContCampo.idCfgContador
 WHERE CfgContCampo.idCfgCampo = @idCfgCampo ORDER BY CfgContador.idCfgContador
 GO
+-- Split a receipt line across projects (052): the receipt lines of materials; the warehouse cell's button opens the split.
+CREATE PROCEDURE PEA_EA_DesgloseAlbaran_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
+SELECT CAST(0 AS BIT) AS Seleccion, AlCompraLin.idAlCompraLin, AlCompraCab.NumOficial, AlCompraCab.Fecha, AlCompraCab.RazonSocial,
+    AlCompraLin.idMaterial, AlCompraLin.DesLinea, AlCompraLin.Cantidad, ISNULL(Almacen.NomAlmacen, '') AS NomAlmacen
+FROM AlCompraLin INNER JOIN AlCompraCab ON AlCompraLin.idAlCompraCab = AlCompraCab.idAlCompraCab
+    LEFT OUTER JOIN Almacen ON AlCompraLin.idAlmacen = Almacen.idAlmacen
+WHERE AlCompraLin.idMaterial > 0
+ORDER BY AlCompraCab.idAlCompraCab, AlCompraLin.Orden
+GO
 -- Receipts to invoices (003): the receipt lines not yet invoiced, with the supplier's invoice number to give (SuFactura).
 CREATE PROCEDURE PEA_EA_AlCompraCab_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
 SELECT CAST(0 AS BIT) AS Seleccion, AlCompraCab.idAlCompraCab, AlCompraCab.NumOficial, AlCompraCab.Fecha, AlCompraCab.idProveedor,

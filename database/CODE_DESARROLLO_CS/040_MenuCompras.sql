@@ -34,6 +34,8 @@ INSERT INTO CfgCampo VALUES (4051, 'PREEAAlCompraCab.EA_AlCompraCab_T_General', 
 GO
 INSERT INTO CfgCampo VALUES (4052, 'PREControlStockSeguridad.EA_ControlStockSeguridad_T_General', 'Stock de seguridad', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 8, 2, 'PREControlStockSeguridad', NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (4053, 'PREDesgloseAlbaran.EA_DesgloseAlbaran_T_General', 'Desglose de albaranes por proyecto', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 9, 2, 'PREDesgloseAlbaran', NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 4000 AND 4099
 GO

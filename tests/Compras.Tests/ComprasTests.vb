@@ -1,6 +1,7 @@
 ' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
 ' (110), the purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
-' (011), orders -> goods receipts (087) and goods receipts -> purchase invoices (003).
+' (011), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
+' invoices (003).
 <Collection("BaseDatosCompras")>
 Public Class ComprasTests
 
@@ -143,6 +144,30 @@ Public Class ComprasTests
         Assert.Equal(5.0, CDbl(lineas.Rows(0)("Cantidad")))
         Assert.Equal(4.0, CDbl(lineas.Rows(1)("Cantidad")))
         Assert.StartsWith("PC", lineas.Rows(0)("NumOficial").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub LineaDeAlbaranSeReparteEntreProyectosHastaSuCantidad()
+        Using avisos As New Mensajes
+            Using f As New PREDesgloseAlbaran.EA_DesgloseAlbaran_T_General
+                f.Show()
+                Dim grid = Vista(f)
+                For h As Integer = 0 To grid.RowCount - 1
+                    If CInt(grid.GetRowCellValue(h, "idAlCompraLin")) = 3 Then grid.FocusedRowHandle = h
+                Next
+                f.ButtonEdit_ButtonClick(Nothing, Nothing)
+                Caja(f, "pry_0").Text = "2"
+                Caja(f, "rlaclpry_0").Text = "5"
+                CType(Caja(f, "Btn_Add"), Button).PerformClick()
+                Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Error en la cantidad"))
+                Caja(f, "rlaclpry_0").Text = "1"
+                CType(Caja(f, "Btn_Add"), Button).PerformClick()
+            End Using
+        End Using
+        Dim rl As DataTable = mBD.Consultar("SELECT idPryGestion, cantidad FROM RlAlCompraLinPry WHERE idAlCompraLin = 3")
+        Assert.Equal(1, rl.Rows.Count)
+        Assert.Equal(2, CInt(rl.Rows(0)("idPryGestion")))
+        Assert.Equal(1.0, CDbl(rl.Rows(0)("cantidad")))
     End Sub
 
 End Class
