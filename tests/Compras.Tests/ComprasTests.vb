@@ -1,7 +1,7 @@
 ' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
 ' (110), the purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
 ' (011), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
-' invoices (003).
+' invoices (003), and the states a deleted receipt gives back to its order (133).
 <Collection("BaseDatosCompras")>
 Public Class ComprasTests
 
@@ -168,6 +168,24 @@ Public Class ComprasTests
         Assert.Equal(1, rl.Rows.Count)
         Assert.Equal(2, CInt(rl.Rows(0)("idPryGestion")))
         Assert.Equal(1.0, CDbl(rl.Rows(0)("cantidad")))
+    End Sub
+
+    <Fact>
+    Public Sub BorrarUnAlbaranDevuelveLaCantidadPendienteASuPedido()
+        mBD.Ejecutar("INSERT INTO PedCompra (idPedCompra, NumOficial, idProveedor, idTipEstadoPedCompra) VALUES (90, 'PC00090', 2, 2)")
+        mBD.Ejecutar("INSERT INTO PedCompraLinea (idPedCompraLinea, idPedCompra, Cantidad, CantServida, CantPteServir, idTipEstadoPedCompraLinea) VALUES (90, 90, 2, 2, 0, 2)")
+        mBD.Ejecutar("INSERT INTO AlCompraCab (idAlCompraCab, NumOficial, idProveedor) VALUES (90, 'AC00090', 2)")
+        mBD.Ejecutar("INSERT INTO AlCompraLin (idAlCompraLin, idAlCompraCab, Cantidad, idPedCompraLinea) VALUES (90, 90, 2, 90)")
+        Using avisos As New Mensajes
+            Call New NEGCircuitoComprasEstados.General().borrado(90, "AlCompraCab")
+            Assert.Empty(avisos.Textos)
+        End Using
+        Dim lin As DataRow = mBD.Consultar("SELECT CantPteServir, CantServida, idTipEstadoPedCompraLinea FROM PedCompraLinea WHERE idPedCompraLinea = 90").Rows(0)
+        Assert.Equal(2.0, CDbl(lin("CantPteServir")))
+        Assert.Equal(0.0, CDbl(lin("CantServida")))
+        Assert.Equal(0, CInt(lin("idTipEstadoPedCompraLinea")))
+        Assert.Equal(0, CInt(mBD.Consultar("SELECT idTipEstadoPedCompra FROM PedCompra WHERE idPedCompra = 90").Rows(0)(0)))
+        mBD.Ejecutar("DELETE FROM PedCompraLinea WHERE idPedCompraLinea = 90")
     End Sub
 
 End Class
