@@ -1,5 +1,5 @@
 ' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
-' (110), the purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
+' (110), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
 ' (011), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
 ' invoices (003), and the states a deleted receipt gives back to its order (133).
 <Collection("BaseDatosCompras")>
@@ -45,6 +45,30 @@ Public Class ComprasTests
                      f.MetodoBotonAceptar()
                      f.Close()
                      Assert.Equal("EN REVISION", mBD.Consultar("SELECT EstadoHomologacion FROM Proveedor WHERE idProveedor = 2").Rows(0)(0).ToString.ToUpper)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PedidoDeCompraGrabaSuPedidoYSeVuelveALeer()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of EvdeLia.PedCompra_F_General)(1)
+                     Assert.Equal("PC00001", Caja(f, "text_1").Text)
+                     Assert.Equal(12.1, CDbl(Caja(f, "text_21").Text))
+                     Caja(f, "text_25").Text = "SP-7"
+                     f.MetodoBotonAceptar()
+                     f.Close()
+                     Assert.Equal("SP-7", mBD.Consultar("SELECT SuPedido FROM PedCompra WHERE idPedCompra = 1").Rows(0)(0).ToString)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AlbaranDeCompraMuestraSuAlbaranYAlmacenDeLaLinea()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of EvdeLia.AlCompraCab_F_General)(3)
+                     Assert.Equal("AC00003", Caja(f, "text_1").Text)
+                     Assert.Equal("ALB-80", Caja(f, "text_25").Text)
+                     Assert.Equal("Central", Caja(f, "almacen_1").Text)
+                     f.Close()
                  End Sub)
     End Sub
 
