@@ -504,6 +504,51 @@ CREATE TABLE GstPago (
     ImporteFactura FLOAT NULL
 )
 GO
+-- Offer requests to several suppliers (107): the request, its lines with each supplier's price and the winner, and the
+-- orders' follow-up of where they came from.
+CREATE TABLE PeticionOf (
+    idPeticionOf INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    FechaEntrega DATETIME NULL,
+    idProveedor1 INT NULL,
+    idProveedor2 INT NULL,
+    idProveedor3 INT NULL,
+    idProveedor4 INT NULL,
+    Observaciones NVARCHAR(400) NULL
+)
+GO
+CREATE TABLE PeticionOfLin (
+    idPeticionOfLin INT NOT NULL PRIMARY KEY,
+    idPeticionOf INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    descLinea NVARCHAR(200) NULL,
+    cantidad FLOAT NULL,
+    PrecProv1 FLOAT NULL,
+    PrecProv2 FLOAT NULL,
+    PrecProv3 FLOAT NULL,
+    PrecProv4 FLOAT NULL,
+    idProveedorG INT NULL,
+    RazonSocialG NVARCHAR(200) NULL,
+    idTipEstadoPetOfertaLin INT NULL,
+    observaciones NVARCHAR(400) NULL
+)
+GO
+CREATE TABLE PedCompraSeguimiento (
+    idPedCompraSeguimiento INT NOT NULL PRIMARY KEY,
+    idPedCompra INT NULL,
+    idPedVenta INT NULL,
+    idPedVentaLinea INT NULL,
+    idPetOferta INT NULL
+)
+GO
+INSERT INTO PeticionOf VALUES (1, 'PO-0001', '2026-12-01', '2026-12-20', 1, 2, NULL, NULL, NULL)
+GO
+INSERT INTO PeticionOfLin VALUES (1, 1, 1, -1, 'Tuerca M8', 200, 0.19, 0.21, 0, 0, NULL, NULL, 0, NULL)
+GO
+INSERT INTO PeticionOfLin VALUES (2, 1, 3, -1, 'Llave inglesa', 5, 7.5, 6.8, 0, 0, NULL, NULL, 0, NULL)
+GO
 -- The documents' counters (CfgContador) and the menu entries that take each one by default (CfgContCampo).
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (4000, 'Pedidos de compra', 'PC', '', 5, 1, 1, 1)
 GO
@@ -649,6 +694,25 @@ IF EXISTS (SELECT * FROM sysobjects WHERE name = 'TablaLineasSeleccionadas') DRO
 CREATE TABLE TablaLineasSeleccionadas (idPedCompra INT NULL, idPedCompraLinea INT NULL, idAlCompraCab INT NULL, idAlCompraLin INT NULL,
     descPor FLOAT NULL, descPorLin FLOAT NULL, idProveedor INT NULL)
 GO
+-- Supplier offers to purchase orders (107): the request lines still open, each supplier's price and the winner; the
+-- first column is the cell the screen turns into the winner's search button.
+CREATE PROCEDURE PEA_EA_PeticionOf_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
+SELECT CAST('' AS NVARCHAR(10)) AS Proveedor, PeticionOfLin.idPeticionOfLin, PeticionOf.NumOficial, PeticionOfLin.descLinea AS Descripcion,
+    PeticionOfLin.cantidad AS Cantidad, PeticionOf.idProveedor1, P1.RazonSocial AS RazonSocial1, PeticionOfLin.PrecProv1,
+    PeticionOf.idProveedor2, P2.RazonSocial AS RazonSocial2, PeticionOfLin.PrecProv2, PeticionOf.idProveedor3, P3.RazonSocial AS RazonSocial3,
+    PeticionOfLin.PrecProv3, PeticionOf.idProveedor4, P4.RazonSocial AS RazonSocial4, PeticionOfLin.PrecProv4, PeticionOfLin.idProveedorG,
+    PeticionOfLin.RazonSocialG, PeticionOf.idPeticionOf, PeticionOf.FechaEntrega
+FROM PeticionOfLin INNER JOIN PeticionOf ON PeticionOfLin.idPeticionOf = PeticionOf.idPeticionOf
+    LEFT OUTER JOIN Proveedor P1 ON PeticionOf.idProveedor1 = P1.idProveedor LEFT OUTER JOIN Proveedor P2 ON PeticionOf.idProveedor2 = P2.idProveedor
+    LEFT OUTER JOIN Proveedor P3 ON PeticionOf.idProveedor3 = P3.idProveedor LEFT OUTER JOIN Proveedor P4 ON PeticionOf.idProveedor4 = P4.idProveedor
+WHERE ISNULL(PeticionOfLin.idTipEstadoPetOfertaLin, 0) = 0
+ORDER BY PeticionOf.idPeticionOf, PeticionOfLin.idPeticionOfLin
+GO
+-- The suppliers of a request's four slots, for choosing the winner.
+CREATE PROCEDURE PBuscar_ProveedorGanador @idProveedor1 INT = 0, @idProveedor2 INT = 0, @idProveedor3 INT = 0, @idProveedor4 INT = 0 AS
+SELECT idProveedor, Nombre, RazonSocial FROM Proveedor
+WHERE idProveedor IN (@idProveedor1, @idProveedor2, @idProveedor3, @idProveedor4) ORDER BY RazonSocial
+GO
 -- Safety stock (011): the materials of each warehouse under their safety stock and the quantity that brings them back.
 CREATE PROCEDURE PEA_EA_ControlStockSeguridad_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
 SELECT CAST(0 AS BIT) AS Seleccion, MatAlmacen.idMatAlmacen, MatAlmacen.idMaterial, MatAlmacen.idAlmacen, Material.Descripcion AS Material,
@@ -696,6 +760,9 @@ GO
 INSERT INTO TipContador VALUES (1, 'Anual')
 GO
 INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (4003, 4002, 13, 'NumOficial', 0)
+GO
+-- The orders' counter as the offer requests' pass takes it (ContadorPredefinido(102)).
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (4004, 4000, 102, 'NumOficial', 1)
 GO
 -- Whether a goods receipt may leave the stock negative (SNEGCC, read by 087).
 INSERT INTO CfgParametro (idCfgParametro, idCfgCampo, desCfgCampo, idTipParametro, nomParametro, Valor, RefParametro) VALUES (4000, 4020, 'Albaranes de compra', NULL, 'Stock negativo en compras', '0', 'SNEGCC')

@@ -36,6 +36,8 @@ INSERT INTO CfgCampo VALUES (4052, 'PREControlStockSeguridad.EA_ControlStockSegu
 GO
 INSERT INTO CfgCampo VALUES (4053, 'PREDesgloseAlbaran.EA_DesgloseAlbaran_T_General', 'Desglose de albaranes por proyecto', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 9, 2, 'PREDesgloseAlbaran', NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (4054, 'PREPeticionOferta.EA_PeticionOf_T_General', 'Ofertas de proveedores a pedidos', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 10, 2, 'PREPeticionOferta', NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 4000 AND 4099
 GO

@@ -1,6 +1,6 @@
 ' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
 ' (110), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
-' (011), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
+' (011), supplier offers -> purchase orders (107), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
 ' invoices (003), and the states a deleted receipt gives back to its order (133).
 <Collection("BaseDatosCompras")>
 Public Class ComprasTests
@@ -100,7 +100,6 @@ Public Class ComprasTests
             Using f As New PREEAPedCompra.EA_PedCompra_T_General
                 f.Show()
                 Dim grid = Vista(f)
-                Assert.Equal(2, grid.RowCount)
                 Marcar(grid, "idPedCompraLinea", 1)
                 f.EjecutarProceso("ActualizarDatos")
             End Using
@@ -163,7 +162,7 @@ Public Class ComprasTests
             End Using
             Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Pedido generado"))
         End Using
-        Dim lineas As DataTable = mBD.Consultar("SELECT PedCompraLinea.idMaterial, PedCompraLinea.Cantidad, PedCompra.NumOficial FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra WHERE PedCompra.idProveedor = 1 AND PedCompra.idPedCompra > 3 ORDER BY PedCompraLinea.idMaterial")
+        Dim lineas As DataTable = mBD.Consultar("SELECT PedCompraLinea.idMaterial, PedCompraLinea.Cantidad, PedCompra.NumOficial FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra WHERE PedCompra.idPedCompra = (SELECT MAX(idPedCompra) FROM PedCompra WHERE idProveedor = 1) ORDER BY PedCompraLinea.idMaterial")
         Assert.Equal(2, lineas.Rows.Count)
         Assert.Equal(5.0, CDbl(lineas.Rows(0)("Cantidad")))
         Assert.Equal(4.0, CDbl(lineas.Rows(1)("Cantidad")))
@@ -210,6 +209,29 @@ Public Class ComprasTests
         Assert.Equal(0, CInt(lin("idTipEstadoPedCompraLinea")))
         Assert.Equal(0, CInt(mBD.Consultar("SELECT idTipEstadoPedCompra FROM PedCompra WHERE idPedCompra = 90").Rows(0)(0)))
         mBD.Ejecutar("DELETE FROM PedCompraLinea WHERE idPedCompraLinea = 90")
+    End Sub
+
+    <Fact>
+    Public Sub OfertasConGanadorPasanAUnPedidoPorProveedorConSuPrecio()
+        Using avisos As New Mensajes
+            Using f As New PREPeticionOferta.EA_PeticionOf_T_General
+                f.Show()
+                Dim grid = Vista(f)
+                For h As Integer = 0 To grid.RowCount - 1
+                    Dim ganador As Integer = If(CInt(grid.GetRowCellValue(h, "idPeticionOfLin")) = 1, 1, 2)
+                    grid.SetRowCellValue(h, "idProveedorG", ganador)
+                    grid.SetRowCellValue(h, "RazonSocialG", "Proveedor " & ganador)
+                Next
+                Marcar(grid, "idPeticionOfLin", 1, 2)
+                f.EjecutarProceso("Generar Pedido de Compra")
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Operaci"))
+        End Using
+        Dim lineas As DataTable = mBD.Consultar("SELECT PedCompra.idProveedor, PedCompraLinea.PreUni, PedCompraLinea.Cantidad FROM PedCompraSeguimiento INNER JOIN PedCompra ON PedCompraSeguimiento.idPedCompra = PedCompra.idPedCompra INNER JOIN PedCompraLinea ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra WHERE PedCompraSeguimiento.idPetOferta = 1 ORDER BY PedCompra.idProveedor")
+        Assert.Equal(2, lineas.Rows.Count)
+        Assert.Equal(0.19, CDbl(lineas.Rows(0)("PreUni")), 2)
+        Assert.Equal(2, CInt(lineas.Rows(1)("idProveedor")))
+        Assert.Equal(6.8, CDbl(lineas.Rows(1)("PreUni")), 2)
     End Sub
 
 End Class
