@@ -549,6 +549,119 @@ INSERT INTO PeticionOfLin VALUES (1, 1, 1, -1, 'Tuerca M8', 200, 0.19, 0.21, 0, 
 GO
 INSERT INTO PeticionOfLin VALUES (2, 1, 3, -1, 'Llave inglesa', 5, 7.5, 6.8, 0, 0, NULL, NULL, 0, NULL)
 GO
+-- Quote requests (108): the request, its lines with up to four suppliers (price, reference, winner flag), its annex with
+-- each supplier's offer number and delivery date; the signatures' lookups.
+CREATE TABLE TipEstadoPetOferta (
+    idTipEstadoPetOferta INT NOT NULL PRIMARY KEY,
+    desTipEstadoPetOferta NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoPetOferta VALUES (0, 'Abierta')
+GO
+INSERT INTO TipEstadoPetOferta VALUES (1, 'Cerrada')
+GO
+CREATE TABLE TipFirmReal (
+    idTipFirmReal INT NOT NULL PRIMARY KEY,
+    desTipFirmReal NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipFirmReal VALUES (0, '')
+GO
+INSERT INTO TipFirmReal VALUES (1, 'Firmado')
+GO
+CREATE TABLE TipFirmRev (
+    idTipFirmRev INT NOT NULL PRIMARY KEY,
+    desTipFirmRev NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipFirmRev VALUES (0, '')
+GO
+INSERT INTO TipFirmRev VALUES (1, 'Revisado')
+GO
+CREATE TABLE TipFirmAprob (
+    idTipFirmAprob INT NOT NULL PRIMARY KEY,
+    desTipFirmAprob NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipFirmAprob VALUES (0, '')
+GO
+INSERT INTO TipFirmAprob VALUES (1, 'Aprobado')
+GO
+CREATE TABLE PetOferta (
+    idPetOferta INT NOT NULL PRIMARY KEY,
+    FechaPrevEntrega DATETIME NULL,
+    idTipEstadoPetOferta INT NULL,
+    FechaPeticion DATETIME NULL,
+    FechaEntrega DATETIME NULL,
+    FechaRealizacion DATETIME NULL,
+    idTipFirmReal INT NULL,
+    idTipFirmRev INT NULL,
+    idTipFirmAprob INT NULL,
+    PersonalAtiende NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE PetOfertaLin (
+    idPetOfertaLin INT NOT NULL PRIMARY KEY,
+    idPetOferta INT NULL,
+    Fecha DATETIME NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    Descripcion NVARCHAR(200) NULL,
+    Precio1 FLOAT NULL,
+    Precio2 FLOAT NULL,
+    Precio3 FLOAT NULL,
+    Precio4 FLOAT NULL,
+    idProveedor1 INT NULL,
+    idProveedor2 INT NULL,
+    idProveedor3 INT NULL,
+    idProveedor4 INT NULL,
+    RazonSocial1 NVARCHAR(200) NULL,
+    RazonSocial2 NVARCHAR(200) NULL,
+    RazonSocial3 NVARCHAR(200) NULL,
+    RazonSocial4 NVARCHAR(200) NULL,
+    Referencia1 NVARCHAR(50) NULL,
+    Referencia2 NVARCHAR(50) NULL,
+    Referencia3 NVARCHAR(50) NULL,
+    Referencia4 NVARCHAR(50) NULL,
+    Ganador1 BIT NULL,
+    Ganador2 BIT NULL,
+    Ganador3 BIT NULL,
+    Ganador4 BIT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    Cantidad FLOAT NULL,
+    Cantidad2 FLOAT NULL,
+    Cantidad3 FLOAT NULL,
+    Cantidad4 FLOAT NULL
+)
+GO
+CREATE TABLE PetOfertaAnexo (
+    idPetOfertaAnexo INT NOT NULL PRIMARY KEY,
+    idPetOferta INT NULL,
+    NumOficial NVARCHAR(50) NULL,
+    idProveedor1 INT NULL,
+    NumOferta1 NVARCHAR(50) NULL,
+    idProveedor2 INT NULL,
+    NumOferta2 NVARCHAR(50) NULL,
+    idProveedor3 INT NULL,
+    NumOferta3 NVARCHAR(50) NULL,
+    idProveedor4 INT NULL,
+    NumOferta4 NVARCHAR(50) NULL,
+    FechaEntrega1 DATETIME NULL,
+    FechaEntrega2 DATETIME NULL,
+    FechaEntrega3 DATETIME NULL,
+    FechaEntrega4 DATETIME NULL,
+    Observaciones NVARCHAR(400) NULL
+)
+GO
+INSERT INTO PetOferta VALUES (1, '2026-12-20', 0, '2026-12-01', NULL, NULL, 0, 0, 0, 'Compras')
+GO
+INSERT INTO PetOfertaLin (idPetOfertaLin, idPetOferta, Orden, idMaterial, idCntFacturable, Descripcion, Precio1, Precio2, idProveedor1, idProveedor2, RazonSocial1, RazonSocial2, Ganador1, Ganador2, Ganador3, Ganador4, Cantidad) VALUES (1, 1, 1, 1, -1, 'Tuerca M8', 0.19, 0.21, 1, 2, 'Suministros Norte S.L.', 'Ferreteria Sur S.A.', 1, 0, 0, 0, 200)
+GO
+INSERT INTO PetOfertaLin (idPetOfertaLin, idPetOferta, Orden, idMaterial, idCntFacturable, Descripcion, Precio1, Precio2, idProveedor1, idProveedor2, RazonSocial1, RazonSocial2, Ganador1, Ganador2, Ganador3, Ganador4, Cantidad) VALUES (2, 1, 2, 3, -1, 'Llave inglesa', 7.5, 6.8, 1, 2, 'Suministros Norte S.L.', 'Ferreteria Sur S.A.', 0, 1, 0, 0, 5)
+GO
+INSERT INTO PetOfertaAnexo (idPetOfertaAnexo, idPetOferta, NumOficial, idProveedor1, NumOferta1, idProveedor2, NumOferta2) VALUES (1, 1, 'PO-0001', 1, 'OF-11', 2, 'OF-27')
+GO
 -- The documents' counters (CfgContador) and the menu entries that take each one by default (CfgContCampo).
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (4000, 'Pedidos de compra', 'PC', '', 5, 1, 1, 1)
 GO
@@ -767,6 +880,17 @@ GO
 -- Whether a goods receipt may leave the stock negative (SNEGCC, read by 087).
 INSERT INTO CfgParametro (idCfgParametro, idCfgCampo, desCfgCampo, idTipParametro, nomParametro, Valor, RefParametro) VALUES (4000, 4020, 'Albaranes de compra', NULL, 'Stock negativo en compras', '0', 'SNEGCC')
 GO
+CREATE PROCEDURE PPetOferta_F_General @PetOferta INT, @caso NVARCHAR(50) AS
+IF @caso = 'petofertalin'
+    SELECT PetOfertaLin.* FROM PetOfertaLin WHERE PetOfertaLin.idPetOferta = @PetOferta ORDER BY PetOfertaLin.Orden, PetOfertaLin.idPetOfertaLin
+IF @caso = 'petofertaanexo'
+    SELECT PetOfertaAnexo.* FROM PetOfertaAnexo WHERE PetOfertaAnexo.idPetOferta = @PetOferta ORDER BY PetOfertaAnexo.idPetOfertaAnexo
+GO
+CREATE PROCEDURE PetOferta_T_General_Todos AS
+SELECT PetOferta.idPetOferta, PetOferta.FechaPeticion, PetOferta.FechaPrevEntrega, TipEstadoPetOferta.desTipEstadoPetOferta, PetOferta.PersonalAtiende
+FROM PetOferta LEFT OUTER JOIN TipEstadoPetOferta ON PetOferta.idTipEstadoPetOferta = TipEstadoPetOferta.idTipEstadoPetOferta
+ORDER BY PetOferta.idPetOferta
+GO
 -- <list>_<query>: the lists' saved queries (Consulta).
 CREATE PROCEDURE Proveedor_T_General_Todos AS
 SELECT Proveedor.idProveedor, Proveedor.Nombre, Proveedor.RazonSocial, TipProveedor.DesTipProveedor, Proveedor.EstadoHomologacion
@@ -806,4 +930,6 @@ GO
 INSERT INTO Consulta VALUES (4030, 1, 'FaCompra_T_General', 'Todos', 1)
 GO
 INSERT INTO Consulta VALUES (4040, 1, 'GstPago_T_General', 'Todos', 1)
+GO
+INSERT INTO Consulta VALUES (4060, 1, 'PetOferta_T_General', 'Todos', 1)
 GO

@@ -38,6 +38,12 @@ INSERT INTO CfgCampo VALUES (4053, 'PREDesgloseAlbaran.EA_DesgloseAlbaran_T_Gene
 GO
 INSERT INTO CfgCampo VALUES (4054, 'PREPeticionOferta.EA_PeticionOf_T_General', 'Ofertas de proveedores a pedidos', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 10, 2, 'PREPeticionOferta', NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (4060, 'opPetOferta_T_General', 'Peticiones de oferta', '/RECURSOS/IMAGENES/cabecera.png', 5, 3, 11, 2, 'PREPetOferta', 1, 1)
+GO
+INSERT INTO CfgCampo VALUES (4061, 'petofertalin', 'Lineas', '/RECURSOS/IMAGENES/cabecera.png', 4, 4060, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4062, 'petofertaanexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 4060, 2, 3, NULL, NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 4000 AND 4099
 GO

@@ -1,5 +1,5 @@
 ' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
-' (110), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
+' (110), the quote request (108), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
 ' (011), supplier offers -> purchase orders (107), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
 ' invoices (003), and the states a deleted receipt gives back to its order (133).
 <Collection("BaseDatosCompras")>
@@ -69,6 +69,19 @@ Public Class ComprasTests
                      Assert.Equal("ALB-80", Caja(f, "text_25").Text)
                      Assert.Equal("Central", Caja(f, "almacen_1").Text)
                      f.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PeticionDeOfertaGrabaSuCabeceraYMuestraSusLineas()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREPetOferta.PetOferta_F_General)(1)
+                     Assert.Equal(New Date(2026, 12, 1), CType(Caja(f, "text_3"), DateTimePicker).Value.Date)
+                     Assert.Equal(2, CType(Caja(f, "TDBGrid1"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).RowCount)
+                     Caja(f, "text_9").Text = "Almacen"
+                     f.MetodoBotonAceptar()
+                     f.Close()
+                     Assert.Equal("ALMACEN", mBD.Consultar("SELECT PersonalAtiende FROM PetOferta WHERE idPetOferta = 1").Rows(0)(0).ToString.ToUpper)
                  End Sub)
     End Sub
 
