@@ -506,33 +506,50 @@ CREATE TABLE GstPago (
 GO
 -- Offer requests to several suppliers (107): the request, its lines with each supplier's price and the winner, and the
 -- orders' follow-up of where they came from.
+CREATE TABLE TipUnidadMedida (
+    idTipUnidadMedida INT NOT NULL PRIMARY KEY,
+    desTipUnidadMedida NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipUnidadMedida VALUES (0, '')
+GO
+INSERT INTO TipUnidadMedida VALUES (1, 'Unidades')
+GO
+-- In the order its record form (106 PeticionOf_F_General) binds them: the suppliers' and the winner's ids under their
+-- names.
 CREATE TABLE PeticionOf (
     idPeticionOf INT NOT NULL PRIMARY KEY,
-    NumOficial NVARCHAR(50) NULL,
     Fecha DATETIME NULL,
     FechaEntrega DATETIME NULL,
     idProveedor1 INT NULL,
     idProveedor2 INT NULL,
     idProveedor3 INT NULL,
     idProveedor4 INT NULL,
+    NumOficial NVARCHAR(50) NULL,
+    RazonSocial1 NVARCHAR(200) NULL,
+    RazonSocial2 NVARCHAR(200) NULL,
+    RazonSocial3 NVARCHAR(200) NULL,
+    RazonSocial4 NVARCHAR(200) NULL,
+    idCfgContador INT NULL,
     Observaciones NVARCHAR(400) NULL
 )
 GO
 CREATE TABLE PeticionOfLin (
     idPeticionOfLin INT NOT NULL PRIMARY KEY,
     idPeticionOf INT NULL,
-    idMaterial INT NULL,
-    idCntFacturable INT NULL,
-    descLinea NVARCHAR(200) NULL,
     cantidad FLOAT NULL,
+    idProveedorG INT NULL,
+    RazonSocialG NVARCHAR(200) NULL,
     PrecProv1 FLOAT NULL,
     PrecProv2 FLOAT NULL,
     PrecProv3 FLOAT NULL,
     PrecProv4 FLOAT NULL,
-    idProveedorG INT NULL,
-    RazonSocialG NVARCHAR(200) NULL,
-    idTipEstadoPetOfertaLin INT NULL,
-    observaciones NVARCHAR(400) NULL
+    idTipUnidadMedida INT NULL,
+    descLinea NVARCHAR(200) NULL,
+    observaciones NVARCHAR(400) NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    idTipEstadoPetOfertaLin INT NULL
 )
 GO
 CREATE TABLE PedCompraSeguimiento (
@@ -543,11 +560,11 @@ CREATE TABLE PedCompraSeguimiento (
     idPetOferta INT NULL
 )
 GO
-INSERT INTO PeticionOf VALUES (1, 'PO-0001', '2026-12-01', '2026-12-20', 1, 2, NULL, NULL, NULL)
+INSERT INTO PeticionOf VALUES (1, '2026-12-01', '2026-12-20', 1, 2, NULL, NULL, 'PO-0001', 'Suministros Norte S.L.', 'Ferreteria Sur S.A.', NULL, NULL, NULL, NULL)
 GO
-INSERT INTO PeticionOfLin VALUES (1, 1, 1, -1, 'Tuerca M8', 200, 0.19, 0.21, 0, 0, NULL, NULL, 0, NULL)
+INSERT INTO PeticionOfLin VALUES (1, 1, 200, NULL, NULL, 0.19, 0.21, 0, 0, 1, 'Tuerca M8', NULL, 1, -1, 0)
 GO
-INSERT INTO PeticionOfLin VALUES (2, 1, 3, -1, 'Llave inglesa', 5, 7.5, 6.8, 0, 0, NULL, NULL, 0, NULL)
+INSERT INTO PeticionOfLin VALUES (2, 1, 5, NULL, NULL, 7.5, 6.8, 0, 0, 1, 'Llave inglesa', NULL, 3, -1, 0)
 GO
 -- Quote requests (108): the request, its lines with up to four suppliers (price, reference, winner flag), its annex with
 -- each supplier's offer number and delivery date; the signatures' lookups.
@@ -880,6 +897,15 @@ GO
 -- Whether a goods receipt may leave the stock negative (SNEGCC, read by 087).
 INSERT INTO CfgParametro (idCfgParametro, idCfgCampo, desCfgCampo, idTipParametro, nomParametro, Valor, RefParametro) VALUES (4000, 4020, 'Albaranes de compra', NULL, 'Stock negativo en compras', '0', 'SNEGCC')
 GO
+CREATE PROCEDURE PPeticionOf_F_General @PeticionOf INT, @caso NVARCHAR(50) AS
+IF @caso = 'peticionoflin'
+    SELECT PeticionOfLin.*, TipUnidadMedida.desTipUnidadMedida
+    FROM PeticionOfLin LEFT OUTER JOIN TipUnidadMedida ON PeticionOfLin.idTipUnidadMedida = TipUnidadMedida.idTipUnidadMedida
+    WHERE PeticionOfLin.idPeticionOf = @PeticionOf ORDER BY PeticionOfLin.idPeticionOfLin
+GO
+CREATE PROCEDURE PeticionOf_T_General_Todos AS
+SELECT idPeticionOf, NumOficial, Fecha, FechaEntrega, RazonSocial1, RazonSocial2, RazonSocial3, RazonSocial4 FROM PeticionOf ORDER BY idPeticionOf
+GO
 CREATE PROCEDURE PPetOferta_F_General @PetOferta INT, @caso NVARCHAR(50) AS
 IF @caso = 'petofertalin'
     SELECT PetOfertaLin.* FROM PetOfertaLin WHERE PetOfertaLin.idPetOferta = @PetOferta ORDER BY PetOfertaLin.Orden, PetOfertaLin.idPetOfertaLin
@@ -932,4 +958,6 @@ GO
 INSERT INTO Consulta VALUES (4040, 1, 'GstPago_T_General', 'Todos', 1)
 GO
 INSERT INTO Consulta VALUES (4060, 1, 'PetOferta_T_General', 'Todos', 1)
+GO
+INSERT INTO Consulta VALUES (4070, 1, 'PeticionOf_T_General', 'Todos', 1)
 GO

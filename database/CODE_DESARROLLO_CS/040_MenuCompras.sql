@@ -44,6 +44,10 @@ INSERT INTO CfgCampo VALUES (4061, 'petofertalin', 'Lineas', '/RECURSOS/IMAGENES
 GO
 INSERT INTO CfgCampo VALUES (4062, 'petofertaanexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 4060, 2, 3, NULL, NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (4070, 'opPeticionOf_T_General', 'Peticiones a proveedores', '/RECURSOS/IMAGENES/cabecera.png', 5, 3, 12, 2, 'PREPeticionOF', 1, 0)
+GO
+INSERT INTO CfgCampo VALUES (4071, 'peticionoflin', 'Lineas', '/RECURSOS/IMAGENES/cabecera.png', 4, 4070, 1, 3, NULL, NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 4000 AND 4099
 GO

@@ -1,5 +1,5 @@
 ' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
-' (110), the quote request (108), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
+' (110), the quote request (108) and offer request (106), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
 ' (011), supplier offers -> purchase orders (107), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
 ' invoices (003), and the states a deleted receipt gives back to its order (133).
 <Collection("BaseDatosCompras")>
@@ -82,6 +82,18 @@ Public Class ComprasTests
                      f.MetodoBotonAceptar()
                      f.Close()
                      Assert.Equal("ALMACEN", mBD.Consultar("SELECT PersonalAtiende FROM PetOferta WHERE idPetOferta = 1").Rows(0)(0).ToString.ToUpper)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PeticionAProveedoresGrabaSuNumeroYMuestraSusProveedores()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREPeticionOF.PeticionOf_F_General)(1)
+                     Assert.Equal("Ferreteria Sur S.A.", Caja(f, "text_9").Text)
+                     Caja(f, "text_7").Text = "PO-0001-B"
+                     f.MetodoBotonAceptar()
+                     f.Close()
+                     Assert.Equal("PO-0001-B", mBD.Consultar("SELECT NumOficial FROM PeticionOf WHERE idPeticionOf = 1").Rows(0)(0).ToString.ToUpper)
                  End Sub)
     End Sub
 
