@@ -25,6 +25,14 @@ Public Class ComprasTests
         Return CType(f, T)
     End Function
 
+    ''' <summary>Writes the box, saves the record as its Aceptar button does, closes it and reads the column back.</summary>
+    Private Function Grabar(ByVal f As Object, ByVal nombre As String, ByVal valor As String, ByVal sql As String) As String
+        Caja(CType(f, Form), nombre).Text = valor
+        f.MetodoBotonAceptar()
+        f.Close()
+        Return mBD.Consultar(sql).Rows(0)(0).ToString.ToUpper
+    End Function
+
     Private Shared Function Vista(ByVal f As Form) As DevExpress.XtraGrid.Views.Grid.GridView
         Return CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
     End Function
@@ -41,10 +49,7 @@ Public Class ComprasTests
         EnHiloUI(Sub()
                      Dim f = Ficha(Of PREProveedor.Proveedor_F_General)(2)
                      Assert.Equal("Ferreteria Sur", Caja(f, "text_1").Text)
-                     Caja(f, "text_4").Text = "En revision"
-                     f.MetodoBotonAceptar()
-                     f.Close()
-                     Assert.Equal("EN REVISION", mBD.Consultar("SELECT EstadoHomologacion FROM Proveedor WHERE idProveedor = 2").Rows(0)(0).ToString.ToUpper)
+                     Assert.Equal("EN REVISION", Grabar(f, "text_4", "En revision", "SELECT EstadoHomologacion FROM Proveedor WHERE idProveedor = 2"))
                  End Sub)
     End Sub
 
@@ -54,10 +59,7 @@ Public Class ComprasTests
                      Dim f = Ficha(Of EvdeLia.PedCompra_F_General)(1)
                      Assert.Equal("PC00001", Caja(f, "text_1").Text)
                      Assert.Equal(12.1, CDbl(Caja(f, "text_21").Text))
-                     Caja(f, "text_25").Text = "SP-7"
-                     f.MetodoBotonAceptar()
-                     f.Close()
-                     Assert.Equal("SP-7", mBD.Consultar("SELECT SuPedido FROM PedCompra WHERE idPedCompra = 1").Rows(0)(0).ToString)
+                     Assert.Equal("SP-7", Grabar(f, "text_25", "SP-7", "SELECT SuPedido FROM PedCompra WHERE idPedCompra = 1"))
                  End Sub)
     End Sub
 
@@ -78,10 +80,7 @@ Public Class ComprasTests
                      Dim f = Ficha(Of PREPetOferta.PetOferta_F_General)(1)
                      Assert.Equal(New Date(2026, 12, 1), CType(Caja(f, "text_3"), DateTimePicker).Value.Date)
                      Assert.Equal(2, CType(Caja(f, "TDBGrid1"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).RowCount)
-                     Caja(f, "text_9").Text = "Almacen"
-                     f.MetodoBotonAceptar()
-                     f.Close()
-                     Assert.Equal("ALMACEN", mBD.Consultar("SELECT PersonalAtiende FROM PetOferta WHERE idPetOferta = 1").Rows(0)(0).ToString.ToUpper)
+                     Assert.Equal("ALMACEN", Grabar(f, "text_9", "Almacen", "SELECT PersonalAtiende FROM PetOferta WHERE idPetOferta = 1"))
                  End Sub)
     End Sub
 
@@ -90,10 +89,7 @@ Public Class ComprasTests
         EnHiloUI(Sub()
                      Dim f = Ficha(Of PREPeticionOF.PeticionOf_F_General)(1)
                      Assert.Equal("Ferreteria Sur S.A.", Caja(f, "text_9").Text)
-                     Caja(f, "text_7").Text = "PO-0001-B"
-                     f.MetodoBotonAceptar()
-                     f.Close()
-                     Assert.Equal("PO-0001-B", mBD.Consultar("SELECT NumOficial FROM PeticionOf WHERE idPeticionOf = 1").Rows(0)(0).ToString.ToUpper)
+                     Assert.Equal("PO-0001-B", Grabar(f, "text_7", "PO-0001-B", "SELECT NumOficial FROM PeticionOf WHERE idPeticionOf = 1"))
                  End Sub)
     End Sub
 
