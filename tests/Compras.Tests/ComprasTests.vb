@@ -1,7 +1,7 @@
 ' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
 ' (110), the quote request (108) and offer request (106), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
 ' (011), supplier offers -> purchase orders (107), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
-' invoices (003), and the states a deleted receipt gives back to its order (133).
+' invoices (003), the states a deleted receipt gives back to its order (133) and the traceability of an order (093).
 <Collection("BaseDatosCompras")>
 Public Class ComprasTests
 
@@ -253,6 +253,22 @@ Public Class ComprasTests
         Assert.Equal(0.19, CDbl(lineas.Rows(0)("PreUni")), 2)
         Assert.Equal(2, CInt(lineas.Rows(1)("idProveedor")))
         Assert.Equal(6.8, CDbl(lineas.Rows(1)("PreUni")), 2)
+    End Sub
+
+    <Fact>
+    Public Sub TrazabilidadDeUnPedidoLlegaAlAlbaranYLaFactura()
+        Using avisos As New Mensajes
+            Using f As New PREFormFichaFinanciero.frmTrazabilidadCompra("PedCompra", 2, "pedcompralinea")
+                f.Show()
+                Application.DoEvents()
+                Dim filas As DataTable = CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+                Assert.Equal(1, filas.Rows.Count)
+                Assert.Contains("AC00001", filas.Rows(0)("Albarán C.").ToString)
+                Assert.Contains("FC00001", filas.Rows(0)("Factura C.").ToString)
+                Assert.Equal(1, Vista(f).RowCount)
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
     End Sub
 
 End Class
