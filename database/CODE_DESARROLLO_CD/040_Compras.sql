@@ -917,6 +917,31 @@ SELECT PetOferta.idPetOferta, PetOferta.FechaPeticion, PetOferta.FechaPrevEntreg
 FROM PetOferta LEFT OUTER JOIN TipEstadoPetOferta ON PetOferta.idTipEstadoPetOferta = TipEstadoPetOferta.idTipEstadoPetOferta
 ORDER BY PetOferta.idPetOferta
 GO
+-- <X>_RPT: the prints' data (one row per line, with its header), for the lists' reports of CfgInforme.
+CREATE PROCEDURE PedidoCompra_RPT @id INT AS
+SELECT PedCompra.NumOficial, PedCompra.FechaPedido, PedCompra.FechaEntrega, PedCompra.RazonSocial, PedCompra.BaseImponible,
+    PedCompra.IvaEuros, PedCompra.Total, PedCompraLinea.DesLinea, PedCompraLinea.Cantidad, PedCompraLinea.PreUni, PedCompraLinea.Total AS TotalLinea
+FROM PedCompra INNER JOIN PedCompraLinea ON PedCompra.idPedCompra = PedCompraLinea.idPedCompra
+WHERE PedCompra.idPedCompra = @id ORDER BY PedCompraLinea.Orden
+GO
+CREATE PROCEDURE AlbaranCompra_RPT @id INT AS
+SELECT AlCompraCab.NumOficial, AlCompraCab.Fecha, AlCompraCab.SuAlbaran, AlCompraCab.RazonSocial, AlCompraCab.Total,
+    AlCompraLin.DesLinea, AlCompraLin.Cantidad, AlCompraLin.PreUni, AlCompraLin.Total AS TotalLinea
+FROM AlCompraCab INNER JOIN AlCompraLin ON AlCompraCab.idAlCompraCab = AlCompraLin.idAlCompraCab
+WHERE AlCompraCab.idAlCompraCab = @id ORDER BY AlCompraLin.Orden
+GO
+CREATE PROCEDURE FacturaCompra_RPT @id INT, @observaciones NVARCHAR(4000) = '' AS
+SELECT FaCompra.NumOficial, FaCompra.Fecha, FaCompra.SuFactura, FaCompra.RazonSocial, FaCompra.BaseImponible, FaCompra.IVAEuros,
+    FaCompra.Total, FaCompraLin.DesLinea, FaCompraLin.Cantidad, FaCompraLin.PreUni, FaCompraLin.Total AS TotalLinea, @observaciones AS Observaciones
+FROM FaCompra INNER JOIN FaCompraLin ON FaCompra.idFaCompra = FaCompraLin.idFaCompra
+WHERE FaCompra.idFaCompra = @id ORDER BY FaCompraLin.Orden
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, NCopias, VistaPrevia, idCfgTipInforme) VALUES (4010, 4010, 'PedidoCompra.rpt', 'Pedido de compra', '\RECURSOS\RPT\', 1, 1, 2)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, NCopias, VistaPrevia, idCfgTipInforme) VALUES (4020, 4020, 'AlbaranCompra.rpt', 'Albaran de compra', '\RECURSOS\RPT\', 1, 1, 2)
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, NCopias, VistaPrevia, idCfgTipInforme) VALUES (4030, 4030, 'FacturaCompra.rpt', 'Factura de compra', '\RECURSOS\RPT\', 1, 1, 2)
+GO
 -- <list>_<query>: the lists' saved queries (Consulta).
 CREATE PROCEDURE Proveedor_T_General_Todos AS
 SELECT Proveedor.idProveedor, Proveedor.Nombre, Proveedor.RazonSocial, TipProveedor.DesTipProveedor, Proveedor.EstadoHomologacion
