@@ -936,6 +936,17 @@ SELECT FaCompra.NumOficial, FaCompra.Fecha, FaCompra.SuFactura, FaCompra.RazonSo
 FROM FaCompra INNER JOIN FaCompraLin ON FaCompra.idFaCompra = FaCompraLin.idFaCompra
 WHERE FaCompra.idFaCompra = @id ORDER BY FaCompraLin.Orden
 GO
+-- A quote request as one supplier slot (@proveedor 'Proveedor1' .. 'Proveedor4') receives it, signed by the user.
+CREATE PROCEDURE PeticionOferta_RPT @id INT, @proveedor NVARCHAR(20), @usuario NVARCHAR(100) AS
+SELECT PetOferta.idPetOferta, PetOferta.FechaPeticion, PetOferta.FechaPrevEntrega, @usuario AS Usuario,
+    CASE @proveedor WHEN 'Proveedor1' THEN PetOfertaLin.RazonSocial1 WHEN 'Proveedor2' THEN PetOfertaLin.RazonSocial2
+        WHEN 'Proveedor3' THEN PetOfertaLin.RazonSocial3 ELSE PetOfertaLin.RazonSocial4 END AS Proveedor,
+    PetOfertaLin.Descripcion, PetOfertaLin.Cantidad, PetOfertaLin.Observaciones
+FROM PetOferta INNER JOIN PetOfertaLin ON PetOferta.idPetOferta = PetOfertaLin.idPetOferta
+WHERE PetOferta.idPetOferta = @id ORDER BY PetOfertaLin.Orden
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, NCopias, VistaPrevia, idCfgTipInforme) VALUES (4060, 4060, 'PetOferta1.rpt', 'Peticion de oferta', '\RECURSOS\RPT\', 1, 1, 2)
+GO
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, NCopias, VistaPrevia, idCfgTipInforme) VALUES (4010, 4010, 'PedidoCompra.rpt', 'Pedido de compra', '\RECURSOS\RPT\', 1, 1, 2)
 GO
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, NCopias, VistaPrevia, idCfgTipInforme) VALUES (4020, 4020, 'AlbaranCompra.rpt', 'Albaran de compra', '\RECURSOS\RPT\', 1, 1, 2)
