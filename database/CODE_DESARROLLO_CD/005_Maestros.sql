@@ -46,11 +46,13 @@ INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEsta
 GO
 INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, Referencia, idMtrTipo) VALUES (3, 'Llave inglesa', '8400000000035', '01/01/2026', 1, 1, 1, 0, 1, 0, 'LL-01', 2)
 GO
+-- Proveedor in the order its record form (110 Proveedor_F_General) binds it: text_<n> = column n.
 CREATE TABLE Proveedor (
     idProveedor INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(100) NULL,
     RazonSocial NVARCHAR(200) NULL,
-    idTipProveedor INT NULL
+    idTipProveedor INT NULL,
+    EstadoHomologacion NVARCHAR(100) NULL
 )
 GO
 CREATE TABLE TipIva (
@@ -60,27 +62,35 @@ CREATE TABLE TipIva (
     RE FLOAT NULL
 )
 GO
-INSERT INTO TipIva VALUES (0, '', 0, 0)
+INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal, RE) VALUES (0, '', 0, 0)
 GO
-INSERT INTO TipIva VALUES (1, 'General 21%', 21, 5.2)
+INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal, RE) VALUES (1, 'General 21%', 21, 5.2)
 GO
-INSERT INTO TipIva VALUES (2, 'Reducido 10%', 10, 1.4)
+INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal, RE) VALUES (2, 'Reducido 10%', 10, 1.4)
 GO
-INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal) VALUES (3, 'Superreducido 4%', 4)
+INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal, RE) VALUES (3, 'Superreducido 4%', 4, 0.5)
 GO
-INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial) VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.')
+INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial, idTipProveedor, EstadoHomologacion) VALUES (1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 'Homologado')
 GO
+-- ProAnexo in the order the supplier's record form binds it (txtproanexo_<n>, cmbproanexo_<n>).
 CREATE TABLE ProAnexo (
     idProAnexo INT NOT NULL PRIMARY KEY,
     idProveedor INT NULL,
-    Descuento FLOAT NULL,
+    idTipIdentificacion INT NULL,
+    OpcionIdentificacion NVARCHAR(50) NULL,
+    Notas NVARCHAR(400) NULL,
     idTipIva INT NULL,
-    idCnPago INT NULL,
     idTipFormaPago INT NULL,
-    idTipDiaPago INT NULL
+    idCnPago INT NULL,
+    idTipAgruparPedPro INT NULL,
+    idTipAgruparAlbPro INT NULL,
+    idTipDiaPago INT NULL,
+    Descuento FLOAT NULL,
+    CCProveedor NVARCHAR(50) NULL,
+    CCCompras NVARCHAR(50) NULL
 )
 GO
-INSERT INTO ProAnexo (idProAnexo, idProveedor, Descuento) VALUES (1, 1, 3)
+INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipIva, idTipFormaPago, idCnPago, idTipAgruparPedPro, idTipAgruparAlbPro, idTipDiaPago, Descuento) VALUES (1, 1, 1, 1, 1, 0, 0, 0, 3)
 GO
 CREATE TABLE TipProveedor (
     idTipProveedor INT NOT NULL PRIMARY KEY,
@@ -91,7 +101,7 @@ INSERT INTO TipProveedor VALUES (0, '')
 GO
 INSERT INTO TipProveedor VALUES (1, 'Nacional')
 GO
-INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial) VALUES (2, 'Ferreteria Sur', 'Ferreteria Sur S.A.')
+INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial, idTipProveedor, EstadoHomologacion) VALUES (2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 'Homologado')
 GO
 CREATE TABLE TipCliente (
     idTipCliente INT NOT NULL PRIMARY KEY,

@@ -1,0 +1,274 @@
+' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
+' (110), the quote request (108) and offer request (106), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
+' (011), supplier offers -> purchase orders (107), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
+' invoices (003), the states a deleted receipt gives back to its order (133) and the traceability of an order (093).
+<Collection("BaseDatosCompras")>
+Public Class ComprasTests
+
+    Private ReadOnly mBD As BaseDatosCompras
+
+    Public Sub New(ByVal bd As BaseDatosCompras)
+        mBD = bd
+    End Sub
+
+    Private Shared Function Caja(ByVal f As Form, ByVal nombre As String) As Control
+        Return f.Controls.Find(nombre, True).Single()
+    End Function
+
+    Private Function Ficha(Of T As {Form, New})(ByVal id As Integer) As T
+        Dim f As Object = New T
+        f.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+        f.idTabla = id
+        f.CargaFormulario(mBD.Seguridad(), 1)
+        f.Show()
+        Application.DoEvents()
+        Return CType(f, T)
+    End Function
+
+    ''' <summary>Writes the box, saves the record as its Aceptar button does, closes it and reads the column back.</summary>
+    Private Function Grabar(ByVal f As Object, ByVal nombre As String, ByVal valor As String, ByVal sql As String) As String
+        Caja(CType(f, Form), nombre).Text = valor
+        f.MetodoBotonAceptar()
+        f.Close()
+        Return mBD.Consultar(sql).Rows(0)(0).ToString.ToUpper
+    End Function
+
+    Private Shared Function Vista(ByVal f As Form) As DevExpress.XtraGrid.Views.Grid.GridView
+        Return CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+    End Function
+
+    ''' <summary>Ticks the grid rows whose column has one of the values.</summary>
+    Private Shared Sub Marcar(ByVal grid As DevExpress.XtraGrid.Views.Grid.GridView, ByVal columna As String, ParamArray valores() As Integer)
+        For h As Integer = 0 To grid.RowCount - 1
+            If valores.Contains(CInt(grid.GetRowCellValue(h, columna))) Then grid.SetRowCellValue(h, "Seleccion", True)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ProveedorSeModificaYSeVuelveALeer()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREProveedor.Proveedor_F_General)(2)
+                     Assert.Equal("Ferreteria Sur", Caja(f, "text_1").Text)
+                     Assert.Equal("EN REVISION", Grabar(f, "text_4", "En revision", "SELECT EstadoHomologacion FROM Proveedor WHERE idProveedor = 2"))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PedidoDeCompraGrabaSuPedidoYSeVuelveALeer()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of EvdeLia.PedCompra_F_General)(1)
+                     Assert.Equal("PC00001", Caja(f, "text_1").Text)
+                     Assert.Equal(12.1, CDbl(Caja(f, "text_21").Text))
+                     Assert.Equal("SP-7", Grabar(f, "text_25", "SP-7", "SELECT SuPedido FROM PedCompra WHERE idPedCompra = 1"))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AlbaranDeCompraMuestraSuAlbaranYAlmacenDeLaLinea()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of EvdeLia.AlCompraCab_F_General)(3)
+                     Assert.Equal("AC00003", Caja(f, "text_1").Text)
+                     Assert.Equal("ALB-80", Caja(f, "text_25").Text)
+                     Assert.Equal("Central", Caja(f, "almacen_1").Text)
+                     f.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PeticionDeOfertaGrabaSuCabeceraYMuestraSusLineas()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREPetOferta.PetOferta_F_General)(1)
+                     Assert.Equal(New Date(2026, 12, 1), CType(Caja(f, "text_3"), DateTimePicker).Value.Date)
+                     Assert.Equal(2, CType(Caja(f, "TDBGrid1"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).RowCount)
+                     Assert.Equal("ALMACEN", Grabar(f, "text_9", "Almacen", "SELECT PersonalAtiende FROM PetOferta WHERE idPetOferta = 1"))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PeticionAProveedoresGrabaSuNumeroYMuestraSusProveedores()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREPeticionOF.PeticionOf_F_General)(1)
+                     Assert.Equal("Ferreteria Sur S.A.", Caja(f, "text_9").Text)
+                     Assert.Equal("PO-0001-B", Grabar(f, "text_7", "PO-0001-B", "SELECT NumOficial FROM PeticionOf WHERE idPeticionOf = 1"))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FacturaDeCompraMuestraCabeceraYTotales()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREFaCompra.FaCompra_F_General)(1)
+                     Assert.Equal("FC00001", Caja(f, "text_1").Text)
+                     Assert.Equal("F-2026-881", Caja(f, "text_31").Text)
+                     Assert.Equal(16.94, CDbl(Caja(f, "text_21").Text))
+                     f.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PagoLeeSuFacturaYElBancoDeGestion()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREGstPago.GstPago_F_General)(1)
+                     Assert.Equal("FC00001", Caja(f, "text_15").Text)
+                     Assert.Equal("Banco Atlantico", Caja(f, "text_17").Text)
+                     f.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PedidosMarcadosPasanAAlbaranesConStock()
+        Dim stockAntes As Double = CDbl(mBD.Consultar("SELECT Stock FROM MatAlmacen WHERE idMaterial = 2 AND idAlmacen = 1").Rows(0)(0))
+        Using avisos As New Mensajes
+            Using f As New PREEAPedCompra.EA_PedCompra_T_General
+                f.Show()
+                Dim grid = Vista(f)
+                Marcar(grid, "idPedCompraLinea", 1)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+        Dim lin As DataRow = mBD.Consultar("SELECT AlCompraLin.Cantidad, AlCompraCab.idProveedor FROM AlCompraLin INNER JOIN AlCompraCab ON AlCompraLin.idAlCompraCab = AlCompraCab.idAlCompraCab WHERE AlCompraLin.idPedCompraLinea = 1").Rows(0)
+        Assert.Equal(50.0, CDbl(lin("Cantidad")))
+        Assert.Equal(1, CInt(lin("idProveedor")))
+        Assert.Equal(0.0, CDbl(mBD.Consultar("SELECT CantPteServir FROM PedCompraLinea WHERE idPedCompraLinea = 1").Rows(0)(0)))
+        Assert.Equal(stockAntes + 50, CDbl(mBD.Consultar("SELECT Stock FROM MatAlmacen WHERE idMaterial = 2 AND idAlmacen = 1").Rows(0)(0)))
+        Assert.Equal(3.0, CDbl(mBD.Consultar("SELECT CantPteServir FROM PedCompraLinea WHERE idPedCompraLinea = 4").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub SinLineasMarcadasNoSeGeneraNingunAlbaran()
+        Dim antes As Integer = mBD.Consultar("SELECT idAlCompraCab FROM AlCompraCab").Rows.Count
+        Using avisos As New Mensajes
+            Using f As New PREEAPedCompra.EA_PedCompra_T_General
+                f.Show()
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Ejecutar Proceso"))
+        End Using
+        Assert.Equal(antes, mBD.Consultar("SELECT idAlCompraCab FROM AlCompraCab").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AlbaranMarcadoPasaAFacturaConSuFactura()
+        Using avisos As New Mensajes
+            Using f As New PREEAAlCompraCab.EA_AlCompraCab_T_General
+                f.Show()
+                Dim grid = Vista(f)
+                For h As Integer = 0 To grid.RowCount - 1
+                    If CInt(grid.GetRowCellValue(h, "idAlCompraLin")) = 2 Then grid.SetRowCellValue(h, "SuFactura", "F-900")
+                Next
+                Marcar(grid, "idAlCompraLin", 2)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+        Dim fac As DataRow = mBD.Consultar("SELECT FaCompra.SuFactura, FaCompra.idProveedor, FaCompra.Total FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra WHERE FaCompraLin.idAlCompraLin = 2").Rows(0)
+        Assert.Equal("F-900", fac("SuFactura").ToString)
+        Assert.Equal(1, CInt(fac("idProveedor")))
+        Assert.Equal(2.42, CDbl(fac("Total")), 2)
+    End Sub
+
+    <Fact>
+    Public Sub StockBajoMinimosPasaAUnPedidoDelProveedor()
+        mBD.Ejecutar("UPDATE MatAlmacen SET Stock = 5 WHERE idMatAlmacen = 2")
+        Using avisos As New Mensajes
+            Using f As New PREControlStockSeguridad.EA_ControlStockSeguridad_T_General
+                f.Show()
+                Dim grid = Vista(f)
+                Assert.Equal(2, grid.RowCount)
+                Caja(f, "CfgId").Text = "4000"
+                Caja(f, "ProId").Text = "1"
+                Caja(f, "ProNom").Text = "Suministros Norte"
+                Marcar(grid, "idMatAlmacen", 2, 4000)
+                f.EjecutarProceso("CrearPedido")
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Pedido generado"))
+        End Using
+        Dim lineas As DataTable = mBD.Consultar("SELECT PedCompraLinea.idMaterial, PedCompraLinea.Cantidad, PedCompra.NumOficial FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra WHERE PedCompra.idPedCompra = (SELECT MAX(idPedCompra) FROM PedCompra WHERE idProveedor = 1) ORDER BY PedCompraLinea.idMaterial")
+        Assert.Equal(2, lineas.Rows.Count)
+        Assert.Equal(5.0, CDbl(lineas.Rows(0)("Cantidad")))
+        Assert.Equal(4.0, CDbl(lineas.Rows(1)("Cantidad")))
+        Assert.StartsWith("PC", lineas.Rows(0)("NumOficial").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub LineaDeAlbaranSeReparteEntreProyectosHastaSuCantidad()
+        Using avisos As New Mensajes
+            Using f As New PREDesgloseAlbaran.EA_DesgloseAlbaran_T_General
+                f.Show()
+                Dim grid = Vista(f)
+                For h As Integer = 0 To grid.RowCount - 1
+                    If CInt(grid.GetRowCellValue(h, "idAlCompraLin")) = 3 Then grid.FocusedRowHandle = h
+                Next
+                f.ButtonEdit_ButtonClick(Nothing, Nothing)
+                Caja(f, "pry_0").Text = "2"
+                Caja(f, "rlaclpry_0").Text = "5"
+                CType(Caja(f, "Btn_Add"), Button).PerformClick()
+                Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Error en la cantidad"))
+                Caja(f, "rlaclpry_0").Text = "1"
+                CType(Caja(f, "Btn_Add"), Button).PerformClick()
+            End Using
+        End Using
+        Dim rl As DataTable = mBD.Consultar("SELECT idPryGestion, cantidad FROM RlAlCompraLinPry WHERE idAlCompraLin = 3")
+        Assert.Equal(1, rl.Rows.Count)
+        Assert.Equal(2, CInt(rl.Rows(0)("idPryGestion")))
+        Assert.Equal(1.0, CDbl(rl.Rows(0)("cantidad")))
+    End Sub
+
+    <Fact>
+    Public Sub BorrarUnAlbaranDevuelveLaCantidadPendienteASuPedido()
+        mBD.Ejecutar("INSERT INTO PedCompra (idPedCompra, NumOficial, idProveedor, idTipEstadoPedCompra) VALUES (90, 'PC00090', 2, 2)")
+        mBD.Ejecutar("INSERT INTO PedCompraLinea (idPedCompraLinea, idPedCompra, Cantidad, CantServida, CantPteServir, idTipEstadoPedCompraLinea) VALUES (90, 90, 2, 2, 0, 2)")
+        mBD.Ejecutar("INSERT INTO AlCompraCab (idAlCompraCab, NumOficial, idProveedor) VALUES (90, 'AC00090', 2)")
+        mBD.Ejecutar("INSERT INTO AlCompraLin (idAlCompraLin, idAlCompraCab, Cantidad, idPedCompraLinea) VALUES (90, 90, 2, 90)")
+        Using avisos As New Mensajes
+            Call New NEGCircuitoComprasEstados.General().borrado(90, "AlCompraCab")
+            Assert.Empty(avisos.Textos)
+        End Using
+        Dim lin As DataRow = mBD.Consultar("SELECT CantPteServir, CantServida, idTipEstadoPedCompraLinea FROM PedCompraLinea WHERE idPedCompraLinea = 90").Rows(0)
+        Assert.Equal(2.0, CDbl(lin("CantPteServir")))
+        Assert.Equal(0.0, CDbl(lin("CantServida")))
+        Assert.Equal(0, CInt(lin("idTipEstadoPedCompraLinea")))
+        Assert.Equal(0, CInt(mBD.Consultar("SELECT idTipEstadoPedCompra FROM PedCompra WHERE idPedCompra = 90").Rows(0)(0)))
+        mBD.Ejecutar("DELETE FROM PedCompraLinea WHERE idPedCompraLinea = 90")
+    End Sub
+
+    <Fact>
+    Public Sub OfertasConGanadorPasanAUnPedidoPorProveedorConSuPrecio()
+        Using avisos As New Mensajes
+            Using f As New PREPeticionOferta.EA_PeticionOf_T_General
+                f.Show()
+                Dim grid = Vista(f)
+                For h As Integer = 0 To grid.RowCount - 1
+                    Dim ganador As Integer = If(CInt(grid.GetRowCellValue(h, "idPeticionOfLin")) = 1, 1, 2)
+                    grid.SetRowCellValue(h, "idProveedorG", ganador)
+                    grid.SetRowCellValue(h, "RazonSocialG", "Proveedor " & ganador)
+                Next
+                Marcar(grid, "idPeticionOfLin", 1, 2)
+                f.EjecutarProceso("Generar Pedido de Compra")
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Operaci"))
+        End Using
+        Dim lineas As DataTable = mBD.Consultar("SELECT PedCompra.idProveedor, PedCompraLinea.PreUni, PedCompraLinea.Cantidad FROM PedCompraSeguimiento INNER JOIN PedCompra ON PedCompraSeguimiento.idPedCompra = PedCompra.idPedCompra INNER JOIN PedCompraLinea ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra WHERE PedCompraSeguimiento.idPetOferta = 1 ORDER BY PedCompra.idProveedor")
+        Assert.Equal(2, lineas.Rows.Count)
+        Assert.Equal(0.19, CDbl(lineas.Rows(0)("PreUni")), 2)
+        Assert.Equal(2, CInt(lineas.Rows(1)("idProveedor")))
+        Assert.Equal(6.8, CDbl(lineas.Rows(1)("PreUni")), 2)
+    End Sub
+
+    <Fact>
+    Public Sub TrazabilidadDeUnPedidoLlegaAlAlbaranYLaFactura()
+        Using avisos As New Mensajes
+            Using f As New PREFormFichaFinanciero.frmTrazabilidadCompra("PedCompra", 2, "pedcompralinea")
+                f.Show()
+                Application.DoEvents()
+                Dim filas As DataTable = CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+                Assert.Equal(1, filas.Rows.Count)
+                Assert.Contains("AC00001", filas.Rows(0)("Albarán C.").ToString)
+                Assert.Contains("FC00001", filas.Rows(0)("Factura C.").ToString)
+                Assert.Equal(1, Vista(f).RowCount)
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+    End Sub
+
+End Class
