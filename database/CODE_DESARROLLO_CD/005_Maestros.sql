@@ -248,32 +248,6 @@ INSERT INTO CfgEmpSede VALUES (1, 'CENTRAL', 1, 'CODE_DESARROLLO_CD', 'CODE_DESA
 GO
 INSERT INTO CfgEmpSede VALUES (2, 'TIENDA2', 0, 'CODE_TIENDA2_CD', 'CODE_TIENDA2_CS', '127.0.0.1,14330', 0)
 GO
-CREATE TABLE TipIdentificacion (
-    idTipIdentificacion INT NOT NULL PRIMARY KEY,
-    desTipIdentificacion NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (0, '')
-GO
-INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (1, 'NIF')
-GO
-INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (2, 'CIF')
-GO
-CREATE TABLE TipContador (
-    idTipContador INT NOT NULL PRIMARY KEY,
-    desTipContador NVARCHAR(100) NULL
-)
-GO
-INSERT INTO TipContador (idTipContador, desTipContador) VALUES (0, '')
-GO
-INSERT INTO TipContador (idTipContador, desTipContador) VALUES (1, 'Ventas')
-GO
-INSERT INTO TipContador (idTipContador, desTipContador) VALUES (2, 'Compras')
-GO
-INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11000, 'TICKET')
-GO
-INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11001, 'VALE')
-GO
 CREATE TABLE cliIdioma (
     idcliidioma INT NOT NULL PRIMARY KEY,
     idCliente INT NULL,
@@ -318,40 +292,6 @@ CREATE TABLE RlMatCli (
     DescuentoProveedor NVARCHAR(20) NULL,
     Observaciones NVARCHAR(200) NULL
 )
-GO
-CREATE TABLE RlMatPro (
-    idRlMatPro INT NOT NULL PRIMARY KEY,
-    idMaterial INT NULL,
-    idProveedor INT NULL,
-    Precio FLOAT NULL,
-    Observaciones NVARCHAR(200) NULL,
-    ReferenciaProveedor NVARCHAR(50) NULL,
-    Descuento FLOAT NULL
-)
-GO
-CREATE TABLE TipBanco (
-    idTipBanco INT NOT NULL PRIMARY KEY,
-    desTipBanco NVARCHAR(50) NULL,
-    Entidad NVARCHAR(4) NULL
-)
-GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (0, '', '')
-GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (1, 'Banco Norte', '2100')
-GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (2, 'Caja Sur', '0049')
-GO
-CREATE TABLE TipIdioma (
-    idTipIdioma INT NOT NULL PRIMARY KEY,
-    desTipIdioma NVARCHAR(50) NULL,
-    SufInformes NVARCHAR(10) NULL
-)
-GO
-INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (0, '')
-GO
-INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (1, 'ESPAÑOL')
-GO
-INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (2, 'INGLES')
 GO
 -- Tables that several areas read and write, each created once here.
 CREATE TABLE AlVenta (
@@ -743,19 +683,6 @@ CREATE TABLE RlPerCli (
     idPersonal INT NULL
 )
 GO
-CREATE TABLE RlPryPre (
-    idRlPryPre INT NOT NULL PRIMARY KEY,
-    idPryGestion INT NULL,
-    Cantidad FLOAT NULL,
-    idFaVentaLin INT NULL,
-    idFaCompraLin INT NULL,
-    idPreLinea INT NULL,
-    idAlVentaLin INT NULL,
-    idAlCompraLin INT NULL,
-    idPedCompraLinea INT NULL,
-    idPedVentaLinea INT NULL
-)
-GO
 CREATE TABLE TipAgruparAlbCli (
     idTipAgruparAlbCli INT NOT NULL PRIMARY KEY,
     DesTipAgruparAlbCli NVARCHAR(50) NULL
@@ -764,29 +691,6 @@ GO
 INSERT INTO TipAgruparAlbCli (idTipAgruparAlbCli, DesTipAgruparAlbCli) VALUES (0, 'Por albaran')
 GO
 INSERT INTO TipAgruparAlbCli (idTipAgruparAlbCli, DesTipAgruparAlbCli) VALUES (1, 'Por cliente')
-GO
-CREATE TABLE TipColor (
-    idTipColor INT NOT NULL PRIMARY KEY,
-    desTipColor NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipColor (idTipColor, desTipColor) VALUES (0, '')
-GO
-INSERT INTO TipColor (idTipColor, desTipColor) VALUES (1, 'Natural')
-GO
-INSERT INTO TipColor (idTipColor, desTipColor) VALUES (2, 'Blanco')
-GO
-CREATE TABLE TipDiaPago (
-    idTipDiaPago INT NOT NULL PRIMARY KEY,
-    desTipDiaPago NVARCHAR(50) NULL,
-    Dia1 INT NULL,
-    Dia2 INT NULL,
-    Dia3 INT NULL
-)
-GO
-INSERT INTO TipDiaPago (idTipDiaPago, desTipDiaPago, Dia1, Dia2, Dia3) VALUES (0, 'Cualquier dia', 0, 0, 0)
-GO
-INSERT INTO TipDiaPago (idTipDiaPago, desTipDiaPago, Dia1, Dia2, Dia3) VALUES (1, 'Dias 10 y 25', 10, 25, 0)
 GO
 CREATE TABLE TipDomicilioCliente (
     idTipDomicilioCliente INT NOT NULL PRIMARY KEY,
@@ -825,6 +729,247 @@ INSERT INTO TipEstadoPedVentaLinea (idTipEstadoPedVentaLinea, desTipEstadoPedVen
 GO
 INSERT INTO TipEstadoPedVentaLinea (idTipEstadoPedVentaLinea, desTipEstadoPedVentaLinea) VALUES (2, 'SERVIDO')
 GO
+CREATE TABLE AlCompraLinNSerie (
+    idALCompraLinNSerie INT NOT NULL PRIMARY KEY,
+    idAlCompraLin INT NULL,
+    idMatNSerie INT NULL,
+    Cantidad FLOAT NULL,
+    idPedCompraLin INT NULL
+)
+GO
+CREATE TABLE CfgBanco (
+    idCfgBanco INT NOT NULL PRIMARY KEY,
+    idTipBanco INT NULL,
+    Entidad NVARCHAR(4) NULL,
+    Sucursal NVARCHAR(4) NULL,
+    DC NVARCHAR(2) NULL,
+    Cuenta NVARCHAR(10) NULL,
+    Predeterminado BIT NULL,
+    NumCuenta NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE FaCompra (
+    idFaCompra INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    Fecha DATETIME NULL,
+    idProveedor INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipEstadoFaCompra INT NULL,
+    idTipProveedor INT NULL,
+    idTipFactura INT NULL,
+    idCnPago INT NULL,
+    idTipFormaPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IVAEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    idTipDiaPago INT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    idTipIRPF INT NULL,
+    IRPFEur FLOAT NULL,
+    TotalSinRetencion FLOAT NULL,
+    Contabilizado BIT NULL,
+    SuFactura NVARCHAR(50) NULL,
+    SuFechaFactura DATETIME NULL
+)
+GO
+CREATE TABLE PedCompra (
+    idPedCompra INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    FechaPedido DATETIME NULL,
+    FechaEntrega DATETIME NULL,
+    idProveedor INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipProveedor INT NULL,
+    idTipEstadoPedCompra INT NULL,
+    idCnPago INT NULL,
+    idTipFormaPago INT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL,
+    SuPedido NVARCHAR(50) NULL,
+    SuFechaPedido DATETIME NULL
+)
+GO
+CREATE TABLE PedCompraLinea (
+    idPedCompraLinea INT NOT NULL PRIMARY KEY,
+    idPedCompra INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(200) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    Subtotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    idTipEstadoPedCompraLinea INT NULL,
+    idPedVentaLinea INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(200) NULL,
+    CantPteServir FLOAT NULL,
+    CantServida FLOAT NULL,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL
+)
+GO
+CREATE TABLE PedCompraSeguimiento (
+    idPedCompraSeguimiento INT NOT NULL PRIMARY KEY,
+    idPedCompra INT NULL,
+    idPedVenta INT NULL,
+    idPedVentaLinea INT NULL,
+    idPetOferta INT NULL
+)
+GO
+CREATE TABLE RlMatPro (
+    idRlMatPro INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idProveedor INT NULL,
+    Precio FLOAT NULL,
+    Observaciones NVARCHAR(200) NULL,
+    ReferenciaProveedor NVARCHAR(50) NULL,
+    Descuento FLOAT NULL,
+    PrecioAnterior FLOAT NULL
+)
+GO
+CREATE TABLE RlPryPre (
+    idRlPryPre INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    Cantidad FLOAT NULL,
+    idFaVentaLin INT NULL,
+    idFaCompraLin INT NULL,
+    idPreLinea INT NULL,
+    idAlVentaLin INT NULL,
+    idAlCompraLin INT NULL,
+    idPedCompraLinea INT NULL,
+    idPedVentaLinea INT NULL
+)
+GO
+CREATE TABLE TipBanco (
+    idTipBanco INT NOT NULL PRIMARY KEY,
+    desTipBanco NVARCHAR(50) NULL,
+    Entidad NVARCHAR(4) NULL
+)
+GO
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (0, '', '')
+GO
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (1, 'Banco Norte', '2100')
+GO
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (2, 'Caja Sur', '0049')
+GO
+CREATE TABLE TipColor (
+    idTipColor INT NOT NULL PRIMARY KEY,
+    desTipColor NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipColor (idTipColor, desTipColor) VALUES (0, '')
+GO
+INSERT INTO TipColor (idTipColor, desTipColor) VALUES (1, 'Natural')
+GO
+INSERT INTO TipColor (idTipColor, desTipColor) VALUES (2, 'Blanco')
+GO
+CREATE TABLE TipContacto (
+    idTipContacto INT NOT NULL PRIMARY KEY,
+    desTipContacto NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipContacto (idTipContacto, desTipContacto) VALUES (0, 'NO DEFINIDO')
+GO
+INSERT INTO TipContacto (idTipContacto, desTipContacto) VALUES (1, 'Telefono')
+GO
+INSERT INTO TipContacto (idTipContacto, desTipContacto) VALUES (2, 'Email')
+GO
+CREATE TABLE TipContador (
+    idTipContador INT NOT NULL PRIMARY KEY,
+    desTipContador NVARCHAR(100) NULL
+)
+GO
+INSERT INTO TipContador (idTipContador, desTipContador) VALUES (0, '')
+GO
+INSERT INTO TipContador (idTipContador, desTipContador) VALUES (1, 'Ventas')
+GO
+INSERT INTO TipContador (idTipContador, desTipContador) VALUES (2, 'Compras')
+GO
+INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11000, 'TICKET')
+GO
+INSERT INTO TipContador (idTipContador, DesTipContador) VALUES (11001, 'VALE')
+GO
+CREATE TABLE TipDiaPago (
+    idTipDiaPago INT NOT NULL PRIMARY KEY,
+    desTipDiaPago NVARCHAR(50) NULL,
+    Dia1 INT NULL,
+    Dia2 INT NULL,
+    Dia3 INT NULL
+)
+GO
+INSERT INTO TipDiaPago (idTipDiaPago, desTipDiaPago, Dia1, Dia2, Dia3) VALUES (0, 'Cualquier dia', 0, 0, 0)
+GO
+INSERT INTO TipDiaPago (idTipDiaPago, desTipDiaPago, Dia1, Dia2, Dia3) VALUES (1, 'Dias 10 y 25', 10, 25, 0)
+GO
+CREATE TABLE TipEstadoStock (
+    idTipEstadoStock INT NOT NULL PRIMARY KEY,
+    DesTipEstadoStock NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoStock (idTipEstadoStock, DesTipEstadoStock) VALUES (0, 'Sin actualizar')
+GO
+INSERT INTO TipEstadoStock (idTipEstadoStock, DesTipEstadoStock) VALUES (1, 'Actualizado')
+GO
+CREATE TABLE TipFirmAprob (
+    idTipFirmAprob INT NOT NULL PRIMARY KEY,
+    desTipFirmAprob NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (0, '')
+GO
+INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (1, 'Aprobado')
+GO
+CREATE TABLE TipFirmReal (
+    idTipFirmReal INT NOT NULL PRIMARY KEY,
+    desTipFirmReal NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipFirmReal (idTipFirmReal, desTipFirmReal) VALUES (0, '')
+GO
+INSERT INTO TipFirmReal (idTipFirmReal, desTipFirmReal) VALUES (1, 'Firmado')
+GO
+CREATE TABLE TipFirmRev (
+    idTipFirmRev INT NOT NULL PRIMARY KEY,
+    desTipFirmRev NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipFirmRev (idTipFirmRev, desTipFirmRev) VALUES (0, '')
+GO
+INSERT INTO TipFirmRev (idTipFirmRev, desTipFirmRev) VALUES (1, 'Revisado')
+GO
 CREATE TABLE TipFormaPago (
     idTipFormaPago INT NOT NULL PRIMARY KEY,
     desTipFormaPago NVARCHAR(50) NULL
@@ -837,6 +982,39 @@ GO
 INSERT INTO TipFormaPago (idTipFormaPago, desTipFormaPago) VALUES (2, 'Recibo')
 GO
 INSERT INTO TipFormaPago (idTipFormaPago, desTipFormaPago) VALUES (3, 'Transferencia')
+GO
+CREATE TABLE TipIdentificacion (
+    idTipIdentificacion INT NOT NULL PRIMARY KEY,
+    desTipIdentificacion NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (0, '')
+GO
+INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (1, 'NIF')
+GO
+INSERT INTO TipIdentificacion (idTipIdentificacion, desTipIdentificacion) VALUES (2, 'CIF')
+GO
+CREATE TABLE TipIdioma (
+    idTipIdioma INT NOT NULL PRIMARY KEY,
+    desTipIdioma NVARCHAR(50) NULL,
+    SufInformes NVARCHAR(10) NULL
+)
+GO
+INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (0, '')
+GO
+INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (1, 'ESPAÑOL')
+GO
+INSERT INTO TipIdioma (idTipIdioma, desTipIdioma) VALUES (2, 'INGLES')
+GO
+CREATE TABLE TipIRPF (
+    idTipIRPF INT NOT NULL PRIMARY KEY,
+    DesTipIRPF NVARCHAR(50) NULL,
+    ValorReal FLOAT NULL
+)
+GO
+INSERT INTO TipIRPF (idTipIRPF, DesTipIRPF, ValorReal) VALUES (0, '', 0)
+GO
+INSERT INTO TipIRPF (idTipIRPF, DesTipIRPF, ValorReal) VALUES (1, 'IRPF 15%', 15)
 GO
 CREATE TABLE TipProvincia (
     idTipProvincia INT NOT NULL PRIMARY KEY,
@@ -861,4 +1039,6 @@ GO
 INSERT INTO TipUnidadMedida (idTipUnidadMedida, DesTipUnidadMedida) VALUES (1, 'U')
 GO
 INSERT INTO TipUnidadMedida (idTipUnidadMedida, DesTipUnidadMedida) VALUES (2, 'CAJA')
+GO
+INSERT INTO TipUnidadMedida (idTipUnidadMedida, desTipUnidadMedida) VALUES (0, '')
 GO

@@ -2,74 +2,10 @@
 -- NEGPrilaLin.PedidoVentaCompra) writes them: header, lines, annex and the link to the sales order lines; the
 -- supplier's VAT, payment terms and form; the purchase orders' counter and the action's grid (PEA_). The area of
 -- purchases (040) holds the record form's column order; this is what the generation from sales orders needs.
-CREATE TABLE PedCompra (
-    idPedCompra INT NOT NULL PRIMARY KEY,
-    NumOficial NVARCHAR(50) NULL,
-    FechaPedido DATETIME NULL,
-    idProveedor INT NULL,
-    Nombre NVARCHAR(100) NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    idTipEstadoPedCompra INT NULL,
-    SubTotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    BaseImponible FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    RecargEquivPor FLOAT NULL,
-    RecargEquivEur FLOAT NULL,
-    RecargFinanPor FLOAT NULL,
-    RecargFinanEur FLOAT NULL,
-    Total FLOAT NULL,
-    idCfgContador INT NULL,
-    SuPedido NVARCHAR(50) NULL,
-    SuFechaPedido DATETIME NULL,
-    idCnPago INT NULL,
-    DescProPagoPor FLOAT NULL,
-    DescProPagoEur FLOAT NULL,
-    idTipFormaPago INT NULL,
-    idTipProveedor INT NULL
-)
-GO
-CREATE TABLE PedCompraLinea (
-    idPedCompraLinea INT NOT NULL PRIMARY KEY,
-    idPedCompra INT NULL,
-    Orden INT NULL,
-    idMaterial INT NULL,
-    idCntFacturable INT NULL,
-    DesLinea NVARCHAR(400) NULL,
-    Cantidad FLOAT NULL,
-    PreUni FLOAT NULL,
-    Subtotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    Total FLOAT NULL,
-    Observaciones NVARCHAR(1000) NULL,
-    idTipEstadoPedCompraLinea INT NULL,
-    NombreTarifa NVARCHAR(100) NULL,
-    SeguimientoPrecio NVARCHAR(100) NULL,
-    CantPteServir FLOAT NULL,
-    CantServida FLOAT NULL,
-    idPedVentaLinea INT NULL,
-    idTipColor INT NULL,
-    idMtrTalla INT NULL,
-    CantidadInterna FLOAT NULL
-)
-GO
 CREATE TABLE PedCompraAnexo (
     idPedCompraAnexo INT NOT NULL PRIMARY KEY,
     idPedCompra INT NULL,
     Observaciones NVARCHAR(1000) NULL
-)
-GO
-CREATE TABLE PedCompraSeguimiento (
-    idPedCompraSeguimiento INT NOT NULL PRIMARY KEY,
-    idPedCompra INT NULL,
-    idPedVenta INT NULL,
-    idPedVentaLinea INT NULL,
-    idPetOferta INT NULL
 )
 GO
 -- The sales order lines not yet ordered to a supplier.
@@ -82,7 +18,7 @@ ORDER BY PedVenta.idPedVenta, PedVentaLinea.Orden
 GO
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (1004, 'Pedidos de compra', 'PC-', '', 4, 1, 1, 1)
 GO
-INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (1004, 1004, 1050, 'NumOficial', 1)
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (1004, 1004, 4010, 'NumOficial', 1)
 GO
 INSERT INTO RlMatPro (idRlMatPro, idProveedor, idMaterial, Precio, Descuento) VALUES (1, 1, 3, 6.5, 0)
 GO

@@ -1,28 +1,7 @@
 -- Tables of other areas that the quotes and sales orders read (customers' addresses, annex, contacts and
 -- languages, payment forms, signatures, billable concepts, units of measure, project links), in their plainest
 -- form, until their own areas' scripts hold them; with the rows the sales jobs start from.
-CREATE TABLE TipFirmReal (
-    idTipFirmReal INT NOT NULL PRIMARY KEY,
-    desTipFirmReal NVARCHAR(50) NULL
-)
-GO
-CREATE TABLE TipFirmRev (
-    idTipFirmRev INT NOT NULL PRIMARY KEY,
-    desTipFirmRev NVARCHAR(50) NULL
-)
-GO
-CREATE TABLE TipFirmAprob (
-    idTipFirmAprob INT NOT NULL PRIMARY KEY,
-    desTipFirmAprob NVARCHAR(50) NULL
-)
-GO
 INSERT INTO CliDomicilio (idCliDomicilio, idCliente, Direccion, Poblacion, idTipProvincia, CP, Predeterminado, idTipDomicilioCliente) VALUES (3, 2, 'Calle Mayor 1', 'Madrid', 2, '28001', 1, 5)
-GO
-INSERT INTO TipFirmReal VALUES (0, '')
-GO
-INSERT INTO TipFirmRev VALUES (0, '')
-GO
-INSERT INTO TipFirmAprob VALUES (0, '')
 GO
 INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio) VALUES (1, 'Transporte', 30)
 GO

@@ -70,13 +70,9 @@ CREATE TABLE TipEstadoAlVenta (idTipEstadoAlVenta INT NOT NULL PRIMARY KEY, DesT
 GO
 CREATE TABLE TipEstadoAlVentaLin (idTipEstadoAlVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoAlVentaLin NVARCHAR(50) NULL)
 GO
-CREATE TABLE TipEstadoStock (idTipEstadoStock INT NOT NULL PRIMARY KEY, DesTipEstadoStock NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipEstadoFaVenta (idTipEstadoFaVenta INT NOT NULL PRIMARY KEY, DesTipEstadoFaVenta NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipEstadoFaVentaLin (idTipEstadoFaVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoFaVentaLin NVARCHAR(50) NULL)
-GO
-CREATE TABLE TipIRPF (idTipIRPF INT NOT NULL PRIMARY KEY, DesTipIRPF NVARCHAR(50) NULL, ValorReal FLOAT NULL)
 GO
 -- The menu entries (idCfgCampo) whose record form shows the size and tone of a line.
 CREATE TABLE EmpEspecifico (idEmpEspecifico INT NOT NULL PRIMARY KEY, idCfgCampo INT NULL)
@@ -91,19 +87,11 @@ INSERT INTO TipEstadoAlVentaLin VALUES (0, 'Pendiente')
 GO
 INSERT INTO TipEstadoAlVentaLin VALUES (1, 'Facturada')
 GO
-INSERT INTO TipEstadoStock VALUES (0, 'Sin actualizar')
-GO
-INSERT INTO TipEstadoStock VALUES (1, 'Actualizado')
-GO
 INSERT INTO TipEstadoFaVenta VALUES (0, 'Pendiente')
 GO
 INSERT INTO TipEstadoFaVenta VALUES (1, 'Cobrada')
 GO
 INSERT INTO TipEstadoFaVentaLin VALUES (0, 'Pendiente')
-GO
-INSERT INTO TipIRPF VALUES (0, '', 0)
-GO
-INSERT INTO TipIRPF VALUES (1, 'IRPF 15%', 15)
 GO
 -- What the chain reads of a client (issue 16's area owns the client tables: these go with theirs when merged).
 -- The units an article is sold, bought and kept in and their factors (articles area: goes with its tables when merged).

@@ -10,8 +10,6 @@ CREATE TABLE TipAgruparPedCli (idTipAgruparPedCli INT NOT NULL PRIMARY KEY, desT
 GO
 CREATE TABLE TipEntidadAseguradora (idTipEntidadAseguradora INT NOT NULL PRIMARY KEY, desTipEntidadAseguradora NVARCHAR(50) NULL)
 GO
-CREATE TABLE TipContacto (idTipContacto INT NOT NULL PRIMARY KEY, desTipContacto NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipEspecialidad (idTipEspecialidad INT NOT NULL PRIMARY KEY, desTipEspecialidad NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipSituacionCobro (idTipSituacionCobro INT NOT NULL PRIMARY KEY, desTipSituacionCobro NVARCHAR(50) NULL)
@@ -45,16 +43,6 @@ CREATE TABLE RlCatCli (
 )
 GO
 -- The company's banks and the collections.
-CREATE TABLE CfgBanco (
-    idCfgBanco INT NOT NULL PRIMARY KEY,
-    idTipBanco INT NULL,
-    Entidad NVARCHAR(4) NULL,
-    Sucursal NVARCHAR(4) NULL,
-    DC NVARCHAR(2) NULL,
-    Cuenta NVARCHAR(10) NULL,
-    Predeterminado BIT NULL
-)
-GO
 CREATE TABLE GstCobro (
     idGstCobro INT NOT NULL PRIMARY KEY,
     idFaVenta INT NULL,
@@ -251,12 +239,6 @@ INSERT INTO TipEntidadAseguradora VALUES (0, '')
 GO
 INSERT INTO TipEntidadAseguradora VALUES (1, 'Credito y Caucion')
 GO
-INSERT INTO TipContacto VALUES (0, 'NO DEFINIDO')
-GO
-INSERT INTO TipContacto VALUES (1, 'Telefono')
-GO
-INSERT INTO TipContacto VALUES (2, 'Email')
-GO
 INSERT INTO TipEspecialidad VALUES (0, '')
 GO
 INSERT INTO TipEspecialidad VALUES (1, 'Construccion')
@@ -307,7 +289,7 @@ INSERT INTO CatAnexo VALUES (1, 1, 1, 'Primera balda')
 GO
 INSERT INTO RlCatCli VALUES (1, 1, 1)
 GO
-INSERT INTO CfgBanco VALUES (1, 1, '2080', '0001', '12', '0000123456', 1)
+INSERT INTO CfgBanco (idCfgBanco, idTipBanco, Entidad, Sucursal, DC, Cuenta, Predeterminado) VALUES (1, 1, '2080', '0001', '12', '0000123456', 1)
 GO
 INSERT INTO EmpContabilidad (idEmpContabilidad, idEmpresa, DirRutaCuaderno19) VALUES (1, 1, '/tmp')
 GO

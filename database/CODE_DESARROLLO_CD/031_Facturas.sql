@@ -7,17 +7,5 @@ GO
 INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, IVAEuros, Total, idTipEstadoFaVentaLin) VALUES (3, 3, 1, 1, 'Tuerca M8', 100, 0.5, 50, 1, 10.5, 60.5, 0)
 GO
 -- Purchase invoices as the purchase statistics read them (area 040 owns FaCompra too).
-CREATE TABLE FaCompra (
-    idFaCompra INT NOT NULL PRIMARY KEY,
-    NumOficial NVARCHAR(50) NULL,
-    Fecha DATETIME NULL,
-    idProveedor INT NULL,
-    idCfgContador INT NULL,
-    BaseImponible FLOAT NULL,
-    Total FLOAT NULL
-)
-GO
-INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, BaseImponible, Total) VALUES (1, 'FC-0001', '10/11/2026', 1, 400, 484)
-GO
 INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, BaseImponible, Total) VALUES (2, 'FC-0002', '25/11/2026', 2, 100, 121)
 GO

@@ -60,26 +60,6 @@ CREATE TABLE TipEstadoFaCompraLin (
 GO
 INSERT INTO TipEstadoFaCompraLin VALUES (0, 'Pendiente')
 GO
-CREATE TABLE TipEstadoStock (
-    idTipEstadoStock INT NOT NULL PRIMARY KEY,
-    desTipEstadoStock NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipEstadoStock VALUES (0, 'Sin actualizar')
-GO
-INSERT INTO TipEstadoStock VALUES (1, 'Actualizado')
-GO
-CREATE TABLE TipFormaPago (
-    idTipFormaPago INT NOT NULL PRIMARY KEY,
-    desTipFormaPago NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipFormaPago VALUES (0, '')
-GO
-INSERT INTO TipFormaPago VALUES (1, 'Transferencia')
-GO
-INSERT INTO TipFormaPago VALUES (2, 'Recibo domiciliado')
-GO
 CREATE TABLE TipFactura (
     idTipFactura INT NOT NULL PRIMARY KEY,
     desTipFactura NVARCHAR(50) NULL
@@ -89,36 +69,7 @@ INSERT INTO TipFactura VALUES (0, 'Ordinaria')
 GO
 INSERT INTO TipFactura VALUES (1, 'Rectificativa')
 GO
-CREATE TABLE TipDiaPago (
-    idTipDiaPago INT NOT NULL PRIMARY KEY,
-    desTipDiaPago NVARCHAR(50) NULL,
-    Dia1 INT NULL,
-    Dia2 INT NULL,
-    Dia3 INT NULL
-)
-GO
-INSERT INTO TipDiaPago VALUES (0, '', NULL, NULL, NULL)
-GO
-INSERT INTO TipDiaPago VALUES (1, 'Dias 5 y 20', 5, 20, NULL)
-GO
-CREATE TABLE TipIRPF (
-    idTipIRPF INT NOT NULL PRIMARY KEY,
-    desTipIRPF NVARCHAR(50) NULL,
-    ValorReal FLOAT NULL
-)
-GO
-INSERT INTO TipIRPF VALUES (0, '', 0)
-GO
-INSERT INTO TipIRPF VALUES (1, 'Profesionales 15%', 15)
-GO
 -- The shade of a purchase invoice line (FaCompraLin.idTipColor, the lines' combo).
-CREATE TABLE TipColor (
-    idTipColor INT NOT NULL PRIMARY KEY,
-    desTipColor NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipColor VALUES (0, '')
-GO
 CREATE TABLE TipSituacionPago (
     idTipSituacionPago INT NOT NULL PRIMARY KEY,
     desTipSituacionPago NVARCHAR(50) NULL
@@ -127,23 +78,6 @@ GO
 INSERT INTO TipSituacionPago VALUES (0, 'Pendiente')
 GO
 INSERT INTO TipSituacionPago VALUES (1, 'Pagado')
-GO
-CREATE TABLE TipBanco (
-    idTipBanco INT NOT NULL PRIMARY KEY,
-    desTipBanco NVARCHAR(100) NULL
-)
-GO
-INSERT INTO TipBanco VALUES (1, 'Banco Atlantico')
-GO
-INSERT INTO TipBanco VALUES (2, 'Caja Rural')
-GO
-CREATE TABLE CfgBanco (
-    idCfgBanco INT NOT NULL PRIMARY KEY,
-    idTipBanco INT NULL,
-    NumCuenta NVARCHAR(50) NULL
-)
-GO
-INSERT INTO CfgBanco VALUES (1, 1, '0001-0001-11-0000000001')
 GO
 CREATE TABLE ProBanco (
     idProBanco INT NOT NULL PRIMARY KEY,
@@ -161,15 +95,6 @@ INSERT INTO ProBanco VALUES (1, 1, '2000', '0001', '11', '0000000002', 2, 1, NUL
 GO
 -- The supplier's record form (110): its related tables and their lookups.
 INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipIva, idTipFormaPago, idCnPago, idTipAgruparPedPro, idTipAgruparAlbPro, idTipDiaPago, Descuento) VALUES (4000, 2, 1, 2, 2, 1, 1, 1, 0)
-GO
-CREATE TABLE TipIdentificacion (
-    idTipIdentificacion INT NOT NULL PRIMARY KEY,
-    desTipIdentificacion NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipIdentificacion VALUES (0, '')
-GO
-INSERT INTO TipIdentificacion VALUES (1, 'CIF')
 GO
 CREATE TABLE TipAgruparPedPro (
     idTipAgruparPedPro INT NOT NULL PRIMARY KEY,
@@ -200,17 +125,6 @@ INSERT INTO TipDomicilioProveedor VALUES (1, 'Fiscal')
 GO
 INSERT INTO TipDomicilioProveedor VALUES (2, 'Almacen')
 GO
-CREATE TABLE TipProvincia (
-    idTipProvincia INT NOT NULL PRIMARY KEY,
-    desTipProvincia NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipProvincia VALUES (0, '')
-GO
-INSERT INTO TipProvincia VALUES (1, 'Asturias')
-GO
-INSERT INTO TipProvincia VALUES (2, 'Sevilla')
-GO
 CREATE TABLE ProDomicilio (
     idProDomicilio INT NOT NULL PRIMARY KEY,
     idProveedor INT NULL,
@@ -224,17 +138,6 @@ CREATE TABLE ProDomicilio (
 GO
 INSERT INTO ProDomicilio VALUES (1, 1, 'Calle Mayor 1', 'Oviedo', 1, '33001', 1, 1)
 GO
-CREATE TABLE TipContacto (
-    idTipContacto INT NOT NULL PRIMARY KEY,
-    desTipContacto NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipContacto VALUES (0, 'NO DEFINIDO')
-GO
-INSERT INTO TipContacto VALUES (1, 'Telefono')
-GO
-INSERT INTO TipContacto VALUES (2, 'Email')
-GO
 CREATE TABLE ProContacto (
     idProContacto INT NOT NULL PRIMARY KEY,
     idProveedor INT NULL,
@@ -244,16 +147,6 @@ CREATE TABLE ProContacto (
 )
 GO
 INSERT INTO ProContacto VALUES (1, 1, 1, '985000001', NULL)
-GO
-CREATE TABLE TipIdioma (
-    idTipIdioma INT NOT NULL PRIMARY KEY,
-    desTipIdioma NVARCHAR(50) NULL,
-    SufInformes NVARCHAR(10) NULL
-)
-GO
-INSERT INTO TipIdioma VALUES (1, 'ESPAÑOL', '')
-GO
-INSERT INTO TipIdioma VALUES (2, 'INGLES', 'EN')
 GO
 CREATE TABLE ProIdioma (
     idProIdioma INT NOT NULL PRIMARY KEY,
@@ -265,76 +158,7 @@ CREATE TABLE ProIdioma (
 GO
 INSERT INTO ProIdioma VALUES (1, 1, 1, 1, 1)
 GO
-CREATE TABLE RlMatPro (
-    idRlMatPro INT NOT NULL PRIMARY KEY,
-    idMaterial INT NULL,
-    idProveedor INT NULL,
-    Precio FLOAT NULL,
-    PrecioAnterior FLOAT NULL,
-    ReferenciaProveedor NVARCHAR(50) NULL,
-    Descuento FLOAT NULL
-)
-GO
-INSERT INTO RlMatPro VALUES (1, 2, 1, 0.2, 0, 'TOR-M8', 0)
-GO
-INSERT INTO RlMatPro VALUES (2, 3, 2, 7, 0, 'LL-10', 5)
-GO
-CREATE TABLE PedCompra (
-    idPedCompra INT NOT NULL PRIMARY KEY,
-    NumOficial NVARCHAR(50) NULL,
-    FechaPedido DATETIME NULL,
-    FechaEntrega DATETIME NULL,
-    idProveedor INT NULL,
-    Nombre NVARCHAR(100) NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    idTipProveedor INT NULL,
-    idTipEstadoPedCompra INT NULL,
-    idCnPago INT NULL,
-    idTipFormaPago INT NULL,
-    SubTotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    BaseImponible FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    RecargEquivPor FLOAT NULL,
-    RecargEquivEur FLOAT NULL,
-    RecargFinanPor FLOAT NULL,
-    RecargFinanEur FLOAT NULL,
-    Total FLOAT NULL,
-    idCfgContador INT NULL,
-    DescProPagoPor FLOAT NULL,
-    DescProPagoEur FLOAT NULL,
-    SuPedido NVARCHAR(50) NULL,
-    SuFechaPedido DATETIME NULL
-)
-GO
-CREATE TABLE PedCompraLinea (
-    idPedCompraLinea INT NOT NULL PRIMARY KEY,
-    idPedCompra INT NULL,
-    Orden INT NULL,
-    idMaterial INT NULL,
-    idCntFacturable INT NULL,
-    DesLinea NVARCHAR(200) NULL,
-    Cantidad FLOAT NULL,
-    PreUni FLOAT NULL,
-    Subtotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    Total FLOAT NULL,
-    Observaciones NVARCHAR(400) NULL,
-    idTipEstadoPedCompraLinea INT NULL,
-    idPedVentaLinea INT NULL,
-    NombreTarifa NVARCHAR(100) NULL,
-    SeguimientoPrecio NVARCHAR(200) NULL,
-    CantPteServir FLOAT NULL,
-    CantServida FLOAT NULL,
-    idTipColor INT NULL,
-    idMtrTalla INT NULL,
-    CantidadInterna FLOAT NULL
-)
+INSERT INTO RlMatPro (idRlMatPro, idMaterial, idProveedor, Precio, PrecioAnterior, ReferenciaProveedor, Descuento) VALUES (2, 3, 2, 7, 0, 'LL-10', 5)
 GO
 CREATE TABLE AlCompraCab (
     idAlCompraCab INT NOT NULL PRIMARY KEY,
@@ -394,14 +218,6 @@ CREATE TABLE AlCompraLin (
     idTipColor INT NULL
 )
 GO
-CREATE TABLE AlCompraLinNSerie (
-    idALCompraLinNSerie INT NOT NULL PRIMARY KEY,
-    idAlCompraLin INT NULL,
-    idMatNSerie INT NULL,
-    Cantidad FLOAT NULL,
-    idPedCompraLin INT NULL
-)
-GO
 CREATE TABLE RlAlCompraLinPry (
     idRlAlCompraLinPry INT NOT NULL PRIMARY KEY,
     idAlCompraLin INT NULL,
@@ -410,55 +226,6 @@ CREATE TABLE RlAlCompraLinPry (
 )
 GO
 -- The project a document line is for (077 PREAsignacionProyectos, HerenciaPry passes it from order to receipt to invoice).
-CREATE TABLE RlPryPre (
-    idRlPryPre INT NOT NULL PRIMARY KEY,
-    idPryGestion INT NULL,
-    Cantidad FLOAT NULL,
-    idFaVentaLin INT NULL,
-    idFaCompraLin INT NULL,
-    idPreLinea INT NULL,
-    idAlVentaLin INT NULL,
-    idAlCompraLin INT NULL,
-    idPedCompraLinea INT NULL,
-    idPedVentaLinea INT NULL
-)
-GO
-CREATE TABLE FaCompra (
-    idFaCompra INT NOT NULL PRIMARY KEY,
-    NumOficial NVARCHAR(50) NULL,
-    Fecha DATETIME NULL,
-    idProveedor INT NULL,
-    Nombre NVARCHAR(100) NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    idTipEstadoFaCompra INT NULL,
-    idTipProveedor INT NULL,
-    idTipFactura INT NULL,
-    idCnPago INT NULL,
-    idTipFormaPago INT NULL,
-    SubTotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    BaseImponible FLOAT NULL,
-    idTipIva INT NULL,
-    IVAEuros FLOAT NULL,
-    RecargEquivPor FLOAT NULL,
-    RecargEquivEur FLOAT NULL,
-    RecargFinanPor FLOAT NULL,
-    RecargFinanEur FLOAT NULL,
-    Total FLOAT NULL,
-    idCfgContador INT NULL,
-    idTipDiaPago INT NULL,
-    Observaciones NVARCHAR(400) NULL,
-    DescProPagoPor FLOAT NULL,
-    DescProPagoEur FLOAT NULL,
-    idTipIRPF INT NULL,
-    IRPFEur FLOAT NULL,
-    TotalSinRetencion FLOAT NULL,
-    Contabilizado BIT NULL,
-    SuFactura NVARCHAR(50) NULL,
-    SuFechaFactura DATETIME NULL
-)
-GO
 CREATE TABLE FaCompraLin (
     idFaCompraLin INT NOT NULL PRIMARY KEY,
     idFaCompra INT NULL,
@@ -506,15 +273,6 @@ CREATE TABLE GstPago (
 GO
 -- Offer requests to several suppliers (107): the request, its lines with each supplier's price and the winner, and the
 -- orders' follow-up of where they came from.
-CREATE TABLE TipUnidadMedida (
-    idTipUnidadMedida INT NOT NULL PRIMARY KEY,
-    desTipUnidadMedida NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipUnidadMedida VALUES (0, '')
-GO
-INSERT INTO TipUnidadMedida VALUES (1, 'Unidades')
-GO
 -- In the order its record form (106 PeticionOf_F_General) binds them: the suppliers' and the winner's ids under their
 -- names.
 CREATE TABLE PeticionOf (
@@ -552,14 +310,6 @@ CREATE TABLE PeticionOfLin (
     idTipEstadoPetOfertaLin INT NULL
 )
 GO
-CREATE TABLE PedCompraSeguimiento (
-    idPedCompraSeguimiento INT NOT NULL PRIMARY KEY,
-    idPedCompra INT NULL,
-    idPedVenta INT NULL,
-    idPedVentaLinea INT NULL,
-    idPetOferta INT NULL
-)
-GO
 INSERT INTO PeticionOf VALUES (1, '2026-12-01', '2026-12-20', 1, 2, NULL, NULL, 'PO-0001', 'Suministros Norte S.L.', 'Ferreteria Sur S.A.', NULL, NULL, NULL, NULL)
 GO
 INSERT INTO PeticionOfLin VALUES (1, 1, 200, NULL, NULL, 0.19, 0.21, 0, 0, 1, 'Tuerca M8', NULL, 1, -1, 0)
@@ -576,33 +326,6 @@ GO
 INSERT INTO TipEstadoPetOferta VALUES (0, 'Abierta')
 GO
 INSERT INTO TipEstadoPetOferta VALUES (1, 'Cerrada')
-GO
-CREATE TABLE TipFirmReal (
-    idTipFirmReal INT NOT NULL PRIMARY KEY,
-    desTipFirmReal NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipFirmReal VALUES (0, '')
-GO
-INSERT INTO TipFirmReal VALUES (1, 'Firmado')
-GO
-CREATE TABLE TipFirmRev (
-    idTipFirmRev INT NOT NULL PRIMARY KEY,
-    desTipFirmRev NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipFirmRev VALUES (0, '')
-GO
-INSERT INTO TipFirmRev VALUES (1, 'Revisado')
-GO
-CREATE TABLE TipFirmAprob (
-    idTipFirmAprob INT NOT NULL PRIMARY KEY,
-    desTipFirmAprob NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipFirmAprob VALUES (0, '')
-GO
-INSERT INTO TipFirmAprob VALUES (1, 'Aprobado')
 GO
 CREATE TABLE PetOferta (
     idPetOferta INT NOT NULL PRIMARY KEY,
@@ -696,17 +419,17 @@ GO
 INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (4000, 3, 2, 5, 0, 0, 0, 0, 0, 0, 1)
 GO
 -- First documents: two orders of supplier 1 (one already received), a receipt and its invoice, a payment.
-INSERT INTO PedCompra VALUES (1, 'PC00001', '2026-12-01', '2026-12-10', 1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 0, 1, 1, 10, 0, 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4000, 0, 0, NULL, NULL)
+INSERT INTO PedCompra (idPedCompra, NumOficial, FechaPedido, FechaEntrega, idProveedor, Nombre, RazonSocial, idTipProveedor, idTipEstadoPedCompra, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, SuPedido, SuFechaPedido) VALUES (1, 'PC00001', '2026-12-01', '2026-12-10', 1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 0, 1, 1, 10, 0, 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4000, 0, 0, NULL, NULL)
 GO
-INSERT INTO PedCompraLinea VALUES (1, 1, 1, 2, -1, 'Tornillo M8', 50, 0.2, 10, 0, 0, 1, 2.1, 10, NULL, 0, -1, '', '', 50, 0, NULL, NULL, 50)
+INSERT INTO PedCompraLinea (idPedCompraLinea, idPedCompra, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPedCompraLinea, idPedVentaLinea, NombreTarifa, SeguimientoPrecio, CantPteServir, CantServida, idTipColor, idMtrTalla, CantidadInterna) VALUES (1, 1, 1, 2, -1, 'Tornillo M8', 50, 0.2, 10, 0, 0, 1, 2.1, 10, NULL, 0, -1, '', '', 50, 0, NULL, NULL, 50)
 GO
-INSERT INTO PedCompra VALUES (2, 'PC00002', '2026-12-02', '2026-12-12', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 2, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4000, 0, 0, NULL, NULL)
+INSERT INTO PedCompra (idPedCompra, NumOficial, FechaPedido, FechaEntrega, idProveedor, Nombre, RazonSocial, idTipProveedor, idTipEstadoPedCompra, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, SuPedido, SuFechaPedido) VALUES (2, 'PC00002', '2026-12-02', '2026-12-12', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 2, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4000, 0, 0, NULL, NULL)
 GO
-INSERT INTO PedCompraLinea VALUES (2, 2, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 2, -1, '', '', 0, 2, NULL, NULL, 2)
+INSERT INTO PedCompraLinea (idPedCompraLinea, idPedCompra, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPedCompraLinea, idPedVentaLinea, NombreTarifa, SeguimientoPrecio, CantPteServir, CantServida, idTipColor, idMtrTalla, CantidadInterna) VALUES (2, 2, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 2, -1, '', '', 0, 2, NULL, NULL, 2)
 GO
-INSERT INTO PedCompra VALUES (3, 'PC00003', '2026-12-03', '2026-12-15', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 0, 1, 1, 21, 0, 0, 21, 1, 4.41, 0, 0, 0, 0, 25.41, 4000, 0, 0, NULL, NULL)
+INSERT INTO PedCompra (idPedCompra, NumOficial, FechaPedido, FechaEntrega, idProveedor, Nombre, RazonSocial, idTipProveedor, idTipEstadoPedCompra, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, SuPedido, SuFechaPedido) VALUES (3, 'PC00003', '2026-12-03', '2026-12-15', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 0, 1, 1, 21, 0, 0, 21, 1, 4.41, 0, 0, 0, 0, 25.41, 4000, 0, 0, NULL, NULL)
 GO
-INSERT INTO PedCompraLinea VALUES (4, 3, 1, 3, -1, 'Llave inglesa', 3, 7, 21, 0, 0, 1, 4.41, 21, NULL, 0, -1, '', '', 3, 0, NULL, NULL, 3)
+INSERT INTO PedCompraLinea (idPedCompraLinea, idPedCompra, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPedCompraLinea, idPedVentaLinea, NombreTarifa, SeguimientoPrecio, CantPteServir, CantServida, idTipColor, idMtrTalla, CantidadInterna) VALUES (4, 3, 1, 3, -1, 'Llave inglesa', 3, 7, 21, 0, 0, 1, 4.41, 21, NULL, 0, -1, '', '', 3, 0, NULL, NULL, 3)
 GO
 INSERT INTO AlCompraCab VALUES (1, 'AC00001', '2026-12-05', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 2, NULL, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4001, 0, 0, 'ALB-77', '2026-12-05')
 GO
@@ -720,7 +443,7 @@ INSERT INTO AlCompraCab VALUES (3, 'AC00003', '2026-12-08', 2, 'Ferreteria Sur',
 GO
 INSERT INTO AlCompraLin VALUES (3, 3, 1, 3, -1, 'Llave inglesa', 1, 7, 7, 0, 0, 1, 1.47, 7, NULL, NULL, 0, '', '', 1, 1, 0, 1, NULL, NULL)
 GO
-INSERT INTO FaCompra VALUES (1, 'FC00001', '2026-12-06', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 0, 1, 0, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4002, 0, NULL, 0, 0, 0, 0, 16.94, 0, 'F-2026-881', '2026-12-06')
+INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, Nombre, RazonSocial, idTipEstadoFaCompra, idTipProveedor, idTipFactura, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IVAEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, idTipDiaPago, Observaciones, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, SuFactura, SuFechaFactura) VALUES (1, 'FC00001', '2026-12-06', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 0, 1, 0, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4002, 0, NULL, 0, 0, 0, 0, 16.94, 0, 'F-2026-881', '2026-12-06')
 GO
 INSERT INTO FaCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 1, 0, '', '', NULL, NULL, 2)
 GO
@@ -855,11 +578,6 @@ WHERE MatAlmacen.Stock < MatAlmacen.StockSeguridad
 ORDER BY Material.Descripcion
 GO
 -- The counters a menu entry may number its documents with (the counter searches of the documents' screens).
-CREATE PROCEDURE PBuscar_cfgcontador_especifico @idCfgCampo INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT CfgContador.idCfgContador, CfgContador.Descripcion, CfgContador.Prefijo
-FROM CfgContador INNER JOIN CfgContCampo ON CfgContador.idCfgContador = CfgContCampo.idCfgContador
-WHERE CfgContCampo.idCfgCampo = @idCfgCampo ORDER BY CfgContador.idCfgContador
-GO
 -- Split a receipt line across projects (052): the receipt lines of materials; the warehouse cell's button opens the split.
 CREATE PROCEDURE PEA_EA_DesgloseAlbaran_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
 SELECT CAST(0 AS BIT) AS Seleccion, AlCompraLin.idAlCompraLin, AlCompraCab.NumOficial, AlCompraCab.Fecha, AlCompraCab.RazonSocial,
@@ -882,13 +600,6 @@ CREATE PROCEDURE PEA_EA_AlCompra_CrearTablaAuxiliar AS
 EXEC PEA_EA_PedCompra_CrearTablaAuxiliar
 GO
 -- The counters' types; the receipts to invoices check looks for the invoices' counter under idCfgCampo 13.
-CREATE TABLE TipContador (
-    idTipContador INT NOT NULL PRIMARY KEY,
-    desTipContador NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipContador VALUES (1, 'Anual')
-GO
 INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (4003, 4002, 13, 'NumOficial', 0)
 GO
 -- The orders' counter as the offer requests' pass takes it (ContadorPredefinido(102)).

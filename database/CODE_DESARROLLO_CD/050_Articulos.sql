@@ -501,14 +501,6 @@ CREATE TABLE MatNSerie (
     idAlmacen INT NULL
 )
 GO
-CREATE TABLE AlCompraLinNSerie (
-    idAlCompraLinNSerie INT NOT NULL PRIMARY KEY,
-    idAlCompraLin INT NULL,
-    idMatNSerie INT NULL,
-    Cantidad FLOAT NULL,
-    idPedCompraLin INT NULL
-)
-GO
 INSERT INTO TipEstadoNSerie (idTipEstadoNSerie, desTipEstadoNSerie) VALUES (0, 'En almacen')
 GO
 INSERT INTO TipEstadoNSerie (idTipEstadoNSerie, desTipEstadoNSerie) VALUES (1, 'Vendido')

@@ -22,7 +22,7 @@ Public Class BaseDatosVentas
         Ejecutar(BDSeguridad, "INSERT INTO CfgUsuario VALUES (1, 'admin', 'admin', 1, 'admin')")
         Ejecutar(BDSeguridad, "CREATE TABLE CfgCampo (idCfgCampo int NOT NULL PRIMARY KEY, NombreInterno nvarchar(200))")
         Ejecutar(BDSeguridad, "INSERT INTO CfgCampo VALUES (1040, 'opAlVenta_T_General')")
-        Ejecutar(BDSeguridad, "INSERT INTO CfgCampo VALUES (1050, 'opPedCompra_T_General')")
+        Ejecutar(BDSeguridad, "INSERT INTO CfgCampo VALUES (4010, 'opPedCompra_T_General')")
         Ejecutar("CREATE TABLE " & TablaSeguridad & " (idCfgCampo int, NombreInterno nvarchar(100), NombreExterno nvarchar(100), idCfgCampoPadre int, idCfgTipoCampo int, Orden int, Ver bit, Crear bit, Modificar bit, Eliminar bit, Imprimir bit, Exportar bit)")
         For Each fila As String In {"1000, 'opPresupuesto_T_General', 'Presupuestos', 2, 5, 1", "1001, 'prelinea', 'Lineas', 1000, 4, 1",
                                     "1010, 'opPedVenta_T_General', 'Pedidos de venta', 2, 5, 2", "1011, 'pedventalinea', 'Lineas', 1010, 4, 1"}
