@@ -18,7 +18,8 @@ CREATE TABLE Material (
     KitVenta BIT NULL,
     GestionStock BIT NULL,
     SubProducto BIT NULL,
-    idMtrTipo INT NULL
+    idMtrTipo INT NULL,
+    CodigoBarra NVARCHAR(50) NULL
 )
 GO
 CREATE TABLE MtrTipo (

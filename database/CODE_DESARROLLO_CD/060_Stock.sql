@@ -1,0 +1,40 @@
+-- Area 060, stock: movement history (007), regularisation (111), stock in all shops (062), transfer between the
+-- internal warehouses (033). Tables of the history: 061_Movimientos.sql.
+-- The movements of one material (@modo 'UNO') or of all between two dates given as dd/mm/yyyy text.
+CREATE PROCEDURE PEA_EA_HistoricoMovimientosMaterial_T_General @desde NVARCHAR(30), @hasta NVARCHAR(30), @modo NVARCHAR(10), @idMaterial INT AS
+SELECT HisMovMat.idHisMovMat, HisMovMat.Fecha, HisMovMat.Hora, TipRegulacion.DesTipRegulacion AS Regularizacion, Material.Descripcion, Almacen.NomAlmacen,
+    HisMovMatLinea.StockAnterior, HisMovMatLinea.StockActual, HisMovMatLinea.CantidadDesviacion, HisMovMat.NumOficial, HisMovMatLinea.Observaciones
+FROM HisMovMatLinea INNER JOIN HisMovMat ON HisMovMatLinea.idHisMovMat = HisMovMat.idHisMovMat
+    LEFT OUTER JOIN TipRegulacion ON HisMovMat.idTipRegulacion = TipRegulacion.idTipRegulacion
+    LEFT OUTER JOIN Material ON HisMovMatLinea.idMaterial = Material.idMaterial
+    LEFT OUTER JOIN Almacen ON HisMovMatLinea.idAlmacen = Almacen.idAlmacen
+WHERE HisMovMat.Fecha >= CONVERT(DATETIME, LEFT(@desde, 10), 103) AND HisMovMat.Fecha < DATEADD(DAY, 1, CONVERT(DATETIME, LEFT(@hasta, 10), 103))
+    AND (@modo <> 'UNO' OR HisMovMatLinea.idMaterial = @idMaterial)
+ORDER BY HisMovMat.Fecha, HisMovMatLinea.idHisMovMatLinea
+GO
+-- The stock of each material in each warehouse, with the new stock and sale price to type in.
+CREATE PROCEDURE PEA_EA_RglStock_T_General AS
+SELECT Material.idMaterial, Material.Descripcion, MatAlmacen.idMatAlmacen, MatAlmacen.idAlmacen, Almacen.NomAlmacen, MatAlmacen.StockSeguridad,
+    MatAlmacen.Stock AS [Stock Disponible], CAST(NULL AS FLOAT) AS [Stock Nuevo], MatAnexo.PrecioVentaIva,
+    CAST(NULL AS FLOAT) AS [Precio Venta Iva Nuevo], CAST('' AS NVARCHAR(400)) AS Observaciones
+FROM Material LEFT OUTER JOIN MatAlmacen ON Material.idMaterial = MatAlmacen.idMaterial
+    LEFT OUTER JOIN Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen
+    LEFT OUTER JOIN MatAnexo ON Material.idMaterial = MatAnexo.idMaterial
+ORDER BY Material.idMaterial, MatAlmacen.idAlmacen
+GO
+-- The stock of one warehouse of this shop (@tabla 'ALMACEN'); the other shops hold the same procedure.
+CREATE PROCEDURE PEA_EA_ConsultaStock_T_General @id INT, @tabla NVARCHAR(50) AS
+SELECT Material.idMaterial, Material.CodigoBarra, Material.Descripcion, Almacen.NomAlmacen, MatAlmacen.Stock, MatAlmacen.StockSeguridad
+FROM MatAlmacen INNER JOIN Material ON MatAlmacen.idMaterial = Material.idMaterial
+    INNER JOIN Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen
+WHERE @tabla <> 'ALMACEN' OR MatAlmacen.idAlmacen = @id
+ORDER BY Material.idMaterial
+GO
+UPDATE Material SET CodigoBarra = '8400000000011' WHERE idMaterial = 1
+GO
+UPDATE Material SET CodigoBarra = '8400000000028' WHERE idMaterial = 2
+GO
+UPDATE Material SET CodigoBarra = '8400000000035' WHERE idMaterial = 3
+GO
+INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (6000, 1, 2, 0, 0, 0, 0, 0, 0, 0, 12)
+GO

@@ -1,0 +1,13 @@
+-- Area 060 (stock) on the menu: movement history (007), regularisation (111), stock in all shops (062), transfer
+-- between the internal warehouses (033): action forms of DLLEXTERNAS.
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6000, 'PREEAHistoricoMovimientosMaterial.EA_HistoricoMovimientosMaterial_T_General', 'Historico de movimientos', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 1, 2, 'PREEAHistoricoMovimientosMaterial', NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6001, 'PRERglStock.EA_RglStock_T_General', 'Regularizacion de stock', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 2, 2, 'PRERglStock', NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6002, 'PREConsultaStock.EA_ConsultaStock_T_General', 'Stock en tiendas', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 3, 2, 'PREConsultaStock', NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6003, 'PREEATraspasoAlmacenesInternos.EA_TraspasoAlmacenesInternos_T_General', 'Traspaso entre almacenes', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 4, 2, 'PREEATraspasoAlmacenesInternos', NULL, 0)
+GO
+INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
+SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 6000 AND 6099
+GO

@@ -1,0 +1,96 @@
+''' <summary>
+''' Stock: movement history (007), regularisation with its data dialog (111), stock in every shop (062).
+''' </summary>
+<Collection("BaseDatosStock")>
+Public Class StockTests
+
+    Private Shared Function Caja(Of T As Control)(ByVal f As Form, ByVal nombre As String) As T
+        Return CType(f.Controls.Find(nombre, True).Single(), T)
+    End Function
+
+    Private Shared Function Vista(ByVal f As Form) As DevExpress.XtraGrid.Views.Grid.GridView
+        Return CType(Caja(Of DevExpress.XtraGrid.GridControl)(f, "GC").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+    End Function
+
+    Private Shared Function Tabla(ByVal sql As String, ByVal ParamArray valores() As Object) As DataTable
+        Dim dt As New DataTable
+        Using da As New SqlClient.SqlDataAdapter(sql, "Data Source=" & BaseDatosPruebas.Servidor & ";Initial Catalog=" & BaseDatosStock.BaseDatos & ";User ID=sa;Password=desarrollo")
+            For i As Integer = 0 To valores.Length - 1
+                da.SelectCommand.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
+    <Fact>
+    Public Sub HistoricoMuestraLosMovimientosDeUnMaterialEntreFechas()
+        EnHiloUI(Sub()
+                     Using f As New PREEAHistoricoMovimientosMaterial.EA_HistoricoMovimientosMaterial_T_General
+                         f.Show()
+                         Caja(Of DateTimePicker)(f, "DateTimePickerEx1").Value = New Date(2026, 11, 30)
+                         Caja(Of DateTimePicker)(f, "DateTimePickerEx2").Value = New Date(2026, 12, 1)
+                         Caja(Of RadioButton)(f, "RBUno").Checked = True
+                         Caja(Of TextBox)(f, "TxtIdMaterial").Text = "3"
+                         Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnBuscar").PerformClick()
+                         Assert.Equal(1, Vista(f).RowCount)
+                         Assert.Equal("Llave inglesa", Vista(f).GetRowCellValue(0, "Descripcion").ToString)
+                         Caja(Of RadioButton)(f, "RBTodos").Checked = True
+                         Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnBuscar").PerformClick()
+                         Assert.Equal(2, Vista(f).RowCount)
+                     End Using
+                 End Sub)
+    End Sub
+
+    ''' <summary>The rows of the regularisation screen for one material and warehouse, the new stock typed in.</summary>
+    Private Shared Function FilasRegularizacion(ByVal idMaterial As Integer, ByVal stockNuevo As Double) As DataTable
+        Dim dt As DataTable = Tabla("EXEC PEA_EA_RglStock_T_General")
+        For Each fila As DataRow In dt.Select("idMaterial <> " & idMaterial & " OR idAlmacen <> 1")
+            fila.Delete()
+        Next
+        dt.AcceptChanges()
+        dt.Rows(0)("Stock Nuevo") = stockNuevo
+        Return dt
+    End Function
+
+    <Fact>
+    Public Sub RegularizacionCambiaElStockYAnotaElMovimiento()
+        EnHiloUI(Sub()
+                     Using f As New PRERglStock.frmDatosRegularización(FilasRegularizacion(2, 8), 1)
+                         f.Show()
+                         Caja(Of ComboBox)(f, "cmbRegularizacion").SelectedValue = 1
+                         Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "TBtnAceptar").PerformClick()
+                     End Using
+                 End Sub)
+        Assert.Equal(8.0, CDbl(Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 2 AND idAlmacen = 1").Rows(0)(0)))
+        Dim linea As DataRow = Tabla("SELECT HisMovMat.idPersonal, HisMovMat.idTipRegulacion, StockAnterior, StockActual, CantidadDesviacion FROM HisMovMatLinea " &
+                                     "INNER JOIN HisMovMat ON HisMovMatLinea.idHisMovMat = HisMovMat.idHisMovMat WHERE idMaterial = 2").Rows(0)
+        Assert.Equal("1 1 5 8 3", String.Join(" ", linea.ItemArray.Select(Function(v) CDbl(v).ToString)))
+    End Sub
+
+    <Fact>
+    Public Sub RegularizacionSinTipoNoTocaElStock()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Using f As New PRERglStock.frmDatosRegularización(FilasRegularizacion(3, 1), 1)
+                         f.Show()
+                         Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "TBtnAceptar").PerformClick()
+                     End Using
+                 End Sub, avisos)
+        Assert.Contains(avisos, Function(t) t.Contains("Seleccione un tipo de regularización"))
+        Assert.Equal(4.0, CDbl(Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 1").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub ConsultaStockJuntaElStockDeCadaTienda()
+        EnHiloUI(Sub()
+                     Using f As New PREConsultaStock.EA_ConsultaStock_T_General
+                         f.Show()
+                         Caja(Of CheckBox)(f, "chkTodo").Checked = True
+                         Dim tiendas = Enumerable.Range(0, Vista(f).RowCount).Select(Function(h) Vista(f).GetRowCellValue(h, "TIENDA").ToString & ":" & CDbl(Vista(f).GetRowCellValue(h, "Stock")).ToString)
+                         Assert.Contains("TIENDA2:30", tiendas)
+                         Assert.Contains("CENTRAL:12", tiendas)
+                     End Using
+                 End Sub)
+    End Sub
+End Class
