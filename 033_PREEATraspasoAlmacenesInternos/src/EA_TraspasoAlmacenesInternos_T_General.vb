@@ -121,7 +121,7 @@ Public Class EA_TraspasoAlmacenesInternos_T_General
             ButtonEdit.Buttons.Item(0).Kind = ButtonPredefines.Glyph
             ' The icon is read from the application folder. A missing file throws, and the Catch
             ' reports it, leaving the rest of the column setup undone.
-            ButtonEdit.Buttons.Item(0).Image = Image.FromFile(My.Application.Info.DirectoryPath + "\RECURSOS\IMG\findBoton.ico")
+            ButtonEdit.Buttons.Item(0).Image = Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath + "\RECURSOS\IMG\findBoton.ico"))
             ButtonEdit.Buttons.Item(0).ImageLocation = ImageLocation.MiddleCenter
 
             ButtonEdit.Buttons.Item(0).Appearance.BackColor = Color.Transparent

@@ -38,3 +38,16 @@ UPDATE Material SET CodigoBarra = '8400000000035' WHERE idMaterial = 3
 GO
 INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (6000, 1, 2, 0, 0, 0, 0, 0, 0, 0, 12)
 GO
+-- The materials of the origin warehouse to move: the destination warehouse's name (NomAlmacen) and the quantity
+-- (CantidadValida) typed on each ticked row; colBoton holds the grid's button column.
+CREATE PROCEDURE PEA_EA_TraspasoAlmacenesInternos_T_General @idAlmacen INT AS
+SELECT CAST(0 AS BIT) AS Seleccion, CAST(NULL AS NVARCHAR(1)) AS colBoton, MatAlmacen.idMaterial, Material.Descripcion, MatAlmacen.idAlmacen,
+    MatAlmacen.Stock, CAST('' AS NVARCHAR(100)) AS NomAlmacen, CAST(NULL AS NVARCHAR(20)) AS CantidadValida
+FROM MatAlmacen INNER JOIN Material ON MatAlmacen.idMaterial = Material.idMaterial
+WHERE MatAlmacen.idAlmacen = @idAlmacen
+ORDER BY MatAlmacen.idMaterial
+GO
+-- PBuscar_Almacen: the warehouses to choose from (@idAlmacen, @todos as the searches send them).
+CREATE PROCEDURE PBuscar_Almacen @idAlmacen INT = 0, @todos INT = 0 AS
+SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen ORDER BY idAlmacen
+GO

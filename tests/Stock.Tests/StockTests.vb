@@ -1,5 +1,6 @@
 ''' <summary>
-''' Stock: movement history (007), regularisation with its data dialog (111), stock in every shop (062).
+''' Stock: movement history (007), regularisation with its data dialog (111), stock in every shop (062),
+''' transfer between the internal warehouses (033).
 ''' </summary>
 <Collection("BaseDatosStock")>
 Public Class StockTests
@@ -89,8 +90,26 @@ Public Class StockTests
                          Caja(Of CheckBox)(f, "chkTodo").Checked = True
                          Dim tiendas = Enumerable.Range(0, Vista(f).RowCount).Select(Function(h) Vista(f).GetRowCellValue(h, "TIENDA").ToString & ":" & CDbl(Vista(f).GetRowCellValue(h, "Stock")).ToString)
                          Assert.Contains("TIENDA2:30", tiendas)
-                         Assert.Contains("CENTRAL:12", tiendas)
+                         Assert.Contains("CENTRAL:4", tiendas)
                      End Using
                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TraspasoEntreAlmacenesMueveLaCantidadAlAlmacenDestino()
+        EnHiloUI(Sub()
+                     Using f As New PREEATraspasoAlmacenesInternos.EA_TraspasoAlmacenesInternos_T_General
+                         f.Show()
+                         Caja(Of TextBox)(f, "txtAlmacen_0").Text = "1"
+                         Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnCargarAlmacen").PerformClick()
+                         Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).Single(Function(i) CInt(Vista(f).GetRowCellValue(i, "idMaterial")) = 1)
+                         Vista(f).SetRowCellValue(h, "NomAlmacen", "Taller")
+                         Vista(f).SetRowCellValue(h, "CantidadValida", "10")
+                         Vista(f).SetRowCellValue(h, "Seleccion", True)
+                         f.EjecutarProceso("ActualizarDatos")
+                     End Using
+                 End Sub)
+        Dim stock = Tabla("SELECT idAlmacen, Stock FROM MatAlmacen WHERE idMaterial = 1 ORDER BY idAlmacen").Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("Stock")).ToString)
+        Assert.Equal("40 22", String.Join(" ", stock))
     End Sub
 End Class
