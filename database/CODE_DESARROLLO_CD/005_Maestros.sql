@@ -19,7 +19,8 @@ CREATE TABLE Material (
     GestionStock BIT NULL,
     SubProducto BIT NULL,
     idMtrTipo INT NULL,
-    CodigoBarra NVARCHAR(50) NULL
+    CodigoBarra NVARCHAR(50) NULL,
+    Referencia NVARCHAR(50) NULL
 )
 GO
 CREATE TABLE MtrTipo (

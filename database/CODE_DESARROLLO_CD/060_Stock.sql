@@ -51,3 +51,10 @@ GO
 CREATE PROCEDURE PBuscar_Almacen @idAlmacen INT = 0, @todos INT = 0 AS
 SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen ORDER BY idAlmacen
 GO
+-- The article that the transfer between shops (055) copies to a shop that lacks it, with every annex value that the
+-- copy writes.
+UPDATE Material SET Referencia = 'TU-M8' WHERE idMaterial = 1
+GO
+UPDATE MatAnexo SET idMtrFamilia = 0, idTipUniMedInt = 0, idTipUniMedCom = 0, idTipUniMedVen = 0, PesoBruto = 0, PesoNeto = 0, CuentaContableVenta = '',
+    FechaUltComp = '01/12/2026', CuentaContableComp = '', idSubFamilia = 0, Observaciones = '', GenerarCaracteristicas = 0, Iva = 0 WHERE idMaterial = 1
+GO

@@ -8,6 +8,8 @@ INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipo
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6003, 'PREEATraspasoAlmacenesInternos.EA_TraspasoAlmacenesInternos_T_General', 'Traspaso entre almacenes', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 4, 2, 'PREEATraspasoAlmacenesInternos', NULL, 0)
 GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6004, 'PEATraspasoAlmacen2Direcciones.EA_TraspasoAlmacen2Direcciones_T_General', 'Traspaso entre tiendas', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 5, 2, 'PEATraspasoAlmacen2Direcciones', NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 6000 AND 6099
 GO

@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Stock: movement history (007), regularisation with its data dialog (111), stock in every shop (062),
-''' transfer between the internal warehouses (033).
+''' transfer between the internal warehouses (033), between
+''' two shops (055).
 ''' </summary>
 <Collection("BaseDatosStock")>
 Public Class StockTests
@@ -14,8 +15,12 @@ Public Class StockTests
     End Function
 
     Private Shared Function Tabla(ByVal sql As String, ByVal ParamArray valores() As Object) As DataTable
+        Return TablaEn(BaseDatosStock.BaseDatos, sql, valores)
+    End Function
+
+    Private Shared Function TablaEn(ByVal bd As String, ByVal sql As String, ByVal ParamArray valores() As Object) As DataTable
         Dim dt As New DataTable
-        Using da As New SqlClient.SqlDataAdapter(sql, "Data Source=" & BaseDatosPruebas.Servidor & ";Initial Catalog=" & BaseDatosStock.BaseDatos & ";User ID=sa;Password=desarrollo")
+        Using da As New SqlClient.SqlDataAdapter(sql, "Data Source=" & BaseDatosPruebas.Servidor & ";Initial Catalog=" & bd & ";User ID=sa;Password=desarrollo")
             For i As Integer = 0 To valores.Length - 1
                 da.SelectCommand.Parameters.AddWithValue("@p" & i, valores(i))
             Next
@@ -97,6 +102,7 @@ Public Class StockTests
 
     <Fact>
     Public Sub TraspasoEntreAlmacenesMueveLaCantidadAlAlmacenDestino()
+        Dim antes As Double() = StockMaterial1()
         EnHiloUI(Sub()
                      Using f As New PREEATraspasoAlmacenesInternos.EA_TraspasoAlmacenesInternos_T_General
                          f.Show()
@@ -109,7 +115,35 @@ Public Class StockTests
                          f.EjecutarProceso("ActualizarDatos")
                      End Using
                  End Sub)
-        Dim stock = Tabla("SELECT idAlmacen, Stock FROM MatAlmacen WHERE idMaterial = 1 ORDER BY idAlmacen").Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("Stock")).ToString)
-        Assert.Equal("40 22", String.Join(" ", stock))
+        Assert.Equal({antes(0) - 10, antes(1) + 10}, StockMaterial1())
+    End Sub
+
+    ''' <summary>The stock of material 1 in warehouses 1 and 2 of the central.</summary>
+    Private Shared Function StockMaterial1() As Double()
+        Return Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 1 ORDER BY idAlmacen").Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("Stock"))).ToArray
+    End Function
+
+    <Fact>
+    Public Sub TraspasoEntreTiendasCopiaElMaterialQueFaltaYMueveElStock()
+        Dim antes As Double() = StockMaterial1()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Using f As New PEATraspasoAlmacen2Direcciones.EA_TraspasoAlmacen2Direcciones_T_General
+                         f.Show()
+                         Caja(Of ComboBox)(f, "cmbOrigen").SelectedValue = 1
+                         Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnConectarOrigen").PerformClick()
+                         Caja(Of ComboBox)(f, "cmbDestinos").SelectedValue = 3000
+                         Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnConectarDestino").PerformClick()
+                         Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).Single(Function(i) CInt(Vista(f).GetRowCellValue(i, "idMaterial")) = 1)
+                         Vista(f).FocusedRowHandle = h
+                         Vista(f).SetRowCellValue(h, "Stock a Pasar", "5")
+                         Vista(f).SetRowCellValue(h, "Seleccion", True)
+                         f.EjecutarProceso("RealizarTraspaso")
+                     End Using
+                 End Sub, avisos)
+        Assert.Contains(avisos, Function(t) t.Contains("Traspaso entre Almacenes Realizado Correctamente"))
+        Assert.Equal(antes(0) - 5, StockMaterial1()(0))
+        Dim tienda As DataRow = TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT Material.Referencia, MatAlmacen.Stock FROM Material INNER JOIN MatAlmacen ON Material.idMaterial = MatAlmacen.idMaterial WHERE Material.idMaterial = 1").Rows(0)
+        Assert.Equal("TU-M8 5", tienda("Referencia").ToString & " " & CDbl(tienda("Stock")).ToString)
     End Sub
 End Class
