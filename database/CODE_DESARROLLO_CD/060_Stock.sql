@@ -58,3 +58,20 @@ GO
 UPDATE MatAnexo SET idMtrFamilia = 0, idTipUniMedInt = 0, idTipUniMedCom = 0, idTipUniMedVen = 0, PesoBruto = 0, PesoNeto = 0, CuentaContableVenta = '',
     FechaUltComp = '01/12/2026', CuentaContableComp = '', idSubFamilia = 0, Observaciones = '', GenerarCaracteristicas = 0, Iva = 0 WHERE idMaterial = 1
 GO
+-- The central's stock to send to a shop (001 EA_TraspasoAlmacen_T_General): all of it (@caso TODOS), of one
+-- material or warehouse, or below its safety stock; the searches of its filter (BUSQUEDA_MATERIAL/_ALMACEN). The
+-- shop's warehouse (idAlmacen, NomAlmacen) and the quantity are filled in on the screen.
+CREATE PROCEDURE PEA_EA_TraspasoAlmacen_T_General @id INT, @caso NVARCHAR(50) AS
+IF @caso = 'BUSQUEDA_MATERIAL'
+    SELECT idMaterial, Descripcion FROM Material ORDER BY idMaterial
+ELSE IF @caso = 'BUSQUEDA_ALMACEN'
+    SELECT idAlmacen, NomAlmacen FROM Almacen ORDER BY idAlmacen
+ELSE
+    SELECT '' AS idAlmacen, '' AS NomAlmacen, '0' AS [Stock a Pasar], MatAlmacen.Stock AS [Stock Disponible], Material.idMaterial,
+        MatAlmacen.idMatAlmacen, MatAlmacen.StockSeguridad, Material.Descripcion, Almacen.NomAlmacen AS [Almacen Origen]
+    FROM MatAlmacen INNER JOIN Material ON MatAlmacen.idMaterial = Material.idMaterial
+        INNER JOIN Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen
+    WHERE (@caso = 'MATERIAL' AND MatAlmacen.idMaterial = @id) OR (@caso = 'ALMACEN' AND MatAlmacen.idAlmacen = @id)
+        OR (@caso = 'STOCKMENORSTOCKSEGURIDAD' AND MatAlmacen.Stock < MatAlmacen.StockSeguridad) OR @caso = 'TODOS'
+    ORDER BY Material.idMaterial, MatAlmacen.idAlmacen
+GO

@@ -1,5 +1,5 @@
 -- Area 060 (stock) on the menu: movement history (007), regularisation (111), stock in all shops (062), transfer
--- between the internal warehouses (033): action forms of DLLEXTERNAS.
+-- between the internal warehouses (033) and between shops (055): action forms of DLLEXTERNAS; central to shop (001).
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6000, 'PREEAHistoricoMovimientosMaterial.EA_HistoricoMovimientosMaterial_T_General', 'Historico de movimientos', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 1, 2, 'PREEAHistoricoMovimientosMaterial', NULL, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6001, 'PRERglStock.EA_RglStock_T_General', 'Regularizacion de stock', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 2, 2, 'PRERglStock', NULL, 0)
@@ -9,6 +9,8 @@ GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6003, 'PREEATraspasoAlmacenesInternos.EA_TraspasoAlmacenesInternos_T_General', 'Traspaso entre almacenes', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 4, 2, 'PREEATraspasoAlmacenesInternos', NULL, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6004, 'PEATraspasoAlmacen2Direcciones.EA_TraspasoAlmacen2Direcciones_T_General', 'Traspaso entre tiendas', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 5, 2, 'PEATraspasoAlmacen2Direcciones', NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6005, 'EA_TraspasoAlmacen_T_General', 'Traspaso central a tienda', '/RECURSOS/IMAGENES/cabecera.png', 6, 5, 6, 2, NULL, NULL, 0)
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 6000 AND 6099

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Stock: movement history (007), regularisation with its data dialog (111), stock in every shop (062),
 ''' transfer between the internal warehouses (033), between
-''' two shops (055).
+''' two shops (055), from the central to a shop (001).
 ''' </summary>
 <Collection("BaseDatosStock")>
 Public Class StockTests
@@ -145,5 +145,32 @@ Public Class StockTests
         Assert.Equal(antes(0) - 5, StockMaterial1()(0))
         Dim tienda As DataRow = TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT Material.Referencia, MatAlmacen.Stock FROM Material INNER JOIN MatAlmacen ON Material.idMaterial = MatAlmacen.idMaterial WHERE Material.idMaterial = 1").Rows(0)
         Assert.Equal("TU-M8 5", tienda("Referencia").ToString & " " & CDbl(tienda("Stock")).ToString)
+    End Sub
+
+    ''' <summary>The stock of material 1 in the second shop (0 before it has the material).</summary>
+    Private Shared Function StockTiendaMaterial1() As Double
+        Dim dt As DataTable = TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT Stock FROM MatAlmacen WHERE idMaterial = 1")
+        Return If(dt.Rows.Count = 0, 0, CDbl(dt.Rows(0)(0)))
+    End Function
+
+    <Fact>
+    Public Sub TraspasoCentralATiendaRestaEnLaCentralYSumaEnLaTienda()
+        Dim antes As Double() = StockMaterial1()
+        Dim antesTienda As Double = StockTiendaMaterial1()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Using f As New EvdeLia.EA_TraspasoAlmacen_T_General
+                         f.Show()
+                         Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnConectar").PerformClick()
+                         Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).First(Function(i) CInt(Vista(f).GetRowCellValue(i, "idMaterial")) = 1)
+                         Vista(f).FocusedRowHandle = h
+                         Vista(f).SetRowCellValue(h, "Stock a Pasar", "3")
+                         Vista(f).SetRowCellValue(h, "Seleccion", True)
+                         f.EjecutarProceso("RealizarTraspaso")
+                     End Using
+                 End Sub, avisos)
+        Assert.Contains(avisos, Function(t) t.Contains("Traspaso entre Almacenes Realizado Correctamente"))
+        Assert.Equal(antes(0) - 3, StockMaterial1()(0))
+        Assert.Equal(antesTienda + 3, StockTiendaMaterial1())
     End Sub
 End Class
