@@ -123,6 +123,15 @@ Public Class StockTests
         Return Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 1 ORDER BY idAlmacen").Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("Stock"))).ToArray
     End Function
 
+    ''' <summary>Ticks the first row of material 1 with the quantity to move and runs "Realizar Traspaso".</summary>
+    Private Shared Sub Traspasar(ByVal f As PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid, ByVal cantidad As String)
+        Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).First(Function(i) CInt(Vista(f).GetRowCellValue(i, "idMaterial")) = 1)
+        Vista(f).FocusedRowHandle = h
+        Vista(f).SetRowCellValue(h, "Stock a Pasar", cantidad)
+        Vista(f).SetRowCellValue(h, "Seleccion", True)
+        f.EjecutarProceso("RealizarTraspaso")
+    End Sub
+
     <Fact>
     Public Sub TraspasoEntreTiendasCopiaElMaterialQueFaltaYMueveElStock()
         Dim antes As Double() = StockMaterial1()
@@ -134,11 +143,7 @@ Public Class StockTests
                          Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnConectarOrigen").PerformClick()
                          Caja(Of ComboBox)(f, "cmbDestinos").SelectedValue = 3000
                          Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnConectarDestino").PerformClick()
-                         Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).Single(Function(i) CInt(Vista(f).GetRowCellValue(i, "idMaterial")) = 1)
-                         Vista(f).FocusedRowHandle = h
-                         Vista(f).SetRowCellValue(h, "Stock a Pasar", "5")
-                         Vista(f).SetRowCellValue(h, "Seleccion", True)
-                         f.EjecutarProceso("RealizarTraspaso")
+                         Traspasar(f, "5")
                      End Using
                  End Sub, avisos)
         Assert.Contains(avisos, Function(t) t.Contains("Traspaso entre Almacenes Realizado Correctamente"))
@@ -162,11 +167,7 @@ Public Class StockTests
                      Using f As New EvdeLia.EA_TraspasoAlmacen_T_General
                          f.Show()
                          Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnConectar").PerformClick()
-                         Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).First(Function(i) CInt(Vista(f).GetRowCellValue(i, "idMaterial")) = 1)
-                         Vista(f).FocusedRowHandle = h
-                         Vista(f).SetRowCellValue(h, "Stock a Pasar", "3")
-                         Vista(f).SetRowCellValue(h, "Seleccion", True)
-                         f.EjecutarProceso("RealizarTraspaso")
+                         Traspasar(f, "3")
                      End Using
                  End Sub, avisos)
         Assert.Contains(avisos, Function(t) t.Contains("Traspaso entre Almacenes Realizado Correctamente"))
