@@ -75,3 +75,17 @@ ELSE
         OR (@caso = 'STOCKMENORSTOCKSEGURIDAD' AND MatAlmacen.Stock < MatAlmacen.StockSeguridad) OR @caso = 'TODOS'
     ORDER BY Material.idMaterial, MatAlmacen.idAlmacen
 GO
+-- The sale materials whose price the mass update (001 EA_ActualizacionMasivaPrecios_T_General) changes: all of them
+-- (@tabla todos) or those of the type, family, subfamily or warehouse picked in its filter; the screen fills in the
+-- default warehouse and its stock.
+CREATE PROCEDURE PEA_EA_ActualizacionMasivaPrecios_T_General @id INT, @tabla NVARCHAR(50) AS
+SELECT Material.idMaterial, Material.idTipEstadoMaterial, Material.Venta, Material.Compra, Material.KitVenta, Material.GestionStock, Material.SubProducto,
+    CAST(NULL AS DATETIME) AS Fecha, Material.Referencia, Material.CodigoBarra, Material.Descripcion,
+    CASE WHEN Material.idTipEstadoMaterial = 1 THEN 'Activo' ELSE 'Baja' END AS [Estado Material], MatAnexo.PrecioVenta,
+    CAST('' AS NVARCHAR(100)) AS Almacen, CAST(0 AS FLOAT) AS [Cantidad a imprimir]
+FROM Material LEFT OUTER JOIN MatAnexo ON Material.idMaterial = MatAnexo.idMaterial
+WHERE Material.Venta = 1 AND (UPPER(@tabla) = 'TODOS' OR (UPPER(@tabla) = 'MTRTIPO' AND MatAnexo.idMtrTipo = @id)
+    OR (UPPER(@tabla) = 'MTRFAMILIA' AND MatAnexo.idMtrFamilia = @id) OR (UPPER(@tabla) = 'SUBFAMILIA' AND MatAnexo.idSubFamilia = @id)
+    OR (UPPER(@tabla) = 'ALMACEN' AND Material.idMaterial IN (SELECT idMaterial FROM MatAlmacen WHERE idAlmacen = @id)))
+ORDER BY Material.idMaterial
+GO

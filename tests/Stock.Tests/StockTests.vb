@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Stock: movement history (007), regularisation with its data dialog (111), stock in every shop (062),
 ''' transfer between the internal warehouses (033), between
-''' two shops (055), from the central to a shop (001).
+''' two shops (055), from the central to a shop (001);
+''' the mass sale-price update (001).
 ''' </summary>
 <Collection("BaseDatosStock")>
 Public Class StockTests
@@ -173,5 +174,22 @@ Public Class StockTests
         Assert.Contains(avisos, Function(t) t.Contains("Traspaso entre Almacenes Realizado Correctamente"))
         Assert.Equal(antes(0) - 3, StockMaterial1()(0))
         Assert.Equal(antesTienda + 3, StockTiendaMaterial1())
+    End Sub
+
+    <Fact>
+    Public Sub ActualizacionMasivaSumaLosEurosAlPrecioDeVentaMarcado()
+        Dim precio As Func(Of Double) = Function() CDbl(Tabla("SELECT PrecioVenta FROM MatAnexo WHERE idMaterial = 2").Rows(0)(0))
+        Dim antes As Double = precio()
+        EnHiloUI(Sub()
+                     Using f As New EvdeLia.EA_ActualizacionMasivaPrecios_T_General
+                         f.Show()
+                         Caja(Of RadioButton)(f, "RB_euro").Checked = True
+                         Caja(Of TextBox)(f, "TxTaumento").Text = "2"
+                         Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).Single(Function(i) CInt(Vista(f).GetRowCellValue(i, "idMaterial")) = 2)
+                         Vista(f).SetRowCellValue(h, "Seleccion", True)
+                         f.EjecutarProceso("ActualizarPrecios")
+                     End Using
+                 End Sub)
+        Assert.Equal(Math.Round(antes + 2, 2), precio())
     End Sub
 End Class
