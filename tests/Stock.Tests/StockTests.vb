@@ -2,7 +2,8 @@
 ''' Stock: movement history (007), regularisation with its data dialog (111), stock in every shop (062),
 ''' transfer between the internal warehouses (033), between
 ''' two shops (055), from the central to a shop (001);
-''' the mass sale-price update (001).
+''' the mass sale-price update (001), the price update of one
+''' material (081).
 ''' </summary>
 <Collection("BaseDatosStock")>
 Public Class StockTests
@@ -191,5 +192,22 @@ Public Class StockTests
                      End Using
                  End Sub)
         Assert.Equal(Math.Round(antes + 2, 2), precio())
+    End Sub
+
+    <Fact>
+    Public Sub CambiarPreciosSumaLosEurosALaLineaDeTarifaMarcada()
+        EnHiloUI(Sub()
+                     Using f As New PREEAActualizacionPVBTarPVEC.EA_ActualizacionPVBTarPVEC_T_General
+                         f.Show()
+                         Caja(Of TextBox)(f, "TxtIdMaterial").Text = "3"
+                         Caja(Of RadioButton)(f, "RBEuros").Checked = True
+                         Caja(Of TextBox)(f, "TxtValor").Text = "1"
+                         Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).Single(Function(i) Vista(f).GetRowCellValue(i, "Tipo").ToString = "TV")
+                         Vista(f).SetRowCellValue(h, "Seleccion", True)
+                         f.EjecutarProceso("CAMBIARPRECIOS")
+                     End Using
+                 End Sub)
+        Dim linea As DataRow = Tabla("SELECT Precio, PrecioOpcion FROM TarLineas WHERE idTarLineas = 6002").Rows(0)
+        Assert.Equal({12.5, 12.0}, {CDbl(linea("Precio")), CDbl(linea("PrecioOpcion"))})
     End Sub
 End Class

@@ -1,0 +1,62 @@
+-- Area 060, price lists: Tarifa with its lines (TarLineas: a material's or billable concept's price, discount and the
+-- price option it follows), and the price update by material (081) over sale price, price list lines and client prices.
+CREATE TABLE Tarifa (
+    idTarifa INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(200) NULL,
+    Activa BIT NULL,
+    idTipFirmReal INT NULL,
+    idTipFirmRev INT NULL,
+    idTipFirmAprob INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    FechaRealizacion DATETIME NULL
+)
+GO
+CREATE TABLE TarLineas (
+    idTarLineas INT NOT NULL PRIMARY KEY,
+    idTarifa INT NULL,
+    idMaterial INT NULL,
+    Descripcion NVARCHAR(400) NULL,
+    Precio FLOAT NULL,
+    Descuento NVARCHAR(20) NULL,
+    idCntFacturable INT NULL,
+    DescGenerico BIT NULL,
+    DescProveedor BIT NULL,
+    DescVenta BIT NULL,
+    idProveedor INT NULL,
+    Opcion NVARCHAR(20) NULL,
+    PrecioOpcion FLOAT NULL,
+    IncrementoOpcion FLOAT NULL,
+    Fecha DATETIME NULL,
+    DescuentoProveedor NVARCHAR(20) NULL,
+    idPryGestion INT NULL
+)
+GO
+-- The prices of one material that the update changes: its sale price (PV), its price list lines (TV) and its client
+-- prices (PE), each with the price after adding @valor per cent or euros.
+CREATE PROCEDURE PEA_EA_ActualizacionPVBTarPVEC_T_General @idMaterial INT, @valor FLOAT AS
+SELECT CAST(0 AS BIT) AS Seleccion, 'PV' AS Tipo, idMatAnexo AS IDTabla, 'Precio de venta' AS Origen, PrecioVenta AS Precio,
+    ROUND(PrecioVenta * (1 + @valor / 100), 2) AS PrecioConPorcentaje, PrecioVenta + @valor AS PrecioConEuros
+FROM MatAnexo WHERE idMaterial = @idMaterial
+UNION ALL
+SELECT CAST(0 AS BIT), 'TV', TarLineas.idTarLineas, 'Tarifa ' + Tarifa.Nombre, TarLineas.Precio,
+    ROUND(TarLineas.Precio * (1 + @valor / 100), 2), TarLineas.Precio + @valor
+FROM TarLineas INNER JOIN Tarifa ON TarLineas.idTarifa = Tarifa.idTarifa WHERE TarLineas.idMaterial = @idMaterial
+UNION ALL
+SELECT CAST(0 AS BIT), 'PE', RlMatCli.idRlMatCli, 'Cliente ' + Cliente.Nombre, RlMatCli.Precio,
+    ROUND(RlMatCli.Precio * (1 + @valor / 100), 2), RlMatCli.Precio + @valor
+FROM RlMatCli INNER JOIN Cliente ON RlMatCli.idCliente = Cliente.idCliente WHERE RlMatCli.idMaterial = @idMaterial
+GO
+-- PBuscar_Material: the articles to choose from.
+CREATE PROCEDURE PBuscar_Material AS
+SELECT idMaterial, Descripcion, CodigoBarra, Referencia FROM Material ORDER BY idMaterial
+GO
+INSERT INTO Tarifa (idTarifa, Nombre, Activa, Observaciones, FechaRealizacion) VALUES (6000, 'General', 1, '', '01/12/2026')
+GO
+INSERT INTO Tarifa (idTarifa, Nombre, Activa, Observaciones, FechaRealizacion) VALUES (6001, 'Obras', 1, '', '01/12/2026')
+GO
+INSERT INTO TarLineas (idTarLineas, idTarifa, idMaterial, Descripcion, Precio, Descuento, Opcion, PrecioOpcion, IncrementoOpcion, Fecha) VALUES (6000, 6000, 1, 'Tuerca M8', 0.48, '0', 'RBTNVENTA', 0.5, 0, '01/12/2026')
+GO
+INSERT INTO TarLineas (idTarLineas, idTarifa, idMaterial, Descripcion, Precio, Descuento, Opcion, PrecioOpcion, IncrementoOpcion, Fecha) VALUES (6001, 6001, 1, 'Tuerca M8', 0.4, '0', 'RBTNCOMPRA', 0.2, 100, '01/12/2026')
+GO
+INSERT INTO TarLineas (idTarLineas, idTarifa, idMaterial, Descripcion, Precio, Descuento, Opcion, PrecioOpcion, IncrementoOpcion, Fecha) VALUES (6002, 6000, 3, 'Llave inglesa', 11.5, '0', 'RBTNVENTA', 12, 0, '01/12/2026')
+GO
