@@ -1,5 +1,6 @@
 -- Area 060, price lists: Tarifa with its lines (TarLineas: a material's or billable concept's price, discount and the
--- price option it follows), and the price update by material (081) over sale price, price list lines and client prices.
+-- price option it follows), its clients and works or projects; the price update by material (081) over sale price,
+-- price list lines and client prices, and the price list management (089).
 CREATE TABLE Tarifa (
     idTarifa INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(200) NULL,
@@ -46,6 +47,36 @@ SELECT CAST(0 AS BIT), 'PE', RlMatCli.idRlMatCli, 'Cliente ' + Cliente.Nombre, R
     ROUND(RlMatCli.Precio * (1 + @valor / 100), 2), RlMatCli.Precio + @valor
 FROM RlMatCli INNER JOIN Cliente ON RlMatCli.idCliente = Cliente.idCliente WHERE RlMatCli.idMaterial = @idMaterial
 GO
+CREATE TABLE TarClientes (
+    idTarClientes INT NOT NULL PRIMARY KEY,
+    idTarifa INT NULL,
+    idCliente INT NULL,
+    NombreCliente NVARCHAR(200) NULL,
+    Orden INT NULL
+)
+GO
+CREATE TABLE TarPryGestion (
+    idTarPryGestion INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    idTarifa INT NULL
+)
+GO
+-- The price lists to choose from (@caso TARIFA) and, of price list @idTarifa, its material lines, clients or works
+-- and projects, as the price list management (089) shows them.
+CREATE PROCEDURE PEA_EA_Tarifas_T_General @idTarifa INT, @caso NVARCHAR(20) AS
+IF UPPER(@caso) = 'TARIFA'
+    SELECT idTarifa, Nombre, FechaRealizacion FROM Tarifa ORDER BY idTarifa
+ELSE IF UPPER(@caso) = 'CLIENTES'
+    SELECT TarClientes.idTarClientes, TarClientes.idCliente, Cliente.Nombre, Cliente.RazonSocial
+    FROM TarClientes INNER JOIN Cliente ON TarClientes.idCliente = Cliente.idCliente WHERE TarClientes.idTarifa = @idTarifa ORDER BY Cliente.Nombre
+ELSE IF UPPER(@caso) = 'OBRAPRY'
+    SELECT TarPryGestion.idTarPryGestion, TarPryGestion.idPryGestion, PryGestion.NumOficial, PryGestion.Nombre, PryGestion.idCliente
+    FROM TarPryGestion INNER JOIN PryGestion ON TarPryGestion.idPryGestion = PryGestion.idPryGestion WHERE TarPryGestion.idTarifa = @idTarifa
+ELSE
+    SELECT TarLineas.idTarLineas, TarLineas.idMaterial, TarLineas.Descripcion, TarLineas.Precio, TarLineas.Descuento, TarLineas.Opcion,
+        TarLineas.PrecioOpcion, TarLineas.IncrementoOpcion, TarLineas.Fecha
+    FROM TarLineas WHERE TarLineas.idTarifa = @idTarifa ORDER BY TarLineas.idTarLineas
+GO
 -- PBuscar_Material: the articles to choose from.
 CREATE PROCEDURE PBuscar_Material AS
 SELECT idMaterial, Descripcion, CodigoBarra, Referencia FROM Material ORDER BY idMaterial
@@ -59,4 +90,8 @@ GO
 INSERT INTO TarLineas (idTarLineas, idTarifa, idMaterial, Descripcion, Precio, Descuento, Opcion, PrecioOpcion, IncrementoOpcion, Fecha) VALUES (6001, 6001, 1, 'Tuerca M8', 0.4, '0', 'RBTNCOMPRA', 0.2, 100, '01/12/2026')
 GO
 INSERT INTO TarLineas (idTarLineas, idTarifa, idMaterial, Descripcion, Precio, Descuento, Opcion, PrecioOpcion, IncrementoOpcion, Fecha) VALUES (6002, 6000, 3, 'Llave inglesa', 11.5, '0', 'RBTNVENTA', 12, 0, '01/12/2026')
+GO
+INSERT INTO TarClientes (idTarClientes, idTarifa, idCliente, NombreCliente, Orden) VALUES (6000, 6000, 1, 'Construcciones Lema', 0)
+GO
+INSERT INTO TarPryGestion (idTarPryGestion, idPryGestion, idTarifa) VALUES (6000, 1, 6000)
 GO

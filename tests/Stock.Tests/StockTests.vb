@@ -3,7 +3,7 @@
 ''' transfer between the internal warehouses (033), between
 ''' two shops (055), from the central to a shop (001);
 ''' the mass sale-price update (001), the price update of one
-''' material (081).
+''' material (081), the price list management (089).
 ''' </summary>
 <Collection("BaseDatosStock")>
 Public Class StockTests
@@ -209,5 +209,20 @@ Public Class StockTests
                  End Sub)
         Dim linea As DataRow = Tabla("SELECT Precio, PrecioOpcion FROM TarLineas WHERE idTarLineas = 6002").Rows(0)
         Assert.Equal({12.5, 12.0}, {CDbl(linea("Precio")), CDbl(linea("PrecioOpcion"))})
+    End Sub
+
+    <Fact>
+    Public Sub GestionTarifasEliminaLaLineaMarcada()
+        EnHiloUI(Sub()
+                     Using f As New PREEATarifas.EA_Tarifas_T_General
+                         f.Show()
+                         Caja(Of TextBox)(f, "TxtTarifa_0").Text = "6001"
+                         Caja(Of RadioButton)(f, "RBClientes").Checked = True
+                         Caja(Of RadioButton)(f, "RBMateriales").Checked = True
+                         Vista(f).SetRowCellValue(0, "Seleccion", True)
+                         f.EjecutarProceso("EliminarMateriales")
+                     End Using
+                 End Sub)
+        Assert.Equal(0, Tabla("SELECT idTarLineas FROM TarLineas WHERE idTarifa = 6001").Rows.Count)
     End Sub
 End Class
