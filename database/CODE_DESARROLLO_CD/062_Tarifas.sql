@@ -77,6 +77,21 @@ ELSE
         TarLineas.PrecioOpcion, TarLineas.IncrementoOpcion, TarLineas.Fecha
     FROM TarLineas WHERE TarLineas.idTarifa = @idTarifa ORDER BY TarLineas.idTarLineas
 GO
+-- What the price list management's dialogs offer: the active sale materials not yet in price list @idTarifa
+-- (frmMateriales) and the works and projects that no price list holds (frmObrasPry).
+CREATE PROCEDURE TarifaSeleccionMaterial @idTarifa INT AS
+SELECT CAST(0 AS BIT) AS Seleccion, Material.idMaterial AS [Cod. Material], Material.Descripcion AS Nombre, MatAnexo.PrecioVenta
+FROM Material LEFT OUTER JOIN MatAnexo ON Material.idMaterial = MatAnexo.idMaterial
+WHERE Material.Venta = 1 AND Material.idTipEstadoMaterial = 1
+    AND Material.idMaterial NOT IN (SELECT idMaterial FROM TarLineas WHERE idTarifa = @idTarifa AND idMaterial IS NOT NULL)
+ORDER BY Material.Descripcion
+GO
+CREATE PROCEDURE TarifaSeleccionObraPry AS
+SELECT CAST(0 AS BIT) AS Seleccion, PryGestion.idPryGestion, PryGestion.NumOficial, PryGestion.Nombre, Cliente.Nombre AS Cliente
+FROM PryGestion LEFT OUTER JOIN Cliente ON PryGestion.idCliente = Cliente.idCliente
+WHERE PryGestion.idPryGestion NOT IN (SELECT idPryGestion FROM TarPryGestion)
+ORDER BY PryGestion.idPryGestion
+GO
 -- PBuscar_Material: the articles to choose from.
 CREATE PROCEDURE PBuscar_Material AS
 SELECT idMaterial, Descripcion, CodigoBarra, Referencia FROM Material ORDER BY idMaterial
