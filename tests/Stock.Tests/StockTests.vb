@@ -3,7 +3,8 @@
 ''' transfer between the internal warehouses (033), between
 ''' two shops (055), from the central to a shop (001);
 ''' the mass sale-price update (001), the price update of one
-''' material (081), the price list management (089).
+''' material (081), the price list management (089), the
+''' reception of shipments (045).
 ''' </summary>
 <Collection("BaseDatosStock")>
 Public Class StockTests
@@ -224,5 +225,21 @@ Public Class StockTests
                      End Using
                  End Sub)
         Assert.Equal(0, Tabla("SELECT idTarLineas FROM TarLineas WHERE idTarifa = 6001").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub RecepcionarEnvioLlevaLaLineaAlAlmacenElegido()
+        EnHiloUI(Sub()
+                     Using f As New PRERecepcionarEnvioInterno.EA_RecepcionarEnviosInternos_T_General
+                         f.Show()
+                         Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).Single(Function(i) CInt(Vista(f).GetRowCellValue(i, "idEnvioInternoLinea")) = 6001)
+                         Vista(f).SetRowCellValue(h, "idAlmacen", 2)
+                         Vista(f).SetRowCellValue(h, "Seleccion", True)
+                         GetType(PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid).GetMethod("CargarFilasSeleccionadas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+                         f.EjecutarProceso("Recepcionar")
+                     End Using
+                 End Sub)
+        Assert.Equal(2.0, CDbl(Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 2").Rows(0)(0)))
+        Assert.True(CBool(Tabla("SELECT Recepcionado FROM EnvioInternoLinea WHERE idEnvioInternoLinea = 6001").Rows(0)(0)))
     End Sub
 End Class
