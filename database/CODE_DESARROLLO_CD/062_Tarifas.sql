@@ -1,0 +1,112 @@
+-- Area 060, price lists: Tarifa with its lines (TarLineas: a material's or billable concept's price, discount and the
+-- price option it follows), its clients and works or projects; the price update by material (081) over sale price,
+-- price list lines and client prices, and the price list management (089).
+CREATE TABLE Tarifa (
+    idTarifa INT NOT NULL PRIMARY KEY,
+    Nombre NVARCHAR(200) NULL,
+    Activa BIT NULL,
+    idTipFirmReal INT NULL,
+    idTipFirmRev INT NULL,
+    idTipFirmAprob INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    FechaRealizacion DATETIME NULL
+)
+GO
+CREATE TABLE TarLineas (
+    idTarLineas INT NOT NULL PRIMARY KEY,
+    idTarifa INT NULL,
+    idMaterial INT NULL,
+    Descripcion NVARCHAR(400) NULL,
+    Precio FLOAT NULL,
+    Descuento NVARCHAR(20) NULL,
+    idCntFacturable INT NULL,
+    DescGenerico BIT NULL,
+    DescProveedor BIT NULL,
+    DescVenta BIT NULL,
+    idProveedor INT NULL,
+    Opcion NVARCHAR(20) NULL,
+    PrecioOpcion FLOAT NULL,
+    IncrementoOpcion FLOAT NULL,
+    Fecha DATETIME NULL,
+    DescuentoProveedor NVARCHAR(20) NULL,
+    idPryGestion INT NULL
+)
+GO
+-- The prices of one material that the update changes: its sale price (PV), its price list lines (TV) and its client
+-- prices (PE), each with the price after adding @valor per cent or euros.
+CREATE PROCEDURE PEA_EA_ActualizacionPVBTarPVEC_T_General @idMaterial INT, @valor FLOAT AS
+SELECT CAST(0 AS BIT) AS Seleccion, 'PV' AS Tipo, idMatAnexo AS IDTabla, 'Precio de venta' AS Origen, PrecioVenta AS Precio,
+    ROUND(PrecioVenta * (1 + @valor / 100), 2) AS PrecioConPorcentaje, PrecioVenta + @valor AS PrecioConEuros
+FROM MatAnexo WHERE idMaterial = @idMaterial
+UNION ALL
+SELECT CAST(0 AS BIT), 'TV', TarLineas.idTarLineas, 'Tarifa ' + Tarifa.Nombre, TarLineas.Precio,
+    ROUND(TarLineas.Precio * (1 + @valor / 100), 2), TarLineas.Precio + @valor
+FROM TarLineas INNER JOIN Tarifa ON TarLineas.idTarifa = Tarifa.idTarifa WHERE TarLineas.idMaterial = @idMaterial
+UNION ALL
+SELECT CAST(0 AS BIT), 'PE', RlMatCli.idRlMatCli, 'Cliente ' + Cliente.Nombre, RlMatCli.Precio,
+    ROUND(RlMatCli.Precio * (1 + @valor / 100), 2), RlMatCli.Precio + @valor
+FROM RlMatCli INNER JOIN Cliente ON RlMatCli.idCliente = Cliente.idCliente WHERE RlMatCli.idMaterial = @idMaterial
+GO
+CREATE TABLE TarClientes (
+    idTarClientes INT NOT NULL PRIMARY KEY,
+    idTarifa INT NULL,
+    idCliente INT NULL,
+    NombreCliente NVARCHAR(200) NULL,
+    Orden INT NULL
+)
+GO
+CREATE TABLE TarPryGestion (
+    idTarPryGestion INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    idTarifa INT NULL
+)
+GO
+-- The price lists to choose from (@caso TARIFA) and, of price list @idTarifa, its material lines, clients or works
+-- and projects, as the price list management (089) shows them.
+CREATE PROCEDURE PEA_EA_Tarifas_T_General @idTarifa INT, @caso NVARCHAR(20) AS
+IF UPPER(@caso) = 'TARIFA'
+    SELECT idTarifa, Nombre, FechaRealizacion FROM Tarifa ORDER BY idTarifa
+ELSE IF UPPER(@caso) = 'CLIENTES'
+    SELECT TarClientes.idTarClientes, TarClientes.idCliente, Cliente.Nombre, Cliente.RazonSocial
+    FROM TarClientes INNER JOIN Cliente ON TarClientes.idCliente = Cliente.idCliente WHERE TarClientes.idTarifa = @idTarifa ORDER BY Cliente.Nombre
+ELSE IF UPPER(@caso) = 'OBRAPRY'
+    SELECT TarPryGestion.idTarPryGestion, TarPryGestion.idPryGestion, PryGestion.NumOficial, PryGestion.Nombre, PryGestion.idCliente
+    FROM TarPryGestion INNER JOIN PryGestion ON TarPryGestion.idPryGestion = PryGestion.idPryGestion WHERE TarPryGestion.idTarifa = @idTarifa
+ELSE
+    SELECT TarLineas.idTarLineas, TarLineas.idMaterial, TarLineas.Descripcion, TarLineas.Precio, TarLineas.Descuento, TarLineas.Opcion,
+        TarLineas.PrecioOpcion, TarLineas.IncrementoOpcion, TarLineas.Fecha
+    FROM TarLineas WHERE TarLineas.idTarifa = @idTarifa ORDER BY TarLineas.idTarLineas
+GO
+-- What the price list management's dialogs offer: the active sale materials not yet in price list @idTarifa
+-- (frmMateriales) and the works and projects that no price list holds (frmObrasPry).
+CREATE PROCEDURE TarifaSeleccionMaterial @idTarifa INT AS
+SELECT CAST(0 AS BIT) AS Seleccion, Material.idMaterial AS [Cod. Material], Material.Descripcion AS Nombre, MatAnexo.PrecioVenta
+FROM Material LEFT OUTER JOIN MatAnexo ON Material.idMaterial = MatAnexo.idMaterial
+WHERE Material.Venta = 1 AND Material.idTipEstadoMaterial = 1
+    AND Material.idMaterial NOT IN (SELECT idMaterial FROM TarLineas WHERE idTarifa = @idTarifa AND idMaterial IS NOT NULL)
+ORDER BY Material.Descripcion
+GO
+CREATE PROCEDURE TarifaSeleccionObraPry AS
+SELECT CAST(0 AS BIT) AS Seleccion, PryGestion.idPryGestion, PryGestion.NumOficial, PryGestion.Nombre, Cliente.Nombre AS Cliente
+FROM PryGestion LEFT OUTER JOIN Cliente ON PryGestion.idCliente = Cliente.idCliente
+WHERE PryGestion.idPryGestion NOT IN (SELECT idPryGestion FROM TarPryGestion)
+ORDER BY PryGestion.idPryGestion
+GO
+-- PBuscar_Material: the articles to choose from.
+CREATE PROCEDURE PBuscar_Material AS
+SELECT idMaterial, Descripcion, CodigoBarra, Referencia FROM Material ORDER BY idMaterial
+GO
+INSERT INTO Tarifa (idTarifa, Nombre, Activa, Observaciones, FechaRealizacion) VALUES (6000, 'General', 1, '', '01/12/2026')
+GO
+INSERT INTO Tarifa (idTarifa, Nombre, Activa, Observaciones, FechaRealizacion) VALUES (6001, 'Obras', 1, '', '01/12/2026')
+GO
+INSERT INTO TarLineas (idTarLineas, idTarifa, idMaterial, Descripcion, Precio, Descuento, Opcion, PrecioOpcion, IncrementoOpcion, Fecha) VALUES (6000, 6000, 1, 'Tuerca M8', 0.48, '0', 'RBTNVENTA', 0.5, 0, '01/12/2026')
+GO
+INSERT INTO TarLineas (idTarLineas, idTarifa, idMaterial, Descripcion, Precio, Descuento, Opcion, PrecioOpcion, IncrementoOpcion, Fecha) VALUES (6001, 6001, 1, 'Tuerca M8', 0.4, '0', 'RBTNCOMPRA', 0.2, 100, '01/12/2026')
+GO
+INSERT INTO TarLineas (idTarLineas, idTarifa, idMaterial, Descripcion, Precio, Descuento, Opcion, PrecioOpcion, IncrementoOpcion, Fecha) VALUES (6002, 6000, 3, 'Llave inglesa', 11.5, '0', 'RBTNVENTA', 12, 0, '01/12/2026')
+GO
+INSERT INTO TarClientes (idTarClientes, idTarifa, idCliente, NombreCliente, Orden) VALUES (6000, 6000, 1, 'Construcciones Lema', 0)
+GO
+INSERT INTO TarPryGestion (idTarPryGestion, idPryGestion, idTarifa) VALUES (6000, 1, 6000)
+GO
