@@ -13,9 +13,10 @@ mapfile -t dlls < <(grep -oP '"tests\\[^"\\]+\\\K[^"\\]+(?=\.vbproj")' EvdeLia.s
 : > .test.out
 status=0
 for t in "${dlls[@]}"; do
-  # One Mono process per test assembly: Mono's application domains don't survive several in a row.
+  # One Mono process per test assembly, run in the runner's own domain: Mono's application domains don't survive
+  # several in a row, and unloading one can hang on its timers.
   (cd bin && MONO_IOMAP=all LANG=es_ES.UTF-8 xvfb-run -a -s "-screen 0 1280x1024x24" \
-    timeout 900 mono xunit.console.exe "$t.dll" -noshadow -parallel none) 2>&1 | tee -a .test.out || status=1
+    timeout 900 mono xunit.console.exe "$t.dll" -noshadow -parallel none -appdomains denied) 2>&1 | tee -a .test.out || status=1
 done
 sum() { grep -oP "$1: \K[0-9]+" .test.out | paste -sd+ | bc; }
 total=$(sum Total); failed=$(( $(sum Failed) + $(sum Errors) )); skipped=$(sum Skipped)
