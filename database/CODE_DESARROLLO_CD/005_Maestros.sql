@@ -533,30 +533,6 @@ CREATE TABLE FaVentaRetencion (
     Fecha DATETIME NULL
 )
 GO
-CREATE TABLE HisMovMat (
-    idHisMovMat INT NOT NULL PRIMARY KEY,
-    Fecha DATETIME NULL,
-    Hora NVARCHAR(8) NULL,
-    idTipRegulacion INT NULL,
-    idAlVenta INT NULL,
-    idAlCompra INT NULL,
-    idPersonal INT NULL,
-    Observaciones NVARCHAR(4000) NULL,
-    NumOficial NVARCHAR(50) NULL,
-    Documento NVARCHAR(50) NULL
-)
-GO
-CREATE TABLE HisMovMatLinea (
-    idHisMovMatLinea INT NOT NULL PRIMARY KEY,
-    idHisMovMat INT NULL,
-    idMaterial INT NULL,
-    idAlmacen INT NULL,
-    StockAnterior FLOAT NULL,
-    StockActual FLOAT NULL,
-    CantidadDesviacion FLOAT NULL,
-    Observaciones NVARCHAR(4000) NULL
-)
-GO
 CREATE TABLE MatUdMedidaAB (
     idMatUdMedidaAB INT NOT NULL PRIMARY KEY,
     idMaterial INT NULL,
@@ -1041,4 +1017,28 @@ GO
 INSERT INTO TipUnidadMedida (idTipUnidadMedida, DesTipUnidadMedida) VALUES (2, 'CAJA')
 GO
 INSERT INTO TipUnidadMedida (idTipUnidadMedida, desTipUnidadMedida) VALUES (0, '')
+GO
+CREATE TABLE HisMovMat (
+    idHisMovMat INT NOT NULL PRIMARY KEY,
+    Fecha DATETIME NULL,
+    Hora NVARCHAR(8) NULL,
+    idTipRegulacion INT NULL,
+    idAlVenta INT NULL,
+    idAlCompra INT NULL,
+    idPersonal INT NULL,
+    Observaciones NVARCHAR(4000) NULL,
+    NumOficial NVARCHAR(50) NULL,
+    Documento NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE HisMovMatLinea (
+    idHisMovMatLinea INT NOT NULL PRIMARY KEY,
+    idHisMovMat INT NULL,
+    idMaterial INT NULL,
+    idAlmacen INT NULL,
+    StockAnterior FLOAT NULL,
+    StockActual FLOAT NULL,
+    CantidadDesviacion FLOAT NULL,
+    Observaciones NVARCHAR(4000) NULL
+)
 GO

@@ -48,9 +48,6 @@ WHERE MatAlmacen.idAlmacen = @idAlmacen
 ORDER BY MatAlmacen.idMaterial
 GO
 -- PBuscar_Almacen: the warehouses to choose from (@idAlmacen, @todos as the searches send them).
-CREATE PROCEDURE PBuscar_Almacen @idAlmacen INT = 0, @todos INT = 0 AS
-SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen ORDER BY idAlmacen
-GO
 -- The article that the transfer between shops (055) copies to a shop that lacks it, with every annex value that the
 -- copy writes.
 UPDATE Material SET Referencia = 'TU-M8' WHERE idMaterial = 1

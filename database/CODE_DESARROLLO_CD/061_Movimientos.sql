@@ -5,29 +5,6 @@ CREATE TABLE TipRegulacion (
     DesTipRegulacion NVARCHAR(100) NULL
 )
 GO
-CREATE TABLE HisMovMat (
-    idHisMovMat INT NOT NULL PRIMARY KEY,
-    Fecha SMALLDATETIME NULL,
-    Hora NVARCHAR(8) NULL,
-    idTipRegulacion INT NULL,
-    idAlVenta INT NULL,
-    idAlCompra INT NULL,
-    idPersonal INT NULL,
-    Observaciones NVARCHAR(4000) NULL,
-    NumOficial NVARCHAR(50) NULL
-)
-GO
-CREATE TABLE HisMovMatLinea (
-    idHisMovMatLinea INT NOT NULL PRIMARY KEY,
-    idHisMovMat INT NULL,
-    idMaterial INT NULL,
-    idAlmacen INT NULL,
-    StockAnterior FLOAT NULL,
-    StockActual FLOAT NULL,
-    CantidadDesviacion FLOAT NULL,
-    Observaciones NVARCHAR(4000) NULL
-)
-GO
 INSERT INTO TipRegulacion (idTipRegulacion, DesTipRegulacion) VALUES (0, '')
 GO
 INSERT INTO TipRegulacion (idTipRegulacion, DesTipRegulacion) VALUES (1, 'Inventario')

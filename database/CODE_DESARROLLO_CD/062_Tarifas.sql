@@ -93,9 +93,6 @@ WHERE PryGestion.idPryGestion NOT IN (SELECT idPryGestion FROM TarPryGestion)
 ORDER BY PryGestion.idPryGestion
 GO
 -- PBuscar_Material: the articles to choose from.
-CREATE PROCEDURE PBuscar_Material AS
-SELECT idMaterial, Descripcion, CodigoBarra, Referencia FROM Material ORDER BY idMaterial
-GO
 INSERT INTO Tarifa (idTarifa, Nombre, Activa, Observaciones, FechaRealizacion) VALUES (6000, 'General', 1, '', '01/12/2026')
 GO
 INSERT INTO Tarifa (idTarifa, Nombre, Activa, Observaciones, FechaRealizacion) VALUES (6001, 'Obras', 1, '', '01/12/2026')

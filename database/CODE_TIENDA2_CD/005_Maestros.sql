@@ -1,0 +1,64 @@
+-- Tables that several areas read and write, each created once here.
+CREATE TABLE Almacen (
+    idAlmacen INT NOT NULL PRIMARY KEY,
+    NomAlmacen NVARCHAR(100) NULL,
+    Descripcion NVARCHAR(200) NULL,
+    Activo BIT NULL
+)
+GO
+CREATE TABLE MatAlmacen (
+    idMatAlmacen INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idAlmacen INT NULL,
+    StockSeguridad FLOAT NULL,
+    LoteMin FLOAT NULL,
+    Predeterminado BIT NULL,
+    Inventariado BIT NULL,
+    GestionNumSerie BIT NULL,
+    StockNegativo BIT NULL,
+    GestionPtoPedido BIT NULL,
+    Stock FLOAT NULL
+)
+GO
+CREATE TABLE MatAnexo (
+    idMatAnexo INT NOT NULL PRIMARY KEY,
+    idMaterial INT NULL,
+    idMtrTipo INT NULL,
+    idMtrFamilia INT NULL,
+    idTipUniMedInt INT NULL,
+    idTipUniMedCom INT NULL,
+    idTipUniMedVen INT NULL,
+    StockActual FLOAT NULL,
+    PesoBruto FLOAT NULL,
+    PesoNeto FLOAT NULL,
+    PrecioVenta FLOAT NULL,
+    idTipIva INT NULL,
+    CuentaContableVenta NVARCHAR(50) NULL,
+    PrecMedComp FLOAT NULL,
+    idProveedor INT NULL,
+    PrecUltComp FLOAT NULL,
+    FechaUltComp DATETIME NULL,
+    CuentaContableComp NVARCHAR(50) NULL,
+    idSubFamilia INT NULL,
+    Observaciones NVARCHAR(500) NULL,
+    PrecioVentaIva FLOAT NULL,
+    PrecioCoste FLOAT NULL,
+    GenerarCaracteristicas BIT NULL,
+    Iva BIT NULL,
+    EnAlmacen BIT NULL
+)
+GO
+CREATE TABLE Material (
+    idMaterial INT NOT NULL PRIMARY KEY,
+    Descripcion NVARCHAR(100) NULL,
+    CodigoBarra NVARCHAR(50) NULL,
+    FechaAlta DATETIME NULL,
+    idTipEstadoMaterial INT NULL,
+    Venta BIT NULL,
+    Compra BIT NULL,
+    KitVenta BIT NULL,
+    GestionStock BIT NULL,
+    SubProducto BIT NULL,
+    Referencia NVARCHAR(50) NULL
+)
+GO
