@@ -201,6 +201,9 @@ Partial Class FormFicha
         Me.btnNuevaRela.Top = 175
         Me.btnAceptar.Top = 175
         Me.btnCancelar.Top = 175
+        Me.btnNuevaRela.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
+        Me.btnAceptar.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
+        Me.btnCancelar.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.btnAceptar.Enabled = False
         Me.btnCancelar.Enabled = False
         '

@@ -247,6 +247,8 @@ Public Class FormFicha
                 JTab.TabPages(i).TabVisible = False
             Next
             RefrescarGrid()
+            ' The page's boxes are bound to the first row: its key is the related row the handlers of its boxes read.
+            If dt.Rows.Count > 0 Then idTablaRel = dt.Rows(0)(0)
             Dim pagina As Janus.Windows.UI.Tab.UITabPage = JTab.TabPages(tablaRel)
             ' Una pestaña con Tag -1 es de una sola vez y no se muestra.
             If pagina IsNot Nothing AndAlso CStr(pagina.Tag) <> "-1" Then

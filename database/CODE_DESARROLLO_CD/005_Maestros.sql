@@ -4,10 +4,12 @@ CREATE TABLE Personal (
     idPersonal INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(100) NULL,
     Apellido1 NVARCHAR(100) NULL,
-    Apellido2 NVARCHAR(100) NULL
+    Apellido2 NVARCHAR(100) NULL,
+    PredeterminadoTPV BIT NULL,
+    idTipEstadoPersonal INT NULL
 )
 GO
-INSERT INTO Personal VALUES (1, 'Administrador', 'del', 'Sistema')
+INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (1, 'Administrador', 'del', 'Sistema')
 GO
 CREATE TABLE Material (
     idMaterial INT NOT NULL PRIMARY KEY,

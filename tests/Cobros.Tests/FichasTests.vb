@@ -11,30 +11,10 @@ Public Class FichasTests
         mBD = bd
     End Sub
 
-    Private Function Abrir(Of T As Form)(ByVal ficha As T, ByVal id As Integer) As T
-        Dim f As Object = ficha
-        f.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
-        f.idTabla = id
-        f.CargaFormulario(mBD.Seguridad(), 1)
-        ficha.Show()
-        Application.DoEvents()
-        Return ficha
-    End Function
-
-    Private Shared Function Caja(ByVal ficha As Form, ByVal nombre As String) As Control
-        Return ficha.Controls.Find(nombre, True).Single()
-    End Function
-
-    ''' <summary>A click on row fila of the related tables' list, as the user picks one.</summary>
-    Private Shared Sub MostrarRelacion(ByVal ficha As PREFormFicha.FormFicha, ByVal fila As Integer)
-        ficha.TDBGridBTN.Row = fila
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha.TDBGridBTN, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub FichaMuestraCabeceraYBancosDelCliente()
         EnHiloUI(Sub()
-                     Dim ficha = Abrir(New PRECliente.Cliente_F_General, 1)
+                     Dim ficha = Abrir(New PRECliente.Cliente_F_General, 1, mBD.Seguridad())
                      Assert.Equal("Construcciones Lema", Caja(ficha, "text_1").Text)
                      Assert.Equal("clianexo", ficha.tablaRel)
                      Assert.Equal("B15000001", Caja(ficha, "txtclianexo_3").Text)
@@ -48,7 +28,7 @@ Public Class FichasTests
     <Fact>
     Public Sub FichaGrabaElPrecioDelConcepto()
         EnHiloUI(Sub()
-                     Dim ficha = Abrir(New EvdeLia.CntFacturable_F_General, 2)
+                     Dim ficha = Abrir(New EvdeLia.CntFacturable_F_General, 2, mBD.Seguridad())
                      Assert.Equal("Desplazamiento", Caja(ficha, "text_1").Text)
                      Caja(ficha, "text_2").Text = "18"
                      ficha.MetodoBotonAceptar()
@@ -62,7 +42,7 @@ Public Class FichasTests
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, BancoCliente, idBancoPropio, idTipSituacionCobro, Importe, NumFactura, ImporteFactura) VALUES (1, 1, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema S.L.', 1, 'Banco Norte', 1, 0, 605, 'FV-0001', 1210)")
         EnHiloUI(Sub()
-                     Dim ficha = Abrir(New PREGstCobro.GstCobro_F_General, 1)
+                     Dim ficha = Abrir(New PREGstCobro.GstCobro_F_General, 1, mBD.Seguridad())
                      Assert.Equal("FV-0001", Caja(ficha, "text_15").Text)
                      Assert.Equal("1.210,00", Caja(ficha, "text_16").Text)
                      Assert.Equal("Banco Norte", Caja(ficha, "text_17").Text)
@@ -73,7 +53,7 @@ Public Class FichasTests
     <Fact>
     Public Sub CatalogoListaLosClientesSinElCatalogo()
         EnHiloUI(Sub()
-                     Dim ficha = Abrir(New PRECatalogo.Catalogo_F_General, 1)
+                     Dim ficha = Abrir(New PRECatalogo.Catalogo_F_General, 1, mBD.Seguridad())
                      Assert.Equal("catanexo", ficha.tablaRel)
                      MostrarRelacion(ficha, 2)
                      Assert.Equal("norlcatclli", ficha.tablaRel)

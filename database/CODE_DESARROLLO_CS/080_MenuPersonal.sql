@@ -1,0 +1,37 @@
+-- Area 080 (staff, quality and the accounting exports) on the menu: staff (105) with the related tables its record
+-- form shows.
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8000, 'opPersonal_T_General', 'Personal', '/RECURSOS/IMAGENES/cabecera.png', 5, 9, 1, 2, 'PREPersonal', 1, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8001, 'peranexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8002, 'percliente', 'Clientes', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 2, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8003, 'percontrato', 'Contratos', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 3, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8004, 'perbanco', 'Bancos', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 4, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8005, 'percontacto', 'Contactos', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 5, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8006, 'perdomicilio', 'Domicilios', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 6, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8007, 'perexperienciaprofesional', 'Experiencia profesional', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 7, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8008, 'performacion', 'Formacion', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 8, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8009, 'perincidencia', 'Incidencias', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 9, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8010, 'perperfil', 'Puestos de trabajo', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 10, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8011, 'pervacaciones', 'Vacaciones', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 11, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8012, 'rlpercli', 'Personal Cliente', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 12, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8013, 'percriteriorelacionado', 'Criterios', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 13, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8014, 'pernominas', 'Nominas', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 14, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8015, 'percomision', 'Comisiones', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 15, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
+SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 8000 AND 8099
+GO
