@@ -18,6 +18,10 @@ Public Enum TipTexto
     Derecha = 0
     Descripcion = 0
     Editable = 0
+    ' a course's name, observations and hours (001 Curso_F_General), a quality record's code, names and folder
+    ' (001 ContRegCalidad_F_General): any text
+    Letra = 0
+    Contador = 0
     Escribir = 0
     fijo = 0
     formatos = 0
@@ -87,7 +91,6 @@ Public Enum TipTexto
     PorcentajeConDecimales = 2
     TipDecimal2 = 2
     ' numero entero
-    Contador = 3
     Entero = 3
     Numeros0Decimales = 3
     Numeros_enteros = 3
@@ -95,7 +98,6 @@ Public Enum TipTexto
     ' solo letras
     Aletras = 4
     Alfabetico = 4
-    Letra = 4
     Letras = 4
     Solo_Texto = 4
     SoloLetras = 4

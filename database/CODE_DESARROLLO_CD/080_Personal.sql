@@ -104,7 +104,7 @@ CREATE TABLE PerExperienciaProfesional (
     FechaInicio DATETIME NULL,
     FechaFin DATETIME NULL,
     Empresa NVARCHAR(100) NULL,
-    Puesto NVARCHAR(100) NULL,
+    idPuesto INT NULL,
     Observaciones NVARCHAR(400) NULL
 )
 GO
@@ -194,7 +194,7 @@ CREATE TABLE Puesto (
 )
 GO
 -- PPersonal_F_General: the rows of each related table (@caso) of one staff member: the table's columns first (their
--- index is the box's), then the descriptions the boxes and combos show.
+-- index is the box's), then the descriptions the boxes show (their Tag is the column's index) and the combos'.
 CREATE PROCEDURE PPersonal_F_General @Personal INT, @caso NVARCHAR(50) AS
 IF @caso = 'peranexo'
     SELECT PerAnexo.*, TipIdentificacion.desTipIdentificacion, TipEstadoPersonal.desTipEstadoPersonal, TipEstadoCivil.desTipEstadoCivil,
@@ -206,7 +206,7 @@ IF @caso = 'peranexo'
         LEFT OUTER JOIN TipDepartamento ON PerAnexo.idTipDepartamento = TipDepartamento.idTipDepartamento
     WHERE PerAnexo.idPersonal = @Personal ORDER BY PerAnexo.idPerAnexo
 IF @caso = 'percliente'
-    SELECT PerCliente.*, Cliente.Nombre AS Cliente, PryGestion.Nombre AS Proyecto
+    SELECT PerCliente.*, PryGestion.Nombre AS Proyecto, Cliente.Nombre AS Cliente
     FROM PerCliente LEFT OUTER JOIN Cliente ON PerCliente.idCliente = Cliente.idCliente
         LEFT OUTER JOIN PryGestion ON PerCliente.idPryGestion = PryGestion.idPryGestion
     WHERE PerCliente.idPersonal = @Personal ORDER BY PerCliente.idPerCliente
@@ -228,7 +228,9 @@ IF @caso = 'perdomicilio'
         LEFT OUTER JOIN TipDomicilio ON PerDomicilio.idTipDomicilio = TipDomicilio.idTipDomicilio
     WHERE PerDomicilio.idPersonal = @Personal ORDER BY PerDomicilio.idPerDomicilio
 IF @caso = 'perexperienciaprofesional'
-    SELECT * FROM PerExperienciaProfesional WHERE idPersonal = @Personal ORDER BY idPerExperienciaProfesional
+    SELECT PerExperienciaProfesional.*, Puesto.Nombre AS Puesto
+    FROM PerExperienciaProfesional LEFT OUTER JOIN Puesto ON PerExperienciaProfesional.idPuesto = Puesto.idPuesto
+    WHERE PerExperienciaProfesional.idPersonal = @Personal ORDER BY PerExperienciaProfesional.idPerExperienciaProfesional
 IF @caso = 'performacion'
     SELECT * FROM PerFormacion WHERE idPersonal = @Personal ORDER BY idPerFormacion
 IF @caso = 'perincidencia'
@@ -237,14 +239,14 @@ IF @caso = 'perincidencia'
         LEFT OUTER JOIN TipEstado ON PerIncidencia.idTipEstado = TipEstado.idTipEstado
     WHERE PerIncidencia.idPersonal = @Personal ORDER BY PerIncidencia.idPerIncidencia
 IF @caso = 'perperfil'
-    SELECT PerPerfil.*, TipNivelCompetencia.desTipNivelCompetencia, Puesto.Nombre AS Puesto
+    SELECT PerPerfil.*, Puesto.Nombre AS Puesto, TipNivelCompetencia.desTipNivelCompetencia
     FROM PerPerfil LEFT OUTER JOIN TipNivelCompetencia ON PerPerfil.idTipNivelCompetencia = TipNivelCompetencia.idTipNivelCompetencia
         LEFT OUTER JOIN Puesto ON PerPerfil.idPuesto = Puesto.idPuesto
     WHERE PerPerfil.idPersonal = @Personal ORDER BY PerPerfil.idPerPerfil
 IF @caso = 'pervacaciones'
     SELECT * FROM PerVacaciones WHERE idPersonal = @Personal ORDER BY FechaInicio
 IF @caso = 'rlpercli'
-    SELECT RlPerCli.*, Cliente.Nombre AS Cliente
+    SELECT RlPerCli.*, Cliente.Nombre AS Cliente, Cliente.RazonSocial
     FROM RlPerCli LEFT OUTER JOIN Cliente ON RlPerCli.idCliente = Cliente.idCliente
     WHERE RlPerCli.idPersonal = @Personal ORDER BY RlPerCli.idRlPerCli
 IF @caso = 'percriteriorelacionado'
@@ -252,9 +254,12 @@ IF @caso = 'percriteriorelacionado'
     FROM PerCriterioRelacionado LEFT OUTER JOIN TipCriterio ON PerCriterioRelacionado.idTipCriterio = TipCriterio.idTipCriterio
     WHERE PerCriterioRelacionado.idPersonal = @Personal ORDER BY PerCriterioRelacionado.idPerCriterioRelacionado
 IF @caso = 'pernominas'
-    SELECT PerNominas.*, TipNomina.desTipNomina, TipBanco.desTipBanco
+    SELECT PerNominas.*, TipNomina.desTipNomina, TipBanco.desTipBanco, Propio.desTipBanco AS BancoPropio,
+        CfgBanco.Entidad + ' ' + CfgBanco.Sucursal + ' ' + CfgBanco.DC + ' ' + CfgBanco.Cuenta AS CuentaPropia
     FROM PerNominas LEFT OUTER JOIN TipNomina ON PerNominas.idTipNomina = TipNomina.idTipNomina
         LEFT OUTER JOIN TipBanco ON PerNominas.idTipBanco = TipBanco.idTipBanco
+        LEFT OUTER JOIN CfgBanco ON PerNominas.idCfgBanco = CfgBanco.idCfgBanco
+        LEFT OUTER JOIN TipBanco Propio ON CfgBanco.idTipBanco = Propio.idTipBanco
     WHERE PerNominas.idPersonal = @Personal ORDER BY PerNominas.idPerNominas
 IF @caso = 'percomision'
     SELECT PerComision.*, Cliente.Nombre AS Cliente, MtrTipo.Tipo

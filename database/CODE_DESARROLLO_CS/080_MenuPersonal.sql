@@ -1,5 +1,6 @@
 -- Area 080 (staff, quality and the accounting exports) on the menu: staff (105) with the related tables its record
--- form shows.
+-- form shows; job positions (042), courses (001), process monitoring (046), quality records (001): courses and
+-- records are simple record forms of the program (idCfgTipoFicha 0) under the stock grid of PREFormTablaAdvGrid.
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8000, 'opPersonal_T_General', 'Personal', '/RECURSOS/IMAGENES/cabecera.png', 5, 9, 1, 2, 'PREPersonal', 1, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8001, 'peranexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 1, 3, NULL, NULL, 0)
@@ -31,6 +32,20 @@ GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8014, 'pernominas', 'Nominas', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 14, 3, NULL, NULL, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8015, 'percomision', 'Comisiones', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 15, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8020, 'opPuesto_T_General', 'Puestos de trabajo', '/RECURSOS/IMAGENES/cabecera.png', 5, 9, 2, 2, 'PREPuesto', 1, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8021, 'puecaracteristica', 'Caracteristicas', '/RECURSOS/IMAGENES/cabecera.png', 4, 8020, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8022, 'rlpuecur', 'Cursos', '/RECURSOS/IMAGENES/cabecera.png', 4, 8020, 2, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8023, 'opCurso_T_General', 'Cursos', '/RECURSOS/IMAGENES/cabecera.png', 5, 9, 3, 2, 'PREFormTablaAdvGrid', 0, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8024, 'opSegProceso_T_General', 'Seguimiento de procesos', '/RECURSOS/IMAGENES/cabecera.png', 5, 9, 4, 2, 'PRESegProceso', 1, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8025, 'segindicador', 'Indicadores', '/RECURSOS/IMAGENES/cabecera.png', 4, 8024, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8026, 'opContRegCalidad_T_General', 'Registros de calidad', '/RECURSOS/IMAGENES/cabecera.png', 5, 9, 5, 2, 'PREFormTablaAdvGrid', 0, 0)
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 8000 AND 8099

@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The record forms of area 080 as the main window opens them from their lists (estado modificar, idTabla,
-''' CargaFormulario): the staff member (105 Personal_F_General).
+''' CargaFormulario): the staff member (105 Personal_F_General), the course (001 Curso_F_General), the job position
+''' (042 Puesto_F_General), the process (046 SegProceso_F_General), the quality record (001 ContRegCalidad_F_General).
 ''' </summary>
 <Collection("BaseDatosPersonal")>
 Public Class FichasTests
@@ -29,5 +30,64 @@ Public Class FichasTests
                      ficha.Close()
                  End Sub)
         Assert.Equal(8, CInt(BaseDatosPersonal.Dato("SELECT DiasHabiles FROM PerVacaciones WHERE idPersonal = 8000 AND Descripcion = @p0", "Navidad")))
+    End Sub
+
+    <Fact>
+    Public Sub CursoGrabaSuDuracion()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New EvdeLia.Curso_F_General, 8001, mBD.Seguridad())
+                     Assert.Equal("Soldadura MIG", Caja(ficha, "text_1").Text)
+                     Caja(ficha, "text_5").Text = "64"
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(64.0, CDbl(BaseDatosPersonal.Dato("SELECT DuracionHoras FROM Curso WHERE idCurso = 8001")))
+    End Sub
+
+    <Fact>
+    Public Sub PuestoGanaUnCursoElegido()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPuesto.Puesto_F_General, 8001, mBD.Seguridad())
+                     Assert.Equal("Administrativo", Caja(ficha, "text_1").Text)
+                     MostrarRelacion(ficha, 1)
+                     Assert.Equal("rlpuecur", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtrlpuecur_2").Text = "8001"
+                     ficha.GrabarRelacion()
+                     Assert.Equal("Soldadura MIG", Caja(ficha, "curso_0").Text)
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(1, CInt(BaseDatosPersonal.Dato("SELECT COUNT(*) FROM RlPueCur WHERE idPuesto = 8001 AND idCurso = 8001")))
+    End Sub
+
+    <Fact>
+    Public Sub ProcesoMuestraSusIndicadoresConSuResponsable()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PRESegProceso.SegProceso_F_General, 8000, mBD.Seguridad())
+                     Assert.Equal("segindicador", ficha.tablaRel)
+                     Assert.Equal("Pedidos con retraso", Caja(ficha, "txtsegindicador_3").Text)
+                     Assert.Equal("Lucia", Caja(ficha, "personal_1").Text)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RegistroDeCalidadListaLosArchivosDeSuCarpeta()
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "contregcalidad") & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(carpeta)
+        File.WriteAllText(carpeta & "PNC-001.txt", "")
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New EvdeLia.ContRegCalidad_F_General, 8001, mBD.Seguridad())
+                     Assert.Equal("Papel", Caja(ficha, "text_9").Text)
+                     Caja(ficha, "text_6").Text = carpeta
+                     Caja(ficha, "BtnCargarDatos").PerformClick()
+                     Assert.Equal("PNC-001.txt", Caja(ficha, "TVHistMov").Nodes(0).Nodes(0).Text)
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                 End Sub, avisos)
+        ' The folder of the seed row is missing here: the form says so when it opens.
+        Assert.Contains(avisos, Function(a) a.Contains("/srv/calidad/formacion"))
+        Assert.Equal(carpeta, BaseDatosPersonal.Dato("SELECT LugarAlmacenamiento FROM ContRegCalidad WHERE idContRegCalidad = 8001").ToString)
     End Sub
 End Class
