@@ -223,7 +223,8 @@ CREATE TABLE EmpContabilidad (
     idEmpresa INT NULL,
     DirRutaCuaderno19 NVARCHAR(400) NULL,
     cccompras NVARCHAR(50) NULL,
-    ccventas NVARCHAR(50) NULL
+    ccventas NVARCHAR(50) NULL,
+    CCIVAVenta NVARCHAR(50) NULL
 )
 GO
 -- PCliente_F_General: the rows of each related table (@caso) of one customer: the table's columns first (their

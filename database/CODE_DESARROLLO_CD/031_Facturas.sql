@@ -30,7 +30,8 @@ CREATE TABLE FaVenta (
     idTipDiaPago INT NULL,
     Observaciones NVARCHAR(400) NULL,
     idCliBanco INT NULL,
-    numremesa NVARCHAR(50) NULL
+    numremesa NVARCHAR(50) NULL,
+    Contabilizado BIT NULL
 )
 GO
 CREATE TABLE FaVentaLin (

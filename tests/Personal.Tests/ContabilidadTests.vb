@@ -1,0 +1,56 @@
+''' <summary>
+''' The accounting exports (066 NEGExportarContabilidad) on invoices of the database: Golden from its dialog (054
+''' frmNombreEmpresa, as the action form hands it the rows ticked in PEA_EA_Golden_T_General).
+''' </summary>
+<Collection("BaseDatosPersonal")>
+Public Class ContabilidadTests
+    Private ReadOnly mBD As BaseDatosPersonal
+
+    Public Sub New(ByVal bd As BaseDatosPersonal)
+        mBD = bd
+    End Sub
+
+    ''' <summary>The rows of the action form's grid for the invoices given.</summary>
+    Private Function Facturas(ByVal ParamArray ids() As Integer) As DataTable
+        Dim dt As DataTable = mBD.Consultar("EXEC PEA_EA_Golden_T_General")
+        For Each fila As DataRow In dt.Select("idFaVenta NOT IN (" & String.Join(",", ids) & ")")
+            dt.Rows.Remove(fila)
+        Next
+        Return dt
+    End Function
+
+    <Fact>
+    Public Sub GoldenEscribeLasFacturasYLasDaPorContabilizadas()
+        Dim empresa As String = "P" & Date.Now.ToString("HHmmssfff")
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Using f As New PREEAGolden.frmNombreEmpresa(Facturas(1))
+                         f.Show()
+                         Caja(f, "TxtNomEmpresa").Text = empresa
+                         Caja(f, "TBtnAceptar").PerformClick()
+                     End Using
+                 End Sub, avisos)
+        Assert.Contains(avisos, Function(a) a.Contains("La exportación se ha realizado con éxito"))
+        Dim ruta As String = mBD.Consultar("SELECT DirRutaConta FROM EmpContabilidad").Rows(0)(0).ToString
+        Assert.StartsWith("E      FV-0001V000010511051126    43000001", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".FAC")))
+        Assert.Contains("B15000001", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".CUE")))
+        Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub GoldenNoExportaUnaFacturaSinCuentaDelCliente()
+        Dim ventanas As List(Of String) = Nothing
+        EnHiloUI(Sub()
+                     ' The list of the invoice's empty fields (FrmCamposVacios) opens instead of the export.
+                     Using todas As New Mensajes(True), f As New PREEAGolden.frmNombreEmpresa(Facturas(2))
+                         ventanas = todas.Textos
+                         f.Show()
+                         Caja(f, "TxtNomEmpresa").Text = "SINCUENTA"
+                         Caja(f, "TBtnAceptar").PerformClick()
+                     End Using
+                 End Sub)
+        Assert.Contains(ventanas, Function(a) a.StartsWith("Errores encontrados"))
+        Assert.DoesNotContain(ventanas, Function(a) a.Contains("éxito"))
+        Assert.True(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 2") Is DBNull.Value)
+    End Sub
+End Class
