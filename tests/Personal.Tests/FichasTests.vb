@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The record forms of area 080 as the main window opens them from their lists (estado modificar, idTabla,
 ''' CargaFormulario): the staff member (105 Personal_F_General), the course (001 Curso_F_General), the job position
-''' (042 Puesto_F_General), the process (046 SegProceso_F_General), the quality record (001 ContRegCalidad_F_General).
+''' (042 Puesto_F_General), the process (046 SegProceso_F_General), the quality record (001 ContRegCalidad_F_General);
+''' the quality staff grid (057 CalidadPersonal).
 ''' </summary>
 <Collection("BaseDatosPersonal")>
 Public Class FichasTests
@@ -89,5 +90,21 @@ Public Class FichasTests
         ' The folder of the seed row is missing here: the form says so when it opens.
         Assert.Contains(avisos, Function(a) a.Contains("/srv/calidad/formacion"))
         Assert.Equal(carpeta, BaseDatosPersonal.Dato("SELECT LugarAlmacenamiento FROM ContRegCalidad WHERE idContRegCalidad = 8001").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub PersonalDeCalidadGrabaLaCeldaEditadaEnSuTabla()
+        EnHiloUI(Sub()
+                     Using f As New PreGestionCalidadPersonal.CalidadPersonal
+                         f.Show()
+                         Dim barra = f.Controls.Find("bntBarFicha", True).OfType(Of Janus.Windows.ButtonBar.ButtonBar).Single(Function(b) b.Groups.Count > 0)
+                         Assert.Equal(9, barra.Groups(0).Items.Count)
+                         f.bntBarFicha_SelectingItem(barra, New Janus.Windows.ButtonBar.ItemCancelEventArgs(barra.Groups(0).Items("PrsInterno")))
+                         Dim filas As DataTable = f.TDBGrid1.DataSource
+                         filas.Select("idPrsInterno = 8001")(0)("Cargo") = "Auditor jefe"
+                         f.actualizar()
+                     End Using
+                 End Sub)
+        Assert.Equal("Auditor jefe", BaseDatosPersonal.Dato("SELECT Cargo FROM PrsInterno WHERE idPrsInterno = 8001").ToString)
     End Sub
 End Class
