@@ -48,3 +48,22 @@ INSERT INTO PrsInterno (idPrsInterno, Nombre, Cargo, idPersonal) VALUES (8000, '
 GO
 INSERT INTO PrsInterno (idPrsInterno, Nombre, Cargo, idPersonal) VALUES (8001, 'Andres Soto', 'Auditor interno', 8001)
 GO
+-- Internal audits (001 AuditInt_T_General): date, area audited, description and the internal auditor (PrsInterno).
+CREATE TABLE AuditInt (
+    idAuditInt INT NOT NULL PRIMARY KEY,
+    Fecha DATETIME NULL,
+    Area NVARCHAR(100) NULL,
+    Descripcion NVARCHAR(400) NULL,
+    idPrsInterno INT NULL
+)
+GO
+CREATE PROCEDURE AuditInt_T_General_Todos AS
+SELECT AuditInt.idAuditInt, AuditInt.Fecha, AuditInt.Area, AuditInt.Descripcion, PrsInterno.Nombre AS Auditor
+FROM AuditInt LEFT OUTER JOIN PrsInterno ON AuditInt.idPrsInterno = PrsInterno.idPrsInterno ORDER BY AuditInt.Fecha
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (8005, 1, 'AuditInt_T_General', 'Todos', 1)
+GO
+INSERT INTO AuditInt (idAuditInt, Fecha, Area, Descripcion, idPrsInterno) VALUES (8000, '10/03/2026', 'Compras', 'Evaluacion de proveedores', 8000)
+GO
+INSERT INTO AuditInt (idAuditInt, Fecha, Area, Descripcion, idPrsInterno) VALUES (8001, '15/09/2026', 'Taller', 'Control de equipos de medida', 8001)
+GO

@@ -2,7 +2,7 @@
 ''' The record forms of area 080 as the main window opens them from their lists (estado modificar, idTabla,
 ''' CargaFormulario): the staff member (105 Personal_F_General), the course (001 Curso_F_General), the job position
 ''' (042 Puesto_F_General), the process (046 SegProceso_F_General), the quality record (001 ContRegCalidad_F_General);
-''' the quality staff grid (057 CalidadPersonal).
+''' the quality staff grid (057 CalidadPersonal), the internal audits' list (001 AuditInt_T_General).
 ''' </summary>
 <Collection("BaseDatosPersonal")>
 Public Class FichasTests
@@ -106,5 +106,21 @@ Public Class FichasTests
                      End Using
                  End Sub)
         Assert.Equal("Auditor jefe", BaseDatosPersonal.Dato("SELECT Cargo FROM PrsInterno WHERE idPrsInterno = 8001").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub AuditoriasSeListanConSuAuditor()
+        EnHiloUI(Sub()
+                     Using lista As New EvdeLia.AuditInt_T_General
+                         lista.idConsulta = 8005
+                         lista.NombreForm = lista.Name
+                         lista.DtSeguridad = mBD.Seguridad()
+                         lista.idUsuario = 1
+                         lista.RefrescarGrid()
+                         Dim vista = CType(lista.GC.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                         Assert.Equal(2, vista.RowCount)
+                         Assert.Equal("Andres Soto", vista.GetRowCellValue(1, "Auditor"))
+                     End Using
+                 End Sub)
     End Sub
 End Class
