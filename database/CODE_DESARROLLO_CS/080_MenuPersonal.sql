@@ -1,7 +1,8 @@
 -- Area 080 (staff, quality and the accounting exports) on the menu: staff (105) with the related tables its record
 -- form shows; job positions (042), courses (001), process monitoring (046), quality records (001): courses and
 -- records are simple record forms of the program (idCfgTipoFicha 0) under the stock grid of PREFormTablaAdvGrid;
--- the quality staff grid (057) as a plain form of DLLEXTERNAS; internal audits, a list of the program (type 7); the Golden export (054) under Contabilidad.
+-- the quality staff grid (057) as a plain form of DLLEXTERNAS; internal audits, a list of the program (type 7);
+-- improvement actions (010) with their annex and plan; the Golden export (054) under Contabilidad.
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8000, 'opPersonal_T_General', 'Personal', '/RECURSOS/IMAGENES/cabecera.png', 5, 9, 1, 2, 'PREPersonal', 1, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8001, 'peranexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 1, 3, NULL, NULL, 0)
@@ -51,6 +52,12 @@ GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8027, 'PreGestionCalidadPersonal.CalidadPersonal', 'Personal de calidad', '/RECURSOS/IMAGENES/cabecera.png', 5, 9, 6, 2, 'PreGestionCalidadPersonal', 3, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8028, 'opAuditInt_T_General', 'Auditorias internas', '/RECURSOS/IMAGENES/cabecera.png', 7, 9, 7, 2, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8029, 'opAccMejora_T_General', 'Acciones de mejora', '/RECURSOS/IMAGENES/cabecera.png', 5, 9, 8, 2, 'PREAccMejora', 1, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8030, 'accanexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 8029, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8031, 'accplanaccionseguimiento', 'Plan y seguimiento', '/RECURSOS/IMAGENES/cabecera.png', 4, 8029, 2, 3, NULL, NULL, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8040, 'PREEAGolden.EA_Golden_T_General', 'Exportar a Golden', '/RECURSOS/IMAGENES/cabecera.png', 10, 8, 1, 2, 'PREEAGolden', NULL, 0)
 GO

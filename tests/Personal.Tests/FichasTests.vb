@@ -2,7 +2,8 @@
 ''' The record forms of area 080 as the main window opens them from their lists (estado modificar, idTabla,
 ''' CargaFormulario): the staff member (105 Personal_F_General), the course (001 Curso_F_General), the job position
 ''' (042 Puesto_F_General), the process (046 SegProceso_F_General), the quality record (001 ContRegCalidad_F_General);
-''' the quality staff grid (057 CalidadPersonal), the internal audits' list (001 AuditInt_T_General).
+''' the quality staff grid (057 CalidadPersonal), the internal audits' list (001 AuditInt_T_General),
+''' the improvement action (010 AccMejora_F_General).
 ''' </summary>
 <Collection("BaseDatosPersonal")>
 Public Class FichasTests
@@ -121,6 +122,22 @@ Public Class FichasTests
                          Assert.Equal(2, vista.RowCount)
                          Assert.Equal("Andres Soto", vista.GetRowCellValue(1, "Auditor"))
                      End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AccionDeMejoraMuestraSuAnexoYSuPlan()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREAccMejora.AccMejora_F_General, 8000, mBD.Seguridad())
+                     Assert.Equal("AM-01", Caja(ficha, "text_1").Text)
+                     Assert.Equal("accanexo", ficha.tablaRel)
+                     Assert.Equal("Andres Soto", Caja(ficha, "persresponsable_1").Text)
+                     Assert.Equal("Lucia Moreno", Caja(ficha, "persimplicado_1").Text)
+                     MostrarRelacion(ficha, 1)
+                     Assert.Equal("accplanaccionseguimiento", ficha.tablaRel)
+                     Assert.Equal("Andres", Caja(ficha, "personal_1").Text)
+                     Assert.Equal("Soto", Caja(ficha, "personal_2").Text)
+                     ficha.Close()
                  End Sub)
     End Sub
 End Class
