@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The accounting exports (066 NEGExportarContabilidad) on invoices of the database: Golden from its dialog (054
-''' frmNombreEmpresa, as the action form hands it the rows ticked in PEA_EA_Golden_T_General).
+''' frmNombreEmpresa, as the action form hands it the rows ticked in PEA_EA_Golden_T_General); ContaPlus 2009, which no
+''' screen calls.
 ''' </summary>
 <Collection("BaseDatosPersonal")>
 Public Class ContabilidadTests
@@ -52,5 +53,23 @@ Public Class ContabilidadTests
         Assert.Contains(ventanas, Function(a) a.StartsWith("Errores encontrados"))
         Assert.DoesNotContain(ventanas, Function(a) a.Contains("éxito"))
         Assert.True(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 2") Is DBNull.Value)
+    End Sub
+
+    <Fact>
+    Public Sub ContaPlus2009EscribeElDiarioDeLaFacturaYLaDaPorContabilizada()
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "contaplus" & Date.Now.ToString("HHmmssfff"))
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "UPDATE CfgEmpresa SET DirRutaConta = @p0", carpeta)
+        ' The rows a sales invoices' screen would hand over (the program has none for this export).
+        Dim facturas As DataTable = mBD.Consultar("SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial AS Cliente, " &
+            "FaVenta.RazonSocial AS [Razon Social], CliAnexo.Identificacion AS CIF, ISNULL(FaVenta.Direccion, '') AS domicilio, ISNULL(FaVenta.Poblacion, '') AS Poblacion, " &
+            "ISNULL(FaVenta.Provincia, '') AS Provincia, ISNULL(FaVenta.CP, '') AS CP, CliAnexo.CCCliente, CliAnexo.CCVentas, CliAnexo.CCVentas AS CCVenta, 'Ventas' AS DesCCVentas, '47700000' AS CCIVAVenta, " &
+            "FaVenta.Total AS [Total Factura], FaVenta.BaseImponible, FaVenta.IvaEuros AS [IVA €], 0 AS IRPFEur, TipIva.ValorReal AS TipoIVA, 0 AS ValorReal " &
+            "FROM FaVenta INNER JOIN CliAnexo ON CliAnexo.idCliente = FaVenta.idCliente LEFT OUTER JOIN TipIva ON FaVenta.idTipIva = TipIva.idTipIva " &
+            "WHERE FaVenta.idFaVenta = @p0", 3)
+        EnHiloUI(Sub() Call New NEGExportarContabilidad.SPContaPlus2009Release07().ExportarAContaplus2009(facturas))
+        Dim diario As String = File.ReadAllText(Directory.GetFiles(carpeta, "SPConta2009_Diario*").Single())
+        Assert.Contains("43000001", diario)
+        Assert.Contains("FV-0003", diario)
+        Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 3")))
     End Sub
 End Class
