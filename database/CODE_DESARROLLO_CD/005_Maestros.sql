@@ -5,7 +5,8 @@ CREATE TABLE Personal (
     Nombre NVARCHAR(100) NULL,
     Apellido1 NVARCHAR(100) NULL,
     Apellido2 NVARCHAR(100) NULL,
-    PredeterminadoTPV BIT NULL
+    PredeterminadoTPV BIT NULL,
+    idTipEstadoPersonal INT NULL
 )
 GO
 INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (1, 'Administrador', 'del', 'Sistema')

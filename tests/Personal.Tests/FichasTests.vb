@@ -1,0 +1,143 @@
+''' <summary>
+''' The record forms of area 080 as the main window opens them from their lists (estado modificar, idTabla,
+''' CargaFormulario): the staff member (105 Personal_F_General), the course (001 Curso_F_General), the job position
+''' (042 Puesto_F_General), the process (046 SegProceso_F_General), the quality record (001 ContRegCalidad_F_General);
+''' the quality staff grid (057 CalidadPersonal), the internal audits' list (001 AuditInt_T_General),
+''' the improvement action (010 AccMejora_F_General).
+''' </summary>
+<Collection("BaseDatosPersonal")>
+Public Class FichasTests
+    Private ReadOnly mBD As BaseDatosPersonal
+
+    Public Sub New(ByVal bd As BaseDatosPersonal)
+        mBD = bd
+    End Sub
+
+    <Fact>
+    Public Sub VacacionesCuentanDiasHabilesSinFinesDeSemanaNiFestivos()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPersonal.Personal_F_General, 8000, mBD.Seguridad())
+                     Assert.Equal("Lucia", Caja(ficha, "text_1").Text)
+                     MostrarRelacion(ficha, 10)
+                     Assert.Equal("pervacaciones", ficha.tablaRel)
+                     Assert.Equal("10", Caja(ficha, "txtpervacaciones_6").Text)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtpervacaciones_2").Value = New Date(2026, 12, 21)
+                     Caja(ficha, "txtpervacaciones_3").Value = New Date(2027, 1, 1)
+                     Caja(ficha, "txtpervacaciones_5").Text = "Navidad"
+                     ' 12 days, a weekend (26-27) and two holidays of TipFestivos (25/12, 1/1).
+                     Assert.Equal("12", Caja(ficha, "txtpervacaciones_4").Text)
+                     Assert.Equal("8", Caja(ficha, "txtpervacaciones_6").Text)
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(8, CInt(BaseDatosPersonal.Dato("SELECT DiasHabiles FROM PerVacaciones WHERE idPersonal = 8000 AND Descripcion = @p0", "Navidad")))
+    End Sub
+
+    <Fact>
+    Public Sub CursoGrabaSuDuracion()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New EvdeLia.Curso_F_General, 8001, mBD.Seguridad())
+                     Assert.Equal("Soldadura MIG", Caja(ficha, "text_1").Text)
+                     Caja(ficha, "text_5").Text = "64"
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(64.0, CDbl(BaseDatosPersonal.Dato("SELECT DuracionHoras FROM Curso WHERE idCurso = 8001")))
+    End Sub
+
+    <Fact>
+    Public Sub PuestoGanaUnCursoElegido()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPuesto.Puesto_F_General, 8001, mBD.Seguridad())
+                     Assert.Equal("Administrativo", Caja(ficha, "text_1").Text)
+                     MostrarRelacion(ficha, 1)
+                     Assert.Equal("rlpuecur", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtrlpuecur_2").Text = "8001"
+                     ficha.GrabarRelacion()
+                     Assert.Equal("Soldadura MIG", Caja(ficha, "curso_0").Text)
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(1, CInt(BaseDatosPersonal.Dato("SELECT COUNT(*) FROM RlPueCur WHERE idPuesto = 8001 AND idCurso = 8001")))
+    End Sub
+
+    <Fact>
+    Public Sub ProcesoMuestraSusIndicadoresConSuResponsable()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PRESegProceso.SegProceso_F_General, 8000, mBD.Seguridad())
+                     Assert.Equal("segindicador", ficha.tablaRel)
+                     Assert.Equal("Pedidos con retraso", Caja(ficha, "txtsegindicador_3").Text)
+                     Assert.Equal("Lucia", Caja(ficha, "personal_1").Text)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RegistroDeCalidadListaLosArchivosDeSuCarpeta()
+        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "contregcalidad") & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(carpeta)
+        File.WriteAllText(carpeta & "PNC-001.txt", "")
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New EvdeLia.ContRegCalidad_F_General, 8001, mBD.Seguridad())
+                     Assert.Equal("Papel", Caja(ficha, "text_9").Text)
+                     Caja(ficha, "text_6").Text = carpeta
+                     Caja(ficha, "BtnCargarDatos").PerformClick()
+                     Assert.Equal("PNC-001.txt", Caja(ficha, "TVHistMov").Nodes(0).Nodes(0).Text)
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                 End Sub, avisos)
+        ' The folder of the seed row is missing here: the form says so when it opens.
+        Assert.Contains(avisos, Function(a) a.Contains("/srv/calidad/formacion"))
+        Assert.Equal(carpeta, BaseDatosPersonal.Dato("SELECT LugarAlmacenamiento FROM ContRegCalidad WHERE idContRegCalidad = 8001").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub PersonalDeCalidadGrabaLaCeldaEditadaEnSuTabla()
+        EnHiloUI(Sub()
+                     Using f As New PreGestionCalidadPersonal.CalidadPersonal
+                         f.Show()
+                         Dim barra = f.Controls.Find("bntBarFicha", True).OfType(Of Janus.Windows.ButtonBar.ButtonBar).Single(Function(b) b.Groups.Count > 0)
+                         Assert.Equal(9, barra.Groups(0).Items.Count)
+                         f.bntBarFicha_SelectingItem(barra, New Janus.Windows.ButtonBar.ItemCancelEventArgs(barra.Groups(0).Items("PrsInterno")))
+                         Dim filas As DataTable = f.TDBGrid1.DataSource
+                         filas.Select("idPrsInterno = 8001")(0)("Cargo") = "Auditor jefe"
+                         f.actualizar()
+                     End Using
+                 End Sub)
+        Assert.Equal("Auditor jefe", BaseDatosPersonal.Dato("SELECT Cargo FROM PrsInterno WHERE idPrsInterno = 8001").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub AuditoriasSeListanConSuAuditor()
+        EnHiloUI(Sub()
+                     Using lista As New EvdeLia.AuditInt_T_General
+                         lista.idConsulta = 8005
+                         lista.NombreForm = lista.Name
+                         lista.DtSeguridad = mBD.Seguridad()
+                         lista.idUsuario = 1
+                         lista.RefrescarGrid()
+                         Dim vista = CType(lista.GC.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                         Assert.Equal(2, vista.RowCount)
+                         Assert.Equal("Andres Soto", vista.GetRowCellValue(1, "Auditor"))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AccionDeMejoraMuestraSuAnexoYSuPlan()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREAccMejora.AccMejora_F_General, 8000, mBD.Seguridad())
+                     Assert.Equal("AM-01", Caja(ficha, "text_1").Text)
+                     Assert.Equal("accanexo", ficha.tablaRel)
+                     Assert.Equal("Andres Soto", Caja(ficha, "persresponsable_1").Text)
+                     Assert.Equal("Lucia Moreno", Caja(ficha, "persimplicado_1").Text)
+                     MostrarRelacion(ficha, 1)
+                     Assert.Equal("accplanaccionseguimiento", ficha.tablaRel)
+                     Assert.Equal("Andres", Caja(ficha, "personal_1").Text)
+                     Assert.Equal("Soto", Caja(ficha, "personal_2").Text)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+End Class
