@@ -920,15 +920,6 @@ INSERT INTO TipEstadoStock (idTipEstadoStock, DesTipEstadoStock) VALUES (0, 'Sin
 GO
 INSERT INTO TipEstadoStock (idTipEstadoStock, DesTipEstadoStock) VALUES (1, 'Actualizado')
 GO
-CREATE TABLE TipFirmAprob (
-    idTipFirmAprob INT NOT NULL PRIMARY KEY,
-    desTipFirmAprob NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (0, '')
-GO
-INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (1, 'Aprobado')
-GO
 CREATE TABLE TipFirmReal (
     idTipFirmReal INT NOT NULL PRIMARY KEY,
     desTipFirmReal NVARCHAR(50) NULL
@@ -1042,4 +1033,35 @@ CREATE TABLE HisMovMatLinea (
     CantidadDesviacion FLOAT NULL,
     Observaciones NVARCHAR(4000) NULL
 )
+GO
+CREATE TABLE PerComision (
+    idPerComision INT NOT NULL PRIMARY KEY,
+    idMtrTipo INT NULL,
+    idCliente INT NULL,
+    idPersonal INT NULL,
+    ComisionPor FLOAT NULL,
+    Comision FLOAT NULL
+)
+GO
+CREATE TABLE TipDepartamento (
+    idTipDepartamento INT NOT NULL PRIMARY KEY,
+    desTipDepartamento NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipDepartamento (idTipDepartamento, desTipDepartamento) VALUES (0, 'NO DEFINIDO')
+GO
+INSERT INTO TipDepartamento (idTipDepartamento, desTipDepartamento) VALUES (1, 'Administracion')
+GO
+INSERT INTO TipDepartamento (idTipDepartamento, desTipDepartamento) VALUES (2, 'Taller')
+GO
+CREATE TABLE TipFirmAprob (
+    idTipFirmAprob INT NOT NULL PRIMARY KEY,
+    desTipFirmAprob NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (0, '')
+GO
+INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (1, 'Aprobado')
+GO
+INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (2, 'Responsable de calidad')
 GO

@@ -97,8 +97,6 @@ GO
 -- The units an article is sold, bought and kept in and their factors (articles area: goes with its tables when merged).
 -- The salespeople's commissions by article type and client and the client's salesperson (staff area), the units
 -- of measure and the sizes (articles area), as the invoice line's dialogs read them: they go with those areas' tables.
-CREATE TABLE PerComision (idPerComision INT NOT NULL PRIMARY KEY, idMtrTipo INT NULL, idCliente INT NULL, idPersonal INT NULL, ComisionPor FLOAT NULL)
-GO
 INSERT INTO RlPerCli (idRlPerCli, idCliente, idPersonal) VALUES (2000, 2000, 1)
 GO
 INSERT INTO MtrGrupoTalla (idMtrGrupoTalla, DesMtrGrupoTalla) VALUES (2000, 'Calibres de tornilleria')

@@ -1,8 +1,6 @@
 -- Job positions (042) with their characteristics and courses, courses (001), process monitoring (046) with its
 -- indicators, quality records (001): tables in the order the forms bind them (text_<n> / txt<table>_<n>).
 -- TipFirmAprob: the approval signatures the position's and the process's combos list (the sales area uses it too).
-CREATE TABLE TipFirmAprob (idTipFirmAprob INT NOT NULL PRIMARY KEY, desTipFirmAprob NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipProcesoSeg (idTipProcesoSeg INT NOT NULL PRIMARY KEY, desTipProcesoSeg NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipConservacion (idTipConservacion INT NOT NULL PRIMARY KEY, desTipConservacion NVARCHAR(50) NULL)
@@ -111,12 +109,6 @@ GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (8003, 1, 'SegProceso_T_General', 'Todos', 1)
 GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (8004, 1, 'ContRegCalidad_T_General', 'Todos', 1)
-GO
-INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (0, 'NO DEFINIDO')
-GO
-INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (1, 'Direccion')
-GO
-INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (2, 'Responsable de calidad')
 GO
 INSERT INTO TipProcesoSeg (idTipProcesoSeg, desTipProcesoSeg) VALUES (0, 'NO DEFINIDO')
 GO

@@ -5,8 +5,6 @@ CREATE TABLE TipEstadoPersonal (idTipEstadoPersonal INT NOT NULL PRIMARY KEY, de
 GO
 CREATE TABLE TipPersonal (idTipPersonal INT NOT NULL PRIMARY KEY, desTipPersonal NVARCHAR(50) NULL)
 GO
-CREATE TABLE TipDepartamento (idTipDepartamento INT NOT NULL PRIMARY KEY, desTipDepartamento NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipEstadoCivil (idTipEstadoCivil INT NOT NULL PRIMARY KEY, desTipEstadoCivil NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipContrato (idTipContrato INT NOT NULL PRIMARY KEY, desTipContrato NVARCHAR(50) NULL)
@@ -176,14 +174,6 @@ CREATE TABLE PerNominas (
     ImporteNeto FLOAT NULL
 )
 GO
-CREATE TABLE PerComision (
-    idPerComision INT NOT NULL PRIMARY KEY,
-    idPersonal INT NULL,
-    idCliente INT NULL,
-    idMtrTipo INT NULL,
-    Comision FLOAT NULL
-)
-GO
 CREATE TABLE Puesto (
     idPuesto INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(100) NULL,
@@ -284,12 +274,6 @@ GO
 INSERT INTO TipPersonal (idTipPersonal, desTipPersonal) VALUES (1, 'Interno')
 GO
 INSERT INTO TipPersonal (idTipPersonal, desTipPersonal) VALUES (2, 'Externo')
-GO
-INSERT INTO TipDepartamento (idTipDepartamento, desTipDepartamento) VALUES (0, 'NO DEFINIDO')
-GO
-INSERT INTO TipDepartamento (idTipDepartamento, desTipDepartamento) VALUES (1, 'Administracion')
-GO
-INSERT INTO TipDepartamento (idTipDepartamento, desTipDepartamento) VALUES (2, 'Taller')
 GO
 INSERT INTO TipEstadoCivil (idTipEstadoCivil, desTipEstadoCivil) VALUES (0, 'NO DEFINIDO')
 GO

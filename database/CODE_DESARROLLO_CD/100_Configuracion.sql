@@ -1,10 +1,5 @@
 -- Configuration and tools (area 100): users' agenda visibility and departments (043), counter types and the
 -- counters' list and tables (001 CfgContador), with their saved queries, procedures and first rows.
-CREATE TABLE TipDepartamento (
-    idTipDepartamento INT NOT NULL PRIMARY KEY,
-    desTipDepartamento NVARCHAR(100) NULL
-)
-GO
 CREATE TABLE PerAgeSeg (
     idPerAgeSeg INT NOT NULL PRIMARY KEY,
     idPersonal INT NULL,
@@ -22,12 +17,6 @@ IF @caso = 'cfgcontcampo'
     WHERE idCfgContador = @CfgContador ORDER BY idCfgContCampo
 GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (10000, 1, 'CfgContador_T_General', 'Todos', 1)
-GO
-INSERT INTO TipDepartamento VALUES (0, '')
-GO
-INSERT INTO TipDepartamento VALUES (1, 'Administracion')
-GO
-INSERT INTO TipDepartamento VALUES (2, 'Comercial')
 GO
 INSERT INTO PerAgeSeg VALUES (1, 1, 1)
 GO
