@@ -10,7 +10,7 @@ Imports ComponentFactory.Krypton.Toolkit
 
 Partial Public Class PryGestion_F_General
     Inherits PREFormFicha.FormFicha
-    Dim NGSQL As NEGGeneralAdvGrid.SQL
+    Dim NGSQL As New NEGGeneralAdvGrid.SQL
     Dim ultimoBoton As ComponentFactory.Krypton.Toolkit.KryptonButton
 
     Friend WithEvents personal_10 As CLPTextBox.TextBoxEx

@@ -515,7 +515,8 @@ Public Class General
             Campo = added.Name
             If TypeOf (added) Is CLPTextBox.TextBoxEx Then
                 CType(added, CLPTextBox.TextBoxEx).validar()
-                If CType(added, CLPTextBox.TextBoxEx).validar() = False Then
+                ' Only the boxes saved (txt<tabla>_N) are checked: a name shown beside its id is not saved.
+                If CType(added, CLPTextBox.TextBoxEx).validar() = False OrElse Not UCase(added.Name).StartsWith(UCase(NombreControl) & "_") Then
                     'aqui empieza por _
                     Campo = Campo.Substring(Campo.IndexOf("_"), Campo.Length - Campo.IndexOf("_"))
 

@@ -165,11 +165,26 @@ INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, StockActual, PrecioVent
 GO
 CREATE TABLE PryGestion (
     idPryGestion INT NOT NULL PRIMARY KEY,
+    FechaInicio DATETIME NULL,
+    FechaFinPrevista DATETIME NULL,
+    FechaFin DATETIME NULL,
+    idTipPryGestion INT NULL,
     Nombre NVARCHAR(200) NULL,
-    idCliente INT NULL,
+    DesarrolloBase BIT NULL,
+    Ruta NVARCHAR(500) NULL,
+    Bloqueado BIT NULL,
+    Campo9 NVARCHAR(50) NULL,
+    Campo10 NVARCHAR(50) NULL,
     NumOficial NVARCHAR(50) NULL,
+    idCfgContador INT NULL,
+    idTipEstadoAlVenta INT NULL,
+    CodObraCliente NVARCHAR(50) NULL,
+    Ubicacion NVARCHAR(200) NULL,
+    idTipEstadoPry INT NULL,
     idPresupuesto INT NULL,
-    EstadoProyecto BIT NULL
+    idCliente INT NULL,
+    EstadoProyecto BIT NULL,
+    idTarifa INT NULL
 )
 GO
 INSERT INTO PryGestion (idPryGestion, Nombre, idCliente, NumOficial, EstadoProyecto) VALUES (1, 'Reforma nave', 1, 'PRY-0001', 0)

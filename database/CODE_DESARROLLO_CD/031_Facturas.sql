@@ -30,7 +30,8 @@ CREATE TABLE FaVenta (
     idTipDiaPago INT NULL,
     Observaciones NVARCHAR(400) NULL,
     idCliBanco INT NULL,
-    numremesa NVARCHAR(50) NULL
+    numremesa NVARCHAR(50) NULL,
+    idPryGestion INT NULL
 )
 GO
 CREATE TABLE FaVentaLin (
@@ -102,7 +103,8 @@ CREATE TABLE FaCompra (
     idProveedor INT NULL,
     idCfgContador INT NULL,
     BaseImponible FLOAT NULL,
-    Total FLOAT NULL
+    Total FLOAT NULL,
+    IvaEuros FLOAT NULL
 )
 GO
 INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, BaseImponible, Total) VALUES (1, 'FC-0001', '10/11/2026', 1, 400, 484)

@@ -1,0 +1,213 @@
+-- Area 070 (projects, service, loans, treasury, fixed assets): the projects' record form (014) with its related
+-- tables; the columns of each related table follow the boxes of its tab (txt<tabla>_N is column N).
+CREATE TABLE TipPryGestion (idTipPryGestion INT NOT NULL PRIMARY KEY, desTipPryGestion NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoPry (idTipEstadoPry INT NOT NULL PRIMARY KEY, desTipEstadoPry NVARCHAR(50) NULL)
+GO
+-- TipEstadoAlVenta belongs to delivery notes (area 020); this copy holds the states the project's header combo shows.
+CREATE TABLE TipEstadoAlVenta (idTipEstadoAlVenta INT NOT NULL PRIMARY KEY, desTipEstadoAlVenta NVARCHAR(50) NULL)
+GO
+INSERT INTO TipEstadoAlVenta VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipEstadoAlVenta VALUES (1, 'Facturado')
+GO
+CREATE TABLE TipContrato (idTipContrato INT NOT NULL PRIMARY KEY, desTipContrato NVARCHAR(50) NULL)
+GO
+CREATE TABLE RlPryCli (idRlPryCli INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idCliente INT NULL)
+GO
+CREATE TABLE RlPryPer (idRlPryPer INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idPersonal INT NULL)
+GO
+CREATE TABLE RlPryPro (idRlPryPro INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idProveedor INT NULL)
+GO
+CREATE TABLE PryPersonal (idPryPersonal INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idPersonal INT NULL, Responsable BIT NULL)
+GO
+CREATE TABLE PryContratoMantenimiento (
+    idPryContratoMantenimiento INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    idTipContrato INT NULL,
+    Horas FLOAT NULL,
+    HorasGastadas FLOAT NULL,
+    HorasRestantes FLOAT NULL,
+    TiempoRespuesta NVARCHAR(50) NULL,
+    FechaInicio DATETIME NULL,
+    FechaFin DATETIME NULL,
+    idCliente INT NULL
+)
+GO
+CREATE TABLE PryAnalisis (
+    idPryAnalisis INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    Fecha DATETIME NULL,
+    Nombre NVARCHAR(200) NULL,
+    RutaDocumento NVARCHAR(500) NULL,
+    idPresupuesto INT NULL,
+    idCliente INT NULL
+)
+GO
+CREATE TABLE PryHistoBloqueo (
+    idPryHistoBloqueo INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    Fecha NVARCHAR(20) NULL,
+    Hora NVARCHAR(20) NULL,
+    idCfgUsuario INT NULL,
+    Equipo NVARCHAR(100) NULL,
+    RutaProyecto NVARCHAR(500) NULL
+)
+GO
+CREATE TABLE PryDependencias (idPryDependencias INT NOT NULL PRIMARY KEY, Nombre NVARCHAR(200) NULL, Descripcion NVARCHAR(200) NULL, Ruta NVARCHAR(500) NULL)
+GO
+CREATE TABLE PryDepuracion (idPryDepuracion INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idPryDependencias INT NULL)
+GO
+CREATE TABLE PryAlbaranRecibido (idPryAlbaranRecibido INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idAlVenta INT NULL)
+GO
+CREATE TABLE RlPryPre (
+    idRlPryPre INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    Cantidad FLOAT NULL,
+    idFaVentaLin INT NULL,
+    idFaCompraLin INT NULL,
+    idPreLinea INT NULL,
+    idAlVentaLin INT NULL,
+    idAlCompraLin INT NULL,
+    idPedCompraLinea INT NULL,
+    idPedVentaLinea INT NULL
+)
+GO
+CREATE TABLE ParteTrabajo (
+    idParteTrabajo INT NOT NULL PRIMARY KEY,
+    Horas NVARCHAR(8) NULL,
+    idPryGestion INT NULL,
+    Fecha DATETIME NULL,
+    idPersonal INT NULL,
+    idTarea INT NULL,
+    idTipTarea INT NULL,
+    TotalHorasExtra FLOAT NULL
+)
+GO
+-- FaCompraLin belongs to purchases (area 040); this minimal copy (purchase invoice lines) lets a project sum the
+-- purchase lines linked to it until that area's table is merged.
+CREATE TABLE FaCompraLin (idFaCompraLin INT NOT NULL PRIMARY KEY, idFaCompra INT NULL, Descripcion NVARCHAR(200) NULL, Total FLOAT NULL)
+GO
+INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, Descripcion, Total) VALUES (7000, 1, 'Cable 2,5 mm', 400)
+GO
+INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, Descripcion, Total) VALUES (7001, 2, 'Tubo PVC', 100)
+GO
+INSERT INTO TipPryGestion VALUES (1, 'Obra')
+GO
+INSERT INTO TipPryGestion VALUES (2, 'Desarrollo')
+GO
+INSERT INTO TipEstadoPry VALUES (1, 'Abierto')
+GO
+INSERT INTO TipEstadoPry VALUES (2, 'Cerrado')
+GO
+INSERT INTO TipContrato VALUES (1, 'Bolsa de horas')
+GO
+INSERT INTO TipContrato VALUES (2, 'Anual')
+GO
+INSERT INTO PryDependencias VALUES (1, 'Instalación eléctrica', 'Cuadro y líneas', 'ELECTRICA')
+GO
+INSERT INTO PryDependencias VALUES (2, 'Fontanería', 'Tuberías y desagües', 'FONTANERIA')
+GO
+UPDATE PryGestion SET FechaInicio = '2026-01-10', FechaFinPrevista = '2026-06-30', idTipPryGestion = 1, DesarrolloBase = 1, Bloqueado = 0, idTipEstadoPry = 1, CodObraCliente = 'OB-77', Ubicacion = 'Polígono Sur, nave 4' WHERE idPryGestion = 1
+GO
+UPDATE PryGestion SET FechaInicio = '2026-02-01', FechaFinPrevista = '2026-03-15', idTipPryGestion = 2, DesarrolloBase = 0, Bloqueado = 0, idTipEstadoPry = 1, Ubicacion = 'Calle Mayor 3' WHERE idPryGestion = 2
+GO
+INSERT INTO RlPryCli VALUES (7000, 1, 1)
+GO
+INSERT INTO RlPryCli VALUES (7001, 1, 2)
+GO
+INSERT INTO RlPryPer VALUES (7000, 1, 1)
+GO
+INSERT INTO PryContratoMantenimiento VALUES (7000, 1, 1, 40, 12.5, 27.5, '24 h', '2026-01-10', '2026-12-31', 1)
+GO
+INSERT INTO ParteTrabajo VALUES (7000, '6', 1, '2026-01-12', 1, NULL, NULL, 0)
+GO
+INSERT INTO ParteTrabajo VALUES (7001, '4', 1, '2026-01-13', 1, NULL, NULL, 0)
+GO
+INSERT INTO RlPryPre (idRlPryPre, idPryGestion, Cantidad, idFaVentaLin) SELECT 7000, 1, 1, MIN(idFaVentaLin) FROM FaVentaLin
+GO
+INSERT INTO RlPryPre (idRlPryPre, idPryGestion, Cantidad, idFaCompraLin) VALUES (7001, 1, 1, 7000)
+GO
+UPDATE FaVenta SET idPryGestion = 1 WHERE idFaVenta = 1
+GO
+-- PPryGestion_F_General: the rows of each related table (@caso) of one project: the table's columns first, then
+-- the names the tab's description boxes show.
+CREATE PROCEDURE PPryGestion_F_General @PryGestion INT, @caso NVARCHAR(50) AS
+IF @caso = 'rlprycli'
+    SELECT RlPryCli.*, Cliente.Nombre, Cliente.RazonSocial FROM RlPryCli LEFT OUTER JOIN Cliente ON RlPryCli.idCliente = Cliente.idCliente
+    WHERE RlPryCli.idPryGestion = @PryGestion ORDER BY RlPryCli.idRlPryCli
+IF @caso = 'rlpryper'
+    SELECT RlPryPer.*, Personal.Nombre, Personal.Apellido1, Personal.Apellido2 FROM RlPryPer LEFT OUTER JOIN Personal ON RlPryPer.idPersonal = Personal.idPersonal
+    WHERE RlPryPer.idPryGestion = @PryGestion ORDER BY RlPryPer.idRlPryPer
+IF @caso = 'rlprypro'
+    SELECT RlPryPro.*, Proveedor.Nombre, Proveedor.RazonSocial FROM RlPryPro LEFT OUTER JOIN Proveedor ON RlPryPro.idProveedor = Proveedor.idProveedor
+    WHERE RlPryPro.idPryGestion = @PryGestion ORDER BY RlPryPro.idRlPryPro
+IF @caso = 'prypersonal'
+    SELECT PryPersonal.*, Personal.Nombre + ' ' + Personal.Apellido1 + ' ' + Personal.Apellido2 AS NombreCompleto,
+        Personal.Nombre, Personal.Apellido1, Personal.Apellido2 FROM PryPersonal LEFT OUTER JOIN Personal ON PryPersonal.idPersonal = Personal.idPersonal
+    WHERE PryPersonal.idPryGestion = @PryGestion ORDER BY PryPersonal.idPryPersonal
+IF @caso = 'prycontratomantenimiento'
+    SELECT PryContratoMantenimiento.*, Cliente.Nombre
+    FROM PryContratoMantenimiento LEFT OUTER JOIN Cliente ON PryContratoMantenimiento.idCliente = Cliente.idCliente
+    WHERE PryContratoMantenimiento.idPryGestion = @PryGestion ORDER BY PryContratoMantenimiento.idPryContratoMantenimiento
+IF @caso = 'pryanalisis'
+    SELECT PryAnalisis.*, CAST(NULL AS NVARCHAR(50)) AS Presupuesto, Cliente.RazonSocial FROM PryAnalisis LEFT OUTER JOIN Cliente ON PryAnalisis.idCliente = Cliente.idCliente
+    WHERE PryAnalisis.idPryGestion = @PryGestion ORDER BY PryAnalisis.idPryAnalisis
+IF @caso = 'pryhistobloqueo'
+    SELECT * FROM PryHistoBloqueo WHERE idPryGestion = @PryGestion ORDER BY idPryHistoBloqueo
+IF @caso = 'prydepuracion'
+    SELECT PryDepuracion.*, PryDependencias.Nombre, PryDependencias.Descripcion, PryDependencias.Ruta FROM PryDepuracion LEFT OUTER JOIN PryDependencias ON PryDepuracion.idPryDependencias = PryDependencias.idPryDependencias
+    WHERE PryDepuracion.idPryGestion = @PryGestion ORDER BY PryDepuracion.idPryDepuracion
+IF @caso = 'prypartestrabajo'
+    SELECT ParteTrabajo.idParteTrabajo, ParteTrabajo.Fecha, ParteTrabajo.Horas, Personal.Nombre, Personal.Apellido1
+    FROM ParteTrabajo LEFT OUTER JOIN Personal ON ParteTrabajo.idPersonal = Personal.idPersonal
+    WHERE ParteTrabajo.idPryGestion = @PryGestion ORDER BY ParteTrabajo.Fecha
+IF @caso = 'pryfacturaemitida'
+    SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial, FaVenta.Total FROM FaVenta
+    WHERE FaVenta.idPryGestion = @PryGestion ORDER BY FaVenta.Fecha
+IF @caso = 'pryfacturarecibida'
+    SELECT FaCompra.idFaCompra, FaCompra.NumOficial, FaCompra.Fecha, FaCompra.Total FROM FaCompra
+    WHERE FaCompra.idFaCompra IN (SELECT idFaCompra FROM FaCompraLin WHERE idFaCompraLin IN (SELECT idFaCompraLin FROM RlPryPre WHERE idPryGestion = @PryGestion))
+IF @caso = 'prygestioncobro'
+    SELECT GstCobro.idGstCobro, GstCobro.NumFactura, GstCobro.FechaVencimiento, GstCobro.Importe FROM GstCobro
+    WHERE GstCobro.idFaVenta IN (SELECT idFaVenta FROM FaVenta WHERE idPryGestion = @PryGestion) ORDER BY GstCobro.FechaVencimiento
+GO
+CREATE PROCEDURE PryGestion_T_General_Todos AS
+SELECT PryGestion.idPryGestion, PryGestion.NumOficial, PryGestion.Nombre, Cliente.RazonSocial AS Cliente,
+    PryGestion.FechaInicio, PryGestion.FechaFinPrevista, TipEstadoPry.desTipEstadoPry AS Estado
+FROM PryGestion LEFT OUTER JOIN Cliente ON PryGestion.idCliente = Cliente.idCliente
+    LEFT OUTER JOIN TipEstadoPry ON PryGestion.idTipEstadoPry = TipEstadoPry.idTipEstadoPry
+ORDER BY PryGestion.idPryGestion
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (7000, 1, 'PryGestion_T_General', 'Todos', 1)
+GO
+CREATE PROCEDURE PBuscar_Personal @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idPersonal, Nombre, Apellido1, Apellido2, Nombre + ' ' + Apellido1 + ' ' + Apellido2 AS NombreCompleto FROM Personal ORDER BY Nombre
+GO
+CREATE PROCEDURE PBuscar_PryDependencias @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idPryDependencias, Nombre, Descripcion, Ruta FROM PryDependencias ORDER BY Nombre
+GO
+-- Other expenses (018), read by the VAT (005, 027) and treasury (063) forecasts.
+CREATE TABLE OtrosGastos (
+    idOtrosGastos INT NOT NULL PRIMARY KEY,
+    desOtrosGastos NVARCHAR(200) NULL,
+    Importe FLOAT NULL,
+    FechaVencimiento DATETIME NULL,
+    idFormaPago INT NULL,
+    idBancoPropio INT NULL,
+    CCOtrosGastos NVARCHAR(50) NULL
+)
+GO
+INSERT INTO OtrosGastos (idOtrosGastos, desOtrosGastos, Importe, FechaVencimiento, idFormaPago, idBancoPropio, CCOtrosGastos) VALUES (7000, 'Alquiler oficina', 850, '2026-12-31', 1, 1, '6210000')
+GO
+INSERT INTO OtrosGastos (idOtrosGastos, desOtrosGastos, Importe, FechaVencimiento, idFormaPago, idBancoPropio, CCOtrosGastos) VALUES (7001, 'Seguro furgoneta', 420.5, '2027-01-15', 2, 2, '6250000')
+GO
+-- The quarter's VAT forecast (005, 027) reads the VAT of the purchase invoices and the company's own banks.
+UPDATE FaCompra SET IvaEuros = BaseImponible * 0.21
+GO
+CREATE TABLE EmpBanco (idEmpBanco INT NOT NULL PRIMARY KEY, idTipBanco INT NULL, Predeterminado BIT NULL)
+GO
+INSERT INTO EmpBanco (idEmpBanco, idTipBanco, Predeterminado) VALUES (7000, 1, 1)
+GO
+INSERT INTO EmpBanco (idEmpBanco, idTipBanco, Predeterminado) VALUES (7001, 2, 0)
+GO

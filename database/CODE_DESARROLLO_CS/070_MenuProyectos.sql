@@ -1,0 +1,37 @@
+-- Area 070 (projects, service, loans, treasury, fixed assets) on the menu: projects (014) with the related tables its
+-- record form shows; other expenses (018), the VAT forecasts (027, 005).
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7000, 'opPryGestion_T_General', 'Proyectos', '/RECURSOS/IMAGENES/cabecera.png', 5, 6, 1, 2, 'PREPryGestion', 1, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7001, 'rlprycli', 'Clientes', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7002, 'rlpryper', 'Personal', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 2, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7003, 'rlprypro', 'Proveedores', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 3, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7004, 'prycontratomantenimiento', 'Contrato Mantenimiento', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 4, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7005, 'pryfacturaemitida', 'Facturas Emitidas', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 5, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7006, 'pryfacturarecibida', 'Facturas Recibidas', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 6, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7007, 'prygestioncobro', 'Gestión Cobro', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 7, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7008, 'pryanalisis', 'Análisis', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 8, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7009, 'pryhistobloqueo', 'Histórico Bloqueo', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 9, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7010, 'prydepuracion', 'Depuración', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 10, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7011, 'prypersonal', 'Personal Proyecto', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 11, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7012, 'prypartestrabajo', 'Partes de Trabajo', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 12, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7020, 'PREOtrosGastos.EA_OtrosGastos_T_General', 'Otros Gastos', '/RECURSOS/IMAGENES/cabecera.png', 10, 7, 10, 2, 'PREOtrosGastos', NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7021, 'PREPrevIva.EA_PrevIva_T_General', 'Previsión IVA', '/RECURSOS/IMAGENES/cabecera.png', 5, 7, 11, 2, 'PREPrevIva', 3, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7022, 'PrevIva.PrevIva', 'Previsión IVA (anterior)', '/RECURSOS/IMAGENES/cabecera.png', 5, 7, 12, 2, 'PrevIva', 3, 0)
+GO
+INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
+SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 7000 AND 7099
+GO

@@ -1,0 +1,64 @@
+''' <summary>
+''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
+''' forms of the treasury menu: other expenses (018).
+''' </summary>
+<Collection("BaseDatosProyectos")>
+Public Class ProyectosTests
+    Private ReadOnly mBD As BaseDatosProyectos
+
+    Public Sub New(ByVal bd As BaseDatosProyectos)
+        mBD = bd
+    End Sub
+
+    ' The form's control of that name (its designer field).
+    Private Shared Function Caja(ByVal f As Form, ByVal nombre As String) As Control
+        Return CType(f.GetType.GetProperty(nombre, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(f), Control)
+    End Function
+
+    Private Shared Sub Pulsar(ByVal f As Form, ByVal boton As String)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Caja(f, boton), {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub ProyectoGrabaUnClienteYCalculaSuEstadistica()
+        EnHiloUI(Sub()
+                     Dim ficha As New PREPryGestion.PryGestion_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+                     ficha.idTabla = 1
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     Assert.Equal("Reforma nave", Caja(ficha, "text_5").Text)
+                     Assert.Equal("rlprycli", ficha.tablaRel)
+                     ' A new customer row: its id box and, beside it, the name the search shows (not saved).
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtrlprycli_2").Text = "2"
+                     Caja(ficha, "cliente_1").Text = "Ana Torres"
+                     ficha.GrabarRelacion()
+                     ' Sales lines 1210, purchase lines 400, 10 hours of work reports.
+                     Pulsar(ficha, "BtnMostarEstadistica")
+                     Assert.Equal("810", Caja(ficha, "txtTotFL").Text)
+                     Assert.Equal("10", Caja(ficha, "txtHorasImputadas").Text)
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(2, CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM RlPryCli WHERE idPryGestion = @p0 AND idCliente = @p1", 1, 2)))
+    End Sub
+
+    <Fact>
+    Public Sub OtrosGastosGrabaUnGastoNuevo()
+        EnHiloUI(Sub()
+                     Dim f As New PREOtrosGastos.EA_OtrosGastos_T_General
+                     f.Show()
+                     Application.DoEvents()
+                     Pulsar(f, "BtnNewGasto")
+                     Assert.Equal("7002", Caja(f, "txtOtrosGastos_0").Text)
+                     Caja(f, "txtOtrosGastos_1").Text = "Gestoría"
+                     Caja(f, "txtOtrosGastos_2").Text = "120,5"
+                     Caja(f, "txtOtrosGastos_4").Text = "1"
+                     Caja(f, "txtOtrosGastos_6").Text = "1"
+                     Pulsar(f, "BtnNewGastoOK")
+                     f.Close()
+                 End Sub)
+        Assert.Equal(120.5, CDbl(BaseDatosProyectos.Dato("SELECT Importe FROM OtrosGastos WHERE desOtrosGastos = @p0", "Gestoría")))
+    End Sub
+End Class
