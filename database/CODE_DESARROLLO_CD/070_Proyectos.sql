@@ -207,7 +207,10 @@ UPDATE FaCompra SET IvaEuros = BaseImponible * 0.21
 GO
 CREATE TABLE EmpBanco (idEmpBanco INT NOT NULL PRIMARY KEY, idTipBanco INT NULL, Predeterminado BIT NULL)
 GO
-INSERT INTO EmpBanco (idEmpBanco, idTipBanco, Predeterminado) VALUES (7000, 1, 1)
+INSERT INTO EmpBanco (idEmpBanco, idTipBanco, Predeterminado) VALUES (1, 1, 1)
 GO
-INSERT INTO EmpBanco (idEmpBanco, idTipBanco, Predeterminado) VALUES (7001, 2, 0)
+INSERT INTO EmpBanco (idEmpBanco, idTipBanco, Predeterminado) VALUES (2, 2, 0)
+GO
+-- A summer purchase invoice: its quarter has more VAT to deduct than to pay.
+INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, BaseImponible, Total, IvaEuros) VALUES (7000, 'FC-7000', '10/08/2026', 1, 2000, 2420, 420)
 GO

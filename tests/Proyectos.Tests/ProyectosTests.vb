@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
-''' forms of the treasury menu: other expenses (018).
+''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027).
 ''' </summary>
 <Collection("BaseDatosProyectos")>
 Public Class ProyectosTests
@@ -51,7 +51,7 @@ Public Class ProyectosTests
                      f.Show()
                      Application.DoEvents()
                      Pulsar(f, "BtnNewGasto")
-                     Assert.Equal("7002", Caja(f, "txtOtrosGastos_0").Text)
+                     Assert.Equal(CStr(CInt(BaseDatosProyectos.Dato("SELECT MAX(idOtrosGastos) FROM OtrosGastos")) + 1), Caja(f, "txtOtrosGastos_0").Text)
                      Caja(f, "txtOtrosGastos_1").Text = "Gestoría"
                      Caja(f, "txtOtrosGastos_2").Text = "120,5"
                      Caja(f, "txtOtrosGastos_4").Text = "1"
@@ -60,5 +60,21 @@ Public Class ProyectosTests
                      f.Close()
                  End Sub)
         Assert.Equal(120.5, CDbl(BaseDatosProyectos.Dato("SELECT Importe FROM OtrosGastos WHERE desOtrosGastos = @p0", "Gestoría")))
+    End Sub
+    <Fact>
+    Public Sub PrevisionIvaDelTrimestreSeGuardaComoOtroGasto()
+        EnHiloUI(Sub()
+                     Dim f As New PREPrevIva.EA_PrevIva_T_General
+                     f.Show()
+                     Application.DoEvents()
+                     Caja(f, "cmbTrimestre").Text = "3er TRIMESTRE"
+                     Caja(f, "cmbAnyo").Text = "2026"
+                     Pulsar(f, "Btn_Calcular")
+                     Assert.Equal("420", Caja(f, "txtTotal").Text)
+                     Pulsar(f, "BtnOtrosGastos")
+                     Pulsar(f, "Btn_ok")
+                     f.Close()
+                 End Sub)
+        Assert.Equal(420.0, CDbl(BaseDatosProyectos.Dato("SELECT Importe FROM OtrosGastos WHERE desOtrosGastos LIKE @p0", "IVA DEL 3er TRIMESTRE%")))
     End Sub
 End Class
