@@ -214,3 +214,65 @@ GO
 -- A summer purchase invoice: its quarter has more VAT to deduct than to pay.
 INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, BaseImponible, Total, IvaEuros) VALUES (7000, 'FC-7000', '10/08/2026', 1, 2000, 2420, 420)
 GO
+-- Treasury forecast (063): collections, payments, other expenses, payrolls and balancing movements by own bank and date.
+-- GstPago belongs to purchases (area 040) and PerAnexo / PerNominas to staff (area 080): these are minimal copies with
+-- the columns the forecast reads, until those areas' tables are merged.
+CREATE TABLE TipSituacionPago (idTipSituacionPago INT NOT NULL PRIMARY KEY, DesTipSituacionPago NVARCHAR(50) NULL)
+GO
+CREATE TABLE GstPago (
+    idGstPago INT NOT NULL PRIMARY KEY,
+    idFaCompra INT NULL,
+    NumFactura NVARCHAR(50) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    FechaVencimiento DATETIME NULL,
+    idCfgBanco INT NULL,
+    idTipSituacionPago INT NULL,
+    Importe FLOAT NULL,
+    ImporteFactura FLOAT NULL
+)
+GO
+CREATE TABLE PerAnexo (idPersonal INT NULL, idTipEstadoPersonal INT NULL)
+GO
+CREATE TABLE PerNominas (idPersonal INT NULL, FechaInicio DATETIME NULL, FechaVencimiento DATETIME NULL, ImporteBruto FLOAT NULL, ImporteDeducir FLOAT NULL, ImporteNeto FLOAT NULL)
+GO
+CREATE TABLE MovCuadre (
+    idMovCuadre INT NOT NULL PRIMARY KEY,
+    desMovCuadre NVARCHAR(200) NULL,
+    Importe FLOAT NULL,
+    FechaMovCuadre DATETIME NULL,
+    idPersonal INT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    idTipBanco INT NULL
+)
+GO
+INSERT INTO TipSituacionPago VALUES (0, 'PENDIENTE')
+GO
+INSERT INTO TipSituacionPago VALUES (1, 'PAGADO')
+GO
+INSERT INTO CfgBanco (idCfgBanco, idTipBanco, Entidad, Sucursal, DC, Cuenta, Predeterminado) VALUES (7000, 2, '0049', '0002', '34', '0000654321', 0)
+GO
+INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idCliente, RazonSocial, idTipSituacionCobro, Importe, NumFactura, ImporteFactura, idCfgBanco) VALUES (7000, 1, '05/11/2026', '20/12/2026', 1, 'Construcciones Lema S.L.', 0, 1210, 'FV-0001', 1210, 1)
+GO
+INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idCliente, RazonSocial, idTipSituacionCobro, Importe, NumFactura, ImporteFactura, idCfgBanco) VALUES (7001, 2, '20/11/2026', '22/12/2026', 2, 'Ana Torres Gil', 0, 242, 'FV-0002', 242, 7000)
+GO
+INSERT INTO GstPago (idGstPago, idFaCompra, NumFactura, RazonSocial, FechaVencimiento, idCfgBanco, idTipSituacionPago, Importe, ImporteFactura) VALUES (7000, 1, 'FC-0001', 'Suministros Norte', '18/12/2026', 1, 0, 484, 484)
+GO
+INSERT INTO GstPago (idGstPago, idFaCompra, NumFactura, RazonSocial, FechaVencimiento, idCfgBanco, idTipSituacionPago, Importe, ImporteFactura) VALUES (7001, 2, 'FC-0002', 'Maderas Sur', '28/12/2026', 7000, 0, 121, 121)
+GO
+INSERT INTO PerAnexo (idPersonal, idTipEstadoPersonal) VALUES (1, 1)
+GO
+INSERT INTO PerNominas (idPersonal, FechaInicio, FechaVencimiento, ImporteBruto, ImporteDeducir, ImporteNeto) VALUES (1, '01/12/2026', '29/12/2026', 1800, 300, 1500)
+GO
+INSERT INTO MovCuadre (idMovCuadre, desMovCuadre, Importe, FechaMovCuadre, idPersonal, Observaciones, idTipBanco) VALUES (7000, 'Traspaso entre cuentas', 300, '15/12/2026', 1, 'Cubre la nómina', 1)
+GO
+-- The forecast's grid when it opens: collections and payments due between the two dates, with their own bank.
+CREATE PROCEDURE PEA_EA_PrevTesoreria_T_General @fechaIni DATETIME, @fechaFin DATETIME AS
+SELECT GstCobro.idGstCobro, 'COBRO' AS 'Pagos/Cobros', GstCobro.NumFactura, GstCobro.FechaVencimiento, GstCobro.RazonSocial,
+    TipBanco.DesTipBanco, GstCobro.Importe
+FROM GstCobro LEFT OUTER JOIN CfgBanco ON GstCobro.idCfgBanco = CfgBanco.idCfgBanco LEFT OUTER JOIN TipBanco ON CfgBanco.idTipBanco = TipBanco.idTipBanco
+WHERE GstCobro.FechaVencimiento BETWEEN @fechaIni AND @fechaFin
+UNION
+SELECT GstPago.idGstPago, 'PAGO', GstPago.NumFactura, GstPago.FechaVencimiento, GstPago.RazonSocial, TipBanco.DesTipBanco, GstPago.Importe
+FROM GstPago LEFT OUTER JOIN CfgBanco ON GstPago.idCfgBanco = CfgBanco.idCfgBanco LEFT OUTER JOIN TipBanco ON CfgBanco.idTipBanco = TipBanco.idTipBanco
+WHERE GstPago.FechaVencimiento BETWEEN @fechaIni AND @fechaFin
+GO

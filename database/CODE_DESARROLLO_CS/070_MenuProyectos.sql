@@ -1,5 +1,6 @@
 -- Area 070 (projects, service, loans, treasury, fixed assets) on the menu: projects (014) with the related tables its
--- record form shows; other expenses (018), the VAT forecasts (027, 005).
+-- record form shows; other expenses (018), the VAT forecasts (027, 005), the treasury
+-- forecast (063).
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7000, 'opPryGestion_T_General', 'Proyectos', '/RECURSOS/IMAGENES/cabecera.png', 5, 6, 1, 2, 'PREPryGestion', 1, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7001, 'rlprycli', 'Clientes', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 1, 3, NULL, NULL, 0)
@@ -31,6 +32,8 @@ GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7021, 'PREPrevIva.EA_PrevIva_T_General', 'Previsión IVA', '/RECURSOS/IMAGENES/cabecera.png', 5, 7, 11, 2, 'PREPrevIva', 3, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7022, 'PrevIva.PrevIva', 'Previsión IVA (anterior)', '/RECURSOS/IMAGENES/cabecera.png', 5, 7, 12, 2, 'PrevIva', 3, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7023, 'PREPrevTesoreria.EA_PrevTesoreria_T_General', 'Previsión Tesorería', '/RECURSOS/IMAGENES/cabecera.png', 10, 7, 13, 2, 'PREPrevTesoreria', NULL, 0)
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 7000 AND 7099

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
-''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027).
+''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063).
 ''' </summary>
 <Collection("BaseDatosProyectos")>
 Public Class ProyectosTests
@@ -76,5 +76,21 @@ Public Class ProyectosTests
                      f.Close()
                  End Sub)
         Assert.Equal(420.0, CDbl(BaseDatosProyectos.Dato("SELECT Importe FROM OtrosGastos WHERE desOtrosGastos LIKE @p0", "IVA DEL 3er TRIMESTRE%")))
+    End Sub
+    <Fact>
+    Public Sub PrevisionTesoreriaSumaCobrosPagosYNominasDelBanco()
+        EnHiloUI(Sub()
+                     Dim f As New PREPrevTesoreria.EA_PrevTesoreria_T_General
+                     f.Show()
+                     Application.DoEvents()
+                     Caja(f, "cmbBancoPropio").Text = "Banco Norte"
+                     CType(Caja(f, "FeInicioV"), DateTimePicker).Value = New Date(2026, 12, 1)
+                     CType(Caja(f, "FeFinV"), DateTimePicker).Value = New Date(2026, 12, 31)
+                     Pulsar(f, "BtnFiltrar")
+                     Assert.Equal("1210", Caja(f, "txtCobroP").Text)
+                     Assert.Equal("484", Caja(f, "txtPagosP").Text)
+                     Assert.Equal("1500", Caja(f, "txtNominas").Text)
+                     f.Close()
+                 End Sub)
     End Sub
 End Class
