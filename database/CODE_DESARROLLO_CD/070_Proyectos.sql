@@ -231,7 +231,7 @@ CREATE TABLE GstPago (
     ImporteFactura FLOAT NULL
 )
 GO
-CREATE TABLE PerAnexo (idPersonal INT NULL, idTipEstadoPersonal INT NULL)
+CREATE TABLE PerAnexo (idPersonal INT NULL, idTipEstadoPersonal INT NULL, idTipPersonal INT NULL)
 GO
 CREATE TABLE PerNominas (idPersonal INT NULL, FechaInicio DATETIME NULL, FechaVencimiento DATETIME NULL, ImporteBruto FLOAT NULL, ImporteDeducir FLOAT NULL, ImporteNeto FLOAT NULL)
 GO
@@ -259,7 +259,7 @@ INSERT INTO GstPago (idGstPago, idFaCompra, NumFactura, RazonSocial, FechaVencim
 GO
 INSERT INTO GstPago (idGstPago, idFaCompra, NumFactura, RazonSocial, FechaVencimiento, idCfgBanco, idTipSituacionPago, Importe, ImporteFactura) VALUES (7001, 2, 'FC-0002', 'Maderas Sur', '28/12/2026', 7000, 0, 121, 121)
 GO
-INSERT INTO PerAnexo (idPersonal, idTipEstadoPersonal) VALUES (1, 1)
+INSERT INTO PerAnexo (idPersonal, idTipEstadoPersonal, idTipPersonal) VALUES (1, 1, 2)
 GO
 INSERT INTO PerNominas (idPersonal, FechaInicio, FechaVencimiento, ImporteBruto, ImporteDeducir, ImporteNeto) VALUES (1, '01/12/2026', '29/12/2026', 1800, 300, 1500)
 GO
@@ -275,4 +275,30 @@ UNION
 SELECT GstPago.idGstPago, 'PAGO', GstPago.NumFactura, GstPago.FechaVencimiento, GstPago.RazonSocial, TipBanco.DesTipBanco, GstPago.Importe
 FROM GstPago LEFT OUTER JOIN CfgBanco ON GstPago.idCfgBanco = CfgBanco.idCfgBanco LEFT OUTER JOIN TipBanco ON CfgBanco.idTipBanco = TipBanco.idTipBanco
 WHERE GstPago.FechaVencimiento BETWEEN @fechaIni AND @fechaFin
+GO
+-- Internal hourly cost (001): general expenses of a period plus the direct workers' payrolls, over their hours.
+-- PerContrato belongs to staff (area 080): a minimal copy with the contract dates the cost reads.
+CREATE TABLE PerContrato (idPersonal INT NULL, FecInicio DATETIME NULL, FecFin DATETIME NULL)
+GO
+CREATE TABLE TipGastosGenerales (idTipGastosGenerales INT NOT NULL PRIMARY KEY, desTipGastosGenerales NVARCHAR(100) NULL)
+GO
+CREATE TABLE GastosGenerales (
+    idGastosGenerales INT NOT NULL PRIMARY KEY,
+    desGastosGenerales NVARCHAR(200) NULL,
+    idTipGastosGenerales INT NULL,
+    Importe FLOAT NULL,
+    Fecha DATETIME NULL,
+    idTipPeriodo INT NULL,
+    ImporteAnual FLOAT NULL
+)
+GO
+INSERT INTO PerContrato (idPersonal, FecInicio, FecFin) VALUES (1, '01/01/2026', '31/12/2027')
+GO
+INSERT INTO TipGastosGenerales VALUES (1, 'Suministros')
+GO
+INSERT INTO TipGastosGenerales VALUES (2, 'Alquileres')
+GO
+INSERT INTO GastosGenerales VALUES (1, 'Luz del taller', 1, 400, '10/12/2026', 3000, 4800)
+GO
+INSERT INTO GastosGenerales VALUES (2, 'Alquiler nave', 2, 850, '01/12/2026', 3000, 10200)
 GO

@@ -1,6 +1,6 @@
 -- Area 070 (projects, service, loans, treasury, fixed assets) on the menu: projects (014) with the related tables its
 -- record form shows; other expenses (018), the VAT forecasts (027, 005), the treasury
--- forecast (063).
+-- forecast (063), the internal hourly cost (001).
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7000, 'opPryGestion_T_General', 'Proyectos', '/RECURSOS/IMAGENES/cabecera.png', 5, 6, 1, 2, 'PREPryGestion', 1, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7001, 'rlprycli', 'Clientes', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 1, 3, NULL, NULL, 0)
@@ -34,6 +34,8 @@ GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7022, 'PrevIva.PrevIva', 'Previsión IVA (anterior)', '/RECURSOS/IMAGENES/cabecera.png', 5, 7, 12, 2, 'PrevIva', 3, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7023, 'PREPrevTesoreria.EA_PrevTesoreria_T_General', 'Previsión Tesorería', '/RECURSOS/IMAGENES/cabecera.png', 10, 7, 13, 2, 'PREPrevTesoreria', NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7024, 'EA_CosteHoraInterno_T_General', 'Coste hora interno', '/RECURSOS/IMAGENES/cabecera.png', 6, 7, 14, 2, NULL, NULL, 0)
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 7000 AND 7099

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
-''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063).
+''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001).
 ''' </summary>
 <Collection("BaseDatosProyectos")>
 Public Class ProyectosTests
@@ -90,6 +90,22 @@ Public Class ProyectosTests
                      Assert.Equal("1210", Caja(f, "txtCobroP").Text)
                      Assert.Equal("484", Caja(f, "txtPagosP").Text)
                      Assert.Equal("1500", Caja(f, "txtNominas").Text)
+                     f.Close()
+                 End Sub)
+    End Sub
+    <Fact>
+    Public Sub CosteHoraInternoDeUnPeriodo()
+        EnHiloUI(Sub()
+                     Dim f As New EvdeLia.EA_CosteHoraInterno_T_General
+                     f.Show()
+                     Application.DoEvents()
+                     Caja(f, "CmbFiltro_0").Text = "C.H.I. Entre 2 Fechas"
+                     CType(Caja(f, "txtFiltro_1"), DateTimePicker).Value = New Date(2026, 12, 1)
+                     CType(Caja(f, "txtFiltro_2"), DateTimePicker).Value = New Date(2026, 12, 31)
+                     Pulsar(f, "BtnFiltro")
+                     ' (1800 salaries + 300 social security + 1250 expenses) / (1 worker * 1756 hours).
+                     Assert.Equal("1250", Caja(f, "txtFormula_2").Text)
+                     Assert.Equal(1.9077, CDbl(Caja(f, "txtFormula_5").Text), 4)
                      f.Close()
                  End Sub)
     End Sub
