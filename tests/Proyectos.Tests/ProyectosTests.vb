@@ -15,6 +15,12 @@ Public Class ProyectosTests
         Return CType(f.GetType.GetProperty(nombre, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(f), Control)
     End Function
 
+    ' December 2026 in the period's two date boxes.
+    Private Shared Sub Diciembre(ByVal f As Form, ByVal desde As String, ByVal hasta As String)
+        CType(Caja(f, desde), DateTimePicker).Value = New Date(2026, 12, 1)
+        CType(Caja(f, hasta), DateTimePicker).Value = New Date(2026, 12, 31)
+    End Sub
+
     Private Shared Sub Pulsar(ByVal f As Form, ByVal boton As String)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Caja(f, boton), {EventArgs.Empty})
     End Sub
@@ -84,8 +90,7 @@ Public Class ProyectosTests
                      f.Show()
                      Application.DoEvents()
                      Caja(f, "cmbBancoPropio").Text = "Banco Norte"
-                     CType(Caja(f, "FeInicioV"), DateTimePicker).Value = New Date(2026, 12, 1)
-                     CType(Caja(f, "FeFinV"), DateTimePicker).Value = New Date(2026, 12, 31)
+                     Diciembre(f, "FeInicioV", "FeFinV")
                      Pulsar(f, "BtnFiltrar")
                      Assert.Equal("1210", Caja(f, "txtCobroP").Text)
                      Assert.Equal("484", Caja(f, "txtPagosP").Text)
@@ -100,8 +105,7 @@ Public Class ProyectosTests
                      f.Show()
                      Application.DoEvents()
                      Caja(f, "CmbFiltro_0").Text = "C.H.I. Entre 2 Fechas"
-                     CType(Caja(f, "txtFiltro_1"), DateTimePicker).Value = New Date(2026, 12, 1)
-                     CType(Caja(f, "txtFiltro_2"), DateTimePicker).Value = New Date(2026, 12, 31)
+                     Diciembre(f, "txtFiltro_1", "txtFiltro_2")
                      Pulsar(f, "BtnFiltro")
                      ' (1800 salaries + 300 social security + 1250 expenses) / (1 worker * 1756 hours).
                      Assert.Equal("1250", Caja(f, "txtFormula_2").Text)
