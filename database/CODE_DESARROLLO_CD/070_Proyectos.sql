@@ -19,7 +19,7 @@ CREATE TABLE RlPryPer (idRlPryPer INT NOT NULL PRIMARY KEY, idPryGestion INT NUL
 GO
 CREATE TABLE RlPryPro (idRlPryPro INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idProveedor INT NULL)
 GO
-CREATE TABLE PryPersonal (idPryPersonal INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idPersonal INT NULL, Responsable BIT NULL)
+CREATE TABLE PryPersonal (idPryPersonal INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idPersonal INT NULL, Responsable BIT NULL DEFAULT 0)
 GO
 CREATE TABLE PryContratoMantenimiento (
     idPryContratoMantenimiento INT NOT NULL PRIMARY KEY,
@@ -131,7 +131,7 @@ GO
 UPDATE FaVenta SET idPryGestion = 1 WHERE idFaVenta = 1
 GO
 -- PPryGestion_F_General: the rows of each related table (@caso) of one project: the table's columns first, then
--- the names the tab's description boxes show.
+-- the names the tab's description boxes show, then des<Tip...> for each combo.
 CREATE PROCEDURE PPryGestion_F_General @PryGestion INT, @caso NVARCHAR(50) AS
 IF @caso = 'rlprycli'
     SELECT RlPryCli.*, Cliente.Nombre, Cliente.RazonSocial FROM RlPryCli LEFT OUTER JOIN Cliente ON RlPryCli.idCliente = Cliente.idCliente
@@ -147,8 +147,9 @@ IF @caso = 'prypersonal'
         Personal.Nombre, Personal.Apellido1, Personal.Apellido2 FROM PryPersonal LEFT OUTER JOIN Personal ON PryPersonal.idPersonal = Personal.idPersonal
     WHERE PryPersonal.idPryGestion = @PryGestion ORDER BY PryPersonal.idPryPersonal
 IF @caso = 'prycontratomantenimiento'
-    SELECT PryContratoMantenimiento.*, Cliente.Nombre
+    SELECT PryContratoMantenimiento.*, Cliente.Nombre, TipContrato.desTipContrato
     FROM PryContratoMantenimiento LEFT OUTER JOIN Cliente ON PryContratoMantenimiento.idCliente = Cliente.idCliente
+        LEFT OUTER JOIN TipContrato ON PryContratoMantenimiento.idTipContrato = TipContrato.idTipContrato
     WHERE PryContratoMantenimiento.idPryGestion = @PryGestion ORDER BY PryContratoMantenimiento.idPryContratoMantenimiento
 IF @caso = 'pryanalisis'
     SELECT PryAnalisis.*, CAST(NULL AS NVARCHAR(50)) AS Presupuesto, Cliente.RazonSocial FROM PryAnalisis LEFT OUTER JOIN Cliente ON PryAnalisis.idCliente = Cliente.idCliente
@@ -301,4 +302,148 @@ GO
 INSERT INTO GastosGenerales VALUES (1, 'Luz del taller', 1, 400, '10/12/2026', 3000, 4800)
 GO
 INSERT INTO GastosGenerales VALUES (2, 'Alquiler nave', 2, 850, '01/12/2026', 3000, 10200)
+GO
+-- Fixed assets (056): the asset and its purchase, warranty, breakdowns, maintenance planned and done.
+CREATE TABLE TipFamiliaInmovilizado (idTipFamiliaInmovilizado INT NOT NULL PRIMARY KEY, desTipFamiliaInmovilizado NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoInmControlAveria (idTipEstadoInmControlAveria INT NOT NULL PRIMARY KEY, desTipEstadoInmControlAveria NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipAveria (idTipAveria INT NOT NULL PRIMARY KEY, desTipAveria NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipMantenimiento (idTipMantenimiento INT NOT NULL PRIMARY KEY, desTipMantenimiento NVARCHAR(50) NULL)
+GO
+CREATE TABLE Inmovilizado (idInmovilizado INT NOT NULL PRIMARY KEY, Referencia NVARCHAR(50) NULL, Nombre NVARCHAR(200) NULL, idTipFamiliaInmovilizado INT NULL)
+GO
+CREATE TABLE InmAnexo (
+    idInmAnexo INT NOT NULL PRIMARY KEY,
+    idInmovilizado INT NULL,
+    idProveedor INT NULL,
+    FechaCompra DATETIME NULL,
+    Dependencia BIT NULL DEFAULT 0,
+    idAlCompraCab INT NULL,
+    idFaCompra INT NULL,
+    Compra FLOAT NULL,
+    idTipIva INT NULL,
+    Notas NVARCHAR(500) NULL,
+    Total FLOAT NULL
+)
+GO
+CREATE TABLE InmGarantia (
+    idInmGarantia INT NOT NULL PRIMARY KEY,
+    idInmovilizado INT NULL,
+    NombreServicio NVARCHAR(200) NULL,
+    Direccion NVARCHAR(200) NULL,
+    Observaciones NVARCHAR(500) NULL,
+    Condiciones NVARCHAR(500) NULL,
+    Email NVARCHAR(100) NULL,
+    Telefono NVARCHAR(20) NULL,
+    Movil NVARCHAR(20) NULL,
+    FechaInicio DATETIME NULL,
+    FechaFin DATETIME NULL
+)
+GO
+CREATE TABLE InmControlAveria (
+    idInmControlAveria INT NOT NULL PRIMARY KEY,
+    idInmovilizado INT NULL,
+    Descripcion NVARCHAR(500) NULL,
+    idTipEstadoInmControlAveria INT NULL,
+    FechaInicio DATETIME NULL,
+    FechaFin DATETIME NULL,
+    idTipAveria INT NULL,
+    idProveedor INT NULL,
+    idPersonal INT NULL
+)
+GO
+CREATE TABLE InmMantenimiento (
+    idInmMantenimiento INT NOT NULL PRIMARY KEY,
+    idInmovilizado INT NULL,
+    FechaPrevista DATETIME NULL,
+    FechaRealizado DATETIME NULL,
+    idTipMantenimiento INT NULL,
+    Frecuencia NVARCHAR(50) NULL,
+    idPersonal INT NULL,
+    idProveedor INT NULL,
+    Tareas NVARCHAR(500) NULL
+)
+GO
+CREATE TABLE InmRealMantenimiento (
+    idInmRealMantenimiento INT NOT NULL PRIMARY KEY,
+    idInmovilizado INT NULL,
+    FechaRealizacion DATETIME NULL,
+    idInmMantenimiento INT NULL,
+    idTipMantenimiento INT NULL,
+    idPersonal INT NULL,
+    idProveedor INT NULL
+)
+GO
+INSERT INTO TipFamiliaInmovilizado VALUES (1, 'Maquinaria')
+GO
+INSERT INTO TipFamiliaInmovilizado VALUES (2, 'Vehículos')
+GO
+INSERT INTO TipEstadoInmControlAveria VALUES (1, 'Abierta')
+GO
+INSERT INTO TipEstadoInmControlAveria VALUES (2, 'Reparada')
+GO
+INSERT INTO TipAveria VALUES (0, 'NO DEFINIDO')
+GO
+INSERT INTO TipAveria VALUES (1, 'INTERNA')
+GO
+INSERT INTO TipAveria VALUES (2, 'EXTERNA')
+GO
+INSERT INTO TipMantenimiento VALUES (0, 'NO DEFINIDO')
+GO
+INSERT INTO TipMantenimiento VALUES (1, 'Interno')
+GO
+INSERT INTO TipMantenimiento VALUES (2, 'Externo')
+GO
+INSERT INTO Inmovilizado VALUES (1, 'SN-4471', 'Compresor de aire', 1)
+GO
+INSERT INTO Inmovilizado VALUES (2, 'MAT-1234-BCD', 'Furgoneta de reparto', 2)
+GO
+INSERT INTO InmAnexo VALUES (1, 1, 1, '10/03/2026', 0, NULL, 1, 1200, 1, 'Taller', 1452)
+GO
+INSERT INTO InmGarantia VALUES (1, 1, 'SAT Compresores', 'Calle Industria 5', NULL, 'Dos años piezas', 'sat@compresores.example', '981000000', '600000000', '10/03/2026', '10/03/2028')
+GO
+INSERT INTO InmMantenimiento VALUES (1, 1, '10/09/2026', NULL, 1, 'Semestral', 1, NULL, 'Cambio de filtros')
+GO
+INSERT INTO InmMantenimiento VALUES (2, 1, '10/03/2027', NULL, 2, 'Anual', NULL, 1, 'Revisión de presión')
+GO
+CREATE PROCEDURE PInmovilizado_F_General @Inmovilizado INT, @caso NVARCHAR(50) AS
+IF @caso = 'inmanexo'
+    SELECT InmAnexo.*, Proveedor.Nombre AS Proveedor, CAST(NULL AS NVARCHAR(50)) AS Libre, FaCompra.NumOficial AS FaCompra, CAST(NULL AS NVARCHAR(50)) AS AlCompra,
+        TipIva.DesTipIva
+    FROM InmAnexo LEFT OUTER JOIN TipIva ON InmAnexo.idTipIva = TipIva.idTipIva LEFT OUTER JOIN Proveedor ON InmAnexo.idProveedor = Proveedor.idProveedor LEFT OUTER JOIN FaCompra ON InmAnexo.idFaCompra = FaCompra.idFaCompra
+    WHERE InmAnexo.idInmovilizado = @Inmovilizado ORDER BY InmAnexo.idInmAnexo
+IF @caso = 'inmgarantia'
+    SELECT * FROM InmGarantia WHERE idInmovilizado = @Inmovilizado ORDER BY idInmGarantia
+IF @caso = 'inmcontrolaveria'
+    SELECT InmControlAveria.*, Proveedor.Nombre AS Proveedor, Personal.Nombre AS Personal,
+        TipEstadoInmControlAveria.desTipEstadoInmControlAveria, TipAveria.desTipAveria
+    FROM InmControlAveria LEFT OUTER JOIN TipEstadoInmControlAveria ON InmControlAveria.idTipEstadoInmControlAveria = TipEstadoInmControlAveria.idTipEstadoInmControlAveria
+        LEFT OUTER JOIN TipAveria ON InmControlAveria.idTipAveria = TipAveria.idTipAveria LEFT OUTER JOIN Proveedor ON InmControlAveria.idProveedor = Proveedor.idProveedor LEFT OUTER JOIN Personal ON InmControlAveria.idPersonal = Personal.idPersonal
+    WHERE InmControlAveria.idInmovilizado = @Inmovilizado ORDER BY InmControlAveria.idInmControlAveria
+IF @caso = 'inmmantenimiento'
+    SELECT InmMantenimiento.*, Proveedor.Nombre AS Proveedor, Personal.Nombre AS Personal, TipMantenimiento.desTipMantenimiento
+    FROM InmMantenimiento LEFT OUTER JOIN TipMantenimiento ON InmMantenimiento.idTipMantenimiento = TipMantenimiento.idTipMantenimiento LEFT OUTER JOIN Proveedor ON InmMantenimiento.idProveedor = Proveedor.idProveedor LEFT OUTER JOIN Personal ON InmMantenimiento.idPersonal = Personal.idPersonal
+    WHERE InmMantenimiento.idInmovilizado = @Inmovilizado ORDER BY InmMantenimiento.FechaPrevista
+IF @caso = 'inmrealmantenimiento'
+    SELECT InmRealMantenimiento.*, Personal.Nombre AS Personal, Proveedor.Nombre AS Proveedor, InmMantenimiento.Frecuencia, InmMantenimiento.Tareas,
+        TipMantenimiento.desTipMantenimiento
+    FROM InmRealMantenimiento LEFT OUTER JOIN TipMantenimiento ON InmRealMantenimiento.idTipMantenimiento = TipMantenimiento.idTipMantenimiento LEFT OUTER JOIN Personal ON InmRealMantenimiento.idPersonal = Personal.idPersonal
+        LEFT OUTER JOIN Proveedor ON InmRealMantenimiento.idProveedor = Proveedor.idProveedor
+        LEFT OUTER JOIN InmMantenimiento ON InmRealMantenimiento.idInmMantenimiento = InmMantenimiento.idInmMantenimiento
+    WHERE InmRealMantenimiento.idInmovilizado = @Inmovilizado ORDER BY InmRealMantenimiento.FechaRealizacion
+GO
+CREATE PROCEDURE Inmovilizado_T_General_Todos AS
+SELECT Inmovilizado.idInmovilizado, Inmovilizado.Referencia, Inmovilizado.Nombre, TipFamiliaInmovilizado.desTipFamiliaInmovilizado AS Familia
+FROM Inmovilizado LEFT OUTER JOIN TipFamiliaInmovilizado ON Inmovilizado.idTipFamiliaInmovilizado = TipFamiliaInmovilizado.idTipFamiliaInmovilizado
+ORDER BY Inmovilizado.idInmovilizado
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (7001, 1, 'Inmovilizado_T_General', 'Todos', 1)
+GO
+CREATE PROCEDURE PBuscar_facompraprov @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT FaCompra.idFaCompra, FaCompra.NumOficial, FaCompra.Fecha, FaCompra.Total FROM FaCompra ORDER BY FaCompra.Fecha
+GO
+CREATE PROCEDURE PBuscar_inmmantenimiento @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT * FROM InmMantenimiento WHERE idInmovilizado = @opcional ORDER BY FechaPrevista
 GO

@@ -1,6 +1,7 @@
 -- Area 070 (projects, service, loans, treasury, fixed assets) on the menu: projects (014) with the related tables its
 -- record form shows; other expenses (018), the VAT forecasts (027, 005), the treasury
--- forecast (063), the internal hourly cost (001).
+-- forecast (063), the internal hourly cost (001), fixed assets
+-- (056) with their related tables.
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7000, 'opPryGestion_T_General', 'Proyectos', '/RECURSOS/IMAGENES/cabecera.png', 5, 6, 1, 2, 'PREPryGestion', 1, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7001, 'rlprycli', 'Clientes', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 1, 3, NULL, NULL, 0)
@@ -36,6 +37,18 @@ GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7023, 'PREPrevTesoreria.EA_PrevTesoreria_T_General', 'Previsión Tesorería', '/RECURSOS/IMAGENES/cabecera.png', 10, 7, 13, 2, 'PREPrevTesoreria', NULL, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7024, 'EA_CosteHoraInterno_T_General', 'Coste hora interno', '/RECURSOS/IMAGENES/cabecera.png', 6, 7, 14, 2, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7030, 'opInmovilizado_T_General', 'Inmovilizado', '/RECURSOS/IMAGENES/cabecera.png', 5, 7, 15, 2, 'PREInmovilizado', 1, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7031, 'inmanexo', 'Compra', '/RECURSOS/IMAGENES/cabecera.png', 4, 7030, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7032, 'inmgarantia', 'Garantía', '/RECURSOS/IMAGENES/cabecera.png', 4, 7030, 2, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7033, 'inmcontrolaveria', 'Averías', '/RECURSOS/IMAGENES/cabecera.png', 4, 7030, 3, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7034, 'inmmantenimiento', 'Planificación mantenimiento', '/RECURSOS/IMAGENES/cabecera.png', 4, 7030, 4, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7035, 'inmrealmantenimiento', 'Mantenimiento realizado', '/RECURSOS/IMAGENES/cabecera.png', 4, 7030, 5, 3, NULL, NULL, 0)
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 7000 AND 7099

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
-''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001).
+''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001); the fixed assets' record form (056).
 ''' </summary>
 <Collection("BaseDatosProyectos")>
 Public Class ProyectosTests
@@ -112,5 +112,25 @@ Public Class ProyectosTests
                      Assert.Equal(1.9077, CDbl(Caja(f, "txtFormula_5").Text), 4)
                      f.Close()
                  End Sub)
+    End Sub
+    <Fact>
+    Public Sub InmovilizadoGrabaSuCompra()
+        EnHiloUI(Sub()
+                     Dim ficha As New PREInmovilizado.Inmovilizado_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+                     ficha.idTabla = 2
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     Assert.Equal("Furgoneta de reparto", Caja(ficha, "text_2").Text)
+                     Assert.Equal("inmanexo", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtinmanexo_2").Text = "1"
+                     Caja(ficha, "proveedor_1").Text = "Suministros Norte"
+                     Caja(ficha, "txtinmanexo_7").Text = "1000"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(1000.0, CDbl(BaseDatosProyectos.Dato("SELECT Compra FROM InmAnexo WHERE idInmovilizado = @p0", 2)))
     End Sub
 End Class
