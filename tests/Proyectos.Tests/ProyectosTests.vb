@@ -10,6 +10,16 @@ Public Class ProyectosTests
         mBD = bd
     End Sub
 
+    ' The record form as the main window opens it from its list.
+    Private Function Abrir(Of T As PREFormFicha.FormFicha)(ByVal ficha As T, ByVal id As Integer) As T
+        ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+        ficha.idTabla = id
+        ficha.CargaFormulario(mBD.Seguridad(), 1)
+        ficha.Show()
+        Application.DoEvents()
+        Return ficha
+    End Function
+
     ' The form's control of that name (its designer field).
     Private Shared Function Caja(ByVal f As Form, ByVal nombre As String) As Control
         Return CType(f.GetType.GetProperty(nombre, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(f), Control)
@@ -28,12 +38,7 @@ Public Class ProyectosTests
     <Fact>
     Public Sub ProyectoGrabaUnClienteYCalculaSuEstadistica()
         EnHiloUI(Sub()
-                     Dim ficha As New PREPryGestion.PryGestion_F_General
-                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
-                     ficha.idTabla = 1
-                     ficha.CargaFormulario(mBD.Seguridad(), 1)
-                     ficha.Show()
-                     Application.DoEvents()
+                     Dim ficha = Abrir(New PREPryGestion.PryGestion_F_General, 1)
                      Assert.Equal("Reforma nave", Caja(ficha, "text_5").Text)
                      Assert.Equal("rlprycli", ficha.tablaRel)
                      ' A new customer row: its id box and, beside it, the name the search shows (not saved).
@@ -116,12 +121,7 @@ Public Class ProyectosTests
     <Fact>
     Public Sub InmovilizadoGrabaSuCompra()
         EnHiloUI(Sub()
-                     Dim ficha As New PREInmovilizado.Inmovilizado_F_General
-                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
-                     ficha.idTabla = 2
-                     ficha.CargaFormulario(mBD.Seguridad(), 1)
-                     ficha.Show()
-                     Application.DoEvents()
+                     Dim ficha = Abrir(New PREInmovilizado.Inmovilizado_F_General, 2)
                      Assert.Equal("Furgoneta de reparto", Caja(ficha, "text_2").Text)
                      Assert.Equal("inmanexo", ficha.tablaRel)
                      ficha.NuevaRelacion()
