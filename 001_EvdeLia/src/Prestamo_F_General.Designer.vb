@@ -117,6 +117,7 @@ Partial Class Prestamo_F_General
         Me.y = New CLPTextBox.TextBoxEx
         Me.personal_3 = New CLPTextBox.TextBoxEx
         Me.txtprepersonal_2 = New CLPTextBox.TextBoxEx
+        Me.personal_2 = New CLPTextBox.TextBoxEx
         Me.LabelEx14 = New CLPLabel.LabelEx
         Me.text_1 = New CLPTextBox.TextBoxEx
         Me.text_3 = New CLPTextBox.TextBoxEx

@@ -447,3 +447,110 @@ GO
 CREATE PROCEDURE PBuscar_inmmantenimiento @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT * FROM InmMantenimiento WHERE idInmovilizado = @opcional ORDER BY FechaPrevista
 GO
+-- Loans of material (001 Prestamo_F_General): the header's text_N slots, the lines, the annex and the follow-up.
+CREATE TABLE TipEstadoPrestamo (idTipEstadoPrestamo INT NOT NULL PRIMARY KEY, desTipEstadoPrestamo NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipEstadoPrsLinea (idTipEstadoPrsLinea INT NOT NULL PRIMARY KEY, desTipEstadoPrsLinea NVARCHAR(50) NULL)
+GO
+CREATE TABLE TipFirmAut (idTipFirmAut INT NOT NULL PRIMARY KEY, desTipFirmAut NVARCHAR(50) NULL)
+GO
+CREATE TABLE Prestamo (
+    idPrestamo INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idTipEstadoPrestamo INT NULL,
+    idTipFormaPago INT NULL,
+    idCnPago INT NULL,
+    TomaDatos NVARCHAR(500) NULL,
+    ImporteLineas FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    RecargEquivPor FLOAT NULL,
+    RecargEquivEur FLOAT NULL,
+    RecargFinanPor FLOAT NULL,
+    RecargFinanEur FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    Fecha DATETIME NULL,
+    idCliDomicilio INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(100) NULL,
+    Provincia NVARCHAR(100) NULL,
+    CP NVARCHAR(10) NULL,
+    DescProPagoPor FLOAT NULL,
+    DescProPagoEur FLOAT NULL
+)
+GO
+CREATE TABLE PrsLinea (
+    idPrsLinea INT NOT NULL PRIMARY KEY,
+    idPrestamo INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idAlmacen INT NULL,
+    DesLinea NVARCHAR(200) NULL,
+    Cantidad FLOAT NULL,
+    Precio FLOAT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEur FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(500) NULL,
+    idTipEstadoPrsLinea INT NULL,
+    Tarifa NVARCHAR(50) NULL,
+    SeguimientoPrecio NVARCHAR(50) NULL,
+    CantPteServir FLOAT NULL,
+    CantTrasDev FLOAT NULL,
+    FechaDevolucion DATETIME NULL,
+    Entrega NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE PrsAnexo (idPrsAnexo INT NOT NULL PRIMARY KEY, idPrestamo INT NULL, idProveedor INT NULL, idPersonal INT NULL, idTipFirmAut INT NULL, FechaPrevistaDev DATETIME NULL)
+GO
+CREATE TABLE PrsSeguimiento (idPrsSeguimiento INT NOT NULL PRIMARY KEY, idPrsLinea INT NULL, idPrsLineaGen INT NULL, idAlVentaLin INT NULL, Destino NVARCHAR(50) NULL, Cantidad FLOAT NULL)
+GO
+INSERT INTO TipEstadoPrestamo VALUES (1, 'Prestado')
+GO
+INSERT INTO TipEstadoPrestamo VALUES (2, 'Devuelto')
+GO
+INSERT INTO TipEstadoPrsLinea VALUES (1, 'Pendiente')
+GO
+INSERT INTO TipEstadoPrsLinea VALUES (2, 'Devuelta')
+GO
+INSERT INTO TipFirmAut VALUES (1, 'Gerencia')
+GO
+INSERT INTO Prestamo (idPrestamo, NumOficial, idCliente, Nombre, RazonSocial, idTipEstadoPrestamo, idTipFormaPago, ImporteLineas, idTipIva, BaseImponible, IvaEuros, Total, Fecha, idCliDomicilio, Direccion, Poblacion, CP) VALUES (1, 'PRS-0001', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 1, 1, 24, 1, 24, 5.04, 29.04, '01/12/2026', 1, 'Rua Nova 12', 'A Coruña', '15001')
+GO
+INSERT INTO Prestamo (idPrestamo, NumOficial, idCliente, Nombre, RazonSocial, idTipEstadoPrestamo, idTipFormaPago, ImporteLineas, idTipIva, BaseImponible, IvaEuros, Total, Fecha) VALUES (2, 'PRS-0002', 2, 'Ana Torres', 'Ana Torres Gil', 1, 1, 0, 1, 0, 0, 0, '05/12/2026')
+GO
+INSERT INTO PrsLinea (idPrsLinea, idPrestamo, Orden, idMaterial, idAlmacen, DesLinea, Cantidad, Precio, SubTotal, idTipIva, Total, idTipEstadoPrsLinea, CantPteServir, CantTrasDev) VALUES (1, 1, 1, 3, 1, 'Taladro percutor', 2, 12, 24, 1, 29.04, 1, 2, 0)
+GO
+INSERT INTO PrsAnexo (idPrsAnexo, idPrestamo, idProveedor, idPersonal, idTipFirmAut, FechaPrevistaDev) VALUES (1, 1, NULL, 1, 1, '15/01/2027')
+GO
+CREATE PROCEDURE PPrestamo_F_General @Prestamo INT, @caso NVARCHAR(50) AS
+IF @caso = 'prsanexo'
+    SELECT PrsAnexo.*, Proveedor.Nombre AS Proveedor, Personal.Nombre AS Personal, TipFirmAut.desTipFirmAut
+    FROM PrsAnexo LEFT OUTER JOIN Proveedor ON PrsAnexo.idProveedor = Proveedor.idProveedor LEFT OUTER JOIN Personal ON PrsAnexo.idPersonal = Personal.idPersonal
+        LEFT OUTER JOIN TipFirmAut ON PrsAnexo.idTipFirmAut = TipFirmAut.idTipFirmAut
+    WHERE PrsAnexo.idPrestamo = @Prestamo ORDER BY PrsAnexo.idPrsAnexo
+IF @caso = 'prslinea'
+    SELECT PrsLinea.*, Almacen.NomAlmacen, TipIva.DesTipIva, TipEstadoPrsLinea.desTipEstadoPrsLinea
+    FROM PrsLinea LEFT OUTER JOIN Almacen ON PrsLinea.idAlmacen = Almacen.idAlmacen LEFT OUTER JOIN TipIva ON PrsLinea.idTipIva = TipIva.idTipIva
+        LEFT OUTER JOIN TipEstadoPrsLinea ON PrsLinea.idTipEstadoPrsLinea = TipEstadoPrsLinea.idTipEstadoPrsLinea
+    WHERE PrsLinea.idPrestamo = @Prestamo ORDER BY PrsLinea.Orden
+IF @caso = 'prsseguimiento'
+    SELECT PrsSeguimiento.*, PrsLinea.DesLinea FROM PrsSeguimiento INNER JOIN PrsLinea ON PrsSeguimiento.idPrsLinea = PrsLinea.idPrsLinea
+    WHERE PrsLinea.idPrestamo = @Prestamo ORDER BY PrsSeguimiento.idPrsSeguimiento
+GO
+CREATE PROCEDURE Prestamo_T_General_Todos AS
+SELECT Prestamo.idPrestamo, Prestamo.NumOficial, Prestamo.Fecha, Prestamo.RazonSocial, TipEstadoPrestamo.desTipEstadoPrestamo AS Estado, Prestamo.Total
+FROM Prestamo LEFT OUTER JOIN TipEstadoPrestamo ON Prestamo.idTipEstadoPrestamo = TipEstadoPrestamo.idTipEstadoPrestamo ORDER BY Prestamo.idPrestamo
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (7002, 1, 'Prestamo_T_General', 'Todos', 1)
+GO

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
-''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001); the fixed assets' record form (056).
+''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001); the fixed assets' (056) and loans' (001) record forms.
 ''' </summary>
 <Collection("BaseDatosProyectos")>
 Public Class ProyectosTests
@@ -132,5 +132,14 @@ Public Class ProyectosTests
                      ficha.Close()
                  End Sub)
         Assert.Equal(1000.0, CDbl(BaseDatosProyectos.Dato("SELECT Compra FROM InmAnexo WHERE idInmovilizado = @p0", 2)))
+    End Sub
+    <Fact>
+    Public Sub PrestamoMuestraCabeceraYLineas()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New EvdeLia.Prestamo_F_General, 1)
+                     Assert.Equal("PRS-0001", Caja(ficha, "text_1").Text)
+                     Assert.Equal("prsanexo", ficha.tablaRel)
+                     ficha.Close()
+                 End Sub)
     End Sub
 End Class
