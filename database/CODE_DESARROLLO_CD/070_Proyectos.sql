@@ -554,3 +554,34 @@ FROM Prestamo LEFT OUTER JOIN TipEstadoPrestamo ON Prestamo.idTipEstadoPrestamo 
 GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (7002, 1, 'Prestamo_T_General', 'Todos', 1)
 GO
+-- Daily work reports (103 PREPartesTrabajo2) with their tasks and task types (AddTarea, AddTipTarea).
+CREATE TABLE TipTarea (idTipTarea INT NOT NULL PRIMARY KEY, desTipTarea NVARCHAR(100) NULL)
+GO
+CREATE TABLE Tarea (idTarea INT NOT NULL PRIMARY KEY, desTarea NVARCHAR(200) NULL, idTipTarea INT NULL)
+GO
+INSERT INTO TipTarea VALUES (1, 'Instalación')
+GO
+INSERT INTO TipTarea VALUES (2, 'Mantenimiento')
+GO
+INSERT INTO Tarea VALUES (1, 'Tendido de cable', 1)
+GO
+INSERT INTO Tarea VALUES (2, 'Revisión de cuadro', 2)
+GO
+UPDATE ParteTrabajo SET idTipTarea = 1, idTarea = 1 WHERE idParteTrabajo IN (7000, 7001)
+GO
+-- @opcion: RB1 a day and a person, RB2 a person, RB3 a day, RB4 all.
+CREATE PROCEDURE PParteTrabajo2_T_General @fecha DATETIME, @idPersonal INT, @opcion NVARCHAR(10) AS
+SELECT ParteTrabajo.idParteTrabajo, ParteTrabajo.Fecha, ParteTrabajo.idPersonal,
+    Personal.Nombre + ' ' + Personal.Apellido1 + ' ' + ISNULL(Personal.Apellido2, '') AS Personal,
+    ParteTrabajo.idPryGestion, PryGestion.Nombre AS Proyecto, ParteTrabajo.idTipTarea, TipTarea.desTipTarea,
+    ParteTrabajo.idTarea, Tarea.desTarea, ParteTrabajo.Horas, ParteTrabajo.TotalHorasExtra
+FROM ParteTrabajo LEFT OUTER JOIN Personal ON ParteTrabajo.idPersonal = Personal.idPersonal
+    LEFT OUTER JOIN PryGestion ON ParteTrabajo.idPryGestion = PryGestion.idPryGestion
+    LEFT OUTER JOIN TipTarea ON ParteTrabajo.idTipTarea = TipTarea.idTipTarea
+    LEFT OUTER JOIN Tarea ON ParteTrabajo.idTarea = Tarea.idTarea
+WHERE (@opcion = 'RB4')
+    OR (@opcion = 'RB1' AND ParteTrabajo.Fecha = @fecha AND ParteTrabajo.idPersonal = @idPersonal)
+    OR (@opcion = 'RB2' AND ParteTrabajo.idPersonal = @idPersonal)
+    OR (@opcion = 'RB3' AND ParteTrabajo.Fecha = @fecha)
+ORDER BY ParteTrabajo.Fecha, ParteTrabajo.idParteTrabajo
+GO

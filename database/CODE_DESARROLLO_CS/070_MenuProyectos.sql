@@ -1,7 +1,7 @@
 -- Area 070 (projects, service, loans, treasury, fixed assets) on the menu: projects (014) with the related tables its
 -- record form shows; other expenses (018), the VAT forecasts (027, 005), the treasury
 -- forecast (063), the internal hourly cost (001), fixed assets
--- (056) with their related tables, loans (001).
+-- (056) with their related tables, loans (001), work reports (103).
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7000, 'opPryGestion_T_General', 'Proyectos', '/RECURSOS/IMAGENES/cabecera.png', 5, 6, 1, 2, 'PREPryGestion', 1, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7001, 'rlprycli', 'Clientes', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 1, 3, NULL, NULL, 0)
@@ -57,6 +57,8 @@ GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7042, 'prslinea', 'Líneas', '/RECURSOS/IMAGENES/cabecera.png', 4, 7040, 2, 3, NULL, NULL, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7043, 'prsseguimiento', 'Seguimiento', '/RECURSOS/IMAGENES/cabecera.png', 4, 7040, 3, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7050, 'PREPartesTrabajo2.PREPartesTrabajo2', 'Partes de trabajo', '/RECURSOS/IMAGENES/cabecera.png', 5, 6, 3, 2, 'PREPartesTrabajo2', 3, 0)
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 7000 AND 7099

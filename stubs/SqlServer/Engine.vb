@@ -1054,6 +1054,8 @@ Class Engine
             Dim pv = p.ParameterValue
             If TypeOf pv Is ColumnReferenceExpression AndAlso DirectCast(pv, ColumnReferenceExpression).MultiPartIdentifier IsNot Nothing Then
                 a.Value = DirectCast(pv, ColumnReferenceExpression).MultiPartIdentifier.Identifiers.Last().Value   ' EXEC p RB4: a bare word is a string
+            ElseIf TypeOf pv Is IdentifierLiteral Then
+                a.Value = DirectCast(pv, IdentifierLiteral).Value
             ElseIf TypeOf pv Is DefaultLiteral Then
                 a.ValueType = "default"
             Else

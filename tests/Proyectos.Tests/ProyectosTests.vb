@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
-''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001); the fixed assets' (056) and loans' (001) record forms.
+''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001); the fixed assets' (056) and loans' (001) record forms;
+''' the work reports' new task type (103 AddTipTarea).
 ''' </summary>
 <Collection("BaseDatosProyectos")>
 Public Class ProyectosTests
@@ -141,5 +142,27 @@ Public Class ProyectosTests
                      Assert.Equal("prsanexo", ficha.tablaRel)
                      ficha.Close()
                  End Sub)
+    End Sub
+    <Fact>
+    Public Sub PartesDeTrabajoYTipoDeTareaNuevo()
+        EnHiloUI(Sub()
+                     Dim f As New PREPartesTrabajo2.AddTipTarea
+                     f.Show()
+                     Application.DoEvents()
+                     Caja(f, "txt_TipTarea_1").Text = "Pintura"
+                     Pulsar(f, "Btn_okNewTipTarea")
+                 End Sub)
+        Dim avisos As New List(Of String)
+        Dim filas As Integer
+        EnHiloUI(Sub()
+                     ' The list of every report (EXEC ... RB4, the option as a bare word).
+                     Dim f As New PREPartesTrabajo2.PREPartesTrabajo2
+                     f.Show()
+                     Application.DoEvents()
+                     filas = CType(CType(Caja(f, "GC"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Rows.Count
+                     f.Close()
+                 End Sub, avisos)
+        Assert.Equal(2, filas)
+        Assert.Equal("NO DEFINIDO", BaseDatosProyectos.Dato("SELECT Tarea.desTarea FROM Tarea INNER JOIN TipTarea ON Tarea.idTipTarea = TipTarea.idTipTarea WHERE TipTarea.desTipTarea = @p0", "Pintura"))
     End Sub
 End Class
