@@ -312,7 +312,7 @@ CREATE TABLE TipAveria (idTipAveria INT NOT NULL PRIMARY KEY, desTipAveria NVARC
 GO
 CREATE TABLE TipMantenimiento (idTipMantenimiento INT NOT NULL PRIMARY KEY, desTipMantenimiento NVARCHAR(50) NULL)
 GO
-CREATE TABLE Inmovilizado (idInmovilizado INT NOT NULL PRIMARY KEY, Referencia NVARCHAR(50) NULL, Nombre NVARCHAR(200) NULL, idTipFamiliaInmovilizado INT NULL)
+CREATE TABLE Inmovilizado (idInmovilizado INT NOT NULL PRIMARY KEY, Referencia NVARCHAR(50) NULL, Nombre NVARCHAR(200) NULL, idTipFamiliaInmovilizado INT NULL DEFAULT 1)
 GO
 CREATE TABLE InmAnexo (
     idInmAnexo INT NOT NULL PRIMARY KEY,
