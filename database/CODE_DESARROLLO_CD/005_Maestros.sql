@@ -197,18 +197,26 @@ INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActu
 GO
 CREATE TABLE PryGestion (
     idPryGestion INT NOT NULL PRIMARY KEY,
-    Nombre NVARCHAR(200) NULL,
-    idCliente INT NULL,
-    idPresupuesto INT NULL,
-    EstadoProyecto BIT NULL,
     FechaInicio DATETIME NULL,
     FechaFinPrevista DATETIME NULL,
     FechaFin DATETIME NULL,
-    idTipPryGestion INT NULL,
-    RutaServidor NVARCHAR(200) NULL,
-    Libre BIT NULL,
+    idTipPryGestion INT NULL DEFAULT 1,
+    Nombre NVARCHAR(200) NULL,
+    DesarrolloBase BIT NULL DEFAULT 0,
+    Ruta NVARCHAR(500) NULL,
+    Bloqueado BIT NULL DEFAULT 0,
+    Campo9 NVARCHAR(50) NULL,
+    Campo10 NVARCHAR(50) NULL,
     NumOficial NVARCHAR(50) NULL,
-    DesarrolloBase BIT NULL
+    idCfgContador INT NULL,
+    idTipEstadoAlVenta INT NULL,
+    CodObraCliente NVARCHAR(50) NULL,
+    Ubicacion NVARCHAR(200) NULL,
+    idTipEstadoPry INT NULL DEFAULT 1,
+    idPresupuesto INT NULL,
+    idCliente INT NULL,
+    EstadoProyecto BIT NULL,
+    idTarifa INT NULL
 )
 GO
 INSERT INTO PryGestion (idPryGestion, Nombre, idCliente, NumOficial, EstadoProyecto) VALUES (1, 'Reforma nave', 1, 'PRY-0001', 0)

@@ -1,0 +1,168 @@
+''' <summary>
+''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
+''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001); the fixed assets' (056) and loans' (001) record forms;
+''' the work reports' new task type (103 AddTipTarea).
+''' </summary>
+<Collection("BaseDatosProyectos")>
+Public Class ProyectosTests
+    Private ReadOnly mBD As BaseDatosProyectos
+
+    Public Sub New(ByVal bd As BaseDatosProyectos)
+        mBD = bd
+    End Sub
+
+    ' The record form as the main window opens it from its list.
+    Private Function Abrir(Of T As PREFormFicha.FormFicha)(ByVal ficha As T, ByVal id As Integer) As T
+        ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+        ficha.idTabla = id
+        ficha.CargaFormulario(mBD.Seguridad(), 1)
+        ficha.Show()
+        Application.DoEvents()
+        Return ficha
+    End Function
+
+    ' The form's control of that name (its designer field).
+    Private Shared Function Caja(ByVal f As Form, ByVal nombre As String) As Control
+        Return CType(f.GetType.GetProperty(nombre, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(f), Control)
+    End Function
+
+    ' December 2026 in the period's two date boxes.
+    Private Shared Sub Diciembre(ByVal f As Form, ByVal desde As String, ByVal hasta As String)
+        CType(Caja(f, desde), DateTimePicker).Value = New Date(2026, 12, 1)
+        CType(Caja(f, hasta), DateTimePicker).Value = New Date(2026, 12, 31)
+    End Sub
+
+    Private Shared Sub Pulsar(ByVal f As Form, ByVal boton As String)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Caja(f, boton), {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub ProyectoGrabaUnClienteYCalculaSuEstadistica()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPryGestion.PryGestion_F_General, 1)
+                     Assert.Equal("Reforma nave", Caja(ficha, "text_5").Text)
+                     Assert.Equal("rlprycli", ficha.tablaRel)
+                     ' A new customer row: its id box and, beside it, the name the search shows (not saved).
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtrlprycli_2").Text = "2"
+                     Caja(ficha, "cliente_1").Text = "Ana Torres"
+                     ficha.GrabarRelacion()
+                     ' Sales lines 1210, purchase lines 400, 10 hours of work reports.
+                     Pulsar(ficha, "BtnMostarEstadistica")
+                     Assert.Equal("810", Caja(ficha, "txtTotFL").Text)
+                     Assert.Equal("10", Caja(ficha, "txtHorasImputadas").Text)
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(2, CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM RlPryCli WHERE idPryGestion = @p0 AND idCliente = @p1", 1, 2)))
+    End Sub
+
+    <Fact>
+    Public Sub OtrosGastosGrabaUnGastoNuevo()
+        EnHiloUI(Sub()
+                     Dim f As New PREOtrosGastos.EA_OtrosGastos_T_General
+                     f.Show()
+                     Application.DoEvents()
+                     Pulsar(f, "BtnNewGasto")
+                     Assert.Equal(CStr(CInt(BaseDatosProyectos.Dato("SELECT MAX(idOtrosGastos) FROM OtrosGastos")) + 1), Caja(f, "txtOtrosGastos_0").Text)
+                     Caja(f, "txtOtrosGastos_1").Text = "Gestoría"
+                     Caja(f, "txtOtrosGastos_2").Text = "120,5"
+                     Caja(f, "txtOtrosGastos_4").Text = "1"
+                     Caja(f, "txtOtrosGastos_6").Text = "1"
+                     Pulsar(f, "BtnNewGastoOK")
+                     f.Close()
+                 End Sub)
+        Assert.Equal(120.5, CDbl(BaseDatosProyectos.Dato("SELECT Importe FROM OtrosGastos WHERE desOtrosGastos = @p0", "Gestoría")))
+    End Sub
+    <Fact>
+    Public Sub PrevisionIvaDelTrimestreSeGuardaComoOtroGasto()
+        EnHiloUI(Sub()
+                     Dim f As New PREPrevIva.EA_PrevIva_T_General
+                     f.Show()
+                     Application.DoEvents()
+                     Caja(f, "cmbTrimestre").Text = "3er TRIMESTRE"
+                     Caja(f, "cmbAnyo").Text = "2026"
+                     Pulsar(f, "Btn_Calcular")
+                     Assert.Equal("420", Caja(f, "txtTotal").Text)
+                     Pulsar(f, "BtnOtrosGastos")
+                     Pulsar(f, "Btn_ok")
+                     f.Close()
+                 End Sub)
+        Assert.Equal(420.0, CDbl(BaseDatosProyectos.Dato("SELECT Importe FROM OtrosGastos WHERE desOtrosGastos LIKE @p0", "IVA DEL 3er TRIMESTRE%")))
+    End Sub
+    <Fact>
+    Public Sub PrevisionTesoreriaSumaCobrosPagosYNominasDelBanco()
+        EnHiloUI(Sub()
+                     Dim f As New PREPrevTesoreria.EA_PrevTesoreria_T_General
+                     f.Show()
+                     Application.DoEvents()
+                     Caja(f, "cmbBancoPropio").Text = "Banco Norte"
+                     Diciembre(f, "FeInicioV", "FeFinV")
+                     Pulsar(f, "BtnFiltrar")
+                     Assert.Equal("1210", Caja(f, "txtCobroP").Text)
+                     Assert.Equal("484", Caja(f, "txtPagosP").Text)
+                     Assert.Equal("1500", Caja(f, "txtNominas").Text)
+                     f.Close()
+                 End Sub)
+    End Sub
+    <Fact>
+    Public Sub CosteHoraInternoDeUnPeriodo()
+        EnHiloUI(Sub()
+                     Dim f As New EvdeLia.EA_CosteHoraInterno_T_General
+                     f.Show()
+                     Application.DoEvents()
+                     Caja(f, "CmbFiltro_0").Text = "C.H.I. Entre 2 Fechas"
+                     Diciembre(f, "txtFiltro_1", "txtFiltro_2")
+                     Pulsar(f, "BtnFiltro")
+                     ' (1800 salaries + 300 social security + 1250 expenses) / (1 worker * 1756 hours).
+                     Assert.Equal("1250", Caja(f, "txtFormula_2").Text)
+                     Assert.Equal(1.9077, CDbl(Caja(f, "txtFormula_5").Text), 4)
+                     f.Close()
+                 End Sub)
+    End Sub
+    <Fact>
+    Public Sub InmovilizadoGrabaSuCompra()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREInmovilizado.Inmovilizado_F_General, 2)
+                     Assert.Equal("Furgoneta de reparto", Caja(ficha, "text_2").Text)
+                     Assert.Equal("inmanexo", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtinmanexo_2").Text = "1"
+                     Caja(ficha, "proveedor_1").Text = "Suministros Norte"
+                     Caja(ficha, "txtinmanexo_7").Text = "1000"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(1000.0, CDbl(BaseDatosProyectos.Dato("SELECT Compra FROM InmAnexo WHERE idInmovilizado = @p0", 2)))
+    End Sub
+    <Fact>
+    Public Sub PrestamoMuestraCabeceraYLineas()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New EvdeLia.Prestamo_F_General, 1)
+                     Assert.Equal("PRS-0001", Caja(ficha, "text_1").Text)
+                     Assert.Equal("prsanexo", ficha.tablaRel)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+    <Fact>
+    Public Sub PartesDeTrabajoYTipoDeTareaNuevo()
+        EnHiloUI(Sub()
+                     Dim f As New PREPartesTrabajo2.AddTipTarea
+                     f.Show()
+                     Application.DoEvents()
+                     Caja(f, "txt_TipTarea_1").Text = "Pintura"
+                     Pulsar(f, "Btn_okNewTipTarea")
+                 End Sub)
+        Dim avisos As New List(Of String)
+        Dim filas As Integer
+        EnHiloUI(Sub()
+                     ' The list of every report (EXEC ... RB4, the option as a bare word).
+                     Dim f As New PREPartesTrabajo2.PREPartesTrabajo2
+                     f.Show()
+                     Application.DoEvents()
+                     filas = CType(CType(Caja(f, "GC"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Rows.Count
+                     f.Close()
+                 End Sub, avisos)
+        Assert.Equal(2, filas)
+        Assert.Equal("NO DEFINIDO", BaseDatosProyectos.Dato("SELECT Tarea.desTarea FROM Tarea INNER JOIN TipTarea ON Tarea.idTipTarea = TipTarea.idTipTarea WHERE TipTarea.desTipTarea = @p0", "Pintura"))
+    End Sub
+End Class
