@@ -845,19 +845,6 @@ CREATE TABLE RlMatPro (
     PrecioAnterior FLOAT NULL
 )
 GO
-CREATE TABLE RlPryPre (
-    idRlPryPre INT NOT NULL PRIMARY KEY,
-    idPryGestion INT NULL,
-    Cantidad FLOAT NULL,
-    idFaVentaLin INT NULL,
-    idFaCompraLin INT NULL,
-    idPreLinea INT NULL,
-    idAlVentaLin INT NULL,
-    idAlCompraLin INT NULL,
-    idPedCompraLinea INT NULL,
-    idPedVentaLinea INT NULL
-)
-GO
 CREATE TABLE TipBanco (
     idTipBanco INT NOT NULL PRIMARY KEY,
     desTipBanco NVARCHAR(50) NULL,
@@ -1072,4 +1059,159 @@ GO
 INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (1, 'Aprobado')
 GO
 INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (2, 'Responsable de calidad')
+GO
+CREATE TABLE FaCompraLin (
+    idFaCompraLin INT NOT NULL PRIMARY KEY,
+    idFaCompra INT NULL,
+    Orden INT NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(200) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    idTipIva INT NULL,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    idAlCompraLin INT NULL,
+    idTipEstadoFaCompraLin INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(200) NULL,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL,
+    Descripcion NVARCHAR(200) NULL
+)
+GO
+CREATE TABLE GstPago (
+    idGstPago INT NOT NULL PRIMARY KEY,
+    idFaCompra INT NULL,
+    FechaFactura NVARCHAR(50) NULL,
+    FechaVencimiento DATETIME NULL,
+    FechaPago DATETIME NULL,
+    idTipFormaPago INT NULL,
+    idProveedor INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idProBanco INT NULL,
+    DesProBanco NVARCHAR(100) NULL,
+    idCfgBanco INT NULL,
+    idTipSituacionPago INT NULL,
+    Importe FLOAT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    NumFactura NVARCHAR(50) NULL,
+    ImporteFactura FLOAT NULL
+)
+GO
+CREATE TABLE Inmovilizado (
+    idInmovilizado INT NOT NULL PRIMARY KEY,
+    Referencia NVARCHAR(50) NULL,
+    Nombre NVARCHAR(200) NULL,
+    idTipFamiliaInmovilizado INT NULL DEFAULT 1,
+    NumSerie NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE PerAnexo (
+    idPerAnexo INT NOT NULL PRIMARY KEY,
+    idPersonal INT NULL,
+    idTipIdentificacion INT NULL,
+    Identificacion NVARCHAR(50) NULL,
+    Empresa NVARCHAR(100) NULL,
+    NumSeguridadSocial NVARCHAR(50) NULL,
+    NumLibroMatricula NVARCHAR(50) NULL,
+    idTipEstadoPersonal INT NULL,
+    Edad FLOAT NULL,
+    SalarioBrutoAnual FLOAT NULL,
+    SalarioNetoAnual FLOAT NULL,
+    CosteHora FLOAT NULL,
+    idTipEstadoCivil INT NULL,
+    idTipPersonal INT NULL,
+    idTipDepartamento INT NULL,
+    Fecha DATETIME NULL
+)
+GO
+CREATE TABLE PerContrato (
+    idPerContrato INT NOT NULL PRIMARY KEY,
+    idPersonal INT NULL,
+    idTipContrato INT NULL,
+    FecInicio DATETIME NULL,
+    FecFin DATETIME NULL,
+    Meses INT NULL,
+    DocumentosAnexos NVARCHAR(400) NULL
+)
+GO
+CREATE TABLE PerNominas (
+    idPerNominas INT NOT NULL PRIMARY KEY,
+    idPersonal INT NULL,
+    FechaInicio DATETIME NULL,
+    FechaFin DATETIME NULL,
+    NumDias INT NULL,
+    idTipNomina INT NULL,
+    ImporteBruto FLOAT NULL,
+    ImporteDeducir FLOAT NULL,
+    FechaVencimiento DATETIME NULL,
+    idTipBanco INT NULL,
+    idCfgBanco INT NULL,
+    ImporteNeto FLOAT NULL
+)
+GO
+CREATE TABLE RlPryPre (
+    idRlPryPre INT NOT NULL PRIMARY KEY,
+    idPryGestion INT NULL,
+    Cantidad FLOAT NULL,
+    idFaVentaLin INT NULL,
+    idFaCompraLin INT NULL,
+    idPreLinea INT NULL,
+    idAlVentaLin INT NULL,
+    idAlCompraLin INT NULL,
+    idPedCompraLinea INT NULL,
+    idPedVentaLinea INT NULL
+)
+GO
+CREATE TABLE TipContrato (
+    idTipContrato INT NOT NULL PRIMARY KEY,
+    desTipContrato NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipContrato (idTipContrato, desTipContrato) VALUES (1, 'Bolsa de horas')
+GO
+INSERT INTO TipContrato (idTipContrato, desTipContrato) VALUES (2, 'Anual')
+GO
+INSERT INTO TipContrato (idTipContrato, desTipContrato) VALUES (0, 'NO DEFINIDO')
+GO
+INSERT INTO TipContrato (idTipContrato, desTipContrato) VALUES (3, 'Obra y servicio')
+GO
+CREATE TABLE TipEstadoAlVenta (
+    idTipEstadoAlVenta INT NOT NULL PRIMARY KEY,
+    DesTipEstadoAlVenta NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoAlVenta (idTipEstadoAlVenta, DesTipEstadoAlVenta) VALUES (0, 'No facturado')
+GO
+INSERT INTO TipEstadoAlVenta (idTipEstadoAlVenta, DesTipEstadoAlVenta) VALUES (1, 'Parcialmente facturado')
+GO
+INSERT INTO TipEstadoAlVenta (idTipEstadoAlVenta, DesTipEstadoAlVenta) VALUES (2, 'Facturado')
+GO
+CREATE TABLE TipEstadoPrsLinea (
+    idTipEstadoPrsLinea INT NOT NULL PRIMARY KEY,
+    desTipEstadoPrsLinea NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstadoPrsLinea (idTipEstadoPrsLinea, desTipEstadoPrsLinea) VALUES (0, 'PENDIENTE')
+GO
+INSERT INTO TipEstadoPrsLinea (idTipEstadoPrsLinea, desTipEstadoPrsLinea) VALUES (1, 'PEDIDO')
+GO
+INSERT INTO TipEstadoPrsLinea (idTipEstadoPrsLinea, desTipEstadoPrsLinea) VALUES (2, 'RECHAZADO')
+GO
+CREATE TABLE TipSituacionPago (
+    idTipSituacionPago INT NOT NULL PRIMARY KEY,
+    desTipSituacionPago NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipSituacionPago (idTipSituacionPago, desTipSituacionPago) VALUES (0, 'Pendiente')
+GO
+INSERT INTO TipSituacionPago (idTipSituacionPago, desTipSituacionPago) VALUES (1, 'Pagado')
 GO

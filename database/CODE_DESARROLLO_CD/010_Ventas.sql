@@ -16,11 +16,6 @@ CREATE TABLE TipEstadoPreLinea (
     desTipEstadoPreLinea NVARCHAR(50) NULL
 )
 GO
-CREATE TABLE TipEstadoPrsLinea (
-    idTipEstadoPrsLinea INT NOT NULL PRIMARY KEY,
-    desTipEstadoPrsLinea NVARCHAR(50) NULL
-)
-GO
 CREATE TABLE Presupuesto (
     idPresupuesto INT NOT NULL PRIMARY KEY,
     NumOficial NVARCHAR(50) NULL,
@@ -247,12 +242,6 @@ GO
 INSERT INTO TipEstadoPreLinea VALUES (1, 'PEDIDO')
 GO
 INSERT INTO TipEstadoPreLinea VALUES (2, 'RECHAZADO')
-GO
-INSERT INTO TipEstadoPrsLinea VALUES (0, 'PENDIENTE')
-GO
-INSERT INTO TipEstadoPrsLinea VALUES (1, 'PEDIDO')
-GO
-INSERT INTO TipEstadoPrsLinea VALUES (2, 'RECHAZADO')
 GO
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (1000, 'Presupuestos', 'PRE-', '', 4, 1, 1, 1)
 GO

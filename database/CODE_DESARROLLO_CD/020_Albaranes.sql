@@ -66,8 +66,6 @@ GO
 -- Stock movements (also written by stock regularisation, kits and purchases): the columns of the code's own
 -- CREATE TABLE (068 Ventas.crearHisMovMat), with the document number the later inserts add.
 -- The states and lookups the forms' combos and the document chain read.
-CREATE TABLE TipEstadoAlVenta (idTipEstadoAlVenta INT NOT NULL PRIMARY KEY, DesTipEstadoAlVenta NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipEstadoAlVentaLin (idTipEstadoAlVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoAlVentaLin NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipEstadoFaVenta (idTipEstadoFaVenta INT NOT NULL PRIMARY KEY, DesTipEstadoFaVenta NVARCHAR(50) NULL)
@@ -76,12 +74,6 @@ CREATE TABLE TipEstadoFaVentaLin (idTipEstadoFaVentaLin INT NOT NULL PRIMARY KEY
 GO
 -- The menu entries (idCfgCampo) whose record form shows the size and tone of a line.
 CREATE TABLE EmpEspecifico (idEmpEspecifico INT NOT NULL PRIMARY KEY, idCfgCampo INT NULL)
-GO
-INSERT INTO TipEstadoAlVenta VALUES (0, 'No facturado')
-GO
-INSERT INTO TipEstadoAlVenta VALUES (1, 'Parcialmente facturado')
-GO
-INSERT INTO TipEstadoAlVenta VALUES (2, 'Facturado')
 GO
 INSERT INTO TipEstadoAlVentaLin VALUES (0, 'Pendiente')
 GO

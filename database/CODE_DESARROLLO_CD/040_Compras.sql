@@ -70,15 +70,6 @@ GO
 INSERT INTO TipFactura VALUES (1, 'Rectificativa')
 GO
 -- The shade of a purchase invoice line (FaCompraLin.idTipColor, the lines' combo).
-CREATE TABLE TipSituacionPago (
-    idTipSituacionPago INT NOT NULL PRIMARY KEY,
-    desTipSituacionPago NVARCHAR(50) NULL
-)
-GO
-INSERT INTO TipSituacionPago VALUES (0, 'Pendiente')
-GO
-INSERT INTO TipSituacionPago VALUES (1, 'Pagado')
-GO
 CREATE TABLE ProBanco (
     idProBanco INT NOT NULL PRIMARY KEY,
     idProveedor INT NULL,
@@ -226,51 +217,6 @@ CREATE TABLE RlAlCompraLinPry (
 )
 GO
 -- The project a document line is for (077 PREAsignacionProyectos, HerenciaPry passes it from order to receipt to invoice).
-CREATE TABLE FaCompraLin (
-    idFaCompraLin INT NOT NULL PRIMARY KEY,
-    idFaCompra INT NULL,
-    Orden INT NULL,
-    idMaterial INT NULL,
-    idCntFacturable INT NULL,
-    DesLinea NVARCHAR(200) NULL,
-    Cantidad FLOAT NULL,
-    PreUni FLOAT NULL,
-    SubTotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    Total FLOAT NULL,
-    Observaciones NVARCHAR(400) NULL,
-    idAlCompraLin INT NULL,
-    idTipEstadoFaCompraLin INT NULL,
-    NombreTarifa NVARCHAR(100) NULL,
-    SeguimientoPrecio NVARCHAR(200) NULL,
-    idTipColor INT NULL,
-    idMtrTalla INT NULL,
-    CantidadInterna FLOAT NULL
-)
-GO
-CREATE TABLE GstPago (
-    idGstPago INT NOT NULL PRIMARY KEY,
-    idFaCompra INT NULL,
-    FechaFactura NVARCHAR(50) NULL,
-    FechaVencimiento DATETIME NULL,
-    FechaPago DATETIME NULL,
-    idTipFormaPago INT NULL,
-    idProveedor INT NULL,
-    Nombre NVARCHAR(100) NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    idProBanco INT NULL,
-    DesProBanco NVARCHAR(100) NULL,
-    idCfgBanco INT NULL,
-    idTipSituacionPago INT NULL,
-    Importe FLOAT NULL,
-    Observaciones NVARCHAR(400) NULL,
-    NumFactura NVARCHAR(50) NULL,
-    ImporteFactura FLOAT NULL
-)
-GO
 -- Offer requests to several suppliers (107): the request, its lines with each supplier's price and the winner, and the
 -- orders' follow-up of where they came from.
 -- In the order its record form (106 PeticionOf_F_General) binds them: the suppliers' and the winner's ids under their
@@ -445,9 +391,9 @@ INSERT INTO AlCompraLin VALUES (3, 3, 1, 3, -1, 'Llave inglesa', 1, 7, 7, 0, 0, 
 GO
 INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, Nombre, RazonSocial, idTipEstadoFaCompra, idTipProveedor, idTipFactura, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IVAEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, idTipDiaPago, Observaciones, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, SuFactura, SuFechaFactura) VALUES (1, 'FC00001', '2026-12-06', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 0, 1, 0, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4002, 0, NULL, 0, 0, 0, 0, 16.94, 0, 'F-2026-881', '2026-12-06')
 GO
-INSERT INTO FaCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 1, 0, '', '', NULL, NULL, 2)
+INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idAlCompraLin, idTipEstadoFaCompraLin, NombreTarifa, SeguimientoPrecio, idTipColor, idMtrTalla, CantidadInterna) VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 1, 0, '', '', NULL, NULL, 2)
 GO
-INSERT INTO GstPago VALUES (1, 1, '06/12/2026', '2027-01-05', NULL, 1, 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', NULL, NULL, 1, 0, 16.94, NULL, 'FC00001', 16.94)
+INSERT INTO GstPago (idGstPago, idFaCompra, FechaFactura, FechaVencimiento, FechaPago, idTipFormaPago, idProveedor, Nombre, RazonSocial, idProBanco, DesProBanco, idCfgBanco, idTipSituacionPago, Importe, Observaciones, NumFactura, ImporteFactura) VALUES (1, 1, '06/12/2026', '2027-01-05', NULL, 1, 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', NULL, NULL, 1, 0, 16.94, NULL, 'FC00001', 16.94)
 GO
 -- P<form>: the rows of each related table (@caso) of the record: the table's columns in order, then descriptions.
 CREATE PROCEDURE PProveedor_F_General @Proveedor INT, @caso NVARCHAR(50) AS

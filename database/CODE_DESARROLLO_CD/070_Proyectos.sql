@@ -5,14 +5,6 @@ GO
 CREATE TABLE TipEstadoPry (idTipEstadoPry INT NOT NULL PRIMARY KEY, desTipEstadoPry NVARCHAR(50) NULL)
 GO
 -- TipEstadoAlVenta belongs to delivery notes (area 020); this copy holds the states the project's header combo shows.
-CREATE TABLE TipEstadoAlVenta (idTipEstadoAlVenta INT NOT NULL PRIMARY KEY, desTipEstadoAlVenta NVARCHAR(50) NULL)
-GO
-INSERT INTO TipEstadoAlVenta VALUES (0, 'Pendiente')
-GO
-INSERT INTO TipEstadoAlVenta VALUES (1, 'Facturado')
-GO
-CREATE TABLE TipContrato (idTipContrato INT NOT NULL PRIMARY KEY, desTipContrato NVARCHAR(50) NULL)
-GO
 CREATE TABLE RlPryCli (idRlPryCli INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idCliente INT NULL)
 GO
 CREATE TABLE RlPryPer (idRlPryPer INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idPersonal INT NULL)
@@ -60,19 +52,6 @@ CREATE TABLE PryDepuracion (idPryDepuracion INT NOT NULL PRIMARY KEY, idPryGesti
 GO
 CREATE TABLE PryAlbaranRecibido (idPryAlbaranRecibido INT NOT NULL PRIMARY KEY, idPryGestion INT NULL, idAlVenta INT NULL)
 GO
-CREATE TABLE RlPryPre (
-    idRlPryPre INT NOT NULL PRIMARY KEY,
-    idPryGestion INT NULL,
-    Cantidad FLOAT NULL,
-    idFaVentaLin INT NULL,
-    idFaCompraLin INT NULL,
-    idPreLinea INT NULL,
-    idAlVentaLin INT NULL,
-    idAlCompraLin INT NULL,
-    idPedCompraLinea INT NULL,
-    idPedVentaLinea INT NULL
-)
-GO
 CREATE TABLE ParteTrabajo (
     idParteTrabajo INT NOT NULL PRIMARY KEY,
     Horas NVARCHAR(8) NULL,
@@ -86,8 +65,6 @@ CREATE TABLE ParteTrabajo (
 GO
 -- FaCompraLin belongs to purchases (area 040); this minimal copy (purchase invoice lines) lets a project sum the
 -- purchase lines linked to it until that area's table is merged.
-CREATE TABLE FaCompraLin (idFaCompraLin INT NOT NULL PRIMARY KEY, idFaCompra INT NULL, Descripcion NVARCHAR(200) NULL, Total FLOAT NULL)
-GO
 INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, Descripcion, Total) VALUES (7000, 1, 'Cable 2,5 mm', 400)
 GO
 INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, Descripcion, Total) VALUES (7001, 2, 'Tubo PVC', 100)
@@ -99,10 +76,6 @@ GO
 INSERT INTO TipEstadoPry VALUES (1, 'Abierto')
 GO
 INSERT INTO TipEstadoPry VALUES (2, 'Cerrado')
-GO
-INSERT INTO TipContrato VALUES (1, 'Bolsa de horas')
-GO
-INSERT INTO TipContrato VALUES (2, 'Anual')
 GO
 INSERT INTO PryDependencias VALUES (1, 'Instalación eléctrica', 'Cuadro y líneas', 'ELECTRICA')
 GO
@@ -218,24 +191,6 @@ GO
 -- Treasury forecast (063): collections, payments, other expenses, payrolls and balancing movements by own bank and date.
 -- GstPago belongs to purchases (area 040) and PerAnexo / PerNominas to staff (area 080): these are minimal copies with
 -- the columns the forecast reads, until those areas' tables are merged.
-CREATE TABLE TipSituacionPago (idTipSituacionPago INT NOT NULL PRIMARY KEY, DesTipSituacionPago NVARCHAR(50) NULL)
-GO
-CREATE TABLE GstPago (
-    idGstPago INT NOT NULL PRIMARY KEY,
-    idFaCompra INT NULL,
-    NumFactura NVARCHAR(50) NULL,
-    RazonSocial NVARCHAR(200) NULL,
-    FechaVencimiento DATETIME NULL,
-    idCfgBanco INT NULL,
-    idTipSituacionPago INT NULL,
-    Importe FLOAT NULL,
-    ImporteFactura FLOAT NULL
-)
-GO
-CREATE TABLE PerAnexo (idPersonal INT NULL, idTipEstadoPersonal INT NULL, idTipPersonal INT NULL)
-GO
-CREATE TABLE PerNominas (idPersonal INT NULL, FechaInicio DATETIME NULL, FechaVencimiento DATETIME NULL, ImporteBruto FLOAT NULL, ImporteDeducir FLOAT NULL, ImporteNeto FLOAT NULL)
-GO
 CREATE TABLE MovCuadre (
     idMovCuadre INT NOT NULL PRIMARY KEY,
     desMovCuadre NVARCHAR(200) NULL,
@@ -245,10 +200,6 @@ CREATE TABLE MovCuadre (
     Observaciones NVARCHAR(400) NULL,
     idTipBanco INT NULL
 )
-GO
-INSERT INTO TipSituacionPago VALUES (0, 'PENDIENTE')
-GO
-INSERT INTO TipSituacionPago VALUES (1, 'PAGADO')
 GO
 INSERT INTO CfgBanco (idCfgBanco, idTipBanco, Entidad, Sucursal, DC, Cuenta, Predeterminado) VALUES (7000, 2, '0049', '0002', '34', '0000654321', 0)
 GO
@@ -260,9 +211,9 @@ INSERT INTO GstPago (idGstPago, idFaCompra, NumFactura, RazonSocial, FechaVencim
 GO
 INSERT INTO GstPago (idGstPago, idFaCompra, NumFactura, RazonSocial, FechaVencimiento, idCfgBanco, idTipSituacionPago, Importe, ImporteFactura) VALUES (7001, 2, 'FC-0002', 'Maderas Sur', '28/12/2026', 7000, 0, 121, 121)
 GO
-INSERT INTO PerAnexo (idPersonal, idTipEstadoPersonal, idTipPersonal) VALUES (1, 1, 2)
+INSERT INTO PerAnexo (idPerAnexo, idPersonal, idTipEstadoPersonal, idTipPersonal) VALUES (7000, 1, 1, 2)
 GO
-INSERT INTO PerNominas (idPersonal, FechaInicio, FechaVencimiento, ImporteBruto, ImporteDeducir, ImporteNeto) VALUES (1, '01/12/2026', '29/12/2026', 1800, 300, 1500)
+INSERT INTO PerNominas (idPerNominas, idPersonal, FechaInicio, FechaVencimiento, ImporteBruto, ImporteDeducir, ImporteNeto) VALUES (7000, 1, '01/12/2026', '29/12/2026', 1800, 300, 1500)
 GO
 INSERT INTO MovCuadre (idMovCuadre, desMovCuadre, Importe, FechaMovCuadre, idPersonal, Observaciones, idTipBanco) VALUES (7000, 'Traspaso entre cuentas', 300, '15/12/2026', 1, 'Cubre la nómina', 1)
 GO
@@ -279,8 +230,6 @@ WHERE GstPago.FechaVencimiento BETWEEN @fechaIni AND @fechaFin
 GO
 -- Internal hourly cost (001): general expenses of a period plus the direct workers' payrolls, over their hours.
 -- PerContrato belongs to staff (area 080): a minimal copy with the contract dates the cost reads.
-CREATE TABLE PerContrato (idPersonal INT NULL, FecInicio DATETIME NULL, FecFin DATETIME NULL)
-GO
 CREATE TABLE TipGastosGenerales (idTipGastosGenerales INT NOT NULL PRIMARY KEY, desTipGastosGenerales NVARCHAR(100) NULL)
 GO
 CREATE TABLE GastosGenerales (
@@ -293,7 +242,7 @@ CREATE TABLE GastosGenerales (
     ImporteAnual FLOAT NULL
 )
 GO
-INSERT INTO PerContrato (idPersonal, FecInicio, FecFin) VALUES (1, '01/01/2026', '31/12/2027')
+INSERT INTO PerContrato (idPerContrato, idPersonal, FecInicio, FecFin) VALUES (7000, 1, '01/01/2026', '31/12/2027')
 GO
 INSERT INTO TipGastosGenerales VALUES (1, 'Suministros')
 GO
@@ -311,8 +260,6 @@ GO
 CREATE TABLE TipAveria (idTipAveria INT NOT NULL PRIMARY KEY, desTipAveria NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipMantenimiento (idTipMantenimiento INT NOT NULL PRIMARY KEY, desTipMantenimiento NVARCHAR(50) NULL)
-GO
-CREATE TABLE Inmovilizado (idInmovilizado INT NOT NULL PRIMARY KEY, Referencia NVARCHAR(50) NULL, Nombre NVARCHAR(200) NULL, idTipFamiliaInmovilizado INT NULL DEFAULT 1)
 GO
 CREATE TABLE InmAnexo (
     idInmAnexo INT NOT NULL PRIMARY KEY,
@@ -396,9 +343,9 @@ INSERT INTO TipMantenimiento VALUES (1, 'Interno')
 GO
 INSERT INTO TipMantenimiento VALUES (2, 'Externo')
 GO
-INSERT INTO Inmovilizado VALUES (1, 'SN-4471', 'Compresor de aire', 1)
+INSERT INTO Inmovilizado (idInmovilizado, Referencia, Nombre, idTipFamiliaInmovilizado) VALUES (1, 'SN-4471', 'Compresor de aire', 1)
 GO
-INSERT INTO Inmovilizado VALUES (2, 'MAT-1234-BCD', 'Furgoneta de reparto', 2)
+INSERT INTO Inmovilizado (idInmovilizado, Referencia, Nombre, idTipFamiliaInmovilizado) VALUES (2, 'MAT-1234-BCD', 'Furgoneta de reparto', 2)
 GO
 INSERT INTO InmAnexo VALUES (1, 1, 1, '10/03/2026', 0, NULL, 1, 1200, 1, 'Taller', 1452)
 GO
@@ -449,8 +396,6 @@ SELECT * FROM InmMantenimiento WHERE idInmovilizado = @opcional ORDER BY FechaPr
 GO
 -- Loans of material (001 Prestamo_F_General): the header's text_N slots, the lines, the annex and the follow-up.
 CREATE TABLE TipEstadoPrestamo (idTipEstadoPrestamo INT NOT NULL PRIMARY KEY, desTipEstadoPrestamo NVARCHAR(50) NULL)
-GO
-CREATE TABLE TipEstadoPrsLinea (idTipEstadoPrsLinea INT NOT NULL PRIMARY KEY, desTipEstadoPrsLinea NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipFirmAut (idTipFirmAut INT NOT NULL PRIMARY KEY, desTipFirmAut NVARCHAR(50) NULL)
 GO
@@ -518,10 +463,6 @@ GO
 INSERT INTO TipEstadoPrestamo VALUES (1, 'Prestado')
 GO
 INSERT INTO TipEstadoPrestamo VALUES (2, 'Devuelto')
-GO
-INSERT INTO TipEstadoPrsLinea VALUES (1, 'Pendiente')
-GO
-INSERT INTO TipEstadoPrsLinea VALUES (2, 'Devuelta')
 GO
 INSERT INTO TipFirmAut VALUES (1, 'Gerencia')
 GO

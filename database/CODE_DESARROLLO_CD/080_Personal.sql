@@ -7,8 +7,6 @@ CREATE TABLE TipPersonal (idTipPersonal INT NOT NULL PRIMARY KEY, desTipPersonal
 GO
 CREATE TABLE TipEstadoCivil (idTipEstadoCivil INT NOT NULL PRIMARY KEY, desTipEstadoCivil NVARCHAR(50) NULL)
 GO
-CREATE TABLE TipContrato (idTipContrato INT NOT NULL PRIMARY KEY, desTipContrato NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipDomicilio (idTipDomicilio INT NOT NULL PRIMARY KEY, desTipDomicilio NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipIncidencia (idTipIncidencia INT NOT NULL PRIMARY KEY, desTipIncidencia NVARCHAR(50) NULL)
@@ -23,25 +21,6 @@ CREATE TABLE TipNomina (idTipNomina INT NOT NULL PRIMARY KEY, desTipNomina NVARC
 GO
 CREATE TABLE TipFestivos (idTipFestivos INT NOT NULL PRIMARY KEY, desTipFestivos NVARCHAR(50) NULL, Fecha DATETIME NULL)
 GO
-CREATE TABLE PerAnexo (
-    idPerAnexo INT NOT NULL PRIMARY KEY,
-    idPersonal INT NULL,
-    idTipIdentificacion INT NULL,
-    Identificacion NVARCHAR(50) NULL,
-    Empresa NVARCHAR(100) NULL,
-    NumSeguridadSocial NVARCHAR(50) NULL,
-    NumLibroMatricula NVARCHAR(50) NULL,
-    idTipEstadoPersonal INT NULL,
-    Edad FLOAT NULL,
-    SalarioBrutoAnual FLOAT NULL,
-    SalarioNetoAnual FLOAT NULL,
-    CosteHora FLOAT NULL,
-    idTipEstadoCivil INT NULL,
-    idTipPersonal INT NULL,
-    idTipDepartamento INT NULL,
-    Fecha DATETIME NULL
-)
-GO
 CREATE TABLE PerCliente (
     idPerCliente INT NOT NULL PRIMARY KEY,
     idPersonal INT NULL,
@@ -53,16 +32,6 @@ CREATE TABLE PerCliente (
     idCliente INT NULL,
     idPryGestion INT NULL,
     FechaFinPrevista DATETIME NULL
-)
-GO
-CREATE TABLE PerContrato (
-    idPerContrato INT NOT NULL PRIMARY KEY,
-    idPersonal INT NULL,
-    idTipContrato INT NULL,
-    FecInicio DATETIME NULL,
-    FecFin DATETIME NULL,
-    Meses INT NULL,
-    DocumentosAnexos NVARCHAR(400) NULL
 )
 GO
 CREATE TABLE PerBanco (
@@ -157,21 +126,6 @@ CREATE TABLE PerCriterioRelacionado (
     idTipCriterio INT NULL,
     ValorMaximo FLOAT NULL,
     ValorMinimo FLOAT NULL
-)
-GO
-CREATE TABLE PerNominas (
-    idPerNominas INT NOT NULL PRIMARY KEY,
-    idPersonal INT NULL,
-    FechaInicio DATETIME NULL,
-    FechaFin DATETIME NULL,
-    NumDias INT NULL,
-    idTipNomina INT NULL,
-    ImporteBruto FLOAT NULL,
-    ImporteDeducir FLOAT NULL,
-    FechaVencimiento DATETIME NULL,
-    idTipBanco INT NULL,
-    idCfgBanco INT NULL,
-    ImporteNeto FLOAT NULL
 )
 GO
 CREATE TABLE Puesto (
@@ -280,14 +234,6 @@ GO
 INSERT INTO TipEstadoCivil (idTipEstadoCivil, desTipEstadoCivil) VALUES (1, 'Soltero')
 GO
 INSERT INTO TipEstadoCivil (idTipEstadoCivil, desTipEstadoCivil) VALUES (2, 'Casado')
-GO
-INSERT INTO TipContrato (idTipContrato, desTipContrato) VALUES (0, 'NO DEFINIDO')
-GO
-INSERT INTO TipContrato (idTipContrato, desTipContrato) VALUES (1, 'Indefinido')
-GO
-INSERT INTO TipContrato (idTipContrato, desTipContrato) VALUES (2, 'Temporal')
-GO
-INSERT INTO TipContrato (idTipContrato, desTipContrato) VALUES (3, 'Obra y servicio')
 GO
 INSERT INTO TipDomicilio (idTipDomicilio, desTipDomicilio) VALUES (0, 'NO DEFINIDO')
 GO

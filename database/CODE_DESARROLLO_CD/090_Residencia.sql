@@ -137,12 +137,6 @@ CREATE TABLE TipVerificacion (
     desTipVerificacion NVARCHAR(50) NULL
 )
 GO
-CREATE TABLE Inmovilizado (
-    idInmovilizado INT NOT NULL PRIMARY KEY,
-    NumSerie NVARCHAR(50) NULL,
-    Nombre NVARCHAR(100) NULL
-)
-GO
 CREATE TABLE EquiMedic (
     idEquiMedic INT NOT NULL PRIMARY KEY,
     idInmovilizado INT NULL,
@@ -177,9 +171,6 @@ GO
 CREATE PROCEDURE PBuscar_Inmovilizado @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idInmovilizado, NumSerie, Nombre FROM Inmovilizado ORDER BY idInmovilizado
 GO
-CREATE PROCEDURE PBuscar_Personal @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT idPersonal, Nombre, Apellido1, Apellido2 FROM Personal ORDER BY idPersonal
-GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (9000, 1, 'EquiMedic_T_General', 'Todos', 1)
 GO
 INSERT INTO TipVerificacion (idTipVerificacion, desTipVerificacion) VALUES (0, '')
@@ -187,10 +178,6 @@ GO
 INSERT INTO TipVerificacion (idTipVerificacion, desTipVerificacion) VALUES (1, 'Verificación')
 GO
 INSERT INTO TipVerificacion (idTipVerificacion, desTipVerificacion) VALUES (2, 'Calibración')
-GO
-INSERT INTO Inmovilizado (idInmovilizado, NumSerie, Nombre) VALUES (1, 'TS-1001', 'Tensiómetro digital')
-GO
-INSERT INTO Inmovilizado (idInmovilizado, NumSerie, Nombre) VALUES (2, 'BA-2002', 'Báscula de silla')
 GO
 INSERT INTO EquiMedic (idEquiMedic, idInmovilizado, Caracteristicas, idTipVerificacion, CriterioAceptacion, FrecuenciaVerificacion, NomInmovilizado) VALUES (1, 1, 'Brazo, 40-260 mmHg', 2, '+-3 mmHg', 'Anual', 'Tensiómetro digital')
 GO
