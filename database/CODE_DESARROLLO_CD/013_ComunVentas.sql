@@ -3,6 +3,9 @@
 -- form, until their own areas' scripts hold them; with the rows the sales jobs start from.
 INSERT INTO CliDomicilio (idCliDomicilio, idCliente, Direccion, Poblacion, idTipProvincia, CP, Predeterminado, idTipDomicilioCliente) VALUES (3, 2, 'Calle Mayor 1', 'Madrid', 2, '28001', 1, 5)
 GO
+-- The e-mail contact (idTipContacto 3) of client 1 that a quote is mailed to.
+INSERT INTO CliContacto (idCliContacto, idCliente, idTipContacto, Opcion) VALUES (1300, 1, 3, 'compras@lema.example')
+GO
 INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio) VALUES (1, 'Transporte', 30)
 GO
 INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio) VALUES (2, 'Montaje', 45)

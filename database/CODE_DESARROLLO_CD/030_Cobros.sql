@@ -257,9 +257,9 @@ INSERT INTO TipEstanteria VALUES (1, 'Estanteria A')
 GO
 INSERT INTO TipEstanteria VALUES (2, 'Estanteria B')
 GO
-INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIdentificacion, Identificacion, Riesgo, CantidadRiesgo, idTipEstadoCliente, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, NumCopiasFactura) VALUES (1, 1, 2, 'B15000001', 1, 5000, 1, 1, 2, 2, 1, 1)
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIdentificacion, Identificacion, Riesgo, CantidadRiesgo, idTipEstadoCliente, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, NumCopiasFactura, idTipAgruparPreCli, idTipAgruparPedCli, idTipAgruparAlbCli) VALUES (1, 1, 2, 'B15000001', 1, 5000, 1, 1, 2, 2, 1, 1, 0, 0, 0)
 GO
-INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIdentificacion, Identificacion, Riesgo, CantidadRiesgo, idTipEstadoCliente, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, NumCopiasFactura) VALUES (2, 2, 1, '32000002X', 0, 0, 1, 1, 1, 1, 0, 1)
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIdentificacion, Identificacion, Riesgo, CantidadRiesgo, idTipEstadoCliente, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, NumCopiasFactura, idTipAgruparPreCli, idTipAgruparPedCli, idTipAgruparAlbCli) VALUES (2, 2, 1, '32000002X', 0, 0, 1, 1, 1, 1, 0, 1, 1, 1, 1)
 GO
 INSERT INTO CliDomicilio (idCliDomicilio, idCliente, Direccion, Poblacion, idTipProvincia, CP, idTipDomicilioCliente, Predeterminado, Nombre) VALUES (1, 1, 'Rua Nova 12', 'A Coruña', 1, '15001', 1, 1, 'Oficina')
 GO

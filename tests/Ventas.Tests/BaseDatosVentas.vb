@@ -1,6 +1,6 @@
 ' Databases PRUEBA_VENTAS_CD / PRUEBA_VENTAS_CS (../Comun/BaseDatos.vb) holding the program's own data scripts
-' (database/CODE_DESARROLLO_CD, the company's, the shared tables' and the sales ones), and the permission table the
-' main window hands to the sales screens.
+' (database/CODE_DESARROLLO_CD, the company's, the shared tables', the sales ones and the customers' 030), and the
+' permission table the main window hands to the sales screens.
 Public Class BaseDatosVentas
     Inherits BaseDatosPruebas
 
@@ -12,7 +12,7 @@ Public Class BaseDatosVentas
 
     Protected Overrides Sub Preparar()
         For Each script As String In GetType(BaseDatosVentas).Assembly.GetManifestResourceNames().OrderBy(Function(n) n)
-            If script.StartsWith("00") OrElse script.StartsWith("01") Then
+            If script.StartsWith("00") OrElse script.StartsWith("01") OrElse script = "030_Cobros.sql" Then
                 Using s As Stream = GetType(BaseDatosVentas).Assembly.GetManifestResourceStream(script)
                     EjecutarScript(BDDatos, New StreamReader(s).ReadToEnd)
                 End Using
