@@ -132,7 +132,10 @@ Public Class VentasTests
         Dim carpeta As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Outbox")
         Dim antes As Integer = If(Directory.Exists(carpeta), Directory.GetFiles(carpeta).Length, 0)
         EnHiloUI(Sub()
-                     Dim email As New PREEnviarEmail.PREEnviarEmail(1, "Presupuesto", 1)
+                     ' Any window left open (the address form frmEmail when the client has no e-mail contact) fails the test.
+                     Using New SinMensajes
+                         Dim email As New PREEnviarEmail.PREEnviarEmail(1, "Presupuesto", 1)
+                     End Using
                  End Sub)
         Dim correo As String = File.ReadAllText(Directory.GetFiles(carpeta).OrderBy(Function(f) File.GetLastWriteTime(f)).Last())
         Assert.Equal(antes + 1, Directory.GetFiles(carpeta).Length)
