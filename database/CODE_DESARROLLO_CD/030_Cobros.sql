@@ -213,7 +213,7 @@ SELECT GstCobro.idGstCobro, GstCobro.NumFactura AS NumOficial, GstCobro.FechaFac
 FROM GstCobro INNER JOIN Cliente ON GstCobro.idCliente = Cliente.idCliente
     INNER JOIN FaVenta ON FaVenta.idFaVenta = GstCobro.idFaVenta
     INNER JOIN CliBanco ON CliBanco.idCliBanco = GstCobro.idCliBanco
-    LEFT OUTER JOIN CliDomicilio ON CliDomicilio.idCliente = GstCobro.idCliente AND CliDomicilio.Predeterminado = 1
+    LEFT OUTER JOIN CliDomicilio ON CliDomicilio.idCliente = GstCobro.idCliente AND CliDomicilio.Predeterminado = 1 AND CliDomicilio.idTipDomicilioCliente = 4
     INNER JOIN CfgBanco ON CfgBanco.Predeterminado = 1
     LEFT OUTER JOIN TipBanco ON CfgBanco.idTipBanco = TipBanco.idTipBanco
     INNER JOIN Empresa ON Empresa.idEmpresa = 1
@@ -261,9 +261,9 @@ INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIdentificacion, Identificacion
 GO
 INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIdentificacion, Identificacion, Riesgo, CantidadRiesgo, idTipEstadoCliente, idTipIva, idTipFormaPago, idCnPago, idTipDiaPago, NumCopiasFactura) VALUES (2, 2, 1, '32000002X', 0, 0, 1, 1, 1, 1, 0, 1)
 GO
-INSERT INTO CliDomicilio (idCliDomicilio, idCliente, Direccion, Poblacion, idTipProvincia, CP, idTipDomicilioCliente, Predeterminado, Nombre) VALUES (1, 1, 'Rua Nova 12', 'A Coruña', 1, '15001', 1, 1, 'Oficina')
+INSERT INTO CliDomicilio (idCliDomicilio, idCliente, Direccion, Poblacion, idTipProvincia, CP, idTipDomicilioCliente, Predeterminado, Nombre) VALUES (1, 1, 'Rua Nova 12', 'A Coruña', 1, '15001', 4, 1, 'Oficina')
 GO
-INSERT INTO CliDomicilio (idCliDomicilio, idCliente, Direccion, Poblacion, idTipProvincia, CP, idTipDomicilioCliente, Predeterminado, Nombre) VALUES (2, 2, 'Calle Mayor 3', 'Madrid', 2, '28013', 1, 1, 'Casa')
+INSERT INTO CliDomicilio (idCliDomicilio, idCliente, Direccion, Poblacion, idTipProvincia, CP, idTipDomicilioCliente, Predeterminado, Nombre) VALUES (2, 2, 'Calle Mayor 3', 'Madrid', 2, '28013', 4, 1, 'Casa')
 GO
 INSERT INTO CliContacto (idCliContacto, idCliente, idTipContacto, Opcion, Observaciones) VALUES (1, 1, 1, '981000001', 'Administracion')
 GO
@@ -272,6 +272,8 @@ GO
 INSERT INTO CliBanco (idCliBanco, idCliente, Entidad, Sucursal, DC, Cuenta, idTipBanco, Predeterminado, Observaciones) VALUES (1, 1, '2100', '0418', '45', '0200051332', 1, 1, '')
 GO
 INSERT INTO CliBanco (idCliBanco, idCliente, Entidad, Sucursal, DC, Cuenta, idTipBanco, Predeterminado, Observaciones) VALUES (2, 2, '0049', '1500', '05', '1234567890', 2, 1, '')
+GO
+INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio, idTipIva) VALUES (3000, 'Desplazamiento', 15, 1)
 GO
 INSERT INTO RlCntCli (idRlCntCli, idCntFacturable, idCliente, NumRefInterna, NumReferencia, Precio, NumContrato, Descuento) VALUES (1, 1, 1, 'MO-1', 'REF-1', 28, 'C-2026', '0')
 GO
@@ -290,6 +292,9 @@ GO
 INSERT INTO RlCatCli VALUES (1, 1, 1)
 GO
 INSERT INTO CfgBanco (idCfgBanco, idTipBanco, Entidad, Sucursal, DC, Cuenta, Predeterminado) VALUES (1, 1, '2080', '0001', '12', '0000123456', 1)
+GO
+-- The company's tax id and remittance suffix, which the Cuaderno 19 headers carry (row 1 is seeded by 020).
+UPDATE Empresa SET CIF = 'B15999999', SufijoRemesas = '000' WHERE idEmpresa = 1
 GO
 INSERT INTO EmpContabilidad (idEmpContabilidad, idEmpresa, DirRutaCuaderno19) VALUES (1, 1, '/tmp')
 GO
@@ -353,7 +358,7 @@ SELECT idTipEstanteria, desTipEstanteria FROM TipEstanteria WHERE idTipEstanteri
 GO
 -- 085 statistics: the sales of the invoices between two dates (@caso says which filters hold; -1 is "all"), the
 -- salesperson being the customer's staff (RlPerCli), the factory the supplier of the article (MatAnexo), the province
--- that of the customer's default address; and the purchases per supplier. The prints read the same procedures.
+-- that of the customer's default billing address; and the purchases per supplier. The prints read the same procedures.
 CREATE PROCEDURE PEA_EA_EstadisticasVentasCompras_T_General @caso INT, @fechaIni DATETIME, @fechaFin DATETIME, @idComercial INT, @idContador INT AS
 SELECT RlPerCli.idPersonal, Personal.Nombre AS Comercial, FaVenta.idCliente, Cliente.RazonSocial AS Cliente,
     COUNT(*) AS Facturas, SUM(FaVenta.BaseImponible) AS BaseImponible, SUM(FaVenta.Total) AS Total
@@ -397,7 +402,7 @@ SELECT RlPerCli.idPersonal, MatAnexo.idProveedor, CliDomicilio.idTipProvincia, T
 FROM FaVenta INNER JOIN FaVentaLin ON FaVenta.idFaVenta = FaVentaLin.idFaVenta INNER JOIN Cliente ON FaVenta.idCliente = Cliente.idCliente
     LEFT OUTER JOIN MatAnexo ON FaVentaLin.idMaterial = MatAnexo.idMaterial LEFT OUTER JOIN Proveedor ON MatAnexo.idProveedor = Proveedor.idProveedor
     LEFT OUTER JOIN RlPerCli ON RlPerCli.idCliente = FaVenta.idCliente
-    LEFT OUTER JOIN CliDomicilio ON CliDomicilio.idCliente = FaVenta.idCliente AND CliDomicilio.Predeterminado = 1
+    LEFT OUTER JOIN CliDomicilio ON CliDomicilio.idCliente = FaVenta.idCliente AND CliDomicilio.Predeterminado = 1 AND CliDomicilio.idTipDomicilioCliente = 4
     LEFT OUTER JOIN TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia
 WHERE FaVenta.Fecha BETWEEN @fechaIni AND @fechaFin AND (@caso IN (1, 2) OR RlPerCli.idPersonal = @idComercial)
     AND (@caso IN (1, 3) OR CliDomicilio.idTipProvincia = @idProvincia)

@@ -35,7 +35,7 @@ Public Class CobrosTests
 
     <Fact>
     Public Sub GenerarCobrosCreaUnCobroPorPlazoConSuVencimiento()
-        Assert.Empty(GenerarCobros(1, 2))
+        Assert.Empty(GenerarCobros(3001, 3002))
         Dim cobros As DataTable = BaseDatosCobros.Tabla("SELECT idFaVenta, FechaVencimiento, Importe, idTipSituacionCobro, idCliBanco FROM GstCobro ORDER BY idFaVenta, FechaVencimiento")
         Assert.Equal(3, cobros.Rows.Count)
         Assert.Equal(New Date(2026, 12, 10), CDate(cobros.Rows(0)("FechaVencimiento")))
@@ -43,20 +43,20 @@ Public Class CobrosTests
         Assert.Equal(605.0, CDbl(cobros.Rows(0)("Importe")))
         Assert.Equal(242.0, CDbl(cobros.Rows(2)("Importe")))
         Assert.Equal(1, CInt(cobros.Rows(0)("idCliBanco")))
-        Assert.Equal(1, CInt(BaseDatosCobros.Valor("SELECT idTipEstadoFaVenta FROM FaVenta WHERE idFaVenta = 1")))
-        Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT idTipEstadoFaVenta FROM FaVenta WHERE idFaVenta = 3")))
+        Assert.Equal(1, CInt(BaseDatosCobros.Valor("SELECT idTipEstadoFaVenta FROM FaVenta WHERE idFaVenta = 3001")))
+        Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT idTipEstadoFaVenta FROM FaVenta WHERE idFaVenta = 3003")))
     End Sub
 
     <Fact>
     Public Sub FacturaSinCondicionDePagoAvisaYNoCreaCobros()
-        Assert.Contains(GenerarCobros(3), Function(t) t.Contains("FV-0003"))
+        Assert.Contains(GenerarCobros(3003), Function(t) t.Contains("FV-0003"))
         Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro")))
     End Sub
 
     <Fact>
     Public Sub CobrarPorMenosDejaCobradoElImporteYCreaOtroCobroPorElResto()
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
-        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, Nombre, RazonSocial, idCliBanco, BancoCliente, idBancoPropio, idTipSituacionCobro, Importe, NumFactura, ImporteFactura) VALUES (1, 1, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 1, 'Banco Norte', 1, 0, 605, 'FV-0001', 1210)")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, Nombre, RazonSocial, idCliBanco, BancoCliente, idBancoPropio, idTipSituacionCobro, Importe, NumFactura, ImporteFactura) VALUES (1, 3001, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 1, 'Banco Norte', 1, 0, 605, 'FV-0001', 1210)")
         EnHiloUI(Sub()
                      Using f As New FrmCobrar(1)
                          f.Show()
@@ -84,8 +84,8 @@ Public Class Cuaderno19Tests
     <Fact>
     Public Sub GenerarCuaderno19EscribeLosRegistrosYRemesaLosCobros()
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
-        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, idTipSituacionCobro, Importe, NumFactura) VALUES (1, 1, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema S.L.', 1, 0, 605, 'FV-0001')")
-        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, idTipSituacionCobro, Importe, NumFactura) VALUES (2, 2, '20/11/2026', '10/12/2026', 2, 2, 'Ana Torres Gil', 2, 0, 242, 'FV-0002')")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, idTipSituacionCobro, Importe, NumFactura) VALUES (1, 3001, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema S.L.', 1, 0, 605, 'FV-0001')")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, idTipSituacionCobro, Importe, NumFactura) VALUES (2, 3002, '20/11/2026', '10/12/2026', 2, 2, 'Ana Torres Gil', 2, 0, 242, 'FV-0002')")
         Directory.CreateDirectory("C:")
         File.Delete("C:/Cuaderno19.txt")
         Using avisos As New Mensajes
@@ -113,6 +113,10 @@ Public Class EstadisticasTests
 
     <Fact>
     Public Sub CadaInformeDeVentasMuestraLasFacturasEntreFechas()
+        ' Only this area's invoices (ids 3000-3099) are left, so the other areas' seeds don't change the counts.
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM FaVentaLin WHERE idFaVenta NOT BETWEEN 3000 AND 3099")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM FaVenta WHERE idFaVenta NOT BETWEEN 3000 AND 3099")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM FaCompra WHERE idFaCompra NOT BETWEEN 3000 AND 3099")
         Using avisos As New Mensajes
             Using f As New PREEAEstadisticasVentasCompras.EA_EstadisticasVentasCompras_T_General
                 f.Show()

@@ -48,19 +48,19 @@ Public Class FichasTests
     <Fact>
     Public Sub FichaGrabaElPrecioDelConcepto()
         EnHiloUI(Sub()
-                     Dim ficha = Abrir(New EvdeLia.CntFacturable_F_General, 2)
+                     Dim ficha = Abrir(New EvdeLia.CntFacturable_F_General, 3000)
                      Assert.Equal("Desplazamiento", Caja(ficha, "text_1").Text)
                      Caja(ficha, "text_2").Text = "18"
                      ficha.MetodoBotonAceptar()
                      ficha.Close()
                  End Sub)
-        Assert.Equal(18.0, CDbl(BaseDatosCobros.Valor("SELECT Precio FROM CntFacturable WHERE idCntFacturable = 2")))
+        Assert.Equal(18.0, CDbl(BaseDatosCobros.Valor("SELECT Precio FROM CntFacturable WHERE idCntFacturable = 3000")))
     End Sub
 
     <Fact>
     Public Sub CobroMuestraSuFacturaYElBancoDeGestion()
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
-        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, BancoCliente, idBancoPropio, idTipSituacionCobro, Importe, NumFactura, ImporteFactura) VALUES (1, 1, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema S.L.', 1, 'Banco Norte', 1, 0, 605, 'FV-0001', 1210)")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, BancoCliente, idBancoPropio, idTipSituacionCobro, Importe, NumFactura, ImporteFactura) VALUES (1, 3001, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema S.L.', 1, 'Banco Norte', 1, 0, 605, 'FV-0001', 1210)")
         EnHiloUI(Sub()
                      Dim ficha = Abrir(New PREGstCobro.GstCobro_F_General, 1)
                      Assert.Equal("FV-0001", Caja(ficha, "text_15").Text)
