@@ -24,8 +24,12 @@ Public Class ContabilidadTests
     Public Sub GoldenEscribeLasFacturasYLasDaPorContabilizadas()
         Dim empresa As String = "P" & Date.Now.ToString("HHmmssfff")
         Dim avisos As New List(Of String)
+        ' An invoice of the first customer (its tax id and accounts are set in 080_Contabilidad.sql).
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoFaVenta, " &
+            "idTipFormaPago, SubTotal, BaseImponible, idTipIva, IvaEuros, Total) VALUES (8000, @p0, @p1, 1, @p2, @p3, 0, 2, 1000, 1000, 1, 210, 1210)",
+            "FV-0001", New Date(2026, 11, 5), "Construcciones Lema", "Construcciones Lema S.L.")
         EnHiloUI(Sub()
-                     Using f As New PREEAGolden.frmNombreEmpresa(Facturas(1))
+                     Using f As New PREEAGolden.frmNombreEmpresa(Facturas(8000))
                          f.Show()
                          Caja(f, "TxtNomEmpresa").Text = empresa
                          Caja(f, "TBtnAceptar").PerformClick()
@@ -33,9 +37,9 @@ Public Class ContabilidadTests
                  End Sub, avisos)
         Assert.Contains(avisos, Function(a) a.Contains("La exportación se ha realizado con éxito"))
         Dim ruta As String = mBD.Consultar("SELECT DirRutaConta FROM EmpContabilidad").Rows(0)(0).ToString
-        Assert.StartsWith("E      FV-0001V000010511051126    43000001", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".FAC")))
+        Assert.StartsWith("E      FV-0001V080000511051126    43000001", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".FAC")))
         Assert.Contains("B15000001", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".CUE")))
-        Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 1")))
+        Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 8000")))
     End Sub
 
     <Fact>
