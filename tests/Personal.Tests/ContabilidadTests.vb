@@ -47,7 +47,7 @@ Public Class ContabilidadTests
         Dim ventanas As List(Of String) = Nothing
         EnHiloUI(Sub()
                      ' The list of the invoice's empty fields (FrmCamposVacios) opens instead of the export.
-                     Using todas As New Mensajes(True), f As New PREEAGolden.frmNombreEmpresa(Facturas(2))
+                     Using todas As New Mensajes(True), f As New PREEAGolden.frmNombreEmpresa(Facturas(3002))
                          ventanas = todas.Textos
                          f.Show()
                          Caja(f, "TxtNomEmpresa").Text = "SINCUENTA"
@@ -56,7 +56,7 @@ Public Class ContabilidadTests
                  End Sub)
         Assert.Contains(ventanas, Function(a) a.StartsWith("Errores encontrados"))
         Assert.DoesNotContain(ventanas, Function(a) a.Contains("éxito"))
-        Assert.True(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 2") Is DBNull.Value)
+        Assert.True(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 3002") Is DBNull.Value)
     End Sub
 
     <Fact>
@@ -69,11 +69,11 @@ Public Class ContabilidadTests
             "ISNULL(FaVenta.Provincia, '') AS Provincia, ISNULL(FaVenta.CP, '') AS CP, CliAnexo.CCCliente, CliAnexo.CCVentas, CliAnexo.CCVentas AS CCVenta, 'Ventas' AS DesCCVentas, '47700000' AS CCIVAVenta, " &
             "FaVenta.Total AS [Total Factura], FaVenta.BaseImponible, FaVenta.IvaEuros AS [IVA €], 0 AS IRPFEur, TipIva.ValorReal AS TipoIVA, 0 AS ValorReal " &
             "FROM FaVenta INNER JOIN CliAnexo ON CliAnexo.idCliente = FaVenta.idCliente LEFT OUTER JOIN TipIva ON FaVenta.idTipIva = TipIva.idTipIva " &
-            "WHERE FaVenta.idFaVenta = @p0", 3)
+            "WHERE FaVenta.idFaVenta = @p0", 3003)
         EnHiloUI(Sub() Call New NEGExportarContabilidad.SPContaPlus2009Release07().ExportarAContaplus2009(facturas))
         Dim diario As String = File.ReadAllText(Directory.GetFiles(carpeta, "SPConta2009_Diario*").Single())
         Assert.Contains("43000001", diario)
         Assert.Contains("FV-0003", diario)
-        Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 3")))
+        Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 3003")))
     End Sub
 End Class
