@@ -447,7 +447,9 @@ INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, Nombre, RazonS
 GO
 INSERT INTO FaCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 1, 0, '', '', NULL, NULL, 2)
 GO
-INSERT INTO GstPago VALUES (1, 1, '06/12/2026', '2027-01-05', NULL, 1, 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', NULL, NULL, 1, 0, 16.94, NULL, 'FC00001', 16.94)
+INSERT INTO CfgBanco (idCfgBanco, idTipBanco, NumCuenta) VALUES (4000, 1, '0001-0001-11-0000000001')
+GO
+INSERT INTO GstPago VALUES (1, 1, '06/12/2026', '2027-01-05', NULL, 1, 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', NULL, NULL, 4000, 0, 16.94, NULL, 'FC00001', 16.94)
 GO
 -- P<form>: the rows of each related table (@caso) of the record: the table's columns in order, then descriptions.
 CREATE PROCEDURE PProveedor_F_General @Proveedor INT, @caso NVARCHAR(50) AS

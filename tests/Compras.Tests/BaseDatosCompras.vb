@@ -1,6 +1,5 @@
 ' Databases COMPRAS_CD / COMPRAS_CS (../Comun/BaseDatos.vb) loaded with the program's own scripts of database/ that
-' the purchases read (company, payment terms and parameters, shared tables, purchases; security and the menu), and
-' HisMovMat/HisMovMatLinea as the passes between documents write them (tables of the sales area, 020).
+' the purchases read (company, payment terms and parameters, shared tables, purchases; security and the menu).
 Public Class BaseDatosCompras
     Inherits BaseDatosPruebas
 
@@ -15,8 +14,6 @@ Public Class BaseDatosCompras
         For Each script As String In {"CS.001_Seguridad.sql", "CS.005_Grupos.sql", "CS.040_MenuCompras.sql"}
             EjecutarScript(BDSeguridad, Recurso(script))
         Next
-        Ejecutar("CREATE TABLE HisMovMat (idHisMovMat int NOT NULL PRIMARY KEY, Fecha smalldatetime NULL, Hora nvarchar(8) NULL, idTipRegulacion int NULL, idAlVenta int NULL, idAlCompra int NULL, idPersonal int NULL, Observaciones nvarchar(4000) NULL, NumOficial nvarchar(50) NULL)")
-        Ejecutar("CREATE TABLE HisMovMatLinea (idHisMovMatLinea int NOT NULL PRIMARY KEY, idHisMovMat int NULL, idMaterial int NULL, idAlmacen int NULL, StockAnterior float NULL, StockActual float NULL, CantidadDesviacion float NULL, Observaciones nvarchar(4000) NULL)")
         ' The user's permission table (pControlUsuario's): every purchases' entry with every permission.
         Ejecutar("CREATE TABLE " & TablaSeguridad & " (idCfgCampo int, NombreInterno nvarchar(200), NombreExterno nvarchar(200), idCfgCampoPadre int, idCfgTipoCampo int, Orden int, NombreEnsamblado nvarchar(200), idCfgTipoFicha int, CargaTabla bit, Ver bit, Crear bit, Modificar bit, Eliminar bit, Imprimir bit, Exportar bit)")
         Dim campos As New DataTable

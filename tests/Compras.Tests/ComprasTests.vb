@@ -109,7 +109,7 @@ Public Class ComprasTests
         EnHiloUI(Sub()
                      Dim f = Ficha(Of PREGstPago.GstPago_F_General)(1)
                      Assert.Equal("FC00001", Caja(f, "text_15").Text)
-                     Assert.Equal("Banco Atlantico", Caja(f, "text_17").Text)
+                     Assert.Equal("Banco Norte", Caja(f, "text_17").Text)
                      f.Close()
                  End Sub)
     End Sub
