@@ -36,7 +36,7 @@ FROM EnvioInternoLinea INNER JOIN EnvioInterno ON EnvioInternoLinea.idEnvioInter
 WHERE ISNULL(EnvioInternoLinea.Recepcionado, 0) = 0
 ORDER BY EnvioInterno.idEnvioInterno, EnvioInternoLinea.idEnvioInternoLinea
 GO
-INSERT INTO EnvioInterno (idEnvioInterno, NumOficial, FechaEnvio, IdCfgEmpSedeOrigen, NombreOrigen, IdCfgEmpSedeDestino, NombreDestino, NumPedidoInterno, Enviado) VALUES (6000, 'ENV-0001', '14/12/2026', 3000, 'TIENDA2', 1, 'CENTRAL', 'PI-0001', 1)
+INSERT INTO EnvioInterno (idEnvioInterno, NumOficial, FechaEnvio, IdCfgEmpSedeOrigen, NombreOrigen, IdCfgEmpSedeDestino, NombreDestino, NumPedidoInterno, Enviado) VALUES (6000, 'ENV-0001', '14/12/2026', 2, 'TIENDA2', 1, 'CENTRAL', 'PI-0001', 1)
 GO
 INSERT INTO EnvioInternoLinea (idEnvioInternoLinea, idEnvioInterno, idMaterial, desLinea, Cantidad, idAlmacen, Recepcionado) VALUES (6000, 6000, 2, 'Tornillo M8', 20, 1, 0)
 GO

@@ -144,7 +144,7 @@ Public Class StockTests
                          f.Show()
                          Caja(Of ComboBox)(f, "cmbOrigen").SelectedValue = 1
                          Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnConectarOrigen").PerformClick()
-                         Caja(Of ComboBox)(f, "cmbDestinos").SelectedValue = 3000
+                         Caja(Of ComboBox)(f, "cmbDestinos").SelectedValue = 2
                          Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnConectarDestino").PerformClick()
                          Traspasar(f, "5")
                      End Using
@@ -229,6 +229,7 @@ Public Class StockTests
 
     <Fact>
     Public Sub RecepcionarEnvioLlevaLaLineaAlAlmacenElegido()
+        Dim antes As Double = CDbl(Tabla("SELECT ISNULL(SUM(Stock), 0) FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 2").Rows(0)(0))
         EnHiloUI(Sub()
                      Using f As New PRERecepcionarEnvioInterno.EA_RecepcionarEnviosInternos_T_General
                          f.Show()
@@ -239,7 +240,7 @@ Public Class StockTests
                          f.EjecutarProceso("Recepcionar")
                      End Using
                  End Sub)
-        Assert.Equal(2.0, CDbl(Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 2").Rows(0)(0)))
+        Assert.Equal(antes + 2, CDbl(Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 2").Rows(0)(0)))
         Assert.True(CBool(Tabla("SELECT Recepcionado FROM EnvioInternoLinea WHERE idEnvioInternoLinea = 6001").Rows(0)(0)))
     End Sub
 End Class
