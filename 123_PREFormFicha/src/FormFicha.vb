@@ -92,6 +92,7 @@ Public Class FormFicha
     Protected NegFicha As New NEGFichas.General
 
     Public idTabla As Integer
+    ' The related row's key as text: the record forms compare it with "" before using it.
     Public idTablaRel As Object = ""
     Public tabla As String = ""
     Public tablaRel As String = ""
@@ -299,7 +300,7 @@ Public Class FormFicha
     Public Sub MostrarVistaPrevia()
         Try
             If dt.Rows.Count > 0 AndAlso TDBGrid1.Row >= 0 AndAlso TDBGrid1.Row < dt.Rows.Count Then
-                idTablaRel = dt.Rows(TDBGrid1.Row)(0)
+                idTablaRel = dt.Rows(TDBGrid1.Row)(0).ToString
                 mNegFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, True, False)
             End If
         Catch ex As Exception
@@ -320,7 +321,7 @@ Public Class FormFicha
             If Not validarDatosCabecera() Then Exit Sub
             estadoRelacion = tipestadoRelacion.Nuevo
             deshabilitarControles(False)
-            idTablaRel = mNegFichas.CalcularIdMaximo(tablaRel)
+            idTablaRel = CStr(mNegFichas.CalcularIdMaximo(tablaRel))
             mNegFichas.insertarId(tablaRel, tabla, idTabla, CInt(idTablaRel))
             RefrescarGrid()
             SeleccionarFila(dt.Rows.Count - 1)
@@ -347,7 +348,7 @@ Public Class FormFicha
         Try
             If dt.Rows.Count > 0 AndAlso TDBGrid1.Row >= 0 Then
                 estadoRelacion = tipestadoRelacion.Editar
-                idTablaRel = dt.Rows(TDBGrid1.Row)(0)
+                idTablaRel = dt.Rows(TDBGrid1.Row)(0).ToString
                 mNegFichas.EditarRelacion(JTab, dt, TDBGrid1, tablaRel)
                 mNegFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, False, False)
                 mNegFichas.ManejoBotonesFicha(btnCancelar, btnAceptar, btnNuevaRela, NEGFichas.General.estadoBotones.Enabled)
@@ -509,7 +510,7 @@ Public Class FormFicha
     Private Sub TBtnEliminar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnEliminar.Click
         If dt.Rows.Count = 0 Then Exit Sub
         If MessageBox.Show("¿Desea eliminar el registro seleccionado?", "Eliminar", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-            idTablaRel = dt.Rows(TDBGrid1.Row)(0)
+            idTablaRel = dt.Rows(TDBGrid1.Row)(0).ToString
             eliminarRelacion(False)
         End If
     End Sub

@@ -25,9 +25,6 @@ CREATE TABLE MatAnexo (
     idMaterial INT NULL,
     idMtrTipo INT NULL,
     idMtrFamilia INT NULL,
-    idTipUniMedInt INT NULL,
-    idTipUniMedCom INT NULL,
-    idTipUniMedVen INT NULL,
     StockActual FLOAT NULL,
     PesoBruto FLOAT NULL,
     PesoNeto FLOAT NULL,
@@ -37,7 +34,7 @@ CREATE TABLE MatAnexo (
     PrecMedComp FLOAT NULL,
     idProveedor INT NULL,
     PrecUltComp FLOAT NULL,
-    FechaUltComp DATETIME NULL,
+    FechaUltComp NVARCHAR(20) NULL,
     CuentaContableComp NVARCHAR(50) NULL,
     idSubFamilia INT NULL,
     Observaciones NVARCHAR(500) NULL,
@@ -45,7 +42,10 @@ CREATE TABLE MatAnexo (
     PrecioCoste FLOAT NULL,
     GenerarCaracteristicas BIT NULL,
     Iva BIT NULL,
-    EnAlmacen BIT NULL
+    EnAlmacen BIT NULL,
+    idTipUniMedInt INT NULL,
+    idTipUniMedCom INT NULL,
+    idTipUniMedVen INT NULL
 )
 GO
 CREATE TABLE Material (

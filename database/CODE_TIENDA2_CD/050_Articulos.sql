@@ -1,4 +1,4 @@
--- A second shop's data database on the same server (CfgEmpSede 5000 of CODE_DESARROLLO_CD points at it): only the
+-- A second shop's data database on the same server (CfgEmpSede 2 of CODE_DESARROLLO_CD points at it): only the
 -- tables the articles area writes into another shop.
 CREATE TABLE TipColor (
     idTipColor INT NOT NULL PRIMARY KEY,

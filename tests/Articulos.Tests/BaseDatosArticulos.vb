@@ -35,6 +35,7 @@ Public Class BaseDatosArticulos
         EjecutarScript(BDSeguridad, Script("050_MenuArticulos.sql"))
         Ejecutar("master", "IF DB_ID('" & Tienda2 & "') IS NOT NULL DROP DATABASE " & Tienda2)
         Ejecutar("master", "CREATE DATABASE " & Tienda2)
+        EjecutarScript(Tienda2, Script("005_Tienda2.sql"))
         EjecutarScript(Tienda2, Script("050_Tienda2.sql"))
         Ejecutar("UPDATE CfgEmpSede SET BBDDDatos = '" & Tienda2 & "', IP = '" & Servidor & "' WHERE idCfgEmpSede = 2")
         Ejecutar("SELECT CfgCampo.idCfgCampo, NombreInterno, NombreExterno, idCfgCampoPadre, idCfgTipoCampo, Orden, NombreEnsamblado, Ver, Crear, Modificar, Eliminar, Imprimir, Exportar INTO " & TablaSeguridad & " FROM " & BDSeguridad & ".dbo.CfgCampo CfgCampo INNER JOIN " & BDSeguridad & ".dbo.CfgRGruCam CfgRGruCam ON CfgCampo.idCfgCampo = CfgRGruCam.idCfgCampo")

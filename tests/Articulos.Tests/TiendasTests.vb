@@ -31,7 +31,7 @@ Public Class TiendasTests
 
     <Fact>
     Public Sub ElArticuloSeCopiaAquiYEnLaOtraTienda()
-        Using f As New PRECopiarMaterial.frmCopiaMaterial(3, 2)
+        Using f As New PRECopiarMaterial.frmCopiaMaterial(3, 5000)
             f.Show()
             f.Controls.Find("NomMaterial", True).Single().Text = "Llave inglesa grande"
             Dim sedes = CType(CType(f.Controls.Find("GCSedes", True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
