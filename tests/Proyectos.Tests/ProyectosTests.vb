@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
 ''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001); the fixed assets' (056) and loans' (001) record forms;
 ''' the work reports' new task type (103 AddTipTarea).
@@ -38,9 +38,21 @@ Public Class ProyectosTests
 
     <Fact>
     Public Sub ProyectoGrabaUnClienteYCalculaSuEstadistica()
+        ' A project of its own (other areas' seeds link their documents to projects 1 and 2): a sales line of 1210 and a
+        ' purchase line of 400 linked to it, and two work reports of 6 and 4 hours.
+        For Each sql As String In {"INSERT INTO PryGestion (idPryGestion, Nombre, NumOficial, FechaInicio, FechaFinPrevista, idTipPryGestion, DesarrolloBase, Bloqueado, idTipEstadoPry) VALUES (@p0, @p1, @p2, '2026-01-10', '2026-06-30', 1, 0, 0, 1)",
+                                   "INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Total, idPryGestion) VALUES (@p0, @p2, '2026-01-15', 2, 1210, @p0)",
+                                   "INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, DesLinea, Total) VALUES (@p0, @p0, @p1, 1210)",
+                                   "INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, Descripcion, Total) VALUES (@p0 + 10, 7000, @p1, 400)",
+                                   "INSERT INTO RlPryPre (idRlPryPre, idPryGestion, Cantidad, idFaVentaLin) VALUES (@p0 + 10, @p0, 1, @p0)",
+                                   "INSERT INTO RlPryPre (idRlPryPre, idPryGestion, Cantidad, idFaCompraLin) VALUES (@p0 + 11, @p0, 1, @p0 + 10)",
+                                   "INSERT INTO ParteTrabajo (idParteTrabajo, Horas, idPryGestion, Fecha, idPersonal, idTipTarea, idTarea) VALUES (@p0 + 10, '6', @p0, '2026-01-12', 1, 1, 1)",
+                                   "INSERT INTO ParteTrabajo (idParteTrabajo, Horas, idPryGestion, Fecha, idPersonal, idTipTarea, idTarea) VALUES (@p0 + 11, '4', @p0, '2026-01-13', 1, 1, 1)"}
+            BaseDatosPruebas.Ejecutar(BaseDatosProyectos.BaseDatos, sql, 7050, "Obra de prueba", "PRY-7050")
+        Next
         EnHiloUI(Sub()
-                     Dim ficha = Abrir(New PREPryGestion.PryGestion_F_General, 1)
-                     Assert.Equal("Reforma nave", Caja(ficha, "text_5").Text)
+                     Dim ficha = Abrir(New PREPryGestion.PryGestion_F_General, 7050)
+                     Assert.Equal("Obra de prueba", Caja(ficha, "text_5").Text)
                      Assert.Equal("rlprycli", ficha.tablaRel)
                      ' A new customer row: its id box and, beside it, the name the search shows (not saved).
                      ficha.NuevaRelacion()
@@ -53,7 +65,7 @@ Public Class ProyectosTests
                      Assert.Equal("10", Caja(ficha, "txtHorasImputadas").Text)
                      ficha.Close()
                  End Sub)
-        Assert.Equal(2, CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM RlPryCli WHERE idPryGestion = @p0 AND idCliente = @p1", 1, 2)))
+        Assert.Equal(1, CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM RlPryCli WHERE idPryGestion = @p0 AND idCliente = @p1", 7050, 2)))
     End Sub
 
     <Fact>
@@ -162,7 +174,7 @@ Public Class ProyectosTests
                      filas = CType(CType(Caja(f, "GC"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Rows.Count
                      f.Close()
                  End Sub, avisos)
-        Assert.Equal(2, filas)
+        Assert.Equal(CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM ParteTrabajo")), filas)
         Assert.Equal("NO DEFINIDO", BaseDatosProyectos.Dato("SELECT Tarea.desTarea FROM Tarea INNER JOIN TipTarea ON Tarea.idTipTarea = TipTarea.idTipTarea WHERE TipTarea.desTipTarea = @p0", "Pintura"))
     End Sub
 End Class
