@@ -26,3 +26,6 @@ INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, BaseImponible,
 GO
 INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, BaseImponible, Total) VALUES (3002, 'FC-0002', '25/11/2026', 2, 100, 121)
 GO
+-- The invoices' counter (020's sales invoices counter), which their record form checks when it opens.
+UPDATE FaVenta SET idCfgContador = 2001 WHERE idFaVenta BETWEEN 3001 AND 3003
+GO
