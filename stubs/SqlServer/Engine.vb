@@ -433,19 +433,6 @@ Class Engine
                     RunSql($"DROP VIEW IF EXISTS {Rewriter.ObjectName(v.SchemaObjectName)}", ctx, StmtMode.Silent, Nothing, 0)
                     RunSql($"CREATE VIEW {Rewriter.ObjectName(v.SchemaObjectName)}{colList} AS {rw.Emit(v.SelectStatement)}", ctx, StmtMode.NonQuery, Nothing, 0)
                 End If
-            Case TypeOf st Is CreateFunctionStatement
-                ' A scalar function that returns one expression: a PostgreSQL SQL function, the parameters by name.
-                Dim f = DirectCast(st, CreateFunctionStatement)
-                Dim last = f.StatementList?.Statements.LastOrDefault()
-                If TypeOf last Is BeginEndBlockStatement Then last = DirectCast(last, BeginEndBlockStatement).StatementList.Statements.LastOrDefault()
-                Dim ret = TryCast(last, ReturnStatement)
-                If ret Is Nothing OrElse TypeOf f.ReturnType IsNot ScalarFunctionReturnType Then Throw New SqlFailure(102, 15, "Incorrect syntax near 'FUNCTION'.")
-                Dim body = rw.Emit(ret.Expression)
-                For Each prm In f.Parameters
-                    body = body.Replace(Rewriter.VarOpen & prm.VariableName.Value.ToLowerInvariant() & Rewriter.VarClose, "p_" & prm.VariableName.Value.Substring(1).ToLowerInvariant())
-                Next
-                Dim args = String.Join(", ", f.Parameters.Select(Function(prm) "p_" & prm.VariableName.Value.Substring(1).ToLowerInvariant() & " " & Rewriter.PgType(prm.DataType)))
-                RunSql($"CREATE OR REPLACE FUNCTION {Rewriter.ObjectName(f.Name)}({args}) RETURNS {Rewriter.PgType(DirectCast(f.ReturnType, ScalarFunctionReturnType).DataType)} LANGUAGE sql AS $f$ SELECT {body} $f$", ctx, StmtMode.NonQuery, Nothing, 0)
             Case TypeOf st Is DropTableStatement
                 Dim s = DirectCast(st, DropTableStatement)
                 For Each o In s.Objects

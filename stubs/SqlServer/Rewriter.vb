@@ -101,8 +101,6 @@ Class Rewriter
                     ' T-SQL reads "2WHERE" as "2 WHERE"; PostgreSQL wants the space.
                     sb.Append(tok.Text).Append(" ")
                 Case Else
-                    ' a number run into a keyword (SET x=2WHERE ...): SQL Server reads two tokens, PostgreSQL needs the space
-                    If sb.Length > 0 AndAlso Char.IsDigit(sb(sb.Length - 1)) AndAlso tok.Text <> "" AndAlso Char.IsLetter(tok.Text(0)) Then sb.Append(" ")
                     sb.Append(tok.Text)
             End Select
             Dim a2 As String = Nothing
@@ -329,8 +327,6 @@ Class Rewriter
         Else
             ' other built-ins keep their name (UPPER, LOWER, REPLACE, ABS, ...), unquoted
             _replace(node.FunctionName.FirstTokenIndex) = (node.FunctionName.LastTokenIndex, node.FunctionName.Value.ToLowerInvariant())
-            ' dbo.f(...): the call target and its dot go, the function is found on the search path
-            If node.CallTarget IsNot Nothing Then _replace(node.CallTarget.FirstTokenIndex) = (node.FunctionName.FirstTokenIndex - 1, "")
         End If
     End Sub
 
