@@ -169,7 +169,7 @@ Public Class TextBoxEx
     Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
         If Not Char.IsControl(e.KeyChar) Then
             Dim c As Char = e.KeyChar
-            Select Case CInt(mTipoTexto)
+            Select Case Tipo()
                 Case TipTexto.Mayusculas
                     e.KeyChar = Char.ToUpper(c)
                 Case TipTexto.Minusculas
@@ -257,7 +257,7 @@ Public Class TextBoxEx
 
         Dim numero As Double
         Dim fecha As Date
-        Select Case CInt(mFormat)
+        Select Case Formato()
             Case tbFormats.Entero
                 If LeerNumero(texto, numero) Then texto = Math.Round(numero).ToString("0", FormatoNumero)
             Case tbFormats.Numeric_Sin_Puntos
@@ -299,17 +299,46 @@ Public Class TextBoxEx
         ' a numeric type or format on boxes that hold text (names, descriptions, notes), and a search (CbBuscarEntidad)
         ' fills a box with its column's text.
         Dim esNumerica As Boolean = String.IsNullOrEmpty(mBuscarEntidad) AndAlso _
-            Array.IndexOf(New Integer() {TipTexto.Numerico, TipTexto.Entero, TipTexto.SoloNumeros, TipTexto.NumeroPositivo}, CInt(mTipoTexto)) >= 0 AndAlso _
-            Array.IndexOf(New Integer() {tbFormats.Entero, tbFormats.Numeric_Sin_Puntos, tbFormats.Decimal, tbFormats.Porcentaje, _
-                tbFormats.Importe, tbFormats.Moneda, tbFormats.Decimal2, tbFormats.Decimal4, tbFormats.XPer_5Dec}, CInt(mFormat)) >= 0
+            Array.IndexOf(TiposNumericos, Tipo()) >= 0 AndAlso Array.IndexOf(FormatosNumericos, Formato()) >= 0
         If esNumerica AndAlso Not LeerNumero(texto, numero) Then Return True
-        Select Case CInt(mFormat)
+        Select Case Formato()
             Case tbFormats.Fecha, tbFormats.Fecha_Larga
                 If Not LeerFecha(texto, fecha) Then Return True
             Case tbFormats.Email
                 If Not System.Text.RegularExpressions.Regex.IsMatch(texto, "^[^@\s]+@[^@\s]+\.[^@\s]+$") Then Return True
         End Select
         Return False
+    End Function
+
+    Private Shared ReadOnly TiposNumericos As Integer() = {TipTexto.Numerico, TipTexto.Entero, TipTexto.SoloNumeros, TipTexto.NumeroPositivo}
+    Private Shared ReadOnly FormatosNumericos As Integer() = {tbFormats.Entero, tbFormats.Numeric_Sin_Puntos, tbFormats.Decimal, tbFormats.Porcentaje, _
+        tbFormats.Importe, tbFormats.Moneda, tbFormats.Decimal2, tbFormats.Decimal4, tbFormats.XPer_5Dec}
+
+    ''' <summary>
+    ''' Las fichas ponen a veces un tipo o formato de número o fecha a cajas enlazadas (por el índice de su Tag) a una
+    ''' columna de texto, como el nombre o la matrícula del transporte: esas cajas admiten y guardan cualquier texto.
+    ''' Una caja de formato numérico enlazada a una columna entera se escribe sin decimales, que es lo que la columna lee.
+    ''' </summary>
+    Private Function TipoColumna() As Type
+        Dim enlace As Binding = Me.DataBindings("Text")
+        If enlace Is Nothing OrElse Not TypeOf enlace.DataSource Is DataTable Then Return Nothing
+        Dim columna As DataColumn = CType(enlace.DataSource, DataTable).Columns(enlace.BindingMemberInfo.BindingField)
+        If columna Is Nothing Then Return Nothing
+        Return columna.DataType
+    End Function
+
+    Private Function Tipo() As Integer
+        If (Array.IndexOf(TiposNumericos, CInt(mTipoTexto)) >= 0 OrElse mTipoTexto = TipTexto.Fecha) AndAlso TipoColumna() Is GetType(String) Then Return TipTexto.Normal
+        Return mTipoTexto
+    End Function
+
+    Private Function Formato() As Integer
+        Dim numerico As Boolean = Array.IndexOf(FormatosNumericos, CInt(mFormat)) >= 0
+        If Not numerico AndAlso Array.IndexOf(New Integer() {tbFormats.Fecha, tbFormats.Fecha_Larga, tbFormats.YearFormat}, CInt(mFormat)) < 0 Then Return mFormat
+        Dim columna As Type = TipoColumna()
+        If columna Is GetType(String) Then Return tbFormats.Ninguno
+        If numerico AndAlso (columna Is GetType(Integer) OrElse columna Is GetType(Short) OrElse columna Is GetType(Long)) Then Return tbFormats.Entero
+        Return mFormat
     End Function
 
     ''' <summary>Números con CbDecSeparator como separador decimal y el otro signo como separador de miles.</summary>

@@ -3,7 +3,7 @@ Imports System.ComponentModel
 ''' <summary>
 ''' Campo de fecha de las fichas: un DateTimePicker que pinta con BackColorDisabled y ForeColorDisabled
 ''' cuando está deshabilitado. Con ShowCheckBox, Checked = False es una fecha vacía (Null al grabar,
-''' NEGFichas.TipoCampo); dar Text = "" vacía el campo y vuelve a hoy, como hacen los formularios al limpiar.
+''' NEGFichas.TipoCampo); dar Text = "" (o algo que no es una fecha) vacía el campo y vuelve a hoy, como hacen los formularios al limpiar.
 ''' </summary>
 Public Class DateTimePickerEx
     Inherits System.Windows.Forms.DateTimePicker
@@ -59,11 +59,15 @@ Public Class DateTimePickerEx
             Return MyBase.Text
         End Get
         Set(ByVal value As String)
-            If value Is Nothing OrElse value.Trim = "" Then
+            ' Mono lee el Text solo con el formato del control (sin la hora que trae un enlace) y un enlace a una fila
+            ' sin fecha le pasa el texto de la fila: lo que no es una fecha vacía el campo.
+            Dim fecha As Date
+            If value Is Nothing OrElse Not Date.TryParse(value, fecha) Then
                 Me.Value = Date.Today
                 If Me.ShowCheckBox Then Me.Checked = False
             Else
-                MyBase.Text = value
+                Me.Value = fecha
+                If Me.ShowCheckBox Then Me.Checked = True
             End If
         End Set
     End Property

@@ -298,10 +298,11 @@ Public Class FormFicha
         End Try
     End Sub
 
-    ''' <summary>Enseña en la pestaña, sin poder editar, la fila actual de la cuadrícula.</summary>
+    ''' <summary>Enseña en la pestaña, sin poder editar, la fila actual de la cuadrícula (no mientras RefrescarGrid
+    ''' le pone las filas de otra relación y dt es aún la anterior: sus columnas irían a las cajas de la nueva pestaña).</summary>
     Public Sub MostrarVistaPrevia()
         Try
-            If dt.Rows.Count > 0 AndAlso TDBGrid1.Row >= 0 AndAlso TDBGrid1.Row < dt.Rows.Count Then
+            If TDBGrid1.DataSource Is dt AndAlso dt.Rows.Count > 0 AndAlso TDBGrid1.Row >= 0 AndAlso TDBGrid1.Row < dt.Rows.Count Then
                 idTablaRel = dt.Rows(TDBGrid1.Row)(0).ToString
                 mNegFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, True, False)
             End If
@@ -542,6 +543,15 @@ Public Class FormFicha
         If TBtnGuardar.Enabled Then MetodoBotonAceptar()
         RaiseEvent Event_TBtnAceptar_Click()
         Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Mono valida al cerrar todas las cajas enlazadas (.NET solo la activa), y una caja vacía de una columna numérica
+    ''' no se deja leer: eso no impide cerrar la ficha; lo que la ficha cancele en su FormClosing sí.
+    ''' </summary>
+    Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
+        e.Cancel = False
+        MyBase.OnFormClosing(e)
     End Sub
 
     ''' <summary>Cierra la ficha sin grabar la cabecera.</summary>

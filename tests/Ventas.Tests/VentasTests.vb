@@ -102,6 +102,26 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub LasPestanasDelPresupuestoGrabanElTransporteYPasanAlPersonal()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(Of PREPresupuesto.Presupuesto_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 2)
+                     Dim mostrar = GetType(PREFormFicha.FormFicha).GetMethod("Metodo_TDBGridBTN_Click", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(String), GetType(String)}, Nothing)
+                     mostrar.Invoke(ficha, {"pretransporte", "Transporte"})
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtpretransporte_4").Text = "Juan Transportes"
+                     Caja(ficha, "txtpretransporte_3").Text = "B12345678"
+                     Caja(ficha, "txtpretransporte_7").Text = "100"
+                     ficha.GrabarRelacion()
+                     mostrar.Invoke(ficha, {"prepersonal", "Personal"})
+                     ficha.Close()
+                     Dim fila As DataRow = mBD.Consultar("SELECT Nombre, CIFTransportista, PesoNeto FROM PreTransporte WHERE idPresupuesto = 2").Rows(0)
+                     Assert.Equal("Juan Transportes", fila("Nombre").ToString)
+                     Assert.Equal("B12345678", fila("CIFTransportista").ToString)
+                     Assert.Equal(100, CInt(fila("PesoNeto")))
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LaFichaDelPedidoMuestraCabeceraYLineas()
         EnHiloUI(Sub()
                      Dim ficha = Abrir(Of PREPedVenta.PedVenta_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 2)
@@ -109,7 +129,8 @@ Public Class VentasTests
                      Assert.Equal("Ana Torres Gil", Caja(ficha, "text_5").Text)
                      Assert.Equal("PRY-0002", Caja(ficha, "text_34").Text)
                      Assert.Equal(1, CType(Caja(ficha, "TDBGrid1"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).RowCount)
-                     ficha.Close()
+                     ficha.TBtnCerrar.PerformClick()
+                     Assert.True(ficha.IsDisposed)
                  End Sub)
     End Sub
 
