@@ -682,7 +682,7 @@ Public Class PresupuestoPedido
             dtPersonal = New DataTable
             ' The annex records the personnel linked to the current user; a user with no
             ' CfgUsuario row gets idPersonal 0.
-            dtPersonal = NegFichas.EjecutarSelect(" SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, General.tipoAcceso.Lectura)
+            dtPersonal = NegFichas.EjecutarSelect(" SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, General.tipoAcceso.Configuracion)
             If dtPersonal.Rows.Count > 0 Then
                 idPersonal = dtPersonal.Rows(0)("idPersonal")
             Else

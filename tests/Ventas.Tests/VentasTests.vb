@@ -183,6 +183,8 @@ Public Class VentasTests
         Assert.NotEqual(pedidos.Rows(0)("idPedVenta"), pedidos.Rows(1)("idPedVenta"))
         Assert.StartsWith("PVNA-", pedidos.Rows(1)("NumOficial").ToString)
         Assert.Equal(2, CInt(mBD.Valor("SELECT COUNT(*) FROM PreSeguimiento WHERE idPresupuesto = 1")))
+        ' Each order's annex records the staff member of the user (CfgUsuario 1, in the security database).
+        Assert.Equal(1, CInt(mBD.Valor("SELECT idPersonal FROM PedVentaAnexo WHERE idPedVenta = " & pedidos.Rows(0)("idPedVenta").ToString)))
     End Sub
 
     <Fact>
