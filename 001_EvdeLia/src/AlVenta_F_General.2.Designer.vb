@@ -78,6 +78,14 @@ Partial Class AlVenta_F_General
         Me.ToolTip1.SetToolTip(Me.BtnCnPago, "Buscar Condición Pago")
         Me.BtnCnPago.Values.Text = My.Resources.Resources.cadena
         '
+        'BtnNIFCliVarios
+        '
+        Me.BtnNIFCliVarios.Location = New System.Drawing.Point(660, 88)
+        Me.BtnNIFCliVarios.Name = "BtnNIFCliVarios"
+        Me.BtnNIFCliVarios.Size = New System.Drawing.Size(26, 21)
+        Me.ToolTip1.SetToolTip(Me.BtnNIFCliVarios, "NIF Cliente Varios")
+        Me.BtnNIFCliVarios.Values.Text = ""
+        '
         'BtnCliBanco
         '
         Me.BtnCliBanco.Location = New System.Drawing.Point(507, 49)

@@ -320,7 +320,7 @@ Partial Class FaVenta_F_General
         '
         'BtnUnidades
         '
-        Me.BtnUnidades.Location = New System.Drawing.Point(525, 63)
+        Me.BtnUnidades.Location = New System.Drawing.Point(468, 63)
         Me.BtnUnidades.Name = "BtnUnidades"
         Me.BtnUnidades.Size = New System.Drawing.Size(43, 24)
         Me.BtnUnidades.StateCommon.Content.ShortText.Color1 = System.Drawing.SystemColors.Desktop

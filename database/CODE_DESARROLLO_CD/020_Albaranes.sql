@@ -146,8 +146,8 @@ GO
 INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna, idPedVentaLinea)
 VALUES (3, 2, 1, 3, -1, 'Llave inglesa', 2, 12, 24, 0, 0, 1, 5.04, 24, 0, 1, 0, 2, 2000)
 GO
-INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, Hora)
-VALUES (1, 'FV00001', '2026-11-20', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 0, 0, 0, 0, 16.94, 0, '09:30:00')
+INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, Hora, idTipDiaPago)
+VALUES (1, 'FV00001', '2026-11-20', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 0, 0, 0, 0, 16.94, 0, '09:30:00', 0)
 GO
 INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna)
 VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 1, 12, 12, 0, 0, 1, 2.52, 12, -1, 0, 1)
@@ -273,9 +273,12 @@ ORDER BY FaVenta.idFaVenta, FaVentaLin.Orden
 GO
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (2000, 2010, 'Factura.rpt', 'Factura', '\RECURSOS\RPT\', 'FaVenta_RPT', 1, 1, 2)
 GO
--- The invoice emailed from the list (+ Utilidades, Enviar Email): the same data as its print, as a PDF attachment;
--- the company's name for the subject.
-INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (2001, NULL, 'FVEmail.rpt', 'Factura por email', '\RECURSOS\RPT\', 'FaVenta_RPT', 1, 0, 2)
+-- The invoice emailed from the list (+ Utilidades, Enviar Email): the same data as its print, as a PDF attachment,
+-- under the name the email runs; the company's name for the subject.
+CREATE PROCEDURE FacturaVenta_RPT @id NVARCHAR(4000), @vencimientos NVARCHAR(4000) = '', @observaciones NVARCHAR(4000) = '' AS
+EXEC FaVenta_RPT @id, @vencimientos, @observaciones
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (2001, NULL, 'FVEmail.rpt', 'Factura por email', '\RECURSOS\RPT\', 'FacturaVenta_RPT', 1, 0, 2)
 GO
 INSERT INTO Empresa (idEmpresa, RazonSocial) VALUES (1, 'Empresa de desarrollo S.L.')
 GO

@@ -23,12 +23,7 @@ Public Class AlVentaTests
     Public Sub ActualizarStockDescuentaLasLineasUnaSolaVez()
         EnHiloUI(Sub()
                      Dim antes1 = Stock(1), antes2 = Stock(2)
-                     Dim ficha As New PREAlVenta.AlVenta_F_General
-                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
-                     ficha.idTabla = 1
-                     ficha.CargaFormulario(mBD.Seguridad(), 1)
-                     ficha.Show()
-                     Application.DoEvents()
+                     Dim ficha = Abrir(New PREAlVenta.AlVenta_F_General, 1, mBD.Seguridad())
                      Assert.Equal("AV00001", ficha.Controls.Find("text_1", True).Single().Text)
                      Pulsar(ficha.CMTbtnImprimirCuadricula, "StockTStripMItem")
                      Assert.Equal(antes1 - 20, Stock(1))
@@ -47,12 +42,12 @@ Public Class AlVentaTests
                      ficha.Show()
                      Application.DoEvents()
                      Dim id As Integer = ficha.idTabla
-                     For Each caja In {("text_4", "2001"), ("text_5", "Bar Central"), ("text_6", "Bar Central C.B.")}
-                         ficha.Controls.Find(caja.Item1, True).Single().Text = caja.Item2
+                     For Each par In {("text_4", "2001"), ("text_5", "Bar Central"), ("text_6", "Bar Central C.B.")}
+                         ficha.Controls.Find(par.Item1, True).Single().Text = par.Item2
                      Next
                      ficha.NuevaRelacion()
-                     For Each caja In {("txtalventalin_3", "1"), ("txtalventalin_5", "Tuerca M8"), ("txtalventalin_6", "10"), ("txtalventalin_7", "0,5"), ("txtalventalin_8", "5"), ("txtalventalin_13", "5"), ("txtalventalin_19", "1")}
-                         ficha.JTab.TabPages("alventalin").Controls(caja.Item1).Text = caja.Item2
+                     For Each par In {("txtalventalin_3", "1"), ("txtalventalin_5", "Tuerca M8"), ("txtalventalin_6", "10"), ("txtalventalin_7", "0,5"), ("txtalventalin_8", "5"), ("txtalventalin_13", "5"), ("txtalventalin_19", "1")}
+                         ficha.JTab.TabPages("alventalin").Controls(par.Item1).Text = par.Item2
                      Next
                      ficha.GrabarRelacion()
                      ficha.MetodoBotonAceptar()
@@ -67,16 +62,26 @@ Public Class AlVentaTests
                  End Sub)
     End Sub
 
+    ''' <summary>The note's NIF button (BtnNIFCliVarios) opens frmNIFCliVarios; a changed NIF goes on to the note's order.</summary>
     <Fact>
     Public Sub ElNIFDelClienteVariosPasaAlPedidoDelAlbaran()
-        For Each nif In {"11111111H", "22222222J"}
-            Using avisos As New Mensajes, f As New PREAlVenta.frmNIFCliVarios(2)
-                f.Show()
-                f.Controls.Find("txtNIFCliVarios", True).Single().Text = nif
-                CType(f.Controls.Find("TBtnAceptar", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
-                Assert.Empty(avisos.Textos)
-            End Using
-        Next
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREAlVenta.AlVenta_F_General, 2, mBD.Seguridad())
+                     For Each nif In {"11111111H", "22222222J"}
+                         Using reloj As New Timer With {.Interval = 100}
+                             AddHandler reloj.Tick, Sub()
+                                                        Dim f = Application.OpenForms.OfType(Of PREAlVenta.frmNIFCliVarios).FirstOrDefault()
+                                                        If f Is Nothing Then Return
+                                                        reloj.Stop()
+                                                        f.Controls.Find("txtNIFCliVarios", True).Single().Text = nif
+                                                        CType(f.Controls.Find("TBtnAceptar", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                                                    End Sub
+                             reloj.Start()
+                             CType(ficha.Controls.Find("BtnNIFCliVarios", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                         End Using
+                     Next
+                     ficha.Close()
+                 End Sub)
         Assert.Equal("22222222J", BaseDatosAlbaranes.Valor(BaseDatosAlbaranes.Datos, "SELECT NIF FROM CliVariosNIF WHERE idAlVenta = 2"))
         Assert.Equal("22222222J", BaseDatosAlbaranes.Valor(BaseDatosAlbaranes.Datos, "SELECT NIF FROM CliVariosNIF WHERE idPedVenta = 2000"))
     End Sub

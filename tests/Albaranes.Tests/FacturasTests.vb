@@ -1,7 +1,7 @@
-' Sales invoices (092): the record form (FaVenta_F_General) reads an invoice with its lines, a line's salesperson
+' Sales invoices (092): the record form (FaVenta_F_General) reads an invoice with its lines and closes, a line's salesperson
 ' commission dialog (frmComercialComision) offers the client's salesperson and saves the percentage and euros, and the
-' list's "+ Utilidades / Copiar Factura" (FaVenta_T_General) copies an invoice with its lines for the same client, as
-' the user answers Yes to its question.
+' list's "+ Utilidades" (FaVenta_T_General) copies an invoice with its lines for the same client and emails an invoice,
+' as the user answers Yes to their questions.
 <Collection("BaseDatosAlbaranes")>
 Public Class FacturasTests
 
@@ -14,16 +14,13 @@ Public Class FacturasTests
     <Fact>
     Public Sub FacturaSeLeeConSusLineas()
         EnHiloUI(Sub()
-                     Dim ficha As New PREFaVenta.FaVenta_F_General
-                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
-                     ficha.idTabla = 1
-                     ficha.CargaFormulario(mBD.Seguridad(), 1)
-                     ficha.Show()
-                     Application.DoEvents()
+                     Dim ficha = Abrir(New PREFaVenta.FaVenta_F_General, 1, mBD.Seguridad())
                      Assert.Equal("FV00001", ficha.Controls.Find("text_1", True).Single().Text)
                      Assert.Equal("Talleres Ruiz S.L.", ficha.Controls.Find("text_5", True).Single().Text)
                      Assert.Equal(2, CType(GetType(PREFormFicha.FormFicha).GetField("dt", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(ficha), DataTable).Rows.Count)
-                     ficha.Close()
+                     ' Cerrar closes it, though a line's size box (a number) is empty.
+                     ficha.TBtnCerrar.PerformClick()
+                     Assert.True(ficha.IsDisposed)
                  End Sub)
     End Sub
 
@@ -31,26 +28,46 @@ Public Class FacturasTests
     Public Sub CopiarFacturaCopiaCabeceraYLineas()
         Dim antes = BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVenta")
         Using respuestas As New Respuestas
-            Using lista As New PREFaVenta.FaVenta_T_General
-                lista.NombreForm = "FaVenta_T_General"
-                lista.idConsulta = 2010
-                lista.DtSeguridad = mBD.Seguridad()
-                lista.idUsuario = 1
-                lista.idCfgCampo = 2010
-                lista.RefrescarGrid()
-                lista.Show()
-                Dim vista = CType(lista.GC.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                For h As Integer = 0 To vista.RowCount - 1
-                    If CInt(vista.GetRowCellValue(h, "idFaVenta")) = 1 Then vista.FocusedRowHandle = h
-                Next
-                AlVentaTests.Pulsar(CType(lista.GetType.GetProperty("CMSMasUtilidades", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(lista), ToolStrip), "ICopiarFactura")
-            End Using
+            Utilidad(1, "ICopiarFactura")
             Assert.Single(respuestas.Textos)
         End Using
         Dim copia = BaseDatosAlbaranes.Numero("SELECT MAX(idFaVenta) FROM FaVenta")
         Assert.Equal(antes + 1, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVenta"))
         Assert.Equal(2000.0, BaseDatosAlbaranes.Numero("SELECT idCliente FROM FaVenta WHERE idFaVenta = " & copia))
         Assert.Equal(2.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin WHERE idFaVenta = " & copia))
+    End Sub
+
+    ''' <summary>The invoices' list with one invoice chosen and an item of its "+ Utilidades" pressed.</summary>
+    Private Sub Utilidad(ByVal idFaVenta As Integer, ByVal item As String)
+        Using lista As New PREFaVenta.FaVenta_T_General
+            lista.NombreForm = "FaVenta_T_General"
+            lista.idConsulta = 2010
+            lista.DtSeguridad = mBD.Seguridad()
+            lista.idUsuario = 1
+            lista.idCfgCampo = 2010
+            lista.RefrescarGrid()
+            lista.Show()
+            Dim vista = CType(lista.GC.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            For h As Integer = 0 To vista.RowCount - 1
+                If CInt(vista.GetRowCellValue(h, "idFaVenta")) = idFaVenta Then vista.FocusedRowHandle = h
+            Next
+            AlVentaTests.Pulsar(CType(lista.GetType.GetProperty("CMSMasUtilidades", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(lista), ToolStrip), item)
+        End Using
+    End Sub
+
+    ''' <summary>Enviar Email: the invoice's PDF (its data and due dates, FacturaVenta_RPT) goes to the client's e-mail contact.</summary>
+    <Fact>
+    Public Sub EnviarEmailLlevaLaFacturaALaDireccionDelCliente()
+        Dim carpeta As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Outbox")
+        Dim antes As Integer = If(IO.Directory.Exists(carpeta), IO.Directory.GetFiles(carpeta).Length, 0)
+        Using respuestas As New Respuestas
+            Utilidad(1, "IEnviarEmail")
+            Assert.Equal({"Enviar email"}, respuestas.Textos)
+        End Using
+        Assert.Equal(antes + 1, IO.Directory.GetFiles(carpeta).Length)
+        Dim correo As String = IO.File.ReadAllText(IO.Directory.GetFiles(carpeta).OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last())
+        Assert.Contains("To: compras@talleresruiz.example", correo)
+        Assert.Contains("FV00001-Talleres Ruiz S.L..pdf", correo)
     End Sub
 
     <Fact>
