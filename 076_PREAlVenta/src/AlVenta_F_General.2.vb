@@ -367,7 +367,7 @@ Partial Public Class AlVenta_F_General
                 BusquedaRadioButton("Material", sender)
                 If txtalventalin_3.Text <> "" AndAlso txtalventalin_3.Text <> "-1" Then
                     If text_4.Text <> "" Then
-                        dtPrecio = negFichaFinanciero.PrecioCliente(CInt(text_4.Text), CInt(txtalventalin_3.Text), tabla)
+                        dtPrecio = negFichaFinanciero.PrecioCliente(CInt(text_4.Text), CInt(txtalventalin_3.Text), "MATERIAL")
                     Else
                         MessageBox.Show("Debería haber seleccionado antes el cliente", "Asignar Precio", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If

@@ -259,7 +259,8 @@ Public Class TextBoxEx
         Dim fecha As Date
         Select Case CInt(mFormat)
             Case tbFormats.Entero
-                If LeerNumero(texto, numero) Then texto = Math.Round(numero).ToString("0", FormatoNumero)
+                ' Los formularios ponen Entero también en cajas de importes y cantidades: sin puntos de miles, sin redondear.
+                If LeerNumero(texto, numero) Then texto = numero.ToString("0.##########", FormatoNumero)
             Case tbFormats.Numeric_Sin_Puntos
                 If LeerNumero(texto, numero) Then texto = numero.ToString("F" & mDecimals, FormatoNumero)
             Case tbFormats.Decimal, tbFormats.Porcentaje, tbFormats.Importe, tbFormats.Moneda

@@ -114,7 +114,7 @@ GO
 -- The client's email contact (idTipContacto 3) an invoice is emailed to.
 INSERT INTO CliContacto (idCliContacto, idCliente, idTipContacto, Opcion) VALUES (2000, 2000, 3, 'compras@talleresruiz.example')
 GO
-INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli) VALUES (2001, 2001, 0)
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli, idTipDiaPago) VALUES (2001, 2001, 0, 0)
 GO
 -- Two clients of this area's documents; their invoices take the address written on the note (TextoEditable).
 INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, TextoEditable, Activo) VALUES (2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 1, 1, 1)

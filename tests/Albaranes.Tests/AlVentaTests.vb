@@ -46,7 +46,7 @@ Public Class AlVentaTests
                          ficha.Controls.Find(par.Item1, True).Single().Text = par.Item2
                      Next
                      ficha.NuevaRelacion()
-                     For Each par In {("txtalventalin_3", "1"), ("txtalventalin_5", "Tuerca M8"), ("txtalventalin_6", "10"), ("txtalventalin_7", "0,5"), ("txtalventalin_8", "5"), ("txtalventalin_13", "5"), ("txtalventalin_19", "1")}
+                     For Each par In {("txtalventalin_3", "1"), ("txtalventalin_5", "Tuerca M8"), ("txtalventalin_6", "10"), ("txtalventalin_7", "0,55"), ("txtalventalin_8", "5,5"), ("txtalventalin_13", "5,5"), ("txtalventalin_19", "1")}
                          ficha.JTab.TabPages("alventalin").Controls(par.Item1).Text = par.Item2
                      Next
                      ficha.GrabarRelacion()
@@ -55,9 +55,10 @@ Public Class AlVentaTests
                      Dim cabecera As DataRow = mBD.Consultar("SELECT NumOficial, idCliente, idCfgContador FROM AlVenta WHERE idAlVenta = " & id).Rows(0)
                      Assert.StartsWith("AV", cabecera("NumOficial").ToString)
                      Assert.Equal(2001, CInt(cabecera("idCliente")))
-                     Dim linea As DataRow = mBD.Consultar("SELECT DesLinea, Cantidad, idAlmacen FROM AlVentaLin WHERE idAlVenta = " & id).Rows(0)
+                     Dim linea As DataRow = mBD.Consultar("SELECT DesLinea, Cantidad, Total, idAlmacen FROM AlVentaLin WHERE idAlVenta = " & id).Rows(0)
                      Assert.Equal("Tuerca M8", linea("DesLinea").ToString)
                      Assert.Equal(10.0, CDbl(linea("Cantidad")))
+                     Assert.Equal(5.5, CDbl(linea("Total")))
                      Assert.Equal(1, CInt(linea("idAlmacen")))
                  End Sub)
     End Sub

@@ -43,7 +43,7 @@ Public Class TextBoxExTests
     <InlineData(CLPTextBox.tbFormats.Moneda, 2, "1234,5", "1.234,50")>
     <InlineData(CLPTextBox.tbFormats.Decimales, 4, "-0,5", "-0,5000")>
     <InlineData(CLPTextBox.tbFormats.Numeric_Sin_Puntos, 2, "1234,5", "1234,50")>
-    <InlineData(CLPTextBox.tbFormats.Entero, 2, "1.234", "1234")>
+    <InlineData(CLPTextBox.tbFormats.Entero, 2, "1.234,84", "1234,84")>
     <InlineData(CLPTextBox.tbFormats.Fecha, 2, "15122026", "15/12/2026")>
     <InlineData(CLPTextBox.tbFormats.CodigoPostal, 2, "8001", "08001")>
     <InlineData(CLPTextBox.tbFormats.Ninguno, 2, "1234,5", "1234,5")>
