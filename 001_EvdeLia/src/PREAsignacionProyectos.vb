@@ -250,7 +250,7 @@ Public Class PREAsignacionProyectos
 
     Public Sub ButtonEdit_Pry_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
 
-        Me.frmBuscar = New PREHerramientaBuscar.FRMBuscar("Nombre", "IDPryGestion", " SELECT IDPryGestion, Nombre FROM PryGestion ", "", "", Nothing)
+        Me.frmBuscar = New PREHerramientaBuscar.FRMBuscar("IDPryGestion", "Nombre", " SELECT IDPryGestion, Nombre FROM PryGestion ", "", "", Nothing)
         Me.frmBuscar.ShowDialog(Me)
 
         ' An empty id means the lookup closed without a choice, and the row is left unchanged.

@@ -248,7 +248,7 @@ Partial Public Class PedCompra_F_General
 #End Region
 
 #Region "Proyectos"
-    Private Sub Btn_Pry_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Btn_Pry_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Pry.Click
         Dim formPry As PREAsignacionProyectos
         Dim id_Tabla As Integer = idTabla
         Dim id_TablaRel As Integer = idTablaRel

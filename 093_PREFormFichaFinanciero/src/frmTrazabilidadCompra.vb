@@ -42,6 +42,8 @@ Public Class frmTrazabilidadCompra
                 Case "PEDCOMPRA"
                     ' Rows(0) assumes the record exists. With no row, the exception is caught
                     ' below and shown as a message.
+                    ' The order's chain is the grid under the label: the tree, for quotes and sales orders, would cover both.
+                    Trazaview.Visible = False
                     LbEstadioActual.Text = "Pedido C.: " & dtDatos.Rows(0)!NumOficial & " - Fecha: " & dtDatos.Rows(0)!FechaPedido & " - Cliente: " & dtDatos.Rows(0)!RazonSocial
                     ' The WHERE on idPedCompra keeps only rows that have an order line, so
                     ' delivery and invoice columns are null where a line is not yet delivered or

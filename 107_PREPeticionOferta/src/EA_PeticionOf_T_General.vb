@@ -319,9 +319,9 @@ Public Class EA_PeticionOf_T_General
             ButtonEdit.TextEditStyle = TextEditStyles.DisableTextEditor
             ButtonEdit.Buttons(0).ToolTip = "Seleccionar el proveedor"
             ButtonEdit.Buttons(0).Kind = ButtonPredefines.Glyph
-            ' The icon is read from disk on every call. If the file is missing, FromFile throws
+            ' The icon is read from disk on every call. If the file is missing, reading it throws
             ' and the column editor below is not assigned.
-            ButtonEdit.Buttons(0).Image = Bitmap.FromFile(My.Application.Info.DirectoryPath + "\RECURSOS\IMG\findBoton.ico")
+            ButtonEdit.Buttons(0).Image = New Icon(My.Application.Info.DirectoryPath + "\RECURSOS\IMG\findBoton.ico").ToBitmap
             ButtonEdit.Buttons(0).ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleLeft
             ButtonEdit.Buttons(0).Appearance.BackColor = Color.Transparent
             ButtonEdit.Buttons(0).Appearance.BorderColor = Color.Transparent

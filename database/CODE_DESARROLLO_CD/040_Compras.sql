@@ -209,6 +209,30 @@ CREATE TABLE AlCompraLin (
     idTipColor INT NULL
 )
 GO
+-- The purchase invoice's transport and annex (091 FaCompra_F_General, txtfacompratransporte_<n>, facompraanexo_<n>).
+CREATE TABLE FaCompraTransporte (
+    idFaCompraTransporte INT NOT NULL PRIMARY KEY,
+    idFaCompra INT NULL,
+    idTipAgenciaTrans INT NULL,
+    CIFTransportista NVARCHAR(20) NULL,
+    Nombre NVARCHAR(100) NULL,
+    Matricula NVARCHAR(20) NULL,
+    PesoBruto FLOAT NULL,
+    PesoNeto FLOAT NULL,
+    NumBultos INT NULL,
+    NumContenedores INT NULL,
+    TotPortes FLOAT NULL
+)
+GO
+CREATE TABLE FaCompraAnexo (
+    idFaCompraAnexo INT NOT NULL PRIMARY KEY,
+    idFaCompra INT NULL,
+    idTipFirmReal INT NULL,
+    idTipFirmRev INT NULL,
+    idTipFirmAprob INT NULL,
+    Observaciones NVARCHAR(4000) NULL
+)
+GO
 CREATE TABLE RlAlCompraLinPry (
     idRlAlCompraLinPry INT NOT NULL PRIMARY KEY,
     idAlCompraLin INT NULL,
@@ -377,6 +401,15 @@ INSERT INTO PedCompra (idPedCompra, NumOficial, FechaPedido, FechaEntrega, idPro
 GO
 INSERT INTO PedCompraLinea (idPedCompraLinea, idPedCompra, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPedCompraLinea, idPedVentaLinea, NombreTarifa, SeguimientoPrecio, CantPteServir, CantServida, idTipColor, idMtrTalla, CantidadInterna) VALUES (4, 3, 1, 3, -1, 'Llave inglesa', 3, 7, 21, 0, 0, 1, 4.41, 21, NULL, 0, -1, '', '', 3, 0, NULL, NULL, 3)
 GO
+-- A drill kept by serial number in the central warehouse, two ordered in PC00003: ticking its line to receive it asks for their serials (100 FrmNSerie from 087).
+INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, Referencia, idMtrTipo) VALUES (4000, 'Taladro', '8404000000017', '01/01/2026', 1, 1, 1, 0, 1, 0, 'TA-01', 2)
+GO
+INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (4001, 4000, 1, 0, 0, 1, 0, 1, 0, 0, 0)
+GO
+INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PrecioVenta, idTipIva, PrecMedComp, idProveedor, PrecUltComp, idSubFamilia, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES (4000, 4000, 2, 2, 0, 90, 1, 60, 2, 60, 1, 108.9, 60, 0, 1, 1)
+GO
+INSERT INTO PedCompraLinea (idPedCompraLinea, idPedCompra, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPedCompraLinea, idPedVentaLinea, NombreTarifa, SeguimientoPrecio, CantPteServir, CantServida, idTipColor, idMtrTalla, CantidadInterna) VALUES (4000, 3, 2, 4000, -1, 'Taladro', 2, 0, 0, 0, 0, 1, 0, 0, NULL, 0, -1, '', '', 2, 0, NULL, NULL, 2)
+GO
 INSERT INTO AlCompraCab VALUES (1, 'AC00001', '2026-12-05', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 2, NULL, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4001, 0, 0, 'ALB-77', '2026-12-05')
 GO
 INSERT INTO AlCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 2, 2, '', '', 1, 1, 0, 2, NULL, NULL)
@@ -392,6 +425,10 @@ GO
 INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, Nombre, RazonSocial, idTipEstadoFaCompra, idTipProveedor, idTipFactura, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IVAEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, idTipDiaPago, Observaciones, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, SuFactura, SuFechaFactura) VALUES (1, 'FC00001', '2026-12-06', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 0, 1, 0, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4002, 0, NULL, 0, 0, 0, 0, 16.94, 0, 'F-2026-881', '2026-12-06')
 GO
 INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idAlCompraLin, idTipEstadoFaCompraLin, NombreTarifa, SeguimientoPrecio, idTipColor, idMtrTalla, CantidadInterna) VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 1, 0, '', '', NULL, NULL, 2)
+GO
+INSERT INTO FaCompraTransporte (idFaCompraTransporte, idFaCompra, idTipAgenciaTrans, CIFTransportista, Nombre, Matricula, PesoBruto, PesoNeto, NumBultos, NumContenedores, TotPortes) VALUES (1, 1, NULL, 'B11111111', 'Transportes Rapidos', '1234-ABC', 12.5, 11, 2, 0, 15)
+GO
+INSERT INTO FaCompraAnexo (idFaCompraAnexo, idFaCompra, idTipFirmReal, idTipFirmRev, idTipFirmAprob, Observaciones) VALUES (1, 1, 1, 0, 0, 'Entregado en el almacen central')
 GO
 INSERT INTO CfgBanco (idCfgBanco, idTipBanco, NumCuenta) VALUES (4000, 1, '0001-0001-11-0000000001')
 GO
@@ -461,6 +498,14 @@ IF @caso = 'facompralin'
         LEFT OUTER JOIN TipEstadoFaCompraLin ON FaCompraLin.idTipEstadoFaCompraLin = TipEstadoFaCompraLin.idTipEstadoFaCompraLin
         LEFT OUTER JOIN TipColor ON FaCompraLin.idTipColor = TipColor.idTipColor
     WHERE FaCompraLin.idFaCompra = @FaCompra ORDER BY FaCompraLin.Orden, FaCompraLin.idFaCompraLin
+IF @caso = 'facompratransporte'
+    SELECT * FROM FaCompraTransporte WHERE idFaCompra = @FaCompra ORDER BY idFaCompraTransporte
+IF @caso = 'facompraanexo'
+    SELECT FaCompraAnexo.*, TipFirmReal.desTipFirmReal, TipFirmRev.desTipFirmRev, TipFirmAprob.desTipFirmAprob
+    FROM FaCompraAnexo LEFT OUTER JOIN TipFirmReal ON FaCompraAnexo.idTipFirmReal = TipFirmReal.idTipFirmReal
+        LEFT OUTER JOIN TipFirmRev ON FaCompraAnexo.idTipFirmRev = TipFirmRev.idTipFirmRev
+        LEFT OUTER JOIN TipFirmAprob ON FaCompraAnexo.idTipFirmAprob = TipFirmAprob.idTipFirmAprob
+    WHERE FaCompraAnexo.idFaCompra = @FaCompra ORDER BY FaCompraAnexo.idFaCompraAnexo
 GO
 -- PBuscar_<entity>: the rows a search window offers (@opcional = the record, @caso = the related table).
 CREATE PROCEDURE PBuscar_MaterialCompra @opcional INT = 0, @caso NVARCHAR(50) = '' AS
@@ -496,12 +541,12 @@ CREATE TABLE TablaLineasSeleccionadas (idPedCompra INT NULL, idPedCompraLinea IN
     descPor FLOAT NULL, descPorLin FLOAT NULL, idProveedor INT NULL)
 GO
 -- Supplier offers to purchase orders (107): the request lines still open, each supplier's price and the winner; the
--- first column is the cell the screen turns into the winner's search button.
+-- first column is the cell the screen turns into the winner's search button; an empty supplier slot is 0, as the search takes it.
 CREATE PROCEDURE PEA_EA_PeticionOf_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
 SELECT CAST('' AS NVARCHAR(10)) AS Proveedor, PeticionOfLin.idPeticionOfLin, PeticionOf.NumOficial, PeticionOfLin.descLinea AS Descripcion,
-    PeticionOfLin.cantidad AS Cantidad, PeticionOf.idProveedor1, P1.RazonSocial AS RazonSocial1, PeticionOfLin.PrecProv1,
-    PeticionOf.idProveedor2, P2.RazonSocial AS RazonSocial2, PeticionOfLin.PrecProv2, PeticionOf.idProveedor3, P3.RazonSocial AS RazonSocial3,
-    PeticionOfLin.PrecProv3, PeticionOf.idProveedor4, P4.RazonSocial AS RazonSocial4, PeticionOfLin.PrecProv4, PeticionOfLin.idProveedorG,
+    PeticionOfLin.cantidad AS Cantidad, ISNULL(PeticionOf.idProveedor1, 0) AS idProveedor1, P1.RazonSocial AS RazonSocial1, PeticionOfLin.PrecProv1,
+    ISNULL(PeticionOf.idProveedor2, 0) AS idProveedor2, P2.RazonSocial AS RazonSocial2, PeticionOfLin.PrecProv2, ISNULL(PeticionOf.idProveedor3, 0) AS idProveedor3, P3.RazonSocial AS RazonSocial3,
+    PeticionOfLin.PrecProv3, ISNULL(PeticionOf.idProveedor4, 0) AS idProveedor4, P4.RazonSocial AS RazonSocial4, PeticionOfLin.PrecProv4, PeticionOfLin.idProveedorG,
     PeticionOfLin.RazonSocialG, PeticionOf.idPeticionOf, PeticionOf.FechaEntrega
 FROM PeticionOfLin INNER JOIN PeticionOf ON PeticionOfLin.idPeticionOf = PeticionOf.idPeticionOf
     LEFT OUTER JOIN Proveedor P1 ON PeticionOf.idProveedor1 = P1.idProveedor LEFT OUTER JOIN Proveedor P2 ON PeticionOf.idProveedor2 = P2.idProveedor
@@ -611,6 +656,9 @@ GO
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, NCopias, VistaPrevia, idCfgTipInforme) VALUES (4020, 4020, 'AlbaranCompra.rpt', 'Albaran de compra', '\RECURSOS\RPT\', 1, 1, 2)
 GO
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, NCopias, VistaPrevia, idCfgTipInforme) VALUES (4030, 4030, 'FacturaCompra.rpt', 'Factura de compra', '\RECURSOS\RPT\', 1, 1, 2)
+GO
+-- The purchase invoice emailed to its supplier from the list (+ Utilidades, Enviar Email): its print as a PDF attachment.
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, NCopias, VistaPrevia, idCfgTipInforme) VALUES (4031, NULL, 'FCEmail.rpt', 'Factura de compra por email', '\RECURSOS\RPT\', 1, 0, 2)
 GO
 -- <list>_<query>: the lists' saved queries (Consulta).
 CREATE PROCEDURE Proveedor_T_General_Todos AS

@@ -26,6 +26,10 @@ INSERT INTO CfgCampo VALUES (4030, 'opFaCompra_T_General', 'Facturas de compra',
 GO
 INSERT INTO CfgCampo VALUES (4031, 'facompralin', 'Lineas', '/RECURSOS/IMAGENES/cabecera.png', 4, 4030, 1, 3, NULL, NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (4032, 'facompratransporte', 'Transporte', '/RECURSOS/IMAGENES/cabecera.png', 4, 4030, 2, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4033, 'facompraanexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 4030, 3, 3, NULL, NULL, 0)
+GO
 INSERT INTO CfgCampo VALUES (4040, 'opGstPago_T_General', 'Pagos', '/RECURSOS/IMAGENES/cabecera.png', 5, 3, 5, 2, 'PREGstPago', 0, 0)
 GO
 INSERT INTO CfgCampo VALUES (4050, 'PREEAPedCompra.EA_PedCompra_T_General', 'Pedidos a albaranes', '/RECURSOS/IMAGENES/cabecera.png', 10, 3, 6, 2, 'PREEAPedCompra', NULL, 0)

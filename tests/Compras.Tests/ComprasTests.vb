@@ -1,7 +1,8 @@
 ' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
 ' (110), the quote request (108) and offer request (106), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
 ' (011), supplier offers -> purchase orders (107), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
-' invoices (003), the states a deleted receipt gives back to its order (133) and the traceability of an order (093).
+' invoices (003), the states a deleted receipt gives back to its order (133) and the traceability of an order (093); an order
+' line's projects (077), a purchase invoice's transport and annex and its mail to the supplier (090).
 <Collection("BaseDatosCompras")>
 Public Class ComprasTests
 
@@ -238,6 +239,7 @@ Public Class ComprasTests
             Using f As New PREPeticionOferta.EA_PeticionOf_T_General
                 f.Show()
                 Dim grid = Vista(f)
+                Assert.Equal(0, CInt(grid.GetRowCellValue(0, "idProveedor3")))
                 For h As Integer = 0 To grid.RowCount - 1
                     Dim ganador As Integer = If(CInt(grid.GetRowCellValue(h, "idPeticionOfLin")) = 1, 1, 2)
                     grid.SetRowCellValue(h, "idProveedorG", ganador)
@@ -266,9 +268,70 @@ Public Class ComprasTests
                 Assert.Contains("AC00001", filas.Rows(0)("Albarán C.").ToString)
                 Assert.Contains("FC00001", filas.Rows(0)("Factura C.").ToString)
                 Assert.Equal(1, Vista(f).RowCount)
+                Assert.True(Vista(f).Columns(5).Visible)
+                Assert.False(Caja(f, "Trazaview").Visible)
             End Using
             Assert.Empty(avisos.Textos)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub LineaDelPedidoAbreSusProyectosConSuCantidad()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of EvdeLia.PedCompra_F_General)(3)
+                     f.editarRelacion()
+                     Dim cantidad As String = Nothing
+                     Dim reloj As New Timer With {.Interval = 100}
+                     AddHandler reloj.Tick, Sub()
+                                                For Each d In Application.OpenForms.OfType(Of EvdeLia.PREAsignacionProyectos)().ToList()
+                                                    cantidad = Caja(d, "Txt_Cant").Text
+                                                    d.Close()
+                                                Next
+                                            End Sub
+                     reloj.Start()
+                     CType(Caja(f, "Btn_Pry"), Button).PerformClick()
+                     reloj.Stop()
+                     f.Close()
+                     Assert.Equal("3", cantidad)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FacturaDeCompraMuestraSuAnexoYGrabaOtroTransporte()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREFaCompra.FaCompra_F_General)(1)
+                     Dim pestana = Sub(fila As Integer)
+                                       f.TDBGridBTN.Row = fila
+                                       GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.TDBGridBTN, EventArgs.Empty})
+                                   End Sub
+                     pestana(2)
+                     Assert.Equal("Entregado en el almacen central", Caja(f, "txtfacompraanexo_5").Text)
+                     pestana(1)
+                     Assert.Equal("Transportes Rapidos", Caja(f, "txtfacompratransporte_4").Text)
+                     f.NuevaRelacion()
+                     Caja(f, "txtfacompratransporte_4").Text = "Portes Norte"
+                     f.GrabarRelacion()
+                     f.Close()
+                 End Sub)
+        Assert.Equal(2, mBD.Consultar("SELECT Nombre FROM FaCompraTransporte WHERE idFaCompra = 1").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub FacturaDeCompraSeEnviaAlEmailDelProveedorConSuPdf()
+        Dim carpeta As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Outbox")
+        Dim antes As Integer = If(Directory.Exists(carpeta), Directory.GetFiles(carpeta).Length, 0)
+        mBD.Ejecutar("INSERT INTO ProContacto (idProContacto, idProveedor, idTipContacto, Opcion) VALUES (4090, 2, 3, 'compras@ferreteriasur.example')")
+        EnHiloUI(Sub()
+                     ' The address form (frmEmail) opens when the supplier has no e-mail contact: any window left open fails.
+                     Using New SinMensajes
+                         Dim email As New PREEnviarEmail.PREEnviarEmail(1, "FaCompra", 2)
+                     End Using
+                 End Sub)
+        mBD.Ejecutar("DELETE FROM ProContacto WHERE idProContacto = 4090")
+        Dim correo As String = File.ReadAllText(Directory.GetFiles(carpeta).OrderBy(Function(c) File.GetLastWriteTime(c)).Last())
+        Assert.Equal(antes + 1, Directory.GetFiles(carpeta).Length)
+        Assert.Contains("To: compras@ferreteriasur.example", correo)
+        Assert.Contains("FC00001-Ferreteria Sur S.A..pdf", correo)
     End Sub
 
 End Class

@@ -185,6 +185,8 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
             Set(ByVal value As Boolean)
                 If _visible = value Then Return
+                ' With no group rows here, a grouped column keeps its cells to show its values.
+                If Not value AndAlso _groupIndex >= 0 Then Return
                 _visible = value
                 If _view IsNot Nothing Then _view.OnColumnVisibleChanged(Me, If(value, Integer.MaxValue, -1))
             End Set
