@@ -233,6 +233,14 @@ Public Class TextBoxEx
         Formatear()
         MyBase.OnLeave(e)
     End Sub
+
+    ''' <summary>
+    ''' Una caja de solo lectura no devuelve nada a su origen de datos y no se valida: Mono valida al cerrar
+    ''' todas las cajas del formulario, y una vacía enlazada a una columna numérica impediría cerrarlo.
+    ''' </summary>
+    Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
+        If Not Me.ReadOnly Then MyBase.OnValidating(e)
+    End Sub
 #End Region
 
 #Region "Formato"

@@ -71,7 +71,10 @@ Public Class ComprasTests
                      Assert.Equal("AC00003", Caja(f, "text_1").Text)
                      Assert.Equal("ALB-80", Caja(f, "text_25").Text)
                      Assert.Equal("Central", Caja(f, "almacen_1").Text)
+                     ' Its line comes from no order (an empty id bound to a read-only box): the form still closes after Modificar.
+                     f.TBtnEditar.PerformClick()
                      f.Close()
+                     Assert.True(f.IsDisposed)
                  End Sub)
     End Sub
 
