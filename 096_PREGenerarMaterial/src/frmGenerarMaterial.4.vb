@@ -3,7 +3,7 @@ Imports NEGGeneral.General
 Partial Public Class frmGenerarMaterial
     Inherits System.Windows.Forms.Form
 
-    Private NegFichas As NEGFichas.General
+    Private NegFichas As New NEGFichas.General
 
     Private Sub recorrerTallasColores()
 

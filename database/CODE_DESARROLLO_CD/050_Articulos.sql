@@ -87,7 +87,7 @@ CREATE TABLE MatTalCol (
     idTipComposicion INT NULL,
     idTipTejido INT NULL,
     Modelo NVARCHAR(50) NULL,
-    Orden INT NULL,
+    Orden NVARCHAR(20) NULL,
     idMtrGrupoTalla INT NULL
 )
 GO
@@ -97,11 +97,11 @@ CREATE TABLE MatPartida (
     NumPartida NVARCHAR(50) NULL,
     Fecha NVARCHAR(20) NULL,
     idProveedor INT NULL,
-    idTipTejido INT NULL,
     idTipComposicion INT NULL,
     Modelo NVARCHAR(50) NULL,
     Cantidad FLOAT NULL,
-    idMtrTipo INT NULL
+    idMtrTipo INT NULL,
+    idTipTejido INT NULL
 )
 GO
 CREATE TABLE MatCodRelacional (
@@ -255,7 +255,7 @@ GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (5002, 1, 'CaracteristicaMaterial_T_General', 'Todos', 1)
 GO
 -- PBuscar_<entity>: the rows the article form's searches offer (@opcional = the article).
-CREATE PROCEDURE PBuscar_mtrtipo @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+CREATE PROCEDURE PBuscar_mtrtipo @opcional NVARCHAR(50) = '', @caso NVARCHAR(50) = '' AS
 SELECT idMtrTipo, Tipo FROM MtrTipo ORDER BY Tipo
 GO
 CREATE PROCEDURE PBuscar_mtrfamilia @opcional INT = 0, @caso NVARCHAR(50) = '' AS

@@ -19,7 +19,7 @@ CREATE TABLE MatTalCol (
     idTipComposicion INT NULL,
     idTipTejido INT NULL,
     Modelo NVARCHAR(50) NULL,
-    Orden INT NULL,
+    Orden NVARCHAR(20) NULL,
     idMtrGrupoTalla INT NULL
 )
 GO
@@ -29,11 +29,11 @@ CREATE TABLE MatPartida (
     NumPartida NVARCHAR(50) NULL,
     Fecha NVARCHAR(20) NULL,
     idProveedor INT NULL,
-    idTipTejido INT NULL,
     idTipComposicion INT NULL,
     Modelo NVARCHAR(50) NULL,
     Cantidad FLOAT NULL,
-    idMtrTipo INT NULL
+    idMtrTipo INT NULL,
+    idTipTejido INT NULL
 )
 GO
 CREATE TABLE MatIdioma (idMatIdioma INT NOT NULL PRIMARY KEY, idMaterial INT NULL, idTipIdioma INT NULL, NombreMaterial NVARCHAR(100) NULL)

@@ -213,7 +213,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' columns matches the new data, or when all its columns were made here for other fields
         ''' (a different query); columns the code made stay.
         ''' </summary>
-        Private Sub PopulateColumns()
+        Public Sub PopulateColumns()
             If _table Is Nothing Then Return
             Dim anyMatch As Boolean = False
             For Each c As GridColumn In _columns
