@@ -1223,6 +1223,12 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub View_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
             If _settingValue > 0 Then Return
+            ' The bound table's columns changed (added, removed, cleared): the grid's columns are bound again.
+            If e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted OrElse
+               e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
+                If _dgv IsNot Nothing Then _dgv.DataSource = Nothing
+                RebuildGridColumns()
+            End If
             If e.ListChangedType = ListChangedType.ItemChanged OrElse e.ListChangedType = ListChangedType.ItemAdded OrElse
                e.ListChangedType = ListChangedType.ItemDeleted OrElse e.ListChangedType = ListChangedType.Reset Then
                 ComputeSummaries()
