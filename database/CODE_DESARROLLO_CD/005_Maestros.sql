@@ -1215,3 +1215,21 @@ INSERT INTO TipSituacionPago (idTipSituacionPago, desTipSituacionPago) VALUES (0
 GO
 INSERT INTO TipSituacionPago (idTipSituacionPago, desTipSituacionPago) VALUES (1, 'Pagado')
 GO
+-- Work orders and their lines, with the columns the code reads (the serials' traceability, 100, joins them).
+CREATE TABLE OrdenTrabajo (
+    idOrdenTrabajo INT NOT NULL PRIMARY KEY,
+    idTipEstadoOrdenTrabajo INT NULL,
+    NumOficial NVARCHAR(50) NULL
+)
+GO
+CREATE TABLE OrdenTrabajoLin (
+    idOrdenTrabajoLin INT NOT NULL PRIMARY KEY,
+    idOrdenTrabajo INT NULL,
+    idMaterial INT NULL,
+    Cantidad FLOAT NULL,
+    desLinea NVARCHAR(200) NULL,
+    idAlmacen INT NULL,
+    idPedVentaLinea INT NULL,
+    Orden INT NULL
+)
+GO

@@ -511,3 +511,12 @@ INSERT INTO MatNSerie (idMatNSerie, idMatAlmacen, NSerie, idTipEstadoNSerie, idM
 GO
 INSERT INTO MatNSerie (idMatNSerie, idMatAlmacen, NSerie, idTipEstadoNSerie, idMaterial, idAlmacen) VALUES (2, 3, 'LL-0002', 0, 3, 1)
 GO
+-- Two serials sold on the sales order line 3 (PV-0002, Llave inglesa), for its traceability (FrmNSerieTrazabilidad).
+INSERT INTO MatNSerie (idMatNSerie, idMatAlmacen, NSerie, idTipEstadoNSerie, idMaterial, idAlmacen) VALUES (3, 3, 'LL-0010', 1, 3, 1)
+GO
+INSERT INTO MatNSerie (idMatNSerie, idMatAlmacen, NSerie, idTipEstadoNSerie, idMaterial, idAlmacen) VALUES (4, 3, 'LL-0011', 1, 3, 1)
+GO
+INSERT INTO AlVentaLinNSerie (idAlVentaLinNSerie, Cantidad, idMatNSerie, idPedVentaLin) VALUES (5000, 1, 3, 3)
+GO
+INSERT INTO AlVentaLinNSerie (idAlVentaLinNSerie, Cantidad, idMatNSerie, idPedVentaLin) VALUES (5001, 1, 4, 3)
+GO
