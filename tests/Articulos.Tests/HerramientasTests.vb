@@ -2,7 +2,10 @@
 ' batch number, an article added to the batch being made, the batch generated with the dialog's date, quantity,
 ' supplier and type); sales kits (095 frmGenerarKitVenta: a component added to the kit's structure, the kit refused
 ' while its data is missing, then created as an article with its annex and warehouse); serial numbers (100 FrmNSerie
-' as the stock regularisation opens it: a new serial assigned, one the article already has refused).
+' as the stock regularisation opens it: a new serial assigned, one the article already has refused; FrmNSerieTrazabilidad as
+' the sales order's line opens it); article variants (096 frmGenerarMaterial: one article per ticked size and colour,
+' with its size and colour row); the mass delete's review (022 FrmEliminarMaterial: a ticked line deleted, the rest
+' shown again).
 Imports System.Reflection
 
 Public Class HerramientasTests
@@ -83,5 +86,60 @@ Public Class HerramientasTests
             Assert.StartsWith("Asignación NSerie Cancelada", avisos.Textos(0))
         End Using
         Assert.Equal(3, CInt(mBD.Valor("SELECT COUNT(*) FROM MatNSerie WHERE idMaterial = 3 AND idAlmacen = 1 AND idTipEstadoNSerie = 0")))
+    End Sub
+
+    <Fact>
+    Public Sub LaLineaDelPedidoMuestraSusNumerosDeSerie()
+        Using avisos As New Mensajes
+            Using f As New PRENSerie.FrmNSerieTrazabilidad("PedVentaLinea", 3, "Llave inglesa")
+                f.Show()
+                Dim dt = CType(CType(f.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+                Assert.Equal({"LL-0010", "LL-0011"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("NSerie").ToString))
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LasVariantesSeCreanPorTallaYColor()
+        Using f As New PREGenerarMaterial.frmGenerarMaterial
+            f.Show()
+            Application.DoEvents()
+            Dim caja = Function(nombre As String) f.Controls.Find(nombre, True).Single()
+            Dim tabla = Function(nombre As String) CType(CType(caja(nombre), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+            tabla("GCSedes").Select("idSede = 1 AND idAlmacen = 1")(0)("Seleccion") = True
+            For Each fila As DataRow In tabla("GCTalla").Rows.Cast(Of DataRow).Take(2)
+                fila("Seleccion") = True
+            Next
+            For Each fila As DataRow In tabla("GCColor").Select("idTipColor IN (1, 2)")
+                fila("Seleccion") = True
+            Next
+            caja("text_2").Text = "Polo"
+            CType(caja("cmbTejido"), ComboBox).SelectedValue = 1
+            CType(caja("cmbComposicion"), ComboBox).SelectedIndex = 0
+            CType(caja("cmbgrupotalla"), ComboBox).SelectedIndex = 0
+            Assert.Contains("Crear artículos", EtiquetasTests.Responder(DialogResult.Yes, Sub() CType(caja("TBtnGenerar"), Button).PerformClick()))
+        End Using
+        Assert.Equal(4, CInt(mBD.Valor("SELECT COUNT(*) FROM Material WHERE Descripcion LIKE 'Polo%' AND CodigoBarra IS NOT NULL")))
+        Assert.Equal(4, CInt(mBD.Valor("SELECT COUNT(*) FROM MatTalCol INNER JOIN Material ON MatTalCol.idMaterial = Material.idMaterial WHERE Descripcion LIKE 'Polo%' AND idTipTejido = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub LaLineaMarcadaSeBorraYLaRevisionSigue()
+        mBD.Ejecutar("INSERT INTO PreLinea (idPreLinea, idMaterial, DesLinea) VALUES (5090, 2, 'Tornillo M8')")
+        mBD.Ejecutar("INSERT INTO PreLinea (idPreLinea, idMaterial, DesLinea) VALUES (5091, 2, 'Tornillo M8')")
+        Dim lineas As DataTable = mBD.Consultar("SELECT CAST(0 AS BIT) AS SELECCION, IDMATERIAL, DESLINEA, IDPRELINEA AS IDLINEA, 'PRELINEA' AS TABLALINEA FROM PRELINEA WHERE IDMATERIAL = 2 ORDER BY IDPRELINEA")
+        Using avisos As New Mensajes
+            Using f As New PREEliminacionMaterial.FrmEliminarMaterial(lineas)
+                f.Show()
+                Dim vista = CType(CType(f.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                vista.SetRowCellValue(0, "SELECCION", True)
+                CType(f.Controls.Find("TBtnEliminar", True).Single(), Button).PerformClick()
+                f.Refresh()
+                Assert.Equal(1, vista.RowCount)
+                Assert.Equal(5091, CInt(vista.GetRowCellValue(0, "IDLINEA")))
+            End Using
+        End Using
+        Assert.Equal(0, CInt(mBD.Valor("SELECT COUNT(*) FROM PreLinea WHERE idPreLinea = 5090")))
     End Sub
 End Class
