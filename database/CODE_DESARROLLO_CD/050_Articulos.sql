@@ -87,7 +87,7 @@ CREATE TABLE MatTalCol (
     idTipComposicion INT NULL,
     idTipTejido INT NULL,
     Modelo NVARCHAR(50) NULL,
-    Orden INT NULL,
+    Orden NVARCHAR(20) NULL,
     idMtrGrupoTalla INT NULL
 )
 GO
@@ -97,11 +97,11 @@ CREATE TABLE MatPartida (
     NumPartida NVARCHAR(50) NULL,
     Fecha NVARCHAR(20) NULL,
     idProveedor INT NULL,
-    idTipTejido INT NULL,
     idTipComposicion INT NULL,
     Modelo NVARCHAR(50) NULL,
     Cantidad FLOAT NULL,
-    idMtrTipo INT NULL
+    idMtrTipo INT NULL,
+    idTipTejido INT NULL
 )
 GO
 CREATE TABLE MatCodRelacional (
@@ -255,7 +255,7 @@ GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (5002, 1, 'CaracteristicaMaterial_T_General', 'Todos', 1)
 GO
 -- PBuscar_<entity>: the rows the article form's searches offer (@opcional = the article).
-CREATE PROCEDURE PBuscar_mtrtipo @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+CREATE PROCEDURE PBuscar_mtrtipo @opcional NVARCHAR(50) = '', @caso NVARCHAR(50) = '' AS
 SELECT idMtrTipo, Tipo FROM MtrTipo ORDER BY Tipo
 GO
 CREATE PROCEDURE PBuscar_mtrfamilia @opcional INT = 0, @caso NVARCHAR(50) = '' AS
@@ -510,4 +510,13 @@ GO
 INSERT INTO MatNSerie (idMatNSerie, idMatAlmacen, NSerie, idTipEstadoNSerie, idMaterial, idAlmacen) VALUES (1, 3, 'LL-0001', 0, 3, 1)
 GO
 INSERT INTO MatNSerie (idMatNSerie, idMatAlmacen, NSerie, idTipEstadoNSerie, idMaterial, idAlmacen) VALUES (2, 3, 'LL-0002', 0, 3, 1)
+GO
+-- Two serials sold on the sales order line 3 (PV-0002, Llave inglesa), for its traceability (FrmNSerieTrazabilidad).
+INSERT INTO MatNSerie (idMatNSerie, idMatAlmacen, NSerie, idTipEstadoNSerie, idMaterial, idAlmacen) VALUES (3, 3, 'LL-0010', 1, 3, 1)
+GO
+INSERT INTO MatNSerie (idMatNSerie, idMatAlmacen, NSerie, idTipEstadoNSerie, idMaterial, idAlmacen) VALUES (4, 3, 'LL-0011', 1, 3, 1)
+GO
+INSERT INTO AlVentaLinNSerie (idAlVentaLinNSerie, Cantidad, idMatNSerie, idPedVentaLin) VALUES (5000, 1, 3, 3)
+GO
+INSERT INTO AlVentaLinNSerie (idAlVentaLinNSerie, Cantidad, idMatNSerie, idPedVentaLin) VALUES (5001, 1, 4, 3)
 GO
