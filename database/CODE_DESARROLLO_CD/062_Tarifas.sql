@@ -107,3 +107,51 @@ INSERT INTO TarClientes (idTarClientes, idTarifa, idCliente, NombreCliente, Orde
 GO
 INSERT INTO TarPryGestion (idTarPryGestion, idPryGestion, idTarifa) VALUES (6000, 1, 6000)
 GO
+-- The price lists' list (001 Tarifa_T_General) and its record form (Tarifa_F_General): lines, clients, works and
+-- projects of price list @Tarifa, whole rows with the supplier's and the project's names (its boxes are bound by
+-- column number); the searches of its lines (materials or billable concepts not yet in it).
+CREATE PROCEDURE Tarifa_T_General_Todos AS
+SELECT idTarifa, Nombre, Activa, FechaRealizacion, Observaciones FROM Tarifa ORDER BY idTarifa
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (6000, 1, 'Tarifa_T_General', 'Todos', 1)
+GO
+CREATE PROCEDURE PTarifa_F_General @Tarifa INT, @caso NVARCHAR(50) AS
+IF @caso = 'tarlineas'
+    SELECT TarLineas.*, Proveedor.RazonSocial FROM TarLineas LEFT OUTER JOIN Proveedor ON TarLineas.idProveedor = Proveedor.idProveedor
+    WHERE TarLineas.idTarifa = @Tarifa ORDER BY TarLineas.idTarLineas
+ELSE IF @caso = 'tarclientes'
+    SELECT * FROM TarClientes WHERE idTarifa = @Tarifa ORDER BY Orden
+ELSE IF @caso = 'tarprygestion'
+    SELECT TarPryGestion.*, PryGestion.NumOficial, PryGestion.Nombre FROM TarPryGestion LEFT OUTER JOIN PryGestion ON TarPryGestion.idPryGestion = PryGestion.idPryGestion
+    WHERE TarPryGestion.idTarifa = @Tarifa
+GO
+CREATE PROCEDURE PBuscar_TarLineasMaterial @idTarifa INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT Material.idMaterial, Material.Referencia, Material.Descripcion FROM Material
+WHERE Material.idMaterial NOT IN (SELECT idMaterial FROM TarLineas WHERE idTarifa = @idTarifa AND idMaterial IS NOT NULL)
+ORDER BY Material.Descripcion
+GO
+CREATE PROCEDURE PBuscar_TarLineasCntFacturable @idTarifa INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idCntFacturable, Descripcion, Precio FROM CntFacturable
+WHERE idCntFacturable NOT IN (SELECT idCntFacturable FROM TarLineas WHERE idTarifa = @idTarifa AND idCntFacturable IS NOT NULL)
+ORDER BY Descripcion
+GO
+-- The price list lines that the generation of price lists (001 EA_Tarifa_T_General) shows (@opcion TARIFA: all of
+-- them; the other options filter by the supplier, warehouse, material, type, family and subfamily given): each with
+-- its price list, the code of its material or billable concept (Cod, Tipo) and the new values to type in.
+CREATE PROCEDURE PEA_EA_Tarifa_T_General @idProveedor INT, @idAlmacen INT, @idMaterial INT, @idMtrTipo INT, @idMtrFamilia INT,
+    @idSubFamilia INT, @opcion NVARCHAR(100) AS
+SELECT CAST(0 AS BIT) AS Seleccion, Tarifa.idTarifa, Tarifa.Nombre, Tarifa.Activa, Tarifa.idTipFirmReal, Tarifa.idTipFirmRev, Tarifa.idTipFirmAprob,
+    Tarifa.FechaRealizacion AS Fecha, TarLineas.idTarLineas, TarLineas.idTarifa AS idTarifa1, TarLineas.idMaterial, TarLineas.Descripcion,
+    TarLineas.Precio, TarLineas.Descuento, TarLineas.idCntFacturable, TarLineas.DescGenerico, TarLineas.DescProveedor, TarLineas.DescVenta,
+    TarLineas.idProveedor, TarLineas.Opcion, TarLineas.PrecioOpcion, TarLineas.IncrementoOpcion, TarLineas.Fecha AS Fecha1,
+    CASE WHEN ISNULL(TarLineas.idMaterial, -1) > 0 THEN TarLineas.idMaterial ELSE TarLineas.idCntFacturable END AS Cod,
+    TarLineas.Descripcion AS [Cambiar A], TarLineas.Precio AS [Precio Nuevo], TarLineas.Descuento AS [Descuento Nuevo],
+    CASE WHEN ISNULL(TarLineas.idMaterial, -1) > 0 THEN 'MATERIAL' ELSE 'CNTFACTURABLE' END AS Tipo
+FROM TarLineas INNER JOIN Tarifa ON TarLineas.idTarifa = Tarifa.idTarifa
+    LEFT OUTER JOIN MatAnexo ON TarLineas.idMaterial = MatAnexo.idMaterial
+WHERE Tarifa.Activa = 1 AND (@idProveedor = 0 OR TarLineas.idProveedor = @idProveedor)
+    AND (@idAlmacen = 0 OR TarLineas.idMaterial IN (SELECT idMaterial FROM MatAlmacen WHERE idAlmacen = @idAlmacen))
+    AND (@idMaterial = 0 OR TarLineas.idMaterial = @idMaterial) AND (@idMtrTipo = 0 OR MatAnexo.idMtrTipo = @idMtrTipo)
+    AND (@idMtrFamilia = 0 OR MatAnexo.idMtrFamilia = @idMtrFamilia) AND (@idSubFamilia = 0 OR MatAnexo.idSubFamilia = @idSubFamilia)
+ORDER BY Tarifa.idTarifa, TarLineas.idTarLineas
+GO

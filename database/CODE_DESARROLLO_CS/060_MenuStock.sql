@@ -22,6 +22,28 @@ INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipo
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6009, 'PRERecepcionarEnvioInterno.EA_RecepcionarEnviosInternos_T_General', 'Recepcionar envios', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 10, 2, 'PRERecepcionarEnvioInterno', NULL, 0)
 GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6010, 'opTarifa_T_General', 'Tarifas', '/RECURSOS/IMAGENES/cabecera.png', 7, 5, 11, 2, NULL, 0, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6011, 'tarlineas', 'Líneas', '/RECURSOS/IMAGENES/cabecera.png', 4, 6010, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6012, 'tarclientes', 'Clientes', '/RECURSOS/IMAGENES/cabecera.png', 4, 6010, 2, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6013, 'tarprygestion', 'Obras / Proyectos', '/RECURSOS/IMAGENES/cabecera.png', 4, 6010, 3, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6014, 'opPedInterno_T_General', 'Pedidos internos', '/RECURSOS/IMAGENES/cabecera.png', 5, 5, 12, 2, 'PREPedInterno', 1, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6015, 'pedinternolinea', 'Líneas', '/RECURSOS/IMAGENES/cabecera.png', 4, 6014, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6016, 'opEnvioInterno_T_General', 'Envios internos', '/RECURSOS/IMAGENES/cabecera.png', 5, 5, 13, 2, 'PREEnvioInterno', 1, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6017, 'enviointernolinea', 'Líneas', '/RECURSOS/IMAGENES/cabecera.png', 4, 6016, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6018, 'PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General', 'Recibir pedidos internos', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 14, 2, 'PRERecibirPedidoInterno', NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6019, 'PRERecibirPedidosInternos.PRERecibirPedidosInternos', 'Recibir pedidos de las tiendas', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 15, 2, 'PRERecibirPedidosInternos', NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6020, 'EA_Tarifa_T_General', 'Generar tarifas', '/RECURSOS/IMAGENES/cabecera.png', 6, 5, 16, 2, NULL, NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 6000 AND 6099
 GO

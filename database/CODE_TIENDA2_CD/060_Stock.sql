@@ -15,3 +15,58 @@ INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, Sto
 GO
 INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, Stock) VALUES (2, 3, 1, 1, 3)
 GO
+-- The second shop's internal orders to the central, which receives them (032, 047) from this database.
+CREATE TABLE TipEstadoPedInterno (
+    idTipEstadoPedInterno INT NOT NULL PRIMARY KEY,
+    DesTipEstadoPedInterno NVARCHAR(100) NULL
+)
+GO
+INSERT INTO TipEstadoPedInterno (idTipEstadoPedInterno, DesTipEstadoPedInterno) VALUES (0, 'PENDIENTE')
+GO
+INSERT INTO TipEstadoPedInterno (idTipEstadoPedInterno, DesTipEstadoPedInterno) VALUES (1, 'RECEPCIONADO')
+GO
+INSERT INTO TipEstadoPedInterno (idTipEstadoPedInterno, DesTipEstadoPedInterno) VALUES (2, 'SERVIDO')
+GO
+INSERT INTO TipEstadoPedInterno (idTipEstadoPedInterno, DesTipEstadoPedInterno) VALUES (3, 'PARCIALMENTE SERVIDO')
+GO
+INSERT INTO TipEstadoPedInterno (idTipEstadoPedInterno, DesTipEstadoPedInterno) VALUES (4, 'RECHAZADO')
+GO
+CREATE TABLE PedInterno (
+    idPedInterno INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    FechaSolicitud DATETIME NULL,
+    FechaEntrega DATETIME NULL,
+    IdCfgEmpSedeOrigen INT NULL,
+    NombreOrigen NVARCHAR(100) NULL,
+    IPOrigen NVARCHAR(100) NULL,
+    IdCfgEmpSedeDestino INT NULL,
+    NombreDestino NVARCHAR(100) NULL,
+    IPDestino NVARCHAR(100) NULL,
+    Cerrado BIT NULL,
+    idTipEstadoPedInterno INT NULL,
+    idCfgContador INT NULL,
+    Contador NVARCHAR(100) NULL
+)
+GO
+CREATE TABLE PedInternoLinea (
+    idPedInternoLinea INT NOT NULL PRIMARY KEY,
+    idPedInterno INT NULL,
+    idMaterial INT NULL,
+    desLinea NVARCHAR(400) NULL,
+    cantidad FLOAT NULL,
+    cantRecibida FLOAT NULL,
+    cantPendiente FLOAT NULL,
+    Observaciones NVARCHAR(400) NULL,
+    cerrado BIT NULL
+)
+GO
+INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno) VALUES (1, 'PI-0001', '10/12/2026', 2, 'TIENDA2', '', 1, 'CENTRAL', '', 1, 1)
+GO
+INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno) VALUES (2, 'PI-0002', '12/12/2026', 2, 'TIENDA2', '', 1, 'CENTRAL', '', 1, 0)
+GO
+INSERT INTO PedInternoLinea (idPedInternoLinea, idPedInterno, idMaterial, desLinea, cantidad, cantRecibida, cantPendiente, cerrado) VALUES (1, 1, 1, 'Tuerca M8', 10, 0, 10, 0)
+GO
+INSERT INTO PedInternoLinea (idPedInternoLinea, idPedInterno, idMaterial, desLinea, cantidad, cantRecibida, cantPendiente, cerrado) VALUES (2, 1, 3, 'Llave inglesa', 2, 0, 2, 0)
+GO
+INSERT INTO PedInternoLinea (idPedInternoLinea, idPedInterno, idMaterial, desLinea, cantidad, cantRecibida, cantPendiente, cerrado) VALUES (3, 2, 2, 'Tornillo M8', 25, 0, 25, 0)
+GO
