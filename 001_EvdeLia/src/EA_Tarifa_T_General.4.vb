@@ -406,7 +406,7 @@ Partial Public Class EA_Tarifa_T_General
                     consulta = " SELECT  IDALMACEN,NOMALMACEN,DESCRIPCION  FROM ALMACEN "
                 Case "BTNTIPMAPLI"
                     colID = "MTRTIPO"
-                    colDESC = "TIPO"
+                    colDESC = "TIPO MATERIAL"
                     consulta = " SELECT IDMTRTIPO,TIPO AS 'TIPO MATERIAL' FROM MTRTIPO "
                 Case "BTNSUBFAPLI"
                     colID = "SUBFAMILIA"
