@@ -9,7 +9,7 @@ CREATE TABLE EnvioInterno (
     IPOrigen NVARCHAR(100) NULL,
     NombreDestino NVARCHAR(100) NULL,
     IPDestino NVARCHAR(100) NULL,
-    Enviado BIT NULL,
+    Enviado BIT NULL DEFAULT 0,
     NumPedidoInterno NVARCHAR(50) NULL,
     IdCfgEmpSedeOrigen INT NULL,
     IdCfgEmpSedeDestino INT NULL
@@ -24,7 +24,7 @@ CREATE TABLE EnvioInternoLinea (
     Cantidad FLOAT NULL,
     CantRecepcion FLOAT NULL,
     idAlmacen INT NULL,
-    Recepcionado BIT NULL,
+    Recepcionado BIT NULL DEFAULT 0,
     idPedIntLinea INT NULL
 )
 GO
@@ -56,8 +56,8 @@ CREATE TABLE PedInterno (
     IdCfgEmpSedeDestino INT NULL,
     NombreDestino NVARCHAR(100) NULL,
     IPDestino NVARCHAR(100) NULL,
-    Cerrado BIT NULL,
-    idTipEstadoPedInterno INT NULL,
+    Cerrado BIT NULL DEFAULT 0,
+    idTipEstadoPedInterno INT NULL DEFAULT 0,
     idCfgContador INT NULL,
     Contador NVARCHAR(100) NULL
 )
@@ -71,7 +71,7 @@ CREATE TABLE PedInternoLinea (
     cantRecibida FLOAT NULL,
     cantPendiente FLOAT NULL,
     Observaciones NVARCHAR(400) NULL,
-    cerrado BIT NULL
+    cerrado BIT NULL DEFAULT 0
 )
 GO
 -- The shipment lines not yet received, with the warehouse they go to (typed in where the line has none).
@@ -101,7 +101,8 @@ GO
 INSERT INTO PedInternoLinea (idPedInternoLinea, idPedInterno, idMaterial, desLinea, cantidad, cantRecibida, cantPendiente, cerrado) VALUES (6002, 6001, 2, 'Tornillo M8', 12, 0, 12, 0)
 GO
 -- The internal orders' and the shipments' lists (type 5 entries of PREPedInterno and PREEnvioInterno), the
--- lines their record forms show, and their searches: the orders to ship, the sites to order from.
+-- lines their record forms show (whole rows, the warehouse's name and description), and their searches: the orders
+-- to ship, the sites to order from.
 CREATE PROCEDURE PedInterno_T_General_Todos AS
 SELECT PedInterno.idPedInterno, PedInterno.NumOficial, PedInterno.FechaSolicitud, PedInterno.NombreOrigen, PedInterno.NombreDestino,
     TipEstadoPedInterno.DesTipEstadoPedInterno AS Estado, PedInterno.Cerrado
@@ -117,13 +118,11 @@ INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefi
 GO
 CREATE PROCEDURE PPedInterno_F_General @PedInterno INT, @caso NVARCHAR(50) AS
 IF @caso = 'pedinternolinea'
-    SELECT idPedInternoLinea, idMaterial, desLinea, cantidad, cantRecibida, cantPendiente, Observaciones, cerrado
-    FROM PedInternoLinea WHERE idPedInterno = @PedInterno ORDER BY idPedInternoLinea
+    SELECT * FROM PedInternoLinea WHERE idPedInterno = @PedInterno ORDER BY idPedInternoLinea
 GO
 CREATE PROCEDURE PEnvioInterno_F_General @EnvioInterno INT, @caso NVARCHAR(50) AS
 IF @caso = 'enviointernolinea'
-    SELECT EnvioInternoLinea.idEnvioInternoLinea, EnvioInternoLinea.idMaterial, EnvioInternoLinea.desLinea, EnvioInternoLinea.Cantidad,
-        EnvioInternoLinea.CantRecepcion, Almacen.NomAlmacen, EnvioInternoLinea.Recepcionado
+    SELECT EnvioInternoLinea.*, Almacen.NomAlmacen, Almacen.Descripcion
     FROM EnvioInternoLinea LEFT OUTER JOIN Almacen ON EnvioInternoLinea.idAlmacen = Almacen.idAlmacen
     WHERE EnvioInternoLinea.idEnvioInterno = @EnvioInterno ORDER BY EnvioInternoLinea.idEnvioInternoLinea
 GO

@@ -42,8 +42,8 @@ CREATE TABLE PedInterno (
     IdCfgEmpSedeDestino INT NULL,
     NombreDestino NVARCHAR(100) NULL,
     IPDestino NVARCHAR(100) NULL,
-    Cerrado BIT NULL,
-    idTipEstadoPedInterno INT NULL,
+    Cerrado BIT NULL DEFAULT 0,
+    idTipEstadoPedInterno INT NULL DEFAULT 0,
     idCfgContador INT NULL,
     Contador NVARCHAR(100) NULL
 )
@@ -57,7 +57,7 @@ CREATE TABLE PedInternoLinea (
     cantRecibida FLOAT NULL,
     cantPendiente FLOAT NULL,
     Observaciones NVARCHAR(400) NULL,
-    cerrado BIT NULL
+    cerrado BIT NULL DEFAULT 0
 )
 GO
 INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno) VALUES (1, 'PI-0001', '10/12/2026', 2, 'TIENDA2', '', 1, 'CENTRAL', '', 1, 1)
