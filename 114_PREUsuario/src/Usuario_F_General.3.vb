@@ -15,7 +15,7 @@ Partial Public Class Usuario_F_General
 
 #Region "BOTONES IMPRIMIR"
 
-    Public Sub CmTBtnImprimir_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Public Sub CmTBtnImprimir_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CmTBtnImprimir.ItemClicked
         Try
 
             ' The item's Name is both the option key and the report file name. Its Tag holds the
@@ -77,7 +77,7 @@ Partial Public Class Usuario_F_General
     ''' Only ANEXO8 has an export here. ANEXO2 and ANEXO7 open the date panel, but this button does
     ''' nothing for them. Both dates are cut to the day.
     ''' </summary>
-    Private Sub BtnGBSiguiente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnGBSiguiente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGBSiguiente.Click
         Dim FInicio As Date = FechaGBInicio.Value.Date
         Dim Ffin As Date = FechaGBFin.Value.Date
 
@@ -92,7 +92,7 @@ Partial Public Class Usuario_F_General
         End Select
     End Sub
 
-    Private Sub BtnGBCancelar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BtnGBCancelar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnGBCancelar.Click
         GBFechasExcel.Visible = False
     End Sub
 

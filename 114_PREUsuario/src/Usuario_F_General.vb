@@ -240,11 +240,8 @@ Partial Public Class Usuario_F_General
     Private NGSQL As NEGFichas.General
 
     Private NGGeneral As NEGGeneral.General
-    ''' <summary>
-    ''' NGFicha has the same type as NGSQL but is a separate field. Assigning one does not assign
-    ''' the other, and the two may refer to different instances.
-    ''' </summary>
-    Private NGFicha As NEGFichas.General
+    ''' <summary>NGFicha has the same type as NGSQL but is a separate field.</summary>
+    Private NGFicha As New NEGFichas.General
 
     ''' <summary>
     ''' These strings start as Nothing, not as an empty string. The Visual Basic = operator treats

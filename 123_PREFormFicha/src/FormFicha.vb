@@ -15,7 +15,7 @@ Public Class FormFicha
     ''' <summary>Espacio que se deja a la cabecera y a la pestaña; Ocultar pliega el panel.</summary>
     Public Enum TipoEspacio As Integer
         Ocultar = 0
-        SinEspacio = 0
+        SinEspacio = 2
         None = 0
         Ninguno = 0
         Minimizado = 0

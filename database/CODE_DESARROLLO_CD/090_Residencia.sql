@@ -820,6 +820,561 @@ CREATE TABLE UsuRelaUsuario (
     NomUsuarioRel NVARCHAR(100) NULL
 )
 GO
+-- The beneficiaries' other tabs (annex, resources, mediator, employment, housing, assistance, contracts,
+-- psychological support, legal advice), each with its lookup tables.
+CREATE TABLE TipPais (
+    idTipPais INT NOT NULL PRIMARY KEY,
+    desTipPais NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipPais (idTipPais, desTipPais) VALUES (0, '')
+GO
+INSERT INTO TipPais (idTipPais, desTipPais) VALUES (1, 'Marruecos')
+GO
+INSERT INTO TipPais (idTipPais, desTipPais) VALUES (2, 'Rumanía')
+GO
+CREATE TABLE TipNacionalidad (
+    idTipNacionalidad INT NOT NULL PRIMARY KEY,
+    desTipNacionalidad NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipNacionalidad (idTipNacionalidad, desTipNacionalidad) VALUES (0, '')
+GO
+INSERT INTO TipNacionalidad (idTipNacionalidad, desTipNacionalidad) VALUES (1, 'Marroquí')
+GO
+INSERT INTO TipNacionalidad (idTipNacionalidad, desTipNacionalidad) VALUES (2, 'Rumana')
+GO
+CREATE TABLE TipPermiso (
+    idTipPermiso INT NOT NULL PRIMARY KEY,
+    desTipPermiso NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipPermiso (idTipPermiso, desTipPermiso) VALUES (0, '')
+GO
+INSERT INTO TipPermiso (idTipPermiso, desTipPermiso) VALUES (1, 'Residencia')
+GO
+INSERT INTO TipPermiso (idTipPermiso, desTipPermiso) VALUES (2, 'Residencia y trabajo')
+GO
+CREATE TABLE TipNivelEstudio (
+    idTipNivelEstudio INT NOT NULL PRIMARY KEY,
+    desTipNivelEstudio NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipNivelEstudio (idTipNivelEstudio, desTipNivelEstudio) VALUES (0, '')
+GO
+INSERT INTO TipNivelEstudio (idTipNivelEstudio, desTipNivelEstudio) VALUES (1, 'Primarios')
+GO
+INSERT INTO TipNivelEstudio (idTipNivelEstudio, desTipNivelEstudio) VALUES (2, 'Secundarios')
+GO
+CREATE TABLE TipSituacionLaboral (
+    idTipSituacionLaboral INT NOT NULL PRIMARY KEY,
+    desTipSituacionLaboral NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipSituacionLaboral (idTipSituacionLaboral, desTipSituacionLaboral) VALUES (0, '')
+GO
+INSERT INTO TipSituacionLaboral (idTipSituacionLaboral, desTipSituacionLaboral) VALUES (1, 'Desempleado')
+GO
+INSERT INTO TipSituacionLaboral (idTipSituacionLaboral, desTipSituacionLaboral) VALUES (2, 'Ocupado')
+GO
+INSERT INTO TipSituacionLaboral (idTipSituacionLaboral, desTipSituacionLaboral) VALUES (3, 'Inactivo')
+GO
+CREATE TABLE TipCatalogacionEdad (
+    idTipCatalogacionEdad INT NOT NULL PRIMARY KEY,
+    desTipCatalogacionEdad NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipCatalogacionEdad (idTipCatalogacionEdad, desTipCatalogacionEdad) VALUES (0, '')
+GO
+INSERT INTO TipCatalogacionEdad (idTipCatalogacionEdad, desTipCatalogacionEdad) VALUES (1, 'Menor de 25')
+GO
+INSERT INTO TipCatalogacionEdad (idTipCatalogacionEdad, desTipCatalogacionEdad) VALUES (2, 'De 25 a 45')
+GO
+INSERT INTO TipCatalogacionEdad (idTipCatalogacionEdad, desTipCatalogacionEdad) VALUES (3, 'Mayor de 45')
+GO
+CREATE TABLE TipEdadParo (
+    idTipEdadParo INT NOT NULL PRIMARY KEY,
+    desTipEdadParo NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEdadParo (idTipEdadParo, desTipEdadParo) VALUES (0, '')
+GO
+INSERT INTO TipEdadParo (idTipEdadParo, desTipEdadParo) VALUES (1, 'Corta duración')
+GO
+INSERT INTO TipEdadParo (idTipEdadParo, desTipEdadParo) VALUES (2, 'Larga duración')
+GO
+CREATE TABLE TipCaracteristicaSector (
+    idTipCaracteristicaSector INT NOT NULL PRIMARY KEY,
+    desTipCaracteristicaSector NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipCaracteristicaSector (idTipCaracteristicaSector, desTipCaracteristicaSector) VALUES (0, '')
+GO
+INSERT INTO TipCaracteristicaSector (idTipCaracteristicaSector, desTipCaracteristicaSector) VALUES (1, 'Agricultura')
+GO
+INSERT INTO TipCaracteristicaSector (idTipCaracteristicaSector, desTipCaracteristicaSector) VALUES (2, 'Industria')
+GO
+INSERT INTO TipCaracteristicaSector (idTipCaracteristicaSector, desTipCaracteristicaSector) VALUES (3, 'Construcción')
+GO
+INSERT INTO TipCaracteristicaSector (idTipCaracteristicaSector, desTipCaracteristicaSector) VALUES (4, 'Servicios')
+GO
+INSERT INTO TipCaracteristicaSector (idTipCaracteristicaSector, desTipCaracteristicaSector) VALUES (5, 'Hostelería')
+GO
+INSERT INTO TipCaracteristicaSector (idTipCaracteristicaSector, desTipCaracteristicaSector) VALUES (6, 'Otros')
+GO
+CREATE TABLE TipSectorEco (
+    idTipSectorEco INT NOT NULL PRIMARY KEY,
+    desTipSectorEco NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipSectorEco (idTipSectorEco, desTipSectorEco) VALUES (0, '')
+GO
+INSERT INTO TipSectorEco (idTipSectorEco, desTipSectorEco) VALUES (1, 'Hostelería')
+GO
+INSERT INTO TipSectorEco (idTipSectorEco, desTipSectorEco) VALUES (2, 'Agricultura')
+GO
+CREATE TABLE TipAyuAcogida (
+    idTipAyuAcogida INT NOT NULL PRIMARY KEY,
+    desTipAyuAcogida NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipAyuAcogida (idTipAyuAcogida, desTipAyuAcogida) VALUES (0, '')
+GO
+INSERT INTO TipAyuAcogida (idTipAyuAcogida, desTipAyuAcogida) VALUES (1, 'Ropa')
+GO
+INSERT INTO TipAyuAcogida (idTipAyuAcogida, desTipAyuAcogida) VALUES (2, 'Alimentos')
+GO
+CREATE TABLE TipAtencion (
+    idTipAtencion INT NOT NULL PRIMARY KEY,
+    desTipAtencion NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipAtencion (idTipAtencion, desTipAtencion) VALUES (0, '')
+GO
+INSERT INTO TipAtencion (idTipAtencion, desTipAtencion) VALUES (1, 'Acompañamiento')
+GO
+INSERT INTO TipAtencion (idTipAtencion, desTipAtencion) VALUES (2, 'Traducción oral')
+GO
+CREATE TABLE TipTraduccionEscritas (
+    idTipTraduccionEscritas INT NOT NULL PRIMARY KEY,
+    desTipTraduccionEscritas NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipTraduccionEscritas (idTipTraduccionEscritas, desTipTraduccionEscritas) VALUES (0, '')
+GO
+INSERT INTO TipTraduccionEscritas (idTipTraduccionEscritas, desTipTraduccionEscritas) VALUES (1, 'Documento sanitario')
+GO
+INSERT INTO TipTraduccionEscritas (idTipTraduccionEscritas, desTipTraduccionEscritas) VALUES (2, 'Documento escolar')
+GO
+CREATE TABLE TipSalida (
+    idTipSalida INT NOT NULL PRIMARY KEY,
+    desTipSalida NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipSalida (idTipSalida, desTipSalida) VALUES (0, '')
+GO
+INSERT INTO TipSalida (idTipSalida, desTipSalida) VALUES (1, 'Centro de salud')
+GO
+INSERT INTO TipSalida (idTipSalida, desTipSalida) VALUES (2, 'Ayuntamiento')
+GO
+CREATE TABLE TipZonaVivienda (
+    idTipZonaVivienda INT NOT NULL PRIMARY KEY,
+    desTipZonaVivienda NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipZonaVivienda (idTipZonaVivienda, desTipZonaVivienda) VALUES (0, '')
+GO
+INSERT INTO TipZonaVivienda (idTipZonaVivienda, desTipZonaVivienda) VALUES (1, 'Centro')
+GO
+INSERT INTO TipZonaVivienda (idTipZonaVivienda, desTipZonaVivienda) VALUES (2, 'Periferia')
+GO
+CREATE TABLE TipTurnoAsistencia (
+    idTipTurnoAsistencia INT NOT NULL PRIMARY KEY,
+    desTipTurnoAsistencia NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipTurnoAsistencia (idTipTurnoAsistencia, desTipTurnoAsistencia) VALUES (0, '')
+GO
+INSERT INTO TipTurnoAsistencia (idTipTurnoAsistencia, desTipTurnoAsistencia) VALUES (1, 'Mañana')
+GO
+INSERT INTO TipTurnoAsistencia (idTipTurnoAsistencia, desTipTurnoAsistencia) VALUES (2, 'Tarde')
+GO
+CREATE TABLE TipJornada (
+    idTipJornada INT NOT NULL PRIMARY KEY,
+    desTipJornada NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipJornada (idTipJornada, desTipJornada) VALUES (0, '')
+GO
+INSERT INTO TipJornada (idTipJornada, desTipJornada) VALUES (1, 'Completa')
+GO
+INSERT INTO TipJornada (idTipJornada, desTipJornada) VALUES (2, 'Parcial')
+GO
+CREATE TABLE TipSesion (
+    idTipSesion INT NOT NULL PRIMARY KEY,
+    desTipSesion NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipSesion (idTipSesion, desTipSesion) VALUES (0, '')
+GO
+INSERT INTO TipSesion (idTipSesion, desTipSesion) VALUES (1, 'Individual')
+GO
+INSERT INTO TipSesion (idTipSesion, desTipSesion) VALUES (2, 'Grupal')
+GO
+CREATE TABLE TipAtencionPersonalizada (
+    idTipAtencionPersonalizada INT NOT NULL PRIMARY KEY,
+    desTipAtencionPersonalizada NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipAtencionPersonalizada (idTipAtencionPersonalizada, desTipAtencionPersonalizada) VALUES (0, '')
+GO
+INSERT INTO TipAtencionPersonalizada (idTipAtencionPersonalizada, desTipAtencionPersonalizada) VALUES (1, 'Sí')
+GO
+INSERT INTO TipAtencionPersonalizada (idTipAtencionPersonalizada, desTipAtencionPersonalizada) VALUES (2, 'No')
+GO
+CREATE TABLE TipDerivadoPor (
+    idTipDerivadoPor INT NOT NULL PRIMARY KEY,
+    desTipDerivadoPor NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipDerivadoPor (idTipDerivadoPor, desTipDerivadoPor) VALUES (0, '')
+GO
+INSERT INTO TipDerivadoPor (idTipDerivadoPor, desTipDerivadoPor) VALUES (1, 'Servicios sociales')
+GO
+INSERT INTO TipDerivadoPor (idTipDerivadoPor, desTipDerivadoPor) VALUES (2, 'Cruz Roja')
+GO
+CREATE TABLE TipDerivacion (
+    idTipDerivacion INT NOT NULL PRIMARY KEY,
+    desTipDerivacion NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipDerivacion (idTipDerivacion, desTipDerivacion) VALUES (0, '')
+GO
+INSERT INTO TipDerivacion (idTipDerivacion, desTipDerivacion) VALUES (1, 'Salud mental')
+GO
+INSERT INTO TipDerivacion (idTipDerivacion, desTipDerivacion) VALUES (2, 'Trabajo social')
+GO
+CREATE TABLE TipSeguimiento (
+    idTipSeguimiento INT NOT NULL PRIMARY KEY,
+    desTipSeguimiento NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipSeguimiento (idTipSeguimiento, desTipSeguimiento) VALUES (0, '')
+GO
+INSERT INTO TipSeguimiento (idTipSeguimiento, desTipSeguimiento) VALUES (1, 'Mensual')
+GO
+INSERT INTO TipSeguimiento (idTipSeguimiento, desTipSeguimiento) VALUES (2, 'Trimestral')
+GO
+CREATE TABLE TipEstatusLegal (
+    idTipEstatusLegal INT NOT NULL PRIMARY KEY,
+    desTipEstatusLegal NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEstatusLegal (idTipEstatusLegal, desTipEstatusLegal) VALUES (0, '')
+GO
+INSERT INTO TipEstatusLegal (idTipEstatusLegal, desTipEstatusLegal) VALUES (1, 'Regular')
+GO
+INSERT INTO TipEstatusLegal (idTipEstatusLegal, desTipEstatusLegal) VALUES (2, 'Irregular')
+GO
+CREATE TABLE TipAutorizacionTrabajo (
+    idTipAutorizacionTrabajo INT NOT NULL PRIMARY KEY,
+    desTipAutorizacionTrabajo NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipAutorizacionTrabajo (idTipAutorizacionTrabajo, desTipAutorizacionTrabajo) VALUES (0, '')
+GO
+INSERT INTO TipAutorizacionTrabajo (idTipAutorizacionTrabajo, desTipAutorizacionTrabajo) VALUES (1, 'Con autorización')
+GO
+INSERT INTO TipAutorizacionTrabajo (idTipAutorizacionTrabajo, desTipAutorizacionTrabajo) VALUES (2, 'Sin autorización')
+GO
+CREATE TABLE TipReagrupacion (
+    idTipReagrupacion INT NOT NULL PRIMARY KEY,
+    desTipReagrupacion NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipReagrupacion (idTipReagrupacion, desTipReagrupacion) VALUES (0, '')
+GO
+INSERT INTO TipReagrupacion (idTipReagrupacion, desTipReagrupacion) VALUES (1, 'Solicitada')
+GO
+INSERT INTO TipReagrupacion (idTipReagrupacion, desTipReagrupacion) VALUES (2, 'Concedida')
+GO
+CREATE TABLE TipLaboral (
+    idTipLaboral INT NOT NULL PRIMARY KEY,
+    desTipLaboral NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipLaboral (idTipLaboral, desTipLaboral) VALUES (0, '')
+GO
+INSERT INTO TipLaboral (idTipLaboral, desTipLaboral) VALUES (1, 'Despido')
+GO
+INSERT INTO TipLaboral (idTipLaboral, desTipLaboral) VALUES (2, 'Reclamación de salarios')
+GO
+CREATE TABLE TipFamilia (
+    idTipFamilia INT NOT NULL PRIMARY KEY,
+    desTipFamilia NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipFamilia (idTipFamilia, desTipFamilia) VALUES (0, '')
+GO
+INSERT INTO TipFamilia (idTipFamilia, desTipFamilia) VALUES (1, 'Separación')
+GO
+INSERT INTO TipFamilia (idTipFamilia, desTipFamilia) VALUES (2, 'Custodia')
+GO
+CREATE TABLE TipPenal (
+    idTipPenal INT NOT NULL PRIMARY KEY,
+    desTipPenal NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipPenal (idTipPenal, desTipPenal) VALUES (0, '')
+GO
+INSERT INTO TipPenal (idTipPenal, desTipPenal) VALUES (1, 'Antecedentes')
+GO
+INSERT INTO TipPenal (idTipPenal, desTipPenal) VALUES (2, 'Juicio pendiente')
+GO
+CREATE TABLE TipConsumo (
+    idTipConsumo INT NOT NULL PRIMARY KEY,
+    desTipConsumo NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipConsumo (idTipConsumo, desTipConsumo) VALUES (0, '')
+GO
+INSERT INTO TipConsumo (idTipConsumo, desTipConsumo) VALUES (1, 'Reclamación')
+GO
+INSERT INTO TipConsumo (idTipConsumo, desTipConsumo) VALUES (2, 'Contrato')
+GO
+CREATE TABLE TipCivil (
+    idTipCivil INT NOT NULL PRIMARY KEY,
+    desTipCivil NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipCivil (idTipCivil, desTipCivil) VALUES (0, '')
+GO
+INSERT INTO TipCivil (idTipCivil, desTipCivil) VALUES (1, 'Arrendamiento')
+GO
+INSERT INTO TipCivil (idTipCivil, desTipCivil) VALUES (2, 'Herencia')
+GO
+CREATE TABLE TipOtros (
+    idTipOtros INT NOT NULL PRIMARY KEY,
+    desTipOtros NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipOtros (idTipOtros, desTipOtros) VALUES (0, '')
+GO
+INSERT INTO TipOtros (idTipOtros, desTipOtros) VALUES (1, 'Empadronamiento')
+GO
+INSERT INTO TipOtros (idTipOtros, desTipOtros) VALUES (2, 'Nacionalidad')
+GO
+CREATE TABLE TipDerivadoPorAsJur (
+    idTipDerivadoPorAsJur INT NOT NULL PRIMARY KEY,
+    desTipDerivadoPorAsJur NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipDerivadoPorAsJur (idTipDerivadoPorAsJur, desTipDerivadoPorAsJur) VALUES (0, '')
+GO
+INSERT INTO TipDerivadoPorAsJur (idTipDerivadoPorAsJur, desTipDerivadoPorAsJur) VALUES (1, 'Servicios sociales')
+GO
+INSERT INTO TipDerivadoPorAsJur (idTipDerivadoPorAsJur, desTipDerivadoPorAsJur) VALUES (2, 'ONG')
+GO
+CREATE TABLE TipDerivacionAsJur (
+    idTipDerivacionAsJur INT NOT NULL PRIMARY KEY,
+    desTipDerivacionAsJur NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipDerivacionAsJur (idTipDerivacionAsJur, desTipDerivacionAsJur) VALUES (0, '')
+GO
+INSERT INTO TipDerivacionAsJur (idTipDerivacionAsJur, desTipDerivacionAsJur) VALUES (1, 'Abogado de oficio')
+GO
+INSERT INTO TipDerivacionAsJur (idTipDerivacionAsJur, desTipDerivacionAsJur) VALUES (2, 'Colegio de abogados')
+GO
+CREATE TABLE TipAdministrativo (
+    idTipAdministrativo INT NOT NULL PRIMARY KEY,
+    desTipAdministrativo NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipAdministrativo (idTipAdministrativo, desTipAdministrativo) VALUES (0, '')
+GO
+INSERT INTO TipAdministrativo (idTipAdministrativo, desTipAdministrativo) VALUES (1, 'Renovación')
+GO
+INSERT INTO TipAdministrativo (idTipAdministrativo, desTipAdministrativo) VALUES (2, 'Arraigo')
+GO
+CREATE TABLE TipNacionJuridica (
+    idTipNacionJuridica INT NOT NULL PRIMARY KEY,
+    desTipNacionJuridica NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipNacionJuridica (idTipNacionJuridica, desTipNacionJuridica) VALUES (0, '')
+GO
+INSERT INTO TipNacionJuridica (idTipNacionJuridica, desTipNacionJuridica) VALUES (1, 'Marruecos')
+GO
+INSERT INTO TipNacionJuridica (idTipNacionJuridica, desTipNacionJuridica) VALUES (2, 'Rumanía')
+GO
+CREATE TABLE UsuAnexo (
+    idUsuAnexo INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Pasaporte NVARCHAR(20) NULL,
+    NIE NVARCHAR(20) NULL,
+    idTipSexo INT NULL DEFAULT 0,
+    FechaNacimiento DATETIME NULL,
+    Edad NVARCHAR(10) NULL,
+    idTipPais INT NULL DEFAULT 0,
+    idTipNacionalidad INT NULL DEFAULT 0,
+    idTipEstadoCivil INT NULL DEFAULT 0,
+    FechaLlegada DATETIME NULL,
+    TiempoLlegada NVARCHAR(50) NULL,
+    idTipPermiso INT NULL DEFAULT 0,
+    idTipNivelEstudio INT NULL DEFAULT 0,
+    idTipEstatusLegal INT NULL DEFAULT 0,
+    idTipSituacionLaboral INT NULL DEFAULT 0,
+    NumAdultos NVARCHAR(10) NULL,
+    NumNinos NVARCHAR(10) NULL,
+    MiembrosFamilia NVARCHAR(10) NULL,
+    idTipCatalogacionEdad INT NULL DEFAULT 0,
+    idTipEdadParo INT NULL DEFAULT 0,
+    PoblacionGitana BIT NULL DEFAULT 0,
+    InmigranteEuropeo BIT NULL DEFAULT 0,
+    idTipCaracteristicaSector INT NULL DEFAULT 0,
+    Observaciones NVARCHAR(500) NULL,
+    Empresa NVARCHAR(100) NULL,
+    idTipSectorEco INT NULL DEFAULT 0,
+    FechaInsercion DATETIME NULL,
+    Certificados NVARCHAR(200) NULL
+)
+GO
+INSERT INTO UsuAnexo (idUsuAnexo, idUsuario, Pasaporte, NIE, idTipSexo, FechaNacimiento, Edad, idTipPais, idTipNacionalidad, idTipEstadoCivil, FechaLlegada, TiempoLlegada, idTipPermiso, idTipNivelEstudio, idTipEstatusLegal, idTipSituacionLaboral, NumAdultos, NumNinos, MiembrosFamilia, idTipCatalogacionEdad, idTipEdadParo, PoblacionGitana, InmigranteEuropeo, idTipCaracteristicaSector, Observaciones, Empresa, idTipSectorEco, FechaInsercion, Certificados) VALUES (1, 1, 'AB123456', 'X1234567L', 2, '14/03/1990', '36', 1, 1, 0, '01/06/2024', '2 años', 1, 2, 1, 1, '1', '2', '3', 2, 1, 0, 0, 1, '', 'Hostal Sol', 1, '02/11/2026', '')
+GO
+INSERT INTO UsuAnexo (idUsuAnexo, idUsuario, Pasaporte, NIE, idTipSexo, FechaNacimiento, Edad, idTipPais, idTipNacionalidad, idTipEstadoCivil, FechaLlegada, TiempoLlegada, idTipPermiso, idTipNivelEstudio, idTipEstatusLegal, idTipSituacionLaboral, NumAdultos, NumNinos, MiembrosFamilia, idTipCatalogacionEdad, idTipEdadParo, PoblacionGitana, InmigranteEuropeo, idTipCaracteristicaSector, Observaciones, Empresa, idTipSectorEco, FechaInsercion, Certificados) VALUES (2, 2, 'RO998877', 'Y7654321M', 1, '02/08/2003', '23', 2, 2, 0, '15/09/2026', '3 meses', 2, 1, 1, 1, '1', '0', '1', 1, 2, 1, 1, 2, '', '', 2, '01/12/2026', '')
+GO
+CREATE TABLE UsuAyuAcogida (
+    idUsuAyuAcogida INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Fecha DATETIME NULL,
+    idTipAyuAcogida INT NULL DEFAULT 0,
+    NumLotes NVARCHAR(20) NULL,
+    NumCarnet NVARCHAR(20) NULL,
+    Observaciones NVARCHAR(500) NULL
+)
+GO
+INSERT INTO UsuAyuAcogida (idUsuAyuAcogida, idUsuario, Fecha, idTipAyuAcogida, NumLotes, NumCarnet, Observaciones) VALUES (1, 1, '02/10/2026', 1, '2', 'C-0101', 'Lote de bienvenida')
+GO
+INSERT INTO UsuAyuAcogida (idUsuAyuAcogida, idUsuario, Fecha, idTipAyuAcogida, NumLotes, NumCarnet, Observaciones) VALUES (2, 2, '21/11/2026', 2, '1', 'C-0102', '')
+GO
+CREATE TABLE UsuMedIntercultural (
+    idUsuMedIntercultural INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Fecha DATETIME NULL,
+    idTipAtencion INT NULL DEFAULT 0,
+    Observaciones NVARCHAR(500) NULL,
+    idTipTraduccionEscritas INT NULL DEFAULT 0,
+    idTipSalida INT NULL DEFAULT 0
+)
+GO
+INSERT INTO UsuMedIntercultural (idUsuMedIntercultural, idUsuario, Fecha, idTipAtencion, Observaciones, idTipTraduccionEscritas, idTipSalida) VALUES (1, 1, '05/10/2026', 1, 'Cita en el centro de salud', 1, 0)
+GO
+INSERT INTO UsuMedIntercultural (idUsuMedIntercultural, idUsuario, Fecha, idTipAtencion, Observaciones, idTipTraduccionEscritas, idTipSalida) VALUES (2, 2, '22/11/2026', 2, '', 0, 1)
+GO
+CREATE TABLE UsuEmpleo (
+    idUsuEmpleo INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Fecha DATETIME NULL,
+    Descripcion NVARCHAR(500) NULL,
+    FechaDemanda DATETIME NULL
+)
+GO
+INSERT INTO UsuEmpleo (idUsuEmpleo, idUsuario, Fecha, Descripcion, FechaDemanda) VALUES (1, 1, '12/10/2026', 'Hostelería, cocina', '15/10/2026')
+GO
+INSERT INTO UsuEmpleo (idUsuEmpleo, idUsuario, Fecha, Descripcion, FechaDemanda) VALUES (2, 2, '23/11/2026', 'Construcción', '25/11/2026')
+GO
+CREATE TABLE UsuVivienda (
+    idUsuVivienda INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    NumHabitaciones NVARCHAR(10) NULL,
+    Amueblado BIT NULL DEFAULT 0,
+    Observaciones NVARCHAR(500) NULL,
+    NumHabitacionesBusca NVARCHAR(10) NULL,
+    AmuebladoBusca BIT NULL DEFAULT 0,
+    ObservacionesBusca NVARCHAR(500) NULL,
+    idTipZonaVivienda INT NULL DEFAULT 0,
+    IngresosFamiliares FLOAT NULL,
+    CantidadPagar FLOAT NULL,
+    MotivoBusqueda NVARCHAR(500) NULL,
+    AgenciaInmobiliaria BIT NULL DEFAULT 0,
+    Activo BIT NULL DEFAULT 0
+)
+GO
+INSERT INTO UsuVivienda (idUsuVivienda, idUsuario, NumHabitaciones, Amueblado, Observaciones, NumHabitacionesBusca, AmuebladoBusca, ObservacionesBusca, idTipZonaVivienda, IngresosFamiliares, CantidadPagar, MotivoBusqueda, AgenciaInmobiliaria, Activo) VALUES (1, 1, '2', 1, 'Piso compartido', '3', 0, 'Tres habitaciones cerca del trabajo', 1, 900, 350, 'Fin del contrato de alquiler', 0, 1)
+GO
+INSERT INTO UsuVivienda (idUsuVivienda, idUsuario, NumHabitaciones, Amueblado, Observaciones, NumHabitacionesBusca, AmuebladoBusca, ObservacionesBusca, idTipZonaVivienda, IngresosFamiliares, CantidadPagar, MotivoBusqueda, AgenciaInmobiliaria, Activo) VALUES (2, 2, '', 0, '', '1', 1, 'Habitación amueblada', 2, 600, 250, 'Llegada reciente', 1, 1)
+GO
+CREATE TABLE UsuAsistencia (
+    idUsuAsistencia INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    NumCarnet NVARCHAR(20) NULL,
+    Fecha DATETIME NULL,
+    Observaciones NVARCHAR(500) NULL,
+    idTipTurnoAsistencia INT NULL DEFAULT 0
+)
+GO
+INSERT INTO UsuAsistencia (idUsuAsistencia, idUsuario, NumCarnet, Fecha, Observaciones, idTipTurnoAsistencia) VALUES (1, 1, 'C-0101', '03/11/2026', 'Comedor', 1)
+GO
+INSERT INTO UsuAsistencia (idUsuAsistencia, idUsuario, NumCarnet, Fecha, Observaciones, idTipTurnoAsistencia) VALUES (2, 2, 'C-0102', '24/11/2026', '', 2)
+GO
+CREATE TABLE UsuContrato (
+    idUsuContrato INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Alta DATETIME NULL,
+    Baja DATETIME NULL,
+    ObjetoTrabajo NVARCHAR(200) NULL,
+    idTipContrato INT NULL DEFAULT 0,
+    idTipJornada INT NULL DEFAULT 0,
+    PYME BIT NULL DEFAULT 0
+)
+GO
+INSERT INTO UsuContrato (idUsuContrato, idUsuario, Alta, Baja, ObjetoTrabajo, idTipContrato, idTipJornada, PYME) VALUES (1, 1, '02/11/2026', '31/12/2026', 'Ayudante de cocina', 3, 1, 1)
+GO
+INSERT INTO UsuContrato (idUsuContrato, idUsuario, Alta, Baja, ObjetoTrabajo, idTipContrato, idTipJornada, PYME) VALUES (2, 2, '01/12/2026', NULL, 'Peón', 2, 2, 0)
+GO
+CREATE TABLE UsuAsesoriaPsicologica (
+    idUsuAsesoriaPsicologica INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Fecha DATETIME NULL,
+    idTipSesion INT NULL DEFAULT 0,
+    Acude BIT NULL DEFAULT 0,
+    idTipAtencionPersonalizada INT NULL DEFAULT 0,
+    Observaciones NVARCHAR(500) NULL,
+    idTipDerivadoPor INT NULL DEFAULT 0,
+    idTipDerivacion INT NULL DEFAULT 0,
+    idTipSeguimiento INT NULL DEFAULT 0
+)
+GO
+INSERT INTO UsuAsesoriaPsicologica (idUsuAsesoriaPsicologica, idUsuario, Fecha, idTipSesion, Acude, idTipAtencionPersonalizada, Observaciones, idTipDerivadoPor, idTipDerivacion, idTipSeguimiento) VALUES (1, 1, '06/10/2026', 1, 1, 1, 'Primera sesión', 1, 0, 1)
+GO
+INSERT INTO UsuAsesoriaPsicologica (idUsuAsesoriaPsicologica, idUsuario, Fecha, idTipSesion, Acude, idTipAtencionPersonalizada, Observaciones, idTipDerivadoPor, idTipDerivacion, idTipSeguimiento) VALUES (2, 2, '26/11/2026', 2, 0, 2, '', 2, 1, 2)
+GO
+CREATE TABLE UsuAsesoriaJuridica (
+    idUsuAsesoriaJuridica INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Fecha DATETIME NULL,
+    idTipEstatusLegal INT NULL DEFAULT 0,
+    idTipAutorizacionTrabajo INT NULL DEFAULT 0,
+    idTipReagrupacion INT NULL DEFAULT 0,
+    idTipLaboral INT NULL DEFAULT 0,
+    idTipFamilia INT NULL DEFAULT 0,
+    idTipPenal INT NULL DEFAULT 0,
+    idTipConsumo INT NULL DEFAULT 0,
+    idTipCivil INT NULL DEFAULT 0,
+    idTipOtros INT NULL DEFAULT 0,
+    idTipDerivadoPorAsJur INT NULL DEFAULT 0,
+    idTipDerivacionAsJur INT NULL DEFAULT 0,
+    Pais NVARCHAR(50) NULL,
+    Observaciones NVARCHAR(500) NULL,
+    idTipAdministrativo INT NULL DEFAULT 0,
+    idTipNacionJuridica INT NULL DEFAULT 0
+)
+GO
+INSERT INTO UsuAsesoriaJuridica (idUsuAsesoriaJuridica, idUsuario, Fecha, idTipEstatusLegal, idTipAutorizacionTrabajo, idTipReagrupacion, idTipLaboral, idTipFamilia, idTipPenal, idTipConsumo, idTipCivil, idTipOtros, idTipDerivadoPorAsJur, idTipDerivacionAsJur, Pais, Observaciones, idTipAdministrativo, idTipNacionJuridica) VALUES (1, 1, '07/10/2026', 1, 1, 0, 1, 0, 0, 0, 0, 0, 1, 1, 'Marruecos', 'Renovación del permiso', 1, 1)
+GO
+INSERT INTO UsuAsesoriaJuridica (idUsuAsesoriaJuridica, idUsuario, Fecha, idTipEstatusLegal, idTipAutorizacionTrabajo, idTipReagrupacion, idTipLaboral, idTipFamilia, idTipPenal, idTipConsumo, idTipCivil, idTipOtros, idTipDerivadoPorAsJur, idTipDerivacionAsJur, Pais, Observaciones, idTipAdministrativo, idTipNacionJuridica) VALUES (2, 2, '27/11/2026', 2, 2, 1, 0, 1, 0, 0, 0, 0, 2, 2, 'Rumanía', '', 2, 2)
+GO
 CREATE PROCEDURE Usuario_T_General_Todos AS
 SELECT idUsuario, NumExpediente, Nombre, Apellidos, NumVisitas, PrimeraVisita, UltimaVisita FROM Usuario ORDER BY idUsuario
 GO
@@ -835,6 +1390,33 @@ IF @caso = 'usurelausuario'
 IF @caso = 'usucurso'
     SELECT UsuCurso.idUsuCurso, UsuCurso.idUsuario, UsuCurso.idTipCurso, UsuCurso.Fecha, UsuCurso.Descripcion, UsuCurso.Lugar, UsuCurso.Observaciones, TipCurso.desTipCurso
     FROM UsuCurso LEFT OUTER JOIN TipCurso ON UsuCurso.idTipCurso = TipCurso.idTipCurso WHERE UsuCurso.idUsuario = @Usuario ORDER BY UsuCurso.idUsuCurso
+IF @caso = 'usuanexo'
+    SELECT UsuAnexo.idUsuAnexo, UsuAnexo.idUsuario, UsuAnexo.Pasaporte, UsuAnexo.NIE, UsuAnexo.idTipSexo, UsuAnexo.FechaNacimiento, UsuAnexo.Edad, UsuAnexo.idTipPais, UsuAnexo.idTipNacionalidad, UsuAnexo.idTipEstadoCivil, UsuAnexo.FechaLlegada, UsuAnexo.TiempoLlegada, UsuAnexo.idTipPermiso, UsuAnexo.idTipNivelEstudio, UsuAnexo.idTipEstatusLegal, UsuAnexo.idTipSituacionLaboral, UsuAnexo.NumAdultos, UsuAnexo.NumNinos, UsuAnexo.MiembrosFamilia, UsuAnexo.idTipCatalogacionEdad, UsuAnexo.idTipEdadParo, UsuAnexo.PoblacionGitana, UsuAnexo.InmigranteEuropeo, UsuAnexo.idTipCaracteristicaSector, UsuAnexo.Observaciones, UsuAnexo.Empresa, UsuAnexo.idTipSectorEco, UsuAnexo.FechaInsercion, UsuAnexo.Certificados, TipSexo.desTipSexo, TipPais.desTipPais, TipNacionalidad.desTipNacionalidad, TipEstadoCivil.desTipEstadoCivil, TipPermiso.desTipPermiso, TipNivelEstudio.desTipNivelEstudio, TipEstatusLegal.desTipEstatusLegal, TipSituacionLaboral.desTipSituacionLaboral, TipCatalogacionEdad.desTipCatalogacionEdad, TipEdadParo.desTipEdadParo, TipCaracteristicaSector.desTipCaracteristicaSector, TipSectorEco.desTipSectorEco
+    FROM UsuAnexo LEFT OUTER JOIN TipSexo ON UsuAnexo.idTipSexo = TipSexo.idTipSexo LEFT OUTER JOIN TipPais ON UsuAnexo.idTipPais = TipPais.idTipPais LEFT OUTER JOIN TipNacionalidad ON UsuAnexo.idTipNacionalidad = TipNacionalidad.idTipNacionalidad LEFT OUTER JOIN TipEstadoCivil ON UsuAnexo.idTipEstadoCivil = TipEstadoCivil.idTipEstadoCivil LEFT OUTER JOIN TipPermiso ON UsuAnexo.idTipPermiso = TipPermiso.idTipPermiso LEFT OUTER JOIN TipNivelEstudio ON UsuAnexo.idTipNivelEstudio = TipNivelEstudio.idTipNivelEstudio LEFT OUTER JOIN TipEstatusLegal ON UsuAnexo.idTipEstatusLegal = TipEstatusLegal.idTipEstatusLegal LEFT OUTER JOIN TipSituacionLaboral ON UsuAnexo.idTipSituacionLaboral = TipSituacionLaboral.idTipSituacionLaboral LEFT OUTER JOIN TipCatalogacionEdad ON UsuAnexo.idTipCatalogacionEdad = TipCatalogacionEdad.idTipCatalogacionEdad LEFT OUTER JOIN TipEdadParo ON UsuAnexo.idTipEdadParo = TipEdadParo.idTipEdadParo LEFT OUTER JOIN TipCaracteristicaSector ON UsuAnexo.idTipCaracteristicaSector = TipCaracteristicaSector.idTipCaracteristicaSector LEFT OUTER JOIN TipSectorEco ON UsuAnexo.idTipSectorEco = TipSectorEco.idTipSectorEco WHERE UsuAnexo.idUsuario = @Usuario ORDER BY UsuAnexo.idUsuAnexo
+IF @caso = 'usuayuacogida'
+    SELECT UsuAyuAcogida.idUsuAyuAcogida, UsuAyuAcogida.idUsuario, UsuAyuAcogida.Fecha, UsuAyuAcogida.idTipAyuAcogida, UsuAyuAcogida.NumLotes, UsuAyuAcogida.NumCarnet, UsuAyuAcogida.Observaciones, TipAyuAcogida.desTipAyuAcogida
+    FROM UsuAyuAcogida LEFT OUTER JOIN TipAyuAcogida ON UsuAyuAcogida.idTipAyuAcogida = TipAyuAcogida.idTipAyuAcogida WHERE UsuAyuAcogida.idUsuario = @Usuario ORDER BY UsuAyuAcogida.idUsuAyuAcogida
+IF @caso = 'usumedintercultural'
+    SELECT UsuMedIntercultural.idUsuMedIntercultural, UsuMedIntercultural.idUsuario, UsuMedIntercultural.Fecha, UsuMedIntercultural.idTipAtencion, UsuMedIntercultural.Observaciones, UsuMedIntercultural.idTipTraduccionEscritas, UsuMedIntercultural.idTipSalida, TipAtencion.desTipAtencion, TipTraduccionEscritas.desTipTraduccionEscritas, TipSalida.desTipSalida
+    FROM UsuMedIntercultural LEFT OUTER JOIN TipAtencion ON UsuMedIntercultural.idTipAtencion = TipAtencion.idTipAtencion LEFT OUTER JOIN TipTraduccionEscritas ON UsuMedIntercultural.idTipTraduccionEscritas = TipTraduccionEscritas.idTipTraduccionEscritas LEFT OUTER JOIN TipSalida ON UsuMedIntercultural.idTipSalida = TipSalida.idTipSalida WHERE UsuMedIntercultural.idUsuario = @Usuario ORDER BY UsuMedIntercultural.idUsuMedIntercultural
+IF @caso = 'usuempleo'
+    SELECT UsuEmpleo.idUsuEmpleo, UsuEmpleo.idUsuario, UsuEmpleo.Fecha, UsuEmpleo.Descripcion, UsuEmpleo.FechaDemanda
+    FROM UsuEmpleo WHERE UsuEmpleo.idUsuario = @Usuario ORDER BY UsuEmpleo.idUsuEmpleo
+IF @caso = 'usuvivienda'
+    SELECT UsuVivienda.idUsuVivienda, UsuVivienda.idUsuario, UsuVivienda.NumHabitaciones, UsuVivienda.Amueblado, UsuVivienda.Observaciones, UsuVivienda.NumHabitacionesBusca, UsuVivienda.AmuebladoBusca, UsuVivienda.ObservacionesBusca, UsuVivienda.idTipZonaVivienda, UsuVivienda.IngresosFamiliares, UsuVivienda.CantidadPagar, UsuVivienda.MotivoBusqueda, UsuVivienda.AgenciaInmobiliaria, UsuVivienda.Activo, TipZonaVivienda.desTipZonaVivienda
+    FROM UsuVivienda LEFT OUTER JOIN TipZonaVivienda ON UsuVivienda.idTipZonaVivienda = TipZonaVivienda.idTipZonaVivienda WHERE UsuVivienda.idUsuario = @Usuario ORDER BY UsuVivienda.idUsuVivienda
+IF @caso = 'usuasistencia'
+    SELECT UsuAsistencia.idUsuAsistencia, UsuAsistencia.idUsuario, UsuAsistencia.NumCarnet, UsuAsistencia.Fecha, UsuAsistencia.Observaciones, UsuAsistencia.idTipTurnoAsistencia, TipTurnoAsistencia.desTipTurnoAsistencia
+    FROM UsuAsistencia LEFT OUTER JOIN TipTurnoAsistencia ON UsuAsistencia.idTipTurnoAsistencia = TipTurnoAsistencia.idTipTurnoAsistencia WHERE UsuAsistencia.idUsuario = @Usuario ORDER BY UsuAsistencia.idUsuAsistencia
+IF @caso = 'usucontrato'
+    SELECT UsuContrato.idUsuContrato, UsuContrato.idUsuario, UsuContrato.Alta, UsuContrato.Baja, UsuContrato.ObjetoTrabajo, UsuContrato.idTipContrato, UsuContrato.idTipJornada, UsuContrato.PYME, TipContrato.desTipContrato, TipJornada.desTipJornada
+    FROM UsuContrato LEFT OUTER JOIN TipContrato ON UsuContrato.idTipContrato = TipContrato.idTipContrato LEFT OUTER JOIN TipJornada ON UsuContrato.idTipJornada = TipJornada.idTipJornada WHERE UsuContrato.idUsuario = @Usuario ORDER BY UsuContrato.idUsuContrato
+IF @caso = 'usuasesoriapsicologica'
+    SELECT UsuAsesoriaPsicologica.idUsuAsesoriaPsicologica, UsuAsesoriaPsicologica.idUsuario, UsuAsesoriaPsicologica.Fecha, UsuAsesoriaPsicologica.idTipSesion, UsuAsesoriaPsicologica.Acude, UsuAsesoriaPsicologica.idTipAtencionPersonalizada, UsuAsesoriaPsicologica.Observaciones, UsuAsesoriaPsicologica.idTipDerivadoPor, UsuAsesoriaPsicologica.idTipDerivacion, UsuAsesoriaPsicologica.idTipSeguimiento, TipSesion.desTipSesion, TipAtencionPersonalizada.desTipAtencionPersonalizada, TipDerivadoPor.desTipDerivadoPor, TipDerivacion.desTipDerivacion, TipSeguimiento.desTipSeguimiento
+    FROM UsuAsesoriaPsicologica LEFT OUTER JOIN TipSesion ON UsuAsesoriaPsicologica.idTipSesion = TipSesion.idTipSesion LEFT OUTER JOIN TipAtencionPersonalizada ON UsuAsesoriaPsicologica.idTipAtencionPersonalizada = TipAtencionPersonalizada.idTipAtencionPersonalizada LEFT OUTER JOIN TipDerivadoPor ON UsuAsesoriaPsicologica.idTipDerivadoPor = TipDerivadoPor.idTipDerivadoPor LEFT OUTER JOIN TipDerivacion ON UsuAsesoriaPsicologica.idTipDerivacion = TipDerivacion.idTipDerivacion LEFT OUTER JOIN TipSeguimiento ON UsuAsesoriaPsicologica.idTipSeguimiento = TipSeguimiento.idTipSeguimiento WHERE UsuAsesoriaPsicologica.idUsuario = @Usuario ORDER BY UsuAsesoriaPsicologica.idUsuAsesoriaPsicologica
+IF @caso = 'usuasesoriajuridica'
+    SELECT UsuAsesoriaJuridica.idUsuAsesoriaJuridica, UsuAsesoriaJuridica.idUsuario, UsuAsesoriaJuridica.Fecha, UsuAsesoriaJuridica.idTipEstatusLegal, UsuAsesoriaJuridica.idTipAutorizacionTrabajo, UsuAsesoriaJuridica.idTipReagrupacion, UsuAsesoriaJuridica.idTipLaboral, UsuAsesoriaJuridica.idTipFamilia, UsuAsesoriaJuridica.idTipPenal, UsuAsesoriaJuridica.idTipConsumo, UsuAsesoriaJuridica.idTipCivil, UsuAsesoriaJuridica.idTipOtros, UsuAsesoriaJuridica.idTipDerivadoPorAsJur, UsuAsesoriaJuridica.idTipDerivacionAsJur, UsuAsesoriaJuridica.Pais, UsuAsesoriaJuridica.Observaciones, UsuAsesoriaJuridica.idTipAdministrativo, UsuAsesoriaJuridica.idTipNacionJuridica, TipEstatusLegal.desTipEstatusLegal, TipAutorizacionTrabajo.desTipAutorizacionTrabajo, TipReagrupacion.desTipReagrupacion, TipLaboral.desTipLaboral, TipFamilia.desTipFamilia, TipPenal.desTipPenal, TipConsumo.desTipConsumo, TipCivil.desTipCivil, TipOtros.desTipOtros, TipDerivadoPorAsJur.desTipDerivadoPorAsJur, TipDerivacionAsJur.desTipDerivacionAsJur, TipAdministrativo.desTipAdministrativo, TipNacionJuridica.desTipNacionJuridica
+    FROM UsuAsesoriaJuridica LEFT OUTER JOIN TipEstatusLegal ON UsuAsesoriaJuridica.idTipEstatusLegal = TipEstatusLegal.idTipEstatusLegal LEFT OUTER JOIN TipAutorizacionTrabajo ON UsuAsesoriaJuridica.idTipAutorizacionTrabajo = TipAutorizacionTrabajo.idTipAutorizacionTrabajo LEFT OUTER JOIN TipReagrupacion ON UsuAsesoriaJuridica.idTipReagrupacion = TipReagrupacion.idTipReagrupacion LEFT OUTER JOIN TipLaboral ON UsuAsesoriaJuridica.idTipLaboral = TipLaboral.idTipLaboral LEFT OUTER JOIN TipFamilia ON UsuAsesoriaJuridica.idTipFamilia = TipFamilia.idTipFamilia LEFT OUTER JOIN TipPenal ON UsuAsesoriaJuridica.idTipPenal = TipPenal.idTipPenal LEFT OUTER JOIN TipConsumo ON UsuAsesoriaJuridica.idTipConsumo = TipConsumo.idTipConsumo LEFT OUTER JOIN TipCivil ON UsuAsesoriaJuridica.idTipCivil = TipCivil.idTipCivil LEFT OUTER JOIN TipOtros ON UsuAsesoriaJuridica.idTipOtros = TipOtros.idTipOtros LEFT OUTER JOIN TipDerivadoPorAsJur ON UsuAsesoriaJuridica.idTipDerivadoPorAsJur = TipDerivadoPorAsJur.idTipDerivadoPorAsJur LEFT OUTER JOIN TipDerivacionAsJur ON UsuAsesoriaJuridica.idTipDerivacionAsJur = TipDerivacionAsJur.idTipDerivacionAsJur LEFT OUTER JOIN TipAdministrativo ON UsuAsesoriaJuridica.idTipAdministrativo = TipAdministrativo.idTipAdministrativo LEFT OUTER JOIN TipNacionJuridica ON UsuAsesoriaJuridica.idTipNacionJuridica = TipNacionJuridica.idTipNacionJuridica WHERE UsuAsesoriaJuridica.idUsuario = @Usuario ORDER BY UsuAsesoriaJuridica.idUsuAsesoriaJuridica
 GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (9001, 1, 'Usuario_T_General', 'Todos', 1)
 GO
@@ -842,7 +1424,7 @@ INSERT INTO TipAñoFotocopiadoDNI (idTipAñoFotocopiadoDNI, desTipAñoFotocopiad
 GO
 INSERT INTO TipAñoFotocopiadoDNI (idTipAñoFotocopiadoDNI, desTipAñoFotocopiadoDNI) VALUES (1, '2026')
 GO
-INSERT INTO TipAccion (idTipAccion, desTipAccion) VALUES (0, '')
+INSERT INTO TipAccion (idTipAccion, desTipAccion) VALUES (0, 'NO DEFINIDO')
 GO
 INSERT INTO TipAccion (idTipAccion, desTipAccion) VALUES (1, 'Ropero')
 GO
@@ -852,15 +1434,19 @@ INSERT INTO TipCurso (idTipCurso, desTipCurso) VALUES (0, '')
 GO
 INSERT INTO TipCurso (idTipCurso, desTipCurso) VALUES (1, 'Español para extranjeros')
 GO
-INSERT INTO Usuario (idUsuario, Nombre, Apellidos, NumExpediente, NumVisitas, PrimeraVisita, UltimaVisita, Sancion, InfoSancion, FotocopiaDNI, idTipAñoFotocopiadoDNI) VALUES (1, 'Amina', 'El Idrissi', 'EXP-001', 3, '10/09/2026', '01/12/2026', 0, '', 1, 1)
+INSERT INTO Usuario (idUsuario, Nombre, Apellidos, NumExpediente, NumVisitas, PrimeraVisita, UltimaVisita, Sancion, InfoSancion, FotocopiaDNI, idTipAñoFotocopiadoDNI) VALUES (1, 'Amina', 'El Idrissi', '101', 3, '10/09/2026', '01/12/2026', 0, '', 1, 1)
 GO
-INSERT INTO Usuario (idUsuario, Nombre, Apellidos, NumExpediente, NumVisitas, PrimeraVisita, UltimaVisita, Sancion, InfoSancion, FotocopiaDNI, idTipAñoFotocopiadoDNI) VALUES (2, 'Iulian', 'Popescu', 'EXP-002', 1, '20/11/2026', '20/11/2026', 0, '', 0, 0)
+INSERT INTO Usuario (idUsuario, Nombre, Apellidos, NumExpediente, NumVisitas, PrimeraVisita, UltimaVisita, Sancion, InfoSancion, FotocopiaDNI, idTipAñoFotocopiadoDNI) VALUES (2, 'Iulian', 'Popescu', '102', 1, '20/11/2026', '20/11/2026', 0, '', 0, 0)
 GO
 INSERT INTO UsuAcogida (idUsuAcogida, idUsuario, Fecha, Acogida, Observaciones, IMI, NumLotes, NumCarnet) VALUES (1, 1, '10/09/2026', 'Primera acogida', 'Derivada por los servicios sociales', 'NO', 2, 'C-0101')
 GO
 INSERT INTO UsuAccion (idUsuAccion, idUsuario, Fecha, idTipAccion, Cantidad, Importe) VALUES (1, 1, '01/12/2026', 2, 1, 0)
 GO
+INSERT INTO UsuAccion (idUsuAccion, idUsuario, Fecha, idTipAccion, Cantidad, Importe) VALUES (2, 2, '24/11/2026', 1, 2, 0)
+GO
 INSERT INTO UsuCurso (idUsuCurso, idUsuario, idTipCurso, Fecha, Descripcion, Lugar, Observaciones) VALUES (1, 1, 1, '15/10/2026', 'Nivel A2', 'Centro cívico', '')
+GO
+INSERT INTO UsuCurso (idUsuCurso, idUsuario, idTipCurso, Fecha, Descripcion, Lugar, Observaciones) VALUES (2, 2, 1, '30/11/2026', 'Nivel A1', 'Centro cívico', '')
 GO
 -- The beneficiaries' reports (Imprimir of the list): the Excel ones from their templates and the Word one, whose
 -- header is the centre's data (the residence's general data).
@@ -869,6 +1455,49 @@ SELECT TOP 1 Nombre AS Empresa, Domicilio, Poblacion, CP, Provincia FROM CfgResi
 GO
 CREATE PROCEDURE DOC_ObtenerDatosUsuario AS
 SELECT idUsuario, NumExpediente, Nombre, Apellidos FROM Usuario ORDER BY idUsuario
+GO
+-- The beneficiaries' Excel reports (Imprimir of the list: AISL, DOC.1A, DOC.1B; of the Anexo tab: Anexo8), read by
+-- position or name: the annex data (sex, age band, employment, sector, minority and EU flags) of each user.
+CREATE PROCEDURE XLT_AREA_INTEGRACION_SOCIAL AS
+SELECT Usuario.idUsuario, Usuario.Apellidos + ', ' + Usuario.Nombre AS Usuario, Usuario.NumExpediente, UsuAnexo.NIE,
+    ISNULL(UsuAnexo.idTipSexo, 0) AS Sexo, ISNULL(TipAccion.desTipAccion, 'NO DEFINIDO') AS desTipAccion,
+    ISNULL(UsuAnexo.idTipCatalogacionEdad, 0) AS idEdad, UsuAccion.Fecha, UsuAccion.Cantidad,
+    ISNULL(UsuAnexo.idTipSituacionLaboral, 0) AS iParo, CAST(0 AS BIT) AS Beneficiario, UsuAccion.Importe,
+    UsuAnexo.idTipPais, UsuAnexo.idTipNacionalidad, ISNULL(UsuAnexo.idTipCaracteristicaSector, 0) AS idSector,
+    ISNULL(UsuAnexo.PoblacionGitana, 0) AS PoblacionGitana, ISNULL(UsuAnexo.InmigranteEuropeo, 0) AS EsEuropero
+FROM UsuAccion INNER JOIN Usuario ON UsuAccion.idUsuario = Usuario.idUsuario
+    LEFT OUTER JOIN TipAccion ON UsuAccion.idTipAccion = TipAccion.idTipAccion
+    LEFT OUTER JOIN UsuAnexo ON Usuario.idUsuario = UsuAnexo.idUsuario
+ORDER BY Usuario.idUsuario
+GO
+CREATE PROCEDURE XLT_DOC1A @FechaIni DATETIME, @FechaFin DATETIME AS
+SELECT Usuario.NumExpediente, Usuario.Apellidos + ', ' + Usuario.Nombre AS Usuario, UsuAnexo.NIE, UsuAnexo.idTipSexo AS Sexo,
+    UsuAnexo.idTipCatalogacionEdad AS idEdad, UsuAnexo.idTipSituacionLaboral AS iParo, CAST(0 AS BIT) AS Beneficiario,
+    UsuAnexo.idTipCaracteristicaSector AS idSector, UsuAnexo.PoblacionGitana AS [Poblacion Gitana], UsuAnexo.InmigranteEuropeo AS EsEuropero
+FROM Usuario LEFT OUTER JOIN UsuAnexo ON Usuario.idUsuario = UsuAnexo.idUsuario
+WHERE Usuario.idUsuario IN (SELECT idUsuario FROM UsuAccion WHERE Fecha >= @FechaIni AND Fecha <= @FechaFin)
+ORDER BY Usuario.idUsuario
+GO
+CREATE PROCEDURE XLT_DOC1B AS
+SELECT Usuario.idUsuario, Usuario.Apellidos + ', ' + Usuario.Nombre AS Usuario, Usuario.NumExpediente AS [Nº Expediente],
+    UsuAnexo.NIE, TipCurso.desTipCurso, UsuCurso.Fecha, ISNULL(UsuCurso.Descripcion, ' - ') AS TituloAccion,
+    UsuAnexo.Edad, ISNULL(UsuCurso.Lugar, ' - ') AS Lugar, CAST(0 AS BIT) AS BeneficiarioFSE
+FROM UsuCurso INNER JOIN Usuario ON UsuCurso.idUsuario = Usuario.idUsuario
+    LEFT OUTER JOIN TipCurso ON UsuCurso.idTipCurso = TipCurso.idTipCurso
+    LEFT OUTER JOIN UsuAnexo ON Usuario.idUsuario = UsuAnexo.idUsuario
+WHERE UsuCurso.Fecha IS NOT NULL
+ORDER BY Usuario.idUsuario
+GO
+CREATE PROCEDURE Anexo8_RPT @FechaIni DATETIME, @FechaFin DATETIME AS
+SELECT Usuario.Apellidos + ', ' + Usuario.Nombre AS ApeNom, UsuAnexo.NIE, TipNacionalidad.desTipNacionalidad AS Nacionalidad,
+    UsuAnexo.FechaInsercion AS Fecha, TipSectorEco.desTipSectorEco AS Sector, UsuAnexo.Empresa
+FROM UsuAnexo INNER JOIN Usuario ON UsuAnexo.idUsuario = Usuario.idUsuario
+    LEFT OUTER JOIN TipNacionalidad ON UsuAnexo.idTipNacionalidad = TipNacionalidad.idTipNacionalidad
+    LEFT OUTER JOIN TipSectorEco ON UsuAnexo.idTipSectorEco = TipSectorEco.idTipSectorEco
+WHERE UsuAnexo.FechaInsercion >= @FechaIni AND UsuAnexo.FechaInsercion <= @FechaFin
+ORDER BY Usuario.idUsuario
+GO
+INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (9064, 9080, 'Anexo8', 'Anexo 8', '\RECURSOS\XLT\', NULL, 1, 1, 3)
 GO
 INSERT INTO CfgResidencia (idCfgResidencia, Nombre, Domicilio, Poblacion, Provincia, CP) VALUES (1, 'Residencia Los Olmos', 'Calle Mayor 1', 'Zaragoza', 'Zaragoza', '50001')
 GO

@@ -15,11 +15,29 @@ INSERT INTO CfgCampo VALUES (9060, 'opUsuario_T_General', 'Usuarios servicios so
 GO
 INSERT INTO CfgCampo VALUES (9061, 'usuacogida', 'Acogida', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 1, 3, NULL, NULL, 0)
 GO
-INSERT INTO CfgCampo VALUES (9062, 'usuaccion', 'Recursos', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 2, 3, NULL, NULL, 0)
+INSERT INTO CfgCampo VALUES (9062, 'usuaccion', 'Acciones', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 2, 3, NULL, NULL, 0)
 GO
 INSERT INTO CfgCampo VALUES (9063, 'usucurso', 'Cursos', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 3, 3, NULL, NULL, 0)
 GO
 INSERT INTO CfgCampo VALUES (9064, 'usurelausuario', 'Relación usuarios', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 4, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9080, 'usuanexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 5, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9081, 'usuayuacogida', 'Recursos', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 6, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9082, 'usumedintercultural', 'Mediador intercultural', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 7, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9083, 'usuempleo', 'Empleo', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 8, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9084, 'usuvivienda', 'Vivienda', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 9, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9085, 'usuasistencia', 'Asistencia', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 10, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9086, 'usucontrato', 'Contratos', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 11, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9087, 'usuasesoriapsicologica', 'Apoyo psicológico', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 12, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9088, 'usuasesoriajuridica', 'Asesoría jurídica', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 13, 3, NULL, NULL, 0)
 GO
 INSERT INTO CfgCampo VALUES (9070, 'PREAgenda.Agenda_T_Comunicacion', 'Agenda', '/RECURSOS/IMAGENES/cabecera.png', 5, 12, 7, 2, 'PREAgenda', 3, 0)
 GO

@@ -28,6 +28,43 @@ Public Class UsuarioTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub CadaPestanaMuestraLasFilasDelUsuario()
+        EnHiloUI(Sub()
+                     Dim ficha = AbrirFicha(New PREUsuario.Usuario_F_General, mBD, 1)
+                     Dim mostrar As MethodInfo = GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", BindingFlags.NonPublic Or BindingFlags.Instance)
+                     For fila As Integer = 2 To ficha.TDBGridBTN.RowCount - 1
+                         ficha.TDBGridBTN.Row = fila
+                         mostrar.Invoke(ficha, {ficha, EventArgs.Empty})
+                         Assert.True(ficha.JTab.TabPages(ficha.tablaRel).TabVisible, ficha.tablaRel)
+                         Assert.NotEqual("", ficha.idTablaRel.ToString)
+                     Next
+                     Assert.Equal("usuasesoriajuridica", ficha.tablaRel)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    ''' <summary>Anexo 8 of the Anexo tab's Imprimir: the people placed in a job between the two dates.</summary>
+    <Fact>
+    Public Sub Anexo8ConLasInsercionesEntreLasFechas()
+        Dim carpeta As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RECURSOS", "XLS")
+        For Each f As String In Directory.GetFiles(carpeta, "Anexo8_*")
+            File.Delete(f)
+        Next
+        EnHiloUI(Sub()
+                     Dim ficha = AbrirFicha(New PREUsuario.Usuario_F_General, mBD, 1)
+                     ficha.CmTBtnImprimir_ItemClicked(Nothing, New ToolStripItemClickedEventArgs(New ToolStripMenuItem("Anexo 8") With {.Name = "Anexo8", .Tag = "\RECURSOS\XLT\"}))
+                     CType(ficha.Controls.Find("FechaGBInicio", True)(0), DateTimePicker).Value = New Date(2026, 11, 1)
+                     CType(ficha.Controls.Find("FechaGBFin", True)(0), DateTimePicker).Value = New Date(2026, 11, 30)
+                     Pulsar(ficha, "BtnGBSiguiente_Click")
+                     ficha.Close()
+                 End Sub)
+        Dim texto As String = File.ReadAllText(Directory.GetFiles(carpeta, "Anexo8_*").Single)
+        Assert.Contains("El Idrissi, Amina", texto)
+        Assert.Contains("Hostal Sol", texto)
+        Assert.DoesNotContain("Popescu", texto)
+    End Sub
+
 End Class
 
 ''' <summary>
@@ -52,5 +89,43 @@ Public Class UsuarioInformesTests
         Assert.Contains("Código postal: 50001", texto)
         Assert.DoesNotContain("xPoblacion", texto)
     End Sub
+
+    ''' <summary>AISL: one sheet per action type with the centre's header, each user's line on the sheet of the action.</summary>
+    <Fact>
+    Public Sub InformeAISLUnaHojaPorTipoDeAccion()
+        Dim texto As String = InformeExcel("Doc01_*", Sub(lista) lista.CmBtnImprimir_ItemClicked(Nothing, New ToolStripItemClickedEventArgs(New ToolStripMenuItem("AISL") With {.Name = "AISL"})))
+        Assert.Contains("Empresa de desarrollo", texto)
+        Dim desde As Integer = texto.IndexOf("ss:Name=""Alimentos""")
+        Dim alimentos As String = texto.Substring(desde, texto.IndexOf("ss:Name=""Ropero""") - desde)
+        Assert.Contains("El Idrissi, Amina", alimentos)
+        Assert.DoesNotContain("Popescu", alimentos)
+    End Sub
+
+    ''' <summary>DOC.1A: the users with an action between the dates, and the totals the template's markers ask for.</summary>
+    <Fact>
+    Public Sub InformeDOC1AConLosUsuariosDelPeriodoYSusTotales()
+        Dim texto As String = InformeExcel("Doc1A_*", Sub(lista)
+                                                          CType(lista.Controls.Find("txtFeIni", True)(0), DateTimePicker).Value = New Date(2026, 11, 25)
+                                                          CType(lista.Controls.Find("txtFeFin", True)(0), DateTimePicker).Value = New Date(2026, 12, 31)
+                                                          lista.GetType.GetMethod("BtnAceptar_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, {lista.Controls.Find("BtnAceptar", True)(0), EventArgs.Empty})
+                                                      End Sub)
+        Dim primera As String = texto.Substring(0, texto.IndexOf("ss:Name=""Ropero"""))
+        Assert.Contains("El Idrissi, Amina", primera)
+        Assert.DoesNotContain("Popescu", primera)
+        Assert.DoesNotContain("x_TotalE", primera)
+    End Sub
+
+    Private Shared Function InformeExcel(ByVal patron As String, ByVal imprimir As Action(Of PREUsuario.Usuario_T_General)) As String
+        Dim carpeta As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RECURSOS", "XLS")
+        For Each f As String In Directory.GetFiles(carpeta, patron)
+            File.Delete(f)
+        Next
+        EnHiloUI(Sub()
+                     Using lista As New PREUsuario.Usuario_T_General
+                         imprimir(lista)
+                     End Using
+                 End Sub)
+        Return File.ReadAllText(Directory.GetFiles(carpeta, patron).Single)
+    End Function
 
 End Class
