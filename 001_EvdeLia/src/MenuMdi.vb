@@ -456,7 +456,7 @@ Public Class MenuMdi
             Try
                 For I = varnum To 0 Step -1
                     If My.Application.OpenForms.Item(I).Name.ToUpper <> "FRMLOGIN" And My.Application.OpenForms.Item(I).Name.ToUpper <> "MENUMDI" Then
-                        negFichas.EliminarVentanaAbierta("op" & Me.ActiveMdiChild.Name, idUsuario, False)
+                        negFichas.EliminarVentanaAbierta("op" & My.Application.OpenForms.Item(I).Name, idUsuario, False)
                         My.Application.OpenForms.Item(I).Close()
                     End If
                 Next

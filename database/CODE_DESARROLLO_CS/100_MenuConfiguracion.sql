@@ -30,3 +30,10 @@ INSERT INTO CfgCampo VALUES (10006, 'optipos_t_general', 'Tablas tipo', '/RECURS
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar) VALUES (1, 10006, 1, 1, 1, 1, 1, 1)
 GO
+-- Program versions (001 VersionProgramas_F_General): the main window's list of a part (type 5) shows the saved query and
+-- opens the program's simple record form (idCfgTipoFicha 0); the list class of 126 is not an advanced grid that the
+-- menu can cast, so the stock list of that part stands for it.
+INSERT INTO CfgCampo VALUES (10007, 'opVersionProgramas_T_General', 'Versiones de programas', '/RECURSOS/IMAGENES/cabecera.png', 5, 13, 6, 2, 'PREFormTabla', 0, 0)
+GO
+INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar) VALUES (1, 10007, 1, 1, 1, 1, 1, 1)
+GO

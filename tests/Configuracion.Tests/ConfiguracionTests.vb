@@ -1,5 +1,5 @@
 ' The configuration jobs through the program's own classes: users, groups and permissions (043) and the menu a
-' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094), company data (015), "Mis documentos" (134), report header and footer (008), grid styles (097).
+' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094), company data (015), "Mis documentos" (134), report header and footer (008), grid styles (097), program versions (001).
 Imports System.Reflection
 
 Public Class ConfiguracionTests
@@ -175,5 +175,29 @@ Public Class ConfiguracionTests
                  End Sub)
         Dim fila As DataRow = mBD.Consultar("SELECT NombreColumna, IdCfgTipCondicionEstilo, Valor1, TamañoFuente FROM ConEstilo WHERE IdConsulta = 10000").Rows(0)
         Assert.Equal({"Longitud", "2", "4", "12"}, fila.ItemArray.Select(Function(v) v.ToString).ToArray())
+    End Sub
+    ''' <summary>
+    ''' Program versions (001 VersionProgramas_F_General, a new record as the list opens it): the program chosen fills
+    ''' its name and database, a column type not yet known is added to TipDatoCampo, and Aceptar keeps the version.
+    ''' </summary>
+    <Fact>
+    Public Sub UnaVersionGuardaSuProgramaYElTipoDeCampoNuevo()
+        EnHiloUI(Sub()
+                     Using f As New EvdeLia.VersionProgramas_F_General
+                         f.estadoPrincipal = PREFormFichaSimple.FormFichaSimple.tipestadoPrincipal.Nuevo
+                         f.CargaFormulario(Nothing, 1)
+                         f.Show()
+                         CType(Campo(f, "text_1"), ComboBox).SelectedValue = 1
+                         CType(Campo(f, "text_4"), Control).Text = "2.0"
+                         CType(Campo(f, "text_10"), Control).Text = "importe"
+                         Dim tipo = CType(f.GetType.GetMethod("IdTipDatoCampo", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {"money"}), DataTable)
+                         Assert.Equal(1, tipo.Rows.Count)
+                         f.MetodoBotonAceptar()
+                         f.Close()
+                     End Using
+                 End Sub)
+        Dim fila As DataRow = mBD.Consultar("SELECT Programa, BBDD, NombreCampo FROM VersionProgramas WHERE NumVersion = '2.0'").Rows(0)
+        Assert.Equal({"EvdeLia", "code_desarrollo_cd", "importe"}, fila.ItemArray.Select(Function(v) v.ToString).ToArray())
+        Assert.Equal(1, mBD.Consultar("SELECT idTipDatoCampo FROM TipDatoCampo WHERE DesTipDatoCampo = 'money'").Rows.Count)
     End Sub
 End Class

@@ -29,22 +29,47 @@ Public Class LoginTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub ElUsuarioSembradoEntraConSuMenu()
+    ''' <summary>Signs in as the seeded user and hands the login and the main window to cuerpo.</summary>
+    Private Shared Sub ConElMenu(ByVal cuerpo As Action(Of Login, EvdeLia.MenuMdi))
         Using login As New Login
             login.Show()
             Assert.Equal("", login.Entrar("admin", "admin"))
             Dim menu As EvdeLia.MenuMdi = Principal()
             Try
                 Assert.NotNull(menu)
-                Assert.False(login.Visible)
-                Assert.Equal(1, menu.idUsuario)
-                Dim permisos As DataTable = CType(menu, PREMenuMDI.MenuMDI).dtSeguridadUsuario
-                Assert.Contains(permisos.Rows.Cast(Of DataRow), Function(r) r("NombreInterno").ToString = "opCnPago_T_General")
+                cuerpo(login, menu)
             Finally
                 If menu IsNot Nothing Then menu.Dispose()
             End Try
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElUsuarioSembradoEntraConSuMenu()
+        ConElMenu(Sub(login, menu)
+                      Assert.False(login.Visible)
+                      Assert.Equal(1, menu.idUsuario)
+                      Dim permisos As DataTable = CType(menu, PREMenuMDI.MenuMDI).dtSeguridadUsuario
+                      Assert.Contains(permisos.Rows.Cast(Of DataRow), Function(r) r("NombreInterno").ToString = "opCnPago_T_General")
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The main window's tray icon (001): its menu offers the sticky note, which opens as a borderless yellow note kept
+    ''' on top.
+    ''' </summary>
+    <Fact>
+    Public Sub LaBandejaAbreLaNotaDeUsuario()
+        ConElMenu(Sub(login, menu)
+                      Dim elementos = menu.NotifyIcon1.ContextMenu.MenuItems.Cast(Of MenuItem)()
+                      Assert.Equal({"&Restaurar", "-", "&Acerca de...", "-", "&Cambiar de Usuario", "&Nota de usuario", "&Salir"}, elementos.Select(Function(m) m.Text).ToArray())
+                      elementos.Single(Function(m) m.Text = "&Nota de usuario").PerformClick()
+                      Dim nota As Form = Application.OpenForms.Cast(Of Form).Last()
+                      Assert.Equal(FormBorderStyle.None, nota.FormBorderStyle)
+                      Assert.True(nota.TopMost)
+                      Assert.True(CType(nota.Controls(0), TextBox).Multiline)
+                      nota.Close()
+                  End Sub)
     End Sub
 
 End Class
