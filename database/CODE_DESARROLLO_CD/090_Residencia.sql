@@ -183,6 +183,10 @@ INSERT INTO EquiMedic (idEquiMedic, idInmovilizado, Caracteristicas, idTipVerifi
 GO
 INSERT INTO EquComprobacion (idEquComprobacion, idEquiMedic, Fecha, Aceptado, ResultadoMedicion, idPersonal, Observaciones) VALUES (1, 1, '10/01/2026', 1, '+1 mmHg', 1, 'Sin incidencias')
 GO
+INSERT INTO EquiMedic (idEquiMedic, idInmovilizado, Caracteristicas, idTipVerificacion, CriterioAceptacion, FrecuenciaVerificacion, NomInmovilizado) VALUES (2, 2, 'Adulto, 0-200 kg', 1, '+-100 g', 'Semestral', 'Báscula clínica')
+GO
+INSERT INTO EquComprobacion (idEquComprobacion, idEquiMedic, Fecha, Aceptado, ResultadoMedicion, idPersonal, Observaciones) VALUES (2, 2, '15/06/2026', 1, '+50 g', 1, '')
+GO
 -- Residents, their contact persons (051 PREPersonasContacto: RlResFam links a resident with a family member,
 -- FamContacto holds the member's phones) and the resident data of the clinical history (009 NEGHistoriaClinica).
 CREATE TABLE Residente (
