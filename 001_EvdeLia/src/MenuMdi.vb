@@ -510,7 +510,9 @@ Public Class MenuMdi
             Dim frm As New Form
             'si el formulario es el de documentos no seguir  y si es el POS tampoco
             Select Case NombreForm.ToLower
-                Case "calidadpersonal_t_general", "tipos_t_general", "agenda_t_comunicacion", "alventa_f_tpv"
+                Case "alventa_f_tpv"
+                    frm = New PRETPV.AlVenta_F_TPV
+                Case "calidadpersonal_t_general", "tipos_t_general", "agenda_t_comunicacion"
                     frm = CType(Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & NombreForm).Unwrap(), Form)
                 Case Else
                     frmTabla = CType(Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & NombreForm).Unwrap(), PREFormTablaAdvGrid.frmTabla)
