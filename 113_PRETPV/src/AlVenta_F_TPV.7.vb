@@ -102,7 +102,7 @@ Partial Public Class AlVenta_F_TPV
             ButtonEdit.Buttons(0).Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph
             ' The icon is read from the application folder at run time. If the file is missing,
             ' this throws and the message box is shown.
-            ButtonEdit.Buttons(0).Image = (System.Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\RECURSOS\IMG\findBoton.ico"))
+            ButtonEdit.Buttons(0).Image = (System.Drawing.Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath & "\RECURSOS\IMG\findBoton.ico")))
             ButtonEdit.Buttons(0).ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
             ButtonEdit.Buttons(0).Appearance.BackColor = System.Drawing.Color.Transparent
             ButtonEdit.Buttons(0).Appearance.BorderColor = System.Drawing.Color.Transparent
