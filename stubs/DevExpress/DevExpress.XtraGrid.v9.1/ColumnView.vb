@@ -746,6 +746,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If p >= 0 Then _view(p).EndEdit()
                 _quiet += 1
                 Try
+                    ' Mono's DataView raises ItemAdded again for the row just saved: the grid is shown again from the view.
+                    If _cm IsNot Nothing AndAlso _dgv IsNot Nothing AndAlso _dgv.Rows.Count > _view.Count Then _cm.Refresh()
                     If _cm IsNot Nothing Then
                         _cm.AddNew()
                     Else
