@@ -216,7 +216,7 @@ Partial Class frmTPVCobrar
         Me.txt_dni.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txt_dni.CbEsRequerido = False
         Me.txt_dni.CbFormat = CLPTextBox.tbFormats.NoFormato
-        Me.txt_dni.CbTipoTexto = CLPTextBox.TipTexto.SoloNumeros
+        Me.txt_dni.CbTipoTexto = CLPTextBox.TipTexto.AlfaNumericoMayusculas
         Me.txt_dni.CbUserValues = Nothing
         Me.txt_dni.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txt_dni.ForeColor = System.Drawing.Color.Black
@@ -237,7 +237,7 @@ Partial Class frmTPVCobrar
         Me.txt_nomape.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txt_nomape.CbEsRequerido = False
         Me.txt_nomape.CbFormat = CLPTextBox.tbFormats.NoFormato
-        Me.txt_nomape.CbTipoTexto = CLPTextBox.TipTexto.SoloNumeros
+        Me.txt_nomape.CbTipoTexto = CLPTextBox.TipTexto.AlfaNumericoMayusculas
         Me.txt_nomape.CbUserValues = Nothing
         Me.txt_nomape.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txt_nomape.ForeColor = System.Drawing.Color.Black
