@@ -108,7 +108,7 @@ Public Class frmBuscar
                 con.AgregarParametro(p.Key, p.Value)
             Next
             Dim dt As DataTable = con.CargarDataTable(SentenciaCarga(), DATConSQLServer.ConexionSQLSERVER.tipoConsulta.Texto, DATConSQLServer.ConexionSQLSERVER.tipoAcceso.Normal)
-            GC.DataSource = dt
+            GC.DataSource = dt.DefaultView
             GV.BestFitColumns()
             LbResultados.Text = dt.Rows.Count & " registros"
         Catch ex As Exception
@@ -118,7 +118,7 @@ Public Class frmBuscar
 
     ''' <summary>Keeps the rows in which some column contains the typed text.</summary>
     Private Sub txtFiltro_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtFiltro.TextChanged
-        Dim dt As DataTable = TryCast(GC.DataSource, DataTable)
+        Dim dt As DataTable = TryCast(GC.DataSource, DataView)?.Table
         If dt Is Nothing Then Exit Sub
         Dim texto As String = txtFiltro.Text.Replace("'", "''").Replace("[", "[[]").Replace("%", "[%]").Replace("*", "[*]")
         If texto = "" Then

@@ -42,6 +42,19 @@ Public Class TPVTests
     End Sub
 
     <Fact>
+    Public Sub BusquedaDeArticulosMuestraSoloLosQueLlevanLoEscrito()
+        EnHiloUI(Sub()
+                     Dim busqueda As New PRETPV.frmTPVMaterial
+                     busqueda.Show()
+                     Control(busqueda, "txtFiltro").Text = "Destor"
+                     Dim vista = CType(CType(Control(busqueda, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                     Assert.Equal(1, vista.RowCount)
+                     Assert.Equal("Destornillador", vista.GetRowCellValue(0, "Descripcion").ToString)
+                     busqueda.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CobroEnEfectivoEntraEnLaCajaYEnElDiario()
         Dim caja As Double = mBD.Numero("SELECT Cantidad FROM TPVCaja WHERE idTPVCaja = 11001")
         EnHiloUI(Sub()
