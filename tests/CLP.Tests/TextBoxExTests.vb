@@ -24,15 +24,16 @@ Public Class TextBoxExTests
     End Function
 
     <Theory>
-    <InlineData(CLPTextBox.TipTexto.Numerico, "12a,5b", "12,5")>
-    <InlineData(CLPTextBox.TipTexto.Numerico, "-3.7.5", "-3,75")>
-    <InlineData(CLPTextBox.TipTexto.Entero, "-1a2,3", "-123")>
-    <InlineData(CLPTextBox.TipTexto.SoloNumeros, "-12x", "12")>
-    <InlineData(CLPTextBox.TipTexto.Mayusculas, "pérez 1", "PÉREZ 1")>
-    <InlineData(CLPTextBox.TipTexto.Letras, "ab1 c", "ab c")>
-    <InlineData(CLPTextBox.TipTexto.Normal, "a1,'x", "a1,'x")>
-    Public Sub LaCajaAdmiteLoQueDiceSuTipo(ByVal tipo As CLPTextBox.TipTexto, ByVal tecleado As String, ByVal esperado As String)
-        Dim caja As New CajaTexto With {.CbTipoTexto = tipo, .CbDecSeparator = ","c}
+    <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Decimal, "12a,5b", "12,5")>
+    <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Decimal, "-3.7.5", "-3,75")>
+    <InlineData(CLPTextBox.TipTexto.Entero, CLPTextBox.tbFormats.Ninguno, "-1a2,3", "-123")>
+    <InlineData(CLPTextBox.TipTexto.SoloNumeros, CLPTextBox.tbFormats.Ninguno, "-12x", "12")>
+    <InlineData(CLPTextBox.TipTexto.Mayusculas, CLPTextBox.tbFormats.Ninguno, "pérez 1", "PÉREZ 1")>
+    <InlineData(CLPTextBox.TipTexto.Letras, CLPTextBox.tbFormats.Ninguno, "ab1 c", "ab c")>
+    <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Ninguno, "a1,'x", "a1,'x")>
+    <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Ninguno, "Modelo 1", "Modelo 1")>
+    Public Sub LaCajaAdmiteLoQueDiceSuTipo(ByVal tipo As CLPTextBox.TipTexto, ByVal formato As CLPTextBox.tbFormats, ByVal tecleado As String, ByVal esperado As String)
+        Dim caja As New CajaTexto With {.CbTipoTexto = tipo, .CbFormat = formato, .CbDecSeparator = ","c}
         Using f As Form = Ficha(caja)
             caja.Escribir(tecleado)
             Assert.Equal(esperado, caja.Text)
