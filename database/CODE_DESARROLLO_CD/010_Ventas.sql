@@ -321,3 +321,10 @@ UPDATE MatAnexo SET EnAlmacen = 1 WHERE idMaterial IN (1, 3)
 GO
 UPDATE MatAnexo SET EnAlmacen = 0 WHERE idMaterial = 2
 GO
+-- The sales unit of the quoted articles (U) and a box of 10 of the nuts, for the other units' dialog (frmUnidades).
+INSERT INTO RLMatUdMedida (idRLMatUdMedida, idMaterial, idTipUnidadMedida, Venta, Compra, Interna) VALUES (1000, 1, 1, 1, 1, 1)
+GO
+INSERT INTO RLMatUdMedida (idRLMatUdMedida, idMaterial, idTipUnidadMedida, Venta, Compra, Interna) VALUES (1001, 2, 1, 1, 1, 1)
+GO
+INSERT INTO MatUdMedidaAB (idMatUdMedidaAB, idMaterial, idTipUniMedA, UnidadA, idTipUniMedB, UnidadB, Factor) VALUES (1000, 1, 2, 'CAJA', 1, 'U', 10)
+GO

@@ -121,6 +121,42 @@ Public Class VentasTests
                  End Sub)
     End Sub
 
+    ''' <summary>The other units' dialog (frmUnidades) of a quote line: 2 boxes of nuts are 20 units, the sales unit.</summary>
+    <Fact>
+    Public Sub LasOtrasUnidadesPasanLasCajasALaUnidadDeVenta()
+        EnHiloUI(Sub()
+                     Using f As New PREFaVenta.frmUnidades(1, 10)
+                         f.Show()
+                         Assert.Equal("U", Caja(f, "TxtUdVenta").Text)
+                         Caja(f, "txtUdA").Text = "CAJA"
+                         Caja(f, "TxtidUdA").Text = "2"
+                         Caja(f, "txtCantA").Text = "2"
+                         Caja(f, "txtUdB").Text = "U"
+                         Caja(f, "txtidUdB").Text = "1"
+                         Llamar(f, "comprobarFactor")
+                         CType(Caja(f, "BtnCalcular"), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                         Assert.Equal("10", Caja(f, "txtFactor").Text)
+                         Assert.Equal("20", Caja(f, "TxtCantVenta").Text)
+                     End Using
+                 End Sub)
+    End Sub
+
+    ''' <summary>An occasional customer's tax id on the quote (frmNIFCliVarios): stored once, then changed.</summary>
+    <Fact>
+    Public Sub ElNIFDelClienteVariosDelPresupuestoSeGuardaYSeCambia()
+        EnHiloUI(Sub()
+                     For Each nif In {"11111111H", "22222222J"}
+                         Using f As New PREPresupuesto.frmNIFCliVarios(2)
+                             f.Show()
+                             Caja(f, "txtNIFCliVarios").Text = nif
+                             CType(Caja(f, "TBtnAceptar"), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                         End Using
+                     Next
+                 End Sub)
+        Assert.Equal(1, CInt(mBD.Valor("SELECT COUNT(*) FROM CliVariosNIF WHERE idPresupuesto = 2")))
+        Assert.Equal("22222222J", mBD.Valor("SELECT NIF FROM CliVariosNIF WHERE idPresupuesto = 2").ToString)
+    End Sub
+
     <Fact>
     Public Sub LaFichaDelPedidoMuestraCabeceraYLineas()
         EnHiloUI(Sub()
