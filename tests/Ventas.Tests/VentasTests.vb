@@ -157,6 +157,29 @@ Public Class VentasTests
         Assert.Equal("22222222J", mBD.Valor("SELECT NIF FROM CliVariosNIF WHERE idPresupuesto = 2").ToString)
     End Sub
 
+    ''' <summary>
+    ''' 104 frmUbicacionPedido (where the order waits and who picked it) has no caller in the program: called as its
+    ''' callers would, first without the picker, which it refuses, then with one.
+    ''' </summary>
+    <Fact>
+    Public Sub LaUbicacionDelPedidoPideElAlmaceneroYSeGuardaEnElAnexo()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Using f As New PREPedVenta.frmUbicacionPedido(2)
+                         f.Show()
+                         Caja(f, "txtUbicacionPedido").Text = "Pasillo 3"
+                         Dim aceptar = CType(Caja(f, "TBtnAceptar"), ComponentFactory.Krypton.Toolkit.KryptonButton)
+                         aceptar.PerformClick()
+                         Caja(f, "txtIdAlamcenero").Text = "8000"
+                         aceptar.PerformClick()
+                     End Using
+                 End Sub, avisos)
+        Assert.Equal({"Personal no definido"}, avisos.Select(Function(a) a.Split(":"c)(0)).ToArray())
+        Dim fila As DataRow = mBD.Consultar("SELECT UbicacionPedido, idPersonalAlmacen FROM PedVentaAnexo WHERE idPedVenta = 2").Rows(0)
+        Assert.Equal("Pasillo 3", fila("UbicacionPedido").ToString)
+        Assert.Equal(8000, CInt(fila("idPersonalAlmacen")))
+    End Sub
+
     <Fact>
     Public Sub LaFichaDelPedidoMuestraCabeceraYLineas()
         EnHiloUI(Sub()
