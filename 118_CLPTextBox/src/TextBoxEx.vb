@@ -215,8 +215,6 @@ Public Class TextBoxEx
                     e.Handled = True
                 Case TipTexto.NoLetrasNiNumeros
                     e.Handled = Char.IsLetterOrDigit(c)
-                Case TipTexto.Dirección_WEB
-                    e.Handled = Char.IsWhiteSpace(c)
                 Case TipTexto.NoNumeros
                     e.Handled = Char.IsDigit(c)
             End Select

@@ -140,8 +140,8 @@ Public Enum TipTexto
     ' letras y numeros en mayusculas
     AlfaNumericoMayusculas = 16
     AlfaNumerico_Conmayusculas = 16
-    ' direccion web (sin espacios)
-    Dirección_WEB = 17
+    ' cualquier texto: sus cajas (029 GstCobro_F_General) son observaciones, importes y listas
+    Dirección_WEB = 0
     ' sin cifras
     NoNumeros = 18
 End Enum

@@ -92,8 +92,8 @@ Public Class ComboBoxEx
         NoLetrasNiNumeros = 13
         ' letras y numeros en mayusculas
         SelectUpperNumeric = 16
-        ' direccion web (sin espacios)
-        Dirección_WEB = 17
+        ' cualquier texto: sus cajas (029 GstCobro_F_General) son observaciones, importes y listas
+        Dirección_WEB = 0
         ' solo un valor de la lista
         LIST = 19
         TextoObligatorioDeLista = 19
@@ -263,8 +263,6 @@ Public Class ComboBoxEx
                     e.Handled = True
                 Case TipTexto.NoLetrasNiNumeros
                     e.Handled = Char.IsLetterOrDigit(c)
-                Case TipTexto.Dirección_WEB
-                    e.Handled = Char.IsWhiteSpace(c)
             End Select
         End If
         MyBase.OnKeyPress(e)

@@ -31,6 +31,7 @@ Public Class TextBoxExTests
     <InlineData(CLPTextBox.TipTexto.Mayusculas, "pérez 1", "PÉREZ 1")>
     <InlineData(CLPTextBox.TipTexto.Letras, "ab1 c", "ab c")>
     <InlineData(CLPTextBox.TipTexto.Normal, "a1,'x", "a1,'x")>
+    <InlineData(CLPTextBox.TipTexto.Dirección_WEB, "Llamar antes", "Llamar antes")>
     Public Sub LaCajaAdmiteLoQueDiceSuTipo(ByVal tipo As CLPTextBox.TipTexto, ByVal tecleado As String, ByVal esperado As String)
         Dim caja As New CajaTexto With {.CbTipoTexto = tipo, .CbDecSeparator = ","c}
         Using f As Form = Ficha(caja)
@@ -56,6 +57,28 @@ Public Class TextBoxExTests
             Application.DoEvents()
             Assert.Same(siguiente, f.ActiveControl)
             Assert.Equal(esperado, caja.Text)
+        End Using
+    End Sub
+
+    ' A record form binds each box to a column of its relation's rows by the index in its Tag; the designers put a
+    ' number's type and format on boxes of text columns (a carrier's name) and a two-decimal format on integer ones.
+    <Theory>
+    <InlineData(GetType(String), "Juan 1234", "Juan 1234")>
+    <InlineData(GetType(Integer), "100", "100")>
+    Public Sub LaCajaEnlazadaEscribeLoQueLeeSuColumna(ByVal tipoColumna As Type, ByVal tecleado As String, ByVal esperado As String)
+        Dim filas As New DataTable
+        filas.Columns.Add("Valor", tipoColumna)
+        filas.Rows.Add(filas.NewRow())
+        Dim caja As New CajaTexto With {.CbTipoTexto = CLPTextBox.TipTexto.Numerico, .CbFormat = CLPTextBox.tbFormats.Moneda, .CbDecSeparator = ","c}
+        Dim siguiente As New CLPTextBox.TextBoxEx With {.Top = 30}
+        Using f As Form = Ficha(caja, siguiente)
+            caja.DataBindings.Add("Text", filas, "Valor")
+            caja.Escribir(tecleado)
+            siguiente.Focus()
+            Application.DoEvents()
+            Assert.Same(siguiente, f.ActiveControl)
+            Assert.Equal(esperado, caja.Text)
+            Assert.Equal(esperado, filas.Rows(0)("Valor").ToString)
         End Using
     End Sub
 
