@@ -121,6 +121,65 @@ Public Class VentasTests
                  End Sub)
     End Sub
 
+    ''' <summary>The other units' dialog (frmUnidades) of a quote line: 2 boxes of nuts are 20 units, the sales unit.</summary>
+    <Fact>
+    Public Sub LasOtrasUnidadesPasanLasCajasALaUnidadDeVenta()
+        EnHiloUI(Sub()
+                     Using f As New PREFaVenta.frmUnidades(1, 10)
+                         f.Show()
+                         Assert.Equal("U", Caja(f, "TxtUdVenta").Text)
+                         Caja(f, "txtUdA").Text = "CAJA"
+                         Caja(f, "TxtidUdA").Text = "2"
+                         Caja(f, "txtCantA").Text = "2"
+                         Caja(f, "txtUdB").Text = "U"
+                         Caja(f, "txtidUdB").Text = "1"
+                         Llamar(f, "comprobarFactor")
+                         CType(Caja(f, "BtnCalcular"), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                         Assert.Equal("10", Caja(f, "txtFactor").Text)
+                         Assert.Equal("20", Caja(f, "TxtCantVenta").Text)
+                     End Using
+                 End Sub)
+    End Sub
+
+    ''' <summary>An occasional customer's tax id on the quote (frmNIFCliVarios): stored once, then changed.</summary>
+    <Fact>
+    Public Sub ElNIFDelClienteVariosDelPresupuestoSeGuardaYSeCambia()
+        EnHiloUI(Sub()
+                     For Each nif In {"11111111H", "22222222J"}
+                         Using f As New PREPresupuesto.frmNIFCliVarios(2)
+                             f.Show()
+                             Caja(f, "txtNIFCliVarios").Text = nif
+                             CType(Caja(f, "TBtnAceptar"), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                         End Using
+                     Next
+                 End Sub)
+        Assert.Equal(1, CInt(mBD.Valor("SELECT COUNT(*) FROM CliVariosNIF WHERE idPresupuesto = 2")))
+        Assert.Equal("22222222J", mBD.Valor("SELECT NIF FROM CliVariosNIF WHERE idPresupuesto = 2").ToString)
+    End Sub
+
+    ''' <summary>
+    ''' 104 frmUbicacionPedido (where the order waits and who picked it) has no caller in the program: called as its
+    ''' callers would, first without the picker, which it refuses, then with one.
+    ''' </summary>
+    <Fact>
+    Public Sub LaUbicacionDelPedidoPideElAlmaceneroYSeGuardaEnElAnexo()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Using f As New PREPedVenta.frmUbicacionPedido(2)
+                         f.Show()
+                         Caja(f, "txtUbicacionPedido").Text = "Pasillo 3"
+                         Dim aceptar = CType(Caja(f, "TBtnAceptar"), ComponentFactory.Krypton.Toolkit.KryptonButton)
+                         aceptar.PerformClick()
+                         Caja(f, "txtIdAlamcenero").Text = "8000"
+                         aceptar.PerformClick()
+                     End Using
+                 End Sub, avisos)
+        Assert.Equal({"Personal no definido"}, avisos.Select(Function(a) a.Split(":"c)(0)).ToArray())
+        Dim fila As DataRow = mBD.Consultar("SELECT UbicacionPedido, idPersonalAlmacen FROM PedVentaAnexo WHERE idPedVenta = 2").Rows(0)
+        Assert.Equal("Pasillo 3", fila("UbicacionPedido").ToString)
+        Assert.Equal(8000, CInt(fila("idPersonalAlmacen")))
+    End Sub
+
     <Fact>
     Public Sub LaFichaDelPedidoMuestraCabeceraYLineas()
         EnHiloUI(Sub()
