@@ -160,6 +160,12 @@ Public Class TextBoxEx
         AplicarColores()
         MyBase.OnEnabledChanged(e)
     End Sub
+
+    ''' <summary>Mono da a cada TextBox su propio menú (Deshacer, Copiar...), que se abre antes que ContextMenuStrip: la caja con menú propio abre el suyo.</summary>
+    Protected Overrides Sub OnContextMenuStripChanged(ByVal e As EventArgs)
+        If ContextMenuStrip IsNot Nothing Then ContextMenu = Nothing
+        MyBase.OnContextMenuStripChanged(e)
+    End Sub
 #End Region
 
 #Region "Escritura"

@@ -501,7 +501,7 @@ CREATE TABLE FaVenta (
     idTipIRPF INT NULL,
     IRPFEur FLOAT NULL,
     TotalSinRetencion FLOAT NULL,
-    Contabilizado BIT NULL,
+    Contabilizado BIT NULL DEFAULT 0,
     idPryGestion INT NULL,
     Hora NVARCHAR(8) NULL,
     numremesa INT NULL

@@ -91,11 +91,16 @@ GO
 -- of measure and the sizes (articles area), as the invoice line's dialogs read them: they go with those areas' tables.
 INSERT INTO RlPerCli (idRlPerCli, idCliente, idPersonal) VALUES (2000, 2000, 1)
 GO
-INSERT INTO MtrGrupoTalla (idMtrGrupoTalla, DesMtrGrupoTalla) VALUES (2000, 'Calibres de tornilleria')
+INSERT INTO MtrGrupoTalla (idMtrGrupoTalla, DesMtrGrupoTalla, Nombre) VALUES (2000, 'Calibres de tornilleria', 'Calibres de tornilleria')
 GO
 INSERT INTO MtrTalla (idMtrTalla, idMtrGrupoTalla, Nombre, Abreviatura, Orden) VALUES (2000, 2000, 'Metrica 8', 'M8', 1)
 GO
 INSERT INTO MtrTalla (idMtrTalla, idMtrGrupoTalla, Nombre, Abreviatura, Orden) VALUES (2001, 2000, 'Metrica 10', 'M10', 2)
+GO
+-- The nuts are sold by the unit (U) and come in boxes (CAJA) of 100, for the invoice line's other units (frmUnidades).
+INSERT INTO RLMatUdMedida (idRLMatUdMedida, idMaterial, idTipUnidadMedida, Venta, Compra, Interna) VALUES (2000, 1, 1, 1, 1, 1)
+GO
+INSERT INTO MatUdMedidaAB (idMatUdMedidaAB, idMaterial, idTipUniMedA, UnidadA, idTipUniMedB, UnidadB, Factor) VALUES (2000, 1, 2, 'CAJA', 1, 'U', 100)
 GO
 -- The invoices' record form shows the size and tone of a line.
 INSERT INTO EmpEspecifico VALUES (2000, 2010)

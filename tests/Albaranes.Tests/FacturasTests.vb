@@ -1,7 +1,7 @@
 ' Sales invoices (092): the record form (FaVenta_F_General) reads an invoice with its lines and closes, a line's salesperson
 ' commission dialog (frmComercialComision) offers the client's salesperson and saves the percentage and euros, and the
-' list's "+ Utilidades" (FaVenta_T_General) copies an invoice with its lines for the same client and emails an invoice,
-' as the user answers Yes to their questions.
+' list (FaVenta_T_General) prints an invoice with its due dates, and its "+ Utilidades" copies an invoice with its lines
+' for the same client and emails an invoice, as the user answers Yes to their questions.
 <Collection("BaseDatosAlbaranes")>
 Public Class FacturasTests
 
@@ -37,8 +37,8 @@ Public Class FacturasTests
         Assert.Equal(2.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin WHERE idFaVenta = " & copia))
     End Sub
 
-    ''' <summary>The invoices' list with one invoice chosen and an item of its "+ Utilidades" pressed.</summary>
-    Private Sub Utilidad(ByVal idFaVenta As Integer, ByVal item As String)
+    ''' <summary>The invoices' list with one invoice chosen and an item of one of its menus pressed.</summary>
+    Private Sub Utilidad(ByVal idFaVenta As Integer, ByVal item As String, Optional ByVal menu As String = "CMSMasUtilidades")
         Using lista As New PREFaVenta.FaVenta_T_General
             lista.NombreForm = "FaVenta_T_General"
             lista.idConsulta = 2010
@@ -51,8 +51,21 @@ Public Class FacturasTests
             For h As Integer = 0 To vista.RowCount - 1
                 If CInt(vista.GetRowCellValue(h, "idFaVenta")) = idFaVenta Then vista.FocusedRowHandle = h
             Next
-            AlVentaTests.Pulsar(CType(lista.GetType.GetProperty("CMSMasUtilidades", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(lista), ToolStrip), item)
+            If menu = "CmBtnImprimir" Then CType(lista.Controls.Find("btnImprimir", True).Single(), Button).PerformClick()
+            AlVentaTests.Pulsar(CType(lista.GetType.GetProperty(menu, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(lista), ToolStrip), item)
         End Using
+    End Sub
+
+    ''' <summary>Imprimir / Factura: the invoice and, in its sub-report (TMPImpVencimiento), the due dates of its payment condition on its client's days of payment.</summary>
+    <Fact>
+    Public Sub ImprimirFacturaConSusVencimientos()
+        EnHiloUI(Sub()
+                     Utilidad(3001, "Factura.rpt", "CmBtnImprimir")
+                     For Each informe In Application.OpenForms.OfType(Of PREFormTablaAdvGrid.frmReport).ToList()
+                         informe.Close()
+                     Next
+                 End Sub)
+        Assert.Equal("10/12/2026 , 10/01/2027 ", BaseDatosAlbaranes.Valor(BaseDatosAlbaranes.Datos, "SELECT FVencimiento FROM TMPImpVencimiento WHERE idFaVenta = 3001"))
     End Sub
 
     ''' <summary>Enviar Email: the invoice's PDF (its data and due dates, FacturaVenta_RPT) goes to the client's e-mail contact.</summary>
@@ -68,6 +81,28 @@ Public Class FacturasTests
         Dim correo As String = IO.File.ReadAllText(IO.Directory.GetFiles(carpeta).OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last())
         Assert.Contains("To: compras@talleresruiz.example", correo)
         Assert.Contains("FV00001-Talleres Ruiz S.L..pdf", correo)
+    End Sub
+
+    ''' <summary>The size box's own menu (Añadir Calibres / Tallas) opens frmCalibre on a size group, with its name.</summary>
+    <Fact>
+    Public Sub AnadirCalibresAbreLasTallasDeUnGrupo()
+        Dim grupo As String = Nothing
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREFaVenta.FaVenta_F_General, 1, mBD.Seguridad())
+                     Using reloj As New Timer With {.Interval = 100}
+                         AddHandler reloj.Tick, Sub()
+                                                    Dim f = Application.OpenForms.OfType(Of PREFaVenta.frmCalibre).FirstOrDefault()
+                                                    If f Is Nothing Then Return
+                                                    reloj.Stop()
+                                                    grupo = f.Controls.Find("txtDesMtrGrupoTalla", True).Single().Text
+                                                    f.Close()
+                                                End Sub
+                         reloj.Start()
+                         AlVentaTests.Pulsar(ficha.Controls.Find("Talla_3", True).Single().ContextMenuStrip, "AddCalibreItem")
+                     End Using
+                     ficha.Close()
+                 End Sub)
+        Assert.NotEmpty(grupo)
     End Sub
 
     <Fact>
