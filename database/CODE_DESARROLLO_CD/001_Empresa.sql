@@ -41,7 +41,7 @@ CREATE TABLE Consulta (
     Predefinida BIT NULL
 )
 GO
-INSERT INTO EmpAnexo VALUES (1, 0, 0, NULL, 2, NULL)
+INSERT INTO EmpAnexo VALUES (1, 1, 1, NULL, 2, NULL)
 GO
 INSERT INTO CfgServidor VALUES (1, 'LOCAL', '127.0.0.1', 14330, 1, 1)
 GO
