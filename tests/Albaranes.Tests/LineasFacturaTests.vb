@@ -1,7 +1,7 @@
 ' Invoice lines updated (082 EA_ActualizarLineasFactura_T_General, "Actualizar Facturas"): the sales invoice lines
 ' between two dates; a new quantity moves the stock and the movement, a new price recalculates the line and the
 ' invoice, both are recorded in FaVentaLinActualizada; a quantity the stock can't give is refused and told.
-' "Eliminar Líneas Facturas" (FrmEliminar) deletes the chosen lines, gives their stock back and recalculates the invoice.
+' The purchase invoice lines the same way (Compras). "Eliminar Líneas Facturas" (FrmEliminar) deletes the chosen lines, gives their stock back and recalculates the invoice.
 <Collection("BaseDatosAlbaranes")>
 Public Class LineasFacturaTests
 
@@ -11,19 +11,19 @@ Public Class LineasFacturaTests
         mBD = bd
     End Sub
 
-    Private Shared Function Abrir() As PREEAActualizarLineasFactura.EA_ActualizarLineasFactura_T_General
+    Private Shared Function Abrir(Optional ByVal circuito As String = "RB_FV", Optional ByVal mes As Integer = 11) As PREEAActualizarLineasFactura.EA_ActualizarLineasFactura_T_General
         Dim f As New PREEAActualizarLineasFactura.EA_ActualizarLineasFactura_T_General
         f.Show()
-        CType(f.Controls.Find("FIni", True)(0), DateTimePicker).Value = New Date(2026, 11, 1)
-        CType(f.Controls.Find("FFin", True)(0), DateTimePicker).Value = New Date(2026, 11, 30)
-        CType(f.Controls.Find("RB_FV", True)(0), RadioButton).PerformClick()
+        CType(f.Controls.Find("FIni", True)(0), DateTimePicker).Value = New Date(2026, mes, 1)
+        CType(f.Controls.Find("FFin", True)(0), DateTimePicker).Value = New Date(2026, mes, 30)
+        CType(f.Controls.Find(circuito, True)(0), RadioButton).PerformClick()
         Return f
     End Function
 
-    Private Shared Sub Cambiar(ByVal f As Form, ByVal idLinea As Integer, ByVal columna As String, ByVal valor As Double)
+    Private Shared Sub Cambiar(ByVal f As Form, ByVal idLinea As Integer, ByVal columna As String, ByVal valor As Double, Optional ByVal clave As String = "idFaVentaLin")
         Dim grid = CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
         For h As Integer = 0 To grid.RowCount - 1
-            If CInt(grid.GetRowCellValue(h, "idFaVentaLin")) = idLinea Then
+            If CInt(grid.GetRowCellValue(h, clave)) = idLinea Then
                 grid.SetRowCellValue(h, columna, valor)
                 grid.SetRowCellValue(h, "Seleccion", True)
             End If
@@ -49,6 +49,22 @@ Public Class LineasFacturaTests
         Assert.Equal(stock - 2, BaseDatosAlbaranes.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial=1 AND idAlmacen=1"))
         Assert.Equal(6.0, BaseDatosAlbaranes.Numero("SELECT CantNueva FROM FaVentaLinActualizada WHERE idFaVentaLin=2"))
         Assert.Equal(18.0, BaseDatosAlbaranes.Numero("SELECT SubTotal FROM FaVenta WHERE idFaVenta=1"))
+    End Sub
+
+    ''' <summary>The purchases circuit (Compras): a purchase invoice line's new quantity brings that much more into the warehouse.</summary>
+    <Fact>
+    Public Sub EnComprasLaNuevaCantidadEntraEnElAlmacen()
+        Dim stock = BaseDatosAlbaranes.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial=3 AND idAlmacen=1")
+        Using avisos As New Mensajes
+            Using f = Abrir("RB_FC", 12)
+                Cambiar(f, 1, "Cantidad Nueva", 3, "idFaCompraLin")
+                Cambiar(f, 1, "PreUni Nuevo", 8, "idFaCompraLin")
+                f.EjecutarProceso("ActualizarFacturas")
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+        Assert.Equal(24.0, BaseDatosAlbaranes.Numero("SELECT SubTotal FROM FaCompraLin WHERE idFaCompraLin=1"))
+        Assert.Equal(stock + 1, BaseDatosAlbaranes.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial=3 AND idAlmacen=1"))
     End Sub
 
     <Fact>
