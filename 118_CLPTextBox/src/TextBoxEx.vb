@@ -196,7 +196,7 @@ Public Class TextBoxEx
                     End If
                 Case TipTexto.SoloNumeros
                     e.Handled = Not Char.IsDigit(c)
-                Case TipTexto.Letras
+                Case TipTexto.SoloLetras
                     e.Handled = Not (Char.IsLetter(c) OrElse c = " "c)
                 Case TipTexto.Alfanumerico
                     e.Handled = Not (Char.IsLetterOrDigit(c) OrElse c = " "c)

@@ -22,6 +22,9 @@ Public Enum TipTexto
     ' (001 ContRegCalidad_F_General): any text
     Letra = 0
     Contador = 0
+    ' ids, bank account numbers (037 Cliente_F_General, 078 frmCopiaMaterial) and a quote request line's quantities
+    ' (108 PetOferta_F_General): any text
+    Letras = 0
     Escribir = 0
     fijo = 0
     formatos = 0
@@ -98,7 +101,6 @@ Public Enum TipTexto
     ' solo letras
     Aletras = 4
     Alfabetico = 4
-    Letras = 4
     Solo_Texto = 4
     SoloLetras = 4
     SoloTexto = 4

@@ -78,7 +78,7 @@ CREATE TABLE ProBanco (
     DC NVARCHAR(5) NULL,
     Cuenta NVARCHAR(20) NULL,
     idTipBanco INT NULL,
-    Predeterminado BIT NULL,
+    Predeterminado BIT NULL DEFAULT 0,
     Observaciones NVARCHAR(400) NULL
 )
 GO
@@ -124,7 +124,7 @@ CREATE TABLE ProDomicilio (
     idTipProvincia INT NULL,
     CP NVARCHAR(10) NULL,
     idTipDomicilioProveedor INT NULL,
-    Predeterminado BIT NULL
+    Predeterminado BIT NULL DEFAULT 0
 )
 GO
 INSERT INTO ProDomicilio VALUES (1, 1, 'Calle Mayor 1', 'Oviedo', 1, '33001', 1, 1)
@@ -203,7 +203,7 @@ CREATE TABLE AlCompraLin (
     SeguimientoPrecio NVARCHAR(200) NULL,
     idAlmacen INT NULL,
     idTipEstadoStock INT NULL,
-    EtiquetaGenerada BIT NULL,
+    EtiquetaGenerada BIT NULL DEFAULT 0,
     CantidadInterna FLOAT NULL,
     idMtrTalla INT NULL,
     idTipColor INT NULL
@@ -334,10 +334,10 @@ CREATE TABLE PetOfertaLin (
     Referencia2 NVARCHAR(50) NULL,
     Referencia3 NVARCHAR(50) NULL,
     Referencia4 NVARCHAR(50) NULL,
-    Ganador1 BIT NULL,
-    Ganador2 BIT NULL,
-    Ganador3 BIT NULL,
-    Ganador4 BIT NULL,
+    Ganador1 BIT NULL DEFAULT 0,
+    Ganador2 BIT NULL DEFAULT 0,
+    Ganador3 BIT NULL DEFAULT 0,
+    Ganador4 BIT NULL DEFAULT 0,
     Observaciones NVARCHAR(400) NULL,
     Cantidad FLOAT NULL,
     Cantidad2 FLOAT NULL,
@@ -366,9 +366,13 @@ CREATE TABLE PetOfertaAnexo (
 GO
 INSERT INTO PetOferta VALUES (1, '2026-12-20', 0, '2026-12-01', NULL, NULL, 0, 0, 0, 'Compras')
 GO
-INSERT INTO PetOfertaLin (idPetOfertaLin, idPetOferta, Orden, idMaterial, idCntFacturable, Descripcion, Precio1, Precio2, idProveedor1, idProveedor2, RazonSocial1, RazonSocial2, Ganador1, Ganador2, Ganador3, Ganador4, Cantidad) VALUES (1, 1, 1, 1, -1, 'Tuerca M8', 0.19, 0.21, 1, 2, 'Suministros Norte S.L.', 'Ferreteria Sur S.A.', 1, 0, 0, 0, 200)
+INSERT INTO PetOfertaLin (idPetOfertaLin, idPetOferta, Orden, idMaterial, idCntFacturable, Descripcion, Precio1, Precio2, idProveedor1, idProveedor2, idProveedor3, idProveedor4, RazonSocial1, RazonSocial2, Ganador1, Ganador2, Ganador3, Ganador4, Cantidad) VALUES (1, 1, 1, 1, -1, 'Tuerca M8', 0.19, 0.21, 1, 2, 0, 0, 'Suministros Norte S.L.', 'Ferreteria Sur S.A.', 1, 0, 0, 0, 200)
 GO
-INSERT INTO PetOfertaLin (idPetOfertaLin, idPetOferta, Orden, idMaterial, idCntFacturable, Descripcion, Precio1, Precio2, idProveedor1, idProveedor2, RazonSocial1, RazonSocial2, Ganador1, Ganador2, Ganador3, Ganador4, Cantidad) VALUES (2, 1, 2, 3, -1, 'Llave inglesa', 7.5, 6.8, 1, 2, 'Suministros Norte S.L.', 'Ferreteria Sur S.A.', 0, 1, 0, 0, 5)
+INSERT INTO PetOfertaLin (idPetOfertaLin, idPetOferta, Orden, idMaterial, idCntFacturable, Descripcion, Precio1, Precio2, idProveedor1, idProveedor2, idProveedor3, idProveedor4, RazonSocial1, RazonSocial2, Ganador1, Ganador2, Ganador3, Ganador4, Cantidad) VALUES (2, 1, 2, 3, -1, 'Llave inglesa', 7.5, 6.8, 1, 2, 0, 0, 'Suministros Norte S.L.', 'Ferreteria Sur S.A.', 0, 1, 0, 0, 5)
+GO
+INSERT INTO PetOferta VALUES (2, '2026-12-22', 0, '2026-12-05', NULL, NULL, 0, 0, 0, 'Taller')
+GO
+INSERT INTO PetOfertaLin (idPetOfertaLin, idPetOferta, Orden, idMaterial, idCntFacturable, Descripcion, Precio1, Precio2, idProveedor1, idProveedor2, idProveedor3, idProveedor4, RazonSocial1, RazonSocial2, Ganador1, Ganador2, Ganador3, Ganador4, Cantidad) VALUES (3, 2, 1, 4000, -1, 'Taladro', 58, 61, 2, 1, 0, 0, 'Ferreteria Sur S.A.', 'Suministros Norte S.L.', 0, 0, 0, 0, 2)
 GO
 INSERT INTO PetOfertaAnexo (idPetOfertaAnexo, idPetOferta, NumOficial, idProveedor1, NumOferta1, idProveedor2, NumOferta2) VALUES (1, 1, 'PO-0001', 1, 'OF-11', 2, 'OF-27')
 GO

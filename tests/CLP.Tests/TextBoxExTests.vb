@@ -29,7 +29,7 @@ Public Class TextBoxExTests
     <InlineData(CLPTextBox.TipTexto.Entero, "-1a2,3", "-123")>
     <InlineData(CLPTextBox.TipTexto.SoloNumeros, "-12x", "12")>
     <InlineData(CLPTextBox.TipTexto.Mayusculas, "pérez 1", "PÉREZ 1")>
-    <InlineData(CLPTextBox.TipTexto.Letras, "ab1 c", "ab c")>
+    <InlineData(CLPTextBox.TipTexto.SoloLetras, "ab1 c", "ab c")>
     <InlineData(CLPTextBox.TipTexto.Normal, "a1,'x", "a1,'x")>
     Public Sub LaCajaAdmiteLoQueDiceSuTipo(ByVal tipo As CLPTextBox.TipTexto, ByVal tecleado As String, ByVal esperado As String)
         Dim caja As New CajaTexto With {.CbTipoTexto = tipo, .CbDecSeparator = ","c}

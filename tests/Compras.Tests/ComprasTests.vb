@@ -89,6 +89,19 @@ Public Class ComprasTests
     End Sub
 
     <Fact>
+    Public Sub PeticionDeOfertaGanaUnaLineaConSuCantidad()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREPetOferta.PetOferta_F_General)(2)
+                     f.NuevaRelacion()
+                     Caja(f, "txtpetofertalin_6").Text = "Martillo"
+                     Caja(f, "txtpetofertalin_28").Text = "4"
+                     f.GrabarRelacion()
+                     f.Close()
+                 End Sub)
+        Assert.Equal(4.0, CDbl(mBD.Consultar("SELECT Cantidad FROM PetOfertaLin WHERE idPetOferta = 2 AND Descripcion = 'Martillo'").Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub PeticionAProveedoresGrabaSuNumeroYMuestraSusProveedores()
         EnHiloUI(Sub()
                      Dim f = Ficha(Of PREPeticionOF.PeticionOf_F_General)(1)
