@@ -41,7 +41,8 @@ CREATE TABLE Consulta (
     Predefinida BIT NULL
 )
 GO
-INSERT INTO EmpAnexo VALUES (1, 0, 0, NULL, 2, NULL)
+-- Deleting a purchase document gives its order or receipt lines back their states (133 NEGCircuitoComprasEstados).
+INSERT INTO EmpAnexo VALUES (1, 0, 1, NULL, 2, NULL)
 GO
 INSERT INTO CfgServidor VALUES (1, 'LOCAL', '127.0.0.1', 14330, 1, 1)
 GO
