@@ -29,7 +29,7 @@ Public Class TextBoxExTests
     <InlineData(CLPTextBox.TipTexto.Entero, CLPTextBox.tbFormats.Ninguno, "-1a2,3", "-123")>
     <InlineData(CLPTextBox.TipTexto.SoloNumeros, CLPTextBox.tbFormats.Ninguno, "-12x", "12")>
     <InlineData(CLPTextBox.TipTexto.Mayusculas, CLPTextBox.tbFormats.Ninguno, "pérez 1", "PÉREZ 1")>
-    <InlineData(CLPTextBox.TipTexto.Letras, CLPTextBox.tbFormats.Ninguno, "ab1 c", "ab c")>
+    <InlineData(CLPTextBox.TipTexto.SoloLetras, CLPTextBox.tbFormats.Ninguno, "ab1 c", "ab c")>
     <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Ninguno, "a1,'x", "a1,'x")>
     <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Ninguno, "Modelo 1", "Modelo 1")>
     <InlineData(CLPTextBox.TipTexto.Dirección_WEB, CLPTextBox.tbFormats.Ninguno, "Llamar antes", "Llamar antes")>
