@@ -1,7 +1,8 @@
 ' The dialogs of the articles list's tools menu and the serials' dialog: batches (002 frmGenerarPartida: the next
 ' batch number, an article added to the batch being made, the batch generated with the dialog's date, quantity,
 ' supplier and type); sales kits (095 frmGenerarKitVenta: a component added to the kit's structure, the kit refused
-' while its data is missing, then created as an article with its annex and warehouse); serial numbers (100 FrmNSerie
+' while its data is missing, then created as an article with its annex and warehouse; a kit built from its
+' component's stock taken in FrmSeleccionarStock); serial numbers (100 FrmNSerie
 ' as the stock regularisation opens it: a new serial assigned, one the article already has refused; FrmNSerieTrazabilidad as
 ' the sales order's line opens it); article variants (096 frmGenerarMaterial: one article per ticked size and colour,
 ' with its size and colour row); the mass delete's review (022 FrmEliminarMaterial: a ticked line deleted, the rest
@@ -141,5 +142,33 @@ Public Class HerramientasTests
             End Using
         End Using
         Assert.Equal(0, CInt(mBD.Valor("SELECT COUNT(*) FROM PreLinea WHERE idPreLinea = 5090")))
+    End Sub
+
+    <Fact>
+    Public Sub ElKitSeFabricaConElStockDeSuComponente()
+        mBD.Ejecutar("INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, KitVenta) VALUES (5095, 'Kit tuercas', 1, 1)")
+        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5095, 5095, 1, 'Tuerca M8', 2)")
+        Dim stockTuercas As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1"))
+        Using avisos As New Mensajes, reloj As New Timer With {.Interval = 100}
+            AddHandler reloj.Tick, Sub()
+                                       For Each d As PREGenerarKitVenta.FrmSeleccionarStock In Application.OpenForms.OfType(Of PREGenerarKitVenta.FrmSeleccionarStock)().ToList()
+                                           Dim fila As DataRow = CType(CType(d.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Select("idMatAlmacen = 1")(0)
+                                           fila("Seleccion") = True
+                                           fila("Stock_a_Asignar") = "6"
+                                           Llamar(d, "GV_ValidateRow", Nothing, Nothing)
+                                           CType(d.Controls.Find("TBtnContinuar", True).Single(), Button).PerformClick()
+                                       Next
+                                   End Sub
+            reloj.Start()
+            Using f As New PREGenerarKitVenta.frmGenerarKitVenta(5095)
+                f.Show()
+                f.Controls.Find("TxTCantidad_K", True).Single().Text = "3"
+                f.Controls.Find("TxTidalmacen", True).Single().Text = "1"
+                CType(f.Controls.Find("TBtnFabricar", True).Single(), Button).PerformClick()
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Se han fabricado 3"))
+        End Using
+        Assert.Equal(stockTuercas - 6, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1")))
+        Assert.Equal(3.0, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMaterial = 5095 AND idAlmacen = 1")))
     End Sub
 End Class
