@@ -104,8 +104,11 @@ Public Class HerramientasTests
     <Fact>
     Public Sub LasVariantesSeCreanPorTallaYColor()
         Using f As New PREGenerarMaterial.frmGenerarMaterial
-            f.Show()
-            Application.DoEvents()
+            Using avisos As New Mensajes
+                f.Show()
+                Application.DoEvents()
+                Assert.Empty(avisos.Textos)
+            End Using
             Dim caja = Function(nombre As String) f.Controls.Find(nombre, True).Single()
             Dim tabla = Function(nombre As String) CType(CType(caja(nombre), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
             tabla("GCSedes").Select("idSede = 1 AND idAlmacen = 1")(0)("Seleccion") = True
@@ -130,16 +133,29 @@ Public Class HerramientasTests
         mBD.Ejecutar("INSERT INTO PreLinea (idPreLinea, idMaterial, DesLinea) VALUES (5090, 2, 'Tornillo M8')")
         mBD.Ejecutar("INSERT INTO PreLinea (idPreLinea, idMaterial, DesLinea) VALUES (5091, 2, 'Tornillo M8')")
         Dim lineas As DataTable = mBD.Consultar("SELECT CAST(0 AS BIT) AS SELECCION, IDMATERIAL, DESLINEA, IDPRELINEA AS IDLINEA, 'PRELINEA' AS TABLALINEA FROM PRELINEA WHERE IDMATERIAL = 2 ORDER BY IDPRELINEA")
-        Using avisos As New Mensajes
-            Using f As New PREEliminacionMaterial.FrmEliminarMaterial(lineas)
-                f.Show()
-                Dim vista = CType(CType(f.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                vista.SetRowCellValue(0, "SELECCION", True)
-                CType(f.Controls.Find("TBtnEliminar", True).Single(), Button).PerformClick()
-                f.Refresh()
-                Assert.Equal(1, vista.RowCount)
-                Assert.Equal(5091, CInt(vista.GetRowCellValue(0, "IDLINEA")))
-            End Using
+        Dim avisos As New List(Of String)
+        Using f As New PREEliminacionMaterial.FrmEliminarMaterial(lineas), reloj As New Timer With {.Interval = 100}
+            ' The message that the article still has lines opens while the review's table has no columns: the grid
+            ' behind it is painted then.
+            AddHandler reloj.Tick, Sub()
+                                       For Each caja As Form In Application.OpenForms.Cast(Of Form).Where(Function(c) c.GetType.Name.Contains("MessageBox")).ToList()
+                                           Try
+                                               f.Refresh()
+                                               avisos.Add(caja.Text)
+                                           Catch ex As Exception
+                                               avisos.Add(ex.GetType.Name)
+                                           End Try
+                                           caja.Close()
+                                       Next
+                                   End Sub
+            reloj.Start()
+            f.Show()
+            Dim vista = CType(CType(f.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            vista.SetRowCellValue(0, "SELECCION", True)
+            CType(f.Controls.Find("TBtnEliminar", True).Single(), Button).PerformClick()
+            Assert.Equal({"Comprobar Material"}, avisos)
+            Assert.Equal(1, vista.RowCount)
+            Assert.Equal(5091, CInt(vista.GetRowCellValue(0, "IDLINEA")))
         End Using
         Assert.Equal(0, CInt(mBD.Valor("SELECT COUNT(*) FROM PreLinea WHERE idPreLinea = 5090")))
     End Sub
