@@ -1,5 +1,5 @@
 ' The record forms' text boxes (CLPTextBox.TextBoxEx) on a shown form: what each CbTipoTexto lets the user
-' type, how CbFormat shows the value once the box is left, and what validar() reports to NEGFichas.GrabarDatos.
+' type (a numeric type filters the keys of a box with a format), how CbFormat shows the value once the box is left, and what validar() reports to NEGFichas.GrabarDatos.
 Public Class TextBoxExTests
 
     ' Typing goes to the box as WM_CHAR messages, as the keyboard delivers them.
@@ -32,7 +32,7 @@ Public Class TextBoxExTests
     <InlineData(CLPTextBox.TipTexto.Letras, "ab1 c", "ab c")>
     <InlineData(CLPTextBox.TipTexto.Normal, "a1,'x", "a1,'x")>
     Public Sub LaCajaAdmiteLoQueDiceSuTipo(ByVal tipo As CLPTextBox.TipTexto, ByVal tecleado As String, ByVal esperado As String)
-        Dim caja As New CajaTexto With {.CbTipoTexto = tipo, .CbDecSeparator = ","c}
+        Dim caja As New CajaTexto With {.CbTipoTexto = tipo, .CbFormat = CLPTextBox.tbFormats.Decimal, .CbDecSeparator = ","c}
         Using f As Form = Ficha(caja)
             caja.Escribir(tecleado)
             Assert.Equal(esperado, caja.Text)
