@@ -1,7 +1,8 @@
 ' The dialogs of the articles list's tools menu and the serials' dialog: batches (002 frmGenerarPartida: the next
 ' batch number, an article added to the batch being made, the batch generated with the dialog's date, quantity,
 ' supplier and type); sales kits (095 frmGenerarKitVenta: a component added to the kit's structure, the kit refused
-' while its data is missing, then created as an article with its annex and warehouse); serial numbers (100 FrmNSerie
+' while its data is missing, then created as an article with its annex and warehouse; a kit built from its
+' component's stock taken in FrmSeleccionarStock); serial numbers (100 FrmNSerie
 ' as the stock regularisation opens it: a new serial assigned, one the article already has refused; FrmNSerieTrazabilidad as
 ' the sales order's line opens it); article variants (096 frmGenerarMaterial: one article per ticked size and colour,
 ' with its size and colour row); the mass delete's review (022 FrmEliminarMaterial: a ticked line deleted, the rest
@@ -103,8 +104,11 @@ Public Class HerramientasTests
     <Fact>
     Public Sub LasVariantesSeCreanPorTallaYColor()
         Using f As New PREGenerarMaterial.frmGenerarMaterial
-            f.Show()
-            Application.DoEvents()
+            Using avisos As New Mensajes
+                f.Show()
+                Application.DoEvents()
+                Assert.Empty(avisos.Textos)
+            End Using
             Dim caja = Function(nombre As String) f.Controls.Find(nombre, True).Single()
             Dim tabla = Function(nombre As String) CType(CType(caja(nombre), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
             tabla("GCSedes").Select("idSede = 1 AND idAlmacen = 1")(0)("Seleccion") = True
@@ -129,17 +133,58 @@ Public Class HerramientasTests
         mBD.Ejecutar("INSERT INTO PreLinea (idPreLinea, idMaterial, DesLinea) VALUES (5090, 2, 'Tornillo M8')")
         mBD.Ejecutar("INSERT INTO PreLinea (idPreLinea, idMaterial, DesLinea) VALUES (5091, 2, 'Tornillo M8')")
         Dim lineas As DataTable = mBD.Consultar("SELECT CAST(0 AS BIT) AS SELECCION, IDMATERIAL, DESLINEA, IDPRELINEA AS IDLINEA, 'PRELINEA' AS TABLALINEA FROM PRELINEA WHERE IDMATERIAL = 2 ORDER BY IDPRELINEA")
-        Using avisos As New Mensajes
-            Using f As New PREEliminacionMaterial.FrmEliminarMaterial(lineas)
-                f.Show()
-                Dim vista = CType(CType(f.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                vista.SetRowCellValue(0, "SELECCION", True)
-                CType(f.Controls.Find("TBtnEliminar", True).Single(), Button).PerformClick()
-                f.Refresh()
-                Assert.Equal(1, vista.RowCount)
-                Assert.Equal(5091, CInt(vista.GetRowCellValue(0, "IDLINEA")))
-            End Using
+        Dim avisos As New List(Of String)
+        Using f As New PREEliminacionMaterial.FrmEliminarMaterial(lineas), reloj As New Timer With {.Interval = 100}
+            ' The message that the article still has lines opens while the review's table has no columns: the grid
+            ' behind it is painted then.
+            AddHandler reloj.Tick, Sub()
+                                       For Each caja As Form In Application.OpenForms.Cast(Of Form).Where(Function(c) c.GetType.Name.Contains("MessageBox")).ToList()
+                                           Try
+                                               f.Refresh()
+                                               avisos.Add(caja.Text)
+                                           Catch ex As Exception
+                                               avisos.Add(ex.GetType.Name)
+                                           End Try
+                                           caja.Close()
+                                       Next
+                                   End Sub
+            reloj.Start()
+            f.Show()
+            Dim vista = CType(CType(f.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            vista.SetRowCellValue(0, "SELECCION", True)
+            CType(f.Controls.Find("TBtnEliminar", True).Single(), Button).PerformClick()
+            Assert.Equal({"Comprobar Material"}, avisos)
+            Assert.Equal(1, vista.RowCount)
+            Assert.Equal(5091, CInt(vista.GetRowCellValue(0, "IDLINEA")))
         End Using
         Assert.Equal(0, CInt(mBD.Valor("SELECT COUNT(*) FROM PreLinea WHERE idPreLinea = 5090")))
+    End Sub
+
+    <Fact>
+    Public Sub ElKitSeFabricaConElStockDeSuComponente()
+        mBD.Ejecutar("INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, KitVenta) VALUES (5095, 'Kit tuercas', 1, 1)")
+        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5095, 5095, 1, 'Tuerca M8', 2)")
+        Dim stockTuercas As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1"))
+        Using avisos As New Mensajes, reloj As New Timer With {.Interval = 100}
+            AddHandler reloj.Tick, Sub()
+                                       For Each d As PREGenerarKitVenta.FrmSeleccionarStock In Application.OpenForms.OfType(Of PREGenerarKitVenta.FrmSeleccionarStock)().ToList()
+                                           Dim fila As DataRow = CType(CType(d.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Select("idMatAlmacen = 1")(0)
+                                           fila("Seleccion") = True
+                                           fila("Stock_a_Asignar") = "6"
+                                           Llamar(d, "GV_ValidateRow", Nothing, Nothing)
+                                           CType(d.Controls.Find("TBtnContinuar", True).Single(), Button).PerformClick()
+                                       Next
+                                   End Sub
+            reloj.Start()
+            Using f As New PREGenerarKitVenta.frmGenerarKitVenta(5095)
+                f.Show()
+                f.Controls.Find("TxTCantidad_K", True).Single().Text = "3"
+                f.Controls.Find("TxTidalmacen", True).Single().Text = "1"
+                CType(f.Controls.Find("TBtnFabricar", True).Single(), Button).PerformClick()
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Se han fabricado 3"))
+        End Using
+        Assert.Equal(stockTuercas - 6, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1")))
+        Assert.Equal(3.0, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMaterial = 5095 AND idAlmacen = 1")))
     End Sub
 End Class

@@ -1,5 +1,5 @@
 ' The record forms' text boxes (CLPTextBox.TextBoxEx) on a shown form: what each CbTipoTexto lets the user
-' type, how CbFormat shows the value once the box is left, and what validar() reports to NEGFichas.GrabarDatos.
+' type (a numeric type filters the keys of a box with a format), how CbFormat shows the value once the box is left, and what validar() reports to NEGFichas.GrabarDatos.
 Public Class TextBoxExTests
 
     ' Typing goes to the box as WM_CHAR messages, as the keyboard delivers them.
