@@ -29,7 +29,8 @@ CREATE TABLE EnvioInternoLinea (
 )
 GO
 -- Internal orders from one site to another (030 PedInterno_F_General, in its column order) with their lines and
--- states; the central receives them from every site's database (032, 047) and ships them (EnvioInterno).
+-- states; the central receives them from every site's database (032, 047) and ships them (EnvioInterno), each line
+-- from the warehouse picked in its Almacen column.
 CREATE TABLE TipEstadoPedInterno (
     idTipEstadoPedInterno INT NOT NULL PRIMARY KEY,
     DesTipEstadoPedInterno NVARCHAR(100) NULL
@@ -71,7 +72,8 @@ CREATE TABLE PedInternoLinea (
     cantRecibida FLOAT NULL,
     cantPendiente FLOAT NULL,
     Observaciones NVARCHAR(400) NULL,
-    cerrado BIT NULL DEFAULT 0
+    cerrado BIT NULL DEFAULT 0,
+    Almacen NVARCHAR(100) NULL
 )
 GO
 -- The shipment lines not yet received, with the warehouse they go to (typed in where the line has none).
@@ -89,6 +91,11 @@ GO
 INSERT INTO EnvioInternoLinea (idEnvioInternoLinea, idEnvioInterno, idMaterial, desLinea, Cantidad, idAlmacen, Recepcionado) VALUES (6000, 6000, 2, 'Tornillo M8', 20, 1, 0)
 GO
 INSERT INTO EnvioInternoLinea (idEnvioInternoLinea, idEnvioInterno, idMaterial, desLinea, Cantidad, Recepcionado) VALUES (6001, 6000, 3, 'Llave inglesa', 2, 0)
+GO
+-- A shipment made by hand, with no internal order: the next one received from an order starts a new shipment.
+INSERT INTO EnvioInterno (idEnvioInterno, NumOficial, FechaEnvio, IdCfgEmpSedeOrigen, NombreOrigen, IdCfgEmpSedeDestino, NombreDestino, Enviado) VALUES (6001, 'ENV-0002', '14/12/2026', 1, 'CENTRAL', 2, 'TIENDA2', 1)
+GO
+INSERT INTO EnvioInternoLinea (idEnvioInternoLinea, idEnvioInterno, idMaterial, desLinea, Cantidad, idAlmacen, Recepcionado) VALUES (6002, 6001, 1, 'Tuerca M8', 5, 1, 1)
 GO
 INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno) VALUES (6000, 'PI-0001', '11/12/2026', 1, 'CENTRAL', '', 2, 'TIENDA2', '', 0, 0)
 GO

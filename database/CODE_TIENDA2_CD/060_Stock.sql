@@ -57,7 +57,8 @@ CREATE TABLE PedInternoLinea (
     cantRecibida FLOAT NULL,
     cantPendiente FLOAT NULL,
     Observaciones NVARCHAR(400) NULL,
-    cerrado BIT NULL DEFAULT 0
+    cerrado BIT NULL DEFAULT 0,
+    Almacen NVARCHAR(100) NULL
 )
 GO
 INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno) VALUES (1, 'PI-0001', '10/12/2026', 2, 'TIENDA2', '', 1, 'CENTRAL', '', 1, 1)
