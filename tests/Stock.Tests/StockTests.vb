@@ -4,7 +4,9 @@
 ''' two shops (055), from the central to a shop (001);
 ''' the mass sale-price update (001), the price update of one
 ''' material (081), the price list management (089), the
-''' reception of shipments (045).
+''' reception of shipments (045); price lists (001, 112) and their
+''' generation (001); internal orders (030), their reception (032) and
+''' shipments (060).
 ''' </summary>
 <Collection("BaseDatosStock")>
 Public Class StockTests
@@ -30,6 +32,31 @@ Public Class StockTests
             da.Fill(dt)
         End Using
         Return dt
+    End Function
+
+    ''' <summary>Runs accion; the modal window of type T that it opens is answered by responder.</summary>
+    Private Shared Sub Responder(Of T As Form)(ByVal accion As Action, ByVal responder As Action(Of T))
+        Dim reloj As New Timer With {.Interval = 200}
+        AddHandler reloj.Tick, Sub()
+                                   Dim d As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                   If d IsNot Nothing Then reloj.Stop() : responder(d)
+                               End Sub
+        reloj.Start()
+        accion()
+        reloj.Dispose()
+    End Sub
+
+    ''' <summary>A record form of the program opened on record id (Nothing: a new one) as the main window opens it.</summary>
+    Private Shared Function Ficha(Of T As {PREFormFicha.FormFicha, New})(ByVal id As Integer?) As T
+        Dim f As New T
+        f.estadoPrincipal = If(id.HasValue, PREFormFicha.FormFicha.tipestadoPrincipal.modificar, PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo)
+        If id.HasValue Then f.idTabla = id.Value
+        Dim seguridad As DataTable = Tabla("SELECT * FROM " & BaseDatosStock.TablaSeguridad)
+        seguridad.TableName = BaseDatosStock.TablaSeguridad
+        f.CargaFormulario(seguridad, 1)
+        f.Show()
+        Application.DoEvents()
+        Return f
     End Function
 
     <Fact>
@@ -242,5 +269,98 @@ Public Class StockTests
                  End Sub)
         Assert.Equal(antes + 2, CDbl(Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 2").Rows(0)(0)))
         Assert.True(CBool(Tabla("SELECT Recepcionado FROM EnvioInternoLinea WHERE idEnvioInternoLinea = 6001").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub TarifaAnadeLosMaterialesDeVentaQueLeFaltan()
+        EnHiloUI(Sub()
+                     Using f As New PRETarifa.FrmAllMaterials(6001, "TODOS", New DataTable)
+                         f.Show()
+                         Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "TbtnAceptar").PerformClick()
+                     End Using
+                 End Sub, "Tarifa - Agregar Materiales Activos de Venta")
+        Dim linea As DataRow = Tabla("SELECT Precio, Opcion FROM TarLineas WHERE idTarifa = 6001 AND idMaterial = 3").Rows(0)
+        Assert.Equal({"12", "RBTNVENTA"}, {CDbl(linea("Precio")).ToString, linea("Opcion").ToString})
+        Assert.Equal(0, Tabla("SELECT idMaterial FROM Material WHERE Venta = 1 AND idMaterial NOT IN (SELECT idMaterial FROM TarLineas WHERE idTarifa = 6001)").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub GenerarTarifasCreaLaTarifaDeUnTipoSobreElPrecioGenerico()
+        EnHiloUI(Sub()
+                     Using f As New EvdeLia.EA_Tarifa_T_General
+                         f.Show()
+                         Caja(Of TextBox)(f, "TipMApliId").Text = "1"
+                         Caja(Of RadioButton)(f, "RbCompraGenerico").Checked = True
+                         Caja(Of TextBox)(f, "TxTopcion").Text = "RBTNGENERICO"
+                         Caja(Of TextBox)(f, "TxTincremento").Text = "10"
+                         Responder(Of PREMessagePersonal.FrmMessagePersonal)(Sub() f.EjecutarProceso("GenerarTarifas"),
+                                                                             Sub(d)
+                                                                                 Caja(Of TextBox)(d, "txtValor").Text = "Tornilleria"
+                                                                                 Caja(Of Button)(d, "btnAceptar").PerformClick()
+                                                                             End Sub)
+                     End Using
+                 End Sub)
+        Dim lineas As DataTable = Tabla("SELECT TarLineas.idMaterial, TarLineas.Precio FROM TarLineas INNER JOIN Tarifa ON TarLineas.idTarifa = Tarifa.idTarifa " &
+                                        "WHERE Tarifa.Nombre = 'TORNILLERIA' ORDER BY TarLineas.idMaterial")
+        Assert.Equal({1.0, 2.0}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("idMaterial"))).ToArray())
+        Assert.Equal(Math.Round(CDbl(Tabla("SELECT PrecioCoste FROM MatAnexo WHERE idMaterial = 1").Rows(0)(0)) * 1.1, 2), Math.Round(CDbl(lineas.Rows(0)("Precio")), 2))
+    End Sub
+
+    <Fact>
+    Public Sub PedidoInternoNuevoSaleDeLaTiendaLocalHaciaSuDestino()
+        Dim id As Integer
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREPedInterno.PedInterno_F_General)(Nothing)
+                     id = f.idTabla
+                     Caja(Of TextBox)(f, "text_1").Text = "PI-0009"
+                     Caja(Of TextBox)(f, "text_7").Text = "2"
+                     Caja(Of TextBox)(f, "text_8").Text = "TIENDA2"
+                     f.MetodoBotonAceptar()
+                     f.Close()
+                 End Sub)
+        Dim pedido As DataRow = Tabla("SELECT NumOficial, IdCfgEmpSedeOrigen, NombreOrigen, IdCfgEmpSedeDestino FROM PedInterno WHERE idPedInterno = @p0", id).Rows(0)
+        Assert.Equal({"PI-0009", "1", "CENTRAL", "2"}, pedido.ItemArray.Select(Function(v) v.ToString).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub EnvioInternoCopiaLasLineasDelPedido()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREEnvioInterno.EnvioInterno_F_General)(6001)
+                     Caja(Of TextBox)(f, "txtPedInterno_0").Text = "6001"
+                     Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "Btn_0").PerformClick()
+                     f.Close()
+                 End Sub)
+        Dim lineas As DataTable = Tabla("SELECT idMaterial, Cantidad FROM EnvioInternoLinea WHERE idEnvioInterno = 6001 AND idPedIntLinea IN (6001, 6002) ORDER BY idPedIntLinea")
+        Assert.Equal({3.0, 3.0, 2.0, 12.0}, lineas.Rows.Cast(Of DataRow).SelectMany(Function(r) {CDbl(r(0)), CDbl(r(1))}).ToArray())
+        Assert.Equal("TIENDA2", Tabla("SELECT NombreDestino FROM EnvioInterno WHERE idEnvioInterno = 6001").Rows(0)(0).ToString)
+    End Sub
+
+    <Fact>
+    Public Sub RecibirPedidoCreaElEnvioYDescuentaElStockDelAlmacenElegido()
+        Dim stock As Func(Of Double) = Function() CDbl(Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 1 AND idAlmacen = 1").Rows(0)(0))
+        Dim antes As Double = stock()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Using a As New PRERecibirPedidoInterno.almacenRela(1, 10)
+                         a.Show()
+                         CType(a.Controls.OfType(Of DataGridView).Single().DataSource, DataTable).Select("idAlmacen = 1")(0)("Cantidad") = 10
+                         a.Controls.OfType(Of Button).Single(Function(b) b.Text = "Aceptar").PerformClick()
+                     End Using
+                     Using f As New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General
+                         f.Show()
+                         Dim filtro As ComboBox = Caja(Of ComboBox)(f, "cmbFiltro")
+                         filtro.SelectedIndex = filtro.FindStringExact("RECEPCIONADO")
+                         For h As Integer = 0 To Vista(f).RowCount - 1
+                             Vista(f).SetRowCellValue(h, "Seleccion", Vista(f).GetRowCellValue(h, "NumOficial").ToString = "PI-0001")
+                         Next
+                         GetType(PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid).GetMethod("CargarFilasSeleccionadas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+                         f.EjecutarProceso("CrearEnvio")
+                     End Using
+                 End Sub, avisos)
+        Assert.Contains(avisos, Function(t) t.Contains("Envio Interno realizado con exito"))
+        Assert.Equal(antes - 10, stock())
+        Dim envio As DataRow = Tabla("SELECT TOP 1 idEnvioInterno, NumPedidoInterno, NombreDestino FROM EnvioInterno ORDER BY idEnvioInterno DESC").Rows(0)
+        Assert.Equal({"PI-0001", "TIENDA2"}, {envio("NumPedidoInterno").ToString, envio("NombreDestino").ToString})
+        Assert.Equal(10.0, CDbl(Tabla("SELECT Cantidad FROM EnvioInternoLinea WHERE idEnvioInterno = @p0 AND idMaterial = 1", envio("idEnvioInterno")).Rows(0)(0)))
     End Sub
 End Class
