@@ -64,7 +64,7 @@ Public Class EA_Devolucion_T_General
 
       ' Rows(0) throws when no row matches, and the catch then leaves idCfgCampoDest at 0 and
       ' tipStock at False.
-      idCfgCampoDest = CInt(NegFichas.EjecutarSelect(" SELECT idCfgCampo  FROM  CfgCampo  WHERE NombreInterno='opAlCompraCab_T_General'").Rows(0)(0))
+      idCfgCampoDest = CInt(NegFichas.EjecutarSelect(" SELECT idCfgCampo  FROM  CfgCampo  WHERE NombreInterno='opAlVenta_T_General'", tipoAcceso.Configuracion).Rows(0)(0))
       tipStock = CBool(NegFichas.EjecutarSelect(" SELECT Valor  FROM  CfgParametro  WHERE nomParametro='STOCKNEGATIVO'", tipoAcceso.TablaCFG).Rows(0)(0))
     Catch ex As Exception
       MessageBox.Show(ex.Message, "EA_PedVenta_T_General_Load", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -378,7 +378,9 @@ CREATE TABLE AlVentaLin (
     EtiquetaGenerada BIT NULL DEFAULT 0,
     idTipColor INT NULL,
     idMtrTalla INT NULL,
-    CantidadInterna FLOAT NULL
+    CantidadInterna FLOAT NULL,
+    idOrdenTrabajoLin INT NULL,
+    idPrsLinea INT NULL
 )
 GO
 CREATE TABLE AlVentaLinNSerie (

@@ -409,17 +409,17 @@ CREATE TABLE Prestamo (
     idTipFormaPago INT NULL,
     idCnPago INT NULL,
     TomaDatos NVARCHAR(500) NULL,
-    ImporteLineas FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
-    BaseImponible FLOAT NULL,
+    SubTotal FLOAT NULL DEFAULT 0,
+    DescPor FLOAT NULL DEFAULT 0,
+    DescEur FLOAT NULL DEFAULT 0,
+    BaseImponible FLOAT NULL DEFAULT 0,
     idTipIva INT NULL,
-    IvaEuros FLOAT NULL,
-    RecargEquivPor FLOAT NULL,
-    RecargEquivEur FLOAT NULL,
-    RecargFinanPor FLOAT NULL,
-    RecargFinanEur FLOAT NULL,
-    Total FLOAT NULL,
+    IvaEuros FLOAT NULL DEFAULT 0,
+    RecargEquivPor FLOAT NULL DEFAULT 0,
+    RecargEquivEur FLOAT NULL DEFAULT 0,
+    RecargFinanPor FLOAT NULL DEFAULT 0,
+    RecargFinanEur FLOAT NULL DEFAULT 0,
+    Total FLOAT NULL DEFAULT 0,
     idCfgContador INT NULL,
     Fecha DATETIME NULL,
     idCliDomicilio INT NULL,
@@ -427,8 +427,9 @@ CREATE TABLE Prestamo (
     Poblacion NVARCHAR(100) NULL,
     Provincia NVARCHAR(100) NULL,
     CP NVARCHAR(10) NULL,
-    DescProPagoPor FLOAT NULL,
-    DescProPagoEur FLOAT NULL
+    DescProPagoPor FLOAT NULL DEFAULT 0,
+    DescProPagoEur FLOAT NULL DEFAULT 0,
+    idPryGestion INT NULL
 )
 GO
 CREATE TABLE PrsLinea (
@@ -438,22 +439,27 @@ CREATE TABLE PrsLinea (
     idMaterial INT NULL,
     idAlmacen INT NULL,
     DesLinea NVARCHAR(200) NULL,
-    Cantidad FLOAT NULL,
-    Precio FLOAT NULL,
-    SubTotal FLOAT NULL,
-    DescPor FLOAT NULL,
-    DescEur FLOAT NULL,
+    Cantidad FLOAT NULL DEFAULT 0,
+    PreUni FLOAT NULL DEFAULT 0,
+    SubTotal FLOAT NULL DEFAULT 0,
+    DescPor FLOAT NULL DEFAULT 0,
+    DescEur FLOAT NULL DEFAULT 0,
     idTipIva INT NULL,
-    IvaEur FLOAT NULL,
-    Total FLOAT NULL,
+    IvaEuros FLOAT NULL DEFAULT 0,
+    Total FLOAT NULL DEFAULT 0,
     Observaciones NVARCHAR(500) NULL,
     idTipEstadoPrsLinea INT NULL,
-    Tarifa NVARCHAR(50) NULL,
+    NombreTarifa NVARCHAR(50) NULL,
     SeguimientoPrecio NVARCHAR(50) NULL,
-    CantPteServir FLOAT NULL,
-    CantTrasDev FLOAT NULL,
+    CantPteServir FLOAT NULL DEFAULT 0,
+    CantTrasDev FLOAT NULL DEFAULT 0,
     FechaDevolucion DATETIME NULL,
-    Entrega NVARCHAR(50) NULL
+    Entrega NVARCHAR(50) NULL,
+    idCntFacturable INT NULL,
+    idTipColor INT NULL,
+    idMtrTalla INT NULL,
+    CantidadInterna FLOAT NULL DEFAULT 0,
+    CantServida FLOAT NULL DEFAULT 0
 )
 GO
 CREATE TABLE PrsAnexo (idPrsAnexo INT NOT NULL PRIMARY KEY, idPrestamo INT NULL, idProveedor INT NULL, idPersonal INT NULL, idTipFirmAut INT NULL, FechaPrevistaDev DATETIME NULL)
@@ -466,11 +472,18 @@ INSERT INTO TipEstadoPrestamo VALUES (2, 'Devuelto')
 GO
 INSERT INTO TipFirmAut VALUES (1, 'Gerencia')
 GO
-INSERT INTO Prestamo (idPrestamo, NumOficial, idCliente, Nombre, RazonSocial, idTipEstadoPrestamo, idTipFormaPago, ImporteLineas, idTipIva, BaseImponible, IvaEuros, Total, Fecha, idCliDomicilio, Direccion, Poblacion, CP) VALUES (1, 'PRS-0001', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 1, 1, 24, 1, 24, 5.04, 29.04, '01/12/2026', 1, 'Rua Nova 12', 'A Coruña', '15001')
+-- The loans' counter, of the sales notes' type (1): a loan's note takes the notes' counter of that type.
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (7001, 'Préstamos', 'PRS-', '', 4, 3, 1, 1)
 GO
-INSERT INTO Prestamo (idPrestamo, NumOficial, idCliente, Nombre, RazonSocial, idTipEstadoPrestamo, idTipFormaPago, ImporteLineas, idTipIva, BaseImponible, IvaEuros, Total, Fecha) VALUES (2, 'PRS-0002', 2, 'Ana Torres', 'Ana Torres Gil', 1, 1, 0, 1, 0, 0, 0, '05/12/2026')
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (7001, 7001, 7040, 'Prestamo', 1)
 GO
-INSERT INTO PrsLinea (idPrsLinea, idPrestamo, Orden, idMaterial, idAlmacen, DesLinea, Cantidad, Precio, SubTotal, idTipIva, Total, idTipEstadoPrsLinea, CantPteServir, CantTrasDev) VALUES (1, 1, 1, 3, 1, 'Taladro percutor', 2, 12, 24, 1, 29.04, 1, 2, 0)
+INSERT INTO Prestamo (idPrestamo, NumOficial, idCliente, Nombre, RazonSocial, idTipEstadoPrestamo, idTipFormaPago, SubTotal, idTipIva, BaseImponible, IvaEuros, Total, Fecha, idCliDomicilio, Direccion, Poblacion, CP, idCfgContador) VALUES (1, 'PRS-0001', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 1, 1, 24, 1, 24, 5.04, 29.04, '01/12/2026', 1, 'Rua Nova 12', 'A Coruña', '15001', 7001)
+GO
+INSERT INTO Prestamo (idPrestamo, NumOficial, idCliente, Nombre, RazonSocial, idTipEstadoPrestamo, idTipFormaPago, SubTotal, idTipIva, BaseImponible, IvaEuros, Total, Fecha, idCfgContador) VALUES (2, 'PRS-0002', 2, 'Ana Torres', 'Ana Torres Gil', 1, 1, 6, 1, 6, 1.26, 7.26, '05/12/2026', 7001)
+GO
+INSERT INTO PrsLinea (idPrsLinea, idPrestamo, Orden, idMaterial, idAlmacen, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, Total, idTipEstadoPrsLinea, CantPteServir, CantTrasDev) VALUES (1, 1, 1, 3, 1, 'Taladro percutor', 2, 12, 24, 1, 29.04, 1, 2, 0)
+GO
+INSERT INTO PrsLinea (idPrsLinea, idPrestamo, Orden, idMaterial, idAlmacen, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, Total, idTipEstadoPrsLinea, CantPteServir, CantTrasDev) VALUES (2, 2, 1, 1, 1, 'Tuerca M8', 4, 1.5, 6, 1, 7.26, 1, 4, 0)
 GO
 INSERT INTO PrsAnexo (idPrsAnexo, idPrestamo, idProveedor, idPersonal, idTipFirmAut, FechaPrevistaDev) VALUES (1, 1, NULL, 1, 1, '15/01/2027')
 GO
@@ -525,4 +538,151 @@ WHERE (@opcion = 'RB4')
     OR (@opcion = 'RB2' AND ParteTrabajo.idPersonal = @idPersonal)
     OR (@opcion = 'RB3' AND ParteTrabajo.Fecha = @fecha)
 ORDER BY ParteTrabajo.Fecha, ParteTrabajo.idParteTrabajo
+GO
+-- Work orders (101 OrdenTrabajo_F_General) with their annex and lines, the quick work order (079) and the work
+-- orders to delivery notes (058, NEGPrilaLin.OrdenTrabajoAlbaran). Columns in the order of the form's boxes.
+CREATE TABLE TipEstadoOrdenTrabajo (idTipEstadoOrdenTrabajo INT NOT NULL PRIMARY KEY, desTipEstadoOrdenTrabajo NVARCHAR(50) NULL)
+GO
+CREATE TABLE OrdenTrabajo (
+    idOrdenTrabajo INT NOT NULL PRIMARY KEY,
+    NumOficial NVARCHAR(50) NULL,
+    FechaEntrada DATETIME NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idCliContacto INT NULL,
+    TipoContacto NVARCHAR(50) NULL,
+    Contacto NVARCHAR(100) NULL,
+    PreferenciasContacto NVARCHAR(200) NULL,
+    idMaterial INT NULL,
+    Material NVARCHAR(200) NULL,
+    Presupuesto BIT NULL DEFAULT 0,
+    Garantia BIT NULL DEFAULT 0,
+    Taller BIT NULL DEFAULT 0,
+    Externo BIT NULL DEFAULT 0,
+    Revisado BIT NULL DEFAULT 0,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL DEFAULT 1,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    idTipEstadoOrdenTrabajo INT NULL DEFAULT 1,
+    FechaSalida DATETIME NULL,
+    Mantenimiento BIT NULL DEFAULT 0
+)
+GO
+CREATE TABLE OrdenTrabajoAnexo (
+    idOrdenTrabajoAnexo INT NOT NULL PRIMARY KEY,
+    idOrdenTrabajo INT NULL,
+    Averia NVARCHAR(500) NULL,
+    AccesoriosEntrega NVARCHAR(500) NULL,
+    Observaciones NVARCHAR(500) NULL,
+    Frecuencia BIT NULL DEFAULT 0,
+    Potencia BIT NULL DEFAULT 0,
+    NivelModulacion BIT NULL DEFAULT 0,
+    FrecuenciaModulacion BIT NULL DEFAULT 0,
+    FrecuenciaSubtono BIT NULL DEFAULT 0,
+    NivelSubtono BIT NULL DEFAULT 0,
+    FrecuenciaRecepcion BIT NULL DEFAULT 0,
+    NivelSensibilidad BIT NULL DEFAULT 0,
+    Sinad BIT NULL DEFAULT 0
+)
+GO
+CREATE TABLE OrdenTrabajoLin (
+    idOrdenTrabajoLin INT NOT NULL PRIMARY KEY,
+    idOrdenTrabajo INT NULL,
+    Fecha DATETIME NULL,
+    HoraInicio NVARCHAR(10) NULL,
+    HoraFin NVARCHAR(10) NULL,
+    idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(200) NULL,
+    Cantidad FLOAT NULL,
+    PreUni FLOAT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    Total FLOAT NULL,
+    Tiempo INT NULL,
+    idPersonal INT NULL,
+    SolucionExterna BIT NULL DEFAULT 0,
+    idProveedor INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
+    idPedVentaLinea INT NULL,
+    Orden INT NULL,
+    idAlmacen INT NULL
+)
+GO
+INSERT INTO TipEstadoOrdenTrabajo VALUES (0, 'NO DEFINIDO')
+GO
+INSERT INTO TipEstadoOrdenTrabajo VALUES (1, 'Abierta')
+GO
+INSERT INTO TipEstadoOrdenTrabajo VALUES (2, 'Albaranada')
+GO
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (7000, 'Órdenes de trabajo', 'OT', '', 5, 3, 1, 1)
+GO
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (7000, 7000, 7060, 'OrdenTrabajo', 1)
+GO
+INSERT INTO OrdenTrabajo VALUES (1, 'OT00001', '01/12/2026', 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 0, '', '', '', 3, 'Llave inglesa', 0, 1, 1, 0, 0, 30, 0, 0, 30, 1, 6.3, 36.3, 7000, 1, NULL, 0)
+GO
+INSERT INTO OrdenTrabajo VALUES (2, 'OT00002', '03/12/2026', 2, 'Ana Torres', 'Ana Torres Gil', 0, '', '', '', NULL, '', 0, 0, 1, 0, 0, 12, 0, 0, 12, 1, 2.52, 14.52, 7000, 1, NULL, 0)
+GO
+INSERT INTO OrdenTrabajoAnexo VALUES (1, 1, 'No cierra', 'Funda', 'Cliente habitual', 0, 0, 0, 0, 0, 0, 0, 0, 0)
+GO
+INSERT INTO OrdenTrabajoLin VALUES (1, 1, '01/12/2026', NULL, NULL, 1, NULL, 'Tuerca M8', 10, 1.5, 15, 0, 0, 15, 30, 1, 0, NULL, '', '', NULL, 1, 1)
+GO
+INSERT INTO OrdenTrabajoLin VALUES (2, 1, '01/12/2026', NULL, NULL, 2, NULL, 'Tornillo M8', 10, 1.5, 15, 0, 0, 15, 30, 1, 0, NULL, '', '', NULL, 2, 1)
+GO
+INSERT INTO OrdenTrabajoLin VALUES (3, 2, '03/12/2026', NULL, NULL, 1, NULL, 'Tuerca M8', 8, 1.5, 12, 0, 0, 12, 15, 1, 0, NULL, '', '', NULL, 1, 1)
+GO
+CREATE PROCEDURE POrdenTrabajo_F_General @OrdenTrabajo INT, @caso NVARCHAR(50) AS
+IF @caso = 'ordentrabajoanexo'
+    SELECT * FROM OrdenTrabajoAnexo WHERE idOrdenTrabajo = @OrdenTrabajo ORDER BY idOrdenTrabajoAnexo
+IF @caso = 'ordentrabajolin'
+    SELECT OrdenTrabajoLin.*, Personal.Nombre AS Tecnico, Proveedor.Nombre AS Proveedor, Almacen.NomAlmacen, Almacen.Descripcion AS Almacen
+    FROM OrdenTrabajoLin LEFT OUTER JOIN Almacen ON OrdenTrabajoLin.idAlmacen = Almacen.idAlmacen
+        LEFT OUTER JOIN Personal ON OrdenTrabajoLin.idPersonal = Personal.idPersonal
+        LEFT OUTER JOIN Proveedor ON OrdenTrabajoLin.idProveedor = Proveedor.idProveedor
+    WHERE OrdenTrabajoLin.idOrdenTrabajo = @OrdenTrabajo ORDER BY OrdenTrabajoLin.Orden, OrdenTrabajoLin.idOrdenTrabajoLin
+GO
+CREATE PROCEDURE OrdenTrabajo_T_General_Todos AS
+SELECT OrdenTrabajo.idOrdenTrabajo, OrdenTrabajo.NumOficial, OrdenTrabajo.FechaEntrada, OrdenTrabajo.RazonSocial, OrdenTrabajo.Material,
+    TipEstadoOrdenTrabajo.desTipEstadoOrdenTrabajo AS Estado, OrdenTrabajo.Total
+FROM OrdenTrabajo LEFT OUTER JOIN TipEstadoOrdenTrabajo ON OrdenTrabajo.idTipEstadoOrdenTrabajo = TipEstadoOrdenTrabajo.idTipEstadoOrdenTrabajo
+ORDER BY OrdenTrabajo.idOrdenTrabajo
+GO
+INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (7003, 1, 'OrdenTrabajo_T_General', 'Todos', 1)
+GO
+CREATE PROCEDURE PEA_EA_OrdenTrabajoAlbaran_T_General AS
+SELECT OrdenTrabajo.idOrdenTrabajo, OrdenTrabajo.NumOficial, OrdenTrabajo.FechaEntrada, OrdenTrabajo.RazonSocial, OrdenTrabajo.Material, OrdenTrabajo.Total
+FROM OrdenTrabajo WHERE ISNULL(OrdenTrabajo.idTipEstadoOrdenTrabajo, 1) <> 2 ORDER BY OrdenTrabajo.idOrdenTrabajo
+GO
+CREATE PROCEDURE PBuscar_Personal_Tecnico @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idPersonal, Nombre + ' ' + ISNULL(Apellido1, '') AS Nombre FROM Personal ORDER BY idPersonal
+GO
+CREATE PROCEDURE PBuscar_ContactosCliente @idCliente INT, @caso NVARCHAR(50) = '' AS
+SELECT CliContacto.idCliContacto, TipContacto.desTipContacto, CliContacto.Opcion
+FROM CliContacto LEFT OUTER JOIN TipContacto ON CliContacto.idTipContacto = TipContacto.idTipContacto
+WHERE CliContacto.idCliente = @idCliente ORDER BY CliContacto.idCliContacto
+GO
+-- A client's open sales orders; columns 6 to 12 fill the work order's totals.
+CREATE PROCEDURE PBuscar_OrdenTrabajo_PedVenta @idCliente INT, @caso NVARCHAR(50) = '' AS
+SELECT idPedVenta, NumOficial, Fecha, Nombre, RazonSocial, idTipEstadoPedVenta, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, SubTotal, Total
+FROM PedVenta WHERE idCliente = @idCliente ORDER BY idPedVenta
+GO
+-- Loan lines still out (021 EA_Devolucion_T_General): CantidadValida is what the action moves now (all that is out);
+-- the warehouse as text, as the sales chain compares it with "".
+CREATE PROCEDURE PEA_EA_Devolucion_T_General AS
+SELECT CAST(0 AS BIT) AS Seleccion, Prestamo.idPrestamo, PrsLinea.idPrsLinea, Prestamo.NumOficial, Prestamo.idCliente, Prestamo.Nombre,
+    Prestamo.RazonSocial, PrsLinea.idMaterial, PrsLinea.DesLinea, PrsLinea.Cantidad, PrsLinea.CantTrasDev AS CantServida,
+    PrsLinea.CantPteServir, PrsLinea.CantPteServir AS CantidadValida, PrsLinea.PreUni, PrsLinea.DescPor AS DescPor1,
+    CAST(PrsLinea.idAlmacen AS NVARCHAR(10)) AS idAlmacen, Almacen.NomAlmacen
+FROM PrsLinea INNER JOIN Prestamo ON PrsLinea.idPrestamo = Prestamo.idPrestamo
+    LEFT OUTER JOIN Almacen ON PrsLinea.idAlmacen = Almacen.idAlmacen
+WHERE PrsLinea.CantPteServir > 0
+ORDER BY Prestamo.idPrestamo, PrsLinea.Orden
 GO

@@ -60,6 +60,18 @@ INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipo
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7050, 'PREPartesTrabajo2.PREPartesTrabajo2', 'Partes de trabajo', '/RECURSOS/IMAGENES/cabecera.png', 5, 6, 3, 2, 'PREPartesTrabajo2', 3, 0)
 GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7060, 'opOrdenTrabajo_T_General', 'Órdenes de trabajo', '/RECURSOS/IMAGENES/cabecera.png', 5, 6, 4, 2, 'PREOrdenTrabajo', 1, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7061, 'ordentrabajoanexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 7060, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7062, 'ordentrabajolin', 'Líneas', '/RECURSOS/IMAGENES/cabecera.png', 4, 7060, 2, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7063, 'PRECrearOrdenTrabajo.frmCrearOrdenTrabajo', 'Orden de trabajo rápida', '/RECURSOS/IMAGENES/cabecera.png', 5, 6, 5, 2, 'PRECrearOrdenTrabajo', 3, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7064, 'PREEAOrdenTrabajoAlbaran.EA_OrdenTrabajoAlbaran_T_General', 'Órdenes de trabajo a albaranes', '/RECURSOS/IMAGENES/cabecera.png', 10, 6, 6, 2, 'PREEAOrdenTrabajoAlbaran', NULL, 0)
+GO
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7044, 'PREDevolucion.EA_Devolucion_T_General', 'Devoluciones de préstamos', '/RECURSOS/IMAGENES/cabecera.png', 10, 6, 7, 2, 'PREDevolucion', NULL, 0)
+GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 7000 AND 7099
 GO

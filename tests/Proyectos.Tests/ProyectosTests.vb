@@ -1,7 +1,8 @@
 ﻿''' <summary>
 ''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
 ''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001); the fixed assets' (056) and loans' (001) record forms;
-''' the work reports' new task type (103 AddTipTarea).
+''' the work reports' new task type (103 AddTipTarea); work orders: the record form (101), the quick work order (079), work
+''' orders to delivery notes (058, NEGPrilaLin.OrdenTrabajoAlbaran); the loans' returns (021).
 ''' </summary>
 <Collection("BaseDatosProyectos")>
 Public Class ProyectosTests
@@ -176,5 +177,91 @@ Public Class ProyectosTests
                  End Sub, avisos)
         Assert.Equal(CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM ParteTrabajo")), filas)
         Assert.Equal("NO DEFINIDO", BaseDatosProyectos.Dato("SELECT Tarea.desTarea FROM Tarea INNER JOIN TipTarea ON Tarea.idTipTarea = TipTarea.idTipTarea WHERE TipTarea.desTipTarea = @p0", "Pintura"))
+    End Sub
+    ''' <summary>Ticks the action form's rows whose column has one of the values.</summary>
+    Private Shared Sub Marcar(ByVal f As Form, ByVal columna As String, ByVal ParamArray ids() As Integer)
+        Dim vista = CType(CType(Caja(f, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        For h As Integer = 0 To vista.RowCount - 1
+            If ids.Contains(CInt(vista.GetRowCellValue(h, columna))) Then vista.SetRowCellValue(h, "Seleccion", True)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub OrdenDeTrabajoGrabaUnaLineaDeMaterial()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREOrdenTrabajo.OrdenTrabajo_F_General, 2)
+                     Assert.Equal("OT00002", Caja(ficha, "text_1").Text)
+                     ficha.TDBGridBTN.Row = 1
+                     GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha.TDBGridBTN, {EventArgs.Empty})
+                     Assert.Equal("ordentrabajolin", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtOrdenTrabajoLin_5").Text = "2"
+                     Caja(ficha, "txtOrdenTrabajoLin_7").Text = "Tornillo M8"
+                     Caja(ficha, "txtOrdenTrabajoLin_8").Text = "4"
+                     Caja(ficha, "txtOrdenTrabajoLin_9").Text = "0,3"
+                     Caja(ficha, "txtOrdenTrabajoLin_22").Text = "1"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(4.0, CDbl(BaseDatosProyectos.Dato("SELECT Cantidad FROM OrdenTrabajoLin WHERE idOrdenTrabajo = 2 AND idMaterial = 2")))
+    End Sub
+
+    <Fact>
+    Public Sub OrdenRapidaPideClienteYGrabaOrdenYAnexo()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Dim f As New PRECrearOrdenTrabajo.frmCrearOrdenTrabajo
+                     f.Show()
+                     Application.DoEvents()
+                     Caja(f, "txtOrdenTrabajoAnexo_2").Text = "Pantalla rota"
+                     Pulsar(f, "TBtnAceptar")
+                     Caja(f, "text_3").Text = "2000"
+                     Caja(f, "text_4").Text = "Talleres Ruiz"
+                     Caja(f, "text_5").Text = "Talleres Ruiz S.L."
+                     Caja(f, "text_6").Text = "2000"
+                     Pulsar(f, "TBtnAceptar")
+                 End Sub, avisos)
+        Assert.Equal(1, avisos.Count)
+        Assert.Contains("- Cliente.", avisos(0))
+        Dim id As Integer = CInt(BaseDatosProyectos.Dato("SELECT idOrdenTrabajo FROM OrdenTrabajo WHERE idCliente = 2000"))
+        Assert.StartsWith("OT", CStr(BaseDatosProyectos.Dato("SELECT NumOficial FROM OrdenTrabajo WHERE idOrdenTrabajo = @p0", id)))
+        Assert.Equal("Pantalla rota", BaseDatosProyectos.Dato("SELECT Averia FROM OrdenTrabajoAnexo WHERE idOrdenTrabajo = @p0", id))
+    End Sub
+
+    <Fact>
+    Public Sub OrdenesDeTrabajoAAlbaranesUnoPorOrden()
+        Dim antes As Integer = CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM AlVenta"))
+        Using avisos As New Mensajes
+            Using f As New PREEAOrdenTrabajoAlbaran.EA_OrdenTrabajoAlbaran_T_General
+                f.Show()
+                f.EjecutarProceso("ActualizarDatos")
+                Assert.Equal(antes, CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM AlVenta")))
+                Marcar(f, "idOrdenTrabajo", 1)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.Contains("Debe seleccionar alguna línea"))
+        End Using
+        Assert.Equal(antes + 1, CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM AlVenta")))
+        Assert.Equal(2, CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM AlVentaLin WHERE idOrdenTrabajoLin IN (1, 2)")))
+        Assert.Equal(2, CInt(BaseDatosProyectos.Dato("SELECT idTipEstadoOrdenTrabajo FROM OrdenTrabajo WHERE idOrdenTrabajo = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub DevolverPrestamoDevuelveLaLineaAlAlmacen()
+        Dim stock As Double = CDbl(BaseDatosProyectos.Dato("SELECT Stock FROM MatAlmacen WHERE idMaterial = 1 AND idAlmacen = 1"))
+        Using avisos As New Mensajes
+            Using f As New PREDevolucion.EA_Devolucion_T_General
+                f.Show()
+                Application.DoEvents()
+                CType(Caja(f, "rbDevolver"), RadioButton).Checked = True
+                f.EjecutarProceso("ActualizarDatos")
+                Marcar(f, "idPrsLinea", 2)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.Contains("Debe seleccionar alguna fila"))
+        End Using
+        Assert.Equal(4.0, CDbl(BaseDatosProyectos.Dato("SELECT CantTrasDev FROM PrsLinea WHERE idPrsLinea = 2")))
+        Assert.Equal(stock + 4, CDbl(BaseDatosProyectos.Dato("SELECT Stock FROM MatAlmacen WHERE idMaterial = 1 AND idAlmacen = 1")))
+        Assert.Equal("DEVUELTO", BaseDatosProyectos.Dato("SELECT Destino FROM PrsSeguimiento WHERE idPrsLinea = 2"))
     End Sub
 End Class
