@@ -2,7 +2,7 @@
 ''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
 ''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001); the fixed assets' (056) and loans' (001) record forms;
 ''' the work reports' new task type (103 AddTipTarea); work orders: the record form (101), the quick work order (079), work
-''' orders to delivery notes (058, NEGPrilaLin.OrdenTrabajoAlbaran); the loans' returns (021).
+''' orders to delivery notes (058, NEGPrilaLin.OrdenTrabajoAlbaran); the loans' returns (021); all lines of a sales order to a project (077 frmAllToPry).
 ''' </summary>
 <Collection("BaseDatosProyectos")>
 Public Class ProyectosTests
@@ -263,5 +263,21 @@ Public Class ProyectosTests
         Assert.Equal(4.0, CDbl(BaseDatosProyectos.Dato("SELECT CantTrasDev FROM PrsLinea WHERE idPrsLinea = 2")))
         Assert.Equal(stock + 4, CDbl(BaseDatosProyectos.Dato("SELECT Stock FROM MatAlmacen WHERE idMaterial = 1 AND idAlmacen = 1")))
         Assert.Equal("DEVUELTO", BaseDatosProyectos.Dato("SELECT Destino FROM PrsSeguimiento WHERE idPrsLinea = 2"))
+    End Sub
+    <Fact>
+    Public Sub AsignarTodasLasLineasDelPedidoAUnProyectoUnaVez()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     For Each vez In {1, 2}
+                         Dim f As New PREAsignacionProyectos.frmAllToPry(2, "PedVenta", "PedVentaLinea")
+                         f.Show()
+                         Caja(f, "txtIdPry").Text = "2"
+                         Pulsar(f, "TBtnAceptar")
+                         f.Close()
+                     Next
+                 End Sub, avisos)
+        Assert.Equal(3.0, CDbl(BaseDatosProyectos.Dato("SELECT Cantidad FROM RlPryPre WHERE idPedVentaLinea = 3 AND idPryGestion = 2")))
+        Assert.Equal(1, avisos.Count)
+        Assert.Contains("asociada a un proyecto / obra anteriormente", avisos(0))
     End Sub
 End Class
