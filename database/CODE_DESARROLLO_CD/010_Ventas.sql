@@ -195,10 +195,10 @@ GO
 CREATE PROCEDURE PBuscar_clienteActivo @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idCliente, Nombre, RazonSocial FROM Cliente WHERE ISNULL(Activo, 1) = 1 ORDER BY RazonSocial
 GO
-CREATE PROCEDURE PBuscar_clidomicilioespecial @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
+CREATE PROCEDURE PBuscar_clidomicilioespecial @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT CliDomicilio.idCliDomicilio, CliDomicilio.Direccion, CliDomicilio.Poblacion, TipProvincia.DesTipProvincia AS Provincia, CliDomicilio.CP
 FROM CliDomicilio LEFT OUTER JOIN TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia
-WHERE CliDomicilio.idCliente = @idCliente ORDER BY CliDomicilio.idCliDomicilio
+WHERE CliDomicilio.idCliente = @opcional ORDER BY CliDomicilio.idCliDomicilio
 GO
 CREATE PROCEDURE PBuscar_CliDomicilioEnvio @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT CliDomicilio.idCliDomicilio, CliDomicilio.Direccion, CliDomicilio.Poblacion, CliDomicilio.CP

@@ -494,7 +494,10 @@ IF @caso = 'prsanexo'
         LEFT OUTER JOIN TipFirmAut ON PrsAnexo.idTipFirmAut = TipFirmAut.idTipFirmAut
     WHERE PrsAnexo.idPrestamo = @Prestamo ORDER BY PrsAnexo.idPrsAnexo
 IF @caso = 'prslinea'
-    SELECT PrsLinea.*, Almacen.NomAlmacen, TipIva.DesTipIva, TipEstadoPrsLinea.desTipEstadoPrsLinea
+    SELECT PrsLinea.idPrsLinea, PrsLinea.idPrestamo, PrsLinea.Orden, PrsLinea.idMaterial, PrsLinea.idAlmacen, PrsLinea.DesLinea, PrsLinea.Cantidad,
+        PrsLinea.PreUni, PrsLinea.SubTotal, PrsLinea.DescPor, PrsLinea.DescEur, PrsLinea.idTipIva, PrsLinea.IvaEuros, PrsLinea.Total,
+        PrsLinea.Observaciones, PrsLinea.idTipEstadoPrsLinea, PrsLinea.NombreTarifa, PrsLinea.SeguimientoPrecio, PrsLinea.CantPteServir,
+        PrsLinea.CantTrasDev, PrsLinea.FechaDevolucion, PrsLinea.Entrega, Almacen.NomAlmacen, TipIva.DesTipIva, TipEstadoPrsLinea.desTipEstadoPrsLinea
     FROM PrsLinea LEFT OUTER JOIN Almacen ON PrsLinea.idAlmacen = Almacen.idAlmacen LEFT OUTER JOIN TipIva ON PrsLinea.idTipIva = TipIva.idTipIva
         LEFT OUTER JOIN TipEstadoPrsLinea ON PrsLinea.idTipEstadoPrsLinea = TipEstadoPrsLinea.idTipEstadoPrsLinea
     WHERE PrsLinea.idPrestamo = @Prestamo ORDER BY PrsLinea.Orden
@@ -685,4 +688,8 @@ FROM PrsLinea INNER JOIN Prestamo ON PrsLinea.idPrestamo = Prestamo.idPrestamo
     LEFT OUTER JOIN Almacen ON PrsLinea.idAlmacen = Almacen.idAlmacen
 WHERE PrsLinea.CantPteServir > 0
 ORDER BY Prestamo.idPrestamo, PrsLinea.Orden
+GO
+-- The loan line's material search (txtprslinea_3 the id, txtprslinea_5 the description).
+CREATE PROCEDURE PBuscar_mattar @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idMaterial, Descripcion, Referencia FROM Material ORDER BY idMaterial
 GO
