@@ -1220,18 +1220,58 @@ GO
 -- Work orders and their lines, with the columns the code reads (the serials' traceability, 100, joins them).
 CREATE TABLE OrdenTrabajo (
     idOrdenTrabajo INT NOT NULL PRIMARY KEY,
-    idTipEstadoOrdenTrabajo INT NULL,
-    NumOficial NVARCHAR(50) NULL
+    NumOficial NVARCHAR(50) NULL,
+    FechaEntrada DATETIME NULL,
+    idCliente INT NULL,
+    Nombre NVARCHAR(100) NULL,
+    RazonSocial NVARCHAR(200) NULL,
+    idCliContacto INT NULL,
+    TipoContacto NVARCHAR(50) NULL,
+    Contacto NVARCHAR(100) NULL,
+    PreferenciasContacto NVARCHAR(200) NULL,
+    idMaterial INT NULL,
+    Material NVARCHAR(200) NULL,
+    Presupuesto BIT NULL DEFAULT 0,
+    Garantia BIT NULL DEFAULT 0,
+    Taller BIT NULL DEFAULT 0,
+    Externo BIT NULL DEFAULT 0,
+    Revisado BIT NULL DEFAULT 0,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    BaseImponible FLOAT NULL,
+    idTipIva INT NULL DEFAULT 1,
+    IvaEuros FLOAT NULL,
+    Total FLOAT NULL,
+    idCfgContador INT NULL,
+    idTipEstadoOrdenTrabajo INT NULL DEFAULT 1,
+    FechaSalida DATETIME NULL,
+    Mantenimiento BIT NULL DEFAULT 0
 )
 GO
 CREATE TABLE OrdenTrabajoLin (
     idOrdenTrabajoLin INT NOT NULL PRIMARY KEY,
     idOrdenTrabajo INT NULL,
+    Fecha DATETIME NULL,
+    HoraInicio NVARCHAR(10) NULL,
+    HoraFin NVARCHAR(10) NULL,
     idMaterial INT NULL,
+    idCntFacturable INT NULL,
+    DesLinea NVARCHAR(200) NULL,
     Cantidad FLOAT NULL,
-    desLinea NVARCHAR(200) NULL,
-    idAlmacen INT NULL,
+    PreUni FLOAT NULL,
+    SubTotal FLOAT NULL,
+    DescPor FLOAT NULL,
+    DescEur FLOAT NULL,
+    Total FLOAT NULL,
+    Tiempo INT NULL,
+    idPersonal INT NULL,
+    SolucionExterna BIT NULL DEFAULT 0,
+    idProveedor INT NULL,
+    NombreTarifa NVARCHAR(100) NULL,
+    SeguimientoPrecio NVARCHAR(100) NULL,
     idPedVentaLinea INT NULL,
-    Orden INT NULL
+    Orden INT NULL,
+    idAlmacen INT NULL
 )
 GO
