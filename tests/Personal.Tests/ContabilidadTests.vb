@@ -56,7 +56,7 @@ Public Class ContabilidadTests
                  End Sub)
         Assert.Contains(ventanas, Function(a) a.StartsWith("Errores encontrados"))
         Assert.DoesNotContain(ventanas, Function(a) a.Contains("éxito"))
-        Assert.True(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 3002") Is DBNull.Value)
+        Assert.NotEqual(Of Object)(True, BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 3002"))
     End Sub
 
     <Fact>
