@@ -551,7 +551,7 @@ Partial Public Class Material_F_General
     End Sub
 
 
-    Private Sub BtnGenerarCodeBar_Click(sender As Object, e As EventArgs)
+    Private Sub BtnGenerarCodeBar_Click(sender As Object, e As EventArgs) Handles BtnGenerarCodeBar.Click
         Try
             If MessageBox.Show("¿Estas seguro que deseas generar el Código de Barras?", "Codigo Barras", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
                 Dim Prefijo, UltimosNum, CodigoPartEmp, CodigoDD, GenEAN13, UltimoEAN, Codigo_Barra As String

@@ -1,5 +1,6 @@
 ' The record forms of the articles' lists, as the lists open them: the article (099 Material_F_General) with its
-' header bound to Material by column ordinal and its annex tab bound to PMaterial_F_General's columns; the material
+' header bound to Material by column ordinal and its annex tab bound to PMaterial_F_General's columns, and its barcode
+' made from the company's EAN; the material
 ' type (025 MtrTipo_F_General) with a family added on its tab; the characteristic (001 CaracteristicaMaterial_F_General)
 ' with a value added on its carvalor tab.
 Public Class MaterialTests
@@ -94,5 +95,15 @@ Public Class MaterialTests
                      Assert.Equal(5, CInt(mBD.Valor("SELECT Orden FROM CaracteristicaMaterial WHERE idCaracteristicaMaterial = 5001")))
                      Assert.Equal("1,25 mm", mBD.Valor("SELECT Valor FROM CarValor WHERE idCaracteristicaMaterial = 5001").ToString)
                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ElCodigoDeBarrasLlevaElEanDeLaEmpresa()
+        mBD.Ejecutar("UPDATE CfgEmpresa SET EAN = '8412345678'")
+        Dim ficha = Abrir(3)
+        Assert.Equal({"Codigo Barras"}, EtiquetasTests.Responder(DialogResult.Yes, Sub() CType(Caja(ficha, "BtnGenerarCodeBar"), Button).PerformClick()))
+        Dim codigo As String = Caja(ficha, "text_2").Text
+        ficha.Close()
+        Assert.Matches("^84345678[0-9]{5}$", codigo)
     End Sub
 End Class
