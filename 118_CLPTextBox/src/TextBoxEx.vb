@@ -306,14 +306,15 @@ Public Class TextBoxEx
         ' A box must hold a number only where its type (CbTipoTexto) and its format (CbFormat) both say so: forms put
         ' a numeric type or format on boxes that hold text (names, descriptions, notes), and a search (CbBuscarEntidad)
         ' fills a box with its column's text.
-        Dim esNumerica As Boolean = String.IsNullOrEmpty(mBuscarEntidad) AndAlso _
-            Array.IndexOf(New Integer() {TipTexto.Numerico, TipTexto.Entero, TipTexto.SoloNumeros, TipTexto.NumeroPositivo}, CInt(mTipoTexto)) >= 0 AndAlso _
+        Dim soloCifras As Boolean = Array.IndexOf(New Integer() {TipTexto.Numerico, TipTexto.Entero, TipTexto.SoloNumeros, TipTexto.NumeroPositivo}, CInt(mTipoTexto)) >= 0
+        Dim esNumerica As Boolean = String.IsNullOrEmpty(mBuscarEntidad) AndAlso soloCifras AndAlso _
             Array.IndexOf(New Integer() {tbFormats.Entero, tbFormats.Numeric_Sin_Puntos, tbFormats.Decimal, tbFormats.Porcentaje, _
                 tbFormats.Importe, tbFormats.Moneda, tbFormats.Decimal2, tbFormats.Decimal4, tbFormats.XPer_5Dec}, CInt(mFormat)) >= 0
         If esNumerica AndAlso Not LeerNumero(texto, numero) Then Return True
         Select Case CInt(mFormat)
             Case tbFormats.Fecha, tbFormats.Fecha_Larga
-                If Not LeerFecha(texto, fecha) Then Return True
+                ' A box whose type admits only figures (a supplier discount's percentage) cannot be given a date.
+                If Not soloCifras AndAlso Not LeerFecha(texto, fecha) Then Return True
             Case tbFormats.Email
                 If Not System.Text.RegularExpressions.Regex.IsMatch(texto, "^[^@\s]+@[^@\s]+\.[^@\s]+$") Then Return True
         End Select

@@ -139,6 +139,29 @@ CREATE TABLE ProContacto (
 GO
 INSERT INTO ProContacto VALUES (1, 1, 1, '985000001', NULL)
 GO
+-- A supplier's discounts (prodescuento_<n>): from a date, of a type, its percentage and description, applied to the lines or the header.
+CREATE TABLE TipDescuento (
+    idTipDescuento INT NOT NULL PRIMARY KEY,
+    desTipDescuento NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipDescuento (idTipDescuento, desTipDescuento) VALUES (1, 'Pronto pago')
+GO
+INSERT INTO TipDescuento (idTipDescuento, desTipDescuento) VALUES (2, 'Por volumen')
+GO
+CREATE TABLE ProDescuento (
+    idProDescuento INT NOT NULL PRIMARY KEY,
+    idProveedor INT NULL,
+    FechaInicio DATETIME NULL,
+    idTipDescuento INT NULL,
+    Descuento FLOAT NULL,
+    Descripcion NVARCHAR(200) NULL,
+    Lineas BIT NULL DEFAULT 0,
+    Cabecera BIT NULL DEFAULT 0
+)
+GO
+INSERT INTO ProDescuento (idProDescuento, idProveedor, FechaInicio, idTipDescuento, Descuento, Descripcion, Lineas, Cabecera) VALUES (1, 1, '2026-12-01', 2, 5, 'Pedidos de mas de 100 unidades', 1, 0)
+GO
 CREATE TABLE ProIdioma (
     idProIdioma INT NOT NULL PRIMARY KEY,
     idProveedor INT NULL,
@@ -473,6 +496,10 @@ IF @caso = 'rlmatpro'
         RlMatPro.ReferenciaProveedor, RlMatPro.Descuento, Material.Descripcion
     FROM RlMatPro LEFT OUTER JOIN Material ON RlMatPro.idMaterial = Material.idMaterial
     WHERE RlMatPro.idProveedor = @Proveedor ORDER BY RlMatPro.idRlMatPro
+IF @caso = 'prodescuento'
+    SELECT ProDescuento.*, TipDescuento.desTipDescuento
+    FROM ProDescuento LEFT OUTER JOIN TipDescuento ON ProDescuento.idTipDescuento = TipDescuento.idTipDescuento
+    WHERE ProDescuento.idProveedor = @Proveedor ORDER BY ProDescuento.idProDescuento
 GO
 CREATE PROCEDURE PPedCompra_F_General @PedCompra INT, @caso NVARCHAR(50) AS
 IF @caso = 'pedcompralinea'

@@ -2,7 +2,7 @@
 ' (110), the quote request (108) and offer request (106), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
 ' (011), supplier offers -> purchase orders (107), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
 ' invoices (003), the states a deleted receipt gives back to its order (133) and the traceability of an order (093); an order
-' line's projects (077), a purchase invoice's transport and annex and its mail to the supplier (090).
+' line's projects (077), a purchase invoice's transport and annex and its mail to the supplier (090), a supplier's discounts.
 <Collection("BaseDatosCompras")>
 Public Class ComprasTests
 
@@ -52,6 +52,21 @@ Public Class ComprasTests
                      Assert.Equal("Ferreteria Sur", Caja(f, "text_1").Text)
                      Assert.Equal("EN REVISION", Grabar(f, "text_4", "En revision", "SELECT EstadoHomologacion FROM Proveedor WHERE idProveedor = 2"))
                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ProveedorGanaUnDescuentoEnSuPestana()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREProveedor.Proveedor_F_General)(2)
+                     f.TDBGridBTN.Row = 6
+                     GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.TDBGridBTN, EventArgs.Empty})
+                     Assert.Equal("prodescuento", f.tablaRel)
+                     f.NuevaRelacion()
+                     Caja(f, "txtprodescuento_4").Text = "3"
+                     f.GrabarRelacion()
+                     f.Close()
+                 End Sub)
+        Assert.Equal(3.0, CDbl(mBD.Consultar("SELECT Descuento FROM ProDescuento WHERE idProveedor = 2").Rows(0)(0)))
     End Sub
 
     <Fact>
