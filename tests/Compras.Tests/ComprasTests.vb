@@ -34,6 +34,22 @@ Public Class ComprasTests
         Return mBD.Consultar(sql).Rows(0)(0).ToString.ToUpper
     End Function
 
+    ''' <summary>Shows the related table of the list's row on the left, as a click on it does.</summary>
+    Private Shared Sub Pestana(ByVal f As PREFormFicha.FormFicha, ByVal fila As Integer)
+        f.TDBGridBTN.Row = fila
+        GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.TDBGridBTN, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Adds a row to the tab shown with the boxes' values (name, value pairs), as Nuevo reg. and Aceptar do, and closes the form.</summary>
+    Private Shared Sub NuevaFila(ByVal f As PREFormFicha.FormFicha, ParamArray cajas() As String)
+        f.NuevaRelacion()
+        For i As Integer = 0 To cajas.Length - 1 Step 2
+            Caja(f, cajas(i)).Text = cajas(i + 1)
+        Next
+        f.GrabarRelacion()
+        f.Close()
+    End Sub
+
     Private Shared Function Vista(ByVal f As Form) As DevExpress.XtraGrid.Views.Grid.GridView
         Return CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
     End Function
@@ -58,13 +74,9 @@ Public Class ComprasTests
     Public Sub ProveedorGanaUnDescuentoEnSuPestana()
         EnHiloUI(Sub()
                      Dim f = Ficha(Of PREProveedor.Proveedor_F_General)(2)
-                     f.TDBGridBTN.Row = 6
-                     GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.TDBGridBTN, EventArgs.Empty})
+                     Pestana(f, 6)
                      Assert.Equal("prodescuento", f.tablaRel)
-                     f.NuevaRelacion()
-                     Caja(f, "txtprodescuento_4").Text = "3"
-                     f.GrabarRelacion()
-                     f.Close()
+                     NuevaFila(f, "txtprodescuento_4", "3")
                  End Sub)
         Assert.Equal(3.0, CDbl(mBD.Consultar("SELECT Descuento FROM ProDescuento WHERE idProveedor = 2").Rows(0)(0)))
     End Sub
@@ -106,12 +118,7 @@ Public Class ComprasTests
     <Fact>
     Public Sub PeticionDeOfertaGanaUnaLineaConSuCantidad()
         EnHiloUI(Sub()
-                     Dim f = Ficha(Of PREPetOferta.PetOferta_F_General)(2)
-                     f.NuevaRelacion()
-                     Caja(f, "txtpetofertalin_6").Text = "Martillo"
-                     Caja(f, "txtpetofertalin_28").Text = "4"
-                     f.GrabarRelacion()
-                     f.Close()
+                     NuevaFila(Ficha(Of PREPetOferta.PetOferta_F_General)(2), "txtpetofertalin_6", "Martillo", "txtpetofertalin_28", "4")
                  End Sub)
         Assert.Equal(4.0, CDbl(mBD.Consultar("SELECT Cantidad FROM PetOfertaLin WHERE idPetOferta = 2 AND Descripcion = 'Martillo'").Rows(0)(0)))
     End Sub
@@ -331,18 +338,11 @@ Public Class ComprasTests
     Public Sub FacturaDeCompraMuestraSuAnexoYGrabaOtroTransporte()
         EnHiloUI(Sub()
                      Dim f = Ficha(Of PREFaCompra.FaCompra_F_General)(1)
-                     Dim pestana = Sub(fila As Integer)
-                                       f.TDBGridBTN.Row = fila
-                                       GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.TDBGridBTN, EventArgs.Empty})
-                                   End Sub
-                     pestana(2)
+                     Pestana(f, 2)
                      Assert.Equal("Entregado en el almacen central", Caja(f, "txtfacompraanexo_5").Text)
-                     pestana(1)
+                     Pestana(f, 1)
                      Assert.Equal("Transportes Rapidos", Caja(f, "txtfacompratransporte_4").Text)
-                     f.NuevaRelacion()
-                     Caja(f, "txtfacompratransporte_4").Text = "Portes Norte"
-                     f.GrabarRelacion()
-                     f.Close()
+                     NuevaFila(f, "txtfacompratransporte_4", "Portes Norte")
                  End Sub)
         Assert.Equal(2, mBD.Consultar("SELECT Nombre FROM FaCompraTransporte WHERE idFaCompra = 1").Rows.Count)
     End Sub
