@@ -312,12 +312,13 @@ Public Class TextBoxEx
         ' A box must hold a number only where its type (CbTipoTexto) and its format (CbFormat) both say so: forms put
         ' a numeric type or format on boxes that hold text (names, descriptions, notes), and a search (CbBuscarEntidad)
         ' fills a box with its column's text.
-        Dim esNumerica As Boolean = String.IsNullOrEmpty(mBuscarEntidad) AndAlso _
-            Array.IndexOf(TiposNumericos, Tipo()) >= 0 AndAlso Array.IndexOf(FormatosNumericos, Formato()) >= 0
+        Dim soloCifras As Boolean = Array.IndexOf(TiposNumericos, Tipo()) >= 0
+        Dim esNumerica As Boolean = String.IsNullOrEmpty(mBuscarEntidad) AndAlso soloCifras AndAlso Array.IndexOf(FormatosNumericos, Formato()) >= 0
         If esNumerica AndAlso Not LeerNumero(texto, numero) Then Return True
         Select Case Formato()
             Case tbFormats.Fecha, tbFormats.Fecha_Larga
-                If Not LeerFecha(texto, fecha) Then Return True
+                ' A box whose type admits only figures (a supplier discount's percentage) cannot be given a date.
+                If Not soloCifras AndAlso Not LeerFecha(texto, fecha) Then Return True
             Case tbFormats.Email
                 If Not System.Text.RegularExpressions.Regex.IsMatch(texto, "^[^@\s]+@[^@\s]+\.[^@\s]+$") Then Return True
         End Select
