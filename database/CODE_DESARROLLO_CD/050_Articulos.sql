@@ -273,7 +273,14 @@ GO
 CREATE PROCEDURE PBuscar_proveedortaller @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idProveedor, RazonSocial FROM Proveedor ORDER BY RazonSocial
 GO
+-- The suppliers of material @opcional; the forms that ask for @caso MATERIAL (a customer's prices, a price list's
+-- lines) read them behind the relation's own id.
 CREATE PROCEDURE PBuscar_RLMatPro @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+IF @caso = 'MATERIAL'
+    SELECT RlMatPro.idRlMatPro, Proveedor.idProveedor, Proveedor.RazonSocial, RlMatPro.Precio, RlMatPro.Descuento
+    FROM RlMatPro INNER JOIN Proveedor ON RlMatPro.idProveedor = Proveedor.idProveedor
+    WHERE RlMatPro.idMaterial = @opcional ORDER BY Proveedor.RazonSocial
+ELSE
 SELECT Proveedor.idProveedor, Proveedor.RazonSocial, RlMatPro.Precio, RlMatPro.Descuento
 FROM RlMatPro INNER JOIN Proveedor ON RlMatPro.idProveedor = Proveedor.idProveedor
 WHERE RlMatPro.idMaterial = @opcional ORDER BY Proveedor.RazonSocial
