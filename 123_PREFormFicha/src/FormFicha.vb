@@ -303,6 +303,7 @@ Public Class FormFicha
         Try
             If dt.Rows.Count > 0 AndAlso TDBGrid1.Row >= 0 AndAlso TDBGrid1.Row < dt.Rows.Count Then
                 idTablaRel = dt.Rows(TDBGrid1.Row)(0).ToString
+                Me.BindingContext(TDBGrid1.DataSource).Position = TDBGrid1.Row
                 mNegFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, True, False)
             End If
         Catch ex As Exception

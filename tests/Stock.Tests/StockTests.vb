@@ -363,4 +363,17 @@ Public Class StockTests
         Assert.Equal({"PI-0001", "TIENDA2"}, {envio("NumPedidoInterno").ToString, envio("NombreDestino").ToString})
         Assert.Equal(10.0, CDbl(Tabla("SELECT Cantidad FROM EnvioInternoLinea WHERE idEnvioInterno = @p0 AND idMaterial = 1", envio("idEnvioInterno")).Rows(0)(0)))
     End Sub
+
+    <Fact>
+    Public Sub TarifaEditaLaLineaElegidaEnSuRejilla()
+        Dim descripcion As String = Nothing
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of EvdeLia.Tarifa_F_General)(6000)
+                     f.TDBGrid1.Row = 1
+                     f.editarRelacion()
+                     descripcion = Caja(Of TextBox)(f, "txttarlineas_3").Text
+                     f.Close()
+                 End Sub)
+        Assert.Equal("Llave inglesa", descripcion)
+    End Sub
 End Class
