@@ -5,7 +5,7 @@ CREATE TABLE Personal (
     Nombre NVARCHAR(100) NULL,
     Apellido1 NVARCHAR(100) NULL,
     Apellido2 NVARCHAR(100) NULL,
-    PredeterminadoTPV BIT NULL,
+    PredeterminadoTPV BIT NULL DEFAULT 0,
     idTipEstadoPersonal INT NULL
 )
 GO
@@ -60,7 +60,8 @@ CREATE TABLE TipIva (
     idTipIva INT NOT NULL PRIMARY KEY,
     DesTipIva NVARCHAR(50) NULL,
     ValorReal FLOAT NULL,
-    RE FLOAT NULL
+    RE FLOAT NULL,
+    CCIVACompra NVARCHAR(50) NULL
 )
 GO
 INSERT INTO TipIva (idTipIva, DesTipIva, ValorReal, RE) VALUES (0, '', 0, 0)
@@ -974,7 +975,8 @@ GO
 CREATE TABLE TipIRPF (
     idTipIRPF INT NOT NULL PRIMARY KEY,
     DesTipIRPF NVARCHAR(50) NULL,
-    ValorReal FLOAT NULL
+    ValorReal FLOAT NULL,
+    CCCompra NVARCHAR(50) NULL
 )
 GO
 INSERT INTO TipIRPF (idTipIRPF, DesTipIRPF, ValorReal) VALUES (0, '', 0)

@@ -19,3 +19,8 @@ UPDATE EmpContabilidad SET DirRutaConta = '/tmp/contabilidad', ccventas = '70000
 GO
 UPDATE CliAnexo SET CCCliente = '43000001', CCVentas = '70000001' WHERE idCliAnexo = 1
 GO
+-- The purchase VAT and withholding accounts of each type, which the Golden purchases export checks before it writes.
+UPDATE TipIva SET CCIVACompra = '47200000'
+GO
+UPDATE TipIRPF SET CCCompra = '47510000'
+GO

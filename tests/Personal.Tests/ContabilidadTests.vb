@@ -64,16 +64,98 @@ Public Class ContabilidadTests
         Dim carpeta As String = Path.Combine(Path.GetTempPath(), "contaplus" & Date.Now.ToString("HHmmssfff"))
         BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "UPDATE CfgEmpresa SET DirRutaConta = @p0", carpeta)
         ' The rows a sales invoices' screen would hand over (the program has none for this export).
-        Dim facturas As DataTable = mBD.Consultar("SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial AS Cliente, " &
-            "FaVenta.RazonSocial AS [Razon Social], CliAnexo.Identificacion AS CIF, ISNULL(FaVenta.Direccion, '') AS domicilio, ISNULL(FaVenta.Poblacion, '') AS Poblacion, " &
-            "ISNULL(FaVenta.Provincia, '') AS Provincia, ISNULL(FaVenta.CP, '') AS CP, CliAnexo.CCCliente, CliAnexo.CCVentas, CliAnexo.CCVentas AS CCVenta, 'Ventas' AS DesCCVentas, '47700000' AS CCIVAVenta, " &
-            "FaVenta.Total AS [Total Factura], FaVenta.BaseImponible, FaVenta.IvaEuros AS [IVA €], 0 AS IRPFEur, TipIva.ValorReal AS TipoIVA, 0 AS ValorReal " &
-            "FROM FaVenta INNER JOIN CliAnexo ON CliAnexo.idCliente = FaVenta.idCliente LEFT OUTER JOIN TipIva ON FaVenta.idTipIva = TipIva.idTipIva " &
-            "WHERE FaVenta.idFaVenta = @p0", 3003)
+        Dim facturas As DataTable = Ventas(3003)
         EnHiloUI(Sub() Call New NEGExportarContabilidad.SPContaPlus2009Release07().ExportarAContaplus2009(facturas))
         Dim diario As String = File.ReadAllText(Directory.GetFiles(carpeta, "SPConta2009_Diario*").Single())
         Assert.Contains("43000001", diario)
         Assert.Contains("FV-0003", diario)
         Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 3003")))
+    End Sub
+    ''' <summary>The rows a sales invoices' screen would hand the exports (the program has none for these).</summary>
+    Private Function Ventas(ByVal id As Integer) As DataTable
+        Return mBD.Consultar("SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial AS Cliente, FaVenta.RazonSocial AS Nombre, " &
+            "FaVenta.RazonSocial AS [Razon Social], FaVenta.RazonSocial AS Residente, CliAnexo.Identificacion AS CIF, CliAnexo.Identificacion AS NIF, ISNULL(FaVenta.Direccion, '') AS domicilio, ISNULL(FaVenta.Poblacion, '') AS Poblacion, " &
+            "ISNULL(FaVenta.Provincia, '') AS Provincia, ISNULL(FaVenta.CP, '') AS CP, CliAnexo.CCCliente, CliAnexo.CCCliente AS CCResidente, CliAnexo.CCVentas, CliAnexo.CCVentas AS CCVenta, CliAnexo.CCVentas AS CC705Res, 'Ventas' AS DesCCVentas, " &
+            "'47700000' AS CCIVAVenta, '47700000' AS CCVentaIVA, FaVenta.Total AS [Total Factura], FaVenta.Total, FaVenta.BaseImponible, FaVenta.IvaEuros AS [IVA €], 0 AS IRPFEur, TipIva.ValorReal AS TipoIVA, 0 AS ValorReal " &
+            "FROM FaVenta INNER JOIN CliAnexo ON CliAnexo.idCliente = FaVenta.idCliente LEFT OUTER JOIN TipIva ON FaVenta.idTipIva = TipIva.idTipIva " &
+            "WHERE FaVenta.idFaVenta = @p0", id)
+    End Function
+
+    ''' <summary>The rows a purchase invoices' screen would hand the exports (the program has none for these).</summary>
+    Private Function Compras(ByVal id As Integer) As DataTable
+        Return mBD.Consultar("SELECT FaCompra.idFaCompra, FaCompra.NumOficial, FaCompra.Fecha, FaCompra.RazonSocial AS Proveedor, FaCompra.RazonSocial AS [Razon Social], " &
+            "ProAnexo.OpcionIdentificacion AS CIF, '' AS domicilio, '' AS Poblacion, '' AS Provincia, '' AS CP, FaCompra.BaseImponible, TipIva.ValorReal AS TipoIVA, " &
+            "FaCompra.IVAEuros AS [IVA €], FaCompra.Total AS [Total Factura], ProAnexo.CCCompras, ProAnexo.CCCompras AS CCCompra, ProAnexo.CCProveedor, " &
+            "'47200000' AS CCIVACompra, 0 AS IRPFEur, TipIva.ValorReal, 0 AS RecargEquivPor, FaCompra.idTipIva " &
+            "FROM FaCompra INNER JOIN ProAnexo ON ProAnexo.idProveedor = FaCompra.idProveedor LEFT OUTER JOIN TipIva ON FaCompra.idTipIva = TipIva.idTipIva " &
+            "WHERE FaCompra.idFaCompra = @p0", id)
+    End Function
+
+    ''' <summary>A new folder for the export's files, as CfgEmpresa (and CfgResidencia) point at it; the supplier's accounts.</summary>
+    Private Shared Function Carpeta(ByVal nombre As String) As String
+        Dim ruta As String = Path.Combine(Path.GetTempPath(), nombre & Date.Now.ToString("HHmmssfff"))
+        Directory.CreateDirectory(ruta)
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "UPDATE CfgEmpresa SET DirRutaConta = @p0, CCCompras = '60000000', DesCCCompras = 'Compras'", ruta)
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "UPDATE CfgResidencia SET DirRutaConta = @p0", ruta)
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "UPDATE ProAnexo SET OpcionIdentificacion = 'B27000002', CCProveedor = '40000002', CCCompras = '60000002' WHERE idProveedor = 2")
+        Return ruta
+    End Function
+
+    <Fact>
+    Public Sub ContaPlus2008VentasYComprasEscribenDiarioYSubcuentas()
+        Dim ruta As String = Carpeta("contaplus2008")
+        EnHiloUI(Sub()
+                     Call New NEGExportarContabilidad.SPContaPlus2008().ExportarAContaplus2008(Ventas(3003))
+                     Call New NEGExportarContabilidad.SPContaPlus2008Compra().ExportarAContaplus2008(Compras(1))
+                 End Sub)
+        Assert.Contains("FV-0003", File.ReadAllText(Directory.GetFiles(ruta, "SPConta2008_Diario*").Single()))
+        Assert.Contains("40000002", File.ReadAllText(Directory.GetFiles(ruta, "SPConta2008_XDiario_*").Single()))
+        Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaCompra WHERE idFaCompra = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub ContaPlus2009ComprasEscribeElDiarioDelProveedor()
+        Dim ruta As String = Carpeta("contaplus2009c")
+        EnHiloUI(Sub() Call New NEGExportarContabilidad.SPContaPlus2009Release07Compra().ExportarAContaplus2009(Compras(1)))
+        Assert.Contains("40000002", File.ReadAllText(Directory.GetFiles(ruta, "SPConta2009_XDiario_*").Single()))
+    End Sub
+
+    <Fact>
+    Public Sub GoldenComprasEscribeLaFacturaDelProveedor()
+        Dim ruta As String = Carpeta("goldencompra")
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "UPDATE EmpContabilidad SET DirRutaConta = @p0", ruta)
+        Dim golden As New NEGExportarContabilidad.GoldenCompra
+        Assert.Empty(golden.ComprobarDtFilasSeleccionadas(Compras(1)).Rows)
+        EnHiloUI(Sub() golden.ExportarAGolden(Compras(1), "COMPRAS"))
+        Assert.Contains("FC00001", File.ReadAllText(Path.Combine(ruta, "ICOMPRAS.FAC")))
+        Assert.Contains("40000002", File.ReadAllText(Path.Combine(ruta, "ICOMPRAS.CUE")))
+    End Sub
+
+    <Fact>
+    Public Sub TelmeToYVisualContaEscribenSusFicheros()  ' 066 TelmeTo and VisualConta, 073 NEGVisualConta
+        Dim ruta As String = Carpeta("telmeto")
+        EnHiloUI(Sub()
+                     Call New NEGExportarContabilidad.TelmeTo().ExportarATelmeTo(Ventas(3002))
+                     Call New NEGExportarContabilidad.VisualConta().ExportarAVisualConta(Ventas(3003), "VISUAL")
+                     ' 073's copy puts the file name right after the folder, as a folder ending in \ gives it.
+                     BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "UPDATE CfgResidencia SET DirRutaConta = @p0", ruta & "\")
+                     Call New NEGVisualConta.General().ExportarAVisualConta(Ventas(3003), "VISUAL73")
+                 End Sub)
+        Assert.Contains("|FV-0002|", File.ReadAllText(Path.Combine(ruta, "STI_Apuntes.txt")))
+        Assert.Contains("FV-0003", File.ReadAllText(Path.Combine(ruta, "IVISUAL.VEN")))
+        Assert.Contains("FV-0003", File.ReadAllText(Path.Combine(ruta, "IVISUAL73.FAC")))
+    End Sub
+    ''' <summary>The TelmeTo settings (001 CfgTelmeTo, the lookup tables' form): no menu entry, button or case of the
+    ''' main window opens it (a type 2/7 entry casts to a list, 5/3 and 10 load DLLEXTERNAS), so it is shown as a class.</summary>
+    <Fact>
+    Public Sub AjustesTelmeToMuestranLasTablasTip()
+        EnHiloUI(Sub()
+                     Using f As New EvdeLia.CfgTelmeTo
+                         f.Show()
+                         Application.DoEvents()
+                         Assert.StartsWith("Tip", f.tablaRel, StringComparison.OrdinalIgnoreCase)
+                         Assert.NotEmpty(CType(f.TDBGrid1.DataSource, DataTable).Rows)
+                     End Using
+                 End Sub)
     End Sub
 End Class

@@ -2,8 +2,8 @@
 ''' The record forms of area 080 as the main window opens them from their lists (estado modificar, idTabla,
 ''' CargaFormulario): the staff member (105 Personal_F_General), the course (001 Curso_F_General), the job position
 ''' (042 Puesto_F_General), the process (046 SegProceso_F_General), the quality record (001 ContRegCalidad_F_General);
-''' the quality staff grid (057 CalidadPersonal), the internal audits' list (001 AuditInt_T_General),
-''' the improvement action (010 AccMejora_F_General).
+''' the quality staff grid (057 CalidadPersonal), the internal audits' list (001 AuditInt_T_General) and its record form,
+''' the improvement action (010 AccMejora_F_General); the staff helpers (031 NEGPersonal).
 ''' </summary>
 <Collection("BaseDatosPersonal")>
 Public Class FichasTests
@@ -122,7 +122,14 @@ Public Class FichasTests
                          Assert.Equal(2, vista.RowCount)
                          Assert.Equal("Andres Soto", vista.GetRowCellValue(1, "Auditor"))
                      End Using
+                     ' The record form the list opens by name (AuditInt_F_General).
+                     Dim ficha = Abrir(New EvdeLia.AuditInt_F_General, 8001, mBD.Seguridad())
+                     Assert.Equal("Taller", Caja(ficha, "text_2").Text)
+                     Caja(ficha, "text_3").Text = "Calibración de equipos"
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
                  End Sub)
+        Assert.Equal("Calibración de equipos", BaseDatosPersonal.Dato("SELECT Descripcion FROM AuditInt WHERE idAuditInt = 8001"))
     End Sub
 
     <Fact>
@@ -139,5 +146,17 @@ Public Class FichasTests
                      Assert.Equal("Soto", Caja(ficha, "personal_2").Text)
                      ficha.Close()
                  End Sub)
+    End Sub
+
+    ''' <summary>031 NEGPersonal's helpers, which no form of the program calls.</summary>
+    <Fact>
+    Public Sub AyudasDePersonalLetraDelDniEdadYDias()
+        Dim ayuda As New NEGPersonal.General(1, 0)
+        Assert.Equal("Z", ayuda.DevolverLetraDNI(12345678))
+        Assert.Equal(Date.Today.Year - 1990, ayuda.CalcularEdad(New Date(1990, 1, 1)))
+        Assert.Equal(-9, ayuda.CalculoDiasEntreFechas(New Date(2026, 12, 10), New Date(2026, 12, 1)))
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "UPDATE PerAnexo SET Fecha = @p0 WHERE idPersonal = 1", New Date(1990, 1, 1))
+        ayuda.ActulizarEdadPersonal()
+        Assert.Equal(CDbl(Date.Today.Year - 1990), CDbl(BaseDatosPersonal.Dato("SELECT Edad FROM PerAnexo WHERE idPersonal = 1")))
     End Sub
 End Class
