@@ -558,7 +558,7 @@ Public Class PREPartesTrabajo2
             Else
                 Dim idtiptarea As Integer = CInt(valorTipTarea)
 
-                frmBuscar = New PREHerramientaBuscar.FRMBuscar("desTarea", "IDTarea", " SELECT * FROM tarea WHERE idTipTarea=" & idtiptarea, "", "", Nothing)
+                frmBuscar = New PREHerramientaBuscar.FRMBuscar("IDTarea", "desTarea", " SELECT * FROM tarea WHERE idTipTarea=" & idtiptarea, "", "", Nothing)
                 frmBuscar.ShowDialog(Me)
 
                 If frmBuscar.DevolverColID <> "" Then
@@ -575,7 +575,7 @@ Public Class PREPartesTrabajo2
 
     Public Sub ButtonEdit_Pry_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
         Try
-            frmBuscar = New PREHerramientaBuscar.FRMBuscar("Nombre", "IDPryGestion", " SELECT IDPryGestion, NumOficial, Nombre FROM PryGestion ", "Nombre", "", Nothing)
+            frmBuscar = New PREHerramientaBuscar.FRMBuscar("IDPryGestion", "NumOficial", " SELECT IDPryGestion, NumOficial, Nombre FROM PryGestion ", "Nombre", "", Nothing)
             frmBuscar.ShowDialog(Me)
             If frmBuscar.DevolverColID <> "" Then
 
@@ -592,7 +592,7 @@ Public Class PREPartesTrabajo2
 
     Public Sub ButtonEdit_Personal_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
         Try
-            frmBuscar = New PREHerramientaBuscar.FRMBuscar("Nombre", "IDPersonal", " SELECT idPersonal, Personal.Nombre + ' ' + Personal.Apellido1 + ' ' + Personal.Apellido2 AS Personal FROM Personal ", "", "", Nothing)
+            frmBuscar = New PREHerramientaBuscar.FRMBuscar("IDPersonal", "Personal", " SELECT idPersonal, Personal.Nombre + ' ' + Personal.Apellido1 + ' ' + Personal.Apellido2 AS Personal FROM Personal ", "", "", Nothing)
             frmBuscar.ShowDialog(Me)
             If frmBuscar.DevolverColID <> "" Then
 

@@ -530,7 +530,7 @@ GO
 CREATE PROCEDURE PParteTrabajo2_T_General @fecha DATETIME, @idPersonal INT, @opcion NVARCHAR(10) AS
 SELECT ParteTrabajo.idParteTrabajo, ParteTrabajo.Fecha, ParteTrabajo.idPersonal,
     Personal.Nombre + ' ' + Personal.Apellido1 + ' ' + ISNULL(Personal.Apellido2, '') AS Personal,
-    ParteTrabajo.idPryGestion, PryGestion.Nombre AS Proyecto, ParteTrabajo.idTipTarea, TipTarea.desTipTarea,
+    ParteTrabajo.idPryGestion, PryGestion.Nombre, ParteTrabajo.idTipTarea, TipTarea.desTipTarea,
     ParteTrabajo.idTarea, Tarea.desTarea, ParteTrabajo.Horas, ParteTrabajo.TotalHorasExtra
 FROM ParteTrabajo LEFT OUTER JOIN Personal ON ParteTrabajo.idPersonal = Personal.idPersonal
     LEFT OUTER JOIN PryGestion ON ParteTrabajo.idPryGestion = PryGestion.idPryGestion

@@ -176,6 +176,7 @@ Public Class ProyectosTests
                      f.Close()
                  End Sub, avisos)
         Assert.Equal(CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM ParteTrabajo")), filas)
+        Assert.Empty(avisos)
         Assert.Equal("NO DEFINIDO", BaseDatosProyectos.Dato("SELECT Tarea.desTarea FROM Tarea INNER JOIN TipTarea ON Tarea.idTipTarea = TipTarea.idTipTarea WHERE TipTarea.desTipTarea = @p0", "Pintura"))
     End Sub
     ''' <summary>Ticks the action form's rows whose column has one of the values.</summary>

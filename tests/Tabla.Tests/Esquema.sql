@@ -64,11 +64,9 @@ INSERT INTO Cliente (idCliente, RazonSocial) VALUES (1, 'Talleres Gil')
 GO
 INSERT INTO Cliente (idCliente, RazonSocial) VALUES (2, 'Construcciones Vega')
 GO
-IF EXISTS (SELECT * FROM sysobjects WHERE name='CfgCampo') DROP TABLE CfgCampo
+CREATE TABLE TABLAPRUEBA_CS.dbo.CfgCampo (idCfgCampo INT NOT NULL PRIMARY KEY, NombreInterno NVARCHAR(100) NULL)
 GO
-CREATE TABLE CfgCampo (idCfgCampo INT NOT NULL PRIMARY KEY, NombreInterno NVARCHAR(100) NULL)
-GO
-INSERT INTO CfgCampo (idCfgCampo, NombreInterno) VALUES (12, 'opAlCompraCab_T_General')
+INSERT INTO TABLAPRUEBA_CS.dbo.CfgCampo (idCfgCampo, NombreInterno) VALUES (12, 'opAlVenta_T_General')
 GO
 IF EXISTS (SELECT * FROM sysobjects WHERE name='CfgParametro') DROP TABLE CfgParametro
 GO
