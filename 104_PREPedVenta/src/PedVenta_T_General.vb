@@ -954,7 +954,7 @@ Public Class PedVenta_T_General
                 ' The annex author comes from the logged-in user's CFGUSUARIO row, not from the
                 ' copied annex. If that row is missing, idPersonalAnexoAnt stays 0 and no
                 ' incidence is recorded. A null idPersonal gives -1 and is reported.
-                dtUsuario = fichasGeneral.EjecutarSelect("SELECT * FROM CFGUSUARIO WHERE IDCFGUSUARIO=" & idUsuario, Global.NEGGeneral.General.tipoAcceso.Usuario)
+                dtUsuario = fichasGeneral.EjecutarSelect("SELECT * FROM CFGUSUARIO WHERE IDCFGUSUARIO=" & idUsuario, Global.NEGGeneral.General.tipoAcceso.Configuracion)
 
                 If dtUsuario.Rows.Count > 0 Then
                     If Not IsDBNull(dtUsuario.Rows(0).Item("idPersonal")) Then

@@ -205,6 +205,9 @@ Public Class VentasTests
         Dim nuevo As Integer = CInt(mBD.Valor("SELECT MAX(idPedVenta) FROM PedVenta"))
         Assert.Equal("Construcciones Lema S.L.", mBD.Valor("SELECT RazonSocial FROM PedVenta WHERE idPedVenta = " & nuevo).ToString)
         Assert.Equal(2, CInt(mBD.Valor("SELECT COUNT(*) FROM PedVentaLinea WHERE idPedVenta = " & nuevo)))
+        ' The copy's annex records the user's staff member (CfgUsuario 1, in the security database).
+        Assert.DoesNotContain(avisos, Function(t) t.StartsWith("EjecutarSelect"))
+        Assert.Equal(1, CInt(mBD.Valor("SELECT idPersonal FROM PedVentaAnexo WHERE idPedVenta = " & nuevo)))
     End Sub
 
     <Fact>
