@@ -440,8 +440,8 @@ Partial Public Class Presupuesto_F_General
         Dim dt As New DataTable
 
         Try
-            ' The lookup uses Consulta access, while the rest of the form uses Financieros.
-            dt = NegFicha.EjecutarSelect("SELECT * FROM cfgUsuario WHERE idcfgUsuario=" & idUsuario, Global.NEGGeneral.General.tipoAcceso.Consulta)
+            ' The user's staff member, from CfgUsuario in the security database.
+            dt = NegFicha.EjecutarSelect("SELECT * FROM cfgUsuario WHERE idcfgUsuario=" & idUsuario, Global.NEGGeneral.General.tipoAcceso.Configuracion)
 
             If dt.Rows.Count > 0 Then
                 If Not IsDBNull(dt.Rows(0).Item("idPersonal")) Then

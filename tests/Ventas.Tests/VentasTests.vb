@@ -180,6 +180,20 @@ Public Class VentasTests
         Assert.Equal(8000, CInt(fila("idPersonalAlmacen")))
     End Sub
 
+    ''' <summary>A copy made from the quote's record form (+ Utilidades): its annex is the user's staff member's.</summary>
+    <Fact>
+    Public Sub LaCopiaDesdeLaFichaLlevaElAnexoDelUsuario()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(Of PREPresupuesto.Presupuesto_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 1)
+                     Llamar(ficha, "ReplicarPresupuesto", True, True, 1)
+                     ficha.Close()
+                 End Sub, avisos)
+        Assert.DoesNotContain(avisos, Function(t) t.StartsWith("EjecutarSelect"))
+        Dim nueva As Integer = CInt(mBD.Valor("SELECT MAX(idPresupuesto) FROM Presupuesto"))
+        Assert.Equal(1, CInt(mBD.Valor("SELECT idPersonal FROM PreAnexo WHERE idPresupuesto = " & nueva)))
+    End Sub
+
     <Fact>
     Public Sub LaFichaDelPedidoMuestraCabeceraYLineas()
         EnHiloUI(Sub()
