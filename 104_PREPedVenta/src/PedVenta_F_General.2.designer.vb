@@ -259,9 +259,9 @@ Partial Public Class PedVenta_F_General
         Me.BtnBuscarPry.Values.Text = ""
         'BtnUnidades
         '
-        Me.BtnUnidades.Location = New System.Drawing.Point(524, 19)
+        Me.BtnUnidades.Location = New System.Drawing.Point(522, 43)
         Me.BtnUnidades.Name = "BtnUnidades"
-        Me.BtnUnidades.Size = New System.Drawing.Size(43, 24)
+        Me.BtnUnidades.Size = New System.Drawing.Size(43, 16)
         Me.BtnUnidades.StateCommon.Content.ShortText.Color1 = System.Drawing.SystemColors.Desktop
         Me.BtnUnidades.StateCommon.Content.ShortText.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.Solid
         Me.BtnUnidades.StateCommon.Content.ShortText.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

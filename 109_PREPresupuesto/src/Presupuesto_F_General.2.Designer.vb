@@ -334,7 +334,7 @@ Partial Class Presupuesto_F_General
         '
         'BtnUnidades
         '
-        Me.BtnUnidades.Location = New System.Drawing.Point(539, 24)
+        Me.BtnUnidades.Location = New System.Drawing.Point(528, 45)
         Me.BtnUnidades.Name = "BtnUnidades"
         Me.BtnUnidades.Size = New System.Drawing.Size(28, 18)
         Me.BtnUnidades.StateCommon.Content.ShortText.Color1 = System.Drawing.SystemColors.Desktop
