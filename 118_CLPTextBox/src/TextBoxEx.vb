@@ -190,7 +190,7 @@ Public Class TextBoxEx
                         Else
                             e.KeyChar = mDecSeparator
                         End If
-                    ElseIf c = "-"c AndAlso mTipoTexto = TipTexto.Numerico Then
+                    ElseIf c = "-"c AndAlso Tipo() = TipTexto.Numerico Then
                         e.Handled = Not PuedeSigno()
                     Else
                         e.Handled = Not Char.IsDigit(c)
@@ -332,7 +332,8 @@ Public Class TextBoxEx
     ''' <summary>
     ''' Las fichas ponen a veces un tipo o formato de número o fecha a cajas enlazadas (por el índice de su Tag) a una
     ''' columna de texto, como el nombre o la matrícula del transporte: esas cajas admiten y guardan cualquier texto.
-    ''' Una caja de formato numérico enlazada a una columna entera se escribe sin decimales, que es lo que la columna lee.
+    ''' Una caja de formato numérico enlazada a una columna entera se escribe sin decimales, que es lo que la columna lee;
+    ''' una de tipo entero o de solo cifras enlazada a una columna de decimales (el precio de una línea) admite la coma decimal.
     ''' </summary>
     Private Function TipoColumna() As Type
         Dim enlace As Binding = Me.DataBindings("Text")
@@ -343,7 +344,12 @@ Public Class TextBoxEx
     End Function
 
     Private Function Tipo() As Integer
-        If (Array.IndexOf(TiposNumericos, CInt(mTipoTexto)) >= 0 OrElse mTipoTexto = TipTexto.Fecha) AndAlso TipoColumna() Is GetType(String) Then Return TipTexto.Normal
+        Dim columna As Type = TipoColumna()
+        If (Array.IndexOf(TiposNumericos, CInt(mTipoTexto)) >= 0 OrElse mTipoTexto = TipTexto.Fecha) AndAlso columna Is GetType(String) Then Return TipTexto.Normal
+        If columna Is GetType(Double) OrElse columna Is GetType(Decimal) OrElse columna Is GetType(Single) Then
+            If mTipoTexto = TipTexto.Entero Then Return TipTexto.Numerico
+            If mTipoTexto = TipTexto.SoloNumeros Then Return TipTexto.NumeroPositivo
+        End If
         Return mTipoTexto
     End Function
 

@@ -62,15 +62,19 @@ Public Class TextBoxExTests
     End Sub
 
     ' A record form binds each box to a column of its relation's rows by the index in its Tag; the designers put a
-    ' number's type and format on boxes of text columns (a carrier's name) and a two-decimal format on integer ones.
+    ' number's type and format on boxes of text columns (a carrier's name) and a two-decimal format on integer ones, and a
+    ' type of whole figures on a line's price or discount, a FLOAT column (price list line, delivery note line).
     <Theory>
-    <InlineData(GetType(String), "Juan 1234", "Juan 1234")>
-    <InlineData(GetType(Integer), "100", "100")>
-    Public Sub LaCajaEnlazadaEscribeLoQueLeeSuColumna(ByVal tipoColumna As Type, ByVal tecleado As String, ByVal esperado As String)
+    <InlineData(GetType(String), CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, "Juan 1234", "Juan 1234")>
+    <InlineData(GetType(Integer), CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, "100", "100")>
+    <InlineData(GetType(Double), CLPTextBox.TipTexto.Numeros_enteros, CLPTextBox.tbFormats.dec2enteros, "13,5", "13,5")>
+    <InlineData(GetType(Double), CLPTextBox.TipTexto.Entero_Positivo, CLPTextBox.tbFormats.Porcentaje, "-0,75", "0,75")>
+    Public Sub LaCajaEnlazadaEscribeLoQueLeeSuColumna(ByVal tipoColumna As Type, ByVal tipo As CLPTextBox.TipTexto, ByVal formato As CLPTextBox.tbFormats, _
+                                                      ByVal tecleado As String, ByVal esperado As String)
         Dim filas As New DataTable
         filas.Columns.Add("Valor", tipoColumna)
         filas.Rows.Add(filas.NewRow())
-        Dim caja As New CajaTexto With {.CbTipoTexto = CLPTextBox.TipTexto.Numerico, .CbFormat = CLPTextBox.tbFormats.Moneda, .CbDecSeparator = ","c}
+        Dim caja As New CajaTexto With {.CbTipoTexto = tipo, .CbFormat = formato, .CbDecimals = 2, .CbDecSeparator = ","c}
         Dim siguiente As New CLPTextBox.TextBoxEx With {.Top = 30}
         Using f As Form = Ficha(caja, siguiente)
             caja.DataBindings.Add("Text", filas, "Valor")
