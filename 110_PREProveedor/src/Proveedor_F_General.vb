@@ -453,6 +453,9 @@ Partial Public Class Proveedor_F_General
 
     Private Sub Proveedor_F_General_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         tipoFormularioFicha = "normal"
+        ' The evaluator's surname boxes that EstadoCajasCritPrincipal shows and hides: declared, never created.
+        personal_2 = New CLPTextBox.TextBoxEx
+        personal_3 = New CLPTextBox.TextBoxEx
         ''Actualizamos Idiomas
         comprobarIdioma()
     End Sub

@@ -162,6 +162,56 @@ CREATE TABLE ProDescuento (
 GO
 INSERT INTO ProDescuento (idProDescuento, idProveedor, FechaInicio, idTipDescuento, Descuento, Descripcion, Lineas, Cabecera) VALUES (1, 1, '2026-12-01', 2, 5, 'Pedidos de mas de 100 unidades', 1, 0)
 GO
+-- A supplier's related criteria (procriteriorelacionado_<n>), which its evaluations (proevaluacionproveedor_<n>) are
+-- scored on: each evaluation's criteria (CritProv) with their weight and the value given.
+CREATE TABLE TipCriterioRelacionado (
+    idTipCriterioRelacionado INT NOT NULL PRIMARY KEY,
+    DesTipCriterioRelacionado NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipCriterioRelacionado (idTipCriterioRelacionado, DesTipCriterioRelacionado) VALUES (1, 'CALIDAD')
+GO
+INSERT INTO TipCriterioRelacionado (idTipCriterioRelacionado, DesTipCriterioRelacionado) VALUES (2, 'PLAZO DE ENTREGA')
+GO
+CREATE TABLE ProCriterioRelacionado (
+    idProCriterioRelacionado INT NOT NULL PRIMARY KEY,
+    idProveedor INT NULL,
+    Descripcion NVARCHAR(200) NULL,
+    idTipCriterioRelacionado INT NULL,
+    ValorMaximo INT NULL,
+    ValorMinimo FLOAT NULL
+)
+GO
+INSERT INTO ProCriterioRelacionado (idProCriterioRelacionado, idProveedor, Descripcion, idTipCriterioRelacionado, ValorMaximo, ValorMinimo) VALUES (1, 1, 'PIEZAS SIN DEFECTOS', 1, 10, 0)
+GO
+INSERT INTO ProCriterioRelacionado (idProCriterioRelacionado, idProveedor, Descripcion, idTipCriterioRelacionado, ValorMaximo, ValorMinimo) VALUES (2, 1, 'ENTREGAS EN PLAZO', 2, 5, 0)
+GO
+CREATE TABLE ProEvaluacionProveedor (
+    idProEvaluacionProveedor INT NOT NULL PRIMARY KEY,
+    idProveedor INT NULL,
+    idCritProv INT NULL,
+    FecInicio DATETIME NULL,
+    FecFin DATETIME NULL,
+    ValorEvaluacion FLOAT NULL,
+    idPersonal INT NULL,
+    EvaluaRealizada NVARCHAR(200) NULL,
+    Observaciones NVARCHAR(500) NULL
+)
+GO
+INSERT INTO ProEvaluacionProveedor (idProEvaluacionProveedor, idProveedor, idCritProv, FecInicio, FecFin, ValorEvaluacion, idPersonal, EvaluaRealizada, Observaciones) VALUES (1, 1, 1, '2026-01-01', '2026-06-30', 8, 1, 'Auditoria semestral', 'Sin incidencias')
+GO
+CREATE TABLE CritProv (
+    idCritProv INT NOT NULL PRIMARY KEY,
+    idProEvaluacionProveedor INT NULL,
+    idCritEvalRelacionado INT NULL,
+    Descripcion NVARCHAR(200) NULL,
+    idTipCriterioRelacionado INT NULL,
+    Peso FLOAT NULL,
+    ValorEvaluacion FLOAT NULL
+)
+GO
+INSERT INTO CritProv (idCritProv, idProEvaluacionProveedor, idCritEvalRelacionado, Descripcion, idTipCriterioRelacionado, Peso, ValorEvaluacion) VALUES (1, 1, 1, 'PIEZAS SIN DEFECTOS', 1, 10, 8)
+GO
 CREATE TABLE ProIdioma (
     idProIdioma INT NOT NULL PRIMARY KEY,
     idProveedor INT NULL,
@@ -500,6 +550,23 @@ IF @caso = 'prodescuento'
     SELECT ProDescuento.*, TipDescuento.desTipDescuento
     FROM ProDescuento LEFT OUTER JOIN TipDescuento ON ProDescuento.idTipDescuento = TipDescuento.idTipDescuento
     WHERE ProDescuento.idProveedor = @Proveedor ORDER BY ProDescuento.idProDescuento
+IF @caso = 'procriteriorelacionado'
+    SELECT ProCriterioRelacionado.*, TipCriterioRelacionado.DesTipCriterioRelacionado
+    FROM ProCriterioRelacionado LEFT OUTER JOIN TipCriterioRelacionado ON ProCriterioRelacionado.idTipCriterioRelacionado = TipCriterioRelacionado.idTipCriterioRelacionado
+    WHERE ProCriterioRelacionado.idProveedor = @Proveedor ORDER BY ProCriterioRelacionado.idProCriterioRelacionado
+IF @caso = 'proevaluacionproveedor'
+    SELECT ProEvaluacionProveedor.*, CritProv.Descripcion, TipCriterioRelacionado.DesTipCriterioRelacionado, CritProv.Peso, Personal.Nombre
+    FROM ProEvaluacionProveedor LEFT OUTER JOIN CritProv ON ProEvaluacionProveedor.idCritProv = CritProv.idCritProv
+        LEFT OUTER JOIN TipCriterioRelacionado ON CritProv.idTipCriterioRelacionado = TipCriterioRelacionado.idTipCriterioRelacionado
+        LEFT OUTER JOIN Personal ON ProEvaluacionProveedor.idPersonal = Personal.idPersonal
+    WHERE ProEvaluacionProveedor.idProveedor = @Proveedor ORDER BY ProEvaluacionProveedor.idProEvaluacionProveedor
+GO
+-- The evaluation's criterion search (critevalprov_<n>): id, type, weight (its highest value) and description.
+CREATE PROCEDURE PBuscar_critevalrelacionado @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT ProCriterioRelacionado.idProCriterioRelacionado, TipCriterioRelacionado.DesTipCriterioRelacionado,
+    ProCriterioRelacionado.ValorMaximo AS Peso, ProCriterioRelacionado.Descripcion
+FROM ProCriterioRelacionado LEFT OUTER JOIN TipCriterioRelacionado ON ProCriterioRelacionado.idTipCriterioRelacionado = TipCriterioRelacionado.idTipCriterioRelacionado
+ORDER BY ProCriterioRelacionado.idProCriterioRelacionado
 GO
 CREATE PROCEDURE PPedCompra_F_General @PedCompra INT, @caso NVARCHAR(50) AS
 IF @caso = 'pedcompralinea'

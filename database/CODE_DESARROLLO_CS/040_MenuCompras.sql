@@ -16,6 +16,10 @@ INSERT INTO CfgCampo VALUES (4006, 'rlmatpro', 'Materiales', '/RECURSOS/IMAGENES
 GO
 INSERT INTO CfgCampo VALUES (4007, 'prodescuento', 'Descuentos', '/RECURSOS/IMAGENES/cabecera.png', 4, 4000, 7, 3, NULL, NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (4008, 'procriteriorelacionado', 'Criterios relacionados', '/RECURSOS/IMAGENES/cabecera.png', 4, 4000, 8, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4009, 'proevaluacionproveedor', 'Evaluaciones', '/RECURSOS/IMAGENES/cabecera.png', 4, 4000, 9, 3, NULL, NULL, 0)
+GO
 INSERT INTO CfgCampo VALUES (4010, 'opPedCompra_T_General', 'Pedidos de compra', '/RECURSOS/IMAGENES/cabecera.png', 7, 3, 2, 2, 'PREPedCompra', NULL, 0)
 GO
 INSERT INTO CfgCampo VALUES (4011, 'pedcompralinea', 'Lineas', '/RECURSOS/IMAGENES/cabecera.png', 4, 4010, 1, 3, NULL, NULL, 0)

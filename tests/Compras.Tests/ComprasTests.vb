@@ -2,7 +2,7 @@
 ' (110), the quote request (108) and offer request (106), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
 ' (011), supplier offers -> purchase orders (107), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
 ' invoices (003), the states a deleted receipt gives back to its order (133) and the traceability of an order (093); an order
-' line's projects (077), a purchase invoice's transport and annex and its mail to the supplier (090), a supplier's discounts.
+' line's projects (077), a purchase invoice's transport and annex and its mail to the supplier (090), a supplier's discounts and evaluations.
 <Collection("BaseDatosCompras")>
 Public Class ComprasTests
 
@@ -79,6 +79,18 @@ Public Class ComprasTests
                      NuevaFila(f, "txtprodescuento_4", "3")
                  End Sub)
         Assert.Equal(3.0, CDbl(mBD.Consultar("SELECT Descuento FROM ProDescuento WHERE idProveedor = 2").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub ProveedorMuestraSuEvaluacionYGanaOtra()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREProveedor.Proveedor_F_General)(1)
+                     Pestana(f, 8)
+                     Assert.Equal("proevaluacionproveedor", f.tablaRel)
+                     Assert.Equal(#1/1/2026#, CType(Caja(f, "txtproevaluacionproveedor_3"), DateTimePicker).Value.Date)
+                     NuevaFila(f, "txtproevaluacionproveedor_6", "8000", "txtproevaluacionproveedor_7", "Auditoria anual")
+                 End Sub)
+        Assert.Equal(8000, CInt(mBD.Consultar("SELECT idPersonal FROM ProEvaluacionProveedor WHERE EvaluaRealizada = 'Auditoria anual'").Rows(0)(0)))
     End Sub
 
     <Fact>

@@ -20,6 +20,12 @@ Namespace Microsoft.VisualBasic.PowerPacks
             End Get
         End Property
 
+        ''' <summary>Stays behind the controls of its parent, also those that the designer adds after it.</summary>
+        Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then AddHandler Parent.ControlAdded, Sub() SendToBack()
+        End Sub
+
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             For i As Integer = m_Shapes.Count - 1 To 0 Step -1
