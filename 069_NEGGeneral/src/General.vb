@@ -704,7 +704,7 @@ Public Class General
                     Else
                         contador = 1
                     End If
-                    sql = "INSERT INTO MatAnexo (idMatAnexo, idMaterial, StockActual, idTipIva, GenerarCaracteristica, IVA, EnAlmacen) " & _
+                    sql = "INSERT INTO MatAnexo (idMatAnexo, idMaterial, StockActual, idTipIva, GenerarCaracteristicas, IVA, EnAlmacen) " & _
                         "VALUES(" & contador & ", " & idMaterial & ", '" & Replace(Replace(stockAnt.ToString, ".", ""), ",", ".") & "', 0, 0, 0, 0) "
                 End If
 

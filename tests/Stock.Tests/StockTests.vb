@@ -376,4 +376,11 @@ Public Class StockTests
                  End Sub)
         Assert.Equal("Llave inglesa", descripcion)
     End Sub
+
+    <Fact>
+    Public Sub ElStockDeUnMaterialSinAnexoLeCreaSuAnexo()
+        BaseDatosPruebas.Ejecutar(BaseDatosStock.BaseDatos, "INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, Stock) VALUES (6090, 6090, 1, 4), (6091, 6090, 2, 2.5)")
+        EnHiloUI(Sub() Call New NEGGeneral.General().recalcularStockActualMatAnexo(6090))
+        Assert.Equal(6.5, CDbl(Tabla("SELECT StockActual FROM MatAnexo WHERE idMaterial = 6090").Rows(0)(0)))
+    End Sub
 End Class
