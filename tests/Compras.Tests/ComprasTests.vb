@@ -2,7 +2,8 @@
 ' (110), the quote request (108) and offer request (106), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
 ' (011), supplier offers -> purchase orders (107), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
 ' invoices (003), the states a deleted receipt gives back to its order (133) and the traceability of an order (093); an order
-' line's projects (077), a purchase invoice's transport and annex and its mail to the supplier (090), a supplier's discounts and evaluations.
+' line's projects (077), a purchase invoice's transport and annex and its mail to the supplier (090), a supplier's discounts and evaluations;
+' the serials of a goods receipt line (075 FrmNSeries) and of order lines passed to a receipt (087 FrmNSeries).
 <Collection("BaseDatosCompras")>
 Public Class ComprasTests
 
@@ -59,6 +60,18 @@ Public Class ComprasTests
         For h As Integer = 0 To grid.RowCount - 1
             If valores.Contains(CInt(grid.GetRowCellValue(h, columna))) Then grid.SetRowCellValue(h, "Seleccion", True)
         Next
+    End Sub
+
+    ''' <summary>Types the serials into the serial dialog's rows, one row after another as a user does, and presses Guardar.</summary>
+    Private Shared Sub GuardarSeries(ByVal f As Form, ByVal columna As String, ParamArray series() As String)
+        Dim rejilla As DataGridView = Caja(f, "GC").Controls.OfType(Of DataGridView).First()
+        Dim col As Integer = rejilla.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = columna).Index
+        For h As Integer = 0 To series.Length - 1
+            rejilla.CurrentCell = rejilla.Rows(h).Cells(col)
+            rejilla.CurrentCell.Value = series(h)
+        Next
+        rejilla.CurrentCell = rejilla.Rows(0).Cells(col)
+        CType(Caja(f, "TBtnGuardar"), Button).PerformClick()
     End Sub
 
     <Fact>
@@ -375,6 +388,46 @@ Public Class ComprasTests
         Assert.Equal(antes + 1, Directory.GetFiles(carpeta).Length)
         Assert.Contains("To: compras@ferreteriasur.example", correo)
         Assert.Contains("FC00001-Ferreteria Sur S.A..pdf", correo)
+    End Sub
+
+    ''' <summary>
+    ''' The serial dialog on a receipt line of two drills (material 4000 from order line 4000, MatAlmacen 4001): Guardar with a
+    ''' serial missing is refused and writes nothing; with both it stores them, available, against the line and closes.
+    ''' </summary>
+    Private Sub SeriesSeGuardanCuandoEstanTodas(ByVal f As Form, ByVal columna As String, ByVal idAlCompraLin As Integer)
+        mBD.Ejecutar("INSERT INTO AlCompraLin (idAlCompraLin, idAlCompraCab, idMaterial, DesLinea, Cantidad, idAlmacen, idPedCompraLinea) VALUES (" & idAlCompraLin & ", 3, 4000, 'Taladro', 2, 1, 4000)")
+        Dim serie As String = "TA-" & idAlCompraLin & "-"
+        Using avisos As New Mensajes
+            Using f
+                f.Show()
+                Assert.Equal(2, Vista(f).RowCount)
+                GuardarSeries(f, columna, serie & "1")
+                Assert.True(f.Visible)
+                GuardarSeries(f, columna, serie & "1", serie & "2")
+                Assert.False(f.Visible)
+            End Using
+            Assert.Contains("Es obligatoria la asignación", Assert.Single(avisos.Textos))
+        End Using
+        Dim series As DataTable = mBD.Consultar("SELECT NSerie, idMatAlmacen, idTipEstadoNSerie FROM MatNSerie WHERE idAlCompraLin = " & idAlCompraLin & " ORDER BY NSerie")
+        mBD.Ejecutar("DELETE FROM AlCompraLin WHERE idAlCompraLin = " & idAlCompraLin)
+        Assert.Equal({serie & "1", serie & "2"}, series.Rows.Cast(Of DataRow).Select(Function(r) r("NSerie").ToString))
+        Assert.All(series.Rows.Cast(Of DataRow), Sub(r) Assert.Equal({4001, 0}, {CInt(r("idMatAlmacen")), CInt(r("idTipEstadoNSerie"))}))
+    End Sub
+
+    <Fact>
+    Public Sub SeriesDeLaLineaDelAlbaranSeGuardanCuandoEstanTodas()
+        SeriesSeGuardanCuandoEstanTodas(New PREAlCompraCab.FrmNSeries(4000, 1, 2, 4091, "Taladro", "Central"), "Número de Serie", 4091)
+    End Sub
+
+    <Fact>
+    Public Sub SeriesDelPedidoPasadoAAlbaranSeGuardanCuandoEstanTodas()
+        Dim filas As New DataTable
+        For Each c As String In {"idPedCompraLinea", "idMaterial", "idAlmacen", "CantidadValida", "desLinea", "NomAlmacen"}
+            filas.Columns.Add(c)
+        Next
+        filas.Rows.Add(4000, 4000, 1, 2, "Taladro", "Central")
+        filas.Rows.Add(4, 3, 2, 3, "Llave inglesa", "Taller")
+        SeriesSeGuardanCuandoEstanTodas(New PREEAPedCompra.FrmNSeries(filas), "NSerie", 4092)
     End Sub
 
 End Class
