@@ -62,6 +62,13 @@ Public Class EA_TraspasoAlmacenesInternos_T_General
         End If
     End Sub
 
+    ''' <summary>The button of a row's colBoton cell: the destination warehouse picked is written in its NomAlmacen.</summary>
+    Public Overrides Sub ButtonEdit_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+        Dim Formbuscar As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.TCGrid, "PBuscar_almacen 0, 0 ", "Buscar Almacén", "almacen")
+        Formbuscar.ShowDialog(Me)
+        If Not IsNothing(Formbuscar.FilaADevolver) Then GV.SetRowCellValue(GV.FocusedRowHandle, "NomAlmacen", Formbuscar.FilaADevolver.Item(1).ToString)
+    End Sub
+
     Private Sub BtnCargarAlmacen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCargarAlmacen.Click
         If txtAlmacen_0.Text = "" Then
             MessageBox.Show("Seleccione un almacén de origen para poder cargar sus materiales.", "Almacén origen no seleccionado", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -139,7 +139,15 @@ Public Class StockTests
                          Caja(Of TextBox)(f, "txtAlmacen_0").Text = "1"
                          Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnCargarAlmacen").PerformClick()
                          Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).Single(Function(i) CInt(Vista(f).GetRowCellValue(i, "idMaterial")) = 1)
-                         Vista(f).SetRowCellValue(h, "NomAlmacen", "Taller")
+                         ' The destination is picked with the row's button, as the user does.
+                         Vista(f).FocusedRowHandle = h
+                         Dim boton = CType(Vista(f).Columns("colBoton").ColumnEdit, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+                         Responder(Of PREHerramientaBuscarAG.frmBuscar)(Sub() boton.RaiseButtonClick(boton, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(boton.Buttons(0))),
+                             Sub(d)
+                                 Vista(d).FocusedRowHandle = Enumerable.Range(0, Vista(d).RowCount).Single(Function(i) Vista(d).GetRowCellValue(i, "NomAlmacen").ToString = "Taller")
+                                 d.Aceptar()
+                             End Sub)
+                         Assert.Equal("Taller", Vista(f).GetRowCellValue(h, "NomAlmacen").ToString)
                          Vista(f).SetRowCellValue(h, "CantidadValida", "10")
                          Vista(f).SetRowCellValue(h, "Seleccion", True)
                          f.EjecutarProceso("ActualizarDatos")
