@@ -173,7 +173,7 @@ Public Class TextBoxEx
     ''' Filtra cada tecla según CbTipoTexto; las teclas de control (borrar, copiar, pegar) pasan siempre.
     ''' </summary>
     Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
-        ' A numeric type on a box with no format holds text (a name, a model), as validar reads it.
+        ' Un tipo numérico en una caja sin formato guarda texto (un nombre, un modelo), como lo lee validar.
         If Not Char.IsControl(e.KeyChar) AndAlso Not (CInt(mTipoTexto) = TipTexto.Numerico AndAlso CInt(mFormat) = tbFormats.SinFormato) Then
             Dim c As Char = e.KeyChar
             Select Case Tipo()

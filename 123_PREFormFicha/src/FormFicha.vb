@@ -560,11 +560,6 @@ Public Class FormFicha
         RaiseEvent Event_TBtnCerrar_Click()
         Me.Close()
     End Sub
-
-    ''' <summary>Mono valida al cerrar todas las cajas (Windows solo la activa): una caja enlazada a una columna numérica vacía no impide cerrar.</summary>
-    Private Sub FormFicha_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = False
-    End Sub
 #End Region
 
 End Class
