@@ -61,9 +61,9 @@ Public Class MenuMdi
         NotifyIcon1.Visible = False
         NotifyIcon1 = Nothing
         ContextMenu1 = Nothing
-        ' The temporary table is dropped here on close and by CierraTodasVentanas on a user
-        ' switch.
-        NEGMenuMDI.EliminarTablaTemporal(TablaTemporal)
+        ' The temporary table is dropped on close and by CierraTodasVentanas on a user switch,
+        ' once: the shell's own Closing handler may have dropped it already.
+        If Not tablaTEMPeliminada Then NEGMenuMDI.EliminarTablaTemporal(TablaTemporal)
     End Sub
 
     Private Sub Restaurar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NotifyIcon1.DoubleClick
@@ -464,6 +464,7 @@ Public Class MenuMdi
                 Me.Visible = False
                 Me.krHorizontal.Pages.Clear()
                 NEGMenuMDI.EliminarTablaTemporal(TablaTemporal)
+                tablaTEMPeliminada = True
             Catch ex As Exception
                 Windows.Forms.MessageBox.Show(ex.Message)
             End Try

@@ -32,6 +32,7 @@ Public Class frmLogin
 
             MenuMdi.idUsuario = CInt(dtUsuario.Rows(0)("idCfgUsuario"))
             MenuMdi.TablaTemporal = "TMPSeguridad_" & MenuMdi.idUsuario & "_" & Guid.NewGuid.ToString("N")
+            MenuMdi.tablaTEMPeliminada = False
             MenuMdi.NavBar.Groups.Clear()
             MenuMdi.CargarDatosMenus(MenuMdi.idUsuario, MenuMdi.TablaTemporal)
             ' MenuMdi keeps its own copy of the permission table; the base's menu reads its own.

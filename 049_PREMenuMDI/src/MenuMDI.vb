@@ -117,6 +117,7 @@ Partial Public Class MenuMDI
             ' case this delete is skipped.
             If Not tablaTEMPeliminada Then
                 Me.NEGMenuMDI.EliminarTablaTemporal(TablaTemporal)
+                tablaTEMPeliminada = True
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "MnuMdi_Closing", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)

@@ -302,15 +302,13 @@ Public Class General
         End Try
     End Sub
     ''' <summary>
-    ''' Drops the table when it is there: both the shell and the program's own MenuMdi drop it when
-    ''' the window closes, and the user switch drops it first.
+    ''' There is no existence check, so dropping a table that is not there raises an error, shown as
+    ''' an information message.
     ''' </summary>
     Public Sub EliminarTablaTemporal(ByVal pNombreTabla As String)
         Try
-            Dim con As New ConexionSQLSERVER
-            con.AgregarParametro("tabla", "[DBO].[" & pNombreTabla & "]")
-            Dim SQL As String = "IF EXISTS (SELECT * FROM DBO.SYSOBJECTS WHERE ID = OBJECT_ID(@tabla) AND OBJECTPROPERTY(ID, N'ISUSERTABLE') = 1) DROP TABLE [" & pNombreTabla & "]"
-            con.EjecutarSQL(SQL, ConexionSQLSERVER.tipoAcceso.Normal)
+            Dim SQL As String = " DROP TABLE [" & pNombreTabla & "]"
+            conexion.EjecutarSQL(SQL, ConexionSQLSERVER.tipoAcceso.Normal)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EliminarTablaTemporal", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

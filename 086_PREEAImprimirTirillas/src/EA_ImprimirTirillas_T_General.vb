@@ -23,30 +23,30 @@ Public Class EA_ImprimirTirillas_T_General
         ' above it. Each Name must match a Case in EjecutarProceso after ToUpper.
         CmBtnEjecutarProceso.Items.Add("Histórico etiquetas impresas")
         CmBtnEjecutarProceso.Items(0).Name = "Historico"
-        ' The icons' paths take "/": Mono's Image.FromFile opens the file natively, where "\" is no separator.
-        CmBtnEjecutarProceso.Items(0).Image = Image.FromFile(My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/form_blue (Barra).ico")
+        ' The icons are read as streams: libgdiplus opens a file name itself and takes no backslashes.
+        CmBtnEjecutarProceso.Items(0).Image = Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\form_blue (Barra).ico"))
 
         CmBtnEjecutarProceso.Items.Add(barra1)
         CmBtnEjecutarProceso.Items(1).Name = "Barra1"
 
         CmBtnEjecutarProceso.Items.Add("Añadir etiquetas a la cola")
         CmBtnEjecutarProceso.Items(2).Name = "AddTirilla"
-        CmBtnEjecutarProceso.Items(2).Image = Image.FromFile(My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/add2_16.ico")
+        CmBtnEjecutarProceso.Items(2).Image = Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\add2_16.ico"))
 
         CmBtnEjecutarProceso.Items.Add("Eliminar etiquetas de la cola")
         CmBtnEjecutarProceso.Items(3).Name = "DelTirilla"
-        CmBtnEjecutarProceso.Items(3).Image = Image.FromFile(My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/ToolBarFicha/delete2.ico")
+        CmBtnEjecutarProceso.Items(3).Image = Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ToolBarFicha\delete2.ico"))
 
         CmBtnEjecutarProceso.Items.Add(barra)
         CmBtnEjecutarProceso.Items(4).Name = "Barra"
 
         CmBtnEjecutarProceso.Items.Add("Imprimir etiquetas de la cola")
         CmBtnEjecutarProceso.Items(5).Name = "PrintTirilla"
-        CmBtnEjecutarProceso.Items(5).Image = Image.FromFile(My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/ToolBarTabla/printer16.ico")
+        CmBtnEjecutarProceso.Items(5).Image = Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\ToolBarTabla\printer16.ico"))
 
         CmBtnEjecutarProceso.Items.Add("Guardar en el historico sin imprimir")
         CmBtnEjecutarProceso.Items(6).Name = "addHistorico"
-        CmBtnEjecutarProceso.Items(6).Image = Image.FromFile(My.Application.Info.DirectoryPath.ToString & "/RECURSOS/IMG/scroll2.ico")
+        CmBtnEjecutarProceso.Items(6).Image = Image.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath.ToString & "\RECURSOS\IMG\scroll2.ico"))
 
 
         ' The grid reloads from the stored procedure PEA_ plus the form name, so renaming the form

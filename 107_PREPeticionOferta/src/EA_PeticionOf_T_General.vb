@@ -321,7 +321,7 @@ Public Class EA_PeticionOf_T_General
             ButtonEdit.Buttons(0).Kind = ButtonPredefines.Glyph
             ' The icon is read from disk on every call. If the file is missing, reading it throws
             ' and the column editor below is not assigned.
-            ButtonEdit.Buttons(0).Image = New Icon(My.Application.Info.DirectoryPath + "\RECURSOS\IMG\findBoton.ico").ToBitmap
+            ButtonEdit.Buttons(0).Image = Bitmap.FromStream(IO.File.OpenRead(My.Application.Info.DirectoryPath + "\RECURSOS\IMG\findBoton.ico"))
             ButtonEdit.Buttons(0).ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleLeft
             ButtonEdit.Buttons(0).Appearance.BackColor = Color.Transparent
             ButtonEdit.Buttons(0).Appearance.BorderColor = Color.Transparent

@@ -204,7 +204,7 @@ Public Class frmDatosRegularización
             ' ActualizarMatAlmacen, so the sum already includes the new stock.
             ngSQL.EjecutarSQL("UPDATE MATANEXO SET StockActual=" _
                              & ngficha.FormatoSql(suma) _
-                             & " WHERE idMaterial=" & pidMaterial, NEGGeneralAdvGrid.Grid.tipoAcceso.SIN_PERMISOS)
+                             & "WHERE idMaterial=" & pidMaterial, NEGGeneralAdvGrid.Grid.tipoAcceso.SIN_PERMISOS)
 
 
         Catch ex As Exception
