@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Devolución de las líneas de la venta (BtnDevolucion): las muestra con su total y, al aceptar, devuelve las unidades
-''' a su almacén (el predeterminado del artículo cuando la línea no trae ninguno) y el importe en efectivo al cliente (salida de caja en TPVCaja y movimiento DEVOLUCION en TPVDIARIO).
+''' a su almacén (el predeterminado del artículo cuando la línea no trae ninguno) y a su stock (MatAnexo), y el importe en efectivo al cliente (salida de caja en TPVCaja y movimiento DEVOLUCION en TPVDIARIO).
 ''' </summary>
 Public Class frmTPVDevolucion
     Inherits System.Windows.Forms.Form
@@ -71,7 +71,7 @@ Public Class frmTPVDevolucion
         End Try
     End Sub
 
-    ''' <summary>Las unidades vuelven a su almacén; el importe sale de la caja y queda en el diario.</summary>
+    ''' <summary>Las unidades vuelven a su almacén y al stock del artículo; el importe sale de la caja y queda en el diario.</summary>
     Public Sub Devolver()
         Dim con As New DATConSQLServer.ConexionSQLSERVER
         Dim ngFicha As New NEGFichas.General
@@ -80,6 +80,8 @@ Public Class frmTPVDevolucion
             con.AgregarParametro("idMaterial", fila("idMaterial"))
             con.AgregarParametro("idAlmacen", fila("idAlmacen"))
             con.EjecutarSQL("UPDATE MatAlmacen SET Stock = ISNULL(Stock, 0) + @Cantidad WHERE idMaterial = @idMaterial AND (idAlmacen = @idAlmacen OR (@idAlmacen = 0 AND Predeterminado = 1))")
+            ' Como en la venta (actualizarMatAnexo), el stock del artículo es la suma de sus almacenes.
+            con.EjecutarSQL("UPDATE MatAnexo SET StockActual = (SELECT SUM(ISNULL(Stock, 0)) FROM MatAlmacen WHERE idMaterial = @idMaterial) WHERE idMaterial = @idMaterial AND EXISTS (SELECT * FROM MatAlmacen WHERE idMaterial = @idMaterial)")
         Next
         Dim dtUltimo As DataTable = ngFicha.EjecutarSelect("SELECT TOP 1 CantidadCaja FROM TPVDIARIO ORDER BY IDTPVDIARIO DESC", 0)
         Dim dtTurno As DataTable = ngFicha.EjecutarSelect("SELECT idTPVApeCie FROM TPVApeCie WHERE ApeCie = 1", 0)

@@ -114,6 +114,7 @@ Public Class TPVTests
         Dim devolucion As New PRETPV.frmTPVDevolucion(7.32, 11000, lineas, 2, 11000)
         devolucion.Devolver()
         Assert.Equal(stock + 1, mBD.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial = 11001"))
+        Assert.Equal(mBD.Numero("SELECT SUM(Stock) FROM MatAlmacen WHERE idMaterial = 11001"), mBD.Numero("SELECT StockActual FROM MatAnexo WHERE idMaterial = 11001"))
         Dim diario As DataRow = mBD.Consultar("SELECT TOP 1 Efectivo, Motivo FROM TPVDiario ORDER BY idTPVDiario DESC").Rows(0)
         Assert.Equal("DEVOLUCION", diario("Motivo").ToString)
         Assert.Equal(-7.32, CDbl(diario("Efectivo")), 2)
