@@ -332,7 +332,7 @@ Public Class Agenda_F_Comunicacion
             ' gets two notices, and someone with none gets none.
             dt = negocioFichas.EjecutarSelect(" SELECT UpdateEquipoRed.Nombre  FROM UpdateEquipoRed INNER JOIN       RLAgePer ON UpdateEquipoRed.idPersonal = RLAgePer.idPersonal  WHERE (idagediario=" & idAgenda.ToString() & ")", NEGGeneral.General.tipoAcceso.Empresa)
 
-            For i As Integer = 1 To dt.Rows.Count - 1
+            For i As Integer = 0 To dt.Rows.Count - 1
                 negocioFichas.EjecutarSQL("EXEC ENVIOMENSAJE 'Ha recibido un nuevo mensaje en la Agenda de EvdeLia', '" & dt.Rows(i).Item(0).ToString().Replace("'", "''") & "'", NEGGeneral.General.tipoAcceso.Empresa)
             Next i
 

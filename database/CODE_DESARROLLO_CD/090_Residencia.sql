@@ -538,6 +538,12 @@ INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (9001, 'I
 GO
 INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (9002, 'Raúl', 'Tena', 'Bueno')
 GO
+INSERT INTO PerAnexo (idPerAnexo, idPersonal, idTipEstadoPersonal, idTipPersonal) VALUES (9000, 9000, 1, 1)
+GO
+INSERT INTO PerAnexo (idPerAnexo, idPersonal, idTipEstadoPersonal, idTipPersonal) VALUES (9001, 9001, 1, 1)
+GO
+INSERT INTO PerAnexo (idPerAnexo, idPersonal, idTipEstadoPersonal, idTipPersonal) VALUES (9002, 9002, 1, 1)
+GO
 INSERT INTO EquComponente (idEquComponente, idEquipo, idPersonal, idTemporada, NIF, Foto, Fecha, PagaMutua) VALUES (1, 1, 9000, 1, '11111111H', 'RECURSOS/IMAGENES/cabecera.png', '01/09/2026', 1)
 GO
 INSERT INTO EquComponente (idEquComponente, idEquipo, idPersonal, idTemporada, NIF, Foto, Fecha, PagaMutua) VALUES (2, 1, 9001, 1, '22222222J', 'RECURSOS/IMAGENES/cabecera.png', '01/09/2026', 0)

@@ -64,6 +64,23 @@ Public Class AgendaEntradaTests
         Assert.True(CBool(propietario("Propietario")))
     End Sub
 
+    ''' <summary>A member of staff picked from the entry's staff list is told on every computer of his (UpdateEquipoRed).</summary>
+    <Fact>
+    Public Sub PersonalElegidoRecibeElAvisoEnSuEquipo()
+        mBD.Ejecutar("CREATE TABLE AvisosEnviados (Equipo nvarchar(100) NULL)")
+        mBD.Ejecutar("ALTER PROCEDURE ENVIOMENSAJE @mensaje NVARCHAR(500), @equipo NVARCHAR(100) AS INSERT INTO AvisosEnviados VALUES (@equipo)")
+        EnHiloUI(Sub()
+                     Dim entrada As New EvdeLia.Agenda_F_Comunicacion("19/12/2026", 1)
+                     entrada.CargarPersonal()
+                     Dim personal = CType(entrada.Controls.Find("TDBGridPersonal", True)(0), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+                     personal.Row = CType(personal.DataSource, DataTable).Rows.Cast(Of DataRow).ToList().FindIndex(Function(r) CInt(r("idPersonal")) = 9000)
+                     Pulsar(entrada, "TDBGridPersonal_DoubleClick")
+                     entrada.Controls.Find("text_5", True)(0).Text = "0"
+                     Pulsar(entrada, "TBtnAceptar_Click")
+                 End Sub)
+        Assert.Equal({"PC-RECEPCION"}, mBD.Consultar("SELECT Equipo FROM AvisosEnviados").Rows.Cast(Of DataRow).Select(Function(r) r("Equipo").ToString).ToArray())
+    End Sub
+
 End Class
 
 ''' <summary>
