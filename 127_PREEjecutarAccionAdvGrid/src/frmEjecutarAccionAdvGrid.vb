@@ -303,11 +303,12 @@ Public Class frmEjecutarAccionAdvGrid
     End Sub
 
     ''' <summary>
-    ''' Without a menu of its own, Imprimir offers the screen's reports (CfgInforme of idCfgCampo): Name =
-    ''' NombreInterno, Text = NombreExterno, Tag = RutaInforme; the subclass prints the one clicked.
+    ''' When the screen has filled no print menu of its own (its CmBtnImprimir, the button's strip, is still empty),
+    ''' Imprimir offers the screen's reports (CfgInforme of idCfgCampo): Name = NombreInterno, Text = NombreExterno,
+    ''' Tag = RutaInforme; the subclass prints the one clicked.
     ''' </summary>
     Private Sub btnImprimir_ClickBase(ByVal sender As Object, ByVal e As EventArgs) Handles btnImprimir.Click
-        If btnImprimir.ContextMenuStrip IsNot Nothing Then
+        If btnImprimir.ContextMenuStrip IsNot Nothing AndAlso btnImprimir.ContextMenuStrip.Items.Count > 0 Then
             btnImprimir.ContextMenuStrip.Show(btnImprimir, New Point(0, btnImprimir.Height))
             Exit Sub
         End If

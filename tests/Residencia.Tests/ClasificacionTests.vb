@@ -38,6 +38,29 @@ Public Class ClasificacionTests
         Assert.Contains("No ha seleccionado una competición", avisos(0))
     End Sub
 
+    ''' <summary>Imprimir offers the screen's CfgInforme reports; the standings print the matchday's table.</summary>
+    <Fact>
+    Public Sub ImprimeLaClasificacionDeLaJornada()
+        EnHiloUI(Sub()
+                     Using f As New PREEAClasificacion.EA_Clasificacion_T_General
+                         f.idCfgCampo = 9030
+                         f.Show()
+                         f.Controls.Find("txtCompeticion", True)(0).Text = "Liga Senior"
+                         f.GetType.GetField("idCompeticion", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, 1)
+                         f.Controls.Find("cbJornada", True)(0).Text = "2"
+                         f.GetType.GetMethod("btnMostrarInformacion_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+                         CType(f.Controls.Find("btnImprimir", True)(0), Button).PerformClick()
+                         Dim informes As ContextMenuStrip = CType(f.Controls.Find("btnImprimir", True)(0), Button).ContextMenuStrip
+                         Assert.Equal({"Clasificacion.rpt"}, informes.Items.Cast(Of ToolStripItem).Select(Function(i) i.Name).ToArray())
+                         f.CmBtnImprimir_ItemClicked(informes, New ToolStripItemClickedEventArgs(informes.Items(0)))
+                         Dim informe = Application.OpenForms.OfType(Of PREFormTablaAdvGrid.frmReport).Single()
+                         Dim tabla = informe.CrystalReportViewer1.Controls.OfType(Of TabControl).Single().TabPages(0).Controls.OfType(Of DataGridView).Single()
+                         Assert.Equal(3, tabla.Rows.Count)
+                         informe.Close()
+                     End Using
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub ArbitroDeUnPartidoCreaSuArbitraje()
         EnHiloUI(Sub()
