@@ -66,7 +66,7 @@ Public Class PREPersonasContacto
         Dim _Sql As String
         Dim _FrmBuscar As FRMBuscar
         _TableName = "RESIDENTE"
-        _ColDesc = "NOMBRE"
+        _ColDesc = "RESIDENTE"
         _Sql = "SELECT IDRESIDENTE, NOMBRE + ' ' + APELLIDO1 + ' ' + APELLIDO2 AS RESIDENTE FROM RESIDENTE "
         ' The ID column name is built as "id" & "RESIDENTE" = "idRESIDENTE", matching IDRESIDENTE
         ' in _Sql.

@@ -29,6 +29,29 @@ Public Class PersonasContactoTests
                  End Sub)
     End Sub
 
+    ''' <summary>The resident picked in the search (KryptonButton1) fills the name box and filters the contacts.</summary>
+    <Fact>
+    Public Sub ResidenteElegidoEnLaBusquedaDaSuNombre()
+        EnHiloUI(Sub()
+                     Using f As New PREPersonasContacto.PREPersonasContacto
+                         f.Show()
+                         Using reloj As New Timer With {.Interval = 100}
+                             AddHandler reloj.Tick, Sub()
+                                                        Dim buscar = Application.OpenForms.OfType(Of PREHerramientaBuscar.FRMBuscar).FirstOrDefault(Function(b) b.Visible)
+                                                        If buscar Is Nothing Then Return
+                                                        reloj.Stop()
+                                                        CType(buscar.Controls.Find("TDBGrid", True)(0), C1.Win.C1TrueDBGrid.C1TrueDBGrid).Row = buscar.Datos.Rows.Cast(Of DataRow).ToList().FindIndex(Function(r) CInt(r("idResidente")) = 2)
+                                                        buscar.Aceptar()
+                                                    End Sub
+                             reloj.Start()
+                             CType(f.Controls.Find("KryptonButton1", True)(0), Button).PerformClick()
+                         End Using
+                         Assert.Equal("José Martín Sanz", f.Controls.Find("txtPrePersonasContacto_1", True)(0).Text)
+                         Assert.Equal({"Pablo Martín Ruiz"}, Filas(f).Rows.Cast(Of DataRow).Select(Function(r) r("Persona de contacto").ToString).ToArray())
+                     End Using
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub HistoriaClinicaLeeLosDatosDelResidente()
         EnHiloUI(Sub()
