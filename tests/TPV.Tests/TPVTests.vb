@@ -120,6 +120,32 @@ Public Class TPVTests
         Assert.Equal(-7.32, CDbl(diario("Efectivo")), 2)
     End Sub
 
+    ''' <summary>The journal's VER TICKET, the journal shown modal as the POS shows it: the ticket's viewer is owned by the journal, so it stays in front of it.</summary>
+    <Fact>
+    Public Sub TicketDelDiarioQuedaDelanteDelDiario()
+        Dim dueño As Form = Nothing
+        EnHiloUI(Sub()
+                     Dim diario As New PRETPV.DiarioCajaTPV("DIARIO", 11000, "Marta Ruiz Sanz")
+                     Using reloj As New Timer With {.Interval = 100}
+                         AddHandler reloj.Tick, Sub()
+                                                    If Not diario.Visible Then Return
+                                                    reloj.Stop()
+                                                    CType(Control(diario, "FeIni"), DateTimePicker).Value = New Date(2026, 12, 1)
+                                                    Dim gv = CType(CType(Control(diario, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                    gv.FocusedRowHandle = Enumerable.Range(0, gv.RowCount).First(Function(i) CInt(gv.GetRowCellValue(i, "idAlVenta")) = 11000)
+                                                    CType(Control(diario, "verTicket"), Button).PerformClick()
+                                                    Dim ticket As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "frmReport")
+                                                    dueño = ticket.Owner
+                                                    ticket.Close()
+                                                    diario.Close()
+                                                End Sub
+                         reloj.Start()
+                         diario.ShowDialog()
+                     End Using
+                     Assert.IsType(Of PRETPV.DiarioCajaTPV)(dueño)
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub DiarioDeCajaYCierreDelDia()
         EnHiloUI(Sub()

@@ -1,6 +1,7 @@
 ' Stand-in for CrystalDecisions.Windows.Forms.CrystalReportViewer: a WinForms control that shows the
 ' report set in ReportSource as its name over a read-only grid of its rows (one tab per table and
-' sub-report).
+' sub-report). A window of its own (not an MDI child) that holds it is owned by the window it is opened
+' from, so that it stays in front of it (the journal's ticket, opened from a modal dialog).
 Imports System.Windows.Forms
 Imports CrystalDecisions.CrystalReports.Engine
 
@@ -20,6 +21,28 @@ Namespace CrystalDecisions.Windows.Forms
             m_Hojas.Dock = DockStyle.Fill
             Controls.Add(m_Hojas)
             Controls.Add(m_Titulo)
+        End Sub
+
+        Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+            MyBase.OnParentChanged(e)
+            Dim ventana As Form = FindForm()
+            If ventana IsNot Nothing Then
+                RemoveHandler ventana.Load, AddressOf VentanaLoad
+                AddHandler ventana.Load, AddressOf VentanaLoad
+            End If
+        End Sub
+
+        Private Sub VentanaLoad(ByVal sender As Object, ByVal e As EventArgs)
+            Dim ventana As Form = CType(sender, Form)
+            ' While a modal dialog is open the report is opened from the last one; else from the active window.
+            Dim origen As Form = Nothing
+            For Each f As Form In Application.OpenForms
+                If f IsNot ventana AndAlso f.Visible AndAlso f.Modal Then origen = f
+            Next
+            If origen Is Nothing Then origen = Form.ActiveForm
+            If ventana.TopLevel AndAlso ventana.Owner Is Nothing AndAlso origen IsNot Nothing AndAlso origen IsNot ventana Then
+                ventana.Owner = origen
+            End If
         End Sub
 
         Public Property ActiveViewIndex As Integer = -1
