@@ -41,6 +41,33 @@ Public Class TPVTests
         Assert.Equal(stock - 2, mBD.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial = 11000"))
     End Sub
 
+    ''' <summary>
+    ''' Two articles read by the scanner (the barcode typed in the new line and Enter): each Enter leaves its line in the
+    ''' sale and opens the next, so what COBRAR drops first (4.vb:93, the line not yet begun) is the empty one.
+    ''' </summary>
+    <Fact>
+    Public Sub ElLectorDejaCadaLineaEnLaVentaYCobrarSoloQuitaLaVacia()
+        EnHiloUI(Sub()
+                     Dim tpv As New PRETPV.AlVenta_F_TPV
+                     tpv.Show()
+                     Application.DoEvents()
+                     Dim rejilla As DataGridView = tpv.GC.Controls.OfType(Of DataGridView)().First()
+                     For Each codigo As String In {"8411000000011", "8411000000028"}
+                         tpv.GV.FocusedColumn = tpv.GV.Columns("CodigoBarra")
+                         rejilla.BeginEdit(True)
+                         rejilla.EditingControl.Text = codigo
+                         Dim intro As Message = Message.Create(rejilla.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
+                         rejilla.EditingControl.PreProcessMessage(intro)
+                     Next
+                     Assert.Equal("21,96", Control(tpv, "txtTotal").Text)
+                     tpv.GV.CancelUpdateCurrentRow()
+                     Dim numero As String = tpv.CrearAlbaran()
+                     Assert.Equal(18.15, mBD.Numero("SELECT BaseImponible FROM AlVenta WHERE NumOficial = '" & numero & "'"), 2)
+                     Assert.Equal(2.0, mBD.Numero("SELECT COUNT(*) FROM AlVentaLin INNER JOIN AlVenta ON AlVenta.idAlVenta = AlVentaLin.idAlVenta WHERE NumOficial = '" & numero & "'"))
+                     tpv.Close()
+                 End Sub, "crearBoton")
+    End Sub
+
     <Fact>
     Public Sub BusquedaDeArticulosMuestraSoloLosQueLlevanLoEscrito()
         EnHiloUI(Sub()

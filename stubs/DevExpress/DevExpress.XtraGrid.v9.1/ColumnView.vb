@@ -120,6 +120,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.CurrentCellDirtyStateChanged, AddressOf Dgv_CurrentCellDirtyStateChanged
             AddHandler _dgv.EditingControlShowing, AddressOf Dgv_EditingControlShowing
             If TypeOf _dgv Is GridDataGridView Then AddHandler CType(_dgv, GridDataGridView).RowLeaving, AddressOf Dgv_RowLeaving
+            If TypeOf _dgv Is GridDataGridView Then AddHandler CType(_dgv, GridDataGridView).EditorKeyDown, AddressOf Dgv_KeyDown
             AddHandler _dgv.DataError, AddressOf Dgv_DataError
             AddHandler _dgv.UserAddedRow, AddressOf Dgv_UserAddedRow
             AddHandler _dgv.SelectionChanged, AddressOf Dgv_SelectionChanged
@@ -147,6 +148,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             RemoveHandler _dgv.CurrentCellDirtyStateChanged, AddressOf Dgv_CurrentCellDirtyStateChanged
             RemoveHandler _dgv.EditingControlShowing, AddressOf Dgv_EditingControlShowing
             If TypeOf _dgv Is GridDataGridView Then RemoveHandler CType(_dgv, GridDataGridView).RowLeaving, AddressOf Dgv_RowLeaving
+            If TypeOf _dgv Is GridDataGridView Then RemoveHandler CType(_dgv, GridDataGridView).EditorKeyDown, AddressOf Dgv_KeyDown
             RemoveHandler _dgv.DataError, AddressOf Dgv_DataError
             RemoveHandler _dgv.UserAddedRow, AddressOf Dgv_UserAddedRow
             RemoveHandler _dgv.SelectionChanged, AddressOf Dgv_SelectionChanged

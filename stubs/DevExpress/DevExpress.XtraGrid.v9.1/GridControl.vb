@@ -443,10 +443,26 @@ Namespace DevExpress.XtraGrid
         Inherits FocusingDataGridView
 
         Public Event RowLeaving As CancelEventHandler
+        Public Event EditorKeyDown As KeyEventHandler
 
         Public Sub New()
             DoubleBuffered = True
         End Sub
+
+        ''' <summary>
+        ''' Enter in the cell being edited closes the editor with its value and reaches the view's KeyDown, as
+        ''' the view's own editor hands its keys on (the point of sale adds its next line there); the
+        ''' DataGridView keeps Enter to itself while it edits.
+        ''' </summary>
+        Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+            If keyData = Keys.Enter AndAlso IsCurrentCellInEditMode Then
+                EndEdit()
+                Dim e As New KeyEventArgs(keyData)
+                RaiseEvent EditorKeyDown(Me, e)
+                If e.Handled Then Return True
+            End If
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
 
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean,
                                                                ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
