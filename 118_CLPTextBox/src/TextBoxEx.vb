@@ -270,16 +270,19 @@ Public Class TextBoxEx
 
         Dim numero As Double
         Dim fecha As Date
+        ' Como en validar, el formato de número se da solo si también el tipo admite solo cifras: una caja de tipo
+        ' genérico o de texto (el importe y la cuenta de otros gastos, el resto de un cobro) entrega al código el texto tal como se escribió.
+        Dim cifras As Boolean = Array.IndexOf(TiposNumericos, Tipo()) >= 0
         Select Case Formato()
             Case tbFormats.Entero
                 ' Los formularios ponen Entero también en cajas de importes y cantidades: sin puntos de miles, sin redondear.
-                If LeerNumero(texto, numero) Then texto = numero.ToString("0.##########", FormatoNumero)
+                If cifras AndAlso LeerNumero(texto, numero) Then texto = numero.ToString("0.##########", FormatoNumero)
             Case tbFormats.Numeric_Sin_Puntos
-                If LeerNumero(texto, numero) Then texto = numero.ToString("F" & mDecimals, FormatoNumero)
+                If cifras AndAlso LeerNumero(texto, numero) Then texto = numero.ToString("F" & mDecimals, FormatoNumero)
             Case tbFormats.Decimal, tbFormats.Porcentaje, tbFormats.Importe, tbFormats.Moneda
-                If LeerNumero(texto, numero) Then texto = numero.ToString("N" & mDecimals, FormatoNumero)
+                If cifras AndAlso LeerNumero(texto, numero) Then texto = numero.ToString("N" & mDecimals, FormatoNumero)
             Case tbFormats.Decimal2, tbFormats.Decimal4, tbFormats.XPer_5Dec
-                If LeerNumero(texto, numero) Then texto = numero.ToString("N" & (CInt(mFormat) - 100), FormatoNumero)
+                If cifras AndAlso LeerNumero(texto, numero) Then texto = numero.ToString("N" & (CInt(mFormat) - 100), FormatoNumero)
             Case tbFormats.Fecha
                 If LeerFecha(texto, fecha) Then texto = fecha.ToString("dd/MM/yyyy")
             Case tbFormats.Fecha_Larga

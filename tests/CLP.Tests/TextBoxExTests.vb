@@ -1,5 +1,6 @@
 ' The record forms' text boxes (CLPTextBox.TextBoxEx) on a shown form: what each CbTipoTexto lets the user
-' type (a numeric type filters the keys of a box with a format), how CbFormat shows the value once the box is left, and what validar() reports to NEGFichas.GrabarDatos.
+' type (a numeric type filters the keys of a box with a format), how CbFormat shows the value once the box is left (a number's format where the
+' type too admits only figures: a box of any text hands the code what was typed), and what validar() reports to NEGFichas.GrabarDatos.
 Public Class TextBoxExTests
 
     ' Typing goes to the box as WM_CHAR messages, as the keyboard delivers them.
@@ -45,12 +46,12 @@ Public Class TextBoxExTests
     <InlineData(CLPTextBox.tbFormats.Moneda, 2, "1234,5", "1.234,50")>
     <InlineData(CLPTextBox.tbFormats.Decimales, 4, "-0,5", "-0,5000")>
     <InlineData(CLPTextBox.tbFormats.Numeric_Sin_Puntos, 2, "1234,5", "1234,50")>
-    <InlineData(CLPTextBox.tbFormats.Entero, 2, "1.234,84", "1234,84")>
+    <InlineData(CLPTextBox.tbFormats.Entero, 2, "1234,84", "1234,84")>
     <InlineData(CLPTextBox.tbFormats.Fecha, 2, "15122026", "15/12/2026")>
     <InlineData(CLPTextBox.tbFormats.CodigoPostal, 2, "8001", "08001")>
     <InlineData(CLPTextBox.tbFormats.Ninguno, 2, "1234,5", "1234,5")>
     Public Sub AlSalirLaCajaMuestraElValorConSuFormato(ByVal formato As CLPTextBox.tbFormats, ByVal decimales As Byte, ByVal tecleado As String, ByVal esperado As String)
-        Dim caja As New CajaTexto With {.CbFormat = formato, .CbDecimals = decimales, .CbDecSeparator = ","c}
+        Dim caja As New CajaTexto With {.CbTipoTexto = CLPTextBox.TipTexto.Numerico, .CbFormat = formato, .CbDecimals = decimales, .CbDecSeparator = ","c}
         Dim siguiente As New CLPTextBox.TextBoxEx With {.Top = 30}
         Using f As Form = Ficha(caja, siguiente)
             caja.Escribir(tecleado)
@@ -91,6 +92,7 @@ Public Class TextBoxExTests
     <Theory>
     <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, False, "99,9", False, "99,90")>
     <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, False, "9x9", True, "9x9")>
+    <InlineData(CLPTextBox.TipTexto.Generico, CLPTextBox.tbFormats.Importe, False, "6280000", False, "6280000")>
     <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Fecha, False, "31/02/2026", True, "31/02/2026")>
     <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Email, False, "ventas.empresa.es", True, "ventas.empresa.es")>
     <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Ninguno, True, "  ", True, "  ")>

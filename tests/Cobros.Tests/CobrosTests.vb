@@ -53,10 +53,15 @@ Public Class CobrosTests
         Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro")))
     End Sub
 
-    <Fact>
-    Public Sub CobrarPorMenosDejaCobradoElImporteYCreaOtroCobroPorElResto()
+    ''' <summary>One collection pending, of 605 for invoice FV-0001.</summary>
+    Private Shared Sub UnCobroPendiente()
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, Nombre, RazonSocial, idCliBanco, BancoCliente, idBancoPropio, idTipSituacionCobro, Importe, NumFactura, ImporteFactura) VALUES (1, 3001, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema', 'Construcciones Lema S.L.', 1, 'Banco Norte', 1, 0, 605, 'FV-0001', 1210)")
+    End Sub
+
+    <Fact>
+    Public Sub CobrarPorMenosDejaCobradoElImporteYCreaOtroCobroPorElResto()
+        UnCobroPendiente()
         EnHiloUI(Sub()
                      Using f As New FrmCobrar(1)
                          f.Show()
@@ -74,6 +79,29 @@ Public Class CobrosTests
         Assert.Equal(2, CInt(cobros.Rows(0)("idTipSituacionCobro")))
         Assert.Equal(205.0, CDbl(cobros.Rows(1)("Importe")))
         Assert.Equal(3, CInt(cobros.Rows(1)("idTipFormaPago")))
+    End Sub
+
+    ''' <summary>The whole amount collected, Tab to the remainder (read-only, its type text) and Cobrar: no other collection.</summary>
+    <Fact>
+    Public Sub CobrarTodoTrasTabuladorNoPideFormaDePagoNiCreaOtroCobro()
+        UnCobroPendiente()
+        EnHiloUI(Sub()
+                     Using f As New FrmCobrar(1)
+                         f.Show()
+                         Dim importe = f.Controls.Find("TxtImporteACobrar", True).Single()
+                         importe.Focus()
+                         importe.Text = "605"
+                         f.SelectNextControl(importe, True, True, True, True)
+                         Application.DoEvents()
+                         Assert.Same(f.Controls.Find("TxtImporteNuevo", True).Single(), f.ActiveControl)
+                         Dim cobrar = CType(f.Controls.Find("TBtnCobrar", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton)
+                         cobrar.Focus()
+                         Application.DoEvents()
+                         cobrar.PerformClick()
+                     End Using
+                 End Sub)
+        Dim cobro As DataRow = BaseDatosCobros.Tabla("SELECT COUNT(*), MAX(Importe), MAX(idTipSituacionCobro) FROM GstCobro").Rows(0)
+        Assert.Equal({1.0, 605.0, 2.0}, cobro.ItemArray.Select(Function(v) CDbl(v)).ToArray())
     End Sub
 End Class
 
