@@ -44,10 +44,19 @@ Public Class TiendasTests
         Using avisos As New Mensajes
             Using f As New EvdeLia.EA_VentasTiendas_T_General
                 f.Show()
-                Caja(Of DateTimePicker)(f, "txt_EA_VentasTiendas_0").Value = New Date(2026, 12, 13)
-                f.GetType.GetMethod("CargarAdvacedGrid", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {"13/12/2026", "15/12/2026"})
-                Assert.Equal(2, CobrosTests.Vista(f).RowCount)
+                ' The dates are taken when the first box is left (its LostFocus reloads the grid).
+                Dim desde = Caja(Of DateTimePicker)(f, "txt_EA_VentasTiendas_0")
+                desde.Value = New Date(2026, 12, 1)
+                Caja(Of DateTimePicker)(f, "txt_EA_VentasTiendas_1").Value = New Date(2026, 12, 1)
+                desde.Focus()
+                f.SelectNextControl(desde, True, True, True, True)
+                Application.DoEvents()
+                Assert.Equal(1, CobrosTests.Vista(f).RowCount)
                 Assert.Equal("Central", CobrosTests.Vista(f).GetRowCellValue(0, "Tienda").ToString)
+                ' Its columns once each, the total of 10 + 10 + 14,52 as it reads.
+                Dim rejilla As DataGridView = CobrosTests.Vista(f).GridControl.Controls.OfType(Of DataGridView)().First()
+                Assert.Equal(6, rejilla.Columns.Count)
+                Assert.Equal("34,52", rejilla.Rows(0).Cells("colTotal").FormattedValue.ToString)
             End Using
             Assert.Empty(avisos.Textos)
         End Using

@@ -362,7 +362,11 @@ Namespace DevExpress.XtraGrid.Views.Base
                 ElseIf dc.Width <> c.StoredWidth Then
                     dc.Width = c.StoredWidth
                 End If
-                dc.DefaultCellStyle.Format = c.DisplayFormat.NetFormat()
+                Dim formato As String = c.DisplayFormat.NetFormat()
+                ' Mono writes a Double with all its digits (34,519999999999996); without a format the cell shows it as .NET Framework does.
+                Dim data As DataColumn = DataColumnOf(c.FieldName)
+                If formato = "" AndAlso data IsNot Nothing AndAlso data.DataType Is GetType(Double) Then formato = "G15"
+                dc.DefaultCellStyle.Format = formato
                 Dim readOnlyEditor As Boolean = TypeOf c.ColumnEdit Is RepositoryItemButtonEdit AndAlso
                     Not TypeOf c.ColumnEdit Is RepositoryItemComboBox AndAlso
                     CType(c.ColumnEdit, RepositoryItemButtonEdit).TextEditStyle <> TextEditStyles.Standard

@@ -393,7 +393,11 @@ Namespace DevExpress.XtraGrid
                         fc.ReadOnly = dc.DataPropertyName = ""
                         _filterRow.Columns.Add(fc)
                     Next
+                    ' The new row would open its first cell's editor and take the focus from the box being left (a date whose
+                    ' LostFocus reloads the grid, which would then be rebuilt inside its own rebuilding, its columns twice).
+                    _filterRow.EditMode = DataGridViewEditMode.EditProgrammatically
                     If _filterRow.Columns.Count > 0 Then _filterRow.Rows.Add()
+                    _filterRow.EditMode = DataGridViewEditMode.EditOnEnter
                 End If
                 _filterRow.RowHeadersWidth = _grid.RowHeadersWidth
                 _filterRow.RowHeadersVisible = _grid.RowHeadersVisible
