@@ -295,12 +295,12 @@ Public Class Compras
         dtRegistros = NegFichas.EjecutarSelect("SELECT DescPor FROM " & tablaPrincipalOri & " WHERE id" & tablaPrincipalOri & "=" & idCabOri, NEGGeneral.General.tipoAcceso.Datos)
         vDescPor = dtRegistros.Rows(0)("DescPor")
 
-        If pdtFilasSeleccionadas.Columns("SuFactura") IsNot Nothing Then
+        If dtFilasSeleccionadas.Columns("SuFactura") IsNot Nothing Then
             nTotalFilas = dtFilasSeleccionadas.Rows.Count - 1
             For nFila = 0 To nTotalFilas
                 If dtFilasSeleccionadas.Rows(nFila)("id" + tablaPrincipalOri) = idCabOri Then
-                    If pdtFilasSeleccionadas.Rows(pnFila)("SuFactura").ToString <> "" Then
-                        vSuFac = pdtFilasSeleccionadas.Rows(pnFila)("SuFactura").ToString
+                    If dtFilasSeleccionadas.Rows(nFila)("SuFactura").ToString <> "" Then
+                        vSuFac = dtFilasSeleccionadas.Rows(nFila)("SuFactura").ToString
                     Else
                         vSuFac = ""
                     End If

@@ -211,24 +211,29 @@ Public Class ComprasTests
         Assert.Equal(antes, mBD.Consultar("SELECT idAlCompraCab FROM AlCompraCab").Rows.Count)
     End Sub
 
-    <Fact>
-    Public Sub AlbaranMarcadoPasaAFacturaConSuFactura()
+    ' Supplier 1 groups its receipts' invoices by receipt, supplier 2 by supplier (ProAnexo.idTipAgruparAlbPro 0 and 1);
+    ' the invoice is not yet accounted, so its record form shows its totals.
+    <Theory>
+    <InlineData(2, 1, 2.42)>
+    <InlineData(3, 2, 8.47)>
+    Public Sub AlbaranMarcadoPasaAFacturaConSuFactura(ByVal idAlCompraLin As Integer, ByVal idProveedor As Integer, ByVal total As Double)
         Using avisos As New Mensajes
             Using f As New PREEAAlCompraCab.EA_AlCompraCab_T_General
                 f.Show()
                 Dim grid = Vista(f)
                 For h As Integer = 0 To grid.RowCount - 1
-                    If CInt(grid.GetRowCellValue(h, "idAlCompraLin")) = 2 Then grid.SetRowCellValue(h, "SuFactura", "F-900")
+                    If CInt(grid.GetRowCellValue(h, "idAlCompraLin")) = idAlCompraLin Then grid.SetRowCellValue(h, "SuFactura", "F-900")
                 Next
-                Marcar(grid, "idAlCompraLin", 2)
+                Marcar(grid, "idAlCompraLin", idAlCompraLin)
                 f.EjecutarProceso("ActualizarDatos")
             End Using
             Assert.Empty(avisos.Textos)
         End Using
-        Dim fac As DataRow = mBD.Consultar("SELECT FaCompra.SuFactura, FaCompra.idProveedor, FaCompra.Total FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra WHERE FaCompraLin.idAlCompraLin = 2").Rows(0)
+        Dim fac As DataRow = mBD.Consultar("SELECT FaCompra.SuFactura, FaCompra.idProveedor, FaCompra.Total, FaCompra.Contabilizado FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra WHERE FaCompraLin.idAlCompraLin = " & idAlCompraLin).Rows(0)
         Assert.Equal("F-900", fac("SuFactura").ToString)
-        Assert.Equal(1, CInt(fac("idProveedor")))
-        Assert.Equal(2.42, CDbl(fac("Total")), 2)
+        Assert.Equal(idProveedor, CInt(fac("idProveedor")))
+        Assert.Equal(total, CDbl(fac("Total")), 2)
+        Assert.False(CBool(fac("Contabilizado")))
     End Sub
 
     <Fact>
