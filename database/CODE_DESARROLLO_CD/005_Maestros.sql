@@ -767,7 +767,7 @@ CREATE TABLE FaCompra (
     idTipIRPF INT NULL,
     IRPFEur FLOAT NULL,
     TotalSinRetencion FLOAT NULL,
-    Contabilizado BIT NULL,
+    Contabilizado BIT NULL DEFAULT 0,
     SuFactura NVARCHAR(50) NULL,
     SuFechaFactura DATETIME NULL
 )
