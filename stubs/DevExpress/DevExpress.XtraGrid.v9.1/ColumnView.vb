@@ -120,6 +120,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.CurrentCellDirtyStateChanged, AddressOf Dgv_CurrentCellDirtyStateChanged
             AddHandler _dgv.EditingControlShowing, AddressOf Dgv_EditingControlShowing
             If TypeOf _dgv Is GridDataGridView Then AddHandler CType(_dgv, GridDataGridView).RowLeaving, AddressOf Dgv_RowLeaving
+            If TypeOf _dgv Is GridDataGridView Then AddHandler CType(_dgv, GridDataGridView).EditorKeyDown, AddressOf Dgv_KeyDown
             AddHandler _dgv.DataError, AddressOf Dgv_DataError
             AddHandler _dgv.UserAddedRow, AddressOf Dgv_UserAddedRow
             AddHandler _dgv.SelectionChanged, AddressOf Dgv_SelectionChanged
@@ -147,6 +148,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             RemoveHandler _dgv.CurrentCellDirtyStateChanged, AddressOf Dgv_CurrentCellDirtyStateChanged
             RemoveHandler _dgv.EditingControlShowing, AddressOf Dgv_EditingControlShowing
             If TypeOf _dgv Is GridDataGridView Then RemoveHandler CType(_dgv, GridDataGridView).RowLeaving, AddressOf Dgv_RowLeaving
+            If TypeOf _dgv Is GridDataGridView Then RemoveHandler CType(_dgv, GridDataGridView).EditorKeyDown, AddressOf Dgv_KeyDown
             RemoveHandler _dgv.DataError, AddressOf Dgv_DataError
             RemoveHandler _dgv.UserAddedRow, AddressOf Dgv_UserAddedRow
             RemoveHandler _dgv.SelectionChanged, AddressOf Dgv_SelectionChanged
@@ -360,7 +362,11 @@ Namespace DevExpress.XtraGrid.Views.Base
                 ElseIf dc.Width <> c.StoredWidth Then
                     dc.Width = c.StoredWidth
                 End If
-                dc.DefaultCellStyle.Format = c.DisplayFormat.NetFormat()
+                Dim formato As String = c.DisplayFormat.NetFormat()
+                ' Mono writes a Double with all its digits (34,519999999999996); without a format the cell shows it as .NET Framework does.
+                Dim data As DataColumn = DataColumnOf(c.FieldName)
+                If formato = "" AndAlso data IsNot Nothing AndAlso data.DataType Is GetType(Double) Then formato = "G15"
+                dc.DefaultCellStyle.Format = formato
                 Dim readOnlyEditor As Boolean = TypeOf c.ColumnEdit Is RepositoryItemButtonEdit AndAlso
                     Not TypeOf c.ColumnEdit Is RepositoryItemComboBox AndAlso
                     CType(c.ColumnEdit, RepositoryItemButtonEdit).TextEditStyle <> TextEditStyles.Standard

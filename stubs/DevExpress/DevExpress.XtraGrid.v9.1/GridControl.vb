@@ -393,7 +393,11 @@ Namespace DevExpress.XtraGrid
                         fc.ReadOnly = dc.DataPropertyName = ""
                         _filterRow.Columns.Add(fc)
                     Next
+                    ' The new row would open its first cell's editor and take the focus from the box being left (a date whose
+                    ' LostFocus reloads the grid, which would then be rebuilt inside its own rebuilding, its columns twice).
+                    _filterRow.EditMode = DataGridViewEditMode.EditProgrammatically
                     If _filterRow.Columns.Count > 0 Then _filterRow.Rows.Add()
+                    _filterRow.EditMode = DataGridViewEditMode.EditOnEnter
                 End If
                 _filterRow.RowHeadersWidth = _grid.RowHeadersWidth
                 _filterRow.RowHeadersVisible = _grid.RowHeadersVisible
@@ -443,10 +447,26 @@ Namespace DevExpress.XtraGrid
         Inherits FocusingDataGridView
 
         Public Event RowLeaving As CancelEventHandler
+        Public Event EditorKeyDown As KeyEventHandler
 
         Public Sub New()
             DoubleBuffered = True
         End Sub
+
+        ''' <summary>
+        ''' Enter in the cell being edited closes the editor with its value and reaches the view's KeyDown, as
+        ''' the view's own editor hands its keys on (the point of sale adds its next line there); the
+        ''' DataGridView keeps Enter to itself while it edits.
+        ''' </summary>
+        Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+            If keyData = Keys.Enter AndAlso IsCurrentCellInEditMode Then
+                EndEdit()
+                Dim e As New KeyEventArgs(keyData)
+                RaiseEvent EditorKeyDown(Me, e)
+                If e.Handled Then Return True
+            End If
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
 
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean,
                                                                ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
