@@ -284,6 +284,23 @@ Public Class EA_CosteHoraInterno_T_General
         Next
     End Sub
 
+    ''' <summary>
+    ''' El importe anual del gasto es el importe por las veces que su periodo cabe en un año
+    ''' (TipPeriodo.DiasAnyo): 100 al mes da 1200. Las filas se leen en el orden de cargarCombo.
+    ''' </summary>
+    Private Sub CalculoImporteAnual(ByVal sender As Object, ByVal e As EventArgs) Handles cmbGastoAdd_5.SelectedIndexChanged, txtGastoAdd_4.TextChanged
+        Try
+            Dim DT As DataTable = NGSQL.EjecutarSelect("SELECT idTipPeriodo, DiasAnyo FROM TipPeriodo", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
+            Dim i As Integer = cmbGastoAdd_5.SelectedIndex
+            If i < 0 OrElse i >= DT.Rows.Count OrElse IsDBNull(DT.Rows(i)("DiasAnyo")) Then Exit Sub
+            Dim importe As Double = 0
+            If txtGastoAdd_4.Text <> "" Then importe = CDbl(txtGastoAdd_4.Text)
+            txtGastoAdd_6.Text = importe * CDbl(DT.Rows(i)("DiasAnyo"))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "CalculoImporteAnual", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
     Private Sub Btn_NewTipTarea_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_NewTipTarea.Click
         JTab.TabPages.Item(1).TabVisible = False
         JTab.TabPages.Item(0).TabVisible = False

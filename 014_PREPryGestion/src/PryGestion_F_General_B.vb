@@ -43,7 +43,7 @@ Partial Public Class PryGestion_F_General
         End Try
     End Sub
 
-    Private Sub BtnPresupuesto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnPresupuesto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPresupuesto.Click
         Try
             Dim TablaTipo As String = "PRESUPUESTO"
             Dim claveBusqueda As String = "NUMOFICIAL"

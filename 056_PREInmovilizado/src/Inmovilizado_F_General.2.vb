@@ -502,7 +502,7 @@ Partial Public Class Inmovilizado_F_General
     End Sub
 
     'TOTAL
-    Private Sub cmbinmanexo_8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbinmanexo_8.SelectedIndexChanged
+    Private Sub cmbinmanexo_8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbinmanexo_8.SelectedIndexChanged, txtinmanexo_7.KeyUp
         Select Case tablaRel
             Case "inmanexo"
                 If cmbinmanexo_8.SelectedItem Is Nothing Then Exit Sub

@@ -464,6 +464,45 @@ Partial Public Class AlVenta_F_General
         End If
     End Sub
 
+    ' Como en la factura y el pedido: asignar la línea a proyectos, ver sus números de serie, y la
+    ' cantidad calculada en otras unidades (frmUnidades la deja en TMPCantVenta).
+    Private Sub BtnAsignarProyecto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAsignarProyecto.Click
+        Try
+            Dim frm As New PREAsignacionProyectos.frmAsignacionProyectos(CInt(idTabla), CInt(idTablaRel), CDbl(txtalventalin_6.Text), tabla, tablaRel, txtalventalin_5.Text)
+            frm.ShowDialog()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnAsignarProyecto_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub Btn_VerNSeries_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_VerNSeries.Click
+        Try
+            Dim frm As New PRENSerie.FrmNSerieTrazabilidad("AlVentaLin", CInt(idTablaRel), txtalventalin_5.Text)
+            frm.ShowDialog(Me)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Btn_VerNSeries_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub BtnUnidades_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnUnidades.Click
+        Try
+            Dim IdMat As Integer = -1
+            Dim CantPte As Double = 0
+            If txtalventalin_3.Text <> "" Then IdMat = CInt(txtalventalin_3.Text)
+            If txtalventalin_6.Text <> "" Then CantPte = CDbl(txtalventalin_6.Text)
+            Dim Formulario As New PREFaVenta.frmUnidades(IdMat, CantPte)
+            Formulario.ShowDialog()
+            Dim dthunidades As DataTable = NegFicha.EjecutarSelect("SELECT * FROM TMPCantVenta ", Global.NEGGeneral.General.tipoAcceso.Empresa)
+            If dthunidades.Rows.Count > 0 Then
+                txtalventalin_6.Text = CDbl(dthunidades.Rows(0)("Cantidad"))
+                CalcularDatosLinea()
+                NegFicha.EjecutarSQL("DELETE FROM TMPCantVenta ", Global.NEGGeneral.General.tipoAcceso.Empresa)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnUnidades_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        End Try
+    End Sub
+
 #End Region
 
 End Class

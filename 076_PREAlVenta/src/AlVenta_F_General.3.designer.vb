@@ -66,4 +66,27 @@ Partial Class AlVenta_F_General
     Friend WithEvents Talla_3 As CLPTextBox.TextBoxEx
     Friend WithEvents LabelEx83 As CLPLabel.LabelEx
     Friend WithEvents txtalventalin_23 As CLPTextBox.TextBoxEx
+
+    ' Botones de la línea que tienen sus gemelos en la factura (092) y el pedido (104).
+    Private Sub InitializeComponentBotonesLinea()
+        Me.BtnUnidades = New ComponentFactory.Krypton.Toolkit.KryptonButton
+        Me.BtnAsignarProyecto = New ComponentFactory.Krypton.Toolkit.KryptonButton
+        Me.Btn_VerNSeries = New ComponentFactory.Krypton.Toolkit.KryptonButton
+        Me.BtnUnidades.Location = New System.Drawing.Point(712, 50)
+        Me.BtnUnidades.Name = "BtnUnidades"
+        Me.BtnUnidades.Size = New System.Drawing.Size(43, 24)
+        Me.ToolTip1.SetToolTip(Me.BtnUnidades, "Calculo en otras unidades.")
+        Me.BtnUnidades.Values.Text = "Uds."
+        Me.BtnAsignarProyecto.Location = New System.Drawing.Point(712, 150)
+        Me.BtnAsignarProyecto.Name = "BtnAsignarProyecto"
+        Me.BtnAsignarProyecto.Size = New System.Drawing.Size(26, 24)
+        Me.ToolTip1.SetToolTip(Me.BtnAsignarProyecto, "Asignar Proyecto")
+        Me.BtnAsignarProyecto.Values.Text = ""
+        Me.Btn_VerNSeries.Location = New System.Drawing.Point(740, 150)
+        Me.Btn_VerNSeries.Name = "Btn_VerNSeries"
+        Me.Btn_VerNSeries.Size = New System.Drawing.Size(26, 24)
+        Me.ToolTip1.SetToolTip(Me.Btn_VerNSeries, "Ver N. Series")
+        Me.Btn_VerNSeries.Values.Text = ""
+        Me.UiTabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.BtnUnidades, Me.BtnAsignarProyecto, Me.Btn_VerNSeries})
+    End Sub
 End Class

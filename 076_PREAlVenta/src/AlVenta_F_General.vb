@@ -12,6 +12,7 @@ Partial Public Class AlVenta_F_General
 
     Public Sub New()
         InitializeComponent()
+        InitializeComponentBotonesLinea()
     End Sub
 
     'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento

@@ -388,7 +388,7 @@ Partial Public Class FaVenta_F_General
         CalcularDatosLinea()
     End Sub
 
-    Private Sub text_cabecera_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles text_16.KeyUp, text_17.KeyUp, text_21.KeyUp, text_23.KeyUp, text_29.KeyUp
+    Private Sub text_cabecera_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles text_16.KeyUp, text_17.KeyUp, text_21.KeyUp, text_23.KeyUp, text_29.KeyUp, text_12.KeyUp
         CalculoDatosCabecera()
     End Sub
 

@@ -254,7 +254,7 @@ Partial Public Class Material_F_General
         comprobarIdioma()
     End Sub
 
-    Private Sub BtnKitVenta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnKitVenta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnKitVenta.Click
         Try
             Dim frmbuscar As New frmBuscar(frmBuscar.TipoCarga.Procedimiento, "PBuscar_matkitventa " & idTabla & ",''", "Buscar Material", "Material")
             frmbuscar.ShowDialog(Me)
@@ -268,7 +268,7 @@ Partial Public Class Material_F_General
         End Try
     End Sub
 
-    Private Sub BtnBuscarProveedor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarProveedor.Click
+    Private Sub BtnBuscarProveedor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarProveedor.Click, Btnproveedortaller.Click
         Dim neg As New NEGFichas.Financiero
         Dim FilasConsulta As New DataTable
         Dim descuento As Double
@@ -455,7 +455,7 @@ Partial Public Class Material_F_General
         End If
     End Sub
 
-    Private Sub BtnBusqueda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMtrTipo.Click
+    Private Sub BtnBusqueda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMtrTipo.Click, BtnmtrtipoPartidas.Click
         Dim frmbuscar As New frmBuscar(frmBuscar.TipoCarga.Procedimiento, "PBuscar_mtrtipo " & idTabla & ",''", "Buscar Tipo de Material", "Material")
         frmbuscar.ShowDialog(Me)
         If Not (IsNothing(frmbuscar.FilaADevolver)) Then

@@ -151,7 +151,7 @@ Partial Public Class Material_F_General
         End Select
     End Sub
 
-    Private Sub CMTHerramientaBuscar_ItemClicked(sender As Object, e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub CMTHerramientaBuscar_ItemClicked(sender As Object, e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMTHerramientaBuscar.ItemClicked
 
         Dim frs, id, des As String
 

@@ -159,7 +159,7 @@ Partial Public Class Material_F_General
         End If
     End Sub
 
-    Private Sub BtnTalla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnTalla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTalla.Click
         Dim sql As String
         ' With no group chosen, every size is listed with its group name joined in. Otherwise only
         ' sizes of the group in txtmattalcol_8 are listed.

@@ -64,5 +64,23 @@ Partial Public Class Presupuesto_F_General
         End Try
     End Sub
 
+    ''' <summary>Un presupuesto tiene un solo responsable: marcarlo en otra fila de personal se rechaza (no al
+    ''' enseñar las filas, con la casilla deshabilitada).</summary>
+    Private Sub chkprepersonal_3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkprepersonal_3.CheckedChanged
+        If Not chkprepersonal_3.Checked OrElse Not chkprepersonal_3.Enabled Then Exit Sub
+        Try
+            Conexion.AgregarParametro("idPresupuesto", idTabla)
+            Conexion.AgregarParametro("idPrePersonal", CInt(Val(idTablaRel)))
+            If Conexion.CargarDataTable("SELECT idPrePersonal FROM PrePersonal WHERE idPresupuesto = @idPresupuesto AND Responsable = 1 AND idPrePersonal <> @idPrePersonal").Rows.Count > 0 Then
+                MessageBox.Show("Ya existe un responsable asignado a este presupuesto", "Cambio de responsable", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                chkprepersonal_3.Checked = False
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "chkprepersonal_3_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            Conexion.Parametros.Clear()
+        End Try
+    End Sub
+
 End Class
 End Namespace

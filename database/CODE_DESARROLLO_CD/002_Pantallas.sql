@@ -11,7 +11,8 @@ CREATE TABLE TipPeriodo (
     idTipPeriodo INT NOT NULL PRIMARY KEY,
     desTipPeriodo NVARCHAR(50) NULL,
     ConversionDias INT NULL,
-    Codigo NVARCHAR(1) NULL
+    Codigo NVARCHAR(1) NULL,
+    DiasAnyo INT NULL
 )
 GO
 CREATE TABLE CnPPeriodo (
@@ -75,7 +76,7 @@ INSERT INTO Consulta VALUES (2, 1, 'CfgParametro_T_General', 'Todos', 1)
 GO
 INSERT INTO TipPeriodo (idTipPeriodo, desTipPeriodo) VALUES (0, '')
 GO
-INSERT INTO TipPeriodo (idTipPeriodo, desTipPeriodo, ConversionDias, Codigo) VALUES (1, 'Dias', 1, 'D')
+INSERT INTO TipPeriodo (idTipPeriodo, desTipPeriodo, ConversionDias, Codigo, DiasAnyo) VALUES (1, 'Dias', 1, 'D', 365)
 GO
 INSERT INTO TipParametro VALUES (0, '')
 GO

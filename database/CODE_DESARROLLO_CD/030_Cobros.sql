@@ -300,7 +300,7 @@ GO
 INSERT INTO EmpContabilidad (idEmpContabilidad, idEmpresa, DirRutaCuaderno19) VALUES (1, 1, '/tmp')
 GO
 -- Payment terms the invoices use: cash at once, and 50% at 30 and 60 days (the collections' due dates).
-INSERT INTO TipPeriodo (idTipPeriodo, desTipPeriodo, ConversionDias, Codigo) VALUES (3000, 'Meses', 30, 'M')
+INSERT INTO TipPeriodo (idTipPeriodo, desTipPeriodo, ConversionDias, Codigo, DiasAnyo) VALUES (3000, 'Meses', 30, 'M', 12)
 GO
 INSERT INTO CnPago (idCnPago, Descripcion, DtoProntoPago, RecargoFinanciero) VALUES (3000, '50% a 30 y 60 dias', 0, 0)
 GO
