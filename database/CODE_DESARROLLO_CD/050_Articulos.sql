@@ -270,8 +270,9 @@ GO
 CREATE PROCEDURE PBuscar_promat @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idProveedor, RazonSocial FROM Proveedor ORDER BY RazonSocial
 GO
+-- The record form's boxes read the id at position 0 and the name at position 2 (CbBuscarPosicion).
 CREATE PROCEDURE PBuscar_proveedortaller @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT idProveedor, RazonSocial FROM Proveedor ORDER BY RazonSocial
+SELECT idProveedor, Nombre, RazonSocial FROM Proveedor ORDER BY RazonSocial
 GO
 -- The suppliers of material @opcional; the forms that ask for @caso MATERIAL (a customer's prices, a price list's
 -- lines) read them behind the relation's own id.
@@ -292,7 +293,7 @@ CREATE PROCEDURE PBuscar_matalternativo @opcional INT = 0, @caso NVARCHAR(50) = 
 SELECT idMaterial, Descripcion FROM Material WHERE idMaterial <> @opcional ORDER BY Descripcion
 GO
 CREATE PROCEDURE PBuscar_matkitventa @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT idMaterial, Descripcion FROM Material WHERE idMaterial <> @opcional ORDER BY Descripcion
+SELECT idMaterial, Referencia, Descripcion FROM Material WHERE idMaterial <> @opcional ORDER BY Descripcion
 GO
 -- PETIQUETAS_RPT: the article's barcode labels, from position @inicio to @fin of the sheet.
 CREATE PROCEDURE PETIQUETAS_RPT @idMaterial INT, @inicio INT, @fin INT AS

@@ -1,0 +1,38 @@
+''' <summary>The article's batches tab (matpartida): the workshop supplier and the material type are searched for.</summary>
+Partial Public Class MaterialTests
+
+    ' Clicks the button and, in the search it opens, accepts the row whose first column holds id.
+    Private Shared Sub Elegir(ByVal ficha As Form, ByVal boton As String, ByVal id As Integer)
+        Dim reloj As New Timer With {.Interval = 200}
+        AddHandler reloj.Tick, Sub()
+                                   Dim dlg = Application.OpenForms.OfType(Of PREHerramientaBuscarAG.frmBuscar)().FirstOrDefault()
+                                   If dlg Is Nothing Then Exit Sub
+                                   reloj.Stop()
+                                   Dim vista = CType(CType(Caja(dlg, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                   vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(h) CInt(vista.GetDataRow(h)(0)) = id)
+                                   dlg.Aceptar()
+                               End Sub
+        reloj.Start()
+        CType(Caja(ficha, boton), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+        reloj.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub LaPartidaTomaElProveedorDelTallerYElTipo()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(1)
+                     GetType(PREFormFicha.FormFicha).GetMethod("Metodo_TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(String), GetType(String)}, Nothing).Invoke(ficha, {"matpartida", "Partidas"})
+                     ficha.editarRelacion()
+                     Elegir(ficha, "Btnproveedortaller", 2)
+                     Elegir(ficha, "BtnmtrtipoPartidas", 2)
+                     Assert.Equal("Ferreteria Sur S.A.", Caja(ficha, "proveedortaller_1").Text)
+                     Assert.Equal("Herramienta", Caja(ficha, "mtrtipo_2").Text)
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Dim fila As DataRow = mBD.Consultar("SELECT idProveedor, idMtrTipo FROM MatPartida WHERE idMatPartida = 1").Rows(0)
+        Assert.Equal(2, CInt(fila("idProveedor")))
+        Assert.Equal(2, CInt(fila("idMtrTipo")))
+    End Sub
+
+End Class
