@@ -660,8 +660,8 @@ Partial Public Class PedVenta_F_General
         If dtFormaCondPago.Rows.Count > 0 Then
             text_8.SelectedValue = dtFormaCondPago.Rows(0).Item(0)
             text_33.Text = dtFormaCondPago.Rows(0).Item(1).ToString
-            text_17.Text = dtFormaCondPago.Rows(0).Item(2).ToString
-            text_22.Text = dtFormaCondPago.Rows(0).Item(3).ToString
+            text_22.Text = dtFormaCondPago.Rows(0).Item(2).ToString
+            text_17.Text = dtFormaCondPago.Rows(0).Item(3).ToString
             text_7.Text = "0"
             If dtFormaCondPago.Rows(0).Item(5) IsNot DBNull.Value Then
                 text_7.Text = dtFormaCondPago.Rows(0).Item(5).ToString

@@ -385,16 +385,16 @@ Partial Public Class Presupuesto_F_General
 
                         If dtFormaCondPago.Rows.Count > 0 Then
 
-                            ' Columns are read by position: 0 to text_6, 1 to text_32, 2 to
-                            ' text_17, 3 to text_27, 4 to text_13 and 5 to text_7. Reordering the
+                            ' Columns are read by position: 0 to text_6, 1 to text_32, 2 (D.P.P.) to
+                            ' text_27, 3 (R.F.) to text_17, 4 to text_13 and 5 to text_7. Reordering the
                             ' result of EnlazarFormaCondicionPago shifts every box.
                             text_6.SelectedValue = dtFormaCondPago.Rows(0).Item(0)
                             text_32.Text = dtFormaCondPago.Rows(0).Item(1).ToString
 
                             ' text_17 and text_27 feed CalcularCabeceraFinanciero, so a new
                             ' customer changes the totals recalculated below.
-                            text_17.Text = dtFormaCondPago.Rows(0).Item(2).ToString
-                            text_27.Text = dtFormaCondPago.Rows(0).Item(3).ToString
+                            text_17.Text = dtFormaCondPago.Rows(0).Item(3).ToString
+                            text_27.Text = dtFormaCondPago.Rows(0).Item(2).ToString
                             ' text_7 defaults to "0" and keeps it when column 5 is DBNull, so it
                             ' is not left empty after a customer with payment data is chosen.
                             text_7.Text = "0"

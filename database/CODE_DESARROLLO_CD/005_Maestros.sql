@@ -148,7 +148,7 @@ CREATE TABLE MatAlmacen (
     LoteMin FLOAT NULL,
     Predeterminado BIT NULL,
     Inventariado BIT NULL,
-    GestionNumSerie BIT NULL,
+    GestionNumSerie BIT NULL DEFAULT 0,
     StockNegativo BIT NULL,
     GestionPtoPedido BIT NULL,
     Stock FLOAT NULL
@@ -342,7 +342,7 @@ CREATE TABLE AlVenta (
 GO
 CREATE TABLE AlVentaAnexo (
     idAlVentaAnexo INT NOT NULL PRIMARY KEY,
-    idAlVenta INT NULL,
+    idAlVenta INT NULL REFERENCES AlVenta (idAlVenta) ON DELETE CASCADE,
     idPersonal INT NULL,
     NumPedCliente NVARCHAR(50) NULL,
     Observaciones NVARCHAR(4000) NULL,
@@ -356,7 +356,7 @@ CREATE TABLE AlVentaAnexo (
 GO
 CREATE TABLE AlVentaLin (
     idAlVentaLin INT NOT NULL PRIMARY KEY,
-    idAlVenta INT NULL,
+    idAlVenta INT NULL REFERENCES AlVenta (idAlVenta) ON DELETE CASCADE,
     Orden INT NULL,
     idMaterial INT NULL,
     idCntFacturable INT NULL,
@@ -387,7 +387,7 @@ GO
 CREATE TABLE AlVentaLinNSerie (
     idAlVentaLinNSerie INT NOT NULL PRIMARY KEY,
     Cantidad FLOAT NULL,
-    idAlVentaLin INT NULL,
+    idAlVentaLin INT NULL REFERENCES AlVentaLin (idAlVentaLin) ON DELETE CASCADE,
     idMatNSerie INT NULL,
     idOrdenTrabajoLin INT NULL,
     idPedVentaLin INT NULL,
@@ -512,7 +512,7 @@ CREATE TABLE FaVenta (
 GO
 CREATE TABLE FaVentaLin (
     idFaVentaLin INT NOT NULL PRIMARY KEY,
-    idFaVenta INT NULL,
+    idFaVenta INT NULL REFERENCES FaVenta (idFaVenta) ON DELETE CASCADE,
     Orden INT NULL,
     idMaterial INT NULL,
     idCntFacturable INT NULL,
@@ -538,7 +538,7 @@ CREATE TABLE FaVentaLin (
 GO
 CREATE TABLE FaVentaRetencion (
     idFaVentaRetencion INT NOT NULL PRIMARY KEY,
-    idFaVenta INT NULL,
+    idFaVenta INT NULL REFERENCES FaVenta (idFaVenta) ON DELETE CASCADE,
     idTipRetencion INT NULL,
     RetencionPor FLOAT NULL,
     RetencionEur FLOAT NULL,
@@ -605,7 +605,7 @@ CREATE TABLE PedVenta (
 GO
 CREATE TABLE PedVentaLinea (
     idPedVentaLinea INT NOT NULL PRIMARY KEY,
-    idPedVenta INT NULL,
+    idPedVenta INT NULL REFERENCES PedVenta (idPedVenta) ON DELETE CASCADE,
     Orden INT NULL,
     idMaterial INT NULL,
     idCntFacturable INT NULL,
@@ -804,7 +804,7 @@ CREATE TABLE PedCompra (
 GO
 CREATE TABLE PedCompraLinea (
     idPedCompraLinea INT NOT NULL PRIMARY KEY,
-    idPedCompra INT NULL,
+    idPedCompra INT NULL REFERENCES PedCompra (idPedCompra) ON DELETE CASCADE,
     Orden INT NULL,
     idMaterial INT NULL,
     idCntFacturable INT NULL,
@@ -1066,7 +1066,7 @@ INSERT INTO TipFirmAprob (idTipFirmAprob, desTipFirmAprob) VALUES (2, 'Responsab
 GO
 CREATE TABLE FaCompraLin (
     idFaCompraLin INT NOT NULL PRIMARY KEY,
-    idFaCompra INT NULL,
+    idFaCompra INT NULL REFERENCES FaCompra (idFaCompra) ON DELETE CASCADE,
     Orden INT NULL,
     idMaterial INT NULL,
     idCntFacturable INT NULL,

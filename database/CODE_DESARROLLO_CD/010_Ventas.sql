@@ -51,9 +51,12 @@ CREATE TABLE Presupuesto (
     Hora NVARCHAR(8) NULL
 )
 GO
+-- PreLinea is created in 005_Maestros.sql, before its header: its lines go with the quote.
+ALTER TABLE PreLinea ADD FOREIGN KEY (idPresupuesto) REFERENCES Presupuesto (idPresupuesto) ON DELETE CASCADE
+GO
 CREATE TABLE PreAnexo (
     idPreAnexo INT NOT NULL PRIMARY KEY,
-    idPresupuesto INT NULL,
+    idPresupuesto INT NULL REFERENCES Presupuesto (idPresupuesto) ON DELETE CASCADE,
     FechPrevEntrega DATETIME NULL,
     FechRealPres DATETIME NULL,
     FechEntregCli DATETIME NULL,
@@ -69,7 +72,7 @@ CREATE TABLE PreAnexo (
 GO
 CREATE TABLE PreTransporte (
     idPreTransporte INT NOT NULL PRIMARY KEY,
-    idPresupuesto INT NULL,
+    idPresupuesto INT NULL REFERENCES Presupuesto (idPresupuesto) ON DELETE CASCADE,
     AgenciaTransporte NVARCHAR(100) NULL,
     CIFTransportista NVARCHAR(20) NULL,
     Nombre NVARCHAR(100) NULL,
@@ -85,7 +88,7 @@ CREATE TABLE PreTransporte (
 GO
 CREATE TABLE PrePersonal (
     idPrePersonal INT NOT NULL PRIMARY KEY,
-    idPresupuesto INT NULL,
+    idPresupuesto INT NULL REFERENCES Presupuesto (idPresupuesto) ON DELETE CASCADE,
     idPersonal INT NULL,
     Responsable BIT NULL DEFAULT 0
 )
@@ -98,7 +101,7 @@ CREATE TABLE PreSeguimiento (
 GO
 CREATE TABLE PedVentaAnexo (
     idPedVentaAnexo INT NOT NULL PRIMARY KEY,
-    idPedVenta INT NULL,
+    idPedVenta INT NULL REFERENCES PedVenta (idPedVenta) ON DELETE CASCADE,
     idTipFirmReal INT NULL,
     idTipFirmRev INT NULL,
     idTipFirmAprob INT NULL,
@@ -112,7 +115,7 @@ CREATE TABLE PedVentaAnexo (
 GO
 CREATE TABLE PedVentaTransporte (
     idPedVentaTransporte INT NOT NULL PRIMARY KEY,
-    idPedVenta INT NULL,
+    idPedVenta INT NULL REFERENCES PedVenta (idPedVenta) ON DELETE CASCADE,
     AgenciaTransporte NVARCHAR(100) NULL,
     CIFTransportista NVARCHAR(20) NULL,
     Nombre NVARCHAR(100) NULL,

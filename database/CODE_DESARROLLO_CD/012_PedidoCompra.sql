@@ -4,7 +4,7 @@
 -- purchases (040) holds the record form's column order; this is what the generation from sales orders needs.
 CREATE TABLE PedCompraAnexo (
     idPedCompraAnexo INT NOT NULL PRIMARY KEY,
-    idPedCompra INT NULL,
+    idPedCompra INT NULL REFERENCES PedCompra (idPedCompra) ON DELETE CASCADE,
     Observaciones NVARCHAR(1000) NULL
 )
 GO

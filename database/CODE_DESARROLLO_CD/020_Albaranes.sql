@@ -4,7 +4,7 @@
 -- (text_<n>, txt<table>_<n>: n = column index); the columns only the code's SQL reads follow.
 CREATE TABLE AlVentaTransporte (
     idAlVentaTransporte INT NOT NULL PRIMARY KEY,
-    idAlVenta INT NULL,
+    idAlVenta INT NULL REFERENCES AlVenta (idAlVenta) ON DELETE CASCADE,
     idTipAgenciaTrans INT NULL,
     CIFTransportista NVARCHAR(20) NULL,
     Nombre NVARCHAR(100) NULL,
@@ -18,7 +18,7 @@ CREATE TABLE AlVentaTransporte (
 GO
 CREATE TABLE FaVentaTransporte (
     idFaVentaTransporte INT NOT NULL PRIMARY KEY,
-    idFaVenta INT NULL,
+    idFaVenta INT NULL REFERENCES FaVenta (idFaVenta) ON DELETE CASCADE,
     IDTipAgenciaTrans INT NULL,
     CIFTransportista NVARCHAR(20) NULL,
     Nombre NVARCHAR(100) NULL,
@@ -32,7 +32,7 @@ CREATE TABLE FaVentaTransporte (
 GO
 CREATE TABLE FaVentaAnexo (
     idFaVentaAnexo INT NOT NULL PRIMARY KEY,
-    idFaVenta INT NULL,
+    idFaVenta INT NULL REFERENCES FaVenta (idFaVenta) ON DELETE CASCADE,
     idTipFirmReal INT NULL,
     idTipFirmRev INT NULL,
     idTipFirmAprob INT NULL,
@@ -255,6 +255,16 @@ WHERE CfgContCampo.idCfgCampo = @opcional AND CfgContador.Activo = 1 ORDER BY Cf
 GO
 CREATE PROCEDURE PBuscar_Almacen @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen WHERE ISNULL(Activo, 1) = 1 ORDER BY NomAlmacen
+GO
+-- The client's billing addresses (type 5) for an invoice copied to another client (092): the default one
+-- (@caso PREDETERMINADO) or any (TODOS).
+CREATE PROCEDURE PBuscar_CliDomicilioFacturacion @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT CliDomicilio.idCliDomicilio, CliDomicilio.Direccion AS [Dirección], CliDomicilio.Poblacion AS [Población],
+    TipProvincia.DesTipProvincia AS Provincia, CliDomicilio.CP
+FROM CliDomicilio LEFT OUTER JOIN TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia
+WHERE CliDomicilio.idCliente = @idCliente AND CliDomicilio.idTipDomicilioCliente = 5
+    AND (@caso <> 'PREDETERMINADO' OR CliDomicilio.Predeterminado = 1)
+ORDER BY CliDomicilio.idCliDomicilio
 GO
 -- The client's addresses for the record's address boxes: of the note's client, or of the invoice's (@caso faventa...).
 -- The invoices still open (no collection or payment generated: state 0) that note lines can be added to (083).

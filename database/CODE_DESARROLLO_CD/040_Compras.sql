@@ -256,7 +256,7 @@ CREATE TABLE AlCompraCab (
 GO
 CREATE TABLE AlCompraLin (
     idAlCompraLin INT NOT NULL PRIMARY KEY,
-    idAlCompraCab INT NULL,
+    idAlCompraCab INT NULL REFERENCES AlCompraCab (idAlCompraCab) ON DELETE CASCADE,
     Orden INT NULL,
     idMaterial INT NULL,
     idCntFacturable INT NULL,
@@ -282,10 +282,13 @@ CREATE TABLE AlCompraLin (
     idTipColor INT NULL
 )
 GO
+-- AlCompraLinNSerie is created in 005_Maestros.sql, before its line: the serial rows go with the line.
+ALTER TABLE AlCompraLinNSerie ADD FOREIGN KEY (idAlCompraLin) REFERENCES AlCompraLin (idAlCompraLin) ON DELETE CASCADE
+GO
 -- The purchase invoice's transport and annex (091 FaCompra_F_General, txtfacompratransporte_<n>, facompraanexo_<n>).
 CREATE TABLE FaCompraTransporte (
     idFaCompraTransporte INT NOT NULL PRIMARY KEY,
-    idFaCompra INT NULL,
+    idFaCompra INT NULL REFERENCES FaCompra (idFaCompra) ON DELETE CASCADE,
     idTipAgenciaTrans INT NULL,
     CIFTransportista NVARCHAR(20) NULL,
     Nombre NVARCHAR(100) NULL,
@@ -299,7 +302,7 @@ CREATE TABLE FaCompraTransporte (
 GO
 CREATE TABLE FaCompraAnexo (
     idFaCompraAnexo INT NOT NULL PRIMARY KEY,
-    idFaCompra INT NULL,
+    idFaCompra INT NULL REFERENCES FaCompra (idFaCompra) ON DELETE CASCADE,
     idTipFirmReal INT NULL,
     idTipFirmRev INT NULL,
     idTipFirmAprob INT NULL,

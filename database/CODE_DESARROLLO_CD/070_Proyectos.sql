@@ -67,7 +67,7 @@ GO
 -- purchase lines linked to it until that area's table is merged.
 INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, Descripcion, Total) VALUES (7000, 1, 'Cable 2,5 mm', 400)
 GO
-INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, Descripcion, Total) VALUES (7001, 2, 'Tubo PVC', 100)
+INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, Descripcion, Total) VALUES (7001, 3002, 'Tubo PVC', 100)
 GO
 INSERT INTO TipPryGestion VALUES (1, 'Obra')
 GO

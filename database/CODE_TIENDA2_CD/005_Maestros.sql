@@ -14,7 +14,7 @@ CREATE TABLE MatAlmacen (
     LoteMin FLOAT NULL,
     Predeterminado BIT NULL,
     Inventariado BIT NULL,
-    GestionNumSerie BIT NULL,
+    GestionNumSerie BIT NULL DEFAULT 0,
     StockNegativo BIT NULL,
     GestionPtoPedido BIT NULL,
     Stock FLOAT NULL

@@ -30,7 +30,9 @@ Module Ddl
                 Case TypeOf k Is ForeignKeyConstraintDefinition
                     Dim f = DirectCast(k, ForeignKeyConstraintDefinition)
                     s &= ConstraintName(k, isTemp) & " REFERENCES " & Rewriter.ObjectName(f.ReferenceTableName) &
-                         If(f.ReferencedTableColumns.Count > 0, " (" & String.Join(", ", f.ReferencedTableColumns.Select(Function(x) Idents.Q(x.Value))) & ")", "")
+                         If(f.ReferencedTableColumns.Count > 0, " (" & String.Join(", ", f.ReferencedTableColumns.Select(Function(x) Idents.Q(x.Value))) & ")", "") &
+                         If(f.DeleteAction = DeleteUpdateAction.Cascade, " ON DELETE CASCADE", "") &
+                         If(f.UpdateAction = DeleteUpdateAction.Cascade, " ON UPDATE CASCADE", "")
                 Case TypeOf k Is CheckConstraintDefinition
                     s &= ConstraintName(k, isTemp) & " CHECK (" & rw.Emit(DirectCast(k, CheckConstraintDefinition).CheckCondition) & ")"
             End Select
