@@ -700,9 +700,9 @@ CREATE TABLE TipEstadoPedVenta (
     desTipEstadoPedVenta NVARCHAR(50) NULL
 )
 GO
-INSERT INTO TipEstadoPedVenta (idTipEstadoPedVenta, desTipEstadoPedVenta) VALUES (0, 'PENDIENTE')
+INSERT INTO TipEstadoPedVenta (idTipEstadoPedVenta, desTipEstadoPedVenta) VALUES (0, 'PREPARADO')
 GO
-INSERT INTO TipEstadoPedVenta (idTipEstadoPedVenta, desTipEstadoPedVenta) VALUES (1, 'SERVIDO PARCIAL')
+INSERT INTO TipEstadoPedVenta (idTipEstadoPedVenta, desTipEstadoPedVenta) VALUES (1, 'PARCIALMENTE SERVIDO')
 GO
 INSERT INTO TipEstadoPedVenta (idTipEstadoPedVenta, desTipEstadoPedVenta) VALUES (2, 'SERVIDO')
 GO

@@ -240,11 +240,19 @@ INSERT INTO TipEstadoPresupuesto VALUES (1, 'ACEPTADO', 0, 1, 0)
 GO
 INSERT INTO TipEstadoPresupuesto VALUES (2, 'RECHAZADO', 0, 0, 1)
 GO
+-- 068 writes 3 (every line ordered) and 4 (some left to order) when a quote goes to orders; 065 reads 4 by name
+-- when one of its orders is deleted.
+INSERT INTO TipEstadoPresupuesto VALUES (3, 'PEDIDO', 0, 1, 0)
+GO
+INSERT INTO TipEstadoPresupuesto VALUES (4, 'PARCIALMENTE FACTURADO', 0, 1, 0)
+GO
 INSERT INTO TipEstadoPreLinea VALUES (0, 'PENDIENTE')
 GO
 INSERT INTO TipEstadoPreLinea VALUES (1, 'PEDIDO')
 GO
 INSERT INTO TipEstadoPreLinea VALUES (2, 'RECHAZADO')
+GO
+INSERT INTO TipEstadoPreLinea VALUES (3, 'PARCIALMENTE PEDIDO')
 GO
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (1000, 'Presupuestos', 'PRE-', '', 4, 1, 1, 1)
 GO
