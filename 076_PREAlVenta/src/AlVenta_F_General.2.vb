@@ -308,6 +308,27 @@ Partial Public Class AlVenta_F_General
         ultimoBoton = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton)
         LanzarVentanaBusqueda(ultimoBoton.Tag.ToString, ultimoBoton)
         EnlazarDomicilioPredeterminado()
+        EnlazarFormaCondicionPago()
+    End Sub
+
+    ' The client's payment method and terms, its D.P.P. and R.F. % and its VAT type, as the invoice's and the quote's
+    ' client searches fill them; the VAT type's change recalculates the totals.
+    Private Sub EnlazarFormaCondicionPago()
+        If text_4.Text = "" Then Exit Sub
+        Try
+            Dim dt As DataTable = negFichaFinanciero.EnlazarFormaCondicionPago(CInt(text_4.Text))
+            If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
+                text_9.SelectedValue = dt.Rows(0).Item(0)
+                text_32.Text = dt.Rows(0).Item(1).ToString
+                text_24.Text = dt.Rows(0).Item(2).ToString
+                text_19.Text = dt.Rows(0).Item(3).ToString
+                text_10.Text = dt.Rows(0).Item(5).ToString
+                text_15.SelectedValue = dt.Rows(0).Item(4)
+            End If
+            CalculoDatosCabecera()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "EnlazarFormaCondicionPago", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
     End Sub
 
     Private Sub BtnCnPago_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCnPago.Click

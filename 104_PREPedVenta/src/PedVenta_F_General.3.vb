@@ -582,6 +582,16 @@ Partial Public Class PedVenta_F_General
         End Select
     End Sub
 
+    ' The pending quantity (Pte. Servir, _20) follows the sales quantity less what is already served (_21);
+    ' CantCambiada and CPteServ tell validarDatosTab that a quantity below the served one is refused.
+    Private Sub txtpedventalinea_6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtpedventalinea_6.TextChanged
+        If Not IsNumeric(txtpedventalinea_6.Text) Then Exit Sub
+        Dim servida As Double = If(IsNumeric(txtpedventalinea_21.Text), CDbl(txtpedventalinea_21.Text), 0)
+        CantCambiada = True
+        CPteServ = CDbl(txtpedventalinea_6.Text) >= servida
+        If CPteServ Then txtpedventalinea_20.Text = CStr(CDbl(txtpedventalinea_6.Text) - servida)
+    End Sub
+
     ' Sales units in one internal unit of the material (MatUdMedidaAB, either way round); 1 without both units.
     Private Function ObtenerFactor(ByVal idMat As Integer) As Double
         Dim uv As Integer = idUnidad(idMat, "Venta")

@@ -72,6 +72,13 @@ CREATE TABLE TipEstadoFaVenta (idTipEstadoFaVenta INT NOT NULL PRIMARY KEY, DesT
 GO
 CREATE TABLE TipEstadoFaVentaLin (idTipEstadoFaVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoFaVentaLin NVARCHAR(50) NULL)
 GO
+-- The kinds of warranty retention of an invoice (092's faventaretencion tab, cmbfaventaretencion_2).
+CREATE TABLE TipRetencion (idTipRetencion INT NOT NULL PRIMARY KEY, desTipRetencion NVARCHAR(50) NULL)
+GO
+INSERT INTO TipRetencion VALUES (1, 'GARANTIA')
+GO
+INSERT INTO TipRetencion VALUES (2, 'BUENA EJECUCION')
+GO
 -- The menu entries (idCfgCampo) whose record form shows the size and tone of a line.
 CREATE TABLE EmpEspecifico (idEmpEspecifico INT NOT NULL PRIMARY KEY, idCfgCampo INT NULL)
 GO
@@ -201,7 +208,17 @@ IF @caso = 'faventalin'
 IF @caso = 'faventatransporte'
     SELECT * FROM FaVentaTransporte WHERE idFaVenta = @FaVenta ORDER BY idFaVentaTransporte
 IF @caso = 'faventaanexo'
-    SELECT * FROM FaVentaAnexo WHERE idFaVenta = @FaVenta ORDER BY idFaVentaAnexo
+    -- personal_1 (Tag 11) shows the name of the staff member of column 7.
+    SELECT FaVentaAnexo.*, TipFirmReal.desTipFirmReal, TipFirmRev.desTipFirmRev, TipFirmAprob.desTipFirmAprob, Personal.Nombre
+    FROM FaVentaAnexo LEFT OUTER JOIN Personal ON FaVentaAnexo.idPersonal = Personal.idPersonal
+        LEFT OUTER JOIN TipFirmReal ON FaVentaAnexo.idTipFirmReal = TipFirmReal.idTipFirmReal
+        LEFT OUTER JOIN TipFirmRev ON FaVentaAnexo.idTipFirmRev = TipFirmRev.idTipFirmRev
+        LEFT OUTER JOIN TipFirmAprob ON FaVentaAnexo.idTipFirmAprob = TipFirmAprob.idTipFirmAprob
+    WHERE FaVentaAnexo.idFaVenta = @FaVenta ORDER BY FaVentaAnexo.idFaVentaAnexo
+IF @caso = 'faventaretencion'
+    SELECT FaVentaRetencion.*, TipRetencion.desTipRetencion
+    FROM FaVentaRetencion LEFT OUTER JOIN TipRetencion ON FaVentaRetencion.idTipRetencion = TipRetencion.idTipRetencion
+    WHERE FaVentaRetencion.idFaVenta = @FaVenta ORDER BY FaVentaRetencion.idFaVentaRetencion
 GO
 -- PEA_<form>: the action forms' grids. Notes to invoices: the note lines not yet invoiced, with their note's
 -- header (totals, VAT and discounts the invoice is calculated from).

@@ -16,6 +16,8 @@ INSERT INTO CfgCampo VALUES (2012, 'faventatransporte', 'Transporte', '/RECURSOS
 GO
 INSERT INTO CfgCampo VALUES (2013, 'faventaanexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 2010, 3, 3, NULL, NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (2014, 'faventaretencion', 'Retención Garantía', '/RECURSOS/IMAGENES/cabecera.png', 4, 2010, 4, 3, NULL, NULL, 0)
+GO
 INSERT INTO CfgCampo VALUES (2020, 'PREEAAlVenta.EA_AlVenta_T_General', 'Albaranes a facturas', '/RECURSOS/IMAGENES/cabecera.png', 10, 2, 3, 2, 'PREEAAlVenta', NULL, 0)
 GO
 INSERT INTO CfgCampo VALUES (2021, 'PREActualizarAlVenta.EA_ActualizarAlVenta_T_General', 'Actualizar stock de albaranes', '/RECURSOS/IMAGENES/cabecera.png', 10, 2, 4, 2, 'PREActualizarAlVenta', NULL, 0)
