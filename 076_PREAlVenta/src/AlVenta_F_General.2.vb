@@ -433,6 +433,11 @@ Partial Public Class AlVenta_F_General
         CalculoDatosCabecera()
     End Sub
 
+    ' A line saved or dropped: the header totals are rebuilt from the lines, as the order's form does.
+    Private Sub btnAceptarLinea_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click, btnCancelar.Click
+        CalculoDatosCabecera()
+    End Sub
+
     ' The VAT type brings its R.E. % (column 3); the header totals are recalculated.
     Private Sub text_15_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_15.SelectedIndexChanged
         If FormularioCargado = True Then
