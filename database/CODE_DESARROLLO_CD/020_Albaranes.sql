@@ -273,15 +273,26 @@ GO
 CREATE PROCEDURE PBuscar_Almacen @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen WHERE ISNULL(Activo, 1) = 1 ORDER BY NomAlmacen
 GO
--- The client's billing addresses (type 5) for an invoice copied to another client (092): the default one
--- (@caso PREDETERMINADO) or any (TODOS).
+-- The client's billing addresses (type 4, as the invoice form reads them) for an invoice copied to another client
+-- (092): the default one (@caso PREDETERMINADO) or any (TODOS).
 CREATE PROCEDURE PBuscar_CliDomicilioFacturacion @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT CliDomicilio.idCliDomicilio, CliDomicilio.Direccion AS [Dirección], CliDomicilio.Poblacion AS [Población],
     TipProvincia.DesTipProvincia AS Provincia, CliDomicilio.CP
 FROM CliDomicilio LEFT OUTER JOIN TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia
-WHERE CliDomicilio.idCliente = @idCliente AND CliDomicilio.idTipDomicilioCliente = 5
+WHERE CliDomicilio.idCliente = @idCliente AND CliDomicilio.idTipDomicilioCliente = 4
     AND (@caso <> 'PREDETERMINADO' OR CliDomicilio.Predeterminado = 1)
 ORDER BY CliDomicilio.idCliDomicilio
+GO
+-- The client's banks (the copy of an invoice and the order's bank button): the default one, or all of them.
+CREATE PROCEDURE PBuscar_clibancopredeterminado @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT CliBanco.idCliBanco, TipBanco.DesTipBanco, CliBanco.Entidad + ' ' + CliBanco.Sucursal + ' ' + CliBanco.DC + ' ' + CliBanco.Cuenta AS Cuenta
+FROM CliBanco LEFT OUTER JOIN TipBanco ON CliBanco.idTipBanco = TipBanco.idTipBanco
+WHERE CliBanco.idCliente = @idCliente AND CliBanco.Predeterminado = 1 ORDER BY CliBanco.idCliBanco
+GO
+CREATE PROCEDURE PBuscar_clibanco @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT CliBanco.idCliBanco, TipBanco.DesTipBanco, CliBanco.Entidad + ' ' + CliBanco.Sucursal + ' ' + CliBanco.DC + ' ' + CliBanco.Cuenta AS Cuenta
+FROM CliBanco LEFT OUTER JOIN TipBanco ON CliBanco.idTipBanco = TipBanco.idTipBanco
+WHERE CliBanco.idCliente = @idCliente ORDER BY CliBanco.idCliBanco
 GO
 -- The client's addresses for the record's address boxes: of the note's client, or of the invoice's (@caso faventa...).
 -- The invoices still open (no collection or payment generated: state 0) that note lines can be added to (083).
