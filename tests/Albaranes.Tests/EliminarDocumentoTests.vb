@@ -23,6 +23,23 @@ Public Class EliminarDocumentoTests
         Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVenta WHERE idFaVenta = 2100"))
         Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT idTipEstadoAlVenta FROM AlVenta WHERE idAlVenta = 2100"))
         Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT idTipEstadoAlVentaLin FROM AlVentaLin WHERE idAlVentaLin = 2100"))
+        ' The invoice's lines go with it (ON DELETE CASCADE).
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin WHERE idFaVenta = 2100"))
+    End Sub
+
+    <Fact>
+    Public Sub BorrarUnAlbaranDeUnPedidoDevuelveElPedidoAPreparado()
+        mBD.Ejecutar("INSERT INTO PedVenta (idPedVenta, NumOficial, idCliente, idTipEstadoPedVenta) VALUES (2110, 'PV02110', 2000, 2)")
+        mBD.Ejecutar("INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, DesLinea, Cantidad, CantPteServir, CantServida, idTipEstadoPedVentaLinea) VALUES (2110, 2110, 'Tuerca M8', 3, 0, 3, 2)")
+        mBD.Ejecutar("INSERT INTO AlVenta (idAlVenta, NumOficial, idCliente, idTipEstadoAlVenta) VALUES (2110, 'AV02110', 2000, 0)")
+        mBD.Ejecutar("INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, idPedVentaLinea, DesLinea, Cantidad, idTipEstadoAlVentaLin) VALUES (2110, 2110, 2110, 'Tuerca M8', 3, 0)")
+        Using respuestas As New Respuestas
+            Assert.True(New NEGMenuMDI.General().eliminarRelacion("AlVenta", 2110, True, False))
+            Assert.DoesNotContain(respuestas.Textos, Function(t) t.StartsWith("Estado no valido"))
+        End Using
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT idTipEstadoPedVenta FROM PedVenta WHERE idPedVenta = 2110"))
+        Assert.Equal(3.0, BaseDatosAlbaranes.Numero("SELECT CantPteServir FROM PedVentaLinea WHERE idPedVentaLinea = 2110"))
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM AlVentaLin WHERE idAlVenta = 2110"))
     End Sub
 
 End Class

@@ -37,6 +37,14 @@ Public Class FacturasTests
         Assert.Equal(2.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin WHERE idFaVenta = " & copia))
     End Sub
 
+    <Fact>
+    Public Sub LaCopiaParaOtroClienteTomaSuDomicilioDeFacturacion()
+        Using respuestas As New Respuestas, lista As New PREFaVenta.FaVenta_T_General
+            Dim domicilio = CType(lista.GetType.GetMethod("domicilioCliente", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lista, {2}), DataTable)
+            Assert.Equal("Calle Mayor 3", domicilio.Rows(0)("Direccion").ToString)
+        End Using
+    End Sub
+
     ''' <summary>The invoices' list with one invoice chosen and an item of one of its menus pressed.</summary>
     Private Sub Utilidad(ByVal idFaVenta As Integer, ByVal item As String, Optional ByVal menu As String = "CMSMasUtilidades")
         Using lista As New PREFaVenta.FaVenta_T_General

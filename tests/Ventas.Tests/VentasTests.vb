@@ -207,6 +207,30 @@ Public Class VentasTests
                  End Sub)
     End Sub
 
+    ''' <summary>The order's record form: the client's prompt-payment discount goes to D.P.P. (not R.F.), and a line's pending
+    ''' quantity is its quantity less what is served, a quantity below it being refused.</summary>
+    <Fact>
+    Public Sub ElPedidoLlevaElProntoPagoAlDPPYLaCantidadPendienteSigueALaCantidad()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(Of PREPedVenta.PedVenta_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 1)
+                     ' Client 1 pays on "Giro a 30 dias": 2 % prompt-payment discount, no financial surcharge.
+                     Caja(ficha, "text_3").Text = "1"
+                     Llamar(ficha, "EnlazarDatosCliente")
+                     Assert.Equal("2", Caja(ficha, "text_22").Text)
+                     Assert.Equal("0", Caja(ficha, "text_17").Text)
+                     Caja(ficha, "txtpedventalinea_5").Text = "Tuerca M8"
+                     Caja(ficha, "txtpedventalinea_21").Text = "3"
+                     Caja(ficha, "txtpedventalinea_6").Text = "5"
+                     Assert.Equal("2", Caja(ficha, "txtpedventalinea_20").Text)
+                     Assert.True(ficha.validarDatosTab())
+                     Caja(ficha, "txtpedventalinea_6").Text = "2"
+                     Assert.False(ficha.validarDatosTab())
+                     ficha.Close()
+                 End Sub, avisos)
+        Assert.Contains(avisos, Function(t) t.Contains("inferior a lo ya servido"))
+    End Sub
+
     <Fact>
     Public Sub DuplicarPedidoCopiaCabeceraYLineas()
         Dim avisos As List(Of String) = ConAvisos(Sub()
