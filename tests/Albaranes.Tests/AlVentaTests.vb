@@ -42,19 +42,23 @@ Public Class AlVentaTests
                      ficha.Show()
                      Application.DoEvents()
                      Dim id As Integer = ficha.idTabla
-                     For Each par In {("text_4", "2001"), ("text_5", "Bar Central"), ("text_6", "Bar Central C.B.")}
+                     For Each par In {("text_4", "1"), ("text_5", "Construcciones Lema"), ("text_6", "Construcciones Lema S.L.")}
                          ficha.Controls.Find(par.Item1, True).Single().Text = par.Item2
                      Next
+                     ' The client search's fill: Giro a 30 dias (2 % prompt payment) and VAT type 1 (21 %).
+                     ficha.GetType.GetMethod("EnlazarFormaCondicionPago", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha, Nothing)
                      ficha.NuevaRelacion()
                      For Each par In {("txtalventalin_3", "1"), ("txtalventalin_5", "Tuerca M8"), ("txtalventalin_6", "10"), ("txtalventalin_7", "0,55"), ("txtalventalin_8", "5,5"), ("txtalventalin_13", "5,5"), ("txtalventalin_19", "1")}
                          ficha.JTab.TabPages("alventalin").Controls(par.Item1).Text = par.Item2
                      Next
-                     ficha.GrabarRelacion()
+                     ficha.btnAceptar.PerformClick()
+                     ' 5,5 less 2 % = 5,39, with 21 % VAT and the VAT type's 5,2 % R.E.: 6,80.
+                     Assert.Equal(6.8, CDbl(ficha.Controls.Find("text_21", True).Single().Text), 2)
                      ficha.MetodoBotonAceptar()
                      ficha.Close()
                      Dim cabecera As DataRow = mBD.Consultar("SELECT NumOficial, idCliente, idCfgContador FROM AlVenta WHERE idAlVenta = " & id).Rows(0)
                      Assert.StartsWith("AV", cabecera("NumOficial").ToString)
-                     Assert.Equal(2001, CInt(cabecera("idCliente")))
+                     Assert.Equal(1, CInt(cabecera("idCliente")))
                      Dim linea As DataRow = mBD.Consultar("SELECT DesLinea, Cantidad, Total, idAlmacen FROM AlVentaLin WHERE idAlVenta = " & id).Rows(0)
                      Assert.Equal("Tuerca M8", linea("DesLinea").ToString)
                      Assert.Equal(10.0, CDbl(linea("Cantidad")))

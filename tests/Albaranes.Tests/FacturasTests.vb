@@ -13,11 +13,17 @@ Public Class FacturasTests
 
     <Fact>
     Public Sub FacturaSeLeeConSusLineas()
+        mBD.Ejecutar("INSERT INTO FaVentaAnexo (idFaVentaAnexo, idFaVenta, NumPedCliente, idPersonal) VALUES (2300, 1, 'PC-1', 8000)")
         EnHiloUI(Sub()
                      Dim ficha = Abrir(New PREFaVenta.FaVenta_F_General, 1, mBD.Seguridad())
                      Assert.Equal("FV00001", ficha.Controls.Find("text_1", True).Single().Text)
                      Assert.Equal("Talleres Ruiz S.L.", ficha.Controls.Find("text_5", True).Single().Text)
                      Assert.Equal(2, CType(GetType(PREFormFicha.FormFicha).GetField("dt", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(ficha), DataTable).Rows.Count)
+                     ' The Anexo tab shows its staff member's name (column 11); the warranty retention has its relation row.
+                     Dim relacion = GetType(PREFormFicha.FormFicha).GetMethod("Metodo_TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(String), GetType(String)}, Nothing)
+                     relacion.Invoke(ficha, {"faventaanexo", "Anexo"})
+                     Assert.Equal("Lucia", ficha.Controls.Find("personal_1", True).Single().Text)
+                     Assert.Single(mBD.Seguridad().Select("NombreInterno = 'faventaretencion'"))
                      ' Cerrar closes it, though a line's size box (a number) is empty.
                      ficha.TBtnCerrar.PerformClick()
                      Assert.True(ficha.IsDisposed)
