@@ -51,9 +51,12 @@ CREATE TABLE Presupuesto (
     Hora NVARCHAR(8) NULL
 )
 GO
+-- PreLinea is created in 005_Maestros.sql, before its header: its lines go with the quote.
+ALTER TABLE PreLinea ADD FOREIGN KEY (idPresupuesto) REFERENCES Presupuesto (idPresupuesto) ON DELETE CASCADE
+GO
 CREATE TABLE PreAnexo (
     idPreAnexo INT NOT NULL PRIMARY KEY,
-    idPresupuesto INT NULL,
+    idPresupuesto INT NULL REFERENCES Presupuesto (idPresupuesto) ON DELETE CASCADE,
     FechPrevEntrega DATETIME NULL,
     FechRealPres DATETIME NULL,
     FechEntregCli DATETIME NULL,
@@ -69,7 +72,7 @@ CREATE TABLE PreAnexo (
 GO
 CREATE TABLE PreTransporte (
     idPreTransporte INT NOT NULL PRIMARY KEY,
-    idPresupuesto INT NULL,
+    idPresupuesto INT NULL REFERENCES Presupuesto (idPresupuesto) ON DELETE CASCADE,
     AgenciaTransporte NVARCHAR(100) NULL,
     CIFTransportista NVARCHAR(20) NULL,
     Nombre NVARCHAR(100) NULL,
@@ -85,7 +88,7 @@ CREATE TABLE PreTransporte (
 GO
 CREATE TABLE PrePersonal (
     idPrePersonal INT NOT NULL PRIMARY KEY,
-    idPresupuesto INT NULL,
+    idPresupuesto INT NULL REFERENCES Presupuesto (idPresupuesto) ON DELETE CASCADE,
     idPersonal INT NULL,
     Responsable BIT NULL DEFAULT 0
 )
@@ -98,7 +101,7 @@ CREATE TABLE PreSeguimiento (
 GO
 CREATE TABLE PedVentaAnexo (
     idPedVentaAnexo INT NOT NULL PRIMARY KEY,
-    idPedVenta INT NULL,
+    idPedVenta INT NULL REFERENCES PedVenta (idPedVenta) ON DELETE CASCADE,
     idTipFirmReal INT NULL,
     idTipFirmRev INT NULL,
     idTipFirmAprob INT NULL,
@@ -112,7 +115,7 @@ CREATE TABLE PedVentaAnexo (
 GO
 CREATE TABLE PedVentaTransporte (
     idPedVentaTransporte INT NOT NULL PRIMARY KEY,
-    idPedVenta INT NULL,
+    idPedVenta INT NULL REFERENCES PedVenta (idPedVenta) ON DELETE CASCADE,
     AgenciaTransporte NVARCHAR(100) NULL,
     CIFTransportista NVARCHAR(20) NULL,
     Nombre NVARCHAR(100) NULL,
@@ -237,11 +240,19 @@ INSERT INTO TipEstadoPresupuesto VALUES (1, 'ACEPTADO', 0, 1, 0)
 GO
 INSERT INTO TipEstadoPresupuesto VALUES (2, 'RECHAZADO', 0, 0, 1)
 GO
+-- 068 writes 3 (every line ordered) and 4 (some left to order) when a quote goes to orders; 065 reads 4 by name
+-- when one of its orders is deleted.
+INSERT INTO TipEstadoPresupuesto VALUES (3, 'PEDIDO', 0, 1, 0)
+GO
+INSERT INTO TipEstadoPresupuesto VALUES (4, 'PARCIALMENTE FACTURADO', 0, 1, 0)
+GO
 INSERT INTO TipEstadoPreLinea VALUES (0, 'PENDIENTE')
 GO
 INSERT INTO TipEstadoPreLinea VALUES (1, 'PEDIDO')
 GO
 INSERT INTO TipEstadoPreLinea VALUES (2, 'RECHAZADO')
+GO
+INSERT INTO TipEstadoPreLinea VALUES (3, 'PARCIALMENTE PEDIDO')
 GO
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (1000, 'Presupuestos', 'PRE-', '', 4, 1, 1, 1)
 GO

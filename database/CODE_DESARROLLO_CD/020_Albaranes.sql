@@ -4,7 +4,7 @@
 -- (text_<n>, txt<table>_<n>: n = column index); the columns only the code's SQL reads follow.
 CREATE TABLE AlVentaTransporte (
     idAlVentaTransporte INT NOT NULL PRIMARY KEY,
-    idAlVenta INT NULL,
+    idAlVenta INT NULL REFERENCES AlVenta (idAlVenta) ON DELETE CASCADE,
     idTipAgenciaTrans INT NULL,
     CIFTransportista NVARCHAR(20) NULL,
     Nombre NVARCHAR(100) NULL,
@@ -18,7 +18,7 @@ CREATE TABLE AlVentaTransporte (
 GO
 CREATE TABLE FaVentaTransporte (
     idFaVentaTransporte INT NOT NULL PRIMARY KEY,
-    idFaVenta INT NULL,
+    idFaVenta INT NULL REFERENCES FaVenta (idFaVenta) ON DELETE CASCADE,
     IDTipAgenciaTrans INT NULL,
     CIFTransportista NVARCHAR(20) NULL,
     Nombre NVARCHAR(100) NULL,
@@ -32,7 +32,7 @@ CREATE TABLE FaVentaTransporte (
 GO
 CREATE TABLE FaVentaAnexo (
     idFaVentaAnexo INT NOT NULL PRIMARY KEY,
-    idFaVenta INT NULL,
+    idFaVenta INT NULL REFERENCES FaVenta (idFaVenta) ON DELETE CASCADE,
     idTipFirmReal INT NULL,
     idTipFirmRev INT NULL,
     idTipFirmAprob INT NULL,
@@ -71,6 +71,13 @@ GO
 CREATE TABLE TipEstadoFaVenta (idTipEstadoFaVenta INT NOT NULL PRIMARY KEY, DesTipEstadoFaVenta NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipEstadoFaVentaLin (idTipEstadoFaVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoFaVentaLin NVARCHAR(50) NULL)
+GO
+-- The kinds of warranty retention of an invoice (092's faventaretencion tab, cmbfaventaretencion_2).
+CREATE TABLE TipRetencion (idTipRetencion INT NOT NULL PRIMARY KEY, desTipRetencion NVARCHAR(50) NULL)
+GO
+INSERT INTO TipRetencion VALUES (1, 'GARANTIA')
+GO
+INSERT INTO TipRetencion VALUES (2, 'BUENA EJECUCION')
 GO
 -- The menu entries (idCfgCampo) whose record form shows the size and tone of a line.
 CREATE TABLE EmpEspecifico (idEmpEspecifico INT NOT NULL PRIMARY KEY, idCfgCampo INT NULL)
@@ -201,7 +208,17 @@ IF @caso = 'faventalin'
 IF @caso = 'faventatransporte'
     SELECT * FROM FaVentaTransporte WHERE idFaVenta = @FaVenta ORDER BY idFaVentaTransporte
 IF @caso = 'faventaanexo'
-    SELECT * FROM FaVentaAnexo WHERE idFaVenta = @FaVenta ORDER BY idFaVentaAnexo
+    -- personal_1 (Tag 11) shows the name of the staff member of column 7.
+    SELECT FaVentaAnexo.*, TipFirmReal.desTipFirmReal, TipFirmRev.desTipFirmRev, TipFirmAprob.desTipFirmAprob, Personal.Nombre
+    FROM FaVentaAnexo LEFT OUTER JOIN Personal ON FaVentaAnexo.idPersonal = Personal.idPersonal
+        LEFT OUTER JOIN TipFirmReal ON FaVentaAnexo.idTipFirmReal = TipFirmReal.idTipFirmReal
+        LEFT OUTER JOIN TipFirmRev ON FaVentaAnexo.idTipFirmRev = TipFirmRev.idTipFirmRev
+        LEFT OUTER JOIN TipFirmAprob ON FaVentaAnexo.idTipFirmAprob = TipFirmAprob.idTipFirmAprob
+    WHERE FaVentaAnexo.idFaVenta = @FaVenta ORDER BY FaVentaAnexo.idFaVentaAnexo
+IF @caso = 'faventaretencion'
+    SELECT FaVentaRetencion.*, TipRetencion.desTipRetencion
+    FROM FaVentaRetencion LEFT OUTER JOIN TipRetencion ON FaVentaRetencion.idTipRetencion = TipRetencion.idTipRetencion
+    WHERE FaVentaRetencion.idFaVenta = @FaVenta ORDER BY FaVentaRetencion.idFaVentaRetencion
 GO
 -- PEA_<form>: the action forms' grids. Notes to invoices: the note lines not yet invoiced, with their note's
 -- header (totals, VAT and discounts the invoice is calculated from).
@@ -255,6 +272,27 @@ WHERE CfgContCampo.idCfgCampo = @opcional AND CfgContador.Activo = 1 ORDER BY Cf
 GO
 CREATE PROCEDURE PBuscar_Almacen @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen WHERE ISNULL(Activo, 1) = 1 ORDER BY NomAlmacen
+GO
+-- The client's billing addresses (type 4, as the invoice form reads them) for an invoice copied to another client
+-- (092): the default one (@caso PREDETERMINADO) or any (TODOS).
+CREATE PROCEDURE PBuscar_CliDomicilioFacturacion @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT CliDomicilio.idCliDomicilio, CliDomicilio.Direccion AS [Dirección], CliDomicilio.Poblacion AS [Población],
+    TipProvincia.DesTipProvincia AS Provincia, CliDomicilio.CP
+FROM CliDomicilio LEFT OUTER JOIN TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia
+WHERE CliDomicilio.idCliente = @idCliente AND CliDomicilio.idTipDomicilioCliente = 4
+    AND (@caso <> 'PREDETERMINADO' OR CliDomicilio.Predeterminado = 1)
+ORDER BY CliDomicilio.idCliDomicilio
+GO
+-- The client's banks (the copy of an invoice and the order's bank button): the default one, or all of them.
+CREATE PROCEDURE PBuscar_clibancopredeterminado @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT CliBanco.idCliBanco, TipBanco.DesTipBanco, CliBanco.Entidad + ' ' + CliBanco.Sucursal + ' ' + CliBanco.DC + ' ' + CliBanco.Cuenta AS Cuenta
+FROM CliBanco LEFT OUTER JOIN TipBanco ON CliBanco.idTipBanco = TipBanco.idTipBanco
+WHERE CliBanco.idCliente = @idCliente AND CliBanco.Predeterminado = 1 ORDER BY CliBanco.idCliBanco
+GO
+CREATE PROCEDURE PBuscar_clibanco @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT CliBanco.idCliBanco, TipBanco.DesTipBanco, CliBanco.Entidad + ' ' + CliBanco.Sucursal + ' ' + CliBanco.DC + ' ' + CliBanco.Cuenta AS Cuenta
+FROM CliBanco LEFT OUTER JOIN TipBanco ON CliBanco.idTipBanco = TipBanco.idTipBanco
+WHERE CliBanco.idCliente = @idCliente ORDER BY CliBanco.idCliBanco
 GO
 -- The client's addresses for the record's address boxes: of the note's client, or of the invoice's (@caso faventa...).
 -- The invoices still open (no collection or payment generated: state 0) that note lines can be added to (083).
