@@ -437,6 +437,11 @@ Partial Public Class Prestamo_F_General
         CalcularDatosLinea()
     End Sub
 
+    ' Runs after the base has saved the line: the header totals follow the stored lines.
+    Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
+        If tablaRel.ToUpper = "PRSLINEA" Then CalculoDatosCabecera()
+    End Sub
+
     Private Sub Cabecera_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles text_10.KeyUp, text_15.KeyUp, text_16.KeyUp, text_17.KeyUp, text_27.KeyUp
         CalculoDatosCabecera()
     End Sub

@@ -94,7 +94,9 @@ Public Class EA_Devolucion_T_General
                     CmBtnEjecutarProceso.Visible = False
                     ' Source and destination tables are the same loan tables, and the target
                     ' customer is idCliente, which stays 0 until a search succeeds.
-                    negEAPrestamo = New NEGPrilaLin.Prestamos("Prestamo", "PrsLinea", "PrsAnexo", "Prestamo", "PrsLinea", "PrsAnexo", "TipAgruparAlbCli", dtFilasSeleccionadas, idCfgCampoDest, False, idCliente)
+                    ' A transfer makes a loan, so it takes the loans' counter (a note the sales notes').
+                    Dim idCfgCampoPrestamo As Integer = CInt(NegFichas.EjecutarSelect(" SELECT idCfgCampo  FROM  CfgCampo  WHERE NombreInterno='opPrestamo_T_General'", tipoAcceso.Configuracion).Rows(0)(0))
+                    negEAPrestamo = New NEGPrilaLin.Prestamos("Prestamo", "PrsLinea", "PrsAnexo", "Prestamo", "PrsLinea", "PrsAnexo", "TipAgruparAlbCli", dtFilasSeleccionadas, idCfgCampoPrestamo, False, idCliente)
                     negEAPrestamo.EjecutarProceso()
                 Else
                     CmBtnEjecutarProceso.Visible = False

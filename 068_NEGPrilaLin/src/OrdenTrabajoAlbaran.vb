@@ -497,6 +497,7 @@ Public Class OrdenTrabajoAlbaran
                     ' both because it sets idMat.
                     valorStockAnterior = StockAnterior()
                     RegistroHisMovMatLinea(valorStockAnterior, tablaLinOri.ToUpper)
+                    EAOrdenTrabajoAlbaran(pidLinOri, ptablaLinOri, ptablaLinDest)
                 End If
             End If
         Catch ex As SqlClient.SqlException
@@ -575,8 +576,9 @@ Public Class OrdenTrabajoAlbaran
                 ' Only the first selected row with this material is used, so a material selected
                 ' on several lines always takes that row's warehouse and quantity. If no row
                 ' matches, the function returns 0 and idAlm and CantVal keep the values from the
-                ' previous call.
-                If dtFilasSeleccionadas.Rows(fila)("idMaterial") = idMat Then
+                ' previous call. The rows join OrdenTrabajo.* and OrdenTrabajoLin.*: the line's
+                ' material is the second idMaterial column (idMaterial1), the first is the header's.
+                If dtFilasSeleccionadas.Rows(fila)("idMaterial1").ToString = idMat.ToString Then
                     idAlm = dtFilasSeleccionadas.Rows(fila)("idAlmacen")
                     CantVal = dtFilasSeleccionadas.Rows(fila)("Cantidad")
                     dtMatAlm = NegFichas.EjecutarSelect("SELECT * FROM MatAlmacen WHERE idMaterial=" & idMat & _
@@ -611,10 +613,17 @@ Public Class OrdenTrabajoAlbaran
             ' reports it.
             dtCantidad.ImportRow(row(0))
 
-            If Nalmacen.GestionStock(row(0)("idMaterial")) Then
+            If Nalmacen.GestionStock(row(0)("idMaterial1")) Then
                 If row(0)("idAlmacen").ToString <> "" Then
                     idAlmacen = CInt(row(0)("idAlmacen"))
-                    Nalmacen.ComprobarAlmacenMaterial(idAlmacen, CInt(row(0)("idMaterial")), StockNegativo)
+                    Nalmacen.ComprobarAlmacenMaterial(idAlmacen, CInt(row(0)("idMaterial1")), StockNegativo)
+                    ' The note's line takes the work order line's warehouse, which the stock update reads.
+                    Using con As New SqlClient.SqlConnection(NegFichas.DevolverCadenaConexion()), cmd As New SqlClient.SqlCommand("UPDATE " & pTablaLinDes & " SET idAlmacen = @alm WHERE id" & pTablaLinDes & " = @id", con)
+                        cmd.Parameters.AddWithValue("@alm", CInt(idAlmacen))
+                        cmd.Parameters.AddWithValue("@id", idLineaNuevo)
+                        con.Open()
+                        cmd.ExecuteNonQuery()
+                    End Using
                 End If
             End If
 

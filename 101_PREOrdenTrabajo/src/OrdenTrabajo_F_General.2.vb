@@ -506,4 +506,26 @@ Partial Public Class OrdenTrabajo_F_General
         Proveedor_1.Visible = txtOrdenTrabajoLin_16.Checked
         BtnBuscarProveedor.Visible = txtOrdenTrabajoLin_16.Checked
     End Sub
+
+    ''' <summary>
+    ''' A work order with a quote takes its lines from the client's sales order: the search is
+    ''' open only while "Presupuesto" is checked.
+    ''' </summary>
+    Private Sub text_12_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_12.CheckedChanged
+        btnBuscarPedidoVenta.Enabled = text_12.Checked
+    End Sub
+
+    ''' <summary>
+    ''' The line's figures follow its quantity, price and discount as they are typed.
+    ''' </summary>
+    Private Sub Lineas_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtOrdenTrabajoLin_8.KeyUp, txtOrdenTrabajoLin_9.KeyUp, txtOrdenTrabajoLin_11.KeyUp
+        CalcularDatosLinea()
+    End Sub
+
+    ''' <summary>
+    ''' Runs after the base has saved the line: the header totals are recalculated from the stored lines.
+    ''' </summary>
+    Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
+        If tablaRel.ToUpper = "ORDENTRABAJOLIN" Then CalculoDatosCabecera()
+    End Sub
 End Class

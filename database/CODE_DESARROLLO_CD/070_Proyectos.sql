@@ -481,9 +481,9 @@ INSERT INTO Prestamo (idPrestamo, NumOficial, idCliente, Nombre, RazonSocial, id
 GO
 INSERT INTO Prestamo (idPrestamo, NumOficial, idCliente, Nombre, RazonSocial, idTipEstadoPrestamo, idTipFormaPago, SubTotal, idTipIva, BaseImponible, IvaEuros, Total, Fecha, idCfgContador) VALUES (2, 'PRS-0002', 2, 'Ana Torres', 'Ana Torres Gil', 1, 1, 6, 1, 6, 1.26, 7.26, '05/12/2026', 7001)
 GO
-INSERT INTO PrsLinea (idPrsLinea, idPrestamo, Orden, idMaterial, idAlmacen, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, Total, idTipEstadoPrsLinea, CantPteServir, CantTrasDev) VALUES (1, 1, 1, 3, 1, 'Taladro percutor', 2, 12, 24, 1, 29.04, 1, 2, 0)
+INSERT INTO PrsLinea (idPrsLinea, idPrestamo, Orden, idMaterial, idAlmacen, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, Total, idTipEstadoPrsLinea, CantPteServir, CantTrasDev) VALUES (1, 1, 1, 3, 1, 'Taladro percutor', 2, 12, 24, 1, 24, 1, 2, 0)
 GO
-INSERT INTO PrsLinea (idPrsLinea, idPrestamo, Orden, idMaterial, idAlmacen, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, Total, idTipEstadoPrsLinea, CantPteServir, CantTrasDev) VALUES (2, 2, 1, 1, 1, 'Tuerca M8', 4, 1.5, 6, 1, 7.26, 1, 4, 0)
+INSERT INTO PrsLinea (idPrsLinea, idPrestamo, Orden, idMaterial, idAlmacen, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, Total, idTipEstadoPrsLinea, CantPteServir, CantTrasDev) VALUES (2, 2, 1, 1, 1, 'Tuerca M8', 4, 1.5, 6, 1, 6, 1, 4, 0)
 GO
 INSERT INTO PrsAnexo (idPrsAnexo, idPrestamo, idProveedor, idPersonal, idTipFirmAut, FechaPrevistaDev) VALUES (1, 1, NULL, 1, 1, '15/01/2027')
 GO

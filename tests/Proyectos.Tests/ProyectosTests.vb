@@ -153,8 +153,23 @@ Public Class ProyectosTests
                      Dim ficha = Abrir(New EvdeLia.Prestamo_F_General, 1)
                      Assert.Equal("PRS-0001", Caja(ficha, "text_1").Text)
                      Assert.Equal("prsanexo", ficha.tablaRel)
+                     ficha.TDBGridBTN.Row = 1
+                     Pulsar(ficha, "TDBGridBTN")
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtprslinea_5").Text = "Andamio"
+                     Caja(ficha, "txtprslinea_6").Text = "3"
+                     Caja(ficha, "txtprslinea_7").Text = "12"
+                     Tecla(ficha, "txtprslinea_7")
+                     Pulsar(ficha, "btnAceptar")
+                     ' The seeded line (2 x 12) and the new one (3 x 12), 21 % VAT.
+                     Assert.Equal(60.0, CDbl(Caja(ficha, "text_9").Text))
+                     Assert.Equal(72.6, CDbl(Caja(ficha, "text_19").Text))
                      ficha.Close()
                  End Sub)
+    End Sub
+
+    Private Shared Sub Tecla(ByVal f As Form, ByVal nombre As String)
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Caja(f, nombre), {New KeyEventArgs(Keys.D0)})
     End Sub
     <Fact>
     Public Sub PartesDeTrabajoYTipoDeTareaNuevo()
@@ -201,10 +216,16 @@ Public Class ProyectosTests
                      Caja(ficha, "txtOrdenTrabajoLin_8").Text = "4"
                      Caja(ficha, "txtOrdenTrabajoLin_9").Text = "0,3"
                      Caja(ficha, "txtOrdenTrabajoLin_22").Text = "1"
-                     ficha.GrabarRelacion()
+                     Tecla(ficha, "txtOrdenTrabajoLin_8")
+                     Pulsar(ficha, "btnAceptar")
+                     ' The seeded line of 12 and the new one of 1.20: the header follows the stored lines.
+                     Assert.Equal(13.2, CDbl(Caja(ficha, "text_17").Text))
+                     Assert.False(Caja(ficha, "btnBuscarPedidoVenta").Enabled)
+                     CType(Caja(ficha, "text_12"), CheckBox).Checked = True
+                     Assert.True(Caja(ficha, "btnBuscarPedidoVenta").Enabled)
                      ficha.Close()
                  End Sub)
-        Assert.Equal(4.0, CDbl(BaseDatosProyectos.Dato("SELECT Cantidad FROM OrdenTrabajoLin WHERE idOrdenTrabajo = 2 AND idMaterial = 2")))
+        Assert.Equal(1.2, CDbl(BaseDatosProyectos.Dato("SELECT Total FROM OrdenTrabajoLin WHERE idOrdenTrabajo = 2 AND idMaterial = 2")))
     End Sub
 
     <Fact>
@@ -245,6 +266,48 @@ Public Class ProyectosTests
         Assert.Equal(antes + 1, CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM AlVenta")))
         Assert.Equal(2, CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM AlVentaLin WHERE idOrdenTrabajoLin IN (1, 2)")))
         Assert.Equal(2, CInt(BaseDatosProyectos.Dato("SELECT idTipEstadoOrdenTrabajo FROM OrdenTrabajo WHERE idOrdenTrabajo = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub OrdenSinMaterialEnCabeceraPasaAAlbaranYMueveElStock()
+        ' Order 2, as made on screen, has no header material; its line takes 8 of material 1 from warehouse 1.
+        Dim stock As Double = CDbl(BaseDatosProyectos.Dato("SELECT Stock FROM MatAlmacen WHERE idMaterial = 1 AND idAlmacen = 1"))
+        Using avisos As New Mensajes
+            Using f As New PREEAOrdenTrabajoAlbaran.EA_OrdenTrabajoAlbaran_T_General
+                f.Show()
+                Marcar(f, "idOrdenTrabajo", 2)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.True(avisos.Textos.Count = 0, String.Join("|", avisos.Textos))
+        End Using
+        Assert.Equal(stock - 8, CDbl(BaseDatosProyectos.Dato("SELECT Stock FROM MatAlmacen WHERE idMaterial = 1 AND idAlmacen = 1")))
+        Assert.Equal(1, CInt(BaseDatosProyectos.Dato("SELECT idAlmacen FROM HisMovMatLinea WHERE idHisMovMatLinea = (SELECT MAX(idHisMovMatLinea) FROM HisMovMatLinea WHERE idMaterial = 1)")))
+    End Sub
+
+    Private Shared Sub Devolucion(ByVal opcion As String, ByVal idPrsLinea As Integer, Optional ByVal idCliente As Integer = 0)
+        Using f As New PREDevolucion.EA_Devolucion_T_General
+            f.Show()
+            Application.DoEvents()
+            CType(Caja(f, opcion), RadioButton).Checked = True
+            f.GetType.GetField("idCliente", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, idCliente)
+            Marcar(f, "idPrsLinea", idPrsLinea)
+            f.EjecutarProceso("ActualizarDatos")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrestamoAAlbaranDejaSuLineaServida()
+        Devolucion("rbAlbaran", 1)
+        Assert.Equal(2, CInt(BaseDatosProyectos.Dato("SELECT idTipEstadoPrsLinea FROM PrsLinea WHERE idPrsLinea = 1")))
+        Assert.Equal(0.0, CDbl(BaseDatosProyectos.Dato("SELECT CantPteServir FROM PrsLinea WHERE idPrsLinea = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub TraspasoDePrestamoTomaElContadorDePrestamos()
+        BaseDatosPruebas.Ejecutar(BaseDatosProyectos.BaseDatos, "INSERT INTO PrsLinea (idPrsLinea, idPrestamo, Orden, idMaterial, idAlmacen, DesLinea, Cantidad, PreUni, SubTotal, Total, idTipEstadoPrsLinea, CantPteServir, CantTrasDev) VALUES (@p0, 2, 2, 1, 1, @p1, 1, 5, 5, 5, 1, 1, 0)", 7100, "Escalera")
+        Dim antes As Integer = CInt(BaseDatosProyectos.Dato("SELECT MAX(idPrestamo) FROM Prestamo"))
+        Devolucion("rbTraspaso", 7100, 1)
+        Assert.StartsWith("PRS-", CStr(BaseDatosProyectos.Dato("SELECT NumOficial FROM Prestamo WHERE idPrestamo > @p0 AND idCliente = 1", antes)))
     End Sub
 
     <Fact>
