@@ -357,7 +357,8 @@ Public Class TextBoxEx
         Dim numerico As Boolean = Array.IndexOf(FormatosNumericos, CInt(mFormat)) >= 0
         If Not numerico AndAlso Array.IndexOf(New Integer() {tbFormats.Fecha, tbFormats.Fecha_Larga, tbFormats.YearFormat}, CInt(mFormat)) < 0 Then Return mFormat
         Dim columna As Type = TipoColumna()
-        If columna Is GetType(String) Then Return tbFormats.Ninguno
+        ' Un formato de fecha en una caja enlazada a una columna que no es de fecha (los días de un periodo) no se aplica.
+        If columna Is GetType(String) OrElse (Not numerico AndAlso columna IsNot Nothing AndAlso columna IsNot GetType(Date)) Then Return tbFormats.Ninguno
         If numerico AndAlso (columna Is GetType(Integer) OrElse columna Is GetType(Short) OrElse columna Is GetType(Long)) Then Return tbFormats.Entero
         Return mFormat
     End Function

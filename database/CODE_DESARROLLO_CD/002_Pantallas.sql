@@ -17,10 +17,10 @@ GO
 CREATE TABLE CnPPeriodo (
     idCnPPeriodo INT NOT NULL PRIMARY KEY,
     idCnPago INT NULL,
-    Fecha DATETIME NULL,
+    Periodo FLOAT NULL,
     idTipPeriodo INT NULL,
     Porcentaje FLOAT NULL,
-    Periodo FLOAT NULL
+    Fecha DATETIME NULL
 )
 GO
 CREATE TABLE TipParametro (
@@ -53,7 +53,7 @@ GO
 -- P<form>: the rows of each related table (@caso) of the record.
 CREATE PROCEDURE PCnPago_F_General @CnPago INT, @caso NVARCHAR(50) AS
 IF @caso = 'cnpperiodo'
-    SELECT CnPPeriodo.idCnPPeriodo, CnPPeriodo.idCnPago, CnPPeriodo.Fecha, CnPPeriodo.idTipPeriodo, CnPPeriodo.Porcentaje, TipPeriodo.desTipPeriodo
+    SELECT CnPPeriodo.idCnPPeriodo, CnPPeriodo.idCnPago, CnPPeriodo.Periodo, CnPPeriodo.idTipPeriodo, CnPPeriodo.Porcentaje, TipPeriodo.desTipPeriodo
     FROM CnPPeriodo LEFT OUTER JOIN TipPeriodo ON CnPPeriodo.idTipPeriodo = TipPeriodo.idTipPeriodo
     WHERE CnPPeriodo.idCnPago = @CnPago ORDER BY CnPPeriodo.idCnPPeriodo
 GO

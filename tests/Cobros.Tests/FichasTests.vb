@@ -1,7 +1,7 @@
-''' <summary>
+﻿''' <summary>
 ''' The record forms as the main window opens them from their lists (estado modificar, idTabla, CargaFormulario): the
 ''' customer (037 Cliente_F_General), the billable concept (001 CntFacturable_F_General), the collection (029
-''' GstCobro_F_General), the catalogue (036 Catalogo_F_General); and the C19 folder (080 PRERutaC19).
+''' GstCobro_F_General), the catalogue (036 Catalogo_F_General), the payment term (016 CnPago_F_General); and the C19 folder (080 PRERutaC19).
 ''' </summary>
 <Collection("BaseDatosCobros")>
 Public Class FichasTests
@@ -23,6 +23,20 @@ Public Class FichasTests
                      Assert.Equal("0200051332", Caja(ficha, "txtclibanco_5").Text)
                      ficha.Close()
                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CondicionDePagoGrabaLosDiasDeSuPeriodo()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PRECnPago.CnPago_F_General, 2, mBD.Seguridad())
+                     Assert.Equal("cnpperiodo", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtcnpperiodo_2").Text = "60"
+                     Caja(ficha, "txtcnpperiodo_4").Text = "100"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(60.0, CDbl(BaseDatosCobros.Valor("SELECT Periodo FROM CnPPeriodo WHERE idCnPago = 2")))
     End Sub
 
     <Fact>
