@@ -174,6 +174,11 @@ Public Class CalidadPersonal
 
 #Region "Botones Principales"
 
+    ''' <summary>La ficha no tiene cabecera: Guardar graba la cuadrícula de la tabla elegida.</summary>
+    Public Overrides Sub MetodoBotonAceptar()
+        If ADAPTADOR IsNot Nothing Then actualizar()
+    End Sub
+
     Public Overrides Sub TBtnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
 
         Dim puntTapada As Boolean = False

@@ -151,10 +151,10 @@ Partial Public Class Personal_F_General
                         txtpervacaciones_4.Text = CInt(ODT.Rows(0).Item(0)) + 1
                         fechaIni = txtpervacaciones_2.Value
                         ' The end is moved one day forward to count the last day inclusively. The
-                        ' same date is the upper bound of the holiday query.
+                        ' holiday query runs to the last day itself (BETWEEN includes it).
                         fechaFin = txtpervacaciones_3.Value.AddDays(1)
                         diasWeekend = WeekendDays(fechaIni, fechaFin)
-                        diaFestivos = DiasFestivos(fechaIni, fechaFin)
+                        diaFestivos = DiasFestivos(fechaIni, txtpervacaciones_3.Value.Date)
 
                         ' Working days are the calendar days minus weekend days minus holidays on
                         ' weekdays.

@@ -84,7 +84,7 @@ CREATE TABLE PerFormacion (
     Descripcion NVARCHAR(200) NULL,
     Observaciones NVARCHAR(400) NULL,
     ImpartidoPor NVARCHAR(100) NULL,
-    Previa BIT NULL,
+    Previa BIT NULL DEFAULT 0,
     Lugar NVARCHAR(100) NULL
 )
 GO

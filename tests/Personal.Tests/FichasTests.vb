@@ -22,6 +22,10 @@ Public Class FichasTests
                      Assert.Equal("pervacaciones", ficha.tablaRel)
                      Assert.Equal("10", Caja(ficha, "txtpervacaciones_6").Text)
                      ficha.NuevaRelacion()
+                     ' 15-24/12: 10 days, a weekend (19-20); the holiday of 25/12 is past the end.
+                     Caja(ficha, "txtpervacaciones_2").Value = New Date(2026, 12, 15)
+                     Caja(ficha, "txtpervacaciones_3").Value = New Date(2026, 12, 24)
+                     Assert.Equal("8", Caja(ficha, "txtpervacaciones_6").Text)
                      Caja(ficha, "txtpervacaciones_2").Value = New Date(2026, 12, 21)
                      Caja(ficha, "txtpervacaciones_3").Value = New Date(2027, 1, 1)
                      Caja(ficha, "txtpervacaciones_5").Text = "Navidad"
@@ -94,6 +98,20 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub FormacionNuevaNaceSinPrevia()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPersonal.Personal_F_General, 8000, mBD.Seguridad())
+                     MostrarRelacion(ficha, 7)
+                     Assert.Equal("performacion", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtperformacion_5").Text = "Primeros auxilios"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.False(CBool(BaseDatosPersonal.Dato("SELECT Previa FROM PerFormacion WHERE Descripcion = @p0", "Primeros auxilios")))
+    End Sub
+
+    <Fact>
     Public Sub PersonalDeCalidadGrabaLaCeldaEditadaEnSuTabla()
         EnHiloUI(Sub()
                      Using f As New PreGestionCalidadPersonal.CalidadPersonal
@@ -103,7 +121,8 @@ Public Class FichasTests
                          f.bntBarFicha_SelectingItem(barra, New Janus.Windows.ButtonBar.ItemCancelEventArgs(barra.Groups(0).Items("PrsInterno")))
                          Dim filas As DataTable = f.TDBGrid1.DataSource
                          filas.Select("idPrsInterno = 8001")(0)("Cargo") = "Auditor jefe"
-                         f.actualizar()
+                         ' The toolbar's Guardar of a form with no header saves the grid.
+                         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TBtnGuardar, {EventArgs.Empty})
                      End Using
                  End Sub)
         Assert.Equal("Auditor jefe", BaseDatosPersonal.Dato("SELECT Cargo FROM PrsInterno WHERE idPrsInterno = 8001").ToString)
