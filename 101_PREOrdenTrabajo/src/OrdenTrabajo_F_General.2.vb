@@ -380,10 +380,10 @@ Partial Public Class OrdenTrabajo_F_General
     End Sub
     Private Sub ComprobarContador()
         Try
-            ' The default counter is only checked while modifying, but NumOficial and
+            ' Only a new work order is given its default counter, but NumOficial and
             ' idCfgContador are always refreshed. An empty text_24 makes CInt throw, and the
             ' message is shown.
-            If estadoPrincipal = FormFichaFinanciero.tipestadoPrincipal.modificando Then
+            If estadoPrincipal = FormFichaFinanciero.tipestadoPrincipal.Nuevo Then
                 NegFicha.ComprobarContadorPredefinido(text_1, text_24, text_28, idCfgCampo, tabla)
             End If
             NumOficial = text_1.Text
@@ -505,6 +505,10 @@ Partial Public Class OrdenTrabajo_F_General
         lblProveedor.Visible = txtOrdenTrabajoLin_16.Checked
         Proveedor_1.Visible = txtOrdenTrabajoLin_16.Checked
         BtnBuscarProveedor.Visible = txtOrdenTrabajoLin_16.Checked
+    End Sub
+
+    Private Sub OrdenTrabajo_F_General_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ComprobarContador()
     End Sub
 
     ''' <summary>

@@ -229,6 +229,20 @@ Public Class ProyectosTests
     End Sub
 
     <Fact>
+    Public Sub OrdenDeTrabajoNuevaTomaSuNumeroDelContador()
+        EnHiloUI(Sub()
+                     Dim ficha As New PREOrdenTrabajo.OrdenTrabajo_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     Assert.StartsWith("OT", Caja(ficha, "text_1").Text)
+                     Assert.Equal("7000", Caja(ficha, "text_24").Text)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub OrdenRapidaPideClienteYGrabaOrdenYAnexo()
         Dim avisos As New List(Of String)
         EnHiloUI(Sub()
