@@ -165,8 +165,9 @@ Module Dml
             Dim b = Without(q.SecondTableReference, target, rw, conds, found)
             If a Is Nothing Then conds.Add(rw.Emit(q.SearchCondition)) : Return b
             If b Is Nothing Then conds.Add(rw.Emit(q.SearchCondition)) : Return a
-            ' An inner join's ON may name the updated table, which PostgreSQL's FROM can't see: it goes to WHERE.
-            If q.QualifiedJoinType = QualifiedJoinType.Inner Then conds.Add(rw.Emit(q.SearchCondition)) : Return a & " CROSS JOIN " & b
+            ' An inner join's ON that names the updated table, which PostgreSQL's FROM can't see, goes to WHERE.
+            Dim c = rw.Emit(q.SearchCondition)
+            If q.QualifiedJoinType = QualifiedJoinType.Inner AndAlso c.Contains(Idents.Q(target) & ".") Then conds.Add(c) : Return a & " CROSS JOIN " & b
             Return a & " " & JoinWord(q.QualifiedJoinType) & " " & b & " ON " & rw.Emit(q.SearchCondition)
         End If
         If TypeOf tr Is UnqualifiedJoin Then
