@@ -90,7 +90,7 @@ Public Class TPVTests
                      cobro.Show()
                      CType(Control(cobro, "btnAceptar"), Button).PerformClick()
                      tpv.Close()
-                 End Sub, "crearBoton", "ImprimirTicket", "GV_FocusedColumnChanged")
+                 End Sub, "crearBoton", "ImprimirTicket")
         Assert.Equal(caja + 7.32, mBD.Numero("SELECT Cantidad FROM TPVCaja WHERE idTPVCaja = 11001"), 2)
         Dim diario As DataRow = mBD.Consultar("SELECT TOP 1 Efectivo, Motivo, CantidadCaja, idAlVenta FROM TPVDiario ORDER BY idTPVDiario DESC").Rows(0)
         Assert.Equal("VENTA", diario("Motivo").ToString)
@@ -114,7 +114,7 @@ Public Class TPVTests
                          vale.Close()
                      Next
                      tpv.Close()
-                 End Sub, "crearBoton", "ERROR EN DNI", "ImprimirVale", "GV_FocusedColumnChanged")
+                 End Sub, "crearBoton", "ERROR EN DNI", "ImprimirVale")
         Dim fila As DataRow = mBD.Consultar("SELECT NumOficial, Importe, ImportePendiente, Cliente, DNI, FechaCaduca FROM AlVentaTPVVale ORDER BY idAlVentaTPVVale DESC").Rows(0)
         Assert.Equal(vales + 1, mBD.Numero("SELECT COUNT(*) FROM AlVentaTPVVale"))
         Assert.StartsWith("VAL-", fila("NumOficial").ToString)

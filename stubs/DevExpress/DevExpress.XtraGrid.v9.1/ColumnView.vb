@@ -617,6 +617,11 @@ Namespace DevExpress.XtraGrid.Views.Base
                 RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, h))
             End If
             Dim c As GridColumn = FocusedColumn
+            ' With no cell left to stand on (its rows gone: a row cancelled, a table reloaded empty), the view keeps the column it had focused.
+            If c Is Nothing AndAlso _lastColumn IsNot Nothing AndAlso _columns.Contains(_lastColumn) Then
+                _focusedColumn = _lastColumn
+                c = _lastColumn
+            End If
             If c IsNot _lastColumn Then
                 Dim prevC As GridColumn = _lastColumn
                 _lastColumn = c
