@@ -20,6 +20,16 @@ Public Class TPVTests
         Return tpv
     End Function
 
+    ''' <summary>An article read by the scanner: its barcode typed in the line's code cell, then Enter.</summary>
+    Private Shared Sub Escanear(ByVal tpv As PRETPV.AlVenta_F_TPV, ByVal codigo As String)
+        Dim rejilla As DataGridView = tpv.GC.Controls.OfType(Of DataGridView)().First()
+        tpv.GV.FocusedColumn = tpv.GV.Columns("CodigoBarra")
+        rejilla.BeginEdit(True)
+        rejilla.EditingControl.Text = codigo
+        Dim intro As Message = Message.Create(rejilla.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
+        rejilla.EditingControl.PreProcessMessage(intro)
+    End Sub
+
     Private Shared Function Control(ByVal f As Form, ByVal nombre As String) As Control
         Return f.Controls.Find(nombre, True).Single()
     End Function
@@ -51,13 +61,8 @@ Public Class TPVTests
                      Dim tpv As New PRETPV.AlVenta_F_TPV
                      tpv.Show()
                      Application.DoEvents()
-                     Dim rejilla As DataGridView = tpv.GC.Controls.OfType(Of DataGridView)().First()
                      For Each codigo As String In {"8411000000011", "8411000000028"}
-                         tpv.GV.FocusedColumn = tpv.GV.Columns("CodigoBarra")
-                         rejilla.BeginEdit(True)
-                         rejilla.EditingControl.Text = codigo
-                         Dim intro As Message = Message.Create(rejilla.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
-                         rejilla.EditingControl.PreProcessMessage(intro)
+                         Escanear(tpv, codigo)
                      Next
                      Assert.Equal("21,96", Control(tpv, "txtTotal").Text)
                      tpv.GV.CancelUpdateCurrentRow()
@@ -65,6 +70,19 @@ Public Class TPVTests
                      Assert.Equal(18.15, mBD.Numero("SELECT BaseImponible FROM AlVenta WHERE NumOficial = '" & numero & "'"), 2)
                      Assert.Equal(2.0, mBD.Numero("SELECT COUNT(*) FROM AlVentaLin INNER JOIN AlVenta ON AlVenta.idAlVenta = AlVentaLin.idAlVenta WHERE NumOficial = '" & numero & "'"))
                      tpv.Close()
+                 End Sub, "crearBoton")
+    End Sub
+
+    ''' <summary>The POS closed with a scanned line and the scanner's next line open (the row being added): it closes without an error.</summary>
+    <Fact>
+    Public Sub CerrarConLaLineaSiguienteAbierta()
+        EnHiloUI(Sub()
+                     Dim tpv As New PRETPV.AlVenta_F_TPV
+                     tpv.Show()
+                     Application.DoEvents()
+                     Escanear(tpv, "8411000000011")
+                     tpv.Close()
+                     Assert.True(tpv.IsDisposed)
                  End Sub, "crearBoton")
     End Sub
 

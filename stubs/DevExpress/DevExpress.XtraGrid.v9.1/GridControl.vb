@@ -305,6 +305,16 @@ Namespace DevExpress.XtraGrid
             If _mainView IsNot Nothing Then _mainView.Attach(Me)
         End Sub
 
+        ''' <summary>
+        ''' The view lets go of the inner grid before the controls go: Mono's DataGridView, disposed still bound, leaves its
+        ''' current row while clearing its rows, and the view's row checks there took away the row being added under it
+        ''' (Index out of range: closing the point of sale with its next line open).
+        ''' </summary>
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso _mainView IsNot Nothing Then _mainView.Detach()
+            MyBase.Dispose(disposing)
+        End Sub
+
         Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
             MyBase.OnGotFocus(e)
             If _grid.CanFocus Then _grid.Focus()
