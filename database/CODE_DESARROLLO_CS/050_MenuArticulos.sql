@@ -1,7 +1,7 @@
 -- Articles (050): the articles list with its record form's tabs, material types with their families, material
 -- characteristics, batch labels, care labels and the new-colour dialog, under the group Articulos (4); the
 -- administrators' permissions on them.
-INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (5000, 'opMaterial_T_General', 'Artículos', '/RECURSOS/IMAGENES/cabecera.png', 7, 4, 1, 2, 'PREMaterial', 1, 0)
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (5000, 'opMaterial_T_General', 'Artículos', '/RECURSOS/IMAGENES/cabecera.png', 5, 4, 1, 2, 'PREMaterial', 1, 1)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (5001, 'matanexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 5000, 1, 3, NULL, NULL, 0)
 GO
