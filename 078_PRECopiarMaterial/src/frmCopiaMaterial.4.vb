@@ -368,7 +368,7 @@ Partial Public Class frmCopiaMaterial
                         Else
                             idMat_Precio_Venta = Replace(PrecioVenta.Text, ",", ".")
                         End If
-                        sSql = "INSERT INTO MatAnexo VALUES ( " & idMat & "," & " " & pidMaterial & "," & " " & mtrtipo_id.Text & "," & " " & mtrfamilia_id.Text & "," & " " & idMat_Stock & "," & " " & Replace(CStr(PesoBruto), ",", ".") & "," & " " & Replace(CStr(PesoNeto), ",", ".") & "," & " " & idMat_Precio_Venta & "," & " " & Iva.SelectedItem(0) & "," & "'" & sCtasVenta & "',0,-1,0,''," & "'" & sCtas & "'," & " " & subfamilia_id.Text & "," & "'" & oDt.Rows(0).Item("Observaciones").ToString & "'," & " " & Iva2 & "," & " " & Precio_Coste & "," & " 0, 0, " & EnAlmacen & ")"
+                        sSql = "INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES ( " & idMat & "," & " " & pidMaterial & "," & " " & mtrtipo_id.Text & "," & " " & mtrfamilia_id.Text & "," & " " & idMat_Stock & "," & " " & Replace(CStr(PesoBruto), ",", ".") & "," & " " & Replace(CStr(PesoNeto), ",", ".") & "," & " " & idMat_Precio_Venta & "," & " " & Iva.SelectedItem(0) & "," & "'" & sCtasVenta & "',0,-1,0,''," & "'" & sCtas & "'," & " " & subfamilia_id.Text & "," & "'" & oDt.Rows(0).Item("Observaciones").ToString & "'," & " " & Iva2 & "," & " " & Precio_Coste & "," & " 0, 0, " & EnAlmacen & ")"
                         ejecutarConsulta(sSql)
 
                     End If

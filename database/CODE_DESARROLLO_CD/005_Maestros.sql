@@ -18,11 +18,11 @@ CREATE TABLE Material (
     CodigoBarra NVARCHAR(50) NULL,
     FechaAlta DATETIME NULL,
     idTipEstadoMaterial INT NULL,
-    Venta BIT NULL,
-    Compra BIT NULL,
-    KitVenta BIT NULL,
-    GestionStock BIT NULL,
-    SubProducto BIT NULL,
+    Venta BIT NULL DEFAULT 0,
+    Compra BIT NULL DEFAULT 0,
+    KitVenta BIT NULL DEFAULT 0,
+    GestionStock BIT NULL DEFAULT 0,
+    SubProducto BIT NULL DEFAULT 0,
     Referencia NVARCHAR(50) NULL,
     idMtrTipo INT NULL
 )
@@ -160,41 +160,42 @@ INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, Lot
 GO
 INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (3, 3, 1, 1, 0, 1, 0, 0, 0, 0, 4)
 GO
--- MatAnexo in the order of the record form's annex tab (099 txtmatanexo_N) and of the copy's INSERT (078); the last
--- purchase's date is kept as the text the form and the copy write ('' before any purchase).
+-- MatAnexo in the order of the transfers' INSERTs without column list (055, 019, 001), EnAlmacen after Iva; the
+-- defaults give an annex made on screen the units and figures those INSERTs read. The last purchase's date is kept
+-- as the text the form and the copy write ('' before any purchase).
 CREATE TABLE MatAnexo (
     idMatAnexo INT NOT NULL PRIMARY KEY,
     idMaterial INT NULL,
     idMtrTipo INT NULL,
     idMtrFamilia INT NULL,
-    StockActual FLOAT NULL,
-    PesoBruto FLOAT NULL,
-    PesoNeto FLOAT NULL,
-    PrecioVenta FLOAT NULL,
+    idTipUniMedInt INT NULL DEFAULT 1,
+    idTipUniMedCom INT NULL DEFAULT 1,
+    idTipUniMedVen INT NULL DEFAULT 1,
+    StockActual FLOAT NULL DEFAULT 0,
+    PesoBruto FLOAT NULL DEFAULT 0,
+    PesoNeto FLOAT NULL DEFAULT 0,
+    PrecioVenta FLOAT NULL DEFAULT 0,
     idTipIva INT NULL,
     CuentaContableVenta NVARCHAR(50) NULL,
-    PrecMedComp FLOAT NULL,
-    idProveedor INT NULL,
-    PrecUltComp FLOAT NULL,
+    PrecMedComp FLOAT NULL DEFAULT 0,
+    idProveedor INT NULL DEFAULT -1,
+    PrecUltComp FLOAT NULL DEFAULT 0,
     FechaUltComp NVARCHAR(20) NULL,
     CuentaContableComp NVARCHAR(50) NULL,
     idSubFamilia INT NULL,
     Observaciones NVARCHAR(500) NULL,
-    PrecioVentaIva FLOAT NULL,
-    PrecioCoste FLOAT NULL,
-    GenerarCaracteristicas BIT NULL,
-    Iva BIT NULL,
-    EnAlmacen BIT NULL,
-    idTipUniMedInt INT NULL,
-    idTipUniMedCom INT NULL,
-    idTipUniMedVen INT NULL
+    PrecioVentaIva FLOAT NULL DEFAULT 0,
+    PrecioCoste FLOAT NULL DEFAULT 0,
+    GenerarCaracteristicas BIT NULL DEFAULT 0,
+    Iva BIT NULL DEFAULT 0,
+    EnAlmacen BIT NULL DEFAULT 0
 )
 GO
-INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES (1, 1, 1, 1, 50, 0.01, 0.009, 0.5, 1, NULL, 0.2, 1, 0.2, '01/12/2026', NULL, 1, NULL, 0.605, 0.2, 0, 1, 1)
+INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen, idTipUniMedInt, idTipUniMedCom, idTipUniMedVen) VALUES (1, 1, 1, 1, 50, 0.01, 0.009, 0.5, 1, NULL, 0.2, 1, 0.2, '01/12/2026', NULL, 1, NULL, 0.605, 0.2, 0, 1, 1, 1, 1, 1)
 GO
-INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES (2, 2, 1, 1, 5, 0.012, 0.011, 0.3, 1, NULL, 0.1, 1, 0.1, '01/12/2026', NULL, 1, NULL, 0.363, 0.1, 0, 1, 1)
+INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen, idTipUniMedInt, idTipUniMedCom, idTipUniMedVen) VALUES (2, 2, 1, 1, 5, 0.012, 0.011, 0.3, 1, NULL, 0.1, 1, 0.1, '01/12/2026', NULL, 1, NULL, 0.363, 0.1, 0, 1, 1, 1, 1, 1)
 GO
-INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES (3, 3, 2, 2, 4, 0.4, 0.38, 12, 1, NULL, 7, 2, 7, '02/12/2026', NULL, 3, NULL, 14.52, 7, 0, 1, 1)
+INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen, idTipUniMedInt, idTipUniMedCom, idTipUniMedVen) VALUES (3, 3, 2, 2, 4, 0.4, 0.38, 12, 1, NULL, 7, 2, 7, '02/12/2026', NULL, 3, NULL, 14.52, 7, 0, 1, 1, 1, 1, 1)
 GO
 CREATE TABLE PryGestion (
     idPryGestion INT NOT NULL PRIMARY KEY,
@@ -216,8 +217,7 @@ CREATE TABLE PryGestion (
     idTipEstadoPry INT NULL DEFAULT 1,
     idPresupuesto INT NULL,
     idCliente INT NULL,
-    EstadoProyecto BIT NULL,
-    idTarifa INT NULL
+    EstadoProyecto BIT NULL
 )
 GO
 INSERT INTO PryGestion (idPryGestion, Nombre, idCliente, NumOficial, EstadoProyecto) VALUES (1, 'Reforma nave', 1, 'PRY-0001', 0)
