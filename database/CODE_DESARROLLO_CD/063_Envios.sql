@@ -97,9 +97,14 @@ INSERT INTO EnvioInterno (idEnvioInterno, NumOficial, FechaEnvio, IdCfgEmpSedeOr
 GO
 INSERT INTO EnvioInternoLinea (idEnvioInternoLinea, idEnvioInterno, idMaterial, desLinea, Cantidad, idAlmacen, Recepcionado) VALUES (6002, 6001, 1, 'Tuerca M8', 5, 1, 1)
 GO
-INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno) VALUES (6000, 'PI-0001', '11/12/2026', 1, 'CENTRAL', '', 2, 'TIENDA2', '', 0, 0)
+-- The internal orders' counter, offered by the record form's counter search (menu entry 6014).
+INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (6000, 'Pedidos internos', 'PI-', '', 4, 1, 1, 1)
 GO
-INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno) VALUES (6001, 'PI-0002', '13/12/2026', 1, 'CENTRAL', '', 2, 'TIENDA2', '', 1, 1)
+INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (6000, 6000, 6014, 'NumOficial', 1)
+GO
+INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno, idCfgContador) VALUES (6000, 'PI-0001', '11/12/2026', 1, 'CENTRAL', '', 2, 'TIENDA2', '', 0, 0, 6000)
+GO
+INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno, idCfgContador) VALUES (6001, 'PI-0002', '13/12/2026', 1, 'CENTRAL', '', 2, 'TIENDA2', '', 1, 1, 6000)
 GO
 INSERT INTO PedInternoLinea (idPedInternoLinea, idPedInterno, idMaterial, desLinea, cantidad, cantRecibida, cantPendiente, cerrado) VALUES (6000, 6000, 2, 'Tornillo M8', 40, 0, 40, 0)
 GO
