@@ -208,9 +208,37 @@ Public Class frmEjecutarAccionAdvGrid
         Try
             CmBtnEjecutarProceso.Close()
             CargarFilasSeleccionadas()
+            EjecutarProcedimientoAccion(Caso)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EjecutarProceso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The action's own procedure, PEA_&lt;form&gt;_&lt;Caso&gt;, where the data database holds one: run once per
+    ''' ticked row, given the row's columns that its parameters name. Screens without one do the work themselves.
+    ''' </summary>
+    Protected Sub EjecutarProcedimientoAccion(ByVal Caso As String)
+        Dim proc As String = "PEA_" & Me.Name & "_" & Caso
+        Dim dt As DataTable
+        Conexion.AgregarParametro("proc", proc)
+        Try
+            dt = Conexion.CargarDataTable("SELECT text FROM syscomments WHERE id = OBJECT_ID(@proc)")
+        Finally
+            Conexion.Parametros.Clear()
+        End Try
+        If dt.Rows.Count = 0 Then Exit Sub
+        Dim cabecera As String = System.Text.RegularExpressions.Regex.Split(dt.Rows(0)(0).ToString, "\sAS\s", System.Text.RegularExpressions.RegexOptions.IgnoreCase)(0)
+        For Each fila As DataRow In dtFilasSeleccionadas.Rows
+            For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(cabecera, "@(\w+)")
+                If dtFilasSeleccionadas.Columns.Contains(m.Groups(1).Value) Then Conexion.AgregarParametro(m.Groups(1).Value, fila(m.Groups(1).Value))
+            Next
+            Try
+                Conexion.EjecutarProcedimientoAlmacenado(proc)
+            Finally
+                Conexion.Parametros.Clear()
+            End Try
+        Next
     End Sub
 
     ''' <summary>Button of a ButtonEdit cell; the subclasses that add one handle it.</summary>
