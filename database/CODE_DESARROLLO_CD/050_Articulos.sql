@@ -395,6 +395,23 @@ SELECT CAST(0 AS BIT) AS Seleccion, '' AS Cantidad, Material.*, MatPartida.*
 FROM Material INNER JOIN MatPartida ON Material.idMaterial = MatPartida.idMaterial
 WHERE Material.idTipEstadoMaterial = 1 ORDER BY MatPartida.NumPartida, Material.idMaterial
 GO
+-- Its action "Imprimir Etiquetas", run by the action base once per ticked row: the row's batch labels (Cantidad copies,
+-- one when left empty) go to the labels printed.
+CREATE TABLE HisEtiquetaPartida (
+    idHisEtiquetaPartida INT NOT NULL PRIMARY KEY,
+    idMatPartida INT NULL,
+    idMaterial INT NULL,
+    NumPartida NVARCHAR(50) NULL,
+    Cantidad INT NULL,
+    Fecha DATETIME NULL
+)
+GO
+CREATE PROCEDURE PEA_EA_ImprimirEtiquetas_T_General_ImprimirEtiquetas @idMatPartida INT, @Cantidad NVARCHAR(20) = '' AS
+INSERT INTO HisEtiquetaPartida (idHisEtiquetaPartida, idMatPartida, idMaterial, NumPartida, Cantidad, Fecha)
+SELECT ISNULL((SELECT MAX(idHisEtiquetaPartida) FROM HisEtiquetaPartida), 0) + 1, idMatPartida, idMaterial, NumPartida,
+    CAST(CASE WHEN ISNULL(@Cantidad, '') = '' THEN '1' ELSE @Cantidad END AS INT), GETDATE()
+FROM MatPartida WHERE idMatPartida = @idMatPartida
+GO
 -- Care and composition labels (086): the queue the screen prints from, its history, the article search of the add
 -- dialog, the print's data (one call per copy) and its CfgInforme row.
 CREATE TABLE TMPTirillas (
