@@ -83,5 +83,5 @@ CREATE TABLE CfgEmpresa (
 )
 GO
 INSERT INTO CfgEmpresa (idCfgEmpresa, [Nombre Empresa], [Razon Social], CIF, Direccion, Poblacion, CP, idTipProvincia, Tlfno1, Tlfno2, Fax, Email, Web, LogoEmpresa, DatosReg, EAN, Entidad, Oficina, DigitoControl, NCuenta, img, DirRutaConta, CCVentas, DesCCVentas, CCCompras, DesCCCompras, ApdoCorreos, RutaDesarrolloActual, DecimalesVenta, DecimalesCompra)
-VALUES (1, 'Empresa de desarrollo', 'Empresa de desarrollo', 'B00000000', 'Calle Mayor 1', 'Madrid', '28001', 1, '910000000', '---', '---', 'info@empresa.example', '---', '---', '---', '---', '0000', '0000', '00', '0000000000', '---', 'CONTA/', '700', 'Ventas', '600', 'Compras', '---', '---', 2, 2)
+VALUES (1, 'Empresa de desarrollo', 'Empresa de desarrollo', 'B00000000', 'Calle Mayor 1', 'Madrid', '28001', 1, '910000000', '---', '---', 'info@empresa.example', '---', '---', '---', '8412345678', '0000', '0000', '00', '0000000000', '---', 'CONTA/', '700', 'Ventas', '600', 'Compras', '---', '---', 2, 2)
 GO

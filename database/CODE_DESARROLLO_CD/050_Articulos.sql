@@ -163,8 +163,10 @@ IF @caso = 'matalmacen'
 IF @caso = 'rlmatcli'
     SELECT RlMatCli.idRlMatCli, RlMatCli.idMaterial, RlMatCli.idCliente, RlMatCli.Observaciones, RlMatCli.Referencia,
         RlMatCli.Descuento, RlMatCli.Precio, RlMatCli.NumContrato, RlMatCli.FechaActualizacion, RlMatCli.idProveedor,
-        RlMatCli.Opcion, RlMatCli.PrecioOpcion, RlMatCli.IncrementoOpcion, RlMatCli.DescuentoProveedor, Cliente.RazonSocial
+        RlMatCli.Opcion, RlMatCli.PrecioOpcion, RlMatCli.IncrementoOpcion, RlMatCli.DescuentoProveedor, Cliente.RazonSocial,
+        Proveedor.RazonSocial AS Proveedor
     FROM RlMatCli LEFT OUTER JOIN Cliente ON RlMatCli.idCliente = Cliente.idCliente
+        LEFT OUTER JOIN Proveedor ON RlMatCli.idProveedor = Proveedor.idProveedor
     WHERE RlMatCli.idMaterial = @Material ORDER BY RlMatCli.idRlMatCli
 IF @caso = 'matalternativo'
     SELECT idMatAlternativo, idMaterial, idMaterialSimilar, MaterialAlternativo, Observaciones
