@@ -26,6 +26,22 @@ Public Class EtiquetasTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LasEtiquetasMarcadasSeGrabanPorSuProcedimiento()
+        Using f As New PREImprimirEtiquetas.EA_ImprimirEtiquetas_T_General
+            f.Show()
+            Dim grid = Vista(f)
+            For h As Integer = 0 To grid.RowCount - 1
+                grid.SetRowCellValue(h, "Seleccion", True)
+                If CInt(grid.GetRowCellValue(h, "idMatPartida")) = 1 Then grid.SetRowCellValue(h, "Cantidad", "3")
+            Next
+            GetType(PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid).GetMethod("CargarFilasSeleccionadas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+            f.EjecutarProceso("ImprimirEtiquetas")
+        End Using
+        Assert.Equal(3, CInt(mBD.Valor("SELECT Cantidad FROM HisEtiquetaPartida WHERE idMatPartida = 1")))
+        Assert.Equal(1, CInt(mBD.Valor("SELECT Cantidad FROM HisEtiquetaPartida WHERE idMatPartida = 2")))
+    End Sub
+
     ''' <summary>Runs accion answering each message box it opens with respuesta; the titles of the boxes answered.</summary>
     Public Shared Function Responder(ByVal respuesta As DialogResult, ByVal accion As Action) As List(Of String)
         Dim titulos As New List(Of String)

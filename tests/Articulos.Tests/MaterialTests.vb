@@ -57,6 +57,27 @@ Public Class MaterialTests
     End Sub
 
     <Fact>
+    Public Sub LaPestanaClienteMuestraElProveedorYUnArticuloNuevoLeeSusMarcas()
+        mBD.Ejecutar("INSERT INTO RlMatCli (idRlMatCli, idMaterial, idCliente, Referencia, Precio, idProveedor) VALUES (900, 1, 1, 'C-1', 0.45, 1)")
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(1)
+                     ficha.TDBGridBTN.Row = 3
+                     GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha, {ficha.TDBGridBTN, EventArgs.Empty})
+                     Assert.Equal("rlmatcli", ficha.tablaRel)
+                     Assert.Equal("Suministros Norte S.L.", Caja(ficha, "proveedor_2").Text)
+                     ficha.Close()
+
+                     Dim nueva As New PREMaterial.Material_F_General
+                     nueva.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
+                     nueva.CargaFormulario(mBD.Seguridad(), 1)
+                     nueva.Show()
+                     Application.DoEvents()
+                     Assert.False(CType(Caja(nueva, "text_5"), CheckBox).Checked)
+                     nueva.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UnaFamiliaNuevaSeGrabaEnSuTipo()
         EnHiloUI(Sub()
                      Dim ficha As New PREMtrTipo.MtrTipo_F_General
