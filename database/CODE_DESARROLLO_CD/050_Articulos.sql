@@ -128,7 +128,7 @@ GO
 CREATE TABLE CarValor (
     idCarValor INT NOT NULL PRIMARY KEY,
     idCaracteristicaMaterial INT NULL,
-    Descripcion NVARCHAR(100) NULL,
+    Descripción NVARCHAR(100) NULL,
     Valor NVARCHAR(100) NULL
 )
 GO
@@ -180,8 +180,9 @@ IF @caso = 'matespecificacion'
     FROM MatEspecificacion WHERE idMaterial = @Material ORDER BY Orden
 IF @caso = 'matcaracteristicas'
     SELECT CaracteristicaMaterial.idCaracteristicaMaterial, CaracteristicaMaterial.Caracteristica, CaracteristicaMaterial.Orden,
-        CaracteristicaMaterial.idMtrTipo, CaracteristicaMaterial.NombreSubFamilia, CarValor.idCarValor, CarValor.Valor
+        MtrFamilia.idMtrFamilia, MtrFamilia.Nombre, CarValor.idCarValor, CarValor.Valor, CarValor.Descripción
     FROM CaracteristicaMaterial INNER JOIN MatAnexo ON CaracteristicaMaterial.idMtrTipo = MatAnexo.idMtrTipo
+        LEFT OUTER JOIN MtrFamilia ON MatAnexo.idMtrFamilia = MtrFamilia.idMtrFamilia
         LEFT OUTER JOIN CarValor ON CarValor.idCaracteristicaMaterial = CaracteristicaMaterial.idCaracteristicaMaterial
     WHERE MatAnexo.idMaterial = @Material ORDER BY CaracteristicaMaterial.Orden
 IF @caso = 'matestructura'
@@ -229,7 +230,7 @@ GO
 -- The characteristic's values (001 CaracteristicaMaterial_F_General).
 CREATE PROCEDURE PCaracteristicaMaterial_F_General @CaracteristicaMaterial INT, @caso NVARCHAR(50) AS
 IF @caso = 'carvalor'
-    SELECT idCarValor, idCaracteristicaMaterial, Descripcion, Valor FROM CarValor
+    SELECT idCarValor, idCaracteristicaMaterial, Descripción, Valor FROM CarValor
     WHERE idCaracteristicaMaterial = @CaracteristicaMaterial ORDER BY idCarValor
 GO
 -- <list>_<query>: the saved queries (Consulta) the lists load.
@@ -355,9 +356,9 @@ INSERT INTO CaracteristicaMaterial (idCaracteristicaMaterial, idMtrTipo, Caracte
 GO
 INSERT INTO CaracteristicaMaterial (idCaracteristicaMaterial, idMtrTipo, Caracteristica, NombreSubFamilia, Orden) VALUES (5001, 1, 'Paso de rosca', 'Metrica', 2)
 GO
-INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripcion, Valor) VALUES (5000, 5000, 'Diametro', '8 mm')
+INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripción, Valor) VALUES (5000, 5000, 'Diametro', '8 mm')
 GO
-INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripcion, Valor) VALUES (5001, 5000, 'Diametro', '6 mm')
+INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripción, Valor) VALUES (5001, 5000, 'Diametro', '6 mm')
 GO
 -- The batches dialog (002 frmGenerarPartida): its procedure is named after the form; @caso MATPARTIDA lists the
 -- articles added to the batch being made (no number nor date yet: Fecha holds the dialog's date text), MATERIAL / PROVEEDORTALLER / MTRTIPO feed its searches,

@@ -413,7 +413,8 @@ Namespace C1.Win.C1TrueDBGrid
         End Sub
 
         Private Sub CheckRowColChange()
-            If _quiet > 0 Then Return
+            ' An empty grid has no current cell, so it changes none.
+            If _quiet > 0 OrElse RowCount = 0 Then Return
             Dim r As Integer = Row
             Dim c As Integer = Col
             If r = _lastRow AndAlso c = _lastCol Then Return
