@@ -52,8 +52,8 @@ GO
 -- copy writes.
 UPDATE Material SET Referencia = 'TU-M8' WHERE idMaterial = 1
 GO
-UPDATE MatAnexo SET idMtrFamilia = 0, idTipUniMedInt = 0, idTipUniMedCom = 0, idTipUniMedVen = 0, PesoBruto = 0, PesoNeto = 0, CuentaContableVenta = '',
-    FechaUltComp = '01/12/2026', CuentaContableComp = '', idSubFamilia = 0, Observaciones = '', GenerarCaracteristicas = 0, Iva = 0 WHERE idMaterial = 1
+UPDATE MatAnexo SET PesoBruto = 0, PesoNeto = 0, CuentaContableVenta = '',
+    FechaUltComp = '01/12/2026', CuentaContableComp = '', Observaciones = '', GenerarCaracteristicas = 0, Iva = 0 WHERE idMaterial = 1
 GO
 -- The central's stock to send to a shop (001 EA_TraspasoAlmacen_T_General): all of it (@caso TODOS), of one
 -- material or warehouse, or below its safety stock; the searches of its filter (BUSQUEDA_MATERIAL/_ALMACEN). The
