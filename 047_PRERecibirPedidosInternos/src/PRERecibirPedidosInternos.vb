@@ -347,8 +347,8 @@ Public Class PRERecibirPedidosInternos
     End Sub
 
     ''' <summary>
-    ''' Ticking a line and moving to another column ticks every line of the same NumOficial, so a
-    ''' whole order is selected together.
+    ''' Ticking a line and moving to another column ticks every line of the same NumOficial and clears
+    ''' the lines of other orders, so a whole order is selected together.
     ''' </summary>
     Private Sub gv_FocusedColumnChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedColumnChangedEventArgs) Handles GV.FocusedColumnChanged
         If Me.GV.GetFocusedRowCellValue("Seleccion") = True Then
@@ -361,7 +361,7 @@ Public Class PRERecibirPedidosInternos
                             Me.GV.SetRowCellValue(i, "Seleccion", True)
                         End If
                     Else
-                        Me.GV.SetRowCellValue(GV.FocusedRowHandle, "Seleccion", False)
+                        Me.GV.SetRowCellValue(i, "Seleccion", False)
                     End If
                 Next
             End If
