@@ -373,6 +373,25 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub RecibirPedidosDeLasTiendasMarcaLasLineasDelPedidoDeLaLineaMarcada()
+        Dim marcadas As String() = Nothing
+        EnHiloUI(Sub()
+                     Using f As New PRERecibirPedidosInternos.PRERecibirPedidosInternos
+                         f.Show()
+                         Dim filtro As ComboBox = Caja(Of ComboBox)(f, "cmbFiltro")
+                         filtro.SelectedIndex = filtro.FindStringExact("RECEPCIONADO")
+                         Dim v = Vista(f)
+                         Dim h As Integer = Enumerable.Range(0, v.RowCount).First(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString = "6001")
+                         v.FocusedRowHandle = h
+                         v.SetRowCellValue(h, "Seleccion", True)
+                         v.FocusedColumn = v.Columns("DesLinea")
+                         marcadas = Enumerable.Range(0, v.RowCount).Where(Function(r) CBool(v.GetRowCellValue(r, "Seleccion"))).Select(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString).ToArray()
+                     End Using
+                 End Sub)
+        Assert.Equal({"6001", "6002"}, marcadas)
+    End Sub
+
+    <Fact>
     Public Sub TarifaEditaLaLineaElegidaEnSuRejilla()
         Dim descripcion As String = Nothing
         EnHiloUI(Sub()
