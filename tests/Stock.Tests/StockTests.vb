@@ -263,6 +263,22 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub GestionTarifasEliminaElClienteConSusObras()
+        EnHiloUI(Sub()
+                     Using f As New PREEATarifas.EA_Tarifas_T_General
+                         f.Show()
+                         Caja(Of TextBox)(f, "TxtTarifa_0").Text = "6000"
+                         Caja(Of RadioButton)(f, "RBClientes").Checked = True
+                         Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).Single(Function(i) CInt(Vista(f).GetRowCellValue(i, "idCliente")) = 1)
+                         Vista(f).SetRowCellValue(h, "Seleccion", True)
+                         f.EjecutarProceso("EliminarClientes")
+                     End Using
+                 End Sub)
+        Assert.Equal(0, Tabla("SELECT idTarClientes FROM TarClientes WHERE idTarifa = 6000 AND idCliente = 1").Rows.Count)
+        Assert.Equal(0, Tabla("SELECT idTarPryGestion FROM TarPryGestion WHERE idTarifa = 6000 AND idPryGestion = 1").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub RecepcionarEnvioLlevaLaLineaAlAlmacenElegido()
         Dim antes As Double = CDbl(Tabla("SELECT ISNULL(SUM(Stock), 0) FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 2").Rows(0)(0))
         EnHiloUI(Sub()
