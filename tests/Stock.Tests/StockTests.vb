@@ -188,6 +188,8 @@ Public Class StockTests
         Assert.Equal(antes(0) - 5, StockMaterial1()(0))
         Dim tienda As DataRow = TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT Material.Referencia, MatAlmacen.Stock FROM Material INNER JOIN MatAlmacen ON Material.idMaterial = MatAlmacen.idMaterial WHERE Material.idMaterial = 1").Rows(0)
         Assert.Equal("TU-M8 5", tienda("Referencia").ToString & " " & CDbl(tienda("Stock")).ToString)
+        Dim anexo As DataRow = TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT PrecioVenta, idTipUniMedVen, idMtrFamilia FROM MatAnexo WHERE idMaterial = 1").Rows(0)
+        Assert.Equal({0.5, 1.0, 1.0}, {CDbl(anexo(0)), CDbl(anexo(1)), CDbl(anexo(2))})
     End Sub
 
     ''' <summary>The stock of material 1 in the second shop (0 before it has the material).</summary>
