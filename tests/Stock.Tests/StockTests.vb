@@ -349,6 +349,14 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub ElContadorDePedidosInternosDaElNumeroSiguiente()
+        Assert.Equal("6000", Tabla("EXEC PBuscar_CfgContador 6014").Rows(0)(0).ToString)
+        Dim numero As String = Nothing
+        EnHiloUI(Sub() numero = New NEGFichas.General().Contador(6000, "PedInterno"))
+        Assert.Equal("PI-0003", numero)
+    End Sub
+
+    <Fact>
     Public Sub EnvioInternoCopiaLasLineasDelPedido()
         EnHiloUI(Sub()
                      Dim f = Ficha(Of PREEnvioInterno.EnvioInterno_F_General)(6001)
