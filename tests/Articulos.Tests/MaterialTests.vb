@@ -57,7 +57,7 @@ Public Class MaterialTests
     End Sub
 
     <Fact>
-    Public Sub LaPestanaClienteMuestraElProveedorYUnArticuloNuevoLeeSusMarcas()
+    Public Sub LasPestanasClienteYCaracteristicasAbrenYUnArticuloNuevoLeeSusMarcas()
         mBD.Ejecutar("INSERT INTO RlMatCli (idRlMatCli, idMaterial, idCliente, Referencia, Precio, idProveedor) VALUES (900, 1, 1, 'C-1', 0.45, 1)")
         EnHiloUI(Sub()
                      Dim ficha = Abrir(1)
@@ -65,7 +65,16 @@ Public Class MaterialTests
                      GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha, {ficha.TDBGridBTN, EventArgs.Empty})
                      Assert.Equal("rlmatcli", ficha.tablaRel)
                      Assert.Equal("Suministros Norte S.L.", Caja(ficha, "proveedor_2").Text)
+                     ficha.TDBGridBTN.Row = 7
+                     GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha, {ficha.TDBGridBTN, EventArgs.Empty})
+                     Assert.Equal("matcaracteristicas", ficha.tablaRel)
                      ficha.Close()
+
+                     Dim sinCaracteristicas = Abrir(3)
+                     sinCaracteristicas.TDBGridBTN.Row = 7
+                     GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sinCaracteristicas, {sinCaracteristicas.TDBGridBTN, EventArgs.Empty})
+                     Assert.Equal(0, sinCaracteristicas.TDBGrid1.RowCount)
+                     sinCaracteristicas.Close()
 
                      Dim nueva As New PREMaterial.Material_F_General
                      nueva.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
