@@ -128,7 +128,7 @@ GO
 CREATE TABLE CarValor (
     idCarValor INT NOT NULL PRIMARY KEY,
     idCaracteristicaMaterial INT NULL,
-    Descripcion NVARCHAR(100) NULL,
+    Descripción NVARCHAR(100) NULL,
     Valor NVARCHAR(100) NULL
 )
 GO
@@ -163,8 +163,10 @@ IF @caso = 'matalmacen'
 IF @caso = 'rlmatcli'
     SELECT RlMatCli.idRlMatCli, RlMatCli.idMaterial, RlMatCli.idCliente, RlMatCli.Observaciones, RlMatCli.Referencia,
         RlMatCli.Descuento, RlMatCli.Precio, RlMatCli.NumContrato, RlMatCli.FechaActualizacion, RlMatCli.idProveedor,
-        RlMatCli.Opcion, RlMatCli.PrecioOpcion, RlMatCli.IncrementoOpcion, RlMatCli.DescuentoProveedor, Cliente.RazonSocial
+        RlMatCli.Opcion, RlMatCli.PrecioOpcion, RlMatCli.IncrementoOpcion, RlMatCli.DescuentoProveedor, Cliente.RazonSocial,
+        Proveedor.RazonSocial AS Proveedor
     FROM RlMatCli LEFT OUTER JOIN Cliente ON RlMatCli.idCliente = Cliente.idCliente
+        LEFT OUTER JOIN Proveedor ON RlMatCli.idProveedor = Proveedor.idProveedor
     WHERE RlMatCli.idMaterial = @Material ORDER BY RlMatCli.idRlMatCli
 IF @caso = 'matalternativo'
     SELECT idMatAlternativo, idMaterial, idMaterialSimilar, MaterialAlternativo, Observaciones
@@ -178,8 +180,9 @@ IF @caso = 'matespecificacion'
     FROM MatEspecificacion WHERE idMaterial = @Material ORDER BY Orden
 IF @caso = 'matcaracteristicas'
     SELECT CaracteristicaMaterial.idCaracteristicaMaterial, CaracteristicaMaterial.Caracteristica, CaracteristicaMaterial.Orden,
-        CaracteristicaMaterial.idMtrTipo, CaracteristicaMaterial.NombreSubFamilia, CarValor.idCarValor, CarValor.Valor
+        MtrFamilia.idMtrFamilia, MtrFamilia.Nombre, CarValor.idCarValor, CarValor.Valor, CarValor.Descripción
     FROM CaracteristicaMaterial INNER JOIN MatAnexo ON CaracteristicaMaterial.idMtrTipo = MatAnexo.idMtrTipo
+        LEFT OUTER JOIN MtrFamilia ON MatAnexo.idMtrFamilia = MtrFamilia.idMtrFamilia
         LEFT OUTER JOIN CarValor ON CarValor.idCaracteristicaMaterial = CaracteristicaMaterial.idCaracteristicaMaterial
     WHERE MatAnexo.idMaterial = @Material ORDER BY CaracteristicaMaterial.Orden
 IF @caso = 'matestructura'
@@ -227,7 +230,7 @@ GO
 -- The characteristic's values (001 CaracteristicaMaterial_F_General).
 CREATE PROCEDURE PCaracteristicaMaterial_F_General @CaracteristicaMaterial INT, @caso NVARCHAR(50) AS
 IF @caso = 'carvalor'
-    SELECT idCarValor, idCaracteristicaMaterial, Descripcion, Valor FROM CarValor
+    SELECT idCarValor, idCaracteristicaMaterial, Descripción, Valor FROM CarValor
     WHERE idCaracteristicaMaterial = @CaracteristicaMaterial ORDER BY idCarValor
 GO
 -- <list>_<query>: the saved queries (Consulta) the lists load.
@@ -354,9 +357,9 @@ INSERT INTO CaracteristicaMaterial (idCaracteristicaMaterial, idMtrTipo, Caracte
 GO
 INSERT INTO CaracteristicaMaterial (idCaracteristicaMaterial, idMtrTipo, Caracteristica, NombreSubFamilia, Orden) VALUES (5001, 1, 'Paso de rosca', 'Metrica', 2)
 GO
-INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripcion, Valor) VALUES (5000, 5000, 'Diametro', '8 mm')
+INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripción, Valor) VALUES (5000, 5000, 'Diametro', '8 mm')
 GO
-INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripcion, Valor) VALUES (5001, 5000, 'Diametro', '6 mm')
+INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripción, Valor) VALUES (5001, 5000, 'Diametro', '6 mm')
 GO
 -- The batches dialog (002 frmGenerarPartida): its procedure is named after the form; @caso MATPARTIDA lists the
 -- articles added to the batch being made (no number nor date yet: Fecha holds the dialog's date text), MATERIAL / PROVEEDORTALLER / MTRTIPO feed its searches,
@@ -395,6 +398,23 @@ CREATE PROCEDURE PEA_EA_ImprimirEtiquetas_T_General AS
 SELECT CAST(0 AS BIT) AS Seleccion, '' AS Cantidad, Material.*, MatPartida.*
 FROM Material INNER JOIN MatPartida ON Material.idMaterial = MatPartida.idMaterial
 WHERE Material.idTipEstadoMaterial = 1 ORDER BY MatPartida.NumPartida, Material.idMaterial
+GO
+-- Its action "Imprimir Etiquetas", run by the action base once per ticked row: the row's batch labels (Cantidad copies,
+-- one when left empty) go to the labels printed.
+CREATE TABLE HisEtiquetaPartida (
+    idHisEtiquetaPartida INT NOT NULL PRIMARY KEY,
+    idMatPartida INT NULL,
+    idMaterial INT NULL,
+    NumPartida NVARCHAR(50) NULL,
+    Cantidad INT NULL,
+    Fecha DATETIME NULL
+)
+GO
+CREATE PROCEDURE PEA_EA_ImprimirEtiquetas_T_General_ImprimirEtiquetas @idMatPartida INT, @Cantidad NVARCHAR(20) = '' AS
+INSERT INTO HisEtiquetaPartida (idHisEtiquetaPartida, idMatPartida, idMaterial, NumPartida, Cantidad, Fecha)
+SELECT ISNULL((SELECT MAX(idHisEtiquetaPartida) FROM HisEtiquetaPartida), 0) + 1, idMatPartida, idMaterial, NumPartida,
+    CAST(CASE WHEN ISNULL(@Cantidad, '') = '' THEN '1' ELSE @Cantidad END AS INT), GETDATE()
+FROM MatPartida WHERE idMatPartida = @idMatPartida
 GO
 -- Care and composition labels (086): the queue the screen prints from, its history, the article search of the add
 -- dialog, the print's data (one call per copy) and its CfgInforme row.

@@ -188,6 +188,8 @@ Public Class StockTests
         Assert.Equal(antes(0) - 5, StockMaterial1()(0))
         Dim tienda As DataRow = TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT Material.Referencia, MatAlmacen.Stock FROM Material INNER JOIN MatAlmacen ON Material.idMaterial = MatAlmacen.idMaterial WHERE Material.idMaterial = 1").Rows(0)
         Assert.Equal("TU-M8 5", tienda("Referencia").ToString & " " & CDbl(tienda("Stock")).ToString)
+        Dim anexo As DataRow = TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT PrecioVenta, idTipUniMedVen, idMtrFamilia FROM MatAnexo WHERE idMaterial = 1").Rows(0)
+        Assert.Equal({0.5, 1.0, 1.0}, {CDbl(anexo(0)), CDbl(anexo(1)), CDbl(anexo(2))})
     End Sub
 
     ''' <summary>The stock of material 1 in the second shop (0 before it has the material).</summary>
@@ -263,6 +265,22 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub GestionTarifasEliminaElClienteConSusObras()
+        EnHiloUI(Sub()
+                     Using f As New PREEATarifas.EA_Tarifas_T_General
+                         f.Show()
+                         Caja(Of TextBox)(f, "TxtTarifa_0").Text = "6000"
+                         Caja(Of RadioButton)(f, "RBClientes").Checked = True
+                         Dim h As Integer = Enumerable.Range(0, Vista(f).RowCount).Single(Function(i) CInt(Vista(f).GetRowCellValue(i, "idCliente")) = 1)
+                         Vista(f).SetRowCellValue(h, "Seleccion", True)
+                         f.EjecutarProceso("EliminarClientes")
+                     End Using
+                 End Sub)
+        Assert.Equal(0, Tabla("SELECT idTarClientes FROM TarClientes WHERE idTarifa = 6000 AND idCliente = 1").Rows.Count)
+        Assert.Equal(0, Tabla("SELECT idTarPryGestion FROM TarPryGestion WHERE idTarifa = 6000 AND idPryGestion = 1").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub RecepcionarEnvioLlevaLaLineaAlAlmacenElegido()
         Dim antes As Double = CDbl(Tabla("SELECT ISNULL(SUM(Stock), 0) FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 2").Rows(0)(0))
         EnHiloUI(Sub()
@@ -331,6 +349,14 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub ElContadorDePedidosInternosDaElNumeroSiguiente()
+        Assert.Equal("6000", Tabla("EXEC PBuscar_CfgContador 6014").Rows(0)(0).ToString)
+        Dim numero As String = Nothing
+        EnHiloUI(Sub() numero = New NEGFichas.General().Contador(6000, "PedInterno"))
+        Assert.Equal("PI-0003", numero)
+    End Sub
+
+    <Fact>
     Public Sub EnvioInternoCopiaLasLineasDelPedido()
         EnHiloUI(Sub()
                      Dim f = Ficha(Of PREEnvioInterno.EnvioInterno_F_General)(6001)
@@ -370,6 +396,25 @@ Public Class StockTests
         Dim envio As DataRow = Tabla("SELECT TOP 1 idEnvioInterno, NumPedidoInterno, NombreDestino FROM EnvioInterno ORDER BY idEnvioInterno DESC").Rows(0)
         Assert.Equal({"PI-0001", "TIENDA2"}, {envio("NumPedidoInterno").ToString, envio("NombreDestino").ToString})
         Assert.Equal(10.0, CDbl(Tabla("SELECT Cantidad FROM EnvioInternoLinea WHERE idEnvioInterno = @p0 AND idMaterial = 1", envio("idEnvioInterno")).Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub RecibirPedidosDeLasTiendasMarcaLasLineasDelPedidoDeLaLineaMarcada()
+        Dim marcadas As String() = Nothing
+        EnHiloUI(Sub()
+                     Using f As New PRERecibirPedidosInternos.PRERecibirPedidosInternos
+                         f.Show()
+                         Dim filtro As ComboBox = Caja(Of ComboBox)(f, "cmbFiltro")
+                         filtro.SelectedIndex = filtro.FindStringExact("RECEPCIONADO")
+                         Dim v = Vista(f)
+                         Dim h As Integer = Enumerable.Range(0, v.RowCount).First(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString = "6001")
+                         v.FocusedRowHandle = h
+                         v.SetRowCellValue(h, "Seleccion", True)
+                         v.FocusedColumn = v.Columns("DesLinea")
+                         marcadas = Enumerable.Range(0, v.RowCount).Where(Function(r) CBool(v.GetRowCellValue(r, "Seleccion"))).Select(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString).ToArray()
+                     End Using
+                 End Sub)
+        Assert.Equal({"6001", "6002"}, marcadas)
     End Sub
 
     <Fact>
