@@ -503,6 +503,40 @@ Partial Public Class AlVenta_F_General
         End Try
     End Sub
 
+    ' El grupo Factor se muestra y se oculta; muestra cuántas unidades de venta hacen una interna del material y al
+    ' revés (ConversionVentas de una unidad interna: el factor de MatUdMedidaAB en un sentido u otro, 1 sin él).
+    Private EstadoGBFactor As Boolean
+    Private Sub BtnFactor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnFactor.Click
+        If EstadoGBFactor = True Then
+            EstadoGBFactor = False
+            GBFactor.SendToBack()
+            GBFactor.Visible = False
+        Else
+            EstadoGBFactor = True
+            GBFactor.BringToFront()
+            GBFactor.Visible = True
+            Dim Factor As Double = negFichaFinanciero.ConversionVentas(text_1.Text, CInt(Val(txtalventalin_3.Text)), 1, "INTERNA")
+            FactorA_1.Text = 1
+            FactorB_1.Text = Factor
+            FactorA_2.Text = 1
+            FactorB_2.Text = 1 / Factor
+        End If
+    End Sub
+
+    ' Como en la factura: el calibre / talla se elige de MtrTalla y llena las cajas que lo buscan (id y abreviatura).
+    Private Sub BtnBuscarTalla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarTalla.Click
+        Try
+            Dim busq As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Tabla, "mtrtalla", "Buscar Calibre / Talla", tabla.ToString())
+            busq.ShowDialog(Me)
+            If Not IsNothing(busq.FilaADevolver) Then
+                txtalventalin_23.Text = busq.FilaADevolver(txtalventalin_23.CbBuscarPosicion).ToString()
+                Talla_3.Text = busq.FilaADevolver(Talla_3.CbBuscarPosicion).ToString()
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "BtnBuscarTalla_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
 #End Region
 
 End Class

@@ -178,8 +178,10 @@ GO
 -- P<form>: the rows of each related table (@caso) of the record, the table's columns first.
 CREATE PROCEDURE PAlVenta_F_General @AlVenta INT, @caso NVARCHAR(50) AS
 IF @caso = 'alventalin'
-    SELECT AlVentaLin.*, Almacen.NomAlmacen, TipIva.DesTipIva, TipEstadoAlVentaLin.DesTipEstadoAlVentaLin, TipEstadoStock.DesTipEstadoStock
+    SELECT AlVentaLin.*, Almacen.NomAlmacen, TipIva.DesTipIva, TipEstadoAlVentaLin.DesTipEstadoAlVentaLin, TipEstadoStock.DesTipEstadoStock,
+        MtrTalla.Abreviatura AS Talla
     FROM AlVentaLin LEFT OUTER JOIN Almacen ON AlVentaLin.idAlmacen = Almacen.idAlmacen
+        LEFT OUTER JOIN MtrTalla ON AlVentaLin.idMtrTalla = MtrTalla.idMtrTalla
         LEFT OUTER JOIN TipIva ON AlVentaLin.idTipIva = TipIva.idTipIva
         LEFT OUTER JOIN TipEstadoAlVentaLin ON AlVentaLin.idTipEstadoAlVentaLin = TipEstadoAlVentaLin.idTipEstadoAlVentaLin
         LEFT OUTER JOIN TipEstadoStock ON AlVentaLin.idTipEstadoStock = TipEstadoStock.idTipEstadoStock

@@ -1,4 +1,4 @@
-''' <summary>The delivery note line's buttons its twins have in the invoice and the order: projects and serials.</summary>
+''' <summary>The delivery note line's buttons its twins have in the invoice and the order: projects and serials, factor and size.</summary>
 Partial Public Class AlVentaTests
 
     <Fact>
@@ -23,6 +23,58 @@ Partial Public Class AlVentaTests
                      Assert.Contains("Llave inglesa (cantidad 2)", abiertos(0))
                      ficha.Close()
                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' On a new line of a material kept in CAJA and sold by the unit (6 U a CAJA), Factor shows 1 = 6 and 1 = 1/6 and
+    ''' hides again; the size search takes M10 into the line, saved as its idMtrTalla and shown again from the line's row.
+    ''' </summary>
+    <Fact>
+    Public Sub ElFactorYLaTallaDeUnaLineaNueva()
+        mBD.Ejecutar("INSERT INTO RLMatUdMedida (idRLMatUdMedida, idMaterial, idTipUnidadMedida, Venta, Compra, Interna) VALUES (9001, 3, 1, 1, 1, 0)")
+        mBD.Ejecutar("INSERT INTO RLMatUdMedida (idRLMatUdMedida, idMaterial, idTipUnidadMedida, Venta, Compra, Interna) VALUES (9002, 3, 2, 0, 0, 1)")
+        mBD.Ejecutar("INSERT INTO MatUdMedidaAB (idMatUdMedidaAB, idMaterial, idTipUniMedA, UnidadA, idTipUniMedB, UnidadB, Factor) VALUES (9001, 3, 2, 'CAJA', 1, 'U', 6)")
+        Dim idLinea As Integer = -1
+        Try
+            EnHiloUI(Sub()
+                         Dim ficha = Abrir(New PREAlVenta.AlVenta_F_General, 2, mBD.Seguridad())
+                         ficha.NuevaRelacion()
+                         idLinea = CInt(ficha.idTablaRel)
+                         For Each par In {("txtalventalin_2", "2"), ("txtalventalin_3", "3"), ("txtalventalin_5", "Llave inglesa"), ("txtalventalin_6", "1"), ("txtalventalin_7", "12"), ("txtalventalin_8", "12"), ("txtalventalin_13", "12"), ("txtalventalin_19", "1")}
+                             ficha.JTab.TabPages("alventalin").Controls(par.Item1).Text = par.Item2
+                         Next
+                         Dim factor = CType(Caja(ficha, "BtnFactor"), ComponentFactory.Krypton.Toolkit.KryptonButton)
+                         factor.PerformClick()
+                         Assert.True(CType(Caja(ficha, "GBFactor"), Control).Visible)
+                         Assert.Equal(6.0, CDbl(Caja(ficha, "FactorB_1").Text))
+                         Assert.Equal(1 / 6, CDbl(Caja(ficha, "FactorB_2").Text), 4)
+                         factor.PerformClick()
+                         Assert.False(CType(Caja(ficha, "GBFactor"), Control).Visible)
+                         Dim reloj As New Timer With {.Interval = 200}
+                         AddHandler reloj.Tick, Sub()
+                                                    Dim dlg = Application.OpenForms.OfType(Of PREHerramientaBuscarAG.frmBuscar)().FirstOrDefault()
+                                                    If dlg Is Nothing Then Exit Sub
+                                                    reloj.Stop()
+                                                    Dim vista = CType(CType(Caja(dlg, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                    vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(h) CInt(vista.GetDataRow(h)(0)) = 2001)
+                                                    dlg.Aceptar()
+                                                End Sub
+                         reloj.Start()
+                         CType(Caja(ficha, "BtnBuscarTalla"), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                         reloj.Dispose()
+                         Assert.Equal({"2001", "M10"}, {Caja(ficha, "txtalventalin_23").Text, Caja(ficha, "Talla_3").Text})
+                         ficha.GrabarRelacion()
+                         ficha.TDBGrid1.Row = 1
+                         ficha.MostrarVistaPrevia()
+                         Assert.Equal("M10", Caja(ficha, "Talla_3").Text)
+                         ficha.Close()
+                     End Sub)
+            Assert.Equal(2001.0, BaseDatosAlbaranes.Numero("SELECT idMtrTalla FROM AlVentaLin WHERE idAlVentaLin = " & idLinea))
+        Finally
+            mBD.Ejecutar("DELETE FROM AlVentaLin WHERE idAlVentaLin = " & idLinea)
+            mBD.Ejecutar("DELETE FROM RLMatUdMedida WHERE idRLMatUdMedida IN (9001, 9002)")
+            mBD.Ejecutar("DELETE FROM MatUdMedidaAB WHERE idMatUdMedidaAB = 9001")
+        End Try
     End Sub
 
 End Class
