@@ -153,7 +153,7 @@ Partial Class AlVenta_F_General
         Next
         Me.GBFactor.Controls.AddRange(New System.Windows.Forms.Control() {Me.LabelEx84, Me.LabelEx85, Me.FactorA_1, Me.FactorB_1, Me.FactorA_2, Me.FactorB_2})
         Me.LabelEx83.AutoSize = True
-        Me.LabelEx83.Location = New System.Drawing.Point(290, 223)
+        Me.LabelEx83.Location = New System.Drawing.Point(284, 223)
         Me.LabelEx83.Name = "LabelEx83"
         Me.LabelEx83.Text = "Calibre"
         Me.BtnBuscarTalla.Location = New System.Drawing.Point(335, 219)
