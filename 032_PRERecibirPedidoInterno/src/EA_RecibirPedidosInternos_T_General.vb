@@ -346,8 +346,8 @@ Public Class EA_RecibirPedidosInternos_T_General
         Dim cod As String
         Dim husp As Integer
         Try
-            ' Checking a row and moving focus checks every row with the same NumOficial, so an
-            ' order's lines are selected together. This runs only while pasada is 0.
+            ' Checking a row and moving focus checks every row with the same NumOficial and clears the
+            ' other orders' rows, so an order's lines are selected together. This runs only while pasada is 0.
             If CBool(GV.GetFocusedRowCellValue("Seleccion")) Then
                 If pasada = 0 Then
                     cod = GV.GetRowCellValue(GV.FocusedRowHandle, "NumOficial").ToString
@@ -357,7 +357,7 @@ Public Class EA_RecibirPedidosInternos_T_General
                                 GV.SetRowCellValue(husp, "Seleccion", True)
                             End If
                         Else
-                            GV.SetRowCellValue(GV.FocusedRowHandle, "Seleccion", False)
+                            GV.SetRowCellValue(husp, "Seleccion", False)
                         End If
                     Next
                 End If

@@ -418,6 +418,31 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub RecibirPedidosInternosMarcaLasLineasDelPedidoDeLaLineaMarcada()
+        ' 032 shows the closed orders of the last shop (TIENDA2): PI-0002 with lines 3 and 6101, and another order after it.
+        Const tienda As String = BaseDatosStock.BaseDatosTienda
+        BaseDatosPruebas.Ejecutar(tienda, "SELECT * INTO #p FROM PedInterno WHERE idPedInterno = 2; UPDATE #p SET idPedInterno = 6100, NumOficial = 'PI-6100'; " &
+                                  "INSERT INTO PedInterno SELECT * FROM #p; INSERT INTO PedInternoLinea (idPedInternoLinea, idPedInterno, DesLinea) VALUES (6101, 2, 'Tuerca'), (6102, 6100, 'Tornillo')")
+        Dim marcadas As String() = Nothing
+        Try
+            EnHiloUI(Sub()
+                         Using f As New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General
+                             f.Show()
+                             Dim v = Vista(f)
+                             Dim h As Integer = Enumerable.Range(0, v.RowCount).First(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString = "3")
+                             v.FocusedRowHandle = h
+                             v.SetRowCellValue(h, "Seleccion", True)
+                             v.FocusedColumn = v.Columns("DesLinea")
+                             marcadas = Enumerable.Range(0, v.RowCount).Where(Function(r) CBool(v.GetRowCellValue(r, "Seleccion"))).Select(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString).ToArray()
+                         End Using
+                     End Sub, "crearBoton")
+        Finally
+            BaseDatosPruebas.Ejecutar(tienda, "DELETE FROM PedInternoLinea WHERE idPedInternoLinea IN (6101, 6102); DELETE FROM PedInterno WHERE idPedInterno = 6100")
+        End Try
+        Assert.Equal({"3", "6101"}, marcadas)
+    End Sub
+
+    <Fact>
     Public Sub TarifaEditaLaLineaElegidaEnSuRejilla()
         Dim descripcion As String = Nothing
         EnHiloUI(Sub()
