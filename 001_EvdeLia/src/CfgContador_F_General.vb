@@ -10,7 +10,7 @@ Public Class CfgContador_F_General
         'Este tipo de ordenación permite saber si el formulario fue abierto desde una busqueda
         If Not Me.abiertoDesdeBusqueda Then
             'Dentro de un Adimensional
-            Dim formularioReferencia As PREFormTablaAdvGrid.frmTabla = DirectCast(My.Application.OpenForms.Item(negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.Tabla)), PREFormTablaAdvGrid.frmTabla)
+            Dim formularioReferencia As PREFormTablaAdvGrid.frmTabla = DirectCast(My.Application.OpenForms.Item(negGeneral.DameNombres(Me.Name, Global.NEGGeneral.General.tipNombre.NOMT)), PREFormTablaAdvGrid.frmTabla)
             formularioReferencia.RefrescarGridDesdeFicha()
         ElseIf Me.abiertoDesdeBusqueda = True Then
             'Fuera de un Adimensional (es abierto desde una tabla externa)

@@ -164,16 +164,39 @@ Public Class FormFicha
                 ' El registro nuevo se crea vacío en seguida, para que las relaciones tengan a quién apuntar.
                 idTabla = mNegFichas.CalcularIdMaximo(tabla)
                 mNegFichas.insertarId(tabla, idTabla)
+                CasillasFilaNuevaACero(tabla, idTabla)
             End If
 
             RellenarCabecera()
 
             mNegFichas.CargarGridBTN(TDBGridBTN, "", "op" & tabla, dtSeguridadUsuarioFicha)
             Metodo_TDBGridBTN_Click()
+            ' Sin tablas relacionadas (CfgCampo de tipo 4) no hay fila de pestaña que crear, editar ni borrar.
+            If tablaRel = "" Then
+                TBtnNuevo.Enabled = False
+                btnNuevaRela.Enabled = False
+                TBtnEditar.Enabled = False
+                TBtnEliminar.Enabled = False
+            End If
             ComprobarSeguridadFicha()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Cargar Formulario", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' insertarId crea la fila nueva sólo con sus claves, y las casillas de la ficha leen su columna BIT como Boolean
+    ''' (NEGFichas RellenarText, TabVisible): las columnas BIT de la fila nueva empiezan a 0, no NULL.
+    ''' </summary>
+    Private Sub CasillasFilaNuevaACero(ByVal pTabla As String, ByVal pId As Integer)
+        Dim conexion As New DATConSQLServer.ConexionSQLSERVER
+        conexion.AgregarParametro("id", pId)
+        Dim fila As DataTable = conexion.CargarDataTable("SELECT * FROM " & pTabla & " WHERE id" & pTabla & "=@id")
+        Dim columnas As New List(Of String)
+        For Each columna As DataColumn In fila.Columns
+            If columna.DataType Is GetType(Boolean) Then columnas.Add(columna.ColumnName & "=ISNULL(" & columna.ColumnName & ",0)")
+        Next
+        If columnas.Count > 0 Then conexion.EjecutarSQL("UPDATE " & pTabla & " SET " & String.Join(", ", columnas) & " WHERE id" & pTabla & "=@id")
     End Sub
 
     ''' <summary>La ficha pasa a enseñar el registro pId (con sus relaciones si pRelaciones).</summary>
@@ -327,6 +350,7 @@ Public Class FormFicha
             deshabilitarControles(False)
             idTablaRel = CStr(mNegFichas.CalcularIdMaximo(tablaRel))
             mNegFichas.insertarId(tablaRel, tabla, idTabla, CInt(idTablaRel))
+            CasillasFilaNuevaACero(tablaRel, CInt(idTablaRel))
             RefrescarGrid()
             SeleccionarFila(dt.Rows.Count - 1)
             mNegFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, False, True)
