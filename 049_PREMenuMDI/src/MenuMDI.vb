@@ -1091,6 +1091,11 @@ Partial Public Class MenuMDI
         If IsNothing(lista) Then Exit Sub
         pInfo = lista.GetType.GetProperty("estadoFicha")
         mi2 = lista.GetType.GetMethod("GC_DoubleClick")
+        ' Una lista con su propio GC_DoubleClick abre la fila enfocada: el registro nuevo se abre como en las demás.
+        If pNuevo AndAlso mi2.DeclaringType IsNot GetType(PREFormTablaAdvGrid.frmTabla) Then
+            lista.AbrirFichaNueva()
+            Exit Sub
+        End If
         If Not IsNothing(pInfo) Then pInfo.SetValue(lista, IIf(pNuevo, "NUEVO", "MODIFICAR"), Nothing)
         mi2.Invoke(lista, New Object() {lista, EventArgs.Empty})
     End Sub
@@ -1126,7 +1131,17 @@ Partial Public Class MenuMDI
     End Sub
 
     Private Sub MenuMDI_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MdiChildActivate
+        If Not IsNothing(ActiveMdiChild) Then
+            RemoveHandler ActiveMdiChild.FormClosed, AddressOf ventanaHijaCerrada
+            AddHandler ActiveMdiChild.FormClosed, AddressOf ventanaHijaCerrada
+        End If
         ventanaActiva()
+    End Sub
+
+    ' Mono no avisa de la ventana que queda activa cuando otra se cierra (una ficha que se cierra sola, un visor): la
+    ' barra se ajusta a ella cuando el cierre ha terminado.
+    Private Sub ventanaHijaCerrada(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        BeginInvoke(New MethodInvoker(AddressOf ventanaActiva))
     End Sub
 
     ' Botón derecho sobre el área de ventanas: menú de ventanas abiertas y recientes.

@@ -53,6 +53,15 @@ Public Class frmTabla
         If id >= 0 OrElse estadoFicha.ToUpper = "NUEVO" Then AbrirFicha(id)
     End Sub
 
+    ''' <summary>
+    ''' The main window's Nuevo on a list whose own GC_DoubleClick opens the focused row whatever estadoFicha says:
+    ''' its record form on a new record, as the other lists open it through this class's GC_DoubleClick.
+    ''' </summary>
+    Public Sub AbrirFichaNueva()
+        estadoFicha = "NUEVO"
+        AbrirFicha(-1)
+    End Sub
+
     Protected Overrides ReadOnly Property TablaMostrada() As DataTable
         Get
             If TypeOf GC.DataSource Is DataTable Then Return CType(GC.DataSource, DataTable)
