@@ -11,7 +11,7 @@ Public Class PREEmpresa
     Dim estado As String
     ''' <summary>
     ''' cargarProv runs here, before any save, because both INSERT and UPDATE read
-    ''' cmb_Empresa_7.SelectedIndex and the ADD path sets it to 0, which needs a loaded list.
+    ''' cmb_Empresa_7.SelectedValue and the ADD path sets SelectedIndex to 0, which needs a loaded list.
     ''' </summary>
     Private Sub PREEmpresa_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         OcultarBotonesGrid()
@@ -189,8 +189,7 @@ Public Class PREEmpresa
                 ' together. Txt_Empresa_13 goes to LogoEmpresa, Txt_Empresa_20 to img and
                 ' Txt_Empresa_27 to RutaDesarrolloActual. Fix(Val()) reads the leading number and
                 ' truncates it, so "12abc" gives 12 and "" gives 0. idTipProvincia stores the
-                ' combo's list position, not its ValueMember, so it depends on the row order
-                ' returned by cargarProv.
+                ' combo's ValueMember (the province's id).
                 ngsql.EjecutarSQL("INSERT INTO cfgEmpresa " & _
                                   "(idCfgEmpresa, [Nombre Empresa], [Razon Social], CIF, Direccion, Poblacion, CP, idTipProvincia, Tlfno1, Tlfno2, Fax, Email, Web, LogoEmpresa, DatosReg, EAN, Entidad, Oficina, DigitoControl, NCuenta, img, DirRutaConta, CCVentas, DesCCVentas, CCCompras, DesCCCompras, ApdoCorreos, RutaDesarrolloActual) " & _
                                   "VALUES(  " & _
@@ -201,7 +200,7 @@ Public Class PREEmpresa
                                     TextoSQL(Txt_Empresa_4.Text) & "', '" & _
                                     TextoSQL(Txt_Empresa_5.Text) & "', '" & _
                                     TextoSQL(Txt_Empresa_6.Text) & "',  " & _
-                                    cmb_Empresa_7.SelectedIndex & ", '" & _
+                                    cmb_Empresa_7.SelectedValue & ", '" & _
                                     TextoSQL(Txt_Empresa_8.Text) & "', '" & _
                                     TextoSQL(Txt_Empresa_9.Text) & "', '" & _
                                     TextoSQL(Txt_Empresa_10.Text) & "', '" & _
@@ -234,7 +233,7 @@ Public Class PREEmpresa
                      "', Direccion='" & TextoSQL(Txt_Empresa_4.Text) & _
                      "', Poblacion='" & TextoSQL(Txt_Empresa_5.Text) & _
                      "', CP='" & TextoSQL(Txt_Empresa_6.Text) & _
-                     "', idTipProvincia=" & cmb_Empresa_7.SelectedIndex & _
+                     "', idTipProvincia=" & cmb_Empresa_7.SelectedValue & _
                      ", Tlfno1='" & TextoSQL(Txt_Empresa_8.Text) & _
                      "', Tlfno2='" & TextoSQL(Txt_Empresa_9.Text) & _
                      "', Fax='" & TextoSQL(Txt_Empresa_10.Text) & _
@@ -466,8 +465,7 @@ Public Class PREEmpresa
         CargarGrid()
     End Sub
     ''' <summary>
-    ''' The first column of tipprovincia is the value and the second is the text shown. Their order
-    ''' in the table defines the indexes that get saved.
+    ''' The first column of tipprovincia is the value (the id that gets saved) and the second is the text shown.
     ''' </summary>
     Private Sub cargarProv()
         Dim sql As DataTable

@@ -324,4 +324,21 @@ Public Class ComboBoxEx
         End Set
     End Property
 
+    ''' <summary>
+    ''' A caller may hand SelectedItem the key of a row of the list (015 PREEmpresa the stored idTipProvincia): the
+    ''' combo then selects the row whose ValueMember holds it, as it selects an item of its own list.
+    ''' </summary>
+    Public Shadows Property SelectedItem() As Object
+        Get
+            Return MyBase.SelectedItem
+        End Get
+        Set(ByVal value As Object)
+            If value IsNot Nothing AndAlso DataSource IsNot Nothing AndAlso ValueMember <> "" AndAlso Not Items.Contains(value) Then
+                Me.SelectedValue = value
+            Else
+                MyBase.SelectedItem = value
+            End If
+        End Set
+    End Property
+
 End Class
