@@ -70,6 +70,34 @@ Public Class ConfiguracionTests
         Assert.Equal("PC0100/" & anio.Substring(2), neg.Contador(10001, "DocPrueba"))
     End Sub
 
+    ''' <summary>
+    ''' A new counter (001 CfgContador_F_General, new record of the record-form base): the form reads its Activo check
+    ''' box as a Boolean, shows the new number and Guardar keeps it; Activo is saved unticked.
+    ''' </summary>
+    <Fact>
+    Public Sub UnContadorNuevoEnsenaSuNumeroYSeGuardaConEl()
+        Dim id As Integer
+        ' The permission table as the main window hands it to a record form: named after its table.
+        mBD.Ejecutar("SELECT *, CAST(1 AS BIT) AS Ver, CAST(1 AS BIT) AS Crear, CAST(1 AS BIT) AS Modificar, CAST(1 AS BIT) AS Eliminar, " &
+                     "CAST(1 AS BIT) AS Imprimir, CAST(1 AS BIT) AS Exportar INTO TMPContadorTest FROM " & mBD.BDSeguridad & ".dbo.CfgCampo")
+        Dim seguridad As DataTable = mBD.Consultar("SELECT * FROM TMPContadorTest")
+        seguridad.TableName = "TMPContadorTest"
+        EnHiloUI(Sub()
+                     Dim ficha As New EvdeLia.CfgContador_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
+                     ficha.CargaFormulario(seguridad, 1)
+                     ficha.Show()
+                     id = ficha.idTabla
+                     Assert.Equal(id.ToString, ficha.Controls.Find("text_0", True).Single().Text)
+                     ficha.Controls.Find("text_1", True).Single().Text = "Contador nuevo"
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                 End Sub)
+        Dim fila As DataRow = mBD.Consultar("SELECT Descripcion, Activo FROM CfgContador WHERE idCfgContador = @p0", id).Rows(0)
+        Assert.Equal("CONTADOR NUEVO", fila("Descripcion").ToString.ToUpper)
+        Assert.False(CBool(fila("Activo")))
+    End Sub
+
     ''' <summary>The list's queries are its procedures; the one chosen becomes the user's predefined Consulta.</summary>
     <Fact>
     Public Sub LaConsultaElegidaQuedaPredefinidaParaElUsuario()
@@ -98,7 +126,7 @@ Public Class ConfiguracionTests
         Assert.Equal("Obras", mBD.Consultar("SELECT desTipContador FROM TipContador WHERE idTipContador = 7").Rows(0)(0))
         Assert.Equal("Compras y gastos", mBD.Consultar("SELECT desTipContador FROM TipContador WHERE idTipContador = 2").Rows(0)(0))
     End Sub
-    ''' <summary>Company data (015): Modificar loads the company into its fields, Aceptar writes them back, DirRutaConta included.</summary>
+    ''' <summary>Company data (015): Modificar loads the company into its fields (its province by id), Aceptar writes them back, DirRutaConta and the province's id included.</summary>
     <Fact>
     Public Sub LaEmpresaGuardaSusDatosYLaRutaDeContabilidad()
         EnHiloUI(Sub()
@@ -107,12 +135,17 @@ Public Class ConfiguracionTests
                          Dim pulsar = Sub(boton As String) f.GetType.GetMethod(boton & "_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing, EventArgs.Empty})
                          pulsar("Btn_PartesMod")
                          Assert.Equal("Calle Mayor 1", CType(Campo(f, "Txt_Empresa_4"), Control).Text)
+                         Assert.Equal("Madrid", CType(Campo(f, "cmb_Empresa_7"), Control).Text)
                          CType(Campo(f, "Txt_Empresa_21"), Control).Text = "CONTA/2026/"
+                         CType(Campo(f, "cmb_Empresa_7"), ComboBox).SelectedIndex = CType(Campo(f, "cmb_Empresa_7"), ComboBox).FindStringExact("Lugo")
                          pulsar("Btn_Aceptar")
+                         pulsar("Btn_PartesMod")
+                         Assert.Equal("Lugo", CType(Campo(f, "cmb_Empresa_7"), Control).Text)
                          f.Close()
                      End Using
                  End Sub)
         Assert.Equal("CONTA/2026/", mBD.Consultar("SELECT DirRutaConta FROM cfgEmpresa WHERE idCfgEmpresa = 1").Rows(0)(0))
+        Assert.Equal(27, CInt(mBD.Consultar("SELECT idTipProvincia FROM cfgEmpresa WHERE idCfgEmpresa = 1").Rows(0)(0)))
     End Sub
     ''' <summary>"Mis documentos": the documents the program wrote beside it (RECURSOS\DOC, XLS, PDF), newest first.</summary>
     <Fact>
