@@ -405,7 +405,7 @@ CREATE TABLE Prestamo (
     idCliente INT NULL,
     Nombre NVARCHAR(100) NULL,
     RazonSocial NVARCHAR(200) NULL,
-    idTipEstadoPrestamo INT NULL,
+    idTipEstadoPrestamo INT NULL DEFAULT 1,
     idTipFormaPago INT NULL,
     idCnPago INT NULL,
     TomaDatos NVARCHAR(500) NULL,
