@@ -1141,7 +1141,7 @@ Partial Public Class MenuMDI
     ' Mono no avisa de la ventana que queda activa cuando otra se cierra (una ficha que se cierra sola, un visor): la
     ' barra se ajusta a ella cuando el cierre ha terminado.
     Private Sub ventanaHijaCerrada(ByVal sender As Object, ByVal e As FormClosedEventArgs)
-        BeginInvoke(New MethodInvoker(AddressOf ventanaActiva))
+        If IsHandleCreated AndAlso Not IsDisposed Then BeginInvoke(New MethodInvoker(AddressOf ventanaActiva))
     End Sub
 
     ' Botón derecho sobre el área de ventanas: menú de ventanas abiertas y recientes.
