@@ -282,6 +282,21 @@ Public Class ComboBoxEx
     End Sub
 
     ''' <summary>
+    ''' Como en .NET Framework, dejar el texto vacío quita la selección (SelectedIndex -1). El ComboBox de Mono deja
+    ''' elegido el elemento anterior: al vaciar las cajas de una fila nueva y volver a elegirlo con el ratón no había
+    ''' cambio, el texto seguía vacío y se grababa 0.
+    ''' </summary>
+    Public Overrides Property Text() As String
+        Get
+            Return MyBase.Text
+        End Get
+        Set(ByVal value As String)
+            If String.IsNullOrEmpty(value) AndAlso Me.SelectedIndex <> -1 Then Me.SelectedIndex = -1
+            MyBase.Text = value
+        End Set
+    End Property
+
+    ''' <summary>
     ''' "Configurar Lista": abre el mantenimiento de la tabla del combo (PREFormTablaTipo, que se busca por su
     ''' nombre para no depender de ella al compilar) y vuelve a cargar la lista, dejando elegido lo que estaba.
     ''' </summary>
