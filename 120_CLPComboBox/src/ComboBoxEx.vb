@@ -123,6 +123,7 @@ Public Class ComboBoxEx
     Private mForeColor As Color = SystemColors.WindowText
     Private mBackColorDisabled As Color = Color.Empty
     Private mForeColorDisabled As Color = Color.Empty
+    Private mVaciando As Boolean
     Private WithEvents MenuLista As ContextMenuStrip
     Private WithEvents NuevoMenuItem As ToolStripMenuItem
 
@@ -282,19 +283,31 @@ Public Class ComboBoxEx
     End Sub
 
     ''' <summary>
-    ''' Como en .NET Framework, dejar el texto vacío quita la selección (SelectedIndex -1). El ComboBox de Mono deja
-    ''' elegido el elemento anterior: al vaciar las cajas de una fila nueva y volver a elegirlo con el ratón no había
-    ''' cambio, el texto seguía vacío y se grababa 0.
+    ''' Como en .NET Framework, dejar el texto vacío quita la selección (SelectedIndex -1) sin avisar de ello, como la
+    ''' lista nativa. El ComboBox de Mono deja elegido el elemento anterior: al vaciar las cajas de una fila nueva y
+    ''' volver a elegirlo con el ratón no había cambio, el texto seguía vacío y se grababa 0.
     ''' </summary>
     Public Overrides Property Text() As String
         Get
             Return MyBase.Text
         End Get
         Set(ByVal value As String)
-            If String.IsNullOrEmpty(value) AndAlso Me.SelectedIndex <> -1 Then Me.SelectedIndex = -1
+            If String.IsNullOrEmpty(value) AndAlso Me.SelectedIndex <> -1 Then
+                mVaciando = True
+                Me.SelectedIndex = -1
+                mVaciando = False
+            End If
             MyBase.Text = value
         End Set
     End Property
+
+    Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+        If Not mVaciando Then MyBase.OnSelectedIndexChanged(e)
+    End Sub
+
+    Protected Overrides Sub OnSelectedValueChanged(ByVal e As EventArgs)
+        If Not mVaciando Then MyBase.OnSelectedValueChanged(e)
+    End Sub
 
     ''' <summary>
     ''' "Configurar Lista": abre el mantenimiento de la tabla del combo (PREFormTablaTipo, que se busca por su

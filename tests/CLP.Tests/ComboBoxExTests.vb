@@ -3,6 +3,7 @@ Public Class ComboBoxExTests
 
     ' A relation's new row empties its boxes (NEGFichas.TabVisible, borrarCajas) and the user picks with the mouse the item
     ' the previous row had. Mono's list sets SelectedIndex on a pick, which does nothing when the index is already that one.
+    ' Emptying tells no SelectedIndexChanged handler, as the native list does not (the forms' handlers read SelectedItem).
     <Fact>
     Public Sub ElegirDeNuevoConElRatonElElementoDeLaFilaAnteriorLoDejaEscrito()
         Dim tipos As New DataTable
@@ -18,7 +19,10 @@ Public Class ComboBoxExTests
             combo.ValueMember = "idTipRetencion"
             combo.DataSource = tipos
             combo.SelectedIndex = 1
+            Dim avisos As Integer = 0
+            AddHandler combo.SelectedIndexChanged, Sub() avisos += 1
             combo.Text = ""
+            Assert.Equal(0, avisos)
             combo.SelectedIndex = 1
             Assert.Equal("BUENA EJECUCION", combo.Text)
             Assert.Equal(2, combo.SelectedValue)
