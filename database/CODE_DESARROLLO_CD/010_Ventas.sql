@@ -173,11 +173,12 @@ GO
 CREATE PROCEDURE PPedVenta_F_General @PedVenta INT, @caso NVARCHAR(50) AS
 IF @caso = 'pedventalinea'
     SELECT PedVentaLinea.*, CAST(NULL AS NVARCHAR(50)) AS C26, CAST(NULL AS NVARCHAR(50)) AS C27, CAST(NULL AS NVARCHAR(50)) AS C28,
-        CAST(NULL AS NVARCHAR(50)) AS C29, CAST(NULL AS NVARCHAR(50)) AS C30, CAST(NULL AS NVARCHAR(50)) AS Talla,
+        CAST(NULL AS NVARCHAR(50)) AS C29, CAST(NULL AS NVARCHAR(50)) AS C30, MtrTalla.Abreviatura AS Talla,
         CAST(PedVentaLinea.idPedCompra AS NVARCHAR(50)) AS PedidoCompra,
         TipIva.DesTipIva, TipEstadoPedVentaLinea.desTipEstadoPedVentaLinea, TipColor.desTipColor
     FROM PedVentaLinea LEFT OUTER JOIN TipIva ON PedVentaLinea.idTipIva = TipIva.idTipIva
         LEFT OUTER JOIN TipColor ON PedVentaLinea.idTipColor = TipColor.idTipColor
+        LEFT OUTER JOIN MtrTalla ON PedVentaLinea.idMtrTalla = MtrTalla.idMtrTalla
         LEFT OUTER JOIN TipEstadoPedVentaLinea ON PedVentaLinea.idTipEstadoPedVentaLinea = TipEstadoPedVentaLinea.idTipEstadoPedVentaLinea
     WHERE PedVentaLinea.idPedVenta = @PedVenta ORDER BY PedVentaLinea.Orden, PedVentaLinea.idPedVentaLinea
 IF @caso = 'pedventaanexo'
@@ -302,6 +303,10 @@ CREATE PROCEDURE PBuscar_prelinea @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT PreLinea.idPreLinea, Presupuesto.NumOficial, PreLinea.DesLinea, PreLinea.Cantidad, PreLinea.CantPtePedir
 FROM PreLinea INNER JOIN Presupuesto ON PreLinea.idPresupuesto = Presupuesto.idPresupuesto
 ORDER BY PreLinea.idPreLinea
+GO
+-- The sizes of an order line: the boxes searching "mtrtalla" read the id at 0 and the abbreviation at 3 (MtrTalla's own order).
+CREATE PROCEDURE PBuscar_mtrtalla @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idMtrTalla, idMtrGrupoTalla, Nombre, Abreviatura, Orden FROM MtrTalla ORDER BY idMtrGrupoTalla, Orden
 GO
 CREATE PROCEDURE PedidoVenta_RPT @idPedVenta INT AS
 SELECT PedVenta.idPedVenta, PedVenta.NumOficial, PedVenta.Fecha, PedVenta.RazonSocial, PedVenta.Direccion, PedVenta.Poblacion,

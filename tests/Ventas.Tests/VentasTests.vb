@@ -207,6 +207,42 @@ Public Class VentasTests
                  End Sub)
     End Sub
 
+    ''' <summary>The order line's size button lists the sizes (PBuscar_mtrtalla): the chosen one fills the line's boxes, is
+    ''' saved as its idMtrTalla and shows again when the line is read back.</summary>
+    <Fact>
+    Public Sub LaTallaDeLaLineaDelPedidoSeEligeYSeGraba()
+        mBD.Ejecutar("INSERT INTO MtrTalla (idMtrTalla, idMtrGrupoTalla, Nombre, Abreviatura, Orden) VALUES (9001, 9001, 'Metrica 12', 'M12', 1)")
+        Try
+            EnHiloUI(Sub()
+                         Dim ficha = Abrir(Of PREPedVenta.PedVenta_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 2)
+                         ficha.editarRelacion()
+                         Using reloj As New Timer With {.Interval = 200}
+                             AddHandler reloj.Tick, Sub()
+                                                        Dim dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType.Name = "FRMBuscar")
+                                                        If dlg Is Nothing Then Return
+                                                        reloj.Stop()
+                                                        Dim rejilla = CType(Caja(dlg, "TDBGrid"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+                                                        Dim tallas = TryCast(rejilla.DataSource, DataTable)
+                                                        If tallas IsNot Nothing Then rejilla.Row = tallas.Rows.IndexOf(tallas.Select("idMtrTalla = 9001")(0))
+                                                        CType(Caja(dlg, "btnAceptar"), Button).PerformClick()
+                                                        If dlg.Visible Then dlg.Close()
+                                                    End Sub
+                             reloj.Start()
+                             CType(Caja(ficha, "BtnBuscarTalla"), Button).PerformClick()
+                         End Using
+                         Assert.Equal({"9001", "M12"}, {Caja(ficha, "txtpedventalinea_23").Text, Caja(ficha, "Talla_3").Text})
+                         ficha.GrabarRelacion()
+                         ficha.MostrarVistaPrevia()
+                         Assert.Equal("M12", Caja(ficha, "Talla_3").Text)
+                         ficha.Close()
+                     End Sub)
+            Assert.Equal(9001, CInt(mBD.Valor("SELECT idMtrTalla FROM PedVentaLinea WHERE idPedVentaLinea = 3")))
+        Finally
+            mBD.Ejecutar("UPDATE PedVentaLinea SET idMtrTalla = 0 WHERE idPedVentaLinea = 3")
+            mBD.Ejecutar("DELETE FROM MtrTalla WHERE idMtrTalla = 9001")
+        End Try
+    End Sub
+
     ''' <summary>The order's record form: the client's prompt-payment discount goes to D.P.P. (not R.F.), and a line's pending
     ''' quantity is its quantity less what is served, a quantity below it being refused.</summary>
     <Fact>
