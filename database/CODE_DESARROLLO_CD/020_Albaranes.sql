@@ -185,8 +185,15 @@ GO
 -- P<form>: the rows of each related table (@caso) of the record, the table's columns first.
 CREATE PROCEDURE PAlVenta_F_General @AlVenta INT, @caso NVARCHAR(50) AS
 IF @caso = 'alventalin'
-    SELECT AlVentaLin.*, Almacen.NomAlmacen, TipIva.DesTipIva, TipEstadoAlVentaLin.DesTipEstadoAlVentaLin, TipEstadoStock.DesTipEstadoStock,
-        MtrTalla.Abreviatura AS Talla
+    -- The line's boxes read the table's columns by their place; the store name (almacen_1, Tag 22) comes right after
+    -- EtiquetaGenerada, and idTipColor, which no box of the note shows, goes where the store name would be after the table.
+    SELECT AlVentaLin.idAlVentaLin, AlVentaLin.idAlVenta, AlVentaLin.Orden, AlVentaLin.idMaterial, AlVentaLin.idCntFacturable,
+        AlVentaLin.DesLinea, AlVentaLin.Cantidad, AlVentaLin.PreUni, AlVentaLin.SubTotal, AlVentaLin.DescPor, AlVentaLin.DescEur,
+        AlVentaLin.idTipIva, AlVentaLin.IvaEuros, AlVentaLin.Total, AlVentaLin.Observaciones, AlVentaLin.idPedVentaLinea,
+        AlVentaLin.idTipEstadoAlVentaLin, AlVentaLin.NombreTarifa, AlVentaLin.SeguimientoPrecio, AlVentaLin.idAlmacen,
+        AlVentaLin.idTipEstadoStock, AlVentaLin.EtiquetaGenerada, Almacen.NomAlmacen, AlVentaLin.idMtrTalla, AlVentaLin.CantidadInterna,
+        AlVentaLin.idOrdenTrabajoLin, AlVentaLin.idPrsLinea, AlVentaLin.idTipColor, TipIva.DesTipIva, TipEstadoAlVentaLin.DesTipEstadoAlVentaLin,
+        TipEstadoStock.DesTipEstadoStock, MtrTalla.Abreviatura AS Talla
     FROM AlVentaLin LEFT OUTER JOIN Almacen ON AlVentaLin.idAlmacen = Almacen.idAlmacen
         LEFT OUTER JOIN MtrTalla ON AlVentaLin.idMtrTalla = MtrTalla.idMtrTalla
         LEFT OUTER JOIN TipIva ON AlVentaLin.idTipIva = TipIva.idTipIva

@@ -27,7 +27,8 @@ Partial Public Class AlVentaTests
 
     ''' <summary>
     ''' On a new line of a material kept in CAJA and sold by the unit (6 U a CAJA), Factor shows 1 = 6 and 1 = 1/6 and
-    ''' hides again; the size search takes M10 into the line, saved as its idMtrTalla and shown again from the line's row.
+    ''' hides again; the size search takes M10 into the line, saved as its idMtrTalla and shown again from the line's row,
+    ''' with the name of the line's store (almacen_1, Tag 22).
     ''' </summary>
     <Fact>
     Public Sub ElFactorYLaTallaDeUnaLineaNueva()
@@ -66,7 +67,7 @@ Partial Public Class AlVentaTests
                          ficha.GrabarRelacion()
                          ficha.TDBGrid1.Row = 1
                          ficha.MostrarVistaPrevia()
-                         Assert.Equal("M10", Caja(ficha, "Talla_3").Text)
+                         Assert.Equal({"M10", "Central"}, {Caja(ficha, "Talla_3").Text, Caja(ficha, "almacen_1").Text})
                          ficha.Close()
                      End Sub)
             Assert.Equal(2001.0, BaseDatosAlbaranes.Numero("SELECT idMtrTalla FROM AlVentaLin WHERE idAlVentaLin = " & idLinea))
