@@ -31,6 +31,9 @@ Public Class FormFichaFinanciero
 
     Public Overrides Sub CargaFormulario(ByVal dtSeguridadUsuario As DataTable, ByVal idUsuarioActual As Integer)
         FormularioCargado = False
+        ' Los parámetros que las fichas leen de dtParametro (STOCKNEGATIVO, SNEGCC...) son las filas de CfgParametro.
+        dtParametro.Clear()
+        dtParametro.Merge(New DATConSQLServer.ConexionSQLSERVER().CargarDataTable("SELECT * FROM CfgParametro"))
         MyBase.CargaFormulario(dtSeguridadUsuario, idUsuarioActual)
         FormularioCargado = True
     End Sub
