@@ -15,6 +15,7 @@ Public Class BaseDatosFinanciero
         Ejecutar("CREATE TABLE CfgEmpresa (idCfgEmpresa int NOT NULL PRIMARY KEY, DecimalesVenta int NULL, DecimalesCompra int NULL)")
         Ejecutar("INSERT INTO CfgEmpresa VALUES (1, 2, 2)")
         Ejecutar("CREATE TABLE CfgInforme (idCfgInforme int, idCfgCampo int, NombreInterno nvarchar(100), NombreExterno nvarchar(100), RutaInforme nvarchar(200))")
+        Ejecutar("CREATE TABLE CfgParametro (idCfgParametro int NOT NULL PRIMARY KEY, nomParametro nvarchar(50), Valor nvarchar(50), RefParametro nvarchar(50))")
         For Each guion As String In {"005_Maestros.sql", "003_Financiero.sql"}
             Using s As Stream = GetType(BaseDatosFinanciero).Assembly.GetManifestResourceStream(guion)
                 EjecutarScript(BDDatos, New StreamReader(s).ReadToEnd)
