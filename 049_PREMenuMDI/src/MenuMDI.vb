@@ -108,6 +108,28 @@ Partial Public Class MenuMDI
         End If
     End Sub
 
+    ' Under Mono (X11) Show() raises Resize while the window is still minimised, so a minimise
+    ' handler (here or in the shell) hid it again on the tray's Restaurar and it came back as not
+    ' Visible: a bar that paints nothing, no active child. And a window hidden while minimised stays
+    ' with the window manager, which may bring it back unmapped (black, no clicks): it is shown.
+    Private cambiandoVisible, ocultoMinimizado As Boolean
+
+    Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
+        cambiandoVisible = True
+        Try
+            MyBase.SetVisibleCore(value)
+        Finally
+            cambiandoVisible = False
+        End Try
+        ocultoMinimizado = Not value AndAlso IsHandleCreated AndAlso WindowState = FormWindowState.Minimized
+    End Sub
+
+    Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
+        If cambiandoVisible AndAlso WindowState = FormWindowState.Minimized Then Return
+        If ocultoMinimizado AndAlso Not cambiandoVisible AndAlso Not Visible Then Visible = True
+        MyBase.OnResize(e)
+    End Sub
+
     Private Sub MnuMdi_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Try
             NotifyIcon1.Visible = False
