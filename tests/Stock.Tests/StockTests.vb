@@ -401,20 +401,40 @@ Public Class StockTests
     <Fact>
     Public Sub RecibirPedidosDeLasTiendasMarcaLasLineasDelPedidoDeLaLineaMarcada()
         Dim marcadas As String() = Nothing
+        ConPedidosRecepcionados(Sub(v)
+                                    Dim h As Integer = Enumerable.Range(0, v.RowCount).First(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString = "6001")
+                                    v.FocusedRowHandle = h
+                                    v.SetRowCellValue(h, "Seleccion", True)
+                                    v.FocusedColumn = v.Columns("DesLinea")
+                                    marcadas = Enumerable.Range(0, v.RowCount).Where(Function(r) CBool(v.GetRowCellValue(r, "Seleccion"))).Select(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString).ToArray()
+                                End Sub)
+        Assert.Equal({"6001", "6002"}, marcadas)
+    End Sub
+
+    <Fact>
+    Public Sub RecibirPedidosDeLasTiendasLlegaAlAlmacenSinPerderLaSeleccion()
+        ' The grid's columns fill its width (three hidden): the warehouse button at the right is reached with the tick column still in view.
+        Dim vistas As Boolean() = Nothing
+        ConPedidosRecepcionados(Sub(v)
+                                    v.FocusedRowHandle = 1
+                                    v.FocusedColumn = v.Columns("Almacen")
+                                    Application.DoEvents()
+                                    Dim g As DataGridView = v.GridControl.InnerGrid
+                                    vistas = {"Seleccion", "Almacen"}.Select(Function(c) g.GetColumnDisplayRectangle(v.Columns(c).GridColumnControl.Index, True).Width > 0).ToArray()
+                                End Sub)
+        Assert.Equal({True, True}, vistas)
+    End Sub
+
+    ''' <summary>Runs the action on the grid of the shops' orders screen (047) filtered by RECEPCIONADO.</summary>
+    Private Shared Sub ConPedidosRecepcionados(ByVal accion As Action(Of DevExpress.XtraGrid.Views.Grid.GridView))
         EnHiloUI(Sub()
                      Using f As New PRERecibirPedidosInternos.PRERecibirPedidosInternos
                          f.Show()
                          Dim filtro As ComboBox = Caja(Of ComboBox)(f, "cmbFiltro")
                          filtro.SelectedIndex = filtro.FindStringExact("RECEPCIONADO")
-                         Dim v = Vista(f)
-                         Dim h As Integer = Enumerable.Range(0, v.RowCount).First(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString = "6001")
-                         v.FocusedRowHandle = h
-                         v.SetRowCellValue(h, "Seleccion", True)
-                         v.FocusedColumn = v.Columns("DesLinea")
-                         marcadas = Enumerable.Range(0, v.RowCount).Where(Function(r) CBool(v.GetRowCellValue(r, "Seleccion"))).Select(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString).ToArray()
+                         accion(Vista(f))
                      End Using
                  End Sub)
-        Assert.Equal({"6001", "6002"}, marcadas)
     End Sub
 
     <Fact>

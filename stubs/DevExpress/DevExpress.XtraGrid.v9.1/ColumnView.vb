@@ -357,7 +357,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             Try
                 dc.HeaderText = c.GetCaption()
                 dc.Visible = c.Visible
-                If dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill Then
+                If Not c.Visible Then
+                    ' Mono's DataGridView counts a hidden column's width in its scrolling (the columns it sees displayed, the
+                    ' first column a scroll position shows): the hidden column keeps the narrowest width while hidden.
+                    dc.Width = dc.MinimumWidth
+                ElseIf dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill Then
                     dc.FillWeight = Math.Max(1, c.StoredWidth)
                 ElseIf dc.Width <> c.StoredWidth Then
                     dc.Width = c.StoredWidth
@@ -384,12 +388,26 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub ApplyDisplayOrder()
             If _dgv Is Nothing Then Return
             Try
-                Dim i As Integer = 0
+                ' The visible columns in their order, then the hidden ones: Mono's DataGridView counts the columns it
+                ' displays in display order with the hidden ones' widths, and took a grid whose columns all fit for wider
+                ' than its area (a click at the right scrolled its first columns away, with no scroll bar to bring them back).
+                Dim order As New List(Of DataGridViewColumn)
                 For Each c As GridColumn In _visibleOrder
-                    If c.GridColumnControl IsNot Nothing AndAlso c.GridColumnControl.DataGridView Is _dgv Then
-                        c.GridColumnControl.DisplayIndex = i
-                        i += 1
-                    End If
+                    If c.GridColumnControl IsNot Nothing AndAlso c.GridColumnControl.DataGridView Is _dgv Then order.Add(c.GridColumnControl)
+                Next
+                For Each dc As DataGridViewColumn In _dgv.Columns
+                    If Not order.Contains(dc) Then order.Add(dc)
+                Next
+                ' Mono sets a display index as given, without moving the column that held it: each column passes through
+                ' an index no other one holds (.NET refuses those and moves the others itself).
+                Try
+                    For i As Integer = 0 To order.Count - 1
+                        order(i).DisplayIndex = order.Count + i
+                    Next
+                Catch ex As ArgumentOutOfRangeException
+                End Try
+                For i As Integer = 0 To order.Count - 1
+                    order(i).DisplayIndex = i
                 Next
             Catch ex As Exception
                 Trace.WriteLine("XtraGrid stand-in: " & ex.Message)
@@ -1341,7 +1359,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Dgv_ColumnWidthChanged(ByVal sender As Object, ByVal e As DataGridViewColumnEventArgs)
             Dim c As GridColumn = TryCast(e.Column.Tag, GridColumn)
-            If c IsNot Nothing AndAlso e.Column.AutoSizeMode <> DataGridViewAutoSizeColumnMode.Fill Then c.StoredWidth = e.Column.Width
+            If c IsNot Nothing AndAlso e.Column.Visible AndAlso e.Column.AutoSizeMode <> DataGridViewAutoSizeColumnMode.Fill Then c.StoredWidth = e.Column.Width
             OnGridLayoutChanged()
         End Sub
 

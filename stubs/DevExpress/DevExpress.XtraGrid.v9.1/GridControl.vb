@@ -478,6 +478,30 @@ Namespace DevExpress.XtraGrid
             Return MyBase.ProcessDialogKey(keyData)
         End Function
 
+        Private Shared ReadOnly PrimeraColumna As Reflection.FieldInfo =
+            GetType(DataGridView).GetField("first_col_index", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+        ''' <summary>
+        ''' Mono's DataGridView scrolls by whole columns to show the current cell and counts in it the hidden columns it
+        ''' finds before it: a grid whose visible columns all fit was left with its first columns scrolled away and no scroll
+        ''' bar to bring them back (the tick column of the shops' orders, after the warehouse button). While they all fit,
+        ''' the grid shows them from the first one (Mono keeps that column in a field of its own; .NET has none).
+        ''' </summary>
+        Protected Overrides Sub OnScroll(ByVal e As ScrollEventArgs)
+            If e.ScrollOrientation = ScrollOrientation.HorizontalScroll AndAlso PrimeraColumna IsNot Nothing Then
+                Dim ancho As Integer = If(RowHeadersVisible, RowHeadersWidth, 0)
+                For Each c As DataGridViewColumn In Columns
+                    If c.Visible Then ancho += c.Width
+                Next
+                If ancho <= ClientSize.Width - If(VerticalScrollBar.Visible, VerticalScrollBar.Width, 0) AndAlso CInt(PrimeraColumna.GetValue(Me)) <> 0 Then
+                    PrimeraColumna.SetValue(Me, 0)
+                    HorizontalScrollingOffset = 0
+                    Invalidate()
+                End If
+            End If
+            MyBase.OnScroll(e)
+        End Sub
+
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean,
                                                                ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
             If CurrentCellAddress.Y >= 0 AndAlso rowIndex <> CurrentCellAddress.Y Then
