@@ -217,7 +217,7 @@ Namespace DevExpress.XtraGrid.Columns
 
         Public Property Width() As Integer
             Get
-                If GridColumnControl IsNot Nothing AndAlso GridColumnControl.DataGridView IsNot Nothing AndAlso GridColumnControl.AutoSizeMode <> DataGridViewAutoSizeColumnMode.Fill Then Return GridColumnControl.Width
+                If GridColumnControl IsNot Nothing AndAlso GridColumnControl.DataGridView IsNot Nothing AndAlso GridColumnControl.Visible AndAlso GridColumnControl.AutoSizeMode <> DataGridViewAutoSizeColumnMode.Fill Then Return GridColumnControl.Width
                 Return _width
             End Get
             Set(ByVal value As Integer)
