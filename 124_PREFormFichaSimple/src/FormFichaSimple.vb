@@ -57,6 +57,13 @@ Public Class FormFichaSimple
                 idTabla = mNegFichas.CalcularIdMaximo(tabla)
                 mNegFichas.insertarId(tabla, idTabla)
             End If
+            ' Cada caja se enlaza a la columna de su Tag sin pasar valores en ningún sentido (las rellena RellenarText): así admite al escribir lo que su columna lee
+            ' (CLPTextBox.TextBoxEx.Tipo: una caja de tipo numérico sobre una columna de texto, como el nombre, toma cualquier texto).
+            Dim columnas As DataTable = New DATConSQLServer.ConexionSQLSERVER().CargarDataTable("SELECT * FROM " & tabla & " WHERE 1 = 0", , DATConSQLServer.ConexionSQLSERVER.tipoAcceso.acsSegu)
+            For Each caja As TextBox In SplitContainer1.Panel2.Controls.OfType(Of TextBox)()
+                caja.DataBindings.Clear()
+                If IsNumeric(caja.Tag) AndAlso CInt(caja.Tag) < columnas.Columns.Count Then caja.DataBindings.Add("Text", columnas, columnas.Columns(CInt(caja.Tag)).ColumnName, False, DataSourceUpdateMode.Never).ControlUpdateMode = ControlUpdateMode.Never
+            Next
             mSimple.RellenarText(Me, idTabla)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Cargar Formulario", MessageBoxButtons.OK, MessageBoxIcon.Information)

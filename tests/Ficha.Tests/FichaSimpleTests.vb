@@ -47,4 +47,19 @@ Public Class FichaSimpleTests
                             End Sub)
     End Sub
 
+    ' Text_4 (nomParametro) and Text_6 (RefParametro) are numeric in the designer: bound by their Tag to text columns, they take letters.
+    <Fact>
+    Public Sub NombreYReferenciaAdmitenLetras()
+        EnHiloUI(Sub()
+                                Dim nuevo = Abrir(PREFormFichaSimple.FormFichaSimple.tipestadoPrincipal.Nuevo, 0)
+                                Dim tecla As Reflection.MethodInfo = GetType(CLPTextBox.TextBoxEx).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                For Each nombre As String In New String() {"Text_4", "Text_6"}
+                                    Dim e As New KeyPressEventArgs("I"c)
+                                    tecla.Invoke(Caja(nuevo, nombre), New Object() {e})
+                                    Assert.False(e.Handled, nombre)
+                                Next
+                                nuevo.Close()
+                            End Sub)
+    End Sub
+
 End Class
