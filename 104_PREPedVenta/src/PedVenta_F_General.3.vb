@@ -592,6 +592,15 @@ Partial Public Class PedVenta_F_General
         If CPteServ Then txtpedventalinea_20.Text = CStr(CDbl(txtpedventalinea_6.Text) - servida)
     End Sub
 
+    ' A description typed by the user on a material line with no material makes it a billable-concept line, as the
+    ' work order lines do (101), so CalcularDatosLinea keeps its C.I. (_25) equal to the quantity.
+    Private Sub txtpedventalinea_5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtpedventalinea_5.TextChanged
+        If RadioButMaterial.Checked And txtpedventalinea_3.Text = "" And txtpedventalinea_5.Focused Then
+            RadioButMaterial.Checked = False
+            RadioButConceptosFacturables.Checked = True
+        End If
+    End Sub
+
     ' Sales units in one internal unit of the material (MatUdMedidaAB, either way round); 1 without both units.
     Private Function ObtenerFactor(ByVal idMat As Integer) As Double
         Dim uv As Integer = idUnidad(idMat, "Venta")

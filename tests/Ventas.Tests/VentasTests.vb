@@ -268,6 +268,23 @@ Public Class VentasTests
     End Sub
 
     <Fact>
+    Public Sub LaLineaDelPedidoSinMaterialConDescripcionEscritaEsUnConceptoYSuCIEsLaCantidad()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(Of PREPedVenta.PedVenta_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 2)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtpedventalinea_5").Focus()
+                     Caja(ficha, "txtpedventalinea_5").Text = "Montaje en obra"
+                     Caja(ficha, "txtpedventalinea_6").Text = "3"
+                     Caja(ficha, "txtpedventalinea_7").Text = "40"
+                     Llamar(ficha, "CalcularDatosLinea")
+                     Dim ci As String = Caja(ficha, "txtpedventalinea_25").Text
+                     ficha.CancelarRelacion()
+                     ficha.Close()
+                     Assert.Equal("3", ci)
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DuplicarPedidoCopiaCabeceraYLineas()
         Dim avisos As List(Of String) = ConAvisos(Sub()
                                      Dim lista = AbrirLista(Of PREPedVenta.PedVenta_T_General)("PedVenta_T_General", 1001, 1010)
