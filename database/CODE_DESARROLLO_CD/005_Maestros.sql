@@ -667,8 +667,8 @@ CREATE TABLE RLMatUdMedida (
 GO
 CREATE TABLE RlPerCli (
     idRlPerCli INT NOT NULL PRIMARY KEY,
-    idCliente INT NULL,
-    idPersonal INT NULL
+    idPersonal INT NULL,
+    idCliente INT NULL
 )
 GO
 CREATE TABLE TipAgruparAlbCli (

@@ -51,18 +51,7 @@ Partial Public Class AlVentaTests
                          Assert.Equal(1 / 6, CDbl(Caja(ficha, "FactorB_2").Text), 4)
                          factor.PerformClick()
                          Assert.False(CType(Caja(ficha, "GBFactor"), Control).Visible)
-                         Dim reloj As New Timer With {.Interval = 200}
-                         AddHandler reloj.Tick, Sub()
-                                                    Dim dlg = Application.OpenForms.OfType(Of PREHerramientaBuscarAG.frmBuscar)().FirstOrDefault()
-                                                    If dlg Is Nothing Then Exit Sub
-                                                    reloj.Stop()
-                                                    Dim vista = CType(CType(Caja(dlg, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                                    vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(h) CInt(vista.GetDataRow(h)(0)) = 2001)
-                                                    dlg.Aceptar()
-                                                End Sub
-                         reloj.Start()
-                         CType(Caja(ficha, "BtnBuscarTalla"), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
-                         reloj.Dispose()
+                         Elegir(ficha, "BtnBuscarTalla", 2001)
                          Assert.Equal({"2001", "M10"}, {Caja(ficha, "txtalventalin_23").Text, Caja(ficha, "Talla_3").Text})
                          ficha.GrabarRelacion()
                          ficha.TDBGrid1.Row = 1

@@ -4,22 +4,6 @@
 ''' </summary>
 Partial Public Class MaterialTests
 
-    ' Clicks the button and, in the search it opens, accepts the row whose first column holds id.
-    Private Shared Sub Elegir(ByVal ficha As Form, ByVal boton As String, ByVal id As Integer)
-        Dim reloj As New Timer With {.Interval = 200}
-        AddHandler reloj.Tick, Sub()
-                                   Dim dlg = Application.OpenForms.OfType(Of PREHerramientaBuscarAG.frmBuscar)().FirstOrDefault()
-                                   If dlg Is Nothing Then Exit Sub
-                                   reloj.Stop()
-                                   Dim vista = CType(CType(Caja(dlg, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-                                   vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(h) CInt(vista.GetDataRow(h)(0)) = id)
-                                   dlg.Aceptar()
-                               End Sub
-        reloj.Start()
-        CType(Caja(ficha, boton), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
-        reloj.Dispose()
-    End Sub
-
     <Fact>
     Public Sub LaPartidaTomaElProveedorDelTallerYElTipo()
         EnHiloUI(Sub()

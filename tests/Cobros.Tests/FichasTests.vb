@@ -85,6 +85,21 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub PersonalDelClienteGrabaElEmpleadoElegido()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PRECliente.Cliente_F_General, 2, mBD.Seguridad())
+                     MostrarRelacion(ficha, 4)
+                     Assert.Equal("rlpercli", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     Elegir(ficha, "BtnBuscarPersonal_CliPersonal", 8000)
+                     ficha.GrabarRelacion()
+                     Assert.Equal("Lucia", ficha.TDBGrid1.Columns("Nombre").CellText(0))
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(8000, CInt(BaseDatosCobros.Valor("SELECT idPersonal FROM RlPerCli WHERE idCliente = 2")))
+    End Sub
+
+    <Fact>
     Public Sub RutaCuaderno19SeGuardaEnLaContabilidadDeLaEmpresa()
         EnHiloUI(Sub()
                      Using f As New PRECuadernillo19.PRERutaC19
