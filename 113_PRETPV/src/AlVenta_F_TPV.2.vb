@@ -117,6 +117,8 @@ Partial Public Class AlVenta_F_TPV
             GV.Columns.Item(3).DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
             GV.Columns.Item(3).DisplayFormat.FormatString = "0.00,#.##"
 
+            GV.Columns.Item(4).Caption = "Cantidad"
+
             GV.Columns.Item(5).Caption = "Descuento"
             GV.Columns.Item(5).DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
             GV.Columns.Item(5).DisplayFormat.FormatString = "0.00,#.##"

@@ -22,10 +22,15 @@ Public Class TPVTests
 
     ''' <summary>An article read by the scanner: its barcode typed in the line's code cell, then Enter.</summary>
     Private Shared Sub Escanear(ByVal tpv As PRETPV.AlVenta_F_TPV, ByVal codigo As String)
+        Teclear(tpv, "CodigoBarra", codigo)
+    End Sub
+
+    ''' <summary>A value typed in the focused line's cell of the field, then Enter.</summary>
+    Private Shared Sub Teclear(ByVal tpv As PRETPV.AlVenta_F_TPV, ByVal campo As String, ByVal texto As String)
         Dim rejilla As DataGridView = tpv.GC.Controls.OfType(Of DataGridView)().First()
-        tpv.GV.FocusedColumn = tpv.GV.Columns("CodigoBarra")
+        tpv.GV.FocusedColumn = tpv.GV.Columns(campo)
         rejilla.BeginEdit(True)
-        rejilla.EditingControl.Text = codigo
+        rejilla.EditingControl.Text = texto
         Dim intro As Message = Message.Create(rejilla.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
         rejilla.EditingControl.PreProcessMessage(intro)
     End Sub
@@ -69,6 +74,27 @@ Public Class TPVTests
                      Dim numero As String = tpv.CrearAlbaran()
                      Assert.Equal(18.15, mBD.Numero("SELECT BaseImponible FROM AlVenta WHERE NumOficial = '" & numero & "'"), 2)
                      Assert.Equal(2.0, mBD.Numero("SELECT COUNT(*) FROM AlVentaLin INNER JOIN AlVenta ON AlVenta.idAlVenta = AlVentaLin.idAlVenta WHERE NumOficial = '" & numero & "'"))
+                     tpv.Close()
+                 End Sub, "crearBoton")
+    End Sub
+
+    ''' <summary>
+    ''' Enter in the last line's quantity (3.vb:189, the column captioned "Cantidad") opens the next line: the article scanned
+    ''' after it is a second line, not the last one's replacement.
+    ''' </summary>
+    <Fact>
+    Public Sub IntroEnLaCantidadDeLaUltimaLineaAbreLaSiguiente()
+        EnHiloUI(Sub()
+                     Dim tpv As New PRETPV.AlVenta_F_TPV
+                     tpv.Show()
+                     Application.DoEvents()
+                     Escanear(tpv, "8411000000011")
+                     tpv.GV.FocusedRowHandle = 0
+                     Teclear(tpv, "Cantidad", "3")
+                     Escanear(tpv, "8411000000028")
+                     tpv.GV.CancelUpdateCurrentRow()
+                     Dim numero As String = tpv.CrearAlbaran()
+                     Assert.Equal(42.35, mBD.Numero("SELECT BaseImponible FROM AlVenta WHERE NumOficial = '" & numero & "'"), 2)
                      tpv.Close()
                  End Sub, "crearBoton")
     End Sub
