@@ -678,7 +678,7 @@ Partial Class Personal_F_General
         Me.txtrlpercli_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.txtrlpercli_2.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.txtrlpercli_2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtrlpercli_2.CbBuscarEntidad = "cliente"
+        Me.txtrlpercli_2.CbBuscarEntidad = "Cliente"
         Me.txtrlpercli_2.CbBuscarPosicion = 0
         Me.txtrlpercli_2.CbDecimals = CType(2, Byte)
         Me.txtrlpercli_2.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)

@@ -77,17 +77,7 @@ Partial Public Class AlVentaTests
                          ficha.NuevaRelacion()
                          idLinea = CInt(ficha.idTablaRel)
                          Caja(ficha, "txtalventalin_3").Text = "3"
-                         Dim reloj As New Timer With {.Interval = 200}
-                         AddHandler reloj.Tick, Sub()
-                                                    Dim dlg = Application.OpenForms.OfType(Of PREHerramientaBuscar.FRMBuscar)().FirstOrDefault()
-                                                    If dlg Is Nothing Then Exit Sub
-                                                    reloj.Stop()
-                                                    CType(dlg.Controls.Find("TDBGrid", True).Single(), C1.Win.C1TrueDBGrid.C1TrueDBGrid).Row = dlg.Datos.Rows.IndexOf(dlg.Datos.Select(dlg.Datos.Columns(0).ColumnName & "=2")(0))
-                                                    dlg.Aceptar()
-                                                End Sub
-                         reloj.Start()
-                         CType(Caja(ficha, "BtnBuscarAlmacen"), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
-                         reloj.Dispose()
+                         ElegirEnFicha(ficha, "BtnBuscarAlmacen", 2)
                          Assert.Equal("2", Caja(ficha, "txtalventalin_19").Text)
                          ficha.Close()
                      End Sub)

@@ -112,6 +112,20 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub ClienteElegidoEnPersonalClienteSeGrabaConElEmpleado()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPersonal.Personal_F_General, 8001, mBD.Seguridad())
+                     MostrarRelacion(ficha, 11)
+                     Assert.Equal("rlpercli", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     ElegirEnFicha(ficha, "btnBuscarCliente_", 2000)
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(2000, CInt(BaseDatosPersonal.Dato("SELECT idCliente FROM RlPerCli WHERE idPersonal = 8001")))
+    End Sub
+
+    <Fact>
     Public Sub PersonalDeCalidadGrabaLaCeldaEditadaEnSuTabla()
         EnHiloUI(Sub()
                      Using f As New PreGestionCalidadPersonal.CalidadPersonal

@@ -37,17 +37,7 @@ Partial Public Class ProyectosTests
     Public Sub ElProyectoTomaUnPresupuestoLibreYSuCliente()
         EnHiloUI(Sub()
                      Dim ficha = Abrir(New PREPryGestion.PryGestion_F_General, 2)
-                     Dim reloj As New Timer With {.Interval = 200}
-                     AddHandler reloj.Tick, Sub()
-                                                Dim dlg = Application.OpenForms.OfType(Of PREHerramientaBuscar.FRMBuscar)().FirstOrDefault()
-                                                If dlg Is Nothing Then Exit Sub
-                                                reloj.Stop()
-                                                CType(dlg.Controls.Find("TDBGrid", True).Single(), C1.Win.C1TrueDBGrid.C1TrueDBGrid).Row = dlg.Datos.Rows.IndexOf(dlg.Datos.Select("IDPRESUPUESTO=2")(0))
-                                                dlg.Aceptar()
-                                            End Sub
-                     reloj.Start()
-                     Pulsar(ficha, "BtnPresupuesto")
-                     reloj.Dispose()
+                     ElegirEnFicha(ficha, "BtnPresupuesto", 2)
                      Assert.Equal("2", Caja(ficha, "text_17").Text)
                      Assert.Equal("Ana Torres Gil", Caja(ficha, "txtClientePre").Text)
                      Assert.Equal("2", Caja(ficha, "text_18").Text)
