@@ -177,6 +177,8 @@ Class Rewriter
             Dim col = Q(node.Column.MultiPartIdentifier.Identifiers(node.Column.MultiPartIdentifier.Identifiers.Count - 1).Value)
             Dim op = " = "
             Dim val = Emit(node.NewValue)
+            ' SET col = '': converted to the column's type as SQL Server does (0 for numbers, 1900-01-01 for dates)
+            If TypeOf node.NewValue Is StringLiteral AndAlso DirectCast(node.NewValue, StringLiteral).Value.Trim() = "" Then val = "tsql.cast_like(" & val & ", " & col & ")"
             Select Case node.AssignmentKind
                 Case AssignmentKind.AddEquals : val = col & " + (" & val & ")"
                 Case AssignmentKind.SubtractEquals : val = col & " - (" & val & ")"
