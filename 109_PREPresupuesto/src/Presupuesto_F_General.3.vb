@@ -190,10 +190,10 @@ Partial Public Class Presupuesto_F_General
                 If DomMod = True Then Cp = CStr(tDtDom.Rows(0).Item(4))
 
                 If tDt1.Rows.Count > 0 Then FormaPagoMod = True
-                ' idCnPago and idTipFormaPago are both read from column 0 of the same
-                ' payment-condition row.
-                If FormaPagoMod = True Then idCnPago = CInt(tDt1.Rows(0).Item(0))
-                If FormaPagoMod = True Then DescProPagoPor = CInt(tDt1.Rows(0).Item(3))
+                ' EnlazarFormaCondicionPago: 0 idTipFormaPago, 2 DtoProntoPago, 3 RecargoFinanciero,
+                ' 4 idTipIva, 5 idCnPago.
+                If FormaPagoMod = True Then idCnPago = CInt(tDt1.Rows(0).Item(5))
+                If FormaPagoMod = True Then DescProPagoPor = CInt(tDt1.Rows(0).Item(2))
                 If FormaPagoMod = True Then DescProPagoEur = CInt(tDt1.Rows(0).Item(2))
 
                 If FormaPagoMod = True Then idTipFormaPago = CInt(tDt1.Rows(0).Item(0).ToString)

@@ -470,11 +470,10 @@ Public Class Presupuesto_T_General
 
                 If dtClientePagoApoyo.Rows.Count > 0 Then CondExiste = True
 
-                ' Payment columns by position: 0 is used both as idCnPago and as idTipFormaPago, 2
-                ' is the prompt-payment amount, 3 its percent and 4 the IVA type. CInt rounds each
-                ' to an integer.
-                If CondExiste Then idCPago = CInt(dtClientePagoApoyo.Rows(0)(0))
-                If CondExiste Then ProPagoPor = CInt(dtClientePagoApoyo.Rows(0)(3))
+                ' Payment columns by position: 0 idTipFormaPago, 2 the prompt-payment percent, 3 the
+                ' financial surcharge, 4 the IVA type and 5 idCnPago. CInt rounds each to an integer.
+                If CondExiste Then idCPago = CInt(dtClientePagoApoyo.Rows(0)(5))
+                If CondExiste Then ProPagoPor = CInt(dtClientePagoApoyo.Rows(0)(2))
                 If CondExiste Then ProPagoEu = CInt(dtClientePagoApoyo.Rows(0)(2))
                 If CondExiste Then pidFormaPago = CInt(dtClientePagoApoyo.Rows(0)(0))
                 If CondExiste Then pidTipoIva = CInt(dtClientePagoApoyo.Rows(0)(4))
