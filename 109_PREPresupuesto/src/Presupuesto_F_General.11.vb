@@ -38,11 +38,12 @@ Partial Public Class Presupuesto_F_General
         Return "U"
     End Function
 
-    ''' <summary>Marks the line as a billable concept (txtprelinea_4) or a material (txtprelinea_3), whichever it holds.</summary>
+    ''' <summary>Marks the line as a billable concept (txtprelinea_4) or a material (txtprelinea_3), whichever it holds
+    ''' (BusquedaRadioButton leaves -1 in the other box).</summary>
     Private Sub comprobarMatCnt()
-        If txtprelinea_4.Text <> "" Then
+        If txtprelinea_4.Text <> "" AndAlso txtprelinea_4.Text <> "-1" Then
             RadioButConceptosFacturables.Checked = True
-        ElseIf txtprelinea_3.Text <> "" Then
+        ElseIf txtprelinea_3.Text <> "" AndAlso txtprelinea_3.Text <> "-1" Then
             RadioButMaterial.Checked = True
         End If
     End Sub
