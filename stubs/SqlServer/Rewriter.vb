@@ -454,6 +454,16 @@ Class Rewriter
             Dim ids = c.MultiPartIdentifier.Identifiers
             If ids.Count > 1 Then Replace(c, Emit(ids(ids.Count - 1)))
         Next
+        ' INSERT ... VALUES ('0:00:00'): a time alone is 1900-01-01 at that time for a datetime column, as SQL Server
+        ' converts it (a Date never set, written by VB as its time only), and stays text for a text column
+        Dim valores = TryCast(node.InsertSpecification.InsertSource, ValuesInsertSource)
+        If valores IsNot Nothing Then
+            For Each fila In valores.RowValues
+                For Each v In fila.ColumnValues
+                    If TypeOf v Is StringLiteral AndAlso RegularExpressions.Regex.IsMatch(DirectCast(v, StringLiteral).Value, "^\s*\d{1,2}:\d{2}(:\d{2}(\.\d{1,3})?)?\s*$") Then Replace(v, "ROW(" & Emit(v) & ")::tsql.hora")
+                Next
+            Next
+        End If
         ' INSERT t (...) VALUES: PostgreSQL needs INTO
         If _t(node.FirstTokenIndex).TokenType = TSqlTokenType.Insert Then
             Dim nx = node.FirstTokenIndex + 1

@@ -21,6 +21,22 @@ DO $$ BEGIN
     CREATE CAST (varchar AS timestamp) WITH INOUT AS IMPLICIT; END IF;
 END $$;
 
+-- a time alone ('0:00:00') in INSERT ... VALUES: 1900-01-01 at that time for datetime, the text itself for text
+DO $$ BEGIN
+  IF NOT EXISTS (SELECT 1 FROM pg_type t JOIN pg_namespace n ON n.oid = t.typnamespace WHERE n.nspname = 'tsql' AND t.typname = 'hora') THEN
+    CREATE TYPE tsql.hora AS (t text); END IF;
+END $$;
+CREATE OR REPLACE FUNCTION tsql.hora_ts(tsql.hora) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $f$SELECT timestamp '1900-01-01' + ($1).t::time$f$;
+CREATE OR REPLACE FUNCTION tsql.hora_text(tsql.hora) RETURNS text LANGUAGE sql IMMUTABLE AS $f$SELECT ($1).t$f$;
+CREATE OR REPLACE FUNCTION tsql.hora_varchar(tsql.hora) RETURNS varchar LANGUAGE sql IMMUTABLE AS $f$SELECT ($1).t::varchar$f$;
+DO $$ BEGIN
+  IF NOT EXISTS (SELECT 1 FROM pg_cast WHERE castsource = 'tsql.hora'::regtype AND casttarget = 'timestamp'::regtype) THEN
+    CREATE CAST (tsql.hora AS timestamp) WITH FUNCTION tsql.hora_ts(tsql.hora) AS ASSIGNMENT;
+    CREATE CAST (tsql.hora AS text) WITH FUNCTION tsql.hora_text(tsql.hora) AS ASSIGNMENT;
+    CREATE CAST (tsql.hora AS varchar) WITH FUNCTION tsql.hora_varchar(tsql.hora) AS ASSIGNMENT;
+  END IF;
+END $$;
+
 -- + on strings
 CREATE OR REPLACE FUNCTION tsql.concat_plus(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT $1 || $2';
 DO $$ BEGIN
