@@ -1,0 +1,50 @@
+Imports System.Reflection
+
+''' <summary>The quote's copy for another client (109 ReplicarPresupuesto, record form and list) and its lines' kind.</summary>
+Partial Public Class VentasTests
+
+    ''' <summary>+ Utilidades, Copiar Presupuesto, another client: the copy of a quote with no validity date takes that
+    ''' client's payment condition (3 % prompt payment, 1,5 % surcharge) from the record form and from the list.</summary>
+    <Fact>
+    Public Sub LaCopiaParaOtroClienteTomaSuCondicionDePago()
+        mBD.Ejecutar("INSERT INTO CnPago (idCnPago, Descripcion, DtoProntoPago, RecargoFinanciero) VALUES (3100, 'Pronto pago 3', 3, 1.5)")
+        mBD.Ejecutar("INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, Activo) VALUES (3100, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 1, 1)")
+        mBD.Ejecutar("INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIva, idTipFormaPago, idCnPago) VALUES (3100, 3100, 1, 1, 3100)")
+        mBD.Ejecutar("INSERT INTO Presupuesto (idPresupuesto, NumOficial, idCliente, Nombre, RazonSocial, idTipEstadoPresupuesto, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, Fecha, idCliDomicilio, DescProPagoPor, DescProPagoEur, Version) " &
+                     "SELECT 3100, 'PRE-3100', idCliente, Nombre, RazonSocial, 0, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, Fecha, idCliDomicilio, DescProPagoPor, DescProPagoEur, 1 FROM Presupuesto WHERE idPresupuesto = 2")
+        mBD.Ejecutar("INSERT INTO PreLinea (idPreLinea, idPresupuesto, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPreLinea, NombreTarifa, SeguimientoPrecio, CantPtePedir, CantPedida, CantidadInterna) " &
+                     "SELECT 3100, 3100, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPreLinea, NombreTarifa, SeguimientoPrecio, CantPtePedir, CantPedida, CantidadInterna FROM PreLinea WHERE idPreLinea = 3")
+        For Each desdeLaLista As Boolean In {False, True}
+            EnHiloUI(Sub()
+                         If desdeLaLista Then
+                             Dim lista = AbrirLista(Of PREPresupuesto.Presupuesto_T_General)("Presupuesto_T_General", 1000, 1000)
+                             Enfocar(lista, "idPresupuesto", 3100)
+                             Llamar(lista, "ReplicarPresupuesto", True, False, 3100)
+                             lista.Close()
+                         Else
+                             Dim ficha = Abrir(Of PREPresupuesto.Presupuesto_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 3100)
+                             Llamar(ficha, "ReplicarPresupuesto", True, False, 3100)
+                             ficha.Close()
+                         End If
+                     End Sub)
+            Dim copia As DataRow = mBD.Consultar("SELECT idCliente, idCnPago, DescProPagoPor, DescProPagoEur, RecargFinanPor FROM Presupuesto WHERE idPresupuesto = (SELECT MAX(idPresupuesto) FROM Presupuesto)").Rows(0)
+            Assert.Equal({3100, 3100}, {CInt(copia("idCliente")), CInt(copia("idCnPago"))})
+            Assert.Equal({3, 0.72, 1.5}, {CDbl(copia("DescProPagoPor")), Math.Round(CDbl(copia("DescProPagoEur")), 2), CDbl(copia("RecargFinanPor"))})
+        Next
+    End Sub
+
+    ''' <summary>A material line read back (its concept box holds the -1 the search leaves) shows Materiales.</summary>
+    <Fact>
+    Public Sub LaLineaDeMaterialLeidaSigueSiendoDeMaterial()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(Of PREPresupuesto.Presupuesto_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 1)
+                     GetType(PREFormFicha.FormFicha).GetMethod("Metodo_TDBGridBTN_Click", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(String), GetType(String)}, Nothing).Invoke(ficha, {"prelinea", "Lineas"})
+                     CType(Caja(ficha, "RadioButConceptosFacturables"), RadioButton).Checked = True
+                     Llamar(ficha, "TDBGrid1_RowColChange_1", Nothing, Nothing)
+                     Assert.Equal("-1", Caja(ficha, "txtprelinea_4").Text)
+                     Assert.True(CType(Caja(ficha, "RadioButMaterial"), RadioButton).Checked)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+End Class
