@@ -6,9 +6,9 @@ GO
 -- The e-mail contact (idTipContacto 3) of client 1 that a quote is mailed to.
 INSERT INTO CliContacto (idCliContacto, idCliente, idTipContacto, Opcion) VALUES (1300, 1, 3, 'compras@lema.example')
 GO
-INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio) VALUES (1, 'Transporte', 30)
+INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio, idTipIva) VALUES (1, 'Transporte', 30, 1)
 GO
-INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio) VALUES (2, 'Montaje', 45)
+INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio, idTipIva) VALUES (2, 'Montaje', 45, 1)
 GO
 INSERT INTO RlMatCli (idRlMatCli, idCliente, idMaterial, Precio, Descuento) VALUES (1, 1, 3, 11, 5)
 GO
