@@ -126,6 +126,23 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub AceptarDeLaRelacionMuestraSuTexto()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPersonal.Personal_F_General, 8000, mBD.Seguridad())
+                     ' The designer makes the relation's Aceptar 61 x 21, lower than the base's 85 x 27.
+                     Dim boton As Control = ficha.btnAceptar
+                     Assert.Equal("Aceptar", boton.Text)
+                     Using imagen As New Drawing.Bitmap(boton.Width, boton.Height)
+                         boton.DrawToBitmap(imagen, New Drawing.Rectangle(Drawing.Point.Empty, boton.Size))
+                         Dim fondo As Drawing.Color = imagen.GetPixel(3, 3)
+                         Dim trazos = Enumerable.Range(4, boton.Width - 8).Sum(Function(x) Enumerable.Range(4, boton.Height - 8).Count(Function(y) imagen.GetPixel(x, y) <> fondo))
+                         Assert.True(trazos > 20, "Píxeles del texto: " & trazos)
+                     End Using
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PersonalDeCalidadGrabaLaCeldaEditadaEnSuTabla()
         EnHiloUI(Sub()
                      Using f As New PreGestionCalidadPersonal.CalidadPersonal

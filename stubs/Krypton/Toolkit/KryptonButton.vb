@@ -73,6 +73,25 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Get
         End Property
 
+        ' Mono's Button keeps 4 px each side for its text and leaves out (or cuts) a line taller than what is left: a
+        ' button 21 px high showed no caption. The toolkit draws its text in the whole button: there Mono paints the
+        ' border and the text is drawn here.
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            If Text = "" OrElse Image IsNot Nothing OrElse ClientSize.Height - 8 >= TextRenderer.MeasureText(Text, Font).Height Then
+                MyBase.OnPaint(e)
+                Return
+            End If
+            Dim recorte As Region = e.Graphics.Clip
+            e.Graphics.ExcludeClip(Rectangle.Inflate(ClientRectangle, -2, -2))
+            MyBase.OnPaint(e)
+            e.Graphics.Clip = recorte
+            Dim horizontal As TextFormatFlags = TextFormatFlags.HorizontalCenter
+            If (TextAlign And (ContentAlignment.TopLeft Or ContentAlignment.MiddleLeft Or ContentAlignment.BottomLeft)) <> 0 Then horizontal = TextFormatFlags.Left
+            If (TextAlign And (ContentAlignment.TopRight Or ContentAlignment.MiddleRight Or ContentAlignment.BottomRight)) <> 0 Then horizontal = TextFormatFlags.Right
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText),
+                                  horizontal Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
