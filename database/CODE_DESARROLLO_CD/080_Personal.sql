@@ -24,14 +24,14 @@ GO
 CREATE TABLE PerCliente (
     idPerCliente INT NOT NULL PRIMARY KEY,
     idPersonal INT NULL,
-    FechaInicio DATETIME NULL,
-    FechaFin DATETIME NULL,
+    FecInicio DATETIME NULL,
+    FecFin DATETIME NULL,
     Descripcion NVARCHAR(400) NULL,
     PrevisionMeses INT NULL,
     RealMeses INT NULL,
     idCliente INT NULL,
     idPryGestion INT NULL,
-    FechaFinPrevista DATETIME NULL
+    FecFinPrevista DATETIME NULL
 )
 GO
 CREATE TABLE PerBanco (

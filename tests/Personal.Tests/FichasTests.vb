@@ -39,6 +39,24 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub ClienteDelEmpleadoCuentaLosMesesPrevistos()
+        Dim avisos As New List(Of String)
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPersonal.Personal_F_General, 8001, mBD.Seguridad())
+                     MostrarRelacion(ficha, 1)
+                     Assert.Equal("percliente", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtpercliente_2").Value = New Date(2026, 12, 15)
+                     Caja(ficha, "txtpercliente_9").Checked = True
+                     Caja(ficha, "txtpercliente_9").Value = New Date(2027, 6, 15)
+                     Assert.Equal("6", Caja(ficha, "txtpercliente_5").Text)
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub, avisos)
+        Assert.Empty(avisos)
+    End Sub
+
+    <Fact>
     Public Sub CursoGrabaSuDuracion()
         EnHiloUI(Sub()
                      Dim ficha = Abrir(New EvdeLia.Curso_F_General, 8001, mBD.Seguridad())
