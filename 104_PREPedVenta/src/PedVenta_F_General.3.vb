@@ -569,23 +569,26 @@ Partial Public Class PedVenta_F_General
         End Try
     End Sub
 
-    ' "CUI": the sales quantity (C.V., _6) from the internal one (C.I., _25), rounded up; "CUV": the reverse.
+    ' "CUI": the sales quantity (C.V., _6) from the internal one (C.I., _25), rounded up, only where C.I. is the quantity
+    ' entered (PPUI, as CalcularDatosLinea reads it); "CUV": C.I. from C.V. The boxes hold the quantity with a decimal comma.
     Private Sub comprobarCantidades(ByVal Origen As String)
         Dim IdMat As Integer = Val(txtpedventalinea_3.Text)
         If IdMat <= 0 Then Exit Sub
         Dim Factor As Double = ObtenerFactor(IdMat)
         Select Case Origen
             Case "CUI"
-                txtpedventalinea_6.Text = -Int(-(Val(txtpedventalinea_25.Text) * Factor))
+                If PPUI Then txtpedventalinea_6.Text = -Int(-(If(IsNumeric(txtpedventalinea_25.Text), CDbl(txtpedventalinea_25.Text), 0) * Factor))
             Case "CUV"
-                txtpedventalinea_25.Text = Val(txtpedventalinea_6.Text) / Factor
+                txtpedventalinea_25.Text = If(IsNumeric(txtpedventalinea_6.Text), CDbl(txtpedventalinea_6.Text), 0) / Factor
         End Select
     End Sub
 
     ' The pending quantity (Pte. Servir, _20) follows the sales quantity less what is already served (_21);
-    ' CantCambiada and CPteServ tell validarDatosTab that a quantity below the served one is refused.
+    ' CantCambiada and CPteServ tell validarDatosTab that a quantity below the served one is refused. A quantity typed
+    ' by the user carries C.I. (_25) with it, as the quote's C.V. does (109 txtprelinea_6_Validated), before the line is saved.
     Private Sub txtpedventalinea_6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtpedventalinea_6.TextChanged
         If Not IsNumeric(txtpedventalinea_6.Text) Then Exit Sub
+        If txtpedventalinea_6.Focused Then comprobarCantidades("CUV")
         Dim servida As Double = If(IsNumeric(txtpedventalinea_21.Text), CDbl(txtpedventalinea_21.Text), 0)
         CantCambiada = True
         CPteServ = CDbl(txtpedventalinea_6.Text) >= servida

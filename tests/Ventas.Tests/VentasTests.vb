@@ -284,6 +284,36 @@ Public Class VentasTests
                  End Sub)
     End Sub
 
+    ''' <summary>A material line whose C.V. is typed (2,5) after the search left C.I. at 1 is saved with C.I. 2,5, and the
+    ''' order's Aceptar, run after the base saved it, leaves C.V. and the subtotal as typed.</summary>
+    <Fact>
+    Public Sub LaCantidadEscritaEnLaLineaDelPedidoLlevaSuCIYSeQuedaTrasAceptar()
+        Dim pantalla As Double() = Nothing
+        Try
+            EnHiloUI(Sub()
+                         Dim ficha = Abrir(Of PREPedVenta.PedVenta_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 2)
+                         ficha.NuevaRelacion()
+                         ' What the material search leaves (BtnBusquedaEspecial_Click): Llave inglesa, C.I. 1; Orden 2 keeps the
+                         ' line in its place in the grid once saved, so the boxes still show it.
+                         Caja(ficha, "txtpedventalinea_2").Text = "2"
+                         Caja(ficha, "txtpedventalinea_3").Text = "3"
+                         Caja(ficha, "txtpedventalinea_5").Text = "Llave inglesa"
+                         Caja(ficha, "txtpedventalinea_7").Text = "11"
+                         Caja(ficha, "txtpedventalinea_25").Text = "1"
+                         Caja(ficha, "txtpedventalinea_6").Focus()
+                         Caja(ficha, "txtpedventalinea_6").Text = "2,5"
+                         CType(Caja(ficha, "btnAceptar"), Button).PerformClick()
+                         pantalla = {CDbl(Caja(ficha, "txtpedventalinea_6").Text), CDbl(Caja(ficha, "txtpedventalinea_8").Text)}
+                         ficha.Close()
+                     End Sub)
+            Dim fila As DataRow = mBD.Consultar("SELECT Cantidad, CantidadInterna FROM PedVentaLinea WHERE idPedVenta = 2 AND idPedVentaLinea <> 3").Rows(0)
+            Assert.Equal({2.5, 2.5}, {CDbl(fila("Cantidad")), CDbl(fila("CantidadInterna"))})
+            Assert.Equal({2.5, 27.5}, pantalla)
+        Finally
+            mBD.Ejecutar("DELETE FROM PedVentaLinea WHERE idPedVenta = 2 AND idPedVentaLinea <> 3")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DuplicarPedidoCopiaCabeceraYLineas()
         Dim avisos As List(Of String) = ConAvisos(Sub()
