@@ -437,6 +437,13 @@ Partial Public Class Prestamo_F_General
         CalcularDatosLinea()
     End Sub
 
+    ' The quantity in deposit (CantPteServir, _18) follows the quantity lent (_6) less the invoiced one (_19), so
+    ' a new line has its whole quantity pending for the returns, notes and transfers (021).
+    Private Sub txtprslinea_6_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtprslinea_6.KeyUp
+        If Not IsNumeric(txtprslinea_6.Text) Then Exit Sub
+        txtprslinea_18.Text = CStr(CDbl(txtprslinea_6.Text) - If(IsNumeric(txtprslinea_19.Text), CDbl(txtprslinea_19.Text), 0))
+    End Sub
+
     ' Runs after the base has saved the line: the header totals follow the stored lines.
     Private Sub btnAceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         If tablaRel.ToUpper = "PRSLINEA" Then CalculoDatosCabecera()

@@ -158,6 +158,7 @@ Public Class ProyectosTests
                      ficha.NuevaRelacion()
                      Caja(ficha, "txtprslinea_5").Text = "Andamio"
                      Caja(ficha, "txtprslinea_6").Text = "3"
+                     Tecla(ficha, "txtprslinea_6")
                      Caja(ficha, "txtprslinea_7").Text = "12"
                      Tecla(ficha, "txtprslinea_7")
                      Pulsar(ficha, "btnAceptar")
@@ -166,6 +167,8 @@ Public Class ProyectosTests
                      Assert.Equal(72.6, CDbl(Caja(ficha, "text_19").Text))
                      ficha.Close()
                  End Sub)
+        ' The new line is saved with its 3 lent still in deposit, as the returns and notes (021) read it.
+        Assert.Equal(3.0, CDbl(BaseDatosProyectos.Dato("SELECT CantPteServir FROM PrsLinea WHERE idPrsLinea = (SELECT MAX(idPrsLinea) FROM PrsLinea WHERE idPrestamo = 1)")))
     End Sub
 
     Private Shared Sub Tecla(ByVal f As Form, ByVal nombre As String)
