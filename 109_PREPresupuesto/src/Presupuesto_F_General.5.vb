@@ -202,7 +202,7 @@ Partial Public Class Presupuesto_F_General
             Return "U"
         End Try
     End Function
-    Private Sub TBtnNuevo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnNuevo.Click
+    Private Sub TBtnNuevo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnNuevo.Click, btnNuevaRela.Click
         Try
             Select Case tablaRel
                 Case "prelinea"

@@ -1,0 +1,25 @@
+Imports System.Reflection
+
+''' <summary>A quote line made with the tab's "Nuevo reg." (109 TBtnNuevo_Click, calcularAutoOrden).</summary>
+Partial Public Class VentasTests
+
+    ''' <summary>After a line of Orden 1, the line made with "Nuevo reg." is saved with Orden 2.</summary>
+    <Fact>
+    Public Sub LaLineaNuevaDelPresupuestoSigueElOrden()
+        mBD.Ejecutar("INSERT INTO Presupuesto (idPresupuesto, NumOficial, idCliente, Nombre, RazonSocial, idTipEstadoPresupuesto, idTipFormaPago, idCnPago, idTipIva, idCfgContador, Fecha, Version) " &
+                     "SELECT 3300, 'PRE-3300', idCliente, Nombre, RazonSocial, 0, idTipFormaPago, idCnPago, idTipIva, idCfgContador, Fecha, 1 FROM Presupuesto WHERE idPresupuesto = 2")
+        mBD.Ejecutar("INSERT INTO PreLinea (idPreLinea, idPresupuesto, Orden, DesLinea, Cantidad, PreUni, Subtotal, Total, CantidadInterna) VALUES (3300, 3300, 1, 'Primera', 1, 10, 10, 10, 1)")
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(Of PREPresupuesto.Presupuesto_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 3300)
+                     GetType(PREFormFicha.FormFicha).GetMethod("Metodo_TDBGridBTN_Click", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(String), GetType(String)}, Nothing).Invoke(ficha, {"prelinea", "Lineas"})
+                     ficha.btnNuevaRela.PerformClick()
+                     Caja(ficha, "txtprelinea_5").Text = "Segunda"
+                     Caja(ficha, "txtprelinea_6").Text = "2"
+                     Caja(ficha, "txtprelinea_7").Text = "5"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(2, CInt(mBD.Valor("SELECT Orden FROM PreLinea WHERE idPresupuesto = 3300 AND DesLinea = 'Segunda'")))
+    End Sub
+
+End Class
