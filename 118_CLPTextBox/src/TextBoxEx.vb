@@ -360,6 +360,10 @@ Public Class TextBoxEx
         Dim numerico As Boolean = Array.IndexOf(FormatosNumericos, CInt(mFormat)) >= 0
         If Not numerico AndAlso Array.IndexOf(New Integer() {tbFormats.Fecha, tbFormats.Fecha_Larga, tbFormats.YearFormat}, CInt(mFormat)) < 0 Then Return mFormat
         Dim columna As Type = TipoColumna()
+        ' Una caja sin enlazar con formato de fecha que tiene una cifra (los totales de la cabecera de una factura, 092,
+        ' o de un presupuesto, 001, que se rellenan sin enlace) sigue siendo una cifra: "29,04" no es el 29 de abril.
+        Dim numero As Double
+        If Not numerico AndAlso columna Is Nothing AndAlso Not (Me.Text.Trim.Length = 8 AndAlso IsNumeric(Me.Text.Trim)) AndAlso LeerNumero(Me.Text, numero) Then Return tbFormats.Ninguno
         ' Un formato de fecha en una caja enlazada a una columna que no es de fecha (los días de un periodo) no se aplica.
         If columna Is GetType(String) OrElse (Not numerico AndAlso columna IsNot Nothing AndAlso columna IsNot GetType(Date)) Then Return tbFormats.Ninguno
         If numerico AndAlso (columna Is GetType(Integer) OrElse columna Is GetType(Short) OrElse columna Is GetType(Long)) Then Return tbFormats.Entero

@@ -94,6 +94,7 @@ Public Class TextBoxExTests
     <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, False, "9x9", True, "9x9")>
     <InlineData(CLPTextBox.TipTexto.Generico, CLPTextBox.tbFormats.Importe, False, "6280000", False, "6280000")>
     <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Fecha, False, "31/02/2026", True, "31/02/2026")>
+    <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Date8Digit, False, "29,04", False, "29,04")>
     <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Email, False, "ventas.empresa.es", True, "ventas.empresa.es")>
     <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Ninguno, True, "  ", True, "  ")>
     <InlineData(CLPTextBox.TipTexto.Normal, CLPTextBox.tbFormats.Ninguno, False, "", False, "")>
