@@ -349,10 +349,15 @@ Public Class TextBoxEx
     Private Function Tipo() As Integer
         Dim columna As Type = TipoColumna()
         If (Array.IndexOf(TiposNumericos, CInt(mTipoTexto)) >= 0 OrElse mTipoTexto = TipTexto.Fecha) AndAlso columna Is GetType(String) Then Return TipTexto.Normal
+        Dim letras As Boolean = (mTipoTexto = TipTexto.SoloLetras OrElse mTipoTexto = TipTexto.Alfabetico)
         If columna Is GetType(Double) OrElse columna Is GetType(Decimal) OrElse columna Is GetType(Single) Then
             If mTipoTexto = TipTexto.Entero Then Return TipTexto.Numerico
             If mTipoTexto = TipTexto.SoloNumeros Then Return TipTexto.NumeroPositivo
+            ' Un tipo de letras sobre una columna de número (las horas de un curso, 105) admite el número.
+            If letras Then Return TipTexto.Numerico
         End If
+        If letras AndAlso (columna Is GetType(Integer) OrElse columna Is GetType(Short) OrElse columna Is GetType(Long)) Then Return TipTexto.Entero
+        If mTipoTexto = TipTexto.Alfabetico Then Return TipTexto.Normal
         Return mTipoTexto
     End Function
 

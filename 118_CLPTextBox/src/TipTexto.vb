@@ -100,7 +100,6 @@ Public Enum TipTexto
     Numérico_enteros = 3
     ' solo letras
     Aletras = 4
-    Alfabetico = 4
     Solo_Texto = 4
     SoloLetras = 4
     SoloTexto = 4
@@ -144,6 +143,10 @@ Public Enum TipTexto
     AlfaNumerico_Conmayusculas = 16
     ' cualquier texto: sus cajas (029 GstCobro_F_General) son observaciones, importes y listas
     Dirección_WEB = 0
+    ' texto en una columna de texto (la descripción, el lugar y quien imparte un curso, 105; la descripción y las
+    ' observaciones de una línea de presupuesto, 001), número en una columna de número (las horas del curso; el orden,
+    ' la cantidad, el precio y el descuento de la línea): TextBoxEx.Tipo lo lee según la columna de la caja
+    Alfabetico = 17
     ' sin cifras
     NoNumeros = 18
 End Enum

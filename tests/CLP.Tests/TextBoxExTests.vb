@@ -70,6 +70,8 @@ Public Class TextBoxExTests
     <InlineData(GetType(Integer), CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, "100", "100")>
     <InlineData(GetType(Double), CLPTextBox.TipTexto.Numeros_enteros, CLPTextBox.tbFormats.dec2enteros, "13,5", "13,5")>
     <InlineData(GetType(Double), CLPTextBox.TipTexto.Entero_Positivo, CLPTextBox.tbFormats.Porcentaje, "-0,75", "0,75")>
+    <InlineData(GetType(Double), CLPTextBox.TipTexto.Alfabetico, CLPTextBox.tbFormats.Ninguno, "abc12,5", "12,5")>
+    <InlineData(GetType(String), CLPTextBox.TipTexto.Alfabetico, CLPTextBox.tbFormats.Ninguno, "Aula 3", "Aula 3")>
     Public Sub LaCajaEnlazadaEscribeLoQueLeeSuColumna(ByVal tipoColumna As Type, ByVal tipo As CLPTextBox.TipTexto, ByVal formato As CLPTextBox.tbFormats, _
                                                       ByVal tecleado As String, ByVal esperado As String)
         Dim filas As New DataTable
