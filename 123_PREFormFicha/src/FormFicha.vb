@@ -354,12 +354,15 @@ Public Class FormFicha
             RefrescarGrid()
             SeleccionarFila(dt.Rows.Count - 1)
             mNegFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, False, True)
+            ' La clave del registro principal va a la caja de la columna id<tabla>, la que escribe insertarId: en RlPerCli
+            ' (idRlPerCli, idPersonal, idCliente) la de Tag 1 es la del personal que se elige.
+            Dim tagPadre As Integer = dt.Columns.IndexOf("id" & tabla)
             For Each control As Control In JTab.TabPages(tablaRel).Controls
                 If TypeOf control Is CLPTextBox.TextBoxEx AndAlso IsNumeric(control.Tag) Then
-                    ' Tag 0 recibe la clave de la fila nueva y Tag 1 la del registro principal.
+                    ' Tag 0 recibe la clave de la fila nueva y la caja de id<tabla> la del registro principal.
                     If CInt(control.Tag) = 0 Then
                         control.Text = CStr(idTablaRel)
-                    ElseIf CInt(control.Tag) = 1 Then
+                    ElseIf tagPadre > 0 AndAlso CInt(control.Tag) = tagPadre Then
                         control.Text = CStr(idTabla)
                     End If
                 End If

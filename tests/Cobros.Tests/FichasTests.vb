@@ -100,6 +100,22 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub PersonalDelClienteSinElegirNoTomaElIdDelCliente()
+        Dim idFila As Integer
+        EnHiloUI(Sub()
+                     ' RlPerCli is (idRlPerCli, idPersonal, idCliente): the customer's id goes to idCliente, not to the staff box.
+                     Dim ficha = Abrir(New PRECliente.Cliente_F_General, 1, mBD.Seguridad())
+                     MostrarRelacion(ficha, 4)
+                     ficha.NuevaRelacion()
+                     idFila = CInt(ficha.idTablaRel)
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(1, CInt(BaseDatosCobros.Valor("SELECT idCliente FROM RlPerCli WHERE idRlPerCli = " & idFila)))
+        Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT ISNULL(idPersonal, 0) FROM RlPerCli WHERE idRlPerCli = " & idFila)))
+    End Sub
+
+    <Fact>
     Public Sub RutaCuaderno19SeGuardaEnLaContabilidadDeLaEmpresa()
         EnHiloUI(Sub()
                      Using f As New PRECuadernillo19.PRERutaC19
