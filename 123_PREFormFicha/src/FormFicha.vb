@@ -374,10 +374,11 @@ Public Class FormFicha
         End Try
     End Sub
 
-    ''' <summary>Pone en edición la fila actual de la cuadrícula.</summary>
+    ''' <summary>Pone en edición la fila actual de la cuadrícula. No con la pestaña plegada (SplitContainer3.Panel2, la
+    ''' estructura de un artículo que no es kit): sin su Aceptar y Cancelar la edición no se podría dejar.</summary>
     Public Sub editarRelacion()
         Try
-            If dt.Rows.Count > 0 AndAlso TDBGrid1.Row >= 0 Then
+            If dt.Rows.Count > 0 AndAlso TDBGrid1.Row >= 0 AndAlso Not SplitContainer3.Panel2Collapsed Then
                 estadoRelacion = tipestadoRelacion.Editar
                 idTablaRel = dt.Rows(TDBGrid1.Row)(0).ToString
                 mNegFichas.EditarRelacion(JTab, dt, TDBGrid1, tablaRel)

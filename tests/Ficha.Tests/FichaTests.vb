@@ -88,6 +88,21 @@ Public Class FichaTests
     End Sub
 
     <Fact>
+    Public Sub ConLaPestanaPlegadaUnaFilaNoSeEdita()
+        EnHiloUI(Sub()
+                     Dim ficha = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
+                     ficha.NuevaRelacion()
+                     ficha.GrabarRelacion()
+                     ' Its Aceptar and Cancelar are on the folded panel: editing would leave the form locked.
+                     ficha.SplitContainer3.Panel2Collapsed = True
+                     ficha.editarRelacion()
+                     Assert.True(ficha.TDBGrid1.Enabled)
+                     Assert.True(ficha.SplitContainer1.Panel1.Enabled)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SinPermisoDeCrearNoSePuedeAnadirFila()
         EnHiloUI(Sub()
                      Dim ficha = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0, False)
