@@ -38,7 +38,8 @@ Partial Public Class frmGenerarKitVenta
     ''' <summary>
     ''' Builds TxTCantidad_K kits: each component's stock is taken from the warehouses chosen in
     ''' FrmSeleccionarStock (kits x component quantity), then the kits enter the chosen warehouse.
-    ''' A component whose stock was not taken stops the build before the kits are added.
+    ''' A component whose stock was not taken stops the build before the kits are added, and the
+    ''' stock already taken for the build's components is put back.
     ''' </summary>
     Private Sub TBtnFabricar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnFabricar.Click
         Try
@@ -57,15 +58,19 @@ Partial Public Class frmGenerarKitVenta
             End If
 
             Dim cantKits As Double = CDbl(TxTCantidad_K.Text)
+            ' Each component's warehouses as they were before its dialog deducted from them.
+            Dim almacenesAntes As New List(Of DataTable)
             ' MatEstructura columns: 2 the component, 4 its name, 5 its quantity per kit.
             For Each linea As DataRow In componentes.Rows
                 Dim idComponente As Integer = CInt(linea(2))
                 Dim cantComponente As Double = CDbl(linea(5))
                 Dim stockAntes As Double = StockMaterial(idComponente)
+                almacenesAntes.Add(StockAlmacenes(idComponente))
                 Dim frm As New FrmSeleccionarStock(idMat, idComponente, linea(4).ToString, cantKits, cantComponente, TxtRefKit.Text)
                 frm.idUsuario = idUsuario
                 frm.ShowDialog(Me)
                 If Math.Abs(stockAntes - cantKits * cantComponente - StockMaterial(idComponente)) > 0.0001 Then
+                    DevolverStock(almacenesAntes)
                     MessageBox.Show("No se ha asignado el stock del componente " & linea(4).ToString & ". Fabricación cancelada.", "Fabricar Kits", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End If
@@ -113,6 +118,50 @@ Partial Public Class frmGenerarKitVenta
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TBtnFabricar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
+    End Sub
+
+    Private Function StockAlmacenes(ByVal idMaterial As Integer) As DataTable
+        Dim con As New DATConSQLServer.ConexionSQLSERVER
+        con.AgregarParametro("idMaterial", idMaterial)
+        Return con.CargarDataTable("SELECT idMatAlmacen, idMaterial, idAlmacen, Stock FROM MatAlmacen WHERE idMaterial = @idMaterial")
+    End Function
+
+    ''' <summary>
+    ''' A cancelled build: each warehouse of the components whose stock changed since its
+    ''' StockAlmacenes reading gets that stock back, with the material's total and a movement.
+    ''' </summary>
+    Private Sub DevolverStock(ByVal almacenesAntes As List(Of DataTable))
+        For Each almacenes As DataTable In almacenesAntes
+            For Each fila As DataRow In almacenes.Rows
+                Dim con As New DATConSQLServer.ConexionSQLSERVER
+                con.AgregarParametro("idMatAlmacen", fila("idMatAlmacen"))
+                Dim ahora As Double = CDbl(con.CargarDataTable("SELECT ISNULL(Stock, 0) FROM MatAlmacen WHERE idMatAlmacen = @idMatAlmacen").Rows(0)(0))
+                Dim antes As Double = If(IsDBNull(fila("Stock")), 0, CDbl(fila("Stock")))
+                If Math.Abs(antes - ahora) > 0.0001 Then
+                    con.AgregarParametro("Stock", antes)
+                    con.EjecutarSQL("UPDATE MatAlmacen SET Stock = @Stock WHERE idMatAlmacen = @idMatAlmacen")
+                    Dim his As New DATConSQLServer.ConexionSQLSERVER
+                    his.AgregarParametro("idMaterial", fila("idMaterial"))
+                    his.EjecutarSQL("UPDATE MatAnexo SET StockActual = (SELECT SUM(Stock) FROM MatAlmacen WHERE idMaterial = @idMaterial) WHERE idMaterial = @idMaterial")
+                    Dim idHis As Integer = NGFicha.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.usuario)
+                    Dim idHisLin As Integer = NGFicha.CalcularIdMaximo("HisMovMatLinea", NEGGeneral.General.tipoAcceso.usuario)
+                    his.AgregarParametro("idHisMovMat", idHis)
+                    his.AgregarParametro("Fecha", Format(Now.Date, "dd/MM/yyyy"))
+                    his.AgregarParametro("Hora", FormatDateTime(Now, DateFormat.ShortTime))
+                    his.AgregarParametro("idPersonal", idUsuario)
+                    his.AgregarParametro("Observaciones", "KIT DE VENTA " & TxtRefKit.Text & " - FABRICACION CANCELADA")
+                    his.EjecutarSQL("INSERT INTO HisMovMat (idHisMovMat, Fecha, Hora, idTipRegulacion, idAlVenta, idAlCompra, idPersonal, Observaciones, NumOficial) " & _
+                                    "VALUES (@idHisMovMat, @Fecha, @Hora, 0, -1, -1, @idPersonal, @Observaciones, '')")
+                    his.AgregarParametro("idHisMovMatLinea", idHisLin)
+                    his.AgregarParametro("idAlmacen", fila("idAlmacen"))
+                    his.AgregarParametro("StockAnterior", ahora)
+                    his.AgregarParametro("StockActual", antes)
+                    his.AgregarParametro("CantidadDesviacion", antes - ahora)
+                    his.EjecutarSQL("INSERT INTO HisMovMatLinea (idHisMovMatLinea, idHisMovMat, idMaterial, idAlmacen, StockAnterior, StockActual, CantidadDesviacion, Observaciones) " & _
+                                    "VALUES (@idHisMovMatLinea, @idHisMovMat, @idMaterial, @idAlmacen, @StockAnterior, @StockActual, @CantidadDesviacion, @Observaciones)")
+                End If
+            Next
+        Next
     End Sub
 
     Private Function StockMaterial(ByVal idMaterial As Integer) As Double

@@ -2,11 +2,11 @@
 ' batch number, an article added to the batch being made, the batch generated with the dialog's date, quantity,
 ' supplier and type); sales kits (095 frmGenerarKitVenta: a component added to the kit's structure, the kit refused
 ' while its data is missing, then created as an article with its annex and warehouse; a kit built from its
-' component's stock taken in FrmSeleccionarStock); serial numbers (100 FrmNSerie
-' as the stock regularisation opens it: a new serial assigned, one the article already has refused; FrmNSerieTrazabilidad as
-' the sales order's line opens it); article variants (096 frmGenerarMaterial: one article per ticked size and colour,
-' with its size and colour row); the mass delete's review (022 FrmEliminarMaterial: a ticked line deleted, the rest
-' shown again).
+' component's stock taken in FrmSeleccionarStock, and a cancelled build putting back what it took); serial
+' numbers (100 FrmNSerie as the stock regularisation opens it: a new serial assigned, one the article already has
+' refused; FrmNSerieTrazabilidad as the sales order's line opens it); article variants (096 frmGenerarMaterial: one
+' article per ticked size and colour, with its size and colour row); the mass delete's review (022
+' FrmEliminarMaterial: a ticked line deleted, the rest shown again).
 Imports System.Reflection
 
 Public Class HerramientasTests
@@ -160,14 +160,18 @@ Public Class HerramientasTests
         Assert.Equal(0, CInt(mBD.Valor("SELECT COUNT(*) FROM PreLinea WHERE idPreLinea = 5090")))
     End Sub
 
-    <Fact>
-    Public Sub ElKitSeFabricaConElStockDeSuComponente()
-        mBD.Ejecutar("INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, KitVenta) VALUES (5095, 'Kit tuercas', 1, 1)")
-        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5095, 5095, 1, 'Tuerca M8', 2)")
-        Dim stockTuercas As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1"))
+    ''' <summary>
+    ''' Builds 3 kits of idKit into the Central warehouse: each component's dialog takes 6 from MatAlmacen 1 (Tuerca M8,
+    ''' Central), but the one of the component named cerrar, which is closed. Returns the messages shown.
+    ''' </summary>
+    Private Shared Function FabricarKits(ByVal idKit As Integer, Optional ByVal cerrar As String = "") As List(Of String)
         Using avisos As New Mensajes, reloj As New Timer With {.Interval = 100}
             AddHandler reloj.Tick, Sub()
                                        For Each d As PREGenerarKitVenta.FrmSeleccionarStock In Application.OpenForms.OfType(Of PREGenerarKitVenta.FrmSeleccionarStock)().ToList()
+                                           If d.Controls.Find("TxtNomMatC", True).Single().Text = cerrar Then
+                                               d.Close()
+                                               Continue For
+                                           End If
                                            Dim fila As DataRow = CType(CType(d.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Select("idMatAlmacen = 1")(0)
                                            fila("Seleccion") = True
                                            fila("Stock_a_Asignar") = "6"
@@ -176,15 +180,35 @@ Public Class HerramientasTests
                                        Next
                                    End Sub
             reloj.Start()
-            Using f As New PREGenerarKitVenta.frmGenerarKitVenta(5095)
+            Using f As New PREGenerarKitVenta.frmGenerarKitVenta(idKit)
                 f.Show()
                 f.Controls.Find("TxTCantidad_K", True).Single().Text = "3"
                 f.Controls.Find("TxTidalmacen", True).Single().Text = "1"
                 CType(f.Controls.Find("TBtnFabricar", True).Single(), Button).PerformClick()
             End Using
-            Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Se han fabricado 3"))
+            Return avisos.Textos
         End Using
+    End Function
+
+    <Fact>
+    Public Sub ElKitSeFabricaConElStockDeSuComponente()
+        mBD.Ejecutar("INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, KitVenta) VALUES (5095, 'Kit tuercas', 1, 1)")
+        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5095, 5095, 1, 'Tuerca M8', 2)")
+        Dim stockTuercas As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1"))
+        Assert.Contains(FabricarKits(5095), Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Se han fabricado 3"))
         Assert.Equal(stockTuercas - 6, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1")))
         Assert.Equal(3.0, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMaterial = 5095 AND idAlmacen = 1")))
+    End Sub
+
+    ''' <summary>The second component's dialog closed: the first one's stock, already taken, is put back.</summary>
+    <Fact>
+    Public Sub UnKitCanceladoDevuelveElStockTomado()
+        mBD.Ejecutar("INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, KitVenta) VALUES (5096, 'Kit tuercas y tornillos', 1, 1)")
+        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5096, 5096, 1, 'Tuerca M8', 2)")
+        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5097, 5096, 2, 'Tornillo M8', 1)")
+        Dim stockTuercas As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1"))
+        Assert.Contains(FabricarKits(5096, "Tornillo M8"), Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Tornillo M8") AndAlso t.Contains("cancelada"))
+        Assert.Equal(stockTuercas, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1")))
+        Assert.Equal(0, CInt(mBD.Valor("SELECT COUNT(*) FROM MatAlmacen WHERE idMaterial = 5096 AND Stock > 0")))
     End Sub
 End Class
