@@ -238,4 +238,22 @@ Public Class TPVTests
         mBD.Ejecutar("UPDATE TPVApeCie SET ApeCie = 1 WHERE idTPVApeCie = 11001")
     End Sub
 
+    ''' <summary>The close takes out what the till holds (its last CantidadCaja) less what is left: 355,64 less 200.</summary>
+    <Fact>
+    Public Sub LaSalidaDeCierreEsLoQueSaleDeLaCaja()
+        mBD.Ejecutar("INSERT INTO TPVDiario (idTPVDiario, Fecha, Hora, idVendedor, Credito, Cheque, Efectivo, Cambio, Tarjeta, Vale, ValeDevolucion, Motivo, CantidadCaja, idAlVenta) " &
+                     "SELECT MAX(idTPVDiario) + 1, '" & Format(Today, "dd/MM/yyyy") & "', '12:00', 11000, 0, 0, 55.64, 0, 0, 0, 0, 'VENTA', 355.64, -1 FROM TPVDiario")
+        EnHiloUI(Sub()
+                     Dim diario As New PRETPV.DiarioCajaTPV("CIERRE", 11000, "Marta Ruiz Sanz")
+                     diario.Show()
+                     Application.DoEvents()
+                     CType(Control(diario, "TBtnCierre"), Button).PerformClick()
+                     Control(diario, "txtCierreSalida").Text = "200"
+                     CType(Control(diario, "btnContinuar"), Button).PerformClick()
+                     diario.Close()
+                 End Sub, "OPERACION REALIZADA")
+        Assert.Equal(-155.64, mBD.Numero("SELECT TOP 1 Efectivo FROM TPVDiario WHERE Motivo = 'SALIDA DE CIERRE' ORDER BY idTPVDiario DESC"), 2)
+        mBD.Ejecutar("UPDATE TPVApeCie SET ApeCie = 1 WHERE idTPVApeCie = 11001")
+    End Sub
+
 End Class
