@@ -392,6 +392,11 @@ Partial Public Class FaVenta_F_General
         CalculoDatosCabecera()
     End Sub
 
+    ' A line saved or dropped: the header totals are rebuilt from the lines, as the order's and the note's forms do.
+    Private Sub btnAceptarLinea_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click, btnCancelar.Click
+        CalculoDatosCabecera()
+    End Sub
+
     Private Sub text_19_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_19.SelectedIndexChanged
         If Me.FormularioCargado Then
             If text_19.SelectedItem IsNot Nothing AndAlso text_19.SelectedItem(0) > 0 Then

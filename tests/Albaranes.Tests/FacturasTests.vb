@@ -119,6 +119,34 @@ Public Class FacturasTests
         Assert.NotEmpty(grupo)
     End Sub
 
+    ''' <summary>
+    ''' A line changed and accepted (btnAceptar) rebuilds the invoice's totals from its lines, on screen and, saved, in the
+    ''' database: Tornillo M8 10 -> 20 at 0,30 and Tuerca M8 20 at 0,50 make 6 + 10 = 16, with 21 % VAT 3,36: 19,36.
+    ''' </summary>
+    <Fact>
+    Public Sub AceptarUnaLineaRecalculaLaCabecera()
+        mBD.Ejecutar("INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, Hora, idTipDiaPago) " &
+                     "VALUES (2500, 'FV02500', '2026-12-15', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 2, 1, 13, 0, 0, 13, 1, 2.73, 0, 0, 0, 0, 15.73, 0, 0, 0, 0, 15.73, 0, '10:00:00', 0)")
+        mBD.Ejecutar("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna) VALUES (2500, 2500, 1, 2, -1, 'Tornillo M8', 10, 0.3, 3, 0, 0, 1, 0.63, 3, -1, 0, 10)")
+        mBD.Ejecutar("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna) VALUES (2501, 2500, 2, 1, -1, 'Tuerca M8', 20, 0.5, 10, 0, 0, 1, 2.1, 10, -1, 0, 20)")
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREFaVenta.FaVenta_F_General, 2500, mBD.Seguridad())
+                     Dim lineas = CType(GetType(PREFormFicha.FormFicha).GetField("dt", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(ficha), DataTable)
+                     ficha.TDBGrid1.Row = lineas.Rows.IndexOf(lineas.Select("idFaVentaLin = 2500")(0))
+                     ficha.MostrarVistaPrevia()
+                     ficha.editarRelacion()
+                     For Each par In {("txtfaventalin_6", "20"), ("txtfaventalin_8", "6"), ("txtfaventalin_13", "6")}
+                         ficha.JTab.TabPages("faventalin").Controls(par.Item1).Text = par.Item2
+                     Next
+                     ficha.btnAceptar.PerformClick()
+                     Assert.Equal({16.0, 3.36, 19.36}, {"text_18", "text_20", "text_25"}.Select(Function(c) Math.Round(CDbl(Caja(ficha, c).Text), 2)).ToArray())
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(16.0, BaseDatosAlbaranes.Numero("SELECT BaseImponible FROM FaVenta WHERE idFaVenta = 2500"))
+        Assert.Equal(19.36, BaseDatosAlbaranes.Numero("SELECT Total FROM FaVenta WHERE idFaVenta = 2500"), 6)
+    End Sub
+
     <Fact>
     Public Sub ComisionDelComercialDelCliente()
         Using avisos As New Mensajes, f As New PREFaVenta.frmComercialComision(2, 2, 1, 2000)
