@@ -394,6 +394,8 @@ CREATE TABLE AlVentaLinNSerie (
     Stockado FLOAT NULL
 )
 GO
+-- A client's anexo made on screen starts with its keys only: it takes no payment method (0) and Contado (CnPago 1),
+-- the terms the documents' client fill joins (067 Financiero.EnlazarFormaCondicionPago) and an invoice copy reads.
 CREATE TABLE CliAnexo (
     idCliAnexo INT NOT NULL PRIMARY KEY,
     idCliente INT NULL,
@@ -404,8 +406,8 @@ CREATE TABLE CliAnexo (
     Notas NVARCHAR(500) NULL,
     idTipEstadoCliente INT NULL,
     idTipIva INT NULL,
-    idTipFormaPago INT NULL,
-    idCnPago INT NULL,
+    idTipFormaPago INT NULL DEFAULT 0,
+    idCnPago INT NULL DEFAULT 1,
     idTipAgruparPreCli INT NULL,
     idTipAgruparPedCli INT NULL,
     idTipAgruparAlbCli INT NULL,

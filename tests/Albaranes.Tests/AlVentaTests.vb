@@ -33,14 +33,20 @@ Public Class AlVentaTests
                  End Sub)
     End Sub
 
+    ''' <summary>A new note's record form, as the list's Nuevo opens it.</summary>
+    Private Function NuevoAlbaran() As PREAlVenta.AlVenta_F_General
+        Dim ficha As New PREAlVenta.AlVenta_F_General
+        ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
+        ficha.CargaFormulario(mBD.Seguridad(), 1)
+        ficha.Show()
+        Application.DoEvents()
+        Return ficha
+    End Function
+
     <Fact>
     Public Sub AlbaranNuevoGrabaCabeceraYLinea()
         EnHiloUI(Sub()
-                     Dim ficha As New PREAlVenta.AlVenta_F_General
-                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
-                     ficha.CargaFormulario(mBD.Seguridad(), 1)
-                     ficha.Show()
-                     Application.DoEvents()
+                     Dim ficha = NuevoAlbaran()
                      Dim id As Integer = ficha.idTabla
                      For Each par In {("text_4", "1"), ("text_5", "Construcciones Lema"), ("text_6", "Construcciones Lema S.L.")}
                          ficha.Controls.Find(par.Item1, True).Single().Text = par.Item2
@@ -64,6 +70,25 @@ Public Class AlVentaTests
                      Assert.Equal(10.0, CDbl(linea("Cantidad")))
                      Assert.Equal(5.5, CDbl(linea("Total")))
                      Assert.Equal(1, CInt(linea("idAlmacen")))
+                 End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A new note takes its client's own VAT type: Talleres Ruiz (General 21 %, with its payment method and terms), and a
+    ''' client whose anexo holds only its keys and VAT type (Reducido 10 %), as the client form's Nuevo makes it.
+    ''' </summary>
+    <Fact>
+    Public Sub UnAlbaranNuevoTomaElIvaDeSuCliente()
+        mBD.Ejecutar("INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, Activo) VALUES (2130, 'Ferreteria Sol', 'Ferreteria Sol S.A.', 1, 1)")
+        mBD.Ejecutar("INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIva) VALUES (2130, 2130, 2)")
+        EnHiloUI(Sub()
+                     Dim ficha = NuevoAlbaran()
+                     For Each par In {(2000, 1), (2130, 2)}
+                         Caja(ficha, "text_4").Text = CStr(par.Item1)
+                         ficha.GetType.GetMethod("EnlazarFormaCondicionPago", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha, Nothing)
+                         Assert.Equal(par.Item2, CInt(CType(Caja(ficha, "text_15"), ComboBox).SelectedValue))
+                     Next
+                     ficha.Close()
                  End Sub)
     End Sub
 
