@@ -454,15 +454,6 @@ CREATE TABLE CliDomicilio (
     Nombre NVARCHAR(100) NULL
 )
 GO
-CREATE TABLE CliVariosNIF (
-    idCliVariosNIF INT NOT NULL PRIMARY KEY,
-    NIF NVARCHAR(20) NULL,
-    idPresupuesto INT NULL,
-    idPedVenta INT NULL,
-    idAlVenta INT NULL,
-    idFaVenta INT NULL
-)
-GO
 CREATE TABLE Empresa (
     idEmpresa INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(200) NULL,
@@ -632,6 +623,17 @@ CREATE TABLE PedVentaLinea (
     idMtrTalla INT NULL,
     idPedCompra INT NULL,
     CantidadInterna FLOAT NULL
+)
+GO
+-- An occasional customer's NIF goes with its document: created after the order's tables, the quote's key
+-- is added with Presupuesto (010_Ventas.sql).
+CREATE TABLE CliVariosNIF (
+    idCliVariosNIF INT NOT NULL PRIMARY KEY,
+    NIF NVARCHAR(20) NULL,
+    idPresupuesto INT NULL,
+    idPedVenta INT NULL REFERENCES PedVenta (idPedVenta) ON DELETE CASCADE,
+    idAlVenta INT NULL REFERENCES AlVenta (idAlVenta) ON DELETE CASCADE,
+    idFaVenta INT NULL REFERENCES FaVenta (idFaVenta) ON DELETE CASCADE
 )
 GO
 CREATE TABLE PreLinea (

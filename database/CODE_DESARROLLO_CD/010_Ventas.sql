@@ -54,6 +54,8 @@ GO
 -- PreLinea is created in 005_Maestros.sql, before its header: its lines go with the quote.
 ALTER TABLE PreLinea ADD FOREIGN KEY (idPresupuesto) REFERENCES Presupuesto (idPresupuesto) ON DELETE CASCADE
 GO
+ALTER TABLE CliVariosNIF ADD FOREIGN KEY (idPresupuesto) REFERENCES Presupuesto (idPresupuesto) ON DELETE CASCADE
+GO
 CREATE TABLE PreAnexo (
     idPreAnexo INT NOT NULL PRIMARY KEY,
     idPresupuesto INT NULL REFERENCES Presupuesto (idPresupuesto) ON DELETE CASCADE,

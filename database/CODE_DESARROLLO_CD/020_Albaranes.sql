@@ -56,7 +56,7 @@ CREATE TABLE FaVentaLinActualizada (
 GO
 CREATE TABLE PerComisionFaVenta (
     idPerComisionFaVenta INT NOT NULL PRIMARY KEY,
-    idFaVentaLinea INT NULL,
+    idFaVentaLinea INT NULL REFERENCES FaVentaLin (idFaVentaLin) ON DELETE CASCADE,
     idPersonal INT NULL,
     desPersonal NVARCHAR(200) NULL,
     ComisionPor FLOAT NULL,

@@ -42,4 +42,20 @@ Public Class EliminarDocumentoTests
         Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM AlVentaLin WHERE idAlVenta = 2110"))
     End Sub
 
+    ''' <summary>What hangs on a document goes with it: a note's occasional-customer NIF, an invoice line's commission.</summary>
+    <Fact>
+    Public Sub BorrarUnDocumentoSeLlevaSuNIFYSusComisiones()
+        mBD.Ejecutar("INSERT INTO AlVenta (idAlVenta, NumOficial, idCliente, idTipEstadoAlVenta) VALUES (2120, 'AV02120', 2000, 0)")
+        mBD.Ejecutar("INSERT INTO CliVariosNIF (idCliVariosNIF, NIF, idAlVenta) VALUES (2120, '33333333P', 2120)")
+        mBD.Ejecutar("INSERT INTO FaVenta (idFaVenta, NumOficial, idCliente) VALUES (2120, 'FV02120', 2000)")
+        mBD.Ejecutar("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Cantidad) VALUES (2120, 2120, 1)")
+        mBD.Ejecutar("INSERT INTO PerComisionFaVenta (idPerComisionFaVenta, idFaVentaLinea, idPersonal, ComisionPor, ComisionEur) VALUES (2120, 2120, 8000, 10, 1)")
+        Using respuestas As New Respuestas
+            Assert.True(New NEGMenuMDI.General().eliminarRelacion("AlVenta", 2120, True, False))
+            Assert.True(New NEGMenuMDI.General().eliminarRelacion("FaVenta", 2120, True, False))
+        End Using
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM CliVariosNIF WHERE idCliVariosNIF = 2120"))
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM PerComisionFaVenta WHERE idPerComisionFaVenta = 2120"))
+    End Sub
+
 End Class
