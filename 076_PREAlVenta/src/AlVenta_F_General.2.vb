@@ -492,12 +492,12 @@ Partial Public Class AlVenta_F_General
 
     ' Como en la factura y el pedido: asignar la línea a proyectos, ver sus números de serie, y la
     ' cantidad calculada en otras unidades (frmUnidades la deja en TMPCantVenta).
-    Private Sub BtnAsignarProyecto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAsignarProyecto.Click
+    Private Sub Btn_Pry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Pry.Click
         Try
             Dim frm As New PREAsignacionProyectos.frmAsignacionProyectos(CInt(idTabla), CInt(idTablaRel), CDbl(txtalventalin_6.Text), tabla, tablaRel, txtalventalin_5.Text)
             frm.ShowDialog()
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "BtnAsignarProyecto_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(ex.Message, "Btn_Pry_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 

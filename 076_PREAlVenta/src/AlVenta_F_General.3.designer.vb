@@ -46,7 +46,6 @@ Partial Class AlVenta_F_General
     Friend WithEvents LabelEx70 As CLPLabel.LabelEx
     Friend WithEvents LabelEx71 As CLPLabel.LabelEx
     Friend WithEvents text_26 As CLPTextBox.TextBoxEx
-    Friend WithEvents BtnAsignarProyecto As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents ShapeContainer3 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
     Friend WithEvents RectangleShape4 As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents txtalventaanexo_11 As CLPTextBox.TextBoxEx
@@ -70,24 +69,18 @@ Partial Class AlVenta_F_General
     ' Botones de la línea que tienen sus gemelos en la factura (092) y el pedido (104).
     Private Sub InitializeComponentBotonesLinea()
         Me.BtnUnidades = New ComponentFactory.Krypton.Toolkit.KryptonButton
-        Me.BtnAsignarProyecto = New ComponentFactory.Krypton.Toolkit.KryptonButton
         Me.Btn_VerNSeries = New ComponentFactory.Krypton.Toolkit.KryptonButton
         Me.BtnUnidades.Location = New System.Drawing.Point(712, 50)
         Me.BtnUnidades.Name = "BtnUnidades"
         Me.BtnUnidades.Size = New System.Drawing.Size(43, 24)
         Me.ToolTip1.SetToolTip(Me.BtnUnidades, "Calculo en otras unidades.")
         Me.BtnUnidades.Values.Text = "Uds."
-        Me.BtnAsignarProyecto.Location = New System.Drawing.Point(712, 150)
-        Me.BtnAsignarProyecto.Name = "BtnAsignarProyecto"
-        Me.BtnAsignarProyecto.Size = New System.Drawing.Size(26, 24)
-        Me.ToolTip1.SetToolTip(Me.BtnAsignarProyecto, "Asignar Proyecto")
-        Me.BtnAsignarProyecto.Values.Text = ""
         Me.Btn_VerNSeries.Location = New System.Drawing.Point(740, 150)
         Me.Btn_VerNSeries.Name = "Btn_VerNSeries"
         Me.Btn_VerNSeries.Size = New System.Drawing.Size(26, 24)
         Me.ToolTip1.SetToolTip(Me.Btn_VerNSeries, "Ver N. Series")
         Me.Btn_VerNSeries.Values.Text = ""
-        Me.UiTabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.BtnUnidades, Me.BtnAsignarProyecto, Me.Btn_VerNSeries})
+        Me.UiTabPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.BtnUnidades, Me.Btn_VerNSeries})
         InitializeComponentFactorTalla()
     End Sub
 

@@ -15,7 +15,7 @@ Partial Public Class AlVentaTests
                                             End Sub
                      ficha.editarRelacion()
                      reloj.Start()
-                     For Each boton In {"BtnAsignarProyecto", "Btn_VerNSeries"}
+                     For Each boton In {"Btn_Pry", "Btn_VerNSeries"}
                          CType(ficha.Controls.Find(boton, True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
                      Next
                      reloj.Dispose()
