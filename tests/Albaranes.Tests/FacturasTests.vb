@@ -147,6 +147,16 @@ Public Class FacturasTests
         Assert.Equal(19.36, BaseDatosAlbaranes.Numero("SELECT Total FROM FaVenta WHERE idFaVenta = 2500"), 6)
     End Sub
 
+    ''' <summary>The client's default bank for a new invoice (067 BuscarBancoPredeterminado): Construcciones Lema's Banco Norte.</summary>
+    <Fact>
+    Public Sub ElBancoPredeterminadoDelCliente()
+        Using avisos As New Mensajes
+            Dim banco As DataRow = New NEGFichas.Financiero().BuscarBancoPredeterminado(1).Rows(0)
+            Assert.Empty(avisos.Textos)
+            Assert.Equal({"1", "Banco Norte"}, {banco(0).ToString, banco(1).ToString})
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ComisionDelComercialDelCliente()
         Using avisos As New Mensajes, f As New PREFaVenta.frmComercialComision(2, 2, 1, 2000)
