@@ -394,6 +394,8 @@ CREATE TABLE AlVentaLinNSerie (
     Stockado FLOAT NULL
 )
 GO
+-- A client's anexo made on screen starts with its keys only: it takes no payment method (0) and Contado (CnPago 1),
+-- the terms the documents' client fill joins (067 Financiero.EnlazarFormaCondicionPago) and an invoice copy reads.
 CREATE TABLE CliAnexo (
     idCliAnexo INT NOT NULL PRIMARY KEY,
     idCliente INT NULL,
@@ -404,8 +406,8 @@ CREATE TABLE CliAnexo (
     Notas NVARCHAR(500) NULL,
     idTipEstadoCliente INT NULL,
     idTipIva INT NULL,
-    idTipFormaPago INT NULL,
-    idCnPago INT NULL,
+    idTipFormaPago INT NULL DEFAULT 0,
+    idCnPago INT NULL DEFAULT 1,
     idTipAgruparPreCli INT NULL,
     idTipAgruparPedCli INT NULL,
     idTipAgruparAlbCli INT NULL,
@@ -450,15 +452,6 @@ CREATE TABLE CliDomicilio (
     idTipDomicilioCliente INT NULL,
     Predeterminado BIT NULL DEFAULT 0,
     Nombre NVARCHAR(100) NULL
-)
-GO
-CREATE TABLE CliVariosNIF (
-    idCliVariosNIF INT NOT NULL PRIMARY KEY,
-    NIF NVARCHAR(20) NULL,
-    idPresupuesto INT NULL,
-    idPedVenta INT NULL,
-    idAlVenta INT NULL,
-    idFaVenta INT NULL
 )
 GO
 CREATE TABLE Empresa (
@@ -630,6 +623,17 @@ CREATE TABLE PedVentaLinea (
     idMtrTalla INT NULL,
     idPedCompra INT NULL,
     CantidadInterna FLOAT NULL
+)
+GO
+-- An occasional customer's NIF goes with its document: created after the order's tables, the quote's key
+-- is added with Presupuesto (010_Ventas.sql).
+CREATE TABLE CliVariosNIF (
+    idCliVariosNIF INT NOT NULL PRIMARY KEY,
+    NIF NVARCHAR(20) NULL,
+    idPresupuesto INT NULL,
+    idPedVenta INT NULL REFERENCES PedVenta (idPedVenta) ON DELETE CASCADE,
+    idAlVenta INT NULL REFERENCES AlVenta (idAlVenta) ON DELETE CASCADE,
+    idFaVenta INT NULL REFERENCES FaVenta (idFaVenta) ON DELETE CASCADE
 )
 GO
 CREATE TABLE PreLinea (
@@ -850,15 +854,14 @@ CREATE TABLE RlMatPro (
 GO
 CREATE TABLE TipBanco (
     idTipBanco INT NOT NULL PRIMARY KEY,
-    desTipBanco NVARCHAR(50) NULL,
-    Entidad NVARCHAR(4) NULL
+    desTipBanco NVARCHAR(50) NULL
 )
 GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (0, '', '')
+INSERT INTO TipBanco (idTipBanco, desTipBanco) VALUES (0, '')
 GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (1, 'Banco Norte', '2100')
+INSERT INTO TipBanco (idTipBanco, desTipBanco) VALUES (1, 'Banco Norte')
 GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (2, 'Caja Sur', '0049')
+INSERT INTO TipBanco (idTipBanco, desTipBanco) VALUES (2, 'Caja Sur')
 GO
 CREATE TABLE TipColor (
     idTipColor INT NOT NULL PRIMARY KEY,
