@@ -378,9 +378,8 @@ Public Class EA_ControlStockSeguridad_T_General
                     RecargEquivPor = 0
 
                 ElseIf dt.Rows(0).Item("RecargEquivPor").ToString <> "0" Then
-                    ' Here Base is multiplied by the remaining factor, not by the percentage. With
-                    ' RecargEquivPor 5.2: 176 * 0.948 = 166.848.
-                    RecargEquivPor = Base * Me.CadenaPorcentApli(dt.Rows(0).Item("RecargEquivPor"))
+                    ' RecargEquivPor 5.2 on Base 176 gives 176 - 176 * 0.948 = 9.152.
+                    RecargEquivPor = Base - (Base * Me.CadenaPorcentApli(dt.Rows(0).Item("RecargEquivPor")))
 
                 End If
 
@@ -396,9 +395,9 @@ Public Class EA_ControlStockSeguridad_T_General
                     RecargFinanPor = Base - (Base * Me.CadenaPorcentApli(dt.Rows(0).Item("RecargFinanPor")))
                 End If
 
-                ' Base already has DescuentoProntoPago taken out, and it is subtracted once more
-                ' here. With the figures above: 176 + 36.96 - 4 + 166.848 + 1.76 = 377.568.
-                Dim TotalGenerado As Double = Format(Base + idTipIva - DescuentoProntoPago + RecargEquivPor + RecargFinanPor, "#.##0,00")
+                ' Base already has DescuentoProntoPago taken out. With the figures above:
+                ' 176 + 36.96 + 9.152 + 1.76 = 223.872.
+                Dim TotalGenerado As Double = Format(Base + idTipIva + RecargEquivPor + RecargFinanPor, "#.##0,00")
 
                 NGSQL.EjecutarSQL("UPDATE PedCompra SET  " & _
                                   " SubTotal= " & NGFicha.FormatoSql(FormatNumber(SubTotalLineas, 2, , , True)) & ", " & _

@@ -257,6 +257,8 @@ Public Class ComprasTests
         Assert.Equal(5.0, CDbl(lineas.Rows(0)("Cantidad")))
         Assert.Equal(4.0, CDbl(lineas.Rows(1)("Cantidad")))
         Assert.StartsWith("PC", lineas.Rows(0)("NumOficial").ToString)
+        ' 0,5 + 28 = 28,5 less 3 %: base 27,645; IVA 21 % 5,81 and surcharge 5,2 % 1,44.
+        Assert.Equal(34.89, CDbl(mBD.Consultar("SELECT Total FROM PedCompra WHERE idPedCompra = (SELECT MAX(idPedCompra) FROM PedCompra WHERE idProveedor = 1)").Rows(0)(0)), 2)
     End Sub
 
     <Fact>
