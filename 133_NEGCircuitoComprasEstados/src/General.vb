@@ -25,13 +25,18 @@ Public Class General
     End Sub
 
     ''' <summary>
-    ''' Las líneas de albarán facturadas en la factura borrada vuelven a pendientes de facturar.
+    ''' Las líneas de albarán facturadas en la factura borrada vuelven a pendientes de facturar, y cada albarán
+    ''' de esas líneas toma el estado de las suyas: 1 si alguna sigue facturada en otra factura, 0 si no.
     ''' </summary>
     Private Sub cambiarEstadoAlCompra(ByVal pidFaCompra As Integer)
         Try
             Conexion.AgregarParametro("idFaCompra", pidFaCompra)
             Conexion.EjecutarSQL("UPDATE AlCompraLin SET idTipEstadoAlCompraLin=0 " &
                                  "WHERE idAlCompraLin IN (SELECT idAlCompraLin FROM FaCompraLin WHERE idFaCompra=@idFaCompra)", ConexionSQLSERVER.tipoAcceso.Normal)
+            Conexion.EjecutarSQL("UPDATE AlCompraCab SET idTipEstadoAlCompraCab=CASE WHEN EXISTS (SELECT idAlCompraLin FROM AlCompraLin " &
+                                 "WHERE AlCompraLin.idAlCompraCab=AlCompraCab.idAlCompraCab AND AlCompraLin.idTipEstadoAlCompraLin<>0) THEN 1 ELSE 0 END " &
+                                 "WHERE idAlCompraCab IN (SELECT AlCompraLin.idAlCompraCab FROM FaCompraLin INNER JOIN AlCompraLin " &
+                                 "ON FaCompraLin.idAlCompraLin=AlCompraLin.idAlCompraLin WHERE FaCompraLin.idFaCompra=@idFaCompra)", ConexionSQLSERVER.tipoAcceso.Normal)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "cambiarEstadoAlCompra", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Finally

@@ -303,6 +303,24 @@ Public Class ComprasTests
         mBD.Ejecutar("DELETE FROM PedCompraLinea WHERE idPedCompraLinea = 90")
     End Sub
 
+    ' Receipt 9095's two lines on invoices 9095 and 9096: deleting one leaves it partly invoiced, deleting both pending.
+    <Fact>
+    Public Sub BorrarUnaFacturaDevuelveSuAlbaranAPendiente()
+        mBD.Ejecutar("INSERT INTO AlCompraCab (idAlCompraCab, NumOficial, idProveedor, idTipEstadoAlCompraCab) VALUES (9095, 'AC09095', 2, 2)")
+        For Each n As Integer In {9095, 9096}
+            mBD.Ejecutar("INSERT INTO AlCompraLin (idAlCompraLin, idAlCompraCab, Cantidad, idTipEstadoAlCompraLin) VALUES (" & n & ", 9095, 1, 1)")
+            mBD.Ejecutar("INSERT INTO FaCompra (idFaCompra, NumOficial, idProveedor) VALUES (" & n & ", 'FC0" & n & "', 2)")
+            mBD.Ejecutar("INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, idAlCompraLin) VALUES (" & n & ", " & n & ", " & n & ")")
+        Next
+        Using avisos As New Mensajes
+            Call New NEGCircuitoComprasEstados.General().borrado(9095, "FaCompra")
+            Assert.Equal(1, CInt(mBD.Consultar("SELECT idTipEstadoAlCompraCab FROM AlCompraCab WHERE idAlCompraCab = 9095").Rows(0)(0)))
+            Call New NEGCircuitoComprasEstados.General().borrado(9096, "FaCompra")
+            Assert.Empty(avisos.Textos)
+        End Using
+        Assert.Equal(0, CInt(mBD.Consultar("SELECT idTipEstadoAlCompraCab FROM AlCompraCab WHERE idAlCompraCab = 9095").Rows(0)(0)))
+    End Sub
+
     <Fact>
     Public Sub OfertasConGanadorPasanAUnPedidoPorProveedorConSuPrecio()
         Using avisos As New Mensajes
