@@ -224,11 +224,11 @@ Public Class Compras
 
             Else
                 ' A header change closes the previous header's totals, starting from the row
-                ' before this one, and then opens a new header.
+                ' before this one, and its state, and then opens a new header.
                 If pnFila > 0 And pdtFilasSeleccionadas.Rows(pnFila - 1)("id" + tablaPrincipalOri) <> idCabOri Then
                     'Recalcular total de la anterior cabecera
                     RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila - 1, "NORMAL")
-                    EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
+                    EstadoCabecera(tablaPrincipalOri, tablaLinOri, pdtFilasSeleccionadas.Rows(pnFila - 1)("id" + tablaPrincipalOri), tablaLinDest)
                     ' Insertar Cabecera
                     If tablaPrincipalOri.ToUpper = "ALCOMPRACAB" And tablaPrincipalDest.ToUpper = "FACOMPRA" Then
                         InsertarCabecerasFaCompra(idCabOri, tablaPrincipalOri, tablaPrincipalDest, vSuFac)
@@ -246,8 +246,7 @@ Public Class Compras
                 End If
             End If
 
-            ' The last row closes the current header. On the IRPF path only DIFERENTE passes the
-            ' row index; the other cases start from row 0.
+            ' The last row closes the current header, with the percentages of its own row.
             If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
                 ' These comparisons are case-sensitive, unlike the ToUpper tests that choose the
                 ' header routine. A table name in another casing gets the FaCompra header but the
@@ -257,7 +256,7 @@ Public Class Compras
                     If Caso = "DIFERENTE" Then
                         RecalcularTotalconIRPF(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila, Caso)
                     Else
-                        RecalcularTotalconIRPF(idCabeceraNuevo, pdtFilasSeleccionadas, 0, "NORMAL")
+                        RecalcularTotalconIRPF(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila, "NORMAL")
                     End If
 
                 Else
@@ -342,6 +341,8 @@ Public Class Compras
             End Select
 
         End If
+        ' Each origin header whose line was carried takes its state; the last call per header counts.
+        EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
 
         ' All rows share one header here, so totals are recalculated once, from row 0, after the
         ' last line is in.
@@ -354,7 +355,6 @@ Public Class Compras
 
                 RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0, "NORMAL")
             End If
-            EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
         End If
 
     End Sub

@@ -261,6 +261,25 @@ Public Class ComprasTests
         Assert.Equal(34.89, CDbl(mBD.Consultar("SELECT Total FROM PedCompra WHERE idPedCompra = (SELECT MAX(idPedCompra) FROM PedCompra WHERE idProveedor = 1)").Rows(0)(0)), 2)
     End Sub
 
+    ' Two receipts of supplier 1 (an invoice each, the second's with its own 10 %) and two of supplier 2 (one invoice).
+    <Fact>
+    Public Sub VariosAlbaranesPasanAFacturaYQuedanFacturados()
+        For Each a In {New Object() {8091, 1, "2026-12-20", 0}, New Object() {8092, 1, "2026-12-21", 10}, New Object() {8093, 2, "2026-12-20", 0}, New Object() {8094, 2, "2026-12-21", 0}}
+            mBD.Ejecutar("INSERT INTO AlCompraCab VALUES (" & a(0) & ", 'AC0" & a(0) & "', '" & a(2) & "', " & a(1) & ", 'P', 'P', 1, 0, NULL, 1, 1, 10, " & a(3) & ", 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4001, 0, 0, '', '" & a(2) & "')")
+            mBD.Ejecutar("INSERT INTO AlCompraLin VALUES (" & a(0) & ", " & a(0) & ", 1, 1, -1, 'Tuerca M8', 50, 0.2, 10, 0, 0, 1, 2.1, 10, NULL, NULL, 0, '', '', 1, 1, 0, 50, NULL, NULL)")
+        Next
+        Using avisos As New Mensajes
+            Using f As New PREEAAlCompraCab.EA_AlCompraCab_T_General
+                f.Show()
+                Marcar(Vista(f), "idAlCompraLin", 8091, 8092, 8093, 8094)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+        Assert.Equal(4, mBD.Consultar("SELECT idAlCompraCab FROM AlCompraCab WHERE idAlCompraCab BETWEEN 8091 AND 8094 AND idTipEstadoAlCompraCab = 2").Rows.Count)
+        Assert.Equal(10.89, CDbl(mBD.Consultar("SELECT FaCompra.Total FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra WHERE FaCompraLin.idAlCompraLin = 8092").Rows(0)(0)), 2)
+    End Sub
+
     <Fact>
     Public Sub LineaDeAlbaranSeReparteEntreProyectosHastaSuCantidad()
         Using avisos As New Mensajes
