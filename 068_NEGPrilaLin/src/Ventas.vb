@@ -183,7 +183,7 @@ Public Class Ventas
                         RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila - 1, "NORMAL")
 
                     End If
-                    EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
+                    EstadoCabecera(tablaPrincipalOri, tablaLinOri, pdtFilasSeleccionadas.Rows(pnFila - 1).Item("id" & tablaPrincipalOri), tablaLinDest)
                 End If
             End If
             If pnFila = 0 Then
@@ -242,6 +242,8 @@ Public Class Ventas
         Else
             InsertarLineas(idCabeceraNuevo, idLinOri, tablaLinOri, tablaPrincipalDest, tablaLinDest)
         End If
+        ' Each source header whose line was carried takes its state; the last call per header counts.
+        EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
 
         ' The last row closes the document. With a single row, both the opening and the closing
         ' run on the same call.
@@ -252,7 +254,6 @@ Public Class Ventas
             Else
                 RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0, "NORMAL")
             End If
-            EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
         End If
     End Sub
 
