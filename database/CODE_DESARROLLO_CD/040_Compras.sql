@@ -42,7 +42,7 @@ CREATE TABLE TipEstadoAlCompraLin (
 GO
 INSERT INTO TipEstadoAlCompraLin VALUES (0, 'Pendiente de facturar')
 GO
-INSERT INTO TipEstadoAlCompraLin VALUES (2, 'Facturada')
+INSERT INTO TipEstadoAlCompraLin VALUES (1, 'Facturada')
 GO
 CREATE TABLE TipEstadoFaCompra (
     idTipEstadoFaCompra INT NOT NULL PRIMARY KEY,
@@ -492,7 +492,7 @@ INSERT INTO PedCompraLinea (idPedCompraLinea, idPedCompra, Orden, idMaterial, id
 GO
 INSERT INTO AlCompraCab VALUES (1, 'AC00001', '2026-12-05', 2, 'Ferreteria Sur', 'Ferreteria Sur S.A.', 1, 2, NULL, 1, 1, 14, 0, 0, 14, 1, 2.94, 0, 0, 0, 0, 16.94, 4001, 0, 0, 'ALB-77', '2026-12-05')
 GO
-INSERT INTO AlCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 2, 2, '', '', 1, 1, 0, 2, NULL, NULL)
+INSERT INTO AlCompraLin VALUES (1, 1, 1, 3, -1, 'Llave inglesa', 2, 7, 14, 0, 0, 1, 2.94, 14, NULL, 2, 1, '', '', 1, 1, 0, 2, NULL, NULL)
 GO
 INSERT INTO AlCompraCab VALUES (2, 'AC00002', '2026-12-07', 1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 0, NULL, 1, 1, 2, 0, 0, 2, 1, 0.42, 0, 0, 0, 0, 2.42, 4001, 0, 0, 'N-15', '2026-12-07')
 GO
