@@ -177,7 +177,7 @@ Public Class Ventas
                     ' FaCompra). Only these delivery-note-to-invoice pairs take the IRPF total.
                     If tablaPrincipalOri = "AlVenta" And tablaPrincipalDest = "FaVenta" _
                         Or tablaPrincipalOri = "AlCompraCab" And tablaPrincipalDest = "FaCompra" Then
-                        RecalcularTotalconIRPF(idCabeceraNuevo, pdtFilasSeleccionadas, 0, "NORMAL")
+                        RecalcularTotalconIRPF(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila - 1, "NORMAL")
 
                     Else
                         RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila - 1, "NORMAL")
@@ -212,7 +212,7 @@ Public Class Ventas
                 If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
                     If tablaPrincipalOri = "AlVenta" And tablaPrincipalDest = "FaVenta" _
                         Or tablaPrincipalOri = "AlCompraCab" And tablaPrincipalDest = "FaCompra" Then
-                        RecalcularTotalconIRPF(idCabeceraNuevo, pdtFilasSeleccionadas, 0, "NORMAL")
+                        RecalcularTotalconIRPF(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila, "NORMAL")
 
                     Else
                         RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0, "NORMAL")

@@ -36,12 +36,13 @@ Public Class FacturarAlbaranesTests
         Assert.Equal(BaseDatosAlbaranes.Numero("SELECT idFaVentaLin FROM FaVentaLin WHERE idAlVentaLin = 3"), BaseDatosAlbaranes.Numero("SELECT idFaVentaLin FROM RlPryPre WHERE idRlPryPre = 2000"))
     End Sub
 
-    ' Two notes of client 2001 (an invoice each) and two of client 2000 (one invoice): all four end Facturado.
+    ' Two notes of client 2001 (an invoice each, the second's with its own 10 %) and two of client 2000 (one invoice):
+    ' all four end Facturado.
     <Fact>
     Public Sub VariosAlbaranesDeUnClientePasanAFacturaYQuedanFacturados()
-        For Each a In {New Object() {8101, 2001, "2026-12-20"}, New Object() {8102, 2001, "2026-12-21"}, New Object() {8103, 2000, "2026-12-20"}, New Object() {8104, 2000, "2026-12-21"}}
+        For Each a In {New Object() {8101, 2001, "2026-12-20", 0}, New Object() {8102, 2001, "2026-12-21", 10}, New Object() {8103, 2000, "2026-12-20", 0}, New Object() {8104, 2000, "2026-12-21", 0}}
             BaseDatosAlbaranes.Ejecutar(BaseDatosAlbaranes.Datos, "INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoAlVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur, Hora) " &
-                                        "VALUES (" & a(0) & ", 'AV0" & a(0) & "', '" & a(2) & "', " & a(1) & ", 'C', 'C', 0, 1, 1, 10, 0, 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 2000, 0, 0, '10:00:00')")
+                                        "VALUES (" & a(0) & ", 'AV0" & a(0) & "', '" & a(2) & "', " & a(1) & ", 'C', 'C', 0, 1, 1, 10, " & a(3) & ", 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 2000, 0, 0, '10:00:00')")
             BaseDatosAlbaranes.Ejecutar(BaseDatosAlbaranes.Datos, "INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoAlVentaLin, idAlmacen, idTipEstadoStock, CantidadInterna) " &
                                         "VALUES (" & a(0) & ", " & a(0) & ", 1, 1, -1, 'Tuerca M8', 20, 0.5, 10, 0, 0, 1, 2.1, 10, 0, 1, 0, 20)")
         Next
@@ -57,6 +58,7 @@ Public Class FacturarAlbaranesTests
             Assert.Empty(avisos.Textos)
         End Using
         Assert.Equal(4.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM AlVenta WHERE idAlVenta BETWEEN 8101 AND 8104 AND idTipEstadoAlVenta = 2"))
+        Assert.Equal(10.89, BaseDatosAlbaranes.Numero("SELECT FaVenta.Total FROM FaVentaLin INNER JOIN FaVenta ON FaVentaLin.idFaVenta = FaVenta.idFaVenta WHERE FaVentaLin.idAlVentaLin = 8102"), 2)
     End Sub
 
 End Class
