@@ -257,6 +257,27 @@ Public Class ComprasTests
         Assert.Equal(5.0, CDbl(lineas.Rows(0)("Cantidad")))
         Assert.Equal(4.0, CDbl(lineas.Rows(1)("Cantidad")))
         Assert.StartsWith("PC", lineas.Rows(0)("NumOficial").ToString)
+        ' 0,5 + 28 = 28,5 less 3 %: base 27,645; IVA 21 % 5,81 and surcharge 5,2 % 1,44.
+        Assert.Equal(34.89, CDbl(mBD.Consultar("SELECT Total FROM PedCompra WHERE idPedCompra = (SELECT MAX(idPedCompra) FROM PedCompra WHERE idProveedor = 1)").Rows(0)(0)), 2)
+    End Sub
+
+    ' Two receipts of supplier 1 (an invoice each, the second's with its own 10 %) and two of supplier 2 (one invoice).
+    <Fact>
+    Public Sub VariosAlbaranesPasanAFacturaYQuedanFacturados()
+        For Each a In {New Object() {8091, 1, "2026-12-20", 0}, New Object() {8092, 1, "2026-12-21", 10}, New Object() {8093, 2, "2026-12-20", 0}, New Object() {8094, 2, "2026-12-21", 0}}
+            mBD.Ejecutar("INSERT INTO AlCompraCab VALUES (" & a(0) & ", 'AC0" & a(0) & "', '" & a(2) & "', " & a(1) & ", 'P', 'P', 1, 0, NULL, 1, 1, 10, " & a(3) & ", 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4001, 0, 0, '', '" & a(2) & "')")
+            mBD.Ejecutar("INSERT INTO AlCompraLin VALUES (" & a(0) & ", " & a(0) & ", 1, 1, -1, 'Tuerca M8', 50, 0.2, 10, 0, 0, 1, 2.1, 10, NULL, NULL, 0, '', '', 1, 1, 0, 50, NULL, NULL)")
+        Next
+        Using avisos As New Mensajes
+            Using f As New PREEAAlCompraCab.EA_AlCompraCab_T_General
+                f.Show()
+                Marcar(Vista(f), "idAlCompraLin", 8091, 8092, 8093, 8094)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.Empty(avisos.Textos)
+        End Using
+        Assert.Equal(4, mBD.Consultar("SELECT idAlCompraCab FROM AlCompraCab WHERE idAlCompraCab BETWEEN 8091 AND 8094 AND idTipEstadoAlCompraCab = 2").Rows.Count)
+        Assert.Equal(10.89, CDbl(mBD.Consultar("SELECT FaCompra.Total FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra WHERE FaCompraLin.idAlCompraLin = 8092").Rows(0)(0)), 2)
     End Sub
 
     <Fact>
@@ -299,6 +320,24 @@ Public Class ComprasTests
         Assert.Equal(0, CInt(lin("idTipEstadoPedCompraLinea")))
         Assert.Equal(0, CInt(mBD.Consultar("SELECT idTipEstadoPedCompra FROM PedCompra WHERE idPedCompra = 90").Rows(0)(0)))
         mBD.Ejecutar("DELETE FROM PedCompraLinea WHERE idPedCompraLinea = 90")
+    End Sub
+
+    ' Receipt 9095's two lines on invoices 9095 and 9096: deleting one leaves it partly invoiced, deleting both pending.
+    <Fact>
+    Public Sub BorrarUnaFacturaDevuelveSuAlbaranAPendiente()
+        mBD.Ejecutar("INSERT INTO AlCompraCab (idAlCompraCab, NumOficial, idProveedor, idTipEstadoAlCompraCab) VALUES (9095, 'AC09095', 2, 2)")
+        For Each n As Integer In {9095, 9096}
+            mBD.Ejecutar("INSERT INTO AlCompraLin (idAlCompraLin, idAlCompraCab, Cantidad, idTipEstadoAlCompraLin) VALUES (" & n & ", 9095, 1, 1)")
+            mBD.Ejecutar("INSERT INTO FaCompra (idFaCompra, NumOficial, idProveedor) VALUES (" & n & ", 'FC0" & n & "', 2)")
+            mBD.Ejecutar("INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, idAlCompraLin) VALUES (" & n & ", " & n & ", " & n & ")")
+        Next
+        Using avisos As New Mensajes
+            Call New NEGCircuitoComprasEstados.General().borrado(9095, "FaCompra")
+            Assert.Equal(1, CInt(mBD.Consultar("SELECT idTipEstadoAlCompraCab FROM AlCompraCab WHERE idAlCompraCab = 9095").Rows(0)(0)))
+            Call New NEGCircuitoComprasEstados.General().borrado(9096, "FaCompra")
+            Assert.Empty(avisos.Textos)
+        End Using
+        Assert.Equal(0, CInt(mBD.Consultar("SELECT idTipEstadoAlCompraCab FROM AlCompraCab WHERE idAlCompraCab = 9095").Rows(0)(0)))
     End Sub
 
     <Fact>
