@@ -858,7 +858,7 @@ Public Class Financiero
             If pidCliente.ToString <> "" Then
                 itblResultado = New DataTable
                 CadenaSQL = " SELECT  CliBanco.idCliBanco, TipBanco.DesTipBanco ," & _
-                            "           Entidad + ' ' + ' ' + Sucursal + ' ' + ' ' + DC + ' ' + Cuenta AS Cuenta " & _
+                            "           CliBanco.Entidad + ' ' + ' ' + Sucursal + ' ' + ' ' + DC + ' ' + Cuenta AS Cuenta " & _
                             " FROM    CliBanco LEFT OUTER JOIN         " & _
                             " TipBanco ON CliBanco.idTipBanco = TipBanco.idTipBanco " & _
                             " WHERE   (CliBanco.idCliente = " & pidCliente & " ) AND (CliBanco.Predeterminado = 1) "

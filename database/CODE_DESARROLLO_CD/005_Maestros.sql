@@ -854,14 +854,15 @@ CREATE TABLE RlMatPro (
 GO
 CREATE TABLE TipBanco (
     idTipBanco INT NOT NULL PRIMARY KEY,
-    desTipBanco NVARCHAR(50) NULL
+    desTipBanco NVARCHAR(50) NULL,
+    Entidad NVARCHAR(4) NULL
 )
 GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco) VALUES (0, '')
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (0, '', '')
 GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco) VALUES (1, 'Banco Norte')
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (1, 'Banco Norte', '2100')
 GO
-INSERT INTO TipBanco (idTipBanco, desTipBanco) VALUES (2, 'Caja Sur')
+INSERT INTO TipBanco (idTipBanco, desTipBanco, Entidad) VALUES (2, 'Caja Sur', '0049')
 GO
 CREATE TABLE TipColor (
     idTipColor INT NOT NULL PRIMARY KEY,
