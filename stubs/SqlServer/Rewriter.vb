@@ -461,6 +461,8 @@ Class Rewriter
             For Each fila In valores.RowValues
                 For Each v In fila.ColumnValues
                     If TypeOf v Is StringLiteral AndAlso RegularExpressions.Regex.IsMatch(DirectCast(v, StringLiteral).Value, "^\s*\d{1,2}:\d{2}(:\d{2}(\.\d{1,3})?)?\s*$") Then Replace(v, "ROW(" & Emit(v) & ")::tsql.hora")
+                    ' '' as SQL Server converts it: 0 for a number or bit, 1900-01-01 for a date, '' for text
+                    If TypeOf v Is StringLiteral AndAlso DirectCast(v, StringLiteral).Value.Trim() = "" Then Replace(v, "ROW(" & Emit(v) & ")::tsql.blanco")
                 Next
             Next
         End If

@@ -37,6 +37,25 @@ DO $$ BEGIN
   END IF;
 END $$;
 
+-- '' in INSERT ... VALUES: 0 for numbers and bit, 1900-01-01 for dates, the text itself for text (and bytea, as
+-- before); decimal/numeric fails as in SQL Server (8114), uuid as for any other text
+DO $$ BEGIN
+  IF NOT EXISTS (SELECT 1 FROM pg_type t JOIN pg_namespace n ON n.oid = t.typnamespace WHERE n.nspname = 'tsql' AND t.typname = 'blanco') THEN
+    CREATE TYPE tsql.blanco AS (t text); END IF;
+END $$;
+DO $$ DECLARE c record; BEGIN
+  FOR c IN SELECT * FROM (VALUES ('integer', '0'), ('bigint', '0'), ('smallint', '0'), ('boolean', 'false'),
+      ('double precision', '0'), ('real', '0'), ('numeric', '($1).t::numeric'), ('timestamp', $v$'1900-01-01'$v$),
+      ('date', $v$'1900-01-01'$v$), ('time', $v$'00:00'$v$), ('text', '($1).t'), ('varchar', '($1).t'),
+      ('bpchar', '($1).t'), ('uuid', '($1).t::uuid'), ('bytea', '($1).t::bytea')) AS v(ty, expr) LOOP
+    EXECUTE format('CREATE OR REPLACE FUNCTION tsql.blanco_%s(tsql.blanco) RETURNS %s LANGUAGE sql IMMUTABLE AS %L',
+        replace(c.ty, ' ', '_'), c.ty, 'SELECT (' || c.expr || ')::' || c.ty);
+    IF NOT EXISTS (SELECT 1 FROM pg_cast WHERE castsource = 'tsql.blanco'::regtype AND casttarget = c.ty::regtype) THEN
+      EXECUTE format('CREATE CAST (tsql.blanco AS %s) WITH FUNCTION tsql.blanco_%s(tsql.blanco) AS ASSIGNMENT', c.ty, replace(c.ty, ' ', '_'));
+    END IF;
+  END LOOP;
+END $$;
+
 -- + on strings
 CREATE OR REPLACE FUNCTION tsql.concat_plus(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT $1 || $2';
 DO $$ BEGIN

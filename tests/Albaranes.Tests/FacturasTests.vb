@@ -43,6 +43,18 @@ Public Class FacturasTests
         Assert.Equal(2.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin WHERE idFaVenta = " & copia))
     End Sub
 
+    ''' <summary>FV-0001 has no discount nor surcharges (NULL): the copy writes them as '', which SQL Server takes as 0.</summary>
+    <Fact>
+    Public Sub CopiarFacturaSinDescuentoLosDejaACero()
+        Using respuestas As New Respuestas
+            Utilidad(3001, "ICopiarFactura")
+            Assert.Single(respuestas.Textos)
+        End Using
+        Dim copia = BaseDatosAlbaranes.Numero("SELECT MAX(idFaVenta) FROM FaVenta")
+        Assert.Equal(1000.0, BaseDatosAlbaranes.Numero("SELECT BaseImponible FROM FaVenta WHERE idFaVenta = " & copia))
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT DescPor + RecargEquivPor + IRPFEur FROM FaVenta WHERE idFaVenta = " & copia))
+    End Sub
+
     <Fact>
     Public Sub LaCopiaParaOtroClienteTomaSuDomicilioDeFacturacion()
         Using respuestas As New Respuestas, lista As New PREFaVenta.FaVenta_T_General
