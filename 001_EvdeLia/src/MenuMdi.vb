@@ -163,7 +163,13 @@ Public Class MenuMdi
                                     CrearFormularioFicha(e.Item.Name, "F")
                                 End If
                             Case "SIMPLE"
-                                CrearFormularioFicha(e.Item.Name, "S")
+                                ' A simple record form built in its part is no FormFicha, which the part's route of
+                                ' FINANCIERO casts to: it opens as the top bar's Nuevo and Modificar open it.
+                                If GetType(MenuMdi).Assembly.GetType(My.Application.Info.AssemblyName & "." & NEGGeneral.DameNombres(frmTabla.Name, Global.NEGGeneral.General.tipNombre.objeto)) Is Nothing Then
+                                    abrirFicha(e.Item.Name = "PNuevo")
+                                Else
+                                    CrearFormularioFicha(e.Item.Name, "S")
+                                End If
 
                         End Select
 

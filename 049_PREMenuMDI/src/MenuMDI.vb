@@ -1108,7 +1108,7 @@ Partial Public Class MenuMDI
     End Sub
 
     ' Nuevo / Modificar: la lista activa abre su ficha, con el estado que pide el botón.
-    Private Sub abrirFicha(ByVal pNuevo As Boolean)
+    Protected Sub abrirFicha(ByVal pNuevo As Boolean)
         Dim lista As PREFormTablaAdvGrid.frmTabla = TryCast(Me.ActiveMdiChild, PREFormTablaAdvGrid.frmTabla)
         If IsNothing(lista) Then Exit Sub
         pInfo = lista.GetType.GetProperty("estadoFicha")
