@@ -33,7 +33,7 @@ INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipo
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (5015, 'matudmedidaab', 'Uds. de Medida A/B', '/RECURSOS/IMAGENES/cabecera.png', 4, 5000, 15, 3, NULL, NULL, 0)
 GO
-INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (5020, 'opMtrTipo_T_General', 'Tipos de material', '/RECURSOS/IMAGENES/cabecera.png', 7, 4, 2, 2, 'PREMtrTipo', 1, 0)
+INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (5020, 'opMtrTipo_T_General', 'Tipos de material', '/RECURSOS/IMAGENES/cabecera.png', 5, 4, 2, 2, 'PREMtrTipo', 1, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (5021, 'mtrfamilia', 'Familias', '/RECURSOS/IMAGENES/cabecera.png', 4, 5020, 1, 3, NULL, NULL, 0)
 GO
