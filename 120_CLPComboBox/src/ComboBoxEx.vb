@@ -267,6 +267,9 @@ Public Class ComboBoxEx
             End Select
         End If
         MyBase.OnKeyPress(e)
+        ' Escape e Intro no cambian el texto y, como en .NET Framework, dejan elegido lo que estaba. La caja de texto del
+        ' ComboBox de Mono quita la selección con cualquier tecla y deja el texto: el login leía un SelectedItem vacío.
+        If e.KeyChar = ChrW(Keys.Escape) OrElse e.KeyChar = ChrW(Keys.Enter) Then e.Handled = True
     End Sub
 
     ''' <summary>Un combo que solo admite valores de la lista se queda vacío si lo escrito no está en ella.</summary>

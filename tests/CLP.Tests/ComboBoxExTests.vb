@@ -29,4 +29,32 @@ Public Class ComboBoxExTests
         End Using
     End Sub
 
+    ' The login's company list (098 cmbBBDD): Escape or Enter typed in it keep the company picked, whose SelectedItem
+    ' Aceptar reads. Mono's combo text box dropped the pick on any key and left the text.
+    <Fact>
+    Public Sub EscapeEIntroDejanElegidoLoQueEstaba()
+        Dim bases As New DataTable
+        bases.Columns.Add("idCfgBBDD", GetType(Integer))
+        bases.Columns.Add("Descripcion", GetType(String))
+        bases.Rows.Add(1, "Desarrollo")
+        bases.Rows.Add(2, "Tienda 2")
+        Dim combo As New CLPComboBox.ComboBoxEx
+        Using f As New Form
+            f.Controls.Add(combo)
+            f.Show()
+            combo.DisplayMember = "Descripcion"
+            combo.ValueMember = "idCfgBBDD"
+            combo.DataSource = bases
+            combo.SelectedIndex = 1
+            ' The key as the user types it: a WM_CHAR to the focused combo, which hands it on to its text box.
+            Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            For Each tecla As Keys In {Keys.Escape, Keys.Enter}
+                wndProc.Invoke(combo, New Object() {Message.Create(combo.Handle, &H102, New IntPtr(tecla), IntPtr.Zero)})
+                Assert.Equal(1, combo.SelectedIndex)
+                Assert.NotNull(combo.SelectedItem)
+                Assert.Equal("Tienda 2", combo.Text)
+            Next
+        End Using
+    End Sub
+
 End Class
