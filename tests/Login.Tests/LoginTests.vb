@@ -72,4 +72,27 @@ Public Class LoginTests
                   End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The main window's second bar (krBotonesMDI) on lists whose record form is built in their part: Nuevo opens it on a
+    ''' new record, as the top bar's Nuevo does (Parametros, a SIMPLE entry of 006; Tipos de material, an entry of 025).
+    ''' </summary>
+    <Theory>
+    <InlineData("opCfgParametro_T_General", "PREParametros.CfgParametro_F_General")>
+    <InlineData("opMtrTipo_T_General", "PREMtrTipo.MtrTipo_F_General")>
+    Public Sub LaSegundaBarraAbreLaFichaDeSuParte(ByVal lista As String, ByVal ficha As String)
+        Using avisos As New Mensajes
+            ConElMenu(Sub(login, menu)
+                          Dim enlace = menu.NavBar.Groups.Cast(Of DevExpress.XtraNavBar.NavBarGroup).SelectMany(Function(g) g.ItemLinks.Cast(Of DevExpress.XtraNavBar.NavBarItemLink)).First(Function(l) l.ItemName = lista)
+                          menu.NavBar.PerformLinkClick(enlace)
+                          Application.DoEvents()
+                          menu.krBotonesMDI.SelectedPage = menu.krBotonesMDI.Pages("PNuevo")
+                          Application.DoEvents()
+                          Dim abierta As Object = menu.MdiChildren.FirstOrDefault(Function(f) f.GetType.FullName = ficha)
+                          Assert.NotNull(abierta)
+                          Assert.Equal(1, CInt(abierta.estadoPrincipal))
+                      End Sub)
+            Assert.Empty(avisos.Textos)
+        End Using
+    End Sub
+
 End Class
