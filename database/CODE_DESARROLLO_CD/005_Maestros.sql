@@ -191,11 +191,11 @@ CREATE TABLE MatAnexo (
     EnAlmacen BIT NULL DEFAULT 0
 )
 GO
-INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen, idTipUniMedInt, idTipUniMedCom, idTipUniMedVen) VALUES (1, 1, 1, 1, 50, 0.01, 0.009, 0.5, 1, NULL, 0.2, 1, 0.2, '01/12/2026', NULL, 1, NULL, 0.605, 0.2, 0, 1, 1, 1, 1, 1)
+INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen, idTipUniMedInt, idTipUniMedCom, idTipUniMedVen) VALUES (1, 1, 1, 1, 62, 0.01, 0.009, 0.5, 1, NULL, 0.2, 1, 0.2, '01/12/2026', NULL, 1, NULL, 0.605, 0.2, 0, 1, 1, 1, 1, 1)
 GO
 INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen, idTipUniMedInt, idTipUniMedCom, idTipUniMedVen) VALUES (2, 2, 1, 1, 5, 0.012, 0.011, 0.3, 1, NULL, 0.1, 1, 0.1, '01/12/2026', NULL, 1, NULL, 0.363, 0.1, 0, 1, 1, 1, 1, 1)
 GO
-INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen, idTipUniMedInt, idTipUniMedCom, idTipUniMedVen) VALUES (3, 3, 2, 2, 4, 0.4, 0.38, 12, 1, NULL, 7, 2, 7, '02/12/2026', NULL, 3, NULL, 14.52, 7, 0, 1, 1, 1, 1, 1)
+INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen, idTipUniMedInt, idTipUniMedCom, idTipUniMedVen) VALUES (3, 3, 2, 2, 5, 0.4, 0.38, 12, 1, NULL, 7, 2, 7, '02/12/2026', NULL, 3, NULL, 14.52, 7, 0, 1, 1, 1, 1, 1)
 GO
 CREATE TABLE PryGestion (
     idPryGestion INT NOT NULL PRIMARY KEY,
