@@ -211,4 +211,41 @@ Public Class HerramientasTests
         Assert.Equal(stockTuercas, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1")))
         Assert.Equal(0, CInt(mBD.Valor("SELECT COUNT(*) FROM MatAlmacen WHERE idMaterial = 5096 AND Stock > 0")))
     End Sub
+
+    ''' <summary>
+    ''' A component held in one warehouse: its only row ticked, the quantity typed in its cell and Continuar clicked,
+    ''' with no other row to move to. Leaving the grid validates the row, so the quantity is assigned.
+    ''' </summary>
+    <Fact>
+    Public Sub ElComponenteDeUnSoloAlmacenSeAsignaAlPulsarContinuar()
+        mBD.Ejecutar("INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, KitVenta) VALUES (5098, 'Kit tornillos', 1, 1)")
+        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5098, 5098, 2, 'Tornillo M8', 1)")
+        Dim stockTornillos As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 2"))
+        Using avisos As New Mensajes, reloj As New Timer With {.Interval = 100}
+            AddHandler reloj.Tick, Sub()
+                                       For Each d As PREGenerarKitVenta.FrmSeleccionarStock In Application.OpenForms.OfType(Of PREGenerarKitVenta.FrmSeleccionarStock)().Where(Function(x) x.Visible).ToList()
+                                           Dim gc = CType(d.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl)
+                                           Dim rejilla As DataGridView = gc.InnerGrid
+                                           Dim boton = CType(d.Controls.Find("TBtnContinuar", True).Single(), Button)
+                                           rejilla.Focus()
+                                           CType(gc.MainView, DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "Seleccion", True)
+                                           rejilla.CurrentCell = rejilla.Rows(0).Cells.Cast(Of DataGridViewCell).Single(Function(c) c.OwningColumn.DataPropertyName = "Stock_a_Asignar")
+                                           rejilla.BeginEdit(True)
+                                           rejilla.EditingControl.Text = "2"
+                                           boton.Focus()
+                                           boton.PerformClick()
+                                           If d.Visible Then d.Close()
+                                       Next
+                                   End Sub
+            reloj.Start()
+            Using f As New PREGenerarKitVenta.frmGenerarKitVenta(5098)
+                f.Show()
+                f.Controls.Find("TxTCantidad_K", True).Single().Text = "2"
+                f.Controls.Find("TxTidalmacen", True).Single().Text = "1"
+                CType(f.Controls.Find("TBtnFabricar", True).Single(), Button).PerformClick()
+            End Using
+            Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Se han fabricado 2"))
+        End Using
+        Assert.Equal(stockTornillos - 2, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 2")))
+    End Sub
 End Class

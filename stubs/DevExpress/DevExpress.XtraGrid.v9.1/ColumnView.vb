@@ -136,6 +136,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler _dgv.MouseUp, AddressOf Dgv_MouseUp
             AddHandler _dgv.GotFocus, AddressOf Dgv_GotFocus
             AddHandler _dgv.LostFocus, AddressOf Dgv_LostFocus
+            AddHandler _dgv.Validating, AddressOf Dgv_Validating
             AddHandler _dgv.Sorted, AddressOf Dgv_Sorted
             SetDataSource(grid.DataSource)
         End Sub
@@ -164,6 +165,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             RemoveHandler _dgv.MouseUp, AddressOf Dgv_MouseUp
             RemoveHandler _dgv.GotFocus, AddressOf Dgv_GotFocus
             RemoveHandler _dgv.LostFocus, AddressOf Dgv_LostFocus
+            RemoveHandler _dgv.Validating, AddressOf Dgv_Validating
             RemoveHandler _dgv.Sorted, AddressOf Dgv_Sorted
             UnhookCurrency()
             _dgv = Nothing
@@ -1412,6 +1414,19 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Dgv_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
             RaiseEvent LostFocus(Me, e)
+        End Sub
+
+        ''' <summary>
+        ''' The focus goes to a control outside the grid (not to its own cell editor): the edited row is validated and
+        ''' saved, as the view does when the user clicks outside it; a row ValidateRow refuses keeps the focus. Mono also
+        ''' validates the grid when a form is shown or activated (the focus passes through the grid control on its way
+        ''' back to the grid), so a new row nothing was typed in is left as it is (the point of sale's next line).
+        ''' </summary>
+        Private Sub Dgv_Validating(ByVal sender As Object, ByVal e As CancelEventArgs)
+            If _quiet > 0 Then Return
+            Dim rv As DataRowView = GetRowView(FocusedRowHandle)
+            If rv IsNot Nothing AndAlso rv.IsNew AndAlso _editedRow IsNot rv.Row Then Return
+            If Not UpdateCurrentRow() Then e.Cancel = True
         End Sub
 
         ''' <summary>Focuses the clicked row before a cell button raises its editor's ButtonClick.</summary>
