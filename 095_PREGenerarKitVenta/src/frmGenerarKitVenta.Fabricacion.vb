@@ -90,28 +90,8 @@ Partial Public Class frmGenerarKitVenta
             Else
                 Insert_MatAlmacen(idMat, idAlmacen, 0, 0, 0, 0, 0, 0, 0, cantKits)
             End If
-            con.EjecutarSQL("UPDATE MatAnexo SET StockActual = (SELECT SUM(Stock) FROM MatAlmacen WHERE idMaterial = @idMaterial) WHERE idMaterial = @idMaterial")
-
             ' Movement history of the kit, as FrmSeleccionarStock writes it for each component.
-            Dim idHis As Integer = NGFicha.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.usuario)
-            Dim idHisLin As Integer = NGFicha.CalcularIdMaximo("HisMovMatLinea", NEGGeneral.General.tipoAcceso.usuario)
-            Dim obs As String = "KIT DE VENTA " & TxtRefKit.Text & " - FABRICACION"
-            Dim his As New DATConSQLServer.ConexionSQLSERVER
-            his.AgregarParametro("idHisMovMat", idHis)
-            his.AgregarParametro("Fecha", Format(Now.Date, "dd/MM/yyyy"))
-            his.AgregarParametro("Hora", FormatDateTime(Now, DateFormat.ShortTime))
-            his.AgregarParametro("idPersonal", idUsuario)
-            his.AgregarParametro("Observaciones", obs)
-            his.EjecutarSQL("INSERT INTO HisMovMat (idHisMovMat, Fecha, Hora, idTipRegulacion, idAlVenta, idAlCompra, idPersonal, Observaciones, NumOficial) " & _
-                            "VALUES (@idHisMovMat, @Fecha, @Hora, 0, -1, -1, @idPersonal, @Observaciones, '')")
-            his.AgregarParametro("idHisMovMatLinea", idHisLin)
-            his.AgregarParametro("idMaterial", idMat)
-            his.AgregarParametro("idAlmacen", idAlmacen)
-            his.AgregarParametro("StockAnterior", stockAnterior)
-            his.AgregarParametro("StockActual", stockAnterior + cantKits)
-            his.AgregarParametro("CantidadDesviacion", cantKits)
-            his.EjecutarSQL("INSERT INTO HisMovMatLinea (idHisMovMatLinea, idHisMovMat, idMaterial, idAlmacen, StockAnterior, StockActual, CantidadDesviacion, Observaciones) " & _
-                            "VALUES (@idHisMovMatLinea, @idHisMovMat, @idMaterial, @idAlmacen, @StockAnterior, @StockActual, @CantidadDesviacion, @Observaciones)")
+            AnotarMovimiento(idMat, idAlmacen, stockAnterior, stockAnterior + cantKits, "KIT DE VENTA " & TxtRefKit.Text & " - FABRICACION")
 
             MessageBox.Show("Se han fabricado " & cantKits & " kits de " & NombreKitVenta.Text & ".", "Fabricar Kits", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Close()
@@ -140,28 +120,36 @@ Partial Public Class frmGenerarKitVenta
                 If Math.Abs(antes - ahora) > 0.0001 Then
                     con.AgregarParametro("Stock", antes)
                     con.EjecutarSQL("UPDATE MatAlmacen SET Stock = @Stock WHERE idMatAlmacen = @idMatAlmacen")
-                    Dim his As New DATConSQLServer.ConexionSQLSERVER
-                    his.AgregarParametro("idMaterial", fila("idMaterial"))
-                    his.EjecutarSQL("UPDATE MatAnexo SET StockActual = (SELECT SUM(Stock) FROM MatAlmacen WHERE idMaterial = @idMaterial) WHERE idMaterial = @idMaterial")
-                    Dim idHis As Integer = NGFicha.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.usuario)
-                    Dim idHisLin As Integer = NGFicha.CalcularIdMaximo("HisMovMatLinea", NEGGeneral.General.tipoAcceso.usuario)
-                    his.AgregarParametro("idHisMovMat", idHis)
-                    his.AgregarParametro("Fecha", Format(Now.Date, "dd/MM/yyyy"))
-                    his.AgregarParametro("Hora", FormatDateTime(Now, DateFormat.ShortTime))
-                    his.AgregarParametro("idPersonal", idUsuario)
-                    his.AgregarParametro("Observaciones", "KIT DE VENTA " & TxtRefKit.Text & " - FABRICACION CANCELADA")
-                    his.EjecutarSQL("INSERT INTO HisMovMat (idHisMovMat, Fecha, Hora, idTipRegulacion, idAlVenta, idAlCompra, idPersonal, Observaciones, NumOficial) " & _
-                                    "VALUES (@idHisMovMat, @Fecha, @Hora, 0, -1, -1, @idPersonal, @Observaciones, '')")
-                    his.AgregarParametro("idHisMovMatLinea", idHisLin)
-                    his.AgregarParametro("idAlmacen", fila("idAlmacen"))
-                    his.AgregarParametro("StockAnterior", ahora)
-                    his.AgregarParametro("StockActual", antes)
-                    his.AgregarParametro("CantidadDesviacion", antes - ahora)
-                    his.EjecutarSQL("INSERT INTO HisMovMatLinea (idHisMovMatLinea, idHisMovMat, idMaterial, idAlmacen, StockAnterior, StockActual, CantidadDesviacion, Observaciones) " & _
-                                    "VALUES (@idHisMovMatLinea, @idHisMovMat, @idMaterial, @idAlmacen, @StockAnterior, @StockActual, @CantidadDesviacion, @Observaciones)")
+                    AnotarMovimiento(CInt(fila("idMaterial")), CInt(fila("idAlmacen")), ahora, antes, "KIT DE VENTA " & TxtRefKit.Text & " - FABRICACION CANCELADA")
                 End If
             Next
         Next
+    End Sub
+
+    ''' <summary>
+    ''' A warehouse's stock of the material went from stockAnterior to stockActual: the material's total follows its
+    ''' warehouses, and the change is written to the movement history (HisMovMat and its line).
+    ''' </summary>
+    Private Sub AnotarMovimiento(ByVal idMaterial As Integer, ByVal idAlmacen As Integer, ByVal stockAnterior As Double, ByVal stockActual As Double, ByVal observaciones As String)
+        Dim his As New DATConSQLServer.ConexionSQLSERVER
+        his.AgregarParametro("idMaterial", idMaterial)
+        his.EjecutarSQL("UPDATE MatAnexo SET StockActual = (SELECT SUM(Stock) FROM MatAlmacen WHERE idMaterial = @idMaterial) WHERE idMaterial = @idMaterial")
+        Dim idHis As Integer = NGFicha.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.usuario)
+        Dim idHisLin As Integer = NGFicha.CalcularIdMaximo("HisMovMatLinea", NEGGeneral.General.tipoAcceso.usuario)
+        his.AgregarParametro("idHisMovMat", idHis)
+        his.AgregarParametro("Fecha", Format(Now.Date, "dd/MM/yyyy"))
+        his.AgregarParametro("Hora", FormatDateTime(Now, DateFormat.ShortTime))
+        his.AgregarParametro("idPersonal", idUsuario)
+        his.AgregarParametro("Observaciones", observaciones)
+        his.EjecutarSQL("INSERT INTO HisMovMat (idHisMovMat, Fecha, Hora, idTipRegulacion, idAlVenta, idAlCompra, idPersonal, Observaciones, NumOficial) " & _
+                        "VALUES (@idHisMovMat, @Fecha, @Hora, 0, -1, -1, @idPersonal, @Observaciones, '')")
+        his.AgregarParametro("idHisMovMatLinea", idHisLin)
+        his.AgregarParametro("idAlmacen", idAlmacen)
+        his.AgregarParametro("StockAnterior", stockAnterior)
+        his.AgregarParametro("StockActual", stockActual)
+        his.AgregarParametro("CantidadDesviacion", stockActual - stockAnterior)
+        his.EjecutarSQL("INSERT INTO HisMovMatLinea (idHisMovMatLinea, idHisMovMat, idMaterial, idAlmacen, StockAnterior, StockActual, CantidadDesviacion, Observaciones) " & _
+                        "VALUES (@idHisMovMatLinea, @idHisMovMat, @idMaterial, @idAlmacen, @StockAnterior, @StockActual, @CantidadDesviacion, @Observaciones)")
     End Sub
 
     Private Function StockMaterial(ByVal idMaterial As Integer) As Double

@@ -161,28 +161,20 @@ Public Class HerramientasTests
     End Sub
 
     ''' <summary>
-    ''' Builds 3 kits of idKit into the Central warehouse: each component's dialog takes 6 from MatAlmacen 1 (Tuerca M8,
-    ''' Central), but the one of the component named cerrar, which is closed. Returns the messages shown.
+    ''' Builds the given number of kits of idKit into the Central warehouse, each component's FrmSeleccionarStock answered
+    ''' by responder. Returns the messages shown.
     ''' </summary>
-    Private Shared Function FabricarKits(ByVal idKit As Integer, Optional ByVal cerrar As String = "") As List(Of String)
+    Private Shared Function FabricarKits(ByVal idKit As Integer, ByVal kits As String, ByVal responder As Action(Of PREGenerarKitVenta.FrmSeleccionarStock)) As List(Of String)
         Using avisos As New Mensajes, reloj As New Timer With {.Interval = 100}
             AddHandler reloj.Tick, Sub()
-                                       For Each d As PREGenerarKitVenta.FrmSeleccionarStock In Application.OpenForms.OfType(Of PREGenerarKitVenta.FrmSeleccionarStock)().ToList()
-                                           If d.Controls.Find("TxtNomMatC", True).Single().Text = cerrar Then
-                                               d.Close()
-                                               Continue For
-                                           End If
-                                           Dim fila As DataRow = CType(CType(d.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Select("idMatAlmacen = 1")(0)
-                                           fila("Seleccion") = True
-                                           fila("Stock_a_Asignar") = "6"
-                                           Llamar(d, "GV_ValidateRow", Nothing, Nothing)
-                                           CType(d.Controls.Find("TBtnContinuar", True).Single(), Button).PerformClick()
+                                       For Each d As PREGenerarKitVenta.FrmSeleccionarStock In Application.OpenForms.OfType(Of PREGenerarKitVenta.FrmSeleccionarStock)().Where(Function(x) x.Visible).ToList()
+                                           responder(d)
                                        Next
                                    End Sub
             reloj.Start()
             Using f As New PREGenerarKitVenta.frmGenerarKitVenta(idKit)
                 f.Show()
-                f.Controls.Find("TxTCantidad_K", True).Single().Text = "3"
+                f.Controls.Find("TxTCantidad_K", True).Single().Text = kits
                 f.Controls.Find("TxTidalmacen", True).Single().Text = "1"
                 CType(f.Controls.Find("TBtnFabricar", True).Single(), Button).PerformClick()
             End Using
@@ -190,12 +182,27 @@ Public Class HerramientasTests
         End Using
     End Function
 
+    ''' <summary>Each component's dialog takes 6 from MatAlmacen 1 (Tuerca M8, Central), but the one of the component named cerrar, which is closed.</summary>
+    Private Shared Function TomarSeisDeCentral(Optional ByVal cerrar As String = "") As Action(Of PREGenerarKitVenta.FrmSeleccionarStock)
+        Return Sub(d)
+                   If d.Controls.Find("TxtNomMatC", True).Single().Text = cerrar Then
+                       d.Close()
+                       Return
+                   End If
+                   Dim fila As DataRow = CType(CType(d.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Select("idMatAlmacen = 1")(0)
+                   fila("Seleccion") = True
+                   fila("Stock_a_Asignar") = "6"
+                   Llamar(d, "GV_ValidateRow", Nothing, Nothing)
+                   CType(d.Controls.Find("TBtnContinuar", True).Single(), Button).PerformClick()
+               End Sub
+    End Function
+
     <Fact>
     Public Sub ElKitSeFabricaConElStockDeSuComponente()
         mBD.Ejecutar("INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, KitVenta) VALUES (5095, 'Kit tuercas', 1, 1)")
         mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5095, 5095, 1, 'Tuerca M8', 2)")
         Dim stockTuercas As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1"))
-        Assert.Contains(FabricarKits(5095), Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Se han fabricado 3"))
+        Assert.Contains(FabricarKits(5095, "3", TomarSeisDeCentral()), Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Se han fabricado 3"))
         Assert.Equal(stockTuercas - 6, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1")))
         Assert.Equal(3.0, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMaterial = 5095 AND idAlmacen = 1")))
     End Sub
@@ -207,7 +214,7 @@ Public Class HerramientasTests
         mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5096, 5096, 1, 'Tuerca M8', 2)")
         mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5097, 5096, 2, 'Tornillo M8', 1)")
         Dim stockTuercas As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1"))
-        Assert.Contains(FabricarKits(5096, "Tornillo M8"), Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Tornillo M8") AndAlso t.Contains("cancelada"))
+        Assert.Contains(FabricarKits(5096, "3", TomarSeisDeCentral("Tornillo M8")), Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Tornillo M8") AndAlso t.Contains("cancelada"))
         Assert.Equal(stockTuercas, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1")))
         Assert.Equal(0, CInt(mBD.Valor("SELECT COUNT(*) FROM MatAlmacen WHERE idMaterial = 5096 AND Stock > 0")))
     End Sub
@@ -221,31 +228,20 @@ Public Class HerramientasTests
         mBD.Ejecutar("INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, KitVenta) VALUES (5098, 'Kit tornillos', 1, 1)")
         mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5098, 5098, 2, 'Tornillo M8', 1)")
         Dim stockTornillos As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 2"))
-        Using avisos As New Mensajes, reloj As New Timer With {.Interval = 100}
-            AddHandler reloj.Tick, Sub()
-                                       For Each d As PREGenerarKitVenta.FrmSeleccionarStock In Application.OpenForms.OfType(Of PREGenerarKitVenta.FrmSeleccionarStock)().Where(Function(x) x.Visible).ToList()
-                                           Dim gc = CType(d.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl)
-                                           Dim rejilla As DataGridView = gc.InnerGrid
-                                           Dim boton = CType(d.Controls.Find("TBtnContinuar", True).Single(), Button)
-                                           rejilla.Focus()
-                                           CType(gc.MainView, DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "Seleccion", True)
-                                           rejilla.CurrentCell = rejilla.Rows(0).Cells.Cast(Of DataGridViewCell).Single(Function(c) c.OwningColumn.DataPropertyName = "Stock_a_Asignar")
-                                           rejilla.BeginEdit(True)
-                                           rejilla.EditingControl.Text = "2"
-                                           boton.Focus()
-                                           boton.PerformClick()
-                                           If d.Visible Then d.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            Using f As New PREGenerarKitVenta.frmGenerarKitVenta(5098)
-                f.Show()
-                f.Controls.Find("TxTCantidad_K", True).Single().Text = "2"
-                f.Controls.Find("TxTidalmacen", True).Single().Text = "1"
-                CType(f.Controls.Find("TBtnFabricar", True).Single(), Button).PerformClick()
-            End Using
-            Assert.Contains(avisos.Textos, Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Se han fabricado 2"))
-        End Using
+        Dim avisos = FabricarKits(5098, "2", Sub(d)
+                                                 Dim gc = CType(d.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl)
+                                                 Dim rejilla As DataGridView = gc.InnerGrid
+                                                 Dim boton = CType(d.Controls.Find("TBtnContinuar", True).Single(), Button)
+                                                 rejilla.Focus()
+                                                 CType(gc.MainView, DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "Seleccion", True)
+                                                 rejilla.CurrentCell = rejilla.Rows(0).Cells.Cast(Of DataGridViewCell).Single(Function(c) c.OwningColumn.DataPropertyName = "Stock_a_Asignar")
+                                                 rejilla.BeginEdit(True)
+                                                 rejilla.EditingControl.Text = "2"
+                                                 boton.Focus()
+                                                 boton.PerformClick()
+                                                 If d.Visible Then d.Close()
+                                             End Sub)
+        Assert.Contains(avisos, Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Se han fabricado 2"))
         Assert.Equal(stockTornillos - 2, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 2")))
     End Sub
 End Class

@@ -1,24 +1,30 @@
 ' The record forms' combos (CLPComboBox.ComboBoxEx): what NEGFichas.GrabarDatos reads from them (Text, SelectedValue).
 Public Class ComboBoxExTests
 
+    ''' <summary>The combo on the shown form lists the texts (ids 1, 2 ...) of a table's id and text columns, the second picked.</summary>
+    Private Shared Sub Lista(ByVal f As Form, ByVal combo As CLPComboBox.ComboBoxEx, ByVal id As String, ByVal texto As String, ByVal ParamArray textos() As String)
+        Dim tabla As New DataTable
+        tabla.Columns.Add(id, GetType(Integer))
+        tabla.Columns.Add(texto, GetType(String))
+        For i As Integer = 0 To textos.Length - 1
+            tabla.Rows.Add(i + 1, textos(i))
+        Next
+        f.Controls.Add(combo)
+        f.Show()
+        combo.DisplayMember = texto
+        combo.ValueMember = id
+        combo.DataSource = tabla
+        combo.SelectedIndex = 1
+    End Sub
+
     ' A relation's new row empties its boxes (NEGFichas.TabVisible, borrarCajas) and the user picks with the mouse the item
     ' the previous row had. Mono's list sets SelectedIndex on a pick, which does nothing when the index is already that one.
     ' Emptying tells no SelectedIndexChanged handler, as the native list does not (the forms' handlers read SelectedItem).
     <Fact>
     Public Sub ElegirDeNuevoConElRatonElElementoDeLaFilaAnteriorLoDejaEscrito()
-        Dim tipos As New DataTable
-        tipos.Columns.Add("idTipRetencion", GetType(Integer))
-        tipos.Columns.Add("desTipRetencion", GetType(String))
-        tipos.Rows.Add(1, "GARANTIA")
-        tipos.Rows.Add(2, "BUENA EJECUCION")
         Dim combo As New CLPComboBox.ComboBoxEx With {.CbBuscarEntidad = "TipRetencion"}
         Using f As New Form
-            f.Controls.Add(combo)
-            f.Show()
-            combo.DisplayMember = "desTipRetencion"
-            combo.ValueMember = "idTipRetencion"
-            combo.DataSource = tipos
-            combo.SelectedIndex = 1
+            Lista(f, combo, "idTipRetencion", "desTipRetencion", "GARANTIA", "BUENA EJECUCION")
             Dim avisos As Integer = 0
             AddHandler combo.SelectedIndexChanged, Sub() avisos += 1
             combo.Text = ""
@@ -33,19 +39,9 @@ Public Class ComboBoxExTests
     ' Aceptar reads. Mono's combo text box dropped the pick on any key and left the text.
     <Fact>
     Public Sub EscapeEIntroDejanElegidoLoQueEstaba()
-        Dim bases As New DataTable
-        bases.Columns.Add("idCfgBBDD", GetType(Integer))
-        bases.Columns.Add("Descripcion", GetType(String))
-        bases.Rows.Add(1, "Desarrollo")
-        bases.Rows.Add(2, "Tienda 2")
         Dim combo As New CLPComboBox.ComboBoxEx
         Using f As New Form
-            f.Controls.Add(combo)
-            f.Show()
-            combo.DisplayMember = "Descripcion"
-            combo.ValueMember = "idCfgBBDD"
-            combo.DataSource = bases
-            combo.SelectedIndex = 1
+            Lista(f, combo, "idCfgBBDD", "Descripcion", "Desarrollo", "Tienda 2")
             ' The key as the user types it: a WM_CHAR to the focused combo, which hands it on to its text box.
             Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             For Each tecla As Keys In {Keys.Escape, Keys.Enter}
