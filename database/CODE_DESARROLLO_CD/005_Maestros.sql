@@ -122,7 +122,7 @@ CREATE TABLE Cliente (
     RazonSocial NVARCHAR(200) NULL,
     idTipCliente INT NULL,
     TextoEditable NVARCHAR(200) NULL,
-    Activo BIT NULL
+    Activo BIT NULL DEFAULT 1
 )
 GO
 INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, Activo) VALUES (1, 'Construcciones Lema', 'Construcciones Lema S.L.', 1, 1)

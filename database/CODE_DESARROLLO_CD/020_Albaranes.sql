@@ -115,7 +115,7 @@ GO
 -- The project links of document lines (projects area: goes with its tables when merged).
 INSERT INTO RlPryPre (idRlPryPre, idPryGestion, Cantidad, idAlVentaLin) VALUES (2000, 1, 2, 3)
 GO
-INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli, idTipDiaPago, idTipIva, idTipFormaPago, idCnPago) VALUES (2000, 2000, 1, 1, 1, 2, 1)
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparPreCli, idTipAgruparPedCli, idTipAgruparAlbCli, idTipDiaPago, idTipIva, idTipFormaPago, idCnPago) VALUES (2000, 2000, 1, 1, 1, 1, 1, 2, 1)
 GO
 INSERT INTO CliDomicilio (idCliDomicilio, idCliente, idTipDomicilioCliente, Direccion, Poblacion, idTipProvincia, CP, Predeterminado) VALUES (2000, 2000, 5, 'Calle Mayor 3', 'Lugo', 27, '27001', 1)
 GO
@@ -126,7 +126,7 @@ GO
 -- The client's email contact (idTipContacto 3) an invoice is emailed to.
 INSERT INTO CliContacto (idCliContacto, idCliente, idTipContacto, Opcion) VALUES (2000, 2000, 3, 'compras@talleresruiz.example')
 GO
-INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparAlbCli, idTipDiaPago, idTipIva, idTipFormaPago, idCnPago) VALUES (2001, 2001, 0, 0, 1, 1, 1)
+INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparPreCli, idTipAgruparPedCli, idTipAgruparAlbCli, idTipDiaPago, idTipIva, idTipFormaPago, idCnPago) VALUES (2001, 2001, 0, 0, 0, 0, 1, 1, 1)
 GO
 -- Two clients of this area's documents; their invoices take the address written on the note (TextoEditable).
 INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, TextoEditable, Activo) VALUES (2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 1, 1, 1)

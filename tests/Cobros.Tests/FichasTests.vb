@@ -25,6 +25,21 @@ Public Class FichasTests
                  End Sub)
     End Sub
 
+    ' A client made with Nuevo (the form has no Activo box) is active: the quote's client search lists it.
+    <Fact>
+    Public Sub ClienteNuevoSaleEnLaBusquedaDeClientesActivos()
+        EnHiloUI(Sub()
+                     Dim ficha As New PRECliente.Cliente_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Caja(ficha, "text_1").Text = "Ferreteria Pazos"
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                 End Sub)
+        Assert.Contains("Ferreteria Pazos", BaseDatosCobros.Tabla("EXEC PBuscar_clienteActivo").Rows.Cast(Of DataRow).Select(Function(r) r("Nombre").ToString))
+    End Sub
+
     <Fact>
     Public Sub CondicionDePagoGrabaLosDiasDeSuPeriodo()
         EnHiloUI(Sub()
