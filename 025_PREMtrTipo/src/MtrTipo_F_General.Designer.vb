@@ -686,6 +686,7 @@ Partial Class MtrTipo_F_General
         Me.subfamilia_2.Name = "subfamilia_2"
         Me.subfamilia_2.Size = New System.Drawing.Size(268, 20)
         Me.subfamilia_2.TabIndex = 21224
+        Me.subfamilia_2.Tag = "-1"
         Me.subfamilia_2.Visible = False
         '
         'subfamilia_1
@@ -709,6 +710,7 @@ Partial Class MtrTipo_F_General
         Me.subfamilia_1.ReadOnly = True
         Me.subfamilia_1.Size = New System.Drawing.Size(0, 20)
         Me.subfamilia_1.TabIndex = 21224
+        Me.subfamilia_1.Tag = "-1"
         Me.subfamilia_1.Visible = False
         '
         'subfamilia_0
@@ -732,6 +734,7 @@ Partial Class MtrTipo_F_General
         Me.subfamilia_0.ReadOnly = True
         Me.subfamilia_0.Size = New System.Drawing.Size(0, 20)
         Me.subfamilia_0.TabIndex = 21224
+        Me.subfamilia_0.Tag = "-1"
         Me.subfamilia_0.Visible = False
         '
         'LabelEx2

@@ -333,7 +333,7 @@ Public Class General
                             CType(ctl, ComponentFactory.Krypton.Toolkit.KryptonButton).Enabled = False
                         End If
 
-                        If TypeOf (ctl) Is System.Windows.Forms.TextBox Then
+                        If TypeOf (ctl) Is System.Windows.Forms.TextBox AndAlso Not CStr(ctl.Tag) = "-1" Then
                             Dim nombreColumnaO As Integer = CType(ctl, CLPTextBox.TextBoxEx).Tag
 
                             CType(ctl, CLPTextBox.TextBoxEx).Enabled = False
@@ -377,7 +377,7 @@ Public Class General
                                 CType(ctl, ComponentFactory.Krypton.Toolkit.KryptonButton).Enabled = True
                             End If
 
-                            If TypeOf (ctl) Is System.Windows.Forms.TextBox Then
+                            If TypeOf (ctl) Is System.Windows.Forms.TextBox AndAlso Not CStr(ctl.Tag) = "-1" Then
                                 Dim nombreColumnaO As Integer = CType(ctl, CLPTextBox.TextBoxEx).Tag
 
                                 CType(ctl, CLPTextBox.TextBoxEx).Enabled = True

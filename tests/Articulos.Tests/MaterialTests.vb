@@ -1,8 +1,7 @@
 ' The record forms of the articles' lists, as the lists open them: the article (099 Material_F_General) with its
 ' header bound to Material by column ordinal and its annex tab bound to PMaterial_F_General's columns, and its barcode
-' made from the company's EAN; the material
-' type (025 MtrTipo_F_General) with a family added on its tab; the characteristic (001 CaracteristicaMaterial_F_General)
-' with a value added on its carvalor tab.
+' made from the company's EAN; the material type (025 MtrTipo_F_General) with a family and a named subfamily added on
+' its tab; the characteristic (001 CaracteristicaMaterial_F_General) with a value added on its carvalor tab.
 Public Class MaterialTests
     Implements IClassFixture(Of BaseDatosArticulos)
 
@@ -104,6 +103,29 @@ Public Class MaterialTests
                      ficha.Close()
                      Assert.Equal(2, CInt(mBD.Valor("SELECT idMtrTipo FROM MtrFamilia WHERE Nombre = 'Electrica'")))
                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnaSubfamiliaConNombreDejaLaCajaYSeGrabaEnSuFamilia()
+        EnHiloUI(Sub()
+                     Dim ficha As New PREMtrTipo.MtrTipo_F_General
+                     ficha.idTabla = 2
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     Application.DoEvents()
+                     ficha.editarRelacion()
+                     CType(Caja(ficha, "BtnNuevaSubFamilia"), Button).PerformClick()
+                     Dim nombre = Caja(ficha, "subfamilia_2")
+                     nombre.Focus()
+                     nombre.Text = "Cobre"
+                     Dim aceptar = CType(Caja(ficha, "BtnAceptarSubFamilia"), Button)
+                     aceptar.Focus()
+                     Application.DoEvents()
+                     Assert.True(aceptar.Focused)
+                     aceptar.PerformClick()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(2, CInt(mBD.Valor("SELECT idMtrFamilia FROM SubFamilia WHERE Nombre = 'Cobre'")))
     End Sub
 
     <Fact>
