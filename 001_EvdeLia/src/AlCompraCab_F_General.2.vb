@@ -150,6 +150,7 @@ Partial Public Class AlCompraCab_F_General
                 text_15.SelectedValue = 0
                 text_28.Text = "0"
                 text_19.Text = "0"
+                text_23.Text = "0"
                 text_17.Text = "0"
 
                 ' Only the first row is used if ProAnexo holds several for the supplier.
@@ -157,8 +158,8 @@ Partial Public Class AlCompraCab_F_General
 
                     text_10.SelectedValue = dtsCondiciones.Rows(0).Item(0)
                     text_28.Text = dtsCondiciones.Rows(0).Item(1).ToString
-                    text_19.Text = dtsCondiciones.Rows(0).Item(2).ToString
-                    text_23.Text = dtsCondiciones.Rows(0).Item(3).ToString
+                    text_19.Text = dtsCondiciones.Rows(0).Item(3).ToString
+                    text_23.Text = dtsCondiciones.Rows(0).Item(2).ToString
                     text_9.Text = dtsCondiciones.Rows(0).Item(4).ToString
                     text_15.SelectedValue = dtsCondiciones.Rows(0).Item(5).ToString
                     ' This is only reached when terms were found. If the supplier has no Proveedor

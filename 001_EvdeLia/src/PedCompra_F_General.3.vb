@@ -53,12 +53,13 @@ Partial Public Class PedCompra_F_General
                 text_15.SelectedValue = 0
                 text_28.Text = "0"
                 text_19.Text = "0"
+                text_23.Text = "0"
                 text_17.Text = "0"
                 If dtsCondiciones.Rows.Count > 0 Then
                     text_10.SelectedValue = dtsCondiciones.Rows(0).Item(0)
                     text_28.Text = dtsCondiciones.Rows(0).Item(1).ToString
-                    text_19.Text = dtsCondiciones.Rows(0).Item(2).ToString
-                    text_23.Text = dtsCondiciones.Rows(0).Item(3).ToString
+                    text_19.Text = dtsCondiciones.Rows(0).Item(3).ToString
+                    text_23.Text = dtsCondiciones.Rows(0).Item(2).ToString
                     text_9.Text = dtsCondiciones.Rows(0).Item(4).ToString
                     text_15.SelectedValue = dtsCondiciones.Rows(0).Item(5).ToString
                     Dim dtsTipo As DataTable = con.CargarDataTable(" SELECT idTipProveedor FROM Proveedor WHERE (idProveedor = @idProveedor)", , Global.NEGGeneral.General.tipoAcceso.FichaGeneral)

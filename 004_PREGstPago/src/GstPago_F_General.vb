@@ -202,7 +202,7 @@ Public Class GstPago_F_General
                     Else
 
 
-                        idcodBuscar = "idFaVenta"
+                        idcodBuscar = "idFaCompra"
                         descBuscar = "NumOficial"
                         sql = "SELECT " & _
                                    "     	idFaCompra, " & _

@@ -1,5 +1,5 @@
 ' Databases COMPRAS_CD / COMPRAS_CS (../Comun/BaseDatos.vb) loaded with the program's own scripts of database/ that
-' the purchases read (company, payment terms and parameters, shared tables, purchases; security and the menu).
+' the purchases read (company, payment terms and parameters, the supplier search, shared tables, purchases; security and the menu).
 Public Class BaseDatosCompras
     Inherits BaseDatosPruebas
 
@@ -8,7 +8,7 @@ Public Class BaseDatosCompras
     End Sub
 
     Protected Overrides Sub Preparar()
-        For Each script As String In {"CD.001_Empresa.sql", "CD.002_Pantallas.sql", "CD.005_Maestros.sql", "CD.040_Compras.sql"}
+        For Each script As String In {"CD.001_Empresa.sql", "CD.002_Pantallas.sql", "CD.003_Financiero.sql", "CD.005_Maestros.sql", "CD.040_Compras.sql"}
             EjecutarScript(BDDatos, Recurso(script))
         Next
         For Each script As String In {"CS.001_Seguridad.sql", "CS.005_Grupos.sql", "CS.040_MenuCompras.sql"}

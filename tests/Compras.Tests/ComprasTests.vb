@@ -179,6 +179,33 @@ Public Class ComprasTests
     End Sub
 
     <Fact>
+    Public Sub PagoTomaLaFacturaElegidaEnSuBusqueda()
+        mBD.Ejecutar("INSERT INTO FaCompra (idFaCompra, NumOficial, idProveedor, Total) VALUES (4093, 'FC04093', 2, 35.37)")
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREGstPago.GstPago_F_General)(1)
+                     ElegirEnFicha(f, "BtnBuscarFacturaCompra", 4093)
+                     Assert.Equal({"4093", "FC04093"}, {Caja(f, "text_1").Text, Caja(f, "text_15").Text})
+                     f.Close()
+                 End Sub)
+    End Sub
+
+    ' Ferreteria Sur's Giro a 30 dias (D.P.P. 2, R.F. 0) in their boxes; a supplier with no terms (4093) keeps no D.P.P.
+    <Fact>
+    Public Sub ProveedorElegidoDaSuProntoPagoYUnoSinCondicionesNinguno()
+        mBD.Ejecutar("INSERT INTO Proveedor (idProveedor, Nombre) VALUES (4093, 'Sin condiciones')")
+        EnHiloUI(Sub()
+                     For Each f As PREFormFicha.FormFicha In {Ficha(Of EvdeLia.AlCompraCab_F_General)(3), Ficha(Of EvdeLia.PedCompra_F_General)(1)}
+                         Dim boton As String = If(TypeOf f Is EvdeLia.PedCompra_F_General, "BtnBuscarProveedor", "BtnBuscarProveedor_AlCompraCab")
+                         ElegirEnFicha(f, boton, 2)
+                         Assert.Equal({"2", "0"}, {Caja(f, "text_23").Text, Caja(f, "text_19").Text})
+                         ElegirEnFicha(f, boton, 4093)
+                         Assert.Equal("0", Caja(f, "text_23").Text)
+                         f.Close()
+                     Next
+                 End Sub, "EnlazarFormaCondicionCobro")
+    End Sub
+
+    <Fact>
     Public Sub PedidosMarcadosPasanAAlbaranesConStock()
         Dim stockAntes As Double = CDbl(mBD.Consultar("SELECT Stock FROM MatAlmacen WHERE idMaterial = 2 AND idAlmacen = 1").Rows(0)(0))
         Using avisos As New Mensajes
