@@ -433,8 +433,8 @@ Partial Public Class AlVenta_F_General
         CalculoDatosCabecera()
     End Sub
 
-    ' A line saved or dropped: the header totals are rebuilt from the lines, as the order's form does.
-    Private Sub btnAceptarLinea_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click, btnCancelar.Click
+    ' A line saved, dropped or removed (Eliminar): the header totals are rebuilt from the lines, as the order's form does.
+    Private Sub btnAceptarLinea_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click, btnCancelar.Click, TBtnEliminar.Click
         CalculoDatosCabecera()
     End Sub
 

@@ -164,7 +164,7 @@ Partial Public Class FaVenta_F_General
         Dim dt As New DataTable
         Try
             If Me.txtfaventalin_3.Text <> "" Then
-
+                dt = NegFichaFin.PrecioCliente(Me.text_3.Text, Me.txtfaventalin_3.Text, "MATERIAL")
             ElseIf Me.txtfaventalin_4.Text <> "" Then
                 dt = NegFichaFin.PrecioCntFacturable(Me.txtfaventalin_4.Text)
             End If

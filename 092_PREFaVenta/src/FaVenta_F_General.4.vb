@@ -392,8 +392,8 @@ Partial Public Class FaVenta_F_General
         CalculoDatosCabecera()
     End Sub
 
-    ' A line saved or dropped: the header totals are rebuilt from the lines, as the order's and the note's forms do.
-    Private Sub btnAceptarLinea_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click, btnCancelar.Click
+    ' A line saved, dropped or removed (Eliminar): the header totals are rebuilt from the lines, as the order's and the note's forms do.
+    Private Sub btnAceptarLinea_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click, btnCancelar.Click, TBtnEliminar.Click
         CalculoDatosCabecera()
     End Sub
 

@@ -569,6 +569,11 @@ Partial Public Class PedVenta_F_General
         End Try
     End Sub
 
+    ' A line removed with the record form's Eliminar: the header totals are rebuilt from the lines that remain.
+    Private Sub TBtnEliminar_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnEliminar.Click
+        CalculoDatosCabecera()
+    End Sub
+
     ' "CUI": the sales quantity (C.V., _6) from the internal one (C.I., _25), rounded up, only where C.I. is the quantity
     ' entered (PPUI, as CalcularDatosLinea reads it); "CUV": C.I. from C.V. The boxes hold the quantity with a decimal comma.
     Private Sub comprobarCantidades(ByVal Origen As String)

@@ -92,6 +92,23 @@ Public Class AlVentaTests
                  End Sub)
     End Sub
 
+    ''' <summary>A line removed with Eliminar (answered Yes), then Guardar: the note's total is rebuilt from the line left, Tuerca M8 20 x 0,50 = 10 with 21 % VAT: 12,10.</summary>
+    <Fact>
+    Public Sub EliminarUnaLineaRecalculaLaCabecera()
+        mBD.Ejecutar("INSERT INTO AlVenta (idAlVenta, NumOficial, idCliente, idTipEstadoAlVenta, idCfgContador, idTipIva, DescPor, DescProPagoPor, RecargEquivPor, RecargFinanPor, SubTotal, Total) VALUES (2210, 'AV02210', 2000, 0, 2000, 1, 0, 0, 0, 0, 13, 15.73)")
+        For Each linea In {"2210, 1, 2, 'Tornillo M8', 10, 0.3, 3", "2211, 2, 1, 'Tuerca M8', 20, 0.5, 10"}
+            mBD.Ejecutar("INSERT INTO AlVentaLin (idAlVentaLin, Orden, idMaterial, DesLinea, Cantidad, PreUni, Total, idAlVenta, idAlmacen, idTipEstadoStock) VALUES (" & linea & ", 2210, 1, 0)")
+        Next
+        Using respuestas As New Respuestas
+            Dim ficha = Abrir(New PREAlVenta.AlVenta_F_General, 2210, mBD.Seguridad())
+            ficha.TBtnEliminar.PerformClick()
+            ficha.MetodoBotonAceptar()
+            ficha.Close()
+            Assert.Equal({"Eliminar"}, respuestas.Textos)
+        End Using
+        Assert.Equal(12.1, BaseDatosAlbaranes.Numero("SELECT Total FROM AlVenta WHERE idAlVenta = 2210"), 6)
+    End Sub
+
     ''' <summary>The note's NIF button (BtnNIFCliVarios) opens frmNIFCliVarios; a changed NIF goes on to the note's order.</summary>
     <Fact>
     Public Sub ElNIFDelClienteVariosPasaAlPedidoDelAlbaran()

@@ -137,10 +137,7 @@ Public Class FacturasTests
     ''' </summary>
     <Fact>
     Public Sub AceptarUnaLineaRecalculaLaCabecera()
-        mBD.Ejecutar("INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, Hora, idTipDiaPago) " &
-                     "VALUES (2500, 'FV02500', '2026-12-15', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 2, 1, 13, 0, 0, 13, 1, 2.73, 0, 0, 0, 0, 15.73, 0, 0, 0, 0, 15.73, 0, '10:00:00', 0)")
-        mBD.Ejecutar("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna) VALUES (2500, 2500, 1, 2, -1, 'Tornillo M8', 10, 0.3, 3, 0, 0, 1, 0.63, 3, -1, 0, 10)")
-        mBD.Ejecutar("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna) VALUES (2501, 2500, 2, 1, -1, 'Tuerca M8', 20, 0.5, 10, 0, 0, 1, 2.1, 10, -1, 0, 20)")
+        FacturaDeDosLineas(2500)
         EnHiloUI(Sub()
                      Dim ficha = Abrir(New PREFaVenta.FaVenta_F_General, 2500, mBD.Seguridad())
                      Dim lineas = CType(GetType(PREFormFicha.FormFicha).GetField("dt", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(ficha), DataTable)
@@ -157,6 +154,45 @@ Public Class FacturasTests
                  End Sub)
         Assert.Equal(16.0, BaseDatosAlbaranes.Numero("SELECT BaseImponible FROM FaVenta WHERE idFaVenta = 2500"))
         Assert.Equal(19.36, BaseDatosAlbaranes.Numero("SELECT Total FROM FaVenta WHERE idFaVenta = 2500"), 6)
+    End Sub
+
+    ''' <summary>Invoice id: Tornillo M8 10 x 0,30 (line id) and Tuerca M8 20 x 0,50 (line id + 1), its header saved at 13 + 21 % VAT.</summary>
+    Private Sub FacturaDeDosLineas(ByVal id As Integer)
+        mBD.Ejecutar(String.Format("INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, Hora, idTipDiaPago) " &
+                     "VALUES ({0}, 'FV0{0}', '2026-12-15', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 2, 1, 13, 0, 0, 13, 1, 2.73, 0, 0, 0, 0, 15.73, 0, 0, 0, 0, 15.73, 0, '10:00:00', 0)", id, id + 1))
+        mBD.Ejecutar(String.Format("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna) VALUES ({0}, {0}, 1, 2, -1, 'Tornillo M8', 10, 0.3, 3, 0, 0, 1, 0.63, 3, -1, 0, 10)", id, id + 1))
+        mBD.Ejecutar(String.Format("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna) VALUES ({1}, {0}, 2, 1, -1, 'Tuerca M8', 20, 0.5, 10, 0, 0, 1, 2.1, 10, -1, 0, 20)", id, id + 1))
+    End Sub
+
+    ''' <summary>
+    ''' The first line (Tornillo M8) removed with the record form's Eliminar (answered Yes) rebuilds the totals from the line
+    ''' left, on screen and, saved, in the database: Tuerca M8 20 x 0,50 = 10, with 21 % VAT 2,10: 12,10.
+    ''' </summary>
+    <Fact>
+    Public Sub EliminarUnaLineaRecalculaLaCabecera()
+        FacturaDeDosLineas(2510)
+        Using respuestas As New Respuestas
+            Dim ficha = Abrir(New PREFaVenta.FaVenta_F_General, 2510, mBD.Seguridad())
+            ficha.TBtnEliminar.PerformClick()
+            ficha.MetodoBotonAceptar()
+            ficha.Close()
+            Assert.Equal({"Eliminar"}, respuestas.Textos)
+        End Using
+        Assert.Equal(12.1, BaseDatosAlbaranes.Numero("SELECT Total FROM FaVenta WHERE idFaVenta = 2510"), 6)
+    End Sub
+
+    ''' <summary>A material with no tariff for the invoice's client, picked on a new line, takes its price for that client: Martillo 10.</summary>
+    <Fact>
+    Public Sub UnMaterialSinTarifaTomaSuPrecio()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREFaVenta.FaVenta_F_General, 1, mBD.Seguridad())
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtfaventalin_3").Text = "11000"
+                     ficha.GetType.GetMethod("AplicarTarifas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha, Nothing)
+                     Assert.Equal(10.0, CDbl(Caja(ficha, "txtfaventalin_7").Text))
+                     ficha.CancelarRelacion()
+                     ficha.Close()
+                 End Sub)
     End Sub
 
     ''' <summary>The client's default bank for a new invoice (067 BuscarBancoPredeterminado): Construcciones Lema's Banco Norte.</summary>

@@ -207,6 +207,23 @@ Public Class VentasTests
                  End Sub)
     End Sub
 
+    ''' <summary>A line removed with Eliminar (answered Yes), then Guardar: the order's total is rebuilt from the line left, 10 with 21 % VAT: 12,10.</summary>
+    <Fact>
+    Public Sub EliminarUnaLineaDelPedidoRecalculaLaCabecera()
+        mBD.Ejecutar("INSERT INTO PedVenta (idPedVenta, NumOficial, idCliente, idCfgContador, idTipIva, DescPor, DescProPagoPor, RecargEquivPor, RecargFinanPor, SubTotal, Total) VALUES (2210, 'PV02210', 2, 1001, 1, 0, 0, 0, 0, 13, 15.73)")
+        For Each linea In {"2210, 1, 'Tornillo M8', 3", "2211, 2, 'Tuerca M8', 10"}
+            mBD.Ejecutar("INSERT INTO PedVentaLinea (idPedVentaLinea, Orden, DesLinea, Total, idPedVenta) VALUES (" & linea & ", 2210)")
+        Next
+        Using respuestas As New Respuestas
+            Dim ficha = Abrir(Of PREPedVenta.PedVenta_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 2210)
+            ficha.TBtnEliminar.PerformClick()
+            ficha.MetodoBotonAceptar()
+            ficha.Close()
+            Assert.Equal({"Eliminar"}, respuestas.Textos)
+        End Using
+        Assert.Equal(12.1, CDbl(mBD.Valor("SELECT Total FROM PedVenta WHERE idPedVenta = 2210")), 6)
+    End Sub
+
     ''' <summary>The order line's size button lists the sizes (PBuscar_mtrtalla): the chosen one fills the line's boxes, is
     ''' saved as its idMtrTalla and shows again when the line is read back.</summary>
     <Fact>
