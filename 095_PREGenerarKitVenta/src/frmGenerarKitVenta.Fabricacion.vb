@@ -109,8 +109,11 @@ Partial Public Class frmGenerarKitVenta
     ''' <summary>
     ''' A cancelled build: each warehouse of the components whose stock changed since its
     ''' StockAlmacenes reading gets that stock back, with the material's total and a movement.
+    ''' The readings are put back last to first, so that a component on two lines ends at its
+    ''' first reading, taken before the build.
     ''' </summary>
     Private Sub DevolverStock(ByVal almacenesAntes As List(Of DataTable))
+        almacenesAntes.Reverse()
         For Each almacenes As DataTable In almacenesAntes
             For Each fila As DataRow In almacenes.Rows
                 Dim con As New DATConSQLServer.ConexionSQLSERVER

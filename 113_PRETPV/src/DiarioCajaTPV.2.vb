@@ -259,9 +259,10 @@ Partial Public Class DiarioCajaTPV
             nvale += ntablaitem.Rows(i).Item("Vale")
             ndevoluc += ntablaitem.Rows(i).Item("ValeDevolucion")
         Next
-        ' This is the cash taken out, recorded as a negative: the till's amount (ncajaactual) less
-        ' what is left. E.g. 800 in the till and 300 left gives -500.
-        ncajafinal = ((ncajaactual - CDbl(txtCierreSalida.Text)) * -1)
+        ' This is the cash taken out, recorded as a negative: the till's amount (ncajaactual), which
+        ' adds each sale's whole total, less the tenders that are not cash (card, voucher, cheque,
+        ' credit) and less what is left. E.g. 800 in the till, 100 by card and 300 left gives -400.
+        ncajafinal = ((ncajaactual - ntarjeta - nvale - ncheque - ncredito - CDbl(txtCierreSalida.Text)) * -1)
 
 
         'ACTUALIZAMOS TABLA, SUPONGOMOS QUE LO SACAMOS NOSOTROS Y NOS AGRADECERÁN LA TRANSPARENCIA

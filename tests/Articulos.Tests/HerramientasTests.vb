@@ -207,12 +207,13 @@ Public Class HerramientasTests
         Assert.Equal(3.0, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMaterial = 5095 AND idAlmacen = 1")))
     End Sub
 
-    ''' <summary>The second component's dialog closed: the first one's stock, already taken, is put back.</summary>
+    ''' <summary>The last component's dialog closed: the stock already taken for Tuerca M8, on two lines, is put back whole.</summary>
     <Fact>
     Public Sub UnKitCanceladoDevuelveElStockTomado()
         mBD.Ejecutar("INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, KitVenta) VALUES (5096, 'Kit tuercas y tornillos', 1, 1)")
-        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5096, 5096, 1, 'Tuerca M8', 2)")
-        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5097, 5096, 2, 'Tornillo M8', 1)")
+        For Each linea As String In {"5096, 5096, 1, 'Tuerca M8', 2", "5097, 5096, 1, 'Tuerca M8', 2", "5099, 5096, 2, 'Tornillo M8', 1"}
+            mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (" & linea & ")")
+        Next
         Dim stockTuercas As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1"))
         Assert.Contains(FabricarKits(5096, "3", TomarSeisDeCentral("Tornillo M8")), Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Tornillo M8") AndAlso t.Contains("cancelada"))
         Assert.Equal(stockTuercas, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1")))

@@ -238,11 +238,11 @@ Public Class TPVTests
         mBD.Ejecutar("UPDATE TPVApeCie SET ApeCie = 1 WHERE idTPVApeCie = 11001")
     End Sub
 
-    ''' <summary>The close takes out what the till holds (its last CantidadCaja) less what is left: 355,64 less 200.</summary>
+    ''' <summary>The close takes out what the till holds (its last CantidadCaja) less the card's 14,64, which adds to the till but not to the cash, less what is left: 370,28 - 14,64 - 200.</summary>
     <Fact>
     Public Sub LaSalidaDeCierreEsLoQueSaleDeLaCaja()
         mBD.Ejecutar("INSERT INTO TPVDiario (idTPVDiario, Fecha, Hora, idVendedor, Credito, Cheque, Efectivo, Cambio, Tarjeta, Vale, ValeDevolucion, Motivo, CantidadCaja, idAlVenta) " &
-                     "SELECT MAX(idTPVDiario) + 1, '" & Format(Today, "dd/MM/yyyy") & "', '12:00', 11000, 0, 0, 55.64, 0, 0, 0, 0, 'VENTA', 355.64, -1 FROM TPVDiario")
+                     "SELECT MAX(idTPVDiario) + 1, '" & Format(Today, "dd/MM/yyyy") & "', '12:00', 11000, 0, 0, 55.64, 0, 14.64, 0, 0, 'VENTA', 370.28, -1 FROM TPVDiario")
         EnHiloUI(Sub()
                      Dim diario As New PRETPV.DiarioCajaTPV("CIERRE", 11000, "Marta Ruiz Sanz")
                      diario.Show()
