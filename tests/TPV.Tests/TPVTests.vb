@@ -207,11 +207,12 @@ Public Class TPVTests
                                                     CType(Control(diario, "verTicket"), Button).PerformClick()
                                                     Dim ticket As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name = "frmReport")
                                                     dueño = ticket.Owner
-                                                    ticket.Close()
+                                                    ticket.Dispose()
                                                     diario.Close()
                                                 End Sub
                          reloj.Start()
                          diario.ShowDialog()
+                         diario.Dispose()
                      End Using
                      Assert.IsType(Of PRETPV.DiarioCajaTPV)(dueño)
                  End Sub)
