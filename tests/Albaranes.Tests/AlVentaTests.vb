@@ -99,13 +99,7 @@ Public Class AlVentaTests
         For Each linea In {"2210, 1, 2, 'Tornillo M8', 10, 0.3, 3", "2211, 2, 1, 'Tuerca M8', 20, 0.5, 10"}
             mBD.Ejecutar("INSERT INTO AlVentaLin (idAlVentaLin, Orden, idMaterial, DesLinea, Cantidad, PreUni, Total, idAlVenta, idAlmacen, idTipEstadoStock) VALUES (" & linea & ", 2210, 1, 0)")
         Next
-        Using respuestas As New Respuestas
-            Dim ficha = Abrir(New PREAlVenta.AlVenta_F_General, 2210, mBD.Seguridad())
-            ficha.TBtnEliminar.PerformClick()
-            ficha.MetodoBotonAceptar()
-            ficha.Close()
-            Assert.Equal({"Eliminar"}, respuestas.Textos)
-        End Using
+        Assert.Equal({"Eliminar"}, Respuestas.EliminarLineaYAceptar(Abrir(New PREAlVenta.AlVenta_F_General, 2210, mBD.Seguridad())))
         Assert.Equal(12.1, BaseDatosAlbaranes.Numero("SELECT Total FROM AlVenta WHERE idAlVenta = 2210"), 6)
     End Sub
 

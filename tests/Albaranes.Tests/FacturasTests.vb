@@ -159,8 +159,8 @@ Public Class FacturasTests
     ''' <summary>Invoice id: Tornillo M8 10 x 0,30 (line id) and Tuerca M8 20 x 0,50 (line id + 1), its header saved at 13 + 21 % VAT.</summary>
     Private Sub FacturaDeDosLineas(ByVal id As Integer)
         mBD.Ejecutar(String.Format("INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idCfgContador, idTipEstadoFaVenta, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, DescProPagoPor, DescProPagoEur, idTipIRPF, IRPFEur, TotalSinRetencion, Contabilizado, Hora, idTipDiaPago) " &
-                     "VALUES ({0}, 'FV0{0}', '2026-12-15', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 2, 1, 13, 0, 0, 13, 1, 2.73, 0, 0, 0, 0, 15.73, 0, 0, 0, 0, 15.73, 0, '10:00:00', 0)", id, id + 1))
-        mBD.Ejecutar(String.Format("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna) VALUES ({0}, {0}, 1, 2, -1, 'Tornillo M8', 10, 0.3, 3, 0, 0, 1, 0.63, 3, -1, 0, 10)", id, id + 1))
+                     "VALUES ({0}, 'FV0{0}', '2026-12-15', 2000, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 2001, 0, 2, 1, 13, 0, 0, 13, 1, 2.73, 0, 0, 0, 0, 15.73, 0, 0, 0, 0, 15.73, 0, '10:00:00', 0)", id))
+        mBD.Ejecutar(String.Format("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna) VALUES ({0}, {0}, 1, 2, -1, 'Tornillo M8', 10, 0.3, 3, 0, 0, 1, 0.63, 3, -1, 0, 10)", id))
         mBD.Ejecutar(String.Format("INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, SubTotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idAlVentaLin, idTipEstadoFaVentaLin, CantidadInterna) VALUES ({1}, {0}, 2, 1, -1, 'Tuerca M8', 20, 0.5, 10, 0, 0, 1, 2.1, 10, -1, 0, 20)", id, id + 1))
     End Sub
 
@@ -171,13 +171,7 @@ Public Class FacturasTests
     <Fact>
     Public Sub EliminarUnaLineaRecalculaLaCabecera()
         FacturaDeDosLineas(2510)
-        Using respuestas As New Respuestas
-            Dim ficha = Abrir(New PREFaVenta.FaVenta_F_General, 2510, mBD.Seguridad())
-            ficha.TBtnEliminar.PerformClick()
-            ficha.MetodoBotonAceptar()
-            ficha.Close()
-            Assert.Equal({"Eliminar"}, respuestas.Textos)
-        End Using
+        Assert.Equal({"Eliminar"}, Respuestas.EliminarLineaYAceptar(Abrir(New PREFaVenta.FaVenta_F_General, 2510, mBD.Seguridad())))
         Assert.Equal(12.1, BaseDatosAlbaranes.Numero("SELECT Total FROM FaVenta WHERE idFaVenta = 2510"), 6)
     End Sub
 

@@ -20,4 +20,14 @@ Public Class Respuestas
     Public Sub Dispose() Implements IDisposable.Dispose
         reloj.Dispose()
     End Sub
+
+    ''' <summary>The record form's Eliminar on its selected line, answered Yes, then Aceptar, and the form closed: the titles of the boxes shown.</summary>
+    Public Shared Function EliminarLineaYAceptar(ByVal ficha As PREFormFicha.FormFicha) As List(Of String)
+        Using respuestas As New Respuestas
+            ficha.TBtnEliminar.PerformClick()
+            ficha.MetodoBotonAceptar()
+            ficha.Close()
+            Return respuestas.Textos
+        End Using
+    End Function
 End Class

@@ -214,13 +214,7 @@ Public Class VentasTests
         For Each linea In {"2210, 1, 'Tornillo M8', 3", "2211, 2, 'Tuerca M8', 10"}
             mBD.Ejecutar("INSERT INTO PedVentaLinea (idPedVentaLinea, Orden, DesLinea, Total, idPedVenta) VALUES (" & linea & ", 2210)")
         Next
-        Using respuestas As New Respuestas
-            Dim ficha = Abrir(Of PREPedVenta.PedVenta_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 2210)
-            ficha.TBtnEliminar.PerformClick()
-            ficha.MetodoBotonAceptar()
-            ficha.Close()
-            Assert.Equal({"Eliminar"}, respuestas.Textos)
-        End Using
+        Assert.Equal({"Eliminar"}, Respuestas.EliminarLineaYAceptar(Abrir(Of PREPedVenta.PedVenta_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 2210)))
         Assert.Equal(12.1, CDbl(mBD.Valor("SELECT Total FROM PedVenta WHERE idPedVenta = 2210")), 6)
     End Sub
 
