@@ -121,7 +121,7 @@ CREATE TABLE Cliente (
     Nombre NVARCHAR(100) NULL,
     RazonSocial NVARCHAR(200) NULL,
     idTipCliente INT NULL,
-    TextoEditable NVARCHAR(200) NULL,
+    TextoEditable NVARCHAR(200) NULL DEFAULT 0,
     Activo BIT NULL DEFAULT 1
 )
 GO
