@@ -165,6 +165,7 @@ Partial Public Class FaVenta_F_General
         Try
             If Me.txtfaventalin_3.Text <> "" Then
                 dt = NegFichaFin.PrecioCliente(Me.text_3.Text, Me.txtfaventalin_3.Text, "MATERIAL")
+                Me.txtfaventalin_9.Text = dt.Rows(0).Item(1).ToString
             ElseIf Me.txtfaventalin_4.Text <> "" Then
                 dt = NegFichaFin.PrecioCntFacturable(Me.txtfaventalin_4.Text)
             End If

@@ -175,15 +175,21 @@ Public Class FacturasTests
         Assert.Equal(12.1, BaseDatosAlbaranes.Numero("SELECT Total FROM FaVenta WHERE idFaVenta = 2510"), 6)
     End Sub
 
-    ''' <summary>A material with no tariff for the invoice's client, picked on a new line, takes its price for that client: Martillo 10.</summary>
-    <Fact>
-    Public Sub UnMaterialSinTarifaTomaSuPrecio()
+    ''' <summary>
+    ''' A material with no tariff for the invoice's client, picked on a new line, takes its price for that client with that
+    ''' price's discount: Martillo 10 for Talleres Ruiz; Llave inglesa 11 less 5 % (its RlMatCli row) for Construcciones Lema.
+    ''' </summary>
+    <Theory>
+    <InlineData(1, "11000", 10.0, "0")>
+    <InlineData(3001, "3", 11.0, "5")>
+    Public Sub UnMaterialSinTarifaTomaSuPrecio(ByVal factura As Integer, ByVal material As String, ByVal precio As Double, ByVal descuento As String)
         EnHiloUI(Sub()
-                     Dim ficha = Abrir(New PREFaVenta.FaVenta_F_General, 1, mBD.Seguridad())
+                     Dim ficha = Abrir(New PREFaVenta.FaVenta_F_General, factura, mBD.Seguridad())
                      ficha.NuevaRelacion()
-                     Caja(ficha, "txtfaventalin_3").Text = "11000"
+                     Caja(ficha, "txtfaventalin_3").Text = material
                      ficha.GetType.GetMethod("AplicarTarifas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha, Nothing)
-                     Assert.Equal(10.0, CDbl(Caja(ficha, "txtfaventalin_7").Text))
+                     Assert.Equal(precio, CDbl(Caja(ficha, "txtfaventalin_7").Text))
+                     Assert.Equal(descuento, Caja(ficha, "txtfaventalin_9").Text)
                      ficha.CancelarRelacion()
                      ficha.Close()
                  End Sub)
