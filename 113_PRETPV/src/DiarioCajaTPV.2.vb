@@ -250,18 +250,22 @@ Partial Public Class DiarioCajaTPV
 
         'Sacamos cantidad en caja actual 
         ntablaitem = ngficha.EjecutarSelect("SELECT TPVDiario.*, Personal.Nombre + N' ' + Personal.Apellido1 AS Vendedor FROM TPVDiario LEFT OUTER JOIN Personal ON TPVDiario.idVendedor = Personal.idPersonal WHERE CONVERT(DATETIME, TPVDiario.Fecha, 103)= '" & Today & "'")
+        ' Of the day's rows only the open shift's count: an earlier shift's were taken out at its own close.
+        Dim nturno As DataTable = ngficha.EjecutarSelect("SELECT idTPVApeCie FROM TPVApeCie WHERE ApeCie=1")
         For i = 0 To ntablaitem.Rows.Count - 1
+            If nturno.Rows.Count = 0 OrElse Not ntablaitem.Rows(i).Item("idTPVApeCie").Equals(nturno.Rows(0).Item("idTPVApeCie")) Then Continue For
             ncredito += ntablaitem.Rows(i).Item("Credito")
             ncheque += ntablaitem.Rows(i).Item("Cheque")
             nefectivo += ntablaitem.Rows(i).Item("Efectivo")
             ncambio += ntablaitem.Rows(i).Item("Cambio")
             ntarjeta += ntablaitem.Rows(i).Item("Tarjeta")
-            nvale += ntablaitem.Rows(i).Item("Vale")
+            ' The Vale of a CREACION VALE DEVOLUCION row is a voucher handed out, not tendered.
+            If ntablaitem.Rows(i).Item("Motivo") <> "CREACION VALE DEVOLUCION" Then nvale += ntablaitem.Rows(i).Item("Vale")
             ndevoluc += ntablaitem.Rows(i).Item("ValeDevolucion")
         Next
         ' This is the cash taken out, recorded as a negative: the till's amount (ncajaactual), which
-        ' adds each sale's whole total, less the tenders that are not cash (card, voucher, cheque,
-        ' credit) and less what is left. E.g. 800 in the till, 100 by card and 300 left gives -400.
+        ' adds each sale's whole total, less the shift's tenders that are not cash (card, voucher,
+        ' cheque, credit) and less what is left. E.g. 800 in the till, 100 by card and 300 left gives -400.
         ncajafinal = ((ncajaactual - ntarjeta - nvale - ncheque - ncredito - CDbl(txtCierreSalida.Text)) * -1)
 
 

@@ -239,11 +239,17 @@ Public Class TPVTests
         mBD.Ejecutar("UPDATE TPVApeCie SET ApeCie = 1 WHERE idTPVApeCie = 11001")
     End Sub
 
-    ''' <summary>The close takes out what the till holds (its last CantidadCaja) less the card's 14,64, which adds to the till but not to the cash, less what is left: 370,28 - 14,64 - 200.</summary>
+    ''' <summary>
+    ''' The close takes out what the till holds (its last CantidadCaja) less the shift's card 14,64, which adds to the till
+    ''' but not to the cash, less what is left: 370,28 - 14,64 - 200. An earlier shift's cheque that day and a voucher
+    ''' handed out on a return (CREACION VALE DEVOLUCION) are not taken off.
+    ''' </summary>
     <Fact>
     Public Sub LaSalidaDeCierreEsLoQueSaleDeLaCaja()
-        mBD.Ejecutar("INSERT INTO TPVDiario (idTPVDiario, Fecha, Hora, idVendedor, Credito, Cheque, Efectivo, Cambio, Tarjeta, Vale, ValeDevolucion, Motivo, CantidadCaja, idAlVenta) " &
-                     "SELECT MAX(idTPVDiario) + 1, '" & Format(Today, "dd/MM/yyyy") & "', '12:00', 11000, 0, 0, 55.64, 0, 14.64, 0, 0, 'VENTA', 370.28, -1 FROM TPVDiario")
+        For Each fila As String In {"21.96, 0, 0, 0, 'VENTA', 321.96, 11000", "0, 0, 0, 14.64, 'CREACION VALE DEVOLUCION', 355.64, 11001", "0, 55.64, 14.64, 0, 'VENTA', 370.28, 11001"}
+            mBD.Ejecutar("INSERT INTO TPVDiario (idTPVDiario, Fecha, Hora, idVendedor, Credito, Cambio, ValeDevolucion, idAlVenta, Cheque, Efectivo, Tarjeta, Vale, Motivo, CantidadCaja, idTPVApeCie) " &
+                         "SELECT MAX(idTPVDiario) + 1, '" & Format(Today, "dd/MM/yyyy") & "', '12:00', 11000, 0, 0, 0, -1, " & fila & " FROM TPVDiario")
+        Next
         EnHiloUI(Sub()
                      Dim diario As New PRETPV.DiarioCajaTPV("CIERRE", 11000, "Marta Ruiz Sanz")
                      diario.Show()
