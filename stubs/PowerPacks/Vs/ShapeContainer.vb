@@ -1,17 +1,18 @@
-' Stand-in for Microsoft.VisualBasic.PowerPacks.ShapeContainer: a transparent WinForms control that
-' paints its shapes (in the order added, the first on top) behind the controls placed over it.
+' Stand-in for Microsoft.VisualBasic.PowerPacks.ShapeContainer: a control that paints its shapes (in the order added,
+' the first on top) on its parent's surface, behind the parent's controls. It keeps no window of its own: under Mono
+' each control is an X window restacked after its siblings, a zero-sized sibling breaks that restacking, and a
+' page-sized container window was left above the controls and hid them.
 Namespace Microsoft.VisualBasic.PowerPacks
 
     Public Class ShapeContainer
         Inherits Control
 
         Private ReadOnly m_Shapes As ShapeCollection
+        Private m_Padre As Control
 
         Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer Or
-                     ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
-            BackColor = Color.Transparent
             m_Shapes = New ShapeCollection(Me)
+            Visible = False
         End Sub
 
         Public ReadOnly Property Shapes As ShapeCollection
@@ -20,17 +21,25 @@ Namespace Microsoft.VisualBasic.PowerPacks
             End Get
         End Property
 
-        ''' <summary>Stays behind the controls of its parent, also those that the designer adds after it.</summary>
         Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
             MyBase.OnParentChanged(e)
-            If Parent IsNot Nothing Then AddHandler Parent.ControlAdded, Sub() SendToBack()
+            If m_Padre IsNot Nothing Then RemoveHandler m_Padre.Paint, AddressOf PintarFormas
+            m_Padre = Parent
+            If m_Padre IsNot Nothing Then AddHandler m_Padre.Paint, AddressOf PintarFormas
+            Redibujar()
         End Sub
 
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            MyBase.OnPaint(e)
+        Friend Sub Redibujar()
+            If Parent IsNot Nothing Then Parent.Invalidate(Bounds)
+        End Sub
+
+        Private Sub PintarFormas(ByVal sender As Object, ByVal e As PaintEventArgs)
+            Dim estado = e.Graphics.Save()
+            e.Graphics.TranslateTransform(Left, Top)
             For i As Integer = m_Shapes.Count - 1 To 0 Step -1
                 If m_Shapes(i).Visible Then m_Shapes(i).Dibujar(e.Graphics)
             Next
+            e.Graphics.Restore(estado)
         End Sub
 
     End Class
@@ -53,7 +62,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As Shape)
             MyBase.InsertItem(index, item)
             item.Parent = m_Owner
-            m_Owner.Invalidate()
+            m_Owner.Redibujar()
         End Sub
 
     End Class

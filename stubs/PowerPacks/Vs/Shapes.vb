@@ -47,7 +47,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Property
 
         Protected Sub Redibujar()
-            If Parent IsNot Nothing Then Parent.Invalidate()
+            If Parent IsNot Nothing Then Parent.Redibujar()
         End Sub
 
         Friend MustOverride Sub Dibujar(ByVal g As Graphics)
