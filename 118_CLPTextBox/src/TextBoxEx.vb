@@ -220,8 +220,6 @@ Public Class TextBoxEx
                     e.KeyChar = QuitarAcentos(c.ToString).Chars(0)
                 Case TipTexto.SoloLectura
                     e.Handled = True
-                Case TipTexto.NoLetrasNiNumeros
-                    e.Handled = Char.IsLetterOrDigit(c)
                 Case TipTexto.NoNumeros
                     e.Handled = Char.IsDigit(c)
             End Select

@@ -131,8 +131,6 @@ Public Enum TipTexto
     ' no se escribe
     Blanco_Lectura = 12
     SoloLectura = 12
-    ' ni letras ni numeros
-    NoLetrasNiNumeros = 13
     ' solo cifras
     Entero_Positivo = 14
     SoloNumeros = 14
@@ -143,6 +141,8 @@ Public Enum TipTexto
     AlfaNumerico_Conmayusculas = 16
     ' cualquier texto: sus cajas (029 GstCobro_F_General) son observaciones, importes y listas
     Dirección_WEB = 0
+    ' cualquier texto: sus cajas (el anexo del personal, 105) son la empresa, la identificación, la seguridad social y el salario
+    NoLetrasNiNumeros = 0
     ' texto en una columna de texto (la descripción, el lugar y quien imparte un curso, 105; la descripción y las
     ' observaciones de una línea de presupuesto, 001), número en una columna de número (las horas del curso; el orden,
     ' la cantidad, el precio y el descuento de la línea): TextBoxEx.Tipo lo lee según la columna de la caja

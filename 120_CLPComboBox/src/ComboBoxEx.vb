@@ -88,12 +88,12 @@ Public Class ComboBoxEx
         SoloLectura = 12
         Bloqueado = 12
         [Protected] = 12
-        ' ni letras ni numeros
-        NoLetrasNiNumeros = 13
         ' letras y numeros en mayusculas
         SelectUpperNumeric = 16
         ' cualquier texto: sus cajas (029 GstCobro_F_General) son observaciones, importes y listas
         Dirección_WEB = 0
+        ' cualquier texto: sus listas (el anexo del personal, 105) son el tipo de personal, el estado civil y el departamento
+        NoLetrasNiNumeros = 0
         ' solo un valor de la lista
         LIST = 19
         TextoObligatorioDeLista = 19
@@ -262,8 +262,6 @@ Public Class ComboBoxEx
                     If c <> "ñ"c AndAlso c <> "Ñ"c Then e.KeyChar = c.ToString.Normalize(System.Text.NormalizationForm.FormD).Chars(0)
                 Case TipTexto.SoloLectura
                     e.Handled = True
-                Case TipTexto.NoLetrasNiNumeros
-                    e.Handled = Char.IsLetterOrDigit(c)
             End Select
         End If
         MyBase.OnKeyPress(e)

@@ -39,6 +39,34 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub AnexoMuestraSusCajasYElRecuadroDeSuShapeContainer()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPersonal.Personal_F_General, 8000, mBD.Seguridad())
+                     Assert.Equal("peranexo", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     For i = 1 To 10 : Application.DoEvents() : Threading.Thread.Sleep(50) : Next
+                     Dim enPantalla = Function(c As Control, x As Integer, y As Integer)
+                                          Using b As New Drawing.Bitmap(1, 1), g = Drawing.Graphics.FromImage(b)
+                                              g.CopyFromScreen(c.PointToScreen(New Drawing.Point(x, y)), Drawing.Point.Empty, New Drawing.Size(1, 1))
+                                              Return b.GetPixel(0, 0).ToArgb()
+                                          End Using
+                                      End Function
+                     ' Salario Bruto Anual, inside the rectangle (478, 47, 243 x 93) that ShapeContainer2 draws over the whole page.
+                     Dim salario As Control = Caja(ficha, "txtperanexo_9")
+                     Assert.Equal(salario.BackColor.ToArgb(), enPantalla(salario, salario.Width - 4, salario.Height \ 2))
+                     Assert.Equal(Drawing.SystemColors.WindowText.ToArgb(), enPantalla(Caja(ficha, "UiTabPage1"), 600, 47))
+                     ' Typed as the user types (the boxes' CbTipoTexto is NoLetrasNiNumeros), saved.
+                     salario.Focus()
+                     SendKeys.SendWait("24000")
+                     Caja(ficha, "txtperanexo_4").Focus()
+                     SendKeys.SendWait("Transportes Lema 2")
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(24000.0, CDbl(BaseDatosPersonal.Dato("SELECT SalarioBrutoAnual FROM PerAnexo WHERE Empresa = @p0", "Transportes Lema 2")))
+    End Sub
+
+    <Fact>
     Public Sub ClienteDelEmpleadoCuentaLosMesesPrevistos()
         Dim avisos As New List(Of String)
         EnHiloUI(Sub()
