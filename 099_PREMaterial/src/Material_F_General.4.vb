@@ -162,7 +162,7 @@ Partial Public Class Material_F_General
         Try
 
             ' The new value's ID comes from CalcularIdMaximo, not from the database on insert.
-            idmaximovalor = NegFichas.CalcularIdMaximo("CARVALOR", NEGGeneral.General.tipoAcceso.Local)
+            idmaximovalor = NegFichas.CalcularIdMaximo("CARVALOR", NEGGeneral.General.tipoAcceso.D)
             ' VALUES without a column list depends on the table's column order. The four values
             ' are the new ID, the characteristic of the selected row, and an empty value and
             ' description.

@@ -1,7 +1,8 @@
 ' The record forms of the articles' lists, as the lists open them: the article (099 Material_F_General) with its
 ' header bound to Material by column ordinal and its annex tab bound to PMaterial_F_General's columns, and its barcode
 ' made from the company's EAN; the material type (025 MtrTipo_F_General) with a family and a named subfamily added on
-' its tab; the characteristic (001 CaracteristicaMaterial_F_General) with a value added on its carvalor tab.
+' its tab; the characteristic (001 CaracteristicaMaterial_F_General) with a value added on its carvalor tab, and from
+' the article's characteristics tab (Nueva).
 Public Class MaterialTests
     Implements IClassFixture(Of BaseDatosArticulos)
 
@@ -147,6 +148,20 @@ Public Class MaterialTests
                      Assert.Equal(5, CInt(mBD.Valor("SELECT Orden FROM CaracteristicaMaterial WHERE idCaracteristicaMaterial = 5001")))
                      Assert.Equal("1,25 mm", mBD.Valor("SELECT Valor FROM CarValor WHERE idCaracteristicaMaterial = 5001").ToString)
                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NuevaEnCaracteristicasDelArticuloGrabaUnValor()
+        Dim valores = Function() CInt(mBD.Valor("SELECT COUNT(*) FROM CarValor WHERE idCaracteristicaMaterial = 5000"))
+        Dim antes As Integer = valores()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(1)
+                     GetType(PREFormFicha.FormFicha).GetMethod("Metodo_TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(String), GetType(String)}, Nothing).Invoke(ficha, {"matcaracteristicas", "Características"})
+                     Dim menu As ContextMenuStrip = Caja(ficha, "BtnCaracteristicasMaterial").ContextMenuStrip
+                     GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, {New ToolStripItemClickedEventArgs(menu.Items("TLSNueva"))})
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(antes + 1, valores())
     End Sub
 
     <Fact>
