@@ -89,7 +89,6 @@ Namespace C1.Win.C1TrueDBGrid
             _filterBar.ScrollBars = ScrollBars.None
             _filterBar.RowHeadersWidth = 22
             _filterBar.BackgroundColor = SystemColors.Info
-            _filterBar.EditMode = DataGridViewEditMode.EditOnEnter
             _filterBar.TabStop = False
             _filterBar.Visible = False
             _captionLabel.Dock = DockStyle.Top
