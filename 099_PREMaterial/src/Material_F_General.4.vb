@@ -84,30 +84,32 @@ Partial Public Class Material_F_General
     End Function
 
     ''' <summary>
-    ''' This writes the current grid row back as three independent UPDATEs, each skipped when its ID
-    ''' cell is blank. The column positions follow the SELECT in FilasMarCaracteristicas: 0
-    ''' characteristic ID, 1 name, 3 family ID, 4 family name, 5 value ID, 6 value, 7 description.
+    ''' This writes the row given (RowColChange gives the row the grid left) or else the current grid
+    ''' row back as three independent UPDATEs, each skipped when its ID cell is blank. The column
+    ''' positions follow the SELECT in FilasMarCaracteristicas: 0 characteristic ID, 1 name,
+    ''' 3 family ID, 4 family name, 5 value ID, 6 value, 7 description.
     ''' </summary>
-    Private Sub ActulizarCaracteristicas()
+    Private Sub ActulizarCaracteristicas(Optional ByVal fila As Integer = -1)
         Try
 
             Dim id As Integer
-            If TDBGrid1.Row >= 0 Then
-                id = TDBGrid1.Columns(0).CellText(TDBGrid1.Row)
-                If TDBGrid1.Columns(5).CellText(TDBGrid1.Row) <> "" Then
-                    NGSQL.EjecutarSQL(" UPDATE CARVALOR SET  VALOR ='" & Replace(TDBGrid1.Columns(6).CellText(TDBGrid1.Row).ToString, "'", "''") & _
-                                                      "', DESCRIPCIÓN ='" & Replace(TDBGrid1.Columns(7).CellText(TDBGrid1.Row).ToString, "'", "''") & _
-                                                      "' WHERE ( IDCARVALOR = " & CLng(TDBGrid1.Columns(5).CellText(TDBGrid1.Row)) & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Local)
+            If fila < 0 Then fila = TDBGrid1.Row
+            If fila >= 0 Then
+                id = TDBGrid1.Columns(0).CellText(fila)
+                If TDBGrid1.Columns(5).CellText(fila) <> "" Then
+                    NGSQL.EjecutarSQL(" UPDATE CARVALOR SET  VALOR ='" & Replace(TDBGrid1.Columns(6).CellText(fila).ToString, "'", "''") & _
+                                                      "', DESCRIPCIÓN ='" & Replace(TDBGrid1.Columns(7).CellText(fila).ToString, "'", "''") & _
+                                                      "' WHERE ( IDCARVALOR = " & CLng(TDBGrid1.Columns(5).CellText(fila)) & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Local)
                 End If
-                If TDBGrid1.Columns(3).CellText(TDBGrid1.Row) <> "" Then
+                If TDBGrid1.Columns(3).CellText(fila) <> "" Then
                     ' This renames the family itself, so the new name shows for every material and
                     ' characteristic that shares this idMtrFamilia.
-                    NGSQL.EjecutarSQL("UPDATE MTRFAMILIA SET  NOMBRE = '" & Replace(TDBGrid1.Columns(4).CellText(TDBGrid1.Row), "'", "''") & "'WHERE (IDMTRFAMILIA = " & CLng(TDBGrid1.Columns(3).CellText(TDBGrid1.Row)) & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Local)
+                    NGSQL.EjecutarSQL("UPDATE MTRFAMILIA SET  NOMBRE = '" & Replace(TDBGrid1.Columns(4).CellText(fila), "'", "''") & "'WHERE (IDMTRFAMILIA = " & CLng(TDBGrid1.Columns(3).CellText(fila)) & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Local)
                 End If
-                If TDBGrid1.Columns(0).CellText(TDBGrid1.Row) <> "" Then
+                If TDBGrid1.Columns(0).CellText(fila) <> "" Then
                     ' This renames the characteristic for all of its values, not only the current
                     ' grid row.
-                    NGSQL.EjecutarSQL("UPDATE CARACTERISTICAMATERIAL SET  Caracteristica = '" & Replace(TDBGrid1.Columns(1).CellText(TDBGrid1.Row), "'", "''") & "'WHERE ( IDCARACTERISTICAMATERIAL = " & CLng(TDBGrid1.Columns(0).CellText(TDBGrid1.Row)) & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Local)
+                    NGSQL.EjecutarSQL("UPDATE CARACTERISTICAMATERIAL SET  Caracteristica = '" & Replace(TDBGrid1.Columns(1).CellText(fila), "'", "''") & "'WHERE ( IDCARACTERISTICAMATERIAL = " & CLng(TDBGrid1.Columns(0).CellText(fila)) & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Local)
                 End If
             End If
 

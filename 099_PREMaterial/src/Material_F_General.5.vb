@@ -408,7 +408,7 @@ Partial Public Class Material_F_General
                 RecuperarDatosPrecios()
             Case "MATCARACTERISTICAS"
                 TDBGrid1.AllowUpdate = False
-                Call ActulizarCaracteristicas()
+                Call ActulizarCaracteristicas(e.LastRow)
 
             Case "MATANEXO"
                 FacturaCompraUltima(idTabla)

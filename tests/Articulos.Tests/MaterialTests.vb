@@ -159,9 +159,17 @@ Public Class MaterialTests
                      GetType(PREFormFicha.FormFicha).GetMethod("Metodo_TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(String), GetType(String)}, Nothing).Invoke(ficha, {"matcaracteristicas", "Características"})
                      Dim menu As ContextMenuStrip = Caja(ficha, "BtnCaracteristicasMaterial").ContextMenuStrip
                      GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, {New ToolStripItemClickedEventArgs(menu.Items("TLSNueva"))})
+                     ' The new value typed in its row, then a move to another row: the row left is written.
+                     Dim grid As Object = Caja(ficha, "TDBGrid1")
+                     Dim id As String = mBD.Valor("SELECT MAX(idCarValor) FROM CarValor").ToString
+                     Dim fila As Integer = Enumerable.Range(0, grid.RowCount).First(Function(i) grid.Columns(5).CellText(i) = id)
+                     grid.Row = fila
+                     grid.Columns(6).Value = "1,5 mm"
+                     grid.Row = If(fila = 0, 1, 0)
                      ficha.Close()
                  End Sub)
         Assert.Equal(antes + 1, valores())
+        Assert.Equal("1,5 mm", mBD.Valor("SELECT Valor FROM CarValor WHERE idCarValor = (SELECT MAX(idCarValor) FROM CarValor)"))
     End Sub
 
     <Fact>
