@@ -486,8 +486,12 @@ Partial Public Class AlVenta_F_TPV
                             iddia & ", '" & Format(Today.Date, "dd/MM/yyyy") & "', '" & hora & "', " & _
                             CInt(idPersonal.Text) & ", 0,0,0,0,0,0,0, " & "'ENTRADA DE APERTURA', " & cantiEntrada & " , -1, 1, " & idMaximo & ")")
 
-            ' The day's till (TPVCaja), which the payments then move.
-            ngTPV.AperturaCaja()
+            ' The day's till (TPVCaja), which the payments then move: one row a day, opened by
+            ' the day's first shift (when the latest row is not dated today).
+            Dim dtCaja As DataTable = ngficha.EjecutarSelect("SELECT TOP 1 Fecha FROM TPVCaja ORDER BY idTPVCaja DESC", tipoAcceso.SqlServer)
+            If dtCaja.Rows.Count = 0 OrElse dtCaja.Rows(0).Item("Fecha") <> Today Then
+                ngTPV.AperturaCaja()
+            End If
             TxtEstadoTurno.BackColor = Color.Green
             LblEstadoCerrada.Visible = False
             LblEstadoAbierta.Visible = True

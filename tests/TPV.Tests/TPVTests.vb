@@ -218,6 +218,27 @@ Public Class TPVTests
                  End Sub)
     End Sub
 
+    ''' <summary>A later shift of the day opened as on screen (Turno, Inicio día / turno, then a click on the seller): the day keeps its one till (TPVCaja).</summary>
+    <Fact>
+    Public Sub OtroTurnoDelDiaNoAbreOtraCaja()
+        mBD.Ejecutar("UPDATE TPVApeCie SET ApeCie = 0")
+        EnHiloUI(Sub()
+                     Dim tpv As New PRETPV.AlVenta_F_TPV
+                     tpv.Show()
+                     Application.DoEvents()
+                     For Each boton As String In {"BtnShift", "BtnSifth_InicioDiaTurno"}
+                         CType(Control(tpv, boton), Button).PerformClick()
+                     Next
+                     Dim vendedores As DataGridView = Control(tpv, "GridControl1").Controls.OfType(Of DataGridView)().First()
+                     GetType(System.Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(vendedores, {EventArgs.Empty})
+                     tpv.Close()
+                 End Sub, "crearBoton", "APERTURA DE CAJA")
+        Assert.Equal(1.0, mBD.Numero("SELECT COUNT(*) FROM TPVCaja WHERE Fecha = '" & Format(Today, "dd/MM/yyyy") & "'"))
+        mBD.Ejecutar("DELETE FROM TPVDiario WHERE idTPVApeCie > 11001")
+        mBD.Ejecutar("DELETE FROM TPVApeCie WHERE idTPVApeCie > 11001")
+        mBD.Ejecutar("UPDATE TPVApeCie SET ApeCie = 1 WHERE idTPVApeCie = 11001")
+    End Sub
+
     <Fact>
     Public Sub DiarioDeCajaYCierreDelDia()
         EnHiloUI(Sub()
