@@ -166,6 +166,9 @@ Public Class MaterialTests
                      grid.Row = fila
                      grid.Columns(6).Value = "1,5 mm"
                      grid.Row = If(fila = 0, 1, 0)
+                     ' From the last row, a filter that leaves fewer rows shows no box.
+                     grid.Row = grid.RowCount - 1
+                     grid.Columns(6).FilterText = "1,5"
                      ficha.Close()
                  End Sub)
         Assert.Equal(antes + 1, valores())

@@ -819,6 +819,8 @@ Namespace C1.Win.C1TrueDBGrid
 #Region "Filter bar"
 
         Private Sub OnFilterChanged() Implements IColumnHost.OnFilterChanged
+            ' The filter gives other rows, as a binding does: the old row index names none of them.
+            _lastRow = -1
             ApplyFilter()
             RaiseEvent FilterChange(Me, EventArgs.Empty)
             CheckRowColChange()
