@@ -271,6 +271,8 @@ Public Class TextBoxEx
         ' Como en validar, el formato de número se da solo si también el tipo admite solo cifras: una caja de tipo
         ' genérico o de texto (el importe y la cuenta de otros gastos, el resto de un cobro) entrega al código el texto tal como se escribió.
         Dim cifras As Boolean = Array.IndexOf(TiposNumericos, Tipo()) >= 0
+        ' Una caja enlazada devuelve su texto a la columna, que en Mono no lee el punto de miles: la muestra sin él.
+        Dim miles As String = IIf(Me.DataBindings("Text") Is Nothing, "N", "F")
         Select Case Formato()
             Case tbFormats.Entero
                 ' Los formularios ponen Entero también en cajas de importes y cantidades: sin puntos de miles, sin redondear.
@@ -278,9 +280,9 @@ Public Class TextBoxEx
             Case tbFormats.Numeric_Sin_Puntos
                 If cifras AndAlso LeerNumero(texto, numero) Then texto = numero.ToString("F" & mDecimals, FormatoNumero)
             Case tbFormats.Decimal, tbFormats.Porcentaje, tbFormats.Importe, tbFormats.Moneda
-                If cifras AndAlso LeerNumero(texto, numero) Then texto = numero.ToString("N" & mDecimals, FormatoNumero)
+                If cifras AndAlso LeerNumero(texto, numero) Then texto = numero.ToString(miles & mDecimals, FormatoNumero)
             Case tbFormats.Decimal2, tbFormats.Decimal4, tbFormats.XPer_5Dec
-                If cifras AndAlso LeerNumero(texto, numero) Then texto = numero.ToString("N" & (CInt(mFormat) - 100), FormatoNumero)
+                If cifras AndAlso LeerNumero(texto, numero) Then texto = numero.ToString(miles & (CInt(mFormat) - 100), FormatoNumero)
             Case tbFormats.Fecha
                 If LeerFecha(texto, fecha) Then texto = fecha.ToString("dd/MM/yyyy")
             Case tbFormats.Fecha_Larga

@@ -64,10 +64,12 @@ Public Class TextBoxExTests
 
     ' A record form binds each box to a column of its relation's rows by the index in its Tag; the designers put a
     ' number's type and format on boxes of text columns (a carrier's name) and a two-decimal format on integer ones, and a
-    ' type of whole figures on a line's price or discount, a FLOAT column (price list line, delivery note line).
+    ' type of whole figures on a line's price or discount, a FLOAT column (price list line, delivery note line). An amount of
+    ' 1000 or more (a salary) is shown without the thousands point, which the binding cannot read back.
     <Theory>
     <InlineData(GetType(String), CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, "Juan 1234", "Juan 1234")>
     <InlineData(GetType(Integer), CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, "100", "100")>
+    <InlineData(GetType(Double), CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, "2345,67", "2345,67")>
     <InlineData(GetType(Double), CLPTextBox.TipTexto.Numeros_enteros, CLPTextBox.tbFormats.dec2enteros, "13,5", "13,5")>
     <InlineData(GetType(Double), CLPTextBox.TipTexto.Entero_Positivo, CLPTextBox.tbFormats.Porcentaje, "-0,75", "0,75")>
     <InlineData(GetType(Double), CLPTextBox.TipTexto.Alfabetico, CLPTextBox.tbFormats.Ninguno, "abc12,5", "12,5")>
