@@ -1159,11 +1159,11 @@ CREATE TABLE PerNominas (
     NumDias INT NULL,
     idTipNomina INT NULL,
     ImporteBruto FLOAT NULL,
-    ImporteDeducir FLOAT NULL,
+    ImporteNeto FLOAT NULL,
     FechaVencimiento DATETIME NULL,
     idTipBanco INT NULL,
     idCfgBanco INT NULL,
-    ImporteNeto FLOAT NULL
+    ImporteDeducir FLOAT NULL
 )
 GO
 CREATE TABLE RlPryPre (

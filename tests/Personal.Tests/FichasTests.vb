@@ -71,6 +71,23 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub NominaNuevaGrabaCadaImporteEnSuColumna()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPersonal.Personal_F_General, 8001, mBD.Seguridad())
+                     MostrarRelacion(ficha, 13)
+                     Assert.Equal("pernominas", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtpernominas_6").Text = "1500"
+                     ' Importe a Deducir and Importe Neto: the treasury forecast (063) reads ImporteNeto by name.
+                     Caja(ficha, "txtpernominas_11").Text = "200"
+                     Caja(ficha, "txtpernominas_7").Text = "1300"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(1300.0, CDbl(BaseDatosPersonal.Dato("SELECT ImporteNeto FROM PerNominas WHERE idPersonal = 8001 AND ImporteBruto = @p0", 1500)))
+    End Sub
+
+    <Fact>
     Public Sub ClienteDelEmpleadoCuentaLosMesesPrevistos()
         Dim avisos As New List(Of String)
         EnHiloUI(Sub()
