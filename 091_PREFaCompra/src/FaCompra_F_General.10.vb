@@ -153,6 +153,16 @@ Partial Public Class FaCompra_F_General
             LanzarVentanaBusquedaAG(ultimoBoton, 0, "GENERAL")
             If text_3.Text <> "" Then
                 text_12.Text = negFichaFinanciero.DescuentoProveedor(CInt(text_3.Text))
+                ' La forma y la condición de pago del proveedor (ProAnexo), como las toma el albarán de compra.
+                Dim con As New DATConSQLServer.ConexionSQLSERVER
+                con.AgregarParametro("idProveedor", CInt(text_3.Text))
+                Dim condiciones As DataTable = con.CargarDataTable("SELECT ProAnexo.idTipFormaPago, CnPago.idCnPago, CnPago.Descripcion, CnPago.DtoProntoPago, CnPago.RecargoFinanciero FROM ProAnexo LEFT OUTER JOIN CnPago ON ProAnexo.idCnPago = CnPago.idCnPago WHERE ProAnexo.idProveedor = @idProveedor", , Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
+                If condiciones.Rows.Count = 0 Then condiciones.Rows.Add(0, DBNull.Value, "", 0, 0)
+                text_10.SelectedValue = condiciones.Rows(0)(0)
+                text_9.Text = condiciones.Rows(0)(1).ToString()
+                text_34.Text = condiciones.Rows(0)(2).ToString()
+                text_25.Text = condiciones.Rows(0)(3).ToString()
+                text_19.Text = condiciones.Rows(0)(4).ToString()
             End If
             CalculoDatosCabecera()
         Catch ex As Exception
@@ -388,6 +398,11 @@ Partial Public Class FaCompra_F_General
     End Sub
 
     Private Sub text_cabecera_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles text_12.KeyUp, text_17.KeyUp, text_18.KeyUp, text_19.KeyUp, text_25.KeyUp
+        CalculoDatosCabecera()
+    End Sub
+
+    ' Una línea grabada, descartada o borrada: los totales de la cabecera se rehacen con sus líneas, como en la factura de venta.
+    Private Sub btnAceptarLinea_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAceptar.Click, btnCancelar.Click, TBtnEliminar.Click
         CalculoDatosCabecera()
     End Sub
 

@@ -168,6 +168,35 @@ Public Class ComprasTests
                  End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A purchase invoice made by hand: Ferreteria Sur brings its Recibo and Giro a 30 dias (D.P.P. 2 %); a line of 10 x 2
+    ''' with 21 % VAT (24,20) and its Aceptar give the header 20 less 2 % = 19,60 plus the line's 4,20: 23,80, saved by Guardar.
+    ''' </summary>
+    <Fact>
+    Public Sub FacturaDeCompraNuevaTomaLasCondicionesDelProveedorYElTotalDeSusLineas()
+        Dim id As Integer
+        EnHiloUI(Sub()
+                     Dim f As New PREFaCompra.FaCompra_F_General
+                     f.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
+                     f.CargaFormulario(mBD.Seguridad(), 1)
+                     f.Show()
+                     Application.DoEvents()
+                     id = f.idTabla
+                     Elegir(f, "BtnBuscarProveedor", 2)
+                     Assert.Equal({"2", "2", "Giro a 30 dias"}, {CStr(CType(Caja(f, "text_10"), ComboBox).SelectedValue), Caja(f, "text_9").Text, Caja(f, "text_34").Text})
+                     f.NuevaRelacion()
+                     For Each par In {("txtfacompralin_3", "1"), ("txtfacompralin_5", "Tuerca M8"), ("txtfacompralin_6", "10"), ("txtfacompralin_7", "2"), ("txtfacompralin_8", "20"), ("txtfacompralin_12", "4,2"), ("txtfacompralin_13", "24,2")}
+                         Caja(f, par.Item1).Text = par.Item2
+                     Next
+                     f.btnAceptar.PerformClick()
+                     Assert.Equal(23.8, CDbl(Caja(f, "text_21").Text), 2)
+                     f.MetodoBotonAceptar()
+                     f.Close()
+                 End Sub)
+        Dim fac As DataRow = mBD.Consultar("SELECT SubTotal, DescProPagoEur, Total, idCnPago, idTipFormaPago FROM FaCompra WHERE idFaCompra = " & id).Rows(0)
+        Assert.Equal({20, 0.4, 23.8, 2, 2}, fac.ItemArray.Select(Function(v) Math.Round(CDbl(v), 2)))
+    End Sub
+
     <Fact>
     Public Sub PagoLeeSuFacturaYElBancoDeGestion()
         EnHiloUI(Sub()
