@@ -198,8 +198,8 @@ Partial Public Class FaVenta_F_General
 
                     Case 1
 
-                        ' Column 6 of the tariff row is the price and column 7 is the discount.
-                        UnaSolaTarifa(dt.Rows(0).Item(6), dt.Rows(0).Item(7))
+                        ' Column 0 of the tariff row is the price and column 1 is the discount.
+                        UnaSolaTarifa(dt.Rows(0).Item(0), dt.Rows(0).Item(1))
 
                     Case Is > 1
 

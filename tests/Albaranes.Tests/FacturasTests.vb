@@ -30,6 +30,24 @@ Public Class FacturasTests
                  End Sub)
     End Sub
 
+    ''' <summary>Ana Torres on tariff Obras (Tuerca M8 0,40): a new line of her invoice takes the tariff's price from the material search.</summary>
+    <Fact>
+    Public Sub LineaNuevaTomaElPrecioDeLaTarifaDelCliente()
+        mBD.Ejecutar("INSERT INTO TarClientes (idTarClientes, idTarifa, idCliente, NombreCliente, Orden) VALUES (2500, 6001, 2, 'Ana Torres', 0)")
+        Try
+            EnHiloUI(Sub()
+                         Dim ficha = Abrir(New PREFaVenta.FaVenta_F_General, 3002, mBD.Seguridad())
+                         ficha.NuevaRelacion()
+                         Elegir(ficha, "BtnBusquedaEspecial", 1)
+                         Assert.Equal({0.4, 0.0}, {CDbl(Caja(ficha, "txtfaventalin_7").Text), CDbl(Caja(ficha, "txtfaventalin_9").Text)})
+                         ficha.CancelarRelacion()
+                         ficha.Close()
+                     End Sub)
+        Finally
+            mBD.Ejecutar("DELETE FROM TarClientes WHERE idTarClientes = 2500")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub CopiarFacturaCopiaCabeceraYLineas()
         Dim antes = BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVenta")
