@@ -12,10 +12,11 @@ INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idCntFacturable, DesLine
 GO
 INSERT INTO FaVentaLin (idFaVentaLin, idFaVenta, Orden, idMaterial, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, IVAEuros, Total, idTipEstadoFaVentaLin) VALUES (3003, 3003, 1, 1, 'Tuerca M8', 100, 0.5, 50, 1, 10.5, 60.5, 0)
 GO
--- Delivery notes (sales) as the shops' sales screens read them (area 020 owns AlVenta and AlVentaLin too).
-INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, RazonSocial, Total, Hora) VALUES (3001, 'AV-0001', '14/12/2026', 1, 'Construcciones Lema S.L.', 14.52, '10:15:00')
+-- Delivery notes (sales) as the shops' sales screens read them (area 020 owns AlVenta and AlVentaLin too), numbered by the
+-- delivery notes' counter AV- (1003), which their record form reads when it opens.
+INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, RazonSocial, Total, Hora, idCfgContador) VALUES (3001, 'AV-0001', '14/12/2026', 1, 'Construcciones Lema S.L.', 14.52, '10:15:00', 1003)
 GO
-INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, RazonSocial, Total, Hora) VALUES (3002, 'AV-0002', '14/12/2026', 2, 'Ana Torres Gil', 6.05, '12:40:00')
+INSERT INTO AlVenta (idAlVenta, NumOficial, Fecha, idCliente, RazonSocial, Total, Hora, idCfgContador) VALUES (3002, 'AV-0002', '14/12/2026', 2, 'Ana Torres Gil', 6.05, '12:40:00', 1003)
 GO
 INSERT INTO AlVentaLin (idAlVentaLin, idAlVenta, idMaterial, DesLinea, Cantidad, PreUni, Total, idAlmacen) VALUES (3001, 3001, 3, 'Llave inglesa', 1, 12, 14.52, 1)
 GO

@@ -33,6 +33,16 @@ Public Class AlVentaTests
                  End Sub)
     End Sub
 
+    ''' <summary>The collections' seed note AV-0002 opens with its counter, with no box.</summary>
+    <Fact>
+    Public Sub ElAlbaranDeLosCobrosSeAbreConSuContador()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREAlVenta.AlVenta_F_General, 3002, mBD.Seguridad())
+                     Assert.Equal("AV-0002", Caja(ficha, "text_1").Text)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
     ''' <summary>A new note's record form, as the list's Nuevo opens it.</summary>
     Private Function NuevoAlbaran() As PREAlVenta.AlVenta_F_General
         Dim ficha As New PREAlVenta.AlVenta_F_General
