@@ -105,7 +105,7 @@ Partial Public Class PetOferta_F_General
                     Dim NombreColumnaValor As String = "PROVEEDOR"
                     NombreColumnaMostrar = "RAZONSOCIAL"
                     Dim strSQl As String = "select idproveedor, RazonSocial from proveedor"
-                    FBuscar = New FRMBuscar(NombreColumnaMostrar, ("id" & NombreColumnaValor), strSQl, "", "", Nothing)
+                    FBuscar = New FRMBuscar(("id" & NombreColumnaValor), NombreColumnaMostrar, strSQl, "", "", Nothing)
                     FBuscar.ShowDialog(Me)
                     ' An empty id means the dialog closed without a choice, so the previous values
                     ' stay.
@@ -177,7 +177,7 @@ Partial Public Class PetOferta_F_General
                     Dim NombreColumnaValor As String = "PROVEEDOR"
                     NombreColumnaMostrar = "RAZONSOCIAL"
                     Dim strSQl As String = "select idproveedor, RazonSocial from proveedor"
-                    FBuscar = New FRMBuscar(NombreColumnaMostrar, ("id" & NombreColumnaValor), strSQl, "", "", Nothing)
+                    FBuscar = New FRMBuscar(("id" & NombreColumnaValor), NombreColumnaMostrar, strSQl, "", "", Nothing)
                     FBuscar.ShowDialog(Me)
                     If FBuscar.DevolverColID <> "" Then
                         Me.txtpetofertalin_12.Text = FBuscar.DevolverColID
@@ -239,7 +239,7 @@ Partial Public Class PetOferta_F_General
                     Dim NombreColumnaValor As String = "PROVEEDOR"
                     NombreColumnaMostrar = "RAZONSOCIAL"
                     Dim strSQl As String = "select idproveedor, RazonSocial from proveedor"
-                    FBuscar = New FRMBuscar(NombreColumnaMostrar, ("id" & NombreColumnaValor), strSQl, "", "", Nothing)
+                    FBuscar = New FRMBuscar(("id" & NombreColumnaValor), NombreColumnaMostrar, strSQl, "", "", Nothing)
                     FBuscar.ShowDialog(Me)
 
                     If FBuscar.DevolverColID <> "" Then
@@ -296,7 +296,7 @@ Partial Public Class PetOferta_F_General
                     Dim NombreColumnaValor As String = "PROVEEDOR"
                     NombreColumnaMostrar = "RAZONSOCIAL"
                     Dim strSQl As String = "select idproveedor, RazonSocial from proveedor"
-                    FBuscar = New FRMBuscar(NombreColumnaMostrar, ("id" & NombreColumnaValor), strSQl, "", "", Nothing)
+                    FBuscar = New FRMBuscar(("id" & NombreColumnaValor), NombreColumnaMostrar, strSQl, "", "", Nothing)
                     FBuscar.ShowDialog(Me)
 
                     If FBuscar.DevolverColID <> "" Then
@@ -388,7 +388,7 @@ Partial Public Class PetOferta_F_General
                     ' count that is always 0 here. CLng throws on a non-numeric material box, and
                     ' the Catch reports it.
                     strasql = "EXEC PBuscar_proveedor1  " & CLng(Me.txtpetofertalin_4.Text) & ", " & hayex
-                    Dim FBuscar As New FRMBuscar(NombreColumnaMostrar, ("id" & NombreColumnaValor), strasql, "ReferenciaProveedor", "", Nothing)
+                    Dim FBuscar As New FRMBuscar(("id" & NombreColumnaValor), NombreColumnaMostrar, strasql, "ReferenciaProveedor", "", Nothing)
                     FBuscar.ShowDialog(Me)
                     ' The form is returned after the modal dialog closes, so the caller reads the
                     ' selection from it.
@@ -412,7 +412,7 @@ Partial Public Class PetOferta_F_General
                     ' minus the one already chosen. ISNULL shows 'NO DEFINIDA' when no part
                     ' reference is stored.
                     strasql = "SELECT Proveedor.idProveedor, Proveedor.RazonSocial, ISNULL(RlMatPro.ReferenciaProveedor, 'NO DEFINIDA') AS ReferenciaProveedor FROM RlMatPro INNER JOIN Proveedor ON RlMatPro.idProveedor = Proveedor.idProveedor WHERE RlMatPro.idMaterial =" & CLng(Me.txtpetofertalin_4.Text) & " AND Proveedor.idProveedor <> " & prov1
-                    Dim FBuscar As New FRMBuscar(NombreColumnaMostrar, ("id" & NombreColumnaValor), strasql, "ReferenciaProveedor", "", Nothing)
+                    Dim FBuscar As New FRMBuscar(("id" & NombreColumnaValor), NombreColumnaMostrar, strasql, "ReferenciaProveedor", "", Nothing)
                     FBuscar.ShowDialog(Me)
                     ProcBusquedaProvee = FBuscar
                 Case Is = 2 'existe al menos 2 de ellos
@@ -452,7 +452,7 @@ Partial Public Class PetOferta_F_General
                     Dim NombreColumnaValor As String = "PROVEEDOR"
                     NombreColumnaMostrar = "RAZONSOCIAL"
                     strasql = "SELECT Proveedor.idProveedor, Proveedor.RazonSocial, ISNULL(RlMatPro.ReferenciaProveedor, 'NO DEFINIDA') AS ReferenciaProveedor FROM RlMatPro INNER JOIN Proveedor ON RlMatPro.idProveedor = Proveedor.idProveedor WHERE RlMatPro.idMaterial =" & CLng(Me.txtpetofertalin_4.Text) & " AND Proveedor.idProveedor <> " & prov1 & " AND Proveedor.idProveedor <> " & prov2
-                    Dim FBuscar As New FRMBuscar(NombreColumnaMostrar, ("id" & NombreColumnaValor), strasql, "ReferenciaProveedor", "", Nothing)
+                    Dim FBuscar As New FRMBuscar(("id" & NombreColumnaValor), NombreColumnaMostrar, strasql, "ReferenciaProveedor", "", Nothing)
                     FBuscar.ShowDialog(Me)
                     ProcBusquedaProvee = FBuscar
                 Case Is = 3 'existe al menos 3 de ellos
@@ -499,7 +499,7 @@ Partial Public Class PetOferta_F_General
                     Dim NombreColumnaValor As String = "PROVEEDOR"
                     NombreColumnaMostrar = "RAZONSOCIAL"
                     strasql = "SELECT Proveedor.idProveedor, Proveedor.RazonSocial, ISNULL(RlMatPro.ReferenciaProveedor, 'NO DEFINIDA') AS ReferenciaProveedor FROM RlMatPro INNER JOIN Proveedor ON RlMatPro.idProveedor = Proveedor.idProveedor WHERE RlMatPro.idMaterial =" & CLng(Me.txtpetofertalin_4.Text) & " AND Proveedor.idProveedor <> " & prov1 & " AND Proveedor.idProveedor <> " & prov2 & " AND Proveedor.idProveedor <> " & prov3
-                    Dim FBuscar As New FRMBuscar(NombreColumnaMostrar, ("id" & NombreColumnaValor), strasql, "ReferenciaProveedor", "", Nothing)
+                    Dim FBuscar As New FRMBuscar(("id" & NombreColumnaValor), NombreColumnaMostrar, strasql, "ReferenciaProveedor", "", Nothing)
                     FBuscar.ShowDialog(Me)
 
                     ProcBusquedaProvee = FBuscar

@@ -426,6 +426,16 @@ GO
 CREATE PROCEDURE PBuscar_Provincia AS
 SELECT idTipProvincia, desTipProvincia FROM TipProvincia WHERE idTipProvincia <> 0 ORDER BY desTipProvincia
 GO
+-- The statistics' counter (085, TxtIdContador / TxtIdContador_4): the counters the sales or purchase invoices are
+-- numbered with, the ones the statistics filter by.
+CREATE PROCEDURE PBuscar_Contador_FaVenta AS
+SELECT idCfgContador, Descripcion, Prefijo FROM CfgContador
+WHERE idCfgContador IN (SELECT idCfgContador FROM FaVenta) ORDER BY Descripcion
+GO
+CREATE PROCEDURE PBuscar_Contador_FaCompra AS
+SELECT idCfgContador, Descripcion, Prefijo FROM CfgContador
+WHERE idCfgContador IN (SELECT idCfgContador FROM FaCompra) ORDER BY Descripcion
+GO
 -- The statistics' prints (085): the menu item's name, the layout under RECURSOS\RPT and its procedure.
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (3000, 3025, 'VentasClienteComercial.rpt', 'IVCC', '\RECURSOS\RPT\', 'PEA_EA_EstadisticasVentasCompras_T_General', 1, 1, 0)
 GO

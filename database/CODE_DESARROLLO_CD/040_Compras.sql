@@ -635,6 +635,15 @@ FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedComp
 WHERE PedCompraLinea.CantPteServir > 0
 ORDER BY PedCompra.idPedCompra, PedCompraLinea.Orden
 GO
+-- A receipt line's order line (AlCompraCab_F_General, txtalcompralin_15): the order lines still to be served, with
+-- their order and supplier.
+CREATE PROCEDURE PBuscar_pedcompralinea @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT PedCompraLinea.idPedCompraLinea, PedCompra.NumOficial, PedCompra.RazonSocial, PedCompraLinea.DesLinea,
+    PedCompraLinea.CantPteServir, PedCompraLinea.PreUni
+FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra
+WHERE PedCompraLinea.CantPteServir > 0
+ORDER BY PedCompra.RazonSocial, PedCompra.idPedCompra, PedCompraLinea.Orden
+GO
 -- The temporary table the grouping by supplier fills with the ticked lines (087 and 003).
 CREATE PROCEDURE PEA_EA_PedCompra_CrearTablaAuxiliar AS
 IF EXISTS (SELECT * FROM sysobjects WHERE name = 'TablaLineasSeleccionadas') DROP TABLE TablaLineasSeleccionadas
@@ -659,6 +668,12 @@ GO
 CREATE PROCEDURE PBuscar_ProveedorGanador @idProveedor1 INT = 0, @idProveedor2 INT = 0, @idProveedor3 INT = 0, @idProveedor4 INT = 0 AS
 SELECT idProveedor, Nombre, RazonSocial FROM Proveedor
 WHERE idProveedor IN (@idProveedor1, @idProveedor2, @idProveedor3, @idProveedor4) ORDER BY RazonSocial
+GO
+-- An offer request line's first supplier (108, read by name): the suppliers of the line's material (RlMatPro).
+CREATE PROCEDURE PBuscar_proveedor1 @idMaterial INT, @hayex INT = 0 AS
+SELECT Proveedor.idProveedor, Proveedor.RazonSocial, ISNULL(RlMatPro.ReferenciaProveedor, 'NO DEFINIDA') AS ReferenciaProveedor
+FROM RlMatPro INNER JOIN Proveedor ON RlMatPro.idProveedor = Proveedor.idProveedor
+WHERE RlMatPro.idMaterial = @idMaterial ORDER BY Proveedor.RazonSocial
 GO
 -- Safety stock (011): the materials of each warehouse under their safety stock and the quantity that brings them back.
 CREATE PROCEDURE PEA_EA_ControlStockSeguridad_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS

@@ -357,9 +357,10 @@ INSERT INTO InmMantenimiento VALUES (2, 1, '10/03/2027', NULL, 2, 'Anual', NULL,
 GO
 CREATE PROCEDURE PInmovilizado_F_General @Inmovilizado INT, @caso NVARCHAR(50) AS
 IF @caso = 'inmanexo'
-    SELECT InmAnexo.*, Proveedor.Nombre AS Proveedor, CAST(NULL AS NVARCHAR(50)) AS Libre, FaCompra.NumOficial AS FaCompra, CAST(NULL AS NVARCHAR(50)) AS AlCompra,
+    SELECT InmAnexo.*, Proveedor.Nombre AS Proveedor, CAST(NULL AS NVARCHAR(50)) AS Libre, FaCompra.NumOficial AS FaCompra, AlCompraCab.NumOficial AS AlCompra,
         TipIva.DesTipIva
     FROM InmAnexo LEFT OUTER JOIN TipIva ON InmAnexo.idTipIva = TipIva.idTipIva LEFT OUTER JOIN Proveedor ON InmAnexo.idProveedor = Proveedor.idProveedor LEFT OUTER JOIN FaCompra ON InmAnexo.idFaCompra = FaCompra.idFaCompra
+        LEFT OUTER JOIN AlCompraCab ON InmAnexo.idAlCompraCab = AlCompraCab.idAlCompraCab
     WHERE InmAnexo.idInmovilizado = @Inmovilizado ORDER BY InmAnexo.idInmAnexo
 IF @caso = 'inmgarantia'
     SELECT * FROM InmGarantia WHERE idInmovilizado = @Inmovilizado ORDER BY idInmGarantia
@@ -390,6 +391,11 @@ INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefi
 GO
 CREATE PROCEDURE PBuscar_facompraprov @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT FaCompra.idFaCompra, FaCompra.NumOficial, FaCompra.Fecha, FaCompra.Total FROM FaCompra ORDER BY FaCompra.Fecha
+GO
+-- The fixed asset's receipt (txtinmanexo_5, alcompracab_1): the receipts of the supplier chosen (@opcional).
+CREATE PROCEDURE PBuscar_alcompracabproveedor @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT AlCompraCab.idAlCompraCab, AlCompraCab.NumOficial, AlCompraCab.Fecha, AlCompraCab.Total FROM AlCompraCab
+WHERE AlCompraCab.idProveedor = @opcional ORDER BY AlCompraCab.Fecha
 GO
 CREATE PROCEDURE PBuscar_inmmantenimiento @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT * FROM InmMantenimiento WHERE idInmovilizado = @opcional ORDER BY FechaPrevista

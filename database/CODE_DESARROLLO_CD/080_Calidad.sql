@@ -102,6 +102,10 @@ SELECT ContRegCalidad.idContRegCalidad, ContRegCalidad.NombreRegistro, ContRegCa
 FROM ContRegCalidad LEFT OUTER JOIN TipConservacion ON ContRegCalidad.idTipConservacion = TipConservacion.idTipConservacion
 ORDER BY ContRegCalidad.idContRegCalidad
 GO
+-- The quality record's document (text_8 its id, text_9 its format).
+CREATE PROCEDURE PBuscar_gstdocumentacion @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idGstDocumentacion, Nombre, Formato FROM GstDocumentacion ORDER BY Nombre
+GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (8001, 1, 'Puesto_T_General', 'Todos', 1)
 GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (8002, 1, 'Curso_T_General', 'Todos', 1)

@@ -77,6 +77,8 @@ CREATE TABLE TipFirmAccAprobada (idTipFirmAccAprobada INT NOT NULL PRIMARY KEY, 
 GO
 CREATE TABLE TipFirmAccCerrada (idTipFirmAccCerrada INT NOT NULL PRIMARY KEY, desTipFirmAccCerrada NVARCHAR(50) NULL)
 GO
+CREATE TABLE NoConformidad (idNoConformidad INT NOT NULL PRIMARY KEY, Fecha DATETIME NULL, Descripcion NVARCHAR(400) NULL)
+GO
 CREATE TABLE AccMejora (
     idAccMejora INT NOT NULL PRIMARY KEY,
     NumAccion NVARCHAR(50) NULL,
@@ -134,6 +136,17 @@ CREATE PROCEDURE AccMejora_T_General_Todos AS
 SELECT AccMejora.idAccMejora, AccMejora.NumAccion, AccMejora.Fecha, TipAccMejora.desTipAccMejora, AccMejora.Descripcion, AccMejora.Eficaz
 FROM AccMejora LEFT OUTER JOIN TipAccMejora ON AccMejora.idTipAccMejora = TipAccMejora.idTipAccMejora ORDER BY AccMejora.idAccMejora
 GO
+-- The action's searches: its non-conformity (text_8), the people responsible and involved (txtaccanexo_5 / _6 the id,
+-- persresponsable_1 / persimplicado_1 the name).
+CREATE PROCEDURE PBuscar_noconformidad @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idNoConformidad, Descripcion, Fecha FROM NoConformidad ORDER BY Fecha
+GO
+CREATE PROCEDURE PBuscar_persimplicado @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idPersImplicado, Nombre, Cargo FROM PersImplicado ORDER BY Nombre
+GO
+CREATE PROCEDURE PBuscar_persresponsable @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idPersResponsable, Nombre, Cargo FROM PersResponsable ORDER BY Nombre
+GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (8006, 1, 'AccMejora_T_General', 'Todos', 1)
 GO
 INSERT INTO TipAccMejora (idTipAccMejora, desTipAccMejora) VALUES (0, 'NO DEFINIDO')
@@ -153,6 +166,10 @@ GO
 INSERT INTO TipFirmAccCerrada (idTipFirmAccCerrada, desTipFirmAccCerrada) VALUES (0, 'NO DEFINIDO')
 GO
 INSERT INTO TipFirmAccCerrada (idTipFirmAccCerrada, desTipFirmAccCerrada) VALUES (1, 'Responsable de calidad')
+GO
+INSERT INTO NoConformidad (idNoConformidad, Fecha, Descripcion) VALUES (8000, '12/03/2026', 'Evaluaciones de proveedores sin registrar')
+GO
+INSERT INTO NoConformidad (idNoConformidad, Fecha, Descripcion) VALUES (8001, '25/09/2026', 'Pedido de cliente entregado fuera de plazo')
 GO
 INSERT INTO AccMejora (idAccMejora, NumAccion, Fecha, Correctiva, Preventiva, idTipAccMejora, Eficaz, Descripcion, Causas) VALUES (8000, 'AM-01', '20/03/2026', 1, 0, 2, 0, 'Proveedores sin evaluar', 'Falta de registro de evaluaciones')
 GO

@@ -140,6 +140,35 @@ End Class
 Public Class EstadisticasTests
 
     <Fact>
+    Public Sub SeleccionarContadorDaElDeLasFacturasDeCadaPestana()
+        ' An invoice of each kind numbered with its counter (outside the ids the test below keeps).
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO FaVenta (idFaVenta, NumOficial, idCfgContador) VALUES (3153, 'FV03153', 2001)")
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO FaCompra (idFaCompra, NumOficial, idCfgContador) VALUES (3153, 'FC03153', 4002)")
+        Using avisos As New Mensajes, f As New PREEAEstadisticasVentasCompras.EA_EstadisticasVentasCompras_T_General
+            f.Show()
+            ' "Seleccionar contador" on the sales and the purchases tab: the invoices' counters (PBuscar_Contador_FaVenta,
+            ' _FaCompra), each accepted as the user does (closed when the counter is not listed).
+            For Each caso In {({"RBUnContador", "TxtIdContador", "2001"}), ({"RBUnContador_4", "TxtIdContador_4", "4002"})}
+                Dim reloj As New Timer With {.Interval = 200}
+                AddHandler reloj.Tick, Sub()
+                                           Dim dlg = Application.OpenForms.OfType(Of PREHerramientaBuscarAG.frmBuscar)().FirstOrDefault()
+                                           If dlg Is Nothing Then Exit Sub
+                                           reloj.Stop()
+                                           Dim vista = CobrosTests.Vista(dlg)
+                                           Dim fila = Enumerable.Range(0, vista.RowCount).Where(Function(h) vista.GetDataRow(h)(0).ToString = caso(2)).DefaultIfEmpty(-1).First()
+                                           If fila = -1 Then dlg.Close() : Exit Sub
+                                           vista.FocusedRowHandle = fila
+                                           dlg.Aceptar()
+                                       End Sub
+                reloj.Start()
+                CType(f.Controls.Find(caso(0), True).Single(), RadioButton).Checked = True
+                reloj.Dispose()
+                Assert.Equal(caso(2), f.Controls.Find(caso(1), True).Single().Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CadaInformeDeVentasMuestraLasFacturasEntreFechas()
         ' Only this area's invoices (ids 3000-3099) are left, so the other areas' seeds don't change the counts.
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM FaVentaLin WHERE idFaVenta NOT BETWEEN 3000 AND 3099")

@@ -130,6 +130,31 @@ Public Class ComprasTests
                  End Sub)
     End Sub
 
+    ' A new receipt line takes its order line from the order-line button (PBuscar_pedcompralinea): Ferreteria Sur's Taladro.
+    <Fact>
+    Public Sub LineaNuevaDeAlbaranTomaSuLineaDePedido()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of EvdeLia.AlCompraCab_F_General)(3)
+                     f.NuevaRelacion()
+                     ElegirEnFicha(f, "BtnBuscarPedCompra", 4000)
+                     Assert.Equal("4000", Caja(f, "txtalcompralin_15").Text)
+                     f.Close()
+                 End Sub)
+    End Sub
+
+    ' A new line of material 3 (Llave inglesa) with no supplier: supplier 1 lists its suppliers (PBuscar_proveedor1) and takes the reference.
+    <Fact>
+    Public Sub LineaNuevaDePeticionDeOfertaTomaUnProveedorDelMaterial()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREPetOferta.PetOferta_F_General)(2)
+                     f.NuevaRelacion()
+                     Caja(f, "txtpetofertalin_4").Text = "3"
+                     ElegirEnFicha(f, "BtnBuscarPro1", 2)
+                     Assert.Equal({"2", "LL-10"}, {Caja(f, "txtpetofertalin_11").Text, Caja(f, "txtpetofertalin_19").Text})
+                     f.Close()
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub PeticionDeOfertaGrabaSuCabeceraYMuestraSusLineas()
         EnHiloUI(Sub()

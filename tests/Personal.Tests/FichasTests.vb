@@ -265,6 +265,43 @@ Public Class FichasTests
                  End Sub)
     End Sub
 
+    ' A new annex row of action AM-02: its non-conformity, person responsible and person involved from their searches
+    ' (PBuscar_noconformidad, PBuscar_persresponsable, PBuscar_persimplicado), saved with the action.
+    <Fact>
+    Public Sub AccionDeMejoraTomaSuNoConformidadYSuGente()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREAccMejora.AccMejora_F_General, 8001, mBD.Seguridad())
+                     ElegirEnFicha(ficha, "BtnBuscarNoConformidad", 8001)
+                     Assert.Equal("8001", Caja(ficha, "text_8").Text)
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                     ficha = Abrir(New PREAccMejora.AccMejora_F_General, 8001, mBD.Seguridad())
+                     Assert.Equal("accanexo", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     ElegirEnFicha(ficha, "BtnBuscarPersonalResponsable", 8001)
+                     ElegirEnFicha(ficha, "BtnBuscarPersonalImplicado", 8001)
+                     Assert.Equal({"8001", "Lucia Moreno", "8001", "Andres Soto"}, {Caja(ficha, "txtaccanexo_5").Text, Caja(ficha, "persresponsable_1").Text, Caja(ficha, "txtaccanexo_6").Text, Caja(ficha, "persimplicado_1").Text})
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(8001, CInt(BaseDatosPersonal.Dato("SELECT idNoConformidad FROM AccMejora WHERE idAccMejora = 8001")))
+        Assert.Equal("8001 8001", String.Join(" ", BaseDatosPersonal.Dato("SELECT CAST(idPersResponsable AS NVARCHAR(10)) + ' ' + CAST(idPersImplicado AS NVARCHAR(10)) FROM AccAnexo WHERE idAccMejora = 8001")))
+    End Sub
+
+    ' A quality record's document from its search (PBuscar_gstdocumentacion): its id and format, saved.
+    <Fact>
+    Public Sub RegistroDeCalidadTomaSuDocumento()
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO ContRegCalidad (idContRegCalidad, Codigo, NombreRegistro, LugarAlmacenamiento, idTipConservacion) VALUES (8053, 'RC-53', 'Actas de auditoria', '', 1)")
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New EvdeLia.ContRegCalidad_F_General, 8053, mBD.Seguridad())
+                     ElegirEnFicha(ficha, "BtnBuscarGstDocumentacion", 8000)
+                     Assert.Equal({"8000", "PDF"}, {Caja(ficha, "text_8").Text, Caja(ficha, "text_9").Text})
+                     ficha.MetodoBotonAceptar()
+                     ficha.Close()
+                 End Sub, New List(Of String))
+        Assert.Equal(8000, CInt(BaseDatosPersonal.Dato("SELECT idGstDocumentacion FROM ContRegCalidad WHERE idContRegCalidad = 8053")))
+    End Sub
+
     ''' <summary>031 NEGPersonal's helpers, which no form of the program calls.</summary>
     <Fact>
     Public Sub AyudasDePersonalLetraDelDniEdadYDias()

@@ -147,6 +147,25 @@ Public Class ProyectosTests
                  End Sub)
         Assert.Equal(1000.0, CDbl(BaseDatosProyectos.Dato("SELECT Compra FROM InmAnexo WHERE idInmovilizado = @p0", 2)))
     End Sub
+    ' A new asset's purchase from Ferreteria Sur: the receipt button lists its receipts (PBuscar_alcompracabproveedor); the
+    ' one chosen is saved and shown again by its number.
+    <Fact>
+    Public Sub InmovilizadoNuevoTomaElAlbaranDeSuProveedor()
+        BaseDatosPruebas.Ejecutar(BaseDatosProyectos.BaseDatos, "INSERT INTO Inmovilizado (idInmovilizado, Referencia, Nombre) VALUES (7053, 'SN-7053', 'Carretilla')")
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREInmovilizado.Inmovilizado_F_General, 7053)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtinmanexo_2").Text = "2"
+                     Elegir(ficha, "BtnBuscarAlCompra", 3)
+                     Assert.Equal({"3", "AC00003"}, {Caja(ficha, "txtinmanexo_5").Text, Caja(ficha, "alcompracab_1").Text})
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                     ficha = Abrir(New PREInmovilizado.Inmovilizado_F_General, 7053)
+                     Assert.Equal("AC00003", Caja(ficha, "alcompracab_1").Text)
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(3, CInt(BaseDatosProyectos.Dato("SELECT idAlCompraCab FROM InmAnexo WHERE idInmovilizado = @p0", 7053)))
+    End Sub
     <Fact>
     Public Sub PrestamoMuestraCabeceraYLineas()
         EnHiloUI(Sub()
