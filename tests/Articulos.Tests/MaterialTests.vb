@@ -176,6 +176,42 @@ Public Class MaterialTests
     End Sub
 
     <Fact>
+    Public Sub UnValorQueSaleDelFiltroSeGrabaAlDejarSuFila()
+        Dim ids As New List(Of String)
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(1)
+                     GetType(PREFormFicha.FormFicha).GetMethod("Metodo_TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(String), GetType(String)}, Nothing).Invoke(ficha, {"matcaracteristicas", "Características"})
+                     Dim menu As ContextMenuStrip = Caja(ficha, "BtnCaracteristicasMaterial").ContextMenuStrip
+                     Dim opcion = Sub(nombre As String) GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, {New ToolStripItemClickedEventArgs(menu.Items(nombre))})
+                     Dim grid As Object = Caja(ficha, "TDBGrid1")
+                     Dim fila = Function(id As String) Enumerable.Range(0, grid.RowCount).First(Function(i) grid.Columns(5).CellText(i) = id)
+                     ' Two new values that the filter "10" shows.
+                     For Each valor As String In {"10 mm", "10,5 mm"}
+                         opcion("TLSNueva")
+                         ids.Add(mBD.Valor("SELECT MAX(idCarValor) FROM CarValor").ToString)
+                         grid.Row = fila(ids.Last())
+                         grid.Columns(6).Value = valor
+                         grid.Row = If(fila(ids.Last()) = 0, 1, 0)
+                     Next
+                     grid.Columns(6).FilterText = "10"
+                     Assert.Equal(2, grid.RowCount)
+                     ' Editar on the first shown row, "11 mm" typed in its cell, then the other row.
+                     grid.Col = 6
+                     grid.Row = fila(ids(0))
+                     opcion("TLSEditar")
+                     Dim celdas As DataGridView = grid.InnerGrid
+                     Assert.True(celdas.BeginEdit(True))
+                     celdas.EditingControl.Text = "11 mm"
+                     grid.Row = fila(ids(1))
+                     Application.DoEvents()
+                     Assert.Equal(1, grid.RowCount)
+                     Assert.Equal(ids(1), grid.Columns(5).CellText(grid.Row))
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal("11 mm", mBD.Valor("SELECT Valor FROM CarValor WHERE idCarValor = " & ids(0)))
+    End Sub
+
+    <Fact>
     Public Sub ElCodigoDeBarrasLlevaElEanDeLaEmpresa()
         mBD.Ejecutar("UPDATE CfgEmpresa SET EAN = '8412345678'")
         Dim ficha = Abrir(3)

@@ -27,6 +27,7 @@ Namespace C1.Win.C1TrueDBGrid
         Private _dataSource As Object
         Private _table As DataTable
         Private _view As System.Data.DataView
+        Private _shown As New ShownRows
         Private _cm As CurrencyManager
         Private _quiet As Integer
         Private _lastRow As Integer = -1
@@ -183,6 +184,7 @@ Namespace C1.Win.C1TrueDBGrid
             _quiet += 1
             Try
                 If _cm IsNot Nothing Then RemoveHandler _cm.PositionChanged, AddressOf Cm_PositionChanged
+                If _view IsNot Nothing Then RemoveHandler _view.ListChanged, AddressOf View_ListChanged
                 _cm = Nothing
                 _table = Nothing
                 _view = Nothing
@@ -216,10 +218,12 @@ Namespace C1.Win.C1TrueDBGrid
                     End If
                     _columns.Changed = Sub() RebuildColumns()
                 End If
+                _shown = New ShownRows With {.View = _view}
+                If _view IsNot Nothing Then AddHandler _view.ListChanged, AddressOf View_ListChanged
                 ApplyFilter()
                 RebuildColumns()
                 If _view IsNot Nothing Then
-                    _cm = CType(BindingContext(_view), CurrencyManager)
+                    _cm = CType(BindingContext(_shown), CurrencyManager)
                     AddHandler _cm.PositionChanged, AddressOf Cm_PositionChanged
                 End If
                 ApplyBehavior()
@@ -241,15 +245,15 @@ Namespace C1.Win.C1TrueDBGrid
         Public ReadOnly Property RowCount() As Integer
             Get
                 If _view Is Nothing Then Return 0
-                Dim n As Integer = _view.Count
-                If n > 0 AndAlso _view(n - 1).IsNew Then n -= 1
+                Dim n As Integer = _shown.Count
+                If n > 0 AndAlso _shown(n - 1).IsNew Then n -= 1
                 Return n
             End Get
         End Property
 
         Private Function RowView(ByVal row As Integer) As DataRowView
-            If _view Is Nothing OrElse row < 0 OrElse row >= _view.Count Then Return Nothing
-            Return _view(row)
+            If _view Is Nothing OrElse row < 0 OrElse row >= _shown.Count Then Return Nothing
+            Return _shown(row)
         End Function
 
         Friend Function GetCellValue(ByVal row As Integer, ByVal column As C1DataColumn) As Object Implements IColumnHost.GetCellValue
@@ -329,7 +333,7 @@ Namespace C1.Win.C1TrueDBGrid
         ''' <summary>Index of the current row (RowCount on the add-new row).</summary>
         Public Property Row() As Integer
             Get
-                If _dgv.CurrentCell IsNot Nothing AndAlso _dgv.DataSource Is _view AndAlso _view IsNot Nothing Then Return _dgv.CurrentCell.RowIndex
+                If _dgv.CurrentCell IsNot Nothing AndAlso _dgv.DataSource Is _shown AndAlso _view IsNot Nothing Then Return _dgv.CurrentCell.RowIndex
                 If _cm IsNot Nothing AndAlso _cm.Position >= 0 Then Return _cm.Position
                 Return 0
             End Get
@@ -457,7 +461,7 @@ Namespace C1.Win.C1TrueDBGrid
                     _dgv.Columns.Add(gc)
                     UpdateGridColumn(c)
                 Next
-                _dgv.DataSource = _view
+                _dgv.DataSource = If(_view Is Nothing, Nothing, _shown)
                 ApplyStyles()
                 If row >= 0 AndAlso row < _dgv.Rows.Count Then MoveToRow(row, -1)
             Catch ex As Exception
@@ -842,6 +846,45 @@ Namespace C1.Win.C1TrueDBGrid
             Catch ex As Exception
                 Trace.WriteLine("C1TrueDBGrid stand-in: filter " & ex.Message)
             End Try
+            If _shown.Count <> _view.Count Then ShowRows()
+        End Sub
+
+        ''' <summary>The rows shown become the view's rows again, the current one kept current.</summary>
+        Private Sub ShowRows()
+            Dim current As DataRowView = RowView(Row)
+            _quiet += 1
+            Try
+                _shown.RaiseListChangedEvents = False
+                _shown.Clear()
+                For Each rv As DataRowView In _view
+                    _shown.Add(rv)
+                Next
+                _shown.RaiseListChangedEvents = True
+                _shown.ResetBindings()
+                If current IsNot Nothing AndAlso _shown.Contains(current) Then MoveToRow(_shown.IndexOf(current), -1)
+            Finally
+                _quiet -= 1
+            End Try
+        End Sub
+
+        ''' <summary>
+        ''' The view's changes reach the rows shown, save that a row an edit takes out of the filter stays
+        ''' shown, and at its index, until the row is left (CommitRow): Mono's DataGridView ends the program
+        ''' when its row goes while it ends the edit or moves to another row.
+        ''' </summary>
+        Private Sub View_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            Select Case e.ListChangedType
+                Case ListChangedType.ItemAdded
+                    If e.NewIndex = _view.Count - 1 AndAlso Not _shown.Contains(_view(e.NewIndex)) Then _shown.Add(_view(e.NewIndex)) Else ShowRows()
+                Case ListChangedType.ItemDeleted
+                    For i As Integer = _shown.Count - 1 To 0 Step -1
+                        If Not _shown(i).IsNew AndAlso (_shown(i).Row.RowState = DataRowState.Deleted OrElse _shown(i).Row.RowState = DataRowState.Detached) Then _shown.RemoveAt(i)
+                    Next
+                Case ListChangedType.ItemChanged, ListChangedType.ItemMoved
+                Case Else
+                    ShowRows()
+                    CheckRowColChange()
+            End Select
         End Sub
 
         Private Sub LayoutFilterBar()
@@ -921,9 +964,9 @@ Namespace C1.Win.C1TrueDBGrid
             Try
                 If _dgv.IsCurrentCellInEditMode Then _dgv.EndEdit()
                 If _cm IsNot Nothing Then _cm.AddNew() Else _view.AddNew()
-                Dim last As Integer = _view.Count - 1
-                If last >= 0 AndAlso _view(last).IsNew Then
-                    _addedRow = _view(last)
+                Dim last As Integer = _shown.Count - 1
+                If last >= 0 AndAlso _shown(last).IsNew Then
+                    _addedRow = _shown(last)
                     MoveToRow(last, Col)
                     If _dgv.CanFocus Then _dgv.Focus()
                 End If
@@ -1023,6 +1066,12 @@ Namespace C1.Win.C1TrueDBGrid
             End Try
             RaiseEvent AfterUpdate(Me, EventArgs.Empty)
             If wasNew Then RaiseEvent AfterInsert(Me, EventArgs.Empty)
+            ' The row left is saved: the filter now leaves out a row the edit took out of it.
+            If _view IsNot Nothing AndAlso _shown.Count <> _view.Count Then
+                ShowRows()
+                _lastRow = -1
+                CheckRowColChange()
+            End If
         End Sub
 
         Private Sub Dgv_Leave(ByVal sender As Object, ByVal e As EventArgs)
@@ -1207,6 +1256,49 @@ Namespace C1.Win.C1TrueDBGrid
                 Return False
             End Try
         End Function
+    End Class
+
+    ''' <summary>
+    ''' The rows a grid shows, each the view's DataRowView (the grid keeps them in step with the view).
+    ''' New rows and sorting go to the view.
+    ''' </summary>
+    Friend Class ShownRows
+        Inherits BindingList(Of DataRowView)
+        Implements ITypedList
+
+        Friend Property View As System.Data.DataView
+
+        Public Sub New()
+            AllowNew = True
+        End Sub
+
+        Public Function GetItemProperties(ByVal listAccessors() As PropertyDescriptor) As PropertyDescriptorCollection Implements ITypedList.GetItemProperties
+            If View Is Nothing Then Return New PropertyDescriptorCollection(Nothing)
+            Return CType(View, ITypedList).GetItemProperties(listAccessors)
+        End Function
+
+        Public Function GetListName(ByVal listAccessors() As PropertyDescriptor) As String Implements ITypedList.GetListName
+            Return ""
+        End Function
+
+        ''' <summary>The view's new row (the view's ItemAdded puts it in the list).</summary>
+        Protected Overrides Function AddNewCore() As Object
+            Return View.AddNew()
+        End Function
+
+        ''' <summary>A cancelled new row leaves the view, and so the list.</summary>
+        Public Overrides Sub CancelNew(ByVal itemIndex As Integer)
+        End Sub
+
+        Protected Overrides ReadOnly Property SupportsSortingCore() As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+        Protected Overrides Sub ApplySortCore(ByVal prop As PropertyDescriptor, ByVal direction As ListSortDirection)
+            View.Sort = "[" & prop.Name.Replace("]", "\]") & "]" & If(direction = ListSortDirection.Descending, " DESC", "")
+        End Sub
     End Class
 
     ''' <summary>
