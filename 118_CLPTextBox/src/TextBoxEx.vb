@@ -23,6 +23,7 @@ Public Class TextBoxEx
     Private mForeColor As Color = SystemColors.WindowText
     Private mBackColorDisabled As Color = Color.Empty
     Private mForeColorDisabled As Color = Color.Empty
+    Private mTeclaDecimal As Boolean
 
 #Region "Propiedades"
     <DefaultValue(CStr(Nothing))> _
@@ -169,6 +170,11 @@ Public Class TextBoxEx
 #End Region
 
 #Region "Escritura"
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        mTeclaDecimal = (e.KeyCode = Keys.Decimal)
+        MyBase.OnKeyDown(e)
+    End Sub
+
     ''' <summary>
     ''' Filtra cada tecla según CbTipoTexto; las teclas de control (borrar, copiar, pegar) pasan siempre.
     ''' </summary>
@@ -187,7 +193,8 @@ Public Class TextBoxEx
                     If c = "."c OrElse c = ","c Then
                         If Me.Text.IndexOf(mDecSeparator) >= 0 AndAlso Me.SelectedText.IndexOf(mDecSeparator) < 0 Then
                             e.Handled = True
-                        Else
+                        ElseIf Not (c = "."c AndAlso Not mTeclaDecimal AndAlso mDecSeparator <> "."c) Then
+                            ' El punto del teclado es el de miles, como lee la caja el número; la coma y la tecla decimal del teclado numérico, el decimal.
                             e.KeyChar = mDecSeparator
                         End If
                     ElseIf c = "-"c AndAlso Tipo() = TipTexto.Numerico Then

@@ -13,6 +13,14 @@ Public Class TextBoxExTests
                 Me.WndProc(m)
             Next
         End Sub
+
+        ''' <summary>The numeric keypad's decimal key: its key down, then the point it writes.</summary>
+        Public Sub TeclaDecimal()
+            Dim m As Message = Message.Create(Me.Handle, &H100, New IntPtr(Keys.Decimal), IntPtr.Zero)
+            Me.WndProc(m)
+            m = Message.Create(Me.Handle, &H102, New IntPtr(AscW("."c)), IntPtr.Zero)
+            Me.WndProc(m)
+        End Sub
     End Class
 
     Private Shared Function Ficha(ByVal ParamArray controles() As Control) As Form
@@ -26,7 +34,7 @@ Public Class TextBoxExTests
 
     <Theory>
     <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Decimal, "12a,5b", "12,5")>
-    <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Decimal, "-3.7.5", "-3,75")>
+    <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Decimal, "-3,7.5", "-3,75")>
     <InlineData(CLPTextBox.TipTexto.Entero, CLPTextBox.tbFormats.Ninguno, "-1a2,3", "-123")>
     <InlineData(CLPTextBox.TipTexto.SoloNumeros, CLPTextBox.tbFormats.Ninguno, "-12x", "12")>
     <InlineData(CLPTextBox.TipTexto.Mayusculas, CLPTextBox.tbFormats.Ninguno, "pérez 1", "PÉREZ 1")>
@@ -89,6 +97,30 @@ Public Class TextBoxExTests
             Assert.Same(siguiente, f.ActiveControl)
             Assert.Equal(esperado, caja.Text)
             Assert.Equal(esperado, filas.Rows(0)("Valor").ToString)
+        End Using
+    End Sub
+
+    ' A point typed in a number box is the thousands point, as the box reads the figure (a delivery note line's price
+    ' "1.100,00"); the comma and the numeric keypad's decimal key give the decimal comma.
+    <Fact>
+    Public Sub ElPuntoTecleadoEsElDeMilesYLaTeclaDecimalLaComa()
+        Dim filas As New DataTable
+        filas.Columns.Add("Valor", GetType(Double))
+        filas.Rows.Add(filas.NewRow())
+        Dim caja As New CajaTexto With {.CbTipoTexto = CLPTextBox.TipTexto.Numerico, .CbFormat = CLPTextBox.tbFormats.Moneda, .CbDecimals = 2, .CbDecSeparator = ","c}
+        Dim siguiente As New CLPTextBox.TextBoxEx With {.Top = 30}
+        Using f As Form = Ficha(caja, siguiente)
+            caja.DataBindings.Add("Text", filas, "Valor")
+            caja.Escribir("12.500,5")
+            siguiente.Focus()
+            Application.DoEvents()
+            Assert.Equal(12500.5, CDbl(filas.Rows(0)("Valor")))
+            caja.Focus()
+            caja.Text = "1"
+            caja.SelectionStart = 1
+            caja.TeclaDecimal()
+            caja.Escribir("5")
+            Assert.Equal("1,5", caja.Text)
         End Using
     End Sub
 
