@@ -50,7 +50,7 @@ Partial Class FaVenta_F_General
         Me.txtfaventalin_12.CbBuscarEntidad = Nothing
         Me.txtfaventalin_12.CbBuscarPosicion = 0
         Me.txtfaventalin_12.CbDecimals = CType(4, Byte)
-        Me.txtfaventalin_12.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(46)
+        Me.txtfaventalin_12.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtfaventalin_12.CbEsRequerido = False
         Me.txtfaventalin_12.CbFormat = CLPTextBox.tbFormats.Decimales
         Me.txtfaventalin_12.CbTipoTexto = CLPTextBox.TipTexto.ALFANUMERICO

@@ -266,7 +266,7 @@ Partial Class FaVenta_F_General
         Me.text_23.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_23.CbEsRequerido = False
         Me.text_23.CbFormat = CLPTextBox.tbFormats.Decimal
-        Me.text_23.CbTipoTexto = CLPTextBox.TipTexto.Alfanumerico
+        Me.text_23.CbTipoTexto = CLPTextBox.TipTexto.Numerico
         Me.text_23.CbUserValues = Nothing
         Me.text_23.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_23.ForeColor = System.Drawing.Color.Black

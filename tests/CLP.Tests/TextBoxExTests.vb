@@ -72,7 +72,8 @@ Public Class TextBoxExTests
 
     ' A record form binds each box to a column of its relation's rows by the index in its Tag; the designers put a
     ' number's type and format on boxes of text columns (a carrier's name) and a two-decimal format on integer ones, and a
-    ' type of whole figures on a line's price or discount, a FLOAT column (price list line, delivery note line). An amount of
+    ' type of whole figures, or of letters and figures, on a line's price or discount, a FLOAT column (price list line, delivery
+    ' note line, goods receipt line). An amount of
     ' 1000 or more (a salary) is shown without the thousands point, which the binding cannot read back.
     <Theory>
     <InlineData(GetType(String), CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, "Juan 1234", "Juan 1234")>
@@ -82,6 +83,7 @@ Public Class TextBoxExTests
     <InlineData(GetType(Double), CLPTextBox.TipTexto.Entero_Positivo, CLPTextBox.tbFormats.Porcentaje, "-0,75", "0,75")>
     <InlineData(GetType(Double), CLPTextBox.TipTexto.Alfabetico, CLPTextBox.tbFormats.Ninguno, "abc12,5", "12,5")>
     <InlineData(GetType(String), CLPTextBox.TipTexto.Alfabetico, CLPTextBox.tbFormats.Ninguno, "Aula 3", "Aula 3")>
+    <InlineData(GetType(Double), CLPTextBox.TipTexto.Alfanumerico, CLPTextBox.tbFormats.Entero, "1250,5", "1250,5")>
     Public Sub LaCajaEnlazadaEscribeLoQueLeeSuColumna(ByVal tipoColumna As Type, ByVal tipo As CLPTextBox.TipTexto, ByVal formato As CLPTextBox.tbFormats, _
                                                       ByVal tecleado As String, ByVal esperado As String)
         Dim filas As New DataTable
