@@ -145,7 +145,7 @@ Partial Class FaCompra_F_General
         Me.txtfacompralin_10.CbBuscarEntidad = Nothing
         Me.txtfacompralin_10.CbBuscarPosicion = 0
         Me.txtfacompralin_10.CbDecimals = CType(4, Byte)
-        Me.txtfacompralin_10.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(46)
+        Me.txtfacompralin_10.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtfacompralin_10.CbEsRequerido = False
         Me.txtfacompralin_10.CbFormat = CLPTextBox.tbFormats.Percent
         Me.txtfacompralin_10.CbTipoTexto = CLPTextBox.TipTexto.SoloNumeros

@@ -443,6 +443,25 @@ Public Class ComprasTests
         Assert.Equal(2, mBD.Consultar("SELECT Nombre FROM FaCompraTransporte WHERE idFaCompra = 1").Rows.Count)
     End Sub
 
+    ' A line's Desc. € is worked out (on a key-up in the line's boxes) the Spanish way, "1.250,00", and saved as that amount.
+    <Fact>
+    Public Sub LineaDeFacturaDeCompraGrabaSuDescuentoEnEuros()
+        mBD.Ejecutar("INSERT INTO FaCompra (idFaCompra, NumOficial, idProveedor) VALUES (5203, 'FC05203', 2)")
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREFaCompra.FaCompra_F_General)(5203)
+                     Pestana(f, 0)
+                     f.NuevaRelacion()
+                     For Each c In {({"txtfacompralin_5", "Tornillo M8"}), ({"txtfacompralin_6", "1"}), ({"txtfacompralin_7", "5000"}), ({"txtfacompralin_9", "25"})}
+                         Caja(f, c(0)).Text = c(1)
+                     Next
+                     GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Caja(f, "txtfacompralin_9"), {New KeyEventArgs(Keys.D5)})
+                     f.GrabarRelacion()
+                     f.Close()
+                 End Sub)
+        Dim linea As DataRow = mBD.Consultar("SELECT SubTotal, DescEur FROM FaCompraLin WHERE idFaCompra = 5203").Rows(0)
+        Assert.Equal({5000.0, 1250.0}, {CDbl(linea("SubTotal")), CDbl(linea("DescEur"))})
+    End Sub
+
     <Fact>
     Public Sub FacturaDeCompraSeEnviaAlEmailDelProveedorConSuPdf()
         Dim carpeta As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Outbox")
