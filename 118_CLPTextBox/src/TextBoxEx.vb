@@ -23,6 +23,7 @@ Public Class TextBoxEx
     Private mForeColor As Color = SystemColors.WindowText
     Private mBackColorDisabled As Color = Color.Empty
     Private mForeColorDisabled As Color = Color.Empty
+    Private mTeclaDecimal As Boolean
 
 #Region "Propiedades"
     <DefaultValue(CStr(Nothing))> _
@@ -169,6 +170,11 @@ Public Class TextBoxEx
 #End Region
 
 #Region "Escritura"
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        mTeclaDecimal = (e.KeyCode = Keys.Decimal)
+        MyBase.OnKeyDown(e)
+    End Sub
+
     ''' <summary>
     ''' Filtra cada tecla según CbTipoTexto; las teclas de control (borrar, copiar, pegar) pasan siempre.
     ''' </summary>
@@ -187,7 +193,8 @@ Public Class TextBoxEx
                     If c = "."c OrElse c = ","c Then
                         If Me.Text.IndexOf(mDecSeparator) >= 0 AndAlso Me.SelectedText.IndexOf(mDecSeparator) < 0 Then
                             e.Handled = True
-                        Else
+                        ElseIf Not (c = "."c AndAlso Not mTeclaDecimal AndAlso mDecSeparator <> "."c) Then
+                            ' El punto del teclado es el de miles, como lee la caja el número; la coma y la tecla decimal del teclado numérico, el decimal.
                             e.KeyChar = mDecSeparator
                         End If
                     ElseIf c = "-"c AndAlso Tipo() = TipTexto.Numerico Then
@@ -353,8 +360,8 @@ Public Class TextBoxEx
         If columna Is GetType(Double) OrElse columna Is GetType(Decimal) OrElse columna Is GetType(Single) Then
             If mTipoTexto = TipTexto.Entero Then Return TipTexto.Numerico
             If mTipoTexto = TipTexto.SoloNumeros Then Return TipTexto.NumeroPositivo
-            ' Un tipo de letras sobre una columna de número (las horas de un curso, 105) admite el número.
-            If letras Then Return TipTexto.Numerico
+            ' Un tipo de letras, o de letras y cifras, sobre una columna de número (las horas de un curso, 105; el precio de una línea de albarán de compra) admite el número.
+            If letras OrElse mTipoTexto = TipTexto.Alfanumerico Then Return TipTexto.Numerico
         End If
         If letras AndAlso (columna Is GetType(Integer) OrElse columna Is GetType(Short) OrElse columna Is GetType(Long)) Then Return TipTexto.Entero
         If mTipoTexto = TipTexto.Alfabetico Then Return TipTexto.Normal

@@ -13,6 +13,14 @@ Public Class TextBoxExTests
                 Me.WndProc(m)
             Next
         End Sub
+
+        ''' <summary>The numeric keypad's decimal key: its key down, then the point it writes.</summary>
+        Public Sub TeclaDecimal()
+            Dim m As Message = Message.Create(Me.Handle, &H100, New IntPtr(Keys.Decimal), IntPtr.Zero)
+            Me.WndProc(m)
+            m = Message.Create(Me.Handle, &H102, New IntPtr(AscW("."c)), IntPtr.Zero)
+            Me.WndProc(m)
+        End Sub
     End Class
 
     Private Shared Function Ficha(ByVal ParamArray controles() As Control) As Form
@@ -26,7 +34,7 @@ Public Class TextBoxExTests
 
     <Theory>
     <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Decimal, "12a,5b", "12,5")>
-    <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Decimal, "-3.7.5", "-3,75")>
+    <InlineData(CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Decimal, "-3,7.5", "-3,75")>
     <InlineData(CLPTextBox.TipTexto.Entero, CLPTextBox.tbFormats.Ninguno, "-1a2,3", "-123")>
     <InlineData(CLPTextBox.TipTexto.SoloNumeros, CLPTextBox.tbFormats.Ninguno, "-12x", "12")>
     <InlineData(CLPTextBox.TipTexto.Mayusculas, CLPTextBox.tbFormats.Ninguno, "pérez 1", "PÉREZ 1")>
@@ -64,7 +72,8 @@ Public Class TextBoxExTests
 
     ' A record form binds each box to a column of its relation's rows by the index in its Tag; the designers put a
     ' number's type and format on boxes of text columns (a carrier's name) and a two-decimal format on integer ones, and a
-    ' type of whole figures on a line's price or discount, a FLOAT column (price list line, delivery note line). An amount of
+    ' type of whole figures, or of letters and figures, on a line's price or discount, a FLOAT column (price list line, delivery
+    ' note line, goods receipt line). An amount of
     ' 1000 or more (a salary) is shown without the thousands point, which the binding cannot read back.
     <Theory>
     <InlineData(GetType(String), CLPTextBox.TipTexto.Numerico, CLPTextBox.tbFormats.Moneda, "Juan 1234", "Juan 1234")>
@@ -74,6 +83,7 @@ Public Class TextBoxExTests
     <InlineData(GetType(Double), CLPTextBox.TipTexto.Entero_Positivo, CLPTextBox.tbFormats.Porcentaje, "-0,75", "0,75")>
     <InlineData(GetType(Double), CLPTextBox.TipTexto.Alfabetico, CLPTextBox.tbFormats.Ninguno, "abc12,5", "12,5")>
     <InlineData(GetType(String), CLPTextBox.TipTexto.Alfabetico, CLPTextBox.tbFormats.Ninguno, "Aula 3", "Aula 3")>
+    <InlineData(GetType(Double), CLPTextBox.TipTexto.Alfanumerico, CLPTextBox.tbFormats.Entero, "1250,5", "1250,5")>
     Public Sub LaCajaEnlazadaEscribeLoQueLeeSuColumna(ByVal tipoColumna As Type, ByVal tipo As CLPTextBox.TipTexto, ByVal formato As CLPTextBox.tbFormats, _
                                                       ByVal tecleado As String, ByVal esperado As String)
         Dim filas As New DataTable
@@ -89,6 +99,30 @@ Public Class TextBoxExTests
             Assert.Same(siguiente, f.ActiveControl)
             Assert.Equal(esperado, caja.Text)
             Assert.Equal(esperado, filas.Rows(0)("Valor").ToString)
+        End Using
+    End Sub
+
+    ' A point typed in a number box is the thousands point, as the box reads the figure (a delivery note line's price
+    ' "1.100,00"); the comma and the numeric keypad's decimal key give the decimal comma.
+    <Fact>
+    Public Sub ElPuntoTecleadoEsElDeMilesYLaTeclaDecimalLaComa()
+        Dim filas As New DataTable
+        filas.Columns.Add("Valor", GetType(Double))
+        filas.Rows.Add(filas.NewRow())
+        Dim caja As New CajaTexto With {.CbTipoTexto = CLPTextBox.TipTexto.Numerico, .CbFormat = CLPTextBox.tbFormats.Moneda, .CbDecimals = 2, .CbDecSeparator = ","c}
+        Dim siguiente As New CLPTextBox.TextBoxEx With {.Top = 30}
+        Using f As Form = Ficha(caja, siguiente)
+            caja.DataBindings.Add("Text", filas, "Valor")
+            caja.Escribir("12.500,5")
+            siguiente.Focus()
+            Application.DoEvents()
+            Assert.Equal(12500.5, CDbl(filas.Rows(0)("Valor")))
+            caja.Focus()
+            caja.Text = "1"
+            caja.SelectionStart = 1
+            caja.TeclaDecimal()
+            caja.Escribir("5")
+            Assert.Equal("1,5", caja.Text)
         End Using
     End Sub
 
