@@ -435,7 +435,7 @@ Partial Public Class Personal_F_General
 
     End Sub
 
-    Private Sub TDBGrid1_RowColChange(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.RowColChangeEventArgs)
+    Private Sub TDBGrid1_RowColChange(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.RowColChangeEventArgs) Handles TDBGrid1.RowColChange
         Try
             Dim dnd As String = "M"
             comprobacionDatosBancarios(dnd)
@@ -445,7 +445,7 @@ Partial Public Class Personal_F_General
         End Try
     End Sub
 
-    Private Sub TDBGrid1_RowColChange(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TDBGrid1_RowColChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnEditar.Click, TDBGrid1.DoubleClick
         Try
             Dim dnd As String = "M"
             comprobacionDatosBancarios(dnd)
@@ -457,7 +457,7 @@ Partial Public Class Personal_F_General
 
 #End Region
 
-    Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         Try
             Select Case tablaRel.ToUpper
                 Case "PERCONTACTO" : RefrescarGrid()

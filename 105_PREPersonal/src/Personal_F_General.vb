@@ -163,7 +163,7 @@ Partial Public Class Personal_F_General
         End Try
     End Sub
 
-    Private Sub TBtnAceptar_Click2(sender As Object, e As EventArgs)
+    Private Sub TBtnAceptar_Click2(sender As Object, e As EventArgs) Handles TBtnAceptar.Click
         Dim tabla As DataTable = New DataTable
         Dim i As Integer
         Try
@@ -183,7 +183,7 @@ Partial Public Class Personal_F_General
         End Try
     End Sub
 
-    Private Sub TBtnCerrar_Click2(sender As Object, e As EventArgs)
+    Private Sub TBtnCerrar_Click2(sender As Object, e As EventArgs) Handles TBtnCerrar.Click
         Try
             Me.Close()
         Catch ex As Exception
@@ -191,7 +191,7 @@ Partial Public Class Personal_F_General
         End Try
     End Sub
 
-    Private Sub TBtnNuevo_Click(sender As Object, e As EventArgs)
+    Private Sub TBtnNuevo_Click(sender As Object, e As EventArgs) Handles TBtnNuevo.Click
         Try
             ' The related table name is compared in upper case, so the case stored in tablaRel
             ' does not matter.
@@ -215,13 +215,15 @@ Partial Public Class Personal_F_General
         End Try
     End Sub
     '------------------------------
-    Private Sub TDBGrid1_RowColChange_1(sender As Object, e As C1.Win.C1TrueDBGrid.RowColChangeEventArgs)
+    Private Sub TDBGrid1_RowColChange_1(sender As Object, e As C1.Win.C1TrueDBGrid.RowColChangeEventArgs) Handles TDBGrid1.RowColChange
         Dim tabla As DataTable = New DataTable
         Dim valor As Integer
         Dim multi As Integer
         Dim resu As Integer
         Dim resul As Integer
         Try
+            ' Not while RefrescarGrid loads another relation: dt and idTablaRel are still the previous one's.
+            If TDBGrid1.DataSource IsNot dt Then Exit Sub
             Select Case tablaRel
                 Case "percliente"
                     tabla.Columns.Clear()
@@ -271,7 +273,7 @@ Partial Public Class Personal_F_General
         End Try
     End Sub
 
-    Private Sub TDBGrid1_DoubleClick_1(sender As Object, e As EventArgs)
+    Private Sub TDBGrid1_DoubleClick_1(sender As Object, e As EventArgs) Handles TDBGrid1.DoubleClick
         Dim tabla As DataTable = New DataTable
         Try
             Select Case tablaRel
@@ -305,7 +307,7 @@ Partial Public Class Personal_F_General
         End Try
     End Sub
 
-    Private Sub btnNuevaRela_Click(sender As Object, e As EventArgs)
+    Private Sub btnNuevaRela_Click(sender As Object, e As EventArgs) Handles btnNuevaRela.Click
         Try
             ' The flag is reset on every click, so it stays True only while a holiday record is
             ' being created.

@@ -114,7 +114,7 @@ CREATE TABLE PerVacaciones (
     idPersonal INT NULL,
     FechaInicio DATETIME NULL,
     FechaFin DATETIME NULL,
-    NumDias INT NULL,
+    Duracion INT NULL,
     Descripcion NVARCHAR(200) NULL,
     DiasHabiles INT NULL
 )
@@ -285,5 +285,5 @@ INSERT INTO Puesto (idPuesto, Nombre, FechaDefinicion, PrecioHora, Funcion) VALU
 GO
 INSERT INTO PerContrato (idPerContrato, idPersonal, idTipContrato, FecInicio, FecFin, Meses) VALUES (8000, 8000, 1, '01/03/2025', '28/02/2027', 24)
 GO
-INSERT INTO PerVacaciones (idPerVacaciones, idPersonal, FechaInicio, FechaFin, NumDias, Descripcion, DiasHabiles) VALUES (8000, 8000, '03/08/2026', '14/08/2026', 12, 'Verano', 10)
+INSERT INTO PerVacaciones (idPerVacaciones, idPersonal, FechaInicio, FechaFin, Duracion, Descripcion, DiasHabiles) VALUES (8000, 8000, '03/08/2026', '14/08/2026', 12, 'Verano', 10)
 GO

@@ -88,6 +88,23 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub NominaNuevaTomaElBancoPredeterminadoDelEmpleado()
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO PerBanco (idPerBanco, idPersonal, idTipBanco, Predeterminado) VALUES (9001, 9001, 2, 1)")
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPersonal.Personal_F_General, 9001, mBD.Seguridad())
+                     MostrarRelacion(ficha, 13)
+                     Assert.Equal("pernominas", ficha.tablaRel)
+                     ' Nuevo of the toolbar, as the user clicks it.
+                     GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha.TBtnNuevo, {EventArgs.Empty})
+                     Assert.Equal("Caja Sur", Caja(ficha, "Banco_1").Text)
+                     Caja(ficha, "txtpernominas_6").Text = "1400"
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(2, CInt(BaseDatosPersonal.Dato("SELECT idTipBanco FROM PerNominas WHERE idPersonal = 9001 AND ImporteBruto = @p0", 1400)))
+    End Sub
+
+    <Fact>
     Public Sub ClienteDelEmpleadoCuentaLosMesesPrevistos()
         Dim avisos As New List(Of String)
         EnHiloUI(Sub()
