@@ -66,7 +66,7 @@ Partial Public Class PryGestion_F_General
         End Try
     End Sub
 
-    Private Sub TDBGrid1_DoubleClick_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TDBGrid1_DoubleClick_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles TDBGrid1.DoubleClick
         Select Case tablaRel.ToUpper
 
             Case "PRYCONTRATOMANTENIMIENTO"
@@ -78,7 +78,7 @@ Partial Public Class PryGestion_F_General
         End Select
     End Sub
 
-    Private Sub TDBGrid1_RowColChange_1(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.RowColChangeEventArgs)
+    Private Sub TDBGrid1_RowColChange_1(ByVal sender As Object, ByVal e As C1.Win.C1TrueDBGrid.RowColChangeEventArgs) Handles TDBGrid1.RowColChange
         Select Case tablaRel.ToUpper
             Case "PRYCONTRATOMANTENIMIENTO"
                 CalculoHoras()

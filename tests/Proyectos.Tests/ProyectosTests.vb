@@ -118,6 +118,24 @@ Public Class ProyectosTests
                  End Sub)
     End Sub
     <Fact>
+    Public Sub ContratoDeMantenimientoMuestraSusHorasRestantesAlEntrarEnSuFila()
+        For Each sql As String In {"INSERT INTO PryGestion (idPryGestion, Nombre, NumOficial, FechaInicio, idTipPryGestion, DesarrolloBase, Bloqueado, idTipEstadoPry) VALUES (@p0, @p1, @p2, '2026-01-10', 1, 0, 0, 1)",
+                                   "INSERT INTO PryContratoMantenimiento (idPryContratoMantenimiento, idPryGestion, Horas, HorasGastadas) VALUES (@p0, @p0, 40, 12.5)",
+                                   "INSERT INTO PryContratoMantenimiento (idPryContratoMantenimiento, idPryGestion, Horas, HorasGastadas) VALUES (@p0 + 1, @p0, 20, 5)"}
+            BaseDatosPruebas.Ejecutar(BaseDatosProyectos.BaseDatos, sql, 7061, "Mantenimiento", "PRY-7061")
+        Next
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPryGestion.PryGestion_F_General, 7061)
+                     ficha.TDBGridBTN.Row = 3
+                     Pulsar(ficha, "TDBGridBTN")
+                     Assert.Equal("prycontratomantenimiento", ficha.tablaRel)
+                     ' The second contract's row entered: 20 hours less 5 spent, with no HorasRestantes stored.
+                     ficha.TDBGrid1.Row = 1
+                     Assert.Equal("15,00", Caja(ficha, "txtprycontratomantenimiento_5").Text)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+    <Fact>
     Public Sub CosteHoraInternoDeUnPeriodo()
         EnHiloUI(Sub()
                      Dim f As New EvdeLia.EA_CosteHoraInterno_T_General
