@@ -178,10 +178,10 @@ Public Class EA_PrevTesoreria_T_General
             ' drops rows that are identical in all 14 columns. BETWEEN includes both end dates.
             data = NGSQL.EjecutarSelect("SELECT " & _
             " GstCobro.idGstCobro, 'COBRO' as 'Pagos/Cobros', GstCobro.idFaVenta, GstCobro.NumFactura, CONVERT(NVARCHAR, GstCobro.FechaVencimiento, 103) as FechaVencimiento, GstCobro.RazonSocial," & _
-            " GstCobro.idTipSituacionCobro, TipSituacionCobro.DesTipSituacionCobro, GstCobro.idCfgBanco, CfgBanco.idTipBanco, TipBanco.DesTipBanco," & _
+            " GstCobro.idTipSituacionCobro, TipSituacionCobro.DesTipSituacionCobro, GstCobro.idBancoPropio AS idCfgBanco, CfgBanco.idTipBanco, TipBanco.DesTipBanco," & _
             " CfgBanco.Entidad + ' ' + CfgBanco.Sucursal + ' ' + CfgBanco.DC + ' ' + CfgBanco.Cuenta AS Cuenta, GstCobro.ImporteFactura, GstCobro.Importe" & _
             " FROM TipBanco RIGHT OUTER JOIN CfgBanco ON TipBanco.idTipBanco = CfgBanco.idTipBanco RIGHT OUTER JOIN GstCobro" & _
-            " ON CfgBanco.idCfgBanco = GstCobro.idCfgBanco LEFT OUTER JOIN TipSituacionCobro ON GstCobro.idTipSituacionCobro = TipSituacionCobro.idTipSituacionCobro" & _
+            " ON CfgBanco.idCfgBanco = GstCobro.idBancoPropio LEFT OUTER JOIN TipSituacionCobro ON GstCobro.idTipSituacionCobro = TipSituacionCobro.idTipSituacionCobro" & _
             " WHERE TipBanco.idTipBanco=" & idBanP & " AND (GstCobro.FechaVencimiento  BETWEEN CONVERT(DATETIME, '" & FeInicio & "', 103) AND CONVERT(DATETIME, '" & FeFin & "', 103))" & _
             " UNION" & _
             " SELECT     GstPago.idGstPago, 'PAGO' as 'Pagos/Cobros', GstPago.idFaCompra, " & _
@@ -217,7 +217,7 @@ Public Class EA_PrevTesoreria_T_General
             Dim FeInicio As String = Strings.Left(FeInicioV.Text, 10)
             Dim FeFin As String = Strings.Left(FeFinV.Text, 10)
             data = NGSQL.EjecutarSelect("SELECT GstCobro.Importe FROM TipBanco RIGHT OUTER JOIN CfgBanco ON TipBanco.idTipBanco = CfgBanco.idTipBanco " & _
-                                                    "RIGHT OUTER JOIN GstCobro ON CfgBanco.idCfgBanco = GstCobro.idCfgBanco LEFT OUTER JOIN TipSituacionCobro " & _
+                                                    "RIGHT OUTER JOIN GstCobro ON CfgBanco.idCfgBanco = GstCobro.idBancoPropio LEFT OUTER JOIN TipSituacionCobro " & _
                                                     "ON GstCobro.idTipSituacionCobro = TipSituacionCobro.idTipSituacionCobro" & _
                                                     " WHERE TipBanco.idTipBanco=" & idBanP & _
                                                     " AND (GstCobro.FechaVencimiento  BETWEEN CONVERT(DATETIME, '" & FeInicio & "', 103) AND CONVERT(DATETIME, '" & FeFin & "', 103)) ", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)

@@ -61,7 +61,6 @@ CREATE TABLE GstCobro (
     Observaciones NVARCHAR(400) NULL,
     NumFactura NVARCHAR(50) NULL,
     ImporteFactura FLOAT NULL,
-    idCfgBanco INT NULL,
     Automatico BIT NULL
 )
 GO

@@ -203,9 +203,9 @@ CREATE TABLE MovCuadre (
 GO
 INSERT INTO CfgBanco (idCfgBanco, idTipBanco, Entidad, Sucursal, DC, Cuenta, Predeterminado) VALUES (7000, 2, '0049', '0002', '34', '0000654321', 0)
 GO
-INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idCliente, RazonSocial, idTipSituacionCobro, Importe, NumFactura, ImporteFactura, idCfgBanco) VALUES (7000, 1, '05/11/2026', '20/12/2026', 1, 'Construcciones Lema S.L.', 0, 1210, 'FV-0001', 1210, 1)
+INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idCliente, RazonSocial, idTipSituacionCobro, Importe, NumFactura, ImporteFactura, idBancoPropio) VALUES (7000, 1, '05/11/2026', '20/12/2026', 1, 'Construcciones Lema S.L.', 0, 1210, 'FV-0001', 1210, 1)
 GO
-INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idCliente, RazonSocial, idTipSituacionCobro, Importe, NumFactura, ImporteFactura, idCfgBanco) VALUES (7001, 2, '20/11/2026', '22/12/2026', 2, 'Ana Torres Gil', 0, 242, 'FV-0002', 242, 7000)
+INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idCliente, RazonSocial, idTipSituacionCobro, Importe, NumFactura, ImporteFactura, idBancoPropio) VALUES (7001, 2, '20/11/2026', '22/12/2026', 2, 'Ana Torres Gil', 0, 242, 'FV-0002', 242, 7000)
 GO
 INSERT INTO GstPago (idGstPago, idFaCompra, NumFactura, RazonSocial, FechaVencimiento, idCfgBanco, idTipSituacionPago, Importe, ImporteFactura) VALUES (7000, 1, 'FC-0001', 'Suministros Norte', '18/12/2026', 1, 0, 484, 484)
 GO
@@ -221,7 +221,7 @@ GO
 CREATE PROCEDURE PEA_EA_PrevTesoreria_T_General @fechaIni DATETIME, @fechaFin DATETIME AS
 SELECT GstCobro.idGstCobro, 'COBRO' AS 'Pagos/Cobros', GstCobro.NumFactura, GstCobro.FechaVencimiento, GstCobro.RazonSocial,
     TipBanco.DesTipBanco, GstCobro.Importe
-FROM GstCobro LEFT OUTER JOIN CfgBanco ON GstCobro.idCfgBanco = CfgBanco.idCfgBanco LEFT OUTER JOIN TipBanco ON CfgBanco.idTipBanco = TipBanco.idTipBanco
+FROM GstCobro LEFT OUTER JOIN CfgBanco ON GstCobro.idBancoPropio = CfgBanco.idCfgBanco LEFT OUTER JOIN TipBanco ON CfgBanco.idTipBanco = TipBanco.idTipBanco
 WHERE GstCobro.FechaVencimiento BETWEEN @fechaIni AND @fechaFin
 UNION
 SELECT GstPago.idGstPago, 'PAGO', GstPago.NumFactura, GstPago.FechaVencimiento, GstPago.RazonSocial, TipBanco.DesTipBanco, GstPago.Importe

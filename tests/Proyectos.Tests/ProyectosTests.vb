@@ -118,6 +118,22 @@ Public Class ProyectosTests
                  End Sub)
     End Sub
     <Fact>
+    Public Sub PrevisionTesoreriaCuentaUnCobroConSuBancoPropio()
+        ' A collection as the collection form (029) and the generated ones (068) store it: the company bank in idBancoPropio.
+        BaseDatosPruebas.Ejecutar(BaseDatosProyectos.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaVencimiento, idCliente, RazonSocial, idBancoPropio, idTipSituacionCobro, Importe) VALUES (7060, -1, '15/03/2027', 1, @p0, 1, 0, 333)", "Construcciones Lema")
+        EnHiloUI(Sub()
+                     Dim f As New PREPrevTesoreria.EA_PrevTesoreria_T_General
+                     f.Show()
+                     Application.DoEvents()
+                     Caja(f, "cmbBancoPropio").Text = "Banco Norte"
+                     CType(Caja(f, "FeInicioV"), DateTimePicker).Value = New Date(2027, 3, 15)
+                     CType(Caja(f, "FeFinV"), DateTimePicker).Value = New Date(2027, 3, 15)
+                     Pulsar(f, "BtnFiltrar")
+                     Assert.Equal("333", Caja(f, "txtCobroP").Text)
+                     f.Close()
+                 End Sub)
+    End Sub
+    <Fact>
     Public Sub ContratoDeMantenimientoMuestraSusHorasRestantesAlEntrarEnSuFila()
         For Each sql As String In {"INSERT INTO PryGestion (idPryGestion, Nombre, NumOficial, FechaInicio, idTipPryGestion, DesarrolloBase, Bloqueado, idTipEstadoPry) VALUES (@p0, @p1, @p2, '2026-01-10', 1, 0, 0, 1)",
                                    "INSERT INTO PryContratoMantenimiento (idPryContratoMantenimiento, idPryGestion, Horas, HorasGastadas) VALUES (@p0, @p0, 40, 12.5)",
