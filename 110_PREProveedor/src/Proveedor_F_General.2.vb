@@ -86,8 +86,9 @@ Partial Public Class Proveedor_F_General
             Case "RLMATPRO"
                 ' These lines run after AbrirVentana returns. The material id in txtrlmatpro_1 is
                 ' used to look up a price, which is filled in only when a row comes back with a
-                ' non-null first cell.
+                ' non-null first cell; a search cancelled leaves no material and no price.
                 txtrlmatpro_2.Text = idTabla
+                If txtrlmatpro_1.Text = "" Then Exit Sub
 
                 tblTablaPadre = PrecioMaterial(CInt(txtrlmatpro_1.Text))
 

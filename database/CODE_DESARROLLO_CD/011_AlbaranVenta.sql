@@ -15,6 +15,15 @@ FROM PedVentaLinea INNER JOIN PedVenta ON PedVentaLinea.idPedVenta = PedVenta.id
 WHERE PedVentaLinea.CantPteServir > 0
 ORDER BY PedVenta.idPedVenta, PedVentaLinea.Orden
 GO
+-- The delivery note line's order-line button (076, @opcional 0, @caso alventalin): the order lines still to be served,
+-- with their order and client; the line's id goes to txtalventalin_15.
+CREATE PROCEDURE PBuscar_pedventalinea @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT PedVentaLinea.idPedVentaLinea, PedVenta.NumOficial, PedVenta.RazonSocial, PedVentaLinea.DesLinea, PedVentaLinea.Cantidad,
+    PedVentaLinea.CantPteServir, PedVentaLinea.PreUni
+FROM PedVentaLinea INNER JOIN PedVenta ON PedVentaLinea.idPedVenta = PedVenta.idPedVenta
+WHERE PedVentaLinea.CantPteServir > 0
+ORDER BY PedVenta.idPedVenta, PedVentaLinea.Orden
+GO
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (1003, 'Albaranes de venta', 'AV-', '', 4, 1, 1, 1)
 GO
 INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (1003, 1003, 1040, 'NumOficial', 1)

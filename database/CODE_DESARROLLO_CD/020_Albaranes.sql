@@ -239,6 +239,14 @@ FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta
 WHERE ISNULL(AlVentaLin.idTipEstadoAlVentaLin, 0) = 0
 ORDER BY AlVenta.Fecha, AlVentaLin.idAlVentaLin
 GO
+-- The sales invoice line's Alb. button (092, @idCaso the invoice's client): that client's note lines not yet invoiced;
+-- the line's id goes to txtfaventalin_15.
+CREATE PROCEDURE PBuscar_alventalin @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT AlVentaLin.idAlVentaLin, AlVenta.NumOficial, AlVenta.Fecha, AlVentaLin.DesLinea, AlVentaLin.Cantidad, AlVentaLin.PreUni, AlVentaLin.Total
+FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta
+WHERE AlVenta.idCliente = @idCliente AND ISNULL(AlVentaLin.idTipEstadoAlVentaLin, 0) = 0
+ORDER BY AlVenta.Fecha, AlVentaLin.idAlVentaLin
+GO
 -- Stock from notes: the note lines of a stock-managed article with a warehouse whose stock is not applied yet.
 CREATE PROCEDURE PEA_EA_ActualizarAlVenta_T_General AS
 SELECT CAST(0 AS BIT) AS Seleccion, AlVentaLin.idAlVentaLin, AlVenta.idAlVenta, AlVenta.NumOficial, AlVenta.Fecha, AlVenta.RazonSocial,

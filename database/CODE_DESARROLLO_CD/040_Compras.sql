@@ -614,6 +614,14 @@ SELECT Material.idMaterial, MtrTipo.Tipo, Material.Descripcion
 FROM Material LEFT OUTER JOIN MtrTipo ON Material.idMtrTipo = MtrTipo.idMtrTipo
 WHERE Material.Compra = 1 ORDER BY Material.Descripcion
 GO
+-- The supplier's materials tab (rlmatpro, EXEC PBuscar_matpro <idProveedor>,''): the purchase materials the supplier
+-- does not list yet; id to txtrlmatpro_1, description to material_1 (the form then reads its cost in MatAnexo).
+CREATE PROCEDURE PBuscar_matpro @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT Material.idMaterial, MtrTipo.Tipo, Material.Descripcion
+FROM Material LEFT OUTER JOIN MtrTipo ON Material.idMtrTipo = MtrTipo.idMtrTipo
+WHERE Material.Compra = 1 AND NOT EXISTS (SELECT * FROM RlMatPro WHERE RlMatPro.idMaterial = Material.idMaterial AND RlMatPro.idProveedor = @opcional)
+ORDER BY Material.Descripcion
+GO
 -- The name a document table shows in the messages of the passes between documents (NEGPrilaLin): its description
 -- (extended property MS_Description), else the table's own name.
 CREATE FUNCTION TABLA_DESC (@tabla NVARCHAR(128)) RETURNS NVARCHAR(200) AS
@@ -688,6 +696,15 @@ SELECT CAST(0 AS BIT) AS Seleccion, AlCompraCab.idAlCompraCab, AlCompraCab.NumOf
     AlCompraLin.DesLinea, AlCompraLin.Cantidad, AlCompraLin.PreUni, AlCompraLin.Total, AlCompraCab.DescPor, AlCompraLin.DescPor AS DescPor1
 FROM AlCompraLin INNER JOIN AlCompraCab ON AlCompraLin.idAlCompraCab = AlCompraCab.idAlCompraCab
 WHERE ISNULL(AlCompraLin.idTipEstadoAlCompraLin, 0) = 0
+ORDER BY AlCompraCab.idAlCompraCab, AlCompraLin.Orden
+GO
+-- The purchase invoice line's receipt-line button (091, @idCaso the invoice's supplier): that supplier's receipt lines
+-- not yet invoiced; the line's id goes to txtfacompralin_15.
+CREATE PROCEDURE PBuscar_alcompralin @idProveedor INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT AlCompraLin.idAlCompraLin, AlCompraCab.NumOficial, AlCompraCab.Fecha, AlCompraCab.SuAlbaran, AlCompraLin.DesLinea, AlCompraLin.Cantidad,
+    AlCompraLin.PreUni, AlCompraLin.Total
+FROM AlCompraLin INNER JOIN AlCompraCab ON AlCompraLin.idAlCompraCab = AlCompraCab.idAlCompraCab
+WHERE AlCompraCab.idProveedor = @idProveedor AND ISNULL(AlCompraLin.idTipEstadoAlCompraLin, 0) = 0
 ORDER BY AlCompraCab.idAlCompraCab, AlCompraLin.Orden
 GO
 CREATE PROCEDURE PEA_EA_AlCompra_CrearTablaAuxiliar AS

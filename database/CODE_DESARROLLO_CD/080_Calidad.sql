@@ -89,6 +89,23 @@ CREATE PROCEDURE Puesto_T_General_Todos AS
 SELECT Puesto.idPuesto, Puesto.Nombre, Puesto.FechaDefinicion, Puesto.PrecioHora, TipFirmAprob.desTipFirmAprob
 FROM Puesto LEFT OUTER JOIN TipFirmAprob ON Puesto.idTipFirmAprob = TipFirmAprob.idTipFirmAprob ORDER BY Puesto.idPuesto
 GO
+-- PBuscar_puesto: the positions the staff member's Experiencia and Perfil tabs offer (@opcional = the staff member):
+-- id and name to both tabs, the price per hour and the position's courses (RlPueCur) to the profile's boxes 7 and 8.
+CREATE PROCEDURE PBuscar_puesto @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+DECLARE @idPuesto INT, @curso NVARCHAR(100)
+SELECT idPuesto, Nombre, FechaDefinicion, PrecioHora, CAST('' AS NVARCHAR(400)) AS CursosRequeridos INTO #Puesto FROM Puesto
+DECLARE cursos CURSOR FOR SELECT RlPueCur.idPuesto, Curso.Nombre FROM RlPueCur INNER JOIN Curso ON RlPueCur.idCurso = Curso.idCurso ORDER BY RlPueCur.idRlPueCur
+OPEN cursos
+FETCH NEXT FROM cursos INTO @idPuesto, @curso
+WHILE @@FETCH_STATUS = 0
+BEGIN
+    UPDATE #Puesto SET CursosRequeridos = CursosRequeridos + CASE WHEN CursosRequeridos = '' THEN '' ELSE ', ' END + @curso WHERE idPuesto = @idPuesto
+    FETCH NEXT FROM cursos INTO @idPuesto, @curso
+END
+CLOSE cursos
+DEALLOCATE cursos
+SELECT * FROM #Puesto ORDER BY Nombre
+GO
 CREATE PROCEDURE Curso_T_General_Todos AS
 SELECT idCurso, Nombre, FechaInicio, FechaFin, DuracionHoras FROM Curso ORDER BY idCurso
 GO

@@ -215,6 +215,11 @@ CREATE PROCEDURE Personal_T_General_Todos AS
 SELECT Personal.idPersonal, Personal.Nombre, Personal.Apellido1, Personal.Apellido2, Personal.PredeterminadoTPV
 FROM Personal ORDER BY Personal.idPersonal
 GO
+-- PBuscar_tipbanco: the banks the Nóminas tab's Banco button offers (@opcional = the staff member): id to
+-- txtpernominas_9, name to Banco_1.
+CREATE PROCEDURE PBuscar_tipbanco @opcional INT = 0, @caso NVARCHAR(50) = '' AS
+SELECT idTipBanco, desTipBanco, Entidad FROM TipBanco WHERE idTipBanco <> 0 ORDER BY desTipBanco
+GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (8000, 1, 'Personal_T_General', 'Todos', 1)
 GO
 INSERT INTO TipEstadoPersonal (idTipEstadoPersonal, desTipEstadoPersonal) VALUES (0, 'NO DEFINIDO')
