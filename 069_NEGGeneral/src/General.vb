@@ -156,7 +156,7 @@ Public Class General
         microImplantacion = 0
         classeForm = 0
         GRID = 1
-        Clase = 2
+        Clase = 3
         ClaseNormal = 2
         ClaseFormBD = 2
         claTipoFormulario = 2

@@ -319,6 +319,22 @@ Public Class FichasTests
         Assert.Equal(8000, CInt(BaseDatosPersonal.Dato("SELECT idGstDocumentacion FROM ContRegCalidad WHERE idContRegCalidad = 8053")))
     End Sub
 
+    ' Aceptar on a quality record refreshes the list it came from: the stock list the main window names
+    ' ContRegCalidad_T_General (DameNombres with tipNombre.Clase gives the list's name). The seed's folder is missing here.
+    <Fact>
+    Public Sub RegistroDeCalidadAceptadoRefrescaSuLista()
+        EnHiloUI(Sub()
+                     Dim lista As New PREFormTablaAdvGrid.frmTabla With {.Name = "ContRegCalidad_T_General", .NombreForm = "ContRegCalidad_T_General", .idConsulta = 8004, .DtSeguridad = mBD.Seguridad(), .idUsuario = 1}
+                     lista.RefrescarGrid()
+                     lista.Show()
+                     Dim ficha = Abrir(New EvdeLia.ContRegCalidad_F_General, 8000, mBD.Seguridad())
+                     Caja(ficha, "text_3").Text = "Partes revisados"
+                     GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Caja(ficha, "TBtnAceptar"), {EventArgs.Empty})
+                     Assert.Equal("Partes revisados", CType(lista.GC.DataSource, DataTable).Select("idContRegCalidad = 8000")(0)("NombreRegistro"))
+                     lista.Close()
+                 End Sub, "CargarTreeview")
+    End Sub
+
     ''' <summary>031 NEGPersonal's helpers, which no form of the program calls.</summary>
     <Fact>
     Public Sub AyudasDePersonalLetraDelDniEdadYDias()
