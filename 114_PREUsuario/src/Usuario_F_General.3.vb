@@ -12,6 +12,12 @@ Partial Public Class Usuario_F_General
 
 #End Region
 
+    ''' <summary>A new person is given its Nº Expediente (text_3, read-only) when it is saved: the highest number plus one.</summary>
+    Protected Overrides Sub GrabarCabecera()
+        If text_3.Text = "" Then text_3.Text = NGFicha.EjecutarSelect("SELECT ISNULL(MAX(CAST(NumExpediente AS INT)), 0) + 1 FROM Usuario", tipoAcceso.Usuario).Rows(0)(0).ToString
+        MyBase.GrabarCabecera()
+    End Sub
+
 
 #Region "BOTONES IMPRIMIR"
 

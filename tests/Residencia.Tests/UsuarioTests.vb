@@ -44,6 +44,38 @@ Public Class UsuarioTests
                  End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A person made on the form is given its Nº Expediente, the next whole number, when Guardar saves it; the box shows
+    ''' it on reopening and DOC.1A, which reads it as an integer, lists the person.
+    ''' </summary>
+    <Fact>
+    Public Sub UsuarioNuevoRecibeSuExpedienteYSaleEnElDOC1A()
+        Dim id As Integer
+        Dim numero As String = ""
+        EnHiloUI(Sub()
+                     Dim ficha As New PREUsuario.Usuario_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     ficha.Controls.Find("text_1", True)(0).Text = "Yusuf"
+                     ficha.Controls.Find("text_2", True)(0).Text = "Benali"
+                     ficha.MetodoBotonAceptar()
+                     id = ficha.idTabla
+                     ficha.Close()
+                     ficha = AbrirFicha(New PREUsuario.Usuario_F_General, mBD, id)
+                     numero = ficha.Controls.Find("text_3", True)(0).Text
+                     ficha.Close()
+                 End Sub)
+        Assert.True(CInt(numero) > CInt(BaseDatosResidencia.Leer("SELECT MAX(CAST(NumExpediente AS INT)) FROM Usuario WHERE idUsuario <> @p0", id)), numero)
+        BaseDatosPruebas.Ejecutar(BaseDatosResidencia.BaseDatos, "INSERT INTO UsuAccion (idUsuAccion, idUsuario, Fecha, idTipAccion, Cantidad, Importe) VALUES (@p0, @p1, @p2, 1, 1, 0)", 9001, id, New Date(2027, 1, 15))
+        Dim texto As String = UsuarioInformesTests.InformeExcel("Doc1A_*", Sub(lista)
+                                                                             CType(lista.Controls.Find("txtFeIni", True)(0), DateTimePicker).Value = New Date(2027, 1, 15)
+                                                                             CType(lista.Controls.Find("txtFeFin", True)(0), DateTimePicker).Value = New Date(2027, 1, 15)
+                                                                             lista.GetType.GetMethod("BtnAceptar_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, {lista.Controls.Find("BtnAceptar", True)(0), EventArgs.Empty})
+                                                                         End Sub)
+        Assert.Contains("Benali, Yusuf", texto)
+    End Sub
+
     ''' <summary>Anexo 8 of the Anexo tab's Imprimir: the people placed in a job between the two dates.</summary>
     <Fact>
     Public Sub Anexo8ConLasInsercionesEntreLasFechas()
@@ -115,7 +147,7 @@ Public Class UsuarioInformesTests
         Assert.DoesNotContain("x_TotalE", primera)
     End Sub
 
-    Private Shared Function InformeExcel(ByVal patron As String, ByVal imprimir As Action(Of PREUsuario.Usuario_T_General)) As String
+    Friend Shared Function InformeExcel(ByVal patron As String, ByVal imprimir As Action(Of PREUsuario.Usuario_T_General)) As String
         Dim carpeta As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RECURSOS", "XLS")
         For Each f As String In Directory.GetFiles(carpeta, patron)
             File.Delete(f)
