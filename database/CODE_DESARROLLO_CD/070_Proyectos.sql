@@ -389,8 +389,10 @@ ORDER BY Inmovilizado.idInmovilizado
 GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (7001, 1, 'Inmovilizado_T_General', 'Todos', 1)
 GO
+-- The fixed asset's invoice (txtinmanexo_6, facompra_1): the invoices of the supplier chosen (@opcional).
 CREATE PROCEDURE PBuscar_facompraprov @opcional INT = 0, @caso NVARCHAR(50) = '' AS
-SELECT FaCompra.idFaCompra, FaCompra.NumOficial, FaCompra.Fecha, FaCompra.Total FROM FaCompra ORDER BY FaCompra.Fecha
+SELECT FaCompra.idFaCompra, FaCompra.NumOficial, FaCompra.Fecha, FaCompra.Total FROM FaCompra
+WHERE FaCompra.idProveedor = @opcional ORDER BY FaCompra.Fecha
 GO
 -- The fixed asset's receipt (txtinmanexo_5, alcompracab_1): the receipts of the supplier chosen (@opcional).
 CREATE PROCEDURE PBuscar_alcompracabproveedor @opcional INT = 0, @caso NVARCHAR(50) = '' AS

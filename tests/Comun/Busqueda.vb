@@ -1,16 +1,20 @@
 ' The search windows (130 frmBuscar, 129 FRMBuscar) that a record form's button opens modally, answered as the user answers them.
 Public Module Busqueda
-    ''' <summary>Clicks the button and, in the search (130) it opens, accepts the row whose first column holds id.</summary>
-    Public Sub Elegir(ByVal ficha As Form, ByVal boton As String, ByVal id As Integer)
+    ''' <summary>Clicks the button and, in the search (130) it opens, accepts the row whose first column holds id; gives
+    ''' the first column of the rows it listed.</summary>
+    Public Function Elegir(ByVal ficha As Form, ByVal boton As String, ByVal id As Integer) As Integer()
+        Dim listadas As Integer() = Nothing
         Pulsar(ficha, boton, Function()
                                  Dim dlg = Application.OpenForms.OfType(Of PREHerramientaBuscarAG.frmBuscar)().FirstOrDefault()
                                  If dlg Is Nothing Then Return False
                                  Dim vista = CType(CType(dlg.Controls.Find("GC", True).Single(), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                 listadas = Enumerable.Range(0, vista.RowCount).Select(Function(h) CInt(vista.GetDataRow(h)(0))).ToArray()
                                  vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(h) CInt(vista.GetDataRow(h)(0)) = id)
                                  dlg.Aceptar()
                                  Return True
                              End Function)
-    End Sub
+        Return listadas
+    End Function
 
     ''' <summary>The same with the search (129) that opens over a record form's tab.</summary>
     Public Sub ElegirEnFicha(ByVal ficha As Form, ByVal boton As String, ByVal id As Integer)

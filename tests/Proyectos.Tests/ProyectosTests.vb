@@ -200,6 +200,24 @@ Public Class ProyectosTests
                  End Sub)
         Assert.Equal(3, CInt(BaseDatosProyectos.Dato("SELECT idAlCompraCab FROM InmAnexo WHERE idInmovilizado = @p0", 7053)))
     End Sub
+    ' A new asset's purchase from Ferreteria Sur: the invoice button lists only its invoices (PBuscar_facompraprov); the
+    ' one chosen is saved.
+    <Fact>
+    Public Sub InmovilizadoNuevoTomaLaFacturaDeSuProveedor()
+        BaseDatosPruebas.Ejecutar(BaseDatosProyectos.BaseDatos, "INSERT INTO Inmovilizado (idInmovilizado, Referencia, Nombre) VALUES (7054, 'SN-7054', 'Taladro')")
+        Dim listadas As Integer() = Nothing
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREInmovilizado.Inmovilizado_F_General, 7054)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtinmanexo_2").Text = "2"
+                     listadas = Elegir(ficha, "BtnBuscarFaCompra_Inm", 1)
+                     Assert.Equal({"1", "FC00001"}, {Caja(ficha, "txtinmanexo_6").Text, Caja(ficha, "facompra_1").Text})
+                     ficha.GrabarRelacion()
+                     ficha.Close()
+                 End Sub)
+        Assert.All(listadas, Sub(id) Assert.Equal(2, CInt(BaseDatosProyectos.Dato("SELECT idProveedor FROM FaCompra WHERE idFaCompra = @p0", id))))
+        Assert.Equal(1, CInt(BaseDatosProyectos.Dato("SELECT idFaCompra FROM InmAnexo WHERE idInmovilizado = @p0", 7054)))
+    End Sub
     <Fact>
     Public Sub PrestamoMuestraCabeceraYLineas()
         EnHiloUI(Sub()
