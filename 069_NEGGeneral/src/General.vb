@@ -1139,6 +1139,10 @@ Public Class General
                     variable.FilterEscape = "*"
                     variable.Caption = dtCampo.Rows(0).Item(3).ToString
                     variable.DataField = dtColumnas.Rows(cont).Item(0).ToString
+                    ' The same column of a second joined table (PersResponsable.Nombre, PersImplicado.Nombre) is Nombre1 in the data.
+                    For Each anterior As C1.Win.C1TrueDBGrid.C1DataColumn In GridACargar.Columns
+                        If anterior.DataField = variable.DataField Then variable.DataField = variable.DataField & "1"
+                    Next
                     GridACargar.Columns.Add(variable)
                     GridACargar.Splits(0).DisplayColumns(variable).Visible = True
                     GridACargar.Splits(0).DisplayColumns(variable).AutoSize()

@@ -119,7 +119,7 @@ GO
 -- the plan with the name and surnames of the person in charge (columns 7 to 9).
 CREATE PROCEDURE PAccMejora_F_General @AccMejora INT, @caso NVARCHAR(50) AS
 IF @caso = 'accanexo'
-    SELECT AccAnexo.*, PersResponsable.Nombre AS Responsable, PersImplicado.Nombre AS Implicado, TipFirmAccRevisada.desTipFirmAccRevisada,
+    SELECT AccAnexo.*, PersResponsable.Nombre, PersImplicado.Nombre, TipFirmAccRevisada.desTipFirmAccRevisada,
         TipFirmAccAprobada.desTipFirmAccAprobada, TipFirmAccCerrada.desTipFirmAccCerrada
     FROM AccAnexo LEFT OUTER JOIN PersResponsable ON AccAnexo.idPersResponsable = PersResponsable.idPersResponsable
         LEFT OUTER JOIN PersImplicado ON AccAnexo.idPersImplicado = PersImplicado.idPersImplicado

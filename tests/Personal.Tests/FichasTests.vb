@@ -282,6 +282,18 @@ Public Class FichasTests
                  End Sub)
     End Sub
 
+    ' The annex grid of action AM-01 shows the names of its person responsible and person involved: its two Nombre
+    ' columns are the described columns of PersResponsable and PersImplicado (PAccMejora_F_General, accanexo).
+    <Fact>
+    Public Sub AnexoDeAccionDeMejoraMuestraSusNombresEnLaRejilla()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREAccMejora.AccMejora_F_General, 8000, mBD.Seguridad())
+                     Dim nombres = ficha.TDBGrid1.Columns.Where(Function(c) c.Caption = "Nombre").Select(Function(c) c.CellText(0))
+                     Assert.Equal({"Andres Soto", "Lucia Moreno"}, nombres)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
     ' A new annex row of action AM-02: its non-conformity, person responsible and person involved from their searches
     ' (PBuscar_noconformidad, PBuscar_persresponsable, PBuscar_persimplicado), saved with the action.
     <Fact>
