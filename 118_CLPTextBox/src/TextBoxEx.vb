@@ -360,8 +360,8 @@ Public Class TextBoxEx
         If columna Is GetType(Double) OrElse columna Is GetType(Decimal) OrElse columna Is GetType(Single) Then
             If mTipoTexto = TipTexto.Entero Then Return TipTexto.Numerico
             If mTipoTexto = TipTexto.SoloNumeros Then Return TipTexto.NumeroPositivo
-            ' Un tipo de letras, o de letras y cifras, sobre una columna de número (las horas de un curso, 105; el precio de una línea de albarán de compra) admite el número.
-            If letras OrElse mTipoTexto = TipTexto.Alfanumerico Then Return TipTexto.Numerico
+            ' Un tipo de texto, de letras o de letras y cifras sobre una columna de número (las horas de un curso, 105; el precio de una línea de albarán de compra, de presupuesto o de préstamo) admite el número.
+            If mTipoTexto <> TipTexto.NumeroPositivo AndAlso mTipoTexto <> TipTexto.Fecha AndAlso mTipoTexto <> TipTexto.SoloLectura Then Return TipTexto.Numerico
         End If
         If letras AndAlso (columna Is GetType(Integer) OrElse columna Is GetType(Short) OrElse columna Is GetType(Long)) Then Return TipTexto.Entero
         If mTipoTexto = TipTexto.Alfabetico Then Return TipTexto.Normal

@@ -55,11 +55,12 @@ Public Class FichasTests
                      Dim salario As Control = Caja(ficha, "txtperanexo_9")
                      Assert.Equal(salario.BackColor.ToArgb(), enPantalla(salario, salario.Width - 4, salario.Height \ 2))
                      Assert.Equal(Drawing.SystemColors.WindowText.ToArgb(), enPantalla(Caja(ficha, "UiTabPage1"), 600, 47))
-                     ' The boxes' CbTipoTexto is NoLetrasNiNumeros: they take digits and letters as typed, and are saved.
+                     ' The boxes' CbTipoTexto is NoLetrasNiNumeros (any text): the company's, on a text column, takes digits and letters as
+                     ' typed, the salary's, on a FLOAT column, its figure; both are saved.
                      Dim tecla As Reflection.MethodInfo = GetType(CLPTextBox.TextBoxEx).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                      For Each c As Char In "2T"
                          Dim e As New KeyPressEventArgs(c)
-                         tecla.Invoke(salario, New Object() {e})
+                         tecla.Invoke(Caja(ficha, "txtperanexo_4"), New Object() {e})
                          Assert.False(e.Handled, c)
                      Next
                      salario.Text = "24000"
