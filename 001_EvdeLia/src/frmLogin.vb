@@ -6,6 +6,10 @@
 Public Class frmLogin
     Inherits PRELogin.frmLogin
 
+    ' The login stays the program's main form, hidden while the main window it opened is used: when that window
+    ' closes (its Closing handlers run first), the login closes too and the program ends.
+    Private WithEvents principal As MenuMdi
+
     Public Sub New()
         MyBase.New()
         Dim updater As New NEGUpdater.General
@@ -38,12 +42,17 @@ Public Class frmLogin
             ' MenuMdi keeps its own copy of the permission table; the base's menu reads its own.
             CType(MenuMdi, PREMenuMDI.MenuMDI).dtSeguridadUsuario = MenuMdi.dtSeguridadUsuario
             TextBoxEx2.Text = ""
+            principal = MenuMdi
             MenuMdi.Show()
             MenuMdi.WindowState = FormWindowState.Maximized
             Me.Visible = False
         Catch ex As Exception
             MessageBox.Show(ex.Message, "frmLogin", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
+    End Sub
+
+    Private Sub principal_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles principal.FormClosed
+        Close()
     End Sub
 
 End Class

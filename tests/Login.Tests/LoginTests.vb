@@ -54,6 +54,15 @@ Public Class LoginTests
                   End Sub)
     End Sub
 
+    ''' <summary>Closing the main window (its title bar's X) closes the hidden login, the program's main form, so the program ends.</summary>
+    <Fact>
+    Public Sub CerrarLaVentanaPrincipalCierraElLogin()
+        ConElMenu(Sub(login, menu)
+                      menu.Close()
+                      Assert.True(login.IsDisposed)
+                  End Sub)
+    End Sub
+
     ''' <summary>
     ''' The main window's tray icon (001): its menu offers the sticky note, which opens as a borderless yellow note kept
     ''' on top.
