@@ -358,9 +358,8 @@ Public Class TextBoxEx
         If (Array.IndexOf(TiposNumericos, CInt(mTipoTexto)) >= 0 OrElse mTipoTexto = TipTexto.Fecha) AndAlso columna Is GetType(String) Then Return TipTexto.Normal
         Dim letras As Boolean = (mTipoTexto = TipTexto.SoloLetras OrElse mTipoTexto = TipTexto.Alfabetico)
         If columna Is GetType(Double) OrElse columna Is GetType(Decimal) OrElse columna Is GetType(Single) Then
-            If mTipoTexto = TipTexto.Entero Then Return TipTexto.Numerico
             If mTipoTexto = TipTexto.SoloNumeros Then Return TipTexto.NumeroPositivo
-            ' Un tipo de texto, de letras o de letras y cifras sobre una columna de número (las horas de un curso, 105; el precio de una línea de albarán de compra, de presupuesto o de préstamo) admite el número.
+            ' Un tipo entero, de texto, de letras o de letras y cifras sobre una columna de número (las horas de un curso, 105; el precio de una línea de albarán de compra, de presupuesto o de préstamo) admite el número.
             If mTipoTexto <> TipTexto.NumeroPositivo AndAlso mTipoTexto <> TipTexto.Fecha AndAlso mTipoTexto <> TipTexto.SoloLectura Then Return TipTexto.Numerico
         End If
         If letras AndAlso (columna Is GetType(Integer) OrElse columna Is GetType(Short) OrElse columna Is GetType(Long)) Then Return TipTexto.Entero
