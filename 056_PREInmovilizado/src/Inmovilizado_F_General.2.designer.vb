@@ -270,7 +270,7 @@ Partial Class Inmovilizado_F_General
         Me.txtinmanexo_7.ForeColor = System.Drawing.Color.Black
         Me.txtinmanexo_7.ForeColorDisabled = System.Drawing.Color.Red
         Me.txtinmanexo_7.Location = New System.Drawing.Point(641, 289)
-        Me.txtinmanexo_7.MaxLength = 4
+        Me.txtinmanexo_7.MaxLength = 50
         Me.txtinmanexo_7.Name = "txtinmanexo_7"
         Me.txtinmanexo_7.Size = New System.Drawing.Size(86, 20)
         Me.txtinmanexo_7.TabIndex = 3

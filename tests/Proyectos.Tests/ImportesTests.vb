@@ -19,18 +19,28 @@ Partial Public Class ProyectosTests
                  End Sub)
     End Sub
 
+    ' The purchase amount typed key by key, with its thousands point and cents, and saved with its total.
     <Fact>
     Public Sub ElInmovilizadoSumaElIvaAlTeclearLaCompra()
+        BaseDatosPruebas.Ejecutar(BaseDatosProyectos.BaseDatos, "INSERT INTO Inmovilizado (idInmovilizado, Referencia, Nombre) VALUES (7055, 'SN-7055', 'Grua')")
         EnHiloUI(Sub()
-                     Dim ficha = Abrir(New PREInmovilizado.Inmovilizado_F_General, 2)
+                     Dim ficha = Abrir(New PREInmovilizado.Inmovilizado_F_General, 7055)
                      ficha.NuevaRelacion()
+                     Caja(ficha, "txtinmanexo_2").Text = "2"
                      Dim iva = CType(Caja(ficha, "cmbinmanexo_8"), ComboBox)
                      iva.SelectedIndex = Enumerable.Range(0, iva.Items.Count).First(Function(i) Val(iva.Items(i)(2).ToString) = 21)
-                     Caja(ficha, "txtinmanexo_7").Text = "1000"
-                     GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Caja(ficha, "txtinmanexo_7"), {New KeyEventArgs(Keys.D0)})
-                     Assert.Equal("1210", Caja(ficha, "txtinmanexo_10").Text)
+                     Dim compra = Caja(ficha, "txtinmanexo_7")
+                     compra.Focus()
+                     For Each c As Char In "2.352,94"
+                         GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(compra, {Message.Create(compra.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+                     Next
+                     GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(compra, {New KeyEventArgs(Keys.D4)})
+                     ficha.GrabarRelacion()
                      ficha.Close()
                  End Sub)
+        Assert.Equal(2352.94, CDbl(BaseDatosProyectos.Dato("SELECT Compra FROM InmAnexo WHERE idInmovilizado = @p0", 7055)))
+        ' 2352.94 with 21 % VAT.
+        Assert.Equal(2847.06, Math.Round(CDbl(BaseDatosProyectos.Dato("SELECT Total FROM InmAnexo WHERE idInmovilizado = @p0", 7055)), 2))
     End Sub
 
     <Fact>
