@@ -798,9 +798,10 @@ Partial Public Class MenuMDI
         Try
             ComprobarSeguridadNEM(pidCfgCampo)
             ' Column 1 of the matching row, minus its first two characters, is used as the key
-            ' into OpenForms. If no open form has that name, Item returns Nothing and the call
-            ' throws into the catch.
-            System.Windows.Forms.Application.OpenForms.Item(dtSeguridadUsuario.Select("idCfgCampo= " & pidCfgCampo)(0).Item(1).ToString.Substring(2)).BringToFront()
+            ' into OpenForms. A list already closed (the main window closes its children, the list
+            ' before its record form) is no open form, and there is nothing to bring to the front.
+            Dim lista As Form = System.Windows.Forms.Application.OpenForms.Item(dtSeguridadUsuario.Select("idCfgCampo= " & pidCfgCampo)(0).Item(1).ToString.Substring(2))
+            If lista IsNot Nothing Then lista.BringToFront()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "MetodoFichaCerrada", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try

@@ -64,6 +64,27 @@ Public Class LoginTests
     End Sub
 
     ''' <summary>
+    ''' The same with a record form open from its list (Usuarios servicios sociales, a row double-clicked): the list closes
+    ''' first, and the record form's closing after it shows no message.
+    ''' </summary>
+    <Fact>
+    Public Sub CerrarLaVentanaPrincipalConUnaFichaAbiertaNoAvisa()
+        Using avisos As New Mensajes
+            ConElMenu(Sub(login, menu)
+                          Dim enlace = menu.NavBar.Groups.Cast(Of DevExpress.XtraNavBar.NavBarGroup).SelectMany(Function(g) g.ItemLinks.Cast(Of DevExpress.XtraNavBar.NavBarItemLink)).First(Function(l) l.ItemName = "opUsuario_T_General")
+                          menu.NavBar.PerformLinkClick(enlace)
+                          Application.DoEvents()
+                          CType(menu.ActiveMdiChild, PREFormTablaAdvGrid.frmTabla).GC_DoubleClick(Nothing, EventArgs.Empty)
+                          Application.DoEvents()
+                          Assert.Equal(2, menu.MdiChildren.Length)
+                          menu.Close()
+                          Assert.True(login.IsDisposed)
+                      End Sub)
+            Assert.Empty(avisos.Textos)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' The main window's tray icon (001): its menu offers the sticky note, which opens as a borderless yellow note kept
     ''' on top.
     ''' </summary>
