@@ -185,7 +185,8 @@ IF @caso = 'pedventalinea'
     WHERE PedVentaLinea.idPedVenta = @PedVenta ORDER BY PedVentaLinea.Orden, PedVentaLinea.idPedVentaLinea
 IF @caso = 'pedventaanexo'
     SELECT PedVentaAnexo.*, Personal.Nombre, Personal.Apellido1, Personal.Apellido2,
-        (ISNULL(Almacenero.Nombre, '') + ' ' + ISNULL(Almacenero.Apellido1, '')) AS Almacenero, CAST(NULL AS NVARCHAR(50)) AS C15,
+        (ISNULL(Personal.Nombre, '') + ' ' + ISNULL(Personal.Apellido1, '')) AS Personal,
+        (ISNULL(Almacenero.Nombre, '') + ' ' + ISNULL(Almacenero.Apellido1, '')) AS Almacenero,
         TipFirmReal.desTipFirmReal, TipFirmRev.desTipFirmRev, TipFirmAprob.desTipFirmAprob
     FROM PedVentaAnexo LEFT OUTER JOIN Personal ON PedVentaAnexo.idPersonal = Personal.idPersonal
         LEFT OUTER JOIN Personal Almacenero ON PedVentaAnexo.idPersonalAlmacen = Almacenero.idPersonal

@@ -207,6 +207,24 @@ Public Class VentasTests
                  End Sub)
     End Sub
 
+    ''' <summary>The order's Anexo tab: the office person's box (personal_1, column 14) and the warehouse person's
+    ''' (personal_3, column 15) each show their own person, and the grid its row.</summary>
+    <Fact>
+    Public Sub ElAnexoDelPedidoMuestraCadaPersonaEnSuCaja()
+        mBD.Ejecutar("INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (2220, 'Elena', 'Prieto', 'Sanz')")
+        mBD.Ejecutar("INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (2221, 'Tomas', 'Vidal', 'Rey')")
+        mBD.Ejecutar("INSERT INTO PedVenta (idPedVenta, NumOficial, idCliente, idCfgContador, idTipIva, DescPor, DescProPagoPor, RecargEquivPor, RecargFinanPor, SubTotal, Total) VALUES (2220, 'PV02220', 2, 1001, 1, 0, 0, 0, 0, 0, 0)")
+        mBD.Ejecutar("INSERT INTO PedVentaAnexo (idPedVentaAnexo, idPedVenta, idTipFirmReal, idTipFirmRev, idTipFirmAprob, idPersonal, idPersonalAlmacen) VALUES (2220, 2220, 0, 0, 0, 2220, 2221)")
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(Of PREPedVenta.PedVenta_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 2220)
+                     Dim relacion = GetType(PREFormFicha.FormFicha).GetMethod("Metodo_TDBGridBTN_Click", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(String), GetType(String)}, Nothing)
+                     relacion.Invoke(ficha, {"pedventaanexo", "Anexo"})
+                     Assert.Equal({"Elena Prieto", "Tomas Vidal"}, {Caja(ficha, "personal_1").Text, Caja(ficha, "personal_3").Text})
+                     Assert.Equal(1, CType(Caja(ficha, "TDBGrid1"), C1.Win.C1TrueDBGrid.C1TrueDBGrid).RowCount)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
     ''' <summary>A line removed with Eliminar (answered Yes), then Guardar: the order's total is rebuilt from the line left, 10 with 21 % VAT: 12,10.</summary>
     <Fact>
     Public Sub EliminarUnaLineaDelPedidoRecalculaLaCabecera()
