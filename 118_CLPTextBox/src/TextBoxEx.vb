@@ -247,9 +247,18 @@ Public Class TextBoxEx
     ''' <summary>
     ''' Una caja de solo lectura no devuelve nada a su origen de datos y no se valida: Mono valida al cerrar
     ''' todas las cajas del formulario, y una vacía enlazada a una columna numérica impediría cerrarlo.
+    ''' Una caja vacía enlazada a una columna de número deja en ella NULL, como cuando no se entra: el enlace no lee ""
+    ''' como número y cancelaría la validación, y la caja retendría el foco.
     ''' </summary>
     Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
+        Dim enlace As Binding = Me.DataBindings("Text")
+        If enlace IsNot Nothing Then RemoveHandler enlace.Parse, AddressOf LeerVacia : AddHandler enlace.Parse, AddressOf LeerVacia
         If Not Me.ReadOnly Then MyBase.OnValidating(e)
+    End Sub
+
+    Private Sub LeerVacia(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        Dim tipo As TypeCode = Type.GetTypeCode(e.DesiredType)
+        If CStr(e.Value).Trim = "" AndAlso tipo >= TypeCode.SByte AndAlso tipo <= TypeCode.Decimal Then e.Value = DBNull.Value
     End Sub
 #End Region
 

@@ -72,6 +72,34 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub AnexoConGastosVaciosDejaLaCajaYSeGrabaSinEllos()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPersonal.Personal_F_General, 8000, mBD.Seguridad())
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtperanexo_4").Text = "Gastos Vacios"
+                     Dim salario As Control = Caja(ficha, "txtperanexo_9")
+                     salario.Focus()
+                     salario.Text = "30000"
+                     ' Tab into the empty Gastos S.S. % (a FLOAT column), then on to the next box and to Aceptar.
+                     Dim gastos As Control = Caja(ficha, "txtperanexo_10")
+                     gastos.Focus()
+                     Dim siguiente As Control = Caja(ficha, "txtperanexo_11")
+                     siguiente.Focus()
+                     Application.DoEvents()
+                     Assert.True(siguiente.Focused)
+                     Dim enlace As Binding = gastos.DataBindings("Text")
+                     Assert.IsType(Of DBNull)(CType(enlace.BindingManagerBase.Current, DataRowView)(enlace.BindingMemberInfo.BindingField))
+                     Dim aceptar As Control = ficha.btnAceptar
+                     aceptar.Focus()
+                     Application.DoEvents()
+                     Assert.True(aceptar.Focused)
+                     ficha.btnAceptar.PerformClick()
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(30000.0, CDbl(BaseDatosPersonal.Dato("SELECT SalarioBrutoAnual FROM PerAnexo WHERE Empresa = @p0", "Gastos Vacios")))
+    End Sub
+
+    <Fact>
     Public Sub NominaNuevaGrabaCadaImporteEnSuColumna()
         EnHiloUI(Sub()
                      Dim ficha = Abrir(New PREPersonal.Personal_F_General, 8001, mBD.Seguridad())
