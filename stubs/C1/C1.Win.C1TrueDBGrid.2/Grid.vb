@@ -454,6 +454,7 @@ Namespace C1.Win.C1TrueDBGrid
             Try
                 If _dgv.IsCurrentCellInEditMode Then _dgv.EndEdit()
                 _dgv.DataSource = Nothing
+                _dgv.ScrollToFirstColumn()
                 _dgv.Columns.Clear()
                 For Each c As C1DataColumn In _columns
                     Dim gc As DataGridViewColumn = CreateGridColumn(c)
@@ -1237,6 +1238,19 @@ Namespace C1.Win.C1TrueDBGrid
 
         Public Sub New()
             DoubleBuffered = True
+        End Sub
+
+        Private Shared ReadOnly FirstColumn As Reflection.FieldInfo =
+            GetType(DataGridView).GetField("first_col_index", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+        ''' <summary>
+        ''' Scrolls back to the first column before the columns are replaced: Mono's DataGridView keeps the column it shows
+        ''' first in a field of its own (.NET has none) and paints the new columns from there, past their end.
+        ''' </summary>
+        Friend Sub ScrollToFirstColumn()
+            If FirstColumn IsNot Nothing Then FirstColumn.SetValue(Me, 0)
+            HorizontalScrollingOffset = 0
+            HorizontalScrollBar.Value = 0
         End Sub
 
         ''' <summary>Takes the focus when clicked (Mono leaves it where it was).</summary>
