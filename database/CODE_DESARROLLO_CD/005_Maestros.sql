@@ -343,15 +343,17 @@ GO
 CREATE TABLE AlVentaAnexo (
     idAlVentaAnexo INT NOT NULL PRIMARY KEY,
     idAlVenta INT NULL REFERENCES AlVenta (idAlVenta) ON DELETE CASCADE,
-    idPersonal INT NULL,
-    NumPedCliente NVARCHAR(50) NULL,
-    Observaciones NVARCHAR(4000) NULL,
-    FechaEntrega DATETIME NULL,
-    Recibido NVARCHAR(100) NULL,
+    FechaPrevistaEntrega DATETIME NULL,
+    FechaRealPresentacion DATETIME NULL,
+    FechaEntregaCliente DATETIME NULL,
+    FechaInicioValidacion DATETIME NULL,
+    FechaFinValidacion DATETIME NULL,
     idTipEstado INT NULL,
     idTipFirmReal INT NULL,
     idTipFirmRev INT NULL,
-    idTipFirmAprob INT NULL
+    idTipFirmAprob INT NULL,
+    idPersonal INT NULL,
+    Observaciones NVARCHAR(4000) NULL
 )
 GO
 CREATE TABLE AlVentaLin (
@@ -921,6 +923,14 @@ GO
 INSERT INTO TipEstadoStock (idTipEstadoStock, DesTipEstadoStock) VALUES (0, 'Sin actualizar')
 GO
 INSERT INTO TipEstadoStock (idTipEstadoStock, DesTipEstadoStock) VALUES (1, 'Actualizado')
+GO
+CREATE TABLE TipEstado (idTipEstado INT NOT NULL PRIMARY KEY, desTipEstado NVARCHAR(50) NULL)
+GO
+INSERT INTO TipEstado (idTipEstado, desTipEstado) VALUES (0, 'NO DEFINIDO')
+GO
+INSERT INTO TipEstado (idTipEstado, desTipEstado) VALUES (1, 'Abierta')
+GO
+INSERT INTO TipEstado (idTipEstado, desTipEstado) VALUES (2, 'Cerrada')
 GO
 CREATE TABLE TipFirmReal (
     idTipFirmReal INT NOT NULL PRIMARY KEY,

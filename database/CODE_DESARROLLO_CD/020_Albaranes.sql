@@ -203,7 +203,12 @@ IF @caso = 'alventalin'
 IF @caso = 'alventatransporte'
     SELECT * FROM AlVentaTransporte WHERE idAlVenta = @AlVenta ORDER BY idAlVentaTransporte
 IF @caso = 'alventaanexo'
-    SELECT * FROM AlVentaAnexo WHERE idAlVenta = @AlVenta ORDER BY idAlVentaAnexo
+    SELECT AlVentaAnexo.*, TipEstado.desTipEstado, TipFirmReal.desTipFirmReal, TipFirmRev.desTipFirmRev, TipFirmAprob.desTipFirmAprob
+    FROM AlVentaAnexo LEFT OUTER JOIN TipEstado ON AlVentaAnexo.idTipEstado = TipEstado.idTipEstado
+        LEFT OUTER JOIN TipFirmReal ON AlVentaAnexo.idTipFirmReal = TipFirmReal.idTipFirmReal
+        LEFT OUTER JOIN TipFirmRev ON AlVentaAnexo.idTipFirmRev = TipFirmRev.idTipFirmRev
+        LEFT OUTER JOIN TipFirmAprob ON AlVentaAnexo.idTipFirmAprob = TipFirmAprob.idTipFirmAprob
+    WHERE AlVentaAnexo.idAlVenta = @AlVenta ORDER BY AlVentaAnexo.idAlVentaAnexo
 GO
 CREATE PROCEDURE PFaVenta_F_General @FaVenta INT, @caso NVARCHAR(50) AS
 IF @caso = 'faventalin'

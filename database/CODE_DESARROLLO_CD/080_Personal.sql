@@ -11,8 +11,6 @@ CREATE TABLE TipDomicilio (idTipDomicilio INT NOT NULL PRIMARY KEY, desTipDomici
 GO
 CREATE TABLE TipIncidencia (idTipIncidencia INT NOT NULL PRIMARY KEY, desTipIncidencia NVARCHAR(50) NULL)
 GO
-CREATE TABLE TipEstado (idTipEstado INT NOT NULL PRIMARY KEY, desTipEstado NVARCHAR(50) NULL)
-GO
 CREATE TABLE TipNivelCompetencia (idTipNivelCompetencia INT NOT NULL PRIMARY KEY, desTipNivelCompetencia NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipCriterio (idTipCriterio INT NOT NULL PRIMARY KEY, desTipCriterio NVARCHAR(50) NULL)
@@ -251,12 +249,6 @@ GO
 INSERT INTO TipIncidencia (idTipIncidencia, desTipIncidencia) VALUES (1, 'Retraso')
 GO
 INSERT INTO TipIncidencia (idTipIncidencia, desTipIncidencia) VALUES (2, 'Accidente')
-GO
-INSERT INTO TipEstado (idTipEstado, desTipEstado) VALUES (0, 'NO DEFINIDO')
-GO
-INSERT INTO TipEstado (idTipEstado, desTipEstado) VALUES (1, 'Abierta')
-GO
-INSERT INTO TipEstado (idTipEstado, desTipEstado) VALUES (2, 'Cerrada')
 GO
 INSERT INTO TipNivelCompetencia (idTipNivelCompetencia, desTipNivelCompetencia) VALUES (0, 'NO DEFINIDO')
 GO

@@ -113,6 +113,33 @@ Public Class AlVentaTests
         Assert.Equal(12.1, BaseDatosAlbaranes.Numero("SELECT Total FROM AlVenta WHERE idAlVenta = 2210"), 6)
     End Sub
 
+    ''' <summary>The note's Anexo (third row of its relations): Nuevo, two dates and the four choices, Aceptar, Guardar;
+    ''' stored, and shown again when the note is opened anew.</summary>
+    <Fact>
+    Public Sub ElAnexoDelAlbaranSeGrabaYSeVuelveAMostrar()
+        mBD.Ejecutar("INSERT INTO AlVenta (idAlVenta, NumOficial, idCliente, idTipEstadoAlVenta, idCfgContador, idTipIva, DescPor, DescProPagoPor, RecargEquivPor, RecargFinanPor, SubTotal, Total) VALUES (2230, 'AV02230', 2000, 0, 2000, 1, 0, 0, 0, 0, 0, 0)")
+        Dim combos = {"cmbalventaanexo_7", "cmbalventaanexo_8", "cmbalventaanexo_9", "cmbalventaanexo_10"}
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREAlVenta.AlVenta_F_General, 2230, mBD.Seguridad())
+                     MostrarRelacion(ficha, 2)
+                     ficha.TBtnNuevo.PerformClick()
+                     CType(Caja(ficha, "txtalventaanexo_2"), DateTimePicker).Value = #3/10/2025#
+                     CType(Caja(ficha, "txtalventaanexo_4"), DateTimePicker).Value = #3/20/2025#
+                     For Each combo In combos
+                         CType(Caja(ficha, combo), ComboBox).SelectedValue = 1
+                     Next
+                     ficha.btnAceptar.PerformClick()
+                     ficha.TBtnGuardar.PerformClick()
+                     ficha.Close()
+                     ficha = Abrir(New PREAlVenta.AlVenta_F_General, 2230, mBD.Seguridad())
+                     MostrarRelacion(ficha, 2)
+                     Assert.Equal({"20/03/2025", "Abierta", "Firmado", "Revisado", "Aprobado"}, {"txtalventaanexo_4"}.Concat(combos).Select(Function(c) CStr(Caja(ficha, c).Text)))
+                     ficha.Close()
+                 End Sub)
+        Dim fila As DataRow = mBD.Consultar("SELECT FechaPrevistaEntrega, idTipEstado, idTipFirmReal, idTipFirmRev, idTipFirmAprob FROM AlVentaAnexo WHERE idAlVenta = 2230").Rows(0)
+        Assert.Equal({#3/10/2025#, 1, 1, 1, 1}, fila.ItemArray.Select(Function(v) If(TypeOf v Is Date, v, CInt(v))))
+    End Sub
+
     ''' <summary>The note's NIF button (BtnNIFCliVarios) opens frmNIFCliVarios; a changed NIF goes on to the note's order.</summary>
     <Fact>
     Public Sub ElNIFDelClienteVariosPasaAlPedidoDelAlbaran()
