@@ -1385,6 +1385,256 @@ INSERT INTO UsuAsesoriaJuridica (idUsuAsesoriaJuridica, idUsuario, Fecha, idTipE
 GO
 INSERT INTO UsuAsesoriaJuridica (idUsuAsesoriaJuridica, idUsuario, Fecha, idTipEstatusLegal, idTipAutorizacionTrabajo, idTipReagrupacion, idTipLaboral, idTipFamilia, idTipPenal, idTipConsumo, idTipCivil, idTipOtros, idTipDerivadoPorAsJur, idTipDerivacionAsJur, Pais, Observaciones, idTipAdministrativo, idTipNacionJuridica) VALUES (2, 2, '27/11/2026', 2, 2, 1, 0, 1, 0, 0, 0, 0, 2, 2, 'Rumanía', '', 2, 2)
 GO
+-- The beneficiaries' address, contact, training, language, housing mediation and employment annex tabs (laid out as
+-- their boxes' Tags bind them), with the lookup tables their combos read that no other area has.
+CREATE TABLE TipTitulos (
+    idTipTitulos INT NOT NULL PRIMARY KEY,
+    desTipTitulos NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipTitulos (idTipTitulos, desTipTitulos) VALUES (0, '')
+GO
+INSERT INTO TipTitulos (idTipTitulos, desTipTitulos) VALUES (1, 'Sin homologar')
+GO
+INSERT INTO TipTitulos (idTipTitulos, desTipTitulos) VALUES (2, 'Homologado')
+GO
+CREATE TABLE TipEscolarizacion (
+    idTipEscolarizacion INT NOT NULL PRIMARY KEY,
+    desTipEscolarizacion NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipEscolarizacion (idTipEscolarizacion, desTipEscolarizacion) VALUES (0, '')
+GO
+INSERT INTO TipEscolarizacion (idTipEscolarizacion, desTipEscolarizacion) VALUES (1, 'Escolarizado')
+GO
+INSERT INTO TipEscolarizacion (idTipEscolarizacion, desTipEscolarizacion) VALUES (2, 'No escolarizado')
+GO
+CREATE TABLE TipApoyoEscolar (
+    idTipApoyoEscolar INT NOT NULL PRIMARY KEY,
+    desTipApoyoEscolar NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipApoyoEscolar (idTipApoyoEscolar, desTipApoyoEscolar) VALUES (0, '')
+GO
+INSERT INTO TipApoyoEscolar (idTipApoyoEscolar, desTipApoyoEscolar) VALUES (1, 'Refuerzo')
+GO
+INSERT INTO TipApoyoEscolar (idTipApoyoEscolar, desTipApoyoEscolar) VALUES (2, 'Deberes')
+GO
+CREATE TABLE TipCursoEspañol (
+    idTipCursoEspañol INT NOT NULL PRIMARY KEY,
+    desTipCursoEspañol NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipCursoEspañol (idTipCursoEspañol, desTipCursoEspañol) VALUES (0, '')
+GO
+INSERT INTO TipCursoEspañol (idTipCursoEspañol, desTipCursoEspañol) VALUES (1, 'Inicial')
+GO
+INSERT INTO TipCursoEspañol (idTipCursoEspañol, desTipCursoEspañol) VALUES (2, 'Avanzado')
+GO
+CREATE TABLE TipNivelIdioma (
+    idTipNivelIdioma INT NOT NULL PRIMARY KEY,
+    desTipNivelIdioma NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipNivelIdioma (idTipNivelIdioma, desTipNivelIdioma) VALUES (0, '')
+GO
+INSERT INTO TipNivelIdioma (idTipNivelIdioma, desTipNivelIdioma) VALUES (1, 'Básico')
+GO
+INSERT INTO TipNivelIdioma (idTipNivelIdioma, desTipNivelIdioma) VALUES (2, 'Alto')
+GO
+CREATE TABLE TipInformacion (
+    idTipInformacion INT NOT NULL PRIMARY KEY,
+    desTipInformacion NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipInformacion (idTipInformacion, desTipInformacion) VALUES (0, '')
+GO
+INSERT INTO TipInformacion (idTipInformacion, desTipInformacion) VALUES (1, 'Alquiler')
+GO
+INSERT INTO TipInformacion (idTipInformacion, desTipInformacion) VALUES (2, 'Compra')
+GO
+CREATE TABLE TipMediacion (
+    idTipMediacion INT NOT NULL PRIMARY KEY,
+    desTipMediacion NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipMediacion (idTipMediacion, desTipMediacion) VALUES (0, '')
+GO
+INSERT INTO TipMediacion (idTipMediacion, desTipMediacion) VALUES (1, 'Con propietario')
+GO
+INSERT INTO TipMediacion (idTipMediacion, desTipMediacion) VALUES (2, 'Con inmobiliaria')
+GO
+CREATE TABLE TipAyuda (
+    idTipAyuda INT NOT NULL PRIMARY KEY,
+    desTipAyuda NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipAyuda (idTipAyuda, desTipAyuda) VALUES (0, '')
+GO
+INSERT INTO TipAyuda (idTipAyuda, desTipAyuda) VALUES (1, 'Fianza')
+GO
+INSERT INTO TipAyuda (idTipAyuda, desTipAyuda) VALUES (2, 'Mensualidad')
+GO
+CREATE TABLE TipResultado (
+    idTipResultado INT NOT NULL PRIMARY KEY,
+    desTipResultado NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipResultado (idTipResultado, desTipResultado) VALUES (0, '')
+GO
+INSERT INTO TipResultado (idTipResultado, desTipResultado) VALUES (1, 'Favorable')
+GO
+INSERT INTO TipResultado (idTipResultado, desTipResultado) VALUES (2, 'Desfavorable')
+GO
+CREATE TABLE TipTrabajo (
+    idTipTrabajo INT NOT NULL PRIMARY KEY,
+    desTipTrabajo NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipTrabajo (idTipTrabajo, desTipTrabajo) VALUES (0, '')
+GO
+INSERT INTO TipTrabajo (idTipTrabajo, desTipTrabajo) VALUES (1, 'Hostelería')
+GO
+INSERT INTO TipTrabajo (idTipTrabajo, desTipTrabajo) VALUES (2, 'Limpieza')
+GO
+CREATE TABLE TipExperienciaProfesional (
+    idTipExperienciaProfesional INT NOT NULL PRIMARY KEY,
+    desTipExperienciaProfesional NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipExperienciaProfesional (idTipExperienciaProfesional, desTipExperienciaProfesional) VALUES (0, '')
+GO
+INSERT INTO TipExperienciaProfesional (idTipExperienciaProfesional, desTipExperienciaProfesional) VALUES (1, 'Sin experiencia')
+GO
+INSERT INTO TipExperienciaProfesional (idTipExperienciaProfesional, desTipExperienciaProfesional) VALUES (2, 'Más de un año')
+GO
+CREATE TABLE TipActividadEco (
+    idTipActividadEco INT NOT NULL PRIMARY KEY,
+    desTipActividadEco NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipActividadEco (idTipActividadEco, desTipActividadEco) VALUES (0, '')
+GO
+INSERT INTO TipActividadEco (idTipActividadEco, desTipActividadEco) VALUES (1, 'Servicios')
+GO
+INSERT INTO TipActividadEco (idTipActividadEco, desTipActividadEco) VALUES (2, 'Industria')
+GO
+CREATE TABLE TipNivelInformatico (
+    idTipNivelInformatico INT NOT NULL PRIMARY KEY,
+    desTipNivelInformatico NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipNivelInformatico (idTipNivelInformatico, desTipNivelInformatico) VALUES (0, '')
+GO
+INSERT INTO TipNivelInformatico (idTipNivelInformatico, desTipNivelInformatico) VALUES (1, 'Básico')
+GO
+INSERT INTO TipNivelInformatico (idTipNivelInformatico, desTipNivelInformatico) VALUES (2, 'Avanzado')
+GO
+CREATE TABLE TipNivelEspañol (
+    idTipNivelEspañol INT NOT NULL PRIMARY KEY,
+    desTipNivelEspañol NVARCHAR(50) NULL
+)
+GO
+INSERT INTO TipNivelEspañol (idTipNivelEspañol, desTipNivelEspañol) VALUES (0, '')
+GO
+INSERT INTO TipNivelEspañol (idTipNivelEspañol, desTipNivelEspañol) VALUES (1, 'Básico')
+GO
+INSERT INTO TipNivelEspañol (idTipNivelEspañol, desTipNivelEspañol) VALUES (2, 'Fluido')
+GO
+CREATE TABLE UsuDomicilio (
+    idUsuDomicilio INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Direccion NVARCHAR(200) NULL,
+    Poblacion NVARCHAR(200) NULL,
+    idTipProvincia INT NULL DEFAULT 0,
+    CP NVARCHAR(10) NULL,
+    idTipDomicilio INT NULL DEFAULT 0
+)
+GO
+INSERT INTO UsuDomicilio (idUsuDomicilio, idUsuario, Direccion, Poblacion, idTipProvincia, CP, idTipDomicilio) VALUES (1, 1, 'Calle del Carmen 12, 2º B', 'Madrid', 1, '28013', 1)
+GO
+INSERT INTO UsuDomicilio (idUsuDomicilio, idUsuario, Direccion, Poblacion, idTipProvincia, CP, idTipDomicilio) VALUES (2, 2, 'Avenida del Puerto 40', 'Valencia', 2, '46023', 1)
+GO
+CREATE TABLE UsuContacto (
+    idUsuContacto INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    idTipContacto INT NULL DEFAULT 0,
+    Opcion NVARCHAR(100) NULL,
+    Observaciones NVARCHAR(4000) NULL
+)
+GO
+INSERT INTO UsuContacto (idUsuContacto, idUsuario, idTipContacto, Opcion, Observaciones) VALUES (1, 1, 1, '600555111', 'Por las tardes')
+GO
+INSERT INTO UsuContacto (idUsuContacto, idUsuario, idTipContacto, Opcion, Observaciones) VALUES (2, 2, 2, 'iulian.p@correo.es', '')
+GO
+CREATE TABLE UsuFormacion (
+    idUsuFormacion INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Fecha DATETIME NULL,
+    idTipTitulos INT NULL DEFAULT 0,
+    idTipEscolarizacion INT NULL DEFAULT 0,
+    idTipApoyoEscolar INT NULL DEFAULT 0,
+    OtrosServicios NVARCHAR(500) NULL,
+    idTipCursoEspañol INT NULL DEFAULT 0,
+    NumCarnet NVARCHAR(20) NULL,
+    Observaciones NVARCHAR(500) NULL
+)
+GO
+INSERT INTO UsuFormacion (idUsuFormacion, idUsuario, Fecha, idTipTitulos, idTipEscolarizacion, idTipApoyoEscolar, OtrosServicios, idTipCursoEspañol, NumCarnet, Observaciones) VALUES (1, 1, '14/10/2026', 1, 1, 1, 'Biblioteca', 1, 'C-0101', '')
+GO
+INSERT INTO UsuFormacion (idUsuFormacion, idUsuario, Fecha, idTipTitulos, idTipEscolarizacion, idTipApoyoEscolar, OtrosServicios, idTipCursoEspañol, NumCarnet, Observaciones) VALUES (2, 2, '28/11/2026', 0, 2, 0, '', 2, 'C-0102', 'Título en trámite')
+GO
+CREATE TABLE UsuIdioma (
+    idUsuIdioma INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    idTipIdioma INT NULL DEFAULT 0,
+    idTipNivelIdioma INT NULL DEFAULT 0
+)
+GO
+INSERT INTO UsuIdioma (idUsuIdioma, idUsuario, idTipIdioma, idTipNivelIdioma) VALUES (1, 1, 1, 1)
+GO
+INSERT INTO UsuIdioma (idUsuIdioma, idUsuario, idTipIdioma, idTipNivelIdioma) VALUES (2, 2, 2, 2)
+GO
+CREATE TABLE UsuMediacionVivienda (
+    idUsuMediacionVivienda INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    idTipInformacion INT NULL DEFAULT 0,
+    idTipMediacion INT NULL DEFAULT 0,
+    idTipAyuda INT NULL DEFAULT 0,
+    idTipResultado INT NULL DEFAULT 0,
+    Seguimiento NVARCHAR(500) NULL
+)
+GO
+INSERT INTO UsuMediacionVivienda (idUsuMediacionVivienda, idUsuario, idTipInformacion, idTipMediacion, idTipAyuda, idTipResultado, Seguimiento) VALUES (1, 1, 1, 1, 1, 1, 'Piso encontrado en el barrio')
+GO
+INSERT INTO UsuMediacionVivienda (idUsuMediacionVivienda, idUsuario, idTipInformacion, idTipMediacion, idTipAyuda, idTipResultado, Seguimiento) VALUES (2, 2, 1, 2, 2, 2, '')
+GO
+CREATE TABLE UsuEmpleoAnexo (
+    idUsuEmpleoAnexo INT NOT NULL PRIMARY KEY,
+    idUsuario INT NULL,
+    Orientacion BIT NULL DEFAULT 0,
+    CV BIT NULL DEFAULT 0,
+    EntrevistaTrabajo BIT NULL DEFAULT 0,
+    AltaSS BIT NULL DEFAULT 0,
+    ContratoSinAlta BIT NULL DEFAULT 0,
+    TallerInternet BIT NULL DEFAULT 0,
+    DerivacionCursos BIT NULL DEFAULT 0,
+    Coche BIT NULL DEFAULT 0,
+    PermisoConducir BIT NULL DEFAULT 0,
+    Observaciones NVARCHAR(MAX) NULL,
+    idTipTrabajo INT NULL DEFAULT 0,
+    idTipExperienciaProfesional INT NULL DEFAULT 0,
+    idTipActividadEco INT NULL DEFAULT 0,
+    idTipNivelInformatico INT NULL DEFAULT 0,
+    idTipNivelEspañol INT NULL DEFAULT 0,
+    idTipSectorEco INT NULL DEFAULT 0,
+    Beneficiario BIT NULL DEFAULT 0
+)
+GO
+INSERT INTO UsuEmpleoAnexo (idUsuEmpleoAnexo, idUsuario, Orientacion, CV, EntrevistaTrabajo, AltaSS, ContratoSinAlta, TallerInternet, DerivacionCursos, Coche, PermisoConducir, Observaciones, idTipTrabajo, idTipExperienciaProfesional, idTipActividadEco, idTipNivelInformatico, idTipNivelEspañol, idTipSectorEco, Beneficiario) VALUES (1, 1, 1, 1, 1, 0, 0, 1, 0, 0, 0, 'Busca empleo en cocina', 1, 2, 1, 1, 1, 1, 1)
+GO
+INSERT INTO UsuEmpleoAnexo (idUsuEmpleoAnexo, idUsuario, Orientacion, CV, EntrevistaTrabajo, AltaSS, ContratoSinAlta, TallerInternet, DerivacionCursos, Coche, PermisoConducir, Observaciones, idTipTrabajo, idTipExperienciaProfesional, idTipActividadEco, idTipNivelInformatico, idTipNivelEspañol, idTipSectorEco, Beneficiario) VALUES (2, 2, 1, 0, 0, 0, 0, 0, 1, 0, 1, '', 0, 1, 2, 0, 2, 2, 0)
+GO
 CREATE PROCEDURE Usuario_T_General_Todos AS
 SELECT idUsuario, NumExpediente, Nombre, Apellidos, NumVisitas, PrimeraVisita, UltimaVisita FROM Usuario ORDER BY idUsuario
 GO
@@ -1427,6 +1677,24 @@ IF @caso = 'usuasesoriapsicologica'
 IF @caso = 'usuasesoriajuridica'
     SELECT UsuAsesoriaJuridica.idUsuAsesoriaJuridica, UsuAsesoriaJuridica.idUsuario, UsuAsesoriaJuridica.Fecha, UsuAsesoriaJuridica.idTipEstatusLegal, UsuAsesoriaJuridica.idTipAutorizacionTrabajo, UsuAsesoriaJuridica.idTipReagrupacion, UsuAsesoriaJuridica.idTipLaboral, UsuAsesoriaJuridica.idTipFamilia, UsuAsesoriaJuridica.idTipPenal, UsuAsesoriaJuridica.idTipConsumo, UsuAsesoriaJuridica.idTipCivil, UsuAsesoriaJuridica.idTipOtros, UsuAsesoriaJuridica.idTipDerivadoPorAsJur, UsuAsesoriaJuridica.idTipDerivacionAsJur, UsuAsesoriaJuridica.Pais, UsuAsesoriaJuridica.Observaciones, UsuAsesoriaJuridica.idTipAdministrativo, UsuAsesoriaJuridica.idTipNacionJuridica, TipEstatusLegal.desTipEstatusLegal, TipAutorizacionTrabajo.desTipAutorizacionTrabajo, TipReagrupacion.desTipReagrupacion, TipLaboral.desTipLaboral, TipFamilia.desTipFamilia, TipPenal.desTipPenal, TipConsumo.desTipConsumo, TipCivil.desTipCivil, TipOtros.desTipOtros, TipDerivadoPorAsJur.desTipDerivadoPorAsJur, TipDerivacionAsJur.desTipDerivacionAsJur, TipAdministrativo.desTipAdministrativo, TipNacionJuridica.desTipNacionJuridica
     FROM UsuAsesoriaJuridica LEFT OUTER JOIN TipEstatusLegal ON UsuAsesoriaJuridica.idTipEstatusLegal = TipEstatusLegal.idTipEstatusLegal LEFT OUTER JOIN TipAutorizacionTrabajo ON UsuAsesoriaJuridica.idTipAutorizacionTrabajo = TipAutorizacionTrabajo.idTipAutorizacionTrabajo LEFT OUTER JOIN TipReagrupacion ON UsuAsesoriaJuridica.idTipReagrupacion = TipReagrupacion.idTipReagrupacion LEFT OUTER JOIN TipLaboral ON UsuAsesoriaJuridica.idTipLaboral = TipLaboral.idTipLaboral LEFT OUTER JOIN TipFamilia ON UsuAsesoriaJuridica.idTipFamilia = TipFamilia.idTipFamilia LEFT OUTER JOIN TipPenal ON UsuAsesoriaJuridica.idTipPenal = TipPenal.idTipPenal LEFT OUTER JOIN TipConsumo ON UsuAsesoriaJuridica.idTipConsumo = TipConsumo.idTipConsumo LEFT OUTER JOIN TipCivil ON UsuAsesoriaJuridica.idTipCivil = TipCivil.idTipCivil LEFT OUTER JOIN TipOtros ON UsuAsesoriaJuridica.idTipOtros = TipOtros.idTipOtros LEFT OUTER JOIN TipDerivadoPorAsJur ON UsuAsesoriaJuridica.idTipDerivadoPorAsJur = TipDerivadoPorAsJur.idTipDerivadoPorAsJur LEFT OUTER JOIN TipDerivacionAsJur ON UsuAsesoriaJuridica.idTipDerivacionAsJur = TipDerivacionAsJur.idTipDerivacionAsJur LEFT OUTER JOIN TipAdministrativo ON UsuAsesoriaJuridica.idTipAdministrativo = TipAdministrativo.idTipAdministrativo LEFT OUTER JOIN TipNacionJuridica ON UsuAsesoriaJuridica.idTipNacionJuridica = TipNacionJuridica.idTipNacionJuridica WHERE UsuAsesoriaJuridica.idUsuario = @Usuario ORDER BY UsuAsesoriaJuridica.idUsuAsesoriaJuridica
+IF @caso = 'usudomicilio'
+    SELECT UsuDomicilio.idUsuDomicilio, UsuDomicilio.idUsuario, UsuDomicilio.Direccion, UsuDomicilio.Poblacion, UsuDomicilio.idTipProvincia, UsuDomicilio.CP, UsuDomicilio.idTipDomicilio, TipProvincia.desTipProvincia, TipDomicilio.desTipDomicilio
+    FROM UsuDomicilio LEFT OUTER JOIN TipProvincia ON UsuDomicilio.idTipProvincia = TipProvincia.idTipProvincia LEFT OUTER JOIN TipDomicilio ON UsuDomicilio.idTipDomicilio = TipDomicilio.idTipDomicilio WHERE UsuDomicilio.idUsuario = @Usuario ORDER BY UsuDomicilio.idUsuDomicilio
+IF @caso = 'usucontacto'
+    SELECT UsuContacto.idUsuContacto, UsuContacto.idUsuario, UsuContacto.idTipContacto, UsuContacto.Opcion, UsuContacto.Observaciones, TipContacto.desTipContacto
+    FROM UsuContacto LEFT OUTER JOIN TipContacto ON UsuContacto.idTipContacto = TipContacto.idTipContacto WHERE UsuContacto.idUsuario = @Usuario ORDER BY UsuContacto.idUsuContacto
+IF @caso = 'usuformacion'
+    SELECT UsuFormacion.idUsuFormacion, UsuFormacion.idUsuario, UsuFormacion.Fecha, UsuFormacion.idTipTitulos, UsuFormacion.idTipEscolarizacion, UsuFormacion.idTipApoyoEscolar, UsuFormacion.OtrosServicios, UsuFormacion.idTipCursoEspañol, UsuFormacion.NumCarnet, UsuFormacion.Observaciones, TipTitulos.desTipTitulos, TipEscolarizacion.desTipEscolarizacion, TipApoyoEscolar.desTipApoyoEscolar, TipCursoEspañol.desTipCursoEspañol
+    FROM UsuFormacion LEFT OUTER JOIN TipTitulos ON UsuFormacion.idTipTitulos = TipTitulos.idTipTitulos LEFT OUTER JOIN TipEscolarizacion ON UsuFormacion.idTipEscolarizacion = TipEscolarizacion.idTipEscolarizacion LEFT OUTER JOIN TipApoyoEscolar ON UsuFormacion.idTipApoyoEscolar = TipApoyoEscolar.idTipApoyoEscolar LEFT OUTER JOIN TipCursoEspañol ON UsuFormacion.idTipCursoEspañol = TipCursoEspañol.idTipCursoEspañol WHERE UsuFormacion.idUsuario = @Usuario ORDER BY UsuFormacion.idUsuFormacion
+IF @caso = 'usuidioma'
+    SELECT UsuIdioma.idUsuIdioma, UsuIdioma.idUsuario, UsuIdioma.idTipIdioma, UsuIdioma.idTipNivelIdioma, TipIdioma.desTipIdioma, TipNivelIdioma.desTipNivelIdioma
+    FROM UsuIdioma LEFT OUTER JOIN TipIdioma ON UsuIdioma.idTipIdioma = TipIdioma.idTipIdioma LEFT OUTER JOIN TipNivelIdioma ON UsuIdioma.idTipNivelIdioma = TipNivelIdioma.idTipNivelIdioma WHERE UsuIdioma.idUsuario = @Usuario ORDER BY UsuIdioma.idUsuIdioma
+IF @caso = 'usumediacionvivienda'
+    SELECT UsuMediacionVivienda.idUsuMediacionVivienda, UsuMediacionVivienda.idUsuario, UsuMediacionVivienda.idTipInformacion, UsuMediacionVivienda.idTipMediacion, UsuMediacionVivienda.idTipAyuda, UsuMediacionVivienda.idTipResultado, UsuMediacionVivienda.Seguimiento, TipInformacion.desTipInformacion, TipMediacion.desTipMediacion, TipAyuda.desTipAyuda, TipResultado.desTipResultado
+    FROM UsuMediacionVivienda LEFT OUTER JOIN TipInformacion ON UsuMediacionVivienda.idTipInformacion = TipInformacion.idTipInformacion LEFT OUTER JOIN TipMediacion ON UsuMediacionVivienda.idTipMediacion = TipMediacion.idTipMediacion LEFT OUTER JOIN TipAyuda ON UsuMediacionVivienda.idTipAyuda = TipAyuda.idTipAyuda LEFT OUTER JOIN TipResultado ON UsuMediacionVivienda.idTipResultado = TipResultado.idTipResultado WHERE UsuMediacionVivienda.idUsuario = @Usuario ORDER BY UsuMediacionVivienda.idUsuMediacionVivienda
+IF @caso = 'usuempleoanexo'
+    SELECT UsuEmpleoAnexo.idUsuEmpleoAnexo, UsuEmpleoAnexo.idUsuario, UsuEmpleoAnexo.Orientacion, UsuEmpleoAnexo.CV, UsuEmpleoAnexo.EntrevistaTrabajo, UsuEmpleoAnexo.AltaSS, UsuEmpleoAnexo.ContratoSinAlta, UsuEmpleoAnexo.TallerInternet, UsuEmpleoAnexo.DerivacionCursos, UsuEmpleoAnexo.Coche, UsuEmpleoAnexo.PermisoConducir, UsuEmpleoAnexo.Observaciones, UsuEmpleoAnexo.idTipTrabajo, UsuEmpleoAnexo.idTipExperienciaProfesional, UsuEmpleoAnexo.idTipActividadEco, UsuEmpleoAnexo.idTipNivelInformatico, UsuEmpleoAnexo.idTipNivelEspañol, UsuEmpleoAnexo.idTipSectorEco, UsuEmpleoAnexo.Beneficiario, TipTrabajo.desTipTrabajo, TipExperienciaProfesional.desTipExperienciaProfesional, TipActividadEco.desTipActividadEco, TipNivelInformatico.desTipNivelInformatico, TipNivelEspañol.desTipNivelEspañol, TipSectorEco.desTipSectorEco
+    FROM UsuEmpleoAnexo LEFT OUTER JOIN TipTrabajo ON UsuEmpleoAnexo.idTipTrabajo = TipTrabajo.idTipTrabajo LEFT OUTER JOIN TipExperienciaProfesional ON UsuEmpleoAnexo.idTipExperienciaProfesional = TipExperienciaProfesional.idTipExperienciaProfesional LEFT OUTER JOIN TipActividadEco ON UsuEmpleoAnexo.idTipActividadEco = TipActividadEco.idTipActividadEco LEFT OUTER JOIN TipNivelInformatico ON UsuEmpleoAnexo.idTipNivelInformatico = TipNivelInformatico.idTipNivelInformatico LEFT OUTER JOIN TipNivelEspañol ON UsuEmpleoAnexo.idTipNivelEspañol = TipNivelEspañol.idTipNivelEspañol LEFT OUTER JOIN TipSectorEco ON UsuEmpleoAnexo.idTipSectorEco = TipSectorEco.idTipSectorEco WHERE UsuEmpleoAnexo.idUsuario = @Usuario ORDER BY UsuEmpleoAnexo.idUsuEmpleoAnexo
 GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (9001, 1, 'Usuario_T_General', 'Todos', 1)
 GO

@@ -39,6 +39,18 @@ INSERT INTO CfgCampo VALUES (9087, 'usuasesoriapsicologica', 'Apoyo psicológico
 GO
 INSERT INTO CfgCampo VALUES (9088, 'usuasesoriajuridica', 'Asesoría jurídica', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 13, 3, NULL, NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (9089, 'usudomicilio', 'Domicilio', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 14, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9090, 'usucontacto', 'Contactos', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 15, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9091, 'usuformacion', 'Formación', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 16, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9092, 'usuidioma', 'Idiomas', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 17, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9093, 'usumediacionvivienda', 'Mediación de Vivienda', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 18, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (9094, 'usuempleoanexo', 'Empleo Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 9060, 19, 3, NULL, NULL, 0)
+GO
 INSERT INTO CfgCampo VALUES (9070, 'PREAgenda.Agenda_T_Comunicacion', 'Agenda', '/RECURSOS/IMAGENES/cabecera.png', 5, 12, 7, 2, 'PREAgenda', 3, 0)
 GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)

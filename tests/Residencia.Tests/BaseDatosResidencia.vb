@@ -1,5 +1,6 @@
 ' Databases RESIDENCIATEST_CD / RESIDENCIATEST_CS (../Comun/BaseDatos.vb) with the program's own scripts
-' database/CODE_DESARROLLO_CD/005_Maestros.sql, 001_Empresa.sql (the company and the lists' queries) and 090_Residencia.sql, and
+' database/CODE_DESARROLLO_CD/005_Maestros.sql, 001_Empresa.sql (the company and the lists' queries), 080_Personal.sql (its
+' TipDomicilio) and 090_Residencia.sql, and
 ' the user's permission table with this area's menu entries.
 Public Class BaseDatosResidencia
     Inherits BaseDatosPruebas
@@ -13,7 +14,7 @@ Public Class BaseDatosResidencia
 
     Protected Overrides Sub Preparar()
         Ejecutar("CREATE TABLE CfgInforme (idCfgInforme int NOT NULL PRIMARY KEY, idCfgCampo int NULL, NombreInterno nvarchar(100) NULL, NombreExterno nvarchar(100) NULL, RutaInforme nvarchar(200) NULL, SQLValido nvarchar(200) NULL, NCopias int NULL, VistaPrevia bit NULL, idCfgTipInforme int NULL)")
-        For Each guion As String In {"005_Maestros.sql", "001_Empresa.sql", "090_Residencia.sql", "001_Seguridad.sql", "090_MenuResidencia.sql"}
+        For Each guion As String In {"005_Maestros.sql", "001_Empresa.sql", "080_Personal.sql", "090_Residencia.sql", "001_Seguridad.sql", "090_MenuResidencia.sql"}
             Using s As Stream = GetType(BaseDatosResidencia).Assembly.GetManifestResourceStream(guion)
                 EjecutarScript(If(guion.Contains("Menu") OrElse guion.Contains("Seguridad"), BDSeguridad, BDDatos), New StreamReader(s).ReadToEnd)
             End Using
@@ -24,7 +25,7 @@ Public Class BaseDatosResidencia
         Ejecutar("INSERT INTO " & TablaSeguridad & " VALUES (9060, 'opUsuario_T_General', 'Usuarios servicios sociales', 12, 5, 6, 1, 1, 1, 1, 1, 1)")
         Ejecutar("INSERT INTO " & TablaSeguridad & " VALUES (9061, 'usuacogida', 'Acogida', 9060, 4, 1, 1, 1, 1, 1, 1, 1)")
         Ejecutar("INSERT INTO " & TablaSeguridad & " VALUES (9063, 'usucurso', 'Cursos', 9060, 4, 3, 1, 1, 1, 1, 1, 1)")
-        Ejecutar("INSERT INTO " & TablaSeguridad & " SELECT idCfgCampo, NombreInterno, NombreExterno, idCfgCampoPadre, idCfgTipoCampo, Orden, 1, 1, 1, 1, 1, 1 FROM " & BDSeguridad & ".dbo.CfgCampo WHERE idCfgCampo BETWEEN 9081 AND 9088")
+        Ejecutar("INSERT INTO " & TablaSeguridad & " SELECT idCfgCampo, NombreInterno, NombreExterno, idCfgCampoPadre, idCfgTipoCampo, Orden, 1, 1, 1, 1, 1, 1 FROM " & BDSeguridad & ".dbo.CfgCampo WHERE idCfgCampo BETWEEN 9081 AND 9094")
     End Sub
 
     ''' <summary>The permission table as the main window hands it to CargaFormulario.</summary>

@@ -39,7 +39,49 @@ Public Class UsuarioTests
                          Assert.True(ficha.JTab.TabPages(ficha.tablaRel).TabVisible, ficha.tablaRel)
                          Assert.NotEqual("", ficha.idTablaRel.ToString)
                      Next
-                     Assert.Equal("usuasesoriajuridica", ficha.tablaRel)
+                     Assert.Equal("usuempleoanexo", ficha.tablaRel)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The address, contacts, training, languages, housing mediation and employment annex pages, offered in the relation list:
+    ''' on a new person a row added on each (Nuevo, its boxes, Aceptar), Guardar; reopened, each page shows its row.
+    ''' </summary>
+    <Fact>
+    Public Sub PaginasNuevasGuardanSuFilaYLaMuestranAlReabrir()
+        Dim cajas = {({"usudomicilio", "txtusudomicilio_2", "Calle Mayor 5"}), ({"usudomicilio", "cmbusudomicilio_4", "Valencia"}),
+                     ({"usucontacto", "cmbusucontacto_2", "Email"}), ({"usuformacion", "cmbusuformacion_3", "Homologado"}),
+                     ({"usuidioma", "cmbusuidioma_3", "Alto"}), ({"usumediacionvivienda", "cmbusumediacionvivienda_3", "Con inmobiliaria"}),
+                     ({"usuempleoanexo", "cmbusuempleoanexo_16", "Fluido"})}
+        Dim mostrar = Sub(f As PREUsuario.Usuario_F_General, pagina As String)
+                          Dim paginas = Enumerable.Range(0, f.TDBGridBTN.RowCount).Select(Function(i) f.TDBGridBTN.Columns(0).CellText(i)).ToList
+                          Assert.Contains(pagina, paginas)
+                          f.TDBGridBTN.Row = paginas.IndexOf(pagina)
+                          GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+                      End Sub
+        EnHiloUI(Sub()
+                     Dim ficha As New PREUsuario.Usuario_F_General
+                     ficha.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo
+                     ficha.CargaFormulario(mBD.Seguridad(), 1)
+                     ficha.Show()
+                     ficha.Controls.Find("text_1", True)(0).Text = "Nadia"
+                     For Each pagina In cajas.GroupBy(Function(c) c(0))
+                         mostrar(ficha, pagina.Key)
+                         ficha.NuevaRelacion()
+                         For Each c In pagina
+                             ficha.Controls.Find(c(1), True)(0).Text = c(2)
+                         Next
+                         ficha.GrabarRelacion()
+                     Next
+                     ficha.MetodoBotonAceptar()
+                     Dim id As Integer = ficha.idTabla
+                     ficha.Close()
+                     ficha = AbrirFicha(New PREUsuario.Usuario_F_General, mBD, id)
+                     For Each c In cajas
+                         mostrar(ficha, c(0))
+                         Assert.Equal(c(2), ficha.Controls.Find(c(1), True)(0).Text)
+                     Next
                      ficha.Close()
                  End Sub)
     End Sub
