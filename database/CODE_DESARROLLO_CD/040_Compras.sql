@@ -285,6 +285,48 @@ GO
 -- AlCompraLinNSerie is created in 005_Maestros.sql, before its line: the serial rows go with the line.
 ALTER TABLE AlCompraLinNSerie ADD FOREIGN KEY (idAlCompraLin) REFERENCES AlCompraLin (idAlCompraLin) ON DELETE CASCADE
 GO
+-- The goods receipt's and the purchase order's transport and the receipt's annex (001 AlCompraCab_F_General,
+-- PedCompra_F_General: txtalcompratransporte_<n>, cmbalcompraanexo_<n>, txtpedcompratransporte_<n>); the order's annex
+-- is PedCompraAnexo (012_PedidoCompra.sql).
+CREATE TABLE AlCompraTransporte (
+    idAlCompraTransporte INT NOT NULL PRIMARY KEY,
+    idAlCompraCab INT NULL REFERENCES AlCompraCab (idAlCompraCab) ON DELETE CASCADE,
+    AgenciaTransporte NVARCHAR(100) NULL,
+    CIFTransportista NVARCHAR(20) NULL,
+    Nombre NVARCHAR(100) NULL,
+    Matricula NVARCHAR(20) NULL,
+    PesoBruto FLOAT NULL,
+    PesoNeto FLOAT NULL,
+    NumBultos INT NULL,
+    NumContenedores INT NULL,
+    Total FLOAT NULL
+)
+GO
+CREATE TABLE AlCompraAnexo (
+    idAlCompraAnexo INT NOT NULL PRIMARY KEY,
+    idAlCompraCab INT NULL REFERENCES AlCompraCab (idAlCompraCab) ON DELETE CASCADE,
+    idTipFirmReal INT NULL,
+    idTipFirmRev INT NULL
+)
+GO
+CREATE TABLE TipFirmAut (idTipFirmAut INT NOT NULL PRIMARY KEY, desTipFirmAut NVARCHAR(50) NULL)
+GO
+INSERT INTO TipFirmAut VALUES (1, 'Gerencia')
+GO
+CREATE TABLE PedCompraTransporte (
+    idPedCompraTransporte INT NOT NULL PRIMARY KEY,
+    idPedCompra INT NULL REFERENCES PedCompra (idPedCompra) ON DELETE CASCADE,
+    AgenciaTransporte NVARCHAR(100) NULL,
+    CIFTransportista NVARCHAR(20) NULL,
+    Nombre NVARCHAR(100) NULL,
+    Matricula NVARCHAR(20) NULL,
+    PesoBruto FLOAT NULL,
+    PesoNeto FLOAT NULL,
+    NumBultos INT NULL,
+    NumContenedores INT NULL,
+    Total FLOAT NULL
+)
+GO
 -- The purchase invoice's transport and annex (091 FaCompra_F_General, txtfacompratransporte_<n>, facompraanexo_<n>).
 CREATE TABLE FaCompraTransporte (
     idFaCompraTransporte INT NOT NULL PRIMARY KEY,
@@ -577,6 +619,14 @@ IF @caso = 'pedcompralinea'
     FROM PedCompraLinea LEFT OUTER JOIN TipIva ON PedCompraLinea.idTipIva = TipIva.idTipIva
         LEFT OUTER JOIN TipEstadoPedCompraLinea ON PedCompraLinea.idTipEstadoPedCompraLinea = TipEstadoPedCompraLinea.idTipEstadoPedCompraLinea
     WHERE PedCompraLinea.idPedCompra = @PedCompra ORDER BY PedCompraLinea.Orden, PedCompraLinea.idPedCompraLinea
+IF @caso = 'pedcompratransporte'
+    SELECT * FROM PedCompraTransporte WHERE idPedCompra = @PedCompra ORDER BY idPedCompraTransporte
+IF @caso = 'pedcompraanexo'
+    SELECT PedCompraAnexo.*, TipFirmReal.desTipFirmReal, TipFirmRev.desTipFirmRev, TipFirmAut.desTipFirmAut
+    FROM PedCompraAnexo LEFT OUTER JOIN TipFirmReal ON PedCompraAnexo.idTipFirmReal = TipFirmReal.idTipFirmReal
+        LEFT OUTER JOIN TipFirmRev ON PedCompraAnexo.idTipFirmRev = TipFirmRev.idTipFirmRev
+        LEFT OUTER JOIN TipFirmAut ON PedCompraAnexo.idTipFirmAut = TipFirmAut.idTipFirmAut
+    WHERE PedCompraAnexo.idPedCompra = @PedCompra ORDER BY PedCompraAnexo.idPedCompraAnexo
 GO
 CREATE PROCEDURE PAlCompraCab_F_General @AlCompraCab INT, @caso NVARCHAR(50) AS
 IF @caso = 'alcompralin'
@@ -590,6 +640,13 @@ IF @caso = 'alcompralin'
         LEFT OUTER JOIN TipEstadoAlCompraLin ON AlCompraLin.idTipEstadoAlCompraLin = TipEstadoAlCompraLin.idTipEstadoAlCompraLin
         LEFT OUTER JOIN TipEstadoStock ON AlCompraLin.idTipEstadoStock = TipEstadoStock.idTipEstadoStock
     WHERE AlCompraLin.idAlCompraCab = @AlCompraCab ORDER BY AlCompraLin.Orden, AlCompraLin.idAlCompraLin
+IF @caso = 'alcompratransporte'
+    SELECT * FROM AlCompraTransporte WHERE idAlCompraCab = @AlCompraCab ORDER BY idAlCompraTransporte
+IF @caso = 'alcompraanexo'
+    SELECT AlCompraAnexo.*, TipFirmReal.desTipFirmReal, TipFirmRev.desTipFirmRev
+    FROM AlCompraAnexo LEFT OUTER JOIN TipFirmReal ON AlCompraAnexo.idTipFirmReal = TipFirmReal.idTipFirmReal
+        LEFT OUTER JOIN TipFirmRev ON AlCompraAnexo.idTipFirmRev = TipFirmRev.idTipFirmRev
+    WHERE AlCompraAnexo.idAlCompraCab = @AlCompraCab ORDER BY AlCompraAnexo.idAlCompraAnexo
 GO
 CREATE PROCEDURE PFaCompra_F_General @FaCompra INT, @caso NVARCHAR(50) AS
 IF @caso = 'facompralin'

@@ -402,10 +402,9 @@ GO
 CREATE PROCEDURE PBuscar_inmmantenimiento @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT * FROM InmMantenimiento WHERE idInmovilizado = @opcional ORDER BY FechaPrevista
 GO
--- Loans of material (001 Prestamo_F_General): the header's text_N slots, the lines, the annex and the follow-up.
+-- Loans of material (001 Prestamo_F_General): the header's text_N slots, the lines, the annex and the follow-up
+-- (TipFirmAut, which the purchase order's annex names too, is in 040_Compras.sql).
 CREATE TABLE TipEstadoPrestamo (idTipEstadoPrestamo INT NOT NULL PRIMARY KEY, desTipEstadoPrestamo NVARCHAR(50) NULL)
-GO
-CREATE TABLE TipFirmAut (idTipFirmAut INT NOT NULL PRIMARY KEY, desTipFirmAut NVARCHAR(50) NULL)
 GO
 CREATE TABLE Prestamo (
     idPrestamo INT NOT NULL PRIMARY KEY,
@@ -477,8 +476,6 @@ GO
 INSERT INTO TipEstadoPrestamo VALUES (1, 'Prestado')
 GO
 INSERT INTO TipEstadoPrestamo VALUES (2, 'Devuelto')
-GO
-INSERT INTO TipFirmAut VALUES (1, 'Gerencia')
 GO
 -- The loans' counter, of the sales notes' type (1): a loan's note takes the notes' counter of that type.
 INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (7001, 'Préstamos', 'PRS-', '', 4, 3, 1, 1)

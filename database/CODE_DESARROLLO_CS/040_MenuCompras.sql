@@ -24,9 +24,17 @@ INSERT INTO CfgCampo VALUES (4010, 'opPedCompra_T_General', 'Pedidos de compra',
 GO
 INSERT INTO CfgCampo VALUES (4011, 'pedcompralinea', 'Lineas', '/RECURSOS/IMAGENES/cabecera.png', 4, 4010, 1, 3, NULL, NULL, 0)
 GO
+INSERT INTO CfgCampo VALUES (4012, 'pedcompratransporte', 'Transporte', '/RECURSOS/IMAGENES/cabecera.png', 4, 4010, 2, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4013, 'pedcompraanexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 4010, 3, 3, NULL, NULL, 0)
+GO
 INSERT INTO CfgCampo VALUES (4020, 'opAlCompraCab_T_General', 'Albaranes de compra', '/RECURSOS/IMAGENES/cabecera.png', 7, 3, 3, 2, NULL, NULL, 0)
 GO
 INSERT INTO CfgCampo VALUES (4021, 'alcompralin', 'Lineas', '/RECURSOS/IMAGENES/cabecera.png', 4, 4020, 1, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4022, 'alcompratransporte', 'Transporte', '/RECURSOS/IMAGENES/cabecera.png', 4, 4020, 2, 3, NULL, NULL, 0)
+GO
+INSERT INTO CfgCampo VALUES (4023, 'alcompraanexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 4020, 3, 3, NULL, NULL, 0)
 GO
 INSERT INTO CfgCampo VALUES (4030, 'opFaCompra_T_General', 'Facturas de compra', '/RECURSOS/IMAGENES/cabecera.png', 5, 3, 4, 2, 'PREFaCompra', 2, 1)
 GO

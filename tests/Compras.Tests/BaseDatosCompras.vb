@@ -11,6 +11,8 @@ Public Class BaseDatosCompras
         For Each script As String In {"CD.001_Empresa.sql", "CD.002_Pantallas.sql", "CD.003_Financiero.sql", "CD.005_Maestros.sql", "CD.040_Compras.sql"}
             EjecutarScript(BDDatos, Recurso(script))
         Next
+        ' The purchase orders' annex: the first batch of 012_PedidoCompra.sql (the rest is for the orders from sales).
+        EjecutarScript(BDDatos, Recurso("CD.012_PedidoCompra.sql").Split({vbLf & "GO" & vbLf}, StringSplitOptions.None)(0))
         For Each script As String In {"CS.001_Seguridad.sql", "CS.005_Grupos.sql", "CS.040_MenuCompras.sql"}
             EjecutarScript(BDSeguridad, Recurso(script))
         Next

@@ -2,7 +2,7 @@
 ' (110), the quote request (108) and offer request (106), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
 ' (011), supplier offers -> purchase orders (107), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
 ' invoices (003), the states a deleted receipt gives back to its order (133) and the traceability of an order (093); an order
-' line's projects (077), a purchase invoice's transport and annex and its mail to the supplier (090), a supplier's discounts and evaluations;
+' line's projects (077), a purchase invoice's, receipt's and order's transport and annex and its mail to the supplier (090), a supplier's discounts and evaluations;
 ' the serials of a goods receipt line (075 FrmNSeries) and of order lines passed to a receipt (087 FrmNSeries).
 <Collection("BaseDatosCompras")>
 Public Class ComprasTests
@@ -495,6 +495,48 @@ Public Class ComprasTests
                      NuevaFila(f, "txtfacompratransporte_4", "Portes Norte")
                  End Sub)
         Assert.Equal(2, mBD.Consultar("SELECT Nombre FROM FaCompraTransporte WHERE idFaCompra = 1").Rows.Count)
+    End Sub
+
+    ' The receipt's Transporte and Anexo pages are offered in its relation list: a row on each, shown again on reopening.
+    <Fact>
+    Public Sub AlbaranDeCompraGrabaSuTransporteYSuAnexo()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of EvdeLia.AlCompraCab_F_General)(3)
+                     Pestana(f, 1)
+                     Assert.Equal("alcompratransporte", f.tablaRel)
+                     NuevaFila(f, "txtalcompratransporte_4", "Portes Sur", "txtalcompratransporte_6", "12,5")
+                     f = Ficha(Of EvdeLia.AlCompraCab_F_General)(3)
+                     Pestana(f, 2)
+                     NuevaFila(f, "cmbalcompraanexo_2", "Firmado", "cmbalcompraanexo_3", "Revisado")
+                     f = Ficha(Of EvdeLia.AlCompraCab_F_General)(3)
+                     Pestana(f, 1)
+                     Assert.Equal("Portes Sur", Caja(f, "txtalcompratransporte_4").Text)
+                     Pestana(f, 2)
+                     Assert.Equal({"Firmado", "Revisado"}, {Caja(f, "cmbalcompraanexo_2").Text, Caja(f, "cmbalcompraanexo_3").Text})
+                     f.Close()
+                 End Sub)
+        Assert.Equal(12.5, CDbl(mBD.Consultar("SELECT PesoBruto FROM AlCompraTransporte WHERE idAlCompraCab = 3").Rows(0)(0)))
+    End Sub
+
+    ' The order's Transporte and Anexo pages likewise; the annex keeps the Observaciones the orders from sales write.
+    <Fact>
+    Public Sub PedidoDeCompraGrabaSuTransporteYSuAnexo()
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of EvdeLia.PedCompra_F_General)(1)
+                     Pestana(f, 1)
+                     Assert.Equal("pedcompratransporte", f.tablaRel)
+                     NuevaFila(f, "txtpedcompratransporte_4", "Portes Norte", "txtpedcompratransporte_8", "3")
+                     f = Ficha(Of EvdeLia.PedCompra_F_General)(1)
+                     Pestana(f, 2)
+                     NuevaFila(f, "cmbpedcompraanexo_2", "Firmado", "cmbpedcompraanexo_4", "Gerencia", "txtpedcompraanexo_5", "Urgente", "txtpedcompraanexo_6", "Ana")
+                     f = Ficha(Of EvdeLia.PedCompra_F_General)(1)
+                     Pestana(f, 1)
+                     Assert.Equal("Portes Norte", Caja(f, "txtpedcompratransporte_4").Text)
+                     Pestana(f, 2)
+                     Assert.Equal({"Firmado", "Gerencia", "Urgente"}, {Caja(f, "cmbpedcompraanexo_2").Text, Caja(f, "cmbpedcompraanexo_4").Text, Caja(f, "txtpedcompraanexo_5").Text})
+                     f.Close()
+                 End Sub)
+        Assert.Equal("Ana", mBD.Consultar("SELECT PersonalAtendio FROM PedCompraAnexo WHERE idPedCompra = 1").Rows(0)(0))
     End Sub
 
     ' A line's Desc. € is worked out (on a key-up in the line's boxes) the Spanish way, "1.250,00", and saved as that amount.
