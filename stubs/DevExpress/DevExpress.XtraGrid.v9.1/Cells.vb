@@ -1,4 +1,4 @@
-' Stand-in for the XtraGrid in-place editors (v9.1): DataGridView cells for the button and combo repository items.
+' Stand-in for the XtraGrid in-place editors (v9.1): DataGridView cells for the button and combo repository items and number columns.
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
@@ -135,6 +135,22 @@ Namespace DevExpress.XtraGrid
                 e.Handled = True
             End If
         End Sub
+    End Class
+
+    ''' <summary>
+    ''' A text cell whose number column reads a typed figure as the culture writes it ("1.200", "12,5"), as the text
+    ''' boxes do (Mono's DataGridView raises no CellParsing); anything else is parsed as before.
+    ''' </summary>
+    Public Class NumberTextCell
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+            Dim n As Decimal
+            Dim tipo As TypeCode = Type.GetTypeCode(OwningColumn.ValueType)
+            If tipo >= TypeCode.Single AndAlso tipo <= TypeCode.Decimal AndAlso TypeOf formattedValue Is String AndAlso
+               Decimal.TryParse(CStr(formattedValue), Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, n) Then Return Convert.ChangeType(n, OwningColumn.ValueType)
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
     End Class
 
     ''' <summary>

@@ -339,7 +339,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             ElseIf data IsNot Nothing AndAlso data.DataType Is GetType(Boolean) Then
                 dc = New DataGridViewCheckBoxColumn
             Else
-                dc = New DataGridViewTextBoxColumn
+                dc = New DataGridViewTextBoxColumn With {.CellTemplate = New NumberTextCell}
+                ' Mono's text cells take Object as their value type: the column keeps the data's, which NumberTextCell reads.
+                If data IsNot Nothing Then dc.ValueType = data.DataType
             End If
             dc.Name = If(c.Name <> "", c.Name, "col" & c.FieldName)
             If data IsNot Nothing Then
