@@ -73,4 +73,14 @@ Public Class almacenRela
         End Try
     End Sub
 
+    ''' <summary>A quantity the grid's own parsing refuses, such as "1.500", is read as the program's boxes read it
+    ''' and committed as a plain figure; other text stays refused.</summary>
+    Private Sub GridAlmacenes_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles GridAlmacenes.DataError
+        Dim cantidad As Double
+        If GridAlmacenes.IsCurrentCellInEditMode AndAlso Double.TryParse(GridAlmacenes.EditingControl.Text, Globalization.NumberStyles.Number, Nothing, cantidad) Then
+            GridAlmacenes.EditingControl.Text = cantidad.ToString
+            GridAlmacenes.EndEdit()
+        End If
+    End Sub
+
 End Class

@@ -251,6 +251,9 @@ Partial Public Class PedVenta_F_General
             If text_18.Text = "" Then
                 text_18.Text = "0"
             End If
+            If text_22.Text = "" Then
+                text_22.Text = "0"
+            End If
             If text_23.Text = "" Then
                 text_23.Text = "0"
             End If

@@ -18,6 +18,24 @@ Partial Public Class Usuario_F_General
         MyBase.GrabarCabecera()
     End Sub
 
+    Private Sub cmbusucontacto_2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbusucontacto_2.SelectedIndexChanged
+        Try
+            ' Column 1 is the contact type description. The contact box is shown, cleared and labelled for a defined
+            ' type and hidden for "NO DEFINIDO", as on the client's form.
+            If cmbusucontacto_2.SelectedItem(1) <> "NO DEFINIDO" Then
+                txtusucontacto_3.Visible = True
+                lblEnlazar.Visible = True
+                txtusucontacto_3.Text = ""
+                lblEnlazar.Text = cmbusucontacto_2.SelectedItem(1)
+            ElseIf cmbusucontacto_2.SelectedItem(1) = "NO DEFINIDO" Then
+                txtusucontacto_3.Visible = False
+                lblEnlazar.Visible = False
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "cmbusucontacto_2_SelectedIndexChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
 
 #Region "BOTONES IMPRIMIR"
 

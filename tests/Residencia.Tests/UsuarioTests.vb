@@ -46,12 +46,13 @@ Public Class UsuarioTests
 
     ''' <summary>
     ''' The address, contacts, training, languages, housing mediation and employment annex pages, offered in the relation list:
-    ''' on a new person a row added on each (Nuevo, its boxes, Aceptar), Guardar; reopened, each page shows its row.
+    ''' on a new person a row added on each (Nuevo, its boxes, Aceptar), Guardar; reopened, each page shows its row, the
+    ''' contact's value in its box, shown and labelled by its type.
     ''' </summary>
     <Fact>
     Public Sub PaginasNuevasGuardanSuFilaYLaMuestranAlReabrir()
         Dim cajas = {({"usudomicilio", "txtusudomicilio_2", "Calle Mayor 5"}), ({"usudomicilio", "cmbusudomicilio_4", "Valencia"}),
-                     ({"usucontacto", "cmbusucontacto_2", "Email"}), ({"usuformacion", "cmbusuformacion_3", "Homologado"}),
+                     ({"usucontacto", "cmbusucontacto_2", "Telefono"}), ({"usucontacto", "txtusucontacto_3", "600111222"}), ({"usuformacion", "cmbusuformacion_3", "Homologado"}),
                      ({"usuidioma", "cmbusuidioma_3", "Alto"}), ({"usumediacionvivienda", "cmbusumediacionvivienda_3", "Con inmobiliaria"}),
                      ({"usuempleoanexo", "cmbusuempleoanexo_16", "Fluido"})}
         Dim mostrar = Sub(f As PREUsuario.Usuario_F_General, pagina As String)
@@ -82,6 +83,8 @@ Public Class UsuarioTests
                          mostrar(ficha, c(0))
                          Assert.Equal(c(2), ficha.Controls.Find(c(1), True)(0).Text)
                      Next
+                     mostrar(ficha, "usucontacto")
+                     Assert.Equal({"True", "Telefono"}, {ficha.Controls.Find("txtusucontacto_3", True)(0).Visible.ToString, ficha.Controls.Find("lblEnlazar", True)(0).Text})
                      ficha.Close()
                  End Sub)
     End Sub

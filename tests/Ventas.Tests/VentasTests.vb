@@ -313,6 +313,23 @@ Public Class VentasTests
                  End Sub)
     End Sub
 
+    ''' <summary>The order line's Cancelar with D.P.P. empty: D.P.P. counts as 0 and the header totals are rebuilt from
+    ''' the lines, with no message.</summary>
+    <Fact>
+    Public Sub CancelarLaLineaConElDPPVacioRecalculaLaCabecera()
+        Dim subTotal As String = Nothing
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(Of PREPedVenta.PedVenta_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 2)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "text_22").Text = ""
+                     Caja(ficha, "text_9").Text = ""
+                     CType(Caja(ficha, "btnCancelar"), Button).PerformClick()
+                     subTotal = Caja(ficha, "text_9").Text
+                     ficha.Close()
+                 End Sub)
+        Assert.Equal(CDbl(mBD.Valor("SELECT SUM(Total) FROM PedVentaLinea WHERE idPedVenta = 2")), CDbl(subTotal), 6)
+    End Sub
+
     ''' <summary>A material line whose C.V. is typed (2,5) after the search left C.I. at 1 is saved with C.I. 2,5, and the
     ''' order's Aceptar, run after the base saved it, leaves C.V. and the subtotal as typed.</summary>
     <Fact>
