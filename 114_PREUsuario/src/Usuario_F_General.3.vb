@@ -27,7 +27,7 @@ Partial Public Class Usuario_F_General
                 lblEnlazar.Visible = True
                 txtusucontacto_3.Text = ""
                 lblEnlazar.Text = cmbusucontacto_2.SelectedItem(1)
-            ElseIf cmbusucontacto_2.SelectedItem(1) = "NO DEFINIDO" Then
+            Else
                 txtusucontacto_3.Visible = False
                 lblEnlazar.Visible = False
             End If
