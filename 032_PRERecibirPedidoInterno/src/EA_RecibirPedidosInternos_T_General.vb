@@ -66,12 +66,13 @@ Public Class EA_RecibirPedidosInternos_T_General
                     Caso = "ESTADO"
                     DtMostrar = NGRemoto.EjecutarSelect("SELECT cast (0 as bit) as Seleccion, * FROM PedInterno LEFT OUTER JOIN PedInternoLinea ON PedInterno.idPedInterno = PedInternoLinea.idPedInterno LEFT OUTER JOIN TipEstadoPedInterno ON PedInterno.idTipEstadoPedInterno = TipEstadoPedInterno.idTipEstadoPedInterno WHERE (TipEstadoPedInterno.IDTipEstadoPedInterno = " & idCaso & ") AND (PedInterno.Cerrado = 1)")
                 End If
-                DTMOV = DtMostrar.Clone
+                ' The first site's result sets the table shape, and every site's rows are added to it.
+                If DTMOV.Columns.Count = 0 Then DTMOV = DtMostrar.Clone
                 For Each fila As DataRow In DtMostrar.Rows
                     DTMOV.ImportRow(fila)
                 Next
             Next
-            GC.DataSource = DtMostrar
+            GC.DataSource = DTMOV
             GV.Columns("idPedInterno").Visible = False
             GV.Columns("idTipEstadoPedInterno").Visible = False
             ' The join returns idTipEstadoPedInterno twice; the second copy arrives in the

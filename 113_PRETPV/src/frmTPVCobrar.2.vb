@@ -38,9 +38,9 @@ Partial Class frmTPVCobrar
             txtTotal.Text = String.Format("{0:F2}", Total)
             frmAlventaTPV = pfrmAlventaTPV
 
-            ' Cash starts as the full total, so an exact cash sale needs no typing. For example,
-            ' 12.5 shows as "12.50" with the current culture's separator.
-            Me.txtEfectivo.Text = String.Format("{0:F2}", Total)
+            ' Cash starts as the full total, so an exact cash sale needs no typing. It is written as
+            ' CajasTexto_Enter looks for it to move it: 1345.64 shows as "1.345,64" in Spanish.
+            Me.txtEfectivo.Text = Total.ToString("##,##0.00")
             Me.emitirVale = False
             Me.Origen = "COBRAR"
             Me.txt_idVendedor.Text = idvendedor

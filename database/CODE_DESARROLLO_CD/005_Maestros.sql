@@ -886,7 +886,8 @@ INSERT INTO TipContacto (idTipContacto, desTipContacto) VALUES (0, 'NO DEFINIDO'
 GO
 INSERT INTO TipContacto (idTipContacto, desTipContacto) VALUES (1, 'Telefono')
 GO
-INSERT INTO TipContacto (idTipContacto, desTipContacto) VALUES (2, 'Email')
+-- E-mail contacts are read and written as type 3 (quotes, orders and invoices mailed, 090, 104, 109).
+INSERT INTO TipContacto (idTipContacto, desTipContacto) VALUES (3, 'Email')
 GO
 CREATE TABLE TipContador (
     idTipContador INT NOT NULL PRIMARY KEY,

@@ -267,7 +267,7 @@ INSERT INTO CliDomicilio (idCliDomicilio, idCliente, Direccion, Poblacion, idTip
 GO
 INSERT INTO CliContacto (idCliContacto, idCliente, idTipContacto, Opcion, Observaciones) VALUES (1, 1, 1, '981000001', 'Administracion')
 GO
-INSERT INTO CliContacto (idCliContacto, idCliente, idTipContacto, Opcion, Observaciones) VALUES (2, 2, 2, 'ana@example.com', '')
+INSERT INTO CliContacto (idCliContacto, idCliente, idTipContacto, Opcion, Observaciones) VALUES (2, 2, 3, 'ana@example.com', '')
 GO
 INSERT INTO CliBanco (idCliBanco, idCliente, Entidad, Sucursal, DC, Cuenta, idTipBanco, Predeterminado, Observaciones) VALUES (1, 1, '2100', '0418', '45', '0200051332', 1, 1, '')
 GO

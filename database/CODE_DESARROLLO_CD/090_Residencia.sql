@@ -1565,7 +1565,7 @@ CREATE TABLE UsuContacto (
 GO
 INSERT INTO UsuContacto (idUsuContacto, idUsuario, idTipContacto, Opcion, Observaciones) VALUES (1, 1, 1, '600555111', 'Por las tardes')
 GO
-INSERT INTO UsuContacto (idUsuContacto, idUsuario, idTipContacto, Opcion, Observaciones) VALUES (2, 2, 2, 'iulian.p@correo.es', '')
+INSERT INTO UsuContacto (idUsuContacto, idUsuario, idTipContacto, Opcion, Observaciones) VALUES (2, 2, 3, 'iulian.p@correo.es', '')
 GO
 CREATE TABLE UsuFormacion (
     idUsuFormacion INT NOT NULL PRIMARY KEY,

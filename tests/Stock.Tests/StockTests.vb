@@ -439,17 +439,18 @@ Public Class StockTests
 
     <Fact>
     Public Sub RecibirPedidosInternosMarcaLasLineasDelPedidoDeLaLineaMarcada()
-        ' 032 shows the closed orders of the last shop (TIENDA2): PI-0002 with lines 3 and 6101, and another order after it.
+        ' 032 shows the closed orders of every site: in TIENDA2, PI-6100 with lines 6101 and 6102, and PI-6103 after it.
         Const tienda As String = BaseDatosStock.BaseDatosTienda
         BaseDatosPruebas.Ejecutar(tienda, "SELECT * INTO #p FROM PedInterno WHERE idPedInterno = 2; UPDATE #p SET idPedInterno = 6100, NumOficial = 'PI-6100'; " &
-                                  "INSERT INTO PedInterno SELECT * FROM #p; INSERT INTO PedInternoLinea (idPedInternoLinea, idPedInterno, DesLinea) VALUES (6101, 2, 'Tuerca'), (6102, 6100, 'Tornillo')")
+                                  "INSERT INTO PedInterno SELECT * FROM #p; UPDATE #p SET idPedInterno = 6103, NumOficial = 'PI-6103'; INSERT INTO PedInterno SELECT * FROM #p; " &
+                                  "INSERT INTO PedInternoLinea (idPedInternoLinea, idPedInterno, DesLinea) VALUES (6101, 6100, 'Tuerca'), (6102, 6100, 'Tornillo'), (6104, 6103, 'Llave')")
         Dim marcadas As String() = Nothing
         Try
             EnHiloUI(Sub()
                          Using f As New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General
                              f.Show()
                              Dim v = Vista(f)
-                             Dim h As Integer = Enumerable.Range(0, v.RowCount).First(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString = "3")
+                             Dim h As Integer = Enumerable.Range(0, v.RowCount).First(Function(r) v.GetRowCellValue(r, "idPedInternoLinea").ToString = "6101")
                              v.FocusedRowHandle = h
                              v.SetRowCellValue(h, "Seleccion", True)
                              v.FocusedColumn = v.Columns("DesLinea")
@@ -457,9 +458,40 @@ Public Class StockTests
                          End Using
                      End Sub, "crearBoton")
         Finally
-            BaseDatosPruebas.Ejecutar(tienda, "DELETE FROM PedInternoLinea WHERE idPedInternoLinea IN (6101, 6102); DELETE FROM PedInterno WHERE idPedInterno = 6100")
+            BaseDatosPruebas.Ejecutar(tienda, "DELETE FROM PedInternoLinea WHERE idPedInternoLinea IN (6101, 6102, 6104); DELETE FROM PedInterno WHERE idPedInterno IN (6100, 6103)")
         End Try
-        Assert.Equal({"3", "6101"}, marcadas)
+        Assert.Equal({"6101", "6102"}, marcadas)
+    End Sub
+
+    ''' <summary>
+    ''' 032 lists the RECEPCIONADO orders of every site in cfgEmpSede (TIENDA2's PI-0001, CENTRAL's PI-0002), and CAMBIAR
+    ''' ESTADO on CENTRAL's order changes it in CENTRAL's data.
+    ''' </summary>
+    <Fact>
+    Public Sub RecibirPedidosInternosListaCadaSedeYCambiaElEstadoEnLaSuya()
+        Dim listados As String() = Nothing
+        Try
+            EnHiloUI(Sub()
+                         Using f As New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General
+                             f.Show()
+                             Dim filtro As ComboBox = Caja(Of ComboBox)(f, "cmbFiltro")
+                             filtro.SelectedIndex = filtro.FindStringExact("RECEPCIONADO")
+                             Dim v = Vista(f)
+                             listados = Enumerable.Range(0, v.RowCount).Select(Function(h) v.GetRowCellValue(h, "NumOficial").ToString & " " & v.GetRowCellValue(h, "idcfgEmpSedeOrigen").ToString).Distinct().OrderBy(Function(t) t).ToArray()
+                             For h As Integer = 0 To v.RowCount - 1
+                                 v.SetRowCellValue(h, "Seleccion", v.GetRowCellValue(h, "idPedInterno").ToString = "6001")
+                             Next
+                             Dim cambio As ComboBox = Caja(Of ComboBox)(f, "cmbCambio")
+                             cambio.SelectedIndex = cambio.FindStringExact("RECHAZADO")
+                             GetType(PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid).GetMethod("CargarFilasSeleccionadas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+                             f.EjecutarProceso("CambiarEstado")
+                         End Using
+                     End Sub, "crearBoton")
+            Assert.Equal({"PI-0001 2", "PI-0002 1"}, listados)
+            Assert.Equal("4", Tabla("SELECT idTipEstadoPedInterno FROM PedInterno WHERE idPedInterno = 6001").Rows(0)(0).ToString)
+        Finally
+            BaseDatosPruebas.Ejecutar(BaseDatosStock.BaseDatos, "UPDATE PedInterno SET idTipEstadoPedInterno = 1 WHERE idPedInterno = 6001")
+        End Try
     End Sub
 
     <Fact>

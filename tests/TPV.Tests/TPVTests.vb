@@ -142,6 +142,30 @@ Public Class TPVTests
         Assert.Equal(7.32, mBD.Numero("SELECT Efectivo FROM AlVentaTPV WHERE idAlVenta = " & diario("idAlVenta").ToString), 2)
     End Sub
 
+    ''' <summary>
+    ''' A sale of 1000 or more paid by card: entering Tarjeta takes the whole amount from the cash box, and the card box reads
+    ''' "1.345,64" typed with its thousands point and decimal comma.
+    ''' </summary>
+    <Fact>
+    Public Sub CobroConTarjetaDeMasDeMilLlevaElImporteYLeeLosCentimos()
+        EnHiloUI(Sub()
+                     Dim tpv = TPVConLinea(11001, 1)
+                     Dim cobro As New PRETPV.frmTPVCobrar(1345.64, tpv, 11000, 0, tpv.idAlventa)
+                     cobro.Show()
+                     Dim tarjeta = CType(Control(cobro, "txtTarjeta"), TextBox)
+                     tarjeta.Focus()
+                     Application.DoEvents()
+                     tarjeta.SelectAll()
+                     For Each c As Char In "1.345,64"
+                         GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tarjeta, {Message.Create(tarjeta.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+                     Next
+                     CType(Control(cobro, "btnAceptar"), Button).PerformClick()
+                     tpv.Close()
+                 End Sub, "crearBoton", "ImprimirTicket")
+        Dim cobrado As DataRow = mBD.Consultar("SELECT TOP 1 Efectivo, Tarjeta FROM AlVentaTPV ORDER BY idAlVentaTPV DESC").Rows(0)
+        Assert.Equal({0.0, 1345.64}, {CDbl(cobrado("Efectivo")), Math.Round(CDbl(cobrado("Tarjeta")), 2)})
+    End Sub
+
     <Fact>
     Public Sub ValeConLosDatosDelClienteYSinElSiElDNINoEsValido()
         Dim vales As Double = mBD.Numero("SELECT COUNT(*) FROM AlVentaTPVVale")

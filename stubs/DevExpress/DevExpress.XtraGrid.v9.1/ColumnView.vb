@@ -772,6 +772,8 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub AddNewRowCore(ByVal validate As Boolean)
             If _view Is Nothing Then Return
+            ' A value its cell refuses keeps the editor open: no row is added under it, and the caller hears the step refused.
+            If validate AndAlso _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode AndAlso Not _dgv.EndEdit() Then Throw New DevExpress.Utils.HideException("El valor de la celda no es válido.")
             If validate AndAlso Not ValidateCurrentRow() Then Return
             Try
                 If _dgv IsNot Nothing AndAlso _dgv.IsCurrentCellInEditMode Then _dgv.EndEdit()

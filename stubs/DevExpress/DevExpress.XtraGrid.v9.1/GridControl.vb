@@ -373,7 +373,11 @@ Namespace DevExpress.XtraGrid
             Dim view As ColumnView = TryCast(_mainView, ColumnView)
             If view Is Nothing Then Return
             If _grid.CanFocus Then _grid.Focus()
-            view.AddNewRow()
+            Try
+                view.AddNewRow()
+            Catch ex As DevExpress.Utils.HideException
+                ' The cell being edited refuses its value: its editor stays open and no row is added.
+            End Try
         End Sub
 
         Friend Sub ShowFilterRow(ByVal visible As Boolean)
