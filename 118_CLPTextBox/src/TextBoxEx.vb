@@ -373,7 +373,7 @@ Public Class TextBoxEx
         End If
         If letras AndAlso (columna Is GetType(Integer) OrElse columna Is GetType(Short) OrElse columna Is GetType(Long)) Then Return TipTexto.Entero
         ' Una caja sin enlazar de solo cifras cuyo formato es un número con decimales (los importes del cobro del TPV, 113; el D.P.P. % de un pedido de compra) admite la coma decimal.
-        If mTipoTexto = TipTexto.SoloNumeros AndAlso columna Is Nothing AndAlso Array.IndexOf(FormatosNumericos, CInt(mFormat)) >= 0 AndAlso mFormat <> tbFormats.Entero AndAlso (mDecimals > 0 OrElse CInt(mFormat) > 100) Then Return TipTexto.NumeroPositivo
+        If mTipoTexto = TipTexto.SoloNumeros AndAlso columna Is Nothing AndAlso Array.IndexOf(FormatosNumericos, CInt(mFormat)) >= 0 AndAlso mFormat <> tbFormats.Entero Then Return TipTexto.NumeroPositivo
         If mTipoTexto = TipTexto.Alfabetico Then Return TipTexto.Normal
         Return mTipoTexto
     End Function
