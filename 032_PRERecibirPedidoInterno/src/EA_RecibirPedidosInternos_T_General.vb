@@ -247,7 +247,7 @@ Public Class EA_RecibirPedidosInternos_T_General
                                               "VALUES(" & _
                                                fila("idMaterial").ToString & ", '" & _
                                                fila("desLinea").ToString.Replace("'", "''") & "',  " & _
-                                               fila("cantRecibida").ToString & ",  " & _
+                                               fila("cantRecibida").ToString.Replace(",", ".") & ",  " & _
                                                fila("idPedInternoLinea").ToString & ") ")
                         Next
 
@@ -275,8 +275,8 @@ Public Class EA_RecibirPedidosInternos_T_General
                                               numPedcli & ",  " & _
                                               DS4.Rows(fa2).Item("idMaterial").ToString & ", '" & _
                                               DS4.Rows(fa2).Item("DesLinea").ToString.Replace("'", "''") & "',  " & _
-                                              DS4.Rows(fa2).Item("Cantidad").ToString & ",  " & _
-                                              DS4.Rows(fa2).Item("CantRecibida").ToString & ",  " & _
+                                              DS4.Rows(fa2).Item("Cantidad").ToString.Replace(",", ".") & ",  " & _
+                                              DS4.Rows(fa2).Item("CantRecibida").ToString.Replace(",", ".") & ",  " & _
                                               DS4.Rows(fa2).Item("idAlmacen").ToString & ",  1,  " & _
                                               DS4.Rows(fa2).Item("idPedInternoLinea").ToString & " )")
 
@@ -290,7 +290,7 @@ Public Class EA_RecibirPedidosInternos_T_General
                             ' e.g. stock 50 and Cantidad 8 give 42. There is no lower bound, and a
                             ' matAlmacen row must exist for the warehouse and material.
                             stocknuevo = stockActual - CType(DS4.Rows(fa2).Item("Cantidad").ToString, Double)
-                            NGSQL.EjecutarSQL("UPDATE matAlmacen SET stock=" & stocknuevo & " WHERE idalmacen=" & DS4.Rows(fa2).Item("idalmacen").ToString & " AND idMaterial=" & DS4.Rows(fa2).Item("idMaterial").ToString)
+                            NGSQL.EjecutarSQL("UPDATE matAlmacen SET stock=" & Replace(stocknuevo, ",", ".") & " WHERE idalmacen=" & DS4.Rows(fa2).Item("idalmacen").ToString & " AND idMaterial=" & DS4.Rows(fa2).Item("idMaterial").ToString)
                             'Aquí ya se ha hecho la tabla de ENvioInternoLinea (similar a FacturaRapidaLinea) en el Remoto donde 
                             'hay que registrar la linea de TmpEnvAlm
                         Next

@@ -257,21 +257,21 @@ Public Class EA_TraspasoAlmacenesInternos_T_General
         If dt.Rows.Count > 0 Then
             Dim NewStockDest As Double
             NewStockDest = CDbl(dt.Rows(0).Item("Stock")) + Cant
-            objNegFichas.EjecutarSQL("UPDATE MatAlmacen SET Stock=" & NewStockDest & " WHERE idMaterial=" & idMat & " AND idAlmacen=" & idAlmDest, tipoAcceso.db_consulta)
+            objNegFichas.EjecutarSQL("UPDATE MatAlmacen SET Stock=" & Replace(NewStockDest, ",", ".") & " WHERE idMaterial=" & idMat & " AND idAlmacen=" & idAlmDest, tipoAcceso.db_consulta)
 
             Dim NewStockOri As Double
             NewStockOri = StockOri - Cant
-            objNegFichas.EjecutarSQL("UPDATE MatAlmacen SET Stock=" & NewStockOri & " WHERE idMaterial=" & idMat & " AND idAlmacen=" & CInt(txtAlmacen_0.Text), tipoAcceso.db_consulta)
+            objNegFichas.EjecutarSQL("UPDATE MatAlmacen SET Stock=" & Replace(NewStockOri, ",", ".") & " WHERE idMaterial=" & idMat & " AND idAlmacen=" & CInt(txtAlmacen_0.Text), tipoAcceso.db_consulta)
         Else
 
             ' The id for the inserted row comes from CalcularIdMaximo on MatAlmacen, since the
             ' insert supplies idMatAlmacen itself.
             Dim max As Integer = objNegFichas.CalcularIdMaximo("MatAlmacen", tipoAcceso.db_consulta)
-            objNegFichas.EjecutarSQL("INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (" & max & ", " & idMat & ", " & idAlmDest & ", 0,0,0,0,0,0,0, " & Cant & ")", tipoAcceso.db_consulta)
+            objNegFichas.EjecutarSQL("INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (" & max & ", " & idMat & ", " & idAlmDest & ", 0,0,0,0,0,0,0, " & Replace(Cant, ",", ".") & ")", tipoAcceso.db_consulta)
 
             Dim NewStockOri As Double
             NewStockOri = StockOri - Cant
-            objNegFichas.EjecutarSQL("UPDATE MatAlmacen SET Stock=" & NewStockOri & " WHERE idMaterial=" & idMat & " AND idAlmacen=" & CInt(txtAlmacen_0.Text), tipoAcceso.db_consulta)
+            objNegFichas.EjecutarSQL("UPDATE MatAlmacen SET Stock=" & Replace(NewStockOri, ",", ".") & " WHERE idMaterial=" & idMat & " AND idAlmacen=" & CInt(txtAlmacen_0.Text), tipoAcceso.db_consulta)
 
         End If
 

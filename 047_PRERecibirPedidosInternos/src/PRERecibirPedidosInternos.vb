@@ -262,7 +262,7 @@ Public Class PRERecibirPedidosInternos
                                       "END")
 
                     For Each dr As DataRow In dtFilasSeleccionadas.Rows
-                        NGSQL.EjecutarSQL("INSERT INTO TmpFilSel (idMaterial, desLinea, CantRecibida, idPedInternoLinea) VALUES(" & dr.Item("idMaterial") & ", " & "'" & TextoSQL(dr.Item("desLinea")) & "', " & " " & dr.Item("cantRecibida") & ", " & _
+                        NGSQL.EjecutarSQL("INSERT INTO TmpFilSel (idMaterial, desLinea, CantRecibida, idPedInternoLinea) VALUES(" & dr.Item("idMaterial") & ", " & "'" & TextoSQL(dr.Item("desLinea")) & "', " & " " & dr.Item("cantRecibida").ToString.Replace(",", ".") & ", " & _
                                           " " & dr.Item("idPedInternoLinea") & ") ")
                     Next
 
@@ -285,7 +285,7 @@ Public Class PRERecibirPedidosInternos
 
                         NGSQL.EjecutarSQL("INSERT INTO EnvioInternoLinea (IdEnvioInternoLinea, IdEnvioInterno, IdMaterial, desLinea, Cantidad, CantRecepcion, idAlmacen, Recepcionado, IdPedIntLinea) " & _
                                           "VALUES ( " & cont & ", " & " " & numid & ", " & " " & TablaEnvInt.Rows(i).Item("idMaterial") & ", " & "'" & TextoSQL(TablaEnvInt.Rows(i).Item("DesLinea")) & "', " & _
-                                          " " & TablaEnvInt.Rows(i).Item("Cantidad") & ", " & " " & TablaEnvInt.Rows(i).Item("CantRecibida") & ", " & " " & TablaEnvInt.Rows(i).Item("idAlmacen") & ", " & _
+                                          " " & TablaEnvInt.Rows(i).Item("Cantidad").ToString.Replace(",", ".") & ", " & " " & TablaEnvInt.Rows(i).Item("CantRecibida").ToString.Replace(",", ".") & ", " & " " & TablaEnvInt.Rows(i).Item("idAlmacen") & ", " & _
                                           " 1, " & " " & TablaEnvInt.Rows(i).Item("idPedInternoLinea") & " " & ")")
 
                         ' A matAlmacen row must exist for that warehouse and material, otherwise
@@ -297,7 +297,7 @@ Public Class PRERecibirPedidosInternos
                         ' Stock is read and then overwritten, so it can go negative.
                         cantBuena = cantMax - TablaEnvInt.Rows(i).Item("Cantidad")
 
-                        NGSQL.EjecutarSQL("UPDATE matAlmacen SET stock=" & cantBuena & " WHERE idalmacen=" & TablaEnvInt.Rows(i).Item("idalmacen") & " AND " & _
+                        NGSQL.EjecutarSQL("UPDATE matAlmacen SET stock=" & Replace(cantBuena, ",", ".") & " WHERE idalmacen=" & TablaEnvInt.Rows(i).Item("idalmacen") & " AND " & _
                                           "idMaterial=" & TablaEnvInt.Rows(i).Item("idMaterial"))
                     Next
 

@@ -167,7 +167,7 @@ Partial Class FaCompra_F_General
         Me.text_19.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_19.CbEsRequerido = False
         Me.text_19.CbFormat = CLPTextBox.tbFormats.DOUBLE
-        Me.text_19.CbTipoTexto = CLPTextBox.TipTexto.Entero
+        Me.text_19.CbTipoTexto = CLPTextBox.TipTexto.Numerico
         Me.text_19.CbUserValues = Nothing
         Me.text_19.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_19.ForeColor = System.Drawing.Color.Black
@@ -477,7 +477,7 @@ Partial Class FaCompra_F_General
         Me.text_12.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_12.CbEsRequerido = False
         Me.text_12.CbFormat = CLPTextBox.tbFormats.DOUBLE
-        Me.text_12.CbTipoTexto = CLPTextBox.TipTexto.Entero
+        Me.text_12.CbTipoTexto = CLPTextBox.TipTexto.Numerico
         Me.text_12.CbUserValues = Nothing
         Me.text_12.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_12.ForeColor = System.Drawing.Color.Black
@@ -501,7 +501,7 @@ Partial Class FaCompra_F_General
         Me.text_17.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_17.CbEsRequerido = False
         Me.text_17.CbFormat = CLPTextBox.tbFormats.DOUBLE
-        Me.text_17.CbTipoTexto = CLPTextBox.TipTexto.Entero
+        Me.text_17.CbTipoTexto = CLPTextBox.TipTexto.Numerico
         Me.text_17.CbUserValues = Nothing
         Me.text_17.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_17.ForeColor = System.Drawing.Color.Black
@@ -672,7 +672,7 @@ Partial Class FaCompra_F_General
         Me.text_25.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_25.CbEsRequerido = False
         Me.text_25.CbFormat = CLPTextBox.tbFormats.DOUBLE
-        Me.text_25.CbTipoTexto = CLPTextBox.TipTexto.Entero
+        Me.text_25.CbTipoTexto = CLPTextBox.TipTexto.Numerico
         Me.text_25.CbUserValues = Nothing
         Me.text_25.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_25.ForeColor = System.Drawing.Color.Black

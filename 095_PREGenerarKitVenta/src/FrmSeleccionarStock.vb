@@ -223,7 +223,7 @@ Public Class FrmSeleccionarStock
 
 
                     '       UPDATE STOCK MATERIAL ALMACEN
-                    negFicha.EjecutarSQL("UPDATE MATALMACEN SET STOCK=" & CanteNueva & " WHERE IDMATALMACEN=" & idMatAlmacen, NEGGeneral.General.tipoAcceso.usuario)
+                    negFicha.EjecutarSQL("UPDATE MATALMACEN SET STOCK=" & negFicha.FormatoSql(CanteNueva) & " WHERE IDMATALMACEN=" & idMatAlmacen, NEGGeneral.General.tipoAcceso.usuario)
 
                     Dim ultimoHisMovMat As Integer
                     Dim ultimoHisMovMatLin As Integer
@@ -244,7 +244,7 @@ Public Class FrmSeleccionarStock
                             totStockActualAlm = totStockActualAlm + dtMatAlm.Rows(m)("Stock")
                         Next
                         '       Actualizar stock actual del material
-                        negFicha.EjecutarSQL("UPDATE MatAnexo SET StockActual=" & totStockActualAlm & " WHERE idMaterial=" & idMatcomponente, NEGGeneral.General.tipoAcceso.usuario)
+                        negFicha.EjecutarSQL("UPDATE MatAnexo SET StockActual=" & negFicha.FormatoSql(totStockActualAlm) & " WHERE idMaterial=" & idMatcomponente, NEGGeneral.General.tipoAcceso.usuario)
                     End If
 
                     ' Quotes are doubled so Ref can sit inside the SQL string literals below.

@@ -61,9 +61,10 @@ CREATE TABLE PedInternoLinea (
     Almacen NVARCHAR(100) NULL
 )
 GO
-INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno) VALUES (1, 'PI-0001', '10/12/2026', 2, 'TIENDA2', '', 1, 'CENTRAL', '', 1, 1)
+-- TIENDA2's orders carry a series of their own (T2-PI-): the Nº Oficial names one order across the sites.
+INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno) VALUES (1, 'T2-PI-0001', '10/12/2026', 2, 'TIENDA2', '', 1, 'CENTRAL', '', 1, 1)
 GO
-INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno) VALUES (2, 'PI-0002', '12/12/2026', 2, 'TIENDA2', '', 1, 'CENTRAL', '', 1, 0)
+INSERT INTO PedInterno (idPedInterno, NumOficial, FechaSolicitud, IdCfgEmpSedeOrigen, NombreOrigen, IPOrigen, IdCfgEmpSedeDestino, NombreDestino, IPDestino, Cerrado, idTipEstadoPedInterno) VALUES (2, 'T2-PI-0002', '12/12/2026', 2, 'TIENDA2', '', 1, 'CENTRAL', '', 1, 0)
 GO
 INSERT INTO PedInternoLinea (idPedInternoLinea, idPedInterno, idMaterial, desLinea, cantidad, cantRecibida, cantPendiente, cerrado) VALUES (1, 1, 1, 'Tuerca M8', 10, 0, 10, 0)
 GO

@@ -194,8 +194,9 @@ Public Class ComprasTests
     End Sub
 
     ''' <summary>
-    ''' A purchase invoice made by hand: Ferreteria Sur brings its Recibo and Giro a 30 dias (D.P.P. 2 %); a line of 10 x 2
-    ''' with 21 % VAT (24,20) and its Aceptar give the header 20 less 2 % = 19,60 plus the line's 4,20: 23,80, saved by Guardar.
+    ''' A purchase invoice made by hand: Ferreteria Sur brings its Recibo and Giro a 30 dias (D.P.P. 2 %, typed over as "1,5"); a
+    ''' line of 10 x 2 with 21 % VAT (24,20) and its Aceptar give the header 20 less 1,5 % = 19,70 plus the line's 4,20: 23,90,
+    ''' saved by Guardar.
     ''' </summary>
     <Fact>
     Public Sub FacturaDeCompraNuevaTomaLasCondicionesDelProveedorYElTotalDeSusLineas()
@@ -209,17 +210,22 @@ Public Class ComprasTests
                      id = f.idTabla
                      Elegir(f, "BtnBuscarProveedor", 2)
                      Assert.Equal({"2", "2", "Giro a 30 dias"}, {CStr(CType(Caja(f, "text_10"), ComboBox).SelectedValue), Caja(f, "text_9").Text, Caja(f, "text_34").Text})
+                     Dim dpp = Caja(f, "text_25")
+                     dpp.Text = ""
+                     For Each c As Char In "1,5"
+                         GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dpp, {Message.Create(dpp.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+                     Next
                      f.NuevaRelacion()
                      For Each par In {("txtfacompralin_3", "1"), ("txtfacompralin_5", "Tuerca M8"), ("txtfacompralin_6", "10"), ("txtfacompralin_7", "2"), ("txtfacompralin_8", "20"), ("txtfacompralin_12", "4,2"), ("txtfacompralin_13", "24,2")}
                          Caja(f, par.Item1).Text = par.Item2
                      Next
                      f.btnAceptar.PerformClick()
-                     Assert.Equal(23.8, CDbl(Caja(f, "text_21").Text), 2)
+                     Assert.Equal(23.9, CDbl(Caja(f, "text_21").Text), 2)
                      f.MetodoBotonAceptar()
                      f.Close()
                  End Sub)
-        Dim fac As DataRow = mBD.Consultar("SELECT SubTotal, DescProPagoEur, Total, idCnPago, idTipFormaPago FROM FaCompra WHERE idFaCompra = " & id).Rows(0)
-        Assert.Equal({20, 0.4, 23.8, 2, 2}, fac.ItemArray.Select(Function(v) Math.Round(CDbl(v), 2)))
+        Dim fac As DataRow = mBD.Consultar("SELECT SubTotal, DescProPagoPor, DescProPagoEur, Total, idCnPago, idTipFormaPago FROM FaCompra WHERE idFaCompra = " & id).Rows(0)
+        Assert.Equal({20, 1.5, 0.3, 23.9, 2, 2}, fac.ItemArray.Select(Function(v) Math.Round(CDbl(v), 2)))
     End Sub
 
     <Fact>

@@ -377,7 +377,7 @@ Public Class StockTests
         EnHiloUI(Sub()
                      Using a As New PRERecibirPedidoInterno.almacenRela(1, 10)
                          a.Show()
-                         CType(a.Controls.OfType(Of DataGridView).Single().DataSource, DataTable).Select("idAlmacen = 1")(0)("Cantidad") = 10
+                         CType(a.Controls.OfType(Of DataGridView).Single().DataSource, DataTable).Select("idAlmacen = 1")(0)("Cantidad") = 2.75
                          a.Controls.OfType(Of Button).Single(Function(b) b.Text = "Aceptar").PerformClick()
                      End Using
                      Using f As New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General
@@ -385,17 +385,17 @@ Public Class StockTests
                          Dim filtro As ComboBox = Caja(Of ComboBox)(f, "cmbFiltro")
                          filtro.SelectedIndex = filtro.FindStringExact("RECEPCIONADO")
                          For h As Integer = 0 To Vista(f).RowCount - 1
-                             Vista(f).SetRowCellValue(h, "Seleccion", Vista(f).GetRowCellValue(h, "NumOficial").ToString = "PI-0001")
+                             Vista(f).SetRowCellValue(h, "Seleccion", Vista(f).GetRowCellValue(h, "NumOficial").ToString = "T2-PI-0001")
                          Next
                          GetType(PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid).GetMethod("CargarFilasSeleccionadas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
                          f.EjecutarProceso("CrearEnvio")
                      End Using
                  End Sub, avisos)
         Assert.Contains(avisos, Function(t) t.Contains("Envio Interno realizado con exito"))
-        Assert.Equal(antes - 10, stock())
+        Assert.Equal(antes - 2.75, stock())
         Dim envio As DataRow = Tabla("SELECT TOP 1 idEnvioInterno, NumPedidoInterno, NombreDestino FROM EnvioInterno ORDER BY idEnvioInterno DESC").Rows(0)
-        Assert.Equal({"PI-0001", "TIENDA2"}, {envio("NumPedidoInterno").ToString, envio("NombreDestino").ToString})
-        Assert.Equal(10.0, CDbl(Tabla("SELECT Cantidad FROM EnvioInternoLinea WHERE idEnvioInterno = @p0 AND idMaterial = 1", envio("idEnvioInterno")).Rows(0)(0)))
+        Assert.Equal({"T2-PI-0001", "TIENDA2"}, {envio("NumPedidoInterno").ToString, envio("NombreDestino").ToString})
+        Assert.Equal(2.75, CDbl(Tabla("SELECT Cantidad FROM EnvioInternoLinea WHERE idEnvioInterno = @p0 AND idMaterial = 1", envio("idEnvioInterno")).Rows(0)(0)))
     End Sub
 
     <Fact>
@@ -464,7 +464,7 @@ Public Class StockTests
     End Sub
 
     ''' <summary>
-    ''' 032 lists the RECEPCIONADO orders of every site in cfgEmpSede (TIENDA2's PI-0001, CENTRAL's PI-0002), and CAMBIAR
+    ''' 032 lists the RECEPCIONADO orders of every site in cfgEmpSede (CENTRAL's PI-0002, TIENDA2's T2-PI-0001), and CAMBIAR
     ''' ESTADO on CENTRAL's order changes it in CENTRAL's data.
     ''' </summary>
     <Fact>
@@ -487,7 +487,7 @@ Public Class StockTests
                              f.EjecutarProceso("CambiarEstado")
                          End Using
                      End Sub, "crearBoton")
-            Assert.Equal({"PI-0001 2", "PI-0002 1"}, listados)
+            Assert.Equal({"PI-0002 1", "T2-PI-0001 2"}, listados)
             Assert.Equal("4", Tabla("SELECT idTipEstadoPedInterno FROM PedInterno WHERE idPedInterno = 6001").Rows(0)(0).ToString)
         Finally
             BaseDatosPruebas.Ejecutar(BaseDatosStock.BaseDatos, "UPDATE PedInterno SET idTipEstadoPedInterno = 1 WHERE idPedInterno = 6001")
