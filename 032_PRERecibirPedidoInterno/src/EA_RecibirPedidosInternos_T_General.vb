@@ -163,14 +163,14 @@ Public Class EA_RecibirPedidosInternos_T_General
                         Dim NumOficialp As String
                         For Each fila As DataRow In dtFilasSeleccionadas.Rows
                             ' A header is inserted only when the newest EnvioInterno row has no
-                            ' NumPedidoInterno and this order's NumOficial differs from Piant.
+                            ' NumPedidoInterno or another order's, and this order's NumOficial differs from Piant.
                             ' Only Rows(0) is ever read, and Piant then makes later passes, and
                             ' later lines of the same order, skip. If EnvioInterno is empty the
                             ' loop body never runs and no header is inserted.
                             DSEI = NGSQL.EjecutarSelect("SELECT * FROM EnvioInterno ORDER BY idEnvioInterno desc")
                             For ea2 = 0 To DSEI.Rows.Count - 1
                                 NumOficialp = CType(fila("NumOficial"), String)
-                                If IsDBNull(DSEI.Rows(0).Item("NumPedidoInterno")) Then
+                                If IsDBNull(DSEI.Rows(0).Item("NumPedidoInterno")) OrElse NumOficialp <> DSEI.Rows(0).Item("NumPedidoInterno").ToString Then
                                     If Piant = NumOficialp Then
                                         Continue For
                                     Else

@@ -198,12 +198,12 @@ Public Class PRERecibirPedidosInternos
                     For Each dr As DataRow In dtFilasSeleccionadas.Rows
 
                         ' Only the newest EnvioInterno row is examined, on every pass. A new
-                        ' header is created only when that row has no NumPedidoInterno yet.
+                        ' header is created when that row belongs to no order or to another one.
                         TablaGen = NGSQL.EjecutarSelect("SELECT * FROM EnvioInterno ORDER BY idEnvioInterno desc")
 
                         For i = 0 To TablaGen.Rows.Count - 1
                             NumOficial = dr.Item("NumOficial")
-                            If IsDBNull(TablaGen.Rows(0).Item("NumPedidoInterno")) Then
+                            If IsDBNull(TablaGen.Rows(0).Item("NumPedidoInterno")) OrElse NumOficial <> TablaGen.Rows(0).Item("NumPedidoInterno") Then
                                 ' Piant holds the last order number a header was made for. Lines
                                 ' of the same order therefore share one header, even across runs
                                 ' of this form.

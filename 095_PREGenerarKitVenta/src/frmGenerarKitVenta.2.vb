@@ -136,7 +136,7 @@ Partial Public Class frmGenerarKitVenta
     Private Sub Insert_MatAlmacen(ByVal idMaterial As Integer, ByVal idAlmacen As Integer, ByVal StockSeguridad As Integer, ByVal LoteMin As Double, ByVal Predeterminado As Integer, ByVal Inventariado As Integer, ByVal GestionNumSerie As Integer, ByVal StockNegativo As Integer, ByVal GestionPtoPedido As Integer, ByVal Stock As Double)
         Try
             Dim id As Integer = NGFicha.CalcularIdMaximo("MATALMACEN", NEGGeneral.General.tipoAcceso.TAReadUncommited)
-            NGSQL.EjecutarSQL("INSERT INTO MatAlmacen VALUES(  " & id & ", " & idMaterial & ", " & idAlmacen & ", " & StockSeguridad & ", " & LoteMin & ", " & Predeterminado & ", " & Inventariado & ", " & GestionNumSerie & ", " & StockNegativo & ", " & GestionPtoPedido & ", " & Stock & ") ", Grid.tipoAcceso.TAReadUncommited)
+            NGSQL.EjecutarSQL("INSERT INTO MatAlmacen VALUES(  " & id & ", " & idMaterial & ", " & idAlmacen & ", " & StockSeguridad & ", " & Replace(LoteMin, ",", ".") & ", " & Predeterminado & ", " & Inventariado & ", " & GestionNumSerie & ", " & StockNegativo & ", " & GestionPtoPedido & ", " & Replace(Stock, ",", ".") & ") ", Grid.tipoAcceso.TAReadUncommited)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Insert_MatAlmacen", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

@@ -200,11 +200,11 @@ Public Class HerramientasTests
     <Fact>
     Public Sub ElKitSeFabricaConElStockDeSuComponente()
         mBD.Ejecutar("INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, KitVenta) VALUES (5095, 'Kit tuercas', 1, 1)")
-        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5095, 5095, 1, 'Tuerca M8', 2)")
+        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5095, 5095, 1, 'Tuerca M8', 4)")
         Dim stockTuercas As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1"))
-        Assert.Contains(FabricarKits(5095, "3", TomarSeisDeCentral()), Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Se han fabricado 3"))
+        Assert.Contains(FabricarKits(5095, "1,5", TomarSeisDeCentral()), Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("Se han fabricado 1,5"))
         Assert.Equal(stockTuercas - 6, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1")))
-        Assert.Equal(3.0, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMaterial = 5095 AND idAlmacen = 1")))
+        Assert.Equal(1.5, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMaterial = 5095 AND idAlmacen = 1")))
     End Sub
 
     ''' <summary>The last component's dialog closed: the stock already taken for Tuerca M8, on two lines, is put back whole.</summary>

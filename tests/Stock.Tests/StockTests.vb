@@ -369,15 +369,12 @@ Public Class StockTests
         Assert.Equal("TIENDA2", Tabla("SELECT NombreDestino FROM EnvioInterno WHERE idEnvioInterno = 6001").Rows(0)(0).ToString)
     End Sub
 
-    <Fact>
-    Public Sub RecibirPedidoCreaElEnvioYDescuentaElStockDelAlmacenElegido()
-        Dim stock As Func(Of Double) = Function() CDbl(Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 1 AND idAlmacen = 1").Rows(0)(0))
-        Dim antes As Double = stock()
-        Dim avisos As New List(Of String)
+    ''' <summary>Ships the cantidad of idMaterial from the warehouse idAlmacen for the order numero through 032's CREAR ENVIO.</summary>
+    Private Shared Sub CrearEnvio(ByVal numero As String, ByVal idMaterial As Integer, ByVal idAlmacen As Integer, ByVal cantidad As Double, ByVal avisos As List(Of String))
         EnHiloUI(Sub()
-                     Using a As New PRERecibirPedidoInterno.almacenRela(1, 10)
+                     Using a As New PRERecibirPedidoInterno.almacenRela(idMaterial, 10)
                          a.Show()
-                         CType(a.Controls.OfType(Of DataGridView).Single().DataSource, DataTable).Select("idAlmacen = 1")(0)("Cantidad") = 2.75
+                         CType(a.Controls.OfType(Of DataGridView).Single().DataSource, DataTable).Select("idAlmacen = " & idAlmacen)(0)("Cantidad") = cantidad
                          a.Controls.OfType(Of Button).Single(Function(b) b.Text = "Aceptar").PerformClick()
                      End Using
                      Using f As New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General
@@ -385,17 +382,28 @@ Public Class StockTests
                          Dim filtro As ComboBox = Caja(Of ComboBox)(f, "cmbFiltro")
                          filtro.SelectedIndex = filtro.FindStringExact("RECEPCIONADO")
                          For h As Integer = 0 To Vista(f).RowCount - 1
-                             Vista(f).SetRowCellValue(h, "Seleccion", Vista(f).GetRowCellValue(h, "NumOficial").ToString = "T2-PI-0001")
+                             Vista(f).SetRowCellValue(h, "Seleccion", Vista(f).GetRowCellValue(h, "NumOficial").ToString = numero)
                          Next
                          GetType(PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid).GetMethod("CargarFilasSeleccionadas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
                          f.EjecutarProceso("CrearEnvio")
                      End Using
                  End Sub, avisos)
-        Assert.Contains(avisos, Function(t) t.Contains("Envio Interno realizado con exito"))
+    End Sub
+
+    ''' <summary>A second order's shipment gets its own header: its lines do not go under the first order's.</summary>
+    <Fact>
+    Public Sub RecibirPedidoCreaElEnvioYDescuentaElStockDelAlmacenElegido()
+        Dim stock As Func(Of Double) = Function() CDbl(Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 1 AND idAlmacen = 1").Rows(0)(0))
+        Dim antes As Double = stock()
+        Dim avisos As New List(Of String)
+        CrearEnvio("T2-PI-0001", 1, 1, 2.75, avisos)
+        CrearEnvio("PI-0002", 3, 2, 1, avisos)
+        Assert.Equal(2, avisos.Where(Function(t) t.Contains("Envio Interno realizado con exito")).Count)
         Assert.Equal(antes - 2.75, stock())
-        Dim envio As DataRow = Tabla("SELECT TOP 1 idEnvioInterno, NumPedidoInterno, NombreDestino FROM EnvioInterno ORDER BY idEnvioInterno DESC").Rows(0)
-        Assert.Equal({"T2-PI-0001", "TIENDA2"}, {envio("NumPedidoInterno").ToString, envio("NombreDestino").ToString})
-        Assert.Equal(2.75, CDbl(Tabla("SELECT Cantidad FROM EnvioInternoLinea WHERE idEnvioInterno = @p0 AND idMaterial = 1", envio("idEnvioInterno")).Rows(0)(0)))
+        Dim envios As DataTable = Tabla("SELECT TOP 2 idEnvioInterno, NumOficial, NumPedidoInterno, NombreDestino FROM EnvioInterno ORDER BY idEnvioInterno DESC")
+        Assert.Equal({"EDP-00002 PI-0002 CENTRAL", "EDP-00001 T2-PI-0001 TIENDA2"}, envios.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Skip(1))).ToArray())
+        Dim lineas As DataTable = Tabla("SELECT idEnvioInterno, idMaterial, Cantidad FROM EnvioInternoLinea WHERE idEnvioInterno IN (@p0, @p1) ORDER BY idEnvioInternoLinea", envios.Rows(1)(0), envios.Rows(0)(0))
+        Assert.Equal({envios.Rows(1)(0).ToString & " 1 2.75", envios.Rows(0)(0).ToString & " 3 1"}, lineas.Rows.Cast(Of DataRow).Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2}", r.ItemArray)).ToArray())
     End Sub
 
     <Fact>
