@@ -161,11 +161,12 @@ Public Class EA_RecibirPedidosInternos_T_General
                         Dim numenviv, numPedcli, numenvinv3, NumForm, identrenvioI As Integer
                         Dim numenvinv4 As String
                         Dim NumOficialp As String
+                        Piant = Nothing
                         For Each fila As DataRow In dtFilasSeleccionadas.Rows
                             ' A header is inserted only when the newest EnvioInterno row has no
                             ' NumPedidoInterno or another order's, and this order's NumOficial differs from Piant.
-                            ' Only Rows(0) is ever read, and Piant then makes later passes, and
-                            ' later lines of the same order, skip. If EnvioInterno is empty the
+                            ' Only Rows(0) is ever read, and Piant, the order this run made a header
+                            ' for, then makes later passes skip. If EnvioInterno is empty the
                             ' loop body never runs and no header is inserted.
                             DSEI = NGSQL.EjecutarSelect("SELECT * FROM EnvioInterno ORDER BY idEnvioInterno desc")
                             For ea2 = 0 To DSEI.Rows.Count - 1

@@ -195,6 +195,7 @@ Public Class PRERecibirPedidosInternos
                 Dim cantBuena As Double
 
                 If dtFilasSeleccionadas.Rows.Count > 0 Then
+                    Piant = Nothing
                     For Each dr As DataRow In dtFilasSeleccionadas.Rows
 
                         ' Only the newest EnvioInterno row is examined, on every pass. A new
@@ -204,9 +205,8 @@ Public Class PRERecibirPedidosInternos
                         For i = 0 To TablaGen.Rows.Count - 1
                             NumOficial = dr.Item("NumOficial")
                             If IsDBNull(TablaGen.Rows(0).Item("NumPedidoInterno")) OrElse NumOficial <> TablaGen.Rows(0).Item("NumPedidoInterno") Then
-                                ' Piant holds the last order number a header was made for. Lines
-                                ' of the same order therefore share one header, even across runs
-                                ' of this form.
+                                ' Piant holds the last order number a header was made for in
+                                ' this run, so the later passes over Rows(0) make no second one.
                                 If Piant = NumOficial Then
                                     Continue For
                                 Else
@@ -228,9 +228,9 @@ Public Class PRERecibirPedidosInternos
                                             Case 1
                                                 numOf = "0000" & numSiguiente.ToString
                                             Case 3
-                                                numOf = "000" & numSiguiente.ToString
-                                            Case 2
                                                 numOf = "00" & numSiguiente.ToString
+                                            Case 2
+                                                numOf = "000" & numSiguiente.ToString
                                             Case 4
                                                 numOf = "0" & numSiguiente.ToString
                                             Case 5

@@ -88,7 +88,7 @@ INSERT INTO TipEstadoAlVentaLin VALUES (1, 'Facturada')
 GO
 INSERT INTO TipEstadoFaVenta VALUES (0, 'Pendiente')
 GO
-INSERT INTO TipEstadoFaVenta VALUES (1, 'Cobrada')
+INSERT INTO TipEstadoFaVenta VALUES (1, 'Cobro generado')
 GO
 INSERT INTO TipEstadoFaVentaLin VALUES (0, 'Pendiente')
 GO

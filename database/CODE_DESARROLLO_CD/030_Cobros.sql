@@ -298,12 +298,14 @@ UPDATE Empresa SET CIF = 'B15999999', SufijoRemesas = '000' WHERE idEmpresa = 1
 GO
 INSERT INTO EmpContabilidad (idEmpContabilidad, idEmpresa, DirRutaCuaderno19) VALUES (1, 1, '/tmp')
 GO
--- Payment terms the invoices use: cash at once, and 50% at 30 and 60 days (the collections' due dates).
+-- Payment terms the invoices use: cash at once, a bill at 30 days, and 50% at 30 and 60 days (the collections' due dates).
 INSERT INTO TipPeriodo (idTipPeriodo, desTipPeriodo, ConversionDias, Codigo, DiasAnyo) VALUES (3000, 'Meses', 30, 'M', 12)
 GO
 INSERT INTO CnPago (idCnPago, Descripcion, DtoProntoPago, RecargoFinanciero) VALUES (3000, '50% a 30 y 60 dias', 0, 0)
 GO
 INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Periodo) VALUES (3000, 1, 1, 100, 0)
+GO
+INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Periodo) VALUES (3003, 2, 1, 100, 30)
 GO
 INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Periodo) VALUES (3001, 3000, 1, 50, 30)
 GO

@@ -51,7 +51,7 @@ Public Class FichasTests
                      ficha.GrabarRelacion()
                      ficha.Close()
                  End Sub)
-        Assert.Equal(60.0, CDbl(BaseDatosCobros.Valor("SELECT Periodo FROM CnPPeriodo WHERE idCnPago = 2")))
+        Assert.Equal(60.0, CDbl(BaseDatosCobros.Valor("SELECT Periodo FROM CnPPeriodo WHERE idCnPago = 2 ORDER BY idCnPPeriodo DESC")))
     End Sub
 
     <Fact>

@@ -369,25 +369,65 @@ Public Class StockTests
         Assert.Equal("TIENDA2", Tabla("SELECT NombreDestino FROM EnvioInterno WHERE idEnvioInterno = 6001").Rows(0)(0).ToString)
     End Sub
 
-    ''' <summary>Ships the cantidad of idMaterial from the warehouse idAlmacen for the order numero through 032's CREAR ENVIO.</summary>
-    Private Shared Sub CrearEnvio(ByVal numero As String, ByVal idMaterial As Integer, ByVal idAlmacen As Integer, ByVal cantidad As Double, ByVal avisos As List(Of String))
-        EnHiloUI(Sub()
-                     Using a As New PRERecibirPedidoInterno.almacenRela(idMaterial, 10)
-                         a.Show()
-                         CType(a.Controls.OfType(Of DataGridView).Single().DataSource, DataTable).Select("idAlmacen = " & idAlmacen)(0)("Cantidad") = cantidad
-                         a.Controls.OfType(Of Button).Single(Function(b) b.Text = "Aceptar").PerformClick()
-                     End Using
-                     Using f As New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General
-                         f.Show()
-                         Dim filtro As ComboBox = Caja(Of ComboBox)(f, "cmbFiltro")
-                         filtro.SelectedIndex = filtro.FindStringExact("RECEPCIONADO")
-                         For h As Integer = 0 To Vista(f).RowCount - 1
-                             Vista(f).SetRowCellValue(h, "Seleccion", Vista(f).GetRowCellValue(h, "NumOficial").ToString = numero)
-                         Next
-                         GetType(PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid).GetMethod("CargarFilasSeleccionadas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
-                         f.EjecutarProceso("CrearEnvio")
-                     End Using
-                 End Sub, avisos)
+    ''' <summary>Ships the cantidad of idMaterial from the warehouse idAlmacen for the order numero through the CREAR ENVIO of the window f (032 or 047), shown filtered by RECEPCIONADO on its first run.</summary>
+    Private Shared Sub CrearEnvio(ByVal f As PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid, ByVal numero As String, ByVal idMaterial As Integer, ByVal idAlmacen As Integer, ByVal cantidad As Double)
+        Using a As New PRERecibirPedidoInterno.almacenRela(idMaterial, 10)
+            a.Show()
+            CType(a.Controls.OfType(Of DataGridView).Single().DataSource, DataTable).Select("idAlmacen = " & idAlmacen)(0)("Cantidad") = cantidad
+            a.Controls.OfType(Of Button).Single(Function(b) b.Text = "Aceptar").PerformClick()
+        End Using
+        If Not f.Visible Then
+            f.Show()
+            Dim filtro As ComboBox = Caja(Of ComboBox)(f, "cmbFiltro")
+            filtro.SelectedIndex = filtro.FindStringExact("RECEPCIONADO")
+        End If
+        For h As Integer = 0 To Vista(f).RowCount - 1
+            Vista(f).SetRowCellValue(h, "Seleccion", Vista(f).GetRowCellValue(h, "NumOficial").ToString = numero)
+        Next
+        GetType(PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid).GetMethod("CargarFilasSeleccionadas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+        f.EjecutarProceso("CrearEnvio")
+    End Sub
+
+    ''' <summary>Runs prueba with the newest shipment's id, then deletes the shipments made after it, so that other tests' EDP numbers stay.</summary>
+    Private Shared Sub ConEnviosDeLaPrueba(ByVal prueba As Action(Of Integer))
+        Dim desde As Integer = CInt(Tabla("SELECT MAX(idEnvioInterno) FROM EnvioInterno").Rows(0)(0))
+        Try
+            prueba(desde)
+        Finally
+            BaseDatosStock.Ejecutar(BaseDatosStock.BaseDatos, "DELETE FROM EnvioInternoLinea WHERE idEnvioInterno > @p0", desde)
+            BaseDatosStock.Ejecutar(BaseDatosStock.BaseDatos, "DELETE FROM EnvioInterno WHERE idEnvioInterno > @p0", desde)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RecibirPedidosDeLasTiendasNumeraElEnvioQueSigueAlNoveno()
+        ConEnviosDeLaPrueba(Sub(desde)
+                                BaseDatosStock.Ejecutar(BaseDatosStock.BaseDatos, "INSERT INTO EnvioInterno (idEnvioInterno, NumOficial, Enviado) VALUES (@p0, 'EDP-00009', 1)", desde + 1)
+                                EnHiloUI(Sub()
+                                             Using f As New PRERecibirPedidosInternos.PRERecibirPedidosInternos
+                                                 CrearEnvio(f, "T2-PI-0001", 1, 2, 1)
+                                             End Using
+                                         End Sub, New List(Of String))
+                                Assert.Equal("EDP-00010", Tabla("SELECT TOP 1 NumOficial FROM EnvioInterno ORDER BY idEnvioInterno DESC").Rows(0)(0).ToString)
+                            End Sub)
+    End Sub
+
+    ''' <summary>A window's run for an order whose shipment the other screen has followed with a newer one makes that order's own header (047, then 032).</summary>
+    <Fact>
+    Public Sub RecibirPedidoTrasElEnvioDeLaOtraPantallaCreaElSuyo()
+        ConEnviosDeLaPrueba(Sub(desde)
+                                EnHiloUI(Sub()
+                                             Using tiendas As New PRERecibirPedidosInternos.PRERecibirPedidosInternos, internos As New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General
+                                                 CrearEnvio(tiendas, "T2-PI-0001", 1, 2, 1)
+                                                 CrearEnvio(internos, "PI-0002", 3, 2, 1)
+                                                 CrearEnvio(tiendas, "T2-PI-0001", 1, 2, 1)
+                                                 CrearEnvio(internos, "PI-0002", 3, 2, 1)
+                                             End Using
+                                         End Sub, New List(Of String))
+                                Dim envios As DataTable = Tabla("SELECT EnvioInterno.NumPedidoInterno, COUNT(EnvioInternoLinea.idEnvioInternoLinea) FROM EnvioInterno LEFT OUTER JOIN EnvioInternoLinea ON EnvioInterno.idEnvioInterno = EnvioInternoLinea.idEnvioInterno " &
+                                                                "WHERE EnvioInterno.idEnvioInterno > @p0 GROUP BY EnvioInterno.idEnvioInterno, EnvioInterno.NumPedidoInterno ORDER BY EnvioInterno.idEnvioInterno", desde)
+                                Assert.Equal({"T2-PI-0001 1", "PI-0002 1", "T2-PI-0001 1", "PI-0002 1"}, envios.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & " " & r(1).ToString).ToArray())
+                            End Sub)
     End Sub
 
     ''' <summary>A second order's shipment gets its own header: its lines do not go under the first order's.</summary>
@@ -396,8 +436,12 @@ Public Class StockTests
         Dim stock As Func(Of Double) = Function() CDbl(Tabla("SELECT Stock FROM MatAlmacen WHERE idMaterial = 1 AND idAlmacen = 1").Rows(0)(0))
         Dim antes As Double = stock()
         Dim avisos As New List(Of String)
-        CrearEnvio("T2-PI-0001", 1, 1, 2.75, avisos)
-        CrearEnvio("PI-0002", 3, 2, 1, avisos)
+        EnHiloUI(Sub()
+                     Using f As New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General
+                         CrearEnvio(f, "T2-PI-0001", 1, 1, 2.75)
+                         CrearEnvio(f, "PI-0002", 3, 2, 1)
+                     End Using
+                 End Sub, avisos)
         Assert.Equal(2, avisos.Where(Function(t) t.Contains("Envio Interno realizado con exito")).Count)
         Assert.Equal(antes - 2.75, stock())
         Dim envios As DataTable = Tabla("SELECT TOP 2 idEnvioInterno, NumOficial, NumPedidoInterno, NombreDestino FROM EnvioInterno ORDER BY idEnvioInterno DESC")
