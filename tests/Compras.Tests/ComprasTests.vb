@@ -212,9 +212,7 @@ Public Class ComprasTests
                      Assert.Equal({"2", "2", "Giro a 30 dias"}, {CStr(CType(Caja(f, "text_10"), ComboBox).SelectedValue), Caja(f, "text_9").Text, Caja(f, "text_34").Text})
                      Dim dpp = Caja(f, "text_25")
                      dpp.Text = ""
-                     For Each c As Char In "1,5"
-                         GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dpp, {Message.Create(dpp.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
-                     Next
+                     Teclear(dpp, "1,5")
                      f.NuevaRelacion()
                      For Each par In {("txtfacompralin_3", "1"), ("txtfacompralin_5", "Tuerca M8"), ("txtfacompralin_6", "10"), ("txtfacompralin_7", "2"), ("txtfacompralin_8", "20"), ("txtfacompralin_12", "4,2"), ("txtfacompralin_13", "24,2")}
                          Caja(f, par.Item1).Text = par.Item2

@@ -78,4 +78,11 @@ Public Module HiloUI
         If fallo IsNot Nothing Then Throw New Exception(fallo.Message & " Mensajes: " & String.Join(" | ", textos), fallo)
         avisos.AddRange(textos)
     End Sub
+
+    ''' <summary>Types the texto into the box key by key, as the keyboard does (WM_CHAR to the text box).</summary>
+    Public Sub Teclear(ByVal caja As Control, ByVal texto As String)
+        For Each c As Char In texto
+            GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(caja, {Message.Create(caja.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
 End Module

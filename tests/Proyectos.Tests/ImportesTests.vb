@@ -31,9 +31,7 @@ Partial Public Class ProyectosTests
                      iva.SelectedIndex = Enumerable.Range(0, iva.Items.Count).First(Function(i) Val(iva.Items(i)(2).ToString) = 21)
                      Dim compra = Caja(ficha, "txtinmanexo_7")
                      compra.Focus()
-                     For Each c As Char In "2.352,94"
-                         GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(compra, {Message.Create(compra.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
-                     Next
+                     Teclear(compra, "2.352,94")
                      GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(compra, {New KeyEventArgs(Keys.D4)})
                      ficha.GrabarRelacion()
                      ficha.Close()

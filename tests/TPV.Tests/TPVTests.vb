@@ -156,9 +156,7 @@ Public Class TPVTests
                      tarjeta.Focus()
                      Application.DoEvents()
                      tarjeta.SelectAll()
-                     For Each c As Char In "1.345,64"
-                         GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tarjeta, {Message.Create(tarjeta.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
-                     Next
+                     HiloUI.Teclear(tarjeta, "1.345,64")
                      CType(Control(cobro, "btnAceptar"), Button).PerformClick()
                      tpv.Close()
                  End Sub, "crearBoton", "ImprimirTicket")
