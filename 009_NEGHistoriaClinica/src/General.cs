@@ -149,7 +149,7 @@ namespace NEGHistoriaClinica
                     NGSQL.EjecutarSQL(" UPDATE " + pNombreTabla + "  SET " + pNamCOL + " = '" + valorSeguro + "'  WHERE (" + pColWHERE + " = " + pValWHERE + ")");
                     break;
                 case TipConsulta.SinWhere:
-                    NGSQL.EjecutarSQL(" UPDATE " + pNombreTabla + "  SET " + pNamCOL + " = '" + valorSeguro + "'  WHERE (" + pColWHERE + " = " + pValWHERE + ")");
+                    NGSQL.EjecutarSQL(" UPDATE " + pNombreTabla + "  SET " + pNamCOL + " = '" + valorSeguro + "'");
                     break;
             }
         }
