@@ -7,6 +7,7 @@ using System.ComponentModel;
 using System.Data;
 using System.Diagnostics;
 using System.Drawing;
+using System.Globalization;
 using System.Windows.Forms;
 
 namespace PREActualizarAlVenta
@@ -290,11 +291,11 @@ namespace PREActualizarAlVenta
 						", ",
 						Conversions.ToString(idAlmacen),
 						", ",
-						Conversions.ToString(this.StockAnterior),
+						this.StockAnterior.ToString(CultureInfo.InvariantCulture),
 						", ",
-						Conversions.ToString(num),
+						num.ToString(CultureInfo.InvariantCulture),
 						", ",
-						Conversions.ToString(cantidad),
+						cantidad.ToString(CultureInfo.InvariantCulture),
 						", '')"
 					}), NEGGeneral.General.tipoAcceso.DA);
 				}
