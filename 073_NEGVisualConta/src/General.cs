@@ -49,6 +49,10 @@ namespace NEGVisualConta {
                 else if (!Operators.CompareString(dtRuta.Rows[0][0].ToString(), "", false).Equals(0))
                 {
                     this.DirFicherosConta = dtRuta.Rows[0][0].ToString();
+                    if (!this.DirFicherosConta.EndsWith("\\"))
+                    {
+                        this.DirFicherosConta += "\\";
+                    }
                 }
                 // Dir returns an empty string when the folder does not exist, so the folder is
                 // created before any file is opened for append.
@@ -65,14 +69,15 @@ namespace NEGVisualConta {
                 this.FichError = Microsoft.VisualBasic.FileSystem.FreeFile();
                 this.NombreFichError = this.DirFicherosConta + "\\Err_VisualConta.dat";
                 // Existing output files are deleted only when the user answers Yes. Otherwise they
-                // stay, and later lines are appended after their contents.
-                this.ComprobarSiExiste(this.NombreFichCuenta);
-                this.ComprobarSiExiste(this.NombreFichApunte);
-                this.ComprobarSiExiste(this.NombreFichIVA);
-                this.ComprobarSiExiste(this.NombreFichError);
+                // stay and the export stops.
+                if (this.ComprobarSiExiste(this.NombreFichCuenta) || this.ComprobarSiExiste(this.NombreFichApunte) || this.ComprobarSiExiste(this.NombreFichIVA) || this.ComprobarSiExiste(this.NombreFichError))
+                {
+                    return;
+                }
                 // NumAsiento starts at 1 and goes up by one per invoice. With three invoices it
                 // ends at 4.
                 this.NumAsiento = (long)1;
+                this.ErrorEscritura = false;
                 int num = DTFacturas.Rows.Count - 1;
                 // Each invoice adds one line to every file, in the order CUE, FAC, VEN. The files
                 // therefore line up row by row.
@@ -84,8 +89,11 @@ namespace NEGVisualConta {
                     this.NumAsiento = this.NumAsiento + (long)1;
                 }
                 // This runs after all rows are written. It marks every row in the table as posted,
-                // whatever the individual writers reported.
-                this.cambioEstado(DTFacturas);
+                // unless writing to a file failed.
+                if (!this.ErrorEscritura)
+                {
+                    this.cambioEstado(DTFacturas);
+                }
             }
             catch (Exception error)
             {
@@ -321,6 +329,7 @@ namespace NEGVisualConta {
             catch (Exception error)
             {
                 ProjectData.SetProjectError(error);
+                this.ErrorEscritura = true;
                 MessageBox.Show(error.Message, "EscribirFichero", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
                 ProjectData.ClearProjectError();
             }
@@ -505,5 +514,7 @@ namespace NEGVisualConta {
         private long NumAsiento;
 
         private long NumLinea;
+
+        private bool ErrorEscritura;
     }
 }

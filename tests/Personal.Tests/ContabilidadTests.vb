@@ -137,8 +137,6 @@ Public Class ContabilidadTests
         EnHiloUI(Sub()
                      Call New NEGExportarContabilidad.TelmeTo().ExportarATelmeTo(Ventas(3002))
                      Call New NEGExportarContabilidad.VisualConta().ExportarAVisualConta(Ventas(3003), "VISUAL")
-                     ' 073's copy puts the file name right after the folder, as a folder ending in \ gives it.
-                     BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "UPDATE CfgResidencia SET DirRutaConta = @p0", ruta & "\")
                      Call New NEGVisualConta.General().ExportarAVisualConta(Ventas(3003), "VISUAL73")
                  End Sub)
         Assert.Contains("|FV-0002|", File.ReadAllText(Path.Combine(ruta, "STI_Apuntes.txt")))
