@@ -228,7 +228,7 @@ namespace PREAgenda
                     dataview.RowFilter = "";
                     return;
                 }
-                var frm = new Agenda_F_Comunicacion(dataview, IdPersonalAgenda, Conversions.ToBoolean(GVCitas.GetRowCellValue(GVCitas.FocusedRowHandle, "Propietario")), aplicacion, DiaActual)
+                var frm = new Agenda_F_Comunicacion(dataview, IdPersonalAgenda, Conversions.ToBoolean(pcitasAntelacion ? GVCitasAnt.GetRowCellValue(GVCitasAnt.FocusedRowHandle, "Propietario") : GVCitas.GetRowCellValue(GVCitas.FocusedRowHandle, "Propietario")), aplicacion, DiaActual)
                 {
                     Nuevo = false,
                     WindowState = FormWindowState.Normal,
@@ -261,8 +261,12 @@ namespace PREAgenda
                 }
                 if (cortar == true)
                 {
-                    NEGFichas.EjecutarSQL(" UPDATE AGEDIARIO SET Fecha= '" + DiaActual + "' WHERE IDAGEDIARIO=" + Conversions.ToString(idCitaCopiar) + " ");
+                    NEGFichas.EjecutarSQL(" UPDATE AGEDIARIO SET Fecha= '" + DiaActual + "', FecInicio= '" + DiaActual + "'" + (string.IsNullOrEmpty(fecFinCita) ? "" : ", FecFin= '" + fecFinCita + "'") + " WHERE IDAGEDIARIO=" + Conversions.ToString(idCitaCopiar) + " ");
                     cortar = false;
+                    CargarCitasDiaActual();
+                    ColoreaCitas(GVCitas);
+                    ColoreaCitas(GVCitasAnt);
+                    return;
                 }
                 else
                 {
@@ -310,7 +314,7 @@ namespace PREAgenda
                 dt = NEGFichas.EjecutarSelect(" SELECT  " + "\t[idRLAgePer] ,  " + "\t" + Conversions.ToString(idNuevoAgeDiario) + ",  " + "\t[idPersonal],  Propietario,  Leido,  Confirmado,  idPerLeyenda " + " FROM RLAgePer " + " WHERE IDAGEDIARIO=" + Conversions.ToString(idCitaCopiar) + " ");
                 int loopTo = dt.Rows.Count - 1;
                 for (i = 0; i <= loopTo; i++)
-                    NEGFichas.EjecutarSQL(" INSERT INTO RLAgePer " + " VALUES (" + Conversions.ToString(NEGFichas.CalcularIdMaximo("RLAgePer")) + ", " + " " + Conversions.ToString(idNuevoAgeDiario) + ",  " + " " + Conversions.ToString(dt.Rows[i][2]) + ", " + " " + Conversions.ToInteger(dt.Rows[i][3]) + ", " + " " + Conversions.ToInteger(dt.Rows[i][4]) + ", " + " " + Conversions.ToInteger(dt.Rows[i][5]) + ", " + " " + dt.Rows[i][6] + ",0 " + ") ");
+                    NEGFichas.EjecutarSQL(" INSERT INTO RLAgePer " + " VALUES (" + Conversions.ToString(NEGFichas.CalcularIdMaximo("RLAgePer")) + ", " + " " + Conversions.ToString(idNuevoAgeDiario) + ",  " + " " + Conversions.ToString(dt.Rows[i][2]) + ", " + " " + Conversions.ToInteger(dt.Rows[i][3]) + ", " + " " + Conversions.ToInteger(dt.Rows[i][4]) + ", " + " " + Conversions.ToInteger(dt.Rows[i][5]) + ", " + " " + (Information.IsDBNull(dt.Rows[i][6]) ? "NULL" : dt.Rows[i][6].ToString()) + ",0 " + ") ");
             }
             catch (Exception ex)
             {
