@@ -582,19 +582,26 @@ namespace PREPresupuesto
 		}
 		
 		/// <summary>
-		/// Without a try block, if text_7 is empty or not numeric, or the condition returns no
-		/// rows, the exception leaves this handler unhandled.
+		/// If text_7 is empty or not numeric, or the condition returns no rows, the error is
+		/// shown in a message box.
 		/// </summary>
 		private void BtnCnPago_Click(object sender, System.EventArgs e)
 		{
 			DataTable dt = new DataTable();
-			this.ultimoBoton = (KryptonButton)sender;
-			LanzarVentanaBusqueda(((KryptonButton)sender).Tag.ToString(), (KryptonButton)sender);
-			dt = negFichaFinanciero.DescripcionCondicionPago(Conversions.ToInteger(text_7.Text));
-			text_31.Text = dt.Rows[0][0].ToString();
-			text_17.Text = dt.Rows[0][1].ToString();
-			text_27.Text = dt.Rows[0][2].ToString();
-			CalculoDatosCabecera();
+			try {
+				this.ultimoBoton = (KryptonButton)sender;
+				LanzarVentanaBusqueda(((KryptonButton)sender).Tag.ToString(), (KryptonButton)sender);
+				dt = negFichaFinanciero.DescripcionCondicionPago(Conversions.ToInteger(text_7.Text));
+				text_31.Text = dt.Rows[0][0].ToString();
+				text_17.Text = dt.Rows[0][1].ToString();
+				text_27.Text = dt.Rows[0][2].ToString();
+				CalculoDatosCabecera();
+			} catch (System.Exception ex) {
+				ProjectData.SetProjectError(ex);
+				System.Exception ex1 = ex;
+				MessageBox.Show(ex1.Message, "BtnCnPago_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				ProjectData.ClearProjectError();
+			}
 		}
 		
 		/// <summary>
