@@ -13,6 +13,7 @@ Public Class Golden
     Private FichAsiento, FichCuentas, FichApunte, FichIVA, FichError As Integer
     Private NombreFichCuenta, NombreFichAsientos, NombreFichApunte, NombreFichIVA, NombreFichError As String
     Private Linea As String
+    Private ErrorEscritura As Boolean
 
 #End Region
 
@@ -191,7 +192,7 @@ Public Class Golden
 #Region "Creacion de Ficheros"
     ''' <summary>
     ''' Existing output files are offered for deletion before any line is written, because every
-    ''' write appends. A file the user keeps receives this export's lines after its old ones.
+    ''' write appends. Keeping a file stops the export.
     ''' </summary>
     Private Sub crearFicheros(ByVal strRuta As String, ByVal DTFacturas As DataTable)
         ' Dir returns an empty string when the folder does not exist.
@@ -220,17 +221,18 @@ Public Class Golden
         FichAsiento = FreeFile()
         NombreFichAsientos = strRuta + "\I" + NomEmp + ".ASI"
 
-        ComprobarSiExiste(NombreFichCuenta)
-        ComprobarSiExiste(NombreFichApunte)
-        ComprobarSiExiste(NombreFichIVA)
-        ComprobarSiExiste(NombreFichError)
-        ComprobarSiExiste(NombreFichAsientos)
+        If ComprobarSiExiste(NombreFichCuenta) Then Exit Sub
+        If ComprobarSiExiste(NombreFichApunte) Then Exit Sub
+        If ComprobarSiExiste(NombreFichIVA) Then Exit Sub
+        If ComprobarSiExiste(NombreFichError) Then Exit Sub
+        If ComprobarSiExiste(NombreFichAsientos) Then Exit Sub
 
         'Comprobamos las cuentas de las facturas 
         Dim CuentaBien As Boolean
         Dim i As Integer
         ' Entry numbering restarts at 1 on every export and rises by one per invoice.
         NumAsiento = 1
+        ErrorEscritura = False
 
         'Escribimos el fichero de cuentas y comprobamos que no existan
         For i = 0 To DTFacturas.Rows.Count - 1
@@ -249,7 +251,7 @@ Public Class Golden
             NumAsiento = NumAsiento + 1
         Next
         'Cambiar estado factura
-        cambioEstado(DTFacturas)
+        If Not ErrorEscritura Then cambioEstado(DTFacturas)
     End Sub
 #End Region
 
@@ -557,6 +559,7 @@ Public Class Golden
             fitxer.WriteLine(Texto)
             fitxer.Close()
         Catch ex As Exception
+            ErrorEscritura = True
             MessageBox.Show(ex.Message, "EscribirFichero", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -564,8 +567,8 @@ Public Class Golden
 
 #Region "Cambio de estado de la factura"
     ''' <summary>
-    ''' Marks every invoice passed in as posted, after the files are written. Write errors are
-    ''' caught inside each writer, so invoices are marked even if one of their lines failed. A
+    ''' Marks every invoice passed in as posted, after the files are written, unless writing to a
+    ''' file failed. Other errors are caught inside each writer and do not stop it. A
     ''' failed update stops the loop and leaves later invoices unmarked.
     ''' </summary>
     Private Sub cambioEstado(ByVal dtFilasSel As DataTable)

@@ -31,6 +31,7 @@ Public Class GoldenCompra
     Private NombreFichError As String
 
     Private NombreFichAsientos As String
+    Private ErrorEscritura As Boolean
     ''' <summary>
     ''' This is a shared buffer for the record being built. Each writer starts it anew before
     ''' appending fields.
@@ -321,15 +322,16 @@ Public Class GoldenCompra
         NombreFichAsientos = strRuta & "\I" & NomEmp & ".ASI"
 
         'Comprobamos si los Ficheros existen y dependiendo de lo que nos digan, los sobreescribimos o no.
-        ComprobarSiExiste(NombreFichCuenta)
+        If ComprobarSiExiste(NombreFichCuenta) Then Exit Sub
         ' All five files are checked before anything is written, so every prompt appears before
         ' the export starts.
-        ComprobarSiExiste(NombreFichApunte)
-        ComprobarSiExiste(NombreFichIVA)
-        ComprobarSiExiste(NombreFichError)
-        ComprobarSiExiste(NombreFichAsientos)
+        If ComprobarSiExiste(NombreFichApunte) Then Exit Sub
+        If ComprobarSiExiste(NombreFichIVA) Then Exit Sub
+        If ComprobarSiExiste(NombreFichError) Then Exit Sub
+        If ComprobarSiExiste(NombreFichAsientos) Then Exit Sub
 
         NumAsiento = 1
+        ErrorEscritura = False
 
         Dim bComprobarExportacion As Boolean
         Dim i As Integer
@@ -356,9 +358,9 @@ Public Class GoldenCompra
             NumAsiento = NumAsiento + 1
         Next
 
-        ' Every row passed in is marked as posted. The writers report their errors in message
-        ' boxes and do not stop this loop.
-        cambioEstado(DTFacturas)
+        ' Every row passed in is marked as posted unless writing to a file failed. The writers
+        ' report their errors in message boxes and do not stop this loop.
+        If Not ErrorEscritura Then cambioEstado(DTFacturas)
     End Sub
 
     Private Function ComprobarSiExiste(ByVal Fichero As String) As Boolean
@@ -367,7 +369,7 @@ Public Class GoldenCompra
         Try
             If My.Computer.FileSystem.FileExists(Fichero) Then
                 ' On Yes the file is deleted, so the appended lines start a new file. On No the
-                ' new lines are appended after the existing content.
+                ' export stops.
                 If MessageBox.Show("Existen datos sin importar desde VisualConta" & vbCrLf & "¿Desea sobreescribir el fichero " & My.Computer.FileSystem.GetName(Fichero) & "?" & vbCrLf & " · Sí, deberá incorporar los datos de este fichero a mano en VisualConta." & vbCrLf & " · No, para detener la importación.", "Aviso Importación VisualConta", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
                     'Primero borramos el fichero.
                     My.Computer.FileSystem.DeleteFile(Fichero)
@@ -812,6 +814,7 @@ Public Class GoldenCompra
             escribir.WriteLine(Texto)
             escribir.Close()
         Catch ex As Exception
+            ErrorEscritura = True
             MessageBox.Show(ex.Message, "EscribirFichero", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
         End Try
     End Sub

@@ -28,18 +28,26 @@ Public Class ContabilidadTests
         BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoFaVenta, " &
             "idTipFormaPago, SubTotal, BaseImponible, idTipIva, IvaEuros, Total) VALUES (8000, @p0, @p1, 1, @p2, @p3, 0, 2, 1000, 1000, 1, 210, 1210)",
             "FV-0001", New Date(2026, 11, 5), "Construcciones Lema", "Construcciones Lema S.L.")
-        EnHiloUI(Sub()
-                     Using f As New PREEAGolden.frmNombreEmpresa(Facturas(8000))
-                         f.Show()
-                         Caja(f, "TxtNomEmpresa").Text = empresa
-                         Caja(f, "TBtnAceptar").PerformClick()
-                     End Using
-                 End Sub, avisos)
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoFaVenta, " &
+            "idTipFormaPago, SubTotal, BaseImponible, idTipIva, IvaEuros, Total) SELECT 8001, @p0, Fecha, idCliente, Nombre, RazonSocial, 0, idTipFormaPago, SubTotal, BaseImponible, idTipIva, IvaEuros, Total FROM FaVenta WHERE idFaVenta = 8000", "FV-0801")
+        ' The second export, under the same name, finds the first one's files: the notice is closed (not Sí), which stops it.
+        For Each id As Integer In {8000, 8001}
+            EnHiloUI(Sub()
+                         Using f As New PREEAGolden.frmNombreEmpresa(Facturas(id))
+                             f.Show()
+                             Caja(f, "TxtNomEmpresa").Text = empresa
+                             Caja(f, "TBtnAceptar").PerformClick()
+                         End Using
+                     End Sub, avisos)
+        Next
         Assert.Contains(avisos, Function(a) a.Contains("La exportación se ha realizado con éxito"))
+        Assert.Contains(avisos, Function(a) a.StartsWith("Aviso Importación VisualConta"))
         Dim ruta As String = mBD.Consultar("SELECT DirRutaConta FROM EmpContabilidad").Rows(0)(0).ToString
         Assert.StartsWith("E      FV-0001V080000511051126    43000001", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".FAC")))
+        Assert.DoesNotContain("FV-0801", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".FAC")))
         Assert.Contains("B15000001", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".CUE")))
         Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 8000")))
+        Assert.NotEqual(Of Object)(True, BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 8001"))
     End Sub
 
     <Fact>
