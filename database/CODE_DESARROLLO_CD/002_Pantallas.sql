@@ -82,6 +82,8 @@ INSERT INTO TipParametro VALUES (0, '')
 GO
 INSERT INTO TipParametro VALUES (1, 'General')
 GO
+INSERT INTO CnPago VALUES (0, '', 0, 0)
+GO
 INSERT INTO CnPago VALUES (1, 'Contado', 0, 0)
 GO
 INSERT INTO CnPago VALUES (2, 'Giro a 30 dias', 2, 0)

@@ -4,7 +4,8 @@ Imports System.Reflection
 Partial Public Class VentasTests
 
     ''' <summary>+ Utilidades, Copiar Presupuesto, another client: the copy of a quote with no validity date takes that
-    ''' client's payment condition (3 % prompt payment, 1,5 % surcharge) from the record form and from the list.</summary>
+    ''' client's payment condition (3 % prompt payment, 1,5 % surcharge) from the record form and from the list; for a
+    ''' client with none, its totals are worked out with no condition.</summary>
     <Fact>
     Public Sub LaCopiaParaOtroClienteTomaSuCondicionDePago()
         mBD.Ejecutar("INSERT INTO CnPago (idCnPago, Descripcion, DtoProntoPago, RecargoFinanciero) VALUES (3100, 'Pronto pago 3', 3, 1.5)")
@@ -14,22 +15,30 @@ Partial Public Class VentasTests
                      "SELECT 3100, 'PRE-3100', idCliente, Nombre, RazonSocial, 0, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, Fecha, idCliDomicilio, DescProPagoPor, DescProPagoEur, 1 FROM Presupuesto WHERE idPresupuesto = 2")
         mBD.Ejecutar("INSERT INTO PreLinea (idPreLinea, idPresupuesto, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPreLinea, NombreTarifa, SeguimientoPrecio, CantPtePedir, CantPedida, CantidadInterna) " &
                      "SELECT 3100, 3100, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPreLinea, NombreTarifa, SeguimientoPrecio, CantPtePedir, CantPedida, CantidadInterna FROM PreLinea WHERE idPreLinea = 3")
-        For Each desdeLaLista As Boolean In {False, True}
-            EnHiloUI(Sub()
-                         If desdeLaLista Then
-                             Dim lista = AbrirLista(Of PREPresupuesto.Presupuesto_T_General)("Presupuesto_T_General", 1000, 1000)
-                             Enfocar(lista, "idPresupuesto", 3100)
-                             Llamar(lista, "ReplicarPresupuesto", True, False, 3100)
-                             lista.Close()
-                         Else
-                             Dim ficha = Abrir(Of PREPresupuesto.Presupuesto_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 3100)
-                             Llamar(ficha, "ReplicarPresupuesto", True, False, 3100)
-                             ficha.Close()
-                         End If
-                     End Sub)
-            Dim copia As DataRow = mBD.Consultar("SELECT idCliente, idCnPago, DescProPagoPor, DescProPagoEur, RecargFinanPor FROM Presupuesto WHERE idPresupuesto = (SELECT MAX(idPresupuesto) FROM Presupuesto)").Rows(0)
-            Assert.Equal({3100, 3100}, {CInt(copia("idCliente")), CInt(copia("idCnPago"))})
-            Assert.Equal({3, 0.72, 1.5}, {CDbl(copia("DescProPagoPor")), Math.Round(CDbl(copia("DescProPagoEur")), 2), CDbl(copia("RecargFinanPor"))})
+        mBD.Ejecutar("INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, Activo) VALUES (3101, 'Pinturas Vilar', 'Pinturas Vilar S.L.', 1, 1)")
+        For Each cliente As Integer In {3100, 3101}
+            For Each desdeLaLista As Boolean In {False, True}
+                EnHiloUI(Sub()
+                             If desdeLaLista Then
+                                 Dim lista = AbrirLista(Of PREPresupuesto.Presupuesto_T_General)("Presupuesto_T_General", 1000, 1000)
+                                 Enfocar(lista, "idPresupuesto", 3100)
+                                 Llamar(lista, "ReplicarPresupuesto", True, False, cliente)
+                                 lista.Close()
+                             Else
+                                 Dim ficha = Abrir(Of PREPresupuesto.Presupuesto_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 3100)
+                                 Llamar(ficha, "ReplicarPresupuesto", True, False, cliente)
+                                 ficha.Close()
+                             End If
+                         End Sub, "Comprobar Condicion Pago", "Comprobar Datos Cliente")
+                Dim copia As DataRow = mBD.Consultar("SELECT idCliente, idCnPago, DescProPagoPor, DescProPagoEur, RecargFinanPor, BaseImponible, IvaEuros, RecargEquivEur, Total FROM Presupuesto WHERE idPresupuesto = (SELECT MAX(idPresupuesto) FROM Presupuesto)").Rows(0)
+                If cliente = 3100 Then
+                    Assert.Equal({3100, 3100}, {CInt(copia("idCliente")), CInt(copia("idCnPago"))})
+                    Assert.Equal({3, 0.72, 1.5}, {CDbl(copia("DescProPagoPor")), Math.Round(CDbl(copia("DescProPagoEur")), 2), CDbl(copia("RecargFinanPor"))})
+                Else
+                    Assert.Equal({3101, 0}, {CInt(copia("idCliente")), CInt(copia("idCnPago"))})
+                    Assert.Equal({0, 0, Math.Round(CDbl(copia("BaseImponible")) + CDbl(copia("IvaEuros")) + CDbl(copia("RecargEquivEur")), 2)}, {CDbl(copia("DescProPagoEur")), CDbl(copia("RecargFinanPor")), Math.Round(CDbl(copia("Total")), 2)})
+                End If
+            Next
         Next
     End Sub
 
