@@ -92,8 +92,8 @@ INSERT INTO TipEstadoFaVenta VALUES (1, 'Cobro generado')
 GO
 INSERT INTO TipEstadoFaVentaLin VALUES (0, 'Pendiente')
 GO
--- What the chain reads of a client (issue 16's area owns the client tables: these go with theirs when merged).
--- The units an article is sold, bought and kept in and their factors (articles area: goes with its tables when merged).
+-- What the chain reads of a client.
+-- The units an article is sold, bought and kept in and their factors.
 -- The salespeople's commissions by article type and client and the client's salesperson (staff area), the units
 -- of measure and the sizes (articles area), as the invoice line's dialogs read them: they go with those areas' tables.
 INSERT INTO RlPerCli (idRlPerCli, idCliente, idPersonal) VALUES (2000, 2000, 1)
@@ -112,7 +112,7 @@ GO
 -- The invoices' record form shows the size and tone of a line.
 INSERT INTO EmpEspecifico VALUES (2000, 2010)
 GO
--- The project links of document lines (projects area: goes with its tables when merged).
+-- The project links of document lines.
 INSERT INTO RlPryPre (idRlPryPre, idPryGestion, Cantidad, idAlVentaLin) VALUES (2000, 1, 2, 3)
 GO
 INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipAgruparPreCli, idTipAgruparPedCli, idTipAgruparAlbCli, idTipDiaPago, idTipIva, idTipFormaPago, idCnPago) VALUES (2000, 2000, 1, 1, 1, 1, 1, 2, 1)

@@ -1,5 +1,4 @@
--- What the delivery notes' chain reads of the sales orders (the orders area, 010, owns these tables: this script
--- goes with its copy when merged): the order lines a note line comes from, and their states.
+-- What the delivery notes' chain reads of the sales orders: the order lines a note line comes from, and their states.
 -- One order of the client 2001 served by the note AV00002 (its line 3).
 INSERT INTO PedVenta (idPedVenta, NumOficial, Fecha, idCliente, idTipEstadoPedVenta) VALUES (2000, 'PV02000', '2026-11-28', 2001, 2)
 GO

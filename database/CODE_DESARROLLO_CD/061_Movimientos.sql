@@ -1,4 +1,4 @@
--- Stock movement history (area 060; issue 15's sales and purchases write it too): one HisMovMat per movement (a
+-- Stock movement history (area 060; sales and purchases write it too): one HisMovMat per movement (a
 -- regularisation, a delivery note) with a HisMovMatLinea per material and warehouse; the regularisation types.
 CREATE TABLE TipRegulacion (
     idTipRegulacion INT NOT NULL PRIMARY KEY,

@@ -1,4 +1,4 @@
--- Residence, clinic, social services and sports (issue 22): the tables, procedures and rows of their screens.
+-- Residence, clinic, social services and sports: the tables, procedures and rows of their screens.
 -- Residence configuration (034 frmConfiguracionResidencia): general data, floors, rooms, places, dining rooms,
 -- tables, seats. The screen inserts by position, so the column order is the screen's.
 CREATE TABLE CfgResidencia (

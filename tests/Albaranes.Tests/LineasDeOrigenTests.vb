@@ -1,4 +1,4 @@
-''' <summary>A new line linked to the line it comes from through its search (issue 53): the invoice line's Alb. button
+''' <summary>A new line linked to the line it comes from through its search: the invoice line's Alb. button
 ''' (PBuscar_alventalin, the invoice client's note lines) and the note line's order-line button (PBuscar_pedventalinea).</summary>
 Partial Public Class FacturasTests
 

@@ -1,4 +1,4 @@
-''' <summary>The purchases' searches on new rows (issue 53): a supplier's material (PBuscar_matpro) and the receipt line of a
+''' <summary>The purchases' searches on new rows: a supplier's material (PBuscar_matpro) and the receipt line of a
 ''' purchase invoice line (PBuscar_alcompralin).</summary>
 Partial Public Class ComprasTests
 

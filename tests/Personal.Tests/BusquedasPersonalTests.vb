@@ -1,4 +1,4 @@
-''' <summary>The staff record's searches on new rows (issue 53): the nómina's bank (PBuscar_tipbanco) and the profile's job (PBuscar_puesto).</summary>
+''' <summary>The staff record's searches on new rows: the nómina's bank (PBuscar_tipbanco) and the profile's job (PBuscar_puesto).</summary>
 Partial Public Class FichasTests
 
     <Fact>
