@@ -9,7 +9,7 @@ using Microsoft.VisualBasic.CompilerServices;
 namespace PREAgenda
 {
     // La otra mitad de Agenda_T_Comunicacion: los controles y las variables que usa la región de
-    // funciones (Agenda_T_Comunicacion.Designer.cs), la carga de las citas del día y su color.
+    // funciones (Agenda_T_Comunicacion.Citas.cs), la carga de las citas del día y su color.
     public partial class Agenda_T_Comunicacion : Form
     {
         #region Variables

@@ -1,357 +1,1118 @@
-using System;
-using System.Data;
-using System.Windows.Forms;
-using Microsoft.VisualBasic;
+using System.Runtime.CompilerServices;
 using Microsoft.VisualBasic.CompilerServices;
 
 namespace PREPresupuesto
 {
-	
-	public partial class Presupuesto_F_General : PREFormFichaFinanciero.FormFichaFinanciero
-	{
-		private static string TextoSql(string valor)
-		{
-			return valor == null ? valor : valor.Replace("'", "''");
-		}
-		private void ReplicarPresupuesto(bool pesCopia, bool pEsElMismoCliente, int pidCliente)
-		{
-			bool esMismoCliente = true;
-			string NumOficial;
-			int idTipFormaPago = 0;
-			int IdCnPago = 0;
-			int DescProPagoEuros = 0;
-			int DescProPagoPer = 0;
-			int idTipIva = 0;
-			string Direccion = "";
-			string Poblacion = "";
-			string Provincia = "";
-			string CP = "";
-			int idCliDomicilio = -1;
-			DataTable dtPresupuestoOrigen = new DataTable();
-			DataTable dtCliente = new DataTable();
-			DataTable dtDomFacturacion = new DataTable();
-			DataTable dtCondicionPago = new DataTable();
-			string FechaValidez = "NULL";
-			string Fecha = "NULL";
-			int Version = 0;
-			int idPresupuestoNuevo;
-			bool existe_DomFacturacion = false;
-			bool existe_CondicionPago = false;
-			try
-			{
-				if ((text_29.Text.ToString() == ""))
-				{
-					text_29.Text = 1.ToString();
-				}
-				idPresupuestoNuevo = NegFicha.CalcularIdMaximo("Presupuesto");
-				int idPresupuestoAntiguo = Convert.ToInt32(this.idTabla);
-				DataRow drPresupuesto = NegFicha.EjecutarSelect(" SELECT "
-                        + "* FROM Presupuesto "
-                        + "WHERE" +
-                        " ( idPresupuesto =" + idPresupuestoAntiguo.ToString() + ")").Rows[0];
-				//Recojo la Fecha
-				Fecha = drPresupuesto[21].ToString();
-				//Recojo la Fecha de Validez
-				FechaValidez = drPresupuesto[30].ToString();
-				if ((drPresupuesto[29] != System.DBNull.Value))
-				{
-					Version = Convert.ToInt32(drPresupuesto[29]);
-				}
-				if (pesCopia)
-				{
-					NumOficial = NegFicha.Contador(this.idCfgContador, this.tabla);
-				}
-				else
-				{
-					NumOficial = drPresupuesto[1].ToString();
-				}
-				NegFicha.insertarId(this.tabla, idPresupuestoNuevo);
-				if (!pesCopia)
-				{
-					Version = Convert.ToInt32(Conversion.Str(Convert.ToInt32(text_29.Text) + 1).ToString());
-				}
-				if (pesCopia)
-				{
-					Version = 1;
-				}
-				NegFicha.EjecutarSQL("UPDATE "+ 
-                        "Presupuesto " +
-                        "SET   " +
-                        "NumOficial = '" + TextoSql(NumOficial) + "',  " +
-                        "idCliente = " + pidCliente + ",  " +
-                        "Nombre = '" + TextoSql(drPresupuesto[3].ToString()) + "',  " +
-                        "RazonSocial = '" + TextoSql(drPresupuesto[4].ToString()) + "',  " +
-                        "idTipEstadoPresupuesto = 0,  " +
-                        "Observaciones = '" + TextoSql(drPresupuesto[8].ToString()) + "',  " +
-                        "SubTotal = " + NegFicha.FormatoSql(drPresupuesto[9].ToString()) + ",  " +
-                        "DescPor = " + NegFicha.FormatoSql(drPresupuesto[10].ToString()) + ",  " +
-                        "DescEur = " + NegFicha.FormatoSql(drPresupuesto[11].ToString()) + ",  " +
-                        "BaseImponible = " + NegFicha.FormatoSql(drPresupuesto[12].ToString()) + ",  " +
-                        "idTipIva = " + Conversion.Str(Convert.ToInt32(drPresupuesto[13])).ToString() + ",  " +
-                        "IvaEuros = " + NegFicha.FormatoSql(drPresupuesto[14].ToString()) + ",  " +
-                        "RecargEquivPor = " + NegFicha.FormatoSql(drPresupuesto[15].ToString()) + ",  " +
-                        "RecargEquivEur = " + NegFicha.FormatoSql(drPresupuesto[16].ToString()) + ",  " +
-                        "RecargFinanPor = " + NegFicha.FormatoSql(drPresupuesto[17].ToString()) + ",  " +
-                        "RecargFinanEur = " + NegFicha.FormatoSql(drPresupuesto[18].ToString()) + ",  " +
-                        "Total = " + NegFicha.FormatoSql(drPresupuesto[19].ToString()) + ",  " +
-                        "idCfgContador = " + idCfgContador.ToString() + ",  " +
-                        "Fecha = '" + Fecha + "',  " +
-                        "idCliDomicilio = " + Conversion.Str(Convert.ToInt32(drPresupuesto[22])).ToString() + ",  " +
-                        "Direccion = '" + TextoSql(drPresupuesto[23].ToString()) + "',  " +
-                        "Poblacion = '" + TextoSql(drPresupuesto[24].ToString()) + "',  " +
-                        "Provincia = '" + TextoSql(drPresupuesto[25].ToString()) + "',  " +
-                        "CP = '" + TextoSql(drPresupuesto[26].ToString()) + "',  " +
-                        "DescProPagoPor =  " + NegFicha.FormatoSql(drPresupuesto[27].ToString()) + ",  " +
-                        "DescProPagoEur =" + NegFicha.FormatoSql(drPresupuesto[28].ToString()) + ",  " +
-                        "Version = " + Version + ",  " +
-                        "FechaValidez = '" + FechaValidez + "'  " +
-                        "WHERE " +
-                        "(idPresupuesto = " + idPresupuestoNuevo + ")");
-				if ((!pEsElMismoCliente))
-				{
-					IdCnPago = 0;
-					dtCliente = NegFicha.EjecutarSelect(" SELECT "+ 
-                            "NOMBRE,RAZONSOCIAL " + 
-                            " FROM " + 
-                            "CLIENTE " + 
-                            " WHERE (IDCLIENTE = " + pidCliente.ToString() + ")");
-					dtCondicionPago = negFichaFinanciero.EnlazarFormaCondicionPago(pidCliente);
-					dtDomFacturacion = NegFicha.EjecutarSelect(" SELECT "+ 
-                            "CliDomicilio.idCliDomicilio,"+ 
-                            "CliDomicilio.Direccion,"+ 
-                            "CliDomicilio.Poblacion,"+ 
-                            "TipProvincia.DesTipProvincia,"+ 
-                            "CliDomicilio.CP " +
-                            "FROM " + 
-                            "CliDomicilio LEFT OUTER JOIN " + 
-                            "TipProvincia ON CliDomicilio.idTipProvincia = TipProvincia.idTipProvincia " + 
-                            " WHERE" + 
-                            "(CliDomicilio.idCliente = " + pidCliente.ToString() + ") AND" + 
-                            "(CliDomicilio.Predeterminado = 1) AND" + 
-                            "(CliDomicilio.idTipDomicilioCliente= 5 )");
-					if (dtDomFacturacion.Rows.Count > 0)
-					{
-						existe_DomFacturacion = true;
-					}
-					if (existe_DomFacturacion)
-					{
-						idCliDomicilio = Convert.ToInt32(dtDomFacturacion.Rows[0][0]);
-					}
-					if (existe_DomFacturacion)
-					{
-						Direccion = Convert.ToString(dtDomFacturacion.Rows[0][1]);
-					}
-					if (existe_DomFacturacion)
-					{
-						Poblacion = Convert.ToString(dtDomFacturacion.Rows[0][2]);
-					}
-					if (existe_DomFacturacion)
-					{
-						Provincia = Convert.ToString(dtDomFacturacion.Rows[0][3]);
-					}
-					if (existe_DomFacturacion)
-					{
-						CP = Convert.ToString(dtDomFacturacion.Rows[0][4]);
-					}
-					if (dtCondicionPago.Rows.Count > 0)
-					{
-						existe_CondicionPago = true;
-					}
-					if (existe_CondicionPago)
-					{
-						IdCnPago = Convert.ToInt32(dtCondicionPago.Rows[0][0]);
-					}
-					if (existe_CondicionPago)
-					{
-						DescProPagoPer = Convert.ToInt32(dtCondicionPago.Rows[0][3]);
-					}
-					if (existe_CondicionPago)
-					{
-						DescProPagoEuros = Convert.ToInt32(dtCondicionPago.Rows[0][2]);
-					}
-					if (existe_CondicionPago)
-					{
-						idTipFormaPago = Convert.ToInt32(dtCondicionPago.Rows[0][0].ToString());
-					}
-					if (existe_CondicionPago)
-					{
-						idTipIva = Convert.ToInt32(dtCondicionPago.Rows[0][4].ToString());
-					}
-					if ((!existe_CondicionPago))
-					{
-						MessageBox.Show("El Cliente que has seleccionado no tiene condición de pago,por la tanto sera no definida", "Comprobar Condicion Pago", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-					}
-					NegFicha.EjecutarSQL("UPDATE "+ 
-                        "Presupuesto " +
-                        "SET   " +
-                        "Nombre = '" + TextoSql(dtCliente.Rows[0][0].ToString()) + "',  " +
-                        "RazonSocial = '" + TextoSql(dtCliente.Rows[0][1].ToString()) + "',  " +
-                        "idTipFormaPago = " + Convert.ToString(idTipFormaPago) + ",  " +
-                        "idCnPago = " + Convert.ToString(IdCnPago) + ",  " +
-                        "idTipIva = " + Convert.ToString(idTipIva) + ",  " +
-                        "idCliDomicilio = " + Convert.ToString(idCliDomicilio) + ",  " +
-                        "Direccion = '" + TextoSql(Direccion) + "',  " +
-                        "Poblacion = '" + TextoSql(Poblacion) + "',  " +
-                        "Provincia = '" + TextoSql(Provincia) + "',  " +
-                        "CP = '" + TextoSql(CP) + "',  " +
-                        "DescProPagoPor =  " + Convert.ToString(DescProPagoPer) + ",  " +
-                        "DescProPagoEur =" + Convert.ToString(DescProPagoEuros) + "  " +
-                        "WHERE " +
-                        "(idPresupuesto = " + idPresupuestoNuevo + ")");
-				}
-				else if ((pEsElMismoCliente == esMismoCliente))
-				{
-					IdCnPago = 0;
-					if ((drPresupuesto[7] != System.DBNull.Value))
-					{
-						IdCnPago = Convert.ToInt32(drPresupuesto[7]);
-					}
-					NegFicha.EjecutarSQL("UPDATE "+ 
-                            "Presupuesto " +
-                            "SET   " +
-                            "idTipFormaPago = " + Convert.ToString(Convert.ToInt32(drPresupuesto[6])) + ",  " +
-                            "idCnPago = " + Convert.ToString(IdCnPago) + ",  " +
-                            "idTipIva = " + Convert.ToString(Convert.ToInt32(drPresupuesto[13])) + ",  " +
-                            "idCliDomicilio = " + Convert.ToString(Convert.ToInt32(drPresupuesto[22])) + ",  " +
-                            "Direccion = '" + TextoSql(drPresupuesto[23].ToString()) + "',  " +
-                            "Poblacion = '" + TextoSql(drPresupuesto[24].ToString()) + "',  " +
-                            "Provincia = '" + TextoSql(drPresupuesto[25].ToString()) + "',  " +
-                            "CP = '" + TextoSql(drPresupuesto[26].ToString()) + "',  " +
-                            "DescProPagoPor =  " + NegFicha.FormatoSql(drPresupuesto[27].ToString()) + ",  " +
-                            "DescProPagoEur =" + NegFicha.FormatoSql(drPresupuesto[28].ToString()) + "  " +
-                            "WHERE " +
-                            "(idPresupuesto = " + idPresupuestoNuevo + ")");
-				}
-				//copiar y actualizar anexios
-				this.copiarAnexo(idPresupuestoNuevo, idPresupuestoAntiguo);
-				//copiar y actualizar lineas
-				this.copiarLineas(idPresupuestoNuevo, idPresupuestoAntiguo);
-				//copiar y actualizar transporte
-				this.copiarTransporte(idPresupuestoNuevo, idPresupuestoAntiguo);
-				//copiar y actualizar personal
-				this.copiarPersonal(idPresupuestoNuevo, idPresupuestoAntiguo);
-				NegFicha.EjecutarSQL("UPDATE PRESUPUESTO SET FECHA = NULL WHERE FECHA = '01-01-1900'");
-				NegFicha.EjecutarSQL("UPDATE PRESUPUESTO SET FECHAVALIDEZ = NULL WHERE FECHAVALIDEZ = '01-01-1900'");
-				if ((!pEsElMismoCliente))
-				{
-					DataTable dtTablaCabFin = new DataTable();
-					DataTable dtTablaCondPag = new DataTable();
-					DataTable dtCondPago = new DataTable();
-					DataTable dtTipIva = new DataTable();
-					double SubTotalLin = negFichaFinanciero.CalcularSubTotalFactura("Presupuesto", "PreLinea", idPresupuestoNuevo);
-					if ((IdCnPago.ToString() != ""))
-					{
-						dtCondPago = negFichaFinanciero.DescripcionCondicionPago(IdCnPago);
-					}
-					if ((IdCnPago.ToString() == ""))
-					{
-						dtCondPago = negFichaFinanciero.DescripcionCondicionPago(0);
-					}
-					if ((idTipIva.ToString() != ""))
-					{
-						idTipIva = Convert.ToInt32(dtCondicionPago.Rows[0][4].ToString());
-					}
-					if ((idTipIva.ToString() == ""))
-					{
-						idTipIva = 0;
-					}
-					dtTipIva = NegFicha.EjecutarSelect("SELECT ValorReal,RE  "+ 
-                            "FROM TIPIVA "+ 
-                            "WHERE IDTIPIVA = " + Convert.ToString(idTipIva) + "");
-					dtTablaCabFin = negFichaFinanciero.CalcularCabeceraFinanciero(SubTotalLin, Convert.ToDouble(drPresupuesto[10].ToString()), Convert.ToDouble(dtTipIva.Rows[0][0]), Convert.ToDouble(dtTipIva.Rows[0][1]), Convert.ToDouble(dtCondPago.Rows[0][1].ToString()), Convert.ToDouble(dtCondPago.Rows[0][2].ToString()));
-					NegFicha.EjecutarSQL("UPDATE "+ 
-                            "Presupuesto " +
-                            "SET   " +
-                            "SubTotal = " + NegFicha.FormatoSql(dtTablaCabFin.Rows[0]["SUBTOTAL"].ToString()) + ",  " +
-                            "DescProPagoEur = " + NegFicha.FormatoSql(dtTablaCabFin.Rows[0]["PROPAGOEUROS"].ToString()) + ",  " +
-                            "DescEur = " + NegFicha.FormatoSql(dtTablaCabFin.Rows[0]["DESCEUROS"].ToString()) + ",  " +
-                            "BaseImponible = " + NegFicha.FormatoSql(dtTablaCabFin.Rows[0]["BASEIMPONIBLE"].ToString()) + ",  " +
-                            "IvaEuros = " + NegFicha.FormatoSql(dtTablaCabFin.Rows[0]["IVAEUROS"].ToString()) + ",  " +
-                            "RecargEquivPor = " + NegFicha.FormatoSql(dtTipIva.Rows[0][1].ToString()) + ",  " +
-                            "RecargEquivEur = " + NegFicha.FormatoSql(dtTablaCabFin.Rows[0]["REEUROS"].ToString()) + ",  " +
-                            "RecargFinanPor = " + NegFicha.FormatoSql(dtCondPago.Rows[0][1].ToString()) + ",  " +
-                            "RecargFinanEur=" + NegFicha.FormatoSql(dtTablaCabFin.Rows[0]["RFEUROS"].ToString()) + ",  " +
-                            "Total= " + NegFicha.FormatoSql(dtTablaCabFin.Rows[0]["TOTALCAB"].ToString()) + "  " +
-                            "WHERE " +
-                            "(idPresupuesto = " + idPresupuestoNuevo + ")");
-				}
-				this.cargarRegistro(true, idPresupuestoNuevo);
-				this.cargarRegistro(true, idPresupuestoNuevo);
-			}
-			catch (Exception excp)
-			{
-				MessageBox.Show(excp.Message, "ReplicarPresupuesto", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-			}
-		}
-		private void copiarAnexo(int pidPresupuestoNuevo, int pidPresupuestoActual)
-		{
-			DataTable dt = new DataTable();
-			DateTime FechaConveni = default(DateTime);
-			DateTime FechaFinCampa = default(DateTime);
-			DateTime FechaIniCampa = default(DateTime);
-			DateTime FechaEnvi = default(DateTime);
-			DateTime FechaIniVali = default(DateTime);
-			int idAnexo;
-			try
-			{
-				idAnexo = NegFicha.CalcularIdMaximo("PREANEXO");
-				dt = NegFicha.EjecutarSelect(" SELECT * FROM preAnexo " + " WHERE idPresupuesto=" + Conversion.Str(pidPresupuestoActual));
-				if ((dt.Rows.Count > 0))
-				{
-					//recojo los datos de las fechas correspondientes
-					if ((dt.Rows[0][2] != System.DBNull.Value))
-					{
-						FechaConveni = Convert.ToDateTime(dt.Rows[0][2].ToString());
-					}
-					if ((dt.Rows[0][3] != System.DBNull.Value))
-					{
-						FechaFinCampa = Convert.ToDateTime(dt.Rows[0][3].ToString());
-					}
-					if ((dt.Rows[0][4] != System.DBNull.Value))
-					{
-						FechaIniCampa = Convert.ToDateTime(dt.Rows[0][4].ToString());
-					}
-					if ((dt.Rows[0][5] != System.DBNull.Value))
-					{
-						FechaEnvi = Convert.ToDateTime(dt.Rows[0][5].ToString());
-					}
-					if ((dt.Rows[0][6] != System.DBNull.Value))
-					{
-						FechaIniVali = Convert.ToDateTime(dt.Rows[0][6].ToString());
-					}
-					NegFicha.EjecutarSQL("INSERT INTO PreAnexo VALUES(  " + Conversion.Str(idAnexo) + ",  " + Conversion.Str(pidPresupuestoNuevo) + ", '" + Conversions.ToString(FechaConveni) + "', '" + Conversions.ToString(FechaFinCampa) + "', '" + Conversions.ToString(FechaIniCampa) + "', '" + Conversions.ToString(FechaEnvi) + "', '" + Conversions.ToString(FechaIniVali) + "',  " + Conversion.Str(Convert.ToInt32(dt.Rows[0][7])) + ",  " + Conversion.Str(Convert.ToInt32(dt.Rows[0][8])) + ",  " + Conversion.Str(Convert.ToInt32(dt.Rows[0][9])) + ", '" + TextoSql(dt.Rows[0][10].ToString()) + "', '" + TextoSql(dt.Rows[0][11].ToString()) + "') ");
-					NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechPrevEntrega = NULL WHERE FechPrevEntrega = '01-01-1900'");
-					NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechRealPres = NULL WHERE FechRealPres = '01-01-1900'");
-					NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechEntregCli = NULL WHERE FechEntregCli = '01-01-1900'");
-					NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechIniVal = NULL WHERE FechIniVal = '01-01-1900'");
-					NegFicha.EjecutarSQL("UPDATE PREANEXO SET FechFinVal = NULL WHERE FechFinVal = '01-01-1900'");
-				}
-			}
-			catch (Exception excp)
-			{
-				MessageBox.Show(excp.Message, "copiarAnexo", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-			}
-		}
-		private void copiarLineas(int pidPresuspuestoNuevo, int pidPresupuestoActual)
-		{
-			DataTable dt = new DataTable();
-			int idLinea;
-			try
-			{
-				dt = NegFicha.EjecutarSelect("SELECT * FROM preLinea " + "WHERE (idPresupuesto=" + Conversion.Str(pidPresupuestoActual) + ")");
-				if ((dt.Rows.Count > 0))
-				{
-					for (int i = 0; i <= dt.Rows.Count - 1; i++)
-					{
-						idLinea = NegFicha.CalcularIdMaximo("PreLinea");
-						NegFicha.EjecutarSQL("INSERT INTO PreLinea VALUES(  " + Conversion.Str(idLinea) + ",  " + Conversion.Str(pidPresuspuestoNuevo) + ",  " + Conversion.Str(Convert.ToInt32(dt.Rows[i][2])) + ",  " + Conversion.Str(Convert.ToInt32(dt.Rows[i][3])) + ",  " + Conversion.Str(Convert.ToInt32(dt.Rows[i][4])) + ", '" + TextoSql(dt.Rows[i][5].ToString()) + "',  " + Strings.Replace(dt.Rows[i][6].ToString(), ",", ".", 1, -1, CompareMethod.Binary) + ",  " + Strings.Replace(dt.Rows[i][7].ToString(), ",", ".", 1, -1, CompareMethod.Binary) + ",  " + Strings.Replace(dt.Rows[i][8].ToString(), ",", ".", 1, -1, CompareMethod.Binary) + ",  " + Strings.Replace(dt.Rows[i][9].ToString(), ",", ".", 1, -1, CompareMethod.Binary) + ",  " + Strings.Replace(dt.Rows[i][10].ToString(), ",", ".", 1, -1, CompareMethod.Binary) + ",  " + Conversion.Str(Convert.ToInt32(dt.Rows[i][11])) + ",  " + Strings.Replace(dt.Rows[i][12].ToString(), ",", ".", 1, -1, CompareMethod.Binary) + ",  " + Strings.Replace(dt.Rows[i][13].ToString(), ",", ".", 1, -1, CompareMethod.Binary) + ", '" + TextoSql(dt.Rows[i][14].ToString()) + "',  " + Conversion.Str(Convert.ToInt32(dt.Rows[i][15])) + ", '" + TextoSql(dt.Rows[i][16].ToString()) + "', '" + TextoSql(dt.Rows[i][17].ToString()) + "',  " + Strings.Replace(dt.Rows[i][18].ToString(), ",", ".", 1, -1, CompareMethod.Binary) + ",  " + Strings.Replace(dt.Rows[i][19].ToString(), ",", ".", 1, -1, CompareMethod.Binary) + ") ");
-					}
-				}
-			}
-			catch (Exception excp)
-			{
-				MessageBox.Show(excp.Message, "copiarLineas", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
-			}
-		}
-	}
+    public partial class Presupuesto_F_General : PREFormFichaFinanciero.FormFichaFinanciero
+    {
+        internal virtual CLPLabel.LabelEx LabelEx64
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx64;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx64 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx64;
+
+        internal virtual CLPCheckBox.CheckBoxEx chkprepersonal_3
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _chkprepersonal_3;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (_chkprepersonal_3 != null)
+                {
+                    _chkprepersonal_3.CheckedChanged -= chkprepersonal_3_CheckedChanged;
+                }
+
+                _chkprepersonal_3 = value;
+                if (_chkprepersonal_3 != null)
+                {
+                    _chkprepersonal_3.CheckedChanged += chkprepersonal_3_CheckedChanged;
+                }
+            }
+        }
+        private CLPCheckBox.CheckBoxEx _chkprepersonal_3;
+        internal virtual CLPLabel.LabelEx LabelEx72
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx72;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx72 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx72;
+
+        internal virtual CLPTextBox.TextBoxEx txtprelinea_19
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _txtprelinea_19;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _txtprelinea_19 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _txtprelinea_19;
+
+        internal virtual CLPLabel.LabelEx LabelEx21
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx21;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx21 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx21;
+
+        internal virtual CLPTextBox.TextBoxEx txtprelinea_18
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _txtprelinea_18;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _txtprelinea_18 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _txtprelinea_18;
+        internal virtual CLPLabel.LabelEx LabelEx71
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx71;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx71 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx71;
+
+        internal virtual CLPDateTimePicker.DateTimePickerEx text_30
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_30;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_30 = value;
+            }
+        }
+        private CLPDateTimePicker.DateTimePickerEx _text_30;
+
+        internal virtual CLPLabel.LabelEx LabelEx74
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx74;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx74 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx74;
+
+        internal virtual CLPLabel.LabelEx LabelEx75
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx75;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx75 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx75;
+
+        internal virtual CLPTextBox.TextBoxEx text_29
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_29;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_29 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_29;
+
+        internal virtual CLPTextBox.TextBoxEx text_31
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_31;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_31 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_31;
+        internal virtual CLPTextBox.TextBoxEx text_32
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_32;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_32 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_32;
+
+        internal virtual CLPLabel.LabelEx LabelEx48
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx48;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx48 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx48;
+
+        internal virtual CLPLabel.LabelEx LabelEx18
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx18;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx18 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx18;
+
+        internal virtual ComponentFactory.Krypton.Toolkit.KryptonButton BtnPresupuesto
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _BtnPresupuesto;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (_BtnPresupuesto != null)
+                {
+                    _BtnPresupuesto.Click -= Btn_CopPresu_Click;
+                }
+
+                _BtnPresupuesto = value;
+                if (_BtnPresupuesto != null)
+                {
+                    _BtnPresupuesto.Click += Btn_CopPresu_Click;
+                }
+            }
+        }
+        private ComponentFactory.Krypton.Toolkit.KryptonButton _BtnPresupuesto;
+
+        internal virtual CLPTextBox.TextBoxEx text_9
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_9;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_9 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_9;
+
+        internal virtual CLPTextBox.TextBoxEx text_10
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_10;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (_text_10 != null)
+                {
+                    _text_10.KeyUp -= text_11_keyup;
+                }
+
+                _text_10 = value;
+                if (_text_10 != null)
+                {
+                    _text_10.KeyUp += text_11_keyup;
+                }
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_10;
+
+        internal virtual CLPTextBox.TextBoxEx text_11
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_11;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_11 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_11;
+
+        internal virtual CLPComboBox.ComboBoxEx text_13
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_13;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (_text_13 != null)
+                {
+                    _text_13.SelectedIndexChanged -= text_13_SelectedIndexChanged;
+                }
+
+                _text_13 = value;
+                if (_text_13 != null)
+                {
+                    _text_13.SelectedIndexChanged += text_13_SelectedIndexChanged;
+                }
+            }
+        }
+        private CLPComboBox.ComboBoxEx _text_13;
+
+        internal virtual CLPTextBox.TextBoxEx text_14
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_14;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_14 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_14;
+
+        internal virtual CLPTextBox.TextBoxEx text_15
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_15;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (_text_15 != null)
+                {
+                    _text_15.KeyUp -= text_11_keyup;
+                }
+
+                _text_15 = value;
+                if (_text_15 != null)
+                {
+                    _text_15.KeyUp += text_11_keyup;
+                }
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_15;
+
+        internal virtual CLPTextBox.TextBoxEx text_16
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_16;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_16 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_16;
+        internal virtual CLPTextBox.TextBoxEx text_17
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_17;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (_text_17 != null)
+                {
+                    _text_17.KeyUp -= text_11_keyup;
+                }
+
+                _text_17 = value;
+                if (_text_17 != null)
+                {
+                    _text_17.KeyUp += text_11_keyup;
+                }
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_17;
+
+        internal virtual CLPTextBox.TextBoxEx text_18
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_18;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_18 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_18;
+
+        internal virtual CLPTextBox.TextBoxEx text_19
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_19;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_19 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_19;
+
+        internal virtual CLPTextBox.TextBoxEx text_27
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_27;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (_text_27 != null)
+                {
+                    _text_27.KeyUp -= text_11_keyup;
+                }
+
+                _text_27 = value;
+                if (_text_27 != null)
+                {
+                    _text_27.KeyUp += text_11_keyup;
+                }
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_27;
+
+        internal virtual CLPTextBox.TextBoxEx text_28
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_28;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_28 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_28;
+        internal virtual CLPLabel.LabelEx LabelEx16
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx16;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx16 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx16;
+
+        internal virtual CLPLabel.LabelEx LabelEx19
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx19;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx19 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx19;
+
+        internal virtual CLPLabel.LabelEx LabelEx20
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx20;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx20 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx20;
+
+        internal virtual CLPLabel.LabelEx LabelEx22
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx22;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx22 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx22;
+
+        internal virtual CLPLabel.LabelEx LabelEx23
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx23;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx23 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx23;
+
+        internal virtual CLPLabel.LabelEx LabelEx37
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx37;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx37 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx37;
+        internal virtual CLPLabel.LabelEx LabelEx54
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx54;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx54 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx54;
+        internal virtual CLPLabel.LabelEx LabelEx68
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx68;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx68 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx68;
+
+        internal virtual CLPLabel.LabelEx LabelEx69
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx69;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx69 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx69;
+
+        internal virtual CLPLabel.LabelEx LabelEx70
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx70;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx70 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx70;
+
+        internal virtual CLPLabel.LabelEx LabelEx76
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx76;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx76 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx76;
+
+        internal virtual CLPLabel.LabelEx LabelEx73
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx73;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx73 = value;
+            }
+        }
+
+        private CLPLabel.LabelEx _LabelEx73;
+        internal virtual CLPDateTimePicker.DateTimePickerEx txtpretransporte_12
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _txtpretransporte_12;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _txtpretransporte_12 = value;
+            }
+        }
+        private CLPDateTimePicker.DateTimePickerEx _txtpretransporte_12;
+
+        internal virtual ComponentFactory.Krypton.Toolkit.KryptonButton BtnBuscarDomicilioEnvio
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _BtnBuscarDomicilioEnvio;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (_BtnBuscarDomicilioEnvio != null)
+                {
+                    _BtnBuscarDomicilioEnvio.Click -= BtnBuscarDomicilioEnvio_Click;
+                }
+
+                _BtnBuscarDomicilioEnvio = value;
+                if (_BtnBuscarDomicilioEnvio != null)
+                {
+                    _BtnBuscarDomicilioEnvio.Click += BtnBuscarDomicilioEnvio_Click;
+                }
+            }
+        }
+        private ComponentFactory.Krypton.Toolkit.KryptonButton _BtnBuscarDomicilioEnvio;
+
+        internal virtual CLPTextBox.TextBoxEx direccionenvio_0
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _direccionenvio_0;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _direccionenvio_0 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _direccionenvio_0;
+        internal virtual CLPTextBox.TextBoxEx txtpretransporte_11
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _txtpretransporte_11;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _txtpretransporte_11 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _txtpretransporte_11;
+
+        internal virtual ComponentFactory.Krypton.Toolkit.KryptonButton BtnAsignarProyecto
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _BtnAsignarProyecto;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (_BtnAsignarProyecto != null)
+                {
+                    _BtnAsignarProyecto.Click -= BtnAsignarProyecto_Click;
+                }
+
+                _BtnAsignarProyecto = value;
+                if (_BtnAsignarProyecto != null)
+                {
+                    _BtnAsignarProyecto.Click += BtnAsignarProyecto_Click;
+                }
+            }
+        }
+        private ComponentFactory.Krypton.Toolkit.KryptonButton _BtnAsignarProyecto;
+        internal virtual CLPTextBox.TextBoxEx text_0
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_0;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_0 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_0;
+
+        internal virtual System.Windows.Forms.ContextMenuStrip CMPresupuesto
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _CMPresupuesto;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (_CMPresupuesto != null)
+                {
+                    _CMPresupuesto.ItemClicked -= CMPresupuesto_ItemClicked;
+                }
+
+                _CMPresupuesto = value;
+                if (_CMPresupuesto != null)
+                {
+                    _CMPresupuesto.ItemClicked += CMPresupuesto_ItemClicked;
+                }
+            }
+        }
+        private System.Windows.Forms.ContextMenuStrip _CMPresupuesto;
+        internal virtual System.Windows.Forms.ToolStripMenuItem TSMCopiarPresupuesto
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _TSMCopiarPresupuesto;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _TSMCopiarPresupuesto = value;
+            }
+        }
+        private System.Windows.Forms.ToolStripMenuItem _TSMCopiarPresupuesto;
+
+        internal virtual System.Windows.Forms.ToolStripMenuItem TSMNuevaVersion
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _TSMNuevaVersion;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _TSMNuevaVersion = value;
+            }
+        }
+        private System.Windows.Forms.ToolStripMenuItem _TSMNuevaVersion;
+
+        internal virtual Microsoft.VisualBasic.PowerPacks.ShapeContainer ShapeContainer1
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _ShapeContainer1;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _ShapeContainer1 = value;
+            }
+        }
+        private Microsoft.VisualBasic.PowerPacks.ShapeContainer _ShapeContainer1;
+        internal virtual Microsoft.VisualBasic.PowerPacks.RectangleShape RectangleShape3
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _RectangleShape3;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _RectangleShape3 = value;
+            }
+        }
+        private Microsoft.VisualBasic.PowerPacks.RectangleShape _RectangleShape3;
+        internal virtual Microsoft.VisualBasic.PowerPacks.RectangleShape RectangleShape2
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _RectangleShape2;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _RectangleShape2 = value;
+            }
+        }
+        private Microsoft.VisualBasic.PowerPacks.RectangleShape _RectangleShape2;
+        internal virtual Microsoft.VisualBasic.PowerPacks.RectangleShape RectangleShape1
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _RectangleShape1;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _RectangleShape1 = value;
+            }
+        }
+        private Microsoft.VisualBasic.PowerPacks.RectangleShape _RectangleShape1;
+        internal virtual CLPLabel.LabelEx LabelEx78
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx78;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx78 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx78;
+
+        internal virtual CLPLabel.LabelEx LabelEx77
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx77;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx77 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx77;
+        internal virtual Microsoft.VisualBasic.PowerPacks.ShapeContainer ShapeContainer2
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _ShapeContainer2;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _ShapeContainer2 = value;
+            }
+        }
+        private Microsoft.VisualBasic.PowerPacks.ShapeContainer _ShapeContainer2;
+        internal virtual Microsoft.VisualBasic.PowerPacks.RectangleShape RectangleShape4
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _RectangleShape4;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _RectangleShape4 = value;
+            }
+        }
+        private Microsoft.VisualBasic.PowerPacks.RectangleShape _RectangleShape4;
+        internal virtual Microsoft.VisualBasic.PowerPacks.ShapeContainer ShapeContainer3
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _ShapeContainer3;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _ShapeContainer3 = value;
+            }
+        }
+        private Microsoft.VisualBasic.PowerPacks.ShapeContainer _ShapeContainer3;
+
+        internal virtual Microsoft.VisualBasic.PowerPacks.RectangleShape RectangleShape5
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _RectangleShape5;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _RectangleShape5 = value;
+            }
+        }
+        private Microsoft.VisualBasic.PowerPacks.RectangleShape _RectangleShape5;
+        internal virtual CLPLabel.LabelEx LabelEx79
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx79;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx79 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx79;
+        internal virtual CLPLabel.LabelEx LabelEx81
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx81;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx81 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx81;
+        internal virtual CLPLabel.LabelEx LabelEx80
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _LabelEx80;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _LabelEx80 = value;
+            }
+        }
+        private CLPLabel.LabelEx _LabelEx80;
+
+        internal virtual Microsoft.VisualBasic.PowerPacks.ShapeContainer ShapeContainer4
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _ShapeContainer4;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _ShapeContainer4 = value;
+            }
+        }
+        private Microsoft.VisualBasic.PowerPacks.ShapeContainer _ShapeContainer4;
+
+        internal virtual Microsoft.VisualBasic.PowerPacks.RectangleShape RectangleShape6
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _RectangleShape6;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _RectangleShape6 = value;
+            }
+        }
+        private Microsoft.VisualBasic.PowerPacks.RectangleShape _RectangleShape6;
+
+        internal virtual CLPTextBox.TextBoxEx text_12
+        {
+            [System.Diagnostics.DebuggerNonUserCode()]
+            get
+            {
+                return _text_12;
+            }
+            [System.Diagnostics.DebuggerNonUserCode()]
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                _text_12 = value;
+            }
+        }
+        private CLPTextBox.TextBoxEx _text_12;
+    }
 }
