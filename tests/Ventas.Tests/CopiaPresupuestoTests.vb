@@ -29,7 +29,7 @@ Partial Public Class VentasTests
                                  Llamar(ficha, "ReplicarPresupuesto", True, False, cliente)
                                  ficha.Close()
                              End If
-                         End Sub, "Comprobar Condicion Pago", "Comprobar Datos Cliente")
+                         End Sub, "Comprobar Datos Cliente")
                 Dim copia As DataRow = mBD.Consultar("SELECT idCliente, idCnPago, DescProPagoPor, DescProPagoEur, RecargFinanPor, BaseImponible, IvaEuros, RecargEquivEur, Total FROM Presupuesto WHERE idPresupuesto = (SELECT MAX(idPresupuesto) FROM Presupuesto)").Rows(0)
                 If cliente = 3100 Then
                     Assert.Equal({3100, 3100}, {CInt(copia("idCliente")), CInt(copia("idCnPago"))})
