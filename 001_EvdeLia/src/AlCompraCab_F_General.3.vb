@@ -25,7 +25,7 @@ Partial Public Class AlCompraCab_F_General
                 ' boxes.
                 Dim datoParametro() As DataRow = dtParametro.Select("NomParametro='STOCKNEGATIVO'")
                 If datoParametro.Length <> 0 Then
-                    If txtalcompralin_19.Text <> "" Then
+                    If txtalcompralin_19.Text <> "" AndAlso txtalcompralin_19.Text <> "NULL" Then
                         ' The STOCKNEGATIVO value must be text that CBool accepts. There is no Try
                         ' in this handler, so any other value raises straight out of the click.
                         idMatAlmacen = oAlmacen.ComprobarAlmacenMaterial(CInt(txtalcompralin_19.Text), CInt(txtalcompralin_3.Text), CBool(datoParametro(0)("VALOR").ToString)) '---Solo hay que hacer esta llamada cuando se ha buscado el almacén para asignar el material es decir en la búsqueda desde btnAsignarMaterial.
@@ -257,11 +257,11 @@ Partial Public Class AlCompraCab_F_General
         Select Case e.ClickedItem.Name.ToUpper
             ' Only these two report items are handled. Any other menu item does nothing.
             Case "ALBARANCOMPRA.RPT", "ALBARANCOMPRASINOBSERVACIONES.RPT"
-                ' Picks the report file that matches the supplier's language.
-                nombre = comprobarIdiomaDoc(e.ClickedItem.Name)
                 ' Single quotes in the id are doubled so the value cannot close the SQL literal.
                 empresa = "Exec AlbaranCompra_RPT '" & Replace(CStr(idTabla), "'", "''") & "'"
                 Try
+                    ' Picks the report file that matches the supplier's language.
+                    nombre = comprobarIdiomaDoc(e.ClickedItem.Name)
                     dt = NegFicha.EjecutarSelect(empresa, Global.NEGGeneral.General.tipoAcceso.SqlServer)
                     ' A UNC path in the item's Tag is used as it is. Any other path is appended to
                     ' the application folder, so it must begin with a separator. For example,
@@ -343,7 +343,7 @@ Partial Public Class AlCompraCab_F_General
         If tablaRel.ToUpper = "ALCOMPRALIN" Then
             ' With no material (id 0) there can be no warehouse. With a material, an empty
             ' warehouse box is turned into the "NULL" marker.
-            If txtalcompralin_3.Text = 0 Then
+            If txtalcompralin_3.Text = "" OrElse txtalcompralin_3.Text = 0 Then
                 txtalcompralin_19.Text = "NULL"
             ElseIf txtalcompralin_3.Text > 0 Then
                 If txtalcompralin_19.Text = "" Then
