@@ -420,7 +420,7 @@ Partial Class AlCompraCab_F_General
         Me.text_19.CbBuscarEntidad = Nothing
         Me.text_19.CbBuscarPosicion = 0
         Me.text_19.CbDecimals = CType(2, Byte)
-        Me.text_19.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(46)
+        Me.text_19.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_19.CbEsRequerido = False
         Me.text_19.CbFormat = CLPTextBox.tbFormats.Numerico
         Me.text_19.CbTipoTexto = CLPTextBox.TipTexto.Cadena
