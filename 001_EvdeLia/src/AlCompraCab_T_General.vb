@@ -80,7 +80,7 @@ Public Class AlCompraCab_T_General
                 'algún informe de tipo 1 apareciese en las FichasSimples no reconocería el informe, pero no daría error
             ElseIf idInforme = "2" Then
                 Select Case e.ClickedItem.Name.ToUpper
-                    Case "ALBARANCOMPRA.RPT", "ALBARANCOMPRASINOBSERVACIONES"
+                    Case "ALBARANCOMPRA.RPT", "ALBARANCOMPRASINOBSERVACIONES", "ALBARANCOMPRASINOBSERVACIONES.RPT"
                         Generico = comprobarIdiomaDoc(e.ClickedItem.Name)
                         Dim ConsultaAnterior As String = "Exec AlbaranCompra_RPT '" & Replace(CStr(DevolveridTablaSeleccionada()), "'", "''") & "'"
 
@@ -111,6 +111,10 @@ Public Class AlCompraCab_T_General
                         End Try
                 End Select
             End If
+        End If
+
+        If Not frmReport.Visible Then
+            frmReport.Dispose()
         End If
     End Sub
 
