@@ -296,7 +296,7 @@ Public Class AlVenta
             If index = 5 Then Return Nombre.ToString()
             If index = 6 Then Return RazonSocial.ToString()
             If index = 7 Then Return idTipEstadoAlVenta.ToString()
-            If index = 8 Then Return Observaciones.ToString()
+            If index = 8 Then Return Observaciones & ""
             If index = 9 Then Return idTipFormaPago.ToString()
             If index = 10 Then Return idCnPago.ToString()
             If index = 11 Then Return SubTotal.ToString()
@@ -450,7 +450,7 @@ Public Class AlVenta
             End If
             If index = 21 Then
                 Try
-                    Total = Double.Parse("0" & Value)
+                    Total = Double.Parse(Value)
                 Catch
                     Total = Double.Parse("0")
                 End Try
@@ -496,7 +496,7 @@ Public Class AlVenta
             If index = "Nombre" Then Return Nombre.ToString()
             If index = "RazonSocial" Then Return RazonSocial.ToString()
             If index = "idTipEstadoAlVenta" Then Return idTipEstadoAlVenta.ToString()
-            If index = "Observaciones" Then Return Observaciones.ToString()
+            If index = "Observaciones" Then Return Observaciones & ""
             If index = "idTipFormaPago" Then Return idTipFormaPago.ToString()
             If index = "idCnPago" Then Return idCnPago.ToString()
             If index = "SubTotal" Then Return SubTotal.ToString()
@@ -699,6 +699,11 @@ Public Class AlVenta
 
 #Region "Funciones Privadas para pasar el DataRow al Objeto y viceversa"
 
+    Private Shared Function aDouble(ByVal texto As String) As Double
+        If texto.Length = 0 Then Return 0
+        Return Double.Parse(texto)
+    End Function
+
     Private Shared Function row2AlVenta(ByVal r As DataRow) As AlVenta
         Dim aAlVenta As New AlVenta()
 
@@ -731,35 +736,35 @@ Public Class AlVenta
 
         aAlVenta.idCnPago = Integer.Parse("0" & r("idCnPago").ToString())
 
-        aAlVenta.SubTotal = Double.Parse("0" & r("SubTotal").ToString())
+        aAlVenta.SubTotal = aDouble(r("SubTotal").ToString())
 
-        aAlVenta.DescPor = Double.Parse("0" & r("DescPor").ToString())
+        aAlVenta.DescPor = aDouble(r("DescPor").ToString())
 
-        aAlVenta.DescEur = Double.Parse("0" & r("DescEur").ToString())
+        aAlVenta.DescEur = aDouble(r("DescEur").ToString())
 
-        aAlVenta.BaseImponible = Double.Parse("0" & r("BaseImponible").ToString())
+        aAlVenta.BaseImponible = aDouble(r("BaseImponible").ToString())
 
         aAlVenta.idTipIva = Integer.Parse("0" & r("idTipIva").ToString())
 
-        aAlVenta.IvaEuros = Double.Parse("0" & r("IvaEuros").ToString())
+        aAlVenta.IvaEuros = aDouble(r("IvaEuros").ToString())
 
-        aAlVenta.RecargEquivPor = Double.Parse("0" & r("RecargEquivPor").ToString())
+        aAlVenta.RecargEquivPor = aDouble(r("RecargEquivPor").ToString())
 
-        aAlVenta.RecargEquivEur = Double.Parse("0" & r("RecargEquivEur").ToString())
+        aAlVenta.RecargEquivEur = aDouble(r("RecargEquivEur").ToString())
 
-        aAlVenta.RecargFinanPor = Double.Parse("0" & r("RecargFinanPor").ToString())
+        aAlVenta.RecargFinanPor = aDouble(r("RecargFinanPor").ToString())
 
-        aAlVenta.RecargFinanEur = Double.Parse("0" & r("RecargFinanEur").ToString())
+        aAlVenta.RecargFinanEur = aDouble(r("RecargFinanEur").ToString())
 
-        aAlVenta.Total = Double.Parse("0" & r("Total").ToString())
+        aAlVenta.Total = aDouble(r("Total").ToString())
 
         aAlVenta.idCfgContador = Integer.Parse("0" & r("idCfgContador").ToString())
 
         aAlVenta.idCliBanco = Integer.Parse("0" & r("idCliBanco").ToString())
 
-        aAlVenta.DescProPagoPor = Double.Parse("0" & r("DescProPagoPor").ToString())
+        aAlVenta.DescProPagoPor = aDouble(r("DescProPagoPor").ToString())
 
-        aAlVenta.DescProPagoEur = Double.Parse("0" & r("DescProPagoEur").ToString())
+        aAlVenta.DescProPagoEur = aDouble(r("DescProPagoEur").ToString())
 
 
         Return aAlVenta
@@ -844,6 +849,7 @@ Public Class AlVenta
         Dim dt As New DataTable("AlVenta")
 
         Try
+            If cadenaConexion = "" Then cadenaConexion = (New NEGFichas.General).DevolverCadenaConexion()
 
             Dim da As New SqlClient.SqlDataAdapter(sel, AlVenta.cadenaConexion)
             da.Fill(dt)
@@ -861,6 +867,7 @@ Public Class AlVenta
         Dim dt As New DataTable("AlVenta")
 
         Dim sel As String = "SELECT * FROM AlVenta WHERE " & sWhere
+        If cadenaConexion = "" Then cadenaConexion = (New NEGFichas.General).DevolverCadenaConexion()
 
         Dim da As New SqlClient.SqlDataAdapter(sel, AlVenta.cadenaConexion)
         da.Fill(dt)
