@@ -415,7 +415,7 @@ Public Class AlVentaLin
             ElseIf index = 4 Then
                 Return idCntFacturable.ToString
             ElseIf index = 5 Then
-                Return DesLinea.ToString
+                Return DesLinea & ""
             ElseIf index = 6 Then
                 Return Cantidad.ToString
             ElseIf index = 7 Then
@@ -433,7 +433,7 @@ Public Class AlVentaLin
             ElseIf index = 13 Then
                 Return Total.ToString
             ElseIf index = 14 Then
-                Return Observaciones.ToString
+                Return Observaciones & ""
             ElseIf index = 15 Then
                 Return idPedVentaLinea.ToString
             ElseIf index = 16 Then
@@ -483,7 +483,7 @@ Public Class AlVentaLin
                 DesLinea = value
             ElseIf index = 6 Then
                 Try
-                    Cantidad = Double.Parse("0" & value)
+                    Cantidad = aDouble(value)
                 Catch ex As Exception
                     Cantidad = Double.Parse("0")
                 End Try
@@ -587,7 +587,7 @@ Public Class AlVentaLin
             ElseIf index = "idCntFacturable" Then
                 Return idCntFacturable.ToString
             ElseIf index = "DesLinea" Then
-                Return DesLinea.ToString
+                Return DesLinea & ""
             ElseIf index = "Cantidad" Then
                 Return Cantidad.ToString
             ElseIf index = "PreUni" Then
@@ -605,7 +605,7 @@ Public Class AlVentaLin
             ElseIf index = "Total" Then
                 Return Total.ToString
             ElseIf index = "Observaciones" Then
-                Return Observaciones.ToString
+                Return Observaciones & ""
             ElseIf index = "idPedVentaLinea" Then
                 Return idPedVentaLinea.ToString
             ElseIf index = "idTipEstadoAlVentaLin" Then
@@ -766,6 +766,16 @@ Public Class AlVentaLin
 
 #Region " Metodos Generador "
 
+    Private Shared Function aDouble(ByVal s As String) As Double
+        If s = "" Then Return 0
+        Return Double.Parse(s)
+    End Function
+
+    Private Shared Function conexion() As String
+        If cadenaConexion = "" Then cadenaConexion = (New NEGFichas.General).DevolverCadenaConexion()
+        Return cadenaConexion
+    End Function
+
     ''' <summary>
     ''' Funcion de paso de DataRow a clase AlVentaLin
     ''' </summary>
@@ -781,14 +791,14 @@ Public Class AlVentaLin
         o.idMaterial = Integer.Parse("0" & r.Item("idMaterial").ToString)
         o.idCntFacturable = Integer.Parse("0" & r.Item("idCntFacturable").ToString)
         o.DesLinea = r.Item("DesLinea").ToString
-        o.Cantidad = Double.Parse("0" & r.Item("Cantidad").ToString)
-        o.PreUni = Double.Parse("0" & r.Item("PreUni").ToString)
-        o.Subtotal = Double.Parse("0" & r.Item("Subtotal").ToString)
-        o.DescPor = Double.Parse("0" & r.Item("DescPor").ToString)
-        o.DescEur = Double.Parse("0" & r.Item("DescEur").ToString)
+        o.Cantidad = aDouble(r.Item("Cantidad").ToString)
+        o.PreUni = aDouble(r.Item("PreUni").ToString)
+        o.Subtotal = aDouble(r.Item("Subtotal").ToString)
+        o.DescPor = aDouble(r.Item("DescPor").ToString)
+        o.DescEur = aDouble(r.Item("DescEur").ToString)
         o.idTipIva = Integer.Parse("0" & r.Item("idTipIva").ToString)
-        o.IvaEuros = Double.Parse("0" & r.Item("IvaEuros").ToString)
-        o.Total = Double.Parse("0" & r.Item("Total").ToString)
+        o.IvaEuros = aDouble(r.Item("IvaEuros").ToString)
+        o.Total = aDouble(r.Item("Total").ToString)
         o.Observaciones = r.Item("Observaciones").ToString
         o.idPedVentaLinea = Integer.Parse("0" & r.Item("idPedVentaLinea").ToString)
         o.idTipEstadoAlVentaLin = Integer.Parse("0" & r.Item("idTipEstadoAlVentaLin").ToString)
@@ -900,7 +910,7 @@ Public Class AlVentaLin
         Dim da As SqlDataAdapter
 
         Try
-            da = New SqlDataAdapter(sel, cadenaConexion)
+            da = New SqlDataAdapter(sel, conexion())
             da.Fill(dt)
         Catch
             Return Nothing
@@ -920,7 +930,7 @@ Public Class AlVentaLin
         Dim dt As New DataTable("AlVentaLin")
 
         Dim sel As String = "SELECT * FROM AlVentaLin WHERE " & sWhere
-        Dim da As New SqlDataAdapter(sel, cadenaConexion)
+        Dim da As New SqlDataAdapter(sel, conexion())
         da.Fill(dt)
 
         If dt.Rows.Count > 0 Then
@@ -1088,7 +1098,7 @@ Public Class AlVentaLin
         Dim strDelete As String = "DELETE FROM AlVentaLin WHERE (idAlVentaLin = @p1)"
         da.DeleteCommand = New SqlCommand(strDelete, cn)
         da.DeleteCommand.Parameters.Add("@p1", SqlDbType.Int, 0, "idAlVentaLin")
-        da.DeleteCommand.Parameters.Add("@p2", SqlDbType.Int, 0, "")
+        da.DeleteCommand.Parameters.Add("@p2", SqlDbType.Int, 0, "idAlVentaLin")
 
         da.Fill(dt)
 
