@@ -580,7 +580,7 @@ Partial Class AlVenta_F_General
         Me.text_8.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_8.CbEsRequerido = False
         Me.text_8.CbFormat = CLPTextBox.tbFormats.SinFormato
-        Me.text_8.CbTipoTexto = CLPTextBox.TipTexto.Numerico
+        Me.text_8.CbTipoTexto = CLPTextBox.TipTexto.Todo
         Me.text_8.CbUserValues = Nothing
         Me.text_8.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_8.ForeColor = System.Drawing.Color.Black
