@@ -175,6 +175,10 @@ Partial Public Class AlVenta_F_TPV
                 Else
                     ' The voucher text is converted to Double and must be numeric. An empty box
                     ' counts as 0.
+                    If Not IsNumeric(txt_ImpVale.Text) Then
+                        MsgBox("El importe del vale ha de ser numérico.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "ERROR AL COBRAR")
+                        Exit Sub
+                    End If
                     ua = txt_ImpVale.Text
                 End If
 
@@ -365,11 +369,11 @@ Partial Public Class AlVenta_F_TPV
 
             ' Creamos apertura de caja del día que se inicia.
             ngficha.EjecutarSQL("INSERT INTO TPVDiario (idTPVDiario, Fecha, Hora, idVendedor, Credito, Cheque, Efectivo, Cambio, Tarjeta, Vale, ValeDevolucion, Motivo, CantidadCaja, idAlVenta)" & _
-                " VALUES(  " & ultidia & ", '" & Format(Today.Date, "dd/MM/yyyy") & "', '" & Format(Date.UtcNow.AddHours(1), "hh:mm") & "', " & _
+                " VALUES(  " & ultidia & ", '" & Format(Today.Date, "dd/MM/yyyy") & "', '" & Format(Now, "HH:mm") & "', " & _
                 "1, 0, 0, " & _
                 "0, 0, 0, " & _
                 "0, 0, 'APERTURA', " & ngficha.FormatoSql(dtCierre.Rows.Item(0).Item("CantidadCaja")) & ", -1)", Global.NEGGeneral.General.tipoAcceso.tpv)
-            MsgBox("La apertura ha sido realizada a las " & Format(Date.UtcNow.AddHours(1), "hh:mm") & " de hoy " & Today.Date & "." & Chr(13) & Chr(10) & "La apertura se realizó con " & dtCierre.Rows.Item(0).Item("CantidadCaja") & "€ en caja.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "INFORMACION DE LA APERTURA.")
+            MsgBox("La apertura ha sido realizada a las " & Format(Now, "HH:mm") & " de hoy " & Today.Date & "." & Chr(13) & Chr(10) & "La apertura se realizó con " & dtCierre.Rows.Item(0).Item("CantidadCaja") & "€ en caja.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "INFORMACION DE LA APERTURA.")
 
         End If
     End Sub
