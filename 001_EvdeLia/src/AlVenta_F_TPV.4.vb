@@ -31,7 +31,7 @@ Partial Public Class AlVenta_F_TPV
                 oAlventaLin.DescPor = Format(GV.GetRowCellValue(f, "DescPor"), "##,##0.00")
                 Dim descpoc As Double = Format(GV.GetRowCellValue(f, "DescPor"), "##,##0.00")
                 ' The discount in euros is taken back from the grid as Cantidad × PreUni − Total,
-                ' e.g. 3 × 10 − 29,50 = 0,50.
+                ' e.g. 3 × 10 − 28,50 = 1,50.
                 oAlventaLin.DescEur = Format((GV.GetRowCellValue(f, "Cantidad") * GV.GetRowCellValue(f, "PreUni")) - GV.GetRowCellValue(f, "Total"), "##,##0.00")
                 Dim descEu As Double = Format((GV.GetRowCellValue(f, "Cantidad") * GV.GetRowCellValue(f, "PreUni")) - GV.GetRowCellValue(f, "Total"), "##,##0.00")
                 oAlventaLin.Cantidad = GV.GetRowCellValue(f, "Cantidad")
@@ -68,11 +68,12 @@ Partial Public Class AlVenta_F_TPV
                         ' This needs idAlVentaLin, so it runs only after the line has been saved.
                         ngAlmacen.ActualizarStockVentaLinea(oAlventaLin.idAlVentaLin)
                     End If
+                Catch exc As Exception
+                    MessageBox.Show(exc.Message + vbCrLf + mensage, "Actualizar Linea Albarán", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Finally
                     ' The flag is cleared so the stock update applies only to the line that set
                     ' it.
                     añadido = False
-                Catch exc As Exception
-                    MessageBox.Show(exc.Message + vbCrLf + mensage, "Actualizar Linea Albarán", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End Try
             Next
         Catch ex As Exception
@@ -125,9 +126,9 @@ Partial Public Class AlVenta_F_TPV
             Dim dtSelect As DataTable = ngficha.EjecutarSelect("SELECT * FROM ALVENTALIN ORDER BY IDALVENTALIN DESC")
 
             ' The new line id is the highest existing idAlVentaLin plus one, since the select
-            ' sorts descending. With an empty AlVentaLin table Rows(0) throws, and the line is not
-            ' inserted; only the message box shows it.
-            Dim idAlventalin As Integer = dtSelect.Rows(0)("idAlVentaLin") + 1
+            ' sorts descending. With an empty AlVentaLin table the first id is 1.
+            Dim idAlventalin As Integer = 1
+            If dtSelect.Rows.Count > 0 Then idAlventalin = dtSelect.Rows(0)("idAlVentaLin") + 1
 
             ' CStr follows the current culture, so with a comma decimal separator 2,5 would break
             ' the value list; commas become dots for SQL and single quotes in the text are
@@ -146,9 +147,9 @@ Partial Public Class AlVenta_F_TPV
             If IsDBNull(GV.GetRowCellValue(pFila, "Cantidad")) Then Exit Sub
             If IsDBNull(GV.GetRowCellValue(pFila, "PreUni")) Then Exit Sub
             If IsDBNull(GV.GetRowCellValue(pFila, "DescPor")) Then Exit Sub
-            ' Total = PreUni × Cantidad − DescPor% of one PreUni. For example, PreUni 10, Cantidad
-            ' 3 and DescPor 5 give 30 − 0,50 = 29,50.
-            GV.SetRowCellValue(pFila, "Total", (GV.GetRowCellValue(pFila, "PreUni") * GV.GetRowCellValue(pFila, "Cantidad")) - ((GV.GetRowCellValue(pFila, "DescPor") * GV.GetRowCellValue(pFila, "PreUni")) * 0.01))
+            ' Total = PreUni × Cantidad − DescPor% of PreUni × Cantidad. For example, PreUni 10,
+            ' Cantidad 3 and DescPor 5 give 30 − 1,50 = 28,50.
+            GV.SetRowCellValue(pFila, "Total", (GV.GetRowCellValue(pFila, "PreUni") * GV.GetRowCellValue(pFila, "Cantidad")) - ((GV.GetRowCellValue(pFila, "DescPor") * GV.GetRowCellValue(pFila, "PreUni") * GV.GetRowCellValue(pFila, "Cantidad")) * 0.01))
             ActualizarTotal()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CalcularTotal", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -281,11 +282,17 @@ Partial Public Class AlVenta_F_TPV
         End Try
     End Sub
     ''' <summary>
-    ''' All three buttons open the same voucher form, with this form passed as its owner.
+    ''' The search buttons run their searches; the voucher button opens the voucher form, with this form passed as its owner.
     ''' </summary>
     Private Sub Busqueda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscarClientes.Click, btnBuscarArticulos.Click, btnVerVales.Click
-        Dim frm As New frmTPVVale(Me)
-        frm.Show(Me)
+        If sender Is btnBuscarClientes Then
+            BuscarCliente()
+        ElseIf sender Is btnBuscarArticulos Then
+            Buscar()
+        Else
+            Dim frm As New frmTPVVale(Me)
+            frm.Show(Me)
+        End If
     End Sub
     Private Sub Buscar()
         Try
