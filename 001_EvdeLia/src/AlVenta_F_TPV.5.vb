@@ -98,7 +98,8 @@ Partial Public Class AlVenta_F_TPV
 
 
         Catch ex As Exception
-
+            GV.CancelUpdateCurrentRow()
+            MessageBox.Show(ex.Message, "ButtonEdit_ButtonClick", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         End Try
 
@@ -159,7 +160,8 @@ Partial Public Class AlVenta_F_TPV
             End If
 
         Catch ex As Exception
-
+            Me.GBVendedor.Visible = False
+            MessageBox.Show(ex.Message, "KryptonButton1_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
 
     End Sub
