@@ -74,7 +74,7 @@ Partial Public Class AlVenta_F_TPV
     ''' matching call with it, or Windows treats the key as still held down.
     ''' </summary>
     Private Declare Sub keybd_event Lib "user32" _
-             (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Long, ByVal dwExtraInfo As Long)
+             (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As IntPtr)
     ''' <summary>
     ''' These are the Win32 flag values for keybd_event. KEYUP releases the key and EXTENDEDKEY
     ''' marks it as an extended key, so neither value can change.
