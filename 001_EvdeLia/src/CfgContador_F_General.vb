@@ -109,6 +109,7 @@ Public Class CfgContador_F_General
                 formulario.Owner = Me
 
                 formulario.ShowDialog()
+                formulario.Dispose()
                 ' The combo is reloaded after the dialog closes so entries added there appear in
                 ' the list.
                 negFicha.CargarCombo(tablaFK, campoClave, campoDescripcion, 0, comboEx, Global.NEGGeneral.General.tipoConsulta.Tabla, Global.NEGGeneral.General.tipoAcceso.Normal)
@@ -130,8 +131,8 @@ Public Class CfgContador_F_General
 
     Private Sub ComprobarPredefinido()
         Try
-            ' An empty or non-numeric table id throws here and is only reported by the catch. The
-            ' box stays checked.
+            ' An empty or non-numeric table id throws here and is reported by the catch, which
+            ' clears the box.
             Dim idCfgCampo As Long = Long.Parse(txtcfgcontcampo_2.Text)
             Dim consulta As String = " SELECT COUNT(*)  FROM  CfgContCampo  WHERE (idCfgCampo = " & idCfgCampo & ") AND  (Predefinido = 1)"
             ' The count covers every counter of this table, including the one being edited. So a
@@ -154,6 +155,7 @@ Public Class CfgContador_F_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ComprobarPredefinido", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            txtcfgcontcampo_4.Checked = False
         End Try
     End Sub
 
