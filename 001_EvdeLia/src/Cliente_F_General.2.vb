@@ -54,8 +54,8 @@ Partial Public Class Cliente_F_General
     ''' <summary>
     ''' Returns the rows of a child table that belong to the current record (idTabla). The key
     ''' column is "ID" plus the main table name in upper case. For example, "clidomicilio" and
-    ''' "cliente" give SELECT * FROM CLIDOMICILIO WHERE (IDCLIENTE = 5). If the query fails, no
-    ''' message is shown and the empty table made first is returned.
+    ''' "cliente" give SELECT * FROM CLIDOMICILIO WHERE (IDCLIENTE = 5). If the query fails, the
+    ''' error is shown as a message and the empty table made first is returned.
     ''' </summary>
     Private Function ComprobarNumFilas(ByVal NombreTablaHija As String, ByVal NombreTablaPrincipal As String) As DataTable
         ComprobarNumFilas = New DataTable
@@ -64,12 +64,13 @@ Partial Public Class Cliente_F_General
             Return ComprobarNumFilas
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "ComprobarNumFilas", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Function
 
     ''' <summary>
-    ''' May return zero rows when the material has no MATANEXO entry. If the query fails, the empty
-    ''' table is returned without a message.
+    ''' May return zero rows when the material has no MATANEXO entry. If the query fails, the error
+    ''' is shown as a message and the empty table is returned.
     ''' </summary>
     Private Function PrecioMaterial(ByVal idMaterial As Integer) As DataTable
         PrecioMaterial = New DataTable
@@ -78,6 +79,7 @@ Partial Public Class Cliente_F_General
             Return PrecioMaterial
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "PrecioMaterial", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Function
     ''' <summary>
