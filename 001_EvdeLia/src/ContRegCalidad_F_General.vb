@@ -51,7 +51,7 @@ Public Class ContRegCalidad_F_General
             archivos = rutaSELEC.GetFiles("*.*")
             For Each Ficheros In archivos
                 hijoNODO = New TreeNode(Ficheros.Name, 0, 1)
-                padreNODO.Nodes.Add(hijoNODO.Text)
+                padreNODO.Nodes.Add(hijoNODO)
             Next
             padreNODO.ExpandAll()
         Catch ex As Exception
@@ -74,8 +74,7 @@ Public Class ContRegCalidad_F_General
                         .ShowNewFolderButton = False
                         .RootFolder = Environment.SpecialFolder.Desktop
                         If .ShowDialog = Windows.Forms.DialogResult.OK Then
-                            ' A trailing backslash is appended here so the node path can be built
-                            ' by plain concatenation in TVHistMov_AfterSelect.
+                            ' A trailing backslash is appended to the selected folder here.
                             text_6.Text = .SelectedPath & "\"
                             CargarTreeview(text_6.Text)
                         End If
@@ -185,12 +184,12 @@ Public Class ContRegCalidad_F_General
     Private Sub TVHistMov_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TVHistMov.AfterSelect
         Try
             If Not IsNothing(TVHistMov.SelectedNode) Then
-                ' A typed folder may lack the trailing backslash. For example, "C:\Docs" and
-                ' "a.pdf" still give "C:\Docs\a.pdf".
-                If Strings.Right(text_6.Text, 1) = "\" Then
-                    lblruta.Tag = text_6.Text + e.Node.Text
+                ' Only file nodes give a path, built from the folder last loaded into the tree.
+                ' For example, "C:\Docs" and "a.pdf" give "C:\Docs\a.pdf".
+                If e.Node.Parent Is Nothing Then
+                    lblruta.Tag = ""
                 Else
-                    lblruta.Tag = text_6.Text & "\" + e.Node.Text
+                    lblruta.Tag = Path.Combine(rutaSELEC.FullName, e.Node.Text)
                 End If
             End If
         Catch ex As Exception
