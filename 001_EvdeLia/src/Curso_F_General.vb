@@ -12,20 +12,24 @@ Public Class Curso_F_General
 #Region "procedimientos de Btn Aceptar y Cancelar"
 
     Private Sub AbrirFormularioLLamadorBusqueda()
-        Dim f As New PREFormTabla.frmTabla
+        Dim f As PREFormTabla.frmTabla
         ' Creates the caller's class only to read its tipoFormulario; the open caller itself is
         ' found in OpenForms by NomFormularioLlamador.
         f = Activator.CreateInstance(Nothing, My.Application.Info.AssemblyName.ToString & "." & negocioGeneral.DameNombres(NomFormularioLlamador, NEGGeneral.General.tipNombre.porClase)).Unwrap
         ' This value picks the base type for the cast; any other value leaves abiertoDesdeBusqueda
         ' unset.
-        Select Case f.tipoFormulario
-            Case "normal"
-                CType(My.Application.OpenForms.Item(NomFormularioLlamador), PREFormFicha.FormFicha).abiertoDesdeBusqueda = True
-            Case "financiero"
-                CType(My.Application.OpenForms.Item(NomFormularioLlamador), PREFormFichaFinanciero.FormFichaFinanciero).abiertoDesdeBusqueda = True
-            Case "simple"
-                CType(My.Application.OpenForms.Item(NomFormularioLlamador), PREFormFichaSimple.FormFichaSimple).abiertoDesdeBusqueda = True
-        End Select
+        Try
+            Select Case f.tipoFormulario
+                Case "normal"
+                    CType(My.Application.OpenForms.Item(NomFormularioLlamador), PREFormFicha.FormFicha).abiertoDesdeBusqueda = True
+                Case "financiero"
+                    CType(My.Application.OpenForms.Item(NomFormularioLlamador), PREFormFichaFinanciero.FormFichaFinanciero).abiertoDesdeBusqueda = True
+                Case "simple"
+                    CType(My.Application.OpenForms.Item(NomFormularioLlamador), PREFormFichaSimple.FormFichaSimple).abiertoDesdeBusqueda = True
+            End Select
+        Finally
+            f.Dispose()
+        End Try
     End Sub
 
     Public Sub LanzarVentanaBusqueda(ByVal nombretabla As String, ByVal boton As KryptonButton)
