@@ -87,9 +87,11 @@ Partial Public Class DiarioCajaTPV
         txtTarjeta.Text = Tarjeta
         txtVale.Text = Vale
         txtVDevolucion.Text = Devolucion
+        txtTotal.Text = 0
+        txtCajaApertura.Text = 0
+        txtTotalVentas.Text = 0
 
-        ' With no rows, the totals above show 0, but txtTotal, txtCajaApertura and txtTotalVentas
-        ' keep the values from the previous load.
+        ' With no rows, all the totals show 0.
         If filaacum < 0 Then Exit Sub
 
         ' The cash in the till is the running CantidadCaja of the last row returned.
@@ -115,6 +117,10 @@ Partial Public Class DiarioCajaTPV
 
     Private Sub verTicket_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles verTicket.Click
         ' Manual movements are stored with idAlVenta -1. A missing cell converts to 0, not -1.
+        If GV.FocusedRowHandle < 0 Then
+            MsgBox("No ha seleccionado ningún movimiento.", MsgBoxStyle.Information, "ERROR AL MOSTRAR TICKET")
+            Exit Sub
+        End If
         Dim nidAlVent As Integer = GV.GetRowCellValue(GV.FocusedRowHandle, "idAlVenta")
 
         If nidAlVent = -1 Then
@@ -238,6 +244,11 @@ Partial Public Class DiarioCajaTPV
         If txtCierreSalida.Text = "" Then
             txtCierreSalida.Text = 300
             MsgBox("Por defecto se dejan 300")
+        End If
+
+        If Not IsNumeric(txtCierreSalida.Text) Then
+            MsgBox("El importe a dejar en caja no es válido.", MsgBoxStyle.Information, "CIERRE DE CAJA")
+            Exit Sub
         End If
 
         'Cogemos nuestro número de serie actualizando el último número de venta
