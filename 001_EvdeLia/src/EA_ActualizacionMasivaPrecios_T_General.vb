@@ -184,6 +184,8 @@ Public Class EA_ActualizacionMasivaPrecios_T_General
                     Else
                         PrecioActual = 0
                     End If
+                Else
+                    Continue For
                 End If
 
 
@@ -223,6 +225,7 @@ Public Class EA_ActualizacionMasivaPrecios_T_General
 
             Return dtTablaTPV
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Material_PrecioVenta", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return dtTablaTPV
         End Try
     End Function
@@ -270,16 +273,16 @@ Public Class EA_ActualizacionMasivaPrecios_T_General
                     Material_AumentarDisminuirPrecio()
                     CargarAdvancedGrid()
                     TxTaumento.Text = ""
-                    lblAD.Visible = False
                     RB_Estado(GB_Filtrar)
                     RB_Estado(GB_ADPrecio)
+                    lblAD.Visible = False
                 ElseIf RB_euro.Checked = True Then
                     Material_AumentarDisminuirPrecio()
                     CargarAdvancedGrid()
                     TxTaumento.Text = ""
-                    lblAD.Visible = False
                     RB_Estado(GB_Filtrar)
                     RB_Estado(GB_ADPrecio)
+                    lblAD.Visible = False
                 Else
                     MessageBox.Show(" Por Favor,debes seleccionar un opción para aumentar el Precio del material", " Comprobar Opción Precio", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
