@@ -128,30 +128,34 @@ Public Class EA_ConsultaStock_T_General
         'dtc tiene todas las tiendas
         Dim strDatos, strIP, strSEG, strNOM As String
         Dim dtunido As New DataTable
-        For i As Integer = 0 To dtc.Rows.Count - 1
-            strIP = dtc.Rows(i).Item(0)
-            strDatos = dtc.Rows(i).Item(1)
-            strSEG = dtc.Rows(i).Item(2)
-            strNOM = dtc.Rows(i).Item(3)
-            NGRemoto = New NEGFichas.Remoto(strIP, strDatos, strSEG)
-            ' Quotes in the store name are doubled so the name stays one SQL literal. The TIENDA
-            ' column tags each row with its store once all rows are merged.
-            dtRes = NGRemoto.EjecutarSelect("SELECT '" & Replace(strNOM, "'", "''") & "' AS TIENDA, Material.Descripcion, Almacen.NomAlmacen, Almacen.Descripcion AS desAlmacen, MatAlmacen.Stock" & _
-            " FROM MatAlmacen LEFT OUTER JOIN" & _
-            " Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen LEFT OUTER JOIN" & _
-            " Material ON MatAlmacen.idMaterial = Material.idMaterial" & _
-            " WHERE MatAlmacen.idMaterial=" & txtmat_0.Text, NEGGeneral.General.tipoAcceso.Normal)
-            ' The first store's result sets the merged table's columns. Every store must return
-            ' the same columns or ImportRow will not line up. With no stores, dtunido stays an
-            ' empty table with no columns.
-            If i = 0 Then
-                dtunido = dtRes.Clone 'para copiar la estructura de dtResul
-            End If
-            For Each dtr As DataRow In dtRes.Rows
-                dtunido.ImportRow(dtr)
+        Try
+            For i As Integer = 0 To dtc.Rows.Count - 1
+                strIP = dtc.Rows(i).Item(0)
+                strDatos = dtc.Rows(i).Item(1)
+                strSEG = dtc.Rows(i).Item(2)
+                strNOM = dtc.Rows(i).Item(3)
+                NGRemoto = New NEGFichas.Remoto(strIP, strDatos, strSEG)
+                ' Quotes in the store name are doubled so the name stays one SQL literal. The TIENDA
+                ' column tags each row with its store once all rows are merged.
+                dtRes = NGRemoto.EjecutarSelect("SELECT '" & Replace(strNOM, "'", "''") & "' AS TIENDA, Material.Descripcion, Almacen.NomAlmacen, Almacen.Descripcion AS desAlmacen, MatAlmacen.Stock" & _
+                " FROM MatAlmacen LEFT OUTER JOIN" & _
+                " Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen LEFT OUTER JOIN" & _
+                " Material ON MatAlmacen.idMaterial = Material.idMaterial" & _
+                " WHERE MatAlmacen.idMaterial=" & txtmat_0.Text, NEGGeneral.General.tipoAcceso.Normal)
+                ' The first store's result sets the merged table's columns. Every store must return
+                ' the same columns or ImportRow will not line up. With no stores, dtunido stays an
+                ' empty table with no columns.
+                If i = 0 Then
+                    dtunido = dtRes.Clone 'para copiar la estructura de dtResul
+                End If
+                For Each dtr As DataRow In dtRes.Rows
+                    dtunido.ImportRow(dtr)
+                Next
             Next
-        Next
-        dtRes.Columns.Clear()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "cargarGridMat", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+        If dtRes IsNot Nothing Then dtRes.Columns.Clear()
         ' Columns are cleared so the view builds them from the new table instead of keeping the
         ' previous result's.
         GV.Columns.Clear()
@@ -178,33 +182,37 @@ Public Class EA_ConsultaStock_T_General
             'dtc tiene todas las tiendas
             Dim strDatos, strIP, strSEG, strNOM As String
             Dim dtunido As New DataTable
-            For i As Integer = 0 To dtc.Rows.Count - 1
-                strIP = dtc.Rows(i).Item(0)
-                strDatos = dtc.Rows(i).Item(1)
-                strSEG = dtc.Rows(i).Item(2)
-                strNOM = dtc.Rows(i).Item(3)
-                NGRemoto = New NEGFichas.Remoto(strIP, strDatos, strSEG)
-                dtRes = NGRemoto.EjecutarSelect("SELECT '" & Replace(strNOM, "'", "''") & "' AS TIENDA, Material.Descripcion, Almacen.NomAlmacen, Almacen.Descripcion AS desAlmacen, MatAlmacen.Stock" & _
-                " FROM MatAlmacen LEFT OUTER JOIN" & _
-                " Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen LEFT OUTER JOIN" & _
-                " Material ON MatAlmacen.idMaterial = Material.idMaterial ", NEGGeneral.General.tipoAcceso.Normal)
-                If i = 0 Then
-                    dtunido = dtRes.Clone 'para copiar la estructura de dtResul
-                End If
-                For Each dtr As DataRow In dtRes.Rows
-                    dtunido.ImportRow(dtr)
+            Try
+                For i As Integer = 0 To dtc.Rows.Count - 1
+                    strIP = dtc.Rows(i).Item(0)
+                    strDatos = dtc.Rows(i).Item(1)
+                    strSEG = dtc.Rows(i).Item(2)
+                    strNOM = dtc.Rows(i).Item(3)
+                    NGRemoto = New NEGFichas.Remoto(strIP, strDatos, strSEG)
+                    dtRes = NGRemoto.EjecutarSelect("SELECT '" & Replace(strNOM, "'", "''") & "' AS TIENDA, Material.Descripcion, Almacen.NomAlmacen, Almacen.Descripcion AS desAlmacen, MatAlmacen.Stock" & _
+                    " FROM MatAlmacen LEFT OUTER JOIN" & _
+                    " Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen LEFT OUTER JOIN" & _
+                    " Material ON MatAlmacen.idMaterial = Material.idMaterial ", NEGGeneral.General.tipoAcceso.Normal)
+                    If i = 0 Then
+                        dtunido = dtRes.Clone 'para copiar la estructura de dtResul
+                    End If
+                    For Each dtr As DataRow In dtRes.Rows
+                        dtunido.ImportRow(dtr)
+                    Next
+                    ' The imported rows are already in dtunido, so clearing dtRes loses nothing.
+                    dtRes.Columns.Clear()
                 Next
-                ' The imported rows are already in dtunido, so clearing dtRes loses nothing.
-                dtRes.Columns.Clear()
-            Next
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "chkTodo_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End Try
             GC.DataSource = ""
             GV.Columns.Clear()
             GC.DataSource = dtunido
             '4- rellenar el grid con dtunido.
         Else
-            GBConexion.Enabled = True
+            GBConexion.Enabled = Not BtnDesconectar.Visible
             GBFiltro.Enabled = True
-            GBFiltro_Mat.Enabled = True
+            GBFiltro_Mat.Enabled = Not BtnDesconectar.Visible
             GV.Columns.Clear()
             GC.DataSource = ""
         End If
