@@ -244,6 +244,7 @@ Public Class EA_ControlStockSeguridad_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CrearPedCompra", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
 
 
@@ -299,9 +300,9 @@ Public Class EA_ControlStockSeguridad_T_General
                     ' branch, so both query shapes must keep the price first.
                     Total_sDto = CDbl(dt.Rows(0)(0)) * dtFilasSeleccionadas.Rows(n)("Cantidad a Pedir")
 
-                    ' Takes PrecioCosteMaterial off the line total once; it is not multiplied by
-                    ' the quantity.
-                    NetoParaCalcular = Total_sDto - PrecioCosteMaterial
+                    ' Takes PrecioCosteMaterial off the line total once per unit ordered, so it
+                    ' is multiplied by the quantity.
+                    NetoParaCalcular = Total_sDto - PrecioCosteMaterial * CDbl(dtFilasSeleccionadas.Rows(n)("Cantidad a Pedir"))
 
                     NGSQL.EjecutarSQL("INSERT INTO PedCompraLinea VALUES( " & idPedCompraLinea & "," & _
                                       "" & idPedCompra & ",0," & _
@@ -387,7 +388,7 @@ Public Class EA_ControlStockSeguridad_T_General
 
                     ' The UPDATE below formats TotalPedido again to two decimals before storing
                     ' it.
-                    TotalPedido = Format(BaseImponible + IvaEuros - DescProPagoEur + RecargEquivEur + RecargFinanEur, "#.##0,00")
+                    TotalPedido = Format(BaseImponible + IvaEuros + RecargEquivEur + RecargFinanEur, "#.##0,00")
 
                     NGSQL.EjecutarSQL("UPDATE PedCompra SET " & _
                                       "  SubTotal= " & NGFicha.FormatoSql(FormatNumber(Total, 2, , , TriState.True)) & ", " & _
