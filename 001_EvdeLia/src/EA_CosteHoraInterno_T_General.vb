@@ -127,7 +127,7 @@ Public Class EA_CosteHoraInterno_T_General
         If txtFormula_2.Text = "" Then
             txtFormula_2.Text = 0
         End If
-        If txtFormula_3.Text = "" Then
+        If txtFormula_3.Text = "" Or txtFormula_3.Text = "0" Then
             txtFormula_3.Text = 1
         End If
         If txtFormula_4.Text = "" Then
@@ -136,7 +136,7 @@ Public Class EA_CosteHoraInterno_T_General
 
         ' Internal cost per hour = (wages + social security + overheads) / (workers * yearly
         ' hours). For example, (30000 + 9000 + 12000) / (3 * 1756) = 51000 / 5268 ≈ 9.68. The
-        ' fallbacks of 1 worker and 1756 hours only apply when those boxes are empty.
+        ' fallback of 1 worker applies when that box is empty or 0, and 1756 hours when empty.
         txtFormula_5.Text = (CDec(txtFormula_0.Text) + CDec(txtFormula_1.Text) + CDec(txtFormula_2.Text)) / (CDec(txtFormula_3.Text) * CDec(txtFormula_4.Text))
 
     End Sub
@@ -146,8 +146,11 @@ Public Class EA_CosteHoraInterno_T_General
         txtFormula_2.LostFocus, txtFormula_3.LostFocus, txtFormula_4.LostFocus
 
         ' This repeats the formula when any of the five inputs loses focus, and rounds the result
-        ' to two decimals. It needs all five boxes to hold numbers, and only the Buscar click
-        ' fills empty ones first.
+        ' to two decimals. It does nothing while any box is empty, and only the Buscar click
+        ' fills empty ones.
+        If txtFormula_0.Text = "" Or txtFormula_1.Text = "" Or txtFormula_2.Text = "" Or txtFormula_3.Text = "" Or txtFormula_4.Text = "" Then
+            Exit Sub
+        End If
         txtFormula_5.Text = Format((CDec(txtFormula_0.Text) + CDec(txtFormula_1.Text) + CDec(txtFormula_2.Text)) / (CDec(txtFormula_3.Text) * CDec(txtFormula_4.Text)), "0.00")
     End Sub
 
@@ -178,9 +181,13 @@ Public Class EA_CosteHoraInterno_T_General
 
     Private Sub BtnNewGastoOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNewGastoOK.Click
         ' The period is looked up by the combo's text, which must match one TipPeriodo
-        ' description. With no match, Rows(0) raises an exception.
+        ' description. With no match, nothing is saved.
         Dim DT As DataTable = NGSQL.EjecutarSelect("SELECT idTipPeriodo FROM TipPeriodo WHERE desTipPeriodo='" + Replace(cmbGastoAdd_5.Text, "'", "''") + "'", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
         Dim idTipPeriodo As Integer
+
+        If DT.Rows.Count = 0 Then
+            Exit Sub
+        End If
 
         idTipPeriodo = DT.Rows(0).Item(0)
 
@@ -351,6 +358,9 @@ Public Class EA_CosteHoraInterno_T_General
     End Sub
 
     Private Sub BtnModGasto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnModGasto.Click, Btn_PartesMod.Click
+        If CStr(GV.GetRowCellValue(GV.FocusedRowHandle, "idGastosGenerales")) = "" Then
+            Exit Sub
+        End If
         JTab.TabPages.Item(2).TabVisible = False
         JTab.TabPages.Item(0).TabVisible = False
         JTab.TabPages.Item(1).TabVisible = True
@@ -391,6 +401,9 @@ Public Class EA_CosteHoraInterno_T_General
     ''' </summary>
     Private Sub BtnDelGasto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelGasto.Click, Btn_PartesDel.Click
         Dim idGasto As String = CStr(GV.GetRowCellValue(GV.FocusedRowHandle, "idGastosGenerales"))
+        If idGasto = "" Then
+            Exit Sub
+        End If
 
         NGSQL.EjecutarSQL("DELETE FROM GastosGenerales " & _
                           "WHERE idGastosGenerales=" + idGasto, NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
@@ -452,11 +465,12 @@ Public Class EA_CosteHoraInterno_T_General
 
         ' A contract is counted when it overlaps the filter range. For a March filter, a contract
         ' from January to 15 March counts, January to 28 February does not, and one starting 10
-        ' March counts whatever its end. FecInicio and FecFin must hold dates, because CDate of
-        ' DBNull raises InvalidCastException.
+        ' March counts whatever its end. A row with no FecInicio has no contract and is skipped,
+        ' and a contract with no FecFin is open-ended.
         For i As Integer = 0 To DTTrDit.Rows.Count - 1
+            If IsDBNull(DTTrDit.Rows(i)("FecInicio")) Then Continue For
             dte_FecInicio = CDate(DTTrDit.Rows(i)("FecInicio"))
-            dte_FecFin = CDate(DTTrDit.Rows(i)("FecFin"))
+            If IsDBNull(DTTrDit.Rows(i)("FecFin")) Then dte_FecFin = Date.MaxValue Else dte_FecFin = CDate(DTTrDit.Rows(i)("FecFin"))
 
             'Buscar comienzo finales
             'cuando el inicio del contrato es menor que la fecha de inicio del filtro
@@ -497,13 +511,12 @@ Public Class EA_CosteHoraInterno_T_General
     Private Function calculoSalario(ByVal idPer As Integer, ByVal FI As Date, ByVal FF As Date)
         Dim dt_Nominas As DataTable
         Dim suma_Nomina As Double
-        Dim mes_inicio As Integer = FI.Month
-        Dim mes_fin As Integer = FF.Month
+        Dim mes_inicio As Integer = FI.Year * 12 + FI.Month
+        Dim mes_fin As Integer = FF.Year * 12 + FF.Month
 
-        ' Payslips are matched only by the month of FechaInicio, so every year with those months
-        ' is added. If the range crosses the new year, for example November to February, BETWEEN
-        ' 11 AND 2 matches nothing.
-        dt_Nominas = NGSQL.EjecutarSelect("SELECT * FROM PerNominas WHERE idPersonal=" + CStr(idPer) + " AND MONTH(FechaInicio) between '" + CStr(mes_inicio) + "' and '" + CStr(mes_fin) + "'", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
+        ' Payslips are matched by the year and month of FechaInicio, counted as Year * 12 + Month,
+        ' so only the months of the range are added, even when it crosses the new year.
+        dt_Nominas = NGSQL.EjecutarSelect("SELECT * FROM PerNominas WHERE idPersonal=" + CStr(idPer) + " AND YEAR(FechaInicio) * 12 + MONTH(FechaInicio) between '" + CStr(mes_inicio) + "' and '" + CStr(mes_fin) + "'", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
 
         If dt_Nominas.Rows.Count < 1 Then
             suma_Nomina = 0
@@ -523,10 +536,10 @@ Public Class EA_CosteHoraInterno_T_General
     Private Function calculoSegSocial(ByVal idPer As Integer, ByVal FI As Date, ByVal FF As Date)
         Dim dt_Nominas As DataTable
         Dim suma_Nomina As Double
-        Dim mes_inicio As Integer = FI.Month
-        Dim mes_fin As Integer = FF.Month
+        Dim mes_inicio As Integer = FI.Year * 12 + FI.Month
+        Dim mes_fin As Integer = FF.Year * 12 + FF.Month
 
-        dt_Nominas = NGSQL.EjecutarSelect("SELECT * FROM PerNominas WHERE idPersonal=" + CStr(idPer) + " AND MONTH(FechaInicio) between '" + CStr(mes_inicio) + "' and '" + CStr(mes_fin) + "'", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
+        dt_Nominas = NGSQL.EjecutarSelect("SELECT * FROM PerNominas WHERE idPersonal=" + CStr(idPer) + " AND YEAR(FechaInicio) * 12 + MONTH(FechaInicio) between '" + CStr(mes_inicio) + "' and '" + CStr(mes_fin) + "'", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
 
         If dt_Nominas.Rows.Count < 1 Then
             suma_Nomina = 0
