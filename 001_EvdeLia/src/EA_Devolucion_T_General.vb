@@ -26,7 +26,11 @@ Public Class EA_Devolucion_T_General
         ' The client code is read from cliente_0 straight after the search window opens, so it
         ' must already hold the chosen code here. Until this runs, idCliente keeps its default of
         ' 0.
-        idCliente = cliente_0.Text
+        If cliente_0.Text.Trim() = "" Then
+            idCliente = 0
+        Else
+            idCliente = cliente_0.Text
+        End If
     End Sub
 
     Private Sub EA_PedVenta_T_General_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
