@@ -153,12 +153,13 @@ Public Class EA_RglStock_T_General
         For i As Integer = 0 To E_AlmacenMaterial.Rows.Count - 1
             Dim IAlmacenMaterial As Integer
             IAlmacenMaterial = E_AlmacenMaterial.Rows(i).Item("idMaterial")
-            ' Re-read on every pass so each new id sees the row inserted just before it. Needs at
-            ' least one MatAlmacen row, or Rows(0) raises an exception.
+            ' Re-read on every pass so each new id sees the row inserted just before it. With no
+            ' MatAlmacen row yet, numbering starts at 1.
             Dim Max As DataTable = NGFicha.EjecutarSelect("select * from matalmacen order by idmatalmacen desc", NEGGeneral.General.tipoAcceso.Lectura)
             ' Next id is the highest existing one plus one; with a highest of 57, two missing
             ' materials get 58 and 59.
-            Dim SMax0 As Integer = (Max.Rows(0).Item("idmatalmacen") + 1)
+            Dim SMax0 As Integer = 1
+            If Max.Rows.Count > 0 Then SMax0 = (Max.Rows(0).Item("idmatalmacen") + 1)
             ' Every created record goes to warehouse 1 with zero stock.
             NGFicha.EjecutarSQL("INSERT INTO MatAlmacen (IDMATAlmacen, IDMATERIAL, IDALMACEN, STOCK) VALUES(" & SMax0 & ", " & IAlmacenMaterial & ", 1, 0)", NEGGeneral.General.tipoAcceso.Lectura)
         Next
