@@ -23,16 +23,16 @@ Partial Public Class EA_Tarifa_T_General
                         If TipMApliId.Text <> "" Then
                             If FamApliId.Text <> "" Then
                                 If SubFApliId.Text <> "" Then
-                                    CargarTarifasActivas(ProvApliId.Text, AlmApliId.Text, MatApliId.Text, MatApliId.Text, FamApliId.Text, SubFApliId.Text, "TARIFA_TOTAL_C")
+                                    CargarTarifasActivas(ProvApliId.Text, AlmApliId.Text, MatApliId.Text, TipMApliId.Text, FamApliId.Text, SubFApliId.Text, "TARIFA_TOTAL_C")
                                 Else
                                     If SubFApliId.Text = "" Then
-                                        CargarTarifasActivas(ProvApliId.Text, AlmApliId.Text, MatApliId.Text, MatApliId.Text, FamApliId.Text, 0, "TARIFA_TOTAL_B")
+                                        CargarTarifasActivas(ProvApliId.Text, AlmApliId.Text, MatApliId.Text, TipMApliId.Text, FamApliId.Text, 0, "TARIFA_TOTAL_B")
                                     End If
                                 End If
                             Else
                                 If FamApliId.Text = "" Then
                                     If SubFApliId.Text <> "" Then
-                                        CargarTarifasActivas(ProvApliId.Text, AlmApliId.Text, MatApliId.Text, MatApliId.Text, 0, SubFApliId.Text, "TARIFATOTAL_SINMTRFAMILIA")
+                                        CargarTarifasActivas(ProvApliId.Text, AlmApliId.Text, MatApliId.Text, TipMApliId.Text, 0, SubFApliId.Text, "TARIFATOTAL_SINMTRFAMILIA")
                                     Else
                                         If SubFApliId.Text = "" Then
                                             CargarTarifasActivas(ProvApliId.Text, AlmApliId.Text, MatApliId.Text, TipMApliId.Text, 0, 0, "TARIFA_TOTAL_A")
@@ -118,10 +118,10 @@ Partial Public Class EA_Tarifa_T_General
                             If TipMApliId.Text <> "" Then
                                 If FamApliId.Text <> "" Then
                                     If SubFApliId.Text <> "" Then
-                                        CargarTarifasActivas(ProvApliId.Text, 0, MatApliId.Text, MatApliId.Text, FamApliId.Text, SubFApliId.Text, "TARIFA_FAMILIA_A")
+                                        CargarTarifasActivas(ProvApliId.Text, 0, MatApliId.Text, TipMApliId.Text, FamApliId.Text, SubFApliId.Text, "TARIFA_FAMILIA_A")
                                     Else
                                         If SubFApliId.Text = "" Then
-                                            CargarTarifasActivas(ProvApliId.Text, 0, MatApliId.Text, MatApliId.Text, FamApliId.Text, 0, "TARIFA_FAMILIA_B")
+                                            CargarTarifasActivas(ProvApliId.Text, 0, MatApliId.Text, TipMApliId.Text, FamApliId.Text, 0, "TARIFA_FAMILIA_B")
                                         End If
                                     End If
                                 Else
