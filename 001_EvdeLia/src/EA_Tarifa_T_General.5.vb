@@ -116,8 +116,8 @@ Partial Public Class EA_Tarifa_T_General
             TDBGrid.Splits.Item(0).DisplayColumns("Tipo").Visible = False
             TDBGrid.Splits.Item(0).DisplayColumns("Cambiar A").ButtonText = False
 
-            TDBGrid.Columns("Descuento Nuevo").Text = TDBGrid.Columns("Descuento").Text
-            TDBGrid.Columns("Precio Nuevo").Text = TDBGrid.Columns("Precio").Text
+            TDBGrid.Item(f, "Descuento Nuevo") = TDBGrid.Item(f, "Descuento")
+            TDBGrid.Item(f, "Precio Nuevo") = TDBGrid.Item(f, "Precio")
 
         Next
     End Sub
@@ -166,7 +166,7 @@ Partial Public Class EA_Tarifa_T_General
         Dim FRM As PREMessagePersonal.FrmMessagePersonal
         Dim Columna As String
 
-        Columna = TDBGrid.Columns(TDBGrid.Col - 1).Caption
+        Columna = TDBGrid.Columns(TDBGrid.Col).Caption
 
         Select Case Columna
 
@@ -281,11 +281,11 @@ Partial Public Class EA_Tarifa_T_General
                         ' discount from the DescuentoProveedor box.
                         If dtFilasSeleccionadas.Rows(fila).Item("OPCION") = "RBTNPROVEEDOR" Then
 
-                            UpdateTarLinea_Sql(-1, _
+                            UpdateTarLinea_Sql(CInt(dtFilasSeleccionadas.Rows(fila).Item("COD")), _
                                                CStr(dtFilasSeleccionadas.Rows(fila).Item("CAMBIAR A")), _
                                                PrecioNuevo, _
                                                DescuentoNuevo, _
-                                               CInt(dtFilasSeleccionadas.Rows(fila).Item("COD")), _
+                                               -1, _
                                                dtFilasSeleccionadas.Rows(fila).Item("IDPROVEEDOR"), _
                                                dtFilasSeleccionadas.Rows(fila).Item("OPCION"), _
                                                dtFilasSeleccionadas.Rows(fila).Item("Precio Nuevo"), _
