@@ -27,7 +27,7 @@ Partial Public Class EA_Tarifa_T_General
                         If ComprobarRlMatProv(Dt.Rows(i)("IDMATERIAL"), CInt(ProGenId.Text)) = True Then
                             Dt1 = EnlazarPrecio("PROVEEDOR", Dt.Rows(i)("IDMATERIAL"), CInt(ProGenId.Text))
                             If Dt1.Rows(0)("PRECIO").ToString <> "" Then
-                                If Dt1.Rows(0)("DESCUENTO").ToString <> "" Or CDbl(Dt1.Rows(0)("DESCUENTO").ToString) <> 0 Then
+                                If Dt1.Rows(0)("DESCUENTO").ToString = "" Then Dt1.Rows(0)("DESCUENTO") = 0
                                     ' The supplier price less its discount, e.g. 200 with a
                                     ' discount of 10 gives 200 * 90 / 100 = 180. An increment of 5
                                     ' then gives 189.
@@ -41,7 +41,6 @@ Partial Public Class EA_Tarifa_T_General
                                     ' increment, the increment and the discount, so each line
                                     ' keeps the figures it was worked out from.
                                     InsertTarLineas_Sql(idTarifa, Dt.Rows(i)("IDMATERIAL"), Dt.Rows(i)("DESCRIPCION"), Precio, 0, -1, CInt(ProGenId.Text), OpcionRB.ToUpper, Dt1.Rows(0)(Column), CDbl(TxTincremento.Text), CDbl(Dt1.Rows(0)("DESCUENTO")))
-                                End If
                             End If
                         Else
                             If ComprobarRlMatProv(Dt.Rows(i)("IDMATERIAL"), CInt(ProGenId.Text)) = False Then
@@ -207,11 +206,13 @@ Partial Public Class EA_Tarifa_T_General
                 If ComprobarRlMatProv(DtMaterial.Rows(i)("IDMATERIAL"), CInt(ProvApliId.Text)) = True Then
                     DtMaterialPrecio = EnlazarPrecio("PROVEEDOR", DtMaterial.Rows(i)("IDMATERIAL"), CInt(ProvApliId.Text))
                     If DtMaterialPrecio.Rows(0)("PRECIO").ToString <> "" Then
-                        If DtMaterialPrecio.Rows(0)("DESCUENTO").ToString <> "" Or CDbl(DtMaterialPrecio.Rows(0)("DESCUENTO").ToString) > 0 Then
+                        If DtMaterialPrecio.Rows(0)("DESCUENTO").ToString <> "" AndAlso CDbl(DtMaterialPrecio.Rows(0)("DESCUENTO").ToString) > 0 Then
                             PrecioProv = DtMaterialPrecio.Rows(0)("PRECIO") * ((100 - DtMaterialPrecio.Rows(0)("DESCUENTO")) / 100)
                         Else
                             PrecioProv = DtMaterialPrecio.Rows(0)("PRECIO")
                         End If
+                    Else
+                        PrecioProv = 0
                     End If
                     If Precio.ToString <> "" Then
                         Precio = PrecioProv + PrecioProv * TxTincremento.Text / 100
@@ -222,7 +223,7 @@ Partial Public Class EA_Tarifa_T_General
                     ' inserted for them.
                     If DtMaterial.Rows(i)("DESCRIPCION") Is DBNull.Value = False Then
 
-                        InsertTarLineas_Sql(idTarifa, DtMaterial.Rows(i)("IDMATERIAL"), DtMaterial.Rows(i)("DESCRIPCION"), Precio, 0, -1, CInt(ProvApliId.Text), TxTopcion.Text.ToUpper, PrecioProv, CDbl(TxTincremento.Text), DtMaterialPrecio.Rows(0)("DESCUENTO"))
+                        InsertTarLineas_Sql(idTarifa, DtMaterial.Rows(i)("IDMATERIAL"), DtMaterial.Rows(i)("DESCRIPCION"), Precio, 0, -1, CInt(ProvApliId.Text), TxTopcion.Text.ToUpper, PrecioProv, CDbl(TxTincremento.Text), If(DtMaterialPrecio.Rows(0)("DESCUENTO").ToString <> "", DtMaterialPrecio.Rows(0)("DESCUENTO"), 0))
                     End If
 
                 Else
