@@ -809,7 +809,7 @@ Partial Class EA_Tarifa_T_General
         Me.AlmApliNom.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.AlmApliNom.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.AlmApliNom.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AlmApliNom.CbBuscarEntidad = "cliente"
+        Me.AlmApliNom.CbBuscarEntidad = "almacen"
         Me.AlmApliNom.CbBuscarPosicion = 2
         Me.AlmApliNom.CbDecimals = CType(2, Byte)
         Me.AlmApliNom.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
@@ -906,7 +906,7 @@ Partial Class EA_Tarifa_T_General
         Me.ProvApliId.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.ProvApliId.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ProvApliId.CbBuscarEntidad = "proveedor"
-        Me.ProvApliId.CbBuscarPosicion = 2
+        Me.ProvApliId.CbBuscarPosicion = 1
         Me.ProvApliId.CbDecimals = CType(2, Byte)
         Me.ProvApliId.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.ProvApliId.CbEsRequerido = False
