@@ -17,6 +17,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
     ''' settings. MatAlmacen_Update reopens the one it needs before writing.
     ''' </summary>
     Dim NGRemotoDestino As NEGFichas.Remoto
+    Dim ErrorEnTraspaso As Boolean
 
 
 #End Region
@@ -212,26 +213,26 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
                         ' MatAnexo columns. Replace turns a decimal comma from the current culture
                         ' into a SQL point, so 12,5 becomes 12.5. If GenerarCaracteristicas or Iva
                         ' are Boolean, CInt gives -1 for True.
-                        NGRemotoDestino.EjecutarSQL("INSERT INTO MatAnexo VALUES ( " & dt_MaterialOrigen.Rows(0).Item("idMatAnexo") & "," & " " & dt_MaterialOrigen.Rows(0).Item("idMaterial") & "," & " " & dt_MaterialOrigen.Rows(0).Item("idMtrTipo") & "," & " " & dt_MaterialOrigen.Rows(0).Item("idMtrFamilia") & "," & " " & dt_MaterialOrigen.Rows(0).Item("idTipUniMedInt") & _
-                                 "," & " " & dt_MaterialOrigen.Rows(0).Item("idTipUniMedCom") & _
-                                 "," & " " & dt_MaterialOrigen.Rows(0).Item("idTipUniMedVen") & _
-                                 "," & " " & Replace(dt_MaterialOrigen.Rows(0).Item("StockActual"), ",", ".") & _
-                                 "," & " " & dt_MaterialOrigen.Rows(0).Item("PesoBruto").ToString & _
-                                 "," & " " & dt_MaterialOrigen.Rows(0).Item("PesoNeto").ToString & _
-                                 "," & " " & Replace(dt_MaterialOrigen.Rows(0).Item("PrecioVenta"), ",", ".") & _
-                                 "," & " " & dt_MaterialOrigen.Rows(0).Item("idTipIva") & _
-                                 "," & "'" & TextoSQL(dt_MaterialOrigen.Rows(0).Item("CuentaContableVenta")) & _
-                                 "'," & " " & Replace(dt_MaterialOrigen.Rows(0).Item("PrecMedComp"), ",", ".") & _
-                                 "," & " " & dt_MaterialOrigen.Rows(0).Item("idProveedor") & _
-                                 "," & " " & Replace(dt_MaterialOrigen.Rows(0).Item("PrecUltComp"), ",", ".") & _
-                                 "," & "'" & dt_MaterialOrigen.Rows(0).Item("FechaUltComp").ToString & _
-                                 "'," & "'" & TextoSQL(dt_MaterialOrigen.Rows(0).Item("CuentaContableComp")) & _
-                                 "'," & " " & dt_MaterialOrigen.Rows(0).Item("idSubFamilia") & _
-                                 "," & "'" & TextoSQL(dt_MaterialOrigen.Rows(0).Item("Observaciones")) & _
-                                 "'," & " " & Replace(dt_MaterialOrigen.Rows(0).Item("PrecioVentaIva"), ",", ".") & _
-                                 "," & " " & Replace(dt_MaterialOrigen.Rows(0).Item("PrecioCoste"), ",", ".") & _
-                                 "," & " " & CInt(dt_MaterialOrigen.Rows(0).Item("GenerarCaracteristicas")) & _
-                                 "," & " " & CInt(dt_MaterialOrigen.Rows(0).Item("Iva")) & ")")
+                        NGRemotoDestino.EjecutarSQL("INSERT INTO MatAnexo VALUES ( " & dt_MaterialOrigen.Rows(i).Item("idMatAnexo") & "," & " " & dt_MaterialOrigen.Rows(i).Item("idMaterial") & "," & " " & dt_MaterialOrigen.Rows(i).Item("idMtrTipo") & "," & " " & dt_MaterialOrigen.Rows(i).Item("idMtrFamilia") & "," & " " & dt_MaterialOrigen.Rows(i).Item("idTipUniMedInt") & _
+                                 "," & " " & dt_MaterialOrigen.Rows(i).Item("idTipUniMedCom") & _
+                                 "," & " " & dt_MaterialOrigen.Rows(i).Item("idTipUniMedVen") & _
+                                 "," & " " & Replace(dt_MaterialOrigen.Rows(i).Item("StockActual"), ",", ".") & _
+                                 "," & " " & Replace(dt_MaterialOrigen.Rows(i).Item("PesoBruto").ToString, ",", ".") & _
+                                 "," & " " & Replace(dt_MaterialOrigen.Rows(i).Item("PesoNeto").ToString, ",", ".") & _
+                                 "," & " " & Replace(dt_MaterialOrigen.Rows(i).Item("PrecioVenta"), ",", ".") & _
+                                 "," & " " & dt_MaterialOrigen.Rows(i).Item("idTipIva") & _
+                                 "," & "'" & TextoSQL(dt_MaterialOrigen.Rows(i).Item("CuentaContableVenta")) & _
+                                 "'," & " " & Replace(dt_MaterialOrigen.Rows(i).Item("PrecMedComp"), ",", ".") & _
+                                 "," & " " & dt_MaterialOrigen.Rows(i).Item("idProveedor") & _
+                                 "," & " " & Replace(dt_MaterialOrigen.Rows(i).Item("PrecUltComp"), ",", ".") & _
+                                 "," & "'" & dt_MaterialOrigen.Rows(i).Item("FechaUltComp").ToString & _
+                                 "'," & "'" & TextoSQL(dt_MaterialOrigen.Rows(i).Item("CuentaContableComp")) & _
+                                 "'," & " " & dt_MaterialOrigen.Rows(i).Item("idSubFamilia") & _
+                                 "," & "'" & TextoSQL(dt_MaterialOrigen.Rows(i).Item("Observaciones")) & _
+                                 "'," & " " & Replace(dt_MaterialOrigen.Rows(i).Item("PrecioVentaIva"), ",", ".") & _
+                                 "," & " " & Replace(dt_MaterialOrigen.Rows(i).Item("PrecioCoste"), ",", ".") & _
+                                 "," & " " & CInt(dt_MaterialOrigen.Rows(i).Item("GenerarCaracteristicas")) & _
+                                 "," & " " & CInt(dt_MaterialOrigen.Rows(i).Item("Iva")) & ")")
 
                     Next
 
@@ -300,7 +301,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 
 #Region "EjecutarTraspaso"
     ''' <summary>
-    ''' Returns False on any error as well, which sends the caller down the insert path.
+    ''' Any error is passed on to the caller.
     ''' </summary>
     Private Function ComprobarAlmacenMaterial(ByVal pidAlmacen As Integer, ByVal pidMaterial As Integer) As Boolean
         Dim dt_Reso As New DataTable
@@ -316,7 +317,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
                 Return False
             End If
         Catch ex As Exception
-            Return False
+            Throw
         End Try
     End Function
     ''' <summary>
@@ -339,6 +340,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
                                                 " VALUES( " & idMaxIDMatAlmacen & ", " & pidMaterial & ", " & pidAlmacen & ",0,0,0,0,0,0,0, " & Replace(pStock, ",", ".") & ")")
         Catch ex As Exception
             MessageBox.Show(ex.Message, "MatAlmacen_Insert", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -350,10 +352,10 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
     ''' <remarks></remarks>
     Private Sub MatAlmacen_Update(ByVal pidMatAlmacen As Integer, ByVal pStockActualizado As Double, ByVal pOrigenoDestino As String, Optional ByVal idAlmacen As Integer = 0)
         ' idAlmacen, not pOrigenoDestino, picks the statement. With 0 it runs on NGRemotoOrigen
-        ' and sets Stock to the given value. With a value above 0 it runs on NGRemotoDestino and
+        ' and subtracts the value from Stock. With a value above 0 it runs on NGRemotoDestino and
         ' adds the value. With a negative value nothing runs. pOrigenoDestino only chooses which
         ' connection is reopened from its combo first. Example: origin has 10 and 3 are passed, so
-        ' the origin is set to 7; a destination holding 4 becomes 4 + 3 = 7.
+        ' the origin becomes 10 - 3 = 7; a destination holding 4 becomes 4 + 3 = 7.
         Try
             Select Case pOrigenoDestino.ToUpper
                 Case "ORIGEN"
@@ -364,7 +366,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
             'Si es origen restar , sino sumar.
             If idAlmacen = 0 Then
                 NGRemotoOrigen.EjecutarSQL(" UPDATE    MatAlmacen" & _
-                                              " SET        Stock = " & Replace(pStockActualizado, ",", ".") & " " & _
+                                              " SET        Stock = Stock - " & Replace(pStockActualizado, ",", ".") & " " & _
                                               " WHERE        (IDMATALMACEN =" & pidMatAlmacen & " )")
             Else
                 If idAlmacen > 0 Then
@@ -376,6 +378,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "MatAlmacen_Update", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 
@@ -404,6 +407,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
         Dim i As Integer
         Dim StockOrigen As Double
         Try
+            ErrorEnTraspaso = False
             For i = 0 To dtFilasSeleccionadas.Rows.Count - 1
                 StockOrigen = 0
                 ConfirmarExistenciaMaterial(CInt(dtFilasSeleccionadas.Rows(i).Item("idMaterial")), cmbDestinos.SelectedItem(5), _
@@ -413,8 +417,8 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
                                                                                                   cmbOrigen.SelectedItem(3).ToString, _
                                                                                                   cmbOrigen.SelectedItem(4).ToString)
 
-                ' When Stock Disponible is DBNull, StockOrigen stays 0, and the origin row is
-                ' later set to 0 rather than reduced.
+                ' When Stock Disponible is DBNull, StockOrigen stays 0. The origin row is later
+                ' reduced in the database by Stock a Pasar.
                 If Not dtFilasSeleccionadas.Rows(i).Item("Stock Disponible") Is System.DBNull.Value Then
                     StockOrigen = CDbl(dtFilasSeleccionadas.Rows(i).Item("Stock Disponible")) - CDbl(dtFilasSeleccionadas.Rows(i).Item("Stock a Pasar"))
                 End If
@@ -435,12 +439,13 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
                     End If
 
                     'Actualizamos el Stock en Origen.
-                    MatAlmacen_Update(dtFilasSeleccionadas.Rows(i).Item("idMatAlmacen"), StockOrigen, "ORIGEN")
+                    MatAlmacen_Update(dtFilasSeleccionadas.Rows(i).Item("idMatAlmacen"), CDbl(dtFilasSeleccionadas.Rows(i).Item("Stock a Pasar")), "ORIGEN")
 
                 End If
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EfectuarTraspasoAlmacenDeOrigenADestino", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ErrorEnTraspaso = True
         End Try
     End Sub
 
@@ -488,6 +493,9 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
             If GV.GetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar") <> "" Then
                 If GV.GetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar") > GV.GetRowCellValue(GV.FocusedRowHandle, "Stock Disponible") Then
                     MessageBox.Show("El Stock a pasar es mayor al disponible", "Comprobar Stock a Pasar de " & GV.GetRowCellValue(GV.FocusedRowHandle, "Descripcion"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    GV.SetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar", 0)
+                ElseIf GV.GetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar") < 0 Then
+                    MessageBox.Show("El Stock a pasar no puede ser negativo", "Comprobar Stock a Pasar de " & GV.GetRowCellValue(GV.FocusedRowHandle, "Descripcion"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     GV.SetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar", 0)
                 End If
             End If
@@ -614,8 +622,8 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 #Region "Iniciamos Eventos Botones "
 
     ''' <summary>
-    ''' dtFilasSeleccionadas is read after the base call. The success message appears even if a step
-    ''' failed, because each helper catches and shows its own error.
+    ''' dtFilasSeleccionadas is read after the base call. An error that stops the transfer is
+    ''' recorded in ErrorEnTraspaso, and the success message is then not shown.
     ''' </summary>
     Public Overrides Sub EjecutarProceso(ByVal Caso As String)
         MyBase.EjecutarProceso(Caso)
@@ -624,7 +632,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
             EfectuarTraspasoAlmacenDeOrigenADestino()
             ' Reloads the origin grid so Stock Disponible shows the updated stock.
             RefrescarDatosConexionRemota()
-            MessageBox.Show("Traspaso entre Almacenes Realizado Correctamente.", "Comprobar Traspaso entre Almacenes", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If Not ErrorEnTraspaso Then MessageBox.Show("Traspaso entre Almacenes Realizado Correctamente.", "Comprobar Traspaso entre Almacenes", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             MessageBox.Show("Debe seleccionar alguna línea", "Ejecutar Proceso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
