@@ -20,6 +20,8 @@ Public Class EA_TraspasoAlmacen_T_General
     Private NGGeneral As New NEGGeneral.General
     Private NGGRID As New NEGGeneralAdvGrid.Grid
     Private NGRemoto As Remoto
+    Private ConexionRemotaEstablecida As Boolean
+    Private ErrorEnTraspaso As Boolean
 
     Private Sub EA_TraspasoAlmacen_T_General_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
@@ -99,13 +101,12 @@ Public Class EA_TraspasoAlmacen_T_General
                                   pBBDDDatos, _
                                   pBBDDSeguridad)
             Dt_AlmacenDestino = New DataTable
-            ' If the Remoto constructor fails, the function returns Nothing. If the select fails,
-            ' it returns the empty table.
+            ' If the Remoto constructor or the select fails, the error is passed to the caller.
             Dt_AlmacenDestino = NGRemoto.EjecutarSelect(" SELECT idAlmacen,NomAlmacen " & _
                                                         " FROM ALMACEN " & _
                                                         " WHERE (ACTIVO = 1)")
         Catch ex As Exception
-            Return Dt_AlmacenDestino
+            Throw
         End Try
     End Function
 
@@ -129,7 +130,7 @@ Public Class EA_TraspasoAlmacen_T_General
                                                       " FROM " & pNomTabla & " ")
             End Select
         Catch ex As Exception
-            Return DevolverDT
+            Throw
         End Try
     End Function
 
@@ -154,8 +155,10 @@ Public Class EA_TraspasoAlmacen_T_General
             cmbAlmacen.ValueMember = "IDALMACEN"
             cmbAlmacen.DisplayMember = "DESCRIPCION"
             cmbAlmacen.DataSource = NGRemoto.EjecutarSelect("SELECT * FROM ALMACEN")
+            ConexionRemotaEstablecida = True
             MessageBox.Show("Conexión con Tienda,Satisfactoria", "Conexión", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
+            ConexionRemotaEstablecida = False
             MessageBox.Show(ex.Message, "EstablecerConexionRemota", MessageBoxButtons.OK, MessageBoxIcon.Information)
             MessageBox.Show("Conexión con Tienda,No Satisfactoria", "Conexión", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -174,11 +177,13 @@ Public Class EA_TraspasoAlmacen_T_General
                     EstablecerConexionRemota(cmbDestinos.SelectedItem(5), _
                                              cmbDestinos.SelectedItem(3).ToString, _
                                              cmbDestinos.SelectedItem(4).ToString)
-                    ' EstablecerConexionRemota handles its own errors, so these lines also run
-                    ' after a failed connection.
-                    GBConexion.Enabled = False
-                    BtnDesconectar.Visible = True
-                    GBFiltro.Enabled = True
+                    ' EstablecerConexionRemota handles its own errors, so these lines only run
+                    ' when it reports a successful connection.
+                    If ConexionRemotaEstablecida Then
+                        GBConexion.Enabled = False
+                        BtnDesconectar.Visible = True
+                        GBFiltro.Enabled = True
+                    End If
                 Case "BTNDESCONECTAR"
                     GBConexion.Enabled = True
                     BtnDesconectar.Visible = False
@@ -230,6 +235,7 @@ Public Class EA_TraspasoAlmacen_T_General
                                  " VALUES( " & nuevoIdMatAlmacen & ", " & pidMaterial & ", " & pidAlmacen & ",0,0,0,0,0,0,0, " & Replace(pStock, ",", ".") & ")")
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Insert_MatAlmacen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ErrorEnTraspaso = True
         End Try
     End Sub
 
@@ -240,12 +246,12 @@ Public Class EA_TraspasoAlmacen_T_General
             NGRemoto = New Remoto(cmbDestinos.SelectedItem(5), _
                                   cmbDestinos.SelectedItem(3).ToString, _
                                   cmbDestinos.SelectedItem(4).ToString)
-            ' idAlmacen 0 (the default) writes to the central database and sets the stock
-            ' outright. A positive value writes to the branch and adds to the existing stock. A
-            ' negative value writes nothing.
+            ' idAlmacen 0 (the default) writes to the central database and subtracts the amount
+            ' from the existing stock. A positive value writes to the branch and adds to the
+            ' existing stock. A negative value writes nothing.
             If idAlmacen = 0 Then
                 NGSQL.EjecutarSQL(" UPDATE    MatAlmacen" & _
-                                  " SET        Stock = " & Replace(pStockActualizado, ",", ".") & " " & _
+                                  " SET        Stock = Stock - " & Replace(pStockActualizado, ",", ".") & " " & _
                                   " WHERE        (IDMATALMACEN =" & pidMatAlmacen & " )")
             ElseIf idAlmacen > 0 Then
                 NGRemoto.EjecutarSQL(" UPDATE    MatAlmacen" & _
@@ -255,6 +261,7 @@ Public Class EA_TraspasoAlmacen_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Update_MatAlmacen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ErrorEnTraspaso = True
         End Try
     End Sub
 
@@ -278,8 +285,9 @@ Public Class EA_TraspasoAlmacen_T_General
     Private Sub EfectuarTraspasoAlmacen()
         Dim Stock As Double
         Try
+            ErrorEnTraspaso = False
             ' For each selected row: copy the material to the branch if missing, compute the
-            ' central remainder, add the amount on the branch, then overwrite the central stock.
+            ' central remainder, add the amount on the branch, then lower the central stock.
             ' The material copy runs before the idAlmacen check, so a row with no destination
             ' warehouse still copies the material.
             For i As Integer = 0 To dtFilasSeleccionadas.Rows.Count - 1 'Recorremos las filas del nuevo Datatable dtFilas seleccionadas
@@ -288,10 +296,11 @@ Public Class EA_TraspasoAlmacen_T_General
                                             cmbDestinos.SelectedItem(5), _
                                             cmbDestinos.SelectedItem(3).ToString, _
                                             cmbDestinos.SelectedItem(4).ToString)
+                If ErrorEnTraspaso Then Exit For
 
                 If dtFilasSeleccionadas.Rows(i)("Stock Disponible") IsNot DBNull.Value Then
-                    ' Worked numbers: Stock Disponible 10 and Stock a Pasar 4 give 6, which
-                    ' becomes the new central stock. When Stock Disponible is null, Stock stays at
+                    ' Worked numbers: Stock Disponible 10 and Stock a Pasar 4 give 6, the
+                    ' expected central stock. When Stock Disponible is null, Stock stays at
                     ' zero from the reset above.
                     Stock = CDbl(dtFilasSeleccionadas.Rows(i)("Stock Disponible")) - CDbl(dtFilasSeleccionadas.Rows(i)("Stock a Pasar"))
                 End If
@@ -310,15 +319,16 @@ Public Class EA_TraspasoAlmacen_T_General
                                           pidAlmacen:=dtFilasSeleccionadas.Rows(i)("idAlmacen"), _
                                           pStock:=dtFilasSeleccionadas.Rows(i)("Stock a Pasar"))
                     End If
-                    ' The central row is set to an absolute value computed from the grid figures,
-                    ' not from the stock currently stored, so changes made since the grid loaded
-                    ' are replaced.
+                    If ErrorEnTraspaso Then Exit For
+                    ' The central row is lowered by the amount passed, applied to the stock
+                    ' currently stored, so changes made since the grid loaded are kept.
                     Update_MatAlmacen(pidMatAlmacen:=dtFilasSeleccionadas.Rows(i)("idMatAlmacen"), _
-                                      pStockActualizado:=Stock)
+                                      pStockActualizado:=dtFilasSeleccionadas.Rows(i)("Stock a Pasar"))
                 End If
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EfectuarTraspasoAlmacen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ErrorEnTraspaso = True
         End Try
     End Sub
 
@@ -377,30 +387,30 @@ Public Class EA_TraspasoAlmacen_T_General
                 Dt_Material_ = DevolverDT(pidMaterialaTraspasar, "MATANEXO", True, "MATERIAL")
                 For i As Integer = 0 To Dt_Material_.Rows.Count - 1
                     NGRemoto.EjecutarSQL("INSERT INTO MatAnexo" & _
-                                         " VALUES ( " & Dt_Material_.Rows(0).Item("idMatAnexo") & "," & _
-                                         " " & Dt_Material_.Rows(0).Item("idMaterial") & "," & _
-                                         " " & Dt_Material_.Rows(0).Item("idMtrTipo") & "," & _
-                                         " " & Dt_Material_.Rows(0).Item("idMtrFamilia") & "," & _
-                                         " " & Dt_Material_.Rows(0).Item("idTipUniMedInt") & "," & _
-                                         " " & Dt_Material_.Rows(0).Item("idTipUniMedCom") & "," & _
-                                         " " & Dt_Material_.Rows(0).Item("idTipUniMedVen") & "," & _
-                                         " " & Replace(Dt_Material_.Rows(0).Item("StockActual"), ",", ".") & "," & _
-                                         " " & Dt_Material_.Rows(0).Item("PesoBruto") & "," & _
-                                         " " & Dt_Material_.Rows(0).Item("PesoNeto") & "," & _
-                                         " " & Replace(Dt_Material_.Rows(0).Item("PrecioVenta"), ",", ".") & "," & _
-                                         " " & Dt_Material_.Rows(0).Item("idTipIva") & "," & _
-                                         "'" & Replace(Dt_Material_.Rows(0).Item("CuentaContableVenta").ToString, "'", "''") & "'," & _
-                                         " " & Replace(Dt_Material_.Rows(0).Item("PrecMedComp"), ",", ".") & "," & _
-                                         " " & Dt_Material_.Rows(0).Item("idProveedor") & "," & _
-                                         " " & Replace(Dt_Material_.Rows(0).Item("PrecUltComp"), ",", ".") & "," & _
-                                         "'" & Dt_Material_.Rows(0).Item("FechaUltComp") & "'," & _
-                                         "'" & Replace(Dt_Material_.Rows(0).Item("CuentaContableComp").ToString, "'", "''") & "'," & _
-                                         " " & Dt_Material_.Rows(0).Item("idSubFamilia") & "," & _
-                                         "'" & Replace(Dt_Material_.Rows(0).Item("Observaciones").ToString, "'", "''") & "'," & _
-                                         " " & Replace(Dt_Material_.Rows(0).Item("PrecioVentaIva"), ",", ".") & "," & _
-                                         " " & Replace(Dt_Material_.Rows(0).Item("PrecioCoste"), ",", ".") & "," & _
-                                         " " & CType(Dt_Material_.Rows(0).Item("GenerarCaracteristicas"), Integer) & "," & _
-                                         " " & CType(Dt_Material_.Rows(0).Item("Iva"), Integer) & ")")
+                                         " VALUES ( " & Dt_Material_.Rows(i).Item("idMatAnexo") & "," & _
+                                         " " & Dt_Material_.Rows(i).Item("idMaterial") & "," & _
+                                         " " & Dt_Material_.Rows(i).Item("idMtrTipo") & "," & _
+                                         " " & Dt_Material_.Rows(i).Item("idMtrFamilia") & "," & _
+                                         " " & Dt_Material_.Rows(i).Item("idTipUniMedInt") & "," & _
+                                         " " & Dt_Material_.Rows(i).Item("idTipUniMedCom") & "," & _
+                                         " " & Dt_Material_.Rows(i).Item("idTipUniMedVen") & "," & _
+                                         " " & Replace(Dt_Material_.Rows(i).Item("StockActual"), ",", ".") & "," & _
+                                         " " & Replace(Dt_Material_.Rows(i).Item("PesoBruto"), ",", ".") & "," & _
+                                         " " & Replace(Dt_Material_.Rows(i).Item("PesoNeto"), ",", ".") & "," & _
+                                         " " & Replace(Dt_Material_.Rows(i).Item("PrecioVenta"), ",", ".") & "," & _
+                                         " " & Dt_Material_.Rows(i).Item("idTipIva") & "," & _
+                                         "'" & Replace(Dt_Material_.Rows(i).Item("CuentaContableVenta").ToString, "'", "''") & "'," & _
+                                         " " & Replace(Dt_Material_.Rows(i).Item("PrecMedComp"), ",", ".") & "," & _
+                                         " " & Dt_Material_.Rows(i).Item("idProveedor") & "," & _
+                                         " " & Replace(Dt_Material_.Rows(i).Item("PrecUltComp"), ",", ".") & "," & _
+                                         "'" & Dt_Material_.Rows(i).Item("FechaUltComp") & "'," & _
+                                         "'" & Replace(Dt_Material_.Rows(i).Item("CuentaContableComp").ToString, "'", "''") & "'," & _
+                                         " " & Dt_Material_.Rows(i).Item("idSubFamilia") & "," & _
+                                         "'" & Replace(Dt_Material_.Rows(i).Item("Observaciones").ToString, "'", "''") & "'," & _
+                                         " " & Replace(Dt_Material_.Rows(i).Item("PrecioVentaIva"), ",", ".") & "," & _
+                                         " " & Replace(Dt_Material_.Rows(i).Item("PrecioCoste"), ",", ".") & "," & _
+                                         " " & CType(Dt_Material_.Rows(i).Item("GenerarCaracteristicas"), Integer) & "," & _
+                                         " " & CType(Dt_Material_.Rows(i).Item("Iva"), Integer) & ")")
                 Next
 
             ElseIf ExisteMaterial = True Then
@@ -408,6 +418,7 @@ Public Class EA_TraspasoAlmacen_T_General
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ConfirmarExistenciaMaterial", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ErrorEnTraspaso = True
         End Try
     End Sub
 
@@ -542,10 +553,12 @@ Public Class EA_TraspasoAlmacen_T_General
         MyBase.EjecutarProceso(Caso)
         If dtFilasSeleccionadas.Rows.Count > 0 Then
             EfectuarTraspasoAlmacen()
-            ' EfectuarTraspasoAlmacen handles its own errors, so this message appears even when a
-            ' row failed.
-            MessageBox.Show("Traspaso entre Almacenes Realizado Correctamente.", _
-                            "Confirmar Traspaso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ' EfectuarTraspasoAlmacen handles its own errors and records them, so this message
+            ' only appears when no row failed.
+            If Not ErrorEnTraspaso Then
+                MessageBox.Show("Traspaso entre Almacenes Realizado Correctamente.", _
+                                "Confirmar Traspaso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
             ' Returns the form to the disconnected state, the same state Load leaves it in.
             CargarAdvancedGrid(0, "TODOS")
             BtnDesconectar.Visible = False
