@@ -31,6 +31,7 @@ Public Class EnvioInterno_F_General
     Private Sub Btn_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_0.Click
 
         ' An internal order must be picked first, because CInt fails on an empty box.
+        If txtPedInterno_0.Text = "" Then Exit Sub
         Dim envio As System.Data.DataTable = NGFicha.EjecutarSelect("Select NombreOrigen, IPOrigen, NombreDestino, IPDestino FROM pedInterno where idPedInterno=" & CInt(txtPedInterno_0.Text), NEGGeneral.General.tipoAcceso.LecturaSQL)
         Dim envInterno As System.Data.DataTable
         Dim nombreOrigen As String = envio.Rows(0).Item(0)
@@ -55,7 +56,7 @@ Public Class EnvioInterno_F_General
         ' NumOficial becomes 42.
         envInterno = NGFicha.EjecutarSelect("SELECT idEnvioInterno FROM enviointerno ORDER BY idEnvioInterno DESC", NEGGeneral.General.tipoAcceso.LecturaSQL)
         Dim idEnvioInt As Integer
-        If IsDBNull(envInterno) Then
+        If envInterno.Rows.Count = 0 Then
             idEnvioInt = 0
         Else
             idEnvioInt = envInterno.Rows(0).Item(0) + 1
@@ -115,7 +116,7 @@ Public Class EnvioInterno_F_General
             idPedIntLinea = NFila.Item(4)
             cantRec = NFila.Item(5)
 
-            NGFicha.EjecutarSQL("INSERT INTO EnvioInternoLinea (idenviointernolinea,idEnvioInterno, idMaterial, desLinea, Cantidad, CantRecepcion, idPedIntLinea)VALUES(" & idEnvioIntLin & ", " & CInt(text_0.Text) & ", " & idPedInt & ", '" & Replace(idMaterial, "'", "''") & "', " & cantidad & ", " & cantPedRec & ", " & idPedIntLinea & ")", NEGGeneral.General.tipoAcceso.LecturaSQL)
+            NGFicha.EjecutarSQL("INSERT INTO EnvioInternoLinea (idenviointernolinea,idEnvioInterno, idMaterial, desLinea, Cantidad, CantRecepcion, idPedIntLinea)VALUES(" & idEnvioIntLin & ", " & CInt(text_0.Text) & ", " & idPedInt & ", '" & Replace(idMaterial, "'", "''") & "', " & cantidad.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & cantPedRec.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & idPedIntLinea & ")", NEGGeneral.General.tipoAcceso.LecturaSQL)
 
             idEnvioIntLin = idEnvioIntLin + 1
 
@@ -169,7 +170,7 @@ Public Class EnvioInterno_F_General
                 Dim messa = MsgBox("Se va a proceder ha actualizar el stock del Material:" & txtenviointernolinea_2.Text & " en el Almacen: " & txtenviointernolinea_6.Text & ". ¿Actualizar?", MsgBoxStyle.OkCancel, "ACTUALIZACION DE STOCK")
 
                 If messa = MsgBoxResult.Ok Then
-                    NGFicha.EjecutarSQL("UPDATE MatAlmacen SET(idMatAlmacen=" & cargaIdMatAlm + 1 & ", idMaterial=" & idMaterialLinea & ", idAlmacen=" & idAlmacenLinea & ", stock=" & stockLinea & ")", NEGGeneral.General.tipoAcceso.LecturaSQL)
+                    NGFicha.EjecutarSQL("UPDATE MatAlmacen SET stock=stock-" & stockLinea & " WHERE idMatAlmacen=" & CInt(matAlmacen.Rows(0).Item(0)), NEGGeneral.General.tipoAcceso.LecturaSQL)
 
 
 
