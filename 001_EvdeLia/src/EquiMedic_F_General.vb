@@ -15,7 +15,7 @@ Public Class EquiMedic_F_General
     ' Abre la instancia del Formulario que abrio la ventana de la ficha actual
     '</summary>
     Private Sub AbrirFormularioLLamadorBusqueda()
-        Dim frm As New PREFormTabla.frmTabla
+        Dim frm As PREFormTabla.frmTabla
         ' An instance of the caller's table form is created only to read its tipoFormulario. The
         ' type name is the assembly name, a dot, and the name DameNombres derives from
         ' NomFormularioLlamador.
@@ -30,6 +30,7 @@ Public Class EquiMedic_F_General
             Case "simple"
                 CType(My.Application.OpenForms.Item(Me.NomFormularioLlamador), PREFormFichaSimple.FormFichaSimple).abiertoDesdeBusqueda = True
         End Select
+        frm.Dispose()
     End Sub
 
     Private Sub EquiMedic_F_General_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
