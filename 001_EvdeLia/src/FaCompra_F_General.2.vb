@@ -32,10 +32,11 @@ Partial Public Class FaCompra_F_General
 
         ' The dialog gets the invoice's table and id, its related table and id, and the text of
         ' txtfacompralin_6.
-        Dim frm As New PREAsignacionProyectos(id1, id2, txtfacompralin_6.Text, tab1, tab2)
+        Using frm As New PREAsignacionProyectos(id1, id2, txtfacompralin_6.Text, tab1, tab2)
 
-        ' Modal, so this form waits until the assignment is closed.
-        frm.ShowDialog()
+            ' Modal, so this form waits until the assignment is closed.
+            frm.ShowDialog()
+        End Using
     End Sub
 
 End Class
