@@ -52,9 +52,9 @@ Partial Public Class FaVenta_F_General
     Friend WithEvents Btn_Pry As ComponentFactory.Krypton.Toolkit.KryptonButton
 
     ''' <summary>
-    ''' Returns the CONTABILIZADO value of the current invoice (idTabla). On any error it returns a
-    ''' new table with no rows and no columns, so callers must check Rows.Count before reading a
-    ''' value.
+    ''' Returns the CONTABILIZADO value of the current invoice (idTabla). On any error the exception
+    ''' is passed on to the caller. A missing invoice gives a table with no rows, so callers must
+    ''' check Rows.Count before reading a value.
     ''' </summary>
     Private Function EstContabilizado() As DataTable
         Dim DatoEstContabilizado As DataTable = New DataTable
@@ -64,7 +64,7 @@ Partial Public Class FaVenta_F_General
             Return DatoEstContabilizado
         Catch ex As Exception
 
-            Return DatoEstContabilizado
+            Throw
         End Try
     End Function
     ''' <summary>
