@@ -138,7 +138,7 @@ Partial Public Class Inmovilizado_F_General
         ' On returning to a record opened from a search window, the same search is reopened with
         ' the stored case and button. The flag is cleared afterwards so this happens only once per
         ' return.
-        If (abiertoDesdeBusqueda = True And ultimoBoton.Name <> "") Then
+        If (abiertoDesdeBusqueda = True AndAlso ultimoBoton IsNot Nothing AndAlso ultimoBoton.Name <> "") Then
             LanzarVentanaBusqueda(casoBusqueda, ultimoBoton)
 
             abiertoDesdeBusqueda = False
@@ -323,6 +323,7 @@ Partial Public Class Inmovilizado_F_General
                 lblinmreal.Visible = True
                 lblinmreal1.Visible = False
                 personal_2.Visible = True
+                txtinmrealmantenimiento_5.Visible = True
                 lblinmreal.Text = "Nombre Personal"
             ElseIf cmbinmrealmantenimiento_4.SelectedItem(0) = 2 Then
 
@@ -511,7 +512,7 @@ Partial Public Class Inmovilizado_F_General
         Select Case tablaRel
             Case "inmanexo"
                 tipiva = cmbinmanexo_8.SelectedItem(2).ToString
-                If txtinmanexo_7.Text <> "" Then
+                If txtinmanexo_7.Text <> "" AndAlso IsNumeric(txtinmanexo_7.Text) Then
                     ' Worked example: amount 100 with a rate of 21 gives 100 + 100 * 21 / 100 =
                     ' 121. The rate is read from column 2 of the selected tax row as a percentage,
                     ' and the total only updates while the amount box holds text.
