@@ -192,9 +192,13 @@ Partial Public Class Material_F_General
                                    MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = _
                                    Windows.Forms.DialogResult.Yes Then
 
+                    Dim idFamilia As String = "NULL"
+                    If FRMSubFamilia.DevolverColDesc.ToString <> "" Then dtFamiliaSubFamilia = IdMtrFamilia(FRMSubFamilia.DevolverColDesc.ToString)
+                    If dtFamiliaSubFamilia.Rows.Count > 0 Then idFamilia = CStr(CInt(dtFamiliaSubFamilia.Rows(0).Item(0)))
+
                     'Actualizamos Grid
                     TDBGrid1.Columns("Nombre Familia").Text = ""
-                    TDBGrid1.Columns(3).Value = FRMSubFamilia.DevolverColID
+                    TDBGrid1.Columns(3).Value = IIf(idFamilia = "NULL", "", idFamilia)
                     TDBGrid1.Columns(4).Value = FRMSubFamilia.DevolverColDesc
 
                     'Actualizamos CarMaterial
@@ -204,12 +208,10 @@ Partial Public Class Material_F_General
                                          " WHERE (IDCARACTERISTICAMATERIAL = " & CInt(TDBGrid1.Columns(0).CellText(TDBGrid1.Row)) & ")", _
                                          NEGGeneralAdvGrid.Grid.tipoAcceso.Read)
 
-                    dtFamiliaSubFamilia = IdMtrFamilia(FRMSubFamilia.DevolverColDesc.ToString)
-
                     'Actualizamos MatAnexo
                     NGSQL.EjecutarSelect("UPDATE MATANEXO SET  " & _
                                          " IDMTRTIPO = " & CInt(FRMSubFamilia.DevolverColID) & _
-                                         " ,IDMTRFAMILIA = " & CInt(dtFamiliaSubFamilia.Rows(0).Item(0)) & _
+                                         " ,IDMTRFAMILIA = " & idFamilia & _
                                          " ,IDSUBFAMILIA = NULL" & _
                                          " WHERE (IDMATERIAL = " & idTabla & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Read)
 
