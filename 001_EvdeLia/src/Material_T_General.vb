@@ -81,23 +81,27 @@ Public Class Material_T_General
 
                 Dim frmGeneraMaterial As New PREGenerarMaterial.frmGenerarMaterial
                 frmGeneraMaterial.ShowDialog(Me)
+                frmGeneraMaterial.Dispose()
 
             Case "TSMCOPIARMAT"
 
                 Dim frmCopiaMaterial As New PRECopiarMaterial.frmCopiaMaterial(Me.DevolveridTablaSeleccionada, Me.idCfgCampo)
                 frmCopiaMaterial.ShowDialog(Me)
                 frmCopiaMaterial.BringToFront()
+                frmCopiaMaterial.Dispose()
 
             Case "TSMGENKITVENTA"
 
                 Dim frmGeneraKitVenta As New PREGenerarKitVenta.frmGenerarKitVenta
                 frmGeneraKitVenta.ShowDialog(Me)
                 frmGeneraKitVenta.BringToFront()
+                frmGeneraKitVenta.Dispose()
             Case "TSMGENPARTIDA"
 
                 Dim frmGenerarPartida As New PREGenerarPartida.frmGenerarPartida
                 frmGenerarPartida.ShowDialog(Me)
                 frmGenerarPartida.BringToFront()
+                frmGenerarPartida.Dispose()
         End Select
     End Sub
 
