@@ -18,6 +18,8 @@ Public Class PREAsignacionProyectos
 
     Dim estado As String
 
+    Dim ajustando As Boolean
+
     'FIN------------------------------------>
 
 
@@ -133,7 +135,12 @@ Public Class PREAsignacionProyectos
                 ' becomes 4 and the boxes show 0 left and 10 assigned.
                 If (Txt_CantAda.Text + GV.GetFocusedRowCellValue("Cantidad")) > (Txt_Cant.Text) Then
                     MsgBox("La cantidad máxima posible por adjudicar es de " & Txt_CantPor.Text & ". Se asignara por defecto.")
+                    ajustando = True
                     GV.SetRowCellValue(GV.FocusedRowHandle, "Cantidad", Txt_CantPor.Text)
+                    ajustando = False
+                    Txt_CantPor.Text = (CDbl(Txt_Cant.Text)) - ((CDbl(Txt_CantAda.Text)) + GV.GetFocusedRowCellValue("Cantidad"))
+                    Txt_CantAda.Text = (CDbl(Txt_CantAda.Text)) + GV.GetFocusedRowCellValue("Cantidad")
+                ElseIf Not ajustando Then
                     Txt_CantPor.Text = (CDbl(Txt_Cant.Text)) - ((CDbl(Txt_CantAda.Text)) + GV.GetFocusedRowCellValue("Cantidad"))
                     Txt_CantAda.Text = (CDbl(Txt_CantAda.Text)) + GV.GetFocusedRowCellValue("Cantidad")
                 End If
@@ -167,7 +174,8 @@ Public Class PREAsignacionProyectos
 
         ' The quantity is stored as an Integer, so any decimals are rounded before saving.
         Dim cant As Integer = GV.GetFocusedRowCellValue("Cantidad")
-        Dim idPryGestion As Integer = GV.GetFocusedRowCellValue("idPryGestion")
+        Dim idPryGestion As String = "NULL"
+        If Not IsDBNull(GV.GetFocusedRowCellValue("idPryGestion")) Then idPryGestion = CStr(CInt(GV.GetFocusedRowCellValue("idPryGestion")))
 
         If estado = "NEW" Then
             Dim idRlPryPre As Integer = GV.GetFocusedRowCellValue("idRlPryPre")
