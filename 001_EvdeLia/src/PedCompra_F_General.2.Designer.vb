@@ -320,7 +320,7 @@ Partial Class PedCompra_F_General
         Me.txtpedcompralinea_7.CbDecimals = CType(2, Byte)
         Me.txtpedcompralinea_7.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtpedcompralinea_7.CbEsRequerido = False
-        Me.txtpedcompralinea_7.CbFormat = CLPTextBox.tbFormats.Percent
+        Me.txtpedcompralinea_7.CbFormat = CLPTextBox.tbFormats.Money
         Me.txtpedcompralinea_7.CbTipoTexto = CLPTextBox.TipTexto.TextoLibre
         Me.txtpedcompralinea_7.CbUserValues = Nothing
         Me.txtpedcompralinea_7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
