@@ -98,9 +98,9 @@ Partial Public Class PedCompra_T_General
                     Select Case e.ClickedItem.Name.ToUpper
                         Case "PEDIDOCOMPRA.RPT", "PEDIDOCOMPRASINOBSERVACIONES"
 
-                            NombreInforme = comprobarIdiomaDoc(e.ClickedItem.Name)
                             consulta = "Exec PedidoCompra_RPT '" & DevolveridTablaSeleccionada() & "'"
                             Try
+                                NombreInforme = comprobarIdiomaDoc(e.ClickedItem.Name)
                                 myds = negFichas.EjecutarSelect(consulta, 0)
                                 ' A Tag starting with \\ is used as is. Any other Tag is appended
                                 ' to the application folder, so it needs a leading separator, e.g.
@@ -123,6 +123,10 @@ Partial Public Class PedCompra_T_General
 
                     End Select
             End Select
+        End If
+        If Not frmNavegador.Visible Then
+            frmNavegador.reportDocument1.Dispose()
+            frmNavegador.Dispose()
         End If
     End Sub
 #End Region
