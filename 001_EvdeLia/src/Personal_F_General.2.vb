@@ -315,7 +315,7 @@ Partial Public Class Personal_F_General
                 dt2 = CalculoDiferencialFechas("month", txtpercontrato_3.Value.ToShortDateString, Now.Date, tablaRel, tabla, idTabla)
                 If dt2.Rows.Count > 0 Then
                     If dt2.Rows(0).Item(0) IsNot DBNull.Value Then
-                        txtpercontrato_5.Text = dt.Rows(0).Item(0)
+                        txtpercontrato_5.Text = dt2.Rows(0).Item(0)
                     End If
                 End If
             End If
@@ -342,11 +342,11 @@ Partial Public Class Personal_F_General
                         txtpervacaciones_4.Text = dt.Rows(0).Item(0) + 1
 
                         FecInicio = txtpervacaciones_2.Value
-                        ' The end is moved one day later before both counts, and the SQL BETWEEN
+                        ' The end is moved one day later before the weekend count, and the SQL BETWEEN
                         ' below includes both of its bounds.
                         FecFinal = txtpervacaciones_3.Value.AddDays(1)
                         daDom = WeekendDays(FecInicio, FecFinal)
-                        DiasFest = DiasFestivos(FecInicio, FecFinal)
+                        DiasFest = DiasFestivos(FecInicio, txtpervacaciones_3.Value)
 
                         ' Working days equal inclusive days minus weekend days minus holiday rows.
                         ' For example, 10 - 4 - 1 = 5.
