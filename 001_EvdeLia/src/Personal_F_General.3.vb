@@ -31,12 +31,14 @@ Partial Public Class Personal_F_General
         End If
 
         ' The id goes through Val and CLng, so only a whole number is placed in the query text.
-        ' Rows(0) assumes the id matches a configured bank.
+        ' The account number is only shown when the id matches a configured bank.
         Dim tabla As DataTable = NGSQL.EjecutarSelect("SELECT entidad + ' ' + sucursal + ' ' + dc + ' ' + cuenta as ncuenta " & _
                                                       "FROM cfgBanco " & _
                                                       "WHERE idcfgBanco=" & CLng(Val(txtpernominas_10.Text)), NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
 
-        BancoP_1.Text = tabla.Rows(0).Item(0)
+        If tabla.Rows.Count > 0 Then
+            BancoP_1.Text = tabla.Rows(0).Item(0)
+        End If
     End Sub
     ''' <summary>
     ''' Passing "M" lets four empty fields pass without any message. Otherwise the lengths must be
