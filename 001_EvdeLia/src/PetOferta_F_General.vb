@@ -77,33 +77,40 @@ Partial Public Class PetOferta_F_General
                 ' order as the slots.
                 a = NegFicha.EjecutarSelect("SELECT idProveedor1, idProveedor2, idProveedor3, idProveedor4 FROM PetOfertaAnexo WHERE idPetOfertaAnexo=" & idpedidoanexo, CType(0, NEGGeneral.General.tipoAcceso))
 
-                ' A null or zero id leaves the matching proveedor field as it was, so a name from
-                ' an earlier row can remain. Each filled id needs a matching proveedor row; if
-                ' there is none, Rows(0) fails and the message below is shown.
+                ' A null or zero id clears the matching name field. Each filled id needs a matching
+                ' proveedor row; if there is none, Rows(0) fails and the message below is shown.
                 If Not IsDBNull(a.Rows(0).Item(0)) AndAlso a.Rows(0).Item(0) <> 0 Then
                     idproveedor1 = CInt(a.Rows(0).Item(0))
                     c = NegFicha.EjecutarSelect("select razonsocial from proveedor where idproveedor=" & idproveedor1, CType(0, NEGGeneral.General.tipoAcceso))
                     ' Column 0 maps to proveedor_3, and the next three columns map to proveedor_4
                     ' to proveedor_6.
                     proveedor_3.Text = c.Rows(0).Item(0)
+                Else
+                    proveedor_3.Text = ""
                 End If
 
                 If Not IsDBNull(a.Rows(0).Item(1)) AndAlso a.Rows(0).Item(1) <> 0 Then
                     idproveedor2 = CInt(a.Rows(0).Item(1))
                     c = NegFicha.EjecutarSelect("select razonsocial from proveedor where idproveedor=" & idproveedor2, CType(0, NEGGeneral.General.tipoAcceso))
                     proveedor_4.Text = c.Rows(0).Item(0)
+                Else
+                    proveedor_4.Text = ""
                 End If
 
                 If Not IsDBNull(a.Rows(0).Item(2)) AndAlso a.Rows(0).Item(2) <> 0 Then
                     idproveedor3 = CInt(a.Rows(0).Item(2))
                     c = NegFicha.EjecutarSelect("select razonsocial from proveedor where idproveedor=" & idproveedor3, CType(0, NEGGeneral.General.tipoAcceso))
                     proveedor_5.Text = c.Rows(0).Item(0)
+                Else
+                    proveedor_5.Text = ""
                 End If
 
                 If Not IsDBNull(a.Rows(0).Item(3)) AndAlso a.Rows(0).Item(3) <> 0 Then
                     idproveedor4 = CInt(a.Rows(0).Item(3))
                     c = NegFicha.EjecutarSelect("select razonsocial from proveedor where idproveedor=" & idproveedor4, CType(0, NEGGeneral.General.tipoAcceso))
                     proveedor_6.Text = c.Rows(0).Item(0)
+                Else
+                    proveedor_6.Text = ""
                 End If
 
             End If
@@ -153,6 +160,7 @@ Partial Public Class PetOferta_F_General
                     txtpetofertaanexo_3.Text = _FRMBuscar.DevolverColDesc
                     proveedor_3.Text = _FRMBuscar.DevolverColID
                 End If
+                _FRMBuscar.Dispose()
 
                 ' The slot's check box is enabled only once the id field has text. The field is
                 ' also switched to numeric input, which holds the id typed in.
@@ -181,6 +189,7 @@ Partial Public Class PetOferta_F_General
                     txtpetofertalin_19.Text = _FRMBuscar.DevolverColOpcional1
                 End If
             End If
+            _FRMBuscar.Dispose()
         End If
 
         ' This runs after both branches so the check box follows the slot whichever search was
@@ -218,6 +227,7 @@ Partial Public Class PetOferta_F_General
                     txtpetofertaanexo_5.Text = _FRMBuscar.DevolverColDesc
                     proveedor_4.Text = _FRMBuscar.DevolverColID
                 End If
+                _FRMBuscar.Dispose()
 
                 If txtpetofertalin_12.Text.Length > 0 Then
                     chkpetofertalin_24.Enabled = True
@@ -239,7 +249,9 @@ Partial Public Class PetOferta_F_General
                 Else
                     txtpetofertalin_20.Text = _FRMBuscar.DevolverColOpcional1
                 End If
+                chkpetofertalin_24.Enabled = True
             End If
+            _FRMBuscar.Dispose()
         End If
     End Sub
 
@@ -268,6 +280,7 @@ Partial Public Class PetOferta_F_General
                     txtpetofertaanexo_7.Text = _FRMBuscar.DevolverColDesc
                     proveedor_5.Text = _FRMBuscar.DevolverColID
                 End If
+                _FRMBuscar.Dispose()
                 If txtpetofertalin_13.Text.Length > 0 Then
                     chkpetofertalin_25.Enabled = True
                     txtpetofertalin_13.CbTipoTexto = CLPTextBox.TipTexto.Numero
@@ -284,7 +297,9 @@ Partial Public Class PetOferta_F_General
                 txtpetofertalin_21.Text = _FRMBuscar.DevolverColOpcional1
                 txtpetofertaanexo_7.Text = _FRMBuscar.DevolverColDesc
                 proveedor_5.Text = _FRMBuscar.DevolverColID
+                chkpetofertalin_25.Enabled = True
             End If
+            _FRMBuscar.Dispose()
         End If
     End Sub
 
@@ -313,6 +328,7 @@ Partial Public Class PetOferta_F_General
                     txtpetofertaanexo_9.Text = _FRMBuscar.DevolverColDesc
                     proveedor_6.Text = _FRMBuscar.DevolverColID
                 End If
+                _FRMBuscar.Dispose()
 
                 If txtpetofertalin_14.Text.Length > 0 Then
                     chkpetofertalin_26.Enabled = True
@@ -331,7 +347,9 @@ Partial Public Class PetOferta_F_General
                 txtpetofertalin_22.Text = _FRMBuscar.DevolverColOpcional1
                 txtpetofertaanexo_9.Text = _FRMBuscar.DevolverColDesc
                 proveedor_6.Text = _FRMBuscar.DevolverColID
+                chkpetofertalin_26.Enabled = True
             End If
+            _FRMBuscar.Dispose()
         End If
     End Sub
 
@@ -513,6 +531,17 @@ Partial Public Class PetOferta_F_General
                         "WHERE RlMatPro.idMaterial =" & CLng(Val(txtpetofertalin_4.Text)) & " AND Proveedor.idProveedor <> " & CODPROV1 & _
                         " AND Proveedor.idProveedor <> " & CODPROV2 & " AND Proveedor.idProveedor <> " & CODPROV3
 
+                _FRMBuscar = New PREHerramientaBuscar.FRMBuscar(campos, "id" & t, where, "ReferenciaProveedor", "", Nothing)
+                _FRMBuscar.ShowDialog(Me)
+
+            Case 4
+                t = "PROVEEDOR" 'nombre de la tabla
+                campos = "RAZONSOCIAL"
+                where = "SELECT Proveedor.idProveedor, Proveedor.RazonSocial, ISNULL(RlMatPro.ReferenciaProveedor, 'NO DEFINIDA') AS ReferenciaProveedor " & _
+                        "FROM RlMatPro INNER JOIN Proveedor ON RlMatPro.idProveedor = Proveedor.idProveedor " & _
+                        "WHERE RlMatPro.idMaterial =" & CLng(Val(txtpetofertalin_4.Text)) & " AND Proveedor.idProveedor <> " & CInt(txtpetofertalin_11.Text) & _
+                        " AND Proveedor.idProveedor <> " & CInt(txtpetofertalin_12.Text) & " AND Proveedor.idProveedor <> " & CInt(txtpetofertalin_13.Text) & _
+                        " AND Proveedor.idProveedor <> " & CInt(txtpetofertalin_14.Text)
                 _FRMBuscar = New PREHerramientaBuscar.FRMBuscar(campos, "id" & t, where, "ReferenciaProveedor", "", Nothing)
                 _FRMBuscar.ShowDialog(Me)
         End Select
