@@ -95,7 +95,7 @@ Partial Public Class Prestamo_F_General
 #Region "Abrir Formularios de Proveedor"
 
     Private Sub AbrirFormularioLLamadorBusqueda()
-        Dim frmFicha As New PREFormTabla.frmTabla
+        Dim frmFicha As PREFormTabla.frmTabla = Nothing
         Try
             ' The caller's form class is instantiated by name only to read its tipoFormulario. The
             ' flag is then set on the already open instance looked up by NomFormularioLlamador.
@@ -117,6 +117,10 @@ Partial Public Class Prestamo_F_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "AbrirFormularioLLamadorBusqueda", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        Finally
+            If frmFicha IsNot Nothing Then
+                frmFicha.Dispose()
+            End If
         End Try
 
     End Sub
@@ -248,6 +252,7 @@ Partial Public Class Prestamo_F_General
 
                         ' Only the first tracking row of each line decides the destination and the
                         ' query used.
+                        dt_Destino = New DataTable
                         Select Case dt_SegLinea.Rows(0)("DESTINO").ToString.ToUpper
                             Case "PRESTAMO"
                                 dt_Destino = NegFicha.EjecutarSelect("SELECT      " & _
@@ -308,11 +313,11 @@ Partial Public Class Prestamo_F_General
 
                         End Select
 
-                        ' The result table takes its schema from the first line's destination
-                        ' query, and the clone happens only when i = 0. The three queries return
-                        ' different column sets, so the grid columns follow whatever the first
-                        ' line returned.
-                        If i = 0 Then
+                        ' The result table takes its schema from the first destination query that
+                        ' returns columns, and the clone happens only while it has none. The three
+                        ' queries return different column sets, so the grid columns follow whatever
+                        ' that line returned.
+                        If dt_DestinoAlb.Columns.Count = 0 Then
                             dt_DestinoAlb = dt_Destino.Clone
                         End If
 
