@@ -300,7 +300,7 @@ Partial Class Presupuesto_F_General
         Me.txtprelinea_7.CbDecimals = CType(2, Byte)
         Me.txtprelinea_7.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtprelinea_7.CbEsRequerido = False
-        Me.txtprelinea_7.CbFormat = CLPTextBox.tbFormats.Porcentaje
+        Me.txtprelinea_7.CbFormat = CLPTextBox.tbFormats.Moneda
         Me.txtprelinea_7.CbTipoTexto = CLPTextBox.TipTexto.Alfabetico
         Me.txtprelinea_7.CbUserValues = Nothing
         Me.txtprelinea_7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
