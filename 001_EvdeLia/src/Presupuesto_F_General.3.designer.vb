@@ -609,7 +609,7 @@ Partial Class Presupuesto_F_General
         Me.personal_3.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.personal_3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.personal_3.CbBuscarEntidad = "Personal"
-        Me.personal_3.CbBuscarPosicion = 2
+        Me.personal_3.CbBuscarPosicion = 3
         Me.personal_3.CbDecimals = CType(2, Byte)
         Me.personal_3.CbDecSeparator = ","c
         Me.personal_3.CbEsRequerido = False
