@@ -140,8 +140,8 @@ Partial Public Class Presupuesto_F_General
     End Sub
 
     Private Sub Btn_NewVer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_NewVer.Click
-        ' For example, a version of 2 becomes 3. This only changes the text box.
-        Me.text_29.Text = CDbl(Me.text_29.Text) + 1
+        ' For example, a version of 2 becomes 3, and an empty version counts as 0. This only changes the text box.
+        Me.text_29.Text = Val(Me.text_29.Text) + 1
     End Sub
 
     Private Function copiarCabecera()
@@ -216,11 +216,11 @@ Partial Public Class Presupuesto_F_General
                 "idTipFirmAprob, Observaciones, Dirigido ) " & _
                 "VALUES(  " & _
                 siguienteA & ", " & " " & siguienteP & ", " & _
-                " " & fecprevent & ", " & " " & fecrealpres & ", " & _
-                " " & fecentcli & ", " & " " & fecinival & ", " & _
-                " " & fecfinval & ", " & " " & dtrNuevoAnexo(7) & ", " & _
-                " " & dtrNuevoAnexo(8) & ", " & " " & dtrNuevoAnexo(9) & ", " & _
-                "'" & Replace(dtrNuevoAnexo(10), "'", "''") & "', " & "'" & Replace(dtrNuevoAnexo(11), "'", "''") & "') "
+                " " & fechaSQL(fecprevent) & ", " & " " & fechaSQL(fecrealpres) & ", " & _
+                " " & fechaSQL(fecentcli) & ", " & " " & fechaSQL(fecinival) & ", " & _
+                " " & fechaSQL(fecfinval) & ", " & " " & numeroSQL(dtrNuevoAnexo(7)) & ", " & _
+                " " & numeroSQL(dtrNuevoAnexo(8)) & ", " & " " & numeroSQL(dtrNuevoAnexo(9)) & ", " & _
+                textoSQL(dtrNuevoAnexo(10)) & ", " & textoSQL(dtrNuevoAnexo(11)) & ") "
         NegFicha.EjecutarSQL(sqlInsert)
     End Sub
 
@@ -303,15 +303,29 @@ Partial Public Class Presupuesto_F_General
         "RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, " & _
         "Total, idCfgContador, Fecha, idCliDomicilio, Direccion, Poblacion, Provincia, CP, " & _
         "DescProPagoPor, DescProPagoEur, Version, FechaValidez ) " & _
-        "VALUES(  " & siguienteP & ", " & "'" & Replace(dtr_cabecera(1), "'", "''") & "', " & " " & dtr_cabecera(2) & ", " & "'" & Replace(dtr_cabecera(3), "'", "''") & "', " & _
-        "'" & Replace(dtr_cabecera(4), "'", "''") & "', " & " " & dtr_cabecera(5) & ", " & " " & dtr_cabecera(6) & ", " & _
-        " " & dtr_cabecera(7) & ", " & "'" & Replace(dtr_cabecera(8), "'", "''") & "', " & " " & Replace(dtr_cabecera(9), ",", ".") & ", " & _
-        " " & dtr_cabecera(10) & ", " & " " & Replace(dtr_cabecera(11), ",", ".") & ", " & " " & Replace(dtr_cabecera(12), ",", ".") & ", " & " " & dtr_cabecera(13) & ", " & _
-        " " & Replace(dtr_cabecera(14), ",", ".") & ", " & " " & dtr_cabecera(15) & ", " & " " & Replace(dtr_cabecera(16), ",", ".") & ", " & " " & dtr_cabecera(17) & ", " & " " & Replace(dtr_cabecera(18), ",", ".") & ", " & _
-        " " & Replace(dtr_cabecera(19), ",", ".") & ", " & " " & dtr_cabecera(20) & ", " & " " & fechafac & ", " & " " & dtr_cabecera(22) & ", " & "'" & Replace(dtr_cabecera(23), "'", "''") & "', " & _
-        "'" & Replace(dtr_cabecera(24), "'", "''") & "', " & "'" & Replace(dtr_cabecera(25), "'", "''") & "', " & "'" & Replace(dtr_cabecera(26), "'", "''") & "', " & " " & Replace(dtr_cabecera(27), ",", ".") & ", " & _
-        " " & Replace(dtr_cabecera(28), ",", ".") & ", " & " " & version + 1 & ", " & " " & fechaval & ")"
+        "VALUES(  " & siguienteP & ", " & textoSQL(dtr_cabecera(1)) & ", " & " " & numeroSQL(dtr_cabecera(2)) & ", " & textoSQL(dtr_cabecera(3)) & ", " & _
+        textoSQL(dtr_cabecera(4)) & ", " & " " & numeroSQL(dtr_cabecera(5)) & ", " & " " & numeroSQL(dtr_cabecera(6)) & ", " & _
+        " " & numeroSQL(dtr_cabecera(7)) & ", " & textoSQL(dtr_cabecera(8)) & ", " & " " & numeroSQL(dtr_cabecera(9)) & ", " & _
+        " " & numeroSQL(dtr_cabecera(10)) & ", " & " " & numeroSQL(dtr_cabecera(11)) & ", " & " " & numeroSQL(dtr_cabecera(12)) & ", " & " " & numeroSQL(dtr_cabecera(13)) & ", " & _
+        " " & numeroSQL(dtr_cabecera(14)) & ", " & " " & numeroSQL(dtr_cabecera(15)) & ", " & " " & numeroSQL(dtr_cabecera(16)) & ", " & " " & numeroSQL(dtr_cabecera(17)) & ", " & " " & numeroSQL(dtr_cabecera(18)) & ", " & _
+        " " & numeroSQL(dtr_cabecera(19)) & ", " & " " & numeroSQL(dtr_cabecera(20)) & ", " & " " & fechaSQL(fechafac) & ", " & " " & numeroSQL(dtr_cabecera(22)) & ", " & textoSQL(dtr_cabecera(23)) & ", " & _
+        textoSQL(dtr_cabecera(24)) & ", " & textoSQL(dtr_cabecera(25)) & ", " & textoSQL(dtr_cabecera(26)) & ", " & " " & numeroSQL(dtr_cabecera(27)) & ", " & _
+        " " & numeroSQL(dtr_cabecera(28)) & ", " & " " & version + 1 & ", " & " " & fechaSQL(fechaval) & ")"
         NegFicha.EjecutarSQL(inst_cabecera)
         Return siguienteP
+    End Function
+
+    Private Function fechaSQL(ByVal fecha As Date) As String
+        Return "'" & fecha.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
+    End Function
+
+    Private Function textoSQL(ByVal valor As Object) As String
+        If IsDBNull(valor) Then Return "NULL"
+        Return "'" & Replace(CStr(valor), "'", "''") & "'"
+    End Function
+
+    Private Function numeroSQL(ByVal valor As Object) As String
+        If IsDBNull(valor) Then Return "NULL"
+        Return Convert.ToString(valor, System.Globalization.CultureInfo.InvariantCulture)
     End Function
 End Class
