@@ -59,6 +59,14 @@ Partial Public Class Proveedor_F_General
         numeros2 = txtprobanco_4.Text
         Dim numeros As String
         numeros = txtprobanco_5.Text
+        If Not System.Text.RegularExpressions.Regex.IsMatch(Cadena, "^[0-9]+$") Then
+            MsgBox("Los numeros de banco y oficina, han de contener solo cifras.")
+            Exit Sub
+        End If
+        If Not System.Text.RegularExpressions.Regex.IsMatch(numeros, "^[0-9]+$") Then
+            MsgBox("El numero de cuenta, ha de contener solo cifras.")
+            Exit Sub
+        End If
         For j As Integer = 0 To 9
             Select Case j
                 Case 0
