@@ -216,13 +216,14 @@ Partial Public Class PryGestion_F_General
                             CType(Me.text_8, Janus.Windows.EditControls.UICheckBox).BackColor = Color.Red
                             CType(Me.text_8, Janus.Windows.EditControls.UICheckBox).Text = "BLOQUEADO"
                             CType(Me.text_8, Janus.Windows.EditControls.UICheckBox).ForeColor = Color.White
-                            Process.Start(My.Application.Info.DirectoryPath & "\RECURSOS\PRY\BATH\NombreEquipo.bat")
+                            Process.Start(My.Application.Info.DirectoryPath & "\RECURSOS\PRY\BATH\NombreEquipo.bat").WaitForExit()
                             ' The machine name is taken from the first line of this file, read
-                            ' right after the batch file is started, and goes into the lock
+                            ' once the batch file has finished, and goes into the lock
                             ' history row.
                             ruta = "C:\NombreEquipo.txt"
                             bloqueo = New StreamReader(ruta)
                             nombre = bloqueo.ReadLine
+                            bloqueo.Close()
                             ' The lock row stores the date as a short date string and the time
                             ' with "hh", which is the 12-hour clock, so 15:04:05 is logged as
                             ' "03:04:05" with no AM/PM marker.
@@ -276,7 +277,7 @@ Partial Public Class PryGestion_F_General
                 MessageBox.Show("No has introducido ninguna ruta.", "Selección Ruta", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Catch Ex As Exception
-
+            MessageBox.Show(Ex.Message, "GuardarRutas", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 
@@ -298,6 +299,8 @@ Partial Public Class PryGestion_F_General
             End If
         Catch ex As Exception
             MessageBox.Show("La ruta a la que esta usted intentando acceder no se encuentre disponible por que no hay ninguna ruta asociada a él.Por Favor escoga una ruta para asociarla a él", "El Archivo no se encuentra", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Finally
+            If texto IsNot Nothing Then texto.Close()
         End Try
 
     End Sub
@@ -466,9 +469,11 @@ Partial Public Class PryGestion_F_General
             ' The client is found by company name. When names repeat, the first row returned is
             ' used.
             dtCliente = NGSQL.EjecutarSelect("SELECT * FROM CLIENTE WHERE RAZONSOCIAL='" & Replace(BuscadorVentana.DevolverColOpcional1, "'", "''") & "'", tipoAcceso.usuario)
-            Me.text_18.Text = dtCliente.Rows(0).Item("IDCLIENTE")
-            ' The client now comes from the quote, so choosing a client by hand is turned off.
-            Me.BtnCliente.Enabled = False
+            If dtCliente.Rows.Count > 0 Then
+                Me.text_18.Text = dtCliente.Rows(0).Item("IDCLIENTE")
+                ' The client now comes from the quote, so choosing a client by hand is turned off.
+                Me.BtnCliente.Enabled = False
+            End If
         End If
     End Sub
 End Class
