@@ -216,7 +216,8 @@ Partial Public Class Tarifa_F_General
             PrecioCntFacturable()
 
             If Not txttarlineas_6.Text = "" Then
-                negfichaFinanciero.PrecioMaterialGenerico(CInt(txttarlineas_6.Text), "CNTFACTURABLE")
+                Me.txtPrecioVenta.Text = CType(negfichaFinanciero.PrecioMaterialGenerico(CInt(txttarlineas_6.Text), "CNTFACTURABLE").Rows(0).Item(0), String)
+                Me.txtTotalVenta.Text = CType(negfichaFinanciero.PrecioMaterialGenerico(CInt(txttarlineas_6.Text), "CNTFACTURABLE").Rows(0).Item(0), String)
             End If
 
         End If
