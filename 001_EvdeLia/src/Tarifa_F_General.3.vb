@@ -106,7 +106,7 @@ Partial Public Class Tarifa_F_General
 #Region "Metodos Propios"
     ''' <summary>
     ''' Returns the ORDEN of the most recently created customer row of this price list (highest
-    ''' IDTARCLIENTES), leaving out the current row, or Nothing on any failure. It takes the newest
+    ''' IDTARCLIENTES), leaving out the current row; any failure reaches the caller. It takes the newest
     ''' row, not the highest ORDEN.
     ''' </summary>
     Private Function OrdenUltimaFila() As DataTable
@@ -117,7 +117,7 @@ Partial Public Class Tarifa_F_General
                                               " ORDER BY idTarClientes DESC", General.tipoAcceso.SinBaseDatos)
             Return dtOrden
         Catch ex As Exception
-            Return Nothing
+            Throw
         End Try
     End Function
 
