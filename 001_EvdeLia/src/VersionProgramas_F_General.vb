@@ -360,6 +360,7 @@ Public Class VersionProgramas_F_General
                 formulario.Dock = DockStyle.Fill
                 formulario.Owner = Me
                 formulario.ShowDialog()
+                formulario.Dispose()
                 ' The combo is reloaded only after the modal dialog closes, so any edits made
                 ' there appear in it.
                 NegFicha.CargarCombo(namecombo, id, des, 0, combo, tipoConsulta.grid, tipoAcceso.normal)
