@@ -69,18 +69,18 @@ Public Class VersionProgramas_T_General
         If NegocioFichas.ComprobarSeguridad(DtSeguridad, "op" & Me.Name.ToString) Then
 
             Dim intF As Integer = My.Application.OpenForms.Count - 1
-            ' DataSource must be a DataTable, and this runs outside the Try.
+            ' DataSource must be a DataTable.
+            Try
             dt = TDBGrid.DataSource
             Dim dv As DataRowView = TDBGrid(TDBGrid.Bookmark)
             ' The index is taken in the bound DataTable, not in the grid's row order, so a sorted
             ' grid still opens the clicked record.
             Dim PosicionActual As Integer = dt.Rows.IndexOf(dv.Row)
             'comprobamos que el formulario no está abierto
-            Try
-                For i = 0 To intF
+                For i = intF To 0 Step -1
                     If My.Application.OpenForms.Item(i).Name = NegocioGeneral.DameNombres(Me.Name, NEGGeneral.General.tipNombre.Programas) Then
                         Cargar = False
-                        My.Application.OpenForms.Item(i).Hide()
+                        My.Application.OpenForms.Item(i).Close()
                     End If
                 Next
                 ' The type name is the assembly name plus the name from DameNombres, and the type
