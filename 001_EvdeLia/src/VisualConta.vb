@@ -28,6 +28,7 @@ Public Class VisualConta
         Else
             If Not IsDBNull(DTDirRutaConta.Rows(0)(0)) Then
                 DirFicherosConta = DTDirRutaConta.Rows(0)(0)
+                If Not DirFicherosConta.EndsWith("\") Then DirFicherosConta = DirFicherosConta & "\"
             Else
                 MsgBox("No tiene configurada la ruta para exportar a contabilidad. Se guardaran los ficheros en C:\CONTABILIDAD", MsgBoxStyle.Information, "Exportar a ContaPlus 2008")
                 DirFicherosConta = "C:\CONTABILIDAD\"
