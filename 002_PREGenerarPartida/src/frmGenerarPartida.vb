@@ -222,6 +222,7 @@ Public Class frmGenerarPartida
                                      , NEGGeneralAdvGrid.Grid.tipoAcceso.Administrador)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "MatPartida_Insert", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 
@@ -307,6 +308,7 @@ Public Class frmGenerarPartida
             GenerarPartidas()
             ' Every TextBoxEx in Panel1 is cleared, including TxTnumpartida and TxTcantidad.
             LimpiarCajas()
+            ContTxTnumpartida()
             GC.DataSource = NGSQL.EjecutarSelect("EXEC " & Me.Name & " " & 0 & ",'" & "MATPARTIDA" & "'", NEGGeneralAdvGrid.Grid.tipoAcceso.Administrador)
         End If
     End Sub
