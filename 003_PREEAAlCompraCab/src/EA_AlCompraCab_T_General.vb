@@ -84,9 +84,8 @@ Public Class EA_AlCompraCab_T_General
                     ElseIf rbCliente.Checked = True Then
                         EstadoDescuento = 1
                     End If
-                    ' CasoDto is a field that is only assigned in the client mode of
-                    ' comprobacionDatos and is not reset here. A value from an earlier run carries
-                    ' over unless that check sets it again.
+                    ' CasoDto is a field that is cleared at the start of comprobacionDatos and only
+                    ' assigned in its client mode. When that check leaves it unset, NORMAL is used.
                     If CasoDto Is Nothing Then CasoDto = "NORMAL"
                     Select Case CasoDto
                         Case "NORMAL", "TODOSIGUAL"
@@ -127,6 +126,7 @@ Public Class EA_AlCompraCab_T_General
         Try
             Dim i, j As Integer
             dterror.Rows.Clear()
+            CasoDto = Nothing
 
             For i = 0 To dtFilasSeleccionadas.Rows.Count - 1
                 If CInt(dtFilasSeleccionadas.Rows(i)("idProveedor")) = 0 Then
@@ -168,8 +168,8 @@ Public Class EA_AlCompraCab_T_General
             If rbCliente.Checked = True Then
                 objFichas.EjecutarSelect("EXEC PEA_EA_AlCompra_CrearTablaAuxiliar", NEGGeneral.General.tipoAcceso.NORMAL)
                 For j = 0 To dtFilasSeleccionadas.Rows.Count - 1
-                    ' CInt rounds half to even, so a discount of 2.5 is stored as 2 and 7.5 as 8.
-                    objFichas.EjecutarSQL("INSERT INTO TablaLineasSeleccionadas (idAlCompraCab, idAlCompraLin, descPor, descPorLin, idProveedor) VALUES (" & CInt(dtFilasSeleccionadas.Rows(j)("idAlCompraCab")) & ", " & CInt(dtFilasSeleccionadas.Rows(j)("idAlCompraLin")) & ", " & CInt(dtFilasSeleccionadas.Rows(j)("descPor")) & ", " & CInt(dtFilasSeleccionadas.Rows(j)("descPor1")) & ", " & CInt(dtFilasSeleccionadas.Rows(j)("idProveedor")) & ") ", NEGGeneral.General.tipoAcceso.NORMAL)
+                    ' Discounts are written with an invariant decimal point so fractional values are kept.
+                    objFichas.EjecutarSQL("INSERT INTO TablaLineasSeleccionadas (idAlCompraCab, idAlCompraLin, descPor, descPorLin, idProveedor) VALUES (" & CInt(dtFilasSeleccionadas.Rows(j)("idAlCompraCab")) & ", " & CInt(dtFilasSeleccionadas.Rows(j)("idAlCompraLin")) & ", " & CDbl(dtFilasSeleccionadas.Rows(j)("descPor")).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & CDbl(dtFilasSeleccionadas.Rows(j)("descPor1")).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & CInt(dtFilasSeleccionadas.Rows(j)("idProveedor")) & ") ", NEGGeneral.General.tipoAcceso.NORMAL)
                 Next
 
                 Dim NLineas, idAlbCab As Integer
