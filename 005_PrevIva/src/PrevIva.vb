@@ -20,13 +20,13 @@ Public Class PrevIva
         ' Returns one MAX/MIN row per invoice table. Row 0 is read as sales and row 1 as
         ' purchases.
         Dim DTAux As DataTable = NGSQL.EjecutarSelect("SELECT MAX(Fecha) AS FechaMax, MIN(Fecha) AS FechaMin FROM FaVenta " & _
-                                                    "UNION " & _
+                                                    "UNION ALL " & _
                                                     "SELECT MAX(Fecha) AS FechaMax, MIN(Fecha) AS FechaMin FROM FaCompra", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
 
         ' The year is taken from the last four characters of the date text, so "15/03/2021" gives
         ' 2021.
-        Dim AnyoMxVen As Integer = Microsoft.VisualBasic.Right(DTAux.Rows(0).Item(0), 4)
-        Dim AnyoMxCom As Integer = Microsoft.VisualBasic.Right(DTAux.Rows(1).Item(0), 4)
+        Dim AnyoMxVen As Integer = If(IsDBNull(DTAux.Rows(0).Item(0)), Date.Today.Year.ToString(), Microsoft.VisualBasic.Right(DTAux.Rows(0).Item(0), 4))
+        Dim AnyoMxCom As Integer = If(IsDBNull(DTAux.Rows(1).Item(0)), Date.Today.Year.ToString(), Microsoft.VisualBasic.Right(DTAux.Rows(1).Item(0), 4))
         Dim MaxAnyo As Integer
 
         If AnyoMxVen >= AnyoMxCom Then
@@ -35,8 +35,8 @@ Public Class PrevIva
             MaxAnyo = AnyoMxCom
         End If
 
-        Dim AnyoMiVen As Integer = Microsoft.VisualBasic.Right(DTAux.Rows(0).Item(1), 4)
-        Dim AnyoMiCom As Integer = Microsoft.VisualBasic.Right(DTAux.Rows(1).Item(1), 4)
+        Dim AnyoMiVen As Integer = If(IsDBNull(DTAux.Rows(0).Item(1)), Date.Today.Year.ToString(), Microsoft.VisualBasic.Right(DTAux.Rows(0).Item(1), 4))
+        Dim AnyoMiCom As Integer = If(IsDBNull(DTAux.Rows(1).Item(1)), Date.Today.Year.ToString(), Microsoft.VisualBasic.Right(DTAux.Rows(1).Item(1), 4))
         Dim MinAnyo As Integer
 
         If AnyoMiVen <= AnyoMiCom Then
@@ -175,7 +175,11 @@ Public Class PrevIva
 
         Dim DTAux As DataTable = NGSQL.EjecutarSelect("SELECT IDOTROSGASTOS FROM OTROSGASTOS ORDER BY IDOTROSGASTOS DESC", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
         ' The next id is the highest existing one plus one, so 41 gives 42.
-        txtOtrosG_0.Text = DTAux.Rows(0).Item(0) + 1
+        If DTAux.Rows.Count = 0 Then
+            txtOtrosG_0.Text = 1
+        Else
+            txtOtrosG_0.Text = DTAux.Rows(0).Item(0) + 1
+        End If
 
     End Sub
 
@@ -243,9 +247,9 @@ Public Class PrevIva
 
         Dim CuentaContable As Long = CLng(txtOtrosG_8.Text)
 
-        ' Decimal commas become points for the SQL literal, so "200,50" is sent as 200.50. Single
+        ' The amount is read as a number and written with a decimal point, so "200,50" is sent as 200.5. Single
         ' quotes in the description are doubled.
-        NGSQL.EjecutarSQL("INSERT INTO OTROSGASTOS (IDOTROSGASTOS, DESOTROSGASTOS, IMPORTE, FECHAVENCIMIENTO, IDFORMAPAGO, IDBANCOPROPIO, CCOTROSGASTOS) VALUES (" & txtOtrosG_0.Text & ",'" & txtOtrosG_1.Text.Replace("'", "''") & "', " & txtOtrosG_2.Text.Replace(",", ".") & ",CONVERT(DATETIME,'" & txtOtrosG_3.Text & "', 103), " & txtOtrosG_4.Text & ", " & txtOtrosG_6.Text & ", " & CuentaContable.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
+        NGSQL.EjecutarSQL("INSERT INTO OTROSGASTOS (IDOTROSGASTOS, DESOTROSGASTOS, IMPORTE, FECHAVENCIMIENTO, IDFORMAPAGO, IDBANCOPROPIO, CCOTROSGASTOS) VALUES (" & CLng(txtOtrosG_0.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ",'" & txtOtrosG_1.Text.Replace("'", "''") & "', " & CDbl(txtOtrosG_2.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ",CONVERT(DATETIME,'" & CDate(txtOtrosG_3.Text).ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "', 103), " & CLng(txtOtrosG_4.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & CLng(txtOtrosG_6.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & CuentaContable.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
 
         GroupBox1.Enabled = False
         txtOtrosG_0.Text = ""
