@@ -84,6 +84,7 @@ Public Class CfgParametro_F_General
             GBBoolean.Enabled = True
             GBBoolean.Visible = True
             Text_5.Text = "1"
+            RadioButton1.Checked = True
             Text_5.Visible = False
             LabelEx4.Visible = False
         Else
