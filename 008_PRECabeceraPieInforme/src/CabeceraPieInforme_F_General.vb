@@ -21,7 +21,9 @@ Public Class CabeceraPieInforme_F_General
             text_2.Text = OpenFileDialog1.FileName
             ' The preview loads before the upload, so a file that is not a readable image is never
             ' sent.
+            Dim anterior As Image = Cabecera.BackgroundImage
             Cabecera.BackgroundImage = Image.FromFile(text_2.Text)
+            If anterior IsNot Nothing Then anterior.Dispose()
             Cabecera.BackgroundImageLayout = ImageLayout.Stretch
             ConversionImagen(text_2.Text, "CABECERA")
 
@@ -88,7 +90,9 @@ Public Class CabeceraPieInforme_F_General
             ' Cabecera and Pie share one location and size; bringing one to front chooses which is
             ' shown, and LabelPicture names it.
             Cabecera.BringToFront()
+            Dim anterior As Image = Cabecera.BackgroundImage
             Cabecera.BackgroundImage = Image.FromFile(text_2.Text)
+            If anterior IsNot Nothing Then anterior.Dispose()
             Cabecera.BackgroundImageLayout = ImageLayout.Stretch
 
             LabelPicture.Text = "Cabecera"
@@ -101,7 +105,9 @@ Public Class CabeceraPieInforme_F_General
     Private Sub BtnVerPie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnVerPie.Click
         If text_5.Text <> "" Then
             Pie.BringToFront()
+            Dim anterior As Image = Pie.BackgroundImage
             Pie.BackgroundImage = Image.FromFile(text_5.Text)
+            If anterior IsNot Nothing Then anterior.Dispose()
             Pie.BackgroundImageLayout = ImageLayout.Stretch
 
             LabelPicture.Text = "Pie"
