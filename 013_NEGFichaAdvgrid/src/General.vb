@@ -60,6 +60,7 @@ Public Class General
                             If TypeOf objeto Is ComboBox Then
                                 Dim ngGeneral As New NEGGeneral.General
                                 Dim indice As Integer = CType(CType(objeto, ComboBox).Tag, Integer)
+                                If indice <> -1 Then
                                 ' The related table name is the column name minus its first two
                                 ' characters. For example, column "idPais" gives "Pais", and the
                                 ' combo then uses "idPais" and "desPais".
@@ -69,6 +70,7 @@ Public Class General
                                 ' dtFicha must also hold the "des" column for that table. If it is
                                 ' missing, Caption fails and the error ends in the message box.
                                 CType(objeto, CLPComboBox.ComboBoxEx).DataBindings.Add("Text", dtFicha, dtFicha.Columns("des" & tablarel_).Caption)
+                                End If
                             End If
 
                         Next
@@ -131,7 +133,7 @@ Public Class General
         Dim tablarel_ As String = ""
 
         ' A page tagged "-1" is never touched. This lookup runs before the empty-name check below.
-        If CType(tab.TabPages(tablarel).Tag, String) = "-1" Then Exit Sub
+        If tab.TabPages(tablarel) IsNot Nothing AndAlso CType(tab.TabPages(tablarel).Tag, String) = "-1" Then Exit Sub
 
 
         If tablarel <> "" Then
@@ -149,8 +151,10 @@ Public Class General
                         ' no Try, so the error reaches the caller.
                         Dim indice As Integer = CType(CType(obj, CLPTextBox.TextBoxEx).Tag, Integer)
                         CType(obj, CLPTextBox.TextBoxEx).Enabled = False
+                        If indice <> -1 Then
                         CType(obj, CLPTextBox.TextBoxEx).DataBindings.Clear()
                         CType(obj, CLPTextBox.TextBoxEx).DataBindings.Add("Text", gridFichas.DataSource, dataTable.Columns(indice).Caption)
+                        End If
                     End If
 
                     If TypeOf obj Is Button Then
