@@ -225,7 +225,7 @@ Partial Public Class PryGestion_F_General
                             text_8.ForeColor = Color.White
 
                             'Recoger el nombre del equipo para guardarlo en la tabla historial de bloqueos
-                            Process.Start(My.Application.Info.DirectoryPath & "\RECURSOS\PRY\BATH\NombreEquipo.bat")
+                            Process.Start(My.Application.Info.DirectoryPath & "\RECURSOS\PRY\BATH\NombreEquipo.bat").WaitForExit()
 
                             Dim ficheroConNombreDelEquipo As String
                             ficheroConNombreDelEquipo = "C:\NombreEquipo.txt"
@@ -237,7 +237,7 @@ Partial Public Class PryGestion_F_General
                             NombreEquipo = leerNombreEquipo.ReadLine
                             leerNombreEquipo.Close()
 
-                            Me.CfgProyectoHistoBloqueosInsert(idTabla, Date.Today.ToShortDateString, Format(Now, "hh:mm:ss"), idUsuario, NombreEquipo, My.Application.Info.DirectoryPath)
+                            Me.CfgProyectoHistoBloqueosInsert(idTabla, Date.Today.ToShortDateString, Format(Now, "HH:mm:ss"), idUsuario, NombreEquipo, My.Application.Info.DirectoryPath)
 
                             'Borrar el proceso
                             Process.Start(My.Application.Info.DirectoryPath & "\RECURSOS\PRY\BATH\BorrarFicheroEquipo.bat")
@@ -292,7 +292,9 @@ Partial Public Class PryGestion_F_General
                 MessageBox.Show("No has introducido ninguna ruta.", "Selección Ruta", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Catch ex As Exception
-            'No necesitamos hacer nada
+            'Cerramos el fichero y avisamos al usuario
+            If StreamWrite IsNot Nothing Then StreamWrite.Close()
+            MessageBox.Show(ex.Message, "GuardarRutas", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 
@@ -310,6 +312,8 @@ Partial Public Class PryGestion_F_General
             End If
         Catch ex As Exception
             MessageBox.Show("La ruta a la que esta usted intentando acceder no se encuentre disponible por que no hay ninguna ruta asociada a él.Por Favor escoga una ruta para asociarla a él", "El Archivo no se encuentra", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Finally
+            If LeerNumLineasTxt IsNot Nothing Then LeerNumLineasTxt.Close()
         End Try
 
 
@@ -343,6 +347,7 @@ Partial Public Class PryGestion_F_General
             End With
             applicacionWord = Nothing
         Catch ex As Exception
+            If applicacionWord IsNot Nothing Then applicacionWord.Quit()
             MessageBox.Show("El Documento de Word al que usted esta accediendo no se encuentra disponible o no esta guardado correctamente", "AbrirDocumentoWord", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
 

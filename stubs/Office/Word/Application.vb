@@ -38,6 +38,12 @@ Namespace Microsoft.Office.Interop.Word
 
         Public Property WindowState As WdWindowState
 
+        ''' <summary>Closes the stand-in: its documents are no longer written.</summary>
+        Public Sub Quit(Optional ByVal SaveChanges As Object = Nothing)
+            m_Visible = False
+            ActivoDocumento = Nothing
+        End Sub
+
         Public Property Visible As Boolean
             Get
                 Return m_Visible
