@@ -50,7 +50,7 @@ Partial Public Class PryGestion_F_General
             ' Lists only budgets that no project uses yet: the outer join keeps budgets without a
             ' PryGestion row.
             Dim primerResultado As String = "SELECT Presupuesto.IDPRESUPUESTO, Presupuesto.NUMOFICIAL, RAZONSOCIAL FROM PryGestion RIGHT OUTER JOIN Presupuesto ON PryGestion.idPresupuesto = Presupuesto.idPresupuesto WHERE (PryGestion.idPryGestion IS NULL)"
-            Dim ventanabusqueda As New PREHerramientaBuscar.FRMBuscar("id" & TablaTipo, claveBusqueda, primerResultado, "RazonSocial", "", Nothing)
+            Using ventanabusqueda As New PREHerramientaBuscar.FRMBuscar("id" & TablaTipo, claveBusqueda, primerResultado, "RazonSocial", "", Nothing)
 
 
             ventanabusqueda.ShowDialog(Me)
@@ -67,11 +67,14 @@ Partial Public Class PryGestion_F_General
                 ' used.
                 dt = NGSQL.EjecutarSelect("SELECT * FROM CLIENTE WHERE RAZONSOCIAL='" & Replace(ventanabusqueda.DevolverColOpcional1, "'", "''") & "'")
 
+                If dt.Rows.Count > 0 Then
                 Me.text_18.Text = dt.Rows(0).Item("IDCLIENTE").ToString
                 ' The client now comes from the budget, so manual client selection is switched
                 ' off.
                 Me.BtnCliente.Enabled = False
+                End If
             End If
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnPresupuesto_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -284,13 +287,14 @@ Partial Public Class PryGestion_F_General
             Dim TablaTipo As String = "CLIENTE"
             Dim claveBusqueda As String = "RAZONSOCIAL"
             Dim primerResultado As String = "SELECT CLIENTE.IDCLIENTE, CLIENTE.RAZONSOCIAL FROM CLIENTE "
-            Dim ventanabusqueda As New PREHerramientaBuscar.FRMBuscar("id" & TablaTipo, claveBusqueda, primerResultado, "", "", Nothing)
+            Using ventanabusqueda As New PREHerramientaBuscar.FRMBuscar("id" & TablaTipo, claveBusqueda, primerResultado, "", "", Nothing)
 
             ventanabusqueda.ShowDialog(Me)
             If ventanabusqueda.DevolverColID <> "" Then
                 Me.text_18.Text = ventanabusqueda.DevolverColID
                 Me.txtClientePre.Text = ventanabusqueda.DevolverColDesc
             End If
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnCliente_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
