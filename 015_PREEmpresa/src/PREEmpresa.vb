@@ -42,12 +42,13 @@ Public Class PREEmpresa
         Dim tbempresa As DataTable = New DataTable
         tbempresa = ngsql.EjecutarSelect("SELECT * FROM cfgEmpresa", NEGGeneral.General.tipoAcceso.Normal)
         ' Nuevo is enabled only while cfgEmpresa is empty, so the screen lets the user create at
-        ' most one row. The grid is rebound only when there are rows.
+        ' most one row. The grid is rebound whether or not there are rows.
         If Not tbempresa.Rows.Count < 1 Then
             Btn_EmpresaAdd.Enabled = False
             GC.DataSource = tbempresa
         Else
             Btn_EmpresaAdd.Enabled = True
+            GC.DataSource = tbempresa
         End If
     End Sub
 
@@ -324,9 +325,9 @@ Public Class PREEmpresa
             Else
                 Txt_Empresa_2.Text = tbEmpresa.Rows(0).Item("Razon Social")
             End If
-            ' This assignment repeats the one inside the If and throws when the column is DBNull.
+            ' This assignment repeats the one inside the If; ToString turns DBNull into "".
             ' The same pattern applies to Direccion, Poblacion and CP.
-            Txt_Empresa_2.Text = tbEmpresa.Rows(0).Item("Razon Social")
+            Txt_Empresa_2.Text = tbEmpresa.Rows(0).Item("Razon Social").ToString()
             If IsDBNull(tbEmpresa.Rows(0).Item("CIF")) Then
                 Txt_Empresa_3.Text = ""
             Else
@@ -338,19 +339,19 @@ Public Class PREEmpresa
             Else
                 Txt_Empresa_4.Text = tbEmpresa.Rows(0).Item("Direccion")
             End If
-            Txt_Empresa_4.Text = tbEmpresa.Rows(0).Item("Direccion")
+            Txt_Empresa_4.Text = tbEmpresa.Rows(0).Item("Direccion").ToString()
             If IsDBNull(tbEmpresa.Rows(0).Item("Poblacion")) Then
                 Txt_Empresa_5.Text = ""
             Else
                 Txt_Empresa_5.Text = tbEmpresa.Rows(0).Item("Poblacion")
             End If
-            Txt_Empresa_5.Text = tbEmpresa.Rows(0).Item("Poblacion")
+            Txt_Empresa_5.Text = tbEmpresa.Rows(0).Item("Poblacion").ToString()
             If IsDBNull(tbEmpresa.Rows(0).Item("CP")) Then
                 Txt_Empresa_6.Text = ""
             Else
                 Txt_Empresa_6.Text = tbEmpresa.Rows(0).Item("CP")
             End If
-            Txt_Empresa_6.Text = tbEmpresa.Rows(0).Item("CP")
+            Txt_Empresa_6.Text = tbEmpresa.Rows(0).Item("CP").ToString()
             If IsDBNull(tbEmpresa.Rows(0).Item("idTipProvincia")) Then
                 ' The combo's SelectedItem is set to the stored value or to 0, not its
                 ' SelectedIndex.
