@@ -158,6 +158,10 @@ Public Class CnPago_F_General
                 If Double.TryParse(txtcnpperiodo_4.Text, PorcLinea) AndAlso PorcLinea > 100 Then
                     MessageBox.Show("La suma de todos los periodos no puede ser superior al 100 % ", "Comprobar Porcentaje Usado", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     txtcnpperiodo_4.Text = "0"
+                ElseIf PorcLinea = 100 Then
+                    TBtnNuevo.Enabled = False
+                Else
+                    TBtnNuevo.Enabled = True
                 End If
 
             End If
