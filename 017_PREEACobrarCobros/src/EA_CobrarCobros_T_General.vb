@@ -42,9 +42,10 @@ Public Class EA_CobrarCobros_T_General
                         If grupo.ToUpper = "COBRADO" Then
                             MessageBox.Show("El cobro: " & IdGstCobro & ", con núm. factura: " & dtFilasSeleccionadas.Rows(indice).Item("NumFactura").ToString() & ", ya esta 'COBRADO'", "Error al cobrar", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Else
-                            Dim FrmCobrar As New FrmCobrar(IdGstCobro)
-                            ' ShowDialog blocks, so rows are handled one at a time.
-                            FrmCobrar.ShowDialog()
+                            Using FrmCobrar As New FrmCobrar(IdGstCobro)
+                                ' ShowDialog blocks, so rows are handled one at a time.
+                                FrmCobrar.ShowDialog()
+                            End Using
                         End If
                     Next
 
