@@ -43,14 +43,16 @@ Public Class FrmCobrar
     ''' Recomputes the remainder each time the collected amount is validated.
     ''' </summary>
     Private Sub TxtImporteACobrar_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtImporteACobrar.Validated
-        TxtImporteNuevo.Text = CDbl(TxtImporteCobro.Text) - CDbl(TxtImporteACobrar.Text)
+        If IsNumeric(TxtImporteACobrar.Text) Then
+            TxtImporteNuevo.Text = CDbl(TxtImporteCobro.Text) - CDbl(TxtImporteACobrar.Text)
+        End If
     End Sub
 
     Private Sub TxtImporteNuevo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtImporteNuevo.TextChanged
-        ' Exact text comparison against "0". Nothing new is generated when nothing remains or
-        ' nothing is collected, e.g. stored 150 and collected 100 leaves "50", so a new payment is
-        ' generated.
-        If TxtImporteNuevo.Text = "0" Then
+        ' Text comparison against "0" and a leading minus sign. Nothing new is generated when nothing
+        ' remains, more than stored is collected, or nothing is collected, e.g. stored 150 and
+        ' collected 100 leaves "50", so a new payment is generated.
+        If TxtImporteNuevo.Text = "0" OrElse TxtImporteNuevo.Text.StartsWith("-") Then
             generarNuevoCobro = False
         ElseIf TxtImporteACobrar.Text = "0" Then
             generarNuevoCobro = False
@@ -68,10 +70,8 @@ Public Class FrmCobrar
             Dim idTipSituacionCobro As Integer
             idTipSituacionCobro = dtSit.Rows(0).Item("idTipSituacionCobro")
 
-            ' The current payment is stored before the payment method check below. If that check
-            ' fails, the dialog stays open with this update already saved.
-            cobrarCobroActual(idTipSituacionCobro)
-
+            ' The current payment is stored only after the payment method check below passes. If
+            ' that check fails, the dialog stays open and nothing is saved.
             If generarNuevoCobro Then
                 Dim puedoIngresarCobroNuevo As Boolean
                 ' A SelectedValue of 0 counts as no payment method chosen.
@@ -82,10 +82,12 @@ Public Class FrmCobrar
                     puedoIngresarCobroNuevo = True
                 End If
                 If puedoIngresarCobroNuevo Then
+                    cobrarCobroActual(idTipSituacionCobro)
                     crearCobroNuevo()
                     Me.Close()
                 End If
             Else
+                cobrarCobroActual(idTipSituacionCobro)
                 Me.Close()
             End If
         Else
@@ -96,7 +98,7 @@ Public Class FrmCobrar
     Private Sub cobrarCobroActual(ByVal idTipSituacionCobro As Integer)
         ' With a partial amount, Importe is overwritten with what was collected, e.g. 150 becomes
         ' 100. The remaining 50 goes to the new row.
-        If CDbl(TxtImporteCobro.Text) <> CDbl(TxtImporteACobrar.Text) Then
+        If (generarNuevoCobro OrElse CDbl(TxtImporteACobrar.Text) <> 0) AndAlso CDbl(TxtImporteCobro.Text) <> CDbl(TxtImporteACobrar.Text) Then
             ngSQL.EjecutarSQL("UPDATE GstCobro SET Importe=" & ngSQL.FormatoSql(CDbl(TxtImporteACobrar.Text)) & ", idTipSituacionCobro=" & idTipSituacionCobro & " WHERE idGstCobro=" & idGstCobro, NEGGeneral.General.tipoAcceso.SqlServer)
         Else
             ngSQL.EjecutarSQL("UPDATE GstCobro SET idTipSituacionCobro=" & idTipSituacionCobro & " WHERE idGstCobro=" & idGstCobro, NEGGeneral.General.tipoAcceso.SqlServer)
@@ -143,7 +145,7 @@ Public Class FrmCobrar
         ImporteFactura = CDbl(dtCobro.Rows(0).Item("ImporteFactura"))
 
 
-        ' Single quotes in text values are doubled. Dates go in as their default string form.
+        ' Single quotes in text values are doubled. Dates go in as yyyyMMdd HH:mm:ss text.
         ngSQL.EjecutarSQL("INSERT INTO GstCobro " & _
                           "(idGstCobro, idFaVenta, idTipFormaPago, idCliente, idCliBanco, idBancoPropio, idTipSituacionCobro, FechaFactura, FechaVencimiento, Nombre, RazonSocial, BancoCliente, Observaciones, NumFactura, Importe, ImporteFactura)" & _
                           "VALUES( " & _
@@ -154,8 +156,8 @@ Public Class FrmCobrar
                           idCliBanco & ", " & _
                           idBancoPropio & ", " & _
                           idTipSituacionCobro & ", " & _
-                          "'" & FechaFactura & "', " & _
-                          "'" & FechaVencimiento & "', " & _
+                          "'" & FechaFactura.ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', " & _
+                          "'" & FechaVencimiento.ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', " & _
                           "'" & Nombre.Replace("'", "''") & "', " & _
                           "'" & RazonSocial.Replace("'", "''") & "', " & _
                           "'" & BancoCliente.Replace("'", "''") & "', " & _
