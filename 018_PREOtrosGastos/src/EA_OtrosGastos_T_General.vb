@@ -170,7 +170,7 @@ Public Class EA_OtrosGastos_T_General
                                     ValorNumerico(txtOtrosGastos_0.Text) & ", '" & _
                                     txtOtrosGastos_1.Text.Replace("'", "''") & "', " & _
                                     ValorNumerico(txtOtrosGastos_2.Text.Replace(",", ".")) & ", '" & _
-                                    txtOtrosGastos_3.Text & "', " & _
+                                    CDate(txtOtrosGastos_3.Value).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "', " & _
                                     ValorNumerico(txtOtrosGastos_4.Text) & ", " & _
                                     ValorNumerico(txtOtrosGastos_6.Text) & ", " & _
                                     ValorNumerico(txtOtrosGastos_8.Text) & ")", CType(0, NEGGeneralAdvGrid.Grid.tipoAcceso))
@@ -179,7 +179,7 @@ Public Class EA_OtrosGastos_T_General
                                   " SET " & _
                                      "desOtrosGastos='" & txtOtrosGastos_1.Text.Replace("'", "''") & "'," & _
                                      "Importe=" & ValorNumerico(txtOtrosGastos_2.Text.Replace(",", ".")) & "," & _
-                                     "FechaVencimiento='" & txtOtrosGastos_3.Value & "'," & _
+                                     "FechaVencimiento='" & CDate(txtOtrosGastos_3.Value).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'," & _
                                      "idFormaPago=" & ValorNumerico(txtOtrosGastos_4.Text) & "," & _
                                      "idBancoPropio =" & ValorNumerico(txtOtrosGastos_6.Text) & "," & _
                                      "CCOtrosGastos=" & ValorNumerico(txtOtrosGastos_8.Text) &
