@@ -212,6 +212,7 @@ Public Class General
             NGRemoto.EjecutarSQL(" INSERT INTO MatAlmacen  VALUES( " & pIdMatAlmacen & ", " & pidMaterial & ", " & pidAlmacen & ",   0,0,0,0,0,0,0, " & Replace(pStock.ToString, ",", ".") & ")", NEGGeneral.General.tipoAcceso.SQLServer)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InsertarMaterialEnAlmacen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
 
     End Sub
@@ -284,6 +285,7 @@ Public Class General
             Next
             If pComprobarMaterial = False Then                                                                                           'En el caso de que no exista el material lo añadimos al Destino
                 dtMaterialaTraspasar = DevolverDatosTablaEquipoRemoto(IPEquipoOrigen, BBDDOrigen, BBDSOrigen, "MATERIAL", True, "MATERIAL", pidMaterialaTraspasar)    'Recuperamos la informacion de la tabla de  MATERIAL
+                NGRemoto = New NEGFichas.Remoto(IPEquipoDestino, BBDDDestino, BBDSDestino)
                 For vcont = 0 To dtMaterialaTraspasar.Rows.Count - 1                                                           'Recorremos el Loop para sacar los datos 
                     NGRemoto.EjecutarSQL("INSERT INTO MATERIAL VALUES (  " & dtMaterialaTraspasar.Rows(0).Item("idMaterial").ToString & "," & _
                                           "'" & Replace(dtMaterialaTraspasar.Rows(0).Item("Descripcion").ToString, "'", "''") & "'" & "," & _
@@ -298,7 +300,8 @@ Public Class General
                                           "'" & Replace(dtMaterialaTraspasar.Rows(0).Item("Referencia").ToString, "'", "''") & "'" & ")", NEGGeneral.General.tipoAcceso.SQLServer)
                 Next
 
-                dtMaterialaTraspasar = DevolverDatosTablaEquipoRemoto(IPEquipoOrigen, BBDDOrigen, BBDSOrigen, "MATERIAL", True, "MATERIAL", pidMaterialaTraspasar)    'Recuperamos la informacion de la tabla de  MATERIAL
+                dtMaterialaTraspasar = DevolverDatosTablaEquipoRemoto(IPEquipoOrigen, BBDDOrigen, BBDSOrigen, "MatAnexo", True, "MATERIAL", pidMaterialaTraspasar)    'Recuperamos la informacion de la tabla de  MatAnexo
+                NGRemoto = New NEGFichas.Remoto(IPEquipoDestino, BBDDDestino, BBDSDestino)
                 For vcont = 0 To dtMaterialaTraspasar.Rows.Count - 1                                                               'Recorremos el Loop para sacar los datos 
                     NGRemoto.EjecutarSQL("INSERT INTO MatAnexo VALUES ( " & dtMaterialaTraspasar.Rows(0).Item("idMatAnexo").ToString & ", " & _
                                                                             "" & dtMaterialaTraspasar.Rows(0).Item("idMaterial").ToString & ", " & _
