@@ -38,8 +38,9 @@ Public Class EA_Devolucion_T_General
             frmBuscar.ShowDialog(Me)
             cliente_0.Text = frmBuscar.DevolverColID
             cliente_1.Text = frmBuscar.DevolverColDesc
-            ' CInt throws when the search leaves cliente_0 without a number, and the catch below
-            ' then keeps the previous idCliente.
+            ' CInt throws when the search leaves cliente_0 without a number, and idCliente
+            ' then stays at 0.
+            idCliente = 0
             idCliente = CInt(cliente_0.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BusquedaProveedor_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
