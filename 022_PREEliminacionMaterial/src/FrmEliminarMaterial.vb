@@ -124,11 +124,11 @@ Public Class FrmEliminarMaterial
                     End If
                 Next
 
+                idMaterial = 0
                 For nFila = 0 To .RowCount - 1
                     If .GetRowCellValue(nFila, "SELECCION") = True Then
-                        idMaterial = 0
-                        ' idMaterial was just set to 0, so this branch runs for every marked row
-                        ' whose IDMATERIAL is not 0.
+                        ' This branch runs for each marked row whose IDMATERIAL differs from the
+                        ' previous marked row's.
                         If idMaterial <> GV.GetRowCellValue(nFila, "IDMATERIAL") Then
                             idMaterial = GV.GetRowCellValue(nFila, "IDMATERIAL")
                             TablaProcedencia = GV.GetRowCellValue(nFila, "TABLALINEA")
@@ -138,10 +138,11 @@ Public Class FrmEliminarMaterial
                                 MessageBox.Show("El Material " & GV.GetRowCellValue(nFila, "DESLINEA") & " no se puede eliminar ya que todavía posee información relacinada.", "Comprobar Material", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             ElseIf CC_Material(idMaterial, TablaProcedencia) = False Then
                                 'comprobar union
-                                If Dt_UnionSQL(idMaterial).Rows.Count < 1 Then
+                                Dim DtUnion As Data.DataTable = Dt_UnionSQL(idMaterial)
+                                If DtUnion.Columns.Count > 0 AndAlso DtUnion.Rows.Count < 1 Then
                                     ' Reached only when none of the seven line tables returns a
-                                    ' row for the material. A failed query also returns no rows
-                                    ' and ends up here.
+                                    ' row for the material. A failed query returns a table with
+                                    ' no columns and does not end up here.
                                     Msgbox_Personal = New PREMessagePersonal.FrmMessagePersonal(("Material " & Material), True, _
                                                                                       "Por Favor,define que es lo que realmente quiere hacer con el Material " & Material & " : ", _
                                                                                       "Eliminar Material", _
@@ -162,6 +163,7 @@ Public Class FrmEliminarMaterial
                                     Else
                                         Msgbox_Personal.Close()
                                     End If
+                                    Msgbox_Personal.Dispose()
                                 End If
                             End If
                         Else
@@ -196,15 +198,15 @@ Public Class FrmEliminarMaterial
     End Function
 
     ''' <summary>
-    ''' This check reads the form field nFila, the caller's current row index. The loop below
-    ''' declares its own local nFila.
+    ''' DTgc is replaced by a new table, so the table the grid is bound to stays readable. The
+    ''' loop below declares its own local nFila.
     ''' </summary>
     Private Sub RefrescarDTgc(ByVal id As Integer)
         Dim DT As New Data.DataTable
         Try
-            DTgc.Columns.Clear()
+            DTgc = New Data.DataTable
             DT = Dt_UnionSQL(id)
-            If nFila = 0 Then
+            If DTgc.Columns.Count = 0 Then
                 DTgc = DT.Clone
             End If
             For nFila As Integer = 0 To DT.Rows.Count - 1
