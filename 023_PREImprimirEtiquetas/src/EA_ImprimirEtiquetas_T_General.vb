@@ -79,7 +79,7 @@ Public Class EA_ImprimirEtiquetas_T_General
 
     Private Sub NumPartida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNumPartida.Click
         Try
-            Dim formBuscar As New PREHerramientaBuscar.FRMBuscar("IDMATPARTIDA", "NUMPARTIDA", "SELECT IDMATPARTIDA,NUMPARTIDA FROM MATPARTIDA", "", "", Nothing)
+            Using formBuscar As New PREHerramientaBuscar.FRMBuscar("IDMATPARTIDA", "NUMPARTIDA", "SELECT IDMATPARTIDA,NUMPARTIDA FROM MATPARTIDA", "", "", Nothing)
             formBuscar.ShowDialog(Me)
             ' An empty ID means nothing was picked; the text box and grid keep their previous
             ' contents.
@@ -100,6 +100,7 @@ Public Class EA_ImprimirEtiquetas_T_General
                             vbTab & "(Material.idTipEstadoMaterial = 1) AND (MatPartida.NumPartida = '" & NumPartida.Text.Replace("'", "''") & "')", NEGGeneral.General.tipoAcceso.Usuario)
 
             End If
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "NumPartida_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
