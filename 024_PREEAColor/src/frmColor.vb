@@ -49,6 +49,7 @@ Public Class frmColor
             Dim dt As New DataTable
             'Recorremos el grid para ver cuantas sedes hay marcadas
             dt = GC.DataSource
+            If dt Is Nothing Then Exit Sub
             ' Seleccion is the tick column and is read from the bound table, not from the view, so
             ' grid sorting does not affect which sites are used.
             For i As Integer = 0 To dt.Rows.Count - 1 Step 1
