@@ -86,7 +86,7 @@ Public Class MtrTipo_F_General
                              " WHERE ( SubFamilia.idMtrFamilia = " & idTablaRel & ")", 0)
             Return DtSubFamilia
         Catch ex As Exception
-            Return Nothing
+            Return New DataTable
         End Try
     End Function
 
@@ -109,7 +109,7 @@ Public Class MtrTipo_F_General
         Try
             NegFicha.EjecutarSQL(" INSERT INTO SubFamilia  " & _
                                  " ([idSubFamilia], [idMtrFamilia], [Nombre]) " & _
-                                 " VALUES(" & Me.subfamilia_0.Text & "," & Me.subfamilia_1.Text & ",'" & Me.subfamilia_2.Text.Replace("'", "''") & "')", 0)
+                                 " VALUES(" & CLng(Me.subfamilia_0.Text) & "," & CLng(Me.subfamilia_1.Text) & ",'" & Me.subfamilia_2.Text.Replace("'", "''") & "')", 0)
             CargarSubFamilias()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Guardar SubFamilia", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -140,10 +140,10 @@ Public Class MtrTipo_F_General
     Private Sub ActualizarSubFamilia()
         Try
             NegFicha.EjecutarSQL(" UPDATE SubFamilia " & _
-                    " SET idSubFamilia = " & Me.subfamilia_0.Text & _
-                    ",     idMtrFamilia = " & Me.subfamilia_1.Text & _
+                    " SET idSubFamilia = " & CLng(Me.subfamilia_0.Text) & _
+                    ",     idMtrFamilia = " & CLng(Me.subfamilia_1.Text) & _
                     ",     Nombre = '" & subfamilia_2.Text.Replace("'", "''") & "'" & _
-                    " WHERE ( idSubFamilia = " & Me.subfamilia_0.Text & ") ", 0)
+                    " WHERE ( idSubFamilia = " & CLng(Me.subfamilia_0.Text) & ") ", 0)
             CargarSubFamilias()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Actualizar SubFamilia ", MessageBoxButtons.OK, MessageBoxIcon.Information)
