@@ -24,7 +24,7 @@ Public Class EA_PrevIva_T_General
     End Sub
     Private Sub verAnyos()
         Try
-            Dim DT As DataTable = NGSQL.EjecutarSelect("SELECT MAX(Fecha) AS FechaMax, MIN(Fecha) AS FechaMin FROM FaVenta UNION SELECT MAX(Fecha) AS FechaMax, MIN(Fecha) AS FechaMin FROM FaCompra")
+            Dim DT As DataTable = NGSQL.EjecutarSelect("SELECT MAX(Fecha) AS FechaMax, MIN(Fecha) AS FechaMin FROM FaVenta UNION ALL SELECT MAX(Fecha) AS FechaMax, MIN(Fecha) AS FechaMin FROM FaCompra")
             If DT.Rows.Count > 1 Then
                 Dim Elegible As Boolean = True
                 For I As Integer = 0 To DT.Rows.Count - 1
@@ -136,7 +136,7 @@ Public Class EA_PrevIva_T_General
                     CantIva += DR(0).ToString
                 Next
                 txtfc.Text = CantIva.ToString
-                txtTotal.Text = CantIva - IVAS.ToString
+                txtTotal.Text = (IVAS - CantIva).ToString
                 If txtTotal.Text.ToString < 0 Then
                     txtTotal.ForeColor = Color.Red
                 Else
@@ -145,7 +145,7 @@ Public Class EA_PrevIva_T_General
             Else
                 Dim CantIva As Double = 0
                 txtfc.Text = CantIva.ToString
-                txtTotal.Text = CantIva - IVAS.ToString
+                txtTotal.Text = (IVAS - CantIva).ToString
                 If txtTotal.Text.ToString < 0 Then
                     txtTotal.ForeColor = Color.Red
                 Else
@@ -275,7 +275,7 @@ Public Class EA_PrevIva_T_General
             If txtOtrosG_8.Text = "" Then
                 txtOtrosG_8.Text = 0
             End If
-            NGSQL.EjecutarSQL("INSERT INTO OTROSGASTOS (IDOTROSGASTOS, DESOTROSGASTOS, IMPORTE, FECHAVENCIMIENTO, IDFORMAPAGO, IDBANCOPROPIO, CCOTROSGASTOS) VALUES (" & ValorNumericoSQL(txtOtrosG_0.Text) & ",'" & txtOtrosG_1.Text.Replace("'", "''") & "', " & txtOtrosG_2.Text.Replace(",", ".") & ",CONVERT(DATETIME,'" & txtOtrosG_3.Text.Replace("'", "''") & "', 103), " & ValorNumericoSQL(txtOtrosG_4.Text) & ", " & ValorNumericoSQL(txtOtrosG_6.Text) & ", " & ValorNumericoSQL(txtOtrosG_8.Text) & ")")
+            NGSQL.EjecutarSQL("INSERT INTO OTROSGASTOS (IDOTROSGASTOS, DESOTROSGASTOS, IMPORTE, FECHAVENCIMIENTO, IDFORMAPAGO, IDBANCOPROPIO, CCOTROSGASTOS) VALUES (" & ValorNumericoSQL(txtOtrosG_0.Text) & ",'" & txtOtrosG_1.Text.Replace("'", "''") & "', " & ValorNumericoSQL(txtOtrosG_2.Text) & ",CONVERT(DATETIME,'" & txtOtrosG_3.Text.Replace("'", "''") & "', 103), " & ValorNumericoSQL(txtOtrosG_4.Text) & ", " & ValorNumericoSQL(txtOtrosG_6.Text) & ", " & ValorNumericoSQL(txtOtrosG_8.Text) & ")")
             GBOtrosGastos.Enabled = False
             txtOtrosG_0.Text = ""
             txtOtrosG_1.Text = ""
