@@ -95,7 +95,7 @@ Partial Public Class EA_CosteHoraInterno_T_General
                 importeTotal = dr("Importe").ToString() / importeAnual
 
                 ' Obtenemos los dias entre la fecha del gasto y la fecha actual
-                total_dias = ((Me.txtFiltro_2.Value.Date) - CDate(dr("Fecha")).Date).Days
+                total_dias = (If(estado = "ENTRE", Me.txtFiltro_2.Value.Date, Today) - CDate(dr("Fecha")).Date).Days
 
                 ' Multiplicamos el importe anual por el total de dias
                 importeTotal = importeTotal * total_dias
@@ -241,11 +241,13 @@ Partial Public Class EA_CosteHoraInterno_T_General
                 Dim idGasto As Long = Long.Parse(txtGastoAdd_0.Text)
                 Dim importeGasto As Double = Double.Parse(txtGastoAdd_4.Text)
                 Dim importeAnualGasto As Double = Double.Parse(txtGastoAdd_6.Text)
+                Dim dtTipGasto As DataTable = NGSQL.EjecutarSelect("SELECT idTipGastosGenerales FROM TipGastosGenerales WHERE desTipGastosGenerales='" + Replace(cmbGastoAdd_3.Text, "'", "''") + "'")
+                Dim idTipGasto As String = dtTipGasto.Rows(0)(0).ToString
 
                 If boton = "ADD" Then
-                    NGSQL.EjecutarSQL("INSERT INTO gastosGenerales (idGastosGenerales, desGastosGenerales, idTipGastosGenerales, Importe, Fecha, idTipPeriodo, ImporteAnual) VALUES(" + idGasto.ToString + ", '" + Replace(txtGastoAdd_1.Text, "'", "''") + "', " + cmbGastoAdd_3.SelectedIndex.ToString + ", " + NGFicha.FormatoSql(txtGastoAdd_4.Text) + ", '" + txtGastoAdd_7.Value.Date + "', " + idTipPeriodo.ToString + ", " + NGFicha.FormatoSql(txtGastoAdd_6.Text) + ") ")
+                    NGSQL.EjecutarSQL("INSERT INTO gastosGenerales (idGastosGenerales, desGastosGenerales, idTipGastosGenerales, Importe, Fecha, idTipPeriodo, ImporteAnual) VALUES(" + idGasto.ToString + ", '" + Replace(txtGastoAdd_1.Text, "'", "''") + "', " + idTipGasto + ", " + NGFicha.FormatoSql(txtGastoAdd_4.Text) + ", '" + txtGastoAdd_7.Value.Date + "', " + idTipPeriodo.ToString + ", " + NGFicha.FormatoSql(txtGastoAdd_6.Text) + ") ")
                 ElseIf boton = "MOD" Then
-                    NGSQL.EjecutarSQL("UPDATE gastosGenerales SET desGastosGenerales='" + Replace(txtGastoAdd_1.Text, "'", "''") + "', idTipGastosGenerales=" + cmbGastoAdd_3.SelectedIndex.ToString + ", Importe=" + NGFicha.FormatoSql(txtGastoAdd_4.Text) + ", Fecha='" + txtGastoAdd_7.Value.Date + "', idTipPeriodo=" + idTipPeriodo.ToString + ", ImporteAnual=" + NGFicha.FormatoSql(txtGastoAdd_6.Text) + " WHERE idGastosGenerales=" + idGasto.ToString)
+                    NGSQL.EjecutarSQL("UPDATE gastosGenerales SET desGastosGenerales='" + Replace(txtGastoAdd_1.Text, "'", "''") + "', idTipGastosGenerales=" + idTipGasto + ", Importe=" + NGFicha.FormatoSql(txtGastoAdd_4.Text) + ", Fecha='" + txtGastoAdd_7.Value.Date + "', idTipPeriodo=" + idTipPeriodo.ToString + ", ImporteAnual=" + NGFicha.FormatoSql(txtGastoAdd_6.Text) + " WHERE idGastosGenerales=" + idGasto.ToString)
                 End If
 
                 ' Al principio no se muestra el formulario de los partes de trabajos
@@ -265,6 +267,9 @@ Partial Public Class EA_CosteHoraInterno_T_General
                 estado = "LOADSUM"
 
                 cargarGrid(estado)
+            Else
+                MessageBox.Show("No existe el tipo de periodo indicado.", "Tipo Periodo", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
             End If
 
             Btn_PartesAdd.Enabled = True
@@ -324,7 +329,7 @@ Partial Public Class EA_CosteHoraInterno_T_General
             Dim combo As Int32
             combo = cmbGastoAdd_5.SelectedIndex
 
-            dt = NGSQL.EjecutarSelect("SELECT DiasAnyo FROM TipPeriodo WHERE idTipperiodo=" & combo)
+            dt = NGSQL.EjecutarSelect("SELECT DiasAnyo FROM TipPeriodo WHERE desTipPeriodo='" & Replace(cmbGastoAdd_5.Text, "'", "''") & "'")
 
             If dt.Rows.Count > 0 Then
                 If txtGastoAdd_4.Text = "" Then
