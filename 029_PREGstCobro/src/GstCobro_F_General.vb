@@ -20,7 +20,7 @@ Public Class GstCobro_F_General
             ' With no client chosen nothing is queried; CLng makes non-numeric text throw before
             ' the query runs.
             If (Me.text_6.Text <> "") Then
-                tbBanco = NegFicha.EjecutarSelect(" SELECT CLIBANCO.IDTIPBANCO,TIPBANCO.DESTIPBANCO " & _
+                tbBanco = NegFicha.EjecutarSelect(" SELECT CLIBANCO.IDCLIBANCO,TIPBANCO.DESTIPBANCO " & _
             " FROM CLIBANCO LEFT OUTER JOIN  TIPBANCO ON CLIBANCO.IDTIPBANCO = TIPBANCO.IDTIPBANCO " & _
             " WHERE (PREDETERMINADO = 1) AND (IDCLIENTE = " & CLng(Me.text_6.Text).ToString() & ")", NEGGeneral.General.tipoAcceso.Seleccionar)
                 ' Only the first default row is used; when none exists the bank fields keep their
@@ -141,8 +141,8 @@ Public Class GstCobro_F_General
             ' renaming a button breaks its case here and in the second Select below.
             Select Case CType(CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Name, String).ToUpper
                 Case Is = "BTNCFGBANCO" 'cfgbanco
-                    ' Cleared before the search, so a cancelled pick leaves the bank name blank
-                    ' while text_11 keeps its id.
+                    ' Cleared before the search; a cancelled pick reloads the bank name for the
+                    ' id that text_11 keeps.
                     text_17.Text = ""
                     consultaID = "idCfgBanco"
                     consultaDesc = "DesTipBanco"
@@ -152,6 +152,7 @@ Public Class GstCobro_F_General
                     frmB = New PREHerramientaBuscar.FRMBuscar(consultaID, consultaDesc, consulta, "", "", Nothing)
 
                     frmB.ShowDialog(Me)
+                    If frmB.DevolverColID = "" Then NombreCfgBanco()
                 Case Is = "BTNBUSCARCLIENTE" 'Cliente
                     consultaID = "idCliente"
                     consultaDesc = "Nombre"
