@@ -226,16 +226,24 @@ Public Class PedInterno_F_General
         End Try
     End Sub
     ''' <summary>
-    ''' Every key release resets the line quantities: pending copies the initial quantity and
-    ''' received becomes "0". An empty box is turned into "0" first, so pending is never left blank.
-    ''' For example, typing "12" leaves pending "12" and received "0".
+    ''' Every key release recomputes pending as the initial quantity less the received quantity;
+    ''' an empty received box becomes "0". An empty box is turned into "0" first, so pending is never left blank.
+    ''' For example, typing "12" with nothing received leaves pending "12" and received "0".
     ''' </summary>
     Private Sub txtpedinternolinea_4_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtpedinternolinea_4.KeyUp
+        Dim inicial As Decimal
+        Dim recibida As Decimal
         If txtpedinternolinea_4.Text = "" Then
             txtpedinternolinea_4.Text = "0"
         End If
-        Me.txtpedinternolinea_6.Text = Me.txtpedinternolinea_4.Text
-        Me.txtpedinternolinea_5.Text = "0"
+        If Me.txtpedinternolinea_5.Text = "" Then
+            Me.txtpedinternolinea_5.Text = "0"
+        End If
+        If Decimal.TryParse(Me.txtpedinternolinea_4.Text, inicial) AndAlso Decimal.TryParse(Me.txtpedinternolinea_5.Text, recibida) Then
+            Me.txtpedinternolinea_6.Text = (inicial - recibida).ToString
+        Else
+            Me.txtpedinternolinea_6.Text = Me.txtpedinternolinea_4.Text
+        End If
     End Sub
 
     Private Sub PedInterno_F_General_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
