@@ -39,8 +39,8 @@ Public Class General
             End If
             Return pDevolver
         Catch ex As Exception
-            ' An error reads the same as finding no active row.
-            Return False
+            ' An error is passed on to the caller rather than read as no active row.
+            Throw
         End Try
 
     End Function
@@ -120,8 +120,8 @@ Public Class General
             For i = 0 To DtDatos.Rows.Count - 1
                 If DtDatos.Rows(i).Item("idTipDia").ToString = pidTipDia.ToString Then
                     pEstaDivia = True
-                    pObservaciones = pObservaciones & DtDatos.Rows(i).Item("idTipDia").ToString & ","
                 End If
+                pObservaciones = pObservaciones & DtDatos.Rows(i).Item("idTipDia").ToString & ","
             Next
 
             If pEstaDivia Then
