@@ -148,11 +148,11 @@ Partial Class EA_TraspasoAlmacenesInternos_T_General
         Me.txtAlmacen_1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtAlmacen_1.ForeColor = System.Drawing.Color.Red
         Me.txtAlmacen_1.ForeColorDisabled = System.Drawing.Color.Red
-        Me.txtAlmacen_1.Location = New System.Drawing.Point(49, 37)
+        Me.txtAlmacen_1.Location = New System.Drawing.Point(100, 37)
         Me.txtAlmacen_1.MaxLength = 4
         Me.txtAlmacen_1.Name = "txtAlmacen_1"
         Me.txtAlmacen_1.ReadOnly = True
-        Me.txtAlmacen_1.Size = New System.Drawing.Size(362, 20)
+        Me.txtAlmacen_1.Size = New System.Drawing.Size(311, 20)
         Me.txtAlmacen_1.TabIndex = 10252
         Me.txtAlmacen_1.Tag = ""
         '
