@@ -117,6 +117,10 @@ Partial Public Class frmConfiguracionResidencia
         Catch ex As Exception
             MessageBox.Show(ex.Message(), "EliminarHabitaciones", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
+        ' negFichas.EjecutarSQL shows and swallows its own errors, so rooms still on the floor mean
+        ' the delete failed; btnAceptar then stops instead of adding a new set on top of them.
+        CargarHabitaciones()
+        If dtHabitaciones Is Nothing OrElse dtHabitaciones.Rows.Count > 0 Then Throw New Exception("No se han podido eliminar las habitaciones de la planta.")
 
     End Sub
 
@@ -308,6 +312,7 @@ Partial Public Class frmConfiguracionResidencia
     Private Sub TBtnNuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnNuevo.Click
 
         LimpiarCajas(JTab)          'Limpia las cajas de TxT
+        modificar = False
         Me.CargarCombos()           'Carga los combos
         ' The id is reserved here, and btnAceptar inserts with it when modificar is False.
         Me.idCfgPlanta = Me.negFichas.CalcularIdMaximo("Cfgplanta", General.tipoAcceso.OLEDB_JET42) 'Asigna un nuevo Id
@@ -410,7 +415,7 @@ Partial Public Class frmConfiguracionResidencia
                 cadenaSql = " INSERT INTO CfgPlaHabitacion   VALUES (  " _
                      & idCfgPlaHabitacion & ",  " _
                         & Me.idCfgPlanta & " ,  " _
-                        & i & " , ' " _
+                        & i & " , '" _
                         & descripcion.Replace("'", "''") & "' ,  " _
                         & tiphabitacionPredefinida & ",  " _
                         & CInt(NumPlazasPredefinida) & ")"
