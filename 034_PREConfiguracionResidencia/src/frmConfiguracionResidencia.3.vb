@@ -276,6 +276,7 @@ Partial Public Class frmConfiguracionResidencia
         LimpiarCajas(JTabComedores)
         CargarCombosComedor()
         idCfgComedor = negFichas.CalcularIdMaximo("CfgComedor", General.tipoAcceso.Normal)
+        modificar = False
         SplitContainer3.Panel2Collapsed = False
         chkGenerarComedores.Checked = True
     End Sub
@@ -331,7 +332,7 @@ Partial Public Class frmConfiguracionResidencia
                 descripcion = txtDescripcionComedor.Text + ", Mesa " & i
                 cadenaSql = " INSERT INTO CfgComMesa " & _
               "  VALUES (  " & idCfgComMesa & _
-              ",  " & idCfgComedor & " ,  " & i & " , ' " & Replace(descripcion, "'", "''") & "' ,  " & numPuestosPredefinidos & ")"
+              ",  " & idCfgComedor & " ,  " & i & " , '" & Replace(descripcion, "'", "''") & "' ,  " & numPuestosPredefinidos & ")"
                 negFichas.EjecutarSQL(cadenaSql, General.tipoAcceso.Normal)
                 If chkGenerarComedores.Checked Then
                     InsertarPuestosMesas(idCfgComMesa, descripcion)
