@@ -184,6 +184,7 @@ Partial Public Class frmConfiguracionResidencia
             ' Every row of CfgResidencia is removed, not only the one on screen.
             cadenaSQL = "DELETE FROM CfgResidencia"
             negFichas.EjecutarSQL(cadenaSQL)
+            DtConfRes.Clear()
             LimpiarTextBox()
             TBtnEditarDatGen.Enabled = False
             TBtnAceptarDatGen.Enabled = False
@@ -216,6 +217,7 @@ Partial Public Class frmConfiguracionResidencia
             ' there.
             text_0.Text = numIndice
             negFichasSimple.GrabarDatos(numIndice, "text", "CfgResidencia", "campopadre", SplitContainer7, Me.Name)
+            DtConfRes = negFichas.EjecutarSelect("SELECT CfgResidencia.* FROM CfgResidencia")
             EstadoCajas(True)
             TBtnNuevoDatGen.Enabled = False
             TBtnEditarDatGen.Enabled = True
@@ -377,7 +379,7 @@ Partial Public Class frmConfiguracionResidencia
         Dim dt As New DataTable
         dt = NGSql.EjecutarSelect("SELECT  NumPlazasConcertadas FROM CfgResidencia ")
         ' If the stored count is empty or not numeric, the button does nothing.
-        If IsNumeric(dt.Rows(0).Item(0)) Then
+        If dt.Rows.Count > 0 AndAlso IsNumeric(dt.Rows(0).Item(0)) Then
             ' Places are only regenerated when the stored contracted count differs from the count
             ' typed in text_16.
             If CInt(dt.Rows(0).Item(0)) <> CInt(text_16.Text) Then
@@ -390,7 +392,7 @@ Partial Public Class frmConfiguracionResidencia
                     ' All existing places are removed before the new ones are inserted, so every
                     ' place row is lost when the user accepts.
                     NGSql.EjecutarSQL("DELETE FROM CFGPLAZA")
-                    For i As Integer = 0 To CInt(text_16.Text)
+                    For i As Integer = 1 To CInt(text_16.Text)
                         NGSql.EjecutarSQL("INSERT INTO CFGPLAZA VALUES (" & i & ", 0 )")
                     Next
                 End If
@@ -402,10 +404,10 @@ Partial Public Class frmConfiguracionResidencia
     Private Sub brnAñadirPlazas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brnAñadirPlazas.Click
         Dim dt As New DataTable
         dt = NGSql.EjecutarSelect("SELECT  NumPlazasConcertadas FROM CfgResidencia ")
-        If IsNumeric(dt.Rows(0).Item(0)) Then
-            ' Adding places goes through the same check as regenerating and only runs when the
-            ' stored count differs from text_16.
-            If CInt(dt.Rows(0).Item(0)) <> CInt(text_16.Text) Then
+        If dt.Rows.Count > 0 AndAlso IsNumeric(dt.Rows(0).Item(0)) Then
+            ' Adding places only runs when the stored count matches text_16, so the new numbers
+            ' follow the existing places.
+            If CInt(dt.Rows(0).Item(0)) = CInt(text_16.Text) Then
                 Dim resp As String = MessageBox.Show("Actualmente dispone de " + text_16.Text + " Plazas Concertadas." + vbNewLine + _
                 "¿Esta seguro que quiere ampliar en " + txtNuevasPlazas.Text + " las Plazas ? .", _
                 "Ampliar Plazas Concertadas", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
@@ -416,6 +418,12 @@ Partial Public Class frmConfiguracionResidencia
                         ' places, rows 21 to 25 are inserted, each with 0 in the second column.
                         NGSql.EjecutarSQL("INSERT INTO CFGPLAZA VALUES (" & CInt(text_16.Text) + i & ", 0 )")
                     Next
+                    ' The stored and shown count grow with the places added, so the next addition
+                    ' numbers after them.
+                    text_16.Text = CInt(text_16.Text) + CInt(txtNuevasPlazas.Text)
+                    Dim con As New DATConSQLServer.ConexionSQLSERVER
+                    con.AgregarParametro("num", CInt(text_16.Text))
+                    con.EjecutarSQL("UPDATE CfgResidencia SET NumPlazasConcertadas = @num")
                 End If
             End If
 
