@@ -220,8 +220,8 @@ Partial Public Class Cliente_F_General
 
         Catch ex As Exception
 
-            ' On failure an empty table is returned, the same as having no related rows.
-            Return DT_Fila
+            ' On failure the error is passed on to the caller.
+            Throw
 
         End Try
 
@@ -265,7 +265,7 @@ Partial Public Class Cliente_F_General
         Dim dt As New DataTable
         Try
 
-            ' One row comes back per matching MATANEXO row. On error the result is an empty table.
+            ' One row comes back per matching MATANEXO row. On error the exception is passed on.
             dt = NGSQL.EjecutarSelect(" SELECT PRECIOVENTA " & _
                                       " FROM MATANEXO " & _
                                       " WHERE  (IDMATERIAL = " & idMaterial & ")" _
@@ -275,7 +275,7 @@ Partial Public Class Cliente_F_General
 
         Catch ex As Exception
 
-            Return dt
+            Throw
 
         End Try
     End Function
