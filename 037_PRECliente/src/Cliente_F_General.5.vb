@@ -426,7 +426,7 @@ Partial Public Class Cliente_F_General
                         For i As Integer = 0 To dt.Columns.Count - 1
                             If dt.Columns(i).Caption = "Precio" Then
                                 preGen = CDbl(dt.Rows(0).Item("Precio"))
-                            ElseIf preGen = dt.Rows(0).Item("PrecioCoste") Then
+                            ElseIf dt.Columns(i).Caption = "PrecioCoste" Then
                                 preGen = CDbl(dt.Rows(0).Item("PrecioCoste"))
                             End If
                         Next
