@@ -183,6 +183,7 @@ Public Class frmCita
             Me.cadenaSQL = "UPDATE AGECITA SET   idTipAgecita=" & textoId(Me.cmbTipoCita.SelectedItem(0)) & ", Fecha='" & Replace(Me.dvCita.Item(0).Item("Fecha").ToString, "'", "''") & "', HoraInicio='" & Replace(Me.dtHoraIni.Text, "'", "''") & "',  HoraFin='" & Replace(Me.dtHoraFin.Text, "'", "''") & "',  idEntFacturable=" & textoId(Me.txtidEntFacturable.Text) & ",  idPaciente=" & textoId(Me.txtidPaciente.Text) & ",  idRlEntCnt=" & textoId(Me.txtidRlEntCnt.Text) & ",  idTipSala=" & textoId(Me.cmbTipSala.SelectedItem(0)) & ",  idTipRegistro=" & textoId(Me.cmbTipRegistro.SelectedItem(0)) & ",  Observaciones='" & Replace(Me.txtObservaciones.Text, "'", "''") & "',  Documentacion='" & Replace(Me.txtDocumentacion.Text, "'", "''") & "',  Recepcionada=" & CInt(Me.chkRecepcionada.Checked) & ",  Confirmar=" & CInt(Me.chkConfirmada.Checked) & ",  idAgeTratamiento=" & textoId(Me.txtidAgetratamiento.Text) & "  WHERE idAgeCita=" & Me.idAgecita & ""
             Me.ngFicha.EjecutarSQL(Me.cadenaSQL, NEGGeneral.General.tipoAcceso.consulta)
         Catch ex As Exception
+            Me.datosValidos = False
             MessageBox.Show(ex.Message, "editarRelacion", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -197,6 +198,7 @@ Public Class frmCita
             Me.cadenaSQL = "INSERT INTO AGECITA VALUES(  " & idNuevaCita & ",  " & textoId(Me.cmbTipoCita.SelectedItem(0)) & ", '" & Replace(Me.Fecha, "'", "''") & "', '" & Replace(Me.dtHoraIni.Text, "'", "''") & "',  '" & Replace(Me.dtHoraFin.Text, "'", "''") & "',  " & textoId(Me.txtidEntFacturable.Text) & ",  " & textoId(Me.txtidPaciente.Text) & ",  " & Me.idPersonal & ",  " & textoId(Me.txtidRlEntCnt.Text) & ",  " & textoId(Me.cmbTipSala.SelectedItem(0)) & ",  " & textoId(Me.cmbTipRegistro.SelectedItem(0)) & ",  '" & Replace(Me.txtObservaciones.Text, "'", "''") & "',  '" & Replace(Me.txtDocumentacion.Text, "'", "''") & "',  " & CInt(Me.chkRecepcionada.Checked) & ",  " & CInt(Me.chkConfirmada.Checked) & ",  NULL,  NULL,  " & textoId(Me.txtidAgetratamiento.Text) & ")"
             Me.ngFicha.EjecutarSQL(Me.cadenaSQL, NEGGeneral.General.tipoAcceso.consulta)
         Catch ex As Exception
+            Me.datosValidos = False
             MessageBox.Show(ex.Message, "guardarRelacion", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -234,8 +236,11 @@ Public Class frmCita
             editarRelacion()
         End If
 
-        ' Close runs after either save. Any error inside the save is shown by that method's own
-        ' handler and is not passed back here.
+        ' Close runs only after a successful save. Any error inside the save is shown by that
+        ' method's own handler, which clears datosValidos.
+        If Not Me.datosValidos Then
+            Exit Sub
+        End If
         Close()
     End Sub
 
@@ -324,6 +329,10 @@ Public Class frmCita
             End If
         ElseIf sender.SOURCECONTROL.NAME.ToString.ToUpper = "BTNBUSCARAGETRATAMIENTO" Then
             Dim frmAux2 As frmNuevoTratamiento
+            If Me.txtidPaciente.Text = "" Then
+                MessageBox.Show("Para poder crear un tratamiento primero debe seleccionar un paciente", "Crear tratamiento", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
             Dim idpaciente As Integer = Me.txtidPaciente.Text
             Dim tratamiento As String = Me.txtPaciente.Text
             ' The two treatment boxes are passed to the new form itself, so that form can write
