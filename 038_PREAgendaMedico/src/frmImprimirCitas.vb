@@ -142,12 +142,18 @@ Public Class frmImprimirCitas
                     ' With no rows the form stays open, so the filters can be changed and the
                     ' print tried again.
                     MessageBox.Show("No se han encontrado citas para el día " & dtFecha.Text & "", "Imprimir citas", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    VentanaEstado.reportDocument1.Dispose()
+                    VentanaEstado.Dispose()
                 End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Imprimir informe", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                VentanaEstado.reportDocument1.Dispose()
+                VentanaEstado.Dispose()
             End Try
         Else
             MessageBox.Show("No se ha encontrado el informe", "Imprimir citas", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            VentanaEstado.reportDocument1.Dispose()
+            VentanaEstado.Dispose()
         End If
     End Sub
 
