@@ -43,7 +43,7 @@ Public Class EA_PedVentaCompra_T_General
             ' This must run after idCfgCampoDest is loaded, since it receives that id.
             negocioFichas.ComprobarContadorPredefinido(text_1, text_11, text_29, idCfgCampoDest, "PedCompra")
         Catch ex As Exception
-            MessageBox.Show("Debe seleccionar alguna línea", "EA_PedVentaCompra_T_General", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            MessageBox.Show(ex.Message, "EA_PedVentaCompra_T_General", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try
     End Sub
     Public Overrides Sub EjecutarProceso(ByVal Caso As String)
