@@ -132,6 +132,7 @@ Public Class Puesto_F_General
                     formtablatipo.Owner = Me
                     'Mostramos el formulario para añadir un nuevo valor
                     formtablatipo.ShowDialog()
+                    formtablatipo.Dispose()
                     'cargamos el combo con el nuevo valor
                     NGFicha.CargarCombo(nombre_tabla, nombid, nombcampo, 0, _
                                                            cmb_combo, _
@@ -171,6 +172,7 @@ Public Class Puesto_F_General
                 curso_0.Text = oConsulta.FilaADevolver(1).ToString
                 curso_1.Text = oConsulta.FilaADevolver(4).ToString
             End If
+            oConsulta.Dispose()
 
         Catch ex As Exception
             'visualizamos los mensajes de error en caso de que los haya
