@@ -102,7 +102,7 @@ Private Sub GVUsuarios_DoubleClick(ByVal sender As Object, ByVal e As System.Eve
     Private Sub GVUsuarios_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GVUsuarios.FocusedRowChanged
         IDUsuarioActual = GVUsuarios.GetRowCellValue(GVUsuarios.FocusedRowHandle, "idCfgUsuario")
         idPersonal = GVUsuarios.GetRowCellValue(GVUsuarios.FocusedRowHandle, "idPersonal")
-        gbAgendas.Text = "Agendas visibles para el usuario : " & GVUsuarios.GetRowCellValue(GVUsuarios.FocusedRowHandle, "Usuario").ToString
+        gbAgendas.Text = "Agendas visibles para el usuario : " & Convert.ToString(GVUsuarios.GetRowCellValue(GVUsuarios.FocusedRowHandle, "Usuario"))
         cargarGridAgendasVisibles()
     End Sub
 
