@@ -73,16 +73,23 @@ Public Class EA_RecepcionarEnviosInternos_T_General
 
                         Dim dtMaterial As DataTable = NGSQL.EjecutarSelect("SELECT idMaterial FROM Material WHERE CodigoBarra='" + fi("CodBarra").ToString.Replace("'", "''") + "'")
 
-                        ' If no material has this barcode, this throws. The Catch below then stops
-                        ' the loop, and lines already processed stay updated.
+                        ' A line whose barcode matches no material is only listed in the message
+                        ' at the end, and the loop goes on with the next line.
+                        If dtMaterial.Rows.Count = 0 Then
+                            FilaError = DT.NewRow
+                            FilaError("Error") = "Envio: " + fi("idEnvioInterno").ToString + " Linea: " + fi("idEnvioInternoLinea").ToString + " (codigo de barras sin material)"
+                            DT.Rows.Add(FilaError)
+                            contador = contador + 1
+                            Continue For
+                        End If
                         IdMat = dtMaterial.Rows.Item(0)("idMaterial")
 
                         dtStock = NGFicha.EjecutarSelect("SELECT count(*) FROM MatAlmacen WHERE idmaterial=" + CStr(IdMat) + " AND idalmacen=" + NumeroSQL(fi("idAlmacen")))
 
                         If dtStock.Rows(0)(0).ToString = "0" Then
-                            Dim dt2 As DataTable = NGFicha.EjecutarSelect("SELECT idMatAlmacen FROM MatAlmacen order by idMatAlmacen desc")
+                            Dim dt2 As DataTable = NGFicha.EjecutarSelect("SELECT COALESCE(MAX(idMatAlmacen), 0) FROM MatAlmacen")
                             ' The new key is the highest existing idMatAlmacen plus one, so 41
-                            ' gives 42. An empty MatAlmacen table throws here.
+                            ' gives 42. An empty MatAlmacen table gives 1.
                             idAux = CDbl(dt2.Rows(0)(0).ToString) + 1
                             NGFicha.EjecutarSQL("INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, stock) VALUES(" + CStr(idAux) + ", " + CStr(IdMat) + ", " + NumeroSQL(fi("idAlmacen")) + ", " + NumeroSQL(fi("Cantidad")) + ")")
                             ' The line is marked received only after its stock has been changed.
