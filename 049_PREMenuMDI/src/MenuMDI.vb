@@ -178,7 +178,9 @@ Partial Public Class MenuMDI
                             AbrirFormulario(NumFormularioAbrir)
                         Else 'si no, lo creamos
                             CrearEnsamblado(plinItemName, IDCfgCampo)
-                            itemAdd(plinItemName, CStr(IDCfgCampo), plinkItemCaption, plinkImagen)
+                            If EstaAbierto(Mid(plinItemName, InStr(plinItemName, ".") + 1)) >= 0 Then
+                                itemAdd(plinItemName, CStr(IDCfgCampo), plinkItemCaption, plinkImagen)
+                            End If
                         End If
 
                         habilitarBarraAccion(True)
@@ -282,13 +284,20 @@ Partial Public Class MenuMDI
         ContextMenu1.Dispose()
         ContextMenu1 = Nothing
 
+        Try
+            If Not tablaTEMPeliminada Then
+                Me.NEGMenuMDI.EliminarTablaTemporal(TablaTemporal)
+                tablaTEMPeliminada = True
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Salir_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        End Try
+
         FinalizarProcesos()
     End Sub
 
     Private Sub CambiarUsurio_Click(ByVal sender As Object, ByVal e As EventArgs)
         CierraTodasVentanas()
-        PopupMenuBuscar.ClearLinks()
-        CMVentana.Items.Clear()
     End Sub
 
     Private Sub OcultarMinimizado_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -424,6 +433,8 @@ Partial Public Class MenuMDI
                 ' until the menus are loaded again; a login that opened it shows again.
                 Me.Visible = False
                 BarMenus.ClearLinks()
+                PopupMenuBuscar.ClearLinks()
+                CMVentana.Items.Clear()
                 krHorizontal.Pages.Clear()
                 If System.Windows.Forms.Application.OpenForms.Item(0) IsNot Me Then System.Windows.Forms.Application.OpenForms.Item(0).Show()
                 Me.NEGMenuMDI.EliminarTablaTemporal(TablaTemporal)
@@ -431,7 +442,7 @@ Partial Public Class MenuMDI
                 ' delete it a second time.
                 tablaTEMPeliminada = True
             Catch ex As Exception
-                MessageBox.Show(ex.Message, "CierraTodasVentanas" & ActiveMdiChild.Name & "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.Message, "CierraTodasVentanas" & If(ActiveMdiChild Is Nothing, "", ActiveMdiChild.Name) & "", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         Else
@@ -635,7 +646,9 @@ Partial Public Class MenuMDI
                         frmACrear = CType(Activator.CreateInstance(tipoClase), Form)
                     End Try
                 Finally
-                    Me.NEGGeneral.AbrirVentana(frmACrear, Me, Global.NEGGeneral.General.tipoFormulario.Normal)
+                    If frmACrear IsNot Nothing Then
+                        Me.NEGGeneral.AbrirVentana(frmACrear, Me, Global.NEGGeneral.General.tipoFormulario.Normal)
+                    End If
                 End Try
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Cargar Ensamblado", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -721,6 +734,7 @@ Partial Public Class MenuMDI
                         Dim FORMCONSULTA As New PREGestionConsultasAdvGrid.PREConsultasAdvGrid(formACrear.Name, False, idUsuario, TablaTemporal, formACrear.GC, 0)
                         FORMCONSULTA.ShowDialog()
                         formACrear.idConsulta = formACrear.idConsulta
+                        FORMCONSULTA.Dispose()
                     End If
                     formACrear.NombreForm = NombreForm
                     dtSeguridadUsuario.TableName = TablaTemporal
@@ -874,15 +888,13 @@ Partial Public Class MenuMDI
 
     Private Sub itemRemove(ByVal pCfgCampo As Integer)
         Try
-            If Not IsNothing(CMVentana.Items(ActiveMdiChild.ToString.Substring(0, ActiveMdiChild.ToString.IndexOf(",")))) Then
-                CMVentana.Items.Remove(CMVentana.Items(ActiveMdiChild.ToString.Substring(0, ActiveMdiChild.ToString.IndexOf(","))))
-            Else
-                If IsNothing(CMVentana.Items(ActiveMdiChild.Name)) Then
-                    CMVentana.Items.Remove(CMVentana.Items("op" & ActiveMdiChild.Name))
-                Else
-                    CMVentana.Items.Remove(CMVentana.Items("op" & ActiveMdiChild.Name))
+            Dim i As Integer
+            For i = 0 To CMVentana.Items.Count - 1
+                If TypeOf (CMVentana.Items(i)) Is ToolStripMenuItem AndAlso CStr(CMVentana.Items(i).Tag) = CStr(pCfgCampo) Then
+                    CMVentana.Items.RemoveAt(i)
+                    Exit For
                 End If
-            End If
+            Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "itemRemove1", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try
@@ -914,7 +926,7 @@ Partial Public Class MenuMDI
         Try
             ' The LIKE pattern matches the text anywhere in NombreExterno. Only level-2 rows below
             ' become results, and the filter is cleared once the popup is shown.
-            dtSeguridadUsuario.DefaultView.RowFilter = "NombreExterno LIKE '%" + pTexto + "%'"
+            dtSeguridadUsuario.DefaultView.RowFilter = "NombreExterno LIKE '%" + Replace(pTexto, "'", "''") + "%'"
             PopupMenuBuscar.ClearLinks()
             Dim Contador As Integer
             For Contador = 0 To dtSeguridadUsuario.DefaultView.Count - 1
