@@ -78,6 +78,7 @@ Public Class PREPersonasContacto
             Me.txtPrePersonasContacto_0.Text = _FrmBuscar.DevolverColID
             Me.txtPrePersonasContacto_1.Text = _FrmBuscar.DevolverColDesc
         End If
+        _FrmBuscar.Dispose()
         ' This also runs when the dialog returns no choice but an earlier resident is still in the
         ' box, so cancelling reapplies the previous filter.
         If Me.txtPrePersonasContacto_0.Text <> "" Then
