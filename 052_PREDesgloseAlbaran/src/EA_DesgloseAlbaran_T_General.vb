@@ -172,6 +172,10 @@ Public Class EA_DesgloseAlbaran_T_General
                     If rlaclpry_0.Text <= 0 Then
                         MessageBox.Show("La cantidad mínima a asignar es 1. " & Chr(10) & Chr(13) & "Se pondrá por defecto", "ASIGNACIóN MíNIMA", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         rlaclpry_0.Text = 1
+                        If CDbl(rlaclpry_0.Text) > CDbl(Asi_2.Text) Then
+                            MessageBox.Show("La cantidad que has asignado a ese proyecto no es valida ya que la cantidad máxima por asignar es " & Asi_2.Text, "Error en la cantidad", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            Exit Sub
+                        End If
                         Guardar()
                     Else
                         Guardar()
@@ -195,7 +199,7 @@ Public Class EA_DesgloseAlbaran_T_General
             End If
             ' InvariantCulture writes a dot as the decimal mark in the SQL literal regardless of
             ' the current culture, so 2,5 is written as 2.5.
-            NGFicha.EjecutarSQL("INSERT INTO rlAlCompraLinPry (idRlAlCompraLinPry, idAlCompraLin, idPryGestion, cantidad) VALUES(" & id & ", " & CInt(txtidlinea.Text) & ", " & CInt(pry_0.Text) & ", " & CDbl(rlaclpry_0.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ")", NEGGeneral.General.tipoAcceso.IdentificarLadoCliente)
+            NGFicha.EjecutarSQL("INSERT INTO rlAlCompraLinPry (idRlAlCompraLinPry, idAlCompraLin, idPryGestion, cantidad) SELECT ISNULL(MAX(idRlAlCompraLinPry), -1) + 1, " & CInt(txtidlinea.Text) & ", " & CInt(pry_0.Text) & ", " & CDbl(rlaclpry_0.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & " FROM RlAlCompraLinPry WITH (UPDLOCK, HOLDLOCK)", NEGGeneral.General.tipoAcceso.IdentificarLadoCliente)
             ' The grid is reloaded here, while txtidlinea and Asi_0 still hold the line and the
             ' total, because both are cleared below.
             cargarSubGrid(txtidlinea.Text, Me.Asi_0.Text)
@@ -242,6 +246,8 @@ Public Class EA_DesgloseAlbaran_T_General
                     Dim DTRefrescarGrid As DataTable = dtSubGrid(txtidlinea.Text)
                     TBDGPresupuesto.DataSource = DTRefrescarGrid
                     GridView1.Columns("idRlAlCompraLinPry").Visible = False
+                    cargarSubGrid(txtidlinea.Text, Me.Asi_0.Text)
+                    cargarSelector(txtidlinea.Text, Me.Asi_0.Text)
                 End If
             Else
                 Btn_BorrarAsig.Visible = False
@@ -258,6 +264,7 @@ Public Class EA_DesgloseAlbaran_T_General
             Return DT
         Catch ex As Exception
             MessageBox.Show(ex.Message, "dtSubGrid", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Function
 #End Region
