@@ -78,8 +78,9 @@ Public Class EA_Golden_T_General
                 Select Case Caso.ToUpper
                     Case "GOLDEN"
                         ' Ejecuta la pantalla que permita seleccionar la empresa con la cual se va a generar el asiento contable
-                        Dim frmEmpresaGolden As New frmNombreEmpresa(Me.dtFilasSeleccionadas)
-                        frmEmpresaGolden.ShowDialog()
+                        Using frmEmpresaGolden As New frmNombreEmpresa(Me.dtFilasSeleccionadas)
+                            frmEmpresaGolden.ShowDialog()
+                        End Using
                         ' The list reloads whenever the dialog closes, whatever the user chose.
                         CargarFacturas()
                 End Select
