@@ -549,7 +549,7 @@ Partial Class Inmovilizado_F_General
         Me.txtinmgarantia_6.ForeColor = System.Drawing.Color.Black
         Me.txtinmgarantia_6.ForeColorDisabled = System.Drawing.Color.Red
         Me.txtinmgarantia_6.Location = New System.Drawing.Point(253, 96)
-        Me.txtinmgarantia_6.MaxLength = 9
+        Me.txtinmgarantia_6.MaxLength = 32767
         Me.txtinmgarantia_6.Name = "txtinmgarantia_6"
         Me.txtinmgarantia_6.Size = New System.Drawing.Size(154, 20)
         Me.txtinmgarantia_6.TabIndex = 2
