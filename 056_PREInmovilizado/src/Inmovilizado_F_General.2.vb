@@ -32,7 +32,7 @@ Partial Public Class Inmovilizado_F_General
         Me.personal_1.Visible = est
 
         Me.BtnBuscarProveedorCA.Visible = est
-        Me.lblEstadoPer.Visible = est
+        Me.LblEstadoProv.Visible = est
         Me.proveedor2_1.Visible = est
         Me.txtinmcontrolaveria_7.Visible = est
 
@@ -46,7 +46,7 @@ Partial Public Class Inmovilizado_F_General
         Me.txtinmmantenimiento_6.Visible = est
 
         Me.BtnBuscarProveedor2.Visible = est
-        Me.lblEnlazador2.Visible = est
+        Me.lblenlazador3.Visible = est
         Me.proveedor3_1.Visible = est
         Me.txtinmmantenimiento_7.Visible = est
 
@@ -73,9 +73,9 @@ Partial Public Class Inmovilizado_F_General
         'para saber que estado poner a las cajas y llamar a sus funciones
         Select Case Me.tablaRel
             Case "inmmantenimiento"
-                Me.EstadoControlAveria(est)
-            Case "inmcontrolaveria"
                 Me.EstadoInmMantenimiento(est)
+            Case "inmcontrolaveria"
+                Me.EstadoControlAveria(est)
             Case "inmrealmantenimiento"
                 Me.EstadoRealMantenimiento(est)
         End Select
@@ -250,6 +250,7 @@ Partial Public Class Inmovilizado_F_General
                 lblinmreal.Visible = True
                 lblinmreal1.Visible = False
                 personal_2.Visible = True
+                txtinmrealmantenimiento_5.Visible = True
                 lblinmreal.Text = "Nombre Personal"
 
             ElseIf cmbinmrealmantenimiento_4.SelectedItem(0) = 2 Then
@@ -262,6 +263,7 @@ Partial Public Class Inmovilizado_F_General
                 lblinmreal1.Text = "Nombre Proveedor"
                 BtnBuscarPersonal_InmReal.Visible = False
                 personal_2.Visible = False
+                txtinmrealmantenimiento_5.Visible = False
 
             ElseIf cmbinmrealmantenimiento_4.SelectedItem(0) = 0 Then
                 BtnBuscarProveedor_InmReal.Visible = False
