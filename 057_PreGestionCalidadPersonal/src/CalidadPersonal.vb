@@ -156,11 +156,10 @@ Public Class CalidadPersonal
             cb.QuoteSuffix = "]"
             CON.ConnectionString = CONEXION
             CON.Open()
-            ' Only SqlException is caught here. Any other exception from Update reaches the grid
-            ' event.
+            ' Any exception from Update is shown here after the connection is closed.
             ADAPTADOR.Update(tablaPres.Select(Nothing, Nothing, DataViewRowState.Deleted))
             CON.Close()
-        Catch excepcion As SqlClient.SqlException
+        Catch excepcion As Exception
             CON.Close()
             MessageBox.Show(excepcion.Message)
 
