@@ -289,8 +289,8 @@ Public Class EA_OrdenTrabajoAlbaran_T_General
 
     ''' <summary>
     ''' Links every delivery note line whose work-order line still has serial rows with no note
-    ''' line. The UPDATE rewrites all serial rows of that work-order line, not only the unlinked
-    ''' ones. If one work-order line produced several note lines, the last one processed wins.
+    ''' line. The UPDATE fills only the serial rows of that work-order line that have no note line
+    ''' yet. If one work-order line produced several note lines, the first one processed takes them.
     ''' </summary>
     Private Sub ActualizarAlVentaLinNSerie(ByVal cadena As String)
         Try
@@ -309,7 +309,7 @@ Public Class EA_OrdenTrabajoAlbaran_T_General
                     idAlVentaLin = dtAlVentaLin.Rows(i)("idAlVentaLin")
                     idOTL = dtAlVentaLin.Rows(i)("idOrdenTrabajoLin")
 
-                    sent = "UPDATE ALVENTALINNSERIE SET IDALVENTALIN=" & idAlVentaLin & " WHERE IDORDENTRABAJOLIN=" & idOTL
+                    sent = "UPDATE ALVENTALINNSERIE SET IDALVENTALIN=" & idAlVentaLin & " WHERE IDORDENTRABAJOLIN=" & idOTL & " AND IDALVENTALIN IS NULL"
                     NegFichas.EjecutarSQL(sent, NEGGeneral.General.tipoAcceso.Empresa)
                 Next
             End If
