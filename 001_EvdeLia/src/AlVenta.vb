@@ -380,28 +380,28 @@ Public Class AlVenta
             End If
             If index = 11 Then
                 Try
-                    SubTotal = Double.Parse("0" & Value)
+                    SubTotal = Double.Parse(Value)
                 Catch
                     SubTotal = Double.Parse("0")
                 End Try
             End If
             If index = 12 Then
                 Try
-                    DescPor = Double.Parse("0" & Value)
+                    DescPor = Double.Parse(Value)
                 Catch
                     DescPor = Double.Parse("0")
                 End Try
             End If
             If index = 13 Then
                 Try
-                    DescEur = Double.Parse("0" & Value)
+                    DescEur = Double.Parse(Value)
                 Catch
                     DescEur = Double.Parse("0")
                 End Try
             End If
             If index = 14 Then
                 Try
-                    BaseImponible = Double.Parse("0" & Value)
+                    BaseImponible = Double.Parse(Value)
                 Catch
                     BaseImponible = Double.Parse("0")
                 End Try
@@ -415,35 +415,35 @@ Public Class AlVenta
             End If
             If index = 16 Then
                 Try
-                    IvaEuros = Double.Parse("0" & Value)
+                    IvaEuros = Double.Parse(Value)
                 Catch
                     IvaEuros = Double.Parse("0")
                 End Try
             End If
             If index = 17 Then
                 Try
-                    RecargEquivPor = Double.Parse("0" & Value)
+                    RecargEquivPor = Double.Parse(Value)
                 Catch
                     RecargEquivPor = Double.Parse("0")
                 End Try
             End If
             If index = 18 Then
                 Try
-                    RecargEquivEur = Double.Parse("0" & Value)
+                    RecargEquivEur = Double.Parse(Value)
                 Catch
                     RecargEquivEur = Double.Parse("0")
                 End Try
             End If
             If index = 19 Then
                 Try
-                    RecargFinanPor = Double.Parse("0" & Value)
+                    RecargFinanPor = Double.Parse(Value)
                 Catch
                     RecargFinanPor = Double.Parse("0")
                 End Try
             End If
             If index = 20 Then
                 Try
-                    RecargFinanEur = Double.Parse("0" & Value)
+                    RecargFinanEur = Double.Parse(Value)
                 Catch
                     RecargFinanEur = Double.Parse("0")
                 End Try
@@ -471,14 +471,14 @@ Public Class AlVenta
             End If
             If index = 24 Then
                 Try
-                    DescProPagoPor = Double.Parse("0" & Value)
+                    DescProPagoPor = Double.Parse(Value)
                 Catch
                     DescProPagoPor = Double.Parse("0")
                 End Try
             End If
             If index = 25 Then
                 Try
-                    DescProPagoEur = Double.Parse("0" & Value)
+                    DescProPagoEur = Double.Parse(Value)
                 Catch
                     DescProPagoEur = Double.Parse("0")
                 End Try
@@ -580,28 +580,28 @@ Public Class AlVenta
             End If
             If index = "SubTotal" Then
                 Try
-                    SubTotal = Double.Parse("0" & Value)
+                    SubTotal = Double.Parse(Value)
                 Catch
                     SubTotal = Double.Parse("0")
                 End Try
             End If
             If index = "DescPor" Then
                 Try
-                    DescPor = Double.Parse("0" & Value)
+                    DescPor = Double.Parse(Value)
                 Catch
                     DescPor = Double.Parse("0")
                 End Try
             End If
             If index = "DescEur" Then
                 Try
-                    DescEur = Double.Parse("0" & Value)
+                    DescEur = Double.Parse(Value)
                 Catch
                     DescEur = Double.Parse("0")
                 End Try
             End If
             If index = "BaseImponible" Then
                 Try
-                    BaseImponible = Double.Parse("0" & Value)
+                    BaseImponible = Double.Parse(Value)
                 Catch
                     BaseImponible = Double.Parse("0")
                 End Try
@@ -615,42 +615,42 @@ Public Class AlVenta
             End If
             If index = "IvaEuros" Then
                 Try
-                    IvaEuros = Double.Parse("0" & Value)
+                    IvaEuros = Double.Parse(Value)
                 Catch
                     IvaEuros = Double.Parse("0")
                 End Try
             End If
             If index = "RecargEquivPor" Then
                 Try
-                    RecargEquivPor = Double.Parse("0" & Value)
+                    RecargEquivPor = Double.Parse(Value)
                 Catch
                     RecargEquivPor = Double.Parse("0")
                 End Try
             End If
             If index = "RecargEquivEur" Then
                 Try
-                    RecargEquivEur = Double.Parse("0" & Value)
+                    RecargEquivEur = Double.Parse(Value)
                 Catch
                     RecargEquivEur = Double.Parse("0")
                 End Try
             End If
             If index = "RecargFinanPor" Then
                 Try
-                    RecargFinanPor = Double.Parse("0" & Value)
+                    RecargFinanPor = Double.Parse(Value)
                 Catch
                     RecargFinanPor = Double.Parse("0")
                 End Try
             End If
             If index = "RecargFinanEur" Then
                 Try
-                    RecargFinanEur = Double.Parse("0" & Value)
+                    RecargFinanEur = Double.Parse(Value)
                 Catch
                     RecargFinanEur = Double.Parse("0")
                 End Try
             End If
             If index = "Total" Then
                 Try
-                    Total = Double.Parse("0" & Value)
+                    Total = Double.Parse(Value)
                 Catch
                     Total = Double.Parse("0")
                 End Try
@@ -671,14 +671,14 @@ Public Class AlVenta
             End If
             If index = "DescProPagoPor" Then
                 Try
-                    DescProPagoPor = Double.Parse("0" & Value)
+                    DescProPagoPor = Double.Parse(Value)
                 Catch
                     DescProPagoPor = Double.Parse("0")
                 End Try
             End If
             If index = "DescProPagoEur" Then
                 Try
-                    DescProPagoEur = Double.Parse("0" & Value)
+                    DescProPagoEur = Double.Parse(Value)
                 Catch
                     DescProPagoEur = Double.Parse("0")
                 End Try

@@ -489,25 +489,25 @@ Public Class AlVentaLin
                 End Try
             ElseIf index = 7 Then
                 Try
-                    PreUni = Double.Parse("0" & value)
+                    PreUni = aDouble(value)
                 Catch ex As Exception
                     PreUni = Double.Parse("0")
                 End Try
             ElseIf index = 8 Then
                 Try
-                    Subtotal = Double.Parse("0" & value)
+                    Subtotal = aDouble(value)
                 Catch ex As Exception
                     Subtotal = Double.Parse("0")
                 End Try
             ElseIf index = 9 Then
                 Try
-                    DescPor = Double.Parse("0" & value)
+                    DescPor = aDouble(value)
                 Catch ex As Exception
                     DescPor = Double.Parse("0")
                 End Try
             ElseIf index = 10 Then
                 Try
-                    DescEur = Double.Parse("0" & value)
+                    DescEur = aDouble(value)
                 Catch ex As Exception
                     DescEur = Double.Parse("0")
                 End Try
@@ -519,13 +519,13 @@ Public Class AlVentaLin
                 End Try
             ElseIf index = 12 Then
                 Try
-                    IvaEuros = Double.Parse("0" & value)
+                    IvaEuros = aDouble(value)
                 Catch ex As Exception
                     IvaEuros = Double.Parse("0")
                 End Try
             ElseIf index = 13 Then
                 Try
-                    Total = Double.Parse("0" & value)
+                    Total = aDouble(value)
                 Catch ex As Exception
                     Total = Double.Parse("0")
                 End Try
@@ -655,31 +655,31 @@ Public Class AlVentaLin
                 DesLinea = value
             ElseIf index = "Cantidad" Then
                 Try
-                    Cantidad = Double.Parse("0" & value)
+                    Cantidad = aDouble(value)
                 Catch ex As Exception
                     Cantidad = Double.Parse("0")
                 End Try
             ElseIf index = "PreUni" Then
                 Try
-                    PreUni = Double.Parse("0" & value)
+                    PreUni = aDouble(value)
                 Catch ex As Exception
                     PreUni = Double.Parse("0")
                 End Try
             ElseIf index = "Subtotal" Then
                 Try
-                    Subtotal = Double.Parse("0" & value)
+                    Subtotal = aDouble(value)
                 Catch ex As Exception
                     Subtotal = Double.Parse("0")
                 End Try
             ElseIf index = "DescPor" Then
                 Try
-                    DescPor = Double.Parse("0" & value)
+                    DescPor = aDouble(value)
                 Catch ex As Exception
                     DescPor = Double.Parse("0")
                 End Try
             ElseIf index = "DescEur" Then
                 Try
-                    DescEur = Double.Parse("0" & value)
+                    DescEur = aDouble(value)
                 Catch ex As Exception
                     DescEur = Double.Parse("0")
                 End Try
@@ -691,13 +691,13 @@ Public Class AlVentaLin
                 End Try
             ElseIf index = "IvaEuros" Then
                 Try
-                    IvaEuros = Double.Parse("0" & value)
+                    IvaEuros = aDouble(value)
                 Catch ex As Exception
                     IvaEuros = Double.Parse("0")
                 End Try
             ElseIf index = "Total" Then
                 Try
-                    Total = Double.Parse("0" & value)
+                    Total = aDouble(value)
                 Catch ex As Exception
                     Total = Double.Parse("0")
                 End Try

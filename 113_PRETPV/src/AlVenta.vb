@@ -276,7 +276,7 @@ Public Class AlVenta
                 Case 7
                     Return idTipEstadoAlVenta.ToString
                 Case 8
-                    Return Observaciones.ToString
+                    Return Observaciones & ""
                 Case 9
                     Return idTipFormaPago.ToString
                 Case 10
@@ -371,25 +371,25 @@ Public Class AlVenta
                     End Try
                 Case 11 ' Inserción de código SubTotal
                     Try
-                        SubTotal = Double.Parse("0" & value)
+                        SubTotal = Double.Parse(value)
                     Catch
                         SubTotal = Double.Parse("0")
                     End Try
                 Case 12 ' Inserción de código DescPor
                     Try
-                        DescPor = Double.Parse("0" & value)
+                        DescPor = Double.Parse(value)
                     Catch
                         DescPor = Double.Parse("0")
                     End Try
                 Case 13 ' Inserción de código DescEur
                     Try
-                        DescEur = Double.Parse("0" & value)
+                        DescEur = Double.Parse(value)
                     Catch
                         DescEur = Double.Parse("0")
                     End Try
                 Case 14 ' Inserción de código BaseImponible
                     Try
-                        BaseImponible = Double.Parse("0" & value)
+                        BaseImponible = Double.Parse(value)
                     Catch
                         BaseImponible = Double.Parse("0")
                     End Try
@@ -401,37 +401,37 @@ Public Class AlVenta
                     End Try
                 Case 16 ' Inserción de código IvaEuros
                     Try
-                        IvaEuros = Double.Parse("0" & value)
+                        IvaEuros = Double.Parse(value)
                     Catch
                         IvaEuros = Double.Parse("0")
                     End Try
                 Case 17 ' Inserción de código RecargEquivPor
                     Try
-                        RecargEquivPor = Double.Parse("0" & value)
+                        RecargEquivPor = Double.Parse(value)
                     Catch
                         RecargEquivPor = Double.Parse("0")
                     End Try
                 Case 18 ' Inserción de código RecargEquivEur
                     Try
-                        RecargEquivEur = Double.Parse("0" & value)
+                        RecargEquivEur = Double.Parse(value)
                     Catch
                         RecargEquivEur = Double.Parse("0")
                     End Try
                 Case 19 ' Inserción de código RecargFinanPor
                     Try
-                        RecargFinanPor = Double.Parse("0" & value)
+                        RecargFinanPor = Double.Parse(value)
                     Catch
                         RecargFinanPor = Double.Parse("0")
                     End Try
                 Case 20 ' Inserción de código RecargFinanEur
                     Try
-                        RecargFinanEur = Double.Parse("0" & value)
+                        RecargFinanEur = Double.Parse(value)
                     Catch
                         RecargFinanEur = Double.Parse("0")
                     End Try
                 Case 21 ' Inserción de código Total
                     Try
-                        Total = Double.Parse("0" & value)
+                        Total = Double.Parse(value)
                     Catch
                         Total = Double.Parse("0")
                     End Try
@@ -449,13 +449,13 @@ Public Class AlVenta
                     End Try
                 Case 24 ' Inserción de código DescProPagoPor
                     Try
-                        DescProPagoPor = Double.Parse("0" & value)
+                        DescProPagoPor = Double.Parse(value)
                     Catch
                         DescProPagoPor = Double.Parse("0")
                     End Try
                 Case 25 ' Inserción de código DescProPagoEur
                     Try
-                        DescProPagoEur = Double.Parse("0" & value)
+                        DescProPagoEur = Double.Parse(value)
                     Catch
                         DescProPagoEur = Double.Parse("0")
                     End Try
@@ -489,7 +489,7 @@ Public Class AlVenta
                 Case "idTipEstadoAlVenta"
                     Return idTipEstadoAlVenta.ToString
                 Case "Observaciones"
-                    Return Observaciones.ToString
+                    Return Observaciones & ""
                 Case "idTipFormaPago"
                     Return idTipFormaPago.ToString
                 Case "idCnPago"
@@ -584,25 +584,25 @@ Public Class AlVenta
                     End Try
                 Case "SubTotal"
                     Try
-                        SubTotal = Double.Parse("0" & value)
+                        SubTotal = Double.Parse(value)
                     Catch
                         SubTotal = Double.Parse("0")
                     End Try
                 Case "DescPor"
                     Try
-                        DescPor = Double.Parse("0" & value)
+                        DescPor = Double.Parse(value)
                     Catch
                         DescPor = Double.Parse("0")
                     End Try
                 Case "DescEur"
                     Try
-                        DescEur = Double.Parse("0" & value)
+                        DescEur = Double.Parse(value)
                     Catch
                         DescEur = Double.Parse("0")
                     End Try
                 Case "BaseImponible"
                     Try
-                        BaseImponible = Double.Parse("0" & value)
+                        BaseImponible = Double.Parse(value)
                     Catch
                         BaseImponible = Double.Parse("0")
                     End Try
@@ -614,37 +614,37 @@ Public Class AlVenta
                     End Try
                 Case "IvaEuros"
                     Try
-                        IvaEuros = Double.Parse("0" & value)
+                        IvaEuros = Double.Parse(value)
                     Catch
                         IvaEuros = Double.Parse("0")
                     End Try
                 Case "RecargEquivPor"
                     Try
-                        RecargEquivPor = Double.Parse("0" & value)
+                        RecargEquivPor = Double.Parse(value)
                     Catch
                         RecargEquivPor = Double.Parse("0")
                     End Try
                 Case "RecargEquivEur"
                     Try
-                        RecargEquivEur = Double.Parse("0" & value)
+                        RecargEquivEur = Double.Parse(value)
                     Catch
                         RecargEquivEur = Double.Parse("0")
                     End Try
                 Case "RecargFinanPor"
                     Try
-                        RecargFinanPor = Double.Parse("0" & value)
+                        RecargFinanPor = Double.Parse(value)
                     Catch
                         RecargFinanPor = Double.Parse("0")
                     End Try
                 Case "RecargFinanEur"
                     Try
-                        RecargFinanEur = Double.Parse("0" & value)
+                        RecargFinanEur = Double.Parse(value)
                     Catch
                         RecargFinanEur = Double.Parse("0")
                     End Try
                 Case "Total"
                     Try
-                        Total = Double.Parse("0" & value)
+                        Total = Double.Parse(value)
                     Catch
                         Total = Double.Parse("0")
                     End Try
@@ -662,13 +662,13 @@ Public Class AlVenta
                     End Try
                 Case "DescProPagoPor"
                     Try
-                        DescProPagoPor = Double.Parse("0" & value)
+                        DescProPagoPor = Double.Parse(value)
                     Catch
                         DescProPagoPor = Double.Parse("0")
                     End Try
                 Case "DescProPagoEur"
                     Try
-                        DescProPagoEur = Double.Parse("0" & value)
+                        DescProPagoEur = Double.Parse(value)
                     Catch
                         DescProPagoEur = Double.Parse("0")
                     End Try
@@ -693,6 +693,10 @@ Public Class AlVenta
 #Region " Metodos Compartidos "
     Private Shared cadenaConexion As String = ""
     Public Shared CadenaSelect As String = "SELECT * FROM AlVenta"
+    Private Shared Function aDouble(ByVal texto As String) As Double
+        If texto.Length = 0 Then Return 0
+        Return Double.Parse(texto)
+    End Function
 
     Private Shared Function row2AlVenta(ByVal r As DataRow) As AlVenta
         Dim obj As New AlVenta()
@@ -715,21 +719,21 @@ Public Class AlVenta
         obj.Observaciones = r("Observaciones").ToString
         obj.idTipFormaPago = Integer.Parse("0" & r("idTipFormaPago").ToString)
         obj.idCnPago = Integer.Parse("0" & r("idCnPago").ToString)
-        obj.SubTotal = Double.Parse("0" & r("SubTotal").ToString)
-        obj.DescPor = Double.Parse("0" & r("DescPor").ToString)
-        obj.DescEur = Double.Parse("0" & r("DescEur").ToString)
-        obj.BaseImponible = Double.Parse("0" & r("BaseImponible").ToString)
+        obj.SubTotal = aDouble(r("SubTotal").ToString)
+        obj.DescPor = aDouble(r("DescPor").ToString)
+        obj.DescEur = aDouble(r("DescEur").ToString)
+        obj.BaseImponible = aDouble(r("BaseImponible").ToString)
         obj.idTipIva = Integer.Parse("0" & r("idTipIva").ToString)
-        obj.IvaEuros = Double.Parse("0" & r("IvaEuros").ToString)
-        obj.RecargEquivPor = Double.Parse("0" & r("RecargEquivPor").ToString)
-        obj.RecargEquivEur = Double.Parse("0" & r("RecargEquivEur").ToString)
-        obj.RecargFinanPor = Double.Parse("0" & r("RecargFinanPor").ToString)
-        obj.RecargFinanEur = Double.Parse("0" & r("RecargFinanEur").ToString)
-        obj.Total = Double.Parse("0" & r("Total").ToString)
+        obj.IvaEuros = aDouble(r("IvaEuros").ToString)
+        obj.RecargEquivPor = aDouble(r("RecargEquivPor").ToString)
+        obj.RecargEquivEur = aDouble(r("RecargEquivEur").ToString)
+        obj.RecargFinanPor = aDouble(r("RecargFinanPor").ToString)
+        obj.RecargFinanEur = aDouble(r("RecargFinanEur").ToString)
+        obj.Total = aDouble(r("Total").ToString)
         obj.idCfgContador = Integer.Parse("0" & r("idCfgContador").ToString)
         obj.idCliBanco = Integer.Parse("0" & r("idCliBanco").ToString)
-        obj.DescProPagoPor = Double.Parse("0" & r("DescProPagoPor").ToString)
-        obj.DescProPagoEur = Double.Parse("0" & r("DescProPagoEur").ToString)
+        obj.DescProPagoPor = aDouble(r("DescProPagoPor").ToString)
+        obj.DescProPagoEur = aDouble(r("DescProPagoEur").ToString)
         obj.Hora = r("Hora").ToString
         Return obj
     End Function
@@ -801,6 +805,7 @@ Public Class AlVenta
     Shared Function Tabla(ByVal sel As String) As DataTable
         Dim dt As New DataTable("AlVenta")
         Try
+            If cadenaConexion = "" Then cadenaConexion = (New NEGFichas.General).DevolverCadenaConexion()
             Dim da As New SqlDataAdapter(sel, cadenaConexion)
             da.Fill(dt)
         Catch
@@ -813,6 +818,7 @@ Public Class AlVenta
         Dim oAlVenta As AlVenta = Nothing
         Dim dt As New DataTable("AlVenta")
         Dim sel As String = "SELECT * FROM AlVenta WHERE " & sWhere
+        If cadenaConexion = "" Then cadenaConexion = (New NEGFichas.General).DevolverCadenaConexion()
         Dim da As New SqlDataAdapter(sel, cadenaConexion)
         da.Fill(dt)
         If dt.Rows.Count > 0 Then
@@ -940,7 +946,7 @@ Public Class AlVenta
         Dim sDelete As String = "DELETE FROM AlVenta WHERE (idAlVenta = @p1)"
         da.DeleteCommand = New SqlCommand(sDelete, cn)
         da.DeleteCommand.Parameters.Add("@p1", SqlDbType.Int, 0, "idAlVenta")
-        da.DeleteCommand.Parameters.Add("@p2", SqlDbType.Int, 0, "")
+        da.DeleteCommand.Parameters.Add("@p2", SqlDbType.Int, 0, "idAlVenta")
         da.Fill(dt)
         If dt.Rows.Count = 0 Then
             Return "ERROR: No hay datos"

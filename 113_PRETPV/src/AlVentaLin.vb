@@ -245,7 +245,7 @@ Public Class AlVentaLin
             ElseIf index = 4 Then
                 Return idCntFacturable.ToString()
             ElseIf index = 5 Then
-                Return DesLinea.ToString()
+                Return DesLinea & ""
             ElseIf index = 6 Then
                 Return Cantidad.ToString()
             ElseIf index = 7 Then
@@ -263,7 +263,7 @@ Public Class AlVentaLin
             ElseIf index = 13 Then
                 Return Total.ToString()
             ElseIf index = 14 Then
-                Return Observaciones.ToString()
+                Return Observaciones & ""
             ElseIf index = 15 Then
                 Return idPedVentaLinea.ToString()
             ElseIf index = 16 Then
@@ -312,31 +312,31 @@ Public Class AlVentaLin
                 DesLinea = Value
             ElseIf index = 6 Then
                 Try
-                    Cantidad = Double.Parse("0" + Value)
+                    Cantidad = aDouble(Value)
                 Catch
                     Cantidad = Double.Parse("0")
                 End Try
             ElseIf index = 7 Then
                 Try
-                    PreUni = Double.Parse("0" + Value)
+                    PreUni = aDouble(Value)
                 Catch
                     PreUni = Double.Parse("0")
                 End Try
             ElseIf index = 8 Then
                 Try
-                    Subtotal = Double.Parse("0" + Value)
+                    Subtotal = aDouble(Value)
                 Catch
                     Subtotal = Double.Parse("0")
                 End Try
             ElseIf index = 9 Then
                 Try
-                    DescPor = Double.Parse("0" + Value)
+                    DescPor = aDouble(Value)
                 Catch
                     DescPor = Double.Parse("0")
                 End Try
             ElseIf index = 10 Then
                 Try
-                    DescEur = Double.Parse("0" + Value)
+                    DescEur = aDouble(Value)
                 Catch
                     DescEur = Double.Parse("0")
                 End Try
@@ -348,13 +348,13 @@ Public Class AlVentaLin
                 End Try
             ElseIf index = 12 Then
                 Try
-                    IvaEuros = Double.Parse("0" + Value)
+                    IvaEuros = aDouble(Value)
                 Catch
                     IvaEuros = Double.Parse("0")
                 End Try
             ElseIf index = 13 Then
                 Try
-                    Total = Double.Parse("0" + Value)
+                    Total = aDouble(Value)
                 Catch
                     Total = Double.Parse("0")
                 End Try
@@ -411,7 +411,7 @@ Public Class AlVentaLin
             ElseIf index = "idCntFacturable" Then
                 Return idCntFacturable.ToString()
             ElseIf index = "DesLinea" Then
-                Return DesLinea.ToString()
+                Return DesLinea & ""
             ElseIf index = "Cantidad" Then
                 Return Cantidad.ToString()
             ElseIf index = "PreUni" Then
@@ -429,7 +429,7 @@ Public Class AlVentaLin
             ElseIf index = "Total" Then
                 Return Total.ToString()
             ElseIf index = "Observaciones" Then
-                Return Observaciones.ToString()
+                Return Observaciones & ""
             ElseIf index = "idPedVentaLinea" Then
                 Return idPedVentaLinea.ToString()
             ElseIf index = "idTipEstadoAlVentaLin" Then
@@ -478,31 +478,31 @@ Public Class AlVentaLin
                 DesLinea = Value
             ElseIf index = "Cantidad" Then
                 Try
-                    Cantidad = Double.Parse("0" + Value)
+                    Cantidad = aDouble(Value)
                 Catch
                     Cantidad = Double.Parse("0")
                 End Try
             ElseIf index = "PreUni" Then
                 Try
-                    PreUni = Double.Parse("0" + Value)
+                    PreUni = aDouble(Value)
                 Catch
                     PreUni = Double.Parse("0")
                 End Try
             ElseIf index = "Subtotal" Then
                 Try
-                    Subtotal = Double.Parse("0" + Value)
+                    Subtotal = aDouble(Value)
                 Catch
                     Subtotal = Double.Parse("0")
                 End Try
             ElseIf index = "DescPor" Then
                 Try
-                    DescPor = Double.Parse("0" + Value)
+                    DescPor = aDouble(Value)
                 Catch
                     DescPor = Double.Parse("0")
                 End Try
             ElseIf index = "DescEur" Then
                 Try
-                    DescEur = Double.Parse("0" + Value)
+                    DescEur = aDouble(Value)
                 Catch
                     DescEur = Double.Parse("0")
                 End Try
@@ -514,13 +514,13 @@ Public Class AlVentaLin
                 End Try
             ElseIf index = "IvaEuros" Then
                 Try
-                    IvaEuros = Double.Parse("0" + Value)
+                    IvaEuros = aDouble(Value)
                 Catch
                     IvaEuros = Double.Parse("0")
                 End Try
             ElseIf index = "Total" Then
                 Try
-                    Total = Double.Parse("0" + Value)
+                    Total = aDouble(Value)
                 Catch
                     Total = Double.Parse("0")
                 End Try
@@ -574,6 +574,16 @@ Public Class AlVentaLin
 
     End Sub
 
+    Private Shared Function aDouble(ByVal s As String) As Double
+        If s = "" Then Return 0
+        Return Double.Parse(s)
+    End Function
+
+    Private Shared Function conexion() As String
+        If cadenaConexion = "" Then cadenaConexion = (New NEGFichas.General).DevolverCadenaConexion()
+        Return cadenaConexion
+    End Function
+
     Private Shared Function row2AlVentaLin(ByVal r As DataRow) As AlVentaLin
         Dim aux As New AlVentaLin
 
@@ -583,14 +593,14 @@ Public Class AlVentaLin
         aux.idMaterial = Integer.Parse("0" + r("idMaterial").ToString)
         aux.idCntFacturable = Integer.Parse("0" + r("idCntFacturable").ToString)
         aux.DesLinea = r("DesLinea").ToString
-        aux.Cantidad = Double.Parse("0" + r("Cantidad").ToString)
-        aux.PreUni = Double.Parse("0" + r("PreUni").ToString)
-        aux.Subtotal = Double.Parse("0" + r("Subtotal").ToString)
-        aux.DescPor = Double.Parse("0" + r("DescPor").ToString)
-        aux.DescEur = Double.Parse("0" + r("DescEur").ToString)
+        aux.Cantidad = aDouble(r("Cantidad").ToString)
+        aux.PreUni = aDouble(r("PreUni").ToString)
+        aux.Subtotal = aDouble(r("Subtotal").ToString)
+        aux.DescPor = aDouble(r("DescPor").ToString)
+        aux.DescEur = aDouble(r("DescEur").ToString)
         aux.idTipIva = Integer.Parse("0" + r("idTipIva").ToString)
-        aux.IvaEuros = Double.Parse("0" + r("IvaEuros").ToString)
-        aux.Total = Double.Parse("0" + r("Total").ToString)
+        aux.IvaEuros = aDouble(r("IvaEuros").ToString)
+        aux.Total = aDouble(r("Total").ToString)
         aux.Observaciones = r("Observaciones").ToString
         aux.idPedVentaLinea = Integer.Parse("0" + r("idPedVentaLinea").ToString)
         aux.idTipEstadoAlVentaLin = Integer.Parse("0" + r("idTipEstadoAlVentaLin").ToString)
@@ -675,7 +685,7 @@ Public Class AlVentaLin
         Dim dt As New DataTable("AlVentaLin")
 
         Try
-            Dim da As New SqlClient.SqlDataAdapter(sel, cadenaConexion)
+            Dim da As New SqlClient.SqlDataAdapter(sel, conexion())
             da.Fill(dt)
         Catch
             Return Nothing
@@ -687,7 +697,7 @@ Public Class AlVentaLin
         Dim aux As AlVentaLin = Nothing
         Dim dt As New DataTable("AlVentaLin")
         Dim sel As String = "SELECT * FROM AlVentaLin WHERE " + sWhere
-        Dim da As New SqlClient.SqlDataAdapter(sel, cadenaConexion)
+        Dim da As New SqlClient.SqlDataAdapter(sel, conexion())
         da.Fill(dt)
         If dt.Rows.Count > 0 Then
             aux = row2AlVentaLin(dt.Rows(0))
@@ -820,7 +830,7 @@ Public Class AlVentaLin
         da.DeleteCommand = New SqlClient.SqlCommand(comm2, cn)
 
         da.DeleteCommand.Parameters.Add("@p1", SqlDbType.Int, 0, "idAlVentaLin")
-        da.DeleteCommand.Parameters.Add("@p2", SqlDbType.Int, 0, "")
+        da.DeleteCommand.Parameters.Add("@p2", SqlDbType.Int, 0, "idAlVentaLin")
         da.Fill(dt)
 
         If dt.Rows.Count = 0 Then

@@ -111,12 +111,13 @@ Partial Public Class AlVenta_F_TPV
                         ngAlmacen.ActualizarStockVentaLinea(oAlventaLin.idAlVentaLin)
                         actualizarMatAnexo(idMaterial)
                         AddHisMovMat(idAlventa, oAlventa.NumOficial, idMaterial, cantidad, oAlventaLin.idAlmacen)
-                        ' The flag is cleared so the next grid row starts without a stock update.
-                        conActStock = False
                     End If
 
                 Catch ex As Exception
                     MessageBox.Show(ex.Message & vbNewLine & mensage, "Actualizar Linea Albarán", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                Finally
+                    ' The flag is cleared so the next grid row starts without a stock update.
+                    conActStock = False
                 End Try
 
             Next
@@ -176,9 +177,10 @@ Partial Public Class AlVenta_F_TPV
 
             dtaux = ngficha.EjecutarSelect("SELECT * FROM ALVENTALIN ORDER BY IDALVENTALIN DESC", 0)
 
-            ' The new line id is the highest existing id plus one. On an empty AlVentaLin, Rows(0)
-            ' throws and the handler below shows the message.
-            Dim idLinea As Integer = dtaux.Rows(0)("idAlVentaLin") + 1
+            ' The new line id is the highest existing id plus one. On an empty AlVentaLin the
+            ' first id is 1.
+            Dim idLinea As Integer = 1
+            If dtaux.Rows.Count > 0 Then idLinea = dtaux.Rows(0)("idAlVentaLin") + 1
 
 
             ' Commas in the numbers are replaced by points so they read as SQL decimals under a

@@ -163,6 +163,8 @@ Partial Public Class AlVenta_F_TPV
             GV.SelectCell(DevExpress.XtraGrid.GridControl.NewItemRowHandle, GV.Columns(7))
             Buscar()
         Catch ex As Exception
+            GV.CancelUpdateCurrentRow()
+            MessageBox.Show(ex.Message, "ButtonEdit_ButtonClick", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 

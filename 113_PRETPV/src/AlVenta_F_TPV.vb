@@ -36,7 +36,7 @@ Partial Public Class AlVenta_F_TPV
     ''' Win32 call that injects a synthetic key press or release into the input stream as if typed.
     ''' The flag constants below are passed in dwFlags.
     ''' </summary>
-    Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Long, ByVal dwExtraInfo As Long)
+    Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As IntPtr)
 
     ''' <summary>
     ''' Set in dwFlags to send a key release. Every press sent through keybd_event needs a matching
