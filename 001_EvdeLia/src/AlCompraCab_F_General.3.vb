@@ -285,6 +285,10 @@ Partial Public Class AlCompraCab_F_General
                 End Try
 
         End Select
+        If Not frmRep.Visible Then
+            frmRep.reportDocument1.Dispose()
+            frmRep.Dispose()
+        End If
 
     End Sub
     '-- Primero mira el idioma del proveedor de la Orden Compra --> idIdComprobar,(sino tiene idioma buscado, documento normal,Español) --
@@ -360,8 +364,9 @@ Partial Public Class AlCompraCab_F_General
         Dim tablaRel As String = Me.tablaRel.ToString
         ' The dialog is modal. It receives the header id, the line id, both table names and the
         ' value of txtalcompralin_6.
-        Dim frmAsignacionProyectos As New PREAsignacionProyectos(idCT, idCL, CInt(txtalcompralin_6.Text), nomTabla, tablaRel)
-        frmAsignacionProyectos.ShowDialog()
+        Using frmAsignacionProyectos As New PREAsignacionProyectos(idCT, idCL, CInt(txtalcompralin_6.Text), nomTabla, tablaRel)
+            frmAsignacionProyectos.ShowDialog()
+        End Using
     End Sub
 
 

@@ -182,10 +182,10 @@ Partial Public Class PedCompra_F_General
         Select Case e.ClickedItem.Name.ToUpper
             ' Both names here include the .RPT extension.
             Case "PEDIDOCOMPRA.RPT", "PEDIDOCOMPRASINOBSERVACIONES.RPT"
-                NombreInforme = comprobarIdiomaDoc(e.ClickedItem.Name)
                 ' Quotes in idTabla are doubled to keep it inside one literal.
                 consulta = "Exec PedidoCompra_RPT '" & Replace(CStr(idTabla), "'", "''") & "'"
                 Try
+                    NombreInforme = comprobarIdiomaDoc(e.ClickedItem.Name)
                     myds = NegFicha.EjecutarSelect(consulta, 0)
                     If Microsoft.VisualBasic.Left(rutaInforme, 2) = "\\" Then
                         frmNavegador.reportDocument1.FileName = rutaInforme & NombreInforme
@@ -203,6 +203,10 @@ Partial Public Class PedCompra_F_General
                     MessageBox.Show(ex.Message, "Imprimir informe", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End Try
         End Select
+        If Not frmNavegador.Visible Then
+            frmNavegador.reportDocument1.Dispose()
+            frmNavegador.Dispose()
+        End If
     End Sub
 
     ''' <summary>
@@ -249,13 +253,13 @@ Partial Public Class PedCompra_F_General
 
 #Region "Proyectos"
     Private Sub Btn_Pry_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Pry.Click
-        Dim formPry As PREAsignacionProyectos
         Dim id_Tabla As Integer = idTabla
         Dim id_TablaRel As Integer = idTablaRel
         Dim part1 As String = tabla.ToString
         Dim part2 As String = tablaRel.ToString
-        formPry = New PREAsignacionProyectos(id_Tabla, id_TablaRel, txtpedcompralinea_6.Text, part1, part2)
-        formPry.ShowDialog()
+        Using formPry As New PREAsignacionProyectos(id_Tabla, id_TablaRel, txtpedcompralinea_6.Text, part1, part2)
+            formPry.ShowDialog()
+        End Using
     End Sub
 #End Region
 

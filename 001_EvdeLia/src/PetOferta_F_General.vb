@@ -10,7 +10,7 @@ Partial Public Class PetOferta_F_General
     ''' Each supplier slot n (1 to 4) is a group of controls. BtnBuscarPron opens the search.
     ''' txtpetofertalin_(10+n) holds the id, _(14+n) the name and _(18+n) the reference.
     ''' chkpetofertalin_(22+n) follows whether the slot is filled. txtpetofertaanexo_(2n+1) holds
-    ''' the name and proveedor_(2+n) the id.
+    ''' the id and proveedor_(2+n) the name.
     ''' </summary>
     Friend WithEvents txtpetofertalin_4 As CLPTextBox.TextBoxEx
     Friend WithEvents txtpetofertalin_6 As CLPTextBox.TextBoxEx

@@ -197,11 +197,11 @@ Public Class EA_AlCompraCab_T_General
                                 If dtDescMismo.Rows.Count > 0 Then
                                     ' Reads the discount stored in AlCompraLin, not the value
                                     ' shown in the grid.
-                                    If CInt(dtDescMismo.Rows(0)("DescPor")) > 0 Then
+                                    If CDbl(dtDescMismo.Rows(0)("DescPor")) > 0 Then
                                         Dim dtDesc As New DataTable
                                         dtDesc = objFichas.EjecutarSelect("SELECT NumOficial, DescPor FROM AlCompraCab WHERE idAlCompraCab=" & idAlbCab, NEGGeneral.General.tipoAcceso.NORMAL)
                                         If dtDesc.Rows.Count > 0 Then
-                                            If CInt(dtDesc.Rows(0)("DescPor")) <> 0 Then
+                                            If CDbl(dtDesc.Rows(0)("DescPor")) <> 0 Then
                                                 ' One message is added per discounted line, so the
                                                 ' same albarán can appear several times in the error
                                                 ' list.

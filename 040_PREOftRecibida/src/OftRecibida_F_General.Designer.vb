@@ -1708,7 +1708,7 @@ Partial Class OftRecibida_F_General
         Me.text_12.CbBuscarEntidad = Nothing
         Me.text_12.CbBuscarPosicion = 0
         Me.text_12.CbDecimals = CType(2, Byte)
-        Me.text_12.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(46)
+        Me.text_12.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_12.CbEsRequerido = False
         Me.text_12.CbFormat = CLPTextBox.tbFormats.Entero
         Me.text_12.CbTipoTexto = CLPTextBox.TipTexto.Normal

@@ -86,14 +86,14 @@ Partial Public Class AlCompraCab_F_General
                     ' the catch shows the message.
                     row = dtParametro.Select("RefParametro='SNEGCC'")
                     If row.Length <> 0 Then
-                        If txtalcompralin_19.Text <> "" Then
+                        If txtalcompralin_19.Text <> "" AndAlso txtalcompralin_19.Text <> "NULL" Then
                             ' Runs only when the search left a warehouse id; the resulting
                             ' relation id is kept in idMatAlmacen.
                             idMatAlmacen = myAlmacen.ComprobarAlmacenMaterial(txtalcompralin_19.Text, txtalcompralin_3.Text, CType(row(0)("VALOR").ToString, Boolean))
                         End If
                     Else
                         MessageBox.Show("El parámetro StockNegativo permite o no el stock negativo " & vbCrLf & "de un material en un almacén de modo genérico, al crearse esa relación. " & vbCrLf & vbCrLf & "Mientras el parámetro no exista, se permitirá el stock negativo por defecto.", "No existe el parámetro StockNegativo.", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                        If txtalcompralin_19.Text <> "" Then
+                        If txtalcompralin_19.Text <> "" AndAlso txtalcompralin_19.Text <> "NULL" Then
                             ' Without the parameter, negative stock is allowed (True), as the
                             ' message above tells the user.
                             idMatAlmacen = myAlmacen.ComprobarAlmacenMaterial(txtalcompralin_19.Text, txtalcompralin_3.Text, True)

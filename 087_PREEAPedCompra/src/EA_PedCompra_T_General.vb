@@ -94,9 +94,8 @@ Public Class EA_PedCompra_T_General
                         tipoAgrupacion = 1
                     End If
 
-                    ' CasoDto is a field and is not cleared between runs. It defaults to NORMAL
-                    ' only while it is still Nothing; otherwise the value from the last
-                    ' client-grouping check is used.
+                    ' CasoDto is a field that is cleared at the start of comprobacionDatos and only
+                    ' assigned in its client mode. When that check leaves it unset, NORMAL is used.
                     If Me.CasoDto Is Nothing Then
                         Me.CasoDto = "NORMAL"
                     End If
@@ -185,6 +184,7 @@ Public Class EA_PedCompra_T_General
         Dim tablaProAnexo As DataTable
         ' Cleared each time so that messages from an earlier attempt are not shown again.
         Me.dterror.Rows.Clear()
+        Me.CasoDto = Nothing
         For i = 0 To Me.dtFilasSeleccionadas.Rows.Count - 1
             If CInt(Me.dtFilasSeleccionadas.Rows(i)("idProveedor")) = 0 Then
                 Me.dterror.Rows.Add("El pedido de compra " & Me.dtFilasSeleccionadas.Rows(i)("NumOficial").ToString & " no tiene proveedor.")
@@ -217,8 +217,8 @@ Public Class EA_PedCompra_T_General
                                  "(idPedCompra, idPedCompraLinea, descPor, descPorLin, idProveedor) VALUES (" & _
                                  CInt(Me.dtFilasSeleccionadas.Rows(j)("idPedCompra")) & ", " & _
                                  CInt(Me.dtFilasSeleccionadas.Rows(j)("idPedCompraLinea")) & ", " & _
-                                 CInt(Me.dtFilasSeleccionadas.Rows(j)("descPor")) & ", " & _
-                                 CInt(Me.dtFilasSeleccionadas.Rows(j)("descPor1")) & ", " & _
+                                 CDbl(Me.dtFilasSeleccionadas.Rows(j)("descPor")).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & _
+                                 CDbl(Me.dtFilasSeleccionadas.Rows(j)("descPor1")).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & _
                                  CInt(Me.dtFilasSeleccionadas.Rows(j)("idProveedor")) & ") ")
             Next
 
@@ -229,8 +229,8 @@ Public Class EA_PedCompra_T_General
                     Nlineas = CInt(tablaLineasSel.Rows(k)("NLineas"))
                     idPedidoCom = CInt(tablaLineasSel.Rows(k)("idPedCompra"))
                     ' Discount checks run only for orders with more than one selected line.
-                    ' CasoDto is set only on this path, so with single-line orders it keeps
-                    ' whatever value it had before.
+                    ' CasoDto is set only on this path, so with single-line orders it stays
+                    ' unset.
                     If Nlineas > 1 Then
 
                         tablaLineasPed = New DataTable
@@ -245,12 +245,12 @@ Public Class EA_PedCompra_T_General
                                 ' A line discount above zero together with a non-zero header
                                 ' discount is rejected for client grouping. A line discount of
                                 ' zero or less falls through to the header classification instead.
-                                If CInt(MostrarLineasPed.Rows(0)("DescPor")) > 0 Then
+                                If CDbl(MostrarLineasPed.Rows(0)("DescPor")) > 0 Then
                                     MostrarCabecera = New DataTable
                                     MostrarCabecera = NegFicha.EjecutarSelect("SELECT NumOficial, DescPor FROM PedCompra WHERE idPedCompra=" & idPedidoCom, NEGGeneral.General.tipoAcceso.SOLOLECTURA)
 
                                     If MostrarCabecera.Rows.Count > 0 Then
-                                        If CInt(MostrarCabecera.Rows(0)("DescPor")) <> 0 Then
+                                        If CDbl(MostrarCabecera.Rows(0)("DescPor")) <> 0 Then
                                             Me.dterror.Rows.Add("El pedido de compra " & MostrarCabecera.Rows(0)("NumOficial").ToString & ", tiene descuento a nivel de línea y de cabecera. No válido para la agrupación por cliente.")
                                         End If
                                     End If

@@ -293,8 +293,9 @@ Partial Public Class FaCompra_F_General
 
     Private Sub BtnAsignarProyecto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAsignarProyecto.Click
         Try
-            Dim Form As New PREAsignacionProyectos.frmAsignacionProyectos(CInt(idTabla), CInt(idTablaRel), CDbl(txtfacompralin_6.Text), tabla.ToString, tablaRel.ToString, txtfacompralin_5.Text)
-            Form.ShowDialog(Me)
+            Using Form As New PREAsignacionProyectos.frmAsignacionProyectos(CInt(idTabla), CInt(idTablaRel), CDbl(txtfacompralin_6.Text), tabla.ToString, tablaRel.ToString, txtfacompralin_5.Text)
+                Form.ShowDialog(Me)
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnAsignarProyecto_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

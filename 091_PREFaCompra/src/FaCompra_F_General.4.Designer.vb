@@ -206,7 +206,7 @@ Partial Class FaCompra_F_General
         Me.txtfacompratransporte_3.CbDecimals = CType(2, Byte)
         Me.txtfacompratransporte_3.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtfacompratransporte_3.CbEsRequerido = False
-        Me.txtfacompratransporte_3.CbFormat = CLPTextBox.tbFormats.Numerico
+        Me.txtfacompratransporte_3.CbFormat = CLPTextBox.tbFormats.Ninguno
         Me.txtfacompratransporte_3.CbTipoTexto = CLPTextBox.TipTexto.Texto
         Me.txtfacompratransporte_3.CbUserValues = Nothing
         Me.txtfacompratransporte_3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)

@@ -224,16 +224,17 @@ Partial Public Class Material_F_General
         If frmBuscar.DevolverColID <> "" Then
 
             If MessageBox.Show("Al cambiar la Familia,también se le cambiara de manera general para ese Material su Familia." & vbCrLf & "¿Desea aplicar esos Cambios?", "Atención", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
+                Dim idFamilia As String = "NULL"
+                If frmBuscar.DevolverColDesc.ToString <> "" Then DtDatos = IdMtrFamilia(frmBuscar.DevolverColDesc.ToString)
+                If DtDatos.Rows.Count > 0 Then idFamilia = CStr(CInt(DtDatos.Rows(0).Item(0)))
                 Me.TDBGrid1.Columns("Nombre Familia").Text = ""
-                Me.TDBGrid1.Columns(3).Value = frmBuscar.DevolverColID
+                Me.TDBGrid1.Columns(3).Value = IIf(idFamilia = "NULL", "", idFamilia)
                 Me.TDBGrid1.Columns(4).Value = frmBuscar.DevolverColDesc
                 ' The type is written to both the characteristic and the material annex, and the
                 ' subfamily is cleared to NULL. The family id is looked up by the name returned
-                ' from the search, so Rows(0) needs a MtrFamilia row with exactly that name. This
-                ' method has no Try, and the first UPDATE has already run by then.
+                ' from the search, and stays NULL when no MtrFamilia row has exactly that name.
                 NGSQL.EjecutarSelect("UPDATE CARACTERISTICAMATERIAL SET   IDMTRTIPO = " & CInt(frmBuscar.DevolverColID) & " ,NOMBRESUBFAMILIA = '" & frmBuscar.DevolverColDesc.Replace("'", "''") & "'  WHERE (IDCARACTERISTICAMATERIAL = " & CInt(Me.TDBGrid1.Columns(0).CellText(Me.TDBGrid1.Row)) & ")")
-                DtDatos = IdMtrFamilia(frmBuscar.DevolverColDesc.ToString)
-                NGSQL.EjecutarSelect("UPDATE MATANEXO SET   IDMTRTIPO = " & CInt(frmBuscar.DevolverColID) & " ,IDMTRFAMILIA = " & CInt(DtDatos.Rows(0).Item(0)) & " ,IDSUBFAMILIA = NULL WHERE (IDMATERIAL = " & idTabla & ")")
+                NGSQL.EjecutarSelect("UPDATE MATANEXO SET   IDMTRTIPO = " & CInt(frmBuscar.DevolverColID) & " ,IDMTRFAMILIA = " & idFamilia & " ,IDSUBFAMILIA = NULL WHERE (IDMATERIAL = " & idTabla & ")")
             End If
 
         End If

@@ -18,22 +18,20 @@ Partial Public Class Material_F_General
             If frmbuscar.DevolverColID <> "" Then
                 If MessageBox.Show("Al cambiar la Familia,también se le cambiara de manera general para ese Material su Familia." & vbCrLf & "¿Desea aplicar esos Cambios?", "Atención", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
 
-                    ' The family name cell is cleared before the new type ID and description go
+                    Dim idFamilia As String = "NULL"
+                    If frmbuscar.DevolverColDesc.ToString <> "" Then dtFamilia = IdMtrFamilia(frmbuscar.DevolverColDesc.ToString)
+                    If dtFamilia.Rows.Count > 0 Then idFamilia = CStr(CInt(dtFamilia.Rows(0)(0)))
+                    ' The family name cell is cleared before the family ID and description go
                     ' into columns 3 and 4.
                     TDBGrid1.Columns("Nombre Familia").Text = ""
-                    TDBGrid1.Columns(3).Value = frmbuscar.DevolverColID
+                    TDBGrid1.Columns(3).Value = IIf(idFamilia = "NULL", "", idFamilia)
                     TDBGrid1.Columns(4).Value = frmbuscar.DevolverColDesc
                     ' Quotes in the description are doubled for the SQL literal. CLng throws if
                     ' the row's ID cell is not numeric.
                     NGSQL.EjecutarSelect("UPDATE CARACTERISTICAMATERIAL SET   IDMTRTIPO = " & CLng(frmbuscar.DevolverColID) & " ,NOMBRESUBFAMILIA = '" & Replace(frmbuscar.DevolverColDesc, "'", "''") & "'  WHERE (IDCARACTERISTICAMATERIAL = " & CLng(TDBGrid1.Columns(0).CellText(TDBGrid1.Row)) & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Local)
-                    ' This runs after CARACTERISTICAMATERIAL has already been updated. If no
-                    ' family matches the description, Rows(0) below throws, and only the first
-                    ' UPDATE has taken effect. The method has no Try, so the exception reaches the
-                    ' caller.
-                    dtFamilia = IdMtrFamilia(frmbuscar.DevolverColDesc.ToString)
                     ' The subfamily is cleared because SubFamilia rows are keyed by idMtrFamilia,
                     ' so the old one would not belong to the new family.
-                    NGSQL.EjecutarSelect("UPDATE MATANEXO SET   IDMTRTIPO = " & CLng(frmbuscar.DevolverColID) & " ,IDMTRFAMILIA = " & CInt(dtFamilia.Rows(0)(0)) & " ,IDSUBFAMILIA = NULL WHERE (IDMATERIAL = " & idTabla & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Local)
+                    NGSQL.EjecutarSelect("UPDATE MATANEXO SET   IDMTRTIPO = " & CLng(frmbuscar.DevolverColID) & " ,IDMTRFAMILIA = " & idFamilia & " ,IDSUBFAMILIA = NULL WHERE (IDMATERIAL = " & idTabla & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Local)
                 End If
             End If
         End If

@@ -32,18 +32,21 @@ Public Class Material_T_General
 
                 Dim frmGeneraMat As New PREGenerarMaterial.frmGenerarMaterial
                 frmGeneraMat.ShowDialog(Me)
+                frmGeneraMat.Dispose()
 
             Case "TSMCOPIARMAT"
 
                 Dim frmCopiaMat As New PRECopiarMaterial.frmCopiaMaterial(DevolveridTablaSeleccionada, idCfgCampo)
                 frmCopiaMat.ShowDialog(Me)
                 frmCopiaMat.BringToFront()
+                frmCopiaMat.Dispose()
 
             Case "TSMGENKITVENTA"
 
                 Dim frmGenKitVent As New PREGenerarKitVenta.frmGenerarKitVenta
                 frmGenKitVent.ShowDialog(Me)
                 frmGenKitVent.BringToFront()
+                frmGenKitVent.Dispose()
 
             Case "TSMFABKITVENTA"
 
@@ -65,6 +68,7 @@ Public Class Material_T_General
                         Dim frmFabKitVent As New PREGenerarKitVenta.frmGenerarKitVenta(DevolveridTablaSeleccionada)
                         frmFabKitVent.ShowDialog(Me)
                         frmFabKitVent.BringToFront()
+                        frmFabKitVent.Dispose()
                     End If
                 Else
                     MessageBox.Show("El material seleccionado no esta definido como Kit de Venta.", "Fabricación Kits - Operación Cancelada", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -75,6 +79,7 @@ Public Class Material_T_General
                 Dim frmGenParti As New PREGenerarPartida.frmGenerarPartida
                 frmGenParti.ShowDialog(Me)
                 frmGenParti.BringToFront()
+                frmGenParti.Dispose()
 
             Case "TSMMATNSERIE"
 

@@ -52,21 +52,29 @@ Partial Public Class PetOferta_F_General
                             valortmp = dv.Rows.Item(0).Item(0)
                             Dim DT2 As DataTable = NegFicha4.EjecutarSelect("select razonsocial from proveedor where idproveedor=" & valortmp, 0)
                             Me.proveedor_3.Text = DT2.Rows.Item(0).Item(0)
+                        Else
+                            Me.proveedor_3.Text = ""
                         End If
                         If IsDBNull(dv.Rows.Item(0).Item(1)) = False And dv.Rows.Item(0).Item(1).ToString = "0" = False Then
                             valortmp = dv.Rows.Item(0).Item(1)
                             Dim DT3 As DataTable = NegFicha4.EjecutarSelect("select razonsocial from proveedor where idproveedor=" & valortmp, 0)
                             Me.proveedor_4.Text = DT3.Rows.Item(0).Item(0)
+                        Else
+                            Me.proveedor_4.Text = ""
                         End If
                         If IsDBNull(dv.Rows.Item(0).Item(2)) = False And dv.Rows.Item(0).Item(2).ToString = "0" = False Then
                             valortmp = dv.Rows.Item(0).Item(2)
                             Dim DT4 As DataTable = NegFicha4.EjecutarSelect("select razonsocial from proveedor where idproveedor=" & valortmp, 0)
                             Me.proveedor_5.Text = DT4.Rows.Item(0).Item(0)
+                        Else
+                            Me.proveedor_5.Text = ""
                         End If
                         If IsDBNull(dv.Rows.Item(0).Item(3)) = False And dv.Rows.Item(0).Item(3).ToString = "0" = False Then
                             valortmp = dv.Rows.Item(0).Item(3)
                             Dim DT5 As DataTable = NegFicha4.EjecutarSelect("select razonsocial from proveedor where idproveedor=" & valortmp, 0)
                             Me.proveedor_6.Text = DT5.Rows.Item(0).Item(0)
+                        Else
+                            Me.proveedor_6.Text = ""
                         End If
 
                     Else
@@ -151,6 +159,7 @@ Partial Public Class PetOferta_F_General
             Else
                 Me.chkpetofertalin_23.Enabled = False
             End If
+            If FBuscar IsNot Nothing Then FBuscar.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarPro1_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -211,9 +220,11 @@ Partial Public Class PetOferta_F_General
                         Else
                             Me.txtpetofertalin_20.Text = FBuscar.DevolverColOpcional1
                         End If
+                        Me.chkpetofertalin_24.Enabled = True
                     End If
                 End If
             End If
+            If FBuscar IsNot Nothing Then FBuscar.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarPro2_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -268,9 +279,11 @@ Partial Public Class PetOferta_F_General
                         Me.txtpetofertalin_21.Text = FBuscar.DevolverColOpcional1
                         Me.txtpetofertaanexo_7.Text = FBuscar.DevolverColDesc
                         Me.proveedor_5.Text = FBuscar.DevolverColID 'campo definido para la tabla de anexo para mantenerla de el id proveedor.
+                        Me.chkpetofertalin_25.Enabled = True
                     End If
                 End If
             End If
+            If FBuscar IsNot Nothing Then FBuscar.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarPro3_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -326,9 +339,11 @@ Partial Public Class PetOferta_F_General
                         Me.txtpetofertalin_22.Text = FBuscar.DevolverColOpcional1
                         Me.txtpetofertaanexo_9.Text = FBuscar.DevolverColDesc
                         Me.proveedor_6.Text = FBuscar.DevolverColID 'campo definido para la tabla de anexo para mantenerla de el id proveedor.
+                        Me.chkpetofertalin_26.Enabled = True
                     End If
                 End If
             End If
+            If FBuscar IsNot Nothing Then FBuscar.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarPro4_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -377,8 +392,8 @@ Partial Public Class PetOferta_F_General
             hayex = prov1Ex + prov2Ex + prov3Ex + prov4Ex
 
             ' hayex counts how many slots are filled, so the case decides how many ids to exclude,
-            ' not which slots hold them. With all four slots filled no case matches, no dialog
-            ' opens and the function returns Nothing. The same happens when the Catch below runs.
+            ' not which slots hold them. When the Catch below runs, no dialog opens and the
+            ' function returns Nothing.
             Select Case hayex
                 Case Is = 0 'no hay proveedor
                     Dim NombreColumnaMostrar As String
@@ -502,6 +517,14 @@ Partial Public Class PetOferta_F_General
                     Dim FBuscar As New FRMBuscar(("id" & NombreColumnaValor), NombreColumnaMostrar, strasql, "ReferenciaProveedor", "", Nothing)
                     FBuscar.ShowDialog(Me)
 
+                    ProcBusquedaProvee = FBuscar
+                Case Is = 4 'existen los 4
+                    Dim NombreColumnaMostrar As String
+                    Dim NombreColumnaValor As String = "PROVEEDOR"
+                    NombreColumnaMostrar = "RAZONSOCIAL"
+                    strasql = "SELECT Proveedor.idProveedor, Proveedor.RazonSocial, ISNULL(RlMatPro.ReferenciaProveedor, 'NO DEFINIDA') AS ReferenciaProveedor FROM RlMatPro INNER JOIN Proveedor ON RlMatPro.idProveedor = Proveedor.idProveedor WHERE RlMatPro.idMaterial =" & CLng(Me.txtpetofertalin_4.Text) & " AND Proveedor.idProveedor <> " & CInt(Me.txtpetofertalin_11.Text) & " AND Proveedor.idProveedor <> " & CInt(Me.txtpetofertalin_12.Text) & " AND Proveedor.idProveedor <> " & CInt(Me.txtpetofertalin_13.Text) & " AND Proveedor.idProveedor <> " & CInt(Me.txtpetofertalin_14.Text)
+                    Dim FBuscar As New FRMBuscar(("id" & NombreColumnaValor), NombreColumnaMostrar, strasql, "ReferenciaProveedor", "", Nothing)
+                    FBuscar.ShowDialog(Me)
                     ProcBusquedaProvee = FBuscar
             End Select
         Catch ex As Exception

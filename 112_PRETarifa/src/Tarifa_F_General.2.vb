@@ -224,7 +224,8 @@ Partial Public Class Tarifa_F_General
             PrecioCntFacturable()
 
             If txttarlineas_6.Text <> "" Then
-                negfichaFinanciero.PrecioMaterialGenerico(txttarlineas_6.Text, "CNTFACTURABLE")
+                txtPrecioVenta.Text = negfichaFinanciero.PrecioMaterialGenerico(txttarlineas_6.Text, "CNTFACTURABLE").Rows(0)(0)
+                txtTotalVenta.Text = negfichaFinanciero.PrecioMaterialGenerico(txttarlineas_6.Text, "CNTFACTURABLE").Rows(0)(0)
             End If
         End If
         EstadoRadioButton(True)
