@@ -375,7 +375,7 @@ Partial Class AlCompraCab_F_General
         Me.txtalcompratransporte_3.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtalcompratransporte_3.CbEsRequerido = False
         Me.txtalcompratransporte_3.CbFormat = CLPTextBox.tbFormats.Cadena
-        Me.txtalcompratransporte_3.CbTipoTexto = CLPTextBox.TipTexto.Entero
+        Me.txtalcompratransporte_3.CbTipoTexto = CLPTextBox.TipTexto.Texto
         Me.txtalcompratransporte_3.CbUserValues = Nothing
         Me.txtalcompratransporte_3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtalcompratransporte_3.ForeColor = System.Drawing.Color.Black

@@ -515,7 +515,7 @@ Partial Public Class Inmovilizado_F_General
                 If txtinmanexo_7.Text <> "" AndAlso IsNumeric(txtinmanexo_7.Text) Then
                     ' Worked example: amount 100 with a rate of 21 gives 100 + 100 * 21 / 100 =
                     ' 121. The rate is read from column 2 of the selected tax row as a percentage,
-                    ' and the total only updates while the amount box holds text.
+                    ' and the total only updates while the amount box holds a number.
                     tot = CDbl(txtinmanexo_7.Text) + CDbl(txtinmanexo_7.Text) * CDbl(tipiva) / 100
                     txtinmanexo_10.Text = String.Format("{0}", tot)
                 End If
@@ -527,7 +527,7 @@ Partial Public Class Inmovilizado_F_General
         Select Case tablaRel
             Case "inmanexo"
                 tipiva = cmbinmanexo_8.SelectedItem(2).ToString
-                If txtinmanexo_7.Text <> "" Then
+                If txtinmanexo_7.Text <> "" AndAlso IsNumeric(txtinmanexo_7.Text) Then
                     ' Same calculation as the amount KeyUp handler, so the annex total follows
                     ' both a new amount and a new tax rate. Keep the two formulas identical.
                     tot = CDbl(txtinmanexo_7.Text) + CDbl(txtinmanexo_7.Text) * CDbl(tipiva) / 100

@@ -62,6 +62,7 @@ Public Class FrmCobrar
     End Sub
 
     Private Sub TBtnCobrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCobrar.Click
+        If Not IsNumeric(TxtImporteACobrar.Text) Then Exit Sub
         Dim dtSit As New DataTable
         ' Needs a status row described exactly as 'COBRADO'. Only the first match is used.
         dtSit = ngSQL.EjecutarSelect("SELECT * FROM TipSituacionCobro WHERE desTipSituacionCobro='COBRADO'", NEGGeneral.General.tipoAcceso.SqlServer)

@@ -349,7 +349,7 @@ Partial Public Class frmConfiguracionResidencia
             Dim i As Integer
             Dim descripcion As String
             For i = 1 To numPuestosPredefinidos
-                descripcion = nombreMesa & " , Puesto " & i
+                descripcion = nombreMesa & ", Puesto " & i
                 idCfgComMesaPuesto = negFichas.CalcularIdMaximo("CfgComMesaPuesto", General.tipoAcceso.Normal)
                 cadenaSql = " INSERT INTO CfgComMesaPuesto " & _
               "  VALUES (  " & idCfgComMesaPuesto & ",  " & Me.idCfgComMesa & " ,  -1 ,  '" & Replace(descripcion, "'", "''") & "',  1)"

@@ -237,8 +237,8 @@ Partial Public Class Cliente_F_General
 
         Try
 
-            ' True only when exactly one default address exists. None, several, or an error all
-            ' give False.
+            ' True only when exactly one default address exists. None or several give False; an
+            ' error is passed on to the caller.
             If NGFicha.EjecutarSelect(" SELECT * FROM CLIDOMICILIO " & _
                                " WHERE (PREDETERMINADO = 1) AND " & _
                                "       (IDCLIENTE = " & Me.idTabla & ")" _
@@ -248,7 +248,7 @@ Partial Public Class Cliente_F_General
 
 
         Catch ex As Exception
-            Return False
+            Throw
         End Try
 
     End Function

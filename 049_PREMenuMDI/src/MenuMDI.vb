@@ -216,7 +216,9 @@ Partial Public Class MenuMDI
                                 habilitarBarraAccion(False)
                             Else 'si no, lo creamos
                                 CrearEnsambladoTabla(plinItemName, IDCfgCampo, dtSeguridadUsuario.Select("NombreInterno='" & plinItemName & "'")(0).Item("NombreEnsamblado"))
-                                itemAdd(plinItemName, CStr(IDCfgCampo), plinkItemCaption, plinkImagen)
+                                If EstaAbierto(Microsoft.VisualBasic.Right(plinItemName, plinItemName.Length - 2)) >= 0 Then
+                                    itemAdd(plinItemName, CStr(IDCfgCampo), plinkItemCaption, plinkImagen)
+                                End If
                             End If
 
                             ComprobarSeguridadNEM(dtSeguridadUsuario.Select("NombreInterno='op" & ActiveMdiChild.Name & "'")(0).Item("idCfgCampo"))
@@ -230,7 +232,9 @@ Partial Public Class MenuMDI
                         AbrirFormulario(NumFormularioAbrir)
                     Else 'si no, lo creamos
                         CrearEnsambladoEAExterna(plinItemName, IDCfgCampo)
-                        itemAdd(plinItemName, CStr(IDCfgCampo), plinkItemCaption, plinkImagen)
+                        If EstaAbierto(Mid(NombreForm, InStr(NombreForm, ".") + 1)) >= 0 Then
+                            itemAdd(plinItemName, CStr(IDCfgCampo), plinkItemCaption, plinkImagen)
+                        End If
                     End If
                     habilitarBarraAccion(True)
                     ActivarBotonesMdi(True, False, False, False)

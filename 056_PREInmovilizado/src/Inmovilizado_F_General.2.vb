@@ -509,7 +509,7 @@ Partial Public Class Inmovilizado_F_General
             Case "inmanexo"
                 If cmbinmanexo_8.SelectedItem Is Nothing Then Exit Sub
                 Dim tipiva As String = cmbinmanexo_8.SelectedItem(2).ToString
-                If txtinmanexo_7.Text <> "" Then
+                If txtinmanexo_7.Text <> "" AndAlso IsNumeric(txtinmanexo_7.Text) Then
                     ' Amount 100 with a rate of 21 gives 100 + 100 * 21 / 100 = 121.
                     Dim tot As Double = CDbl(txtinmanexo_7.Text) + CDbl(txtinmanexo_7.Text) * CDbl(tipiva) / 100
                     txtinmanexo_10.Text = String.Format("{0}", tot)

@@ -292,8 +292,8 @@ Public Class Cobros
                             & " ImporteFactura," _
                             & " Automatico " _
                             & " ) " _
-                            & "   SELECT  " & idGstcobro & ", " & " " & pdtPeriodosCobros.Rows(i)("idFaventa") & " ," & " '" & pdtPeriodosCobros.Rows(i)("Fecha") _
-                            & "'," & " '" & FechaVenc & "', " _
+                            & "   SELECT  " & idGstcobro & ", " & " " & pdtPeriodosCobros.Rows(i)("idFaventa") & " ," & " '" & CDate(pdtPeriodosCobros.Rows(i)("Fecha")).ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) _
+                            & "'," & " '" & FechaVenc.ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', " _
                             & " idCliente, Nombre, RazonSocial," _
                             & " " & idClibanco & ", " & " '" & Replace(BancoCliente, "'", "''") & "', " _
                             & " " & idBancoPro & ", " _
@@ -337,8 +337,8 @@ Public Class Cobros
                                     & " ImporteFactura," _
                                     & " Automatico " _
                                     & " ) " _
-                                    & "   SELECT  " & idGstcobro & ", " & " " & pdtPeriodosCobros.Rows(i)("idFaventa") & " ," & " '" & pdtPeriodosCobros.Rows(i)("Fecha") _
-                                    & "'," & " '" & dtDatosRetencionUlt.Rows(0)("Fecha") & "', " _
+                                    & "   SELECT  " & idGstcobro & ", " & " " & pdtPeriodosCobros.Rows(i)("idFaventa") & " ," & " '" & CDate(pdtPeriodosCobros.Rows(i)("Fecha")).ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) _
+                                    & "'," & " '" & CDate(dtDatosRetencionUlt.Rows(0)("Fecha")).ToString("yyyyMMdd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "', " _
                                     & " idCliente, Nombre, RazonSocial," _
                                     & " " & idClibanco & ", " & " '" & Replace(BancoCliente, "'", "''") & "', " _
                                     & " " & idBancoPro & ", " _

@@ -477,7 +477,7 @@ Partial Class FaVenta_F_General
         Me.txtfaventatransporte_3.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtfaventatransporte_3.CbEsRequerido = False
         Me.txtfaventatransporte_3.CbFormat = CLPTextBox.tbFormats.Alfanumerico
-        Me.txtfaventatransporte_3.CbTipoTexto = CLPTextBox.TipTexto.NUMERICO
+        Me.txtfaventatransporte_3.CbTipoTexto = CLPTextBox.TipTexto.Texto
         Me.txtfaventatransporte_3.CbUserValues = Nothing
         Me.txtfaventatransporte_3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtfaventatransporte_3.ForeColor = System.Drawing.Color.Black

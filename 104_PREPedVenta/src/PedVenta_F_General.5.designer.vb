@@ -297,8 +297,8 @@ Partial Class PedVenta_F_General
         Me.txtpedventatransporte_3.CbDecimals = CType(2, Byte)
         Me.txtpedventatransporte_3.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtpedventatransporte_3.CbEsRequerido = False
-        Me.txtpedventatransporte_3.CbFormat = CLPTextBox.tbFormats.Entero
-        Me.txtpedventatransporte_3.CbTipoTexto = CLPTextBox.TipTexto.Numerico
+        Me.txtpedventatransporte_3.CbFormat = CLPTextBox.tbFormats.Ninguno
+        Me.txtpedventatransporte_3.CbTipoTexto = CLPTextBox.TipTexto.Texto
         Me.txtpedventatransporte_3.CbUserValues = Nothing
         Me.txtpedventatransporte_3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtpedventatransporte_3.ForeColor = System.Drawing.Color.Black

@@ -357,6 +357,14 @@ Partial Public Class Personal_F_General
             aux = txtperbanco_2.Text & txtperbanco_3.Text
             dcIntroducido = txtperbanco_4.Text
             cc = txtperbanco_5.Text
+            If Not System.Text.RegularExpressions.Regex.IsMatch(aux, "^[0-9]+$") Then
+                MessageBox.Show("Los numeros de banco y oficina, han de contener solo cifras.", "DC", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+            If Not System.Text.RegularExpressions.Regex.IsMatch(cc, "^[0-9]+$") Then
+                MessageBox.Show("El numero de cuenta, ha de contener solo cifras.", "DC", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
 
             ' These weights are applied from the rightmost digit leftwards.
             For i = 0 To 9
@@ -377,8 +385,7 @@ Partial Public Class Personal_F_General
 
             For i = 0 To 7
                 ' Entity and branch are read from the right, so the rightmost digit gets weight 6
-                ' and the leftmost gets weight 9. Any non-digit character makes CDbl throw, so the
-                ' colour is left unchanged and a message is shown.
+                ' and the leftmost gets weight 9. The checks above let only digits reach CDbl.
                 c = c + CDbl(aux.Substring(7 - i, 1)) * CDbl(fila(i).ToString)
             Next
             dcCalculado = 11 - (c Mod 11)

@@ -276,6 +276,14 @@ Partial Public Class Proveedor_F_General
             numBanco = txtprobanco_2.Text & txtprobanco_3.Text
             numDc = txtprobanco_4.Text
             numClabe = txtprobanco_5.Text
+            If Not System.Text.RegularExpressions.Regex.IsMatch(numBanco, "^[0-9]+$") Then
+                MsgBox("Los numeros de banco y oficina, han de contener solo cifras.")
+                Exit Sub
+            End If
+            If Not System.Text.RegularExpressions.Regex.IsMatch(numClabe, "^[0-9]+$") Then
+                MsgBox("El numero de cuenta, ha de contener solo cifras.")
+                Exit Sub
+            End If
 
 
             ' Weight i is applied to the i-th digit counted from the right of each number.
@@ -309,8 +317,7 @@ Partial Public Class Proveedor_F_General
             For i As Integer = 0 To 7
                 ' Digits are read from the right, so the rightmost of the 8 bank and office digits
                 ' gets weight 6 and the leftmost gets weight 4. The digit and weight strings are
-                ' turned into numbers by implicit conversion, so a non-digit character throws and
-                ' ends up in the Catch below.
+                ' turned into numbers by implicit conversion; the checks above let only digits in.
                 acumulador += numBanco.Substring(7 - i, 1) * dwPeso(i)
             Next
 
