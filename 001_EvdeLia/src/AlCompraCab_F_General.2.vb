@@ -60,7 +60,7 @@ Partial Public Class AlCompraCab_F_General
     End Sub
 
     Private Sub AbrirFormularioLLamadorBusqueda()
-        Dim frmTabla As New PREFormTabla.frmTabla
+        Dim frmTabla As PREFormTabla.frmTabla
         Try
             ' An instance of the caller's table form is built by name only to read tipoFormulario.
             ' The name must resolve as assembly name plus type name, or CreateInstance throws.
@@ -82,6 +82,7 @@ Partial Public Class AlCompraCab_F_General
                     CType(My.Application.OpenForms.Item(NomFormularioLlamador), FormFichaSimple).abiertoDesdeBusqueda = True
 
             End Select
+            frmTabla.Dispose()
 
 
         Catch ex As Exception
@@ -430,6 +431,7 @@ Partial Public Class AlCompraCab_F_General
                 ' ShowDialog blocks here, so the combo is reloaded only after the type form has
                 ' closed, and entries added there then appear in the list.
                 frmTablaTipo.ShowDialog()
+                frmTablaTipo.Dispose()
 
                 NegFicha.CargarCombo(tabla, campoID, campoDes, 0, cmbCombo, Global.NEGGeneral.General.tipoConsulta.General, Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
 

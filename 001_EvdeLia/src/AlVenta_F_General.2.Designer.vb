@@ -640,7 +640,7 @@ Partial Class AlVenta_F_General
         Me.txtalventalin_7.CbDecimals = CType(2, Byte)
         Me.txtalventalin_7.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtalventalin_7.CbEsRequerido = False
-        Me.txtalventalin_7.CbFormat = CLPTextBox.tbFormats.Porcentaje
+        Me.txtalventalin_7.CbFormat = CLPTextBox.tbFormats.Moneda
         Me.txtalventalin_7.CbTipoTexto = CLPTextBox.TipTexto.Entero_Positivo
         Me.txtalventalin_7.CbUserValues = Nothing
         Me.txtalventalin_7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)

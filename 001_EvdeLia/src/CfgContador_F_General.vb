@@ -66,7 +66,7 @@ Public Class CfgContador_F_General
 
     Private Sub AbrirFormularioLLamadorBusqueda()
 
-        Dim formularioReferencia As New PREFormTabla.frmTabla
+        Dim formularioReferencia As PREFormTabla.frmTabla
         Dim nombreEnsamblado As String = My.Application.Info.AssemblyName.ToString
 
         ' The caller's table form is created only to read tipoFormulario, which decides the cast
@@ -82,6 +82,7 @@ Public Class CfgContador_F_General
                 DirectCast(My.Application.OpenForms.Item(NomFormularioLlamador), PREFormFichaSimple.FormFichaSimple).abiertoDesdeBusqueda = True
 
         End Select
+        formularioReferencia.Dispose()
 
     End Sub
 

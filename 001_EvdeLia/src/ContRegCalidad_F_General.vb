@@ -18,7 +18,7 @@ Public Class ContRegCalidad_F_General
 
     Private Sub AbrirFormularioLLamadorBusqueda()
 
-        Dim frmFicha As New PREFormTabla.frmTabla
+        Dim frmFicha As PREFormTabla.frmTabla
         ' The caller's class is instantiated by name only to read its tipoFormulario, which then
         ' decides which base type the open caller form is cast to. Any other value leaves the
         ' caller untouched.
@@ -33,6 +33,7 @@ Public Class ContRegCalidad_F_General
                 DirectCast(My.Application.OpenForms.Item(nomFormularioLlamador), PREFormFichaSimple.FormFichaSimple).abiertoDesdeBusqueda = True
 
         End Select
+        frmFicha.Dispose()
     End Sub
 
     Private Sub VisualizarArchivo(ByVal pRuta As String)
@@ -129,6 +130,7 @@ Public Class ContRegCalidad_F_General
                 frm.Dock = DockStyle.Fill
                 frm.Owner = Me
                 frm.ShowDialog()
+                frm.Dispose()
 
                 ' The combo is reloaded after the dialog closes so entries added there appear at
                 ' once.

@@ -71,6 +71,7 @@ Public Class EquiMedic_F_General
                 formulario.Owner = Me
                 ' ShowDialog blocks, so the combo is reloaded only after the list has been edited.
                 formulario.ShowDialog()
+                formulario.Dispose()
                 'despues de editar la tabla actualizamos el combo que la ha llamado
                 NegFicha.CargarCombo(comboTabla, nombreId, nombreDes, 0, cmb, tipoConsulta.ComboAyuda, tipoAcceso.Normal)
         End Select

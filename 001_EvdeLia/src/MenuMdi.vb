@@ -530,6 +530,7 @@ Public Class MenuMdi
                         Dim frmGestionConsultas As PREGestionConsultasAdvGrid.PREConsultasAdvGrid
                         frmGestionConsultas = New PREGestionConsultasAdvGrid.PREConsultasAdvGrid(frmTabla.Name, False, idUsuario, TablaTemporal, frmTabla.GC, 0)
                         frmGestionConsultas.ShowDialog()
+                        frmGestionConsultas.Dispose()
                         frmTabla.idConsulta = CInt(frmTabla.idConsulta)
                     End If
                     frmTabla.NombreForm = NombreForm
@@ -786,6 +787,7 @@ Public Class MenuMdi
                         Dim frmGestionConsultas As PREGestionConsultasAdvGrid.PREConsultasAdvGrid
                         frmGestionConsultas = New PREGestionConsultasAdvGrid.PREConsultasAdvGrid(FormTabla.Name, False, idUsuario, TablaTemporal, FormTabla.GC, 0)
                         frmGestionConsultas.ShowDialog()
+                        frmGestionConsultas.Dispose()
                         FormTabla.idConsulta = FormTabla.idConsulta
                     End If
                     FormTabla.NombreForm = NombreForm

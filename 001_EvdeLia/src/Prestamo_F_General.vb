@@ -481,6 +481,7 @@ Partial Public Class Prestamo_F_General
                 frmTablaTipo.Dock = DockStyle.Fill
                 frmTablaTipo.Owner = Me
                 frmTablaTipo.ShowDialog()
+                frmTablaTipo.Dispose()
                 NegFicha.CargarCombo(tablaTipo, "id" & tablaTipo, "des" & tablaTipo, 0, cmbCombo, Global.NEGGeneral.General.tipoConsulta.General, Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
         End Select
     End Sub

@@ -12,7 +12,7 @@ Public Class VersionProgramas_F_General
 
 
     Private Sub AbrirFormularioLLamadorBusqueda()
-        Dim formularioLlamador As New PREFormTabla.frmTabla
+        Dim formularioLlamador As PREFormTabla.frmTabla
 
         ' A new instance of the caller's form type is created only to read tipoFormulario. The
         ' flag is then set on the instance already open under NomFormularioLlamador, and that
@@ -32,6 +32,7 @@ Public Class VersionProgramas_F_General
                 CType(My.Application.OpenForms(NomFormularioLlamador), PREFormFichaSimple.FormFichaSimple).abiertoDesdeBusqueda = True
                 'Si se añaden mas formularios llamadores con diferente tipoFormulario hay que añadirlos aquí
         End Select
+        formularioLlamador.Dispose()
 
     End Sub
 

@@ -144,6 +144,7 @@ Public Class GstPago_F_General
                 tablaTipoform.Dock = DockStyle.Fill
                 tablaTipoform.Owner = Me
                 tablaTipoform.ShowDialog()
+                tablaTipoform.Dispose()
 
                 ' The combo is reloaded only after the modal editor closes, so entries added there
                 ' appear in the list.

@@ -57,6 +57,7 @@ Public Class CfgParametro_F_General
                     front.Dock = Windows.Forms.DockStyle.Fill
                     front.Owner = Me
                     front.ShowDialog()
+                    front.Dispose()
                     ' The list is reloaded after the dialog closes so entries added there show up.
                     NegFicha.CargarCombo(BuscarEntidad, sqlw, strDescripcion, 0, arg3, NEGGeneral.General.tipoConsulta.Texto, NEGGeneral.General.tipoAcceso.Normal)
 

@@ -75,7 +75,9 @@ Public Class CabeceraPieInforme_F_General
             OpenFileDialog1.Multiselect = False
             OpenFileDialog1.ShowDialog()
             text_5.Text = OpenFileDialog1.FileName
+            Dim anterior As Image = Pie.BackgroundImage
             Pie.BackgroundImage = Image.FromFile(text_5.Text)
+            If anterior IsNot Nothing Then anterior.Dispose()
             Pie.BackgroundImageLayout = ImageLayout.Stretch
 
             ConversionImagen(text_5.Text, "PIE")

@@ -173,6 +173,7 @@ Partial Public Class AccMejora_F_General
                 ' The dialog is modal, so the combo is reloaded only after it closes and then
                 ' includes any record just added.
                 FrmNuevoReg.ShowDialog()
+                FrmNuevoReg.Dispose()
 
                 NegFicha.CargarCombo(entidadBuscar, campoValor, campoTexto, 0, cmb)
 

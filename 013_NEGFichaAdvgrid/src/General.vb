@@ -163,26 +163,32 @@ Public Class General
 
                     If TypeOf obj Is ComboBox Then
                         Dim indice As Integer = CType(CType(obj, CLPComboBox.ComboBoxEx).Tag, Integer)
-                        tablarel_ = Mid(dataTable.Columns(indice).ToString, 3)
                         CType(obj, CLPComboBox.ComboBoxEx).Enabled = False
+                        If indice <> -1 Then
+                        tablarel_ = Mid(dataTable.Columns(indice).ToString, 3)
                         CType(obj, CLPComboBox.ComboBoxEx).DataBindings.Clear()
                         CType(obj, CLPComboBox.ComboBoxEx).DataBindings.Add("Text", gridFichas.DataSource, dataTable.Columns("des" & tablarel_).Caption)
+                        End If
                     End If
 
                     If TypeOf obj Is DateTimePicker Then
                         Dim indice As Integer = CType(CType(obj, DateTimePicker).Tag, Integer)
                         CType(obj, DateTimePicker).Enabled = False
+                        If indice <> -1 Then
                         CType(obj, DateTimePicker).DataBindings.Clear()
                         CType(obj, DateTimePicker).DataBindings.Add("Text", gridFichas.DataSource, dataTable.Columns(indice).Caption)
+                        End If
                     End If
 
                     If TypeOf obj Is CLPCheckBox.CheckBoxEx Then
                         Dim indice As Integer = CType(CType(obj, CLPCheckBox.CheckBoxEx).Tag, Integer)
                         CType(obj, CLPCheckBox.CheckBoxEx).Enabled = False
+                        If indice <> -1 Then
                         CType(obj, CLPCheckBox.CheckBoxEx).DataBindings.Clear()
                         ' Check boxes bind to dataTable, while the other controls bind to the
                         ' grid's data source.
                         CType(obj, CLPCheckBox.CheckBoxEx).DataBindings.Add("Checked", dataTable, dataTable.Columns(indice).Caption)
+                        End If
                     End If
                 Next
             ElseIf soloLectura = False Then
@@ -195,8 +201,10 @@ Public Class General
                     If TypeOf obj Is TextBox Then
                         Dim indice As Integer = CType(CType(obj, CLPTextBox.TextBoxEx).Tag, Integer)
                         CType(obj, CLPTextBox.TextBoxEx).Enabled = True
+                        If indice <> -1 Then
                         CType(obj, CLPTextBox.TextBoxEx).DataBindings.Clear()
                         CType(obj, CLPTextBox.TextBoxEx).DataBindings.Add("Text", gridFichas.DataSource, dataTable.Columns(indice).Caption)
+                        End If
                         ' The clear comes after the binding is added, so the box shows empty
                         ' rather than the bound value.
                         If borrarCajas = True Then CType(obj, CLPTextBox.TextBoxEx).Text = ""
@@ -208,18 +216,22 @@ Public Class General
 
                     If TypeOf obj Is ComboBox Then
                         Dim indice As Integer = CType(CType(obj, CLPComboBox.ComboBoxEx).Tag, Integer)
-                        tablarel_ = Mid(dataTable.Columns(indice).ToString, 3)
                         CType(obj, CLPComboBox.ComboBoxEx).Enabled = True
+                        If indice <> -1 Then
+                        tablarel_ = Mid(dataTable.Columns(indice).ToString, 3)
                         CType(obj, CLPComboBox.ComboBoxEx).DataBindings.Clear()
                         CType(obj, CLPComboBox.ComboBoxEx).DataBindings.Add("Text", gridFichas.DataSource, dataTable.Columns("des" & tablarel_).Caption)
+                        End If
                         If borrarCajas = True Then CType(obj, ComboBox).Text = ""
                     End If
 
                     If TypeOf obj Is DateTimePicker Then
                         Dim indice As Integer = CType(CType(obj, DateTimePicker).Tag, Integer)
                         CType(obj, DateTimePicker).Enabled = True
+                        If indice <> -1 Then
                         CType(obj, DateTimePicker).DataBindings.Clear()
                         CType(obj, DateTimePicker).DataBindings.Add("Text", gridFichas.DataSource, dataTable.Columns(indice).Caption)
+                        End If
                         ' A DateTimePicker cannot be empty, so clearing resets it to today. Check
                         ' boxes are not reset.
                         If borrarCajas = True Then CType(obj, DateTimePicker).Value = Now.Date
@@ -228,8 +240,10 @@ Public Class General
                     If TypeOf obj Is CLPCheckBox.CheckBoxEx Then
                         Dim indice As Integer = CType(CType(obj, CLPCheckBox.CheckBoxEx).Tag, Integer)
                         CType(obj, CLPCheckBox.CheckBoxEx).Enabled = True
+                        If indice <> -1 Then
                         CType(obj, CLPCheckBox.CheckBoxEx).DataBindings.Clear()
                         CType(obj, CLPCheckBox.CheckBoxEx).DataBindings.Add("Checked", dataTable, dataTable.Columns(indice).Caption)
+                        End If
                     End If
                 Next
             End If

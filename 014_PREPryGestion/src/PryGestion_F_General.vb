@@ -106,6 +106,7 @@ Partial Public Class PryGestion_F_General
                         Cliente_4.Text = Formulario.DevolverColDesc
                 End Select
             End If
+            Formulario.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -181,6 +182,7 @@ Partial Public Class PryGestion_F_General
                 TablaTipo.Dock = DockStyle.Fill
                 TablaTipo.Owner = Me
                 TablaTipo.ShowDialog()
+                TablaTipo.Dispose()
                 NGFicha.CargarCombo(tablaCombo, valueMember, DisplayMember, 0, CBCombo, NEGGeneral.General.tipoConsulta.Normal, NEGGeneral.General.tipoAcceso.Normal)
         End Select
     End Sub

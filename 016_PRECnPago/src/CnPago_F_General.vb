@@ -70,6 +70,7 @@ Public Class CnPago_F_General
                 FormTipo.Dock = DockStyle.Fill
                 FormTipo.Owner = Me
                 FormTipo.ShowDialog()
+                FormTipo.Dispose()
                 ' Reloads the combo after the dialog closes, so entries added there appear.
                 NegFicha.CargarCombo(NombreTabla, Numeroaux, Campoaux, 0, MiCombo, NEGGeneral.General.tipoConsulta.Normal, NEGGeneral.General.tipoAcceso.Datos)
 

@@ -302,6 +302,7 @@ Public Class MtrTipo_F_General
                 FormTablaTipo.Dock = DockStyle.Fill
                 FormTablaTipo.Owner = Me
                 FormTablaTipo.ShowDialog()
+                FormTablaTipo.Dispose()
                 NegFicha.CargarCombo(nombretabla, nombreid, nombredes, 0, CMCombo, 0, 0)
         End Select
     End Sub

@@ -124,6 +124,7 @@ Public Class GstCobro_F_General
                     frm.Dock = DockStyle.Fill
                     frm.Owner = Me
                     frm.ShowDialog()
+                    frm.Dispose()
                     ' Reloaded after the dialog closes so entries added there appear in the combo.
                     Me.NegFicha.CargarCombo(tabla, id, des, 0, cbCombo, NEGGeneral.General.tipoConsulta.Tabla, NEGGeneral.General.tipoAcceso.Seleccionar)
             End Select

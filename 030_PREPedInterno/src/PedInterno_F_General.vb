@@ -118,6 +118,7 @@ Public Class PedInterno_F_General
                         .Owner = Me
                         .NomFormularioLlamador = Me.Name
                         .ShowDialog()
+                        .Dispose()
                     End With
 
                     ' ShowDialog blocks until the list editor closes, so the combo is reloaded

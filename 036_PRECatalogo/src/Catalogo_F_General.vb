@@ -92,6 +92,7 @@ Public Class Catalogo_F_General
             FORMACTUALTABLATIPODIALOG.Dock = DockStyle.Fill
             FORMACTUALTABLATIPODIALOG.Owner = Me
             FORMACTUALTABLATIPODIALOG.ShowDialog()
+            FORMACTUALTABLATIPODIALOG.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "estanteria_1_MouseClick", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

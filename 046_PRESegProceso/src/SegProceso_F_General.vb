@@ -35,6 +35,7 @@ Public Class SegProceso_F_General
                 FormGestionTablaTipo.Dock = DockStyle.Fill
                 FormGestionTablaTipo.Owner = Me
                 FormGestionTablaTipo.ShowDialog()
+                FormGestionTablaTipo.Dispose()
                 ' Reloads the combo after the modal editor closes, so list changes appear without
                 ' reopening the form.
                 NegFicha.CargarCombo(tablaAconsultar, tablaId, tablaNombre, 0, comboActivado, NEGGeneral.General.tipoConsulta.SinEliminar, NEGGeneral.General.tipoAcceso.Usuario)

@@ -23,6 +23,7 @@ Public Class frmNombreEmpresa
             If (dtFilasConCamposVacios.Rows.Count > 0) Then
                 Dim frm As New frmCamposVacios(dtFilasConCamposVacios)
                 frm.ShowDialog(Me)
+                frm.Dispose()
             Else
                 negGolden.ExportarAGolden(dtFilasSeleccionadas, TxtNomEmpresa.Text)
                 MsgBox("La exportación se ha realizado con éxito", MsgBoxStyle.Information, "Exportar a Golden")

@@ -350,6 +350,7 @@ Partial Public Class FaVenta_F_General
                     frmTablaTipo.Dock = DockStyle.Fill
                     frmTablaTipo.Owner = Me
                     frmTablaTipo.ShowDialog()
+                    frmTablaTipo.Dispose()
                     NegFicha.CargarCombo(tablaCombo, "id" & tablaCombo, "des" & tablaCombo, 0, cmbCombo, Global.NEGGeneral.General.tipoConsulta.General, Global.NEGGeneral.General.tipoAcceso.FichaGeneral)
             End Select
         Catch ex As Exception
@@ -367,6 +368,7 @@ Partial Public Class FaVenta_F_General
                     formulario.Owner = Me
                     formulario.NomFormularioLlamador = Me.Name
                     formulario.ShowDialog()
+                    formulario.Dispose()
             End Select
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CMTHerramientaBuscar_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -137,7 +137,7 @@ Public Class FormTablaTipo
             ' Only rows marked Deleted are sent here.
             ADAPTADOR.Update(tabla.Select(Nothing, Nothing, DataViewRowState.Deleted))
             CON.Close()
-        Catch sqlExcept As SqlException
+        Catch sqlExcept As Exception
             CON.Close()
             MessageBox.Show(sqlExcept.Message)
         End Try

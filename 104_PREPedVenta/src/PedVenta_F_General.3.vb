@@ -878,6 +878,7 @@ Partial Public Class PedVenta_F_General
                     frm.Dock = DockStyle.Fill
                     frm.Owner = Me
                     frm.ShowDialog()
+                    frm.Dispose()
                     NegFicha.CargarCombo(nombretabla, "id" & nombretabla, "des" & nombretabla, 0, combo, Global.NEGGeneral.General.tipoConsulta.Normal)
             End Select
         Catch ex As Exception

@@ -95,8 +95,8 @@ Partial Class Presupuesto_F_General
         Me.txtpretransporte_3.CbDecimals = CType(2, Byte)
         Me.txtpretransporte_3.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtpretransporte_3.CbEsRequerido = False
-        Me.txtpretransporte_3.CbFormat = CLPTextBox.tbFormats.Fecha
-        Me.txtpretransporte_3.CbTipoTexto = CLPTextBox.TipTexto.Decimal
+        Me.txtpretransporte_3.CbFormat = CLPTextBox.tbFormats.Ninguno
+        Me.txtpretransporte_3.CbTipoTexto = CLPTextBox.TipTexto.Texto
         Me.txtpretransporte_3.CbUserValues = Nothing
         Me.txtpretransporte_3.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtpretransporte_3.ForeColor = System.Drawing.Color.Black

@@ -321,6 +321,7 @@ Public Class ComboBoxEx
             Dim formTablaTipo As Form = CType(Activator.CreateInstance(tipo, mBuscarEntidad, padre.Width, padre.Height, padre.Top), Form)
             formTablaTipo.ShowInTaskbar = False
             formTablaTipo.ShowDialog(padre)
+            formTablaTipo.Dispose()
 
             Dim valor As Object = Me.SelectedValue
             Dim conexion As New DATConSQLServer.ConexionSQLSERVER
