@@ -25,6 +25,8 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
     ''' </summary>
     Dim NGRemotoOrigen As NEGFichas.Remoto
     Dim NGRemotoDestino As NEGFichas.Remoto
+    Dim ConexionRemotaEstablecida As Boolean
+    Dim ErrorEnTraspaso As Boolean
 
 
 #End Region
@@ -106,9 +108,8 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
     End Sub 'Refresca los Datos Cargados en la LGrid
 
     ''' <summary>
-    ''' Returns an empty table on any error, which turns the callers' copy loops into no-ops. The
-    ''' filter column is "ID" plus pNomTablaWhere; for example "MATERIAL" with 42 gives IDMATERIAL =
-    ''' 42.
+    ''' Any error is passed on to the caller. The filter column is "ID" plus pNomTablaWhere; for
+    ''' example "MATERIAL" with 42 gives IDMATERIAL = 42.
     ''' </summary>
     Private Function DevolverDT(ByVal pidTabla As Integer, ByVal pNomTabla As String, ByVal pConClausulaWhere As Boolean, ByVal pNomTablaWhere As String, ByVal pIP As String, ByVal pBBDDD As String, ByVal pBBDDS As String) As DataTable
         'Cargar las tablas necesarias para realizar un traspaso a otra BBDD.
@@ -128,14 +129,14 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
             'Retornar un DT con los datos de la Tabla.
 
         Catch ex As Exception
-            Return DtResultado
+            Throw
         End Try
     End Function
 
     ''' <summary>
     ''' Copies the material's MATERIAL and MATANEXO records from the origin shop to the destination
-    ''' shop when its id is not there yet. Errors are shown and swallowed, so the transfer loop
-    ''' carries on with the next row.
+    ''' shop when its id is not there yet. Errors are shown and passed on, so the transfer loop
+    ''' stops.
     ''' </summary>
     Private Sub ConfirmarExistenciaMaterial(ByVal pidMaterialaTraspasar As Integer, ByVal pIPDestino As String, ByVal pBBDDDDestino As String, ByVal pBBDDSDestino As String, ByVal pIPOrigen As String, ByVal pBBDDDOrigen As String, ByVal pBBDDSOrigen As String)
         Dim VExistenciaMaterial As Boolean = True
@@ -179,7 +180,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
                     ' The origin idMatAnexo is kept. CStr gives culture-formatted decimals, so
                     ' commas are turned into dots for the SQL literal, for example "12,5" becomes
                     ' 12.5. CInt of a Boolean gives -1 for True in VB.
-                    NGRemotoDestino.EjecutarSQL("INSERT INTO MatAnexo VALUES ( " & DtTabla.Rows(0)("idMatAnexo").ToString & ", " & DtTabla.Rows(0)("idMaterial").ToString & ", " & DtTabla.Rows(0)("idMtrTipo").ToString & ", " & DtTabla.Rows(0)("idMtrFamilia").ToString & ", " & DtTabla.Rows(0)("idTipUniMedInt").ToString & ", " & DtTabla.Rows(0)("idTipUniMedCom").ToString & ", " & DtTabla.Rows(0)("idTipUniMedVen").ToString & ", " & Replace(CStr(DtTabla.Rows(0)("StockActual")), ",", ".") & ", " & DtTabla.Rows(0)("PesoBruto").ToString & ", " & DtTabla.Rows(0)("PesoNeto").ToString & ", " & Replace(CStr(DtTabla.Rows(0)("PrecioVenta")), ",", ".") & ", " & DtTabla.Rows(0)("idTipIva").ToString & ",'" & Replace(DtTabla.Rows(0)("CuentaContableVenta").ToString, "'", "''") & "', " & Replace(CStr(DtTabla.Rows(0)("PrecMedComp")), ",", ".") & ", " & DtTabla.Rows(0)("idProveedor").ToString & ", " & Replace(CStr(DtTabla.Rows(0)("PrecUltComp")), ",", ".") & ",'" & DtTabla.Rows(0)("FechaUltComp").ToString & "','" & Replace(DtTabla.Rows(0)("CuentaContableComp").ToString, "'", "''") & "', " & DtTabla.Rows(0)("idSubFamilia").ToString & ",'" & Replace(DtTabla.Rows(0)("Observaciones").ToString, "'", "''") & "', " & Replace(CStr(DtTabla.Rows(0)("PrecioVentaIva")), ",", ".") & ", " & Replace(DtTabla.Rows(0)("PrecioCoste").ToString, ",", ".") & ", " & CStr(CInt(DtTabla.Rows(0)("GenerarCaracteristicas"))) & ", " & CStr(CInt(DtTabla.Rows(0)("Iva"))) & ")")
+                    NGRemotoDestino.EjecutarSQL("INSERT INTO MatAnexo VALUES ( " & DtTabla.Rows(i)("idMatAnexo").ToString & ", " & DtTabla.Rows(i)("idMaterial").ToString & ", " & DtTabla.Rows(i)("idMtrTipo").ToString & ", " & DtTabla.Rows(i)("idMtrFamilia").ToString & ", " & DtTabla.Rows(i)("idTipUniMedInt").ToString & ", " & DtTabla.Rows(i)("idTipUniMedCom").ToString & ", " & DtTabla.Rows(i)("idTipUniMedVen").ToString & ", " & Replace(CStr(DtTabla.Rows(i)("StockActual")), ",", ".") & ", " & Replace(DtTabla.Rows(i)("PesoBruto").ToString, ",", ".") & ", " & Replace(DtTabla.Rows(i)("PesoNeto").ToString, ",", ".") & ", " & Replace(CStr(DtTabla.Rows(i)("PrecioVenta")), ",", ".") & ", " & DtTabla.Rows(i)("idTipIva").ToString & ",'" & Replace(DtTabla.Rows(i)("CuentaContableVenta").ToString, "'", "''") & "', " & Replace(CStr(DtTabla.Rows(i)("PrecMedComp")), ",", ".") & ", " & DtTabla.Rows(i)("idProveedor").ToString & ", " & Replace(CStr(DtTabla.Rows(i)("PrecUltComp")), ",", ".") & ",'" & DtTabla.Rows(i)("FechaUltComp").ToString & "','" & Replace(DtTabla.Rows(i)("CuentaContableComp").ToString, "'", "''") & "', " & DtTabla.Rows(i)("idSubFamilia").ToString & ",'" & Replace(DtTabla.Rows(i)("Observaciones").ToString, "'", "''") & "', " & Replace(CStr(DtTabla.Rows(i)("PrecioVentaIva")), ",", ".") & ", " & Replace(DtTabla.Rows(i)("PrecioCoste").ToString, ",", ".") & ", " & CStr(CInt(DtTabla.Rows(i)("GenerarCaracteristicas"))) & ", " & CStr(CInt(DtTabla.Rows(i)("Iva"))) & ")")
                 Next i
 
             ElseIf BooExisteMaterial = VExistenciaMaterial Then
@@ -190,6 +191,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ConfirmarExistenciaMaterial", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            Throw
         End Try
 
     End Sub
@@ -212,8 +214,10 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
             pcmbCombo.ValueMember = "IDALMACEN"
             pcmbCombo.DisplayMember = "NOMALMACEN"
             pcmbCombo.DataSource = NGRemotoOrigen.EjecutarSelect("SELECT * FROM ALMACEN  WHERE (ACTIVO=1)")
+            ConexionRemotaEstablecida = True
             MessageBox.Show("Conexión con Tienda,Satisfactoria", "Conexión", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Catch ex As Exception
+            ConexionRemotaEstablecida = False
             MessageBox.Show(ex.Message, "EstablecerConexionRemota", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             MessageBox.Show("Conexión con Tienda,No Satisfactoria", "Conexión", MessageBoxButtons.OK, MessageBoxIcon.Stop)
         End Try
@@ -239,8 +243,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
     End Function
 
     ''' <summary>
-    ''' Any error returns False, which makes the caller insert a new MatAlmacen row instead of
-    ''' updating one.
+    ''' Any error is passed on to the caller.
     ''' </summary>
     Private Function ComprobarAlmacenMaterial(ByVal pidAlmacen As Integer, ByVal pidMaterial As Integer) As Boolean
         Dim DtResultado As New DataTable
@@ -256,7 +259,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
             End If
 
         Catch ex As Exception
-            Return False
+            Throw
 
         End Try
     End Function
@@ -276,13 +279,14 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "MatAlmacen_Insert", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            Throw
         End Try
     End Sub
 
     ''' <summary>
     ''' The branch is chosen by idAlmacen, not by pOrigenoDestino, so "ORIGEN" must be passed with
-    ''' idAlmacen 0 and "DESTINO" with idAlmacen above 0. Origin stock is overwritten, while
-    ''' destination stock is increased. For example, with 3 to pass, origin 10 is set to 7 and
+    ''' idAlmacen 0 and "DESTINO" with idAlmacen above 0. Origin stock is lowered, while
+    ''' destination stock is increased. For example, with 3 to pass, origin 10 becomes 7 and
     ''' destination 5 becomes 8.
     ''' </summary>
     Private Sub MatAlmacen_Update(ByVal pidMatAlmacen As Integer, ByVal pStockActualizado As Double, ByVal pOrigenoDestino As String, Optional ByVal idAlmacen As Integer = 0)
@@ -296,7 +300,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
             End Select
 
             If idAlmacen = 0 Then
-                NGRemotoOrigen.EjecutarSQL(" UPDATE    MatAlmacen SET        Stock = " & Replace(CStr(pStockActualizado), ",", ".") & "  WHERE        (IDMATALMACEN =" & pidMatAlmacen & " )")
+                NGRemotoOrigen.EjecutarSQL(" UPDATE    MatAlmacen SET        Stock = Stock - " & Replace(CStr(pStockActualizado), ",", ".") & "  WHERE        (IDMATALMACEN =" & pidMatAlmacen & " )")
             ElseIf (idAlmacen > 0) Then
                 NGRemotoDestino.EjecutarSQL(" UPDATE    MatAlmacen SET        Stock = Stock + " & Replace(CStr(pStockActualizado), ",", ".") & "  WHERE        (IDMATALMACEN =" & pidMatAlmacen & " )")
 
@@ -304,6 +308,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "MatAlmacen_Update", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            Throw
         End Try
     End Sub
 
@@ -324,7 +329,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 
     ''' <summary>
     ''' For each selected row, in this order: copy the material if it is missing, add the quantity
-    ''' at the destination, then set the origin stock. Rows without a destination warehouse are
+    ''' at the destination, then lower the origin stock. Rows without a destination warehouse are
     ''' skipped entirely, so neither shop changes.
     ''' </summary>
     Private Sub EfectuarTraspasoAlmacenDeOrigenADestino()
@@ -334,6 +339,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
         Dim DblRestaStock As Double
 
         Try
+            ErrorEnTraspaso = False
             'Recorrer DtFilasSeleccionadas.Rows.Count -1
             For i = 0 To dtFilasSeleccionadas.Rows.Count - 1
                 DblRestaStock = 0
@@ -342,8 +348,8 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
                 'Realizar resta del Stock a pasar menos el stock disponible,siempre que el Stock a pasar sea numerico.
                 If (dtFilasSeleccionadas.Rows(i)("Stock Disponible") IsNot DBNull.Value) Then
                     ' The figures come from the grid as loaded, not re-read from the database. For
-                    ' example, available 10 and to pass 3 gives 7. If Stock Disponible is null,
-                    ' the origin stock is written as 0.
+                    ' example, available 10 and to pass 3 gives 7. The origin row itself is lowered
+                    ' in the database by Stock a Pasar.
                     DblRestaStock = CDbl(dtFilasSeleccionadas.Rows(i)("Stock Disponible")) - CDbl(dtFilasSeleccionadas.Rows(i)("Stock a Pasar"))
                 End If
 
@@ -359,7 +365,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 
                     End If
                     'Restar Stock en origen.
-                    MatAlmacen_Update(dtFilasSeleccionadas.Rows(i)("idMatAlmacen"), DblRestaStock, "ORIGEN")
+                    MatAlmacen_Update(dtFilasSeleccionadas.Rows(i)("idMatAlmacen"), CDbl(dtFilasSeleccionadas.Rows(i)("Stock a Pasar")), "ORIGEN")
 
                 End If
 
@@ -367,6 +373,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EfectuarTraspasoAlmacenDeOrigenADestino", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            ErrorEnTraspaso = True
         End Try
 
     End Sub
@@ -411,6 +418,9 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
             If GV.GetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar").ToString <> "" Then
                 If (Val(GV.GetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar").ToString) > Val(GV.GetRowCellValue(GV.FocusedRowHandle, "Stock Disponible").ToString)) Then
                     MessageBox.Show("El Stock a pasar es mayor al disponible", "Comprobar Stock a Pasar de " & GV.GetRowCellValue(GV.FocusedRowHandle, "Descripcion").ToString, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    GV.SetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar", 0)
+                ElseIf Val(GV.GetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar").ToString) < 0 Then
+                    MessageBox.Show("El Stock a pasar no puede ser negativo", "Comprobar Stock a Pasar de " & GV.GetRowCellValue(GV.FocusedRowHandle, "Descripcion").ToString, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     GV.SetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar", 0)
                 End If
             End If
@@ -480,13 +490,14 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 
     ''' <summary>
     ''' EstablecerConexionRemota catches its own errors, so the panels switch to the connected state
-    ''' even when the connection failed.
+    ''' only when it reports a successful connection.
     ''' </summary>
     Private Sub BtnConexiones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnConectarDestino.Click, BtnConectarOrigen.Click
         Try
             Select Case CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Name.ToUpper.ToString
                 Case "BTNCONECTARORIGEN"
                     Call EstablecerConexionRemota(cmbOrigen.SelectedItem(5), cmbOrigen.SelectedItem(3).ToString, cmbOrigen.SelectedItem(4).ToString, cmbAlmacenOrigen)
+                    If Not ConexionRemotaEstablecida Then Exit Sub
                     GBConexionOrigen.Enabled = False
 
                     Me.BtnDesconectarOrigen.Visible = True
@@ -494,6 +505,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 
                 Case "BTNCONECTARDESTINO"
                     Call EstablecerConexionRemota(cmbDestinos.SelectedItem(5), cmbDestinos.SelectedItem(3).ToString, cmbDestinos.SelectedItem(4).ToString, cmbAlmacenDestino)
+                    If Not ConexionRemotaEstablecida Then Exit Sub
                     BtnDesconectarDestino.Visible = True
                     GBConexionDestino.Enabled = False
                     GBAlmacenDestino.Enabled = True
@@ -536,13 +548,13 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
 
     Public Overrides Sub EjecutarProceso(ByVal Caso As String)
         MyBase.EjecutarProceso(Caso)
-        ' Per-row errors are shown and swallowed inside the helpers, so the success message
-        ' appears even when some rows were not transferred. The grid is then reloaded from the
-        ' origin with the new stock.
+        ' An error that stops the transfer is recorded in ErrorEnTraspaso, and the success
+        ' message is then not shown. The grid is then reloaded from the origin with the new
+        ' stock.
         If dtFilasSeleccionadas.Rows.Count > 0 Then
             EfectuarTraspasoAlmacenDeOrigenADestino()
             RefrescarDatosConexionRemota()
-            MessageBox.Show("Traspaso entre Almacenes Realizado Correctamente.", "Comprobar Traspaso entre Almacenes", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If Not ErrorEnTraspaso Then MessageBox.Show("Traspaso entre Almacenes Realizado Correctamente.", "Comprobar Traspaso entre Almacenes", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             MessageBox.Show("Debe seleccionar alguna línea", "Ejecutar Proceso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
