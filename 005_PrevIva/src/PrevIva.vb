@@ -136,9 +136,9 @@ Public Class PrevIva
 
         txtfc.Text = IvaComTot
 
-        ' Purchase VAT minus sales VAT. For example, sales of 300,00 and purchases of 500,00 give
-        ' 200,00. Only a result above zero enables the button that records it as another expense.
-        txtTotal.Text = IvaComTot - IvaVenTot
+        ' Sales VAT minus purchase VAT. For example, sales of 500,00 and purchases of 300,00 give
+        ' 200,00 to pay. Only a result above zero enables the button that records it as another expense.
+        txtTotal.Text = IvaVenTot - IvaComTot
 
         If txtTotal.Text < 0 Then
             txtTotal.ForeColor = Color.Red

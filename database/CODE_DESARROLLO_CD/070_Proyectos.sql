@@ -185,7 +185,7 @@ INSERT INTO EmpBanco (idEmpBanco, idTipBanco, Predeterminado) VALUES (1, 1, 1)
 GO
 INSERT INTO EmpBanco (idEmpBanco, idTipBanco, Predeterminado) VALUES (2, 2, 0)
 GO
--- A summer purchase invoice: its quarter has more VAT to deduct than to pay.
+-- A summer purchase invoice: its quarter has more VAT to deduct than to pay (a negative forecast).
 INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, BaseImponible, Total, IvaEuros) VALUES (7000, 'FC-7000', '10/08/2026', 1, 2000, 2420, 420)
 GO
 -- Treasury forecast (063): collections, payments, other expenses, payrolls and balancing movements by own bank and date.
