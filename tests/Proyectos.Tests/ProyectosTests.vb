@@ -88,6 +88,11 @@ Public Class ProyectosTests
     End Sub
     <Fact>
     Public Sub PrevisionIvaDelTrimestreSeGuardaComoOtroGasto()
+        ' The VAT to pay is sales VAT less purchase VAT: the third quarter holds only a purchase invoice (420 to deduct),
+        ' the fourth the seeded and earlier tests' invoices.
+        Dim aPagar As Double = CDbl(BaseDatosProyectos.Dato("SELECT SUM(IvaEuros) FROM FaVenta WHERE Fecha BETWEEN '2026-10-01' AND '2026-12-31'")) -
+                               CDbl(BaseDatosProyectos.Dato("SELECT SUM(IvaEuros) FROM FaCompra WHERE Fecha BETWEEN '2026-10-01' AND '2026-12-31'"))
+        Assert.True(aPagar > 0)
         EnHiloUI(Sub()
                      Dim f As New PREPrevIva.EA_PrevIva_T_General
                      f.Show()
@@ -95,12 +100,17 @@ Public Class ProyectosTests
                      Caja(f, "cmbTrimestre").Text = "3er TRIMESTRE"
                      Caja(f, "cmbAnyo").Text = "2026"
                      Pulsar(f, "Btn_Calcular")
-                     Assert.Equal("420", Caja(f, "txtTotal").Text)
+                     Assert.Equal("-420", Caja(f, "txtTotal").Text)
+                     Assert.False(Caja(f, "BtnOtrosGastos").Enabled)
+                     Caja(f, "cmbTrimestre").Text = "4º TRIMESTRE"
+                     Pulsar(f, "Btn_Calcular")
+                     Assert.Equal(aPagar, CDbl(Caja(f, "txtTotal").Text), 2)
+                     Assert.True(Caja(f, "BtnOtrosGastos").Enabled)
                      Pulsar(f, "BtnOtrosGastos")
                      Pulsar(f, "Btn_ok")
                      f.Close()
                  End Sub)
-        Assert.Equal(420.0, CDbl(BaseDatosProyectos.Dato("SELECT Importe FROM OtrosGastos WHERE desOtrosGastos LIKE @p0", "IVA DEL 3er TRIMESTRE%")))
+        Assert.Equal(aPagar, CDbl(BaseDatosProyectos.Dato("SELECT Importe FROM OtrosGastos WHERE desOtrosGastos LIKE @p0", "IVA DEL 4º TRIMESTRE%")), 2)
     End Sub
     <Fact>
     Public Sub PrevisionTesoreriaSumaCobrosPagosYNominasDelBanco()

@@ -32,4 +32,26 @@ Public Class ConfiguracionResidenciaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnadirPlazasNumeraTrasLasConcertadasYLasCuenta()
+        ' Three contracted places stored; two additions of 2 (answered Yes) number 4 to 7, and the count follows.
+        BaseDatosPruebas.Ejecutar(BaseDatosResidencia.BaseDatos, "UPDATE CfgResidencia SET NumPlazasConcertadas = 3")
+        BaseDatosPruebas.Ejecutar(BaseDatosResidencia.BaseDatos, "DELETE FROM CfgPlaza")
+        BaseDatosPruebas.Ejecutar(BaseDatosResidencia.BaseDatos, "INSERT INTO CfgPlaza VALUES (1, 0), (2, 0), (3, 0)")
+        Using respuestas As New Respuestas
+            Using f As New frmConfiguracionResidencia
+                f.Show()
+                For vez As Integer = 1 To 2
+                    Control(Of CLPTextBox.TextBoxEx)(f, "txtNuevasPlazas").Text = "2"
+                    Pulsar(f, "brnAñadirPlazas_Click")
+                Next
+                Assert.Equal(7, CInt(Control(Of CLPTextBox.TextBoxEx)(f, "text_16").Text))
+            End Using
+            Assert.Equal(2, respuestas.Textos.Count)
+        End Using
+        Assert.Equal(7, CInt(BaseDatosResidencia.Leer("SELECT COUNT(*) FROM CfgPlaza")))
+        Assert.Equal(7, CInt(BaseDatosResidencia.Leer("SELECT MAX(idCfgPlaza) FROM CfgPlaza")))
+        Assert.Equal(7, CInt(BaseDatosResidencia.Leer("SELECT NumPlazasConcertadas FROM CfgResidencia")))
+    End Sub
+
 End Class

@@ -207,11 +207,13 @@ Public Class StockTests
                      Using f As New EvdeLia.EA_TraspasoAlmacen_T_General
                          f.Show()
                          Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnConectar").PerformClick()
+                         ' Two units come in at the centre after the grid was loaded: the transfer takes 3 from what is there.
+                         BaseDatosStock.Ejecutar(BaseDatosStock.BaseDatos, "UPDATE MatAlmacen SET Stock = Stock + 2 WHERE idMaterial = 1 AND idAlmacen = (SELECT MIN(idAlmacen) FROM MatAlmacen WHERE idMaterial = 1)")
                          Traspasar(f, "3")
                      End Using
                  End Sub, avisos)
         Assert.Contains(avisos, Function(t) t.Contains("Traspaso entre Almacenes Realizado Correctamente"))
-        Assert.Equal(antes(0) - 3, StockMaterial1()(0))
+        Assert.Equal(antes(0) + 2 - 3, StockMaterial1()(0))
         Assert.Equal(antesTienda + 3, StockTiendaMaterial1())
     End Sub
 
