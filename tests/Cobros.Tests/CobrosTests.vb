@@ -81,6 +81,26 @@ Public Class CobrosTests
         Assert.Equal(3, CInt(cobros.Rows(1)("idTipFormaPago")))
     End Sub
 
+    ''' <summary>Part collected with no payment method for the remainder, and the dialog closed: the collection is left as it was.</summary>
+    <Fact>
+    Public Sub CobrarPorMenosSinFormaDePagoNoGrabaNada()
+        UnCobroPendiente()
+        EnHiloUI(Sub()
+                     Using f As New FrmCobrar(1)
+                         f.Show()
+                         Application.DoEvents()
+                         Dim importe = f.Controls.Find("TxtImporteACobrar", True).Single()
+                         importe.Text = "400"
+                         f.GetType.GetMethod("TxtImporteACobrar_Validated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {importe, EventArgs.Empty})
+                         CType(f.Controls.Find("TBtnCobrar", True).Single(), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                     End Using
+                 End Sub, ".:: Forma de pago no valida ::.")
+        Dim cobros As DataTable = BaseDatosCobros.Tabla("SELECT Importe, idTipSituacionCobro FROM GstCobro")
+        Assert.Equal(1, cobros.Rows.Count)
+        Assert.Equal(605.0, CDbl(cobros.Rows(0)("Importe")))
+        Assert.Equal(0, CInt(cobros.Rows(0)("idTipSituacionCobro")))
+    End Sub
+
     ''' <summary>The whole amount collected, Tab to the remainder (read-only, its type text) and Cobrar: no other collection.</summary>
     <Fact>
     Public Sub CobrarTodoTrasTabuladorNoPideFormaDePagoNiCreaOtroCobro()

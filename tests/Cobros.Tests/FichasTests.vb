@@ -40,6 +40,24 @@ Public Class FichasTests
         Assert.Contains("Ferreteria Pazos", BaseDatosCobros.Tabla("EXEC PBuscar_clienteActivo").Rows.Cast(Of DataRow).Select(Function(r) r("Nombre").ToString))
     End Sub
 
+    ' The client's article prices: the supplier picked for the article gives its price less its discount (RlMatPro 2:
+    ' supplier 2, 7 with 5 %).
+    <Fact>
+    Public Sub PrecioDelArticuloTomaElDelProveedorElegido()
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PRECliente.Cliente_F_General, 1, mBD.Seguridad())
+                     MostrarRelacion(ficha, 5)
+                     Assert.Equal("rlmatcli", ficha.tablaRel)
+                     ficha.NuevaRelacion()
+                     Caja(ficha, "txtrlmatcli_1").Text = "3"
+                     CType(Caja(ficha, "RbtnProveedor"), RadioButton).PerformClick()
+                     Elegir(ficha, "BtnBuscarProveedor", 2)
+                     Assert.Equal("7,00", Caja(ficha, "txtPrecioProveedor").Text)
+                     Assert.Equal("6,65", Caja(ficha, "txtTotalProveedor").Text)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub CondicionDePagoGrabaLosDiasDeSuPeriodo()
         EnHiloUI(Sub()

@@ -173,6 +173,11 @@ Public Class ProyectosTests
                      ' (1800 salaries + 300 social security + 1250 expenses) / (1 worker * 1756 hours).
                      Assert.Equal("1250", Caja(f, "txtFormula_2").Text)
                      Assert.Equal(1.9077, CDbl(Caja(f, "txtFormula_5").Text), 4)
+                     ' A year later: no contract covers it and the December 2026 payslip is not in it.
+                     CType(Caja(f, "txtFiltro_1"), DateTimePicker).Value = New Date(2027, 12, 1)
+                     CType(Caja(f, "txtFiltro_2"), DateTimePicker).Value = New Date(2027, 12, 31)
+                     Pulsar(f, "BtnFiltro")
+                     Assert.Equal({"0", "1"}, {Caja(f, "txtFormula_0").Text, Caja(f, "txtFormula_3").Text})
                      f.Close()
                  End Sub)
     End Sub
