@@ -18,6 +18,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
     ''' </summary>
     Dim NGRemotoDestino As NEGFichas.Remoto
     Dim ErrorEnTraspaso As Boolean
+    Dim ConexionRemotaEstablecida As Boolean
 
 
 #End Region
@@ -129,9 +130,9 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
     ''' <remarks></remarks>
     Private Function DevolverDT(ByVal pidTabla As Integer, ByVal pNomTabla As String, ByVal pConClausulaWhere As Boolean, _
                                 ByVal pNomTablaWhere As String, ByVal pIP As String, ByVal pBBDDD As String, ByVal pBBDDS As String) As DataTable
-        ' Errors are swallowed, and the table is returned as far as it got, which is empty when
-        ' the select failed. The filter column is "ID" plus pNomTablaWhere. For example, (42,
-        ' "MATANEXO", True, "MATERIAL") runs SELECT * FROM MATANEXO WHERE (IDMATERIAL = 42 ).
+        ' Errors are passed on to the caller. The filter column is "ID" plus pNomTablaWhere. For
+        ' example, (42, "MATANEXO", True, "MATERIAL") runs SELECT * FROM MATANEXO WHERE
+        ' (IDMATERIAL = 42 ).
         Dim dtReturn As New DataTable
         Dim dt As New DataTable
         Try
@@ -146,7 +147,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
             End Select
             dtReturn = dt
         Catch ex As Exception
-            dtReturn = dt
+            Throw
         End Try
         Return dtReturn
     End Function
@@ -161,9 +162,9 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
     End Function
 
     ''' <summary>
-    ''' Existe starts False, so an empty destination MATERIAL table, or a failed scan, leads to
-    ''' creating the material. The destination gets the same idMaterial as the origin, which keeps
-    ''' later MatAlmacen rows consistent between stores.
+    ''' Existe starts False, so an empty destination MATERIAL table leads to creating the
+    ''' material. The destination gets the same idMaterial as the origin, which keeps later
+    ''' MatAlmacen rows consistent between stores. Errors are shown and passed on to the caller.
     ''' </summary>
     Private Sub ConfirmarExistenciaMaterial(ByVal pidMaterialaTraspasar As Integer, ByVal pIPDestino As String, ByVal pBBDDDDestino As String, ByVal pBBDDSDestino As String, ByVal pIPOrigen As String, ByVal pBBDDDOrigen As String, ByVal pBBDDSOrigen As String)
         Dim dt_MaterialDestino As New DataTable
@@ -241,6 +242,7 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
             End Select
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ConfirmarExistenciaMaterial", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 
@@ -262,8 +264,8 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
     End Sub
 
     ''' <summary>
-    ''' Only warehouses with ACTIVO=1 are offered. Errors are caught here, so the caller's following
-    ''' lines run whether or not the connection worked.
+    ''' Only warehouses with ACTIVO=1 are offered. Errors are caught here, and
+    ''' ConexionRemotaEstablecida tells the caller whether the connection worked.
     ''' </summary>
     Private Sub EstablecerConexionRemota(ByVal pIP As String, ByVal pBBDDDatos As String, ByVal pBBDDSeguridad As String, ByVal pcmbCombo As CLPComboBox.ComboBoxEx)
         Try
@@ -271,8 +273,10 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
             pcmbCombo.ValueMember = "IDALMACEN"
             pcmbCombo.DisplayMember = "NOMALMACEN"
             pcmbCombo.DataSource = NGRemotoOrigen.EjecutarSelect("SELECT * FROM ALMACEN  WHERE (ACTIVO=1)")
+            ConexionRemotaEstablecida = True
             MessageBox.Show("Conexión con Tienda,Satisfactoria", "Conexión", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
+            ConexionRemotaEstablecida = False
             MessageBox.Show(ex.Message, "EstablecerConexionRemota", MessageBoxButtons.OK, MessageBoxIcon.Information)
             MessageBox.Show("Conexión con Tienda,No Satisfactoria", "Conexión", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -570,17 +574,19 @@ Public Class EA_TraspasoAlmacen2Direcciones_T_General
     ''' <remarks></remarks>
     Private Sub BtnConexiones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnConectarOrigen.Click, BtnConectarDestino.Click
         Try
-            ' Dispatch is by button Name. The boxes are switched even when
-            ' EstablecerConexionRemota reported a failure.
+            ' Dispatch is by button Name. The boxes are switched only when
+            ' EstablecerConexionRemota reported a successful connection.
             Select Case CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Name.ToUpper.ToString
                 Case "BTNCONECTARORIGEN"
                     EstablecerConexionRemota(cmbOrigen.SelectedItem(5), cmbOrigen.SelectedItem(3).ToString, cmbOrigen.SelectedItem(4).ToString, cmbAlmacenOrigen)
+                    If Not ConexionRemotaEstablecida Then Exit Sub
                     Me.GBConexionOrigen.Enabled = False
                     Me.BtnDesconectarOrigen.Visible = True
                     Me.GBAlmacenOrigen.Enabled = True
 
                 Case "BTNCONECTARDESTINO"
                     EstablecerConexionRemota(cmbDestinos.SelectedItem(5), cmbDestinos.SelectedItem(3).ToString, cmbDestinos.SelectedItem(4).ToString, cmbAlmacenDestino)
+                    If Not ConexionRemotaEstablecida Then Exit Sub
                     Me.BtnDesconectarDestino.Visible = True
                     Me.GBConexionDestino.Enabled = False
                     Me.GBAlmacenDestino.Enabled = True

@@ -216,7 +216,7 @@ Public Class EA_TraspasoAlmacen_T_General
             End If
 
         Catch ex As Exception
-            Return False
+            Throw
         End Try
     End Function
 
@@ -431,6 +431,11 @@ Public Class EA_TraspasoAlmacen_T_General
                 If GV.GetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar") <> "" Then
                     If GV.GetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar") > GV.GetRowCellValue(GV.FocusedRowHandle, "Stock Disponible") Then
                         MessageBox.Show("El Stock a pasar es mayor al disponible", _
+                                       "Comprobar Stock a Pasar de " & GV.GetRowCellValue(GV.FocusedRowHandle, "Descripcion"), _
+                                        MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        GV.SetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar", 0)
+                    ElseIf GV.GetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar") < 0 Then
+                        MessageBox.Show("El Stock a pasar no puede ser negativo", _
                                        "Comprobar Stock a Pasar de " & GV.GetRowCellValue(GV.FocusedRowHandle, "Descripcion"), _
                                         MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         GV.SetRowCellValue(GV.FocusedRowHandle, "Stock a Pasar", 0)

@@ -225,6 +225,7 @@ Public Class EA_ControlStockSeguridad_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CrearPedCompra", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 
@@ -237,8 +238,8 @@ Public Class EA_ControlStockSeguridad_T_General
 
         Try
 
-            ' The header is created before any line is checked. Because CrearPedCompra catches its
-            ' own errors, the lines are still attempted if the header insert fails.
+            ' The header is created before any line is checked. CrearPedCompra passes its errors
+            ' on, so no line is attempted if the header insert fails.
             Dim idPedCompra As Integer = NGFicha.CalcularIdMaximo("PedCompra", NEGGeneral.General.tipoAcceso.Privilegiado)
             CrearPedCompra(idPedCompra)
 
@@ -276,9 +277,9 @@ Public Class EA_ControlStockSeguridad_T_General
                     ' one. With price 10 and quantity 4 this gives 40.
                     precioCoste = CDbl(dt.Rows(0).Item(0)) * CDbl(dtFilasSeleccionadas.Rows(i).Item("Cantidad a Pedir").ToString)
 
-                    ' With the figures above: 40 - 1.5 = 38.5. In the generic branch the total
+                    ' With the figures above: 40 - 1.5 * 4 = 34. In the generic branch the total
                     ' equals precioCoste.
-                    Dim TotalDescontado As Double = precioCoste - PrecioDescontado
+                    Dim TotalDescontado As Double = precioCoste - PrecioDescontado * CDbl(dtFilasSeleccionadas.Rows(i).Item("Cantidad a Pedir").ToString)
 
                     ' Every line gets Orden 0. The pending quantity equals the ordered quantity
                     ' and the served quantity is 0. Amounts are rounded to two decimals.

@@ -142,8 +142,8 @@ Public Class General
                 ConfirmarExistenciaMaterial(dtFilasSeleccionadas.Rows(vcont).Item("idMaterial"))
 
                 '---> Comprabamos que la columna del Stock Disponible que solo muestra Stock cuando se le pasa un almacen 
-                '     no este Vacio, ya que si hay un almacen de por medio en el Destion necesitaremos su Stock para modificar 
-                '     la nueva cantidad de Stock del Origen
+                '     no este Vacio. El Stock del Origen no se pisa con este calculo: se le resta el Stock a Pasar
+                '     sobre el Stock que tenga en ese momento
                 If dtFilasSeleccionadas.Rows(vcont).Item("Stock Disponible") IsNot DBNull.Value Then
                     pStockOrigenActualizado = CDbl(dtFilasSeleccionadas.Rows(vcont).Item("Stock Disponible")) - CDbl(dtFilasSeleccionadas.Rows(vcont).Item("Stock a Pasar"))
                 End If
@@ -172,9 +172,9 @@ Public Class General
                     Select Case pTipTraspaso
                         Case General.TipTraspaso.UnaDireccion
                             '---> Modificamos el Stock que ha sido traspasado al almacen en el Destino 
-                            ActualizarMaterialEnAlmacen(dtFilasSeleccionadas.Rows(vcont).Item("idMatAlmacen"), pStockOrigenActualizado, Conexion.Origen, -1)
+                            ActualizarMaterialEnAlmacen(dtFilasSeleccionadas.Rows(vcont).Item("idMatAlmacen"), CDbl(dtFilasSeleccionadas.Rows(vcont).Item("Stock a Pasar")), Conexion.Origen, -1)
                         Case General.TipTraspaso.DosDireccion
-                            ActualizarMaterialEnAlmacen(dtFilasSeleccionadas.Rows(vcont).Item("idMatAlmacen"), pStockOrigenActualizado, Conexion.Origen, 0)
+                            ActualizarMaterialEnAlmacen(dtFilasSeleccionadas.Rows(vcont).Item("idMatAlmacen"), CDbl(dtFilasSeleccionadas.Rows(vcont).Item("Stock a Pasar")), Conexion.Origen, 0)
                     End Select
 
                 End If
@@ -235,11 +235,11 @@ Public Class General
 
             If idAlmacen = 0 Then
                 '--->se procede a actualizar el Stock del Material
-                NGRemoto.EjecutarSQL(" UPDATE    MatAlmacen  SET        Stock = " & Replace(pStockActualizado.ToString, ",", ".") & "  WHERE        (IDMATALMACEN =" & pidMatAlmacen & " )", NEGGeneral.General.tipoAcceso.SQLServer)
+                NGRemoto.EjecutarSQL(" UPDATE    MatAlmacen  SET        Stock = Stock - " & Replace(pStockActualizado.ToString, ",", ".") & "  WHERE        (IDMATALMACEN =" & pidMatAlmacen & " )", NEGGeneral.General.tipoAcceso.SQLServer)
             ElseIf idAlmacen > 0 Then
                 NGRemoto.EjecutarSQL(" UPDATE    MatAlmacen SET        Stock = Stock + " & Replace(pStockActualizado.ToString, ",", ".") & "  WHERE        (IDMATALMACEN =" & pidMatAlmacen & " )", NEGGeneral.General.tipoAcceso.SQLServer)
             ElseIf idAlmacen = -1 Then
-                NGSQL.EjecutarSQL(" UPDATE MatAlmacen  SET        Stock = " & Replace(pStockActualizado.ToString, ",", ".") & "  WHERE (IDMATALMACEN =" & pidMatAlmacen & " )", NEGGeneralAdvGrid.Grid.tipoAcceso.SQLServer)
+                NGSQL.EjecutarSQL(" UPDATE MatAlmacen  SET        Stock = Stock - " & Replace(pStockActualizado.ToString, ",", ".") & "  WHERE (IDMATALMACEN =" & pidMatAlmacen & " )", NEGGeneralAdvGrid.Grid.tipoAcceso.SQLServer)
             End If
 
         Catch ex As Exception

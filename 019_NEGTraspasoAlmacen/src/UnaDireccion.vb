@@ -113,11 +113,12 @@ Public Class UnaDireccion
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InsertarMaterialEnAlmacen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 
     ''' <summary>
-    ''' The two modes behave differently. With idAlmacen = 0 it sets Stock to the given value
+    ''' The two modes behave differently. With idAlmacen = 0 it subtracts the value from Stock
     ''' through NGSQL, which is the source side. With idAlmacen &gt; 0 it adds the value to
     ''' Stock on the remote database.
     ''' </summary>
@@ -126,7 +127,7 @@ Public Class UnaDireccion
             NGRemoto = New NEGFichas.Remoto(IPEquipoRemoto, BBDDRemoto, BBDSResmoto)
             If idAlmacen = 0 Then
                 NGSQL.EjecutarSQL(" UPDATE MatAlmacen " & _
-                " SET        Stock = " & Replace(pStockActualizado.ToString, ",", ".") & _
+                " SET        Stock = Stock - " & Replace(pStockActualizado.ToString, ",", ".") & _
                 "  WHERE (IDMATALMACEN =" & pidMatAlmacen & " )")
 
             ElseIf idAlmacen > 0 Then
@@ -195,7 +196,7 @@ Public Class UnaDireccion
     ''' <summary>
     ''' For each selected row, the item record is made to exist remotely first. The moved
     ''' quantity is then added to, or inserted into, the destination warehouse. Finally the
-    ''' source row is set to its remaining stock.
+    ''' source row is lowered by the moved quantity.
     ''' </summary>
     Sub EfectuarTraspasoAlmacen(ByVal dtFilasSeleccionadas As DataTable)
         Dim StockRestante As Double
@@ -206,8 +207,8 @@ Public Class UnaDireccion
                 ' This runs before the destination warehouse row is added, so that row refers
                 ' to an item already present remotely.
                 ConfirmarExistenciaMaterial(dtFilasSeleccionadas.Rows(i)("idMaterial"))
-                ' When Stock Disponible is null, StockRestante stays 0 and the source row is
-                ' set to 0. For example, 10 available and 4 to move leaves 6.
+                ' When Stock Disponible is null, StockRestante stays 0. For example, 10 available
+                ' and 4 to move leaves 6. The source row itself is lowered by Stock a Pasar.
                 If dtFilasSeleccionadas.Rows(i)("Stock Disponible") Is DBNull.Value = False Then
                     StockRestante = CDbl(dtFilasSeleccionadas.Rows(i)("Stock Disponible")) - CDbl(dtFilasSeleccionadas.Rows(i)("Stock a Pasar"))
                 End If
@@ -222,8 +223,8 @@ Public Class UnaDireccion
                         End If
                     End If
 
-                    ' Without idAlmacen this uses the absolute-set mode on the source row.
-                    ActualizarMaterialesEnAlmacen(dtFilasSeleccionadas.Rows(i)("idMatAlmacen"), StockRestante)
+                    ' Without idAlmacen this lowers the source row by the moved quantity.
+                    ActualizarMaterialesEnAlmacen(dtFilasSeleccionadas.Rows(i)("idMatAlmacen"), CDbl(dtFilasSeleccionadas.Rows(i)("Stock a Pasar")))
                 End If
 
             Next

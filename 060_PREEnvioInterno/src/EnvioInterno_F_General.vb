@@ -119,7 +119,7 @@ Public Class EnvioInterno_F_General
             ' This is a form field, so after the loop it holds the id of the last copied line.
             idPedIntLinea = CInt(auxpedidointlinea(4))
             idPinternoL = CInt(auxpedidointlinea(5))
-            NGFicha.EjecutarSQL("INSERT INTO EnvioInternoLinea (idenviointernolinea,idEnvioInterno, idMaterial, desLinea, Cantidad, CantRecepcion, idPedIntLinea)VALUES(" & idenvioIntLNuevo & ", " & CInt(text_0.Text) & ", " & idmat1 & ", '" & descL.Replace("'", "''") & "', " & cant & ", " & cantRec & ", " & idPedIntLinea & ")", NEGGeneral.General.tipoAcceso.Seleccion)
+            NGFicha.EjecutarSQL("INSERT INTO EnvioInternoLinea (idenviointernolinea,idEnvioInterno, idMaterial, desLinea, Cantidad, CantRecepcion, idPedIntLinea)VALUES(" & idenvioIntLNuevo & ", " & CInt(text_0.Text) & ", " & idmat1 & ", '" & descL.Replace("'", "''") & "', " & cant.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & cantRec.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & idPedIntLinea & ")", NEGGeneral.General.tipoAcceso.Seleccion)
             idenvioIntLNuevo = idenvioIntLNuevo + 1
         Next
         RefrescarGrid()

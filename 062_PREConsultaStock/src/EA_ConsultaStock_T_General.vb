@@ -191,7 +191,7 @@ Public Class EA_ConsultaStock_T_General
                     DTSalidaAcumlado.ImportRow(dr)
                 Next
             Next
-            DTResultado.Columns.Clear()
+            If DTResultado IsNot Nothing Then DTResultado.Columns.Clear()
 
             ' Columns are cleared before binding so the grid builds them from the new table
             ' instead of keeping columns from the previous result.
@@ -206,8 +206,8 @@ Public Class EA_ConsultaStock_T_General
     Private Sub chkTodo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkTodo.CheckedChanged
         Try
 
-            ' "All stock" excludes every other filter. Unchecking re-enables them and leaves the
-            ' grid empty.
+            ' "All stock" excludes every other filter. Unchecking re-enables them, except the
+            ' connection and article groups while a site is connected, and leaves the grid empty.
             If chkTodo.Checked Then
                 Me.GBConexion.Enabled = False
                 Me.GBFiltro.Enabled = False
@@ -257,9 +257,9 @@ Public Class EA_ConsultaStock_T_General
                 Me.GV.Columns.Clear()
                 Me.GC.DataSource = DTSalidaAcumlado
             Else
-                Me.GBConexion.Enabled = True
+                Me.GBConexion.Enabled = Not Me.BtnDesconectar.Visible
                 Me.GBFiltro.Enabled = True
-                Me.GBFiltro_Mat.Enabled = True
+                Me.GBFiltro_Mat.Enabled = Not Me.BtnDesconectar.Visible
                 Me.GV.Columns.Clear()
                 Me.GC.DataSource = ""
             End If

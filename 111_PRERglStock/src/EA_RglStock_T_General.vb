@@ -205,9 +205,9 @@ Public Class EA_RglStock_T_General
                 ' before.
                 dt = NGFicha.EjecutarSelect("select * from matalmacen order by idmatalmacen desc", 0)
                 ' The next id is the highest existing one plus one, so a highest id of 57 gives
-                ' 58. If MatAlmacen has no rows, Rows(0) throws, the catch shows the message and
-                ' the loop stops.
-                idMatAlmacen = CDbl(dt.Rows(0)("idmatalmacen").ToString()) + 1
+                ' 58. With no MatAlmacen row yet, numbering starts at 1.
+                idMatAlmacen = 1
+                If dt.Rows.Count > 0 Then idMatAlmacen = CDbl(dt.Rows(0)("idmatalmacen").ToString()) + 1
                 ' Each new record goes to warehouse 1 with stock 0. Only materials with no
                 ' MatAlmacen row at all are selected above.
                 NGFicha.EjecutarSQL("INSERT INTO MatAlmacen (IDMATAlmacen, IDMATERIAL, IDALMACEN, STOCK) VALUES(" & idMatAlmacen & ", " & idMaterial & ", 1, 0)", 0)
