@@ -225,7 +225,7 @@ Partial Public Class Tarifa_F_General
 
             If txttarlineas_6.Text <> "" Then
                 txtPrecioVenta.Text = negfichaFinanciero.PrecioMaterialGenerico(txttarlineas_6.Text, "CNTFACTURABLE").Rows(0)(0)
-                txtTotalVenta.Text = negfichaFinanciero.PrecioMaterialGenerico(txttarlineas_6.Text, "CNTFACTURABLE").Rows(0)(0)
+                txtTotalVenta.Text = txtPrecioVenta.Text
             End If
         End If
         EstadoRadioButton(True)
