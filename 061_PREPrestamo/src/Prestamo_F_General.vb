@@ -161,8 +161,8 @@ Partial Public Class Prestamo_F_General
             End Select
             Return dt
         Catch ex As Exception
-            ' On an error, whatever dt held is returned instead of the exception.
-            Return dt
+            ' On an error, the exception is passed on to the caller.
+            Throw
         End Try
     End Function
 
