@@ -58,9 +58,8 @@ Public Class EA_PrevTesoreria_T_General
             ' culture, so it is read as day/month/year only where that culture orders dates that
             ' way.
             Dim strFechaIni As Date = "01/" & mes & "/" & ano
-            ' Adds 29 days, not one month: a 31-day month ends on day 30, and a 28-day February
-            ' ends on the 2nd of March.
-            Dim strFechaFin As Date = strFechaIni.AddDays(29)
+            ' End is the last day of the current month.
+            Dim strFechaFin As Date = strFechaIni.AddMonths(1).AddDays(-1)
             ' The procedure name follows the form name, so renaming the form changes which
             ' procedure runs.
             Me.NombreProc = "EXEC PEA_" & Me.Name & " '" & strFechaIni & "', '" & strFechaFin & "'"
@@ -227,9 +226,10 @@ Public Class EA_PrevTesoreria_T_General
             Else
                 For Each dr In data.Rows
                     ' Each value goes through ToString and back to Double by the current culture.
-                    ' A NULL Importe gives "", the conversion throws, and the text box keeps its
-                    ' previous value.
-                    suma = suma + dr.Item(0).ToString
+                    ' A NULL Importe is skipped.
+                    If Not IsDBNull(dr.Item(0)) Then
+                        suma = suma + dr.Item(0).ToString
+                    End If
                 Next
             End If
             txtCobroP.Text = suma.ToString
@@ -455,6 +455,7 @@ Public Class EA_PrevTesoreria_T_General
             txtCuadre_5.Text = ""
             chkCuadre_6.Text = "NO DEFINIDO"
             txtCuadre_7.Text = ""
+            Btn_Filtro.Enabled = True
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Btn_Cancel_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -506,7 +507,7 @@ Public Class EA_PrevTesoreria_T_General
                             "FechaMovCuadre=CONVERT(DATETIME, '" & fechaMovimientoSql() & "', 103), " & _
                             "idPersonal=" & Integer.Parse(txtCuadre_4.Text) & ", " & _
                             "Observaciones='" & Replace(txtCuadre_7.Text, "'", "''") & "', " & _
-                            "idTipBanco=" & Integer.Parse(txtidcmb.Text) & " " & _
+                            "idTipBanco=" & idBanP & " " & _
                             "WHERE idMovCuadre=" & idMC, NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
             End Select
 
@@ -521,6 +522,7 @@ Public Class EA_PrevTesoreria_T_General
             Me.JTab.TabPages(1).TabVisible = False
             Me.JTab.TabPages(0).TabVisible = True
             Me.JTab.TabPages(0).Selected = True
+            Btn_Filtro.Enabled = True
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Btn_Ok_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -579,10 +581,14 @@ Public Class EA_PrevTesoreria_T_General
             txtCuadre_4.Text = data.Rows(0).Item(3).ToString
 
             ' If idPersonal has no Personal row, such as the 0 stored when no person was picked,
-            ' Rows(0) throws. Observaciones and the bank are then left unloaded.
+            ' the name is left empty.
             Dim data2 As DataTable = NGSQL.EjecutarSelect("SELECT Nombre + ' ' + Apellido1 + ' ' + Apellido2 as Nombre FROM Personal WHERE idPersonal=" & data.Rows(0).Item(3).ToString, NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
 
-            txtCuadre_5.Text = data2.Rows(0).Item(0).ToString
+            If data2.Rows.Count > 0 Then
+                txtCuadre_5.Text = data2.Rows(0).Item(0).ToString
+            Else
+                txtCuadre_5.Text = ""
+            End If
             txtCuadre_7.Text = data.Rows(0).Item(4).ToString
             txtidcmb.Text = data.Rows(0).Item(5).ToString
 
