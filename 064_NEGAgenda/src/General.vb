@@ -29,6 +29,7 @@ Public Class General
             idCfgCampo = pidCfgCampo
             idUsuario = pidUsuario
             idTablaPrincipal = pidTablaPrincipal
+            asuntoMensaje = ""
             ' DevolverGrupo returns 0 when the user has no group, which then matches no rule.
             UsuariosEnviar(idCfgCampo, DevolverGrupo(pidUsuario))
 
@@ -79,7 +80,7 @@ Public Class General
                     '' Si el propietario no es al el que va dirigido el mensaje
                     idPersonalEnvio = dtPersonal.Rows(0)(0)
                     '' Creamos la RlAgePer para el personal
-                    InsertarPersonalAgenda(pidUsuarioDestino)
+                    InsertarPersonalAgenda(idPersonalEnvio)
                     ' Enviamos el netsend
                     enviarNetSend(idPersonalEnvio)
                 End If
@@ -185,6 +186,7 @@ Public Class General
             negocioFichas.EjecutarSQL(sql, NEGGeneral.General.tipoAcceso.SQL)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InsertarCitaAgenda", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
     Private Sub InsertarPersonalAgenda(ByVal pidPersonal As Integer)
