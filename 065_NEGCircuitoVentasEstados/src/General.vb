@@ -379,7 +379,7 @@ Public Class General
             Dim t As New DataTable
             t = ngFicha.EjecutarSelect("SELECT AlVentaLin.idAlVentaLin, AlVentaLin.Cantidad, PedVentaLinea.idPedVentaLinea, " & _
                 "PedVentaLinea.CantPteServir, PedVentaLinea.CantServida " & _
-                "FROM AlVentaLin LEFT OUTER JOIN PedVentaLinea ON AlVentaLin.idPedVentaLinea = PedVentaLinea.idPedVentaLinea " & _
+                "FROM AlVentaLin INNER JOIN PedVentaLinea ON AlVentaLin.idPedVentaLinea = PedVentaLinea.idPedVentaLinea " & _
                 "WHERE AlVentaLin.idAlVenta =" & pidTabla, NEGGeneral.General.tipoAcceso.SqlServer)
 
             Dim lCantidad As Double
@@ -398,8 +398,8 @@ Public Class General
 
                     lNewCantPteServir = lCantPteServir + lCantidad
                     lNewCantServida = lCantServida - lCantidad
-                    ngFicha.EjecutarSQL("UPDATE PedVentaLinea SET CantPteServir=" & lNewCantPteServir & _
-                                        ", CantServida=" & lNewCantServida & _
+                    ngFicha.EjecutarSQL("UPDATE PedVentaLinea SET CantPteServir=" & lNewCantPteServir.ToString(System.Globalization.CultureInfo.InvariantCulture) & _
+                                        ", CantServida=" & lNewCantServida.ToString(System.Globalization.CultureInfo.InvariantCulture) & _
                                         " WHERE idPedVentaLinea=" & t.Rows(i).Item("idPedVentaLinea"), NEGGeneral.General.tipoAcceso.SqlServer)
 
                 Next i
@@ -514,7 +514,7 @@ Public Class General
                                 Dim t2 As DataTable
                                 Dim pidPresupuestoLinea As Integer
 
-                                t2 = ngFicha.EjecutarSelect("SELECT idPreLinea FROM PreLinea LEFT OUTER JOIN PedVentaLinea on PreLinea.idPreLinea=PedVentaLinea.idPreLinea WHERE idPedVenta=" & pidTabla, NEGGeneral.General.tipoAcceso.SqlServer)
+                                t2 = ngFicha.EjecutarSelect("SELECT PreLinea.idPreLinea FROM PreLinea LEFT OUTER JOIN PedVentaLinea on PreLinea.idPreLinea=PedVentaLinea.idPreLinea WHERE PedVentaLinea.idPedVenta=" & pidTabla, NEGGeneral.General.tipoAcceso.SqlServer)
 
                                 If t2.Rows.Count > 0 Then
                                     For pidPresupuestoLinea = 0 To t2.Rows.Count - 1
