@@ -95,10 +95,11 @@ Public Class SPContaPlus2008
                     Call EscribirLineaIRPF(DTFacturas.Rows(I))
                 End If
 
-                ' The customer, sales and IRPF writers catch and show their own errors, so the
-                ' invoice is still marked as posted when one of them fails. EscribirLineaIVA
-                ' has no handler. An error there reaches the outer handler and ends the batch,
-                ' and this invoice stays unmarked while its earlier lines remain in the files.
+                ' The IRPF writer catches and shows its own errors, so the invoice is still
+                ' marked as posted when it fails. The customer and sales writers show and
+                ' rethrow, and EscribirLineaIVA has no handler. An error in any of these reaches
+                ' the outer handler and ends the batch, and this invoice stays unmarked while
+                ' its earlier lines remain in the files.
                 Call ActualizarFactura(DTFacturas.Rows(I).Item("idFaVenta"))
 
                 NumAsiento = NumAsiento + 1
@@ -135,7 +136,9 @@ Public Class SPContaPlus2008
             If ImporteTotal > Suma Then
 
                 Dim Total As Double = Format((ImporteTotal - Suma), "#,##0.00")
-                If ImporteTotal - Suma <= 0.01 Then
+                If Total = 0 Then
+                    IRPFEur = Fila.Item("IRPFEur")
+                ElseIf Total <= 0.01 Then
                     ' The database row is changed here, before any line of this invoice is
                     ' written, so a later error leaves the adjusted IRPF stored even though
                     ' the export did not finish.
@@ -143,17 +146,21 @@ Public Class SPContaPlus2008
                     IRPFEur = Fila.Item("IRPFEur") - 0.01
                 Else
                     MessageBox.Show("¡¡¡ Atencion !!! Asiento descuadrado Nº de Factura : " & Fila.Item("NumOficial").ToString(), "Asiento descuadrado", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    IRPFEur = Fila.Item("IRPFEur")
                 End If
 
             Else
 
                 Dim RealTotal As Double = Format((Suma - ImporteTotal), "#,##0.00")
                 ' This branch compares the gap after rounding it to two decimals.
-                If RealTotal <= 0.01 Then
+                If RealTotal = 0 Then
+                    IRPFEur = Fila.Item("IRPFEur")
+                ElseIf RealTotal <= 0.01 Then
                     NGSql.EjecutarSQL(" UPDATE FaVenta  SET IRPFEur=IRPFEur + 0.01  WHERE idFaVenta=" & CInt(Fila.Item("idFaVenta")) & " ", NEGGeneralAdvGrid.Grid.tipoAcceso.SQLServer)
                     IRPFEur = Fila.Item("IRPFEur") + 0.01
                 Else
                     MessageBox.Show("¡¡¡ Atencion !!! Asiento descuadrado Nº de Factura : " & Fila.Item("NumOficial").ToString(), "Asiento descuadrado", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    IRPFEur = Fila.Item("IRPFEur")
 
                 End If
             End If
@@ -251,10 +258,10 @@ Public Class SPContaPlus2008
             EscribirFichero(NombreFichDiario, Linea)
 
 
-            ' The subaccount record takes CCVentas when present, then CCCliente, then
-            ' CCCliente of EmpContabilidad 1, then blanks.
-            If Not IsDBNull(Fila.Item("CCVentas")) Then
-                Linea = PonerEspacios(Fila.Item("CCVentas"), 12, "D")
+            ' The subaccount record takes CCCliente when present, then CCCliente of
+            ' EmpContabilidad 1, then blanks.
+            If Not IsDBNull(Fila.Item("CCCliente")) Then
+                Linea = PonerEspacios(Fila.Item("CCCliente"), 12, "D")
             ElseIf Not IsDBNull(Fila.Item("CCCliente")) And Fila.Item("CCVentas").ToString() = "" Then
                 Linea = PonerEspacios(Fila.Item("CCCliente"), 12, "D")
             Else
@@ -268,8 +275,8 @@ Public Class SPContaPlus2008
             End If
 
             ' These columns go straight into PonerEspacios, which takes a String. A null value
-            ' raises an error that the Try shows, and this subaccount record is skipped after
-            ' the journal line was already written.
+            ' raises an error that the Try shows and rethrows, and this subaccount record is
+            ' skipped after the journal line was already written.
             Linea = Linea & PonerEspacios(Fila.Item("Razon Social"), 40, "D")
             Linea = Linea & PonerEspacios(Fila.Item("CIF"), 15, "D")
             Linea = Linea & PonerEspacios(Fila.Item("domicilio"), 35, "D")
@@ -290,6 +297,7 @@ Public Class SPContaPlus2008
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EscribirLineaCliente", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
 
     End Sub
@@ -396,6 +404,7 @@ Public Class SPContaPlus2008
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EscribirLinea705", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
 
         End Try
 
@@ -407,7 +416,7 @@ Public Class SPContaPlus2008
         Linea = Linea & PonerEspacios(Format(CDate(Fila.Item("Fecha")), "yyyyMMdd"), 8, "I")
         Linea = Linea & PonerEspacios(Fila.Item("CCIVAVenta"), 12, "D")
 
-        If Not IsDBNull(Fila.Item("CCCliente")) Or Not Fila.Item("CCCliente").ToString = "" Then
+        If Not IsDBNull(Fila.Item("CCCliente")) AndAlso Not Fila.Item("CCCliente").ToString = "" Then
             Linea = Linea & PonerEspacios(Fila.Item("CCCliente"), 12, "D")
         Else
             Dim DTCentro As New DataTable
