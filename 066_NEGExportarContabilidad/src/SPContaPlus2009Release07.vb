@@ -31,6 +31,10 @@ Public Class SPContaPlus2009Release07
     ''' invoice. The withholding line uses this field, not the row's IRPFEur column.
     ''' </summary>
     Dim IRPFEur As Double
+    ''' <summary>
+    ''' Set when one of the current invoice's lines could not be written.
+    ''' </summary>
+    Dim LineaFallida As Boolean
 
     ''' <summary>
     ''' Each row needs the columns the writers read: Fecha, NumOficial, Cliente, CCCliente,
@@ -70,11 +74,12 @@ Public Class SPContaPlus2009Release07
             ' cuts longer numbers to their first six digits, so 1000000 is written as 100000.
             NumAsiento = 900000
             ' CuadrarAsientos must run before the writers because it sets IRPFEur for the
-            ' withholding line. Each step below catches its own errors, so an invoice is still
-            ' marked posted when one of its lines fails. Only failures outside those handlers
+            ' withholding line. Each step below catches its own errors; an invoice whose line
+            ' writing fails is left unmarked. Only failures outside those handlers
             ' reach the Catch below and stop the remaining invoices: reading ValorReal, and the
             ' account lookups at the top of EscribirLinea705.
             For Indice = 0 To DTFacturas.Rows.Count - 1
+                LineaFallida = False
                 'Cliente
                 CuadrarAsientos(DTFacturas.Rows(Indice))
                 EscribirLineaCliente(DTFacturas.Rows(Indice))
@@ -89,8 +94,8 @@ Public Class SPContaPlus2009Release07
                     EscribirLineaIRPF(DTFacturas.Rows(Indice))
                 End If
                 'Actualizamos la factura
-                ActualizarFactura(DTFacturas.Rows(Indice).Item("idFaVenta"))
-                ' Incremented only after the invoice is marked, so all of its lines share the
+                If Not LineaFallida Then ActualizarFactura(DTFacturas.Rows(Indice).Item("idFaVenta"))
+                ' Incremented only after the invoice is handled, so all of its lines share the
                 ' current number.
                 NumAsiento = NumAsiento + 1
             Next
@@ -111,6 +116,8 @@ Public Class SPContaPlus2009Release07
             Dim Ingreso As Double
             Dim TotalFactura As Double
             Dim Diferencia As Double
+            IRPFEur = 0
+            If Not IsDBNull(Fila.Item("IRPFEur")) Then IRPFEur = Fila.Item("IRPFEur")
             ' Example: total 106.00 + withholding 15.00 = 121.00, and base 100.00 + VAT 21.00 =
             ' 121.00, so the invoice balances.
             TotalFactura = Fila.Item("Total Factura") + Fila.Item("IRPFEur")
@@ -131,7 +138,7 @@ Public Class SPContaPlus2009Release07
                         NGSql.EjecutarSQL(" UPDATE FaVenta  SET IRPFEur=" & "IRPFEur-0.01" & "  WHERE idFaVenta=" & Fila("idFaVenta") & " ", NEGGeneralAdvGrid.Grid.tipoAcceso.PermisoLectura)
                         IRPFEur = Fila.Item("IRPFEur") - 0.01
                     Else
-                        ' IRPFEur is not assigned on this path.
+                        ' IRPFEur keeps the row's value on this path.
                         MessageBox.Show("¡¡¡ Atencion !!! Asiento descuadrado Nº de Factura : " & Fila("NumOficial").ToString, "Asiento descuadrado", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Else
@@ -150,7 +157,7 @@ Public Class SPContaPlus2009Release07
                 IRPFEur = Fila.Item("IRPFEur")
             End If
         Catch ex As Exception
-            ' After an error here, IRPFEur is not updated for this invoice.
+            ' After an error here, IRPFEur holds the row's value, or 0 when it is null.
             MessageBox.Show(ex.Message, "NEG - CuadrarAsientos", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -430,6 +437,7 @@ Public Class SPContaPlus2009Release07
             ' per invoice.
             EscribirFichero(NombreFichApunte, Linea)
         Catch ex As Exception
+            LineaFallida = True
             MessageBox.Show(ex.Message, "NEG - EscribirLineaCliente", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -687,6 +695,7 @@ Public Class SPContaPlus2009Release07
             ' Appended once per invoice, so the same sales account recurs in the file.
             EscribirFichero(NombreFichApunte, Linea)
         Catch ex As Exception
+            LineaFallida = True
             MessageBox.Show(ex.Message, "NEG - EscribirLinea705", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -927,6 +936,7 @@ Public Class SPContaPlus2009Release07
             Linea = Linea & PonerEspacios("", 1)
             EscribirFichero(NombreFichApunte, Linea)
         Catch ex As Exception
+            LineaFallida = True
             MessageBox.Show(ex.Message, "NEG - EscribirLineaIVA", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -1096,12 +1106,13 @@ Public Class SPContaPlus2009Release07
             'Fichero Asientos Datos Redondeados
             EscribirFichero(NombreFichDiario, Linea)
         Catch ex As Exception
+            LineaFallida = True
             MessageBox.Show(ex.Message, "NEG - EscribirLineaIRPF", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Sets Contabilizado=1. This runs whether or not the invoice's lines were written.
+    ''' Sets Contabilizado=1. The caller skips it when one of the invoice's lines failed.
     ''' </summary>
     Private Sub ActualizarFactura(ByVal pidFaVenta As Integer)
         'Marcamos la factura como contablizada
@@ -1152,6 +1163,7 @@ Public Class SPContaPlus2009Release07
             FS.WriteLine(Texto)
             FS.Close()
         Catch ex As Exception
+            LineaFallida = True
             MessageBox.Show(ex.Message, "NEG - EscribirFichero", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
