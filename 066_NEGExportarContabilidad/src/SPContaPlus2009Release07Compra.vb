@@ -25,6 +25,10 @@ Public Class SPContaPlus2009Release07Compra
     ''' EscribirLineaIRPF.
     ''' </summary>
     Private IRPFEur As Double
+    ''' <summary>
+    ''' Set when a line of the current invoice could not be written to its file.
+    ''' </summary>
+    Private ErrorEscritura As Boolean
 
     ''' <summary>
     ''' DTFacturas rows must carry the columns read below. An empty table writes no lines, so no
@@ -69,6 +73,7 @@ Public Class SPContaPlus2009Release07Compra
             ' withholding line when ValorReal is not "0". All of them share the current
             ' NumAsiento, which only advances at the end of the iteration.
             For i = 0 To DTFacturas.Rows.Count - 1
+                ErrorEscritura = False
                 ' ValorReal gates both CuadrarAsientos and EscribirLineaIRPF. IRPFEur is only set
                 ' in CuadrarAsientos, so the withholding line must stay after it in the same
                 ' iteration, and both calls must keep the same condition.
@@ -81,11 +86,13 @@ Public Class SPContaPlus2009Release07Compra
                 If DTFacturas.Rows(i).Item("ValorReal") <> "0" Then
                     EscribirLineaIRPF(DTFacturas.Rows(i))
                 End If
-                ' Each writer catches its own errors, so this mark runs even if a line above
-                ' failed to write. An exception raised here or in the loop itself goes to the
+                ' Each writer catches its own errors. A failed file write skips this mark, so the
+                ' invoice is exported again. An exception raised here or in the loop itself goes to the
                 ' outer catch and stops the remaining invoices. Lines already appended stay in the
                 ' files.
-                ActualizarFactura(DTFacturas.Rows(i).Item("idFaCompra"))
+                If Not ErrorEscritura Then
+                    ActualizarFactura(DTFacturas.Rows(i).Item("idFaCompra"))
+                End If
                 NumAsiento += 1
             Next
         Catch ex As Exception
@@ -102,6 +109,7 @@ Public Class SPContaPlus2009Release07Compra
         Try
             Dim Izda As Double
             Dim Dcha As Double
+            IRPFEur = Fila.Item("IRPFEur")
             Izda = Fila.Item("Total Factura") + Fila.Item("IRPFEur")
             Dcha = Fila.Item("BaseImponible") + Fila.Item("IVA €")
             ' Lowering IRPFEur when the left side is larger, and raising it when smaller, shrinks
@@ -126,7 +134,7 @@ Public Class SPContaPlus2009Release07Compra
                     End If
                 End If
             Else
-                ' Balanced invoices still need this copy, because the withholding line reads only
+                ' Balanced invoices keep the row value, because the withholding line reads only
                 ' the member.
                 IRPFEur = Fila.Item("IRPFEur")
             End If
@@ -762,6 +770,7 @@ Public Class SPContaPlus2009Release07Compra
             myStream.WriteLine(Texto)
             myStream.Close()
         Catch ex As Exception
+            ErrorEscritura = True
             MessageBox.Show(ex.Message, "NEG - EscribirFichero", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
