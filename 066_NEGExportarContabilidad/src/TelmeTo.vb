@@ -260,8 +260,8 @@ Public Class TelmeTo
         Dim Escribo As IO.StreamWriter
         ' The file is opened in append mode, so each call adds one line. Any file left from an
         ' earlier run would grow rather than be replaced, which is why existing files are deleted
-        ' first. ASCII encoding writes characters such as ñ or accented letters as "?".
-        Escribo = New IO.StreamWriter(Fichero, True, System.Text.Encoding.ASCII)
+        ' first. The system's default encoding keeps characters such as ñ or accented letters.
+        Escribo = New IO.StreamWriter(Fichero, True, System.Text.Encoding.Default)
         Escribo.WriteLine(Texto)
         Escribo.Close()
     End Sub
