@@ -183,12 +183,14 @@ Public Class VisualConta
 
         For j As Integer = 1 To 5
             'Base As String * 14 
-            Linea = Linea & PonerEspacios(Replace(Format(Fila("BaseImponible"), "0.00"), ",", "."), 14, "I")
+            Linea = Linea & PonerEspacios(If(j = 1, Replace(Format(Fila("BaseImponible"), "0.00"), ",", "."), ""), 14, "I")
             ' RIVA0 As String * 19 
-            Linea = Linea & PonerEspacios(Replace(Format(Fila("TipoIVA"), "00.00"), ",", "."), 14, "I")
+            Linea = Linea & PonerEspacios(If(j = 1, Replace(Format(Fila("TipoIVA"), "00.00"), ",", "."), ""), 14, "I")
 
             ' R_RECAR0 As String * 19 
-            Linea = Linea & PonerEspacios("", 14, "I")
+            ' The first block's VAT amount goes in these 14 characters after the rate, as 001's
+            ' VisualConta and Golden write it; the 5-character field below keeps "00.00".
+            Linea = Linea & PonerEspacios(If(j = 1, Replace(Format(Fila("IVA €"), "00.00"), ",", "."), ""), 14, "I")
 
             ' MONTIVA0 As String * 14 ' Formateado con Replace y Format - 
             Linea = Linea & Replace(Format("0", "00.00"), ",", ".")
