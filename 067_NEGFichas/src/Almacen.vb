@@ -51,11 +51,11 @@ Public Class Almacen
                         StockTotal = CDbl(tablaActuStock2.Rows(0).Item("Stock")) - Cantidad
                         'comprobamos que si el stock es negativo o mayor o igual a 0 acualizamos
                         If ((StockTotal < 0 And CBool(tablaActuStock2.Rows(0).Item("StockNegativo"))) Or StockTotal >= 0) Then
-                            ' ToString("#,##0.00") rounds to two decimals and adds group
-                            ' separators of the current culture. For example, 1234.567 becomes
-                            ' "1,234.57" under en-US. That text is what FormatoSql receives.
+                            ' The invariant culture keeps the full value with a point and no
+                            ' group separators in any culture. For example, 1234.567 is written
+                            ' as 1234.567.
                             CadenaSQL = " UPDATE MATALMACEN " & _
-                                        " SET STOCK=" & generalFichas.FormatoSql(StockTotal.ToString("#,##0.00")) & _
+                                        " SET STOCK=" & StockTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & _
                                         "  WHERE idMatAlmacen=" & CInt(tablaActuStock2.Rows(0).Item("idMatAlmacen")) & _
                                         ""
                             ' The stock update runs before the line is marked. If the first
@@ -131,7 +131,7 @@ Public Class Almacen
             'recuperamos el stock del materiales gestio stock
             If tablaActuStock.Rows.Count > 0 Then
                 'quiere gestion de stock
-                If GestionStock(tablaActuStock.Rows(0).Item("idMaterial")) Then
+                If Not IsDBNull(tablaActuStock.Rows(0).Item("idMaterial")) AndAlso GestionStock(tablaActuStock.Rows(0).Item("idMaterial")) Then
                     'TIENE ALMACEN DE LA LINEA DE COMPRA
                     If tablaActuStock.Rows(0).Item("idAlmacen").ToString <> "" Then
                         'obtenemos el stock del almacen
@@ -148,10 +148,10 @@ Public Class Almacen
                         Cantidad = tablaActuStock.Rows(0).Item("Cantidad")
                         'stock total
                         StockTotal = CDbl(tablaActuStock2.Rows(0).Item("Stock")) + Cantidad
-                        ' Example: Stock 4 plus Cantidad 6 writes 6.00 + 4.00 = 10.00, rounded to
-                        ' two decimals.
+                        ' Example: Stock 4 plus Cantidad 6 writes 10, without
+                        ' rounding.
                         CadenaSQL = " UPDATE MATALMACEN " & _
-                                    " SET STOCK=" & generalFichas.FormatoSql(StockTotal.ToString("#,##0.00")) & _
+                                    " SET STOCK=" & StockTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & _
                                     "  WHERE idMatAlmacen=" & CInt(tablaActuStock2.Rows(0).Item("idMatAlmacen")) & _
                                     ""
                         ' Same order as the sale path: the stock first, then the line is marked
@@ -251,7 +251,7 @@ Public Class Almacen
                     'comprobamos que si el stock es negativo o mayor o igual a 0 acualizamos
                     If ((StockTotal < 0 And CBool(tablaActuStock.Rows(0).Item("StockNegativo"))) Or StockTotal >= 0) Then
                         CadenaSQL = " UPDATE MATALMACEN " & _
-                                    " SET STOCK=" & generalFichas.FormatoSql(StockTotal.ToString("#,##0.00")) & _
+                                    " SET STOCK=" & StockTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & _
                                     "  WHERE idMatAlmacen=" & CInt(tablaActuStock.Rows(0).Item("idMatAlmacen")) & _
                                     ""
                         Try
@@ -271,7 +271,7 @@ Public Class Almacen
             Else
                 MessageBox.Show("No se puede actualizar stock para el material: " & _
                                        pDescMaterial & _
-                                       "  y almacén: " & pDescMaterial & _
+                                       "  y almacén: " & pidAlmacen.ToString & _
                                        ", porque no tiene Gestión de Stock", _
                                        "Atualizar Stock", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
