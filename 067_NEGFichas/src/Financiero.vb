@@ -902,6 +902,9 @@ Public Class Financiero
                     If Not itblResultado.Rows(0).Item(0) Is DBNull.Value Then
                         DescripcionBancoCliente = itblResultado.Rows(0).Item(0).ToString
                         Exit Function
+                    Else
+                        DescripcionBancoCliente = ""
+                        Exit Function
                     End If
                 Else
                     DescripcionBancoCliente = ""
@@ -1255,8 +1258,13 @@ Public Class Financiero
 
             If itblResultado.Rows.Count = 0 Then
                 itblResultado.Rows.Add(0, 0)
+                Dim desConcepto As String = ""
+                Conexion.AgregarParametro("idCntFacturable", pidCntFacturable)
+                Dim dtblDes As DataTable = Conexion.CargarDataTable(" SELECT Descripcion FROM CntFacturable WHERE (idCntFacturable = @idCntFacturable)", tipoConsulta.Texto, tipoAcceso.SoloLectura)
+                Conexion.Parametros.Clear()
+                If dtblDes.Rows.Count > 0 Then desConcepto = dtblDes.Rows(0).Item(0).ToString
 
-                MessageBox.Show("El Concepto Facturable : " & itblResultado.Rows(0).Item(1).ToString & vbCrLf & " no tiene ningun precio ni iva asignado ", "Precio concepto Facturable", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("El Concepto Facturable : " & desConcepto & vbCrLf & " no tiene ningun precio ni iva asignado ", "Precio concepto Facturable", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             End If
             Return itblResultado
@@ -1340,7 +1348,7 @@ Public Class Financiero
                                 " FROM RlMatCli " & _
                                 " WHERE (idMaterial = " & pidMaterial & " ) AND (idCliente = " & pidCliente & ") "
             Else
-                If pTabla = "CNTFACTURABLE" Then
+                If pTabla.ToUpper = "CNTFACTURABLE" Then
                     Me.CadenaSQL = " SELECT Precio, Descuento, '' AS Nombre, 'PRECIO CNTFACTURABLE CLIENTE' AS Seguimiento " & _
                                     " FROM RlCntCli " & _
                                     " WHERE (idCliente =  " & pidCliente & ") AND (idCntFacturable = " & pidMaterial & ") "
@@ -1419,7 +1427,7 @@ Public Class Financiero
         Try
             itblResultado = PrecioMaterialCliente(pidCliente, pidMaterial, pTabla)
 
-            If itblResultado.Rows(0).Item(0) = -1 Then
+            If itblResultado Is Nothing OrElse IsDBNull(itblResultado.Rows(0).Item(0)) OrElse itblResultado.Rows(0).Item(0) = -1 Then
                 If pidPryGestion <> -1 Then
                     itblTarifa = TarifasClienteObra(pidCliente, pidMaterial, pTabla, pidPryGestion)
                     If itblTarifa.Rows.Count = 1 Then
