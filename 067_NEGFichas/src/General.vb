@@ -643,6 +643,7 @@ Public Class General
             Conexion.EjecutarSQL(strSQl)
         Catch ex As Exception
             Windows.Forms.MessageBox.Show(ex.Message, "Grabar datos", System.Windows.Forms.MessageBoxButtons.AbortRetryIgnore, Windows.Forms.MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
 
@@ -676,6 +677,7 @@ Public Class General
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Throw
         End Try
 
         Return strComandoSQL
@@ -736,9 +738,11 @@ Public Class General
                                         CadenaSQL = "SELECT name  FROM SYSCOLUMNS WHERE COLID= " & idTabla & " AND id = ( SELECT ID FROM SYSOBJECTS WHERE NAME='" & capTabla & "')"
                                         columnCampo = Conexion.CargarDataTable(CadenaSQL).Rows(0)(0).ToString
                                         CadenaSQL = " SELECT " & columnCampo & "  FROM " & capTabla & "  WHERE id" & capTabla & "=" & id & " "
-                                        CType(ctlControl, CLPTextBox.TextBoxEx).Text = Conexion.CargarDataTable(CadenaSQL).Rows(0)(0).ToString
-                                        If IsDate(CType(ctlControl, CLPTextBox.TextBoxEx).Text) Then
-                                            CType(ctlControl, CLPTextBox.TextBoxEx).Text = String.Format(CType(ctlControl, CLPTextBox.TextBoxEx).Text, "dd/M/yyyy")
+                                        Dim valorCampo As Object = Conexion.CargarDataTable(CadenaSQL).Rows(0)(0)
+                                        CType(ctlControl, CLPTextBox.TextBoxEx).Text = valorCampo.ToString
+                                        ' Only a date column is reformatted: IsDate also takes numbers such as 12,5 and texts such as 1/5.
+                                        If TypeOf valorCampo Is Date Then
+                                            CType(ctlControl, CLPTextBox.TextBoxEx).Text = CDate(valorCampo).ToString("dd/M/yyyy")
                                         End If
                                     End If
 
@@ -816,7 +820,7 @@ Public Class General
                     If Len(txt.text) > 0 Then
                         If txt.SelectedIndex = -1 Then
                             'para las caractersiticas que ademas de numeros pueden tener textos
-                            TipoCampo = NombreCampo & "=" & Trim(txt.displaymember) & " ,"
+                            TipoCampo = NombreCampo & "=" & CInt(Trim(txt.text)).ToString(System.Globalization.CultureInfo.InvariantCulture) & " ,"
 
                         Else
 
@@ -834,7 +838,7 @@ Public Class General
                     Else
                         TipoCampo = NombreCampo & "=0 ,"
                     End If
-                ElseIf txt.text = "1" Then
+                ElseIf CType(txt, CLPCheckBox.CheckBoxEx).Checked Then
                     TipoCampo = NombreCampo & "= 1 ,"
                 Else
                     TipoCampo = NombreCampo & "= 0 ,"
@@ -1040,7 +1044,7 @@ Public Class General
     ''' <param name="idUsuario">Id del usuario que abre la ventana</param>
     Public Sub GrabarVentanaAbierta(ByVal keyBoton As String, ByVal caption As String, ByVal icono As String, ByVal idUsuario As Integer)
         Try
-            CadenaSQL = "INSERT INTO FormulariosAbiertos (idFormulariosAbiertos,KeyBoton, CaptionBoton,Icono,idCfgUsuario) VALUES (" & CalcularIdMaximo("FormulariosAbiertos", NEGGeneral.General.tipoAcceso.TEMPORAL) & " , '" & Replace(keyBoton, "'", "''") & "','" & Replace(caption, "'", "''") & "','" & Replace(icono, "'", "''") & " '," & idUsuario & " )"
+            CadenaSQL = "INSERT INTO FormulariosAbiertos (idFormulariosAbiertos,KeyBoton, CaptionBoton,Icono,idCfgUsuario) VALUES (" & CalcularIdMaximo("FormulariosAbiertos", NEGGeneral.General.tipoAcceso.TEMPORAL) & " , '" & Replace(keyBoton, "'", "''") & "','" & Replace(caption, "'", "''") & "','" & Replace(icono, "'", "''") & "'," & idUsuario & " )"
             Conexion.EjecutarSQL(CadenaSQL, tipoAcceso.TEMPORAL)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Grabar Ventana Abierta", System.Windows.Forms.MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Error)
@@ -1096,6 +1100,7 @@ Public Class General
             Return Conexion.CargarDataTable(cadenaSQL, tipoConsulta.TABLAENDATATABLE, tipAcceso)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "EjecutarSelect", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Error)
+            Throw
         End Try
     End Function
 #End Region
@@ -1723,7 +1728,7 @@ Public Class General
         Dim idPersonal As String
         Try
             Sql = " SELECT idPersonal  FROM   CfgUsuario  WHERE (idCfgUsuario = " & pidUsuario & ") "
-            idPersonal = EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.TEMPORAL).Rows(0)(0)
+            idPersonal = EjecutarSelect(Sql, NEGGeneral.General.tipoAcceso.TEMPORAL).Rows(0)(0).ToString
             If idPersonal.ToString <> "" Then
 
 

@@ -556,7 +556,10 @@ Public Class FormFicha
     End Sub
 
     Private Sub TBtnGuardar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnGuardar.Click
-        MetodoBotonAceptar()
+        Try
+            MetodoBotonAceptar()
+        Catch ' GrabarDatos ya mostró el error
+        End Try
     End Sub
 
     Private Sub TBtnImprimir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnImprimir.Click
@@ -569,7 +572,11 @@ Public Class FormFicha
 
     ''' <summary>Graba la cabecera y cierra la ficha.</summary>
     Public Overridable Sub TBtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
-        If TBtnGuardar.Enabled Then MetodoBotonAceptar()
+        Try
+            If TBtnGuardar.Enabled Then MetodoBotonAceptar()
+        Catch
+            Exit Sub ' GrabarDatos ya mostró el error: la ficha sigue abierta con lo escrito
+        End Try
         RaiseEvent Event_TBtnAceptar_Click()
         Me.Close()
     End Sub
