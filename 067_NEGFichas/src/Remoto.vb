@@ -21,10 +21,15 @@ Public Class Remoto
 
     Function EjecutarSQL(ByVal cadenaSQL As String, Optional ByVal tipAcceso As NEGGeneral.General.tipoAcceso = NEGGeneral.General.tipoAcceso.acsSegu) As Integer
         Try
-            Conexion.EjecutarSQL(cadenaSQL, tipAcceso)
+            Return Conexion.EjecutarSQL(cadenaSQL, tipAcceso)
         Catch ex As Exception
 
-            MessageBox.Show(ex.Message, "EjecutarSQL", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Error)
+            Select Case MessageBox.Show(ex.Message, "EjecutarSQL", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Error)
+                Case DialogResult.Retry
+                    Return EjecutarSQL(cadenaSQL, tipAcceso)
+                Case DialogResult.Abort
+                    Throw
+            End Select
         End Try
 
 
