@@ -78,7 +78,8 @@ Public Class Simple
 
         Catch ex As Exception
 
-            MessageBox.Show(ex.Message, "Grabar datos", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Information)
+            MessageBox.Show(ex.Message, "Grabar datos", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
 
         End Try
 
@@ -168,6 +169,7 @@ Public Class Simple
                                     "  WHERE id" & nombreEntidad & "=" & id & " "
 
                         CType(con_Pos, ComboBoxEx).Text = Conexion.CargarDataTable(CadenaSQL, ConexionSQLSERVER.tipoConsulta.Texto, ConexionSQLSERVER.tipoAcceso.acsSegu).Rows(0).Item(0).ToString
+                        Opc = 0
                         If CType(con_Pos, ComboBoxEx).Text.ToString <> "" Then
                             Opc = CInt(CType(con_Pos, ComboBoxEx).Text)
                         End If

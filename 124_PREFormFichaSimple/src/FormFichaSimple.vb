@@ -78,7 +78,11 @@ Public Class FormFichaSimple
 
     ''' <summary>Graba y cierra la ficha.</summary>
     Public Overridable Sub TBtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
-        MetodoBotonAceptar()
+        Try
+            MetodoBotonAceptar()
+        Catch
+            Exit Sub ' GrabarDatos ya mostró el error: la ficha sigue abierta con lo escrito
+        End Try
         RaiseEvent Event_TBtnAceptar_Click()
         Me.Close()
     End Sub
