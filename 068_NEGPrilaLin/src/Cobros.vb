@@ -140,6 +140,7 @@ Public Class Cobros
 
         Catch ex As SqlException
             MessageBox.Show(ex.Message, "PeriodosCobro", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return dtPeriodosCobro
         End Try
     End Function
 
@@ -187,9 +188,9 @@ Public Class Cobros
                             'Se genera el cobro de la retencion
                             dtDatosRetencionUltFavRet = New DataTable
                             ' The retention date, amount and invoice data come from the invoice of
-                            ' the GstCobro row at index i in the descending list. The first-period
+                            ' the checked GstCobro row 0 in the descending list. The first-period
                             ' guard above means this branch never runs for i = 0.
-                            dtDatosRetencionUltFavRet = fichasGeneral.EjecutarSelect("SELECT * FROM FaVentaRetencion WHERE idFaVenta=" & dtRetUltPer.Rows(i)("idFaVenta"), NEGGeneral.General.tipoAcceso.SqlServer)
+                            dtDatosRetencionUltFavRet = fichasGeneral.EjecutarSelect("SELECT * FROM FaVentaRetencion WHERE idFaVenta=" & dtRetUltPer.Rows(0)("idFaVenta"), NEGGeneral.General.tipoAcceso.SqlServer)
 
                             If dtDatosRetencionUltFavRet.Rows.Count > 0 Then
 
@@ -217,14 +218,14 @@ Public Class Cobros
                                             & " ImporteFactura," _
                                             & " Automatico " _
                                             & " ) " _
-                                            & "   SELECT  " & idGstcobro & ", " & " " & dtRetUltPer.Rows(i)("idFaventa") & " ," & " '" & dtRetUltPer.Rows(i)("Fecha") _
+                                            & "   SELECT  " & idGstcobro & ", " & " " & dtRetUltPer.Rows(0)("idFaventa") & " ," & " '" & dtRetUltPer.Rows(0)("Fecha") _
                                             & "'," & " '" & dtDatosRetencionUltFavRet.Rows(0)("Fecha") & "', " _
                                             & " idCliente, Nombre, RazonSocial," _
                                             & " " & idClibanco & ", " & " '" & Replace(BancoCliente, "'", "''") & "', " _
                                             & " " & idBancoPro & ", " _
                                             & " " & 0 & ", " _
                                             & " " & Replace(dtDatosRetencionUltFavRet.Rows(0)("RetencionEur").ToString(), ",", ".") & ", " _
-                                            & " " & dtRetUltPer.Rows(i)("idTipFormaPago") & ", " _
+                                            & " " & dtRetUltPer.Rows(0)("idTipFormaPago") & ", " _
                                             & "'Retención Garantía', " _
                                             & " NumOficial, Total, 1 " _
                                             & " FROM FaVenta " _
@@ -413,6 +414,7 @@ Public Class Cobros
             Return dtCliente
         Catch ex As SqlException
             MessageBox.Show(ex.Message, "BancoCliente", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return dtCliente
         End Try
     End Function
 
