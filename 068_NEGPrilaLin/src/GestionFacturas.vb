@@ -47,7 +47,7 @@ Public Class GestionFacturas
                 Case "Y"
                     fechaprevista = DateAdd(DateInterval.Year, pPeriodo, pFechafactura)
                 Case "Q"
-                    fechaprevista = DateAdd(DateInterval.WeekOfYear, pPeriodo, pFechafactura)
+                    fechaprevista = DateAdd(DateInterval.WeekOfYear, pPeriodo * 2, pFechafactura)
                 Case "T"
                     fechaprevista = DateAdd(DateInterval.Quarter, pPeriodo, pFechafactura)
             End Select
