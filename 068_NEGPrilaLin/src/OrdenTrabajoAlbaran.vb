@@ -292,7 +292,8 @@ Public Class OrdenTrabajoAlbaran
                                         vbTab & "[idAlVenta] [int] NULL , " & _
                                         vbTab & "[idAlCompra] [int] NULL , " & _
                                         vbTab & "[idPersonal] [int] NULL , " & _
-                                        vbTab & "[Observaciones] [nvarchar] (4000) NULL " & _
+                                        vbTab & "[Observaciones] [nvarchar] (4000) NULL , " & _
+                                        vbTab & "[NumOficial] [nvarchar] (50) NULL " & _
                                         " ) ON [PRIMARY] ", NEGGeneral.General.tipoAcceso.Empresa)
         Dim dtHisMovMatLinea As DataTable
         dtHisMovMatLinea = NegFichas.EjecutarSelect("SELECT * FROM SysObjects WHERE Name='HisMovMatLinea'", NEGGeneral.General.tipoAcceso.Empresa)
@@ -380,7 +381,7 @@ Public Class OrdenTrabajoAlbaran
             cadenaSQL = " UPDATE " + tablaPrincipalDest & _
                                 "  SET idCliBanco=( SELECT ISNULL(idCliBanco,-1) FROM CliBanco " & _
                                 " WHERE idCliente= " & idCliente & ")" & _
-                                " WHERE idAlVenta =" & idCabeceraNuevo & " "
+                                " WHERE id" & tablaPrincipalDest & " =" & idCabeceraNuevo & " "
 
             NegFichas.EjecutarSQL(cadenaSQL, NEGGeneral.General.tipoAcceso.Empresa)
         Catch ex As Exception
