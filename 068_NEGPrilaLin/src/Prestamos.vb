@@ -102,11 +102,11 @@ Public Class Prestamos
                     End If
                 End If
 
-                ' ALVENTA sources are read in date order, and all others in header id order.
+                ' ALVENTA sources are read in date order, then header id, and all others in header id order.
                 ' InsertaPorPresupuesto opens a new document whenever the header id differs from
                 ' the previous row, so each header's lines must arrive together.
                 If tablaPrincipalOri.ToUpper = "ALVENTA" Then
-                    wOrderBy = " ORDER BY " & tablaPrincipalOri & ".Fecha"
+                    wOrderBy = " ORDER BY " & tablaPrincipalOri & ".Fecha, " & tablaPrincipalOri & ".id" & tablaPrincipalOri & ""
                 Else
                     wOrderBy = " ORDER BY " & tablaPrincipalOri & ".id" & tablaPrincipalOri & ""
                 End If
@@ -191,7 +191,7 @@ Public Class Prestamos
             ' repeats the closing already done above.
             If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
 
-                RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0, "NORMAL")
+                RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila, "NORMAL")
                 EstadoCabecera(tablaPrincipalOri, tablaLinOri, idCabOri, tablaLinDest)
             End If
         Catch ex As Exception
@@ -226,7 +226,8 @@ Public Class Prestamos
         Dim dtCliente As New DataTable
         Dim NumOficialAux, cadenaInsertar As String
         ' Contador runs outside the Try, so its exceptions reach the caller. When it returns
-        ' "ERROR", no header is written and InsertarCabeceraOk is left unchanged.
+        ' "ERROR", no header is written and InsertarCabeceraOk stays False.
+        InsertarCabeceraOk = False
         NumOficialAux = Contador(ptablaCabDest)
         Try
             If NumOficialAux <> "ERROR" Then
