@@ -387,6 +387,8 @@ Public Class PresupuestoPedido
                 Return idPedidoNuevo
             Else
                 MessageBox.Show("No tiene creado un contador para crear el pedido de materiales sin la marca en almacen. Al crearlo llamelo 'PEDIDO EN NO ALMACEN'", "EL CONTADOR NO EXISTE", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                InsertarCabeceraOk = False
+                Return -1
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CrearCobros", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -415,6 +417,7 @@ Public Class PresupuestoPedido
                     ' current quote are copied. Without this check a later quote's order would
                     ' receive earlier quotes' lines.
                     If CInt(dtLineasNoEnAlmacen.Rows(fila)("idPresupuesto")) = pidCabecera Then
+                        idLineaOri = CInt(dtLineasNoEnAlmacen.Rows(fila)("idPreLinea"))
                         ' The complete PreLinea row is re-read because the split table only keeps
                         ' the two ids. Rows(0) is used below, so the line must still exist.
                         dtLinea = NegFichas.EjecutarSelect("SELECT * FROM PreLinea WHERE idPresupuesto=" & pidCabecera & " AND idPreLinea=" & dtLineasNoEnAlmacen.Rows(fila)("idPreLinea"), General.tipoAcceso.Escritura)
@@ -509,6 +512,7 @@ Public Class PresupuestoPedido
                     ' The stocked table holds lines of every quote seen so far; this filter keeps
                     ' the order to the current quote's lines.
                     If CInt(dtLineasEnAlmacen.Rows(fila)("idPresupuesto")) = pidCabecera Then
+                        idLineaOri = CInt(dtLineasEnAlmacen.Rows(fila)("idPreLinea"))
                         dtLinea = NegFichas.EjecutarSelect("SELECT * FROM PreLinea WHERE idPresupuesto=" & pidCabecera & " AND idPreLinea=" & dtLineasEnAlmacen.Rows(fila)("idPreLinea"), General.tipoAcceso.Escritura)
 
                         'actualizamos los valores de la tabla destino con vistas a a realizar la insercion
@@ -678,6 +682,7 @@ Public Class PresupuestoPedido
         Dim idPersonal As Integer
 
         Try
+            If pidCabNuevo = -1 Then Exit Sub
             idAnexoNuevo = NegFichas.CalcularIdMaximo(ptablaAnexoDest, General.tipoAcceso.Escritura)
             dtPersonal = New DataTable
             ' The annex records the personnel linked to the current user; a user with no
