@@ -461,7 +461,7 @@ Public Class PrilaLin
 
         Try
             cadenaContador = NegFichas.Contador(pidCfgContador, p_tablaCabDest)
-            Select Case idCfgContador
+            Select Case pidCfgContador
                 Case -1 'problema en la consulta
                     MessageBox.Show("La tabla " & tablaDestP & " no tiene ningún contador del tipo " & NegFichas.ContadorTipoDescripcion(pidCfgContador, True) & " ", "Generar contador", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     cadenaContador = "ERROR"
@@ -472,10 +472,10 @@ Public Class PrilaLin
 
             Select Case cadenaContador
                 Case "-1"
-                    MessageBox.Show("Se han agotado los números del contador " & NegFichas.ContadorDescripcion(idCfgContador) & " de la tabla " & tablaDestP & " ", "Generar contador", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show("Se han agotado los números del contador " & NegFichas.ContadorDescripcion(pidCfgContador) & " de la tabla " & tablaDestP & " ", "Generar contador", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     cadenaContador = "ERROR"
                 Case "-2" 'No tendría que llegar nunca es una salvaguarda
-                    MessageBox.Show("Ha ocurrido algún error en la generación del contador " & NegFichas.ContadorDescripcion(idCfgContador) & " de la tabla " & tablaDestP & " ", "Generar contador", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show("Ha ocurrido algún error en la generación del contador " & NegFichas.ContadorDescripcion(pidCfgContador) & " de la tabla " & tablaDestP & " ", "Generar contador", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     cadenaContador = "ERROR"
             End Select
             Return cadenaContador
@@ -483,6 +483,7 @@ Public Class PrilaLin
             cadenaContador = "ERROR"
             MessageBox.Show(ex.Message, "Contador", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
+        Return cadenaContador
 
     End Function
 
@@ -961,7 +962,7 @@ Public Class PrilaLin
 
             For cont As Integer = 0 To Me.dtFilasSeleccionadas.Rows.Count - 1
                 If Me.dtFilasSeleccionadas.Rows(cont)("idMaterial") = idMat Then
-                    If Me.dtFilasSeleccionadas.Rows(cont)("idAlmacen") <> "" Then
+                    If Me.dtFilasSeleccionadas.Rows(cont)("idAlmacen").ToString <> "" Then
                         idAlm = CInt(Me.dtFilasSeleccionadas.Rows(cont)("idAlmacen"))
                     Else
                         Dim dtAlmacenes As New DataTable
