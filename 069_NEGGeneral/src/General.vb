@@ -303,7 +303,7 @@ Public Class General
                             If Not (IsDBNull(dtEliminar.Rows(i).Item("idAlCompraLin"))) Then
                                 Dim intidAlCompraLin As Integer
                                 intidAlCompraLin = dtEliminar.Rows(i).Item("idAlCompraLin")
-                                dtLineas = Conexion.CargarDataTable("SELECT * FROM AlCompraLinNSerie WHERE idAlCompraLin=" & intidAlCompraLin)
+                                dtLineas.Merge(Conexion.CargarDataTable("SELECT * FROM AlCompraLinNSerie WHERE idAlCompraLin=" & intidAlCompraLin))
                             End If
                         Next
                     End If
@@ -315,7 +315,7 @@ Public Class General
                             If Not (IsDBNull(dtEliminar.Rows(i).Item("idAlVentaLin"))) Then
                                 Dim intidaAlVentaLin As Integer
                                 intidaAlVentaLin = dtEliminar.Rows(i).Item("idAlVentaLin")
-                                dtLineas = Conexion.CargarDataTable("SELECT * FROM AlVentaLinNSerie WHERE idAlVentaLin=" & intidaAlVentaLin)
+                                dtLineas.Merge(Conexion.CargarDataTable("SELECT * FROM AlVentaLinNSerie WHERE idAlVentaLin=" & intidaAlVentaLin))
                             End If
                         Next
                     End If
@@ -1101,13 +1101,13 @@ Public Class General
                 If BuscarUnionTablas = 0 Then
                     BuscarUnionTablas = InStr(Texto, "RIGHT")
                     If BuscarUnionTablas > 0 Then
-                        BuscarUnionTablas = BuscarUnionTablas - 6
+                        BuscarUnionTablas = BuscarUnionTablas - 5
                     End If
                 Else
                     BuscarUnionTablas = BuscarUnionTablas - 5
                 End If
             Else
-                BuscarUnionTablas = BuscarUnionTablas - 6
+                BuscarUnionTablas = BuscarUnionTablas - 5
             End If
             Return BuscarUnionTablas
         Catch ex As Exception
