@@ -235,26 +235,27 @@ Public Class General
 
             Dim I As Integer
             For I = 0 To dtd.Rows.Count - 1
+                Dim J As Integer = butonbargro.Items.Count
 
                 ' A missing icon file removes only this button and deletes its FormulariosAbiertos
                 ' row, so the window does not come back on the next load. Any other error falls to
                 ' the outer catch, which empties the whole group.
                 Try
                     butonbargro.Items.Add(dtd.Rows(I).Item("CaptionBoton").ToString)
-                    butonbargro.Items.Item(I).Key = dtd.Rows(I).Item("KeyBoton").ToString
-                    butonbargro.Items.Item(I).Tag = dtd.Rows(I).Item("idFormulariosAbiertos")
+                    butonbargro.Items.Item(J).Key = dtd.Rows(I).Item("KeyBoton").ToString
+                    butonbargro.Items.Item(J).Tag = dtd.Rows(I).Item("idFormulariosAbiertos")
 
                     If Right((My.Application.Info.DirectoryPath.ToString & dtd.Rows(I).Item("Icono")).ToString, 3) = "ico" Then
-                        butonbargro.Items.Item(I).Icon = New System.Drawing.Icon(dtd.Rows(I).Item("Icono").ToString)
+                        butonbargro.Items.Item(J).Icon = New System.Drawing.Icon(dtd.Rows(I).Item("Icono").ToString)
                     Else
-                        butonbargro.Items.Item(I).Image = System.Drawing.Image.FromFile(dtd.Rows(I).Item("Icono").ToString)
+                        butonbargro.Items.Item(J).Image = System.Drawing.Image.FromFile(dtd.Rows(I).Item("Icono").ToString)
 
                     End If
 
-                    butonbargro.Items.Item(I).TagString = dtd.Rows(I).Item("Icono").ToString
-                    butonbargro.Items.Item(I).FormatStyle.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                    butonbargro.Items.Item(J).TagString = dtd.Rows(I).Item("Icono").ToString
+                    butonbargro.Items.Item(J).FormatStyle.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                 Catch ex As System.IO.FileNotFoundException
-                    butonbargro.Items.RemoveAt(I)
+                    butonbargro.Items.RemoveAt(J)
                     'Borramos la entrada de la lista
                     Sql = "DELETE FROM FormulariosAbiertos  WHERE idFormulariosAbiertos=" & dtd.Rows(I).Item("idFormulariosAbiertos") & ""
 
@@ -402,7 +403,7 @@ Public Class General
             NavBar.Groups.Item(NombreGrupo).ItemLinks.Add(Item)
 
             If cargarFavoritos(dtItems.Rows(C).Item(0)) = True Then
-                ' This relies on cargarFavoritos having just added a group named Favoritos when it
+                ' This relies on cargarFavoritos having added a group named Favoritos when it
                 ' returned True. The same NavBarItem gets a second link, so it shows both in its
                 ' own group and in Favoritos.
                 NavBar.Groups.Item("Favoritos").ItemLinks.Add(Item)
@@ -872,7 +873,8 @@ Public Class General
     End Sub
 
     ''' <summary>
-    ''' Checks dtFavoritos for pidCfgCampo and, on a match, adds a hidden group named Favoritos for
+    ''' Checks dtFavoritos for pidCfgCampo and, on a match, adds a hidden group named Favoritos, if
+    ''' the NavBar has none yet, for
     ''' CargarItems to link into. True needs exactly one matching row; none, or two rows for the
     ''' same field, gives False, and so does an empty table. The RowFilter stays set on the
     ''' DefaultView afterwards.
@@ -885,15 +887,17 @@ Public Class General
 
                 dtFavoritos.DefaultView.RowFilter = "idCfgCampo=" & pidCfgCampo
                 If dtFavoritos.DefaultView.Count = 1 Then
-                    Dim Grupo As New DevExpress.XtraNavBar.NavBarGroup
-                    Grupo.Tag = "-1"
-                    Grupo.Name = "Favoritos"
-                    Grupo.Caption = "Favoritos"
-                    Grupo.Visible = False
-                    Grupo.TopVisibleLinkIndex = 0
+                    If NavBar.Groups.Item("Favoritos") Is Nothing Then
+                        Dim Grupo As New DevExpress.XtraNavBar.NavBarGroup
+                        Grupo.Tag = "-1"
+                        Grupo.Name = "Favoritos"
+                        Grupo.Caption = "Favoritos"
+                        Grupo.Visible = False
+                        Grupo.TopVisibleLinkIndex = 0
 
-                    NavBar.Groups.Add(Grupo)
-                    NavBar.Groups.Item(Grupo.Name).GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.SmallIconsList
+                        NavBar.Groups.Add(Grupo)
+                        NavBar.Groups.Item(Grupo.Name).GroupStyle = DevExpress.XtraNavBar.NavBarGroupStyle.SmallIconsList
+                    End If
                     favorito = True
                 End If
             End If
