@@ -118,6 +118,7 @@ Public Class General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CantidadCaja", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
 
     End Function
@@ -151,6 +152,8 @@ Public Class General
                     cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), VALE=VALE + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today & "'"
                 Case 5
                     cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), VALEDEVOLUCION=VALEDEVOLUCION + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today & "'"
+                Case Else
+                    Exit Sub
             End Select
 
             ngFicha.EjecutarSQL(cadenaSQL, tipoAcceso.SqlServer)
