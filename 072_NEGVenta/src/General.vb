@@ -157,7 +157,7 @@ Public Class General
             Else
                 ' Placeholder for an unknown payment condition. Its three values map to
                 ' descripcion, recargofinanciero and dtoprontopago.
-                DtDatos.Rows.Add("", "", "")
+                DtDatos.Rows.Add("", 0, 0)
                 Return DtDatos
             End If
 
@@ -196,8 +196,8 @@ Public Class General
         End Try
     End Sub
     ''' <summary>
-    ''' DtDatos must have no columns yet. The four values are added by position, and adding a second
-    ''' set of these column names throws.
+    ''' DtDatos is replaced with a new table first. The four values are added by position into
+    ''' these new columns.
     ''' </summary>
     Public Function CalcularDatosLinea(ByVal pCantidad As Double, ByVal pPrecio As Double, ByVal pDescPorc As Double, ByVal pIvaPorc As Double) As DataTable
         Try
@@ -219,6 +219,7 @@ Public Class General
             colTotal.DefaultValue = 1
             colTotal.Caption = "TOTAL"
 
+            DtDatos = New DataTable
             With DtDatos.Columns
                 .Add(colSubTotal)
                 .Add(colDesEur)
@@ -275,7 +276,8 @@ Public Class General
             colTotalCa.Caption = "TOTALCAB"
 
             ' Adding by name creates String columns. Rows.Add below fills them positionally in
-            ' this order, so DtDatos must start without columns.
+            ' this order, so DtDatos is replaced with a new table first.
+            DtDatos = New DataTable
             With DtDatos.Columns
                 .Add("SUBTOTAL")
                 .Add("DESEUR")
