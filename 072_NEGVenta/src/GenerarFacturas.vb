@@ -34,9 +34,9 @@ Public Class GenerarFacturas
             Next y
             Return mensaje
         Catch ex As Exception
-            ' On error the message is lost. FacturaGenerada keeps whatever was found before the
-            ' failure.
-            Return ""
+            ' On error the exception goes to the caller. FacturaGenerada keeps whatever was found
+            ' before the failure.
+            Throw
         End Try
     End Function
     ''' <summary>
