@@ -6,19 +6,18 @@ Public Class Remesa
         Dim NumRemesa As Integer
         Try
             If ComprobarSiElNumRemesaEsNoNull() Then
-                ' Uses the latest invoice by idFaVenta, not the highest numremesa: if it holds 7,
-                ' this gives 8.
-                NumRemesa = CInt(NGSQL.EjecutarSelect(" SELECT top 1 numremesa + 1  " & _
+                ' Uses the highest numremesa across all invoices: if it is 7, this gives 8.
+                NumRemesa = CInt(NGSQL.EjecutarSelect(" SELECT MAX(numremesa) + 1  " & _
                                                 " FROM faventa  " & _
-                                                " WHERE numremesa is not null  " & _
-                                                " ORDER BY idFaVenta DESC ", tipoAcceso.Normal).Rows(0)(0))
+                                                " WHERE numremesa is not null  ", tipoAcceso.Normal).Rows(0)(0))
             ElseIf Not ComprobarSiElNumRemesaEsNoNull() Then
                 NumRemesa = 1
             End If
             Return NumRemesa
         Catch ex As Exception
-            ' The caller then gets 0, as no Return follows.
+            ' The error is passed on to the caller after being shown.
             MessageBox.Show(ex.Message, "ObtenerNumRemesa", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Function
 
@@ -30,13 +29,13 @@ Public Class Remesa
                         " WHERE numremesa is not null  " & _
                         " ORDER BY idFaVenta DESC ", tipoAcceso.Normal)
 
-            ' With no recorded number no row comes back, so Rows(0) throws and the catch returns
-            ' False.
-            If Not dtNumRemesa.Rows(0)(0) Is DBNull.Value Then
+            ' With no recorded number no row comes back, so the function returns False.
+            If dtNumRemesa.Rows.Count > 0 AndAlso Not dtNumRemesa.Rows(0)(0) Is DBNull.Value Then
                 Return True
             End If
-        Catch ex As Exception
             Return False
+        Catch ex As Exception
+            Throw
         End Try
     End Function
 End Class
