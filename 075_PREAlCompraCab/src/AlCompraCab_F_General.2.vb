@@ -105,14 +105,15 @@ Partial Public Class AlCompraCab_F_General
                 text_15.SelectedValue = 0
                 text_28.Text = "0"
                 text_19.Text = "0"
+                text_23.Text = "0"
                 text_17.Text = "0"
                 ' Only the first row is used. The item indices follow the SELECT column order,
                 ' so reordering the columns changes which field gets which value.
                 If dt.Rows.Count > 0 Then
                     text_10.SelectedValue = dt.Rows.Item(0).Item(0)
                     text_28.Text = dt.Rows(0).Item(1).ToString()
-                    text_19.Text = dt.Rows(0).Item(2).ToString()
-                    text_23.Text = dt.Rows(0).Item(3).ToString()
+                    text_19.Text = dt.Rows(0).Item(3).ToString()
+                    text_23.Text = dt.Rows(0).Item(2).ToString()
                     text_9.Text = dt.Rows(0).Item(4).ToString()
                     text_15.SelectedValue = dt.Rows(0).Item(5).ToString()
                     ' TipoProveedor runs only when the supplier has payment data.
