@@ -314,12 +314,16 @@ Public Class FrmNSeries
             For i As Integer = 0 To dtGrid.Rows.Count - 1
                 Serie = dtGrid.Rows(i).Item("Número de Serie").ToString
                 idTipEstadoSerial = CInt(dtGrid.Rows(i).Item("idTipEstadoNSerie"))
+                ' A row still at -1 was typed but not validated: its serial is new, so DISPONIBLE (0).
+                If idTipEstadoSerial = -1 Then idTipEstadoSerial = 0
                 ' This is called inside the loop, after the previous row's INSERT, so each call
                 ' sees the rows already written in this pass.
                 idMatNSerie = negficha.CalcularIdMaximo("MatNSerie", NEGGeneral.General.tipoAcceso.SQLServer)
-                ' When no MatAlmacen row matches, MatAlmacen ends without returning a value and
-                ' idMatAlm becomes 0.
+                ' When no MatAlmacen row matches, MatAlmacen returns -1 and the save stops.
                 idMatAlm = MatAlmacen(idMAT, idALM)
+                If idMatAlm = -1 Then
+                    Throw New Exception("No existe la relación material-almacén para el material " & idMAT & " y el almacén " & idALM & ".")
+                End If
                 ' Mat is overwritten with the row's material name only for the message text.
                 Mat = dtGrid.Rows(i).Item("Material").ToString
 
@@ -356,6 +360,13 @@ Public Class FrmNSeries
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "guardarSeriales", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If dtGrid IsNot Nothing AndAlso dtGrid.Columns.Contains("Generado") Then
+                For Drw As Integer = dtGrid.Rows.Count - 1 To 0 Step -1
+                    If Not IsDBNull(dtGrid.Rows(Drw).Item("Generado")) AndAlso CBool(dtGrid.Rows(Drw).Item("Generado")) = True Then
+                        dtGrid.Rows.Remove(dtGrid.Rows(Drw))
+                    End If
+                Next
+            End If
         End Try
 
     End Sub
@@ -422,8 +433,10 @@ Public Class FrmNSeries
                 idMatAlmacen = CInt(dt.Rows(0).Item("idMatAlmacen"))
                 Return idMatAlmacen
             End If
+            Return -1
         Catch ex As Exception
             MessageBox.Show(ex.Message, "MatAlmacen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return -1
         End Try
 
     End Function
