@@ -118,6 +118,7 @@ Partial Public Class AlVenta_F_General
                     txtalventalin_5.Text = frmBusqueda.FilaADevolver(2).ToString()
                 End If
             End If
+            frmBusqueda.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BusquedaRadioButton", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try
