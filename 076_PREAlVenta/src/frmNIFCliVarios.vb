@@ -139,13 +139,14 @@ Public Class frmNIFCliVarios
 
         Try
             ' No type is given, so the column stores its values as strings.
-            dtPVUtilizados.Columns.Add("idPVUti")
+            If Not dtPVUtilizados.Columns.Contains("idPVUti") Then dtPVUtilizados.Columns.Add("idPVUti")
             dtAux = negficha.EjecutarSelect("SELECT * FROM AlVentalin WHERE idAlVenta=" & idAlVenta, tipoAcceso.Normal)
             If dtAux.Rows.Count > 0 Then
                 For lCont = 0 To dtAux.Rows.Count - 1
                     dtAux1 = New DataTable
-                    ' Each delivery note line points to its order line. A DBNull here fails the
-                    ' conversion to Integer, and the catch ends the whole method.
+                    ' Each delivery note line points to its order line. Lines without an order
+                    ' line are skipped.
+                    If IsDBNull(dtAux.Rows(lCont).Item("idPedVentalinea")) Then Continue For
                     idPedVentalinea = dtAux.Rows(lCont).Item("idPedVentalinea")
                     dtAux1 = negficha.EjecutarSelect("SELECT * FROM PedVentaLinea WHERE idPedVentaLinea=" & idPedVentalinea, tipoAcceso.Normal)
                     If dtAux1.Rows.Count > 0 Then
@@ -215,7 +216,7 @@ Public Class frmNIFCliVarios
         Dim idCliVariosNIFIns As Integer
         Dim dtPREInsert As DataTable
         Try
-            dtPREUtilizados.Columns.Add("idPRUti")
+            If Not dtPREUtilizados.Columns.Contains("idPRUti") Then dtPREUtilizados.Columns.Add("idPRUti")
             ' Only orders recorded by actualizarPedVenta are walked. With none, no quote is
             ' updated.
             For lCont = 0 To dtPVUtilizados.Rows.Count - 1
@@ -295,7 +296,7 @@ Public Class frmNIFCliVarios
             dtAux = negficha.EjecutarSelect("SELECT * FROM AlVentaLin WHERE idAlVenta=" & idAlVenta, tipoAcceso.Normal)
             If dtAux.Rows.Count > 0 Then
                 ' The column is added only when the delivery note has lines.
-                dtFVUtilizados.Columns.Add("idFVUti")
+                If Not dtFVUtilizados.Columns.Contains("idFVUti") Then dtFVUtilizados.Columns.Add("idFVUti")
                 For lCont = 0 To dtAux.Rows.Count - 1
                     ' Holds the delivery note line id, which is used to find invoice lines through
                     ' FaVentaLin.idAlVentaLin.
