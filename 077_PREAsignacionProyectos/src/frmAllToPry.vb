@@ -60,9 +60,9 @@ Public Class frmAllToPry
                 Dim res As Boolean = comprobarLineas()
                 If res Then
                     asociarLineas()
-                    ' The form closes even if inserts fail, because asociarLineas shows and
-                    ' handles its own errors.
-                    Close()
+                    ' The form closes only if every insert succeeded; asociarLineas shows its own
+                    ' errors and leaves text in ErrStr when it fails.
+                    If ErrStr = "" Then Close()
                 Else
                     MessageBox.Show("Se han encontrado las siguientes incidencias: " & vbCrLf & vbCrLf & ErrStr, "Operación Cancelada", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End If
@@ -109,6 +109,7 @@ Public Class frmAllToPry
         Dim dt As New DataTable
         Dim idPY As Integer
         Dim tPrev As Double
+        Dim insertados As New System.Collections.Generic.List(Of Integer)
         Try
             ' Text is converted implicitly; non-numeric input throws and lands in the Catch below.
             If txtIdPry.Text = "" Then idPY = -1 Else idPY = txtIdPry.Text
@@ -122,9 +123,14 @@ Public Class frmAllToPry
                 negficha.EjecutarSQL("INSERT INTO RLPryPre (idRlPryPre, idPryGestion, id" & TablaL & ", Cantidad) " & _
                                      "VALUES(" & idmax & ", " & idPY & ", " & idLinea & ", " & negficha.FormatoSql(CStr(tPrev)) & ") ", _
                                      NEGGeneral.General.tipoAcceso.Select_)
+                insertados.Add(idmax)
             Next
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "asociarLineas", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ErrStr = ex.Message
+            For Each idIns As Integer In insertados
+                negficha.EjecutarSQL("DELETE FROM RLPryPre WHERE idRlPryPre=" & idIns, NEGGeneral.General.tipoAcceso.Select_)
+            Next
         End Try
     End Sub
 
