@@ -21,9 +21,8 @@ Partial Public Class frmCopiaMaterial
             Dt = NGSQL.EjecutarSelect("SELECT 	Material.Descripcion,  	MatAnexo.idMtrTipo,  	MtrTipo.Tipo,  	MatAnexo.idMtrFamilia,  	MtrFamilia.Nombre,  	MatAnexo.idSubFamilia,  	SubFamilia.Nombre,  	MatAnexo.PrecioVenta,  	MatAnexo.PrecioCoste,  	MatAnexo.PrecioVentaIva,  	MatAnexo.idTipIva,  	TipIva.DesTipIva,     ISNULL(MatTalCol.idTipComposicion, 0) AS idTipComposicion, 	MatAlmacen.idAlmacen,  	Almacen.NomAlmacen, 	MatAlmacen.StockSeguridad, 	MatAlmacen.LoteMin, 	MatAlmacen.Predeterminado,  	MatAlmacen.Inventariado,  	MatAlmacen.GestionNumSerie,  	MatAlmacen.StockNegativo,  	MatAlmacen.GestionPtoPedido,  	MatAlmacen.Stock, 	MatTalCol.idTipColor,  	MatTalCol.idmtrTalla,  	ISNULL(MatTalCol.idTipTejido, 0) AS idTipTejido,     TipColor.DesTipColor,    MtrTalla.Nombre AS desTalla,     MtrTalla.idMtrGrupoTalla,    TipComposicion.Lavar30,    TipComposicion.NoLejia,     TipComposicion.NoLavarSeco,    TipComposicion.NoPlanchar,    TipComposicion.PlancharCalorSuave,    MatAnexo.EnAlmacen,    Material.Referencia FROM    TipTejido RIGHT OUTER JOIN    MatTalCol ON TipTejido.idTipTejido = MatTalCol.idTipTejido LEFT OUTER JOIN    MtrTalla ON MatTalCol.idMtrTalla = MtrTalla.idMtrTalla LEFT OUTER JOIN    TipColor ON MatTalCol.idTipColor = TipColor.idTipColor LEFT OUTER JOIN    TipComposicion ON MatTalCol.idTipComposicion = TipComposicion.idTipComposicion RIGHT OUTER JOIN    Material LEFT OUTER JOIN    MatAnexo ON Material.idMaterial = MatAnexo.idMaterial LEFT OUTER JOIN    SubFamilia ON MatAnexo.idSubFamilia = SubFamilia.idSubFamilia LEFT OUTER JOIN    MtrTipo ON MatAnexo.idMtrTipo = MtrTipo.idMtrTipo LEFT OUTER JOIN    MtrFamilia ON MatAnexo.idMtrFamilia = MtrFamilia.idMtrFamilia LEFT OUTER JOIN    TipIva ON MatAnexo.idTipIva = TipIva.idTipIva ON MatTalCol.idMaterial = Material.idMaterial LEFT OUTER JOIN    MatAlmacen ON Material.idMaterial = MatAlmacen.idMaterial LEFT OUTER JOIN    Almacen ON MatAlmacen.idAlmacen = Almacen.idAlmacen WHERE (MatAlmacen.Predeterminado Is NUll Or MATALMACEN.PREDETERMINADO = 1 OR  MatAlmacen.Predeterminado=0) And (Material.idMaterial = " & idMaterialSeleccionado & ")  ", NEGGeneralAdvGrid.Grid.tipoAcceso.UnaTabla)
             Return Dt
         Catch ex As Exception
-            ' On any error an empty table is returned, so callers cannot tell a failure from no
-            ' data.
-            Return Dt
+            ' Any error is passed on to the caller.
+            Throw
         End Try
     End Function
     Private Sub Frm_CargarCajas()
@@ -36,8 +35,8 @@ Partial Public Class frmCopiaMaterial
                     ' is idTipComposicion, 25 is idTipTejido (combos), and 17-21 and 29-34 are the
                     ' warehouse and care flags.
                     If (ctrl.tabindex <= 16 And ctrl.tabindex <> 10 And ctrl.tabindex <> 12) Or (ctrl.tabindex >= 22 And ctrl.tabindex <= 24) Or (ctrl.tabindex >= 26 And ctrl.tabindex <= 28) Or ctrl.tabindex = 35 Then
-                        ' If the material is not found, or the query fails, the table is empty and
-                        ' Rows(0) throws. The catch below reports that.
+                        ' If the material is not found, the table is empty and Rows(0) throws. A
+                        ' failed query throws too. The catch below reports that.
                         ctrl.Text = Dt_MaterialSeleccionador.Rows(0).Item(ctrl.tabindex).ToString
                     End If
                 ElseIf TypeOf ctrl Is ComboBoxEx Then
@@ -118,7 +117,7 @@ Partial Public Class frmCopiaMaterial
             dt = NGSQL.EjecutarSelect("SELECT NombreInterno FROM CfgCampo WHERE (idCfgCampoPadre = " & pidCfgCampo & ") ", NEGGeneralAdvGrid.Grid.tipoAcceso.DosTablas)
             Return dt
         Catch ex As Exception
-            Return dt
+            Throw
         End Try
     End Function
     Private Sub Material_Clonar()
