@@ -315,6 +315,7 @@ Partial Public Class frmCopiaMaterial
             AbrTalla.Text = ventana.FilaADevolver.Item(3).ToString
 
         End If
+        ventana.Dispose()
     End Sub
 
     Private Sub BtnColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnColor.Click
@@ -325,6 +326,7 @@ Partial Public Class frmCopiaMaterial
             idColor.Text = ventana.FilaADevolver.Item(0).ToString
             nomColor.Text = ventana.FilaADevolver.Item(1).ToString
         End If
+        ventana.Dispose()
 
     End Sub
 
@@ -337,6 +339,7 @@ Partial Public Class frmCopiaMaterial
             mtrtipo_des.Text = ventana.FilaADevolver.Item(1).ToString
 
         End If
+        ventana.Dispose()
     End Sub
 
     Private Sub BtnMtrFamilia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMtrFamilia.Click
@@ -355,6 +358,7 @@ Partial Public Class frmCopiaMaterial
                 mtrfamilia_des.Text = ventana.FilaADevolver.Item(2).ToString
 
             End If
+            ventana.Dispose()
         End If
     End Sub
 
@@ -372,6 +376,7 @@ Partial Public Class frmCopiaMaterial
                 subfamilia_des.Text = ventana.FilaADevolver.Item(2).ToString
 
             End If
+            ventana.Dispose()
         End If
     End Sub
 
@@ -387,6 +392,7 @@ Partial Public Class frmCopiaMaterial
             ' Choosing a warehouse also ticks it as the default one.
             Almacen_Predetermiando.Checked = True
         End If
+        ventana.Dispose()
     End Sub
 
 #End Region
