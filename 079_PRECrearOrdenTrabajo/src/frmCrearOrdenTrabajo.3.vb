@@ -306,10 +306,10 @@ Partial Public Class frmCrearOrdenTrabajo
 
         txtNuevoCliente.Text = ""
         txtNuevoRazonSoc.Text = ""
-        cmbTipoCliente.SelectedItem = 0
+        cmbTipoCliente.SelectedIndex = 0
 
         txtContacto.Text = ""
-        cmbTipContacto.SelectedItem = 0
+        cmbTipContacto.SelectedIndex = 0
 
         SplitContainer2.Panel1.Enabled = True
 
@@ -351,7 +351,7 @@ Partial Public Class frmCrearOrdenTrabajo
                 txtNuevoCliente.Text = ""
                 txtNuevoRazonSoc.Text = ""
 
-                cmbTipoCliente.SelectedItem = 0
+                cmbTipoCliente.SelectedIndex = 0
 
                 id = Me.NegFicha.CalcularIdMaximo("CLIANEXO", NEGGeneral.General.tipoAcceso.TaEscritura)
 
@@ -375,7 +375,8 @@ Partial Public Class frmCrearOrdenTrabajo
                 text_8.Text = txtContacto.Text
 
                 txtContacto.Text = ""
-                cmbTipContacto.SelectedItem = 0
+                txtObservaciones.Text = ""
+                cmbTipContacto.SelectedIndex = 0
 
             End If
 
@@ -407,7 +408,7 @@ Partial Public Class frmCrearOrdenTrabajo
         Try
 
             If validarDatos() = True Then
-                guardarOrdenTrabajo()
+                If Not guardarOrdenTrabajo() Then Exit Sub
 
                 limpiarTodasCajas()
 
@@ -440,7 +441,7 @@ Partial Public Class frmCrearOrdenTrabajo
     End Sub
 
 
-    Private Sub guardarOrdenTrabajo()
+    Private Function guardarOrdenTrabajo() As Boolean
         Dim IdMaximoOrdenTrabajo As Integer
 
         Try
@@ -456,17 +457,24 @@ Partial Public Class frmCrearOrdenTrabajo
                 ", '" & text_7.Text.Replace("'", "''") & _
                 "', '" & text_8.Text.Replace("'", "''") & _
                 "', '" & text_9.Text.Replace("'", "''") & _
-                "', -1, '" & text_11.Text.Replace("'", "''") & " ', " & CInt(text_12.Checked) & ", " & CInt(text_13.Checked) & _
+                "', " & idMaterial() & ", '" & text_11.Text.Replace("'", "''") & "', " & CInt(text_12.Checked) & ", " & CInt(text_13.Checked) & _
                 ", " & CInt(text_14.Checked) & ", " & CInt(text_15.Checked) & ", 0,0, 0,0, 0," & idTipIVA & ", 0,0, " & CInt(text_24.Text) & _
                 ",0,NULL," & CInt(text_27.Checked) & ")"
 
             Me.NegFicha.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.TaEscritura)
             guardarOrdenAnexo(IdMaximoOrdenTrabajo)
+            Return True
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "guardarOrdenTrabajo", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return False
         End Try
-    End Sub
+    End Function
+
+    Private Function idMaterial() As Integer
+        If text_10.Text = "" Then Return -1
+        Return CInt(text_10.Text)
+    End Function
 
 #End Region
 
