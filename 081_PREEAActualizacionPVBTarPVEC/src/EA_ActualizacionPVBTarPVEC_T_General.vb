@@ -8,7 +8,7 @@ Public Class EA_ActualizacionPVBTarPVEC_T_General
 
     Private Sub BtnBuscarMaterial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarMaterial.Click
         Try
-            Dim FOrm As New frmBuscar(frmBuscar.TipoCarga.SinTablas, "PBuscar_Material", "Seleccione un material", "Material")
+            Using FOrm As New frmBuscar(frmBuscar.TipoCarga.SinTablas, "PBuscar_Material", "Seleccione un material", "Material")
             FOrm.ShowDialog(Me)
 
             ' An id and a description are taken only when the search form returns a real row.
@@ -20,6 +20,7 @@ Public Class EA_ActualizacionPVBTarPVEC_T_General
                     cargarGrid()
                 End If
             End If
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarMaterial_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
