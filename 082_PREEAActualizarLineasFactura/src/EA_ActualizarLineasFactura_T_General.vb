@@ -170,6 +170,7 @@ Public Class EA_ActualizarLineasFactura_T_General
         Dim NumOficial As String
 
         Dim i As Integer = 0
+        StrError = ""
 
         ' The quantity and price steps catch their own errors, so a failure there does not stop
         ' the remaining rows.
@@ -774,7 +775,7 @@ Public Class EA_ActualizarLineasFactura_T_General
             Select Case Circuito
                 Case "VENTAS"
 
-                    dt = negficha.EjecutarSelect("SELECT * FROM AlVentaLin INNER JOIN FaVentaLin ON AlVentaLin.idAlVentaLin=FaVentaLin.idAlVentaLin WHERE FaVentaLin.idAlVentaLin=" & idFactLin, NEGGeneral.General.tipoAcceso.LecturaRemoto)
+                    dt = negficha.EjecutarSelect("SELECT * FROM AlVentaLin INNER JOIN FaVentaLin ON AlVentaLin.idAlVentaLin=FaVentaLin.idAlVentaLin WHERE FaVentaLin.idFaVentaLin=" & idFactLin, NEGGeneral.General.tipoAcceso.LecturaRemoto)
 
                     If dt.Rows.Count > 0 Then
                         idAlVent = dt.Rows(0).Item("idAlVenta")
@@ -782,7 +783,7 @@ Public Class EA_ActualizarLineasFactura_T_General
                         idAlVent = 0
                     End If
                 Case "COMPRAS"
-                    dt = negficha.EjecutarSelect("SELECT * FROM AlCompraLin INNER JOIN FaCompraLin ON AlCompraLin.idAlCompraLin=FaCompraLin.idAlCompraLin WHERE FaCompraLin.idAlCompraLin=" & idFactLin, NEGGeneral.General.tipoAcceso.LecturaRemoto)
+                    dt = negficha.EjecutarSelect("SELECT * FROM AlCompraLin INNER JOIN FaCompraLin ON AlCompraLin.idAlCompraLin=FaCompraLin.idAlCompraLin WHERE FaCompraLin.idFaCompraLin=" & idFactLin, NEGGeneral.General.tipoAcceso.LecturaRemoto)
 
                     If dt.Rows.Count > 0 Then
                         idAlVent = dt.Rows(0).Item("idAlCompraCab")
