@@ -729,7 +729,7 @@ Partial Class EA_EstadisticasVentasCompras_T_General
         Me.RBUnProvincia.Name = "RBUnProvincia"
         Me.RBUnProvincia.Size = New System.Drawing.Size(126, 17)
         Me.RBUnProvincia.TabIndex = 4
-        Me.RBUnProvincia.Text = "Seleccionar contador"
+        Me.RBUnProvincia.Text = "Seleccionar provincia"
         Me.RBUnProvincia.UseVisualStyleBackColor = True
         '
         'RBAllProvincia
@@ -741,7 +741,7 @@ Partial Class EA_EstadisticasVentasCompras_T_General
         Me.RBAllProvincia.Size = New System.Drawing.Size(127, 17)
         Me.RBAllProvincia.TabIndex = 3
         Me.RBAllProvincia.TabStop = True
-        Me.RBAllProvincia.Text = "Todos los contadores"
+        Me.RBAllProvincia.Text = "Todas las provincias"
         Me.RBAllProvincia.UseVisualStyleBackColor = True
         '
         'TxtIdProvincia
