@@ -58,7 +58,7 @@ Public Class EA_EstadisticasVentasCompras_T_General
 
     Private Sub JTab_SelectedTabChanged(ByVal sender As Object, ByVal e As Janus.Windows.UI.Tab.TabEventArgs) Handles JTab.SelectedTabChanged
         ' The Compras tab rebuilds the print menu with its own two reports. Switching back to
-        ' Ventas leaves the menu as it is until a report type is picked again.
+        ' Ventas rebuilds the menu for the report type already picked, if any.
         If e.Page.Text = "Compras" Then
             CmBtnImprimir.Items.Clear()
             Dim AddItemComi As New ToolStripMenuItem("Imprimir Informe General")
@@ -74,14 +74,23 @@ Public Class EA_EstadisticasVentasCompras_T_General
             ' Indexes come from CmBtnImprimir.Items, but the images are set through
             ' btnImprimir.ContextMenuStrip. Both must refer to the same strip for the counts to
             ' line up.
-            For i As Integer = 0 To CmBtnImprimir.Items.Count - 1
-                btnImprimir.ContextMenuStrip.Items(i).Image = New Icon(My.Application.Info.DirectoryPath & "\RECURSOS\IMG\Document.ico").ToBitmap
-            Next
+            CargarImagenesMenu()
         Else
             TabActual = "Ventas"
+            If CmbInforme.SelectedIndex <> -1 Then
+                CmbInforme_SelectedIndexChanged(CmbInforme, EventArgs.Empty)
+            End If
         End If
+        CargarImagenesMenu()
+    End Sub
+
+    Private Sub CargarImagenesMenu()
         For i As Integer = 0 To CmBtnImprimir.Items.Count - 1
-            btnImprimir.ContextMenuStrip.Items(i).Image = New Icon(My.Application.Info.DirectoryPath & "\RECURSOS\IMG\Document.ico").ToBitmap
+            Using ico As New Icon(My.Application.Info.DirectoryPath & "\RECURSOS\IMG\Document.ico")
+                Dim anterior As Image = btnImprimir.ContextMenuStrip.Items(i).Image
+                btnImprimir.ContextMenuStrip.Items(i).Image = ico.ToBitmap
+                If anterior IsNot Nothing Then anterior.Dispose()
+            End Using
         Next
     End Sub
 
@@ -394,17 +403,13 @@ Public Class EA_EstadisticasVentasCompras_T_General
                     Dim AddItemComi As New ToolStripMenuItem("Imprimir Ventas Cliente Comercial")
                     AddItemComi.Name = "IVCC"
                     CmBtnImprimir.Items.Add(AddItemComi)
-                    For i As Integer = 0 To CmBtnImprimir.Items.Count - 1
-                        btnImprimir.ContextMenuStrip.Items(i).Image = New Icon(My.Application.Info.DirectoryPath & "\RECURSOS\IMG\Document.ico").ToBitmap
-                    Next
+                    CargarImagenesMenu()
                 End If
                 If CmbInforme.SelectedIndex = 1 Then
                     Dim AddItemComi As New ToolStripMenuItem("Imprimir Ventas Tipo Cliente")
                     AddItemComi.Name = "IVTC"
                     CmBtnImprimir.Items.Add(AddItemComi)
-                    For i As Integer = 0 To CmBtnImprimir.Items.Count - 1
-                        btnImprimir.ContextMenuStrip.Items(i).Image = New Icon(My.Application.Info.DirectoryPath & "\RECURSOS\IMG\Document.ico").ToBitmap
-                    Next
+                    CargarImagenesMenu()
                 End If
                 ' Report 2 sits inside the 0–3 branch but undoes it: it hides the
                 ' comercial-contador filter shown above, shows the proveedor/cliente filter
@@ -425,17 +430,13 @@ Public Class EA_EstadisticasVentasCompras_T_General
                     Dim AddItemFV As New ToolStripMenuItem("Imprimir Ventas Cliente Fábrica")
                     AddItemFV.Name = "IVCF"
                     CmBtnImprimir.Items.Add(AddItemFV)
-                    For i As Integer = 0 To CmBtnImprimir.Items.Count - 1
-                        btnImprimir.ContextMenuStrip.Items(i).Image = New Icon(My.Application.Info.DirectoryPath & "\RECURSOS\IMG\Document.ico").ToBitmap
-                    Next
+                    CargarImagenesMenu()
                 End If
                 If CmbInforme.SelectedIndex = 3 Then
                     Dim AddItemVF As New ToolStripMenuItem("Imprimir Ventas Fábrica")
                     AddItemVF.Name = "IVF"
                     CmBtnImprimir.Items.Add(AddItemVF)
-                    For i As Integer = 0 To CmBtnImprimir.Items.Count - 1
-                        btnImprimir.ContextMenuStrip.Items(i).Image = New Icon(My.Application.Info.DirectoryPath & "\RECURSOS\IMG\Document.ico").ToBitmap
-                    Next
+                    CargarImagenesMenu()
                 End If
             ' Report 4's menu item reads "Ventas Fábrica" like report 3, but its Name IVCFP
             ' selects a different CfgInforme row.
@@ -454,9 +455,7 @@ Public Class EA_EstadisticasVentasCompras_T_General
                 Dim AddItemVCFP As New ToolStripMenuItem("Imprimir Ventas Fábrica")
                 AddItemVCFP.Name = "IVCFP"
                 CmBtnImprimir.Items.Add(AddItemVCFP)
-                For i As Integer = 0 To CmBtnImprimir.Items.Count - 1
-                    btnImprimir.ContextMenuStrip.Items(i).Image = New Icon(My.Application.Info.DirectoryPath & "\RECURSOS\IMG\Document.ico").ToBitmap
-                Next
+                CargarImagenesMenu()
             Case 5 'Ventas Material Proveedor
                 GBComercialContador.Enabled = False
                 GBComercialContador.Visible = False
@@ -472,9 +471,7 @@ Public Class EA_EstadisticasVentasCompras_T_General
                 Dim AddItemMP As New ToolStripMenuItem("Imprimir Ventas Material Proveedor")
                 AddItemMP.Name = "IVMP"
                 CmBtnImprimir.Items.Add(AddItemMP)
-                For i As Integer = 0 To CmBtnImprimir.Items.Count - 1
-                    btnImprimir.ContextMenuStrip.Items(i).Image = New Icon(My.Application.Info.DirectoryPath & "\RECURSOS\IMG\Document.ico").ToBitmap
-                Next
+                CargarImagenesMenu()
 
         End Select
         ' The dates and Buscar start disabled in the designer. They are enabled only here, so a
@@ -639,20 +636,20 @@ Public Class EA_EstadisticasVentasCompras_T_General
                 ' The procedure name is built from the form's Name. With the current designer name
                 ' this is "PEA_EA_EstadisticasVentasCompras_T_General", so renaming the form
                 ' changes which procedure is called.
-                procedimiento = "PEA_" & Me.Name & " " & Caso & ", '" & FIni & "', '" & FFin & "', " & idComercial & ", " & idContador
+                procedimiento = "PEA_" & Me.Name & " " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idComercial & ", " & idContador
             Case 1
-                procedimiento = "PEV_Tipo_Cliente " & Caso & ", '" & FIni & "', '" & FFin & "', " & idComercial & ", " & idContador
+                procedimiento = "PEV_Tipo_Cliente " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idComercial & ", " & idContador
             Case 2 ' Ventas Cliente Fabrica
-                procedimiento = "PEV_Cliente_Fabrica " & Caso & ", '" & FIni & "', '" & FFin & "', " & idProveedor & ", " & idCliente
+                procedimiento = "PEV_Cliente_Fabrica " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idProveedor & ", " & idCliente
             Case 3 'Ventas Fábrica
 
-                procedimiento = "PEV_Fabrica " & Caso & ", '" & FIni & "', '" & FFin & "', " & idComercial & ", " & idContador
+                procedimiento = "PEV_Fabrica " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idComercial & ", " & idContador
             Case 4 'Ventas Cliente Fábrica Provincia
 
-                procedimiento = "PEV_Cliente_Fabrica_Provincia " & Caso & ", '" & FIni & "', '" & FFin & "', " & idComercial_2 & ", " & idProvincia
+                procedimiento = "PEV_Cliente_Fabrica_Provincia " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idComercial_2 & ", " & idProvincia
             Case 5 'Ventas Material Proveedor
 
-                procedimiento = "PEV_Ventas_Material_Proveedor " & Caso & ", '" & FIni & "', '" & FFin & "', " & idProveedor
+                procedimiento = "PEV_Ventas_Material_Proveedor " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idProveedor
         End Select
         ' NombreProc must be set before RefrescarGrid, because the grid is refilled from it.
         NombreProc = "EXEC " & procedimiento
