@@ -202,6 +202,10 @@ Public Class EA_ImprimirTirillas_T_General
             MessageBox.Show("El informe de impresión no ha sido declarado.", "Operación Cancelada", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 
+        frmRpt.reportDocument1.Close()
+        frmRpt.reportDocument1.Dispose()
+        frmRpt.Dispose()
+
     End Sub
 
     ''' <summary>
@@ -250,7 +254,7 @@ Public Class EA_ImprimirTirillas_T_General
 
                 If IsDBNull(dt.Rows(0).Item("Hora")) = False Then
                     hora = dt.Rows(0).Item("Hora")
-                Else : hora = Now.ToShortDateString
+                Else : hora = Now.ToShortTimeString
                 End If
 
                 ' Single quotes in the text values are doubled for the SQL literal.

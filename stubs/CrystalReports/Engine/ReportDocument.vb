@@ -118,6 +118,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Using
         End Sub
 
+        ''' <summary>Releases the loaded report: its file, its data and its sub-reports.</summary>
+        Public Sub Close()
+            m_FileName = ""
+            m_Datos = New DataSet
+            m_Subreports.Todos.Clear()
+        End Sub
+
         ''' <summary>The data the report holds (first table first).</summary>
         Friend ReadOnly Property Datos() As DataSet
             Get
