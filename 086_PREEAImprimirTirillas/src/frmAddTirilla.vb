@@ -11,6 +11,7 @@ Public Class frmAddTirilla
     ''' One data-access object serves every query and the insert on this form.
     ''' </summary>
     Dim negficha As New NEGFichas.General
+    Dim TirillaGuardada As Boolean
 #End Region
 #Region "Constructor"
     Public Sub New()
@@ -275,14 +276,16 @@ Public Class frmAddTirilla
     End Sub
     ''' <summary>
     ''' Closes the form only when the user accepted the check. AñadirTMPTirillas reports its own
-    ''' errors, so the form closes either way.
+    ''' errors, and the form stays open when the row was not saved.
     ''' </summary>
     Private Sub BtnAddTirilla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddTirilla.Click
         Dim Rellenado As Boolean
         Rellenado = ComprobarCamposRellenos()
         If Rellenado Then
             AñadirTMPTirillas()
-            Me.Close()
+            If TirillaGuardada Then
+                Me.Close()
+            End If
         End If
     End Sub
     ''' <summary>
@@ -435,13 +438,15 @@ Public Class frmAddTirilla
             Else
                 idMtrFamilia = TxtIdMtrFamilia.Text
             End If
-            ' Fecha and Hora are the pickers' display text, so the stored values follow the
-            ' short-date and time formats of the current culture. Single quotes in Modelo are
-            ' doubled so that they stay inside the SQL literal.
+            ' Fecha is sent as yyyyMMdd, which the server reads the same under any date setting.
+            ' Hora is the picker's display text in the current culture's time format. Single
+            ' quotes in Modelo are doubled so that they stay inside the SQL literal.
             negficha.EjecutarSQL("INSERT INTO TMPTirillas (idTMPTirillas, idTipTejido, idTipComposicion, idMtrGrupoTalla, idMtrTalla, Modelo, idPartida, Cantidad, idMaterial, idMtrTipo, idMtrFamilia, Fecha, Hora) VALUES (" & _
                                 idTMPTirilla & ", " & idTipTejido & ", " & idTipComposicion & ", " & idMtrGrupoTalla & ", " & _
-                                    idMtrTalla & ", '" & TxtModelo.Text.Replace("'", "''") & "', " & Partida & ", " & negficha.FormatoSql(Cantidad) & ", " & idMaterial & ", " & idMtrTipo & ", " & idMtrFamilia & ", '" & DTPFecha.Text & "', '" & DTPHora.Text & "') ", NEGGeneral.General.tipoAcceso.SELECT_)
+                                    idMtrTalla & ", '" & TxtModelo.Text.Replace("'", "''") & "', " & Partida & ", " & negficha.FormatoSql(Cantidad) & ", " & idMaterial & ", " & idMtrTipo & ", " & idMtrFamilia & ", '" & DTPFecha.Value.ToString("yyyyMMdd") & "', '" & DTPHora.Text & "') ", NEGGeneral.General.tipoAcceso.SELECT_)
+            TirillaGuardada = True
         Catch ex As Exception
+            TirillaGuardada = False
             MessageBox.Show(ex.Message, "AñadirTMPTirillas", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -470,7 +475,9 @@ Public Class frmAddTirilla
         Rellenado = ComprobarCamposRellenos()
         If Rellenado Then
             AñadirTMPTirillas()
-            LimpiarCasillas()
+            If TirillaGuardada Then
+                LimpiarCasillas()
+            End If
         End If
     End Sub
     ''' <summary>
