@@ -307,6 +307,15 @@ Public Class FrmNSeries
         Catch ex As Exception
             MessageBox.Show(ex.Message, "guardarSeriales", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
+            'Vaciamos la TP de las filas ya generadas antes del error
+            If dtSerialTemp.Columns.Contains("Generado") Then
+                For y As Integer = dtSerialTemp.Rows.Count - 1 To 0 Step -1
+                    If Not IsDBNull(dtSerialTemp.Rows(y).Item("Generado")) AndAlso dtSerialTemp.Rows(y).Item("Generado") Then
+                        dtSerialTemp.Rows.Remove(dtSerialTemp.Rows(y))
+                    End If
+                Next
+            End If
+
         End Try
     End Sub
 
