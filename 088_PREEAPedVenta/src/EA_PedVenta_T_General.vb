@@ -433,12 +433,12 @@ Public Class EA_PedVenta_T_General
                                             "VALUES(" & idHisMovMatAnt & ", '" & Today.ToShortDateString & "', '" & Now.ToShortTimeString & "', 3, " & idAlVenLin & ", " & Personal() & ", 'VENTA' ) ", NEGGeneral.General.tipoAcceso.Empresa)
 
                         Dim idHisMovMatLin As Integer = negocioFichas.CalcularIdMaximo("HisMovMatLinea", NEGGeneral.General.tipoAcceso.Empresa)
-                        ' The movement line records StockAnterior as Stock minus Cant and
-                        ' StockActual as the current stock. With Stock 7 and Cant 2 that gives 5
+                        ' The movement line records StockAnterior as Stock plus Cant and
+                        ' StockActual as the current stock. With Stock 7 and Cant 2 that gives 9
                         ' and 7. Single quotes in the serial are doubled so it stays a valid SQL
                         ' literal.
                         negocioFichas.EjecutarSelect("INSERT INTO HisMovMatLinea (idHisMovMatLinea, idHisMovMat, idMaterial, idAlmacen, StockAnterior, StockActual, CantidadDesviacion, Observaciones) " & _
-                                                 "VALUES(" & idHisMovMatLin & ", " & idHisMovMatAnt & ", " & idM & ", " & idA & ", " & Stock - Cant & ", " & Stock & ", " & Cant & ", '" & Replace(NSerie, "'", "''") & "' ) ", NEGGeneral.General.tipoAcceso.Empresa)
+                                                 "VALUES(" & idHisMovMatLin & ", " & idHisMovMatAnt & ", " & idM & ", " & idA & ", " & (Stock + Cant) & ", " & Stock & ", " & Cant & ", '" & Replace(NSerie, "'", "''") & "' ) ", NEGGeneral.General.tipoAcceso.Empresa)
                     End If
                 End If
             End If
@@ -489,7 +489,7 @@ Public Class EA_PedVenta_T_General
                         gestionaStock = CType(dtMat.Rows(0).Item("GestionStock"), Boolean)
                         ' Every row is checked before returning, so the message lists all
                         ' offending lines, each with its NumOficial and DesLinea.
-                        If gestionaStock AndAlso dtFilasSeleccionadas.Rows(i).Item("idAlmacen") = "" Then
+                        If gestionaStock AndAlso dtFilasSeleccionadas.Rows(i).Item("idAlmacen").ToString = "" Then
                             blnControlAlm = False
                             strErrAlm = strErrAlm & "NumOficial: " & dtFilasSeleccionadas.Rows(i).Item("NumOficial").ToString & " - " & dtFilasSeleccionadas.Rows(i).Item("DesLinea").ToString & vbNewLine
                         End If
