@@ -9,7 +9,7 @@ Public Class EA_Tarifas_T_General
             Dim Caso As String = "TARIFA"
             ' The tariff list comes from the same procedure as the grid, called with id 0 and the
             ' case "TARIFA".
-            Dim fBuscar As New frmBuscar(frmBuscar.TipoCarga.BusquedaAG, "PEA_EA_Tarifas_T_General 0, " + Caso, Caso, "Tarifa")
+            Using fBuscar As New frmBuscar(frmBuscar.TipoCarga.BusquedaAG, "PEA_EA_Tarifas_T_General 0, " + Caso, Caso, "Tarifa")
             fBuscar.ShowDialog(Me)
             ' Both checks cover the case where no row came back from the search. Then the tariff
             ' text boxes, grid and menu all stay as they were.
@@ -31,6 +31,7 @@ Public Class EA_Tarifas_T_General
                     cargarAcciones(Caso)
                 End If
             End If
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarTarifa_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try
@@ -234,7 +235,7 @@ Public Class EA_Tarifas_T_General
     ''' <summary>
     ''' Every branch removes the selected TarPryGestion link. The client's TarClientes row is
     ''' removed as well only when the project exists, has a client, and no other TarPryGestion link
-    ''' points to a project of that same client.
+    ''' of this tariff points to a project of that same client.
     ''' </summary>
     Private Sub eliminarObrasPry(ByVal dtFilasSeleccionadas As DataTable)
         Try
@@ -253,7 +254,8 @@ Public Class EA_Tarifas_T_General
                             ''mirar si hay alguna obra del mismo cliente dentro de la tarifa
                             tbl2 = negficha.EjecutarSelect("SELECT TarPryGestion.idPryGestion FROM " _
                             & "TarPryGestion INNER JOIN PryGestion ON TarPryGestion.idPryGestion=PryGestion.idPryGestion WHERE " _
-                            & "TarPryGestion.idPryGestion<>" & idPryGestion & " AND PryGestion.idCliente=" & idCliente, NEGGeneral.General.tipoAcceso.Supervisor)
+                            & "TarPryGestion.idPryGestion<>" & idPryGestion & " AND PryGestion.idCliente=" & idCliente _
+                            & " AND TarPryGestion.idTarifa=" & CInt(TxtTarifa_0.Text), NEGGeneral.General.tipoAcceso.Supervisor)
                             ' Another project of the same client is still linked, so the client
                             ' stays and only this link goes.
                             If tbl2.Rows.Count > 0 Then
@@ -263,7 +265,7 @@ Public Class EA_Tarifas_T_General
                                 ''borrar la obra/proyecto de la tarifa si no hay mas del mismo cliente
                                 negficha.EjecutarSQL("DELETE FROM TarPryGestion WHERE idTarPryGestion=" & CInt(dtFilasSeleccionadas.Rows(index)("idTarPryGestion")), NEGGeneral.General.tipoAcceso.Supervisor)
                                 ''borrar el cliente de la tarifa
-                                negficha.EjecutarSQL("DELETE FROM TarClientes WHERE idCliente=" & idCliente, NEGGeneral.General.tipoAcceso.Supervisor)
+                                negficha.EjecutarSQL("DELETE FROM TarClientes WHERE idCliente=" & idCliente & " AND idTarifa=" & CInt(TxtTarifa_0.Text), NEGGeneral.General.tipoAcceso.Supervisor)
                             End If
                         Else
                             ' The project has no client, so there is no client row to remove.
