@@ -305,7 +305,7 @@ Public Class frmCalcularMateriales
             Resul = negficha.CalcularIdMaximo("TarLineas", NEGGeneral.General.tipoAcceso.SqlServer)
 
             ' Single quotes in descripcion are doubled so the text stays inside its SQL literal.
-            negficha.EjecutarSQL("INSERT INTO TarLineas (idTarLineas, idTarifa, idMaterial, descripcion, Precio, Descuento, idCntFacturable, DescGenerico, DescProveedor, DescVenta, idProveedor, Opcion, PrecioOpcion, IncrementoOpcion, Fecha, DescuentoProveedor, idPryGestion) VALUES ( " & Resul & ",  " & idTarifa & ",  " & idMaterial & ", '" & Replace(descripcion, "'", "''") & "',  " & negficha.FormatoSql(PrecioF) & ",  " & negficha.FormatoSql(Dto) & ",  -1, 0, 0, 0, -1, 'RBTNVENTA',  " & negficha.FormatoSql(PrecioV) & ",  " & negficha.FormatoSql(Incremento) & ", '" & Today.Date & "', 0, NULL)", NEGGeneral.General.tipoAcceso.SqlServer)
+            negficha.EjecutarSQL("INSERT INTO TarLineas (idTarLineas, idTarifa, idMaterial, descripcion, Precio, Descuento, idCntFacturable, DescGenerico, DescProveedor, DescVenta, idProveedor, Opcion, PrecioOpcion, IncrementoOpcion, Fecha, DescuentoProveedor, idPryGestion) VALUES ( " & Resul & ",  " & idTarifa & ",  " & idMaterial & ", '" & Replace(descripcion, "'", "''") & "',  " & negficha.FormatoSql(PrecioF) & ",  " & negficha.FormatoSql(Dto) & ",  -1, 0, 0, 0, -1, 'RBTNVENTA',  " & negficha.FormatoSql(PrecioV) & ",  " & negficha.FormatoSql(Incremento) & ", '" & Today.Date.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', 0, NULL)", NEGGeneral.General.tipoAcceso.SqlServer)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "frmCalcularMateriales - InsertarNuevoMaterial", MessageBoxButtons.OK, MessageBoxIcon.Information)
