@@ -90,6 +90,7 @@ Public Class frmMateriales
 
                     Dim FormCalcularMateriales As New frmCalcularMateriales(idTarifa, SeleccionadosDT, "NUEVO")
                     FormCalcularMateriales.ShowDialog()
+                    FormCalcularMateriales.Dispose()
 
                     ' The count is the number of ticked rows. It is shown once the pricing form
                     ' closes, whatever that form returned.
