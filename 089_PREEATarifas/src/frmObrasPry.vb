@@ -75,6 +75,8 @@ Public Class frmObrasPry
 
     Private Sub TbtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbtnAceptar.Click
         Try
+            GV.CloseEditor()
+            GV.UpdateCurrentRow()
             ComprobarSeleccionados()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "frmObrasPry - TbtnAceptar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -118,6 +120,7 @@ Public Class frmObrasPry
                             ' skipped and the form stays open.
                             negficha.EjecutarSQL("INSERT INTO TarPryGestion (idTarPryGestion, idTarifa, idPryGestion) VALUES(" & idtarpry & ", " & idTarifa & ", " & pry & ") ", NEGGeneral.General.tipoAcceso.FrameWork)
                             cont = cont + 1
+                            dt.Rows(i).Item("Seleccion") = False
                             ' The client is added after the project link. When several ticked
                             ' projects share a client, the check inside finds the first insert, so
                             ' the client is added only once.
