@@ -409,7 +409,7 @@ Public Class PREEnviarEmail
                 file = file.Replace("*", "_")
 
                 Dim Attachment As String
-                Attachment = My.Application.Info.DirectoryPath.ToString & "\RECURSOS\PDF\" & file & "-" & RazonSocial & ".pdf"
+                Attachment = My.Application.Info.DirectoryPath.ToString & "\RECURSOS\PDF\" & file & "-" & String.Join("_", CStr(RazonSocial).Split("\/:*?""<>|".ToCharArray())) & ".pdf"
 
                 ' The RECURSOS\PDF folder must already exist, because nothing here creates it.
                 oForm.reportDocument1.ExportToDisk(ExportFormatType.PortableDocFormat, Attachment)
@@ -491,6 +491,9 @@ Public Class PREEnviarEmail
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InformeEmail_Normal", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            oForm.reportDocument1.Close()
+            oForm.Dispose()
         End Try
     End Sub
     Private Sub InformeEmail_FVencimientoObs(ByVal Destinatario As String, ByVal Asunto As String, ByVal NumOficial As String, ByVal RazonSocial As String, ByVal UbicacionPedido As String)
@@ -546,7 +549,7 @@ Public Class PREEnviarEmail
                 file = file.Replace("*", "_")
 
                 Dim Attachment As String
-                Attachment = My.Application.Info.DirectoryPath.ToString & "\RECURSOS\PDF\" & file & "-" & RazonSocial & ".pdf"
+                Attachment = My.Application.Info.DirectoryPath.ToString & "\RECURSOS\PDF\" & file & "-" & String.Join("_", RazonSocial.Split("\/:*?""<>|".ToCharArray())) & ".pdf"
 
                 oForm.reportDocument1.ExportToDisk(ExportFormatType.PortableDocFormat, Attachment)
 
@@ -617,6 +620,9 @@ Public Class PREEnviarEmail
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InformeEmail_FVencimientoObs", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            oForm.reportDocument1.Close()
+            oForm.Dispose()
         End Try
 
     End Sub
@@ -699,7 +705,7 @@ Public Class PREEnviarEmail
                 file = file.Replace("*", "_")
 
                 Dim Attachment As String
-                Attachment = My.Application.Info.DirectoryPath.ToString & "\RECURSOS\PDF\" & file & "-" & RazonSocial & ".pdf"
+                Attachment = My.Application.Info.DirectoryPath.ToString & "\RECURSOS\PDF\" & file & "-" & String.Join("_", RazonSocial.Split("\/:*?""<>|".ToCharArray())) & ".pdf"
 
                 oForm.reportDocument1.ExportToDisk(ExportFormatType.PortableDocFormat, Attachment)
 
@@ -770,6 +776,9 @@ Public Class PREEnviarEmail
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InformeEmail_Obs", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            oForm.reportDocument1.Close()
+            oForm.Dispose()
         End Try
 
 
@@ -811,9 +820,9 @@ Public Class PREEnviarEmail
                     For i = 0 To dt.Rows.Count - 1
                         Texto &= dt.Rows(i).Item(0).ToString & vbCrLf
                     Next
-                Else
-                    ' With no linked delivery notes the result is just ".", even when the invoice
-                    ' has its own observation.
+                ElseIf Texto = "" Then
+                    ' With no linked delivery notes and no observation of its own, the result is
+                    ' just ".".
                     Texto = "."
                 End If
 
