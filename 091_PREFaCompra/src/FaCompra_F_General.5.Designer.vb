@@ -637,7 +637,7 @@ Partial Class FaCompra_F_General
         Me.text_24.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.text_24.CbEsRequerido = False
         Me.text_24.CbFormat = CLPTextBox.tbFormats.Ninguno
-        Me.text_24.CbTipoTexto = CLPTextBox.TipTexto.Entero
+        Me.text_24.CbTipoTexto = CLPTextBox.TipTexto.Texto
         Me.text_24.CbUserValues = Nothing
         Me.text_24.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_24.ForeColor = System.Drawing.Color.Black
