@@ -35,7 +35,7 @@ Public Class FaCompra_T_General
         Dim dsDatos As New DataTable
         Dim dtiTable As New DataTable
         Dim filtro As String
-        ' A new report window is created on every click, even when nothing ends up printed.
+        ' A new report window is created on every click; the Finally below disposes it when it is not shown.
         Dim crReport As New PREFormTablaAdvGrid.frmReport("cob")
 
         'Informes individuales 
@@ -99,6 +99,8 @@ Public Class FaCompra_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CmBtnImprimir_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            If Not crReport.Visible Then crReport.Dispose()
         End Try
     End Sub
 
@@ -162,9 +164,9 @@ Public Class FaCompra_T_General
                 For i = 0 To dt.Rows.Count - 1
                     TextoObserva = TextoObserva & dt.Rows(i).Item(0).ToString & vbCrLf
                 Next
-            Else
-                ' With no delivery-note rows this replaces any invoice observations already
-                ' collected, so the report gets just ".".
+            ElseIf TextoObserva = "" Then
+                ' With no delivery-note rows and no invoice observations, the report gets
+                ' just ".".
                 TextoObserva = "."
             End If
 
