@@ -80,7 +80,7 @@ Partial Class frmCalibre
         Me.txtDesMtrGrupoTalla.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtDesMtrGrupoTalla.ForeColor = System.Drawing.Color.Black
         Me.txtDesMtrGrupoTalla.ForeColorDisabled = System.Drawing.Color.Red
-        Me.txtDesMtrGrupoTalla.Location = New System.Drawing.Point(159, 30)
+        Me.txtDesMtrGrupoTalla.Location = New System.Drawing.Point(186, 30)
         Me.txtDesMtrGrupoTalla.Name = "txtDesMtrGrupoTalla"
         Me.txtDesMtrGrupoTalla.Size = New System.Drawing.Size(187, 20)
         Me.txtDesMtrGrupoTalla.TabIndex = 4324334
