@@ -94,7 +94,7 @@ Public Class frmCalibre
 
     ''' <summary>
     ''' Saves the focused row as soon as the grid accepts it. A row whose idMtrTalla already exists
-    ''' is updated; any other row is inserted. Errors are only shown in a message box.
+    ''' is updated; any other row is inserted. Errors are shown in a message box and the row stays invalid.
     ''' </summary>
     Private Sub GV_ValidateRow(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles GV.ValidateRow
         'aqui se valida el metodo de agragar
@@ -120,6 +120,7 @@ Public Class frmCalibre
 
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "GV_ValidateRow", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            e.Valid = False
         End Try
     End Sub
 End Class
