@@ -121,7 +121,7 @@ Public Class frmNIFCliVarios
     Private Sub actualizarAlVenta()
         Try
             Dim dt As New DataTable
-            dtAVUtilizados.Columns.Add("idAVUti")
+            If Not dtAVUtilizados.Columns.Contains("idAVUti") Then dtAVUtilizados.Columns.Add("idAVUti")
             dt = negficha.EjecutarSelect("SELECT * FROM FaVentaLin WHERE idFaVenta=" & idFaVenta, NEGGeneral.General.tipoAcceso.databasePROYECTOS)
             If dt.Rows.Count > 0 Then
                 Dim i As Integer
@@ -193,7 +193,7 @@ Public Class frmNIFCliVarios
 
     Private Sub actualizarPedVenta()
         Try
-            dtPVUtilizados.Columns.Add("idPVUti")
+            If Not dtPVUtilizados.Columns.Contains("idPVUti") Then dtPVUtilizados.Columns.Add("idPVUti")
 
             Dim idAlVenta As Integer
             Dim dt As DataTable
@@ -271,7 +271,7 @@ Public Class frmNIFCliVarios
 
     Private Sub actualizarPresupuesto()
         Try
-            dtPREUtilizados.Columns.Add("idPreUti")
+            If Not dtPREUtilizados.Columns.Contains("idPreUti") Then dtPREUtilizados.Columns.Add("idPreUti")
 
             Dim idPedVenta As Integer
             Dim dt As DataTable
