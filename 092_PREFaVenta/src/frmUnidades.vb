@@ -242,7 +242,7 @@ Public Class frmUnidades
             Else
                 If MessageBox.Show("La cantidad de la unidad de venta ha variado. ¿Desea que este nuevo valor se refleje en la linea? " & vbCrLf & " · Sí, remplazara la cantidad en la linea recalculando el total." & vbCrLf & " · No, conservará el valor inicial de la cantidad", ":: Cantidad de Venta Modificada ::", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
                     addCantidadNueva()
-                    TBtnAceptar.DialogResult = System.Windows.Forms.DialogResult.OK
+                    Me.DialogResult = System.Windows.Forms.DialogResult.OK
                     Me.Close()
                 Else
                     Me.Close()
