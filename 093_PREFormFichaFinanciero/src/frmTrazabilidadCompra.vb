@@ -157,6 +157,7 @@ Public Class frmTrazabilidadCompra
                             For index2 As Integer = 0 To dtPresuTmp.Rows.Count - 1
                                 Dim numPC As String = dtPresuTmp.Rows(index2)!NumOficial
                                 Dim fechaPC As String = dtPresuTmp.Rows(index2)!Fecha
+                                indice = dtPresuTmp.Rows(index2)!idPresupuesto
 
                                 'si no existe el presupuesto insertamos el nodo
                                 If dtPL.Rows.Count > 0 Then
@@ -241,6 +242,7 @@ Public Class frmTrazabilidadCompra
                                 For index3 As Integer = 0 To dtAV.Rows.Count - 1
                                     If idLinea = dtAV.Rows(index3)!idAV Then
                                         existeRelacion = True
+                                        tablaContador = "Nodo" & dtAV.Rows(index3)!Nodo
                                     End If
                                 Next
                                 If existeRelacion = False Then
@@ -373,6 +375,7 @@ Public Class frmTrazabilidadCompra
                                 For index3 As Integer = 0 To dtPL.Rows.Count - 1
                                     If idLinea = dtPL.Rows(index3)!idPV Then
                                         existeRelacion = True
+                                        tablaContador = "Nodo" & dtPL.Rows(index3)!Nodo
                                     End If
                                 Next
                                 If existeRelacion = False Then
@@ -448,6 +451,7 @@ Public Class frmTrazabilidadCompra
                                         For index4 As Integer = 0 To dtAV.Rows.Count - 1
                                             If idTablaTmp2 = dtAV.Rows(index4)!idAV Then
                                                 existeRelacion = True
+                                                tablaActual = "Nodo" & dtAV.Rows(index4)!Nodo
                                             End If
                                         Next
                                         If existeRelacion = False Then
@@ -498,10 +502,10 @@ Public Class frmTrazabilidadCompra
                                                 Next
                                                 If existeRelacion = False Then
                                                     contNodos += 1
-                                                    ' The parent path runs through the nodes named by
-                                                    ' tablaContador and tablaActual, which are the sales
-                                                    ' order and delivery note keys last assigned.
-                                                    Trazaview.Nodes("PreBase").Nodes(tablaContador).Nodes(tablaActual).Nodes.Add("Nodo" & contNodos, "[FV" & contNodos & "] " & numPC3 & " - Fecha: " & fechaPC3)
+                                                    ' The parent is the node whose key is in tablaActual,
+                                                    ' the delivery note key set for this line, searched
+                                                    ' through the whole tree.
+                                                    Trazaview.Nodes("PreBase").Nodes.Find(tablaActual, True)(0).Nodes.Add("Nodo" & contNodos, "[FV" & contNodos & "] " & numPC3 & " - Fecha: " & fechaPC3)
                                                     ' Only the invoice id is stored. The Nodo column
                                                     ' stays empty because invoice nodes never get
                                                     ' children.
@@ -509,7 +513,7 @@ Public Class frmTrazabilidadCompra
                                                 End If
                                             Else
                                                 contNodos += 1
-                                                Trazaview.Nodes("PreBase").Nodes(tablaContador).Nodes(tablaActual).Nodes.Add("Nodo" & contNodos, "[FV" & contNodos & "] " & numPC3 & " - Fecha: " & fechaPC3)
+                                                Trazaview.Nodes("PreBase").Nodes.Find(tablaActual, True)(0).Nodes.Add("Nodo" & contNodos, "[FV" & contNodos & "] " & numPC3 & " - Fecha: " & fechaPC3)
                                                 dtFV.Rows.Add(idTablaTmp)
                                             End If
                                         Next
