@@ -83,7 +83,7 @@ Partial Public Class frmGenerarMaterial
 
             NGGrid.CargarAdvGrid(GCColor, GVColor, cadenaSQl, tipoConsulta.SQL, tipoAcceso.Informacion, -1, -1)
 
-            Me.GVColor.Columns(2).Visible = False
+            Me.GVColor.Columns(1).Visible = False
             Me.GVColor.BestFitColumns()
 
         Catch ex As Exception
