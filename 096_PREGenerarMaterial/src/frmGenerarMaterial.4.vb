@@ -10,6 +10,7 @@ Partial Public Class frmGenerarMaterial
         Dim nomTalla As String
         Dim nomColor As String
         Dim i As Integer = 0
+        Dim idsMaterial As New System.Collections.Generic.List(Of Integer)
         ' Runs once, before any item is written.
         crearObjetoMaterial()
 
@@ -54,9 +55,10 @@ Partial Public Class frmGenerarMaterial
             ' sizes only one item per size, and with colours only one item per colour. With both
             ' there is one item per size and colour pair.
             If Talla = False And Color = False Then
-                ' The id comes from the central database before any insert. The same id is then
-                ' written to every selected branch.
-                idMaterial = NegFichas.CalcularIdMaximo("Material", tipoAcceso.Remoto)
+                ' The id comes from the central database and the selected branch databases before
+                ' any insert. The same id is then written to every selected branch.
+                idMaterial = CalcularIdMaterialSedes()
+                idsMaterial.Add(idMaterial)
                 nomMaterial = Me.text_2.Text + " " + Me.txtModelo.Text
 
                 CrearMateriales(idMaterial, nomMaterial)
@@ -78,15 +80,16 @@ Partial Public Class frmGenerarMaterial
                 CrearMatTalCol(idMaterial)
                 CrearMatAlmacen(idMaterial)
 
-                ' i counts loop passes. CrearMateriales and CrearMatAnexo catch and show their own
-                ' errors, so an item whose inserts failed there is still counted.
+                ' i counts loop passes. CrearMateriales and CrearMatAnexo show their own errors and
+                ' pass them on, so an item whose inserts failed there ends the run uncounted.
                 i = i + 1
             ElseIf Talla = True And Color = False Then
                 For indT As Integer = 0 To dtsTallas.Rows.Count - 1
                     If dtsTallas.Rows(indT).Item("Seleccion") Then
                         idTipTalla = dtsTallas.Rows(indT).Item("idMtrTalla")
                         nomTalla = dtsTallas.Rows(indT).Item("Abreviatura").ToString
-                        idMaterial = NegFichas.CalcularIdMaximo("Material", tipoAcceso.Remoto)
+                        idMaterial = CalcularIdMaterialSedes()
+                        idsMaterial.Add(idMaterial)
                         ' For example, "Camisa Polo T. M". The colour-only branch gives "Camisa
                         ' Polo Rojo".
                         nomMaterial = Me.text_2.Text + " " + Me.txtModelo.Text + " T. " + nomTalla
@@ -117,7 +120,8 @@ Partial Public Class frmGenerarMaterial
                     If dtsColores.Rows(indC).Item("Seleccion") Then
                         idTipColor = dtsColores.Rows(indC).Item("idTipColor")
                         nomColor = dtsColores.Rows(indC).Item("Color/Tono").ToString
-                        idMaterial = NegFichas.CalcularIdMaximo("Material", tipoAcceso.Remoto)
+                        idMaterial = CalcularIdMaterialSedes()
+                        idsMaterial.Add(idMaterial)
 
                         nomMaterial = Me.text_2.Text + " " + Me.txtModelo.Text + " " + nomColor
 
@@ -155,7 +159,8 @@ Partial Public Class frmGenerarMaterial
                                 idTipColor = dtsColores.Rows(indC).Item("idTipColor")
                                 nomColor = dtsColores.Rows(indC).Item("Color/Tono").ToString
 
-                                idMaterial = NegFichas.CalcularIdMaximo("Material", tipoAcceso.Remoto)
+                                idMaterial = CalcularIdMaterialSedes()
+                                idsMaterial.Add(idMaterial)
                                 ' For example, text_2 "Camisa" and model "Polo" with colour "Rojo"
                                 ' and size "M" give "Camisa Polo Rojo T. M".
                                 nomMaterial = Me.text_2.Text + " " + Me.txtModelo.Text + " " + nomColor + " " + "T. " + nomTalla
@@ -207,25 +212,27 @@ Partial Public Class frmGenerarMaterial
 
                 ' The same central-or-branch choice as in CrearMateriales. The RlMatPro id is
                 ' calculated on the database that receives the insert.
-                If dtsBBDD.Rows(0).Item("BBDDLocal") Then
-                    idsedeprovee = NegFichas.CalcularIdMaximo("RlMatPro", tipoAcceso.Remoto)
-                ElseIf Not CBool(dtsBBDD.Rows(0).Item("BBDDLocal")) Then
-                    idsedeprovee = NGRemoto.CalcularIdMaximo("RlMatPro", tipoAcceso.Remoto)
-                End If
+                For Each idMat As Integer In idsMaterial
+                    If dtsBBDD.Rows(0).Item("BBDDLocal") Then
+                        idsedeprovee = NegFichas.CalcularIdMaximo("RlMatPro", tipoAcceso.Remoto)
+                    ElseIf Not CBool(dtsBBDD.Rows(0).Item("BBDDLocal")) Then
+                        idsedeprovee = NGRemoto.CalcularIdMaximo("RlMatPro", tipoAcceso.Remoto)
+                    End If
 
-                ' After the loops, idMaterial holds the id of the last item generated, so only
-                ' that item is linked to the supplier. A non-numeric supplier makes CInt raise an
-                ' error. The outer Catch shows it, and the count message is not shown.
-                strSQL = "INSERT INTO RlMatPro (idRlMatPro, idMaterial, idProveedor) " & _
-                         "VALUES(" & idsedeprovee & ", " & idMaterial & ", " _
-                         & CInt(TxtProveedor_0.Text) & ") "
+                    ' Each item generated in the loops above is linked to the supplier. A
+                    ' non-numeric supplier makes CInt raise an error. The outer Catch shows it,
+                    ' and the count message is not shown.
+                    strSQL = "INSERT INTO RlMatPro (idRlMatPro, idMaterial, idProveedor) " & _
+                             "VALUES(" & idsedeprovee & ", " & idMat & ", " _
+                             & CInt(TxtProveedor_0.Text) & ") "
 
-                If dtsBBDD.Rows(0).Item("BBDDLocal") Then
-                    NegFichas.EjecutarSQL(strSQL, tipoAcceso.Remoto)
-                ElseIf Not CBool(dtsBBDD.Rows(0).Item("BBDDLocal")) Then
-                    NGRemoto.EjecutarSQL(strSQL, tipoAcceso.Remoto)
+                    If dtsBBDD.Rows(0).Item("BBDDLocal") Then
+                        NegFichas.EjecutarSQL(strSQL, tipoAcceso.Remoto)
+                    ElseIf Not CBool(dtsBBDD.Rows(0).Item("BBDDLocal")) Then
+                        NGRemoto.EjecutarSQL(strSQL, tipoAcceso.Remoto)
 
-                End If
+                    End If
+                Next
             End If
 
 
@@ -323,6 +330,7 @@ Partial Public Class frmGenerarMaterial
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CrearMateriales", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 
@@ -352,6 +360,7 @@ Partial Public Class frmGenerarMaterial
                 Else
                     Zona123 = dtsultimocod.Rows(0).Item(0)
                 End If
+            Else
                 Zona123 = "000000"
             End If
             ' Takes the four digits just before the check digit from existing codes that start
@@ -442,6 +451,23 @@ Partial Public Class frmGenerarMaterial
         NGRemoto = New NEGFichas.Remoto(ip, bbddDat, bbddSeg)
 
         Return NGRemoto
+    End Function
+
+    ' Next Material id that is free in the central database and in every selected branch server.
+    Private Function CalcularIdMaterialSedes() As Integer
+        Dim dtsSedes As DataTable = GCSedes.DataSource
+        Dim idNuevo As Integer = NegFichas.CalcularIdMaximo("Material", tipoAcceso.Remoto)
+        For inds As Integer = 0 To dtsSedes.Rows.Count - 1
+            If dtsSedes.Rows(inds).Item("Seleccion") Then
+                Dim idsede As Integer = dtsSedes.Rows(inds).Item("idSede")
+                Dim dtsBBDD As DataTable = NegFichas.EjecutarSelect("SELECT BBDDLocal FROM EmpSede WHERE idempsede=" & idsede, tipoAcceso.Remoto)
+                If dtsBBDD.Rows.Count > 0 AndAlso Not CBool(dtsBBDD.Rows(0).Item("BBDDLocal")) Then
+                    Dim NGSede As NEGFichas.Remoto = DondeBBDD(idsede)
+                    idNuevo = Math.Max(idNuevo, CInt(NGSede.CalcularIdMaximo("Material", tipoAcceso.Remoto)))
+                End If
+            End If
+        Next
+        Return idNuevo
     End Function
 
     ''' <summary>
@@ -538,6 +564,7 @@ Partial Public Class frmGenerarMaterial
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CrearMatAnexo", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 
