@@ -292,7 +292,7 @@ Partial Public Class frmGenerarMaterial
                             ")  VALUES( " & _
                             " " & idRLMatUdMedida & "," & _
                             idMaterial & "," & _
-                            "  " & cmbUdCompra.SelectedIndex & ",1," & _
+                            "  " & cmbUdCompra.SelectedItem(0) & ",1," & _
                             "  0, 0" & _
                             ")"
 
@@ -358,7 +358,7 @@ Partial Public Class frmGenerarMaterial
                             ")  VALUES( " & _
                             " " & idRLMatUdMedida & "," & _
                             idMaterial & "," & _
-                            "  " & cmbUdInterna.SelectedIndex & ",0," & _
+                            "  " & cmbUdInterna.SelectedItem(0) & ",0," & _
                             "  1, 0" & _
                             ")"
 
