@@ -59,7 +59,7 @@ Partial Public Class frmGenerarMaterial
                     " idTipUnidadMedida, Compra, " & _
                     " Interna, Venta)  VALUES(  " & _
                     idRLMatUdMedida & "," & idMaterial & ", " & _
-                    " " & cmbUdVenta.SelectedIndex & ",0, " & _
+                    " " & cmbUdVenta.SelectedValue & ",0, " & _
                     " 0, 1)"
 
                     If DatosSede.Rows(0).Item("BBDDLocal") = True Then
@@ -219,7 +219,7 @@ Partial Public Class frmGenerarMaterial
     ''' Returns True only when at least one site is selected and a name is given. With
     ''' chkmatanexo_23 checked and no company EAN, the user must also confirm. It also fills the
     ''' form-level fields used for the new material. On an exception the message is shown and the
-    ''' result is whatever had been assigned so far, False if nothing was.
+    ''' result is False.
     ''' </summary>
     Private Function Validar() As Boolean
         Try
@@ -333,6 +333,7 @@ Partial Public Class frmGenerarMaterial
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Validar", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return False
         End Try
 
     End Function
@@ -476,7 +477,16 @@ Partial Public Class frmGenerarMaterial
                 ' Country prefix, six company digits and four article digits: "84" & "123456" &
                 ' "0013" gives "841234560013", 12 characters.
                 CodigoBarras = Pais & RestantesEAN & CodigoArticulo
-                Dim digit As String = ""
+                Dim suma As Integer = 0
+                For k As Integer = 0 To CodigoBarras.Length - 1
+                    Dim d As Integer = CInt(CodigoBarras.Substring(CodigoBarras.Length - 1 - k, 1))
+                    If k Mod 2 = 0 Then
+                        suma = suma + d * 3
+                    Else
+                        suma = suma + d
+                    End If
+                Next
+                Dim digit As String = ((10 - (suma Mod 10)) Mod 10).ToString
 
                 Dim CodigoBarra As String = CodigoBarras & digit
                 ' The result goes into text_2, replacing whatever was typed there.
