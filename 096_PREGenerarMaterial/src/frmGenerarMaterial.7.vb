@@ -57,13 +57,14 @@ Partial Public Class frmGenerarMaterial
         Try
             ' The search loads at once from this stored procedure call and returns the chosen row,
             ' read below as column 0 code and column 1 name.
-            Dim frmb As New frmBuscar(frmBuscar.TipoCarga.Automaticamente, "PBuscar_Proveedor 0,' '", "Seleccione un proveedor", "Proveedor")
+            Using frmb As New frmBuscar(frmBuscar.TipoCarga.Automaticamente, "PBuscar_Proveedor 0,' '", "Seleccione un proveedor", "Proveedor")
             frmb.ShowDialog(Me)
             ' With no row back, both supplier boxes keep their previous values.
             If Not IsNothing(frmb.FilaADevolver) Then
                 TxtProveedor_0.Text = frmb.FilaADevolver.Item(0).ToString
                 TxtProveedor_1.Text = frmb.FilaADevolver.Item(1).ToString
             End If
+            End Using
         Catch ex As Exception
             ' A failure after the code is set can leave the name box stale.
             MessageBox.Show(ex.Message, "BtnProveedor_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
