@@ -13,6 +13,7 @@ Public Class frmEstilosGrid
     ''' TBtnNuevo_Click.
     ''' </summary>
     Dim idConEstilo As Integer
+    Dim idConEstiloNuevo As Integer = -1
     Dim NGGrid As New NEGGeneralAdvGrid.Grid
     Dim NGSql As New NEGGeneralAdvGrid.SQL
     Dim NegocioFichas As New NEGFichas.General
@@ -54,9 +55,8 @@ Public Class frmEstilosGrid
 
     Private Sub GridView1_SelectionChanged(ByVal sender As Object, ByVal e As DevExpress.Data.SelectionChangedEventArgs) Handles GridView1.SelectionChanged
         Try
-            ' With no rows the inputs keep their contents. Because of the empty Catch, a value
-            ' that cannot be converted stops the copy there, and the fields after it keep what
-            ' they held.
+            ' With no rows the inputs keep their contents. A value that cannot be converted
+            ' stops the copy there; the error is shown and the inputs are cleared.
             If GridControl1.MainView.RowCount > 0 Then
 
                 idConEstilo = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "IdConEstilo")
@@ -71,6 +71,14 @@ Public Class frmEstilosGrid
                 cmbColumnas.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle.ToString, "Columna")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Estilos", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            txtVal1.Text = ""
+            txtVal2.Text = ""
+            txtTamañoFuente.Text = ""
+            cmbCondiciones.SelectedIndex = -1
+            txtColorFondo1.ResetBackColor()
+            txtColorFondo2.ResetBackColor()
+            cmbColumnas.Text = ""
         End Try
 
 
@@ -88,7 +96,7 @@ Public Class frmEstilosGrid
             ok = False
         End If
         ' Both bounds are inclusive: 4 and 25 pass, while 3 and 26 are refused.
-        If CInt(txtTamañoFuente.Text) < 4 Or CInt(txtTamañoFuente.Text) > 25 Then
+        If Not IsNumeric(txtTamañoFuente.Text) OrElse CInt(txtTamañoFuente.Text) < 4 OrElse CInt(txtTamañoFuente.Text) > 25 Then
             MessageBox.Show("Por favor seleccione un tamaño fuente entre 4 y 25", "Estilos", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ok = False
 
@@ -102,7 +110,7 @@ Public Class frmEstilosGrid
             NGSql.EjecutarSQL(" UPDATE ConEstilo " & _
                           " SET  " & _
                                " IDCONSULTA=" & idConsulta & " , " & _
-                               " NombreColumna='" & cmbColumnas.SelectedItem.ToString.Replace("'", "''") & "'," & _
+                               " NombreColumna='" & cmbColumnas.Text.Replace("'", "''") & "'," & _
                                " IdCfgTipCondicionEstilo='" & cmbCondiciones.SelectedValue & "'," & _
                                " Valor1='" & txtVal1.Text.Replace("'", "''") & "'," & _
                                " Valor2='" & txtVal2.Text.Replace("'", "''") & "'," & _
@@ -110,6 +118,7 @@ Public Class frmEstilosGrid
                                 " ColorFondo2='" & txtColorFondo2.BackColor.ToArgb & "'," & _
                                 " TamañoFuente='" & txtTamañoFuente.Text & "'" & _
                            " WHERE idConEstilo=" & idConEstilo & " ", NEGGeneralAdvGrid.Grid.tipoAcceso.Texto)
+            If idConEstilo = idConEstiloNuevo Then idConEstiloNuevo = -1
             ' After a save the inputs go back to Entero mode, the same state btnCancelar_Click
             ' sets. The list is then reloaded to show the new values.
             BotonesVisibles(False)
@@ -125,9 +134,11 @@ Public Class frmEstilosGrid
     End Sub
 
     ''' <summary>
-    ''' Hides the save buttons and returns the inputs to Entero mode without writing anything.
+    ''' Hides the save buttons and returns the inputs to Entero mode without saving. A style
+    ''' reserved by TBtnNuevo_Click and not yet saved is removed.
     ''' </summary>
     Private Sub btnCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelar.Click
+        BorrarEstiloReservado()
         BotonesVisibles(False)
         txtVal1.CbTipoTexto = CLPTextBox.TipTexto.Entero
         txtVal2.CbTipoTexto = CLPTextBox.TipTexto.Entero
@@ -153,13 +164,26 @@ Public Class frmEstilosGrid
         ' The id is reserved and its row inserted at once, so btnAceptar can always save with an
         ' UPDATE on idConEstilo instead of an INSERT. CalcularIdMaximo has to run before
         ' insertarId.
+        BorrarEstiloReservado()
         idConEstilo = NegocioFichas.CalcularIdMaximo("ConEstilo", NEGGeneral.General.tipoAcceso.Texto)
         NegocioFichas.insertarId("ConEstilo", idConEstilo)
+        idConEstiloNuevo = idConEstilo
         txtTamañoFuente.Text = "8"
     End Sub
 
     Private Sub TBtnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCerrar.Click
         Me.Close()
+    End Sub
+
+    Private Sub frmEstilosGrid_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        BorrarEstiloReservado()
+    End Sub
+
+    Private Sub BorrarEstiloReservado()
+        If idConEstiloNuevo <> -1 Then
+            NegocioFichas.EjecutarSQL(" DELETE FROM ConEstilo  WHERE idConEstilo=" & idConEstiloNuevo & " ", NEGGeneral.General.tipoAcceso.Texto)
+            idConEstiloNuevo = -1
+        End If
     End Sub
 
     Private Sub TBtnCargarDiseño_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnCargarDiseño.Click
@@ -177,7 +201,7 @@ Public Class frmEstilosGrid
             'AGREGUE UNA NUEVA CONDICION 
             GridPV.FormatConditions.Add(formatCondition1)
             'ASIGNLE LA COLUMNA QUE QUIERE
-            formatCondition1.Column = GridPV.Columns(TabEstilo.Rows(posF).Item("NombreColumna").ToString)
+            formatCondition1.Column = BuscarColumna(TabEstilo.Rows(posF).Item("NombreColumna").ToString)
 
             'ASIGNELE LA CONDICION
             formatCondition1.Condition = CInt(TabEstilo.Rows(posF).Item("IdCfgTipCondicionEstilo").ToString)
@@ -185,6 +209,7 @@ Public Class frmEstilosGrid
 
             'CARGUE EL VALOR ASINGADO PARA COMPARAR
             formatCondition1.Value1 = TabEstilo.Rows(posF).Item("Valor1").ToString
+            formatCondition1.Value2 = TabEstilo.Rows(posF).Item("Valor2").ToString
 
             'LE CARGO EL TAMAÑO DEL FUENTE
             formatCondition1.Appearance.Font = New Font("Tahoma", CSng(TabEstilo.Rows(posF).Item("TamañoFuente").ToString), FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
@@ -259,7 +284,7 @@ Public Class frmEstilosGrid
             'AGREGUE UNA NUEVA CONDICION 
             GridPV.FormatConditions.Add(formatCondition1)
             'ASIGNLE LA COLUMNA QUE QUIERE
-            formatCondition1.Column = GridPV.Columns(TabEstilo.Rows(posF).Item("NombreColumna").ToString)
+            formatCondition1.Column = BuscarColumna(TabEstilo.Rows(posF).Item("NombreColumna").ToString)
 
             'ASIGNELE LA CONDICION
             formatCondition1.Condition = CInt(TabEstilo.Rows(posF).Item("IdCfgTipCondicionEstilo").ToString)
@@ -267,6 +292,7 @@ Public Class frmEstilosGrid
 
             'CARGUE EL VALOR ASINGADO PARA COMPARAR
             formatCondition1.Value1 = TabEstilo.Rows(posF).Item("Valor1").ToString
+            formatCondition1.Value2 = TabEstilo.Rows(posF).Item("Valor2").ToString
 
             'LE CARGO EL TAMAÑO DEL FUENTE
             formatCondition1.Appearance.Font = New Font("Tahoma", CSng(TabEstilo.Rows(posF).Item("TamañoFuente").ToString), FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
@@ -287,6 +313,13 @@ Public Class frmEstilosGrid
         Me.Close()
 
     End Sub
+    Private Function BuscarColumna(ByVal pNombre As String) As DevExpress.XtraGrid.Columns.GridColumn
+        For Each col As DevExpress.XtraGrid.Columns.GridColumn In GridPV.Columns
+            If col.Caption = pNombre Then Return col
+        Next
+        Return GridPV.Columns(pNombre)
+    End Function
+
     Private Sub BotonesVisibles(ByVal pvisibles As Boolean)
         Me.btnAceptar.Visible = pvisibles
         Me.btnCancelar.Visible = pvisibles
@@ -359,13 +392,11 @@ Public Class frmEstilosGrid
     ''' One ColorDialog serves both buttons, so it opens on the last colour chosen in either.
     ''' </summary>
     Private Sub btnColorFondo1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColorFondo1.Click
-        cuadroColor.ShowDialog()
-        txtColorFondo1.BackColor = cuadroColor.Color
+        If cuadroColor.ShowDialog() = Windows.Forms.DialogResult.OK Then txtColorFondo1.BackColor = cuadroColor.Color
     End Sub
 
     Private Sub btnColorFondo2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColorFondo2.Click
-        cuadroColor.ShowDialog()
-        txtColorFondo2.BackColor = cuadroColor.Color
+        If cuadroColor.ShowDialog() = Windows.Forms.DialogResult.OK Then txtColorFondo2.BackColor = cuadroColor.Color
     End Sub
 
 End Class
