@@ -269,7 +269,7 @@ Partial Public Class Material_F_General
             ' MAX without GROUP BY always returns one row; a null value means the material has no
             ' purchase lines, and nothing is updated.
             If DtFechaUltimoMaterial.Rows(0)(0) IsNot DBNull.Value Then
-                FecUltCompra = DtFechaUltimoMaterial.Rows(0)(0).ToString()
+                FecUltCompra = CDate(DtFechaUltimoMaterial.Rows(0)(0)).ToString("yyyyMMdd HH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture)
 
                 DtLineaUltimoMaterial = LineaFacturaCompraUltima(FecUltCompra)
                 Dim idLineaUltimaCompra As Integer
