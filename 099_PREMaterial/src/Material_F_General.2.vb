@@ -45,13 +45,13 @@ Partial Public Class Material_F_General
         Try
 
             ' The child table name and the "ID" + parent column are joined into the SQL as given.
-            ' On error an empty table is returned, so callers cannot tell a failure from a record
-            ' with no lines.
+            ' On error the message is shown and an empty table is returned.
             DataTableNumFilas = NGSQL.EjecutarSelect(" SELECT *  FROM " & NombreTablaHija.ToUpper & " WHERE (ID" & NombreTablaPrincipal.ToUpper & " = " & idTabla & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Consulta)
             Return DataTableNumFilas
 
         Catch ex As Exception
 
+            MessageBox.Show(ex.Message, "ComprobarNumFilas", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return DataTableNumFilas
 
         End Try
@@ -176,12 +176,13 @@ Partial Public Class Material_F_General
         Try
 
             ' Returns at most one row, and an empty table when nothing matches. Errors are
-            ' swallowed without a message, unlike PrecioVentaMaterial.
+            ' shown in a message, as in PrecioVentaMaterial.
             dt = NGSQL.EjecutarSelect(" SELECT TOP 1 PRECIOCOSTE  FROM  MATANEXO  WHERE (IDMATERIAL = " & idMaterial & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.Consulta)
 
             Return dt
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "PrecioCosteMaterial", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return dt
         End Try
 
