@@ -394,6 +394,7 @@ Partial Public Class Material_F_General
                 ' ShowDialog blocks until the dialog closes, so the combo is reloaded only after
                 ' that. Entries added in the dialog then appear in the list.
                 NGFichas.CargarCombo(Tabla, campoN, campoD, 0, cmb, General.tipoConsulta.Tipo)
+                formu.Dispose()
         End Select
     End Sub
 
@@ -498,9 +499,8 @@ Partial Public Class Material_F_General
                     txtrlmatcli_11.Text = tIncGenerico.Text
 
                 ElseIf RbtnProveedor.Checked = True Then
-                    ' CDbl raises if txtPrecioProveedor is empty or not a number, and nothing in
-                    ' this handler catches it.
-                    txtrlmatcli_11.Text = CDbl(txtPrecioProveedor.Text).ToString()
+                    ' CDbl is only used when txtPrecioProveedor holds a number.
+                    If IsNumeric(txtPrecioProveedor.Text) Then txtrlmatcli_11.Text = CDbl(txtPrecioProveedor.Text).ToString()
                     txtrlmatcli_11.Text = tIncProveedor.Text
 
                 ElseIf RbtnVenta.Checked = True Then
