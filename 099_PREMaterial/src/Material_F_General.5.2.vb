@@ -305,7 +305,7 @@ Partial Public Class Material_F_General
         If RadioButton1.Checked = True Then
             Me.TxtIniEti.Text = "1:1"
             Me.PosEti = 1
-            Me.btnEt11.ButtonStyle = ComponentFactory.Krypton.Toolkit.ButtonStyle.BreadCrumb
+            Me.btnEt11.ButtonStyle = ComponentFactory.Krypton.Toolkit.ButtonStyle.Standalone
             Me.RadioButton1.Checked = False
         End If
         ' The start branch above has already cleared RadioButton1. This branch runs only if
