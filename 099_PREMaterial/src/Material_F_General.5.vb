@@ -273,8 +273,8 @@ Partial Public Class Material_F_General
                 dt = PrecioCosteMaterial(idTabla)
                 If dt.Rows.Count > 0 Then
                     If dt.Rows(0).Item(0) IsNot System.DBNull.Value Then
-                        ' CInt rounds to a whole number, while TBtnNuevo keeps decimals with CDbl.
-                        txtrlmatpro_3.Text = CInt(dt.Rows(0).Item(0)).ToString
+                        ' Decimals are kept with CDbl, as in TBtnNuevo.
+                        txtrlmatpro_3.Text = CDbl(dt.Rows(0).Item(0)).ToString
                     End If
                 End If
             Case "RLMATCLI"
@@ -283,7 +283,7 @@ Partial Public Class Material_F_General
                     If dt.Rows(0).Item(0) IsNot System.DBNull.Value Then
                         ' Here the sale price is loaded before AsignarYEstadoPrecioInicial runs.
                         ' TBtnNuevo calls it first.
-                        txtrlmatcli_6.Text = CInt(dt.Rows(0).Item(0)).ToString
+                        txtrlmatcli_6.Text = CDbl(dt.Rows(0).Item(0)).ToString
                     End If
                 End If
                 Call AsignarYEstadoPrecioInicial()
@@ -571,8 +571,8 @@ Partial Public Class Material_F_General
                 If dt.Rows.Count < 1 Then
                     UltimosNum = "0001"
                 Else
-                    ' Once the stored number reaches 9999 this gives five digits. No padding
-                    ' branch applies, so the body becomes 13 characters long.
+                    ' Once the stored number reaches 9999 this gives five digits, and no code
+                    ' is generated.
                     UltimoEAN = CInt(dt.Rows(0).Item(0)) + 1   '---> 2310 + 1 = 2311
                     ' Left-pads to four digits, e.g. 7 becomes "0007" and 42 becomes "0042".
                     If Len(UltimoEAN) = 1 Then
@@ -581,8 +581,10 @@ Partial Public Class Material_F_General
                         UltimosNum = ("00" & UltimoEAN)
                     ElseIf Len(UltimoEAN) = 3 Then
                         UltimosNum = ("0" & UltimoEAN)
-                    Else
+                    ElseIf Len(UltimoEAN) = 4 Then
                         UltimosNum = UltimoEAN
+                    Else
+                        Throw New Exception("No quedan números disponibles para generar el Código de Barras.")
                     End If
                 End If
 
