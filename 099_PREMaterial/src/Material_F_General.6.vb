@@ -151,7 +151,8 @@ Partial Public Class Material_F_General
                     ' The next idMatIdioma is the highest existing one plus one, so ids stay
                     ' unique as long as no other insert runs at the same time.
                     DtMaxIdioma = NGSQL.EjecutarSelect("SELECT idMatidioma FROM MatIdioma ORDER BY idMatIdioma DESC", NEGGeneralAdvGrid.Grid.tipoAcceso.SELECT)
-                    nCajma = DtMaxIdioma.Rows(0).Item(0) + 1
+                    nCajma = 1
+                    If DtMaxIdioma.Rows.Count > 0 Then nCajma = DtMaxIdioma.Rows(0).Item(0) + 1
 
                     NGSQL.EjecutarSQL("INSERT INTO matIdioma (idMatIdioma, idMaterial, idTipIdioma, NombreMaterial) VALUES(" & nCajma & ", " & idTabla & ", " & idtipIdioma & ", '" & txtmatidioma_3.Text.Replace("'", "''") & "')", NEGGeneralAdvGrid.Grid.tipoAcceso.SELECT)
                 Else
