@@ -209,6 +209,8 @@ Partial Public Class Material_F_General
             ' A failed query or a missing report file ends here, and the viewer form is then never
             ' shown.
             MessageBox.Show(ex.Message, "Imprimir informe", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            miReport.reportDocument1.Dispose()
+            miReport.Dispose()
         End Try
 
     End Sub
