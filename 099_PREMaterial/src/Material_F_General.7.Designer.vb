@@ -667,7 +667,7 @@ Partial Class Material_F_General
         Me.txtmatalternativo_4.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtmatalternativo_4.CbEsRequerido = False
         Me.txtmatalternativo_4.CbFormat = CLPTextBox.tbFormats.Sin_formato
-        Me.txtmatalternativo_4.CbTipoTexto = CLPTextBox.TipTexto.SoloNumeros
+        Me.txtmatalternativo_4.CbTipoTexto = CLPTextBox.TipTexto.Normal
         Me.txtmatalternativo_4.CbUserValues = Nothing
         Me.txtmatalternativo_4.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtmatalternativo_4.ForeColor = System.Drawing.Color.Black
