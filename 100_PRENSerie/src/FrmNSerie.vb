@@ -423,9 +423,9 @@ Public Class FrmNSerie
         Try
             texto = TxtNSerieAsociar.Text
             If texto <> "" Then
-                ' The lookup matches material and serial text, not state. A serial already in
-                ' state 1 or 2 is still linked and set to state 1 by accionAsociarNSerie.
-                dtNS = negficha.EjecutarSelect("SELECT * FROM MATNSERIE WHERE IDMATERIAL=" & idMat & " AND NSERIE='" & Replace(texto, "'", "''") & "'", NEGGeneral.General.tipoAcceso.SinFiguras)
+                ' The lookup matches material, serial text and state 0. A serial already in
+                ' state 1 or 2 is not found and is reported as not valid.
+                dtNS = negficha.EjecutarSelect("SELECT * FROM MATNSERIE WHERE IDMATERIAL=" & idMat & " AND NSERIE='" & Replace(texto, "'", "''") & "' AND IDTIPESTADONSERIE=0", NEGGeneral.General.tipoAcceso.SinFiguras)
                 If dtNS.Rows.Count > 0 Then
                     idNSerie = dtNS.Rows(0).Item("idMatNSerie")
                     accionAsociarNSerie(idNSerie)
@@ -448,7 +448,7 @@ Public Class FrmNSerie
             If e.KeyCode = Keys.Enter Then
                 texto = TxtNSerieAsociar.Text
                 If texto <> "" Then
-                    dtNS = negficha.EjecutarSelect("SELECT * FROM MATNSERIE WHERE IDMATERIAL=" & idMat & " AND NSERIE='" & Replace(texto, "'", "''") & "'", NEGGeneral.General.tipoAcceso.SinFiguras)
+                    dtNS = negficha.EjecutarSelect("SELECT * FROM MATNSERIE WHERE IDMATERIAL=" & idMat & " AND NSERIE='" & Replace(texto, "'", "''") & "' AND IDTIPESTADONSERIE=0", NEGGeneral.General.tipoAcceso.SinFiguras)
                     If dtNS.Rows.Count > 0 Then
                         idNSerie = dtNS.Rows(0).Item("idMatNSerie")
                         ' accionAsociarNSerie clears the box on success, so the Validated that
