@@ -116,7 +116,7 @@ Partial Public Class OrdenTrabajo_F_General
                 End If
             End If
             If rbMaterial.Checked Then
-                If txtOrdenTrabajoLin_5.Text <> "" Then
+                If txtOrdenTrabajoLin_5.Text <> "" AndAlso txtOrdenTrabajoLin_5.Text <> "-1" Then
                     If text_3.Text <> "" Then
                         ' Price depends on both client and material. Row columns map as 0 to
                         ' price, 1 to field 11, 2 to field 18 and 3 to field 19.
