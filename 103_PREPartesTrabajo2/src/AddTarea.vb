@@ -4,7 +4,7 @@ Public Class AddTarea
     Private Sub BtnBuscarTipTarea_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarTipTarea.Click
         Dim frmbuscar As PREHerramientaBuscar.FRMBuscar
         Dim strId As String = "TipTarea"
-        Dim strDesc As String = "desTarea"
+        Dim strDesc As String = "desTipTarea"
         Dim sqlSent As String = "SELECT idTipTarea, desTipTarea FROM TipTarea "
         ' "id" & strId gives "idTipTarea", the query's first column.
         Try
