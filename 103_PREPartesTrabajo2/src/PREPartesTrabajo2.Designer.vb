@@ -302,7 +302,7 @@ Partial Public Class PREPartesTrabajo2
         Me.text_2.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.text_2.ForeColor = System.Drawing.Color.Red
         Me.text_2.ForeColorDisabled = System.Drawing.Color.Red
-        Me.text_2.Location = New System.Drawing.Point(238, 53)
+        Me.text_2.Location = New System.Drawing.Point(289, 53)
         Me.text_2.Name = "text_2"
         Me.text_2.ReadOnly = True
         Me.text_2.Size = New System.Drawing.Size(196, 20)
