@@ -523,7 +523,7 @@ Partial Public Class PedVenta_F_General
         Me.txtpedventaanexo_7.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtpedventaanexo_7.CbEsRequerido = False
         Me.txtpedventaanexo_7.CbFormat = CLPTextBox.tbFormats.Normal
-        Me.txtpedventaanexo_7.CbTipoTexto = CLPTextBox.TipTexto.Numerico
+        Me.txtpedventaanexo_7.CbTipoTexto = CLPTextBox.TipTexto.Alfabetico
         Me.txtpedventaanexo_7.CbUserValues = Nothing
         Me.txtpedventaanexo_7.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtpedventaanexo_7.ForeColor = System.Drawing.Color.Black
