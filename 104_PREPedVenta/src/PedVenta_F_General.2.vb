@@ -172,6 +172,9 @@ Partial Public Class PedVenta_F_General
             If txtpedventalinea_13.Text = "" Then
                 txtpedventalinea_13.Text = "0"
             End If
+            If txtpedventalinea_25.Text = "" Then
+                txtpedventalinea_25.Text = "0"
+            End If
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "AsignarValorDatosLinea", MessageBoxButtons.OK, MessageBoxIcon.Information)
