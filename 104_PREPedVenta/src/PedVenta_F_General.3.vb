@@ -341,6 +341,11 @@ Partial Public Class PedVenta_F_General
                 End If
         End Select
 
+        If Not rptForm.Visible Then
+            If rptForm.reportDocument1.IsLoaded Then rptForm.reportDocument1.Close()
+            rptForm.Dispose()
+        End If
+
     End Sub
 
     ''' <summary>
@@ -375,6 +380,7 @@ Partial Public Class PedVenta_F_General
             comprobarIdiomaDoc = dDoc
         Catch ex As Exception
             MessageBox.Show(ex.Message, "comprobarIdiomaDoc", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            comprobarIdiomaDoc = generico
         End Try
 
     End Function
@@ -458,7 +464,7 @@ Partial Public Class PedVenta_F_General
     ''' </summary>
     Private Sub UsuarioAutomatico()
         Dim Tabla As New DataTable
-        Dim nombre As String
+        Dim nombre As String = ""
 
         Dim TPersona As DataTable
         Dim ResPer As DataTable

@@ -118,6 +118,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Using
         End Sub
 
+        ''' <summary>Whether a report file is loaded.</summary>
+        Public ReadOnly Property IsLoaded() As Boolean
+            Get
+                Return m_FileName <> ""
+            End Get
+        End Property
+
         ''' <summary>Releases the loaded report: its file, its data and its sub-reports.</summary>
         Public Sub Close()
             m_FileName = ""
