@@ -24,8 +24,7 @@ Public Class PedVenta_T_General
     Dim fichasGeneral As New NEGFichas.General()
     ''' <summary>
     ''' idPVNuevo carries the new order id from duplicarCabecera to duplicarLineas and
-    ''' duplicarAnexo. It is only reassigned when the source header row is found; otherwise it keeps
-    ''' whatever value it had before.
+    ''' duplicarAnexo. It is set to -1 before each copy and stays -1 when no header is written.
     ''' </summary>
     Dim idPVNuevo, i As Integer
 
@@ -94,8 +93,8 @@ Public Class PedVenta_T_General
                             End If
 
                             ' comprobarIdiomaDoc can replace the clicked file name. For a customer
-                            ' whose language is not Spanish it returns PedidoVenta<suffix>.rpt,
-                            ' whichever of these reports was chosen.
+                            ' whose language is not Spanish it returns PedidoVenta<suffix>.rpt
+                            ' for the valued order reports only.
                             inombreInforme = comprobarIdiomaDoc(e.ClickedItem.Name).ToString
                             ' The selected order id from DevolveridTablaSeleccionada is passed to
                             ' PedidoVenta_RPT as a quoted string.
@@ -149,7 +148,7 @@ Public Class PedVenta_T_General
                                 Dim strQuery As String
 
                                 'Informe de todos los pedidos pteS de un cliente determinado
-                                If GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente") Is Nothing Then
+                                If GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente") Is Nothing OrElse IsDBNull(GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente")) Then
 
                                     MessageBox.Show("Seleccione un pedido que tenga asociado un cliente.", "Pedidos Ptes.", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -208,9 +207,16 @@ Public Class PedVenta_T_General
             End Select
 
         End If
+
+        If Not rpt.Visible Then
+            rpt.reportDocument1.Close()
+            rpt.reportDocument1.Dispose()
+            rpt.Dispose()
+        End If
     End Sub
     ''' <summary>
-    ''' Returns generico unless the focused order's customer has a cliIdioma row whose tipIdioma
+    ''' Returns generico unless generico is a valued PedidoVenta report and the focused order's
+    ''' customer has a cliIdioma row whose tipIdioma
     ''' description is not exactly "ESPAÑOL". In that case it returns "PedidoVenta" &amp;
     ''' SufInformes &amp; ".rpt"; for example, suffix EN gives PedidoVentaEN.rpt. Only the first row
     ''' of each lookup is used.
@@ -229,9 +235,9 @@ Public Class PedVenta_T_General
         Else
             idiomaInf = dtInformes.Rows(0).Item(0)
             dtTipos = fichasGeneral.EjecutarSelect("SELECT desTipIdioma, SufInformes FROM tipIdioma WHERE idTipIdioma=" & idiomaInf)
-            ' The comparison is exact and case-sensitive. Only the description spelled ESPAÑOL in
-            ' this form keeps the generic report.
-            If dtTipos.Rows(0).Item(0).ToString = "ESPAÑOL" Then
+            ' The comparison is exact and case-sensitive. The description spelled ESPAÑOL in
+            ' this form, and any report that is not a valued PedidoVenta, keep the generic report.
+            If dtTipos.Rows(0).Item(0).ToString = "ESPAÑOL" OrElse Not generico.ToUpper.StartsWith("PEDIDOVENTA") OrElse generico.ToUpper.Contains("NOVALORADO") Then
                 Return generico
             Else
                 Return "PedidoVenta" & dtTipos.Rows(0).Item(1).ToString & ".rpt"
@@ -325,8 +331,10 @@ Public Class PedVenta_T_General
             ' Cleared so that incidences from an earlier copy made on this form are not shown
             ' again.
             StrErrDup = ""
+            idPVNuevo = -1
             'Ha de lanzarse una consulta por cada tabla relacionada con la tabla principal (cabecera pedVenta):
             duplicarCabecera(idPedVenta)
+            If idPVNuevo = -1 Then Exit Sub
             duplicarLineas(idPedVenta)
             duplicarAnexo(idPedVenta)
 
@@ -618,14 +626,14 @@ Public Class PedVenta_T_General
 
                 ' All values are written into the SQL text. Text fields have single quotes
                 ' doubled, doubles go through FormatoSql, and integers go in as they are. Fecha is
-                ' turned into text with the workstation's current date format, and Hora is copied
+                ' turned into text in the yyyyMMdd HH:mm:ss form, and Hora is copied
                 ' as text.
                 fichasGeneral.EjecutarSQL("INSERT INTO PEDVENTA    " & _
                        "(idPedVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoPedVenta,    " & _
                        "idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros,    " & _
                        "RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador,    " & _
                        "idCliBanco, DescProPagoPor, DescProPagoEur, idCliDomicilio, Direccion, Poblacion, Provincia, CP, idPryGestion, Hora) " & _
-                       "VALUES( " & idPVNuevo & ", '" & Replace(strPVNumOficialAnt, "'", "''") & "', '" & strPVFechaAnt & "', " & strPVClienteAnt & ", '" & Replace(strPVNombreExpTot, "'", "''") & "', '" & Replace(strPVRazonSocialExpTot, "'", "''") & "', " & strPVEstadoAnt & ", " & strPVCntPago & ", " & strPVFrmPag & ", " & _
+                       "VALUES( " & idPVNuevo & ", '" & Replace(strPVNumOficialAnt, "'", "''") & "', '" & strPVFechaAnt.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', " & strPVClienteAnt & ", '" & Replace(strPVNombreExpTot, "'", "''") & "', '" & Replace(strPVRazonSocialExpTot, "'", "''") & "', " & strPVEstadoAnt & ", " & strPVCntPago & ", " & strPVFrmPag & ", " & _
                        fichasGeneral.FormatoSql(strPvSubTotalDepart.ToString) & ", " & fichasGeneral.FormatoSql(strPvDescPorDepart.ToString) & ", " & _
                        fichasGeneral.FormatoSql(strPvDescEurDepart.ToString) & ", " & fichasGeneral.FormatoSql(strPVBaseImponiblePV.ToString) & ", " & strPVTipoIVAPV & ", " & _
                        fichasGeneral.FormatoSql(strPvIvaEurDepart.ToString) & ", " & fichasGeneral.FormatoSql(strPvRecarEquivPorDepart.ToString) & ", " & _
@@ -633,11 +641,14 @@ Public Class PedVenta_T_General
                        fichasGeneral.FormatoSql(strPvRecargFinanEurDepart.ToString()) & ", " & fichasGeneral.FormatoSql(strPvTotalDepart.ToString) & ", " & strPvCtadorDep & ", " & strPvBancoDep & ", " & _
                        fichasGeneral.FormatoSql(strPvPDescuentoProntoPagoPorDepart.ToString) & ", " & fichasGeneral.FormatoSql(strPvPDescuentoProntoPagoEurDepart.ToString) & ", " & strPvIdDir & ", '" & _
                        Replace(strPvDirDep, "'", "''") & "', '" & Replace(strPvChequeDep, "'", "''") & "', '" & Replace(strPvProvinciaDep, "'", "''") & "', " & strPvCPdep & ", " & strPvProyectoDep & ", '" & Replace(strPvHoraDep, "'", "''") & "') ")
+                ' EjecutarSQL shows a failed insert without raising it: no header, no copy.
+                If DatosPresupuesto(idPVNuevo, "idPedVenta") = "" Then idPVNuevo = -1
 
             End If
 
 
         Catch ex As Exception
+            idPVNuevo = -1
             MessageBox.Show(ex.Message, "duplicarCabecera", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
