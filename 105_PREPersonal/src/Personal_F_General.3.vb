@@ -69,6 +69,7 @@ Partial Public Class Personal_F_General
             txtpercomision_2.Text = Fm.FilaADevolver(0).ToString
             Cliente_2.Text = Fm.FilaADevolver(1).ToString
         End If
+        Fm.Dispose()
     End Sub
 
     Private Sub BtnMtrTipo_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMtrTipo_1.Click
@@ -81,5 +82,6 @@ Partial Public Class Personal_F_General
             txtpercomision_3.Text = Fm.FilaADevolver(0).ToString
             TipoMateria_1.Text = Fm.FilaADevolver(1).ToString
         End If
+        Fm.Dispose()
     End Sub
 End Class
