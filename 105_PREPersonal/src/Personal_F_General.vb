@@ -35,8 +35,7 @@ Partial Public Class Personal_F_General
     '------------------------------------
     Private Function CalculoDiferencialFechas(ByVal CasoDateDiff As String, ByVal FechaInicio As String, ByVal FechaFin As String, ByVal TablaHija As String,
                            ByVal idTablaHija As Integer) As DataTable
-        ' If the query throws, the message is shown and the function ends without assigning, so it
-        ' returns Nothing.
+        ' If the query throws, the message is shown and an empty table is returned.
         Dim nresultado As DataTable
         Try
             ' The dates arrive as short-date strings in the current culture, so the database must
@@ -46,6 +45,7 @@ Partial Public Class Personal_F_General
             Return nresultado
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CalculoDiferencialFechas", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return New DataTable
         End Try
     End Function
     '------------------------------------
@@ -266,7 +266,9 @@ Partial Public Class Personal_F_General
                     tabla = CalculoDiferencialFechas("day", Me.txtpervacaciones_2.Value.ToShortDateString, Me.txtpervacaciones_3.Value.ToShortDateString, tablaRel, idTablaRel)
                     ' Adding 1 counts both the first and last holiday days, so a holiday that
                     ' starts and ends on the same date counts as 1 day.
-                    Me.txtpervacaciones_4.Text = (CInt(tabla.Rows(0).Item(0)) + 1).ToString
+                    If tabla.Rows.Count > 0 Then
+                        Me.txtpervacaciones_4.Text = (CInt(tabla.Rows(0).Item(0)) + 1).ToString
+                    End If
             End Select
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TDBGrid1_RowColChange_1", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -289,11 +291,12 @@ Partial Public Class Personal_F_General
                         txtpercliente_5.Text = tabla.Rows(0).Item(0).ToString
                     End If
                 Case "percontrato"
-                    ' Here the contract length is the raw DATEDIFF in months, while on row change
-                    ' it is worked out from days with the 30-day rounding.
-                    tabla = CalculoDiferencialFechas("month", txtpercontrato_3.Value.ToShortDateString, txtpercontrato_4.Value.ToShortDateString, tablaRel, idTablaRel)
-                    If tabla.Rows.Count > 0 Then
-                        txtpercontrato_5.Text = tabla.Rows(0).Item(0).ToString
+                    ' Here the contract length is worked out from days with the same 30-day
+                    ' rounding as on row change.
+                    tabla = CalculoDiferencialFechas("day", txtpercontrato_3.Value.ToShortDateString, txtpercontrato_4.Value.ToShortDateString, tablaRel, idTablaRel)
+                    If tabla.Rows.Count > 0 AndAlso Not tabla.Rows(0).Item(0) Is System.DBNull.Value Then
+                        Dim dias As Integer = CInt(tabla.Rows(0).Item(0).ToString)
+                        txtpercontrato_5.Text = (CInt(Int(CDbl(dias) / 30)) + If(dias Mod 30 > 15, 1, 0)).ToString
                     End If
                 Case "pervacaciones"
                     tabla = CalculoDiferencialFechas("day", txtpervacaciones_2.Value.ToShortDateString, txtpervacaciones_3.Value.ToShortDateString, tablaRel, idTablaRel)
@@ -369,12 +372,12 @@ Partial Public Class Personal_F_General
     Private Sub chkperbanco_7_CheckedChanged(sender As Object, e As EventArgs) Handles chkperbanco_7.CheckedChanged
         Try
             If chkperbanco_7.Checked = True Then
-                Update_CheckPredeterminado(tablaRel.ToUpper, True, idTabla)
+                Update_CheckPredeterminado(tablaRel.ToUpper, True, idTablaRel)
             End If
             ' Update_CheckPredeterminado changes nothing when it gets False, so unchecking leaves
             ' the other rows as they are.
             If chkperbanco_7.Checked = False Then
-                Update_CheckPredeterminado(tablaRel.ToUpper, False, idTabla)
+                Update_CheckPredeterminado(tablaRel.ToUpper, False, idTablaRel)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "chkperbanco_7_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
