@@ -492,15 +492,15 @@ Partial Public Class Presupuesto_F_General
                 If Not IsNothing(frm.FilaADevolver) Then
                     text_20.Text = frm.FilaADevolver.Item(0).ToString
                     text_33.Text = frm.FilaADevolver.Item(1).ToString
+
+                    'Y esto sería un poco más complicado, para hacer un mix.
+                    'Primero comprobar si el titulo contador y el orden se refieren al mismo campo.
+                    text_1.Text = NegFicha.Contador(CInt(text_20.Text), tabla)
+
+                    'Esto lo hacemos para generar informe
+                    NumOficial = text_1.Text
+                    idCfgContador = text_20.Text
                 End If
-
-                'Y esto sería un poco más complicado, para hacer un mix.
-                'Primero comprobar si el titulo contador y el orden se refieren al mismo campo.
-                text_1.Text = NegFicha.Contador(CInt(text_20.Text), tabla)
-
-                'Esto lo hacemos para generar informe
-                NumOficial = text_1.Text
-                idCfgContador = text_20.Text
 
             Else
                 'Si el estado del presupuesto no es editable se avisa de ello.
