@@ -79,9 +79,9 @@ Partial Public Class Presupuesto_F_General
                     Else
                         Urgente = dt.Rows(i)(11)
                     End If
-                    NegFicha.EjecutarSQL("INSERT INTO PreTransporte VALUES(  " & id & ",  " & pidPresuspuestoNuevo & ", '" & Replace(dt.Rows(i)(2).ToString.Replace("'", "''"), "", "NULL") & "', '" & Replace(dt.Rows(i)(3).ToString.Replace("'", "''"), "", "NULL") & "', '" & _
-                                            Replace(dt.Rows(i)(4).ToString.Replace("'", "''"), "", "NULL") & "', '" & Replace(dt.Rows(i)(5).ToString.Replace("'", "''"), "", "NULL") & "',  " & CInt(dt.Rows(i)(6)) & ",  " & CInt(dt.Rows(i)(7)) & ",  " & CInt(dt.Rows(i)(8)) & ",  " & CInt(dt.Rows(i)(9)) & ",  " & _
-                                              Replace(dt.Rows(i)(10).ToString, ",", ".") & ", " & Urgente & ",'" & fecha & "') ")
+                    NegFicha.EjecutarSQL("INSERT INTO PreTransporte VALUES(  " & id & ",  " & pidPresuspuestoNuevo & ", " & TextoSQL(dt.Rows(i)(2)) & ", " & TextoSQL(dt.Rows(i)(3)) & ", " & _
+                                            TextoSQL(dt.Rows(i)(4)) & ", " & TextoSQL(dt.Rows(i)(5)) & ",  " & CInt(dt.Rows(i)(6)) & ",  " & CInt(dt.Rows(i)(7)) & ",  " & CInt(dt.Rows(i)(8)) & ",  " & CInt(dt.Rows(i)(9)) & ",  " & _
+                                              Replace(dt.Rows(i)(10).ToString, ",", ".") & ", " & Urgente & "," & IIf(dt.Rows(i)(12) Is DBNull.Value, "NULL", "'" & fecha & "'") & ") ")
                 Next
             End If
         Catch ex As Exception
@@ -89,6 +89,11 @@ Partial Public Class Presupuesto_F_General
         End Try
 
     End Sub
+
+    Private Function TextoSQL(ByVal valor As Object) As String
+        If valor Is DBNull.Value OrElse valor.ToString = "" Then Return "NULL"
+        Return "'" & valor.ToString.Replace("'", "''") & "'"
+    End Function
 
     ''' <summary>
     ''' Copies the staff rows, keeping column 2 and writing the column 3 flag as 1 or 0 for the SQL
@@ -361,6 +366,9 @@ Partial Public Class Presupuesto_F_General
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InformeEmail", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            Informe.reportDocument1.Dispose()
+            Informe.Dispose()
         End Try
     End Sub
 
