@@ -43,7 +43,7 @@ Partial Public Class Presupuesto_F_General
                     Dim dt1 As New DataTable
                     dt1 = NegFicha.EjecutarSelect("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, Global.NEGGeneral.General.tipoAcceso.Configuracion)
                     Dim PersonalDev As Integer
-                    Dim NomPresup As String
+                    Dim NomPresup As String = ""
                     Dim dtNom As New DataTable
                     If dt1.Rows.Count > 0 Then
                         PersonalDev = dt1.Rows(0)("idPersonal")
@@ -66,7 +66,7 @@ Partial Public Class Presupuesto_F_General
                 Dim dt1 As New DataTable
                 dt1 = NegFicha.EjecutarSelect("SELECT idPersonal FROM CfgUsuario WHERE idCfgUsuario=" & idUsuario, Global.NEGGeneral.General.tipoAcceso.Configuracion)
                 Dim PersonalDev As Integer
-                Dim NomPresup As String
+                Dim NomPresup As String = ""
                 Dim dtNom As New DataTable
                 If dt1.Rows.Count > 0 Then
                     PersonalDev = dt1.Rows(0)("idPersonal")
@@ -290,7 +290,7 @@ Partial Public Class Presupuesto_F_General
             If Me.txtprelinea_6.Text = "" Then
                 Cantidad = 0
             Else
-                Cantidad = CInt(Me.txtprelinea_6.Text)
+                Cantidad = CDbl(Me.txtprelinea_6.Text)
             End If
             Dim Factor As Double = ObtenerFactor(IdMat)
             Dim CCVTemp As Double
@@ -307,7 +307,7 @@ Partial Public Class Presupuesto_F_General
                 Case "CUV"
                     ' Inverse of the CUI case. With Factor 12, a sales quantity of 30 gives 2.5
                     ' internal units.
-                    Me.txtprelinea_20.Text = Me.txtprelinea_6.Text / Factor
+                    Me.txtprelinea_20.Text = Cantidad / Factor
             End Select
         End If
 
@@ -336,7 +336,7 @@ Partial Public Class Presupuesto_F_General
         Else
             TipTemp2 = -1
         End If
-        If TipTemp2 = -1 Or TipTemp2 = -1 Then
+        If TipTemp1 = -1 Or TipTemp2 = -1 Then
             Return 1
         Else
             Dim dtFact As New DataTable
