@@ -43,14 +43,14 @@ Partial Public Class Presupuesto_F_General
                 If TypeOf (Control) Is TextBoxEx Then
                     ' Clears only normal-type text boxes that are bound to a search entity other
                     ' than CfgContador, so the document counter box keeps its value.
-                    If CType(Control, TextBoxEx).CbBuscarPosicion.ToString >= "0" And CType(Control, TextBoxEx).CbBuscarEntidad.ToString <> "CfgContador" And CType(Control, TextBoxEx).CbTipoTexto = TipTexto.Normal And CType(Control, TextBoxEx).CbBuscarEntidad.ToString <> "" Then
+                    If CType(Control, TextBoxEx).CbBuscarPosicion.ToString >= "0" And CType(Control, TextBoxEx).CbBuscarEntidad <> "CfgContador" And CType(Control, TextBoxEx).CbTipoTexto = TipTexto.Normal And CType(Control, TextBoxEx).CbBuscarEntidad <> "" Then
                         CType(Control, TextBoxEx).Text = ""
                     End If
                 End If
             Next
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "LimpiarCajasCabecera", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
 
 
