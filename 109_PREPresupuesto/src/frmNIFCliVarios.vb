@@ -139,7 +139,9 @@ Public Class frmNIFCliVarios
             ' Holds the ids of orders whose NIF row was changed or created in this pass. Orders
             ' whose NIF already matched are not listed, so their delivery notes and invoices are
             ' not visited.
-            dtPVUtilizados.Columns.Add("idPVUti")
+            If Not dtPVUtilizados.Columns.Contains("idPVUti") Then
+                dtPVUtilizados.Columns.Add("idPVUti")
+            End If
 
             If dtLineaPresupuesto.Rows.Count > 0 Then
                 For j = 0 To dtLineaPresupuesto.Rows.Count - 1
