@@ -370,7 +370,7 @@ Partial Public Class Proveedor_F_General
                             EstadoCajasCritPrincipal(True)
 
 
-                            BtnBuscarcritevalprov.Visible = True
+                            BtnBuscarcritevalprov.Visible = False
 
                             ButCritProv.Visible = False
                             BtnCanCrit.Visible = False
