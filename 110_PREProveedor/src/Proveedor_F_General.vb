@@ -41,9 +41,8 @@ Partial Public Class Proveedor_F_General
         Dim DtGenerico As New DataTable
         Try
             DtGenerico = NegFicha.EjecutarSelect(" SELECT TOP 1 Descuento  FROM ProAnexo  WHERE (idProveedor = " & idTabla & ") ")
-            ' With no ProAnexo row, Rows(0) throws and the error goes to a message box instead of
-            ' the label.
-            If DtGenerico.Rows(0)(0) IsNot DBNull.Value Then
+            ' With no ProAnexo row the label shows 0 %.
+            If DtGenerico.Rows.Count > 0 AndAlso DtGenerico.Rows(0)(0) IsNot DBNull.Value Then
 
                 ' A stored 15 shows as "15 % . Descuento Precio Genérico."; NULL shows 0 %.
                 lblinformativo.Text = CDbl(DtGenerico.Rows(0)(0)) & " % . Descuento Precio Genérico."
@@ -355,6 +354,7 @@ Partial Public Class Proveedor_F_General
 
     Private Sub ModificarDatosCrit()
         Dim i As Integer
+        Dim idFila As Integer
         Dim dt_ModificarCrit As DataTable
         Try
 
@@ -362,13 +362,13 @@ Partial Public Class Proveedor_F_General
             ButCriMod.Visible = True
 
             For i = 0 To TBDGRIDCRIT.SelectedRows.Count - 1
-                i = TBDGRIDCRIT.Item(TBDGRIDCRIT.SelectedRows.Item(i), 0)
+                idFila = TBDGRIDCRIT.Item(TBDGRIDCRIT.SelectedRows.Item(i), 0)
                 dt_ModificarCrit = New DataTable
                 dt_ModificarCrit = NegFicha.EjecutarSelect(" SELECT  CritProv.idCritProv,TipCriterioRelacionado.DesTipCriterioRelacionado, " _
                                                   & "         CritProv.Peso, CritProv.Descripcion,CritProv.ValorEvaluacion " _
                                                   & " FROM CritProv" _
                                                   & " INNER JOIN  TipCriterioRelacionado ON CritProv.idTipCriterioRelacionado = TipCriterioRelacionado.idTipCriterioRelacionado " _
-                                                  & " WHERE (CritProv.idCritProv = " & i & ")")
+                                                  & " WHERE (CritProv.idCritProv = " & idFila & ")")
                 ' Positions follow the SELECT: 0 id, 1 type description, 2 Peso, 3 Descripcion, 4
                 ' ValorEvaluacion; Rows(0) throws if the criterion no longer exists.
                 txtproevaluacionproveedor_2.Text = dt_ModificarCrit.Rows(0).Item(0)
@@ -385,10 +385,11 @@ Partial Public Class Proveedor_F_General
 
     Private Sub GuardarDatosModificadosCrit()
         Dim ii As Integer
+        Dim idFila As Integer
         Try
 
             For ii = 0 To TBDGRIDCRIT.SelectedRows.Count - 1
-                ii = TBDGRIDCRIT.Item(TBDGRIDCRIT.SelectedRows.Item(ii), 0)
+                idFila = TBDGRIDCRIT.Item(TBDGRIDCRIT.SelectedRows.Item(ii), 0)
 
                 ' Must run before the UPDATE because the statement writes id as the criterion
                 ' type.
@@ -402,7 +403,7 @@ Partial Public Class Proveedor_F_General
                                      & ",     idTipCriterioRelacionado=" & id & "" _
                                      & ",     Peso=" & NumeroSql(critevalprov_3.Text) & "" _
                                      & ",     ValorEvaluacion=" & NumeroSql(txtproevaluacionproveedor_5.Text) & "" _
-                                     & "  WHERE (idCritProv = " & ii & ")")
+                                     & "  WHERE (idCritProv = " & idFila & ")")
 
                 TBDGRIDCRIT.ClearFields()
                 ' Reloaded after each update so the grid shows the saved values.
@@ -417,13 +418,14 @@ Partial Public Class Proveedor_F_General
 
     Private Sub EliminarDatosProv()
         Dim g As Integer
+        Dim idFila As Integer
         Try
             ' Rows are deleted only after the user answers Yes; the grid is not reloaded here.
             If MessageBox.Show("¿Estas seguro de que deseas eliminar el siguiente registro?", "Eliminación de Registros", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.Yes Then
                 For g = 0 To TBDGRIDCRIT.SelectedRows.Count - 1
-                    g = TBDGRIDCRIT.Item(TBDGRIDCRIT.SelectedRows.Item(g), 0)
+                    idFila = TBDGRIDCRIT.Item(TBDGRIDCRIT.SelectedRows.Item(g), 0)
                     NegFicha.EjecutarSQL(" DELETE FROM CritProv " _
-                                                  & " WHERE (idCritProv = " & g & ")")
+                                                  & " WHERE (idCritProv = " & idFila & ")")
 
                 Next
             End If
@@ -435,13 +437,14 @@ Partial Public Class Proveedor_F_General
 
     Private Sub GuardarDatosTbdGridCrit()
         Dim g As Integer
+        Dim idFila As Integer
         Try
             For g = 0 To TBDGRIDCRIT.SelectedRows.Count - 1
-                g = TBDGRIDCRIT.Item(TBDGRIDCRIT.SelectedRows.Item(g), 0)
+                idFila = TBDGRIDCRIT.Item(TBDGRIDCRIT.SelectedRows.Item(g), 0)
 
             Next
 
-            GuardarDatos(g)
+            GuardarDatos(idFila)
 
             RefrescarGrid()
         Catch ex As Exception
