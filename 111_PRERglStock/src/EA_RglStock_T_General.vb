@@ -236,7 +236,9 @@ Public Class EA_RglStock_T_General
                 pidMaterial = GV.GetRowCellValue(sender.FocusedRowHandle, "idMaterial")
                 pNomMaterial = GV.GetRowCellValue(sender.FocusedRowHandle, "Descripcion").ToString
                 Dim pidAlmacen As Integer
-                pidAlmacen = GV.GetRowCellValue(sender.FocusedRowHandle, "idAlmacen")
+                Dim vAlmacen As Object = GV.GetRowCellValue(sender.FocusedRowHandle, "idAlmacen")
+                If vAlmacen Is Nothing OrElse IsDBNull(vAlmacen) Then Exit Sub
+                pidAlmacen = vAlmacen
                 pNomAlmacen = GV.GetRowCellValue(sender.FocusedRowHandle, "NomAlmacen").ToString
                 Dim pStockDisponible As Integer
                 pStockDisponible = GV.GetRowCellValue(sender.FocusedRowHandle, "Stock Disponible")
