@@ -34,7 +34,7 @@ Public Class frmDatosRegularización
     End Sub
 
     Private Sub cargarID()
-        ' The header id is computed once at load and reused for the insert.
+        ' The header id is computed at load and again just before the insert.
         TxtidHisMovMat.Text = ngficha.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.SIN_PERMISOS)
     
     End Sub
@@ -167,6 +167,7 @@ Public Class frmDatosRegularización
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ActualizarMatAlmacen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
 
         End Try
     End Sub
@@ -209,6 +210,7 @@ Public Class frmDatosRegularización
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ActualizarMatAnexo", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
 
         End Try
     End Sub
@@ -216,6 +218,7 @@ Public Class frmDatosRegularización
     Private Sub registroHisMovMat()
         Dim idHisMovMat, idPersonal As Integer
 
+        cargarID()
         ' An id or personal number that does not parse stops here without any message.
         If Not Integer.TryParse(TxtidHisMovMat.Text, idHisMovMat) Then
             Regularizar = False
