@@ -38,7 +38,7 @@ Partial Public Class Tarifa_F_General
                                             "(PryGestion.idPryGestion NOT IN (SELECT idPryGestion FROM TarPryGestion WHERE idTarifa=" & idTabla & " AND IDPRYGESTION IS NOT NULL)) "
                 Dim squery As String = CType(sender, Global.ComponentFactory.Krypton.Toolkit.KryptonButton).Tag.ToString()
                 Dim sNombreTabla As String = "Buscar Obra / Proyecto"
-                Dim frmBuscarProyecto As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.CargaNormal, Sql, sNombreTabla, Me.tabla.ToString)
+                Using frmBuscarProyecto As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.CargaNormal, Sql, sNombreTabla, Me.tabla.ToString)
                 frmBuscarProyecto.ShowDialog(Me)
                 If Not IsNothing(frmBuscarProyecto.FilaADevolver) Then
                     ' The returned row follows the SELECT order: 0 id, 1 NumOficial, 2 project
@@ -47,6 +47,7 @@ Partial Public Class Tarifa_F_General
                     Me.Pry_1.Text = CType(frmBuscarProyecto.FilaADevolver(1), Object).ToString
                     Me.Pry_2.Text = CType(frmBuscarProyecto.FilaADevolver(2), Object).ToString
                 End If
+                End Using
             Else
                 MessageBox.Show("No hay clientes asociados a esta tarifa, " & vbNewLine & "las obras que se cargan son de los clientes de la tarifa.", "Tarifa - Clientes obligatorios", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
@@ -427,7 +428,7 @@ Partial Public Class Tarifa_F_General
             Return tblPosibleOrden
 
         Catch ex As Exception
-            Return Nothing
+            Throw
         End Try
 
     End Function
