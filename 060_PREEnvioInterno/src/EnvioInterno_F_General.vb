@@ -81,8 +81,10 @@ Public Class EnvioInterno_F_General
             text_4.Text = IPO
             text_5.Text = nombreD
             text_6.Text = IPD
-            crearLineas()
-            estado = 1
+            ' estado is 1 once this shipment's lines were copied, so a second click copies none.
+            If estado <> 1 Then
+                crearLineas()
+            End If
         End If
     End Sub
 
@@ -109,11 +111,16 @@ Public Class EnvioInterno_F_General
         Dim cantRec As Double
         Dim descL As String
         Dim idPinternoL As Integer
-        ' A null quantity makes CDbl throw and stops the loop, but lines already inserted stay in
-        ' the table.
+        ' Lines with a null quantity stop the copy before anything is inserted.
+        For Each filaPed As DataRow In pedidoint.Rows
+            If IsDBNull(filaPed(2)) OrElse IsDBNull(filaPed(3)) Then
+                MessageBox.Show("El pedido interno tiene líneas sin cantidad. No se han creado las líneas del envío.", "Líneas del envío", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+        Next
         For Each auxpedidointlinea As DataRow In pedidoint.Rows
             idmat1 = CInt(auxpedidointlinea(0))
-            descL = CStr(auxpedidointlinea(1))
+            descL = auxpedidointlinea(1).ToString
             cant = CDbl(auxpedidointlinea(2))
             cantRec = CDbl(auxpedidointlinea(3))
             ' This is a form field, so after the loop it holds the id of the last copied line.
@@ -122,6 +129,7 @@ Public Class EnvioInterno_F_General
             NGFicha.EjecutarSQL("INSERT INTO EnvioInternoLinea (idenviointernolinea,idEnvioInterno, idMaterial, desLinea, Cantidad, CantRecepcion, idPedIntLinea)VALUES(" & idenvioIntLNuevo & ", " & CInt(text_0.Text) & ", " & idmat1 & ", '" & descL.Replace("'", "''") & "', " & cant.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & cantRec.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & idPedIntLinea & ")", NEGGeneral.General.tipoAcceso.Seleccion)
             idenvioIntLNuevo = idenvioIntLNuevo + 1
         Next
+        estado = 1
         RefrescarGrid()
     End Sub
 
