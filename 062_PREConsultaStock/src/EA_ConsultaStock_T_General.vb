@@ -168,7 +168,8 @@ Public Class EA_ConsultaStock_T_General
 
                 ' Ids are not assumed equal across databases. The local id is turned into a
                 ' barcode, and the barcode is looked up in each location's database.
-                DTMaterial = NGSQL.EjecutarSelect("SELECT CODIGOBARRA FROM MATERIAL WHERE IDMATERIAL=" & Me.txtmat_0.Text, NEGGeneralAdvGrid.Grid.tipoAcceso.ConId)
+                ' An empty box (the search closed with nothing picked) looks up id 0, which finds nothing.
+                DTMaterial = NGSQL.EjecutarSelect("SELECT CODIGOBARRA FROM MATERIAL WHERE IDMATERIAL=" & CLng(Val(Me.txtmat_0.Text)), NEGGeneralAdvGrid.Grid.tipoAcceso.ConId)
                 If DTMaterial.Rows.Count > 0 Then
                     DTRemoto = NGRemoto.EjecutarSelect("SELECT IDMATERIAL FROM MATERIAL WHERE CODIGOBARRA='" & DTMaterial.Rows(0).Item("CODIGOBARRA").ToString.Replace("'", "''") & "'", NEGGeneral.General.tipoAcceso.ConId)
                     If DTRemoto.Rows.Count > 0 Then
