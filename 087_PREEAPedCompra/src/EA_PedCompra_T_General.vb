@@ -383,6 +383,7 @@ Public Class EA_PedCompra_T_General
                     NSin = 0
                     NCom = 0
                     NOtr = 0
+                    dig = ""
                     For j = 0 To dtLin.Rows.Count - 1
                         Select Case CInt(dtLin.Rows(j)("idTipEstadoPedCompraLinea"))
                             Case Is = 0
