@@ -12,8 +12,8 @@ Partial Public Class Material_F_General
     Inherits PREFormFicha.FormFicha
 
     ''' <summary>
-    ''' An empty box is set to "0" first because CDbl("") throws. txtTotalProveedor is not defaulted
-    ''' here, so it must already hold a number when the supplier option is checked.
+    ''' An empty box is set to "0" first because CDbl("") throws. txtTotalProveedor is also defaulted
+    ''' when the supplier option is checked.
     ''' </summary>
     Private Sub CalcularPrecioTarifa()
         'PrecioTarifa
@@ -31,6 +31,7 @@ Partial Public Class Material_F_General
         Else
             If RbtnProveedor.Checked Then
                 If tIncProveedor.Text = "" Then tIncProveedor.Text = "0"
+                If txtTotalProveedor.Text = "" Then txtTotalProveedor.Text = "0"
 
                 ' The supplier branch starts from the total after the supplier discount, not from
                 ' txtPrecioProveedor. The box below still shows the undiscounted supplier price.
@@ -280,7 +281,6 @@ Partial Public Class Material_F_General
         Try
             If TDBGrid1.Row < 0 Then Exit Sub
 
-            Dim idCaracteristicaMaterial As Integer = TDBGrid1.Columns("IDCARACTERISTICAMATERIAL").CellText(TDBGrid1.Row)
             If TDBGrid1.Columns("IDCARVALOR").CellText(TDBGrid1.Row) <> "" Then
                 NGSQL.EjecutarSQL(" UPDATE CARVALOR SET  VALOR ='" & TDBGrid1.Columns("Valor").CellText(TDBGrid1.Row).ToString.Replace("'", "''") & "', DESCRIPCIÓN ='" & TDBGrid1.Columns("Descripcion").CellText(TDBGrid1.Row).ToString.Replace("'", "''") & "' WHERE ( IDCARVALOR = " & CInt(TDBGrid1.Columns("idCarValor").CellText(TDBGrid1.Row)) & ")")
             End If
