@@ -138,7 +138,7 @@ Partial Public Class PetOferta_F_General
                 ' including this one. The part reference shown in txtpetofertalin_19 comes from
                 ' DevolverColOpcional1.
                 FBuscar = ProcBusquedaProvee()
-                If FBuscar.DevolverColID <> "" Then
+                If FBuscar IsNot Nothing AndAlso FBuscar.DevolverColID <> "" Then
                     Me.txtpetofertalin_11.Text = FBuscar.DevolverColID
                     Me.txtpetofertalin_15.Text = FBuscar.DevolverColDesc
                     Me.txtpetofertaanexo_3.Text = FBuscar.DevolverColDesc
@@ -210,7 +210,7 @@ Partial Public Class PetOferta_F_General
                     Exit Sub
                 Else
                     FBuscar = ProcBusquedaProvee()
-                    If FBuscar.DevolverColID <> "" Then
+                    If FBuscar IsNot Nothing AndAlso FBuscar.DevolverColID <> "" Then
                         Me.txtpetofertalin_12.Text = FBuscar.DevolverColID
                         Me.txtpetofertalin_16.Text = FBuscar.DevolverColDesc
                         Me.txtpetofertaanexo_5.Text = FBuscar.DevolverColDesc
@@ -273,7 +273,7 @@ Partial Public Class PetOferta_F_General
                     Exit Sub
                 Else
                     FBuscar = ProcBusquedaProvee()
-                    If FBuscar.DevolverColID <> "" Then
+                    If FBuscar IsNot Nothing AndAlso FBuscar.DevolverColID <> "" Then
                         Me.txtpetofertalin_13.Text = FBuscar.DevolverColID
                         Me.txtpetofertalin_17.Text = FBuscar.DevolverColDesc
                         Me.txtpetofertalin_21.Text = FBuscar.DevolverColOpcional1
@@ -333,7 +333,7 @@ Partial Public Class PetOferta_F_General
                     Exit Sub
                 Else
                     FBuscar = ProcBusquedaProvee()
-                    If FBuscar.DevolverColID <> "" Then
+                    If FBuscar IsNot Nothing AndAlso FBuscar.DevolverColID <> "" Then
                         Me.txtpetofertalin_14.Text = FBuscar.DevolverColID
                         Me.txtpetofertalin_18.Text = FBuscar.DevolverColDesc
                         Me.txtpetofertalin_22.Text = FBuscar.DevolverColOpcional1
