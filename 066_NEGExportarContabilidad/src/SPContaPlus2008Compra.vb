@@ -89,13 +89,16 @@ Public Class SPContaPlus2008Compra
         ' An entry balances when Total Factura plus IRPFEur equals BaseImponible plus IVA €. For
         ' example, base 100.00, VAT 21.00, withholding 15.00 and total 106.00 give 121.00 on both
         ' sides.
+        IRPFEur = Fila("IRPFEur")
         Dim TotFacTmp As Double = Fila("Total Factura") + Fila("IRPFEur")
         Dim SumaTmp As Double = Fila("BaseImponible") + Fila("IVA €")
-        If TotFacTmp <> SumaTmp Then
+        ' The gap rounded to two decimals; a residue that rounds to 0.00 counts as balanced.
+        Dim Hueco As Double = Format(TotFacTmp - SumaTmp, "#,##0.00")
+        If Hueco <> 0 Then
             If TotFacTmp > SumaTmp Then     'Retenido más grande
                 ' A gap of up to one cent is absorbed by lowering the stored withholding. The row
                 ' itself is left unchanged, so the corrected figure travels only through IRPFEur.
-                If TotFacTmp - SumaTmp <= 0.01 Then     'Retenido 1 centimo mas grande
+                If Hueco <= 0.01 Then     'Retenido 1 centimo mas grande
                     NGSql.EjecutarSQL(" UPDATE Facompra " & _
                         " SET IRPFEur=IRPFEur-0.01 " & _
                         " WHERE idFaCompra=" & CInt(Fila("idFaCompra")) & " ")
@@ -103,14 +106,14 @@ Public Class SPContaPlus2008Compra
                     ' withholding line is written for the same invoice.
                     IRPFEur = Fila("IRPFEur") - 0.01
                 Else
-                    ' A larger gap only warns. The invoice is still exported and still marked as
-                    ' posted.
+                    ' A larger gap only warns, and IRPFEur keeps the row's value. The invoice is
+                    ' still exported and still marked as posted.
                     MessageBox.Show("¡¡¡ Atencion !!! Asiento descuadrado Nº de Factura : " & Fila("NumOficial").ToString, "Asiento descuadrado", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             Else
                 ' Mirror case: total plus withholding falls short by up to one cent, so the stored
                 ' withholding is raised by 0.01.
-                If SumaTmp - TotFacTmp <= 0.01 Then     'Retenido 1 centimo mas pequeño
+                If -Hueco <= 0.01 Then     'Retenido 1 centimo mas pequeño
                     NGSql.EjecutarSQL(" UPDATE Facompra " & _
                         " SET IRPFEur=IRPFEur + 0.01 " & _
                         " WHERE idFaCompra=" & CInt(Fila("idFaCompra")) & " ")

@@ -123,16 +123,14 @@ Public Class SPContaPlus2009Release07
             TotalFactura = Fila.Item("Total Factura") + Fila.Item("IRPFEur")
             Ingreso = Fila.Item("BaseImponible") + Fila.Item("IVA €")
 
-            ' This is an exact Double comparison, so any representational difference takes one of
-            ' the branches below.
-            If TotalFactura <> Ingreso Then
+            ' Diferencia is the gap rounded to two decimals, formatted and read back as Double, so
+            ' a residue that rounds to 0.00 counts as balanced.
+            Diferencia = Format(TotalFactura - Ingreso, "#,##0.00")
+            If Diferencia <> 0 Then
                 If TotalFactura > Ingreso Then
-                    ' Diferencia is the gap rounded to two decimals, formatted and read back as
-                    ' Double. This branch tests the unrounded difference instead.
-                    Diferencia = Format(TotalFactura - Ingreso, "#,##0.00")
-                    ' Any positive gap up to 0.01 moves a full cent. With total 106.01 and
+                    ' A rounded gap of 0.01 moves a full cent. With total 106.01 and
                     ' withholding 15.00 against 121.00, the withholding drops to 14.99.
-                    If TotalFactura - Ingreso <= 0.01 Then
+                    If Diferencia <= 0.01 Then
                         ' The update is relative to the stored value. The DataRow keeps its old
                         ' IRPFEur, so later steps must use the IRPFEur field.
                         NGSql.EjecutarSQL(" UPDATE FaVenta  SET IRPFEur=" & "IRPFEur-0.01" & "  WHERE idFaVenta=" & Fila("idFaVenta") & " ", NEGGeneralAdvGrid.Grid.tipoAcceso.PermisoLectura)
@@ -143,8 +141,7 @@ Public Class SPContaPlus2009Release07
                     End If
                 Else
                     Diferencia = Format(Ingreso - TotalFactura, "#,##0.00")
-                    ' Tests the rounded gap, so a gap of 0.004 reads as 0.00 and still moves a
-                    ' full cent.
+                    ' Tests the rounded gap; a gap that rounds to 0.00 never reaches here.
                     If Diferencia <= 0.01 Then
                         NGSql.EjecutarSQL(" UPDATE FaVenta  SET IRPFEur=" & "IRPFEur + 0.01" & "  WHERE idFaVenta=" & Fila("idFaVenta") & " ", NEGGeneralAdvGrid.Grid.tipoAcceso.PermisoLectura)
                         IRPFEur = Fila.Item("IRPFEur") + 0.01
@@ -358,12 +355,11 @@ Public Class SPContaPlus2009Release07
 
             'Fichero de subcuentas
             'Si estan con cta de ventas directamente a cliente
-            If Not IsDBNull(Fila.Item("CCVentas")) Then
-                ' When the row has CCVentas, the customer's record is keyed by that code but
-                ' carries the customer's name and address.
-                Linea = PonerEspacios(Fila.Item("CCVentas"), 12, "D")
+            If Not IsDBNull(Fila.Item("CCCliente")) Then
+                ' The customer's record is keyed by the customer account, then the company's.
+                Linea = PonerEspacios(Fila.Item("CCCliente"), 12, "D")
             ElseIf Not IsDBNull(Fila.Item("CCCliente")) And Fila.Item("CCVentas").ToString = "" Then
-                ' Reached only when CCVentas is DBNull, so the second test always holds.
+                ' Never taken: a non-null CCCliente is taken by the test above.
                 Linea = PonerEspacios(Fila.Item("CCCliente"), 12, "D")
             Else
                 'Miramos la cuenta de contabilidad
@@ -715,9 +711,8 @@ Public Class SPContaPlus2009Release07
             'Codigo Subcuenta
             Linea = Linea & PonerEspacios(Fila.Item("CCIVAVenta"), 12, "D")
             'Contrapartida
-            If Not IsDBNull(Fila.Item("CCCliente")) Or Fila.Item("CCCliente").ToString <> "" Then
-                ' Falls back only when CCCliente is DBNull, since DBNull.ToString is empty. A
-                ' non-null empty string is written as 12 blanks.
+            If Not IsDBNull(Fila.Item("CCCliente")) AndAlso Fila.Item("CCCliente").ToString <> "" Then
+                ' A null or empty CCCliente falls back to the company's account.
                 Linea = Linea & PonerEspacios(Fila.Item("CCCliente"), 12, "D")
             Else
                 'Miramos la config de la empresa

@@ -112,11 +112,13 @@ Public Class SPContaPlus2009Release07Compra
             IRPFEur = Fila.Item("IRPFEur")
             Izda = Fila.Item("Total Factura") + Fila.Item("IRPFEur")
             Dcha = Fila.Item("BaseImponible") + Fila.Item("IVA €")
+            ' The gap rounded to two decimals; a residue that rounds to 0.00 counts as balanced.
+            Dim Hueco As Double = Format(Izda - Dcha, "#,##0.00")
             ' Lowering IRPFEur when the left side is larger, and raising it when smaller, shrinks
             ' the gap toward zero.
-            If Izda <> Dcha Then
+            If Hueco <> 0 Then
                 If Izda > Dcha Then
-                    If Izda - Dcha <= 0.01 Then
+                    If Hueco <= 0.01 Then
                         ' The database changes here, before any line of this invoice is written.
                         ' The DataRow keeps the old IRPFEur, so later code must read the IRPFEur
                         ' member, not Fila("IRPFEur").
@@ -126,7 +128,7 @@ Public Class SPContaPlus2009Release07Compra
                         MessageBox.Show("¡¡¡ Atencion !!! Asiento descuadrado Nº de Factura : " & Fila.Item("NumOficial").ToString, "Asiento descuadrado", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Else
-                    If Dcha - Izda <= 0.01 Then
+                    If -Hueco <= 0.01 Then
                         NGSql.EjecutarSQL(" UPDATE Facompra  SET IRPFEur=IRPFEur + 0.01  WHERE idFaCompra=" & CInt(Fila("idFaCompra")) & " ", NEGGeneralAdvGrid.Grid.TipoAcceso.HOME)
                         IRPFEur = Fila.Item("IRPFEur") + 0.01
                     Else

@@ -216,7 +216,7 @@ namespace NEGVisualConta {
                             // its first 14.
                             this.Linea += this.PonerEspacios(Strings.Replace(Strings.Format(RuntimeHelpers.GetObjectValue(dataTable.Rows[num - 1]["BI"]), "0.00"), ".", ",", 1, -1, CompareMethod.Binary), 14, "I");
                             this.Linea += Strings.Replace(Strings.Format(RuntimeHelpers.GetObjectValue(dataTable.Rows[num - 1]["TipoIVA"]), "00.00"), ".", ",", 1, -1, CompareMethod.Binary);
-                            this.Linea += Strings.Space(14);
+                            this.Linea += this.PonerEspacios(Strings.Replace(Strings.Format(RuntimeHelpers.GetObjectValue(dataTable.Rows[num - 1]["IvaEuros"]), "00.00"), ".", ",", 1, -1, CompareMethod.Binary), 14, "I");
                             this.Linea += Strings.Replace(Strings.Format("0", "00.00"), ".", ",", 1, -1, CompareMethod.Binary);
                             this.Linea += Strings.Space(14);
                             this.Linea += "S";
