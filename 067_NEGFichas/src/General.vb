@@ -754,7 +754,7 @@ Public Class General
                                 columnCampo = Conexion.CargarDataTable(CadenaSQL).Rows(0)(0).ToString
                                 CadenaSQL = " SELECT " & columnCampo & "   FROM " & capTabla & "  WHERE id" & capTabla & "=" & id & " "
                                 CType(ctlControl, ComboBox).Text = Conexion.CargarDataTable(CadenaSQL).Rows(0)(0).ToString 'Recupera el indice del combo
-                                Dim idCombo As Integer
+                                Dim idCombo As Integer = 0
                                 If Not CType(ctlControl, ComboBox).Text.ToString = "" Then
                                     idCombo = CType(ctlControl, ComboBox).Text
                                 End If
@@ -1086,10 +1086,15 @@ Public Class General
     Public Function EjecutarSQL(ByVal cadenaSQL As String, Optional ByVal tipAcceso As NEGGeneral.General.tipoAcceso = NEGGeneral.General.tipoAcceso.SEGURIDAD) As Integer
         Try
 
-            Conexion.EjecutarSQL(cadenaSQL, tipAcceso)
+            Return Conexion.EjecutarSQL(cadenaSQL, tipAcceso)
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "EjecutarSQL", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Error)
+            Select Case MessageBox.Show(ex.Message, "EjecutarSQL", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Error)
+                Case DialogResult.Retry
+                    Return EjecutarSQL(cadenaSQL, tipAcceso)
+                Case DialogResult.Abort
+                    Throw
+            End Select
         End Try
     End Function
     ''' <summary>

@@ -116,9 +116,9 @@ Public Class Cobros
             End If
             Return dtPeriodosCobro
         Catch ex As SqlException
-            ' On a SqlException nothing is returned. The caller then fails on Rows and reports
-            ' through its own Catch.
+            ' On a SqlException the empty table is returned: no collections for this invoice.
             MessageBox.Show(ex.Message, "PeriodosCobro", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return dtPeriodosCobro
         End Try
     End Function
     ''' <summary>

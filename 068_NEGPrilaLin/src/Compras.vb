@@ -116,11 +116,10 @@ Public Class Compras
 
 
                 ' InsertaPorPresupuesto opens a new header whenever a row's header id differs from
-                ' the previous row's, so the order must keep one header's lines together. Ordering
-                ' by id does that; ordering by Fecha does not guarantee it when two headers share
-                ' a date.
+                ' the previous row's, so the order must keep one header's lines together: by Fecha
+                ' then header id, or by id.
                 If tablaPrincipalOri.ToUpper = "ALCOMPRACAB" Then
-                    cadenaOrden = " ORDER BY " + tablaPrincipalOri + ".Fecha"
+                    cadenaOrden = " ORDER BY " + tablaPrincipalOri + ".Fecha, " + tablaPrincipalOri + ".id" + tablaPrincipalOri
                 Else
                     cadenaOrden = " ORDER BY " + tablaPrincipalOri + ".id" + tablaPrincipalOri
                 End If
@@ -369,7 +368,8 @@ Public Class Compras
         Dim vNumOficial As String
 
         ' Contador runs outside the Try, so its exceptions reach the caller. On "ERROR" nothing is
-        ' written and idCabeceraNuevo keeps its previous value.
+        ' written, idCabeceraNuevo keeps its previous value and InsertarCabeceraOk stays False.
+        InsertarCabeceraOk = False
         vNumOficial = Contador(ptablaCabDest)
         Try
             If vNumOficial <> "ERROR" Then
@@ -500,6 +500,7 @@ Public Class Compras
 
         ' Same rules as InsertarCabeceras: exceptions from Contador reach the caller, and "ERROR"
         ' writes nothing.
+        InsertarCabeceraOk = False
         vNumOficial = Contador(ptablaCabDest)
         Try
             If vNumOficial <> "ERROR" Then
@@ -620,7 +621,8 @@ Public Class Compras
                                 "	[idAlVenta] [int] NULL , " & _
                                 "	[idAlCompra] [int] NULL , " & _
                                 "	[idPersonal] [int] NULL , " & _
-                                "	[Observaciones] [nvarchar] (4000) NULL  " & _
+                                "	[Observaciones] [nvarchar] (4000) NULL , " & _
+                                "	[NumOficial] [nvarchar] (50) NULL  " & _
                                 ") ON [PRIMARY] ", NEGGeneral.General.tipoAcceso.Datos)
 
         Dim dtExistTablaHisMovMatLinea As Object

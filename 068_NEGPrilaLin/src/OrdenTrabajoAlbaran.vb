@@ -209,14 +209,15 @@ Public Class OrdenTrabajoAlbaran
     Private Sub InsertarCabeceras(ByVal pidCabOri As Integer, ByVal ptablaCabOri As String, ByVal ptablaCabDest As String)
         Dim dtDFcliente As New DataTable
         Dim cadSql As String
+        InsertarCabeceraOk = False
         Dim numContador As String = Contador(ptablaCabDest)
         Dim dtPersonal As DataTable
         Dim dtHisMovMat As DataTable
         Dim personal As Integer
         Dim hismovmat As Integer
         Try
-            ' When Contador returns "ERROR", no header is written and InsertarCabeceraOk keeps its
-            ' previous value, which InsertarLineas then acts on.
+            ' When Contador returns "ERROR", no header is written and InsertarCabeceraOk stays
+            ' False, so InsertarLineas writes nothing.
             If numContador <> "ERROR" Then
                 cadenaSQL = "SELECT IDCLIENTE, RazonSocial FROM " & ptablaCabOri & " WHERE id" & ptablaCabOri & "= " & pidCabOri & ""
                 dtDFcliente = NegFichas.EjecutarSelect(cadenaSQL, NEGGeneral.General.tipoAcceso.Empresa)

@@ -138,6 +138,7 @@ Public Class PedidoVentaCompra
         Dim dt As New DataTable
         Dim cadenaSQL As String
         Dim NumOficial As String
+        InsertarCabeceraOk = False
         NumOficial = Contador(ptablaCabDest, idCfgContadorPedCompra)
         Dim idAnexo As Integer
         Try

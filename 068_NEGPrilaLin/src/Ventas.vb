@@ -116,7 +116,7 @@ Public Class Ventas
                 ' from the previous row's. The lines of one source header must therefore come out
                 ' next to each other in this ordering.
                 If tablaPrincipalOri.ToUpper = "ALVENTA" Then
-                    cadenaOrden = " ORDER BY " & tablaPrincipalOri & ".Fecha"
+                    cadenaOrden = " ORDER BY " & tablaPrincipalOri & ".Fecha, " & tablaPrincipalOri & ".id" & tablaPrincipalOri & ""
                 Else
                     cadenaOrden = " ORDER BY " & tablaPrincipalOri & ".id" & tablaPrincipalOri & ""
                 End If
@@ -215,7 +215,7 @@ Public Class Ventas
                         RecalcularTotalconIRPF(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila, "NORMAL")
 
                     Else
-                        RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0, "NORMAL")
+                        RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, pnFila, "NORMAL")
 
                     End If
 
@@ -262,7 +262,9 @@ Public Class Ventas
         Dim dtCliente As New DataTable
         Dim nuevaCadenaSQL As String
         ' Contador runs at declaration, outside the Try, so an exception from it reaches the
-        ' caller instead of the catch below. An "ERROR" result skips the whole insert.
+        ' caller instead of the catch below. An "ERROR" result skips the whole insert and
+        ' leaves InsertarCabeceraOk False.
+        InsertarCabeceraOk = False
         Dim NumOficial As String = Contador(ptablaCabDest)
         Dim dtCliDatos As DataTable
         Dim dtComprobar As DataTable
@@ -393,7 +395,8 @@ Public Class Ventas
                     "	[idAlVenta] [int] NULL , " & _
                     "	[idAlCompra] [int] NULL , " & _
                     "	[idPersonal] [int] NULL , " & _
-                    "	[Observaciones] [nvarchar] (4000) NULL " & _
+                    "	[Observaciones] [nvarchar] (4000) NULL , " & _
+                    "	[NumOficial] [nvarchar] (50) NULL " & _
                     " ) ON [PRIMARY] ", NEGGeneral.General.tipoAcceso.Empresa)
         Dim dtcomprobarhis
         dtcomprobarhis = NegFichas.EjecutarSelect("SELECT * FROM SysObjects WHERE Name='HisMovMatLinea'", NEGGeneral.General.tipoAcceso.Empresa)
