@@ -73,9 +73,10 @@ Public Class EnvioInterno_F_General
         text_5.Text = nombreDestino
         text_6.Text = ipDestino
 
-        crearLineas()
-
-        estado = 1
+        ' estado is 1 once this shipment's lines were copied, so a second click copies none.
+        If estado <> 1 Then
+            crearLineas()
+        End If
 
     End Sub
     Private Sub crearLineas()
@@ -105,10 +106,17 @@ Public Class EnvioInterno_F_General
         ' An order with no lines inserts nothing, but the grid is still refreshed.
         cargaLinesPedInt = NGFicha.EjecutarSelect("SELECT idMaterial, desLinea, cantidad, cantRecibida, idPedInternoLinea, idPedInterno FROM pedInternoLinea WHERE idPedInterno=" & idEnviInt, NEGGeneral.General.tipoAcceso.LecturaSQL)
 
+        ' Lines with a null quantity stop the copy before anything is inserted.
+        For Each filaPed As System.Data.DataRow In cargaLinesPedInt.Rows
+            If IsDBNull(filaPed(2)) OrElse IsDBNull(filaPed(3)) Then
+                MessageBox.Show("El pedido interno tiene líneas sin cantidad. No se han creado las líneas del envío.", "Líneas del envío", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
+        Next
         For Each NFila As System.Data.DataRow In cargaLinesPedInt.Rows
 
             idPedInt = NFila.Item(0)
-            idMaterial = NFila.Item(1)
+            idMaterial = NFila.Item(1).ToString
             cantidad = NFila.Item(2)
             cantPedRec = NFila.Item(3)
             ' idPedIntLinea is a form field, so after the loop it keeps the id of the last order
@@ -121,6 +129,7 @@ Public Class EnvioInterno_F_General
             idEnvioIntLin = idEnvioIntLin + 1
 
         Next
+        estado = 1
         RefrescarGrid()
     End Sub
 

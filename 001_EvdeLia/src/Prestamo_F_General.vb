@@ -210,8 +210,8 @@ Partial Public Class Prestamo_F_General
 
         Dim dt_Datos As New DataTable
         Try
-            ' Caso is matched case-insensitively. An unknown Caso or a failed query returns an
-            ' empty table with no columns, which callers see as zero rows.
+            ' Caso is matched case-insensitively. An unknown Caso returns an empty table with no
+            ' columns, which callers see as zero rows; a failed query is passed on to the caller.
             Select Case Caso.ToUpper.ToString
 
                 Case "LINEAS_ID"
@@ -225,7 +225,7 @@ Partial Public Class Prestamo_F_General
             Return dt_Datos
 
         Catch ex As Exception
-            Return dt_Datos
+            Throw
         End Try
 
 
@@ -426,9 +426,11 @@ Partial Public Class Prestamo_F_General
         Try
             Dim frmbusc As New PREHerramientaBuscar.FRMBuscar(nombretabla, SplitContainer4, nombretabla, dtSeguridadUsuarioFicha, idUsuario, False, idCfgCampo, Nothing)
             NegGeneral.AbrirVentana(frmbusc, Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
-            text_1.Text = NegFicha.Contador(CInt(text_20.Text), tabla)
-            NumOficial = text_1.Text
-            idCfgContador = CInt(text_20.Text)
+            If frmbusc.DialogResult = System.Windows.Forms.DialogResult.OK Then
+                text_1.Text = NegFicha.Contador(CInt(text_20.Text), tabla)
+                NumOficial = text_1.Text
+                idCfgContador = CInt(text_20.Text)
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
