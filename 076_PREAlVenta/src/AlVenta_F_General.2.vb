@@ -343,9 +343,11 @@ Partial Public Class AlVenta_F_General
         Try
             Dim FrmBusqueda As New PREHerramientaBuscar.FRMBuscar(nombretabla, Me.SplitContainer4, nombretabla, Me.dtSeguridadUsuarioFicha, idUsuario, False, idCfgCampo, Nothing)
             NegGeneral.AbrirVentana(FrmBusqueda, Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
-            text_1.Text = NegFicha.Contador(CInt(text_22.Text), tabla)
-            NumOficial = text_1.Text
-            idCfgContador = CInt(text_22.Text)
+            If FrmBusqueda.DialogResult = DialogResult.OK Then
+                text_1.Text = NegFicha.Contador(CInt(text_22.Text), tabla)
+                NumOficial = text_1.Text
+                idCfgContador = CInt(text_22.Text)
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

@@ -225,7 +225,9 @@ Public Class frmNIFCliVarios
                 If dtAux.Rows.Count > 0 Then
                     For lCont1 = 0 To dtAux.Rows.Count - 1
                         dtAux1 = New DataTable
-                        ' Each order line points to the quote line it came from.
+                        ' Each order line points to the quote line it came from. Lines without a
+                        ' quote line are skipped.
+                        If IsDBNull(dtAux.Rows(lCont1).Item("idPrelinea")) Then Continue For
                         idPrelinea = dtAux.Rows(lCont1).Item("idPrelinea")
                         dtAux1 = negficha.EjecutarSelect("SELECT * FROM Prelinea WHERE idPrelinea=" & idPrelinea, tipoAcceso.Normal)
                         If dtAux1.Rows.Count > 0 Then

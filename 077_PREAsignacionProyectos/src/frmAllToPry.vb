@@ -43,6 +43,7 @@ Public Class frmAllToPry
                 txtNOPry.Text = frm.FilaADevolver(1).ToString
                 txtDesPry.Text = frm.FilaADevolver(2).ToString
             End If
+            frm.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "BtnBuscarPry_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

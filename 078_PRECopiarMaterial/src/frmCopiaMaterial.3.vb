@@ -106,7 +106,7 @@ Partial Public Class frmCopiaMaterial
             dt = NGSQL.EjecutarSelect(" SELECT * FROM " & pTablaFrom & "  WHERE (IDMATERIAL = " & idMaterialSeleccionado & ")", NEGGeneralAdvGrid.Grid.tipoAcceso.UnaTabla)
             Return dt
         Catch ex As Exception
-            Return dt
+            Throw
         End Try
     End Function
     Private Function Dt_TablaHijasMaterial(ByVal pidCfgCampo As Integer) As DataTable

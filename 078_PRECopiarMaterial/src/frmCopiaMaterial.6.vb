@@ -184,6 +184,7 @@ Partial Public Class frmCopiaMaterial
                 TxtProveedor_0.Text = frm.FilaADevolver(0).ToString
                 TxtProveedor_1.Text = frm.FilaADevolver(1).ToString
             End If
+            frm.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnProveedor_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

@@ -76,6 +76,7 @@ Partial Public Class frmCrearOrdenTrabajo
                 idCfgContador = CInt(text_24.Text)
 
             End If
+            vinFil.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -114,6 +115,7 @@ Partial Public Class frmCrearOrdenTrabajo
                     devolverIVACliente()
                 End If
             End If
+            vinFil.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BusquedaCliente_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -151,6 +153,7 @@ Partial Public Class frmCrearOrdenTrabajo
 
                 End If
             End If
+            vinFil.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarContacto_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -180,6 +183,7 @@ Partial Public Class frmCrearOrdenTrabajo
 
                 End If
             End If
+            vinFil.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarMaterial_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -10,9 +10,8 @@ Partial Public Class frmCrearOrdenTrabajo
             SQL = "INSERT INTO OrdenTrabajoAnexo VALUES(" & lidOrdenTrabajoAnexo & "," & pidOrdenTrabajo & ", '" & Replace(txtOrdenTrabajoAnexo_2.Text, "'", "''") & "', '" & Replace(txtOrdenTrabajoAnexo_3.Text, "'", "''") & "', '" & Replace(txtOrdenTrabajoAnexo_4.Text, "'", "''") & "',0,0,0,0,0,0,0,0,0)"
             NegFicha.EjecutarSQL(SQL, NEGGeneral.General.tipoAcceso.Normal)
         Catch ex As Exception
-            ' A failure is only shown to the user. Nothing is rethrown or returned, so the caller
-            ' cannot tell the annex was not saved.
-            MessageBox.Show(ex.Message, "guardarOrdenTrabajo", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ' A failure is passed on to guardarOrdenTrabajo, which shows it and returns False.
+            Throw
         End Try
     End Sub
 
@@ -48,10 +47,9 @@ Partial Public Class frmCrearOrdenTrabajo
     End Function
 
     Private Sub TBtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnAceptar.Click
-        ' The form stays open with its input when validation fails.
+        ' The form stays open with its input when validation or the save fails.
         If validarDatos() Then
-            guardarOrdenTrabajo()
-            Me.Close()
+            If guardarOrdenTrabajo() Then Me.Close()
         End If
     End Sub
 

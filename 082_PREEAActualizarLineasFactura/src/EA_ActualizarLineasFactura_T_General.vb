@@ -98,11 +98,10 @@ Public Class EA_ActualizarLineasFactura_T_General
             Select Case Tipo
                 Case "VENTAS"
                     ' The stored procedure name comes from the form's Name, so renaming the form
-                    ' changes which procedure runs. The dates are passed as the pickers' displayed
-                    ' short-format text.
-                    strNombre = "PEA_" & Me.Name & " 'VENTAS', '" & FIni.Text & "', '" & FFin.Text & "'"
+                    ' changes which procedure runs. The dates are passed as yyyyMMdd text.
+                    strNombre = "PEA_" & Me.Name & " 'VENTAS', '" & FIni.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 Case "COMPRAS"
-                    strNombre = "PEA_" & Me.Name & " 'COMPRAS', '" & FIni.Text & "', '" & FFin.Text & "'"
+                    strNombre = "PEA_" & Me.Name & " 'COMPRAS', '" & FIni.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
             End Select
             Me.NombreProc = "EXEC " + strNombre
             Me.RefrescarGrid()
@@ -138,6 +137,7 @@ Public Class EA_ActualizarLineasFactura_T_General
                             ' after the dialog closes, whatever was done in it.
                             Dim frm As FrmEliminar = New FrmEliminar(Me.dtFilasSeleccionadas, Circuito, Me.idUsuario)
                             frm.ShowDialog()
+                            frm.Dispose()
                             cargarGrid(Circuito)
                         Else
                             MessageBox.Show("Seleccione las líneas que desea eliminar.", "Eliminar líneas - Operación Cancelada")
@@ -767,8 +767,8 @@ Public Class EA_ActualizarLineasFactura_T_General
 
             Dim Id As Integer
             Id = negficha.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.LecturaRemoto)
-            ' Date and time are stored as short strings in the current culture.
-            fecha = Now.ToShortDateString
+            ' The date is sent as yyyyMMdd; the time is a short string in the current culture.
+            fecha = Now.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
             hora = Now.ToShortTimeString
 
 

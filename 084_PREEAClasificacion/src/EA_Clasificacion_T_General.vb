@@ -102,6 +102,7 @@ Public Class EA_Clasificacion_T_General
 
 
         End If
+        fBuscarCompeticion.Dispose()
     End Sub
     Private Sub cargarJornadas()
         Try
@@ -153,6 +154,7 @@ Public Class EA_Clasificacion_T_General
 
 
                 End If
+                fBuscarCampo.Dispose()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ButtonEdit_ButtonClick", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -199,6 +201,7 @@ Public Class EA_Clasificacion_T_General
 
 
         End If
+        fBuscarArbitro1.Dispose()
     End Sub
     Private Sub ButtonEditArbitro2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonEditArbitro2.Click
         Dim fBuscarArbitro2 As New frmBuscar(TipoCarga.TipoProcedimientoGenerico, "PBuscar_Arbitro -1, -1", "Buscar arbitro", "")
@@ -215,6 +218,7 @@ Public Class EA_Clasificacion_T_General
 
 
         End If
+        fBuscarArbitro2.Dispose()
 
     End Sub
     Private Sub ButtonEditCrono_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonEditCrono.Click
@@ -233,6 +237,7 @@ Public Class EA_Clasificacion_T_General
 
 
         End If
+        fBuscarCrono.Dispose()
 
     End Sub
     Private Sub btnOcultarPestaña_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOcultarPestaña.Click
@@ -294,7 +299,6 @@ Public Class EA_Clasificacion_T_General
             ' any other name does nothing.
             Select Case dtInforme.Rows(0).Item("idCfgTipInforme").ToString
                 Case "1"
-                    Exit Sub
                 Case "2"
 
                     ' The name is upper-cased so the match ignores case.
@@ -337,6 +341,11 @@ Public Class EA_Clasificacion_T_General
 
         End If
 
+        If Not form.Visible Then
+            form.reportDocument1.Close()
+            form.reportDocument1.Dispose()
+            form.Dispose()
+        End If
     End Sub
 
 

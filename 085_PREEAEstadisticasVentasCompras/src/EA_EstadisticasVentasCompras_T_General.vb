@@ -166,6 +166,7 @@ Public Class EA_EstadisticasVentasCompras_T_General
                     TxtIdContador_4.Text = -1
                     TxtDesContador_4.Text = "TODOS"
                 End If
+                frmBuscar.Dispose()
 
             End If
         Catch ex As Exception
@@ -205,9 +206,7 @@ Public Class EA_EstadisticasVentasCompras_T_General
             Caso = 2
         End If
 
-        ' The dates go through Visual Basic's default Date-to-string conversion, so the text the
-        ' procedure receives follows the machine's regional date settings.
-        procedimiento = "PEC_Fabrica " & Caso & ", '" & FIni & "', '" & FFin & "', " & idContador
+        procedimiento = "PEC_Fabrica " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idContador
         NombreProc = "EXEC " & procedimiento
         RefrescarGrid()
         GV.BestFitColumns()
@@ -243,6 +242,7 @@ Public Class EA_EstadisticasVentasCompras_T_General
                     TxtIdComercial.Text = -1
                     TxtDesComercial.Text = "TODOS"
                 End If
+                frmBuscar.Dispose()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RBUnComercial_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -280,6 +280,7 @@ Public Class EA_EstadisticasVentasCompras_T_General
                     TxtIdComercial_2.Text = -1
                     TxtDesComercial_2.Text = "TODOS"
                 End If
+                frmBuscar.Dispose()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RBUnComercial_2_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -311,6 +312,7 @@ Public Class EA_EstadisticasVentasCompras_T_General
                     TxtIdContador.Text = -1
                     TxtdesContador.Text = "TODOS"
                 End If
+                frmBuscar.Dispose()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RBUnContador_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -342,6 +344,7 @@ Public Class EA_EstadisticasVentasCompras_T_General
                     TxtIdProvincia.Text = -1
                     TxtDesProvincia.Text = "TODOS"
                 End If
+                frmBuscar.Dispose()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RBUnProvincia_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -375,6 +378,7 @@ Public Class EA_EstadisticasVentasCompras_T_General
                     TxtIdProveedor.Text = -1
                     TxtDesProveedor.Text = "TODOS"
                 End If
+                frmBuscar.Dispose()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RBUnProveedor_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -705,25 +709,25 @@ Public Class EA_EstadisticasVentasCompras_T_General
                     ' The argument order here must match the order used to build the grid
                     ' procedure for the same report type. For example, SQLValido "PX" with Caso 2,
                     ' idContador 5 gives "PX 2, '<FIni>', '<FFin>', 5".
-                    condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni & "', '" & FFin & "', " & idContador
+                    condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idContador
                 Else
                     Select Case CmbInforme.SelectedIndex
                         Case 0
-                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni & "', '" & FFin & "', " & idComercial & ", " & idContador
+                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idComercial & ", " & idContador
                         Case 1
-                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni & "', '" & FFin & "', " & idComercial & ", " & idContador
+                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idComercial & ", " & idContador
                         Case 2
 
 
-                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni & "', '" & FFin & "', " & idProveedor & ", " & idCliente
+                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idProveedor & ", " & idCliente
                         Case 3
-                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni & "', '" & FFin & "', " & idComercial & ", " & idContador
+                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idComercial & ", " & idContador
 
 
                         Case 4
-                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni & "', '" & FFin & "', " & idComercial_2 & ", " & idProvincia
+                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idComercial_2 & ", " & idProvincia
                         Case 5
-                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni & "', '" & FFin & "', " & idProveedor
+                            condTipoInforme = DtInforme.Rows(0).Item("SQLValido").ToString & " " & Caso & ", '" & FIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & idProveedor
                     End Select
 
                 End If
@@ -765,6 +769,7 @@ Public Class EA_EstadisticasVentasCompras_T_General
                     TxtIdCliente.Text = -1
                     TxtDesCliente.Text = "TODOS"
                 End If
+                frmBuscar.Dispose()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "RBUnCliente_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -65,6 +65,7 @@ Public Class EA_ImprimirTirillas_T_General
                 Case "ADDTIRILLA"
                     Dim _frminsert As New frmAddTirilla
                     _frminsert.ShowDialog()
+                    _frminsert.Dispose()
                     ' NombreProc is set again before every refresh so the grid reloads the queue.
                     NombreProc = "EXEC PEA_" + Me.Name
                     Me.RefrescarGrid()
@@ -78,6 +79,7 @@ Public Class EA_ImprimirTirillas_T_General
                 Case "HISTORICO"
                     Dim _frm As New frmHisTirillas
                     _frm.ShowDialog()
+                    _frm.Dispose()
 
                 Case "ADDHISTORICO"
                     Call Me.AddHistorico()
@@ -246,10 +248,10 @@ Public Class EA_ImprimirTirillas_T_General
                 Else : idmtrfamilia = 0
                 End If
 
-                ' A missing Fecha becomes today's short date in the current culture.
+                ' Fecha is sent as yyyyMMdd; a missing one becomes today.
                 If IsDBNull(dt.Rows(0).Item("Fecha")) = False Then
-                    fecha = dt.Rows(0).Item("Fecha")
-                Else : fecha = Now.ToShortDateString
+                    fecha = CDate(dt.Rows(0).Item("Fecha")).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
+                Else : fecha = Now.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
                 End If
 
                 If IsDBNull(dt.Rows(0).Item("Hora")) = False Then

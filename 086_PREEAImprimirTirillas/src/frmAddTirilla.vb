@@ -46,6 +46,7 @@ Public Class frmAddTirilla
                 CargarModelo(idMat)
                 CargarTallaje(idMat)
             End If
+            o_frmBA.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnMaterial_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -199,6 +200,7 @@ Public Class frmAddTirilla
                     CBNoSecadora.Checked = False
                 End If
             End If
+            o_frmBA.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnTejido_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -217,6 +219,7 @@ Public Class frmAddTirilla
                 TxtDesMtrGrupoTalla.Text = o_frmBA.FilaADevolver(2).ToString
                 TxtAbreviatura.Text = o_frmBA.FilaADevolver(3).ToString
             End If
+            o_frmBA.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnTalla_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -267,6 +270,7 @@ Public Class frmAddTirilla
                     CBNoSecadora.Checked = False
                 End If
             End If
+            o_frmBA.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnComposicion_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -463,6 +467,7 @@ Public Class frmAddTirilla
                 TxtIdMtrFamilia.Text = o_frmBA.FilaADevolver(2).ToString
                 TxtDesMtrFamilia.Text = o_frmBA.FilaADevolver(3).ToString
             End If
+            o_frmBA.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnTipo_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
