@@ -261,11 +261,16 @@ Public Class FrmNSeries
                 idAlm = dtSerialTemp.Rows(i).Item("idAlmacen")
                 nSerie = dtSerialTemp.Rows(i).Item("NSerie").ToString
                 idTipEstadoNserie = dtSerialTemp.Rows(i).Item("idTipEstadoNSerie")
+                ' A row still at -1 was typed but not validated: its serial is new, so DISPONIBLE (0).
+                If idTipEstadoNserie = -1 Then idTipEstadoNserie = 0
 
                 ' Computed inside the loop, after the previous row's insert, so each row's id
                 ' reflects what the earlier rows stored.
                 idMaxMatNSerie = negficha.CalcularIdMaximo("MatNSerie", NEGGeneral.General.tipoAcceso.Normal)
                 idMatAlmacen = MatAlmacen(idMat, idAlm)
+                If idMatAlmacen = -1 Then
+                    Throw New Exception("No existe la relación material-almacén para el material " & idMat & " y el almacén " & idAlm & ".")
+                End If
                 material = dtSerialTemp.Rows(i).Item("Material").ToString
 
                 'comprobacion NSerie value, porque solo puede estar disponible una vez.
@@ -373,8 +378,7 @@ Public Class FrmNSeries
     End Sub
 
     ''' <summary>
-    ''' With no MatAlmacen row, the function returns Nothing, which becomes 0 when the caller stores
-    ''' it in an Integer.
+    ''' With no MatAlmacen row, the function returns -1 and the caller stops the save.
     ''' </summary>
     Private Function MatAlmacen(ByVal idMat As Integer, ByVal idAlm As Integer)
         Dim dtDatos As New DataTable
@@ -385,6 +389,7 @@ Public Class FrmNSeries
             Return idMatAlm
         Else
             'no existe el material en este almacen
+            Return -1
         End If
 
     End Function

@@ -166,6 +166,7 @@ Public Class EA_PedVenta_T_General
                     parcFac = 0
                     Fac = 0
                     y = 0
+                    estado = ""
                     For i = 0 To dtLin.Rows.Count - 1
                         Select Case CInt(dtLin.Rows(i).Item("idTipEstadoPedVentaLinea"))
                             Case 0

@@ -147,6 +147,7 @@ Public Class EA_Tarifas_T_General
                 Case "ANADIRCLIENTES"
                     Dim form As New frmClientes(TxtTarifa_0.Text)
                     form.ShowDialog()
+                    form.Dispose()
                     cargarGridTarifa("CLIENTES")
                     cargarAcciones("CLIENTES")
 
@@ -173,6 +174,7 @@ Public Class EA_Tarifas_T_General
                 Case "ANADIRMATERIALES"
                     Dim form As New frmMateriales(TxtTarifa_0.Text)
                     form.ShowDialog()
+                    form.Dispose()
                     cargarGridTarifa("MATERIALES")
                     cargarAcciones("MATERIALES")
 
@@ -182,6 +184,7 @@ Public Class EA_Tarifas_T_General
                         ' "MODIFICAR" mode.
                         Dim form As New frmCalcularMateriales(TxtTarifa_0.Text.ToString(), dtFilasSeleccionadas, "MODIFICAR")
                         form.ShowDialog()
+                        form.Dispose()
                         cargarGridTarifa("MATERIALES")
                         cargarAcciones("MATERIALES")
                     Else
@@ -206,6 +209,7 @@ Public Class EA_Tarifas_T_General
                 Case "ANADIROBRASPRY"
                     Dim form As New frmObrasPry(TxtTarifa_0.Text)
                     form.ShowDialog()
+                    form.Dispose()
                     cargarGridTarifa("OBRAPRY")
                     cargarAcciones("OBRAPRY")
                 Case "ELIMINAROBRASPRY"

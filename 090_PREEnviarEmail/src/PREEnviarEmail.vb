@@ -94,6 +94,7 @@ Public Class PREEnviarEmail
                             ' The dialog is given the temporary table name and origin. If it
                             ' stores nothing there, no email is opened later.
                             Data.ShowDialog()
+                            Data.Dispose()
                         End If
                     End If
 
@@ -137,6 +138,7 @@ Public Class PREEnviarEmail
                             'pedir email para poder continuar
                             Data = New frmEmail(idReceptor, TablaTMP, Origen)
                             Data.ShowDialog()
+                            Data.Dispose()
                         End If
                     End If
                 Catch ex As Exception

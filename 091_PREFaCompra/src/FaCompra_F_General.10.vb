@@ -69,6 +69,7 @@ Partial Public Class FaCompra_F_General
             End If
             txtfacompralin_5.Text = fBuscar.FilaADevolver(2).ToString
         End If
+        fBuscar.Dispose()
     End Sub
 
     Private Sub AsignarValorDatosLinea()
@@ -340,6 +341,7 @@ Partial Public Class FaCompra_F_General
                 Case "IASIGNARALLPRY"
                     Dim frm As New PREAsignacionProyectos.frmAllToPry(CInt(idTabla), tabla, tablaRel)
                     frm.ShowDialog(Me)
+                    frm.Dispose()
             End Select
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CMSMasUtilidades_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -120,6 +120,7 @@ Partial Public Class FaVenta_F_General
 
             End If
         End If
+        fBuscar.Dispose()
 
     End Sub
 

@@ -411,7 +411,7 @@ Partial Public Class FaVenta_F_General
         End If
         Dim factor As Double
 
-        If ui = -1 Or ui = -1 Then
+        If ui = -1 Or uv = -1 Then
             factor = 1
         Else
             Dim dtu1 As New DataTable

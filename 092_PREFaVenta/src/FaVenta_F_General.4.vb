@@ -333,6 +333,7 @@ Partial Public Class FaVenta_F_General
                 Case "IASIGNARALLPRY"
                     Dim frm As New PREAsignacionProyectos.frmAllToPry(CInt(idTabla), tabla, tablaRel)
                     frm.ShowDialog(Me)
+                    frm.Dispose()
             End Select
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CMSMasUtilidades_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -40,7 +40,7 @@ Partial Class FaVenta_F_General
         Me.txtfaventaanexo_5.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtfaventaanexo_5.CbEsRequerido = False
         Me.txtfaventaanexo_5.CbFormat = CLPTextBox.tbFormats.Entero
-        Me.txtfaventaanexo_5.CbTipoTexto = CLPTextBox.TipTexto.Alfanumerico
+        Me.txtfaventaanexo_5.CbTipoTexto = CLPTextBox.TipTexto.Texto
         Me.txtfaventaanexo_5.CbUserValues = Nothing
         Me.txtfaventaanexo_5.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.txtfaventaanexo_5.ForeColor = System.Drawing.Color.Black

@@ -144,6 +144,7 @@ Public Class FaVenta_T_General
 
             End Select
         End If
+        If Not frmRep.Visible Then frmRep.Dispose()
     End Sub
     ''' <summary>
     ''' Rebuilds TMPImpVencimiento with one row per selected invoice (idFaVenta and its due dates

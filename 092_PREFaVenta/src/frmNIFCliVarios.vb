@@ -224,6 +224,7 @@ Public Class frmNIFCliVarios
                     For b = 0 To dt.Rows.Count - 1
                         ' A delivery-note line points to its order line. Ids -1 and 0 are not
                         ' followed.
+                        If IsDBNull(dt.Rows(b)("idPedVentaLinea")) Then Continue For
                         idPVLin = dt.Rows(b)("idPedVentaLinea")
                         dtL = New DataTable
 
@@ -300,6 +301,7 @@ Public Class frmNIFCliVarios
                     For b = 0 To dt.Rows.Count - 1
                         ' In this method idPVLin holds a quote line id (idPreLinea), not an order
                         ' line id.
+                        If IsDBNull(dt.Rows(b)("idPreLinea")) Then Continue For
                         idPVLin = dt.Rows(b)("idPreLinea")
                         dtL = New DataTable
 
