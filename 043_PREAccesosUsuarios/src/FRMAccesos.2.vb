@@ -187,7 +187,7 @@ Partial Public Class FRMAccesos
             txtNombreGrupo.Text = Dt.Rows(0).Item(1)
             CargarDepartamentos()
             If Not IsDBNull(Dt.Rows(0).Item(2)) Then
-                cmbDepartamento.SelectedIndex = Dt.Rows(0).Item(2)
+                cmbDepartamento.SelectedValue = Dt.Rows(0).Item(2)
             End If
 
             SplitContainer6.Panel2Collapsed = False
@@ -224,7 +224,7 @@ Partial Public Class FRMAccesos
     Private Sub KrAceptarGrupo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KrAceptarGrupo.Click
         Try
             NegFichas.EjecutarSQL("UPDATE CfgGrupo SET Nombre='" & txtNombreGrupo.Text.Replace("'", "''") & "', " & _
-            "   idTipDepartamento=" & cmbDepartamento.SelectedIndex & " WHERE IDCfgGrupo=" & IDGrupoActualGestion & " ", NEGGeneral.General.tipoAcceso.Configuracion)
+            "   idTipDepartamento=" & cmbDepartamento.SelectedValue & " WHERE IDCfgGrupo=" & IDGrupoActualGestion & " ", NEGGeneral.General.tipoAcceso.Configuracion)
 
             CargarGrupos(cmbGruposAccesos)
             CargarGrupos(cmbGruposGestion)

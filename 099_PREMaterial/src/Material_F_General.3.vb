@@ -21,7 +21,7 @@ Partial Public Class Material_F_General
             datacomp = FechaUltimaCompra(idMaterial)
             If datacomp.Rows.Count > 0 Then
                 If Not datacomp.Rows(0).Item(0) Is DBNull.Value Then
-                    FechaComp = datacomp.Rows(0).Item(0).ToString
+                    FechaComp = CDate(datacomp.Rows(0).Item(0)).ToString("yyyyMMdd HH:mm:ss.fff", System.Globalization.CultureInfo.InvariantCulture)
                     datalin = LineaFacturaCompraUltima(FechaComp)
                     If datalin.Rows.Count > 0 Then
                         Dim IdLine As Integer = CInt(datalin.Rows(0).Item(0))
@@ -260,6 +260,7 @@ Partial Public Class Material_F_General
             total = CDbl(txtPrecioGenerico.Text) + ((CDbl(txtPrecioGenerico.Text)) * CDbl(tIncGenerico.Text) / 100)
         ElseIf RbtnProveedor.Checked Then
             If tIncProveedor.Text = "" Then tIncProveedor.Text = "0"
+            If txtTotalProveedor.Text = "" Then txtTotalProveedor.Text = "0"
             ' The supplier mark-up is applied to the discounted total, not to txtPrecioProveedor.
             ' For example, a total of 180 with 5 gives 189.
             total = CDbl(txtTotalProveedor.Text) + (CDbl(txtTotalProveedor.Text) * CDbl(tIncProveedor.Text) / 100)

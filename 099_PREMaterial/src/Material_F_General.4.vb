@@ -90,10 +90,8 @@ Partial Public Class Material_F_General
     Private Sub ActulizarCaracteristicas(Optional ByVal fila As Integer = -1)
         Try
 
-            Dim id As Integer
             If fila < 0 Then fila = TDBGrid1.Row
             If fila >= 0 Then
-                id = TDBGrid1.Columns(0).CellText(fila)
                 If TDBGrid1.Columns(5).CellText(fila) <> "" Then
                     NGSQL.EjecutarSQL(" UPDATE CARVALOR SET  VALOR ='" & Replace(TDBGrid1.Columns(6).CellText(fila).ToString, "'", "''") & _
                                                       "', DESCRIPCIÓN ='" & Replace(TDBGrid1.Columns(7).CellText(fila).ToString, "'", "''") & _

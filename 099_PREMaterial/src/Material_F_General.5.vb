@@ -143,6 +143,7 @@ Partial Public Class Material_F_General
                     .Owner = Me
                     .ShowDialog()
                 End With
+                formde.Dispose()
                 ' Reloads the combo after the dialog closes so an entry added there can be chosen
                 ' at once.
                 Call NegFichas.CargarCombo(frs, id, des, 0, combo)
@@ -172,6 +173,7 @@ Partial Public Class Material_F_General
                     .Owner = Me
                     .ShowDialog()
                 End With
+                formde.Dispose()
                 Exit Select
 
         End Select
@@ -246,7 +248,7 @@ Partial Public Class Material_F_General
                     txtrlmatcli_11.Text = txtPrecioGenerico.Text
                     txtrlmatcli_11.Text = tIncGenerico.Text
                 ElseIf RbtnProveedor.Checked = True Then
-                    txtrlmatcli_11.Text = CDbl(txtPrecioProveedor.Text).ToString
+                    If IsNumeric(txtPrecioProveedor.Text) Then txtrlmatcli_11.Text = CDbl(txtPrecioProveedor.Text).ToString
                     txtrlmatcli_11.Text = tIncProveedor.Text
                 ElseIf RbtnVenta.Checked = True Then
                     txtrlmatcli_11.Text = txtPrecioVenta.Text

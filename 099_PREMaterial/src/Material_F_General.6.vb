@@ -50,6 +50,9 @@ Partial Public Class Material_F_General
             rp.Show()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Imprimir informe", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            rp.reportDocument1.Close()
+            rp.reportDocument1.Dispose()
+            rp.Dispose()
         End Try
 
     End Sub
@@ -100,6 +103,9 @@ Partial Public Class Material_F_General
             rp.Show()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Imprimir informe", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            rp.reportDocument1.Close()
+            rp.reportDocument1.Dispose()
+            rp.Dispose()
         End Try
 
     End Sub
@@ -122,10 +128,10 @@ Partial Public Class Material_F_General
 
             If DtTipidioma.Rows.Count < 1 Then
                 ' The new language id is the highest existing id plus one. For example, a highest
-                ' id of 7 gives 8. If TipIdioma is empty, Rows(0) throws and the error appears as
-                ' a message.
+                ' id of 7 gives 8. If TipIdioma is empty, the first id is 1.
                 DtMaxIdioma = NGSQL.EjecutarSelect("SELECT idTipIdioma FROM TipIdioma ORDER BY idTipIdioma DESC", NEGGeneralAdvGrid.Grid.tipoAcceso.SELECT)
-                x = DtMaxIdioma.Rows(0).Item(0) + 1
+                x = 1
+                If DtMaxIdioma.Rows.Count > 0 Then x = DtMaxIdioma.Rows(0).Item(0) + 1
                 NGSQL.EjecutarSQL("INSERT INTO tipIdioma (idTipIdioma, desTipIdioma) VALUES(" & x & ", 'ESPAÑOL')", NEGGeneralAdvGrid.Grid.tipoAcceso.SELECT)
 
                 DtTipidioma = NGSQL.EjecutarSelect("SELECT idmatIdioma FROM matIdioma WHERE idtipIdioma=" & x & " AND idmaterial=" & idTabla, NEGGeneralAdvGrid.Grid.tipoAcceso.SELECT)

@@ -41,6 +41,7 @@ Partial Public Class OrdenTrabajo_F_General
                     devolverIVACliente()
                 End If
             End If
+            frmB.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BusquedaCliente_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -65,6 +66,7 @@ Partial Public Class OrdenTrabajo_F_General
                     text_11.Text = frmB.FilaADevolver(2).ToString
                 End If
             End If
+            frmB.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarMaterial_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -95,6 +97,7 @@ Partial Public Class OrdenTrabajo_F_General
                     text_8.Text = frmB.FilaADevolver(2).ToString
                 End If
             End If
+            frmB.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarContacto_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -164,7 +167,7 @@ Partial Public Class OrdenTrabajo_F_General
 
             Else
                 If rbConcepto.Checked Then
-                    If txtOrdenTrabajoLin_6.Text <> "" Then
+                    If txtOrdenTrabajoLin_6.Text <> "" AndAlso txtOrdenTrabajoLin_6.Text <> "-1" Then
                         ' A concept's price does not depend on the client. Field 11 is forced to 0
                         ' and fields 18 and 19 are cleared.
                         dtPrecios = negFichaFinanciero.PrecioCntFacturable(CInt(txtOrdenTrabajoLin_6.Text))
@@ -211,6 +214,7 @@ Partial Public Class OrdenTrabajo_F_General
                     Tecnico_1.Text = frmB.FilaADevolver(1).ToString
                 End If
             End If
+            frmB.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarTecnico_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -233,6 +237,7 @@ Partial Public Class OrdenTrabajo_F_General
                     Proveedor_1.Text = frmB.FilaADevolver(1).ToString
                 End If
             End If
+            frmB.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarProveedor_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -274,6 +279,7 @@ Partial Public Class OrdenTrabajo_F_General
                     MetodoBotonAceptar()
                 End If
             End If
+            frmB.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarMaterial_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -303,6 +309,7 @@ Partial Public Class OrdenTrabajo_F_General
                         Almacen_2.Text = frmB.FilaADevolver(2).ToString
                     End If
                 End If
+                frmB.Dispose()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarAlmacen_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -458,6 +465,7 @@ Partial Public Class OrdenTrabajo_F_General
                 End If
 
             End If
+            frmB.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BusquedaRadioButton", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -478,6 +486,7 @@ Partial Public Class OrdenTrabajo_F_General
                 NumOficial = text_1.Text
                 idCfgContador = CInt(text_24.Text)
             End If
+            frm.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

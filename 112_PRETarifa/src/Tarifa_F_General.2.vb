@@ -133,6 +133,7 @@ Partial Public Class Tarifa_F_General
                 ' ShowDialog blocks until the table window closes, so the combo is reloaded with
                 ' any entries added there.
                 negFicha.CargarCombo(tabla, cbValor, cbTexto, 0, cb, Global.NEGGeneral.General.tipoConsulta.Texto, Global.NEGGeneral.General.tipoAcceso.Normal)
+                frmTabla.Dispose()
         End Select
     End Sub
     Private Sub TBtnAceptar_Click2(ByVal sender As Object, ByVal e As EventArgs) Handles TBtnAceptar.Click, TBtnCerrar.Click
@@ -179,7 +180,7 @@ Partial Public Class Tarifa_F_General
             nombretabla = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Tag.ToString
             titulo = "Buscar Material"
 
-            Dim Buscar As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Dataset, strQuery, titulo, tabla.ToString)
+            Using Buscar As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Dataset, strQuery, titulo, tabla.ToString)
             Buscar.ShowDialog(Me)
 
             ' FilaADevolver is Nothing when the dialog is closed without a choice, and the fields
@@ -188,6 +189,7 @@ Partial Public Class Tarifa_F_General
                 txttarlineas_2.Text = Buscar.FilaADevolver(0).ToString
                 txttarlineas_3.Text = Buscar.FilaADevolver(2).ToString
             End If
+            End Using
 
             ' Runs even when the search was cancelled; PrecioMaterial does nothing when the id is
             ' empty.
@@ -213,13 +215,14 @@ Partial Public Class Tarifa_F_General
             nombretabla = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Tag.ToString
             titulo = "Buscar Material"
 
-            Dim Buscar As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Dataset, strQuery, titulo, tabla.ToString)
+            Using Buscar As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Dataset, strQuery, titulo, tabla.ToString)
             Buscar.ShowDialog(Me)
 
             If Not (IsNothing(Buscar.FilaADevolver)) Then
                 txttarlineas_6.Text = Buscar.FilaADevolver(0).ToString
                 txttarlineas_3.Text = Buscar.FilaADevolver(1).ToString
             End If
+            End Using
 
             PrecioCntFacturable()
 
@@ -239,13 +242,14 @@ Partial Public Class Tarifa_F_General
         nombretabla = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Tag.ToString
         titulo = "Buscar proveedor relacionado a ese material"
 
-        Dim Buscar As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Dataset, strQuery, titulo, tabla.ToString)
+        Using Buscar As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Dataset, strQuery, titulo, tabla.ToString)
 
         Buscar.ShowDialog(Me)
         If Not (IsNothing(Buscar.FilaADevolver)) Then
             txttarclientes_2.Text = Buscar.FilaADevolver(0).ToString
             txttarclientes_3.Text = Buscar.FilaADevolver(1).ToString
         End If
+        End Using
     End Sub
 
     Private Sub BtnBuscarProveedor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarProveedor.Click
@@ -261,7 +265,7 @@ Partial Public Class Tarifa_F_General
             sSQL = " PBuscar_RLMatPro " & CInt(txttarlineas_2.Text) & ",'MATERIAL'"
 
             Dim nombretabla As String = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Tag.ToString
-            Dim Buscar As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Dataset, sSQL, "Buscar proveedor relacionado a ese material", tabla.ToString)
+            Using Buscar As New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Dataset, sSQL, "Buscar proveedor relacionado a ese material", tabla.ToString)
             Buscar.ShowDialog(Me)
 
             If Not (IsNothing(Buscar.FilaADevolver)) Then
@@ -271,6 +275,7 @@ Partial Public Class Tarifa_F_General
                 txttarlineas_15.Text = Buscar.FilaADevolver(4).ToString
 
             End If
+            End Using
 
             ' This also runs when the search was cancelled, using the supplier id that was already
             ' in the field.

@@ -174,7 +174,7 @@ Public Class FrmAllMaterials
                                                                " 'RBTNVENTA' as Opcion, " & _
                                                                " MatAnexo.PrecioVenta as PrecioOpcion,  " & _
                                                                ADPrecio.ToString(System.Globalization.CultureInfo.InvariantCulture) & " as IncrementoOpcion,  '" & _
-                                                               Today.Date & _
+                                                               Today.Date.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & _
                                                                "' as Fecha, " & _
                                                                " 0 as descuentoProveedor, " & _
                                                                " NULL as idPryGestion" & _
@@ -224,7 +224,7 @@ Public Class FrmAllMaterials
                                                                " 'RBTNVENTA' as Opcion, " & _
                                                                " MatAnexo.PrecioVenta as PrecioOpcion,  " & _
                                                                ADPrecio.ToString(System.Globalization.CultureInfo.InvariantCulture) & " as IncrementoOpcion,  '" & _
-                                                               Today.Date & _
+                                                               Today.Date.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & _
                                                                "' as Fecha, " & _
                                                                " 0 as descuentoProveedor, " & _
                                                                " NULL as idPryGestion" & _

@@ -322,7 +322,7 @@ Partial Public Class DiarioCajaTPV
         frmreporte.CrystalReportViewer1.Dock = DockStyle.Fill
 
         ' The closing report always covers today.
-        cadenaSql = "Exec PInformeCierre '" & Today.Date & "'"
+        cadenaSql = "Exec PInformeCierre '" & Today.Date.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
 
 
         ntabla = ngficha.EjecutarSelect(cadenaSql)
