@@ -99,10 +99,12 @@ Partial Public Class AlCompraCab_F_General
             NegGeneral.AbrirVentana(FrmBusqueda, Me, Global.NEGGeneral.General.tipoFormulario.Buscar)  '----Abre Un Buscar Delante de Cualquier Otra Ventana
 
             '----Actualizamos el cajón de texto del número oficial
-            text_1.Text = NegFicha.Contador(CInt(text_22.Text), tabla)
-            ' NumOficial and idCfgContador are kept in step with the boxes that show them.
-            NumOficial = text_1.Text
-            idCfgContador = CInt(text_22.Text)
+            If FrmBusqueda.DialogResult = System.Windows.Forms.DialogResult.OK Then
+                text_1.Text = NegFicha.Contador(CInt(text_22.Text), tabla)
+                ' NumOficial and idCfgContador are kept in step with the boxes that show them.
+                NumOficial = text_1.Text
+                idCfgContador = CInt(text_22.Text)
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

@@ -58,11 +58,14 @@ Partial Public Class PedCompra_F_General
         Try
             Dim frmbusc As New PREHerramientaBuscar.FRMBuscar(nombretabla, SplitContainer4, nombretabla, dtSeguridadUsuarioFicha, idUsuario, False, idCfgCampo, Nothing)
             NegGeneral.AbrirVentana(frmbusc, Me, 1)
-            ' Runs after the search has filled text_22. An empty or non-numeric value makes CInt
-            ' throw, which is shown and leaves NumOficial and idCfgContador unchanged.
-            text_1.Text = NegFicha.Contador(CInt(text_22.Text), Tabla)
-            NumOficial = text_1.Text
-            idCfgContador = CInt(text_22.Text)
+            ' Runs only when a counter was chosen, which the search wrote into text_22. An empty or
+            ' non-numeric value makes CInt throw, which is shown and leaves NumOficial and
+            ' idCfgContador unchanged.
+            If frmbusc.DialogResult = System.Windows.Forms.DialogResult.OK Then
+                text_1.Text = NegFicha.Contador(CInt(text_22.Text), Tabla)
+                NumOficial = text_1.Text
+                idCfgContador = CInt(text_22.Text)
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

@@ -101,6 +101,7 @@ Partial Public Class PedVenta_F_General
                     txtpedventalinea_5.Text = carga.FilaADevolver(2).ToString
                 End If
             End If
+            carga.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BusquedaRadioButton", MessageBoxButtons.OK, MessageBoxIcon.Information)

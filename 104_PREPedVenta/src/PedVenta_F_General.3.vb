@@ -350,8 +350,9 @@ Partial Public Class PedVenta_F_General
 
     ''' <summary>
     ''' Returns the report file name for the client in text_3. With no cliIdioma row, or with
-    ''' Spanish, the clicked file is kept. Any other language maps all five report variants to the
-    ''' same "PedidoVenta" + SufInformes + ".rpt", e.g. suffix "EN" gives "PedidoVentaEN.rpt".
+    ''' Spanish, the clicked file is kept. Any other language maps the valued report variants (not
+    ''' the "no valorado" ones) to "PedidoVenta" + SufInformes + ".rpt", e.g. suffix "EN" gives
+    ''' "PedidoVentaEN.rpt".
     ''' </summary>
     Private Function comprobarIdiomaDoc(generico As String) As String
 
@@ -370,7 +371,7 @@ Partial Public Class PedVenta_F_General
                 rDoc = NegFicha.EjecutarSelect("SELECT desTipIdioma, SufInformes FROM tipIdioma WHERE idTipIdioma=" & idIdiomaCampaña, Global.NEGGeneral.General.tipoAcceso.Empresa)
 
                 'COMO LA PLANTILLA BASE DE LA BBDD ESTÁ EN ESPAÑOL LA DEJAMOS COMO ESTA. SI NO CAMBIAMOS TODO EL NOMBRE 
-                If rDoc.Rows(0).Item(0).ToString = "ESPAÑOL" Then
+                If rDoc.Rows(0).Item(0).ToString = "ESPAÑOL" OrElse generico.ToUpper.Contains("NOVALORADO") Then
                     dDoc = generico
                 Else
                     dDoc = "PedidoVenta" & rDoc.Rows(0).Item(1).ToString & ".rpt"
@@ -866,6 +867,7 @@ Partial Public Class PedVenta_F_General
                 Case "IASIGNARALLPRY"
                     Dim frm As New PREAsignacionProyectos.frmAllToPry(CInt(idTabla), "PedVenta", "PedVentaLinea")
                     frm.ShowDialog(Me)
+                    frm.Dispose()
             End Select
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CMSMasUtilidades_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)

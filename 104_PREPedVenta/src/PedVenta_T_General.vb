@@ -228,6 +228,7 @@ Public Class PedVenta_T_General
         Dim sufNombreInf As String
         Dim dtTipos As New DataTable
         idCliente = GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente").ToString
+        If idCliente = "" Then Return generico
         dtInformes = fichasGeneral.EjecutarSelect("SELECT idIdiomaPed FROM cliIdioma WHERE idCliente =" & idCliente)
 
         If dtInformes.Rows.Count < 1 Then

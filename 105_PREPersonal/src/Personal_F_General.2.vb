@@ -13,11 +13,11 @@ Partial Public Class Personal_F_General
         Try
             ' The checked state is passed through as the new default flag for the related record.
             If chkperdomicilio_7.Checked Then
-                Update_CheckPredeterminado(tablaRel.ToUpper, True, idTabla)
+                Update_CheckPredeterminado(tablaRel.ToUpper, True, idTablaRel)
             End If
 
             If chkperdomicilio_7.Checked = False Then
-                Update_CheckPredeterminado(tablaRel.ToUpper, False, idTabla)
+                Update_CheckPredeterminado(tablaRel.ToUpper, False, idTablaRel)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "chkperdomicilio_7_CheckedChanged", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -307,6 +307,7 @@ Partial Public Class Personal_F_General
             If FRM.DevolverColID <> "" Then
                 txtpernominas_10.Text = FRM.DevolverColID : BancoP_0.Text = FRM.DevolverColDesc
             End If
+            FRM.Dispose()
 
             ' The account is shown as entity, branch, control digits and number, separated by
             ' spaces.

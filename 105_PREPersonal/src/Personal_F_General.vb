@@ -111,6 +111,7 @@ Partial Public Class Personal_F_General
                     ' ShowDialog blocks until the maintenance window closes, so the combo reload
                     ' below picks up any rows added there.
                     buscador.ShowDialog()
+                    buscador.Dispose()
                     NGFicha.CargarCombo(nombretabla, valorsel, deveti, 0, combo, NEGGeneral.General.tipoConsulta.Normal)
             End Select
         Catch ex As Exception

@@ -299,6 +299,14 @@ Public Class PetOferta_T_General : Inherits PREFormTablaAdvGrid.frmTabla
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Imprimir informe", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
+        Finally
+            For Each rpt As PREFormTablaAdvGrid.frmReport In New PREFormTablaAdvGrid.frmReport() {rptParaDocCrystal, rptParaDocCrystal1, rptParaDocCrystal2, rptParaDocCrystal3}
+                If Not rpt.Visible Then
+                    rpt.reportDocument1.Close()
+                    rpt.reportDocument1.Dispose()
+                    rpt.Dispose()
+                End If
+            Next
         End Try
 
     End Sub

@@ -306,7 +306,7 @@ Partial Public Class Presupuesto_F_General
                 nombre = nombre.Replace("*", "_")
                 ' The file name combines NumOficial with text_4. For example, "A/7" and "15" give
                 ' RECURSOS\PDF\A_7-15.pdf under the application folder.
-                pdf = My.Application.Info.DirectoryPath.ToString & "\RECURSOS\PDF\" & nombre & "-" & Me.text_4.Text & ".pdf"
+                pdf = My.Application.Info.DirectoryPath.ToString & "\RECURSOS\PDF\" & nombre & "-" & String.Join("_", Me.text_4.Text.Split("\/:*?""<>|".ToCharArray())) & ".pdf"
 
                 Informe.reportDocument1.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, pdf)
 

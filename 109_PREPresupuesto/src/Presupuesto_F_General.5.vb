@@ -643,6 +643,7 @@ Partial Public Class Presupuesto_F_General
                 Case "IASIGNARALLPRY"
                     Dim frm As New PREAsignacionProyectos.frmAllToPry(CInt(idTabla), "Presupuesto", "PreLinea")
                     frm.ShowDialog(Me)
+                    frm.Dispose()
             End Select
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CMSMasUtilidades_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -174,6 +174,7 @@ Partial Public Class Presupuesto_F_General
 
                 txtprelinea_5.Text = frm.FilaADevolver(2).ToString
             End If
+            frm.Dispose()
 
         Catch ex As Exception
 

@@ -118,6 +118,11 @@ Public Class Presupuesto_T_General
 
         End If
 
+        If Not Report.Visible Then
+            Report.reportDocument1.Close()
+            Report.reportDocument1.Dispose()
+            Report.Dispose()
+        End If
     End Sub
 
 
@@ -828,9 +833,8 @@ Public Class Presupuesto_T_General
                     End If
 
 
-                    ' Replacing an empty string returns the text unchanged, so columns 2 to 5 are
-                    ' written as quoted text and empty values stay empty strings.
-                    negocioFichas.EjecutarSQL("INSERT INTO PreTransporte VALUES(  " & pidTransp & ",  " & pidPresuspuestoNuevo & ", '" & ComillasSql(Replace(FilaTransp.Rows(contador).Item(2).ToString, "", "NULL")) & "', '" & ComillasSql(Replace(FilaTransp.Rows(contador).Item(3).ToString, "", "NULL")) & "', '" & ComillasSql(Replace(FilaTransp.Rows(contador).Item(4).ToString, "", "NULL")) & "', '" & ComillasSql(Replace(FilaTransp.Rows(contador).Item(5).ToString, "", "NULL")) & "',  " & CInt(FilaTransp.Rows(contador).Item(6)) & ",  " & CInt(FilaTransp.Rows(contador).Item(7)) & ",  " & CInt(FilaTransp.Rows(contador).Item(8)) & ",  " & CInt(FilaTransp.Rows(contador).Item(9)) & ",  " & Replace(FilaTransp.Rows(contador).Item(10).ToString, ",", ".") & ", " & estadoTransporte & ",'" & pFechaTransporte & "') ")
+                    ' Empty or null columns 2 to 5, and a null date, are written as NULL.
+                    negocioFichas.EjecutarSQL("INSERT INTO PreTransporte VALUES(  " & pidTransp & ",  " & pidPresuspuestoNuevo & ", " & TextoSQL(FilaTransp.Rows(contador).Item(2)) & ", " & TextoSQL(FilaTransp.Rows(contador).Item(3)) & ", " & TextoSQL(FilaTransp.Rows(contador).Item(4)) & ", " & TextoSQL(FilaTransp.Rows(contador).Item(5)) & ",  " & CInt(FilaTransp.Rows(contador).Item(6)) & ",  " & CInt(FilaTransp.Rows(contador).Item(7)) & ",  " & CInt(FilaTransp.Rows(contador).Item(8)) & ",  " & CInt(FilaTransp.Rows(contador).Item(9)) & ",  " & Replace(FilaTransp.Rows(contador).Item(10).ToString, ",", ".") & ", " & estadoTransporte & "," & IIf(FilaTransp.Rows(contador)(12) Is System.DBNull.Value, "NULL", "'" & pFechaTransporte & "'") & ") ")
 
                 Next
 
@@ -953,6 +957,11 @@ Public Class Presupuesto_T_General
     ''' </summary>
     Private Function ComillasSql(ByVal valor As String) As String
         Return Replace(valor, "'", "''")
+    End Function
+
+    Private Function TextoSQL(ByVal valor As Object) As String
+        If valor Is DBNull.Value OrElse valor.ToString = "" Then Return "NULL"
+        Return "'" & ComillasSql(valor.ToString) & "'"
     End Function
 
     ''' <summary>
@@ -1125,7 +1134,7 @@ Public Class Presupuesto_T_General
                 NumOficialSinCaracteresProhibidos = NumOficialSinCaracteresProhibidos.Replace("/", "_")
                 NumOficialSinCaracteresProhibidos = NumOficialSinCaracteresProhibidos.Replace("\", "_")
                 NumOficialSinCaracteresProhibidos = NumOficialSinCaracteresProhibidos.Replace("*", "_")
-                result = My.Application.Info.DirectoryPath.ToString & "\RECURSOS\PDF\" & NumOficialSinCaracteresProhibidos & "-" & RazonSocial & ".pdf"
+                result = My.Application.Info.DirectoryPath.ToString & "\RECURSOS\PDF\" & NumOficialSinCaracteresProhibidos & "-" & String.Join("_", RazonSocial.Split("\/:*?""<>|".ToCharArray())) & ".pdf"
                 Report.reportDocument1.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, result)
 
                 '*******************************************************************
@@ -1153,6 +1162,9 @@ Public Class Presupuesto_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InformeEmail", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            Report.reportDocument1.Dispose()
+            Report.Dispose()
         End Try
     End Sub
 #End Region
