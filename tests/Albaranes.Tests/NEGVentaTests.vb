@@ -1,5 +1,5 @@
-' The sales library's calls with no screen (072 NEGVenta): the next remittance number follows the last invoice that
-' has one (the first is 1), and the invoices a collection was generated for are marked in that state.
+' The sales library's calls with no screen (072 NEGVenta): the next remittance number follows the highest one recorded
+' (the first is 1), and the invoices a collection was generated for are marked in that state.
 <Collection("BaseDatosAlbaranes")>
 Public Class NEGVentaTests
 
@@ -14,6 +14,9 @@ Public Class NEGVentaTests
         mBD.Ejecutar("UPDATE FaVenta SET numremesa = NULL")
         Assert.Equal(1, New NEGVenta.Remesa().ObtenerNumRemesa())
         mBD.Ejecutar("UPDATE FaVenta SET numremesa = 7 WHERE idFaVenta = 1")
+        Assert.Equal(8, New NEGVenta.Remesa().ObtenerNumRemesa())
+        ' A later invoice of an older remittance (3) does not bring the number back.
+        mBD.Ejecutar("UPDATE FaVenta SET numremesa = 3 WHERE idFaVenta = (SELECT MAX(idFaVenta) FROM FaVenta)")
         Assert.Equal(8, New NEGVenta.Remesa().ObtenerNumRemesa())
 
         mBD.Ejecutar("INSERT INTO FaVenta (idFaVenta, NumOficial, idCliente, idTipEstadoFaVenta) VALUES (2300, 'FV02300', 2001, 0)")

@@ -57,6 +57,20 @@ Public Class MaterialTests
     End Sub
 
     <Fact>
+    Public Sub UnProveedorNuevoDelArticuloTomaSuPrecioDeCosteConDecimales()
+        mBD.Ejecutar("UPDATE MatAnexo SET PrecioCoste = 12.5 WHERE idMaterial = 2")
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(2)
+                     ficha.TDBGridBTN.Row = 1
+                     GetType(PREFormFicha.FormFicha).GetMethod("TDBGridBTN_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ficha, {ficha.TDBGridBTN, EventArgs.Empty})
+                     Assert.Equal("rlmatpro", ficha.tablaRel)
+                     CType(Caja(ficha, "btnNuevaRela"), Button).PerformClick()
+                     Assert.Equal("12,5", Caja(ficha, "txtrlmatpro_3").Text)
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LasPestanasClienteYCaracteristicasAbrenYUnArticuloNuevoLeeSusMarcas()
         mBD.Ejecutar("INSERT INTO RlMatCli (idRlMatCli, idMaterial, idCliente, Referencia, Precio, idProveedor) VALUES (900, 1, 1, 'C-1', 0.45, 1)")
         EnHiloUI(Sub()

@@ -149,7 +149,12 @@ Public Class ContabilidadTests
                  End Sub)
         Assert.Contains("|FV-0002|", File.ReadAllText(Path.Combine(ruta, "STI_Apuntes.txt")))
         Assert.Contains("FV-0003", File.ReadAllText(Path.Combine(ruta, "IVISUAL.VEN")))
+        ' The invoice's line: the base (50.00) once, in the first VAT block, with its VAT amount (10.50).
+        Dim factura As String = File.ReadAllLines(Path.Combine(ruta, "IVISUAL.FAC"))(0)
+        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(factura, "50\.00").Count)
+        Assert.Contains("10.50", factura)
         Assert.Contains("FV-0003", File.ReadAllText(Path.Combine(ruta, "IVISUAL73.FAC")))
+        Assert.Contains("10,50", File.ReadAllLines(Path.Combine(ruta, "IVISUAL73.FAC"))(0))
     End Sub
     ''' <summary>The TelmeTo settings (001 CfgTelmeTo, the lookup tables' form): no menu entry, button or case of the
     ''' main window opens it (a type 2/7 entry casts to a list, 5/3 and 10 load DLLEXTERNAS), so it is shown as a class.</summary>

@@ -134,6 +134,22 @@ Public Class FichasTests
     End Sub
 
     <Fact>
+    Public Sub ElBancoPredeterminadoMostradoSigueMarcado()
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO PerBanco (idPerBanco, idPersonal, idTipBanco, Predeterminado) VALUES (8100, 8000, 1, 0), (8101, 8000, 2, 1)")
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(New PREPersonal.Personal_F_General, 8000, mBD.Seguridad())
+                     MostrarRelacion(ficha, 3)
+                     Assert.Equal("perbanco", ficha.tablaRel)
+                     ' The second bank, the marked one, is shown: it keeps its mark.
+                     ficha.TDBGrid1.Row = 1
+                     Application.DoEvents()
+                     ficha.Close()
+                 End Sub)
+        Assert.False(CBool(BaseDatosPersonal.Dato("SELECT Predeterminado FROM PerBanco WHERE idPerBanco = 8100")))
+        Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Predeterminado FROM PerBanco WHERE idPerBanco = 8101")))
+    End Sub
+
+    <Fact>
     Public Sub ClienteDelEmpleadoCuentaLosMesesPrevistos()
         Dim avisos As New List(Of String)
         EnHiloUI(Sub()

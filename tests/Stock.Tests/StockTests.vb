@@ -283,6 +283,24 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub GestionTarifasEliminaLaObraYSuClienteSoloDeEsaTarifa()
+        ' Client 1 is in the price lists 6090 (with its project 1) and 6001.
+        BaseDatosStock.Ejecutar(BaseDatosStock.BaseDatos, "INSERT INTO Tarifa (idTarifa, Nombre, Activa) VALUES (6090, 'Obra', 1); " &
+            "INSERT INTO TarClientes (idTarClientes, idTarifa, idCliente) VALUES (6090, 6090, 1), (6091, 6001, 1); INSERT INTO TarPryGestion (idTarPryGestion, idPryGestion, idTarifa) VALUES (6090, 1, 6090)")
+        EnHiloUI(Sub()
+                     Using f As New PREEATarifas.EA_Tarifas_T_General
+                         f.Show()
+                         Caja(Of TextBox)(f, "TxtTarifa_0").Text = "6090"
+                         Caja(Of RadioButton)(f, "RBObraPry").Checked = True
+                         Vista(f).SetRowCellValue(0, "Seleccion", True)
+                         f.EjecutarProceso("EliminarObrasPry")
+                     End Using
+                 End Sub)
+        Assert.Equal(0, Tabla("SELECT idTarClientes FROM TarClientes WHERE idTarifa = 6090").Rows.Count)
+        Assert.Equal(1, Tabla("SELECT idTarClientes FROM TarClientes WHERE idTarClientes = 6091").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub RecepcionarEnvioLlevaLaLineaAlAlmacenElegido()
         Dim antes As Double = CDbl(Tabla("SELECT ISNULL(SUM(Stock), 0) FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 2").Rows(0)(0))
         EnHiloUI(Sub()
@@ -363,6 +381,8 @@ Public Class StockTests
         EnHiloUI(Sub()
                      Dim f = Ficha(Of PREEnvioInterno.EnvioInterno_F_General)(6001)
                      Caja(Of TextBox)(f, "txtPedInterno_0").Text = "6001"
+                     Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "Btn_0").PerformClick()
+                     ' A second click copies nothing more.
                      Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "Btn_0").PerformClick()
                      f.Close()
                  End Sub)
