@@ -1263,10 +1263,14 @@ Namespace C1.Win.C1TrueDBGrid
                                                                ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
             If CurrentCellAddress.Y >= 0 AndAlso rowIndex <> CurrentCellAddress.Y Then RaiseEvent RowLeaving(Me, EventArgs.Empty)
             ' A row its table refuses (a repeated key) stays in edit with the grid's message, as C1 does.
+            Dim fuente As Object = DataSource
             Try
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
             Catch ex As DataException
                 MessageBox.Show(ex.Message, "C1TrueDBGrid", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return False
+            Catch ex As ArgumentOutOfRangeException When DataSource IsNot fuente
+                ' The row change's handler bound the grid again: the cell being entered belongs to the old rows.
                 Return False
             End Try
         End Function
