@@ -629,7 +629,8 @@ Public Class PedVenta_T_General
                 ' doubled, doubles go through FormatoSql, and integers go in as they are. Fecha is
                 ' turned into text in the yyyyMMdd HH:mm:ss form, and Hora is copied
                 ' as text.
-                fichasGeneral.EjecutarSQL("INSERT INTO PEDVENTA    " & _
+                ' EjecutarSQL shows a failed insert and writes no row: then there is no header, and no copy.
+                If fichasGeneral.EjecutarSQL("INSERT INTO PEDVENTA    " & _
                        "(idPedVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoPedVenta,    " & _
                        "idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros,    " & _
                        "RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador,    " & _
@@ -641,9 +642,7 @@ Public Class PedVenta_T_General
                        fichasGeneral.FormatoSql(strPvRecargEquivEurDepart.ToString) & ", " & fichasGeneral.FormatoSql(strPvRecargFinanPorDepart.ToString) & ", " & _
                        fichasGeneral.FormatoSql(strPvRecargFinanEurDepart.ToString()) & ", " & fichasGeneral.FormatoSql(strPvTotalDepart.ToString) & ", " & strPvCtadorDep & ", " & strPvBancoDep & ", " & _
                        fichasGeneral.FormatoSql(strPvPDescuentoProntoPagoPorDepart.ToString) & ", " & fichasGeneral.FormatoSql(strPvPDescuentoProntoPagoEurDepart.ToString) & ", " & strPvIdDir & ", '" & _
-                       Replace(strPvDirDep, "'", "''") & "', '" & Replace(strPvChequeDep, "'", "''") & "', '" & Replace(strPvProvinciaDep, "'", "''") & "', " & strPvCPdep & ", " & strPvProyectoDep & ", '" & Replace(strPvHoraDep, "'", "''") & "') ")
-                ' EjecutarSQL shows a failed insert without raising it: no header, no copy.
-                If DatosPresupuesto(idPVNuevo, "idPedVenta") = "" Then idPVNuevo = -1
+                       Replace(strPvDirDep, "'", "''") & "', '" & Replace(strPvChequeDep, "'", "''") & "', '" & Replace(strPvProvinciaDep, "'", "''") & "', " & strPvCPdep & ", " & strPvProyectoDep & ", '" & Replace(strPvHoraDep, "'", "''") & "') ") = 0 Then idPVNuevo = -1
 
             End If
 
