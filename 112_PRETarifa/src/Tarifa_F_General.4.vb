@@ -296,7 +296,7 @@ Partial Public Class Tarifa_F_General
 
                             ' An empty client name falls back to RazonSocial.
                             If dtCliente.Rows(0).Item("Nombre").ToString = "" Then
-                                Cliente = dtCliente.Rows(0).Item("RazonSocial")
+                                Cliente = dtCliente.Rows(0).Item("RazonSocial").ToString
                             Else
                                 Cliente = dtCliente.Rows(0).Item("Nombre")
                             End If
