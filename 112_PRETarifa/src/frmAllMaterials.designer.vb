@@ -241,7 +241,7 @@ Partial Class FrmAllMaterials
         Me.txtEuro.CbDecimals = CType(2, Byte)
         Me.txtEuro.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtEuro.CbEsRequerido = False
-        Me.txtEuro.CbFormat = CLPTextBox.tbFormats.Percent
+        Me.txtEuro.CbFormat = CLPTextBox.tbFormats.Moneda
         Me.txtEuro.CbTipoTexto = CLPTextBox.TipTexto.numero
         Me.txtEuro.CbUserValues = Nothing
         Me.txtEuro.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
