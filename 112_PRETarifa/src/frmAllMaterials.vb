@@ -50,8 +50,13 @@ Public Class FrmAllMaterials
 
         ' Both values are read before any database work, so the whole run uses a single adjustment
         ' and a single discount.
-        Dim ADPrecio As Double = Me.comprobarADPrecio
-        Dim Dto As Double = Me.comprobarDto
+        Dim ADPrecioRes As Object = Me.comprobarADPrecio
+        Dim DtoRes As Object = Me.comprobarDto
+        If ADPrecioRes Is Nothing OrElse DtoRes Is Nothing Then
+            Exit Sub
+        End If
+        Dim ADPrecio As Double = CDbl(ADPrecioRes)
+        Dim Dto As Double = CDbl(DtoRes)
 
         cargarMateriales(ADPrecio, Dto)
 
@@ -64,7 +69,7 @@ Public Class FrmAllMaterials
     ''' <summary>
     ''' Returns a signed amount, either euros or percent depending on the radio button. A negative
     ''' value lowers the price. If parsing fails, the message is shown and the function ends without
-    ''' a value, which the caller's Double receives as 0.
+    ''' a value (Nothing), and the caller then adds no materials.
     ''' </summary>
     Private Function comprobarADPrecio()
 
