@@ -127,6 +127,8 @@ Partial Public Class AlVenta_F_TPV
 
             GV.RowHeight = 25
 
+            Me.GV.EndInit()
+
             Me.JTab.TabPages.Item("MOVIMIENTO").TabVisible = False
 
             CargarConfiguracionTPV()
@@ -157,7 +159,7 @@ Partial Public Class AlVenta_F_TPV
             ' The empty Catch stops a failure while setting focus from aborting an otherwise
             ' completed load.
             Try
-                GV.FocusedRowHandle = sender.FocusedRowHandle
+                GV.FocusedRowHandle = GV.FocusedRowHandle
                 GV.FocusedColumn = GV.Columns(0)
             Catch ex As Exception
 
