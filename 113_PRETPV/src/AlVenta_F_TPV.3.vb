@@ -184,7 +184,7 @@ Sincambios:
                         'Vuelve a la primera columna nuevamente
                         GV.FocusedColumn = GV.Columns(7)
                         GV.FocusedColumn = GV.Columns(0)
-                        GV.SelectCell(-2147483647, GV.Columns("Cod. Barras"))
+                        GV.SelectCell(-2147483647, GV.Columns("CodigoBarra"))
                         Exit Sub
                     ElseIf GV.RowCount - 1 = sender.FocusedRowHandle And GV.FocusedColumn.Caption = "Cantidad" Then
                         'Lo ponemos en la primera columna para que sea editable
