@@ -130,6 +130,12 @@ Partial Public Class AlVenta_F_TPV
         End Try
     End Sub
 
+    Private Sub AlVenta_F_TPV_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F12 Then
+            AlVenta_F_TPV_KeyPress(sender, New System.Windows.Forms.KeyPressEventArgs(Chr(123)))
+        End If
+    End Sub
+
     Private Sub AlVenta_F_TPV_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Try
             If e.KeyChar = Chr(123) Then
@@ -477,14 +483,14 @@ Partial Public Class AlVenta_F_TPV
             If dtsalida.Rows.Count < 1 Then
                 cantiEntrada = 0
             Else
-                cantiEntrada = ngficha.FormatoSql(dtsalida.Rows(0).Item("CANTIDADCAJA"))
+                cantiEntrada = CDbl(dtsalida.Rows(0).Item("CANTIDADCAJA"))
             End If
 
             ' IDALVENTA is -1 because no sale is attached, as in crearMovDiario. ESTADOTURNO is
             ' set to 1 only on this opening row.
             ngficha.EjecutarSQL("INSERT INTO TPVDiario (idTPVDiario, Fecha, Hora, idVendedor, credito, cheque, efectivo, cambio, tarjeta, vale, valedevolucion, motivo, cantidadcaja, idAlVenta, estadoturno, idTPVApeCie) VALUES(" & _
                             iddia & ", '" & Format(Today.Date, "dd/MM/yyyy") & "', '" & hora & "', " & _
-                            CInt(idPersonal.Text) & ", 0,0,0,0,0,0,0, " & "'ENTRADA DE APERTURA', " & cantiEntrada & " , -1, 1, " & idMaximo & ")")
+                            CInt(idPersonal.Text) & ", 0,0,0,0,0,0,0, " & "'ENTRADA DE APERTURA', " & ngficha.FormatoSql(cantiEntrada) & " , -1, 1, " & idMaximo & ")")
 
             ' The day's till (TPVCaja), which the payments then move: one row a day, opened by
             ' the day's first shift (when the latest row is not dated today).
