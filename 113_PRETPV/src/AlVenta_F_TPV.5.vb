@@ -40,6 +40,7 @@ Partial Public Class AlVenta_F_TPV
         Try
             'BORRAR LINEA SELECCIONADA
             GV.DeleteRow(GV.FocusedRowHandle)
+            ActualizarTotal()
             ' After the delete, focus goes back to the grid's new-item row on the eighth column,
             ' so the next line can be typed at once.
             GC.Focus()
