@@ -100,12 +100,13 @@ Partial Public Class frmTPVCobrar
                         dni = datos.txt_dni.Text
                         datos.txt_nomape.Text = ""
                         datos.txt_dni.Text = ""
+                        datos.Dispose()
 
                         numOficial = frmAlventaTPV.CrearAlbaran
 
                         formapago = ""
 
-                        CrearAlVentaTPV()
+                        If Not CrearAlVentaTPV() Then Exit Sub
                         'GENERAR E IMPRIMIR EL VALE DE DEVOLUCION
                         frmAlventaTPV.refrescarGrid()
                         Dim Operacion As String = "VENTA VALE"
@@ -269,7 +270,7 @@ Partial Public Class frmTPVCobrar
                                         Else
 
                                             Try
-                                                ngTPV.ActualizarCaja(ctrl.text, NEGTPV.General.tipMovimiento.ingreso, ctrl.tag, Total)
+                                                ngTPV.ActualizarCaja(ctrl.text, NEGTPV.General.tipMovimiento.ingreso, ctrl.tag, ctrl.text)
 
                                             Catch ex As Exception
                                                 MessageBox.Show(ex.Message, "ActualizarCaja_Caja", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -278,10 +279,10 @@ Partial Public Class frmTPVCobrar
                                         End If
                                     Else
 
-                                        If ctrl.Name = "txt_idVendedor" Or ctrl.Name = "txt_desVendedor" Or txtDevolucion.Text = "" Then
+                                        If ctrl.Name = "txt_idVendedor" Or ctrl.Name = "txt_desVendedor" Or ctrl.Text = "" Then
 
                                         Else
-                                            ngTPV.ActualizarCaja(ctrl.Text, NEGTPV.General.tipMovimiento.ingreso, ctrl.tag, Total)
+                                            ngTPV.ActualizarCaja(ctrl.Text, NEGTPV.General.tipMovimiento.ingreso, ctrl.tag, ctrl.Text)
 
                                         End If
 
