@@ -124,7 +124,7 @@ Partial Public Class frmTPVCobrar
                             If CDbl(txtTarjeta.Text) > 0 Then
                                 Devol = CDbl(txtEfectivo.Text) - CDbl(txtDevolucion.Text)
                                 If Devol < 0 Then Devol = Devol * -1
-                                If CDbl(txtTarjeta.Text) > Devol Then
+                                If CDbl(txtTarjeta.Text) >= Devol Then
                                     txtEfectivo.Text = "0"
                                     txtTarjeta.Text = (CDbl(txtTarjeta.Text) - Devol).ToString("##,##0.00")
                                 ElseIf CDbl(txtTarjeta.Text) < Devol Then
@@ -136,7 +136,7 @@ Partial Public Class frmTPVCobrar
                             End If
                         End If
                     End If
-                ElseIf CDbl(txtTarjeta.Text) > 0 Then
+                ElseIf txtTarjeta.Text <> "" AndAlso CDbl(txtTarjeta.Text) > 0 Then
                     If CDbl(txtTarjeta.Text) >= CDbl(txtDevolucion.Text) Then
                         txtTarjeta.Text = (CDbl(txtTarjeta.Text) - CDbl(txtDevolucion.Text)).ToString("##,##0.00")
                     ElseIf CDbl(txtTarjeta.Text) < CDbl(txtDevolucion.Text) Then
@@ -157,19 +157,19 @@ Partial Public Class frmTPVCobrar
     ''' </summary>
     Private Sub BtnContinuar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnContinuar.Click
         Try
-            GBCliente.Visible = False
-            btnFacturar.Visible = True
-            btnAceptar.Visible = True
-            btnCancelar.Visible = True
             cliente = txt_nomape.Text
-            ' A DNI of more than 9 characters stops here. By then the group box is already hidden
-            ' and the buttons are shown.
+            ' A DNI of more than 9 characters stops here. The group box stays visible so the DNI
+            ' can be corrected.
             If txt_dni.Text.Length > 9 Then
                 MsgBox("El DNI se compone de 8 números y una letra Ej.: 11111111A. Reviselo, se excede en numero de caracteres.", MsgBoxStyle.Information, "ERROR EN DNI")
                 Exit Sub
             Else
                 dni = txt_dni.Text
             End If
+            GBCliente.Visible = False
+            btnFacturar.Visible = True
+            btnAceptar.Visible = True
+            btnCancelar.Visible = True
             txt_nomape.Text = ""
             txt_dni.Text = ""
 
@@ -323,7 +323,7 @@ Partial Public Class frmTPVCobrar
                 ' A new voucher is passed a negative amount, the opposite sign of the tender
                 ' entered.
                 crearVale(numoficial2, idAlVentaTPV, -CDbl(txtVale.Text), False)
-            ElseIf txtDevolucion.Text <> "0" Then
+            ElseIf valeDevolucion <> 0 Then
                 cadenaSQL = "INSERT INTO AlventaTPVValeDevolucion VALUES(  " & ngFicha.CalcularIdMaximo("AlventaTPVValeDevolucion") & ",  " & idAlventaTPVValeZ & ",  " & idAlVentaTPV & ",   '" & Replace(Tienda, "'", "''") & "')"
                 ngFicha.EjecutarSelect(cadenaSQL)
             End If
