@@ -65,6 +65,7 @@ Partial Public Class frmTPVCobrar
                 idcontadorVale = tablatemp.Rows(0).Item(0)
             Else
                 MessageBox.Show("No existe ningun contador creado para los vales", "Contador", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Return retorno
             End If
 
             idAlventaTPV = ngFicha.CalcularIdMaximo("AlVentaTPV")
@@ -73,7 +74,7 @@ Partial Public Class frmTPVCobrar
             End If
 
             cadenaSQL = "INSERT INTO AlventaTPV VALUES(  " & idAlventaTPV & ", -1, " & _
-                        " '" & Today & "', " & " " & ngFicha.FormatoSql(Total) & ", " & _
+                        " '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & " " & ngFicha.FormatoSql(Total) & ", " & _
                         " 0 , " & _
                         " 0, " & _
                         " 0, " & _
@@ -184,7 +185,7 @@ Partial Public Class frmTPVCobrar
             ngFicha.EjecutarSQL(cadenaSQL)
             idAlventaTPVValeZ = pidAlVentaTPVVale
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "descontarVale", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
 
     End Sub
@@ -227,8 +228,10 @@ Partial Public Class frmTPVCobrar
                     'Minto probar con txtCambio
                     If txtNumVale.Text <> "" Then
                         tabla_limpia = ngFicha.EjecutarSelect("SELECT * FROM AlventaTPVVale WHERE NumOficial='" & Replace(txtNumVale.Text, "'", "''") & "'")
-                        cliente = tabla_limpia.Rows(0).Item("cliente")
-                        dni = tabla_limpia.Rows(0).Item("dni")
+                        If tabla_limpia.Rows.Count > 0 Then
+                            cliente = tabla_limpia.Rows(0).Item("cliente")
+                            dni = tabla_limpia.Rows(0).Item("dni")
+                        End If
                         cambio = CDbl(txtCambio.Text)
                     End If
                 Else
@@ -256,8 +259,11 @@ Partial Public Class frmTPVCobrar
                 'Cargar caja
                 Dim cantCaja As Double
                 dt = ngFicha.EjecutarSelect("SELECT * FROM TPVDiario ORDER BY idTPVDiario DESC")
-                Dim idTPVDiario As Integer = dt.Rows(0).Item("idTPVDiario") + 1
-                cantCaja = dt.Rows(0).Item("CantidadCaja")
+                Dim idTPVDiario As Integer = 1
+                If dt.Rows.Count > 0 Then
+                    idTPVDiario = dt.Rows(0).Item("idTPVDiario") + 1
+                    cantCaja = dt.Rows(0).Item("CantidadCaja")
+                End If
 
                 If IsDBNull(ngFicha.FormatoSql(txtEfectivo.Text)) Then efect = 0 Else efect = txtEfectivo.Text
 
@@ -344,6 +350,10 @@ Partial Public Class frmTPVCobrar
             report.reportDocument1.PrintToPrinter(1, False, 0, 1)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ImprimirTicket", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            report.reportDocument1.Close()
+            report.reportDocument1.Dispose()
+            report.Dispose()
         End Try
     End Sub
 
