@@ -145,18 +145,25 @@ Partial Public Class Usuario_F_General
                 rutXLT = System.Windows.Forms.Application.StartupPath & "\RECURSOS\XLT\"
                 rutaXLS = System.Windows.Forms.Application.StartupPath & "\RECURSOS\XLS\"
                 nomXLS = rutXLT & "Anexo8.xlt"
-                ' The stamp uses "hh", a 12-hour clock with no AM/PM, so 14:30 and 02:30 both give
-                ' "_0230". Two exports in the same minute get the same name.
-                rutanomArchivo = rutaXLS & "Anexo8" & Format(Date.Now, "_dd-MM-yyyy_hhmm")
+                ' The stamp uses "HH", a 24-hour clock, and includes seconds, so exports made at
+                ' different times get different names.
+                rutanomArchivo = rutaXLS & "Anexo8" & Format(Date.Now, "_dd-MM-yyyy_HHmmss")
 
 
                 oExcel = New Excel.ApplicationClass
-                With oExcel
-                    ' The workbook is created from the .xlt template and saved under a new name,
-                    ' so the template itself is not written.
-                    .Workbooks.Add(nomXLS)
-                    .ActiveWorkbook.SaveAs(rutanomArchivo & ".xls", 1, "", "", False, False, Excel.XlSaveAsAccessMode.xlNoChange)
-                End With
+                Try
+                    With oExcel
+                        ' The workbook is created from the .xlt template and saved under a new name,
+                        ' so the template itself is not written.
+                        .Workbooks.Add(nomXLS)
+                        .ActiveWorkbook.SaveAs(rutanomArchivo & ".xls", 1, "", "", False, False, Excel.XlSaveAsAccessMode.xlNoChange)
+                    End With
+                Catch
+                    oExcel.DisplayAlerts = False
+                    oExcel.Quit()
+                    oExcel = Nothing
+                    Throw
+                End Try
 
                 rellenarAnexo8(dtAnexo8)
                 oExcel.Visible = True
@@ -170,8 +177,8 @@ Partial Public Class Usuario_F_General
 
     ''' <summary>
     ''' The dates are concatenated using the current culture's date format, so Anexo8_RPT must be
-    ''' able to parse that text. After an exception this returns Nothing, and the caller's Rows
-    ''' access then fails into its own handler.
+    ''' able to parse that text. After an exception this returns an empty table, so the caller
+    ''' creates no workbook.
     ''' </summary>
     Private Function ConsultaAnexo8(ByVal FInicio As Date, ByVal FFin As Date)
         Try
@@ -185,15 +192,16 @@ Partial Public Class Usuario_F_General
             Return dt
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ConsultaAnexo8", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return New System.Data.DataTable
         End Try
     End Function
 
     Private Sub rellenarAnexo8(ByVal dtA8 As System.Data.DataTable)
         Try
 
-            ' The file name is rebuilt from the clock rather than passed in, so it matches the
-            ' workbook saved in exportarExcelAnexo8 only while the minute stamp is unchanged.
-            objLibroExcel = oExcel.Workbooks.Open(System.Windows.Forms.Application.StartupPath & "\RECURSOS\XLS\Anexo8" & Format(Date.Now, "_dd-MM-yyyy_hhmm"))
+            ' The workbook saved in exportarExcelAnexo8 is the active one, so the path it was
+            ' saved under is opened here.
+            objLibroExcel = oExcel.Workbooks.Open(oExcel.ActiveWorkbook.FullName)
             oExcel.Visible = True
 
             For Each fila As DataRow In dtA8.Rows
@@ -245,8 +253,8 @@ Partial Public Class Usuario_F_General
     Private Sub cargarSubGrid()
         Dim dt As New DataTable
         dt = NGSQL.EjecutarSelect("SELECT * FROM RLUsuAcogida LEFT OUTER JOIN TipAcogida ON RLUsuAcogida.idTipAcogida=TipAcogida.idTipAcogida WHERE idUsuAcogida=" & idTablaRel, tipoAcceso.Usuario)
-        ' With no rows the grid keeps its previous DataSource, so it is not cleared by this call.
-        If dt.Rows.Count > 0 Then
+        ' With no rows the grid still gets the empty table, so deleted rows are cleared.
+        If dt.Columns.Count > 0 Then
             GC.DataSource = dt
             GV.Columns("idRLUsuAcogida").Visible = False
             GV.Columns("idUsuAcogida").Visible = False

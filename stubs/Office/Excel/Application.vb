@@ -80,6 +80,16 @@ Namespace Microsoft.Office.Interop.Excel
             End Set
         End Property
 
+        Public Property DisplayAlerts As Boolean = True
+
+        ''' <summary>Closes the stand-in: its workbooks are closed without saving and no longer written.</summary>
+        Public Sub Quit()
+            m_Visible = False
+            m_Workbooks.Cerrar()
+            ActivoLibro = Nothing
+            Portapapeles = Nothing
+        End Sub
+
         Public Function InchesToPoints(ByVal Inches As Double) As Double
             Return Inches * 72.0
         End Function

@@ -57,6 +57,11 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
+        ''' <summary>Application.Quit: every workbook is closed.</summary>
+        Friend Sub Cerrar()
+            m_Lista.Clear()
+        End Sub
+
         Public Function GetEnumerator() As IEnumerator(Of Workbook) Implements IEnumerable(Of Workbook).GetEnumerator
             Return m_Lista.GetEnumerator()
         End Function
