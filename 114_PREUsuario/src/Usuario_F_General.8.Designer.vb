@@ -556,7 +556,7 @@ Partial Class Usuario_F_General
         Me.txtusuvivienda_11.CbDecSeparator = Global.Microsoft.VisualBasic.ChrW(44)
         Me.txtusuvivienda_11.CbEsRequerido = False
         Me.txtusuvivienda_11.CbFormat = CLPTextBox.tbFormats.Ninguno
-        Me.txtusuvivienda_11.CbTipoTexto = CLPTextBox.TipTexto.Numerico
+        Me.txtusuvivienda_11.CbTipoTexto = CLPTextBox.TipTexto.Texto
         Me.txtusuvivienda_11.CbUserValues = Nothing
         Me.txtusuvivienda_11.Font = New System.Drawing.Font("Tahoma", 8!, System.Drawing.FontStyle.Bold)
         Me.txtusuvivienda_11.ForeColor = System.Drawing.Color.Black
