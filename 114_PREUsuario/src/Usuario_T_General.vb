@@ -104,9 +104,8 @@ Public Class Usuario_T_General
             RutaPlantilla = Application.StartupPath & "\RECURSOS\XLT\"
             RutaFichero = Application.StartupPath & "\RECURSOS\XLS\"
             Plantilla = RutaPlantilla & "Doc01.xlt"
-            ' "hh" is the 12-hour clock, so runs at 14:05 and 02:05 on the same day get the same
-            ' suffix, 0205. Runs within the same minute also share a name.
-            NombreFichero = RutaFichero & "Doc01_" & Format(Date.Now, "dd-MM-yyyy_hhmm")
+            ' "HH" is the 24-hour clock. Runs within the same minute share a name.
+            NombreFichero = RutaFichero & "Doc01_" & Format(Date.Now, "dd-MM-yyyy_HHmm")
             ' Dir0 keeps the file name without its extension.
             Dir0 = NombreFichero
 
@@ -246,8 +245,8 @@ Public Class Usuario_T_General
                     ' The sheet is chosen by the action-type name in column 5, which must equal a
                     ' sheet created from tipaccion. A null type uses "NO DEFINIDO", so that exact
                     ' description must exist in tipaccion. If no sheet matches, indexing throws
-                    ' and the catch ends the loop. The remaining users are not written, the
-                    ' Plantilla sheet is not hidden and Excel is not made visible.
+                    ' and the catch ends the loop. The remaining users are not written and the
+                    ' Plantilla sheet is not hidden.
                     .Sheets(cad).select
                     'primero buscamos marcador x_Lineas
                     .Cells.Find("x_Lineas", .ActiveCell, Excel.XlFindLookIn.xlFormulas, Excel.XlLookAt.xlWhole, Excel.XlSearchOrder.xlByRows, Excel.XlSearchDirection.xlNext, False).Activate()
@@ -409,6 +408,7 @@ Public Class Usuario_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "aisl_rellenar", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If oExcel IsNot Nothing Then oExcel.Visible = True
 
         End Try
 
@@ -633,17 +633,17 @@ Public Class Usuario_T_General
 
             For Each unRegistro As Data.DataRow In dr.Rows
                 ' The guarded fields below are declared outside the loop. A null in one of them
-                ' keeps the value from the previous user rather than resetting it.
+                ' resets it to its empty value rather than keeping the previous user's.
                 Expediente = unRegistro.Item("NumExpediente")
                 SUsuario = unRegistro.Item("Usuario")
-                If unRegistro.Item("NIE") IsNot DBNull.Value Then SNIE = unRegistro.Item("NIE").ToString
-                If unRegistro.Item("Sexo") IsNot DBNull.Value Then EsHombreMujer = unRegistro.Item("Sexo").ToString
-                If unRegistro.Item("idEdad") IsNot DBNull.Value Then EdadUsuario = unRegistro.Item("idEdad").ToString
-                If unRegistro.Item("iParo") IsNot DBNull.Value Then Desempleado = unRegistro.Item("iParo").ToString
-                If unRegistro.Item("Beneficiario") IsNot DBNull.Value Then EsBeneficiario = unRegistro.Item("Beneficiario")
-                If unRegistro.Item("idSector") IsNot DBNull.Value Then TipoSectorUsuario = unRegistro.Item("idSector").ToString
-                If unRegistro.Item("Poblacion Gitana") IsNot DBNull.Value Then PoblacionGitana = unRegistro.Item("Poblacion Gitana")
-                If unRegistro.Item("EsEuropero") IsNot DBNull.Value Then EsEuropero = unRegistro.Item("EsEuropero")
+                If unRegistro.Item("NIE") IsNot DBNull.Value Then SNIE = unRegistro.Item("NIE").ToString Else SNIE = " - "
+                If unRegistro.Item("Sexo") IsNot DBNull.Value Then EsHombreMujer = unRegistro.Item("Sexo").ToString Else EsHombreMujer = 0
+                If unRegistro.Item("idEdad") IsNot DBNull.Value Then EdadUsuario = unRegistro.Item("idEdad").ToString Else EdadUsuario = 0
+                If unRegistro.Item("iParo") IsNot DBNull.Value Then Desempleado = unRegistro.Item("iParo").ToString Else Desempleado = 0
+                If unRegistro.Item("Beneficiario") IsNot DBNull.Value Then EsBeneficiario = unRegistro.Item("Beneficiario") Else EsBeneficiario = False
+                If unRegistro.Item("idSector") IsNot DBNull.Value Then TipoSectorUsuario = unRegistro.Item("idSector").ToString Else TipoSectorUsuario = 0
+                If unRegistro.Item("Poblacion Gitana") IsNot DBNull.Value Then PoblacionGitana = unRegistro.Item("Poblacion Gitana") Else PoblacionGitana = False
+                If unRegistro.Item("EsEuropero") IsNot DBNull.Value Then EsEuropero = unRegistro.Item("EsEuropero") Else EsEuropero = False
 
                 With oExcel
                     .Sheets(NumTipoEnsenyanza + 1).select
@@ -678,7 +678,7 @@ Public Class Usuario_T_General
                     If EsHombreMujer = "1" Then
                         ' Both sex branches end three columns past the NIE cell, so the age block
                         ' always starts from the same column. A sex of 0, which is also what a
-                        ' first row with null Sexo gives, moves no cell.
+                        ' null Sexo gives, moves no cell.
                         .ActiveCell.Offset(0, 1).Activate()
                         .ActiveCell.Value = "X"
                         .ActiveCell.Offset(0, 2).Activate()
@@ -1054,7 +1054,7 @@ Public Class Usuario_T_General
             Dim Usuario As String = " - "
             Dim NumExpediente As Integer
             Dim NIE As String = " - "
-            Dim FechaIni As Date
+            Dim FechaIni As Object
             Dim FechaFin As String = " - "
             Dim Edad As Integer
             Dim BeneficiarioFSE As Boolean
@@ -1068,10 +1068,10 @@ Public Class Usuario_T_General
                 If unRegistro.Item("Nº Expediente") IsNot DBNull.Value Then NumExpediente = unRegistro.Item("Nº Expediente")
                 If unRegistro.Item("NIE") IsNot DBNull.Value Then NIE = unRegistro.Item("NIE")
                 If IsDBNull(unRegistro.Item(5)) Then FechaIni = " - " Else FechaIni = unRegistro.Item(5)
-                Dim TituloAccion As String = unRegistro.Item(6)
+                Dim TituloAccion As String = " - "
                 If IsDBNull(unRegistro.Item(6)) Then TituloAccion = " - " Else TituloAccion = unRegistro.Item(6)
                 If IsDBNull(unRegistro.Item(7)) Then Edad = 0 Else Edad = unRegistro.Item(7)
-                FechaFin = unRegistro.Item(8)
+                FechaFin = " - "
                 If IsDBNull(unRegistro.Item(8)) Then FechaFin = " - " Else FechaFin = unRegistro.Item(8)
                 BeneficiarioFSE = unRegistro.Item(9)
                 With oExcel
@@ -1210,7 +1210,7 @@ Public Class Usuario_T_General
                     .Text = marcas
                     .Replacement.Text = dt.Rows(0).Item(Replace(marcas, "x", ""))
                     .Forward = True
-                    .Wrap = Word.WdFindWrap.wdFindAsk
+                    .Wrap = Word.WdFindWrap.wdFindContinue
                     .Format = False
                     .MatchCase = False
                     .MatchWholeWord = False
@@ -1228,6 +1228,7 @@ Public Class Usuario_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "SustituirMarcadoresWord", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If Not appWord.Visible Then appWord.Quit(Word.WdSaveOptions.wdDoNotSaveChanges)
 
         End Try
 

@@ -6,7 +6,12 @@ Namespace Microsoft.Office.Interop.Word
     End Enum
 
     Public Enum WdFindWrap
+        wdFindContinue = 1
         wdFindAsk = 2
+    End Enum
+
+    Public Enum WdSaveOptions
+        wdDoNotSaveChanges = 0
     End Enum
 
     Public Enum WdReplace

@@ -1,6 +1,7 @@
 ' Stand-in for Word's Selection and Find: a stretch of the active document's text. GoTo a bookmark
 ' selects the place where its name is written; TypeText replaces the selection; Find.Execute finds
-' the next occurrence, or replaces one or all of them.
+' the next occurrence, or replaces one or all of them, from the selection to the end of the document
+' (Wrap wdFindContinue goes on from its start; with no one to ask, wdFindAsk stops at the end).
 Namespace Microsoft.Office.Interop.Word
 
     Public Class Selection
@@ -98,6 +99,7 @@ Namespace Microsoft.Office.Interop.Word
             Dim nuevo As String = If(ReplaceWith Is Nothing, Convert.ToString(m_Replacement.Text), CStr(ReplaceWith))
             Dim mayus As Boolean = If(MatchCase Is Nothing, Me.MatchCase, CBool(MatchCase))
             Dim modo As WdReplace = If(Replace Is Nothing, WdReplace.wdReplaceNone, CType(CInt(Replace), WdReplace))
+            Dim envolver As Boolean = If(Wrap Is Nothing, Me.Wrap, CType(CInt(Wrap), WdFindWrap)) = WdFindWrap.wdFindContinue
             If String.IsNullOrEmpty(buscado) Then Return False
             Dim comparar As StringComparison = If(mayus, StringComparison.Ordinal, StringComparison.OrdinalIgnoreCase)
             Dim doc As Document = m_Sel.Documento
@@ -105,9 +107,10 @@ Namespace Microsoft.Office.Interop.Word
 
             If modo = WdReplace.wdReplaceAll Then
                 Dim sb As New Text.StringBuilder
-                Dim desde As Integer = 0
+                Dim desde As Integer = If(envolver, 0, m_Sel.Inicio)
+                sb.Append(texto, 0, desde)
                 Dim hallado As Boolean = False
-                Dim pos As Integer = texto.IndexOf(buscado, 0, comparar)
+                Dim pos As Integer = texto.IndexOf(buscado, desde, comparar)
                 While pos >= 0
                     hallado = True
                     sb.Append(texto, desde, pos - desde).Append(nuevo)
@@ -123,7 +126,7 @@ Namespace Microsoft.Office.Interop.Word
             End If
 
             Dim p As Integer = texto.IndexOf(buscado, m_Sel.Fin, comparar)
-            If p < 0 Then p = texto.IndexOf(buscado, 0, comparar)
+            If p < 0 AndAlso envolver Then p = texto.IndexOf(buscado, 0, comparar)
             If p < 0 Then Return False
             m_Sel.Colocar(p, p + buscado.Length)
             If modo = WdReplace.wdReplaceOne Then m_Sel.TypeText(nuevo)
