@@ -17,10 +17,10 @@ Public Class PREVentasEntreTiendas
         Dim dtsTodositemsTPV As New DataSet
         Dim IP As String
         Dim Tienda As String
-        ' Keeps only the first 10 characters of the date text, dropping the time, so BETWEEN
+        ' Writes the date alone as yyyyMMdd, dropping the time, so BETWEEN
         ' compares whole days.
-        strFechaIni = Strings.Left(CStr(FechaIni.Value), 10)
-        strFechaFin = Strings.Left(CStr(FechaFin.Value), 10)
+        strFechaIni = CDate(FechaIni.Value).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
+        strFechaFin = CDate(FechaFin.Value).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
         Dim dtAgrupado = New DataTable
         Tabla = ngsql.EjecutarSelect("SELECT IP, BBDDDatos, BBDDSeguridad, Nombre FROM cfgEmpSede", NEGGeneral.General.tipoAcceso.Normal)
         For i = 0 To Tabla.Rows.Count - 1
@@ -43,7 +43,7 @@ Public Class PREVentasEntreTiendas
                 dtAgrupado.ImportRow(Relacionar)
             Next
         Next
-        TablaLinea.Columns.Clear()
+        If TablaLinea IsNot Nothing Then TablaLinea.Columns.Clear()
         GC.DataSource = dtAgrupado
     End Sub
 
