@@ -18,9 +18,9 @@ Partial Public Class AlVenta_F_TPV
 #Region "Crear , Actualizar , Eliminar"
 
     ''' <summary>
-    ''' This builds the delivery note from the grid. It creates the header, adds one line per row
-    ''' with its stock update, then sets the header totals and number. An error on one line is
-    ''' shown, and the loop moves on to the next row.
+    ''' This builds the delivery note from the grid. It creates the header and takes its number,
+    ''' adds one line per row with its stock update, then sets the header totals. An error on one
+    ''' line is shown, and the loop moves on to the next row.
     ''' </summary>
     Public Function CrearAlbaran() As String
         Dim NumeroAlbaran As String
@@ -34,6 +34,8 @@ Partial Public Class AlVenta_F_TPV
         idAlventa = oAlventa.idAlVenta
 
         Try
+            ' The number is taken before the lines, so their stock history (AddHisMovMat) carries it.
+            oAlventa.NumOficial = ngficha.Contador(TPVidCfgContador, "AlVenta")
             For i As Integer = 0 To GV.RowCount - 1
 
                 Dim subtotal As Double
@@ -140,9 +142,6 @@ Partial Public Class AlVenta_F_TPV
             oAlventa.RazonSocial = TPVrsCliente
             oAlventa.idCfgContador = TPVidCfgContador
             oAlventa.idTipIva = TPVidTipIVA
-            ' The official number is taken from the configured counter here, after all the lines
-            ' are processed.
-            oAlventa.NumOficial = ngficha.Contador(TPVidCfgContador, "AlVenta")
 
             oAlventa.IvaEuros = Format(CDbl(dt.Rows(0).Item("IVAEUROS")), "##,##0.00")
             oAlventa.Total = Format(CDbl(dt.Rows(0).Item("TOTALCAB")), "##,##0.00")
