@@ -93,6 +93,7 @@ Partial Public Class AlVenta_F_TPV
                 .Columns(4).DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
                 .Columns(4).DisplayFormat.FormatString = "0.00,#.##"
                 .Columns(4).Width = 80
+                .EndInit()
             End With
             'Cambio el tamaño de las filas
             GV.RowHeight = 25

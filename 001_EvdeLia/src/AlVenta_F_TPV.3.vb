@@ -401,6 +401,7 @@ Partial Public Class AlVenta_F_TPV
         Try
             ' Le pasamos una linea
             GV.DeleteRow(GV.FocusedRowHandle)
+            ActualizarTotal()
 
             ' Focus de nuevo al GV
             GC.Focus()

@@ -69,7 +69,7 @@ Public Class General
             ' each movement stores the day's balance as it was before that movement.
             cadenaSQL = "INSERT INTO TPVCajaMovimiento VALUES ( " & _
             intCodMovimiento & ", '" & _
-            Date.Today & "', '" & _
+            Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & _
             strHora & "', " & _
             ngFicha.FormatoSql(pCantidad) & ", " & _
             idCfgUsuario & ",  'personal' , '" & _
@@ -106,7 +106,7 @@ Public Class General
         Dim dtFechCaja As New Data.DataTable
         Try
             'Obtener la cantidad de caja de la fecha
-            cadenaSQL = "SELECT Cantidad FROM TPVCaja WHERE Fecha='" & Replace(pFecha, "'", "''") & "'"
+            cadenaSQL = "SELECT Cantidad FROM TPVCaja WHERE Fecha='" & CDate(pFecha).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
             dtFechCaja = ngFicha.EjecutarSelect(cadenaSQL, tipoAcceso.SqlServer)
             If dtFechCaja.Rows.Count = 1 Then
                 Return dtFechCaja.Rows(0).Item(0)
@@ -141,17 +141,17 @@ Public Class General
                 Case 0
                     ' The update only touches the row dated today. If today has no opening,
                     ' nothing changes and no error is raised.
-                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "),CREDITO=CREDITO + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today & "'"
+                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "),CREDITO=CREDITO + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 Case 1
-                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), CHEQUE=CHEQUE + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today & "'"
+                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), CHEQUE=CHEQUE + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 Case 2
-                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), EFECTIVO=EFECTIVO + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today & "'"
+                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), EFECTIVO=EFECTIVO + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 Case 3
-                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), TARJETA=TARJETA + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today & "'"
+                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), TARJETA=TARJETA + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 Case 4
-                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), VALE=VALE + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today & "'"
+                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), VALE=VALE + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 Case 5
-                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), VALEDEVOLUCION=VALEDEVOLUCION + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today & "'"
+                    cadenaSQL = " UPDATE TPVCaja  SET Cantidad=(Cantidad + " & ngFicha.FormatoSql(pTotal) & "), VALEDEVOLUCION=VALEDEVOLUCION + " & ngFicha.FormatoSql(dblCantidadMovimiento) & " ,Hora='" & strHora & "' WHERE Fecha='" & Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 Case Else
                     Exit Sub
             End Select
@@ -177,7 +177,7 @@ Public Class General
                 strCantidad = dtTPVCaja.Rows(0).Item(0).ToString
                 ' Copies the total and all six payment-type columns into a new row dated today.
                 ' Running this twice on one day leaves two rows for the date.
-                cadenaSQL = " INSERT TPVCaja SELECT " & intCodCaja & " AS idTPVCaja, '" & Date.Today & "' as Fecha, '" & strHora & "' as Hora, " & _
+                cadenaSQL = " INSERT TPVCaja SELECT " & intCodCaja & " AS idTPVCaja, '" & Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' as Fecha, '" & strHora & "' as Hora, " & _
                 " Cantidad,Credito,Cheque,Efectivo,Tarjeta,Vale,ValeDevolucion " & _
                 " FROM TPVCAJA " & _
                 " WHERE IDTPVCAJA=" & intId & ""
@@ -185,7 +185,7 @@ Public Class General
                 MessageBox.Show("No existe una apertura de caja anterior." & vbNewLine & " Se creará una apertura con importe 0", "Apertura Caja", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' With no earlier row, the day opens with the total and all six payment columns at
                 ' 0.
-                cadenaSQL = "INSERT TPVCaja VALUES (" & intCodCaja & ",'" & Date.Today & "','" & strHora & "',0,0,0,0,0,0,0)"
+                cadenaSQL = "INSERT TPVCaja VALUES (" & intCodCaja & ",'" & Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "','" & strHora & "',0,0,0,0,0,0,0)"
 
             End If
             ngFicha.EjecutarSQL(cadenaSQL, tipoAcceso.SqlServer)

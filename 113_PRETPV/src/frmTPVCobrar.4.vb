@@ -60,15 +60,15 @@ Partial Public Class frmTPVCobrar
                     ' This case writes all amounts as zero and repeats the previous till balance,
                     ' so the till does not move.
                     Case "VENTA VALE"
-                        ngFicha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA, ESTADOTURNO, idTPVApeCie, idAlVentaTPV, idAlVentaTPVVale) VALUES(" & idTPVDIARIO & ", '" & Now.ToShortDateString & "', '" & Now.ToShortTimeString & "', " & CInt(txt_idVendedor.Text) & ", 0,0,0,0,0,0,0, '" & donde & "', " & ngFicha.FormatoSql(dtTPVDiario.Rows(0).Item("CantidadCaja")) & ", " & frmAlventaTPV.idAlventa & ", 1, " & idTPVApeCie & ", " & idAlventaTPVZ & ",  " & idAlventaTPVValeZ & ")")
+                        ngFicha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA, ESTADOTURNO, idTPVApeCie, idAlVentaTPV, idAlVentaTPVVale) VALUES(" & idTPVDIARIO & ", '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & Now.ToShortTimeString & "', " & CInt(txt_idVendedor.Text) & ", 0,0,0,0,0,0,0, '" & donde & "', " & ngFicha.FormatoSql(dtTPVDiario.Rows(0).Item("CantidadCaja")) & ", " & frmAlventaTPV.idAlventa & ", 1, " & idTPVApeCie & ", " & idAlventaTPVZ & ",  " & idAlventaTPVValeZ & ")")
                     ' This case writes only Total, in the VALEDEVOLUCION column. The till balance
                     ' is left unchanged.
                     Case "VENTA NUEVO VALE"
-                        ngFicha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA, ESTADOTURNO, idTPVApeCie, idAlVentaTPV, idAlVentaTPVVale) VALUES(" & idTPVDIARIO & ", '" & Now.ToShortDateString & "', '" & Now.ToShortTimeString & "', " & CInt(txt_idVendedor.Text) & ", 0,0,0,0,0,0," & ngFicha.FormatoSql(Total) & ", '" & donde & "', " & ngFicha.FormatoSql(dtTPVDiario.Rows(0).Item("CantidadCaja")) & ", " & frmAlventaTPV.idAlventa & ", 1, " & idTPVApeCie & ", " & idAlventaTPVZ & ",  " & idAlventaTPVValeZ & ")")
+                        ngFicha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA, ESTADOTURNO, idTPVApeCie, idAlVentaTPV, idAlVentaTPVVale) VALUES(" & idTPVDIARIO & ", '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & Now.ToShortTimeString & "', " & CInt(txt_idVendedor.Text) & ", 0,0,0,0,0,0," & ngFicha.FormatoSql(Total) & ", '" & donde & "', " & ngFicha.FormatoSql(dtTPVDiario.Rows(0).Item("CantidadCaja")) & ", " & frmAlventaTPV.idAlventa & ", 1, " & idTPVApeCie & ", " & idAlventaTPVZ & ",  " & idAlventaTPVValeZ & ")")
                     ' This is the only case that stores the entered amounts and the new
                     ' CantidadCaja.
                     Case Else
-                        ngFicha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA, ESTADOTURNO, idTPVApeCie, idAlVentaTPV, idAlVentaTPVVale) VALUES(" & idTPVDIARIO & ", '" & Now.ToShortDateString & "', '" & Now.ToShortTimeString & "', " & CInt(txt_idVendedor.Text) & ", " & ngFicha.FormatoSql(txtCredito.Text) & ",  " & ngFicha.FormatoSql(txtCheque.Text) & ", " & ngFicha.FormatoSql(txtEfectivo.Text) & ", " & ngFicha.FormatoSql(txtCambio.Text) & ", " & ngFicha.FormatoSql(txtTarjeta.Text) & ", " & ngFicha.FormatoSql(txtVale.Text) & ",  " & ngFicha.FormatoSql(CStr(valeDev)) & ", '" & donde & "', " & ngFicha.FormatoSql(CantidadCaja) & ", " & frmAlventaTPV.idAlventa & ", 1, " & idTPVApeCie & ", " & idAlventaTPVZ & ",  " & idAlventaTPVValeZ & ")")
+                        ngFicha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA, ESTADOTURNO, idTPVApeCie, idAlVentaTPV, idAlVentaTPVVale) VALUES(" & idTPVDIARIO & ", '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & Now.ToShortTimeString & "', " & CInt(txt_idVendedor.Text) & ", " & ngFicha.FormatoSql(txtCredito.Text) & ",  " & ngFicha.FormatoSql(txtCheque.Text) & ", " & ngFicha.FormatoSql(txtEfectivo.Text) & ", " & ngFicha.FormatoSql(txtCambio.Text) & ", " & ngFicha.FormatoSql(txtTarjeta.Text) & ", " & ngFicha.FormatoSql(txtVale.Text) & ",  " & ngFicha.FormatoSql(CStr(valeDev)) & ", '" & donde & "', " & ngFicha.FormatoSql(CantidadCaja) & ", " & frmAlventaTPV.idAlventa & ", 1, " & idTPVApeCie & ", " & idAlventaTPVZ & ",  " & idAlventaTPVValeZ & ")")
                 End Select
             Else
                 MessageBox.Show("No se guardara ya que no hay una caja abierta.", "NO HAY UNA CAJA ABIERTA", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -145,6 +145,7 @@ Partial Public Class frmTPVCobrar
                 End If
                 CalcularCambio()
             End If
+            frmB.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Busqueda_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -316,7 +317,7 @@ Partial Public Class frmTPVCobrar
             If CDbl(txtTotal.Text) < 0 Then txtCambio.Text = (CDbl(txtTotal.Text) * -1)
             ' The INSERT has no column list, so the value order must match the AlventaTPV column
             ' order.
-            cadenaSQL = "INSERT INTO AlventaTPV VALUES(  " & idAlVentaTPV & ", " & frmAlventaTPV.idAlventa & ",  '" & Date.Today & "',  " & ngFicha.FormatoSql(Total) & ",  " & ngFicha.FormatoSql(txtCambio.Text) & ",  " & ngFicha.FormatoSql(txtCredito.Text) & ",  " & ngFicha.FormatoSql(txtCheque.Text) & ",  " & ngFicha.FormatoSql(txtEfectivo.Text) & ",  " & ngFicha.FormatoSql(txtTarjeta.Text) & ",  " & ngFicha.FormatoSql(txtVale.Text) & ",  " & ngFicha.FormatoSql(CStr(valeDevolucion)) & ",  " & cantidadVale & ",  " & CInt(txt_idVendedor.Text) & " )"
+            cadenaSQL = "INSERT INTO AlventaTPV VALUES(  " & idAlVentaTPV & ", " & frmAlventaTPV.idAlventa & ",  '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "',  " & ngFicha.FormatoSql(Total) & ",  " & ngFicha.FormatoSql(txtCambio.Text) & ",  " & ngFicha.FormatoSql(txtCredito.Text) & ",  " & ngFicha.FormatoSql(txtCheque.Text) & ",  " & ngFicha.FormatoSql(txtEfectivo.Text) & ",  " & ngFicha.FormatoSql(txtTarjeta.Text) & ",  " & ngFicha.FormatoSql(txtVale.Text) & ",  " & ngFicha.FormatoSql(CStr(valeDevolucion)) & ",  " & cantidadVale & ",  " & CInt(txt_idVendedor.Text) & " )"
             ngFicha.EjecutarSelect(cadenaSQL)
 
             If txtVale.Text <> "0" Then

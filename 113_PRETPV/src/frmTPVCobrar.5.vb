@@ -31,6 +31,7 @@ Partial Public Class frmTPVCobrar
                 idcontadorVale = tablatemp.Rows(0).Item(0)
             Else
                 MessageBox.Show("No existe ningun contador creado para los vales", "Contador", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
             End If
 
             dt = ngFicha.EjecutarSelect("SELECT idAlVentaTPV FROM AlVentaTPV ORDER BY idAlVentaTPV DESC")
@@ -200,7 +201,7 @@ Partial Public Class frmTPVCobrar
             pngRemoto.EjecutarSQL(cadenaSQL)
             idAlventaTPVValeZ = pidAlVentaTPVVale
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "descontarValeRemoto", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
 
     End Sub
@@ -242,8 +243,8 @@ Partial Public Class frmTPVCobrar
                 cadenaSQL = "INSERT INTO AlventaTPVVale VALUES(  " & idAlventaTPVValeZ _
                 & ", " & pidAlventaTPV _
                 & ",  '" & pnumVale _
-                & "',  '" & Now.ToShortDateString _
-                & "',  '" & fechaCaduca & "',  " _
+                & "',  '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) _
+                & "',  '" & fechaCaduca.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "',  " _
                 & ngFicha.FormatoSql(cambio) & ",  " _
                 & "" & ngFicha.FormatoSql(cambio) & ",  " _
                 & "" & idCfgContador & ",  " _
@@ -289,7 +290,7 @@ Partial Public Class frmTPVCobrar
                     If idAV.ToString = "" Then idAV = -1
                     If Not Dependencia Then
                         ngFicha.EjecutarSQL("INSERT INTO TPVDiario (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA, ESTADOTURNO, idTPVApeCie, idAlventaTPV, idAlventaTPVVale) VALUES(" _
-                                   & idTPVDiario & ", '" & Now.ToShortDateString & "', '" & Now.ToShortTimeString & "', " _
+                                   & idTPVDiario & ", '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & Now.ToShortTimeString & "', " _
                                    & "" & CInt(txt_idVendedor.Text) & ", 0, 0, 0, 0, 0, " _
                                    & ngFicha.FormatoSql(CStr(dif)) & ", 0, " _
                                    & "'CREACION VALE DEVOLUCION', " _
@@ -297,7 +298,7 @@ Partial Public Class frmTPVCobrar
                                    & idAV & ", 1, " & idtpvapecie & ", " & Me.idAlventaTPVZ & ", " & idAlventaTPVValeZ & ")")
                     Else
                         ngFicha.EjecutarSQL("INSERT INTO TPVDiario (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA, ESTADOTURNO, idTPVApeCie, idAlventaTPV, idAlventaTPVVale) VALUES(" _
-                                   & idTPVDiario & ", '" & Now.ToShortDateString & "', '" & Now.ToShortTimeString & "', " _
+                                   & idTPVDiario & ", '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & Now.ToShortTimeString & "', " _
                                    & "" & CInt(txt_idVendedor.Text) & ", 0, 0, 0, 0, 0, " _
                                    & ngFicha.FormatoSql(txtCambio.Text) & ", 0, " _
                                    & "'CREACION VALE DEVOLUCION', " _
@@ -380,6 +381,10 @@ Partial Public Class frmTPVCobrar
             report.reportDocument1.PrintToPrinter(1, False, 0, 1)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ImprimirVale", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            report.reportDocument1.Close()
+            report.reportDocument1.Dispose()
+            report.Dispose()
         End Try
     End Sub
 
