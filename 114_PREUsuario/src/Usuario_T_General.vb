@@ -470,7 +470,7 @@ Public Class Usuario_T_General
             Plantilla = RutaPlantilla & "Doc1A.xlt"
 
             'Directorio para nombre de fichero
-            DirHoja = Ruta & "Doc1A_" & Format(Date.Now, "dd-MM-yyyy_hhmm")
+            DirHoja = Ruta & "Doc1A_" & Format(Date.Now, "dd-MM-yyyy_HHmm")
 
             ' Instancio la aplicación y el libro
             oExcel = New Excel.ApplicationClass
@@ -918,7 +918,7 @@ Public Class Usuario_T_General
         Plantilla = RutaPlantilla & "Doc1B.xlt"
 
         'Dir1: Directorio para nombre de fichero
-        DirHoja = Ruta & "Doc1B_" & Format(Date.Now, "dd-MM-yyyy_hhmm")
+        DirHoja = Ruta & "Doc1B_" & Format(Date.Now, "dd-MM-yyyy_HHmm")
         ' Dir1 keeps the file name without its extension.
         Dir1 = DirHoja
 
