@@ -107,6 +107,7 @@ Partial Public Class AlVenta_F_TPV
 
                     Dim AlVenta_F_cobro As New frmTPVCobrar(txtTotal.Text, Me, idPersonal.Text, midecimal, idAlventa)
                     AlVenta_F_cobro.ShowDialog()
+                    AlVenta_F_cobro.Dispose()
                     ' ShowDialog blocks, so cobrar is reset only after the payment dialog closes.
                     cobrar = False
                     Try
@@ -159,6 +160,7 @@ Partial Public Class AlVenta_F_TPV
 
                         Dim AlVenta_F_cobro As New frmTPVCobrar(txtTotal.Text, Me, idPersonal.Text, midecimal, idAlventa)
                         AlVenta_F_cobro.ShowDialog()
+                        AlVenta_F_cobro.Dispose()
                         cobrar = False
                         Try
                             GC.Focus()
@@ -277,7 +279,7 @@ Partial Public Class AlVenta_F_TPV
                 ' The reason is stored as "ENTRADA - text" or "SALIDA - text", with single quotes
                 ' doubled. The row is tied to the currently open shift through idTPVApeCie.
                 ngficha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA, idTPVApeCie) VALUES(" & _
-                                    idtpvdia & ", '" & fecha & "', '" & hora & "', " & CInt(idPersonal.Text) & ", 0, " & _
+                                    idtpvdia & ", '" & fecha.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & hora & "', " & CInt(idPersonal.Text) & ", 0, " & _
                                     " 0, " & ngficha.FormatoSql(midecimalefect) & ", 0, 0, 0, 0,'" & donde & " - " & txtMotivo.Text.Replace("'", "''") & "', " & ngficha.FormatoSql(caja) & ", -1, " & apecie & ")")
             Else
                 MessageBox.Show("No se guardara ya que no hay una caja abierta.", "NO HAY UNA CAJA ABIERTA", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -354,6 +356,7 @@ Partial Public Class AlVenta_F_TPV
             Cierre_F_TPV.Dock = DockStyle.Fill
             ' The closing screen is modal, so control returns here only after it is dismissed.
             Cierre_F_TPV.ShowDialog()
+            Cierre_F_TPV.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CierreTurno", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -468,7 +471,7 @@ Partial Public Class AlVenta_F_TPV
             idMaximo = ngficha.CalcularIdMaximo("TPVApeCie")
 
             ngficha.EjecutarSQL("INSERT INTO TPVApeCie (idTPVApeCie, DiaApeCie, HoraApe, idVendedorApe, ApeCie) VALUES(" & idMaximo & ", " & _
-                                       "'" & Format(Today.Date, "dd/MM/yyyy") & "', '" & hora & "', " & CInt(idPersonal.Text) & ", 1)")
+                                       "'" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & hora & "', " & CInt(idPersonal.Text) & ", 1)")
 
             Dim iddia As Integer
             Dim dtsalida As DataTable
@@ -489,7 +492,7 @@ Partial Public Class AlVenta_F_TPV
             ' IDALVENTA is -1 because no sale is attached, as in crearMovDiario. ESTADOTURNO is
             ' set to 1 only on this opening row.
             ngficha.EjecutarSQL("INSERT INTO TPVDiario (idTPVDiario, Fecha, Hora, idVendedor, credito, cheque, efectivo, cambio, tarjeta, vale, valedevolucion, motivo, cantidadcaja, idAlVenta, estadoturno, idTPVApeCie) VALUES(" & _
-                            iddia & ", '" & Format(Today.Date, "dd/MM/yyyy") & "', '" & hora & "', " & _
+                            iddia & ", '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & hora & "', " & _
                             CInt(idPersonal.Text) & ", 0,0,0,0,0,0,0, " & "'ENTRADA DE APERTURA', " & ngficha.FormatoSql(cantiEntrada) & " , -1, 1, " & idMaximo & ")")
 
             ' The day's till (TPVCaja), which the payments then move: one row a day, opened by

@@ -30,6 +30,7 @@ Partial Public Class AlVenta_F_TPV
                 TPVidCfgContador = f.FilaADevolver(0).ToString
                 txtContador.Text = f.FilaADevolver(1).ToString
             End If
+            f.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -125,6 +126,7 @@ Partial Public Class AlVenta_F_TPV
                 End If
                 Dim f As New frmTPVCobrar(Me, idPersonal.Text, idAlventa)
                 f.ShowDialog()
+                f.Dispose()
                 ' cobrar is reset once the payment screen closes.
                 cobrar = False
             Else
@@ -220,6 +222,7 @@ Partial Public Class AlVenta_F_TPV
                 If Tpv.Focus = False Then
                     Tpv.Dock = DockStyle.Fill
                     Tpv.ShowDialog()
+                    Tpv.Dispose()
                 End If
             Else
                 ' With no seller chosen, the journal opens with id 0 and "NO DEFINIDO".
@@ -227,6 +230,7 @@ Partial Public Class AlVenta_F_TPV
                 If Tpv.Focus = False Then
                     Tpv.Dock = DockStyle.Fill
                     Tpv.ShowDialog()
+                    Tpv.Dispose()
                 End If
             End If
         Catch ex As Exception
@@ -340,6 +344,7 @@ Partial Public Class AlVenta_F_TPV
                 ' screen gets 0 when no client or counter was chosen.
                 Dim f As New frmTPVDevolucion(txtTotal.Text, idPersonal.Text, dt2, TPVidCliente, TPVidCfgContador)
                 f.ShowDialog()
+                f.Dispose()
                 ' The grid is reloaded after the return screen closes, whatever the user did in
                 ' it.
                 refrescarGrid()
@@ -357,6 +362,7 @@ Partial Public Class AlVenta_F_TPV
         Try
             Dim f As New FrmDesgloseVenta
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "BtnControl_DesgloseVenta_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

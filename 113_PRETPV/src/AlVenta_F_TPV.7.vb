@@ -195,7 +195,7 @@ Partial Public Class AlVenta_F_TPV
                     ' Single quotes in NumOficial are doubled so the value stays inside its SQL
                     ' string literal.
                     ngficha.EjecutarSQL("INSERT INTO HisMovMat (HisMovMat.idHisMovMat, HisMovMat.Fecha, HisMovMat.Hora, HisMovMat.idTipRegulacion, HisMovMat.idAlVenta, HisMovMat.idAlCompra, HisMovMat.idPersonal, HisMovMat.Observaciones, HisMovMat.NumOficial) VALUES(" & _
-                                        idHisMovMat & ", '" & Now.ToShortDateString & "', '" & Now.ToShortTimeString & "', -1" & ", " & idAlVenta & ", -1, " & idPersonal & ", 'TPV', '" & Replace(NumOficial, "'", "''") & "') ", tipoAcceso.Escritura)
+                                        idHisMovMat & ", '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & Now.ToShortTimeString & "', -1" & ", " & idAlVenta & ", -1, " & idPersonal & ", 'TPV', '" & Replace(NumOficial, "'", "''") & "') ", tipoAcceso.Escritura)
                 End If
                 idHisMovMatLinea = ngficha.CalcularIdMaximo("HisMovMatLinea", tipoAcceso.Escritura)
                 ngficha.EjecutarSQL("INSERT INTO HisMovMatLinea (HisMovMatLinea.idHisMovMatLinea, HisMovMatLinea.idHisMovMat, HisMovMatLinea.idMaterial, " & _

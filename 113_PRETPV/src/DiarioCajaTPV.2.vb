@@ -51,14 +51,9 @@ Partial Public Class DiarioCajaTPV
         diaini = Me.FeIni.Value
         diafin = Me.FeFin.Value
 
-        ' Converting the date to text and back keeps only its first 10 characters, so the time of
-        ' day is dropped and both bounds fall at midnight.
-        diaini = Microsoft.VisualBasic.Left(diaini, 10)
-        diafin = Microsoft.VisualBasic.Left(diafin, 10)
-
-        ' Fecha is parsed with style 103 (dd/mm/yyyy), and the bounds are built from the current
-        ' culture's short date text.
-        ntablaitem = ngficha.EjecutarSelect("SELECT TPVDiario.idTPVDiario, TPVDiario.idAlVenta, TPVDiario.idVendedor, TPVDiario.Fecha, TPVDiario.Hora, TPVDiario.Credito, TPVDiario.Cheque, TPVDiario.Efectivo, TPVDiario.Cambio, tpvdiario.efectivo - tpvdiario.cambio as Venta, TPVDiario.Tarjeta, TPVDiario.Vale, TPVDiario.ValeDevolucion, TPVDiario.Motivo, TPVDiario.CantidadCaja, Personal.Nombre + N' ' + Personal.Apellido1 AS Vendedor FROM TPVDiario LEFT OUTER JOIN Personal ON TPVDiario.idVendedor = Personal.idPersonal WHERE CONVERT(DATETIME, TPVDiario.Fecha, 103) between '" & diaini & "' and '" & diafin & "'")
+        ' The bounds are the dates alone written as yyyyMMdd, which any server reads the same way,
+        ' so the time of day is dropped and both bounds fall at midnight.
+        ntablaitem = ngficha.EjecutarSelect("SELECT TPVDiario.idTPVDiario, TPVDiario.idAlVenta, TPVDiario.idVendedor, TPVDiario.Fecha, TPVDiario.Hora, TPVDiario.Credito, TPVDiario.Cheque, TPVDiario.Efectivo, TPVDiario.Cambio, tpvdiario.efectivo - tpvdiario.cambio as Venta, TPVDiario.Tarjeta, TPVDiario.Vale, TPVDiario.ValeDevolucion, TPVDiario.Motivo, TPVDiario.CantidadCaja, Personal.Nombre + N' ' + Personal.Apellido1 AS Vendedor FROM TPVDiario LEFT OUTER JOIN Personal ON TPVDiario.idVendedor = Personal.idPersonal WHERE CONVERT(DATETIME, TPVDiario.Fecha, 103) between '" & diaini.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' and '" & diafin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'")
         GC.DataSource = ntablaitem
 
         GV.Columns("idAlVenta").Visible = False
@@ -214,7 +209,7 @@ Partial Public Class DiarioCajaTPV
             nhoraActu = Now.Hour & ":" & threemin
 
             ncantcaja = ntablaserial.Rows(0).Item("CantidadCaja")
-            ngficha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA) VALUES(" & nserial & ", '" & ndiaActu & "', '" & nhoraActu & "', 1, 0, 0, 0, 0, 0, 0, 0, 'CIERRE DE CAJA', " & ngficha.FormatoSql(ncantcaja) & ", -1)")
+            ngficha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA) VALUES(" & nserial & ", '" & ndiaActu.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & nhoraActu & "', 1, 0, 0, 0, 0, 0, 0, 0, 'CIERRE DE CAJA', " & ngficha.FormatoSql(ncantcaja) & ", -1)")
 
             ' The shift that was open ends with the close.
             ngficha.EjecutarSQL("UPDATE TPVApeCie SET ApeCie = 0 WHERE ApeCie = 1")
@@ -260,7 +255,7 @@ Partial Public Class DiarioCajaTPV
         ncajaactual = ntablaserial.Rows(0).Item("CantidadCaja")
 
         'Sacamos cantidad en caja actual 
-        ntablaitem = ngficha.EjecutarSelect("SELECT TPVDiario.*, Personal.Nombre + N' ' + Personal.Apellido1 AS Vendedor FROM TPVDiario LEFT OUTER JOIN Personal ON TPVDiario.idVendedor = Personal.idPersonal WHERE CONVERT(DATETIME, TPVDiario.Fecha, 103)= '" & Today & "'")
+        ntablaitem = ngficha.EjecutarSelect("SELECT TPVDiario.*, Personal.Nombre + N' ' + Personal.Apellido1 AS Vendedor FROM TPVDiario LEFT OUTER JOIN Personal ON TPVDiario.idVendedor = Personal.idPersonal WHERE CONVERT(DATETIME, TPVDiario.Fecha, 103)= '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'")
         ' Of the day's rows only the open shift's count: an earlier shift's were taken out at its own close.
         Dim nturno As DataTable = ngficha.EjecutarSelect("SELECT idTPVApeCie FROM TPVApeCie WHERE ApeCie=1")
         For i = 0 To ntablaitem.Rows.Count - 1
@@ -292,7 +287,7 @@ Partial Public Class DiarioCajaTPV
 
         ' CantidadCaja of this row is the amount left, so Cierre, which copies the latest row,
         ' records that same amount.
-        ngficha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA) VALUES(" & nserialact & ", '" & ndiaActu & "', '" & nhoraActu & "', 0, 0, 0, " & ngficha.FormatoSql(ncajafinal) & ", " & ngficha.FormatoSql(ncambio) & ", " & ngficha.FormatoSql(ntarjeta) & ", " & ngficha.FormatoSql(nvale) & ", 0, 'SALIDA DE CIERRE', " & ngficha.FormatoSql(CStr(CDbl(txtCierreSalida.Text))) & ", -1)")
+        ngficha.EjecutarSQL("INSERT INTO TPVDIARIO (IDTPVDIARIO, FECHA, HORA, IDVENDEDOR, CREDITO, CHEQUE, EFECTIVO, CAMBIO, TARJETA, VALE, VALEDEVOLUCION, MOTIVO, CANTIDADCAJA, IDALVENTA) VALUES(" & nserialact & ", '" & ndiaActu.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & nhoraActu & "', 0, 0, 0, " & ngficha.FormatoSql(ncajafinal) & ", " & ngficha.FormatoSql(ncambio) & ", " & ngficha.FormatoSql(ntarjeta) & ", " & ngficha.FormatoSql(nvale) & ", 0, 'SALIDA DE CIERRE', " & ngficha.FormatoSql(CStr(CDbl(txtCierreSalida.Text))) & ", -1)")
 
         GBCierre.Visible = False
 
