@@ -22,7 +22,7 @@ Public Class EA_CUADERNO19_T_General
             Me.TDBGrid.ClearFields()
             ' On load, today's date is sent for both dates, with option 'ZZ'. The refresh button
             ' sends the picked dates with option 'FV'.
-            Me.NombreProc = "PEA_" & Me.Name & " '" & Date.Today & "', '" & Date.Today & "','ZZ'"
+            Me.NombreProc = "PEA_" & Me.Name & " '" & Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & Date.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "','ZZ'"
             RefrescarGrid()
             OcultarColumnasGrid()
         Catch ex As Exception
@@ -84,7 +84,7 @@ Public Class EA_CUADERNO19_T_General
                         RegObligatorios = CargarIndividualObligatorio(dtFilasSeleccionadas, cont)
                         'En el caso de devolver cobros que sean devueltos por el banco (por impago, por falta de fondos, o por otra causa), hay  que actualizar
                         'en el módulo de financiero la situación del exportador, para dejarla como "Aceptada"
-                        negFicha.EjecutarSelect("update GstCobro set idTipSituacionCobro=" & 1 & " where idFaVenta='" & Replace(dtFilasSeleccionadas.Rows(cont).Item("idFaVenta") & "", "'", "''") & "' and " & "FechaVencimiento='" & TxtEA_Cuaderno19_0.Value.Date & "'", tipoAcceso.Normal)
+                        negFicha.EjecutarSelect("update GstCobro set idTipSituacionCobro=" & 1 & " where idFaVenta='" & Replace(dtFilasSeleccionadas.Rows(cont).Item("idFaVenta") & "", "'", "''") & "' and " & "FechaVencimiento='" & TxtEA_Cuaderno19_0.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'", tipoAcceso.Normal)
                         'ahora le toca el campo recorredor por el campo Optional de los registros tipo 56
                         Opcionales = CargarOpcional(dtFilasSeleccionadas, cont)
                         InforLinea = InformeLinea(dtFilasSeleccionadas, cont)
@@ -416,9 +416,8 @@ Public Class EA_CUADERNO19_T_General
             'Cargamos los datos en el grid
             dtFilasSeleccionadas.Columns.Clear()
             Me.TDBGrid.ClearFields()
-            ' CStr uses the current culture. With a format like dd/MM/yyyy HH:mm:ss, the first 10
-            ' characters are just the date part sent to the procedure.
-            Me.NombreProc = "PEA_" & Me.Name & " '" & Strings.Left(CStr(FechaFactura), 10) & "', '" & Strings.Left(CStr(FechaVencimiento), 10) & "','" & OpcionConsulta & "'"
+            ' The dates go alone as yyyyMMdd, which no culture or server date order misreads.
+            Me.NombreProc = "PEA_" & Me.Name & " '" & FechaFactura.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & FechaVencimiento.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "','" & OpcionConsulta & "'"
             RefrescarGrid()
             OcultarColumnasGrid()
         Catch ex As Exception

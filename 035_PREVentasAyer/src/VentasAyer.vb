@@ -42,10 +42,10 @@ Public Class VentasAyer
         Dim lCadena As String
         Dim lFecha As String
         Try
-            ' Takes the first 10 characters of the date's text in the current culture, which drops
-            ' the time only when the short date is 10 characters long.
+            ' lFecha is the day as the user reads it, for the message; the procedure gets the date
+            ' alone as yyyyMMdd, which no culture or server date order misreads.
             lFecha = Strings.Left(Txt_Fecha_Venta.Value, 10)
-            lCadena = "PEA_EA_VentasAyer_T_General '" & lFecha & "' "
+            lCadena = "PEA_EA_VentasAyer_T_General '" & Txt_Fecha_Venta.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' "
             ldtlista = NGSQL.EjecutarSelect(lCadena, Grid.tipoAcceso.Consulta)
 
             If ldtlista.Rows.Count > 0 Then
@@ -94,7 +94,7 @@ Public Class VentasAyer
                                                 " Cantidad, " & _
                                                 " PreUni AS 'Precio Unitario', " & _
                                                 " Total FROM [TPV" & SedeTodos.Rows(0)("Nombre").ToString().Replace("]", "]]") & "]" & _
-                                                      " WHERE Fecha='" & lFecha & "'", Grid.tipoAcceso.Consulta)
+                                                      " WHERE Fecha='" & Txt_Fecha_Venta.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'", Grid.tipoAcceso.Consulta)
                     If Sede.Rows.Count < 1 Then
                         MessageBox.Show("No hubo ventas en " & SedeTodos.Rows(0)("Nombre") & " el día " & lFecha, "VENTAS " & SedeTodos.Rows(0)("Nombre"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Else

@@ -62,7 +62,7 @@ Public Class EA_PrevTesoreria_T_General
             Dim strFechaFin As Date = strFechaIni.AddMonths(1).AddDays(-1)
             ' The procedure name follows the form name, so renaming the form changes which
             ' procedure runs.
-            Me.NombreProc = "EXEC PEA_" & Me.Name & " '" & strFechaIni & "', '" & strFechaFin & "'"
+            Me.NombreProc = "EXEC PEA_" & Me.Name & " '" & strFechaIni.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & strFechaFin.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
 
             RefrescarGrid()
 
@@ -168,10 +168,9 @@ Public Class EA_PrevTesoreria_T_General
 
         Try
             Dim data As DataTable
-            ' Keeps the first 10 characters of the picker text, which CONVERT style 103 reads as
-            ' dd/mm/yyyy. This holds only while the short date format has that shape.
-            Dim FeInicio As String = Strings.Left(FeInicioV.Text, 10)
-            Dim FeFin As String = Strings.Left(FeFinV.Text, 10)
+            ' The picked days as dd/mm/yyyy, the text CONVERT style 103 reads, whatever the culture.
+            Dim FeInicio As String = FeInicioV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+            Dim FeFin As String = FeFinV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
             ' The three SELECTs are joined with UNION, so column names come from the first one. A
             ' MovCuadre id lands in idGstCobro and the person's name in NumFactura. UNION also
             ' drops rows that are identical in all 14 columns. BETWEEN includes both end dates.
@@ -213,8 +212,8 @@ Public Class EA_PrevTesoreria_T_General
             Dim data As DataTable
             Dim dr As DataRow
             Dim suma As Double
-            Dim FeInicio As String = Strings.Left(FeInicioV.Text, 10)
-            Dim FeFin As String = Strings.Left(FeFinV.Text, 10)
+            Dim FeInicio As String = FeInicioV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+            Dim FeFin As String = FeFinV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
             data = NGSQL.EjecutarSelect("SELECT GstCobro.Importe FROM TipBanco RIGHT OUTER JOIN CfgBanco ON TipBanco.idTipBanco = CfgBanco.idTipBanco " & _
                                                     "RIGHT OUTER JOIN GstCobro ON CfgBanco.idCfgBanco = GstCobro.idBancoPropio LEFT OUTER JOIN TipSituacionCobro " & _
                                                     "ON GstCobro.idTipSituacionCobro = TipSituacionCobro.idTipSituacionCobro" & _
@@ -243,8 +242,8 @@ Public Class EA_PrevTesoreria_T_General
             Dim data As DataTable
             Dim dr As DataRow
             Dim suma As Double
-            Dim FeInicio As String = Strings.Left(FeInicioV.Text, 10)
-            Dim FeFin As String = Strings.Left(FeFinV.Text, 10)
+            Dim FeInicio As String = FeInicioV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+            Dim FeFin As String = FeFinV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
             data = NGSQL.EjecutarSelect("SELECT GstPago.Importe FROM TipSituacionPago RIGHT OUTER JOIN GstPago ON TipSituacionPago.idTipSituacionPago = GstPago.idTipSituacionPago" & _
                     " LEFT OUTER JOIN TipBanco RIGHT OUTER JOIN CfgBanco ON TipBanco.idTipBanco = CfgBanco.idTipBanco ON GstPago.idCfgBanco = CfgBanco.idCfgBanco" & _
                     " WHERE TipBanco.idTipBanco=" & idBanP & _
@@ -267,8 +266,8 @@ Public Class EA_PrevTesoreria_T_General
             Dim data As DataTable
             Dim dr As DataRow
             Dim suma As Double
-            Dim FeInicio As String = Strings.Left(FeInicioV.Text, 10)
-            Dim FeFin As String = Strings.Left(FeFinV.Text, 10)
+            Dim FeInicio As String = FeInicioV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+            Dim FeFin As String = FeFinV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
             data = NGSQL.EjecutarSelect("SELECT MovCuadre.Importe AS Importe" & _
             " FROM MovCuadre LEFT OUTER JOIN TipBanco ON MovCuadre.idTipBanco = TipBanco.idTipBanco" & _
@@ -328,8 +327,8 @@ Public Class EA_PrevTesoreria_T_General
             Dim data As DataTable
             Dim dr As DataRow
             Dim suma As Double
-            Dim FeInicio As String = Strings.Left(FeInicioV.Text, 10)
-            Dim FeFin As String = Strings.Left(FeFinV.Text, 10)
+            Dim FeInicio As String = FeInicioV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+            Dim FeFin As String = FeFinV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
             data = NGSQL.EjecutarSelect("SELECT importe FROM OtrosGastos" & _
                         " WHERE FechaVencimiento BETWEEN CONVERT(DATETIME, '" & FeInicio & "', 103) AND CONVERT(DATETIME, '" & FeFin & "', 103)", NEGGeneralAdvGrid.Grid.tipoAcceso.Normal)
@@ -352,8 +351,8 @@ Public Class EA_PrevTesoreria_T_General
             Dim data As DataTable
             Dim dr As DataRow
             Dim suma As Double
-            Dim FeInicio As String = Strings.Left(FeInicioV.Text, 10)
-            Dim FeFin As String = Strings.Left(FeFinV.Text, 10)
+            Dim FeInicio As String = FeInicioV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+            Dim FeFin As String = FeFinV.Value.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
             Dim tmp As Double
 
             ' Only staff with idTipEstadoPersonal = 1 and a payroll due in the range are summed.

@@ -55,7 +55,7 @@ Public Class PREPartesTrabajo2
 
     Private Sub cargarGrid(ByVal estado As String)
         Dim dtgrid As DataTable
-        Dim fecha As Date
+        Dim fecha As String
         Try
 
             Select Case estado
@@ -70,11 +70,9 @@ Public Class PREPartesTrabajo2
                         If text_1.Text = "" Then
                             MsgBox("Tiene seleccionado el filtro por fecha y personal, pero no ha elegido el personal.", vbInformation, "Error en la Busqueda")
                         Else
-                            ' Left turns the picked value into text and keeps its first ten
-                            ' characters. This drops the time when the short date is ten
-                            ' characters long, as with dd/mm/yyyy. The text is then read back into
-                            ' a Date.
-                            fecha = Microsoft.VisualBasic.Left(DateTimePickerEx1.Value, 10)
+                            ' The picked day alone as yyyyMMdd, dropping the time, which no
+                            ' culture or server date order misreads.
+                            fecha = DateTimePickerEx1.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
                             dtgrid = ngsql.EjecutarSelect("EXEC PParteTrabajo2_T_General '" & fecha & "', " & CLng(text_1.Text) & ", RB1", NEGGeneral.General.tipoAcceso.readWrite)
                         End If
                     End If
@@ -88,7 +86,7 @@ Public Class PREPartesTrabajo2
                     End If
 
                     If RB3.Checked = True Then 'Fecha
-                        fecha = Microsoft.VisualBasic.Left(DateTimePickerEx1.Value, 10)
+                        fecha = DateTimePickerEx1.Value.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture)
                         dtgrid = ngsql.EjecutarSelect("EXEC PParteTrabajo2_T_General '" & fecha & "', 0, RB3", NEGGeneral.General.tipoAcceso.readWrite)
                     End If
 
@@ -246,9 +244,9 @@ Public Class PREPartesTrabajo2
             ' new and edited lines both go through this one path.
             Dim dt As DataTable = ngsql.EjecutarSelect("SELECT * FROM ParteTrabajo WHERE idParteTrabajo=" & idParteTrabajo, NEGGeneral.General.tipoAcceso.readWrite)
             If dt.Rows.Count < 1 Then
-                ngsql.EjecutarSQL("Insert into ParteTrabajo (idParteTrabajo, idPersonal, IdPryGestion, Horas, TotalHorasExtra, idTarea, idTipTarea, Fecha) VALUES (  " & idParteTrabajo & ",  " & idPersonal & ",  " & idPryGestion & ",  " & ngsql.FormatoSql(Horas) & ",  " & ngsql.FormatoSql(TotalHorasExtra) & ",  " & idTarea & ",  " & idTipTarea & ",  left(Convert(NVARCHAR,'" & Fecha & "', 101), 10) )", NEGGeneral.General.tipoAcceso.readWrite)
+                ngsql.EjecutarSQL("Insert into ParteTrabajo (idParteTrabajo, idPersonal, IdPryGestion, Horas, TotalHorasExtra, idTarea, idTipTarea, Fecha) VALUES (  " & idParteTrabajo & ",  " & idPersonal & ",  " & idPryGestion & ",  " & ngsql.FormatoSql(Horas) & ",  " & ngsql.FormatoSql(TotalHorasExtra) & ",  " & idTarea & ",  " & idTipTarea & ",  '" & Fecha.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' )", NEGGeneral.General.tipoAcceso.readWrite)
             Else
-                ngsql.EjecutarSQL("UPDATE ParteTrabajo SET idPersonal=" & idPersonal & ", IdPryGestion=" & idPryGestion & ", Horas=" & ngsql.FormatoSql(Horas) & ", TotalHorasExtra=" & ngsql.FormatoSql(TotalHorasExtra) & ", idTarea=" & idTarea & ", idTipTarea=" & idTipTarea & ", Fecha=left(Convert(NVARCHAR,'" & Fecha & "', 101), 10) WHERE idParteTrabajo=" & idParteTrabajo, NEGGeneral.General.tipoAcceso.readWrite)
+                ngsql.EjecutarSQL("UPDATE ParteTrabajo SET idPersonal=" & idPersonal & ", IdPryGestion=" & idPryGestion & ", Horas=" & ngsql.FormatoSql(Horas) & ", TotalHorasExtra=" & ngsql.FormatoSql(TotalHorasExtra) & ", idTarea=" & idTarea & ", idTipTarea=" & idTipTarea & ", Fecha='" & Fecha.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' WHERE idParteTrabajo=" & idParteTrabajo, NEGGeneral.General.tipoAcceso.readWrite)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "GV_ValidateRow", MessageBoxButtons.OK, MessageBoxIcon.Information)
