@@ -65,16 +65,16 @@ Public Class SPContaPlus2008
 
 
             FichAsiento = FreeFile()
-            ' The name carries the date and a 12-hour time to the second. Because writes
+            ' The name carries the date and a 24-hour time to the second. Because writes
             ' append, a run that lands on an existing name adds to that file.
             NombreFichDiario = DirFicherosConta & "\SPConta2008_Diario" &
                                   Format(DateTime.Now, "yyyyMMdd") &
-                                  "H" & Format(Now, "hhmmss") & ".txt"
+                                  "H" & Format(Now, "HHmmss") & ".txt"
 
             FichApunte = FreeFile()
             NombreFichApunte = DirFicherosConta & "\SPConta2008_SubCuenta" &
                                   Format(DateTime.Now, "yyyyMMdd") &
-                                  "H" & Format(Now, "hhmmss") & ".txt"
+                                  "H" & Format(Now, "HHmmss") & ".txt"
 
             ' Every batch restarts numbering at 900000. All lines of one invoice share the
             ' number, so each invoice is one entry. The field holds six characters, so a

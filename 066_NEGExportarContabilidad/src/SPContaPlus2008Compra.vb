@@ -51,10 +51,10 @@ Public Class SPContaPlus2008Compra
         ' Both file names are built once per run, so every invoice of one export is appended to
         ' the same journal and subaccount pair.
         NombreFichDiario = DirFicherosConta & "\SPConta2008_XDiario_" & Format(Date.Now, "yyyyMMdd") & "H" & _
-            Format(Now, "hhmmss") & ".txt"
+            Format(Now, "HHmmss") & ".txt"
         FichApunte = FreeFile()
         NombreFichApunte = DirFicherosConta & "\SPConta2008_XSubCta_" & Format(Date.Now, "yyyyMMdd") & "H" & _
-            Format(Now, "hhmmss") & ".txt"
+            Format(Now, "HHmmss") & ".txt"
         ' Entry numbers start at 900000 and go up by one per invoice, whether or not it has
         ' withholding. They fill the six-character field up to 999999; a longer number is cut to
         ' its first six characters by PonerEspacios.

@@ -65,11 +65,11 @@ Public Class SPContaPlus2009Release07
             If Dir(DirFicherosConta, FileAttribute.Directory) = "" Then MkDir(DirFicherosConta)
             FichAsiento = FreeFile()
             ' Both names carry a timestamp to the second, so each run starts a new pair of files.
-            ' hh is the 12-hour clock, so the time part holds no AM/PM. Nothing is created here;
+            ' HH is the 24-hour clock. Nothing is created here;
             ' EscribirFichero creates each file on its first append.
-            NombreFichDiario = DirFicherosConta & "\SPConta2009_Diario" & Format(Date.Now, "yyyyMMdd") & "H" & Format(Now, "hhmmss") & ".txt"
+            NombreFichDiario = DirFicherosConta & "\SPConta2009_Diario" & Format(Date.Now, "yyyyMMdd") & "H" & Format(Now, "HHmmss") & ".txt"
             FichApunte = FreeFile()
-            NombreFichApunte = DirFicherosConta & "\SPConta2009_SubCuenta" & Format(Date.Now, "yyyyMMdd") & "H" & Format(Now, "hhmmss") & ".txt"
+            NombreFichApunte = DirFicherosConta & "\SPConta2009_SubCuenta" & Format(Date.Now, "yyyyMMdd") & "H" & Format(Now, "HHmmss") & ".txt"
             ' Entry numbers start at 900000. The 6-wide field holds up to 999999; PonerEspacios
             ' cuts longer numbers to their first six digits, so 1000000 is written as 100000.
             NumAsiento = 900000

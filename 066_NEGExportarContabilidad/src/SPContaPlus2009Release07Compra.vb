@@ -58,13 +58,12 @@ Public Class SPContaPlus2009Release07Compra
 
             ''Obtenemos el fichero donde exportar Asientos
             FichAsiento = FreeFile()
-            ' The name carries the date and the time to the second. "hh" is the 12-hour clock with
-            ' no AM/PM marker.
-            NombreFichDiario = DirFicherosConta & "\SPConta2009_XDiario_" & Format(Date.Now, "yyyyMMdd") & "H" & Format(Now, "hhmmss") & ".txt"
+            ' The name carries the date and the time to the second. "HH" is the 24-hour clock.
+            NombreFichDiario = DirFicherosConta & "\SPConta2009_XDiario_" & Format(Date.Now, "yyyyMMdd") & "H" & Format(Now, "HHmmss") & ".txt"
 
             ''Obtenemos el fichero donde exportar apuntes
             FichApunte = FreeFile()
-            NombreFichApunte = DirFicherosConta & "\SPConta2009_XSubCta_" & Format(Date.Now, "yyyyMMdd") & "H" & Format(Now, "hhmmss") & ".txt"
+            NombreFichApunte = DirFicherosConta & "\SPConta2009_XSubCta_" & Format(Date.Now, "yyyyMMdd") & "H" & Format(Now, "HHmmss") & ".txt"
 
             ''El numero de asiento comenzará en 900000
             NumAsiento = 900000
