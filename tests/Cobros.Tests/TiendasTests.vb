@@ -39,6 +39,23 @@ Public Class TiendasTests
         End Using
     End Sub
 
+    ''' <summary>With no shop configured (CfgEmpSede empty) the screen opens on an empty grid.</summary>
+    <Fact>
+    Public Sub VentasEntreTiendasSinTiendasMuestraLaRejillaVacia()
+        BaseDatosPruebas.Ejecutar(BaseDatosCobros.BaseDatos, "SELECT * INTO CfgEmpSedeGuardada FROM CfgEmpSede; DELETE FROM CfgEmpSede")
+        Try
+            Using avisos As New Mensajes
+                Using f As New PREVentasEntreTiendas.PREVentasEntreTiendas
+                    f.Show()
+                    Assert.Equal(0, CobrosTests.Vista(f).RowCount)
+                End Using
+                Assert.Empty(avisos.Textos)
+            End Using
+        Finally
+            BaseDatosPruebas.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO CfgEmpSede SELECT * FROM CfgEmpSedeGuardada; DROP TABLE CfgEmpSedeGuardada")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub VentasTiendasAgrupaPorAlmacenYDia()
         Using avisos As New Mensajes

@@ -192,6 +192,21 @@ Public Class UsuarioInformesTests
         Assert.DoesNotContain("x_TotalE", primera)
     End Sub
 
+    ''' <summary>DOC.1A: a user with no annex, listed after one with every mark, gets none of those marks, only the non-EU one.</summary>
+    <Fact>
+    Public Sub InformeDOC1ANoPasaLasMarcasDeUnUsuarioAlSiguiente()
+        BaseDatosPruebas.Ejecutar(BaseDatosResidencia.BaseDatos, "INSERT INTO Usuario (idUsuario, Nombre, Apellidos, NumExpediente) VALUES (9101, 'Con', 'Marcas', '9101'), (9102, 'Sin', 'Anexo', '9102'); " &
+            "INSERT INTO UsuAnexo (idUsuAnexo, idUsuario, idTipSexo, idTipCatalogacionEdad, idTipSituacionLaboral, idTipCaracteristicaSector, PoblacionGitana, InmigranteEuropeo) VALUES (9101, 9101, 1, 1, 1, 1, 1, 1); " &
+            "INSERT INTO UsuAccion (idUsuAccion, idUsuario, Fecha, idTipAccion, Cantidad, Importe) VALUES (9101, 9101, '10/02/2027', 1, 1, 0), (9102, 9102, '10/02/2027', 1, 1, 0)")
+        Dim texto As String = InformeExcel("Doc1A_*", Sub(lista)
+                                                          CType(lista.Controls.Find("txtFeIni", True)(0), DateTimePicker).Value = New Date(2027, 2, 10)
+                                                          CType(lista.Controls.Find("txtFeFin", True)(0), DateTimePicker).Value = New Date(2027, 2, 10)
+                                                          lista.GetType.GetMethod("BtnAceptar_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, {lista.Controls.Find("BtnAceptar", True)(0), EventArgs.Empty})
+                                                      End Sub)
+        Dim fila As String = texto.Split({"<Row"}, StringSplitOptions.None).Single(Function(f) f.Contains("Anexo, Sin"))
+        Assert.Equal(1, fila.Split({">X<"}, StringSplitOptions.None).Length - 1)
+    End Sub
+
     Friend Shared Function InformeExcel(ByVal patron As String, ByVal imprimir As Action(Of PREUsuario.Usuario_T_General)) As String
         Dim carpeta As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RECURSOS", "XLS")
         For Each f As String In Directory.GetFiles(carpeta, patron)

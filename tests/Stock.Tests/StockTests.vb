@@ -330,6 +330,51 @@ Public Class StockTests
         Assert.Equal(0, Tabla("SELECT idMaterial FROM Material WHERE Venta = 1 AND idMaterial NOT IN (SELECT idMaterial FROM TarLineas WHERE idTarifa = 6001)").Rows.Count)
     End Sub
 
+    ''' <summary>An amount that is not a number (a lone minus sign) adds no material, and the dialog stays open to mend it.</summary>
+    <Fact>
+    Public Sub TarifaNoAnadeMaterialesConUnImporteQueNoEsNumero()
+        BaseDatosPruebas.Ejecutar(BaseDatosStock.BaseDatos, "INSERT INTO Tarifa (idTarifa, Nombre, Activa) VALUES (6097, 'Vacia', 1)")
+        EnHiloUI(Sub()
+                     Using f As New PRETarifa.FrmAllMaterials(6097, "TODOS", New DataTable)
+                         f.Show()
+                         Caja(Of CheckBox)(f, "ChkADPrecio").Checked = True
+                         Caja(Of RadioButton)(f, "RBEuro").Checked = True
+                         Caja(Of TextBox)(f, "txtEuro").Text = "-"
+                         Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "TbtnAceptar").PerformClick()
+                         Assert.True(f.Visible)
+                     End Using
+                 End Sub, "comprobarADPrecio")
+        Assert.Equal(0, Tabla("SELECT idTarLineas FROM TarLineas WHERE idTarifa = 6097").Rows.Count)
+    End Sub
+
+    ''' <summary>A price list closed while another active one shares a project with no client: the shared materials are listed with a blank client and the form closes.</summary>
+    <Fact>
+    Public Sub TarifaSeCierraConUnaObraSinCliente()
+        BaseDatosPruebas.Ejecutar(BaseDatosStock.BaseDatos, "INSERT INTO PryGestion (idPryGestion, Nombre, NumOficial) VALUES (6095, 'Obra sin cliente', 'PRY-6095'); " &
+            "INSERT INTO Tarifa (idTarifa, Nombre, Activa) VALUES (6098, 'Obra A', 1), (6099, 'Obra B', 1); " &
+            "INSERT INTO TarLineas (idTarLineas, idTarifa, idMaterial, Descripcion, Precio) VALUES (96098, 6098, 1, 'Tuerca M8', 0.5), (96099, 6099, 1, 'Tuerca M8', 0.4); " &
+            "INSERT INTO TarPryGestion (idTarPryGestion, idPryGestion, idTarifa) VALUES (6095, 6095, 6098), (6096, 6095, 6099)")
+        Dim clientes As New List(Of String)
+        Try
+            EnHiloUI(Sub()
+                         Dim f = Ficha(Of EvdeLia.Tarifa_F_General)(6098)
+                         Responder(Of PRETarifa.frmMaterialTarifaObraDuplicados)(Sub() Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "TBtnCerrar").PerformClick(),
+                                                                                 Sub(d)
+                                                                                     For Each fila As DataGridViewRow In d.Controls.OfType(Of DataGridView)().Single().Rows
+                                                                                         If fila.Cells("NumOficial").Value.ToString = "PRY-6095" Then clientes.Add(fila.Cells("Cliente").Value.ToString)
+                                                                                     Next
+                                                                                     d.Close()
+                                                                                 End Sub)
+                         Assert.True(f.IsDisposed)
+                     End Sub)
+        Finally
+            BaseDatosPruebas.Ejecutar(BaseDatosStock.BaseDatos, "DELETE FROM TarPryGestion WHERE idTarPryGestion IN (6095, 6096); DELETE FROM PryGestion WHERE idPryGestion = 6095; " &
+                "DELETE FROM TarLineas WHERE idTarifa IN (6098, 6099); DELETE FROM Tarifa WHERE idTarifa IN (6098, 6099)")
+        End Try
+        Assert.NotEmpty(clientes)
+        Assert.All(clientes, Sub(c) Assert.Equal("", c))
+    End Sub
+
     <Fact>
     Public Sub GenerarTarifasCreaLaTarifaDeUnTipoSobreElPrecioGenerico()
         EnHiloUI(Sub()

@@ -51,6 +51,7 @@ Public Class TPVTests
                      Assert.Equal(24.2, CDbl(albaran("BaseImponible")), 2)
                      Assert.Equal(29.28, CDbl(albaran("Total")), 2)
                      Assert.Equal(2.0, mBD.Numero("SELECT Cantidad FROM AlVentaLin WHERE idMaterial = 11000 AND idAlVenta = " & albaran("idAlVenta").ToString))
+                     Assert.Equal(numero, mBD.Consultar("SELECT NumOficial FROM HisMovMat WHERE idAlVenta = " & albaran("idAlVenta").ToString).Rows(0)(0).ToString)
                      tpv.Close()
                  End Sub, "crearBoton")
         Assert.Equal(stock - 2, mBD.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial = 11000"))
@@ -128,6 +129,7 @@ Public Class TPVTests
     <Fact>
     Public Sub CobroEnEfectivoEntraEnLaCajaYEnElDiario()
         Dim caja As Double = mBD.Numero("SELECT Cantidad FROM TPVCaja WHERE idTPVCaja = 11001")
+        Dim valesDevueltos As Double = mBD.Numero("SELECT COUNT(*) FROM AlVentaTPVValeDevolucion")
         EnHiloUI(Sub()
                      Dim tpv = TPVConLinea(11001, 1)
                      Dim cobro As New PRETPV.frmTPVCobrar(7.32, tpv, 11000, 0, tpv.idAlventa)
@@ -140,6 +142,31 @@ Public Class TPVTests
         Assert.Equal("VENTA", diario("Motivo").ToString)
         Assert.Equal(7.32, CDbl(diario("Efectivo")), 2)
         Assert.Equal(7.32, mBD.Numero("SELECT Efectivo FROM AlVentaTPV WHERE idAlVenta = " & diario("idAlVenta").ToString), 2)
+        Assert.Equal(valesDevueltos, mBD.Numero("SELECT COUNT(*) FROM AlVentaTPVValeDevolucion"))
+    End Sub
+
+    ''' <summary>A sale of 7,32 paid 5,00 in cash and 2,32 by card: the till grows by the sale once, each payment in its own column.</summary>
+    <Fact>
+    Public Sub CobroEnEfectivoYTarjetaEntraUnaVezEnLaCaja()
+        Dim antes As DataRow = mBD.Consultar("SELECT Cantidad, Efectivo, Tarjeta FROM TPVCaja WHERE idTPVCaja = 11001").Rows(0)
+        EnHiloUI(Sub()
+                     Dim tpv = TPVConLinea(11001, 1)
+                     Dim cobro As New PRETPV.frmTPVCobrar(7.32, tpv, 11000, 0, tpv.idAlventa)
+                     cobro.Show()
+                     For Each pago In {({"txtTarjeta", "2,32"}), ({"txtEfectivo", "5,00"})}
+                         Dim caja = CType(Control(cobro, pago(0)), TextBox)
+                         caja.Focus()
+                         Application.DoEvents()
+                         caja.SelectAll()
+                         HiloUI.Teclear(caja, pago(1))
+                     Next
+                     CType(Control(cobro, "btnAceptar"), Button).PerformClick()
+                     tpv.Close()
+                 End Sub, "crearBoton", "ImprimirTicket")
+        Dim despues As DataRow = mBD.Consultar("SELECT Cantidad, Efectivo, Tarjeta FROM TPVCaja WHERE idTPVCaja = 11001").Rows(0)
+        Assert.Equal(7.32, CDbl(despues("Cantidad")) - CDbl(antes("Cantidad")), 2)
+        Assert.Equal(5.0, CDbl(despues("Efectivo")) - CDbl(antes("Efectivo")), 2)
+        Assert.Equal(2.32, CDbl(despues("Tarjeta")) - CDbl(antes("Tarjeta")), 2)
     End Sub
 
     ''' <summary>
@@ -240,10 +267,12 @@ Public Class TPVTests
                  End Sub)
     End Sub
 
-    ''' <summary>A later shift of the day opened as on screen (Turno, Inicio día / turno, then a click on the seller): the day keeps its one till (TPVCaja).</summary>
+    ''' <summary>A later shift of the day opened as on screen (Turno, Inicio día / turno, then a click on the seller): the day keeps its one till (TPVCaja), and the shift opens with what the last close left, cents included.</summary>
     <Fact>
     Public Sub OtroTurnoDelDiaNoAbreOtraCaja()
         mBD.Ejecutar("UPDATE TPVApeCie SET ApeCie = 0")
+        mBD.Ejecutar("INSERT INTO TPVDiario (idTPVDiario, Fecha, Hora, idVendedor, Credito, Cheque, Efectivo, Cambio, Tarjeta, Vale, ValeDevolucion, Motivo, CantidadCaja, idAlVenta, idTPVApeCie) " &
+                     "SELECT MAX(idTPVDiario) + 1, '" & Format(Today, "dd/MM/yyyy") & "', '08:00', 11000, 0, 0, 0, 0, 0, 0, 0, 'SALIDA DE CIERRE', 200.5, -1, 11099 FROM TPVDiario")
         EnHiloUI(Sub()
                      Dim tpv As New PRETPV.AlVenta_F_TPV
                      tpv.Show()
@@ -256,6 +285,7 @@ Public Class TPVTests
                      tpv.Close()
                  End Sub, "crearBoton", "APERTURA DE CAJA")
         Assert.Equal(1.0, mBD.Numero("SELECT COUNT(*) FROM TPVCaja WHERE Fecha = '" & Format(Today, "dd/MM/yyyy") & "'"))
+        Assert.Equal(200.5, mBD.Numero("SELECT TOP 1 CantidadCaja FROM TPVDiario WHERE Motivo = 'ENTRADA DE APERTURA' ORDER BY idTPVDiario DESC"))
         mBD.Ejecutar("DELETE FROM TPVDiario WHERE idTPVApeCie > 11001")
         mBD.Ejecutar("DELETE FROM TPVApeCie WHERE idTPVApeCie > 11001")
         mBD.Ejecutar("UPDATE TPVApeCie SET ApeCie = 1 WHERE idTPVApeCie = 11001")
