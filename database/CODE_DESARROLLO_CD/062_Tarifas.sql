@@ -57,8 +57,8 @@ CREATE TABLE TarClientes (
 GO
 CREATE TABLE TarPryGestion (
     idTarPryGestion INT NOT NULL PRIMARY KEY,
-    idPryGestion INT NULL,
-    idTarifa INT NULL
+    idTarifa INT NULL,
+    idPryGestion INT NULL
 )
 GO
 -- The price lists to choose from (@caso TARIFA) and, of price list @idTarifa, its material lines, clients or works
