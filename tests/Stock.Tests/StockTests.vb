@@ -330,6 +330,31 @@ Public Class StockTests
         Assert.Equal(0, Tabla("SELECT idMaterial FROM Material WHERE Venta = 1 AND idMaterial NOT IN (SELECT idMaterial FROM TarLineas WHERE idTarifa = 6001)").Rows.Count)
     End Sub
 
+    ''' <summary>A project of the price list's client chosen on its Obras / Proyectos tab is stored against that price list.</summary>
+    <Fact>
+    Public Sub TarifaGuardaLaObraElegidaEnSuPestana()
+        BaseDatosPruebas.Ejecutar(BaseDatosStock.BaseDatos, "INSERT INTO PryGestion (idPryGestion, Nombre, NumOficial, idCliente) VALUES (6094, 'Obra nueva', 'PRY-6094', 1)")
+        Try
+            EnHiloUI(Sub()
+                         Dim f = Ficha(Of EvdeLia.Tarifa_F_General)(6000)
+                         f.TDBGridBTN.Row = 2
+                         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TDBGridBTN, {EventArgs.Empty})
+                         f.NuevaRelacion()
+                         Responder(Of PREHerramientaBuscarAG.frmBuscar)(Sub() Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnBuscarPry").PerformClick(),
+                                                                        Sub(d)
+                                                                            Dim vista = CType(Caja(Of DevExpress.XtraGrid.GridControl)(d, "GC").MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                                                            vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(h) CInt(vista.GetDataRow(h)(0)) = 6094)
+                                                                            d.Aceptar()
+                                                                        End Sub)
+                         f.GrabarRelacion()
+                         f.Close()
+                     End Sub)
+            Assert.Equal(1, Tabla("SELECT idTarPryGestion FROM TarPryGestion WHERE idTarifa = 6000 AND idPryGestion = 6094").Rows.Count)
+        Finally
+            BaseDatosPruebas.Ejecutar(BaseDatosStock.BaseDatos, "DELETE FROM TarPryGestion WHERE idPryGestion = 6094; DELETE FROM PryGestion WHERE idPryGestion = 6094")
+        End Try
+    End Sub
+
     ''' <summary>An amount that is not a number (a lone minus sign) adds no material, and the dialog stays open to mend it.</summary>
     <Fact>
     Public Sub TarifaNoAnadeMaterialesConUnImporteQueNoEsNumero()
