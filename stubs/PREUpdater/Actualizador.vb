@@ -1,4 +1,4 @@
-' Stand-in for PREUpdater.exe, the updater program that 039_NEGUpdater copies from the update share
+' Stand-in for PREUpdater.exe, the updater program that NEGUpdater copies from the update share
 ' (UpdateFTP.RutaUpdaterServidor) into <appdir>\RECURSOS\TMP\ and launches as
 '   PREUpdater.exe <appdir>\ <program>.exe        (spaces written as "#")
 ' It reads the share from ruta.cfg beside it (first line: the folder, bare or between [ and ]), waits for
