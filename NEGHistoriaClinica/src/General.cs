@@ -27,23 +27,17 @@ namespace NEGHistoriaClinica
 
         public DataTable NombreApellidosResidente()
         {
-            DataTable ret2;
-            DataTable ret = (ret2 = NGSQL.EjecutarSelect(" SELECT Nombre, Apellido1, Apellido2 FROM   Residente   WHERE idresidente=" + Conversions.ToString(idResidenteSeleccionado) + " "));
-            return ret2;
+            return NGSQL.EjecutarSelect(" SELECT Nombre, Apellido1, Apellido2 FROM   Residente   WHERE idresidente=" + Conversions.ToString(idResidenteSeleccionado) + " ");
         }
 
         public DataTable FechaNacimientoResidente()
         {
-            DataTable ret2;
-            DataTable ret = (ret2 = NGSQL.EjecutarSelect(" SELECT cast(Fecha as smalldatetime) AS Fecha   FROM   ResNacimiento  WHERE idresidente=" + Conversions.ToString(idResidenteSeleccionado) + " "));
-            return ret2;
+            return NGSQL.EjecutarSelect(" SELECT cast(Fecha as smalldatetime) AS Fecha   FROM   ResNacimiento  WHERE idresidente=" + Conversions.ToString(idResidenteSeleccionado) + " ");
         }
 
         public DataTable DatosResidente()
         {
-            DataTable ret2;
-            DataTable ret = (ret2 = NGSQL.EjecutarSelect(" SELECT  NumSegSocial, NumIdentificacion + '' + letraidentificacion FROM   ResAnexo   WHERE idresidente=" + Conversions.ToString(idResidenteSeleccionado) + " "));
-            return ret2;
+            return NGSQL.EjecutarSelect(" SELECT  NumSegSocial, NumIdentificacion + '' + letraidentificacion FROM   ResAnexo   WHERE idresidente=" + Conversions.ToString(idResidenteSeleccionado) + " ");
         }
 
         public void CargarDatosResidente(TextBox txtSS, TextBox txtDNI, TextBox txtNombre, TextBox txtApellido1, TextBox txtApellido2, TextBox txtFecNac)
@@ -76,8 +70,7 @@ namespace NEGHistoriaClinica
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
-                MessageBox.Show(ex2.Message, "CargarDatosResidente", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+                MessageBox.Show(ex.Message, "CargarDatosResidente", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
                 ProjectData.ClearProjectError();
             }
         }
@@ -96,8 +89,7 @@ namespace NEGHistoriaClinica
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
-                MessageBox.Show(ex2.Message, "DevolverHabitacionResidente", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+                MessageBox.Show(ex.Message, "DevolverHabitacionResidente", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
                 ProjectData.ClearProjectError();
             }
         }
@@ -114,8 +106,7 @@ namespace NEGHistoriaClinica
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
-                MessageBox.Show(ex2.Message, "DevolverSexoResidente", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+                MessageBox.Show(ex.Message, "DevolverSexoResidente", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
                 ProjectData.ClearProjectError();
             }
         }
@@ -134,8 +125,7 @@ namespace NEGHistoriaClinica
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
-                MessageBox.Show(ex2.Message, "DevolverFechaDeIngreso", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+                MessageBox.Show(ex.Message, "DevolverFechaDeIngreso", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
                 ProjectData.ClearProjectError();
             }
         }

@@ -76,17 +76,17 @@ namespace NEGVisualConta {
                 }
                 // NumAsiento starts at 1 and goes up by one per invoice. With three invoices it
                 // ends at 4.
-                this.NumAsiento = (long)1;
+                this.NumAsiento = 1;
                 this.ErrorEscritura = false;
-                int num = DTFacturas.Rows.Count - 1;
+                int ultimaFila = DTFacturas.Rows.Count - 1;
                 // Each invoice adds one line to every file, in the order CUE, FAC, VEN. The files
                 // therefore line up row by row.
-                for (int i = 0; i <= num; i = checked(i + 1))
+                for (int i = 0; i <= ultimaFila; i = checked(i + 1))
                 {
                     this.EscribirFicheroCUE(DTFacturas.Rows[i]);
                     this.EscribirFicheroFAC(DTFacturas.Rows[i]);
                     this.EscribirFicheroVEN(DTFacturas.Rows[i]);
-                    this.NumAsiento = this.NumAsiento + (long)1;
+                    this.NumAsiento = this.NumAsiento + 1;
                 }
                 // This runs after all rows are written. It marks every row in the table as posted,
                 // unless writing to a file failed.
@@ -201,39 +201,39 @@ namespace NEGVisualConta {
                 // Returns one row per VAT rate and sales account for this invoice, leaving out
                 // groups whose base sums to zero. Only the first five rows fit into the record;
                 // any further rows are not written.
-                DataTable dataTable = this.NegFichas.EjecutarSelect("SELECT SUM(FaVentaLin.SubTotal) AS BI, TipIva.ValorReal AS TipoIva, SUM(FaVentaLin.IVAEuros) AS IvaEuros, FaVentaLin.CCVenta FROM FaVentaLin LEFT OUTER JOIN TipIva ON FaVentaLin.idTipIva = TipIva.idTipIva GROUP BY TipIva.ValorReal, FaVentaLin.idFaVenta, FaVentaLin.CCVenta HAVING (FaVentaLin.idFaVenta =" + Conversions.ToString(Conversions.ToInteger(Fila["IDFaVenta"])) + " AND (SUM(FaVentaLin.SubTotal) <> 0))", NEGGeneral.General.tipoAcceso.Aplicacion);
+                DataTable dtIva = this.NegFichas.EjecutarSelect("SELECT SUM(FaVentaLin.SubTotal) AS BI, TipIva.ValorReal AS TipoIva, SUM(FaVentaLin.IVAEuros) AS IvaEuros, FaVentaLin.CCVenta FROM FaVentaLin LEFT OUTER JOIN TipIva ON FaVentaLin.idTipIva = TipIva.idTipIva GROUP BY TipIva.ValorReal, FaVentaLin.idFaVenta, FaVentaLin.CCVenta HAVING (FaVentaLin.idFaVenta =" + Conversions.ToString(Conversions.ToInteger(Fila["IDFaVenta"])) + " AND (SUM(FaVentaLin.SubTotal) <> 0))", NEGGeneral.General.tipoAcceso.Aplicacion);
                 checked
                 {
-                    int num = 1;
+                    int hueco = 1;
                     // A slot with no matching query row is still filled with placeholder values,
                     // so the record length stays fixed.
-                    while (num <= 5)
+                    while (hueco <= 5)
                     {
-                        if (num <= dataTable.Rows.Count)
+                        if (hueco <= dtIva.Rows.Count)
                         {
                             // Example: a base of 1234.5 is formatted as "1234,50" and
                             // right-aligned in 14 chars. A value longer than 14 chars is cut to
                             // its first 14.
-                            this.Linea += this.PonerEspacios(Strings.Replace(Strings.Format(RuntimeHelpers.GetObjectValue(dataTable.Rows[num - 1]["BI"]), "0.00"), ".", ",", 1, -1, CompareMethod.Binary), 14, "I");
-                            this.Linea += Strings.Replace(Strings.Format(RuntimeHelpers.GetObjectValue(dataTable.Rows[num - 1]["TipoIVA"]), "00.00"), ".", ",", 1, -1, CompareMethod.Binary);
-                            this.Linea += this.PonerEspacios(Strings.Replace(Strings.Format(RuntimeHelpers.GetObjectValue(dataTable.Rows[num - 1]["IvaEuros"]), "00.00"), ".", ",", 1, -1, CompareMethod.Binary), 14, "I");
+                            this.Linea += this.PonerEspacios(Strings.Replace(Strings.Format(RuntimeHelpers.GetObjectValue(dtIva.Rows[hueco - 1]["BI"]), "0.00"), ".", ",", 1, -1, CompareMethod.Binary), 14, "I");
+                            this.Linea += Strings.Replace(Strings.Format(RuntimeHelpers.GetObjectValue(dtIva.Rows[hueco - 1]["TipoIVA"]), "00.00"), ".", ",", 1, -1, CompareMethod.Binary);
+                            this.Linea += this.PonerEspacios(Strings.Replace(Strings.Format(RuntimeHelpers.GetObjectValue(dtIva.Rows[hueco - 1]["IvaEuros"]), "00.00"), ".", ",", 1, -1, CompareMethod.Binary), 14, "I");
                             this.Linea += Strings.Replace(Strings.Format("0", "00.00"), ".", ",", 1, -1, CompareMethod.Binary);
                             this.Linea += Strings.Space(14);
                             this.Linea += "S";
                             this.Linea += "1";
                             // A null sales account and the value "0" both produce 12 blanks
                             // instead of an account number.
-                            if (Conversions.ToBoolean(Information.IsDBNull(RuntimeHelpers.GetObjectValue(dataTable.Rows[num - 1]["CCVenta"]))))
+                            if (Conversions.ToBoolean(Information.IsDBNull(RuntimeHelpers.GetObjectValue(dtIva.Rows[hueco - 1]["CCVenta"]))))
                             {
                                 this.Linea += Strings.Space(12);
                             }
-                            else if (Operators.CompareString(dataTable.Rows[num - 1]["CCVenta"].ToString(), "0", false).Equals(0))
+                            else if (Operators.CompareString(dtIva.Rows[hueco - 1]["CCVenta"].ToString(), "0", false).Equals(0))
                             {
                                 this.Linea += Strings.Space(12);
                             }
                             else
                             {
-                                this.Linea += this.PonerEspacios(dataTable.Rows[num - 1]["CCVenta"].ToString(), 12, "I");
+                                this.Linea += this.PonerEspacios(dtIva.Rows[hueco - 1]["CCVenta"].ToString(), 12, "I");
                             }
                         }
                         else
@@ -247,10 +247,10 @@ namespace NEGVisualConta {
                             this.Linea += "1";
                             this.Linea += Strings.Space(12);
                         }
-                        num++;
+                        hueco++;
                     }
                     this.EscribirFichero(this.NombreFichApunte, this.Linea);
-                    this.NumLinea = this.NumLinea + (long)1;
+                    this.NumLinea = this.NumLinea + 1;
                 }
             }
             catch (Exception error)
@@ -280,27 +280,27 @@ namespace NEGVisualConta {
         {
             checked
             {
-                string text = null;
+                string resultado = null;
                 try
                 {
-                    int num = Strings.Len(texto);
+                    int longitud = Strings.Len(texto);
                     // Cutting the text here keeps the column widths fixed, so the positions of
                     // later fields do not shift.
-                    if (num > NumeroEspacios)
+                    if (longitud > NumeroEspacios)
                     {
-                        text = Strings.Left(texto, NumeroEspacios);
-                        return text;
+                        resultado = Strings.Left(texto, NumeroEspacios);
+                        return resultado;
                     }
                     string lado = Donde;
                     if (Operators.CompareString(lado, "I", false).Equals(0))
                     {
-                        text = Strings.Space(NumeroEspacios - num) + texto;
-                        return text;
+                        resultado = Strings.Space(NumeroEspacios - longitud) + texto;
+                        return resultado;
                     }
                     if (Operators.CompareString(lado, "D", false).Equals(0))
                     {
-                        text = texto + Strings.Space(NumeroEspacios - num);
-                        return text;
+                        resultado = texto + Strings.Space(NumeroEspacios - longitud);
+                        return resultado;
                     }
                 }
                 catch (Exception error)
@@ -309,7 +309,7 @@ namespace NEGVisualConta {
                     MessageBox.Show(error.Message, "PonerEspacios", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
                     ProjectData.ClearProjectError();
                 }
-                return text;
+                return resultado;
             }
         }
 
@@ -345,10 +345,10 @@ namespace NEGVisualConta {
             {
                 try
                 {
-                    foreach (DataRow dataRow in dtFilasSel.Rows)
+                    foreach (DataRow fila in dtFilasSel.Rows)
                     {
-                        int num = Conversions.ToInteger(dataRow["idFaVenta"]);
-                        this.NegFichas.EjecutarSQL("UPDATE FaVenta set Contabilizado=1 " + "WHERE idFaVenta=" + Conversions.ToString(num), NEGGeneral.General.tipoAcceso.Aplicacion);
+                        int idFaVenta = Conversions.ToInteger(fila["idFaVenta"]);
+                        this.NegFichas.EjecutarSQL("UPDATE FaVenta set Contabilizado=1 " + "WHERE idFaVenta=" + Conversions.ToString(idFaVenta), NEGGeneral.General.tipoAcceso.Aplicacion);
                     }
                 }
                 catch (Exception error)
@@ -376,82 +376,82 @@ namespace NEGVisualConta {
             {
                 if (dt.Rows.Count > 0)
                 {
-                    int num = dt.Rows.Count - 1;
-                    for (int i = 0; i <= num; i++)
+                    int ultimaFila = dt.Rows.Count - 1;
+                    for (int i = 0; i <= ultimaFila; i++)
                     {
-                        DataRow dataRow = dt.Rows[i];
+                        DataRow fila = dt.Rows[i];
                         // DBNull.ToString() is empty, so null fields are reported the same way as
                         // blank ones.
-                        if (Operators.CompareString(dataRow["NumOficial"].ToString(), "", false).Equals(0))
+                        if (Operators.CompareString(fila["NumOficial"].ToString(), "", false).Equals(0))
                         {
                             dtErrores.Rows.Add(new object[]
                             {
-                                "No tiene numero oficial. Revise la factura de venta cuyo identificador es " + dataRow["idFaVenta"].ToString() + "."
+                                "No tiene numero oficial. Revise la factura de venta cuyo identificador es " + fila["idFaVenta"].ToString() + "."
                             });
                         }
                         else
                         {
-                            if (Operators.CompareString(dataRow["Nombre"].ToString(), "", false).Equals(0))
+                            if (Operators.CompareString(fila["Nombre"].ToString(), "", false).Equals(0))
                             {
                                 dtErrores.Rows.Add(new object[]
                                 {
-                                    "El nombre del destinatario esta vacío. Revise los datos del destinartario de la factura: " + dataRow["NumOficial"].ToString() + "."
+                                    "El nombre del destinatario esta vacío. Revise los datos del destinartario de la factura: " + fila["NumOficial"].ToString() + "."
                                 });
                             }
-                            if (Operators.CompareString(dataRow["Iva €"].ToString(), "", false).Equals(0))
+                            if (Operators.CompareString(fila["Iva €"].ToString(), "", false).Equals(0))
                             {
                                 dtErrores.Rows.Add(new object[]
                                 {
-                                    "El IVA en Euros esta vacío. Revise los datos de la factura: " + dataRow["NumOficial"].ToString() + "."
+                                    "El IVA en Euros esta vacío. Revise los datos de la factura: " + fila["NumOficial"].ToString() + "."
                                 });
                             }
-                            if (Operators.CompareString(dataRow["Total Factura"].ToString(), "", false).Equals(0))
+                            if (Operators.CompareString(fila["Total Factura"].ToString(), "", false).Equals(0))
                             {
                                 dtErrores.Rows.Add(new object[]
                                 {
-                                    "El total esta vacío. Revise los datos de la factura: " + dataRow["NumOficial"].ToString() + "."
+                                    "El total esta vacío. Revise los datos de la factura: " + fila["NumOficial"].ToString() + "."
                                 });
                             }
-                            if (Operators.CompareString(dataRow["NIF"].ToString(), "", false).Equals(0))
+                            if (Operators.CompareString(fila["NIF"].ToString(), "", false).Equals(0))
                             {
                                 dtErrores.Rows.Add(new object[]
                                 {
-                                    "El NIF del destinatario esta vacío. Revise los datos del destinatario de la factura: " + dataRow["NumOficial"].ToString() + "."
+                                    "El NIF del destinatario esta vacío. Revise los datos del destinatario de la factura: " + fila["NumOficial"].ToString() + "."
                                 });
                             }
-                            if (Operators.CompareString(dataRow["CCResidente"].ToString(), "", false).Equals(0))
+                            if (Operators.CompareString(fila["CCResidente"].ToString(), "", false).Equals(0))
                             {
                                 dtErrores.Rows.Add(new object[]
                                 {
-                                    "La cuenta contable del residente esta vacía. Revise los datos del residente de la factura: " + dataRow["NumOficial"].ToString() + "."
+                                    "La cuenta contable del residente esta vacía. Revise los datos del residente de la factura: " + fila["NumOficial"].ToString() + "."
                                 });
                             }
-                            if (Operators.CompareString(dataRow["Direccion"].ToString(), "", false).Equals(0))
+                            if (Operators.CompareString(fila["Direccion"].ToString(), "", false).Equals(0))
                             {
                                 dtErrores.Rows.Add(new object[]
                                 {
-                                    "La dirección del destinatario esta vacía. Revise los datos del destinatario de la factura: " + dataRow["NumOficial"].ToString() + "."
+                                    "La dirección del destinatario esta vacía. Revise los datos del destinatario de la factura: " + fila["NumOficial"].ToString() + "."
                                 });
                             }
-                            if (Operators.CompareString(dataRow["Poblacion"].ToString(), "", false).Equals(0))
+                            if (Operators.CompareString(fila["Poblacion"].ToString(), "", false).Equals(0))
                             {
                                 dtErrores.Rows.Add(new object[]
                                 {
-                                    "La población del destinatario esta vacía. Revise los datos del destinatario de la factura: " + dataRow["NumOficial"].ToString() + "."
+                                    "La población del destinatario esta vacía. Revise los datos del destinatario de la factura: " + fila["NumOficial"].ToString() + "."
                                 });
                             }
-                            if (Operators.CompareString(dataRow["Provincia"].ToString(), "", false).Equals(0))
+                            if (Operators.CompareString(fila["Provincia"].ToString(), "", false).Equals(0))
                             {
                                 dtErrores.Rows.Add(new object[]
                                 {
-                                    "La provincia del destinatario esta vacía. Revise los datos del destinatario de la factura: " + dataRow["NumOficial"].ToString() + "."
+                                    "La provincia del destinatario esta vacía. Revise los datos del destinatario de la factura: " + fila["NumOficial"].ToString() + "."
                                 });
                             }
-                            if (Operators.CompareString(dataRow["CP"].ToString(), "", false).Equals(0))
+                            if (Operators.CompareString(fila["CP"].ToString(), "", false).Equals(0))
                             {
                                 dtErrores.Rows.Add(new object[]
                                 {
-                                    "El código postal del destinatario de factura esta vacío. Revise los datos del destinatario de la factura: " + dataRow["NumOficial"].ToString() + "."
+                                    "El código postal del destinatario de factura esta vacío. Revise los datos del destinatario de la factura: " + fila["NumOficial"].ToString() + "."
                                 });
                             }
                             // This is the same grouping query the FAC writer uses, so the checks
@@ -461,21 +461,21 @@ namespace NEGVisualConta {
                             // or more VAT groups.
                             if (dtAuxiliar.Rows.Count > 1)
                             {
-                                int num2 = dtAuxiliar.Rows.Count - 1;
-                                for (int j = 0; j <= num2; j++)
+                                int ultimaFilaIva = dtAuxiliar.Rows.Count - 1;
+                                for (int j = 0; j <= ultimaFilaIva; j++)
                                 {
                                     if (Operators.CompareString(dtAuxiliar.Rows[j]["BI"].ToString(), "", false).Equals(0))
                                     {
                                         dtErrores.Rows.Add(new object[]
                                         {
-                                            "La base imponible de la factura esta vacía. Revise los datos de la factura: " + dataRow["NumOficial"].ToString() + "."
+                                            "La base imponible de la factura esta vacía. Revise los datos de la factura: " + fila["NumOficial"].ToString() + "."
                                         });
                                     }
                                     if (Operators.CompareString(dtAuxiliar.Rows[j]["TipoIva"].ToString(), "", false).Equals(0))
                                     {
                                         dtErrores.Rows.Add(new object[]
                                         {
-                                            "El tipo de IVA de la factura esta vacío. Revise los datos de la factura: " + dataRow["NumOficial"].ToString() + "."
+                                            "El tipo de IVA de la factura esta vacío. Revise los datos de la factura: " + fila["NumOficial"].ToString() + "."
                                         });
                                     }
                                 }

@@ -119,8 +119,7 @@ namespace PREActualizarAlVenta
 			}
 			catch (Exception ex)
 			{
-				Exception ex2 = ex;
-				MessageBox.Show(ex2.Message, "CONSTRUCTOR", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "CONSTRUCTOR", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -143,8 +142,7 @@ namespace PREActualizarAlVenta
 				}
 				catch (Exception ex)
 				{
-					Exception ex2 = ex;
-					MessageBox.Show(ex2.Message, Name.ToUpper(), MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+					MessageBox.Show(ex.Message, Name.ToUpper(), MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 					ProjectData.ClearProjectError();
 				}
 			}
@@ -161,8 +159,8 @@ namespace PREActualizarAlVenta
 					// not stop the loop or the stock update for later lines.
 					if (this.dtFilasSeleccionadas.Rows.Count > 0)
 					{
-						int num = this.dtFilasSeleccionadas.Rows.Count - 1;
-						for (int i = 0; i <= num; i++)
+						int ultimaFila = this.dtFilasSeleccionadas.Rows.Count - 1;
+						for (int i = 0; i <= ultimaFila; i++)
 						{
 							// StockAnterior must be read before ActualizarStockVentaLinea runs,
 							// because registroHisMovMatLinea later stores it as the old stock next
@@ -182,8 +180,7 @@ namespace PREActualizarAlVenta
 				}
 				catch (Exception ex)
 				{
-					Exception ex2 = ex;
-					MessageBox.Show(ex2.Message, "Actualizar Stock", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+					MessageBox.Show(ex.Message, "Actualizar Stock", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 					ProjectData.ClearProjectError();
 				}
 			}
@@ -194,15 +191,15 @@ namespace PREActualizarAlVenta
 			checked
 			{
 				double result = 0.0;
-				DataTable dataTable = new DataTable();
+				DataTable dtMatAlmacen = new DataTable();
 				try
 				{
-					dataTable = this.ngSQL.EjecutarSelect("SELECT * FROM MatAlmacen WHERE idMaterial=" + Conversions.ToString(idMaterial) + " AND idAlmacen=" + Conversions.ToString(idAlmacen), NEGGeneral.General.tipoAcceso.DA);
+					dtMatAlmacen = this.ngSQL.EjecutarSelect("SELECT * FROM MatAlmacen WHERE idMaterial=" + Conversions.ToString(idMaterial) + " AND idAlmacen=" + Conversions.ToString(idAlmacen), NEGGeneral.General.tipoAcceso.DA);
 					// A material with no MatAlmacen row for this warehouse counts as zero stock.
 					// On a query error the message is shown and 0 is returned as well.
-					if (dataTable.Rows.Count > 0)
+					if (dtMatAlmacen.Rows.Count > 0)
 					{
-						result = Conversions.ToDouble(dataTable.Rows[0]["Stock"]);
+						result = Conversions.ToDouble(dtMatAlmacen.Rows[0]["Stock"]);
 						return result;
 					}
 					result = 0.0;
@@ -210,8 +207,7 @@ namespace PREActualizarAlVenta
 				}
 				catch (Exception ex)
 				{
-					Exception ex2 = ex;
-					MessageBox.Show(ex2.Message, "Stock", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+					MessageBox.Show(ex.Message, "Stock", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 					ProjectData.ClearProjectError();
 				}
 				return result;
@@ -222,45 +218,44 @@ namespace PREActualizarAlVenta
 		{
 			checked
 			{
-				DataTable dataTable = new DataTable();
+				DataTable dtHisMovMat = new DataTable();
 				try
 				{
-					dataTable = this.ngSQL.EjecutarSelect("SELECT * FROM HisMovMat WHERE idAlVenta=" + Conversions.ToString(idAlVenta), NEGGeneral.General.tipoAcceso.DA);
+					dtHisMovMat = this.ngSQL.EjecutarSelect("SELECT * FROM HisMovMat WHERE idAlVenta=" + Conversions.ToString(idAlVenta), NEGGeneral.General.tipoAcceso.DA);
 					// Only the first line of a delivery note creates the header; later lines pick
 					// up the existing idHisMovMat in the else branch.
-					if (dataTable.Rows.Count < 1)
+					if (dtHisMovMat.Rows.Count < 1)
 					{
-						DataTable dataTable2 = new DataTable();
+						DataTable dtUsuario = new DataTable();
 						// The new id comes from CalcularIdMaximo and is used right away in the
 						// insert, so the two steps must stay together.
 						this.idHisMovMat = this.ngSQL.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.DA);
-						dataTable2 = this.ngSQL.EjecutarSelect("SELECT * FROM CfgUsuario WHERE idCfgUsuario=" + Conversions.ToString(this.idUsuario), NEGGeneral.General.tipoAcceso.ADM);
-						int num;
+						dtUsuario = this.ngSQL.EjecutarSelect("SELECT * FROM CfgUsuario WHERE idCfgUsuario=" + Conversions.ToString(this.idUsuario), NEGGeneral.General.tipoAcceso.ADM);
+						int idPersonal;
 						// If the current user has no CfgUsuario row, the movement is recorded with
 						// personnel id 0.
-						if (dataTable2.Rows.Count > 0)
+						if (dtUsuario.Rows.Count > 0)
 						{
-							num = Conversions.ToInteger(dataTable2.Rows[0]["idPersonal"]);
+							idPersonal = Conversions.ToInteger(dtUsuario.Rows[0]["idPersonal"]);
 						}
 						else
 						{
-							num = 0;
+							idPersonal = 0;
 						}
 						// Date and time are written as separate text columns, using the current
 						// culture's short date and long time patterns.
-						string value = string.Format("{0:d}", DateTime.Now);
-						string value2 = string.Format("{0:T}", DateTime.Now);
-						this.ngSQL.EjecutarSQL("INSERT INTO HisMovMat VALUES(" + Conversions.ToString(this.idHisMovMat) + ", '" + value + "', '" + value2 + "', -1, " + Conversions.ToString(idAlVenta) + ", -1, " + Conversions.ToString(num) + ", 'VENTA') ", NEGGeneral.General.tipoAcceso.DA);
+						string fecha = string.Format("{0:d}", DateTime.Now);
+						string hora = string.Format("{0:T}", DateTime.Now);
+						this.ngSQL.EjecutarSQL("INSERT INTO HisMovMat VALUES(" + Conversions.ToString(this.idHisMovMat) + ", '" + fecha + "', '" + hora + "', -1, " + Conversions.ToString(idAlVenta) + ", -1, " + Conversions.ToString(idPersonal) + ", 'VENTA') ", NEGGeneral.General.tipoAcceso.DA);
 					}
 					else
 					{
-						this.idHisMovMat = Conversions.ToInteger(dataTable.Rows[0]["idHisMovMat"]);
+						this.idHisMovMat = Conversions.ToInteger(dtHisMovMat.Rows[0]["idHisMovMat"]);
 					}
 				}
 				catch (Exception ex)
 				{
-					Exception ex2 = ex;
-					MessageBox.Show(ex2.Message, "Registro HisMovMat", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+					MessageBox.Show(ex.Message, "Registro HisMovMat", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 					ProjectData.ClearProjectError();
 				}
 			}
@@ -272,10 +267,10 @@ namespace PREActualizarAlVenta
 			{
 				try
 				{
-					int value = this.ngSQL.CalcularIdMaximo("HisMovMatLinea", NEGGeneral.General.tipoAcceso.DA);
+					int idHisMovMatLinea = this.ngSQL.CalcularIdMaximo("HisMovMatLinea", NEGGeneral.General.tipoAcceso.DA);
 					// This read happens after the stock update, so it is the new stock. With the
 					// old stock it should differ by the quantity taken out.
-					double num = this.Stock(idMaterial, idAlmacen);
+					double stockActual = this.Stock(idMaterial, idAlmacen);
 					// The quantity is logged as negative because a sale takes stock out; for
 					// example, selling 5 units with 20 in stock gives old 20, new 15 and quantity
 					// -5.
@@ -283,7 +278,7 @@ namespace PREActualizarAlVenta
 					this.ngSQL.EjecutarSQL(string.Concat(new string[]
 					{
 						"INSERT INTO HisMovMatLinea VALUES(",
-						Conversions.ToString(value),
+						Conversions.ToString(idHisMovMatLinea),
 						", ",
 						Conversions.ToString(this.idHisMovMat),
 						", ",
@@ -293,7 +288,7 @@ namespace PREActualizarAlVenta
 						", ",
 						this.StockAnterior.ToString(CultureInfo.InvariantCulture),
 						", ",
-						num.ToString(CultureInfo.InvariantCulture),
+						stockActual.ToString(CultureInfo.InvariantCulture),
 						", ",
 						cantidad.ToString(CultureInfo.InvariantCulture),
 						", '')"
@@ -301,8 +296,7 @@ namespace PREActualizarAlVenta
 				}
 				catch (Exception ex)
 				{
-					Exception ex2 = ex;
-					MessageBox.Show(ex2.Message, "Registro HisMovMatLinea", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+					MessageBox.Show(ex.Message, "Registro HisMovMatLinea", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 					ProjectData.ClearProjectError();
 				}
 			}

@@ -25,8 +25,8 @@ namespace PREAgenda
                 Sql = "SELECT FecInicio,FecFin, " + "\t\tCASE  " + "\t\t\tWHEN " + "\t\t\t\tSUM(CASE WHEN IDTipEstadoDia =1 THEN 1 ELSE 0 END) = " + "\t\t\t\tCOUNT(*) THEN  1   " + "\t\t\tWHEN " + "\t\t\t\tSUM(CASE  " + "\t\t\t\t\tWHEN DESCRIPCION IS NOT NULL AND DESCRIPCION <>''THEN 1 " + "\t \t\t\t\t\tELSE 0 END) =  " + "\t\t\t\tCOUNT(*) THEN  2  " + "\t\t\tWHEN " + "\t\t\t\t(SUM(CASE  " + "\t\t\t\t\tWHEN DESCRIPCION IS NOT NULL AND DESCRIPCION <>''THEN 1  " + "\t\t\t\t\tELSE 0 END) < " + "\t\t\t\tCOUNT(*) ) THEN  3" + "\t\tEND AS COLOR   FROM     AgeDiario INNER JOIN          RLAgePer ON AgeDiario.idAgeDiario = RLAgePer.idAgeDiario WHERE " + " (((MONTH(FecInicio) =MONTH('" + DiaActual + "')) AND (YEAR(FecInicio) = YEAR('" + DiaActual + "')) OR " + "  (MONTH(FecInicio)<MONTH('" + DiaActual + "')) AND (YEAR(FecInicio) = YEAR('" + DiaActual + "')) AND FecFin IS NULL) OR " + " (MONTH(FecInicio)<MONTH('" + DiaActual + "')) AND (YEAR(FecInicio) = YEAR('" + DiaActual + "')) AND MONTH(FecFin)=MONTH('" + DiaActual + "') OR " + " ((MONTH(FecInicio)<MONTH('" + DiaActual + "')) AND (YEAR(FecInicio) = YEAR('" + DiaActual + "')) AND MONTH(FecFin)>MONTH('" + DiaActual + "')) )  " + " AND (RLAgePer.idPersonal= " + Conversions.ToString(IdPersonalAgenda) + " ) GROUP BY FecInicio,FecFin HAVING     " + " ((SUM(CASE    WHEN RLAgePer.idPersonal IS NOT NULL THEN 1   ELSE 0   END) > 0) ) ";
                 Calendario.Dates.Clear();
                 dt = NEGFichas.EjecutarSelect(Sql);
-                int loopTo = dt.Rows.Count - 1;
-                for (i = 0; i <= loopTo; i++)
+                int ultimaFila = dt.Rows.Count - 1;
+                for (i = 0; i <= ultimaFila; i++)
                     AgregarDia(Conversions.ToString(dt.Rows[i][0]), dt.Rows[i][1].ToString(), Conversions.ToInteger(dt.Rows[i][2]));
                 Calendario.Refresh();
                 dt = null;
@@ -34,8 +34,7 @@ namespace PREAgenda
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show(ex1.Message, "ColorearCalendario", MessageBoxButtons.OK, MessageBoxIcon.Information);
+                MessageBox.Show(ex.Message, "ColorearCalendario", MessageBoxButtons.OK, MessageBoxIcon.Information);
                 ProjectData.ClearProjectError();
             }
         }
@@ -45,7 +44,7 @@ namespace PREAgenda
             DateItem d;
             var dt = new DataTable();
             string Sql;
-            int i, t = default;
+            int i, primerDia = default;
             try
             {
                 dt = new DataTable();
@@ -55,15 +54,15 @@ namespace PREAgenda
                 {
                     if (Conversions.ToDate(FechaIni).Month == Calendario.ActiveMonth.Month)
                     {
-                        t = Conversions.ToDate(FechaIni).Day;
+                        primerDia = Conversions.ToDate(FechaIni).Day;
                     }
                     else if ((Conversions.ToDate(FechaIni).Month < Calendario.ActiveMonth.Month))
                     {
-                        t = 1;
+                        primerDia = 1;
                     }
 
-                    int loopTo = DateTime.DaysInMonth(Calendario.ActiveMonth.Year, Calendario.ActiveMonth.Month);
-                    for (i = t; i <= loopTo; i++)
+                    int ultimoDia = DateTime.DaysInMonth(Calendario.ActiveMonth.Year, Calendario.ActiveMonth.Month);
+                    for (i = primerDia; i <= ultimoDia; i++)
                     {
                         d = new DateItem();
                         d.BackColor1 = Color.FromName(Conversions.ToString(dt.Rows[0][1]));
@@ -93,8 +92,7 @@ namespace PREAgenda
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show(ex1.Message, "AgregarDia", MessageBoxButtons.OK, MessageBoxIcon.Information);
+                MessageBox.Show(ex.Message, "AgregarDia", MessageBoxButtons.OK, MessageBoxIcon.Information);
                 ProjectData.ClearProjectError();
             }
         }
@@ -107,8 +105,8 @@ namespace PREAgenda
             {
                 DtLeyendas = NEGFichas.EjecutarSelect("SELECT" + "     * FROM" + "         PerLeyenda WHERE (idPersonal = " + Conversions.ToString(IdPersonalAgenda) + ") ");
                 BntRelaciones.Groups["LeyendaPersonalizada"].Items.Clear();
-                int loopTo = DtLeyendas.Rows.Count - 1;
-                for (i = 0; i <= loopTo; i++)
+                int ultimaFila = DtLeyendas.Rows.Count - 1;
+                for (i = 0; i <= ultimaFila; i++)
                 {
                     BLeyenda = new Janus.Windows.ButtonBar.ButtonBarItem();
                     BLeyenda.Key = Conversions.ToString(DtLeyendas.Rows[i][5]);
@@ -125,8 +123,7 @@ namespace PREAgenda
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show(ex1.Message, "CargarLeyendasUsuario", MessageBoxButtons.OK, MessageBoxIcon.Information);
+                MessageBox.Show(ex.Message, "CargarLeyendasUsuario", MessageBoxButtons.OK, MessageBoxIcon.Information);
                 ProjectData.ClearProjectError();
             }
         }
@@ -173,8 +170,8 @@ namespace PREAgenda
 
                 BntRelaciones.Groups[NombreRelacion].Items.Clear();
                 DtUsuarios = NEGFichas.EjecutarSelect(sql);
-                int loopTo = DtUsuarios.Rows.Count - 1;
-                for (i = 0; i <= loopTo; i++)
+                int ultimaFila = DtUsuarios.Rows.Count - 1;
+                for (i = 0; i <= ultimaFila; i++)
                 {
                     boton = new Janus.Windows.ButtonBar.ButtonBarItem();
                     boton.Key = DtUsuarios.Rows[i][0].ToString();
@@ -182,7 +179,7 @@ namespace PREAgenda
                     boton.Visible = true;
                     boton.ToolTipText = Conversions.ToString(DtUsuarios.Rows[i][1]);
                     BntRelaciones.Groups[NombreRelacion].Items.Add(boton);
-                    if ((NombreRelacion.ToUpper() ?? "") == "PERSONAL")
+                    if (NombreRelacion.ToUpper() == "PERSONAL")
                     {
                         if (Conversions.ToBoolean(DtUsuarios.Rows[i]["Confirmado"]))
                         {
@@ -202,8 +199,7 @@ namespace PREAgenda
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show(ex1.Message, "CargarBntRelaciones", MessageBoxButtons.OK, MessageBoxIcon.Information);
+                MessageBox.Show(ex.Message, "CargarBntRelaciones", MessageBoxButtons.OK, MessageBoxIcon.Information);
                 ProjectData.ClearProjectError();
             }
         }
@@ -243,8 +239,7 @@ namespace PREAgenda
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show(ex1.Message, "EditarCita", MessageBoxButtons.OK, MessageBoxIcon.Information);
+                MessageBox.Show(ex.Message, "EditarCita", MessageBoxButtons.OK, MessageBoxIcon.Information);
                 ProjectData.ClearProjectError();
             }
         }
@@ -276,7 +271,7 @@ namespace PREAgenda
 
                 PegarCita_PersonalRelacionado();
                 PegarCita_ProveedoresRelacionados();
-                switch (aplicacion.ToUpper() ?? "")
+                switch (aplicacion.ToUpper())
                 {
                     case "EVDELIA":
                         {
@@ -299,8 +294,7 @@ namespace PREAgenda
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show(ex1.Message, "PegarCita", MessageBoxButtons.OK, MessageBoxIcon.Information);
+                MessageBox.Show(ex.Message, "PegarCita", MessageBoxButtons.OK, MessageBoxIcon.Information);
                 ProjectData.ClearProjectError();
             }
         }
@@ -312,15 +306,14 @@ namespace PREAgenda
             try
             {
                 dt = NEGFichas.EjecutarSelect(" SELECT  " + "\t[idRLAgePer] ,  " + "\t" + Conversions.ToString(idNuevoAgeDiario) + ",  " + "\t[idPersonal],  Propietario,  Leido,  Confirmado,  idPerLeyenda " + " FROM RLAgePer " + " WHERE IDAGEDIARIO=" + Conversions.ToString(idCitaCopiar) + " ");
-                int loopTo = dt.Rows.Count - 1;
-                for (i = 0; i <= loopTo; i++)
+                int ultimaFila = dt.Rows.Count - 1;
+                for (i = 0; i <= ultimaFila; i++)
                     NEGFichas.EjecutarSQL(" INSERT INTO RLAgePer " + " VALUES (" + Conversions.ToString(NEGFichas.CalcularIdMaximo("RLAgePer")) + ", " + " " + Conversions.ToString(idNuevoAgeDiario) + ",  " + " " + Conversions.ToString(dt.Rows[i][2]) + ", " + " " + Conversions.ToInteger(dt.Rows[i][3]) + ", " + " " + Conversions.ToInteger(dt.Rows[i][4]) + ", " + " " + Conversions.ToInteger(dt.Rows[i][5]) + ", " + " " + (Information.IsDBNull(dt.Rows[i][6]) ? "NULL" : dt.Rows[i][6].ToString()) + ",0 " + ") ");
             }
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show(ex1.Message, "PegarCita_PersonalRelacionado", MessageBoxButtons.OK, MessageBoxIcon.Information);
+                MessageBox.Show(ex.Message, "PegarCita_PersonalRelacionado", MessageBoxButtons.OK, MessageBoxIcon.Information);
                 ProjectData.ClearProjectError();
             }
         }
@@ -332,8 +325,8 @@ namespace PREAgenda
             try
             {
                 dt = NEGFichas.EjecutarSelect("SELECT  " + "\t[idRLAgeRes] ,  " + "\t" + Conversions.ToString(idNuevoAgeDiario) + ",  " + "\t[idResidente] " + " FROM RLAgeRes " + "WHERE IDAGEDIARIO=" + Conversions.ToString(idCitaCopiar) + " ");
-                int loopTo = dt.Rows.Count - 1;
-                for (i = 0; i <= loopTo; i++)
+                int ultimaFila = dt.Rows.Count - 1;
+                for (i = 0; i <= ultimaFila; i++)
                 {
                     identificador = NEGFichas.CalcularIdMaximo("RLAgeRes");
                     NEGFichas.EjecutarSQL(" INSERT INTO RLAgeRes VALUES ( " + Conversions.ToString(identificador) + ", " + "\t" + Conversions.ToString(idNuevoAgeDiario) + ",  " + " " + Conversions.ToString(dt.Rows[i][2]) + " " + ")");
@@ -342,8 +335,7 @@ namespace PREAgenda
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show(ex1.Message, "PegarCita_ResidentesRelacionados", MessageBoxButtons.OK, MessageBoxIcon.Information);
+                MessageBox.Show(ex.Message, "PegarCita_ResidentesRelacionados", MessageBoxButtons.OK, MessageBoxIcon.Information);
                 ProjectData.ClearProjectError();
             }
         }
@@ -355,15 +347,14 @@ namespace PREAgenda
             try
             {
                 dt = NEGFichas.EjecutarSelect("SELECT  " + "\t[idRLAgeCli] ,  " + "\t" + Conversions.ToString(idNuevoAgeDiario) + ",  " + "\t[idCliente] " + " FROM RLAgeCli " + "WHERE IDAGEDIARIO=" + Conversions.ToString(idCitaCopiar) + " ");
-                int loopTo = dt.Rows.Count - 1;
-                for (i = 0; i <= loopTo; i++)
+                int ultimaFila = dt.Rows.Count - 1;
+                for (i = 0; i <= ultimaFila; i++)
                     NEGFichas.EjecutarSQL("INSERT INTO RLAgeCli VALUES (" + Conversions.ToString(NEGFichas.CalcularIdMaximo("RLAgeCli")) + ", " + " " + Conversions.ToString(idNuevoAgeDiario) + ",  " + " " + Conversions.ToString(dt.Rows[i][2]) + ") ");
             }
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show(ex1.Message, "PegarCita_ClientesRelacionados", MessageBoxButtons.OK, MessageBoxIcon.Information);
+                MessageBox.Show(ex.Message, "PegarCita_ClientesRelacionados", MessageBoxButtons.OK, MessageBoxIcon.Information);
                 ProjectData.ClearProjectError();
             }
         }
@@ -375,15 +366,14 @@ namespace PREAgenda
             try
             {
                 dt = NEGFichas.EjecutarSelect("SELECT  " + "\t[idRLAgePro] ,  " + "\t" + Conversions.ToString(idNuevoAgeDiario) + ",  " + "\t[idProveedor] " + " FROM RLAgePro " + "WHERE IDAGEDIARIO=" + Conversions.ToString(idCitaCopiar) + " ");
-                int loopTo = dt.Rows.Count - 1;
-                for (i = 0; i <= loopTo; i++)
+                int ultimaFila = dt.Rows.Count - 1;
+                for (i = 0; i <= ultimaFila; i++)
                     NEGFichas.EjecutarSQL("INSERT INTO RLAgePro VALUES (" + Conversions.ToString(NEGFichas.CalcularIdMaximo("RLAgePro")) + ", " + " " + Conversions.ToString(idNuevoAgeDiario) + ",  " + " " + Conversions.ToString(dt.Rows[i][2]) + ") ");
             }
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                var ex1 = ex;
-                MessageBox.Show(ex1.Message, "PegarCita_ProveedoresRelacionados", MessageBoxButtons.OK, MessageBoxIcon.Information);
+                MessageBox.Show(ex.Message, "PegarCita_ProveedoresRelacionados", MessageBoxButtons.OK, MessageBoxIcon.Information);
                 ProjectData.ClearProjectError();
             }
         }

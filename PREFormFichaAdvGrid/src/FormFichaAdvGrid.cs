@@ -173,7 +173,7 @@ namespace PREFormFichaAdvGrid {
             {
                 // This overload looks the view up by query id. RefrescarGrid uses the overload
                 // keyed by table name.
-                IdConDiseño = negGeneral.TieneVista(Convert.ToInt32(idUsuario), Name, pidConsulta);
+                IdConDiseño = negGeneral.TieneVista(idUsuario, Name, pidConsulta);
 
                 if (IdConDiseño > 0)
                 {
@@ -204,11 +204,11 @@ namespace PREFormFichaAdvGrid {
             {
                 // dt is replaced on every call, so any row index taken earlier from dt must be
                 // read again afterwards.
-                dt = negGeneral.CargarGrid(TDBGrid1, Name.ToString(), NEGGeneral.General.tipoConsulta.campo, NEGGeneral.General.tipoAcceso.Extendido, idTabla, tablaRel, Convert.ToInt32(idUsuario), true);
+                dt = negGeneral.CargarGrid(TDBGrid1, Name.ToString(), NEGGeneral.General.tipoConsulta.campo, NEGGeneral.General.tipoAcceso.Extendido, idTabla, tablaRel, idUsuario, true);
                 // Tambien se carga en el Tab Informes para conocer el Total que se ha cargado
-                NFA.CargarGrid(GCF, Name.ToString(), NEGGeneral.General.tipoConsulta.campo, NEGGeneral.General.tipoAcceso.Extendido, idTabla, tablaRel, Convert.ToInt32(idUsuario), true);
+                NFA.CargarGrid(GCF, Name.ToString(), NEGGeneral.General.tipoConsulta.campo, NEGGeneral.General.tipoAcceso.Extendido, idTabla, tablaRel, idUsuario, true);
                 // Este método comprueba si existen diseños de cuadrículas y devuelve el ID correspondiente al estilo de Grid
-                IdConDiseño = negGeneral.TieneVista(Convert.ToInt32(idUsuario), tablaRel, Name);
+                IdConDiseño = negGeneral.TieneVista(idUsuario, tablaRel, Name);
 
 
                 if (IdConDiseño > 0)
@@ -277,9 +277,9 @@ namespace PREFormFichaAdvGrid {
         private object TieneVista()
         {
             int intVistaAplicarPorDefecto = 0;
-            string strSQL = Convert.ToString(("Select  idConDiseño  FROM ConDiseño  WHERE idCfgUsuario=" + idUsuario
+            string strSQL = "Select  idConDiseño  FROM ConDiseño  WHERE idCfgUsuario=" + idUsuario
                 + " AND NombreFormulario='" + EscaparSql(Name) + "' "
-                + "       AND NombreCaso ='" + EscaparSql(tablaRel) + "'  AND Predefinida=1"));
+                + "       AND NombreCaso ='" + EscaparSql(tablaRel) + "'  AND Predefinida=1";
             if (negFichas.EjecutarSelect(strSQL).Rows.Count > 0)
             {
                 //Guardar el Id del diseño
@@ -296,8 +296,7 @@ namespace PREFormFichaAdvGrid {
             }
             else
             {
-                object functionReturnValue = default(object);
-                return functionReturnValue;
+                return null;
             }
         }
 
@@ -311,12 +310,12 @@ namespace PREFormFichaAdvGrid {
                 {
                     // This throws if the design id has no row. The catch shows the message and no
                     // file is written.
-                    Byte[] imageData = (byte[])(negFichas.EjecutarSelect(" SELECT Diseño  FROM ConDiseño  WHERE idConDiseño=" + idConDiseño + "").Rows[0]["Diseño"]);
+                    Byte[] datosDiseño = (byte[])(negFichas.EjecutarSelect(" SELECT Diseño  FROM ConDiseño  WHERE idConDiseño=" + idConDiseño + "").Rows[0]["Diseño"]);
 
-                    long LArrayLen = imageData.Length;
+                    long LArrayLen = datosDiseño.Length;
                     string path = Application.StartupPath + "\\RECURSOS\\TMP\\TMPDiseño_" + Convert.ToString(idConDiseño) + ".xml";
                     System.IO.FileStream fs = new System.IO.FileStream(path, System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Write);
-                    fs.Write(imageData, 0, Convert.ToInt32(LArrayLen));
+                    fs.Write(datosDiseño, 0, Convert.ToInt32(LArrayLen));
                     fs.Close();
                     fs = null;
                 }
@@ -630,7 +629,7 @@ namespace PREFormFichaAdvGrid {
             try
             {
                 //Ultimo paramentro de la funcion infica la ruta de donde se llama el metodo
-                NAgenda.EnviarMensajes(idCfgCampoRel, Convert.ToInt32(idUsuario), idTabla, Convert.ToInt32(idTablaRel), tablaRel, Name);
+                NAgenda.EnviarMensajes(idCfgCampoRel, idUsuario, idTabla, Convert.ToInt32(idTablaRel), tablaRel, Name);
             }
             catch (Exception Ex)
             {
@@ -704,9 +703,7 @@ namespace PREFormFichaAdvGrid {
 
         private void CmTBtnAvisos_ItemClicked(object sender, System.Windows.Forms.ToolStripItemClickedEventArgs e)
         {
-            System.Windows.Forms.ToolStripItem tmpTBtnAvisos = default(System.Windows.Forms.ToolStripItem);
-            tmpTBtnAvisos = e.ClickedItem;
-            string operador = tmpTBtnAvisos.Name.ToUpper();
+            string operador = e.ClickedItem.Name.ToUpper();
             // Menu items are matched by their upper-cased Name, so renaming an item in the
             // designer breaks the match. Other items do nothing.
             if (operador == "NUEVOTSTRIPMITEM")

@@ -28,8 +28,7 @@ namespace PREPresupuesto
 			}
 			catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "CONSTRUCTOR", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "CONSTRUCTOR", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 			
@@ -72,8 +71,7 @@ namespace PREPresupuesto
 				}
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "Comprobar Contador", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "Comprobar Contador", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -91,8 +89,7 @@ namespace PREPresupuesto
 				}
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "LimpiarCajasDomicilioPredeterminado", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "LimpiarCajasDomicilioPredeterminado", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -127,8 +124,7 @@ namespace PREPresupuesto
 				}
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "EnlazarDomicilioPredeterminado", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "EnlazarDomicilioPredeterminado", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -165,8 +161,7 @@ namespace PREPresupuesto
 				LanzarVentanaBusqueda(((KryptonButton)sender).Tag.ToString(), (KryptonButton)sender);
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "BusquedaRadioButton", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "BusquedaRadioButton", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -200,8 +195,7 @@ namespace PREPresupuesto
 				}
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "AsignarValorDatosLinea", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "AsignarValorDatosLinea", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -225,8 +219,7 @@ namespace PREPresupuesto
 				txtprelinea_13.Text = dt.Rows[0]["TOTALLINEA"].ToString();
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "CalcularDatosLinea", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "CalcularDatosLinea", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -278,8 +271,7 @@ namespace PREPresupuesto
 				}
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "AsignarValorCajasCabecera", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "AsignarValorCajasCabecera", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -317,8 +309,7 @@ namespace PREPresupuesto
 				}
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "CalculoDatosCabecera", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "CalculoDatosCabecera", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -333,8 +324,7 @@ namespace PREPresupuesto
 				}
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "PRESUPUESTO_F_General_Activated", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "PRESUPUESTO_F_General_Activated", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -362,8 +352,7 @@ namespace PREPresupuesto
 				}
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, this.Name, MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, this.Name, MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -396,8 +385,7 @@ namespace PREPresupuesto
 				NegGeneral.AbrirVentana(ventanabusqueda, this, NEGGeneral.General.tipoFormulario.BusquedaVinculada);
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "BtnBuscarCliDomicilio_Click_1", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "BtnBuscarCliDomicilio_Click_1", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -445,8 +433,7 @@ namespace PREPresupuesto
 				CalculoDatosCabecera();
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "BusquedaCliente_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "BusquedaCliente_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -487,8 +474,7 @@ namespace PREPresupuesto
 				idCfgContador = Conversions.ToInteger(text_20.Text);
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "BtnBuscarCfgContador_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -500,8 +486,7 @@ namespace PREPresupuesto
 				NumOficial = text_1.Text;
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "text_1_KeyUp1", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "text_1_KeyUp1", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -575,8 +560,7 @@ namespace PREPresupuesto
 				CalcularDatosLinea();
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "BtnBusquedaEspecial_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "BtnBusquedaEspecial_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -598,8 +582,7 @@ namespace PREPresupuesto
 				CalculoDatosCabecera();
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "BtnCnPago_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "BtnCnPago_Click", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -633,8 +616,7 @@ namespace PREPresupuesto
 				}
 			} catch (System.Exception ex) {
 				ProjectData.SetProjectError(ex);
-				System.Exception ex1 = ex;
-				MessageBox.Show(ex1.Message, "CMCombo_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				MessageBox.Show(ex.Message, "CMCombo_ItemClicked", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
 				ProjectData.ClearProjectError();
 			}
 		}
