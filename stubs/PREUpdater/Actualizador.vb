@@ -4,7 +4,7 @@
 ' It reads the share from ruta.cfg beside it (first line: the folder, bare or between [ and ]), waits for
 ' the program to let go of its files, copies every file of the share that is newer than the program's
 ' copy (sub-folders too, so Updates\lastupd.log on the share carries the new LASTUPD number), leaves its
-' own files (PREUpdater.exe, ruta.cfg, ICSharpCode.SharpZipLib.dll: 039 refreshes those) and restarts
+' own files (PREUpdater.exe, ruta.cfg, ICSharpCode.SharpZipLib.dll: NEGUpdater refreshes those) and restarts
 ' the program with the argument ACTUALIZADO.
 Module Actualizador
 

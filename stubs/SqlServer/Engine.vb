@@ -74,7 +74,7 @@ Class Engine
     Public ErrorSink As Action(Of SqlFailure)
     Public Log As Action(Of String) = Sub(s)
                                       End Sub
-    Private _sp As Integer
+    Private _savepointLevel As Integer
 
     Sub New()
         Pg = New NpgsqlConnection(PgConnString)
@@ -333,12 +333,10 @@ Class Engine
                 Dim s = DirectCast(st, RaiseErrorStatement)
                 Dim msg = ValueText(Eval(s.FirstParameter, ps, ctx))
                 Dim sev = CInt(If(ToNumber(Eval(s.SecondParameter, ps, ctx)), 16))
-                Dim idx = 0
                 For Each p In s.OptionalParameters
                     Dim pv = ValueText(Eval(p, ps, ctx))
                     Dim m = Regex.Match(msg, "%[-+ 0#]*\d*(\.\d+)?[sdiuxXo]")
                     If m.Success Then msg = msg.Substring(0, m.Index) & pv & msg.Substring(m.Index + m.Length)
-                    idx += 1
                 Next
                 Dim num = 50000
                 If TypeOf s.FirstParameter Is IntegerLiteral Then num = CInt(DirectCast(s.FirstParameter, IntegerLiteral).Value)
@@ -664,11 +662,11 @@ Class Engine
 
     Shared Function NewVar(name As String, dt As DataTypeReference) As Variable
         Dim v As New Variable With {.Name = name, .TypeName = Rewriter.TypeNameOf(dt)}
-        Dim ps As IList(Of Literal) = Nothing
-        If TypeOf dt Is ParameterizedDataTypeReference Then ps = DirectCast(dt, ParameterizedDataTypeReference).Parameters
-        If ps IsNot Nothing AndAlso ps.Count > 0 Then
-            If TypeOf ps(0) Is MaxLiteral Then v.Length = -1 Else v.Length = CInt(Val(ps(0).Value))
-            If ps.Count > 1 Then v.Scale = CInt(Val(ps(1).Value))
+        Dim typeParams As IList(Of Literal) = Nothing
+        If TypeOf dt Is ParameterizedDataTypeReference Then typeParams = DirectCast(dt, ParameterizedDataTypeReference).Parameters
+        If typeParams IsNot Nothing AndAlso typeParams.Count > 0 Then
+            If TypeOf typeParams(0) Is MaxLiteral Then v.Length = -1 Else v.Length = CInt(Val(typeParams(0).Value))
+            If typeParams.Count > 1 Then v.Scale = CInt(Val(typeParams(1).Value))
         ElseIf {"varchar", "nvarchar", "char", "nchar"}.Contains(v.TypeName) Then
             v.Length = 1
         End If
@@ -835,8 +833,8 @@ Class Engine
             Return result
         End If
         Log("  pg> " & sql.Replace(Rewriter.VarOpen, "").Replace(Rewriter.VarClose, ""))
-        Dim useSp = TranCount > 0
-        If useSp Then _sp += 1 : Exec("SAVEPOINT s" & _sp)
+        Dim useSavepoint = TranCount > 0
+        If useSavepoint Then _savepointLevel += 1 : Exec("SAVEPOINT s" & _savepointLevel)
         Try
             Using cmd = BuildCommand(sql, ctx)
                 Dim behavior = If(FmtOnly AndAlso mode = StmtMode.Results, CommandBehavior.SchemaOnly, CommandBehavior.Default)
@@ -874,19 +872,19 @@ Class Engine
                     End If
                 End Using
             End Using
-            If useSp Then Exec("RELEASE SAVEPOINT s" & _sp)
+            If useSavepoint Then Exec("RELEASE SAVEPOINT s" & _savepointLevel)
             LastError = 0
         Catch ex As PostgresException
-            If useSp Then
+            If useSavepoint Then
                 Try
-                    Exec("ROLLBACK TO SAVEPOINT s" & _sp)
+                    Exec("ROLLBACK TO SAVEPOINT s" & _savepointLevel)
                 Catch
                 End Try
             End If
             Log($"  pg error {ex.SqlState}: {ex.MessageText}")
             Throw Errors.Map(ex, sql, DbName)
         Finally
-            If useSp Then _sp -= 1
+            If useSavepoint Then _savepointLevel -= 1
         End Try
         Return result
     End Function

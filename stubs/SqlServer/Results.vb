@@ -314,7 +314,7 @@ Module Errors
                     Return New SqlFailure(241, 16, "Conversion failed when converting date and/or time from character string.", True)
                 End If
                 Dim ty = If(m.Success, m.Groups(1).Value, "int")
-                ty = If(ty = "integer", "int", If(ty = "boolean", "bit", If(ty = "numeric", "numeric", ty)))
+                ty = If(ty = "integer", "int", If(ty = "boolean", "bit", ty))
                 If ty = "numeric" OrElse ty.StartsWith("double") OrElse ty = "real" Then
                     Return New SqlFailure(8114, 16, "Error converting data type varchar to numeric.", True)
                 End If

@@ -42,7 +42,7 @@ Class Rewriter
     Inherits TSqlFragmentVisitor
 
     Public Const VarOpen As Char = ChrW(1), VarClose As Char = ChrW(2)
-    Private ReadOnly _t As IList(Of TSqlParserToken)
+    Private ReadOnly _tokens As IList(Of TSqlParserToken)
     Private ReadOnly _replace As New Dictionary(Of Integer, (Last As Integer, Text As String))()
     Private ReadOnly _append As New Dictionary(Of Integer, String)()
 
@@ -50,7 +50,7 @@ Class Rewriter
     Public ReadOnly Local As New Dictionary(Of String, String)()
 
     Sub New(tokens As IList(Of TSqlParserToken))
-        _t = tokens
+        _tokens = tokens
         For Each tk In tokens
             If tk.TokenType = TSqlTokenType.Identifier OrElse tk.TokenType = TSqlTokenType.QuotedIdentifier Then
                 Dim n = Unquote(tk.Text)
@@ -76,12 +76,12 @@ Class Rewriter
             If _replace.TryGetValue(i, r) AndAlso r.Last <= last Then
                 ' A space after the rewritten text, as after a number: "SET x=1WHERE" must reach PostgreSQL as "x = 1 WHERE".
                 sb.Append(r.Text).Append(" ")
-                Dim a As String = Nothing
-                If _append.TryGetValue(r.Last, a) Then sb.Append(a)
+                Dim appendedAfterLast As String = Nothing
+                If _append.TryGetValue(r.Last, appendedAfterLast) Then sb.Append(appendedAfterLast)
                 i = r.Last + 1
                 Continue While
             End If
-            Dim tok = _t(i)
+            Dim tok = _tokens(i)
             Select Case tok.TokenType
                 Case TSqlTokenType.QuotedIdentifier, TSqlTokenType.Identifier
                     sb.Append(Q(Unquote(tok.Text)))
@@ -103,8 +103,8 @@ Class Rewriter
                 Case Else
                     sb.Append(tok.Text)
             End Select
-            Dim a2 As String = Nothing
-            If _append.TryGetValue(i, a2) Then sb.Append(a2)
+            Dim appended As String = Nothing
+            If _append.TryGetValue(i, appended) Then sb.Append(appended)
             i += 1
         End While
         Return sb.ToString().Trim()
@@ -175,7 +175,6 @@ Class Rewriter
         If node.Column IsNot Nothing Then
             ' UPDATE t SET t.col = x: PostgreSQL takes the bare column name
             Dim col = Q(node.Column.MultiPartIdentifier.Identifiers(node.Column.MultiPartIdentifier.Identifiers.Count - 1).Value)
-            Dim op = " = "
             Dim val = Emit(node.NewValue)
             ' SET col = '': converted to the column's type as SQL Server does (0 for numbers, 1900-01-01 for dates)
             If TypeOf node.NewValue Is StringLiteral AndAlso DirectCast(node.NewValue, StringLiteral).Value.Trim() = "" Then val = "tsql.cast_like(" & val & ", " & col & ")"
@@ -185,7 +184,7 @@ Class Rewriter
                 Case AssignmentKind.MultiplyEquals : val = col & " * (" & val & ")"
                 Case AssignmentKind.DivideEquals : val = col & " / (" & val & ")"
             End Select
-            Replace(node, col & op & val)
+            Replace(node, col & " = " & val)
         End If
     End Sub
 
@@ -256,7 +255,7 @@ Class Rewriter
 
     ''' <summary>The datepart argument of DATEADD/DATEDIFF/DATEPART as written (day, mm, yyyy ...).</summary>
     Private Function DatePartText(e As ScalarExpression) As String
-        Return "'" & Unquote(_t(e.FirstTokenIndex).Text).Trim("'"c).ToLowerInvariant() & "'"
+        Return "'" & Unquote(_tokens(e.FirstTokenIndex).Text).Trim("'"c).ToLowerInvariant() & "'"
     End Function
 
     Public Overrides Sub ExplicitVisit(node As FunctionCall)
@@ -467,12 +466,12 @@ Class Rewriter
             Next
         End If
         ' INSERT t (...) VALUES: PostgreSQL needs INTO
-        If _t(node.FirstTokenIndex).TokenType = TSqlTokenType.Insert Then
+        If _tokens(node.FirstTokenIndex).TokenType = TSqlTokenType.Insert Then
             Dim nx = node.FirstTokenIndex + 1
-            While nx < _t.Count AndAlso (_t(nx).TokenType = TSqlTokenType.WhiteSpace)
+            While nx < _tokens.Count AndAlso (_tokens(nx).TokenType = TSqlTokenType.WhiteSpace)
                 nx += 1
             End While
-            If nx < _t.Count AndAlso _t(nx).TokenType <> TSqlTokenType.Into Then
+            If nx < _tokens.Count AndAlso _tokens(nx).TokenType <> TSqlTokenType.Into Then
                 Dim prev As String = Nothing
                 _append.TryGetValue(node.FirstTokenIndex, prev)
                 _append(node.FirstTokenIndex) = prev & " INTO"
@@ -484,10 +483,10 @@ Class Rewriter
         MyBase.ExplicitVisit(node)
         ' DELETE t WHERE ...: PostgreSQL needs FROM
         Dim nx = node.FirstTokenIndex + 1
-        While nx < _t.Count AndAlso _t(nx).TokenType = TSqlTokenType.WhiteSpace
+        While nx < _tokens.Count AndAlso _tokens(nx).TokenType = TSqlTokenType.WhiteSpace
             nx += 1
         End While
-        If nx < _t.Count AndAlso _t(nx).TokenType <> TSqlTokenType.From Then
+        If nx < _tokens.Count AndAlso _tokens(nx).TokenType <> TSqlTokenType.From Then
             Dim prev As String = Nothing
             _append.TryGetValue(node.FirstTokenIndex, prev)
             _append(node.FirstTokenIndex) = prev & " FROM"
@@ -497,12 +496,12 @@ Class Rewriter
     ''' <summary>ScriptDom leaves the EXISTS keyword before the predicate's first token.</summary>
     Function StartIndex(f As TSqlFragment) As Integer
         Dim i = f.FirstTokenIndex
-        If TypeOf f Is ExistsPredicate AndAlso _t(i).TokenType <> TSqlTokenType.Exists Then
+        If TypeOf f Is ExistsPredicate AndAlso _tokens(i).TokenType <> TSqlTokenType.Exists Then
             Dim k = i - 1
-            While k >= 0 AndAlso (_t(k).TokenType = TSqlTokenType.WhiteSpace OrElse _t(k).TokenType = TSqlTokenType.SingleLineComment OrElse _t(k).TokenType = TSqlTokenType.MultilineComment)
+            While k >= 0 AndAlso (_tokens(k).TokenType = TSqlTokenType.WhiteSpace OrElse _tokens(k).TokenType = TSqlTokenType.SingleLineComment OrElse _tokens(k).TokenType = TSqlTokenType.MultilineComment)
                 k -= 1
             End While
-            If k >= 0 AndAlso _t(k).TokenType = TSqlTokenType.Exists Then i = k
+            If k >= 0 AndAlso _tokens(k).TokenType = TSqlTokenType.Exists Then i = k
         End If
         Return i
     End Function
@@ -535,8 +534,8 @@ Class Rewriter
                 names.Add(If(sse.ColumnName.Identifier IsNot Nothing, sse.ColumnName.Identifier.Value, sse.ColumnName.Value))
             ElseIf TypeOf sse.Expression Is ColumnReferenceExpression AndAlso DirectCast(sse.Expression, ColumnReferenceExpression).MultiPartIdentifier IsNot Nothing Then
                 Dim col = DirectCast(sse.Expression, ColumnReferenceExpression).MultiPartIdentifier.Identifiers.Last().Value
-                Dim sp As String = Nothing
-                names.Add(If(Spelling.TryGetValue(col.ToLowerInvariant(), sp), sp, col))
+                Dim spelt As String = Nothing
+                names.Add(If(Spelling.TryGetValue(col.ToLowerInvariant(), spelt), spelt, col))
             Else
                 names.Add("")
             End If

@@ -10,14 +10,14 @@ Class Session
     Shared _nextId As Integer
     Private ReadOnly _id As Integer = Interlocked.Increment(_nextId)
     Private ReadOnly _tcp As TcpClient
-    Private ReadOnly _f As TdsFramer
-    Private _e As Engine
+    Private ReadOnly _framer As TdsFramer
+    Private _engine As Engine
     Private _txn As Long
     Public Shared Trace As Boolean
 
     Sub New(tcp As TcpClient)
         _tcp = tcp
-        _f = New TdsFramer(tcp.GetStream())
+        _framer = New TdsFramer(tcp.GetStream())
     End Sub
 
     Private Sub Log(s As String)
@@ -28,11 +28,11 @@ Class Session
         Try
             Do
                 Dim type As Byte, status As Byte
-                Dim payload = _f.ReadMessage(type, status)
+                Dim payload = _framer.ReadMessage(type, status)
                 If payload Is Nothing Then Exit Do
-                If (status And &H8) <> 0 AndAlso _e IsNot Nothing Then
+                If (status And &H8) <> 0 AndAlso _engine IsNot Nothing Then
                     Log("RESETCONNECTION")
-                    _e.ResetSession()
+                    _engine.ResetSession()
                 End If
                 Select Case type
                     Case PacketType.PreLogin
@@ -45,7 +45,7 @@ Class Session
                     Case PacketType.Attention
                         Dim w As New TdsWriter()
                         w.Done(Tok.Done, DoneStatus.Attn, 0, 0)
-                        _f.WriteMessage(PacketType.TabularResult, w.ToArray())
+                        _framer.WriteMessage(PacketType.TabularResult, w.ToArray())
                     Case Else
                         Log($"unhandled packet type 0x{type:X2}") : Exit Do
                 End Select
@@ -55,7 +55,7 @@ Class Session
         Catch ex As Exception
             Console.WriteLine($"[{_id}] session error: {ex}")
         Finally
-            If _e IsNot Nothing Then _e.Close()
+            If _engine IsNot Nothing Then _engine.Close()
             _tcp.Dispose()
         End Try
     End Sub
@@ -63,9 +63,9 @@ Class Session
     Public Shared Dump As Boolean
 
     Private Sub Send()
-        If Dump Then Log("reply " & Convert.ToHexString(_e.W.ToArray()))
-        _f.WriteMessage(PacketType.TabularResult, _e.W.ToArray())
-        _e.W.Clear()
+        If Dump Then Log("reply " & Convert.ToHexString(_engine.W.ToArray()))
+        _framer.WriteMessage(PacketType.TabularResult, _engine.W.ToArray())
+        _engine.W.Clear()
     End Sub
 
     ' ---------------------------------------------------------------- PRELOGIN
@@ -86,7 +86,7 @@ Class Session
             hdr.Write(b, 0, 4) : body.Write(o.Val, 0, o.Val.Length)
         Next
         hdr.WriteByte(&HFF) : body.WriteTo(hdr)
-        _f.WriteMessage(PacketType.TabularResult, hdr.ToArray())
+        _framer.WriteMessage(PacketType.TabularResult, hdr.ToArray())
     End Sub
 
     ' ---------------------------------------------------------------- LOGIN7
@@ -106,27 +106,27 @@ Class Session
         Log($"LOGIN7 tds=0x{tdsVer:X8} user='{user}' app='{app}' db='{db}'")
         Dim w As New TdsWriter()
         Try
-            _e = New Engine() With {.W = w}
-            If Trace Then _e.Log = Sub(s) Log(s)
+            _engine = New Engine() With {.W = w}
+            If Trace Then _engine.Log = Sub(s) Log(s)
             If db = "" Then db = "master"
             If Not Engine.DatabaseExists(db) Then
                 w.Message(True, 4060, 1, 11, $"Cannot open database ""{db}"" requested by the login. The login failed.", "STANDIN", "", 1)
                 w.Message(True, 18456, 1, 14, $"Login failed for user '{user}'.", "STANDIN", "", 1)
                 w.Done(Tok.Done, DoneStatus.Err, 0, 0)
-                _f.WriteMessage(PacketType.TabularResult, w.ToArray())
+                _framer.WriteMessage(PacketType.TabularResult, w.ToArray())
                 Return False
             End If
-            _e.LoginTo(db)
+            _engine.LoginTo(db)
         Catch ex As Exception
             w.Clear()
             w.Message(True, 4060, 1, 11, $"Cannot open database ""{db}"" requested by the login. The login failed. ({ex.Message})", "STANDIN", "", 1)
             w.Done(Tok.Done, DoneStatus.Err, 0, 0)
-            _f.WriteMessage(PacketType.TabularResult, w.ToArray())
+            _framer.WriteMessage(PacketType.TabularResult, w.ToArray())
             Return False
         End Try
         Dim ackVer As UInteger = If(tdsVer >= &H74000004UI, &H74000004UI, If(tdsVer >= &H730B0003UI, &H730B0003UI, &H72090002UI))
-        w.EnvChange(1, _e.DbName, "master")
-        w.Message(False, 5701, 2, 0, $"Changed database context to '{_e.DbName}'.", "STANDIN", "", 1)
+        w.EnvChange(1, _engine.DbName, "master")
+        w.Message(False, 5701, 2, 0, $"Changed database context to '{_engine.DbName}'.", "STANDIN", "", 1)
         w.EnvChangeBin(7, TdsValues.Collation, Array.Empty(Of Byte)())
         w.EnvChange(2, "us_english", "")
         w.LoginAck(ackVer, "Microsoft SQL Server", 16, 0, 4000)
@@ -134,7 +134,7 @@ Class Session
         w.EnvChange(4, negotiated.ToString(), "4096")
         w.Done(Tok.Done, DoneStatus.Final, 0, 0)
         Send()
-        _f.PacketSize = negotiated
+        _framer.PacketSize = negotiated
         Return True
     End Function
 
@@ -144,8 +144,8 @@ Class Session
         r.SkipAllHeaders()
         Dim sql = Encoding.Unicode.GetString(p, r.Pos, p.Length - r.Pos)
         Log("SQLBatch: " & sql)
-        _e.ExecBatch(sql, New Ctx())
-        _e.W.Done(Tok.Done, _e.TranBit(), 0, 0)
+        _engine.ExecBatch(sql, New Ctx())
+        _engine.W.Done(Tok.Done, _engine.TranBit(), 0, 0)
         Send()
     End Sub
 
@@ -179,24 +179,24 @@ Class Session
                         Throw New SqlFailure(2812, 16, $"Could not find stored procedure '{proc}'.")
                     End If
                     Dim parts = proc.Replace("[", "").Replace("]", "").Split("."c)
-                    Dim db = If(parts.Length >= 3 AndAlso parts(0) <> "", parts(0).ToLowerInvariant(), _e.Schema)
-                    rc = _e.CallProc(db, parts.Last(), args, ctx)
+                    Dim db = If(parts.Length >= 3 AndAlso parts(0) <> "", parts(0).ToLowerInvariant(), _engine.Schema)
+                    rc = _engine.CallProc(db, parts.Last(), args, ctx)
                 Catch f As SqlFailure
-                    _e.Report(f, ctx)
+                    _engine.Report(f, ctx)
                     failed = True
                 End Try
-                _e.W.B(Tok.ReturnStatus) : _e.W.I32(rc)
+                _engine.W.B(Tok.ReturnStatus) : _engine.W.I32(rc)
                 For i = 0 To prms.Count - 1
-                    If prms(i).IsOutput Then prms(i).WriteReturnValue(_e.W, i, args(i).Value)
+                    If prms(i).IsOutput Then prms(i).WriteReturnValue(_engine.W, i, args(i).Value)
                 Next
             Catch f As SqlFailure
-                _e.Report(f, ctx)
+                _engine.Report(f, ctx)
                 failed = True
             Finally
-                _e.SaveNames()
+                _engine.SaveNames()
             End Try
             Dim more = Not r.Eof AndAlso (r.Raw(r.Pos) = &H80 OrElse r.Raw(r.Pos) = &HFF OrElse r.Raw(r.Pos) = &HFE)
-            _e.W.Done(Tok.DoneProc, If(more, DoneStatus.More, 0) Or If(failed, DoneStatus.Err, 0) Or _e.TranBit(), 0, 0)
+            _engine.W.Done(Tok.DoneProc, If(more, DoneStatus.More, 0) Or If(failed, DoneStatus.Err, 0) Or _engine.TranBit(), 0, 0)
             If Not more Then Exit Do
             r.B()
         Loop
@@ -208,21 +208,21 @@ Class Session
         Dim r As New TdsReader(p)
         r.SkipAllHeaders()
         Dim req = r.U16()
-        Dim w = _e.W
+        Dim w = _engine.W
         Dim desc(7) As Byte
         Try
             Select Case req
                 Case 5
                     Dim iso = r.B()
                     Log($"TM BEGIN isolation={iso}")
-                    _e.BeginTran()
+                    _engine.BeginTran()
                     _txn = Random.Shared.NextInt64(1, Long.MaxValue)
                     BinaryPrimitives.WriteInt64LittleEndian(desc, _txn)
                     w.EnvChangeBin(8, desc, Array.Empty(Of Byte)())
                 Case 7, 8
                     Log(If(req = 7, "TM COMMIT", "TM ROLLBACK"))
-                    If _e.TranCount > 0 Then
-                        If req = 7 Then _e.TranCount = 1 : _e.CommitTran() Else _e.RollbackTran()
+                    If _engine.TranCount > 0 Then
+                        If req = 7 Then _engine.TranCount = 1 : _engine.CommitTran() Else _engine.RollbackTran()
                     End If
                     BinaryPrimitives.WriteInt64LittleEndian(desc, _txn)
                     w.EnvChangeBin(CByte(If(req = 7, 9, 10)), Array.Empty(Of Byte)(), desc)

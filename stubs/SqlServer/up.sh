@@ -11,10 +11,10 @@ RUN="$ROOT/.rundata"
 RELOAD=""
 [ "${1:-}" = "--reload" ] && RELOAD="--reload"
 
-_sp="${STANDIN_PORT:-}"; _pp="${PG_PORT:-}"
+_env_standin_port="${STANDIN_PORT:-}"; _env_pg_port="${PG_PORT:-}"
 # shellcheck disable=SC1091
 . "$HERE/standin.settings"
-STANDIN_PORT="${_sp:-$STANDIN_PORT}"; PG_PORT="${_pp:-$PG_PORT}"
+STANDIN_PORT="${_env_standin_port:-$STANDIN_PORT}"; PG_PORT="${_env_pg_port:-$PG_PORT}"
 export STANDIN_PORT PG_PORT
 
 PGBIN=/usr/lib/postgresql/15/bin

@@ -1020,7 +1020,6 @@ Namespace C1.Win.C1TrueDBGrid
             If _dgv.IsCurrentCellDirty AndAlso TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
 
-        ''' <summary>After a changed row is left it is saved to the DataTable, then AfterUpdate (and AfterInsert) fire.</summary>
         Private Sub Dgv_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
             OnKeyDown(e)
             If e.Handled Then Return
@@ -1036,6 +1035,7 @@ Namespace C1.Win.C1TrueDBGrid
             End If
         End Sub
 
+        ''' <summary>After a changed row is left it is saved to the DataTable, then AfterUpdate (and AfterInsert) fire.</summary>
         Private Sub Dgv_RowLeaving(ByVal sender As Object, ByVal e As EventArgs)
             If _dgv.IsCurrentCellInEditMode Then _dgv.EndEdit()
             If _addedRow IsNot Nothing AndAlso Not _rowDirty Then

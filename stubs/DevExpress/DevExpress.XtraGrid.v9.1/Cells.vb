@@ -36,8 +36,7 @@ Namespace DevExpress.XtraGrid
         End Property
 
         Public Overrides Function Clone() As Object
-            Dim c As ButtonEditColumn = CType(MyBase.Clone(), ButtonEditColumn)
-            Return c
+            Return MyBase.Clone()
         End Function
     End Class
 

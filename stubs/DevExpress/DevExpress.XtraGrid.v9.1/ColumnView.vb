@@ -393,8 +393,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _dgv Is Nothing Then Return
             Try
                 ' The visible columns in their order, then the hidden ones: Mono's DataGridView counts the columns it
-                ' displays in display order with the hidden ones' widths, and took a grid whose columns all fit for wider
-                ' than its area (a click at the right scrolled its first columns away, with no scroll bar to bring them back).
+                ' displays in display order with the hidden ones' widths, and takes a grid whose columns all fit for wider
+                ' than its area (a click at the right scrolls its first columns away, with no scroll bar to bring them back).
                 Dim order As New List(Of DataGridViewColumn)
                 For Each c As GridColumn In _visibleOrder
                     If c.GridColumnControl IsNot Nothing AndAlso c.GridColumnControl.DataGridView Is _dgv Then order.Add(c.GridColumnControl)

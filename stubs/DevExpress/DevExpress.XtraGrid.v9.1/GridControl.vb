@@ -307,8 +307,8 @@ Namespace DevExpress.XtraGrid
 
         ''' <summary>
         ''' The view lets go of the inner grid before the controls go: Mono's DataGridView, disposed still bound, leaves its
-        ''' current row while clearing its rows, and the view's row checks there took away the row being added under it
-        ''' (Index out of range: closing the point of sale with its next line open).
+        ''' current row while clearing its rows, and the view's row checks there would take away the row being added under
+        ''' it (Index out of range when the point of sale closes with its next line open).
         ''' </summary>
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
             If disposing AndAlso _mainView IsNot Nothing Then _mainView.Detach()
@@ -487,8 +487,8 @@ Namespace DevExpress.XtraGrid
 
         ''' <summary>
         ''' Mono's DataGridView scrolls by whole columns to show the current cell and counts in it the hidden columns it
-        ''' finds before it: a grid whose visible columns all fit was left with its first columns scrolled away and no scroll
-        ''' bar to bring them back (the tick column of the shops' orders, after the warehouse button). While they all fit,
+        ''' finds before it: a grid whose visible columns all fit would be left with its first columns scrolled away and no
+        ''' scroll bar to bring them back (the tick column of the shops' orders, after the warehouse button). While they all fit,
         ''' the grid shows them from the first one (Mono keeps that column in a field of its own; .NET has none).
         ''' </summary>
         Protected Overrides Sub OnScroll(ByVal e As ScrollEventArgs)

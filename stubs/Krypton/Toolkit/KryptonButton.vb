@@ -74,7 +74,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Property
 
         ' Mono's Button keeps 4 px each side for its text and leaves out (or cuts) a line taller than what is left: a
-        ' button 21 px high showed no caption. The toolkit draws its text in the whole button: there Mono paints the
+        ' button 21 px high shows no caption. The toolkit draws its text in the whole button: there Mono paints the
         ' border and the text is drawn here.
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             If Text = "" OrElse Image IsNot Nothing OrElse ClientSize.Height - 8 >= TextRenderer.MeasureText(Text, Font).Height Then

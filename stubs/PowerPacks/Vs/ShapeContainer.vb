@@ -1,7 +1,7 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks.ShapeContainer: a control that paints its shapes (in the order added,
 ' the first on top) on its parent's surface, behind the parent's controls. It keeps no window of its own: under Mono
 ' each control is an X window restacked after its siblings, a zero-sized sibling breaks that restacking, and a
-' page-sized container window was left above the controls and hid them.
+' page-sized container window would stay above the controls and hide them.
 Namespace Microsoft.VisualBasic.PowerPacks
 
     Public Class ShapeContainer
