@@ -90,9 +90,9 @@ Public Class ComboBoxEx
         [Protected] = 12
         ' letras y numeros en mayusculas
         SelectUpperNumeric = 16
-        ' cualquier texto: sus cajas (029 GstCobro_F_General) son observaciones, importes y listas
+        ' cualquier texto: sus cajas (GstCobro_F_General de PREGstCobro) son observaciones, importes y listas
         Dirección_WEB = 0
-        ' cualquier texto: sus listas (el anexo del personal, 105) son el tipo de personal, el estado civil y el departamento
+        ' cualquier texto: sus listas (el anexo del personal, PREPersonal) son el tipo de personal, el estado civil y el departamento
         NoLetrasNiNumeros = 0
         ' solo un valor de la lista
         LIST = 19
@@ -235,7 +235,7 @@ Public Class ComboBoxEx
         If Not Char.IsControl(e.KeyChar) Then
             Dim c As Char = e.KeyChar
             Dim sep As String = CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
-            Select Case CInt(mTipoTexto)
+            Select Case mTipoTexto
                 Case TipTexto.Mayusculas
                     e.KeyChar = Char.ToUpper(c)
                 Case TipTexto.Minusculas
@@ -266,13 +266,13 @@ Public Class ComboBoxEx
         End If
         MyBase.OnKeyPress(e)
         ' Escape e Intro no cambian el texto y, como en .NET Framework, dejan elegido lo que estaba. La caja de texto del
-        ' ComboBox de Mono quita la selección con cualquier tecla y deja el texto: el login leía un SelectedItem vacío.
+        ' ComboBox de Mono quita la selección con cualquier tecla y deja el texto: sin esto, el login leería un SelectedItem vacío.
         If e.KeyChar = ChrW(Keys.Escape) OrElse e.KeyChar = ChrW(Keys.Enter) Then e.Handled = True
     End Sub
 
     ''' <summary>Un combo que solo admite valores de la lista se queda vacío si lo escrito no está en ella.</summary>
     Protected Overrides Sub OnLeave(ByVal e As EventArgs)
-        If CInt(mTipoTexto) = TipTexto.TextoObligatorioDeLista AndAlso Me.Text <> "" Then
+        If mTipoTexto = TipTexto.TextoObligatorioDeLista AndAlso Me.Text <> "" Then
             Dim i As Integer = Me.FindStringExact(Me.Text)
             If i >= 0 Then
                 Me.SelectedIndex = i
@@ -285,8 +285,8 @@ Public Class ComboBoxEx
 
     ''' <summary>
     ''' Como en .NET Framework, dejar el texto vacío quita la selección (SelectedIndex -1) sin avisar de ello, como la
-    ''' lista nativa. El ComboBox de Mono deja elegido el elemento anterior: al vaciar las cajas de una fila nueva y
-    ''' volver a elegirlo con el ratón no había cambio, el texto seguía vacío y se grababa 0.
+    ''' lista nativa. El ComboBox de Mono deja elegido el elemento anterior: sin esto, al vaciar las cajas de una fila nueva y
+    ''' volver a elegirlo con el ratón no habría cambio, el texto seguiría vacío y se grabaría 0.
     ''' </summary>
     Public Overrides Property Text() As String
         Get
@@ -355,7 +355,7 @@ Public Class ComboBoxEx
     End Property
 
     ''' <summary>
-    ''' A caller may hand SelectedItem the key of a row of the list (015 PREEmpresa the stored idTipProvincia): the
+    ''' A caller may hand SelectedItem the key of a row of the list (PREEmpresa: the stored idTipProvincia): the
     ''' combo then selects the row whose ValueMember holds it, as it selects an item of its own list.
     ''' </summary>
     Public Shadows Property SelectedItem() As Object

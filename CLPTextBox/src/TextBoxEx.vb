@@ -180,7 +180,7 @@ Public Class TextBoxEx
     ''' </summary>
     Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
         ' Un tipo numérico en una caja sin formato guarda texto (un nombre, un modelo), como lo lee validar.
-        If Not Char.IsControl(e.KeyChar) AndAlso Not (CInt(mTipoTexto) = TipTexto.Numerico AndAlso CInt(mFormat) = tbFormats.SinFormato) Then
+        If Not Char.IsControl(e.KeyChar) AndAlso Not (mTipoTexto = TipTexto.Numerico AndAlso mFormat = tbFormats.SinFormato) Then
             Dim c As Char = e.KeyChar
             Select Case Tipo()
                 Case TipTexto.Mayusculas
@@ -271,7 +271,7 @@ Public Class TextBoxEx
         Dim texto As String = Me.Text
         If texto.Trim = "" Then Exit Sub
 
-        Select Case CInt(mTipoTexto)
+        Select Case mTipoTexto
             Case TipTexto.Mayusculas, TipTexto.AlfaNumericoMayusculas
                 texto = texto.ToUpper
             Case TipTexto.Minusculas
@@ -368,11 +368,11 @@ Public Class TextBoxEx
         Dim letras As Boolean = (mTipoTexto = TipTexto.SoloLetras OrElse mTipoTexto = TipTexto.Alfabetico)
         If columna Is GetType(Double) OrElse columna Is GetType(Decimal) OrElse columna Is GetType(Single) Then
             If mTipoTexto = TipTexto.SoloNumeros Then Return TipTexto.NumeroPositivo
-            ' Un tipo entero, de texto, de letras o de letras y cifras sobre una columna de número (las horas de un curso, 105; el precio de una línea de albarán de compra, de presupuesto o de préstamo) admite el número.
+            ' Un tipo entero, de texto, de letras o de letras y cifras sobre una columna de número (las horas de un curso, PREPersonal; el precio de una línea de albarán de compra, de presupuesto o de préstamo) admite el número.
             If mTipoTexto <> TipTexto.NumeroPositivo AndAlso mTipoTexto <> TipTexto.Fecha AndAlso mTipoTexto <> TipTexto.SoloLectura Then Return TipTexto.Numerico
         End If
         If letras AndAlso (columna Is GetType(Integer) OrElse columna Is GetType(Short) OrElse columna Is GetType(Long)) Then Return TipTexto.Entero
-        ' Una caja sin enlazar de solo cifras cuyo formato es un número con decimales (los importes del cobro del TPV, 113; el D.P.P. % de un pedido de compra) admite la coma decimal.
+        ' Una caja sin enlazar de solo cifras cuyo formato es un número con decimales (los importes del cobro del TPV, PRETPV; el D.P.P. % de un pedido de compra) admite la coma decimal.
         If mTipoTexto = TipTexto.SoloNumeros AndAlso columna Is Nothing AndAlso Array.IndexOf(FormatosNumericos, CInt(mFormat)) >= 0 AndAlso mFormat <> tbFormats.Entero Then Return TipTexto.NumeroPositivo
         If mTipoTexto = TipTexto.Alfabetico Then Return TipTexto.Normal
         Return mTipoTexto
@@ -382,8 +382,8 @@ Public Class TextBoxEx
         Dim numerico As Boolean = Array.IndexOf(FormatosNumericos, CInt(mFormat)) >= 0
         If Not numerico AndAlso Array.IndexOf(New Integer() {tbFormats.Fecha, tbFormats.Fecha_Larga, tbFormats.YearFormat}, CInt(mFormat)) < 0 Then Return mFormat
         Dim columna As Type = TipoColumna()
-        ' Una caja sin enlazar con formato de fecha que tiene una cifra (los totales de la cabecera de una factura, 092,
-        ' o de un presupuesto, 001, que se rellenan sin enlace) sigue siendo una cifra: "29,04" no es el 29 de abril.
+        ' Una caja sin enlazar con formato de fecha que tiene una cifra (los totales de la cabecera de una factura, PREFaVenta,
+        ' o de un presupuesto, EvdeLia, que se rellenan sin enlace) sigue siendo una cifra: "29,04" no es el 29 de abril.
         Dim numero As Double
         If Not numerico AndAlso columna Is Nothing AndAlso Not (Me.Text.Trim.Length = 8 AndAlso IsNumeric(Me.Text.Trim)) AndAlso LeerNumero(Me.Text, numero) Then Return tbFormats.Ninguno
         ' Un formato de fecha en una caja enlazada a una columna que no es de fecha (los días de un periodo) no se aplica.

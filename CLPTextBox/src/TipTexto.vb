@@ -18,12 +18,12 @@ Public Enum TipTexto
     Derecha = 0
     Descripcion = 0
     Editable = 0
-    ' a course's name, observations and hours (001 Curso_F_General), a quality record's code, names and folder
-    ' (001 ContRegCalidad_F_General): any text
+    ' a course's name, observations and hours (EvdeLia's Curso_F_General), a quality record's code, names and folder
+    ' (EvdeLia's ContRegCalidad_F_General): any text
     Letra = 0
     Contador = 0
-    ' ids, bank account numbers (037 Cliente_F_General, 078 frmCopiaMaterial) and a quote request line's quantities
-    ' (108 PetOferta_F_General): any text
+    ' ids, bank account numbers (PRECliente's Cliente_F_General, PRECopiarMaterial's frmCopiaMaterial) and a quote request line's quantities
+    ' (PREPetOferta's PetOferta_F_General): any text
     Letras = 0
     Escribir = 0
     fijo = 0
@@ -139,12 +139,12 @@ Public Enum TipTexto
     ' letras y numeros en mayusculas
     AlfaNumericoMayusculas = 16
     AlfaNumerico_Conmayusculas = 16
-    ' cualquier texto: sus cajas (029 GstCobro_F_General) son observaciones, importes y listas
+    ' cualquier texto: sus cajas (GstCobro_F_General de PREGstCobro) son observaciones, importes y listas
     Dirección_WEB = 0
-    ' cualquier texto: sus cajas (el anexo del personal, 105) son la empresa, la identificación, la seguridad social y el salario
+    ' cualquier texto: sus cajas (el anexo del personal, PREPersonal) son la empresa, la identificación, la seguridad social y el salario
     NoLetrasNiNumeros = 0
-    ' texto en una columna de texto (la descripción, el lugar y quien imparte un curso, 105; la descripción y las
-    ' observaciones de una línea de presupuesto, 001), número en una columna de número (las horas del curso; el orden,
+    ' texto en una columna de texto (la descripción, el lugar y quien imparte un curso, PREPersonal; la descripción y las
+    ' observaciones de una línea de presupuesto, EvdeLia), número en una columna de número (las horas del curso; el orden,
     ' la cantidad, el precio y el descuento de la línea): TextBoxEx.Tipo lo lee según la columna de la caja
     Alfabetico = 17
     ' sin cifras

@@ -111,13 +111,13 @@ Public Class frmTabla
 #End Region
 
 #Region "Ficha"
+    ''' <summary>"NUEVO" (the main window's Nuevo) opens the record form on a new record; otherwise the selected one.</summary>
+    Public Property estadoFicha As String = ""
+
     ''' <summary>
     ''' Opens this list's record form (X_F_... for the list X_T_...) on the record idTabla, as a
     ''' sibling MDI child. Raises Event_Ficha_Abierta, and Event_Ficha_Cerrada when it closes.
     ''' </summary>
-    ''' <summary>"NUEVO" (the main window's Nuevo) opens the record form on a new record; otherwise the selected one.</summary>
-    Public Property estadoFicha As String = ""
-
     Protected Sub AbrirFicha(ByVal idTabla As Integer)
         Try
             If Not ComprobarPermiso() Then Exit Sub

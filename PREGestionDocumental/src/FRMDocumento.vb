@@ -1,5 +1,5 @@
 ''' <summary>
-''' "Mis documentos" of the main window (001 MenuMdi and 049 MenuMDI load it from DLLEXTERNAS, with the user's
+''' "Mis documentos" of the main window (EvdeLia's MenuMdi and PREMenuMDI's MenuMDI load it from DLLEXTERNAS, with the user's
 ''' id): the documents the program has written beside it (RECURSOS\DOC, XLS and PDF: letters, exported lists,
 ''' prints), newest first; a double click or Abrir opens the chosen one with the program the system has for it.
 ''' </summary>

@@ -1,4 +1,4 @@
-' The delivery note record form (076 AlVenta_F_General on 093's FormFichaFinanciero): a new note takes its counter's
+' The delivery note record form (PREAlVenta's AlVenta_F_General on PREFormFichaFinanciero's FormFichaFinanciero): a new note takes its counter's
 ' number and is saved with its line; a note is read back and the "Actualizar Stock" item of its menu takes its lines
 ' out of their warehouse once (NEGFichas.Almacen).
 <Collection("BaseDatosAlbaranes")>

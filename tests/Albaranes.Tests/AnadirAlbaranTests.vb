@@ -1,4 +1,4 @@
-' Note lines added to an open invoice (083 FRMFacturas, sales and purchases circuits; its caller is not in the program, so the
+' Note lines added to an open invoice (PREEAAddAlbaranAFactura's FRMFacturas, sales and purchases circuits; its caller is not in the program, so the
 ' dialog is opened as that caller would, with the chosen note lines): the invoice of the same client is chosen by a
 ' double click, confirmed, and gets the line; the note line is marked invoiced.
 <Collection("BaseDatosAlbaranes")>

@@ -1,5 +1,5 @@
-' Deleting a sales document (the main window's Eliminar: 070 NEGMenuMDI.General.eliminarRelacion, with the company's
-' cascade flag, through 065 NEGCircuitoVentasEstados.General.borrado and 069 NEGGeneral.General.EliminarRelacion):
+' Deleting a sales document (the main window's Eliminar: NEGMenuMDI.General.eliminarRelacion, with the company's
+' cascade flag, through NEGCircuitoVentasEstados.General.borrado and NEGGeneral.General.EliminarRelacion):
 ' an invoice deleted gives its delivery note back to "not invoiced" and its lines to pending.
 <Collection("BaseDatosAlbaranes")>
 Public Class EliminarDocumentoTests

@@ -1,4 +1,4 @@
-' Delivery notes to invoices (050 EA_AlVenta_T_General, "Generar Facturas" through NEGPrilaLin.Ventas): the ticked
+' Delivery notes to invoices (PREEAAlVenta's EA_AlVenta_T_General, "Generar Facturas" through NEGPrilaLin.Ventas): the ticked
 ' note lines become invoice lines, one invoice per note or per client as CliAnexo groups them, the note lines are
 ' marked invoiced and their project links point at the invoice lines; with nothing ticked nothing is made.
 <Collection("BaseDatosAlbaranes")>

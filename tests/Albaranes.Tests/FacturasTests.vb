@@ -1,4 +1,4 @@
-' Sales invoices (092): the record form (FaVenta_F_General) reads an invoice with its lines and closes, a line's salesperson
+' Sales invoices (PREFaVenta): the record form (FaVenta_F_General) reads an invoice with its lines and closes, a line's salesperson
 ' commission dialog (frmComercialComision) offers the client's salesperson and saves the percentage and euros, and the
 ' list (FaVenta_T_General) prints an invoice with its due dates, and its "+ Utilidades" copies an invoice with its lines
 ' for the same client and emails an invoice, as the user answers Yes to their questions.
@@ -213,7 +213,7 @@ Public Class FacturasTests
                  End Sub)
     End Sub
 
-    ''' <summary>The client's default bank for a new invoice (067 BuscarBancoPredeterminado): Construcciones Lema's Banco Norte.</summary>
+    ''' <summary>The client's default bank for a new invoice (NEGFichas' BuscarBancoPredeterminado): Construcciones Lema's Banco Norte.</summary>
     <Fact>
     Public Sub ElBancoPredeterminadoDelCliente()
         Using avisos As New Mensajes

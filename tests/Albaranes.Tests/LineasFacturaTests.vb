@@ -1,4 +1,4 @@
-' Invoice lines updated (082 EA_ActualizarLineasFactura_T_General, "Actualizar Facturas"): the sales invoice lines
+' Invoice lines updated (PREEAActualizarLineasFactura's EA_ActualizarLineasFactura_T_General, "Actualizar Facturas"): the sales invoice lines
 ' between two dates; a new quantity moves the stock and the movement, a new price recalculates the line and the
 ' invoice, both are recorded in FaVentaLinActualizada; a quantity the stock can't give is refused and told.
 ' The purchase invoice lines the same way (Compras). "Eliminar Líneas Facturas" (FrmEliminar) deletes the chosen lines, gives their stock back and recalculates the invoice.

@@ -1,4 +1,4 @@
-' The sales library's calls with no screen (072 NEGVenta): the next remittance number follows the highest one recorded
+' The sales library's calls with no screen (NEGVenta): the next remittance number follows the highest one recorded
 ' (the first is 1), and the invoices a collection was generated for are marked in that state.
 <Collection("BaseDatosAlbaranes")>
 Public Class NEGVentaTests

@@ -1,4 +1,4 @@
-' Stock from delivery notes (012 EA_ActualizarAlVenta_T_General, "Actualizar Stock"): the ticked line leaves its
+' Stock from delivery notes (PREActualizarAlVenta's EA_ActualizarAlVenta_T_General, "Actualizar Stock"): the ticked line leaves its
 ' warehouse, the movement is written (HisMovMat of the note, HisMovMatLinea with the stock before and after) and the
 ' line leaves the grid; the lines not ticked keep their stock.
 <Collection("BaseDatosAlbaranes")>

@@ -1,4 +1,4 @@
-' Batch labels (023 EA_ImprimirEtiquetas_T_General) and care labels (086 EA_ImprimirTirillas_T_General): the rows of
+' Batch labels (PREImprimirEtiquetas' EA_ImprimirEtiquetas_T_General) and care labels (PREEAImprimirTirillas' EA_ImprimirTirillas_T_General): the rows of
 ' their PEA_ procedures, the warning when nothing is ticked, and a queued care label saved in the history.
 <Collection("Etiquetas")>
 Public Class EtiquetasTests

@@ -1,11 +1,11 @@
-' The dialogs of the articles list's tools menu and the serials' dialog: batches (002 frmGenerarPartida: the next
+' The dialogs of the articles list's tools menu and the serials' dialog: batches (PREGenerarPartida's frmGenerarPartida: the next
 ' batch number, an article added to the batch being made, the batch generated with the dialog's date, quantity,
-' supplier and type); sales kits (095 frmGenerarKitVenta: a component added to the kit's structure, the kit refused
+' supplier and type); sales kits (PREGenerarKitVenta's frmGenerarKitVenta: a component added to the kit's structure, the kit refused
 ' while its data is missing, then created as an article with its annex and warehouse; a kit built from its
 ' component's stock taken in FrmSeleccionarStock, and a cancelled build putting back what it took); serial
-' numbers (100 FrmNSerie as the stock regularisation opens it: a new serial assigned, one the article already has
-' refused; FrmNSerieTrazabilidad as the sales order's line opens it); article variants (096 frmGenerarMaterial: one
-' article per ticked size and colour, with its size and colour row); the mass delete's review (022
+' numbers (PRENSerie's FrmNSerie as the stock regularisation opens it: a new serial assigned, one the article already has
+' refused; FrmNSerieTrazabilidad as the sales order's line opens it); article variants (PREGenerarMaterial's frmGenerarMaterial: one
+' article per ticked size and colour, with its size and colour row); the mass delete's review (PREEliminacionMaterial's
 ' FrmEliminarMaterial: a ticked line deleted, the rest shown again).
 Imports System.Reflection
 

@@ -1,7 +1,7 @@
-' The record forms of the articles' lists, as the lists open them: the article (099 Material_F_General) with its
+' The record forms of the articles' lists, as the lists open them: the article (PREMaterial's Material_F_General) with its
 ' header bound to Material by column ordinal and its annex tab bound to PMaterial_F_General's columns, and its barcode
-' made from the company's EAN; the material type (025 MtrTipo_F_General) with a family and a named subfamily added on
-' its tab; the characteristic (001 CaracteristicaMaterial_F_General) with a value added on its carvalor tab, and from
+' made from the company's EAN; the material type (PREMtrTipo's MtrTipo_F_General) with a family and a named subfamily added on
+' its tab; the characteristic (EvdeLia's CaracteristicaMaterial_F_General) with a value added on its carvalor tab, and from
 ' the article's characteristics tab (Nueva).
 Public Class MaterialTests
     Implements IClassFixture(Of BaseDatosArticulos)

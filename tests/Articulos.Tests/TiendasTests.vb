@@ -1,5 +1,5 @@
-' What the articles area writes into the other shops (CfgEmpSede): a new colour or tone (024 frmColor) created in the
-' ticked shops only, and an article copied (078 frmCopiaMaterial) with its related rows here and in the second shop,
+' What the articles area writes into the other shops (CfgEmpSede): a new colour or tone (PREEAColor's frmColor) created in the
+' ticked shops only, and an article copied (PRECopiarMaterial's frmCopiaMaterial) with its related rows here and in the second shop,
 ' through NEGFichas.Remoto for a shop whose databases are not the local ones.
 Public Class TiendasTests
     Implements IClassFixture(Of BaseDatosArticulos)

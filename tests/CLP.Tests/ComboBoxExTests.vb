@@ -35,8 +35,8 @@ Public Class ComboBoxExTests
         End Using
     End Sub
 
-    ' The login's company list (098 cmbBBDD): Escape or Enter typed in it keep the company picked, whose SelectedItem
-    ' Aceptar reads. Mono's combo text box dropped the pick on any key and left the text.
+    ' The login's company list (PRELogin's cmbBBDD): Escape or Enter typed in it keep the company picked, whose SelectedItem
+    ' Aceptar reads. Mono's combo text box drops the pick on any key and leaves the text.
     <Fact>
     Public Sub EscapeEIntroDejanElegidoLoQueEstaba()
         Dim combo As New CLPComboBox.ComboBoxEx

@@ -2,8 +2,8 @@ Imports PREEAFaVenta
 Imports PREEACobrarCobros
 
 ''' <summary>
-''' Collections: invoices to collections (059 EA_FaVenta_T_General, NEGPrilaLin.Cobros) and collecting one
-''' (017 FrmCobrar).
+''' Collections: invoices to collections (PREEAFaVenta's EA_FaVenta_T_General, NEGPrilaLin.Cobros) and collecting one
+''' (PREEACobrarCobros' FrmCobrar).
 ''' </summary>
 <Collection("BaseDatosCobros")>
 Public Class CobrosTests
@@ -125,7 +125,7 @@ Public Class CobrosTests
     End Sub
 End Class
 
-''' <summary>The bank direct-debit file (001 EA_CUADERNO19_T_General, "Generar Cuaderno 19").</summary>
+''' <summary>The bank direct-debit file (EvdeLia's EA_CUADERNO19_T_General, "Generar Cuaderno 19").</summary>
 <Collection("BaseDatosCobros")>
 Public Class Cuaderno19Tests
 
@@ -155,7 +155,7 @@ Public Class Cuaderno19Tests
     End Sub
 End Class
 
-''' <summary>The sales and purchase statistics (085 EA_EstadisticasVentasCompras_T_General).</summary>
+''' <summary>The sales and purchase statistics (PREEAEstadisticasVentasCompras' EA_EstadisticasVentasCompras_T_General).</summary>
 <Collection("BaseDatosCobros")>
 Public Class EstadisticasTests
 

@@ -1,7 +1,7 @@
 ﻿''' <summary>
 ''' The record forms as the main window opens them from their lists (estado modificar, idTabla, CargaFormulario): the
-''' customer (037 Cliente_F_General), the billable concept (001 CntFacturable_F_General), the collection (029
-''' GstCobro_F_General), the catalogue (036 Catalogo_F_General), the payment term (016 CnPago_F_General); and the C19 folder (080 PRERutaC19).
+''' customer (PRECliente's Cliente_F_General), the billable concept (EvdeLia's CntFacturable_F_General), the collection (PREGstCobro's
+''' GstCobro_F_General), the catalogue (PRECatalogo's Catalogo_F_General), the payment term (PRECnPago's CnPago_F_General); and the C19 folder (PRECuadernillo19's PRERutaC19).
 ''' </summary>
 <Collection("BaseDatosCobros")>
 Public Class FichasTests

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The shops' sales: yesterday's per shop (035 VentasAyer), all shops between dates (115 PREVentasEntreTiendas, each
-''' CfgEmpSede's database) and the older per-warehouse screen (001 EA_VentasTiendas_T_General).
+''' The shops' sales: yesterday's per shop (PREVentasAyer's VentasAyer), all shops between dates (PREVentasEntreTiendas, each
+''' CfgEmpSede's database) and the older per-warehouse screen (EvdeLia's EA_VentasTiendas_T_General).
 ''' </summary>
 <Collection("BaseDatosCobros")>
 Public Class TiendasTests

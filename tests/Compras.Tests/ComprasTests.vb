@@ -1,9 +1,9 @@
 ' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
-' (110), the quote request (108) and offer request (106), the purchase order and goods receipt (001), purchase invoice (091) and payment (004) record forms, and the passes safety stock -> purchase order
-' (011), supplier offers -> purchase orders (107), orders -> goods receipts (087), a receipt line split across projects (052) and goods receipts -> purchase
-' invoices (003), the states a deleted receipt gives back to its order (133) and the traceability of an order (093); an order
-' line's projects (077), a purchase invoice's, receipt's and order's transport and annex and its mail to the supplier (090), a supplier's discounts and evaluations;
-' the serials of a goods receipt line (075 FrmNSeries) and of order lines passed to a receipt (087 FrmNSeries).
+' (PREProveedor), the quote request (PREPetOferta) and offer request (PREPeticionOF), the purchase order and goods receipt (EvdeLia), purchase invoice (PREFaCompra) and payment (PREGstPago) record forms, and the passes safety stock -> purchase order
+' (PREControlStockSeguridad), supplier offers -> purchase orders (PREPeticionOferta), orders -> goods receipts (PREEAPedCompra), a receipt line split across projects (PREDesgloseAlbaran) and goods receipts -> purchase
+' invoices (PREEAAlCompraCab), the states a deleted receipt gives back to its order (NEGCircuitoComprasEstados) and the traceability of an order (PREFormFichaFinanciero); an order
+' line's projects (PREAsignacionProyectos), a purchase invoice's, receipt's and order's transport and annex and its mail to the supplier (PREEnviarEmail), a supplier's discounts and evaluations;
+' the serials of a goods receipt line (PREAlCompraCab's FrmNSeries) and of order lines passed to a receipt (PREEAPedCompra's FrmNSeries).
 <Collection("BaseDatosCompras")>
 Public Class ComprasTests
 

@@ -1,6 +1,6 @@
-' The search windows (130 frmBuscar, 129 FRMBuscar) that a record form's button opens modally, answered as the user answers them.
+' The search windows (PREHerramientaBuscarAG's frmBuscar, PREHerramientaBuscar's FRMBuscar) that a record form's button opens modally, answered as the user answers them.
 Public Module Busqueda
-    ''' <summary>Clicks the button and, in the search (130) it opens, accepts the row whose first column holds id; gives
+    ''' <summary>Clicks the button and, in the search (PREHerramientaBuscarAG) it opens, accepts the row whose first column holds id; gives
     ''' the first column of the rows it listed.</summary>
     Public Function Elegir(ByVal ficha As Form, ByVal boton As String, ByVal id As Integer) As Integer()
         Dim listadas As Integer() = Nothing
@@ -16,7 +16,7 @@ Public Module Busqueda
         Return listadas
     End Function
 
-    ''' <summary>The same with the search (129) that opens over a record form's tab.</summary>
+    ''' <summary>The same with the search (PREHerramientaBuscar) that opens over a record form's tab.</summary>
     Public Sub ElegirEnFicha(ByVal ficha As Form, ByVal boton As String, ByVal id As Integer)
         Pulsar(ficha, boton, Function()
                                  Dim dlg = Application.OpenForms.OfType(Of PREHerramientaBuscar.FRMBuscar)().FirstOrDefault()

@@ -1,5 +1,5 @@
-' The configuration jobs through the program's own classes: users, groups and permissions (043) and the menu a
-' user then gets, document counters (NEGFichas.Contador), a list's saved queries (131), lookup tables (094), company data (015), "Mis documentos" (134), report header and footer (008), grid styles (097), program versions (001).
+' The configuration jobs through the program's own classes: users, groups and permissions (PREAccesosUsuarios) and the menu a
+' user then gets, document counters (NEGFichas.Contador), a list's saved queries (PREGestionConsultasAdvGrid), lookup tables (PREFormTablaTipo), company data (PREEmpresa), "Mis documentos" (PREGestionDocumental), report header and footer (PRECabeceraPieInforme), grid styles (PREHerramientaEstilosGrid), program versions (EvdeLia).
 Imports System.Reflection
 
 Public Class ConfiguracionTests
@@ -71,7 +71,7 @@ Public Class ConfiguracionTests
     End Sub
 
     ''' <summary>
-    ''' A new counter (001 CfgContador_F_General, new record of the record-form base): the form reads its Activo check
+    ''' A new counter (EvdeLia's CfgContador_F_General, new record of the record-form base): the form reads its Activo check
     ''' box as a Boolean, shows the new number and Guardar keeps it; Activo is saved unticked.
     ''' </summary>
     <Fact>
@@ -110,7 +110,7 @@ Public Class ConfiguracionTests
                      End Using
                  End Sub)
     End Sub
-    ''' <summary>A lookup table (094, "Configurar Lista"): a row added and a row changed in its grid reach the table.</summary>
+    ''' <summary>A lookup table (PREFormTablaTipo, "Configurar Lista"): a row added and a row changed in its grid reach the table.</summary>
     <Fact>
     Public Sub LaTablaTipoGuardaLasFilasNuevasYCambiadas()
         EnHiloUI(Sub()
@@ -126,7 +126,7 @@ Public Class ConfiguracionTests
         Assert.Equal("Obras", mBD.Consultar("SELECT desTipContador FROM TipContador WHERE idTipContador = 7").Rows(0)(0))
         Assert.Equal("Compras y gastos", mBD.Consultar("SELECT desTipContador FROM TipContador WHERE idTipContador = 2").Rows(0)(0))
     End Sub
-    ''' <summary>Company data (015): Modificar loads the company into its fields (its province by id), Aceptar writes them back, DirRutaConta and the province's id included.</summary>
+    ''' <summary>Company data (PREEmpresa): Modificar loads the company into its fields (its province by id), Aceptar writes them back, DirRutaConta and the province's id included.</summary>
     <Fact>
     Public Sub LaEmpresaGuardaSusDatosYLaRutaDeContabilidad()
         EnHiloUI(Sub()
@@ -167,7 +167,7 @@ Public Class ConfiguracionTests
             File.Delete(xls)
         End Try
     End Sub
-    ''' <summary>Report header and footer (008): the footer image chosen is stored with its record (UPLOADPIE).</summary>
+    ''' <summary>Report header and footer (PRECabeceraPieInforme): the footer image chosen is stored with its record (UPLOADPIE).</summary>
     <Fact>
     Public Sub LaImagenDelPieSeGuardaConSuRegistro()
         Dim ruta As String = Path.Combine(Path.GetTempPath(), "PiePruebaConfig.png")
@@ -184,7 +184,7 @@ Public Class ConfiguracionTests
         File.Delete(ruta)
     End Sub
     ''' <summary>
-    ''' Conditional grid styles (097; no list's tool opens it, so it is called as a list would): a new style of the
+    ''' Conditional grid styles (PREHerramientaEstilosGrid; no list's tool opens it, so it is called as a list would): a new style of the
     ''' user's query is saved with its column, condition, value and font size.
     ''' </summary>
     <Fact>
@@ -210,7 +210,7 @@ Public Class ConfiguracionTests
         Assert.Equal({"Longitud", "2", "4", "12"}, fila.ItemArray.Select(Function(v) v.ToString).ToArray())
     End Sub
     ''' <summary>
-    ''' Program versions (001 VersionProgramas_F_General, a new record as the list opens it): the program chosen fills
+    ''' Program versions (EvdeLia's VersionProgramas_F_General, a new record as the list opens it): the program chosen fills
     ''' its name and database, a column type not yet known is added to TipDatoCampo, and Aceptar keeps the version.
     ''' </summary>
     <Fact>

@@ -1,5 +1,5 @@
-' 077's HerenciaPry as the action forms call it after turning lines into the next document: the project links of
-' the selected origin lines pass to the lines made from them (088 order lines to delivery-note lines, 003 delivery
+' PREAsignacionProyectos' HerenciaPry as the action forms call it after turning lines into the next document: the project links of
+' the selected origin lines pass to the lines made from them (PREEAPedVenta: order lines to delivery-note lines; PREEAAlCompraCab: delivery
 ' notes to invoice lines).
 Public Class HerenciaPryTests
     Implements IClassFixture(Of BaseDatosDialogos)

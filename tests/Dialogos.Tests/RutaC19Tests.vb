@@ -1,4 +1,4 @@
-' 080's PRERutaC19: the folder chosen for the bank remittance file (Cuaderno 19) is stored in EmpContabilidad of the
+' PRECuadernillo19's PRERutaC19: the folder chosen for the bank remittance file (Cuaderno 19) is stored in EmpContabilidad of the
 ' company, created on the first save and replaced on the next.
 Imports System.Threading
 

@@ -1,7 +1,7 @@
 Imports PREEliminacionMasivaArticulos
 
 ''' <summary>
-''' The action screen EA_EliminacionArticulosMasivamente_T_General (048): its rows come from its PEA_
+''' The action screen EA_EliminacionArticulosMasivamente_T_General (PREEliminacionMasivaArticulos): its rows come from its PEA_
 ''' procedure; "Dar de Baja Material" sets idTipEstadoMaterial 3 on the ticked articles.
 ''' </summary>
 <Collection("BaseDatosEA")>

@@ -1,5 +1,5 @@
 -- Data database of the action-form tests: the articles that EA_EliminacionArticulosMasivamente_T_General
--- (048) lists through its PEA_ procedure and takes out of use (idTipEstadoMaterial 3).
+-- (PREEliminacionMasivaArticulos) lists through its PEA_ procedure and takes out of use (idTipEstadoMaterial 3).
 IF EXISTS (SELECT * FROM sysobjects WHERE name='Material') DROP TABLE Material
 GO
 CREATE TABLE Material (idMaterial INT NOT NULL PRIMARY KEY, Descripcion NVARCHAR(100) NULL, idTipEstadoMaterial INT NULL,

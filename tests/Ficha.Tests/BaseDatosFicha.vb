@@ -1,5 +1,5 @@
 ' Databases FICHATEST_CD / FICHATEST_CS (../Comun/BaseDatos.vb) with what the condiciones de pago ficha
-' (016 CnPago_F_General) and the parámetros ficha (006 CfgParametro_F_General) read and write.
+' (PRECnPago's CnPago_F_General) and the parámetros ficha (PREParametros' CfgParametro_F_General) read and write.
 Public Class BaseDatosFicha
     Inherits BaseDatosPruebas
 

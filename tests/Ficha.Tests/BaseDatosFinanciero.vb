@@ -1,5 +1,5 @@
 ' Databases FINANCIEROTEST_CD / FINANCIEROTEST_CS (../Comun/BaseDatos.vb) with what the ofertas recibidas ficha
-' (040 OftRecibida_F_General, on 093's FormFichaFinanciero) reads and writes: the program's own script
+' (PREOftRecibida's OftRecibida_F_General, on PREFormFichaFinanciero's FormFichaFinanciero) reads and writes: the program's own script
 ' database/CODE_DESARROLLO_CD/005_Maestros.sql and 003_Financiero.sql, and the company row and permission table it starts from.
 Public Class BaseDatosFinanciero
     Inherits BaseDatosPruebas

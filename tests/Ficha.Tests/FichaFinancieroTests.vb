@@ -1,4 +1,4 @@
-' The record cycle of a financial ficha (PREFormFichaFinanciero.FormFichaFinanciero) through a real one, 040's
+' The record cycle of a financial ficha (PREFormFichaFinanciero.FormFichaFinanciero) through a real one, PREOftRecibida's
 ' ofertas recibidas (OftRecibida_F_General): new record, header saved through NEGFichas.Financiero, read back.
 Public Class FichaFinancieroTests
     Implements IClassFixture(Of BaseDatosFinanciero)

@@ -1,4 +1,4 @@
-' The record cycle of a single-table ficha (PREFormFichaSimple.FormFichaSimple) through 006's parámetros
+' The record cycle of a single-table ficha (PREFormFichaSimple.FormFichaSimple) through PREParametros' parámetros
 ' (CfgParametro_F_General): new record, fields saved through NEGFichas.Simple, read back when opened again.
 Public Class FichaSimpleTests
     Implements IClassFixture(Of BaseDatosFicha)

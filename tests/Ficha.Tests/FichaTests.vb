@@ -1,4 +1,4 @@
-' The record cycle of a normal ficha (PREFormFicha.FormFicha) through a real one, 016's condiciones de
+' The record cycle of a normal ficha (PREFormFicha.FormFicha) through a real one, PRECnPago's condiciones de
 ' pago (CnPago_F_General), as the main window drives it: estadoPrincipal, idTabla, CargaFormulario(dt, user).
 
 Public Class FichaTests

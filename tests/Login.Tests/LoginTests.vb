@@ -85,7 +85,7 @@ Public Class LoginTests
     End Sub
 
     ''' <summary>
-    ''' The main window's tray icon (001): its menu offers the sticky note, which opens as a borderless yellow note kept
+    ''' The main window's tray icon (EvdeLia): its menu offers the sticky note, which opens as a borderless yellow note kept
     ''' on top.
     ''' </summary>
     <Fact>
@@ -104,7 +104,7 @@ Public Class LoginTests
 
     ''' <summary>
     ''' The main window's second bar (krBotonesMDI) on lists whose record form is built in their part: Nuevo opens it on a
-    ''' new record, as the top bar's Nuevo does (Parametros, a SIMPLE entry of 006; Tipos de material, an entry of 025).
+    ''' new record, as the top bar's Nuevo does (Parametros, a SIMPLE entry of PREParametros; Tipos de material, an entry of PREMtrTipo).
     ''' </summary>
     <Theory>
     <InlineData("opCfgParametro_T_General", "PREParametros.CfgParametro_F_General")>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The accounting exports (066 NEGExportarContabilidad) on invoices of the database: Golden from its dialog (054
+''' The accounting exports (NEGExportarContabilidad) on invoices of the database: Golden from its dialog (PREEAGolden's
 ''' frmNombreEmpresa, as the action form hands it the rows ticked in PEA_EA_Golden_T_General); ContaPlus 2009, which no
 ''' screen calls.
 ''' </summary>
@@ -140,7 +140,7 @@ Public Class ContabilidadTests
     End Sub
 
     <Fact>
-    Public Sub TelmeToYVisualContaEscribenSusFicheros()  ' 066 TelmeTo and VisualConta, 073 NEGVisualConta
+    Public Sub TelmeToYVisualContaEscribenSusFicheros()  ' NEGExportarContabilidad's TelmeTo and VisualConta, NEGVisualConta
         Dim ruta As String = Carpeta("telmeto")
         EnHiloUI(Sub()
                      Call New NEGExportarContabilidad.TelmeTo().ExportarATelmeTo(Ventas(3002))
@@ -156,7 +156,7 @@ Public Class ContabilidadTests
         Assert.Contains("FV-0003", File.ReadAllText(Path.Combine(ruta, "IVISUAL73.FAC")))
         Assert.Contains("10,50", File.ReadAllLines(Path.Combine(ruta, "IVISUAL73.FAC"))(0))
     End Sub
-    ''' <summary>The TelmeTo settings (001 CfgTelmeTo, the lookup tables' form): no menu entry, button or case of the
+    ''' <summary>The TelmeTo settings (EvdeLia's CfgTelmeTo, the lookup tables' form): no menu entry, button or case of the
     ''' main window opens it (a type 2/7 entry casts to a list, 5/3 and 10 load DLLEXTERNAS), so it is shown as a class.</summary>
     <Fact>
     Public Sub AjustesTelmeToMuestranLasTablasTip()

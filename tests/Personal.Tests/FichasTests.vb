@@ -1,9 +1,9 @@
 ''' <summary>
 ''' The record forms of area 080 as the main window opens them from their lists (estado modificar, idTabla,
-''' CargaFormulario): the staff member (105 Personal_F_General), the course (001 Curso_F_General), the job position
-''' (042 Puesto_F_General), the process (046 SegProceso_F_General), the quality record (001 ContRegCalidad_F_General);
-''' the quality staff grid (057 CalidadPersonal), the internal audits' list (001 AuditInt_T_General) and its record form,
-''' the improvement action (010 AccMejora_F_General); the staff helpers (031 NEGPersonal).
+''' CargaFormulario): the staff member (PREPersonal's Personal_F_General), the course (EvdeLia's Curso_F_General), the job position
+''' (PREPuesto's Puesto_F_General), the process (PRESegProceso's SegProceso_F_General), the quality record (EvdeLia's ContRegCalidad_F_General);
+''' the quality staff grid (PreGestionCalidadPersonal's CalidadPersonal), the internal audits' list (EvdeLia's AuditInt_T_General) and its record form,
+''' the improvement action (PREAccMejora's AccMejora_F_General); the staff helpers (NEGPersonal).
 ''' </summary>
 <Collection("BaseDatosPersonal")>
 Public Class FichasTests
@@ -107,7 +107,7 @@ Public Class FichasTests
                      Assert.Equal("pernominas", ficha.tablaRel)
                      ficha.NuevaRelacion()
                      Caja(ficha, "txtpernominas_6").Text = "1500"
-                     ' Importe a Deducir and Importe Neto: the treasury forecast (063) reads ImporteNeto by name.
+                     ' Importe a Deducir and Importe Neto: the treasury forecast (PREPrevTesoreria) reads ImporteNeto by name.
                      Caja(ficha, "txtpernominas_11").Text = "200"
                      Caja(ficha, "txtpernominas_7").Text = "1300"
                      ficha.GrabarRelacion()
@@ -392,7 +392,7 @@ Public Class FichasTests
                  End Sub, "CargarTreeview")
     End Sub
 
-    ''' <summary>031 NEGPersonal's helpers, which no form of the program calls.</summary>
+    ''' <summary>NEGPersonal's helpers, which no form of the program calls.</summary>
     <Fact>
     Public Sub AyudasDePersonalLetraDelDniEdadYDias()
         Dim ayuda As New NEGPersonal.General(1, 0)

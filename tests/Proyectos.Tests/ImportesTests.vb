@@ -1,6 +1,6 @@
 ''' <summary>
-''' Figures the treasury forms work out as the user types: a new expense's annual amount (001 EA_CosteHoraInterno), the
-''' fixed asset's total with VAT (056 Inmovilizado_F_General); and the project's quote button (014 PryGestion_F_General).
+''' Figures the treasury forms work out as the user types: a new expense's annual amount (EvdeLia's EA_CosteHoraInterno), the
+''' fixed asset's total with VAT (PREInmovilizado's Inmovilizado_F_General); and the project's quote button (PREPryGestion's PryGestion_F_General).
 ''' </summary>
 Partial Public Class ProyectosTests
 

@@ -1,8 +1,8 @@
 ﻿''' <summary>
-''' The projects' record form (014 PryGestion_F_General) as the main window opens it from its list, and the action
-''' forms of the treasury menu: other expenses (018), the quarter's VAT forecast (027), the treasury forecast (063), the internal hourly cost (001); the fixed assets' (056) and loans' (001) record forms;
-''' the work reports' new task type (103 AddTipTarea); work orders: the record form (101), the quick work order (079), work
-''' orders to delivery notes (058, NEGPrilaLin.OrdenTrabajoAlbaran); the loans' returns (021); all lines of a sales order to a project (077 frmAllToPry).
+''' The projects' record form (PREPryGestion's PryGestion_F_General) as the main window opens it from its list, and the action
+''' forms of the treasury menu: other expenses (PREOtrosGastos), the quarter's VAT forecast (PREPrevIva), the treasury forecast (PREPrevTesoreria), the internal hourly cost (EvdeLia); the fixed assets' (PREInmovilizado) and loans' (EvdeLia) record forms;
+''' the work reports' new task type (PREPartesTrabajo2's AddTipTarea); work orders: the record form (PREOrdenTrabajo), the quick work order (PRECrearOrdenTrabajo), work
+''' orders to delivery notes (PREEAOrdenTrabajoAlbaran, NEGPrilaLin.OrdenTrabajoAlbaran); the loans' returns (PREDevolucion); all lines of a sales order to a project (PREAsignacionProyectos' frmAllToPry).
 ''' </summary>
 <Collection("BaseDatosProyectos")>
 Public Class ProyectosTests
@@ -129,7 +129,7 @@ Public Class ProyectosTests
     End Sub
     <Fact>
     Public Sub PrevisionTesoreriaCuentaUnCobroConSuBancoPropio()
-        ' A collection as the collection form (029) and the generated ones (068) store it: the company bank in idBancoPropio.
+        ' A collection as the collection form (PREGstCobro) and the generated ones (NEGPrilaLin) store it: the company bank in idBancoPropio.
         BaseDatosPruebas.Ejecutar(BaseDatosProyectos.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaVencimiento, idCliente, RazonSocial, idBancoPropio, idTipSituacionCobro, Importe) VALUES (7060, -1, '15/03/2027', 1, @p0, 1, 0, 333)", "Construcciones Lema")
         EnHiloUI(Sub()
                      Dim f As New PREPrevTesoreria.EA_PrevTesoreria_T_General
@@ -253,7 +253,7 @@ Public Class ProyectosTests
                      Assert.Equal(72.6, CDbl(Caja(ficha, "text_19").Text))
                      ficha.Close()
                  End Sub)
-        ' The new line is saved with its 3 lent still in deposit, as the returns and notes (021) read it.
+        ' The new line is saved with its 3 lent still in deposit, as the returns and notes (PREDevolucion) read it.
         Assert.Equal(3.0, CDbl(BaseDatosProyectos.Dato("SELECT CantPteServir FROM PrsLinea WHERE idPrsLinea = (SELECT MAX(idPrsLinea) FROM PrsLinea WHERE idPrestamo = 1)")))
     End Sub
 

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Medical appointments (038; no screen of the program opens these dialogs): frmCita saves a new appointment of the
+''' Medical appointments (PREAgendaMedico; no screen of the program opens these dialogs): frmCita saves a new appointment of the
 ''' day for the professional, refusing one without patient and billing entity; frmImprimirCitas prints the day's.
 ''' </summary>
 <Collection("BaseDatosResidencia")>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Agenda messages (064 NEGAgenda, called by the record forms and the agenda): a change on a configured menu entry
+''' Agenda messages (NEGAgenda, called by the record forms and the agenda): a change on a configured menu entry
 ''' becomes an agenda entry for the users told of it, dated by the related record less the days of warning, and is
 ''' removed with its record; a direct message reaches the addressee and its owner.
 ''' </summary>
@@ -34,7 +34,7 @@ Public Class AgendaTests
 End Class
 
 ''' <summary>
-''' An agenda entry's record form (001 Agenda_F_Comunicacion, opened by the agenda): a new entry of a day is made at
+''' An agenda entry's record form (EvdeLia's Agenda_F_Comunicacion, opened by the agenda): a new entry of a day is made at
 ''' once with its owner, and Aceptar keeps its description, date, times and classification.
 ''' </summary>
 <Collection("BaseDatosResidencia")>
@@ -84,7 +84,7 @@ Public Class AgendaEntradaTests
 End Class
 
 ''' <summary>
-''' The agenda (074 Agenda_T_Comunicacion, a plain form on the menu, opened with the user): the day's entries of the
+''' The agenda (PREAgenda's Agenda_T_Comunicacion, a plain form on the menu, opened with the user): the day's entries of the
 ''' user's staff member, and those of later days whose warning has come.
 ''' </summary>
 <Collection("BaseDatosResidencia")>

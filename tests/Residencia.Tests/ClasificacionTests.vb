@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Matchday results and standings (084 EA_Clasificacion_T_General with NEGPartido): "Mostrar información" lists
+''' Matchday results and standings (PREEAClasificacion's EA_Clasificacion_T_General with NEGPartido): "Mostrar información" lists
 ''' the matchday's matches, or warns without a competition; a referee set on a match makes its refereeing row.
 ''' </summary>
 <Collection("BaseDatosResidencia")>

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports PREConfiguracionResidencia
 
 ''' <summary>
-''' The residence configuration (034 frmConfiguracionResidencia): a new floor with automatic generation makes its
+''' The residence configuration (PREConfiguracionResidencia's frmConfiguracionResidencia): a new floor with automatic generation makes its
 ''' rooms and each room's places; the general data are saved from their boxes.
 ''' </summary>
 <Collection("BaseDatosResidencia")>

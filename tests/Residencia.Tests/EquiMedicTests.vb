@@ -1,5 +1,5 @@
 ''' <summary>
-''' Medical equipment (001 EquiMedic_F_General on FormFicha), opened from its list as the main window opens it: the
+''' Medical equipment (EvdeLia's EquiMedic_F_General on FormFicha), opened from its list as the main window opens it: the
 ''' header shows the equipment with its fixed asset's name, the tab its checks, and a new check row belongs to it.
 ''' </summary>
 <Collection("BaseDatosResidencia")>

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Residents' contact persons (051 PREPersonasContacto): every resident's contact at first; with a resident in its
-''' box, "buscar" filters on that resident; and the clinical-history data of a resident (009 NEGHistoriaClinica,
+''' Residents' contact persons (PREPersonasContacto): every resident's contact at first; with a resident in its
+''' box, "buscar" filters on that resident; and the clinical-history data of a resident (NEGHistoriaClinica,
 ''' a library no screen calls) read from the same residents.
 ''' </summary>
 <Collection("BaseDatosResidencia")>

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Player cards (020 EA_Tarjetas_T_General, "Imprimir Tarjetas"): the team's members of the current season; the
+''' Player cards (PREEATarjetas' EA_Tarjetas_T_General, "Imprimir Tarjetas"): the team's members of the current season; the
 ''' ticked ones go into TMPTarjetas with their bar code and photo, one card each; with nobody ticked it warns.
 ''' </summary>
 <Collection("BaseDatosResidencia")>

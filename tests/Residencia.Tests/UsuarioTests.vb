@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Social-services beneficiaries (114 Usuario_F_General on FormFicha): the record opens on its first tab
+''' Social-services beneficiaries (PREUsuario's Usuario_F_General on FormFicha): the record opens on its first tab
 ''' (reception); choosing courses in the related-tables grid shows them, and a new course row belongs to the record.
 ''' </summary>
 <Collection("BaseDatosResidencia")>
@@ -145,7 +145,7 @@ Public Class UsuarioTests
 End Class
 
 ''' <summary>
-''' The beneficiaries' Word report (114 Usuario_T_General, Imprimir "Área de integración social y laboral"): the
+''' The beneficiaries' Word report (PREUsuario's Usuario_T_General, Imprimir "Área de integración social y laboral"): the
 ''' template's markers take the centre's data and the document is written to RECURSOS\DOC.
 ''' </summary>
 <Collection("BaseDatosResidencia")>

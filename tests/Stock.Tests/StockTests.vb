@@ -1,12 +1,12 @@
 ''' <summary>
-''' Stock: movement history (007), regularisation with its data dialog (111), stock in every shop (062),
-''' transfer between the internal warehouses (033), between
-''' two shops (055), from the central to a shop (001);
-''' the mass sale-price update (001), the price update of one
-''' material (081), the price list management (089), the
-''' reception of shipments (045); price lists (001, 112) and their
-''' generation (001); internal orders (030), their reception (032) and
-''' shipments (060).
+''' Stock: movement history (PREEAHistoricoMovimientosMaterial), regularisation with its data dialog (PRERglStock), stock in every shop (PREConsultaStock),
+''' transfer between the internal warehouses (PREEATraspasoAlmacenesInternos), between
+''' two shops (PEATraspasoAlmacen2Direcciones), from the central to a shop (EvdeLia);
+''' the mass sale-price update (EvdeLia), the price update of one
+''' material (PREEAActualizacionPVBTarPVEC), the price list management (PREEATarifas), the
+''' reception of shipments (PRERecepcionarEnvioInterno); price lists (EvdeLia, PRETarifa) and their
+''' generation (EvdeLia); internal orders (PREPedInterno), their reception (PRERecibirPedidoInterno) and
+''' shipments (PREEnvioInterno).
 ''' </summary>
 <Collection("BaseDatosStock")>
 Public Class StockTests
@@ -461,7 +461,7 @@ Public Class StockTests
         Assert.Equal("TIENDA2", Tabla("SELECT NombreDestino FROM EnvioInterno WHERE idEnvioInterno = 6001").Rows(0)(0).ToString)
     End Sub
 
-    ''' <summary>Ships the cantidad of idMaterial from the warehouse idAlmacen for the order numero through the CREAR ENVIO of the window f (032 or 047), shown filtered by RECEPCIONADO on its first run.</summary>
+    ''' <summary>Ships the cantidad of idMaterial from the warehouse idAlmacen for the order numero through the CREAR ENVIO of the window f (PRERecibirPedidoInterno or PRERecibirPedidosInternos), shown filtered by RECEPCIONADO on its first run.</summary>
     Private Shared Sub CrearEnvio(ByVal f As PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid, ByVal numero As String, ByVal idMaterial As Integer, ByVal idAlmacen As Integer, ByVal cantidad As Double)
         Using a As New PRERecibirPedidoInterno.almacenRela(idMaterial, 10)
             a.Show()
@@ -504,7 +504,7 @@ Public Class StockTests
                             End Sub)
     End Sub
 
-    ''' <summary>A window's run for an order whose shipment the other screen has followed with a newer one makes that order's own header (047, then 032).</summary>
+    ''' <summary>A window's run for an order whose shipment the other screen has followed with a newer one makes that order's own header (PRERecibirPedidosInternos, then PRERecibirPedidoInterno).</summary>
     <Fact>
     Public Sub RecibirPedidoTrasElEnvioDeLaOtraPantallaCreaElSuyo()
         ConEnviosDeLaPrueba(Sub(desde)
@@ -569,7 +569,7 @@ Public Class StockTests
         Assert.Equal({True, True}, vistas)
     End Sub
 
-    ''' <summary>Runs the action on the grid of the shops' orders screen (047) filtered by RECEPCIONADO.</summary>
+    ''' <summary>Runs the action on the grid of the shops' orders screen (PRERecibirPedidosInternos) filtered by RECEPCIONADO.</summary>
     Private Shared Sub ConPedidosRecepcionados(ByVal accion As Action(Of DevExpress.XtraGrid.Views.Grid.GridView))
         EnHiloUI(Sub()
                      Using f As New PRERecibirPedidosInternos.PRERecibirPedidosInternos
@@ -583,7 +583,7 @@ Public Class StockTests
 
     <Fact>
     Public Sub RecibirPedidosInternosMarcaLasLineasDelPedidoDeLaLineaMarcada()
-        ' 032 shows the closed orders of every site: in TIENDA2, PI-6100 with lines 6101 and 6102, and PI-6103 after it.
+        ' PRERecibirPedidoInterno shows the closed orders of every site: in TIENDA2, PI-6100 with lines 6101 and 6102, and PI-6103 after it.
         Const tienda As String = BaseDatosStock.BaseDatosTienda
         BaseDatosPruebas.Ejecutar(tienda, "SELECT * INTO #p FROM PedInterno WHERE idPedInterno = 2; UPDATE #p SET idPedInterno = 6100, NumOficial = 'PI-6100'; " &
                                   "INSERT INTO PedInterno SELECT * FROM #p; UPDATE #p SET idPedInterno = 6103, NumOficial = 'PI-6103'; INSERT INTO PedInterno SELECT * FROM #p; " &
@@ -608,7 +608,7 @@ Public Class StockTests
     End Sub
 
     ''' <summary>
-    ''' 032 lists the RECEPCIONADO orders of every site in cfgEmpSede (CENTRAL's PI-0002, TIENDA2's T2-PI-0001), and CAMBIAR
+    ''' PRERecibirPedidoInterno lists the RECEPCIONADO orders of every site in cfgEmpSede (CENTRAL's PI-0002, TIENDA2's T2-PI-0001), and CAMBIAR
     ''' ESTADO on CENTRAL's order changes it in CENTRAL's data.
     ''' </summary>
     <Fact>

@@ -1,4 +1,4 @@
-' Databases TPVTEST_CD / TPVTEST_CS (../Comun/BaseDatos.vb) with what the point of sale (113 PRETPV) reads and writes:
+' Databases TPVTEST_CD / TPVTEST_CS (../Comun/BaseDatos.vb) with what the point of sale (PRETPV) reads and writes:
 ' the program's own scripts 001_Empresa.sql, 005_Maestros.sql, 111_AlbaranVenta.sql and 110_TPV.sql, the POS's menu entry, by which
 ' its load finds itself, and a shift opened today with its till.
 Public Class BaseDatosTPV

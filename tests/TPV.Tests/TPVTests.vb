@@ -1,4 +1,4 @@
-' The point of sale (113 PRETPV) as the menu opens it: a sale written as a delivery note, its payment into the till
+' The point of sale (PRETPV) as the menu opens it: a sale written as a delivery note, its payment into the till
 ' and the cash journal, a voucher with its customer, a return, and the journal's close of the day.
 Public Class TPVTests
     Implements IClassFixture(Of BaseDatosTPV)
@@ -59,7 +59,7 @@ Public Class TPVTests
 
     ''' <summary>
     ''' Two articles read by the scanner (the barcode typed in the new line and Enter): each Enter leaves its line in the
-    ''' sale and opens the next, so what COBRAR drops first (4.vb:93, the line not yet begun) is the empty one.
+    ''' sale and opens the next, so what COBRAR drops first (btnCobrar_Click's CancelUpdateCurrentRow, the line not yet begun) is the empty one.
     ''' </summary>
     <Fact>
     Public Sub ElLectorDejaCadaLineaEnLaVentaYCobrarSoloQuitaLaVacia()
@@ -80,7 +80,7 @@ Public Class TPVTests
     End Sub
 
     ''' <summary>
-    ''' Enter in the last line's quantity (3.vb:189, the column captioned "Cantidad") opens the next line: the article scanned
+    ''' Enter in the last line's quantity (GV_KeyDown, the column captioned "Cantidad") opens the next line: the article scanned
     ''' after it is a second line, not the last one's replacement.
     ''' </summary>
     <Fact>

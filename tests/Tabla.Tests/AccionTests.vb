@@ -1,7 +1,7 @@
 Imports PREEAActualizacionPVBTarPVEC
 
 ''' <summary>
-''' The action screen EA_ActualizacionPVBTarPVEC_T_General (081): the rows come from its PEA_
+''' The action screen EA_ActualizacionPVBTarPVEC_T_General (PREEAActualizacionPVBTarPVEC): the rows come from its PEA_
 ''' procedure, the user ticks some and runs "Cambiar Precios".
 ''' </summary>
 <Collection("BaseDatos")>

@@ -43,7 +43,7 @@ Public Class BuscarTests
 End Class
 
 ''' <summary>
-''' The customer search of EA_Devolucion_T_General (021): FRMBuscar over a query hands back the id
+''' The customer search of EA_Devolucion_T_General (PREDevolucion): FRMBuscar over a query hands back the id
 ''' and description columns of the row the user accepts.
 ''' </summary>
 <Collection("BaseDatos")>

@@ -7,7 +7,7 @@ Imports PREFormTablaAdvGrid
 <Collection("BaseDatos")>
 Public Class ListaTests
 
-    ''' <summary>What the menu does before showing a list (049 MenuMDI.CrearEnsambladoTabla).</summary>
+    ''' <summary>What the menu does before showing a list (PREMenuMDI's MenuMDI.CrearEnsambladoTabla).</summary>
     Private Function AbrirLista(ByVal idConsulta As Integer) As frmTabla
         Dim lista As New frmTabla
         lista.Name = "Proveedor_T_General"

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>The quote's copy for another client (109 ReplicarPresupuesto, record form and list) and its lines' kind.</summary>
+''' <summary>The quote's copy for another client (PREPresupuesto's ReplicarPresupuesto, record form and list) and its lines' kind.</summary>
 Partial Public Class VentasTests
 
     ''' <summary>+ Utilidades, Copiar Presupuesto, another client: the copy of a quote with no validity date takes that

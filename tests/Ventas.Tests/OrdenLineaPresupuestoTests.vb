@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>A quote line made with the tab's "Nuevo reg." (109 TBtnNuevo_Click, calcularAutoOrden).</summary>
+''' <summary>A quote line made with the tab's "Nuevo reg." (PREPresupuesto's TBtnNuevo_Click, calcularAutoOrden).</summary>
 Partial Public Class VentasTests
 
     ''' <summary>After a line of Orden 1, the line made with "Nuevo reg." is saved with Orden 2.</summary>

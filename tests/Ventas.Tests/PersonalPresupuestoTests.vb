@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>The quote's staff tab (109 prepersonal): one Responsable a quote.</summary>
+''' <summary>The quote's staff tab (PREPresupuesto's prepersonal): one Responsable a quote.</summary>
 Partial Public Class VentasTests
 
     <Fact>

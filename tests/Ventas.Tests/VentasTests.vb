@@ -1,6 +1,6 @@
-' The sales screens as the main window joins them: the quotes list (109 Presupuesto_T_General) and record form
-' (Presupuesto_F_General), the sales orders list (104 PedVenta_T_General) and record form (PedVenta_F_General),
-' and the mail of a document (090 PREEnviarEmail), on the program's own scripts (BaseDatosVentas).
+' The sales screens as the main window joins them: the quotes list (PREPresupuesto's Presupuesto_T_General) and record form
+' (Presupuesto_F_General), the sales orders list (PREPedVenta's PedVenta_T_General) and record form (PedVenta_F_General),
+' and the mail of a document (PREEnviarEmail), on the program's own scripts (BaseDatosVentas).
 Imports System.Reflection
 
 <Collection("BaseDatosVentas")>
@@ -12,7 +12,7 @@ Public Class VentasTests
         mBD = bd
     End Sub
 
-    ''' <summary>A list of a part as the main window opens it (001 MenuMdi.CrearEnsambladoCopia, CargaTabla set).</summary>
+    ''' <summary>A list of a part as the main window opens it (EvdeLia's MenuMdi.CrearEnsambladoCopia, CargaTabla set).</summary>
     Private Function AbrirLista(Of T As PREFormTablaAdvGrid.frmTabla)(ByVal nombre As String, ByVal idConsulta As Integer, ByVal idCfgCampo As Integer) As T
         Dim lista As T = Activator.CreateInstance(Of T)()
         lista.NombreForm = nombre
@@ -158,7 +158,7 @@ Public Class VentasTests
     End Sub
 
     ''' <summary>
-    ''' 104 frmUbicacionPedido (where the order waits and who picked it) has no caller in the program: called as its
+    ''' PREPedVenta's frmUbicacionPedido (where the order waits and who picked it) has no caller in the program: called as its
     ''' callers would, first without the picker, which it refuses, then with one.
     ''' </summary>
     <Fact>
@@ -393,7 +393,7 @@ Public Class VentasTests
         Assert.Contains("PRE-0001-Construcciones Lema S.L..pdf", correo)
     End Sub
 
-    ''' <summary>068 PresupuestoPedido has no screen that calls it: called as its callers would, with the ticked quotes.</summary>
+    ''' <summary>NEGPrilaLin's PresupuestoPedido has no screen that calls it: called as its callers would, with the ticked quotes.</summary>
     <Fact>
     Public Sub ElPresupuestoPasaAPedidosSeparandoLoQueEstaEnAlmacen()
         Dim seleccion As New DataTable
