@@ -114,7 +114,7 @@ Public Class Agenda_F_Comunicacion
         End Try
     End Sub
     ''' <summary>
-    ''' As the agenda (074 Agenda_T_Comunicacion) opens a selected entry: also whether the agenda's person owns it,
+    ''' As the agenda (PREAgenda.Agenda_T_Comunicacion) opens a selected entry: also whether the agenda's person owns it,
     ''' the program that shows the agenda and the day it shows (the entry's own dates come from its row).
     ''' </summary>
     Public Sub New(ByVal dtCitaSeleccionada As DataView, ByVal IdUsuarioAgenda As Integer, ByVal pPropietario As Boolean, ByVal aplicacion As String, ByVal DiaActual As String)

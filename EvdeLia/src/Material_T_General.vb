@@ -53,7 +53,7 @@ Public Class Material_T_General
         ' message.
         If negFichas.ComprobarSeguridad(DtSeguridad, "op" & Name.ToString) = True Then
             Try
-                ' The type name is the record form's part (099 PREMaterial) plus the class name from
+                ' The type name is the record form's part (PREMaterial) plus the class name from
                 ' DameNombres; without such a class, the catch below shows the error.
                 frmNuevo = Activator.CreateInstance("PREMaterial", "PREMaterial." & NEGGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.clase)).Unwrap
                 ' The id column is "id" plus the table name from DameNombres, read from the

@@ -46,7 +46,7 @@ Public Class MtrTipo_T_General
             ' The permission key is "op" plus this form's name.
             If negFichas.ComprobarSeguridad(DtSeguridad, "op" & Name.ToString) Then
                 Try
-                    ' The detail form type is this form's menu name inside its part (025 PREMtrTipo).
+                    ' The detail form type is this form's menu name inside its part (PREMtrTipo).
                     ' It must derive from FormFicha, or the assignment throws and the message below
                     ' is shown.
                     frm = Activator.CreateInstance("PREMtrTipo", "PREMtrTipo." & NEGGeneral.DameNombres(Name, Global.NEGGeneral.General.tipNombre.menu)).Unwrap

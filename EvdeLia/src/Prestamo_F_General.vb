@@ -445,7 +445,7 @@ Partial Public Class Prestamo_F_General
     End Sub
 
     ' The quantity in deposit (CantPteServir, _18) follows the quantity lent (_6) less the invoiced one (_19), so
-    ' a new line has its whole quantity pending for the returns, notes and transfers (021).
+    ' a new line has its whole quantity pending for the returns, notes and transfers (PREDevolucion).
     Private Sub txtprslinea_6_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtprslinea_6.KeyUp
         If Not IsNumeric(txtprslinea_6.Text) Then Exit Sub
         txtprslinea_18.Text = CStr(CDbl(txtprslinea_6.Text) - If(IsNumeric(txtprslinea_19.Text), CDbl(txtprslinea_19.Text), 0))

@@ -188,7 +188,7 @@ Public Class VisualConta
             Linea = Linea & PonerEspacios(If(j = 1, Replace(Format(Fila("TipoIVA"), "00.00"), ",", "."), ""), 14, "I")
 
             ' R_RECAR0 As String * 19 
-            ' The first block's VAT amount goes in these 14 characters after the rate, as 001's
+            ' The first block's VAT amount goes in these 14 characters after the rate, as EvdeLia's
             ' VisualConta and Golden write it; the 5-character field below keeps "00.00".
             Linea = Linea & PonerEspacios(If(j = 1, Replace(Format(Fila("IVA €"), "00.00"), ",", "."), ""), 14, "I")
 

@@ -235,27 +235,27 @@ Public Class General
 
             Dim I As Integer
             For I = 0 To dtd.Rows.Count - 1
-                Dim J As Integer = butonbargro.Items.Count
+                Dim posicion As Integer = butonbargro.Items.Count
 
                 ' A missing icon file removes only this button and deletes its FormulariosAbiertos
                 ' row, so the window does not come back on the next load. Any other error falls to
                 ' the outer catch, which empties the whole group.
                 Try
                     butonbargro.Items.Add(dtd.Rows(I).Item("CaptionBoton").ToString)
-                    butonbargro.Items.Item(J).Key = dtd.Rows(I).Item("KeyBoton").ToString
-                    butonbargro.Items.Item(J).Tag = dtd.Rows(I).Item("idFormulariosAbiertos")
+                    butonbargro.Items.Item(posicion).Key = dtd.Rows(I).Item("KeyBoton").ToString
+                    butonbargro.Items.Item(posicion).Tag = dtd.Rows(I).Item("idFormulariosAbiertos")
 
                     If Right((My.Application.Info.DirectoryPath.ToString & dtd.Rows(I).Item("Icono")).ToString, 3) = "ico" Then
-                        butonbargro.Items.Item(J).Icon = New System.Drawing.Icon(dtd.Rows(I).Item("Icono").ToString)
+                        butonbargro.Items.Item(posicion).Icon = New System.Drawing.Icon(dtd.Rows(I).Item("Icono").ToString)
                     Else
-                        butonbargro.Items.Item(J).Image = System.Drawing.Image.FromFile(dtd.Rows(I).Item("Icono").ToString)
+                        butonbargro.Items.Item(posicion).Image = System.Drawing.Image.FromFile(dtd.Rows(I).Item("Icono").ToString)
 
                     End If
 
-                    butonbargro.Items.Item(J).TagString = dtd.Rows(I).Item("Icono").ToString
-                    butonbargro.Items.Item(J).FormatStyle.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                    butonbargro.Items.Item(posicion).TagString = dtd.Rows(I).Item("Icono").ToString
+                    butonbargro.Items.Item(posicion).FormatStyle.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                 Catch ex As System.IO.FileNotFoundException
-                    butonbargro.Items.RemoveAt(J)
+                    butonbargro.Items.RemoveAt(posicion)
                     'Borramos la entrada de la lista
                     Sql = "DELETE FROM FormulariosAbiertos  WHERE idFormulariosAbiertos=" & dtd.Rows(I).Item("idFormulariosAbiertos") & ""
 

@@ -104,8 +104,7 @@ Partial Public Class AlVenta_F_General
             ' The sender must be a KryptonButton with a Tag, or the exception goes to the message
             ' below. The dialog title comes from this button's tag, not from BtnBusquedaEspecial.
             Dim tagBoton As String = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Tag.ToString()
-            Dim titulo As String = tagBoton.ToString()
-            frmBusqueda = New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Procedimiento, "PBuscar_" & txtalventalin_5.CbBuscarEntidad & " 0, 0", titulo, tabla.ToString())
+            frmBusqueda = New PREHerramientaBuscarAG.frmBuscar(PREHerramientaBuscarAG.frmBuscar.TipoCarga.Procedimiento, "PBuscar_" & txtalventalin_5.CbBuscarEntidad & " 0, 0", tagBoton, tabla.ToString())
             frmBusqueda.ShowDialog(Me)
             ' If the dialog closes with no row chosen, the line keeps the reset values set above.
             ' Column 0 of the row is the id and column 2 is the text shown.

@@ -66,7 +66,7 @@ Partial Class AlVenta_F_General
     Friend WithEvents LabelEx83 As CLPLabel.LabelEx
     Friend WithEvents txtalventalin_23 As CLPTextBox.TextBoxEx
 
-    ' Botones de la línea que tienen sus gemelos en la factura (092) y el pedido (104).
+    ' Botones de la línea que tienen sus gemelos en la factura (PREFaVenta) y el pedido (PREPedVenta).
     Private Sub InitializeComponentBotonesLinea()
         Me.BtnUnidades = New ComponentFactory.Krypton.Toolkit.KryptonButton
         Me.Btn_VerNSeries = New ComponentFactory.Krypton.Toolkit.KryptonButton

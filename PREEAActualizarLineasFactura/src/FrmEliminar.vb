@@ -121,18 +121,18 @@ Public Class FrmEliminar
         For i As Integer = 0 To cab.Columns.Count - 1
             If Not IsDBNull(cab.Rows(0)(i)) AndAlso cab.Rows(0)(i).ToString <> "" Then p(i) = CDbl(cab.Rows(0)(i))
         Next
-        Dim dt1 As DataTable
+        Dim totales As DataTable
         If Tabla = "FaCompra" Then
-            dt1 = negFinan.CalcularCabeceraFinancieroFacCompraActualizadorLineas(ivas, subTot, total, p(0), p(1), p(2), p(3), p(4), p(5))
+            totales = negFinan.CalcularCabeceraFinancieroFacCompraActualizadorLineas(ivas, subTot, total, p(0), p(1), p(2), p(3), p(4), p(5))
         Else
-            dt1 = negFinan.CalcularCabeceraFinanciero(total, p(0), p(1), p(2), p(3), p(4))
+            totales = negFinan.CalcularCabeceraFinanciero(total, p(0), p(1), p(2), p(3), p(4))
         End If
         ' Header column = result column of the calculation, each written through a parameter of its name.
         Dim campos As New List(Of String()) From {({"SubTotal", "subtotal"}), ({"DescEur", "DescEuros"}), ({"BaseImponible", "BaseImponible"}), ({"IVAEuros", "IVAEuros"}), _
             ({"RecargEquivEur", "REEuros"}), ({"RecargFinanEur", "RFEuros"}), ({"DescProPagoEur", "ProPagoEuros"}), ({"Total", "TotalCab"})}
         If Tabla = "FaCompra" Then campos.AddRange({({"IRPFEur", "IRPFEuros"}), ({"TotalSinRetencion", "TotalSinRetencion"})})
         For Each c As String() In campos
-            conexion.AgregarParametro(c(0), CDbl(dt1.Rows(0).Item(c(1))))
+            conexion.AgregarParametro(c(0), CDbl(totales.Rows(0).Item(c(1))))
         Next
         conexion.EjecutarSQL("UPDATE " & Tabla & " SET " & String.Join(", ", campos.Select(Function(c) c(0) & "=@" & c(0))) & " WHERE id" & Tabla & " = @idFact")
     End Sub

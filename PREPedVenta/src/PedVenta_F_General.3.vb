@@ -597,7 +597,7 @@ Partial Public Class PedVenta_F_General
 
     ' The pending quantity (Pte. Servir, _20) follows the sales quantity less what is already served (_21);
     ' CantCambiada and CPteServ tell validarDatosTab that a quantity below the served one is refused. A quantity typed
-    ' by the user carries C.I. (_25) with it, as the quote's C.V. does (109 txtprelinea_6_Validated), before the line is saved.
+    ' by the user carries C.I. (_25) with it, as the quote's C.V. does (PREPresupuesto's txtprelinea_6_Validated), before the line is saved.
     Private Sub txtpedventalinea_6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtpedventalinea_6.TextChanged
         If Not IsNumeric(txtpedventalinea_6.Text) Then Exit Sub
         If txtpedventalinea_6.Focused Then comprobarCantidades("CUV")
@@ -608,7 +608,7 @@ Partial Public Class PedVenta_F_General
     End Sub
 
     ' A description typed by the user on a material line with no material makes it a billable-concept line, as the
-    ' work order lines do (101), so CalcularDatosLinea keeps its C.I. (_25) equal to the quantity.
+    ' work order lines do (PREOrdenTrabajo), so CalcularDatosLinea keeps its C.I. (_25) equal to the quantity.
     Private Sub txtpedventalinea_5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtpedventalinea_5.TextChanged
         If RadioButMaterial.Checked And txtpedventalinea_3.Text = "" And txtpedventalinea_5.Focused Then
             RadioButMaterial.Checked = False
@@ -715,7 +715,7 @@ Partial Public Class PedVenta_F_General
         ElseIf TypeOf boton.Parent Is Janus.Windows.UI.Tab.UITabPage Then
             frm = New PREHerramientaBuscar.FRMBuscar(nombretabla, Me.JTab, tablaRel, dtSeguridadUsuarioFicha, idUsuario)
         End If
-        NegGeneral.AbrirVentana(frm, Me, 1)
+        NegGeneral.AbrirVentana(frm, Me, Global.NEGGeneral.General.tipoFormulario.Busqueda)
     End Sub
 
     Private Sub Busqueda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBuscarCliente.Click, BtnCnPago.Click, BtnBuscarclidomiciliofact.Click, BtnBuscarPry.Click

@@ -297,7 +297,7 @@ Partial Public Class Personal_F_General
                     tabla = CalculoDiferencialFechas("day", txtpercontrato_3.Value.ToShortDateString, txtpercontrato_4.Value.ToShortDateString, tablaRel, idTablaRel)
                     If tabla.Rows.Count > 0 AndAlso Not tabla.Rows(0).Item(0) Is System.DBNull.Value Then
                         Dim dias As Integer = CInt(tabla.Rows(0).Item(0).ToString)
-                        txtpercontrato_5.Text = (CInt(Int(CDbl(dias) / 30)) + If(dias Mod 30 > 15, 1, 0)).ToString
+                        txtpercontrato_5.Text = (CInt(Int(dias / 30)) + If(dias Mod 30 > 15, 1, 0)).ToString
                     End If
                 Case "pervacaciones"
                     tabla = CalculoDiferencialFechas("day", txtpervacaciones_2.Value.ToShortDateString, txtpervacaciones_3.Value.ToShortDateString, tablaRel, idTablaRel)

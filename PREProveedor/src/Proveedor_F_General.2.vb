@@ -81,7 +81,7 @@ Partial Public Class Proveedor_F_General
         pasVentana = "EXEC PBuscar_matpro " & idTabla & ",''"
         vtBuscar = New FRMBuscar(pasVentana, BtnBuscarMaterial.Tag.ToString, JTab, tablaRel, Nothing)
 
-        Call New Global.NEGGeneral.General().AbrirVentana(CType(vtBuscar, System.Windows.Forms.Form), Me)
+        Call New Global.NEGGeneral.General().AbrirVentana(vtBuscar, Me)
         Select Case tablaRel.ToUpper
             Case "RLMATPRO"
                 ' These lines run after AbrirVentana returns. The material id in txtrlmatpro_1 is
@@ -120,7 +120,7 @@ Partial Public Class Proveedor_F_General
         End If
 
 
-        Call New Global.NEGGeneral.General().AbrirVentana(CType(vtBuscar, System.Windows.Forms.Form), Me)
+        Call New Global.NEGGeneral.General().AbrirVentana(vtBuscar, Me)
 
     End Sub
 

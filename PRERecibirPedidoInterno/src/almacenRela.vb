@@ -2,7 +2,7 @@
 ''' Warehouses a received internal-order line is served from: lists the active warehouses holding
 ''' the material with their stock; the user writes how much leaves each one and Aceptar keeps those
 ''' quantities in TmpEnvAlm (idMaterial, idAlmacen, Cantidad), which CREAR ENVIO reads and drops.
-''' Used by 032 and 047.
+''' Used by PRERecibirPedidoInterno and PRERecibirPedidosInternos.
 ''' </summary>
 Public Class almacenRela
     Inherits Form

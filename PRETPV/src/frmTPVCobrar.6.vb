@@ -7,7 +7,7 @@ Partial Public Class frmTPVCobrar
     ''' con importe pendiente suficiente, lo descuenta en esa tienda y deja en Tienda su nombre.
     ''' </summary>
     Private Function comprobarValeTiendas(ByVal pnumVale As String) As Boolean
-        Dim tiendas As DataTable = ngFicha.EjecutarSelect("SELECT Nombre, IP, BBDDDatos, BBDDSeguridad FROM CfgEmpSede WHERE ISNULL(BBDDLocal, 0) = 0", 0)
+        Dim tiendas As DataTable = ngFicha.EjecutarSelect("SELECT Nombre, IP, BBDDDatos, BBDDSeguridad FROM CfgEmpSede WHERE ISNULL(BBDDLocal, 0) = 0", Global.NEGGeneral.General.tipoAcceso.D)
         For Each sede As DataRow In tiendas.Rows
             ngRemoto = New Remoto(sede("IP").ToString, sede("BBDDDatos").ToString, sede("BBDDSeguridad").ToString)
             Dim tabla As DataTable = ngRemoto.EjecutarSelect("SELECT AlVentaTPVVale.idAlVentaTPVVale, AlVentaTPVVale.idAlVentaTPV, AlVentaTPVVale.ImportePendiente, AlVentaTPVVale.FechaCaduca, AlVentaTPV.Cobrado " & _

@@ -83,10 +83,10 @@ Public Class frmTPVDevolucion
             ' Como en la venta (actualizarMatAnexo), el stock del artículo es la suma de sus almacenes.
             con.EjecutarSQL("UPDATE MatAnexo SET StockActual = (SELECT SUM(ISNULL(Stock, 0)) FROM MatAlmacen WHERE idMaterial = @idMaterial) WHERE idMaterial = @idMaterial AND EXISTS (SELECT * FROM MatAlmacen WHERE idMaterial = @idMaterial)")
         Next
-        Dim dtUltimo As DataTable = ngFicha.EjecutarSelect("SELECT TOP 1 CantidadCaja FROM TPVDIARIO ORDER BY IDTPVDIARIO DESC", 0)
-        Dim dtTurno As DataTable = ngFicha.EjecutarSelect("SELECT idTPVApeCie FROM TPVApeCie WHERE ApeCie = 1", 0)
+        Dim dtUltimo As DataTable = ngFicha.EjecutarSelect("SELECT TOP 1 CantidadCaja FROM TPVDIARIO ORDER BY IDTPVDIARIO DESC", Global.NEGGeneral.General.tipoAcceso.D)
+        Dim dtTurno As DataTable = ngFicha.EjecutarSelect("SELECT idTPVApeCie FROM TPVApeCie WHERE ApeCie = 1", Global.NEGGeneral.General.tipoAcceso.D)
         con.Parametros.Clear()
-        con.AgregarParametro("id", ngFicha.CalcularIdMaximo("TPVDiario", 0))
+        con.AgregarParametro("id", ngFicha.CalcularIdMaximo("TPVDiario", Global.NEGGeneral.General.tipoAcceso.D))
         con.AgregarParametro("Fecha", Today)
         con.AgregarParametro("Hora", Format(Now, "HH:mm"))
         con.AgregarParametro("idVendedor", idVendedor)

@@ -1,5 +1,6 @@
--- The screens the menu offers: payment terms (record form, 016), parameters (simple record form, 006),
--- mass removal of articles (action form, 048); their lists' saved queries, procedures and rows.
+-- The screens the menu offers: payment terms (record form, PRECnPago), parameters (simple record form, PREParametros),
+-- mass removal of articles (action form, PREEliminacionMasivaArticulos); their lists' saved queries, procedures and
+-- rows.
 CREATE TABLE CnPago (
     idCnPago INT NOT NULL PRIMARY KEY,
     Descripcion NVARCHAR(100) NULL,

@@ -1,5 +1,6 @@
--- A financial record form (093): offers received from suppliers (040, OftRecibida_F_General), its lines,
--- the lookups its header reads (supplier, VAT type), the list's saved query and the lines' procedure.
+-- A financial record form (PREFormFichaFinanciero): offers received from suppliers
+-- (PREOftRecibida.OftRecibida_F_General), its lines, the lookups its header reads (supplier, VAT type), the list's
+-- saved query and the lines' procedure.
 -- Columns in the order the form binds them (text_<n>, txtoftlinea_<n>: n = column index).
 CREATE TABLE OftRecibida (
     idOftRecibida INT NOT NULL PRIMARY KEY,

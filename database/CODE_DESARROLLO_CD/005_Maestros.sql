@@ -11,7 +11,8 @@ CREATE TABLE Personal (
 GO
 INSERT INTO Personal (idPersonal, Nombre, Apellido1, Apellido2) VALUES (1, 'Administrador', 'del', 'Sistema')
 GO
--- Material and MtrTipo in the order their record forms bind them (099 text_N, 025 text_N: N = column ordinal).
+-- Material and MtrTipo in the order their record forms bind them (PREMaterial text_N, PREMtrTipo text_N: N = column
+-- ordinal).
 CREATE TABLE Material (
     idMaterial INT NOT NULL PRIMARY KEY,
     Descripcion NVARCHAR(100) NULL,
@@ -47,7 +48,7 @@ INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEsta
 GO
 INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, Referencia, idMtrTipo) VALUES (3, 'Llave inglesa', '8400000000035', '01/01/2026', 1, 1, 1, 0, 1, 0, 'LL-01', 2)
 GO
--- Proveedor in the order its record form (110 Proveedor_F_General) binds it: text_<n> = column n.
+-- Proveedor in the order its record form (PREProveedor.Proveedor_F_General) binds it: text_<n> = column n.
 CREATE TABLE Proveedor (
     idProveedor INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(100) NULL,
@@ -160,9 +161,10 @@ INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, Lot
 GO
 INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (3, 3, 1, 1, 0, 1, 0, 0, 0, 0, 4)
 GO
--- MatAnexo in the order of the transfers' INSERTs without column list (055, 019, 001), EnAlmacen after Iva; the
--- defaults give an annex made on screen the units and figures those INSERTs read. The last purchase's date is kept
--- as the text the form and the copy write ('' before any purchase).
+-- MatAnexo in the order of the transfers' INSERTs without column list (PEATraspasoAlmacen2Direcciones,
+-- NEGTraspasoAlmacen, EvdeLia), EnAlmacen after Iva; the defaults give an annex made on screen the units and figures
+-- those INSERTs read. The last purchase's date is kept as the text the form and the copy write ('' before any
+-- purchase).
 CREATE TABLE MatAnexo (
     idMatAnexo INT NOT NULL PRIMARY KEY,
     idMaterial INT NULL,
@@ -397,7 +399,8 @@ CREATE TABLE AlVentaLinNSerie (
 )
 GO
 -- A client's anexo made on screen starts with its keys only: it takes no payment method (0) and Contado (CnPago 1),
--- the terms the documents' client fill joins (067 Financiero.EnlazarFormaCondicionPago) and an invoice copy reads.
+-- the terms the documents' client fill joins (NEGFichas.Financiero.EnlazarFormaCondicionPago) and an invoice copy
+-- reads.
 CREATE TABLE CliAnexo (
     idCliAnexo INT NOT NULL PRIMARY KEY,
     idCliente INT NULL,
@@ -886,7 +889,8 @@ INSERT INTO TipContacto (idTipContacto, desTipContacto) VALUES (0, 'NO DEFINIDO'
 GO
 INSERT INTO TipContacto (idTipContacto, desTipContacto) VALUES (1, 'Telefono')
 GO
--- E-mail contacts are read and written as type 3 (quotes, orders and invoices mailed, 090, 104, 109).
+-- E-mail contacts are read and written as type 3 (quotes, orders and invoices mailed, PREEnviarEmail, PREPedVenta,
+-- PREPresupuesto).
 INSERT INTO TipContacto (idTipContacto, desTipContacto) VALUES (3, 'Email')
 GO
 CREATE TABLE TipContador (
@@ -1234,7 +1238,7 @@ INSERT INTO TipSituacionPago (idTipSituacionPago, desTipSituacionPago) VALUES (0
 GO
 INSERT INTO TipSituacionPago (idTipSituacionPago, desTipSituacionPago) VALUES (1, 'Pagado')
 GO
--- Work orders and their lines, with the columns the code reads (the serials' traceability, 100, joins them).
+-- Work orders and their lines, with the columns the code reads (the serials' traceability, PRENSerie, joins them).
 CREATE TABLE OrdenTrabajo (
     idOrdenTrabajo INT NOT NULL PRIMARY KEY,
     NumOficial NVARCHAR(50) NULL,

@@ -1,5 +1,5 @@
--- Sales: quotes (109, Presupuesto_F_General) and sales orders (104, PedVenta_F_General), their lines, annex,
--- transport and staff; the states of both; the lists' saved queries, the record forms' related rows (P<form>),
+-- Sales: quotes (PREPresupuesto.Presupuesto_F_General) and sales orders (PREPedVenta.PedVenta_F_General), their lines,
+-- annex, transport and staff; the states of both; the lists' saved queries, the record forms' related rows (P<form>),
 -- the searches their buttons open, the prints' data and the rows the jobs start from.
 -- Columns in the order the forms bind them (text_<n>, txt<table>_<n>: n = column index) and the lists copy them;
 -- the flags a new related row shows in a check box start at 0.
@@ -244,8 +244,8 @@ INSERT INTO TipEstadoPresupuesto VALUES (1, 'ACEPTADO', 0, 1, 0)
 GO
 INSERT INTO TipEstadoPresupuesto VALUES (2, 'RECHAZADO', 0, 0, 1)
 GO
--- 068 writes 3 (every line ordered) and 4 (some left to order) when a quote goes to orders; 065 reads 4 by name
--- when one of its orders is deleted.
+-- NEGPrilaLin writes 3 (every line ordered) and 4 (some left to order) when a quote goes to orders;
+-- NEGCircuitoVentasEstados reads 4 by name when one of its orders is deleted.
 INSERT INTO TipEstadoPresupuesto VALUES (3, 'PEDIDO', 0, 1, 0)
 GO
 INSERT INTO TipEstadoPresupuesto VALUES (4, 'PARCIALMENTE FACTURADO', 0, 1, 0)

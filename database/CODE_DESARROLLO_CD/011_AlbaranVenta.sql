@@ -1,4 +1,4 @@
--- Sales delivery notes as the orders to delivery notes action (088 EA_PedVenta_T_General, through 068
+-- Sales delivery notes as the orders to delivery notes action (PREEAPedVenta.EA_PedVenta_T_General, through
 -- NEGPrilaLin.Ventas) writes them: header, lines, annex, the lines' serial numbers, and the stock movements' history;
 -- the delivery notes' counter, the action's grid (PEA_) and the list's saved query. The area of delivery notes and
 -- invoices (020) holds the record form's column order; this is what the orders' generation needs.
@@ -15,8 +15,8 @@ FROM PedVentaLinea INNER JOIN PedVenta ON PedVentaLinea.idPedVenta = PedVenta.id
 WHERE PedVentaLinea.CantPteServir > 0
 ORDER BY PedVenta.idPedVenta, PedVentaLinea.Orden
 GO
--- The delivery note line's order-line button (076, @opcional 0, @caso alventalin): the order lines still to be served,
--- with their order and client; the line's id goes to txtalventalin_15.
+-- The delivery note line's order-line button (PREAlVenta, @opcional 0, @caso alventalin): the order lines still to be
+-- served, with their order and client; the line's id goes to txtalventalin_15.
 CREATE PROCEDURE PBuscar_pedventalinea @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT PedVentaLinea.idPedVentaLinea, PedVenta.NumOficial, PedVenta.RazonSocial, PedVentaLinea.DesLinea, PedVentaLinea.Cantidad,
     PedVentaLinea.CantPteServir, PedVentaLinea.PreUni

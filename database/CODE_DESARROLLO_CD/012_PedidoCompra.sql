@@ -1,8 +1,8 @@
--- Purchase orders as the sales orders to purchase orders action (041 EA_PedVentaCompra_T_General, through 068
+-- Purchase orders as the sales orders to purchase orders action (PREPedVentaCompra.EA_PedVentaCompra_T_General, through
 -- NEGPrilaLin.PedidoVentaCompra) writes them: header, lines, annex and the link to the sales order lines; the
 -- supplier's VAT, payment terms and form; the purchase orders' counter and the action's grid (PEA_). The area of
 -- purchases (040) holds the record form's column order; this is what the generation from sales orders needs.
--- The annex in the order its record form's Anexo page binds it (001 PedCompra_F_General, pedcompraanexo_<n>).
+-- The annex in the order its record form's Anexo page binds it (EvdeLia.PedCompra_F_General, pedcompraanexo_<n>).
 CREATE TABLE PedCompraAnexo (
     idPedCompraAnexo INT NOT NULL PRIMARY KEY,
     idPedCompra INT NULL REFERENCES PedCompra (idPedCompra) ON DELETE CASCADE,

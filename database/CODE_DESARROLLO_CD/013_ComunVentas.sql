@@ -34,7 +34,7 @@ GO
 -- The record forms read Cliente.TextoEditable as a flag (occasional customers with editable names).
 UPDATE Cliente SET TextoEditable = 0 WHERE TextoEditable IS NULL
 GO
--- The name of a table as the messages of the documents' generation (068 PrilaLin.Contador) show it.
+-- The name of a table as the messages of the documents' generation (NEGPrilaLin.PrilaLin.Contador) show it.
 CREATE FUNCTION TABLA_DESC (@tabla NVARCHAR(128)) RETURNS NVARCHAR(128) AS
 BEGIN
     RETURN @tabla

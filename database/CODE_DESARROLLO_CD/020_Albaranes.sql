@@ -1,7 +1,8 @@
--- Sales delivery notes and invoices (076 AlVenta_F_General, 092 FaVenta_T_General / FaVenta_F_General), notes to
--- invoices (050), stock from notes (012), invoice lines updated (082), note lines added to an invoice (083), the
--- stock movements (HisMovMat) and the rows they start from. Columns in the order the record forms bind them
--- (text_<n>, txt<table>_<n>: n = column index); the columns only the code's SQL reads follow.
+-- Sales delivery notes and invoices (PREAlVenta.AlVenta_F_General, PREFaVenta's FaVenta_T_General / FaVenta_F_General),
+-- notes to invoices (PREEAAlVenta), stock from notes (PREActualizarAlVenta), invoice lines updated
+-- (PREEAActualizarLineasFactura), note lines added to an invoice (PREEAAddAlbaranAFactura), the stock movements
+-- (HisMovMat) and the rows they start from. Columns in the order the record forms bind them (text_<n>, txt<table>_<n>:
+-- n = column index); the columns only the code's SQL reads follow.
 CREATE TABLE AlVentaTransporte (
     idAlVentaTransporte INT NOT NULL PRIMARY KEY,
     idAlVenta INT NULL REFERENCES AlVenta (idAlVenta) ON DELETE CASCADE,
@@ -64,7 +65,7 @@ CREATE TABLE PerComisionFaVenta (
 )
 GO
 -- Stock movements (also written by stock regularisation, kits and purchases): the columns of the code's own
--- CREATE TABLE (068 Ventas.crearHisMovMat), with the document number the later inserts add.
+-- CREATE TABLE (NEGPrilaLin.Ventas.crearHisMovMat), with the document number the later inserts add.
 -- The states and lookups the forms' combos and the document chain read.
 CREATE TABLE TipEstadoAlVentaLin (idTipEstadoAlVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoAlVentaLin NVARCHAR(50) NULL)
 GO
@@ -72,7 +73,7 @@ CREATE TABLE TipEstadoFaVenta (idTipEstadoFaVenta INT NOT NULL PRIMARY KEY, DesT
 GO
 CREATE TABLE TipEstadoFaVentaLin (idTipEstadoFaVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoFaVentaLin NVARCHAR(50) NULL)
 GO
--- The kinds of warranty retention of an invoice (092's faventaretencion tab, cmbfaventaretencion_2).
+-- The kinds of warranty retention of an invoice (PREFaVenta's faventaretencion tab, cmbfaventaretencion_2).
 CREATE TABLE TipRetencion (idTipRetencion INT NOT NULL PRIMARY KEY, desTipRetencion NVARCHAR(50) NULL)
 GO
 INSERT INTO TipRetencion VALUES (1, 'GARANTIA')
@@ -244,8 +245,8 @@ FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta
 WHERE ISNULL(AlVentaLin.idTipEstadoAlVentaLin, 0) = 0
 ORDER BY AlVenta.Fecha, AlVentaLin.idAlVentaLin
 GO
--- The sales invoice line's Alb. button (092, @idCaso the invoice's client): that client's note lines not yet invoiced;
--- the line's id goes to txtfaventalin_15.
+-- The sales invoice line's Alb. button (PREFaVenta, @idCaso the invoice's client): that client's note lines not yet
+-- invoiced; the line's id goes to txtfaventalin_15.
 CREATE PROCEDURE PBuscar_alventalin @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT AlVentaLin.idAlVentaLin, AlVenta.NumOficial, AlVenta.Fecha, AlVentaLin.DesLinea, AlVentaLin.Cantidad, AlVentaLin.PreUni, AlVentaLin.Total
 FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta
@@ -261,14 +262,14 @@ FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta
 WHERE ISNULL(AlVentaLin.idTipEstadoStock, 0) = 0
 ORDER BY AlVenta.Fecha, AlVentaLin.idAlVentaLin
 GO
--- TABLA_DESC: the name a document table is told by in the document chain's messages (068 PrilaLin.Contador).
+-- TABLA_DESC: the name a document table is told by in the document chain's messages (NEGPrilaLin.PrilaLin.Contador).
 CREATE FUNCTION dbo.TABLA_DESC (@Tabla NVARCHAR(128)) RETURNS NVARCHAR(128) AS
 BEGIN
     RETURN @Tabla
 END
 GO
--- Invoice lines between two dates (082), sales or purchases (@tipo), with the new quantity and price the user types
--- and whether the stock follows the change.
+-- Invoice lines between two dates (PREEAActualizarLineasFactura), sales or purchases (@tipo), with the new quantity and
+-- price the user types and whether the stock follows the change.
 CREATE PROCEDURE PEA_EA_ActualizarLineasFactura_T_General @tipo NVARCHAR(20), @fini DATETIME, @ffin DATETIME AS
 IF @tipo = 'VENTAS'
     SELECT CAST(0 AS BIT) AS Seleccion, FaVenta.idFaVenta, FaVentaLin.idFaVentaLin, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial,
@@ -296,7 +297,7 @@ CREATE PROCEDURE PBuscar_Almacen @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen WHERE ISNULL(Activo, 1) = 1 ORDER BY NomAlmacen
 GO
 -- The client's billing addresses (type 4, as the invoice form reads them) for an invoice copied to another client
--- (092): the default one (@caso PREDETERMINADO) or any (TODOS).
+-- (PREFaVenta): the default one (@caso PREDETERMINADO) or any (TODOS).
 CREATE PROCEDURE PBuscar_CliDomicilioFacturacion @idCliente INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT CliDomicilio.idCliDomicilio, CliDomicilio.Direccion AS [Dirección], CliDomicilio.Poblacion AS [Población],
     TipProvincia.DesTipProvincia AS Provincia, CliDomicilio.CP
@@ -317,7 +318,8 @@ FROM CliBanco LEFT OUTER JOIN TipBanco ON CliBanco.idTipBanco = TipBanco.idTipBa
 WHERE CliBanco.idCliente = @idCliente ORDER BY CliBanco.idCliBanco
 GO
 -- The client's addresses for the record's address boxes: of the note's client, or of the invoice's (@caso faventa...).
--- The invoices still open (no collection or payment generated: state 0) that note lines can be added to (083).
+-- The invoices still open (no collection or payment generated: state 0) that note lines can be added to
+-- (PREEAAddAlbaranAFactura).
 CREATE PROCEDURE PEA_EA_AddAlbaranAFactura_T_General @tipo NVARCHAR(20), @fini NVARCHAR(20) = '', @ffin NVARCHAR(20) = '' AS
 IF @tipo = 'FACTURA_VENTAS'
     SELECT idFaVenta AS idFactura, NumOficial, Fecha, idCliente, RazonSocial, Total FROM FaVenta

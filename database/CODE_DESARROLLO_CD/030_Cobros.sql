@@ -1,6 +1,7 @@
--- Customers and collections (area 030): the customer's related tables (record form 037, Cliente_F_General), the
--- collections (GstCobro, 029) and the jobs on them (059 invoices to collections, 017 collect, 001 Cuaderno 19, 080 its
--- folder), billable concepts, catalogues (036), the shops' sales (035, 115, 001) and the statistics (085).
+-- Customers and collections (area 030): the customer's related tables (record form PRECliente.Cliente_F_General), the
+-- collections (GstCobro, PREGstCobro) and the jobs on them (PREEAFaVenta invoices to collections, PREEACobrarCobros
+-- collect, EvdeLia Cuaderno 19, PRECuadernillo19 its folder), billable concepts, catalogues (PRECatalogo), the shops'
+-- sales (PREVentasAyer, PREVentasEntreTiendas, EvdeLia) and the statistics (PREEAEstadisticasVentasCompras).
 -- Related tables: columns in the order the record forms bind them (txt<table>_<n>: n = column index).
 CREATE TABLE TipEstadoCliente (idTipEstadoCliente INT NOT NULL PRIMARY KEY, desTipEstadoCliente NVARCHAR(50) NULL)
 GO
@@ -181,7 +182,7 @@ INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefi
 GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (3003, 1, 'Catalogo_T_General', 'Todos', 1)
 GO
--- 059: the invoices that have no collections yet (state 0), each with its first line.
+-- PREEAFaVenta: the invoices that have no collections yet (state 0), each with its first line.
 CREATE PROCEDURE PEA_EA_FaVenta_T_General AS
 SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.idCliente, FaVenta.RazonSocial, FaVenta.idCfgContador,
     FaVenta.idTipEstadoFaVenta, FaVenta.idTipFormaPago, FaVenta.idCnPago, FaVenta.SubTotal, FaVenta.DescPor, FaVenta.DescEur,
@@ -193,7 +194,7 @@ FROM FaVenta LEFT OUTER JOIN FaVentaLin ON FaVentaLin.idFaVentaLin =
     (SELECT MIN(l.idFaVentaLin) FROM FaVentaLin l WHERE l.idFaVenta = FaVenta.idFaVenta)
 WHERE ISNULL(FaVenta.idTipEstadoFaVenta, 0) = 0 ORDER BY FaVenta.idFaVenta
 GO
--- 017: the collections not yet collected.
+-- PREEACobrarCobros: the collections not yet collected.
 CREATE PROCEDURE PEA_EA_CobrarCobros_T_General AS
 SELECT GstCobro.idGstCobro, GstCobro.NumFactura, GstCobro.RazonSocial, GstCobro.FechaFactura, GstCobro.FechaVencimiento, GstCobro.Importe,
     GstCobro.ImporteFactura, TipSituacionCobro.desTipSituacionCobro AS [Situación Cobro], GstCobro.idFaVenta, GstCobro.idCliente,
@@ -311,8 +312,8 @@ INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Period
 GO
 INSERT INTO CnPPeriodo (idCnPPeriodo, idCnPago, idTipPeriodo, Porcentaje, Periodo) VALUES (3002, 3000, 1, 50, 60)
 GO
--- The shops (CfgEmpSede, 005_Maestros.sql): the central one's sales come from PEA_EA_VentasAyer_T_General (035), the
--- second shop's closed sales are copied here as TPV<shop> (035).
+-- The shops (CfgEmpSede, 005_Maestros.sql): the central one's sales come from PEA_EA_VentasAyer_T_General
+-- (PREVentasAyer), the second shop's closed sales are copied here as TPV<shop> (PREVentasAyer).
 CREATE TABLE TPVTIENDA2 (
     Fecha DATETIME NULL,
     DesLinea NVARCHAR(400) NULL,
@@ -325,13 +326,13 @@ INSERT INTO TPVTIENDA2 (Fecha, DesLinea, Cantidad, PreUni, Total) VALUES ('14/12
 GO
 INSERT INTO TPVTIENDA2 (Fecha, DesLinea, Cantidad, PreUni, Total) VALUES ('14/12/2026', 'Llave inglesa', 2, 12, 29.04)
 GO
--- 035: the central shop's sales lines of one day.
+-- PREVentasAyer: the central shop's sales lines of one day.
 CREATE PROCEDURE PEA_EA_VentasAyer_T_General @fecha DATETIME AS
 SELECT AlVentaLin.DesLinea AS [Descripción Linea], AlVentaLin.Cantidad, AlVentaLin.PreUni AS [Precio Unitario], AlVentaLin.Total
 FROM AlVenta INNER JOIN AlVentaLin ON AlVenta.idAlVenta = AlVentaLin.idAlVenta
 WHERE AlVenta.Fecha = @fecha ORDER BY AlVenta.idAlVenta, AlVentaLin.idAlVentaLin
 GO
--- 001 EA_VentasTiendas: the sales between two dates per warehouse (shop) and day.
+-- EvdeLia's EA_VentasTiendas: the sales between two dates per warehouse (shop) and day.
 CREATE PROCEDURE PEA_EA_VENTASTIENDAS_T_GENERAL @fechaInicio DATETIME, @fechaFin DATETIME AS
 SELECT Almacen.NomAlmacen AS Tienda, AlVenta.Fecha, COUNT(DISTINCT AlVenta.idAlVenta) AS Ventas, SUM(AlVentaLin.Cantidad) AS Unidades,
     SUM(AlVentaLin.Total) AS Total
@@ -358,9 +359,10 @@ GO
 CREATE PROCEDURE PBuscar_Estanteria @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idTipEstanteria, desTipEstanteria FROM TipEstanteria WHERE idTipEstanteria <> 0 ORDER BY desTipEstanteria
 GO
--- 085 statistics: the sales of the invoices between two dates (@caso says which filters hold; -1 is "all"), the
--- salesperson being the customer's staff (RlPerCli), the factory the supplier of the article (MatAnexo), the province
--- that of the customer's default billing address; and the purchases per supplier. The prints read the same procedures.
+-- PREEAEstadisticasVentasCompras statistics: the sales of the invoices between two dates (@caso says which filters
+-- hold; -1 is "all"), the salesperson being the customer's staff (RlPerCli), the factory the supplier of the article
+-- (MatAnexo), the province that of the customer's default billing address; and the purchases per supplier. The prints
+-- read the same procedures.
 CREATE PROCEDURE PEA_EA_EstadisticasVentasCompras_T_General @caso INT, @fechaIni DATETIME, @fechaFin DATETIME, @idComercial INT, @idContador INT AS
 SELECT RlPerCli.idPersonal, Personal.Nombre AS Comercial, FaVenta.idCliente, Cliente.RazonSocial AS Cliente,
     COUNT(*) AS Facturas, SUM(FaVenta.BaseImponible) AS BaseImponible, SUM(FaVenta.Total) AS Total
@@ -427,8 +429,8 @@ GO
 CREATE PROCEDURE PBuscar_Provincia AS
 SELECT idTipProvincia, desTipProvincia FROM TipProvincia WHERE idTipProvincia <> 0 ORDER BY desTipProvincia
 GO
--- The statistics' counter (085, TxtIdContador / TxtIdContador_4): the counters the sales or purchase invoices are
--- numbered with, the ones the statistics filter by.
+-- The statistics' counter (PREEAEstadisticasVentasCompras, TxtIdContador / TxtIdContador_4): the counters the sales or
+-- purchase invoices are numbered with, the ones the statistics filter by.
 CREATE PROCEDURE PBuscar_Contador_FaVenta AS
 SELECT idCfgContador, Descripcion, Prefijo FROM CfgContador
 WHERE idCfgContador IN (SELECT idCfgContador FROM FaVenta) ORDER BY Descripcion
@@ -437,7 +439,8 @@ CREATE PROCEDURE PBuscar_Contador_FaCompra AS
 SELECT idCfgContador, Descripcion, Prefijo FROM CfgContador
 WHERE idCfgContador IN (SELECT idCfgContador FROM FaCompra) ORDER BY Descripcion
 GO
--- The statistics' prints (085): the menu item's name, the layout under RECURSOS\RPT and its procedure.
+-- The statistics' prints (PREEAEstadisticasVentasCompras): the menu item's name, the layout under RECURSOS\RPT and its
+-- procedure.
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (3000, 3025, 'VentasClienteComercial.rpt', 'IVCC', '\RECURSOS\RPT\', 'PEA_EA_EstadisticasVentasCompras_T_General', 1, 1, 0)
 GO
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (3001, 3025, 'VentasTipoCliente.rpt', 'IVTC', '\RECURSOS\RPT\', 'PEV_Tipo_Cliente', 1, 1, 0)

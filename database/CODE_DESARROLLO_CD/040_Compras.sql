@@ -1,6 +1,6 @@
--- Purchases (040): purchase orders (001 PedCompra_F_General), goods receipts (001 AlCompraCab_F_General), purchase
--- invoices (091 FaCompra_F_General), payments (004 GstPago_F_General), the action forms that pass one into the next,
--- their lookups, the lists' saved queries, the lines' procedures and the first rows.
+-- Purchases (040): purchase orders (EvdeLia.PedCompra_F_General), goods receipts (EvdeLia.AlCompraCab_F_General),
+-- purchase invoices (PREFaCompra.FaCompra_F_General), payments (PREGstPago.GstPago_F_General), the action forms that
+-- pass one into the next, their lookups, the lists' saved queries, the lines' procedures and the first rows.
 -- Headers and lines in the order the record forms bind them (text_<n>, txt<table>_<n>: n = column index).
 CREATE TABLE TipEstadoPedCompra (
     idTipEstadoPedCompra INT NOT NULL PRIMARY KEY,
@@ -84,7 +84,7 @@ CREATE TABLE ProBanco (
 GO
 INSERT INTO ProBanco VALUES (1, 1, '2000', '0001', '11', '0000000002', 2, 1, NULL)
 GO
--- The supplier's record form (110): its related tables and their lookups.
+-- The supplier's record form (PREProveedor): its related tables and their lookups.
 INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipIva, idTipFormaPago, idCnPago, idTipAgruparPedPro, idTipAgruparAlbPro, idTipDiaPago, Descuento) VALUES (4000, 2, 1, 2, 2, 1, 1, 1, 0)
 GO
 CREATE TABLE TipAgruparPedPro (
@@ -285,7 +285,7 @@ GO
 -- AlCompraLinNSerie is created in 005_Maestros.sql, before its line: the serial rows go with the line.
 ALTER TABLE AlCompraLinNSerie ADD FOREIGN KEY (idAlCompraLin) REFERENCES AlCompraLin (idAlCompraLin) ON DELETE CASCADE
 GO
--- The goods receipt's and the purchase order's transport and the receipt's annex (001 AlCompraCab_F_General,
+-- The goods receipt's and the purchase order's transport and the receipt's annex (EvdeLia.AlCompraCab_F_General,
 -- PedCompra_F_General: txtalcompratransporte_<n>, cmbalcompraanexo_<n>, txtpedcompratransporte_<n>); the order's annex
 -- is PedCompraAnexo (012_PedidoCompra.sql).
 CREATE TABLE AlCompraTransporte (
@@ -327,7 +327,8 @@ CREATE TABLE PedCompraTransporte (
     Total FLOAT NULL
 )
 GO
--- The purchase invoice's transport and annex (091 FaCompra_F_General, txtfacompratransporte_<n>, facompraanexo_<n>).
+-- The purchase invoice's transport and annex (PREFaCompra.FaCompra_F_General, txtfacompratransporte_<n>,
+-- facompraanexo_<n>).
 CREATE TABLE FaCompraTransporte (
     idFaCompraTransporte INT NOT NULL PRIMARY KEY,
     idFaCompra INT NULL REFERENCES FaCompra (idFaCompra) ON DELETE CASCADE,
@@ -358,11 +359,11 @@ CREATE TABLE RlAlCompraLinPry (
     cantidad FLOAT NULL
 )
 GO
--- The project a document line is for (077 PREAsignacionProyectos, HerenciaPry passes it from order to receipt to invoice).
--- Offer requests to several suppliers (107): the request, its lines with each supplier's price and the winner, and the
--- orders' follow-up of where they came from.
--- In the order its record form (106 PeticionOf_F_General) binds them: the suppliers' and the winner's ids under their
--- names.
+-- The project a document line is for (PREAsignacionProyectos, HerenciaPry passes it from order to receipt to invoice).
+-- Offer requests to several suppliers (PREPeticionOferta): the request, its lines with each supplier's price and the
+-- winner, and the orders' follow-up of where they came from.
+-- In the order its record form (PREPeticionOF.PeticionOf_F_General) binds them: the suppliers' and the winner's ids
+-- under their names.
 CREATE TABLE PeticionOf (
     idPeticionOf INT NOT NULL PRIMARY KEY,
     Fecha DATETIME NULL,
@@ -404,8 +405,8 @@ INSERT INTO PeticionOfLin VALUES (1, 1, 200, NULL, NULL, 0.19, 0.21, 0, 0, 1, 'T
 GO
 INSERT INTO PeticionOfLin VALUES (2, 1, 5, NULL, NULL, 7.5, 6.8, 0, 0, 1, 'Llave inglesa', NULL, 3, -1, 0)
 GO
--- Quote requests (108): the request, its lines with up to four suppliers (price, reference, winner flag), its annex with
--- each supplier's offer number and delivery date; the signatures' lookups.
+-- Quote requests (PREPetOferta): the request, its lines with up to four suppliers (price, reference, winner flag), its
+-- annex with each supplier's offer number and delivery date; the signatures' lookups.
 CREATE TABLE TipEstadoPetOferta (
     idTipEstadoPetOferta INT NOT NULL PRIMARY KEY,
     desTipEstadoPetOferta NVARCHAR(50) NULL
@@ -523,7 +524,8 @@ INSERT INTO PedCompra (idPedCompra, NumOficial, FechaPedido, FechaEntrega, idPro
 GO
 INSERT INTO PedCompraLinea (idPedCompraLinea, idPedCompra, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPedCompraLinea, idPedVentaLinea, NombreTarifa, SeguimientoPrecio, CantPteServir, CantServida, idTipColor, idMtrTalla, CantidadInterna) VALUES (4, 3, 1, 3, -1, 'Llave inglesa', 3, 7, 21, 0, 0, 1, 4.41, 21, NULL, 0, -1, '', '', 3, 0, NULL, NULL, 3)
 GO
--- A drill kept by serial number in the central warehouse, two ordered in PC00003: ticking its line to receive it asks for their serials (100 FrmNSerie from 087).
+-- A drill kept by serial number in the central warehouse, two ordered in PC00003: ticking its line to receive it asks
+-- for their serials (PRENSerie.FrmNSerie from PREEAPedCompra).
 INSERT INTO Material (idMaterial, Descripcion, CodigoBarra, FechaAlta, idTipEstadoMaterial, Venta, Compra, KitVenta, GestionStock, SubProducto, Referencia, idMtrTipo) VALUES (4000, 'Taladro', '8404000000017', '01/01/2026', 1, 1, 1, 0, 1, 0, 'TA-01', 2)
 GO
 INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, LoteMin, Predeterminado, Inventariado, GestionNumSerie, StockNegativo, GestionPtoPedido, Stock) VALUES (4001, 4000, 1, 0, 0, 1, 0, 1, 0, 0, 0)
@@ -686,8 +688,8 @@ BEGIN
     RETURN (ISNULL((SELECT TOP 1 CAST(value AS NVARCHAR(200)) FROM fn_listextendedproperty('MS_Description', 'user', 'dbo', 'table', @tabla, NULL, NULL)), @tabla))
 END
 GO
--- PEA_<form>: the action forms' grids. Orders to receipts (087): the order lines still to be served, the quantity to
--- receive (CantidadValida, editable) and the material's default warehouse (as text: '' when it has none).
+-- PEA_<form>: the action forms' grids. Orders to receipts (PREEAPedCompra): the order lines still to be served, the
+-- quantity to receive (CantidadValida, editable) and the material's default warehouse (as text: '' when it has none).
 CREATE PROCEDURE PEA_EA_PedCompra_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
 SELECT CAST(0 AS BIT) AS Seleccion, PedCompra.idPedCompra, PedCompra.NumOficial, PedCompra.FechaPedido, PedCompra.idProveedor,
     PedCompra.RazonSocial, PedCompraLinea.idPedCompraLinea, PedCompraLinea.idMaterial, PedCompraLinea.idCntFacturable,
@@ -709,14 +711,15 @@ FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedComp
 WHERE PedCompraLinea.CantPteServir > 0
 ORDER BY PedCompra.RazonSocial, PedCompra.idPedCompra, PedCompraLinea.Orden
 GO
--- The temporary table the grouping by supplier fills with the ticked lines (087 and 003).
+-- The temporary table the grouping by supplier fills with the ticked lines (PREEAPedCompra and PREEAAlCompraCab).
 CREATE PROCEDURE PEA_EA_PedCompra_CrearTablaAuxiliar AS
 IF EXISTS (SELECT * FROM sysobjects WHERE name = 'TablaLineasSeleccionadas') DROP TABLE TablaLineasSeleccionadas
 CREATE TABLE TablaLineasSeleccionadas (idPedCompra INT NULL, idPedCompraLinea INT NULL, idAlCompraCab INT NULL, idAlCompraLin INT NULL,
     descPor FLOAT NULL, descPorLin FLOAT NULL, idProveedor INT NULL)
 GO
--- Supplier offers to purchase orders (107): the request lines still open, each supplier's price and the winner; the
--- first column is the cell the screen turns into the winner's search button; an empty supplier slot is 0, as the search takes it.
+-- Supplier offers to purchase orders (PREPeticionOferta): the request lines still open, each supplier's price and the
+-- winner; the first column is the cell the screen turns into the winner's search button; an empty supplier slot is 0,
+-- as the search takes it.
 CREATE PROCEDURE PEA_EA_PeticionOf_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
 SELECT CAST('' AS NVARCHAR(10)) AS Proveedor, PeticionOfLin.idPeticionOfLin, PeticionOf.NumOficial, PeticionOfLin.descLinea AS Descripcion,
     PeticionOfLin.cantidad AS Cantidad, ISNULL(PeticionOf.idProveedor1, 0) AS idProveedor1, P1.RazonSocial AS RazonSocial1, PeticionOfLin.PrecProv1,
@@ -734,13 +737,14 @@ CREATE PROCEDURE PBuscar_ProveedorGanador @idProveedor1 INT = 0, @idProveedor2 I
 SELECT idProveedor, Nombre, RazonSocial FROM Proveedor
 WHERE idProveedor IN (@idProveedor1, @idProveedor2, @idProveedor3, @idProveedor4) ORDER BY RazonSocial
 GO
--- An offer request line's first supplier (108, read by name): the suppliers of the line's material (RlMatPro).
+-- An offer request line's first supplier (PREPetOferta, read by name): the suppliers of the line's material (RlMatPro).
 CREATE PROCEDURE PBuscar_proveedor1 @idMaterial INT, @hayex INT = 0 AS
 SELECT Proveedor.idProveedor, Proveedor.RazonSocial, ISNULL(RlMatPro.ReferenciaProveedor, 'NO DEFINIDA') AS ReferenciaProveedor
 FROM RlMatPro INNER JOIN Proveedor ON RlMatPro.idProveedor = Proveedor.idProveedor
 WHERE RlMatPro.idMaterial = @idMaterial ORDER BY Proveedor.RazonSocial
 GO
--- Safety stock (011): the materials of each warehouse under their safety stock and the quantity that brings them back.
+-- Safety stock (PREControlStockSeguridad): the materials of each warehouse under their safety stock and the quantity
+-- that brings them back.
 CREATE PROCEDURE PEA_EA_ControlStockSeguridad_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
 SELECT CAST(0 AS BIT) AS Seleccion, MatAlmacen.idMatAlmacen, MatAlmacen.idMaterial, MatAlmacen.idAlmacen, Material.Descripcion AS Material,
     Almacen.NomAlmacen AS Almacen, MatAlmacen.Stock, MatAlmacen.StockSeguridad, MatAlmacen.StockSeguridad - MatAlmacen.Stock AS [Cantidad a Pedir],
@@ -752,7 +756,8 @@ WHERE MatAlmacen.Stock < MatAlmacen.StockSeguridad
 ORDER BY Material.Descripcion
 GO
 -- The counters a menu entry may number its documents with (the counter searches of the documents' screens).
--- Split a receipt line across projects (052): the receipt lines of materials; the warehouse cell's button opens the split.
+-- Split a receipt line across projects (PREDesgloseAlbaran): the receipt lines of materials; the warehouse cell's
+-- button opens the split.
 CREATE PROCEDURE PEA_EA_DesgloseAlbaran_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
 SELECT CAST(0 AS BIT) AS Seleccion, AlCompraLin.idAlCompraLin, AlCompraCab.NumOficial, AlCompraCab.Fecha, AlCompraCab.RazonSocial,
     AlCompraLin.idMaterial, AlCompraLin.DesLinea, AlCompraLin.Cantidad, ISNULL(Almacen.NomAlmacen, '') AS NomAlmacen
@@ -761,7 +766,8 @@ FROM AlCompraLin INNER JOIN AlCompraCab ON AlCompraLin.idAlCompraCab = AlCompraC
 WHERE AlCompraLin.idMaterial > 0
 ORDER BY AlCompraCab.idAlCompraCab, AlCompraLin.Orden
 GO
--- Receipts to invoices (003): the receipt lines not yet invoiced, with the supplier's invoice number to give (SuFactura).
+-- Receipts to invoices (PREEAAlCompraCab): the receipt lines not yet invoiced, with the supplier's invoice number to
+-- give (SuFactura).
 CREATE PROCEDURE PEA_EA_AlCompraCab_T_General @id INT = 0, @tabla NVARCHAR(50) = '' AS
 SELECT CAST(0 AS BIT) AS Seleccion, AlCompraCab.idAlCompraCab, AlCompraCab.NumOficial, AlCompraCab.Fecha, AlCompraCab.idProveedor,
     AlCompraCab.RazonSocial, AlCompraCab.SuAlbaran, CAST('' AS NVARCHAR(50)) AS SuFactura, AlCompraLin.idAlCompraLin, AlCompraLin.idMaterial,
@@ -770,8 +776,8 @@ FROM AlCompraLin INNER JOIN AlCompraCab ON AlCompraLin.idAlCompraCab = AlCompraC
 WHERE ISNULL(AlCompraLin.idTipEstadoAlCompraLin, 0) = 0
 ORDER BY AlCompraCab.idAlCompraCab, AlCompraLin.Orden
 GO
--- The purchase invoice line's receipt-line button (091, @idCaso the invoice's supplier): that supplier's receipt lines
--- not yet invoiced; the line's id goes to txtfacompralin_15.
+-- The purchase invoice line's receipt-line button (PREFaCompra, @idCaso the invoice's supplier): that supplier's
+-- receipt lines not yet invoiced; the line's id goes to txtfacompralin_15.
 CREATE PROCEDURE PBuscar_alcompralin @idProveedor INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT AlCompraLin.idAlCompraLin, AlCompraCab.NumOficial, AlCompraCab.Fecha, AlCompraCab.SuAlbaran, AlCompraLin.DesLinea, AlCompraLin.Cantidad,
     AlCompraLin.PreUni, AlCompraLin.Total
@@ -788,7 +794,7 @@ GO
 -- The orders' counter as the offer requests' pass takes it (ContadorPredefinido(102)).
 INSERT INTO CfgContCampo (idCfgContCampo, idCfgContador, idCfgCampo, NombreCampo, Predefinido) VALUES (4004, 4000, 102, 'NumOficial', 1)
 GO
--- Whether a goods receipt may leave the stock negative (SNEGCC, read by 087).
+-- Whether a goods receipt may leave the stock negative (SNEGCC, read by PREEAPedCompra).
 INSERT INTO CfgParametro (idCfgParametro, idCfgCampo, desCfgCampo, idTipParametro, nomParametro, Valor, RefParametro) VALUES (4000, 4020, 'Albaranes de compra', NULL, 'Stock negativo en compras', '0', 'SNEGCC')
 GO
 CREATE PROCEDURE PPeticionOf_F_General @PeticionOf INT, @caso NVARCHAR(50) AS

@@ -1,5 +1,5 @@
--- Articles (050): the lookups and related tables of the article record form (099 Material_F_General), material
--- types with their families and subfamilies (025), characteristics, variants, kits, batches, labels, colours and
+-- Articles (050): the lookups and related tables of the article record form (PREMaterial.Material_F_General), material
+-- types with their families and subfamilies (PREMtrTipo), characteristics, variants, kits, batches, labels, colours and
 -- serial numbers; the lists' saved queries, P<form> procedures, searches and prints. Columns in the order the forms
 -- bind them (txt<table>_N: N = column of the P<form> result).
 CREATE TABLE TipEstadoMaterial (
@@ -222,12 +222,12 @@ IF @caso = 'matudmedidaab'
     SELECT idMatUdMedidaAB, idMaterial, idTipUniMedA, UnidadA, idTipUniMedB, UnidadB, Factor
     FROM MatUdMedidaAB WHERE idMaterial = @Material ORDER BY idMatUdMedidaAB
 GO
--- The material type's families (025 MtrTipo_F_General).
+-- The material type's families (PREMtrTipo.MtrTipo_F_General).
 CREATE PROCEDURE PMtrTipo_F_General @MtrTipo INT, @caso NVARCHAR(50) AS
 IF @caso = 'mtrfamilia'
     SELECT idMtrFamilia, idMtrTipo, Nombre FROM MtrFamilia WHERE idMtrTipo = @MtrTipo ORDER BY idMtrFamilia
 GO
--- The characteristic's values (001 CaracteristicaMaterial_F_General).
+-- The characteristic's values (EvdeLia.CaracteristicaMaterial_F_General).
 CREATE PROCEDURE PCaracteristicaMaterial_F_General @CaracteristicaMaterial INT, @caso NVARCHAR(50) AS
 IF @caso = 'carvalor'
     SELECT idCarValor, idCaracteristicaMaterial, Descripción, Valor FROM CarValor
@@ -361,9 +361,10 @@ INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripción, Valor)
 GO
 INSERT INTO CarValor (idCarValor, idCaracteristicaMaterial, Descripción, Valor) VALUES (5001, 5000, 'Diametro', '6 mm')
 GO
--- The batches dialog (002 frmGenerarPartida): its procedure is named after the form; @caso MATPARTIDA lists the
--- articles added to the batch being made (no number nor date yet: Fecha holds the dialog's date text), MATERIAL / PROVEEDORTALLER / MTRTIPO feed its searches,
--- DATOS_MATERIAL the fabric, composition and model of an article (its first size and colour).
+-- The batches dialog (PREGenerarPartida.frmGenerarPartida): its procedure is named after the form; @caso MATPARTIDA
+-- lists the articles added to the batch being made (no number nor date yet: Fecha holds the dialog's date text),
+-- MATERIAL / PROVEEDORTALLER / MTRTIPO feed its searches, DATOS_MATERIAL the fabric, composition and model of an
+-- article (its first size and colour).
 CREATE PROCEDURE frmGenerarPartida @id INT, @caso NVARCHAR(50) AS
 IF @caso = 'MATPARTIDA'
     SELECT MatPartida.idMatPartida AS IDMATPARTIDA, MatPartida.idMaterial AS IDMATERIAL, Material.Descripcion AS DESCRIPCION,
@@ -393,7 +394,7 @@ INSERT INTO MatPartida (idMatPartida, idMaterial, NumPartida, Fecha, idProveedor
 GO
 INSERT INTO MatPartida (idMatPartida, idMaterial, NumPartida, Fecha, idProveedor, idTipTejido, idTipComposicion, Modelo, Cantidad, idMtrTipo) VALUES (2, 2, '101', '02/12/2026', 1, 1, 1, 'Allen', 300, 1)
 GO
--- Batch labels (023 EA_ImprimirEtiquetas_T_General): the articles in force that belong to a batch.
+-- Batch labels (PREImprimirEtiquetas.EA_ImprimirEtiquetas_T_General): the articles in force that belong to a batch.
 CREATE PROCEDURE PEA_EA_ImprimirEtiquetas_T_General AS
 SELECT CAST(0 AS BIT) AS Seleccion, '' AS Cantidad, Material.*, MatPartida.*
 FROM Material INNER JOIN MatPartida ON Material.idMaterial = MatPartida.idMaterial
@@ -416,8 +417,8 @@ SELECT ISNULL((SELECT MAX(idHisEtiquetaPartida) FROM HisEtiquetaPartida), 0) + 1
     CAST(CASE WHEN ISNULL(@Cantidad, '') = '' THEN '1' ELSE @Cantidad END AS INT), GETDATE()
 FROM MatPartida WHERE idMatPartida = @idMatPartida
 GO
--- Care and composition labels (086): the queue the screen prints from, its history, the article search of the add
--- dialog, the print's data (one call per copy) and its CfgInforme row.
+-- Care and composition labels (PREEAImprimirTirillas): the queue the screen prints from, its history, the article
+-- search of the add dialog, the print's data (one call per copy) and its CfgInforme row.
 CREATE TABLE TMPTirillas (
     idTMPTirillas INT NOT NULL PRIMARY KEY,
     idTipTejido INT NULL,
@@ -483,7 +484,7 @@ INSERT INTO TMPTirillas (idTMPTirillas, idTipTejido, idTipComposicion, idMtrGrup
 GO
 INSERT INTO TMPTirillas (idTMPTirillas, idTipTejido, idTipComposicion, idMtrGrupoTalla, idMtrTalla, Modelo, idPartida, Cantidad, idMaterial, idMtrTipo, idMtrFamilia, Fecha, Hora) VALUES (2, 2, 2, 1, 1, 'Allen', 2, 1, 2, 1, 1, '10/12/2026', '10:05')
 GO
--- The shops (CfgEmpSede, 005_Maestros.sql) the new-colour dialog (024) and the copies write into: this one and a
+-- The shops (CfgEmpSede, 005_Maestros.sql) the new-colour dialog (PREEAColor) and the copies write into: this one and a
 -- second shop whose databases stand on the same server (database/CODE_TIENDA2_CD).
 CREATE PROCEDURE PBuscar_Sede AS
 SELECT CAST(0 AS BIT) AS Seleccion, CfgEmpSede.idCfgEmpSede AS idEmpSede, CfgEmpresa.idCfgEmpresa AS idEmpresa, CfgEmpSede.Nombre,
@@ -492,12 +493,13 @@ SELECT CAST(0 AS BIT) AS Seleccion, CfgEmpSede.idCfgEmpSede AS idEmpSede, CfgEmp
 FROM CfgEmpSede CROSS JOIN CfgEmpresa
 ORDER BY CfgEmpSede.idCfgEmpSede
 GO
--- The shops as the copy (078) and variants (096) dialogs read them: EmpSede, the same rows as CfgEmpSede.
+-- The shops as the copy (PRECopiarMaterial) and variants (PREGenerarMaterial) dialogs read them: EmpSede, the same rows
+-- as CfgEmpSede.
 CREATE VIEW EmpSede AS
 SELECT idCfgEmpSede AS idEmpSede, Nombre, Central, BBDDDatos, BBDDSeguridad, IP, BBDDLocal FROM CfgEmpSede
 GO
--- Sales kits (095 frmGenerarKitVenta): the searches of the kit dialog (@caso: ALMACEN, MTRTIPO, MTRFAMILIA of the type
--- @id, SUBFAMILIA of the family @id, MATERIAL for a component).
+-- Sales kits (PREGenerarKitVenta.frmGenerarKitVenta): the searches of the kit dialog (@caso: ALMACEN, MTRTIPO,
+-- MTRFAMILIA of the type @id, SUBFAMILIA of the family @id, MATERIAL for a component).
 CREATE PROCEDURE PBUSCAR_GENERACIONKITVENTA @id INT, @caso NVARCHAR(50) AS
 IF @caso = 'ALMACEN'
     SELECT idAlmacen, NomAlmacen, Descripcion FROM Almacen WHERE Activo = 1 ORDER BY NomAlmacen
@@ -512,7 +514,7 @@ IF @caso = 'MATERIAL'
     FROM Material LEFT OUTER JOIN MatAnexo ON Material.idMaterial = MatAnexo.idMaterial
     WHERE Material.idTipEstadoMaterial = 1 AND ISNULL(Material.KitVenta, 0) = 0 ORDER BY Material.Descripcion
 GO
--- Serial numbers (100 FrmNSerie, opened by the stock regularisation, delivery notes, orders and work orders): the
+-- Serial numbers (PRENSerie.FrmNSerie, opened by the stock regularisation, delivery notes, orders and work orders): the
 -- serials of each article and warehouse with their state, and the document lines they went out or came in with.
 CREATE TABLE TipEstadoNSerie (
     idTipEstadoNSerie INT NOT NULL PRIMARY KEY,

@@ -1,2 +1,2 @@
--- The stock movement history the articles area writes when it builds sales kits (095): one header per movement and
--- its lines per material and warehouse (the stock movements area reads them).
+-- The stock movement history the articles area writes when it builds sales kits (PREGenerarKitVenta): one header per
+-- movement and its lines per material and warehouse (the stock movements area reads them).

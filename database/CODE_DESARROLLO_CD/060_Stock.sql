@@ -1,5 +1,6 @@
--- Area 060, stock: movement history (007), regularisation (111), stock in all shops (062), transfer between the
--- internal warehouses (033). Tables of the history: 061_Movimientos.sql.
+-- Area 060, stock: movement history (PREEAHistoricoMovimientosMaterial), regularisation (PRERglStock), stock in all
+-- shops (PREConsultaStock), transfer between the internal warehouses (PREEATraspasoAlmacenesInternos). Tables of the
+-- history: 061_Movimientos.sql.
 -- The movements of one material (@modo 'UNO') or of all between two dates given as dd/mm/yyyy text.
 CREATE PROCEDURE PEA_EA_HistoricoMovimientosMaterial_T_General @desde NVARCHAR(30), @hasta NVARCHAR(30), @modo NVARCHAR(10), @idMaterial INT AS
 SELECT HisMovMat.idHisMovMat, HisMovMat.Fecha, HisMovMat.Hora, TipRegulacion.DesTipRegulacion AS Regularizacion, Material.Descripcion, Almacen.NomAlmacen,
@@ -48,14 +49,14 @@ WHERE MatAlmacen.idAlmacen = @idAlmacen
 ORDER BY MatAlmacen.idMaterial
 GO
 -- PBuscar_Almacen: the warehouses to choose from (@idAlmacen, @todos as the searches send them).
--- The article that the transfer between shops (055) copies to a shop that lacks it, with every annex value that the
--- copy writes.
+-- The article that the transfer between shops (PEATraspasoAlmacen2Direcciones) copies to a shop that lacks it, with
+-- every annex value that the copy writes.
 UPDATE Material SET Referencia = 'TU-M8' WHERE idMaterial = 1
 GO
 UPDATE MatAnexo SET PesoBruto = 0, PesoNeto = 0, CuentaContableVenta = '',
     FechaUltComp = '01/12/2026', CuentaContableComp = '', Observaciones = '', GenerarCaracteristicas = 0, Iva = 0 WHERE idMaterial = 1
 GO
--- The central's stock to send to a shop (001 EA_TraspasoAlmacen_T_General): all of it (@caso TODOS), of one
+-- The central's stock to send to a shop (EvdeLia.EA_TraspasoAlmacen_T_General): all of it (@caso TODOS), of one
 -- material or warehouse, or below its safety stock; the searches of its filter (BUSQUEDA_MATERIAL/_ALMACEN). The
 -- shop's warehouse (idAlmacen, NomAlmacen) and the quantity are filled in on the screen.
 CREATE PROCEDURE PEA_EA_TraspasoAlmacen_T_General @id INT, @caso NVARCHAR(50) AS
@@ -72,7 +73,7 @@ ELSE
         OR (@caso = 'STOCKMENORSTOCKSEGURIDAD' AND MatAlmacen.Stock < MatAlmacen.StockSeguridad) OR @caso = 'TODOS'
     ORDER BY Material.idMaterial, MatAlmacen.idAlmacen
 GO
--- The sale materials whose price the mass update (001 EA_ActualizacionMasivaPrecios_T_General) changes: all of them
+-- The sale materials whose price the mass update (EvdeLia.EA_ActualizacionMasivaPrecios_T_General) changes: all of them
 -- (@tabla todos) or those of the type, family, subfamily or warehouse picked in its filter; the screen fills in the
 -- default warehouse and its stock.
 CREATE PROCEDURE PEA_EA_ActualizacionMasivaPrecios_T_General @id INT, @tabla NVARCHAR(50) AS

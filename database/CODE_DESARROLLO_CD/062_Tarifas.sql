@@ -1,6 +1,7 @@
 -- Area 060, price lists: Tarifa with its lines (TarLineas: a material's or billable concept's price, discount and the
--- price option it follows), its clients and works or projects; the price update by material (081) over sale price,
--- price list lines and client prices, and the price list management (089).
+-- price option it follows), its clients and works or projects; the price update by material
+-- (PREEAActualizacionPVBTarPVEC) over sale price, price list lines and client prices, and the price list management
+-- (PREEATarifas).
 CREATE TABLE Tarifa (
     idTarifa INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(200) NULL,
@@ -62,7 +63,7 @@ CREATE TABLE TarPryGestion (
 )
 GO
 -- The price lists to choose from (@caso TARIFA) and, of price list @idTarifa, its material lines, clients or works
--- and projects, as the price list management (089) shows them.
+-- and projects, as the price list management (PREEATarifas) shows them.
 CREATE PROCEDURE PEA_EA_Tarifas_T_General @idTarifa INT, @caso NVARCHAR(20) AS
 IF UPPER(@caso) = 'TARIFA'
     SELECT idTarifa, Nombre, FechaRealizacion FROM Tarifa ORDER BY idTarifa
@@ -107,7 +108,7 @@ INSERT INTO TarClientes (idTarClientes, idTarifa, idCliente, NombreCliente, Orde
 GO
 INSERT INTO TarPryGestion (idTarPryGestion, idPryGestion, idTarifa) VALUES (6000, 1, 6000)
 GO
--- The price lists' list (001 Tarifa_T_General) and its record form (Tarifa_F_General): lines, clients, works and
+-- The price lists' list (EvdeLia.Tarifa_T_General) and its record form (Tarifa_F_General): lines, clients, works and
 -- projects of price list @Tarifa, whole rows with the supplier's and the project's names (its boxes are bound by
 -- column number); the searches of its lines (materials or billable concepts not yet in it).
 CREATE PROCEDURE Tarifa_T_General_Todos AS
@@ -135,7 +136,7 @@ SELECT idCntFacturable, Descripcion, Precio FROM CntFacturable
 WHERE idCntFacturable NOT IN (SELECT idCntFacturable FROM TarLineas WHERE idTarifa = @idTarifa AND idCntFacturable IS NOT NULL)
 ORDER BY Descripcion
 GO
--- The price list lines that the generation of price lists (001 EA_Tarifa_T_General) shows (@opcion TARIFA: all of
+-- The price list lines that the generation of price lists (EvdeLia.EA_Tarifa_T_General) shows (@opcion TARIFA: all of
 -- them; the other options filter by the supplier, warehouse, material, type, family and subfamily given): each with
 -- its price list, the code of its material or billable concept (Cod, Tipo) and the new values to type in.
 CREATE PROCEDURE PEA_EA_Tarifa_T_General @idProveedor INT, @idAlmacen INT, @idMaterial INT, @idMtrTipo INT, @idMtrFamilia INT,

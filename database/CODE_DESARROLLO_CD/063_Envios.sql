@@ -1,6 +1,6 @@
 -- Area 060, shipments between shops: EnvioInterno (from an internal order, origin and destination CfgEmpSede) with its
--- lines, in the column order of their record form (060 EnvioInterno_F_General), and the reception of their lines
--- into MatAlmacen (045).
+-- lines, in the column order of their record form (PREEnvioInterno.EnvioInterno_F_General), and the reception of their
+-- lines into MatAlmacen (PRERecepcionarEnvioInterno).
 CREATE TABLE EnvioInterno (
     idEnvioInterno INT NOT NULL PRIMARY KEY,
     NumOficial NVARCHAR(50) NULL,
@@ -28,9 +28,9 @@ CREATE TABLE EnvioInternoLinea (
     idPedIntLinea INT NULL
 )
 GO
--- Internal orders from one site to another (030 PedInterno_F_General, in its column order) with their lines and
--- states; the central receives them from every site's database (032, 047) and ships them (EnvioInterno), each line
--- from the warehouse picked in its Almacen column.
+-- Internal orders from one site to another (PREPedInterno.PedInterno_F_General, in its column order) with their lines
+-- and states; the central receives them from every site's database (PRERecibirPedidoInterno, PRERecibirPedidosInternos)
+-- and ships them (EnvioInterno), each line from the warehouse picked in its Almacen column.
 CREATE TABLE TipEstadoPedInterno (
     idTipEstadoPedInterno INT NOT NULL PRIMARY KEY,
     DesTipEstadoPedInterno NVARCHAR(100) NULL

@@ -1,5 +1,5 @@
--- Area 070 (projects, service, loans, treasury, fixed assets): the projects' record form (014) with its related
--- tables; the columns of each related table follow the boxes of its tab (txt<tabla>_N is column N).
+-- Area 070 (projects, service, loans, treasury, fixed assets): the projects' record form (PREPryGestion) with its
+-- related tables; the columns of each related table follow the boxes of its tab (txt<tabla>_N is column N).
 CREATE TABLE TipPryGestion (idTipPryGestion INT NOT NULL PRIMARY KEY, desTipPryGestion NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipEstadoPry (idTipEstadoPry INT NOT NULL PRIMARY KEY, desTipEstadoPry NVARCHAR(50) NULL)
@@ -161,7 +161,7 @@ GO
 CREATE PROCEDURE PBuscar_PryDependencias @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT idPryDependencias, Nombre, Descripcion, Ruta FROM PryDependencias ORDER BY Nombre
 GO
--- Other expenses (018), read by the VAT (005, 027) and treasury (063) forecasts.
+-- Other expenses (PREOtrosGastos), read by the VAT (PrevIva, PREPrevIva) and treasury (PREPrevTesoreria) forecasts.
 CREATE TABLE OtrosGastos (
     idOtrosGastos INT NOT NULL PRIMARY KEY,
     desOtrosGastos NVARCHAR(200) NULL,
@@ -176,7 +176,7 @@ INSERT INTO OtrosGastos (idOtrosGastos, desOtrosGastos, Importe, FechaVencimient
 GO
 INSERT INTO OtrosGastos (idOtrosGastos, desOtrosGastos, Importe, FechaVencimiento, idFormaPago, idBancoPropio, CCOtrosGastos) VALUES (7001, 'Seguro furgoneta', 420.5, '2027-01-15', 2, 2, '6250000')
 GO
--- The quarter's VAT forecast (005, 027) reads the VAT of the purchase invoices and the company's own banks.
+-- The quarter's VAT forecast (PrevIva, PREPrevIva) reads the VAT of the purchase invoices and the company's own banks.
 UPDATE FaCompra SET IvaEuros = BaseImponible * 0.21
 GO
 CREATE TABLE EmpBanco (idEmpBanco INT NOT NULL PRIMARY KEY, idTipBanco INT NULL, Predeterminado BIT NULL)
@@ -188,7 +188,8 @@ GO
 -- A summer purchase invoice: its quarter has more VAT to deduct than to pay (a negative forecast).
 INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, BaseImponible, Total, IvaEuros) VALUES (7000, 'FC-7000', '10/08/2026', 1, 2000, 2420, 420)
 GO
--- Treasury forecast (063): collections, payments, other expenses, payrolls and balancing movements by own bank and date.
+-- Treasury forecast (PREPrevTesoreria): collections, payments, other expenses, payrolls and balancing movements by own
+-- bank and date.
 -- GstPago belongs to purchases (area 040) and PerAnexo / PerNominas to staff (area 080): these are minimal copies with
 -- the columns the forecast reads, until those areas' tables are merged.
 CREATE TABLE MovCuadre (
@@ -228,7 +229,7 @@ SELECT GstPago.idGstPago, 'PAGO', GstPago.NumFactura, GstPago.FechaVencimiento, 
 FROM GstPago LEFT OUTER JOIN CfgBanco ON GstPago.idCfgBanco = CfgBanco.idCfgBanco LEFT OUTER JOIN TipBanco ON CfgBanco.idTipBanco = TipBanco.idTipBanco
 WHERE GstPago.FechaVencimiento BETWEEN @fechaIni AND @fechaFin
 GO
--- Internal hourly cost (001): general expenses of a period plus the direct workers' payrolls, over their hours.
+-- Internal hourly cost (EvdeLia): general expenses of a period plus the direct workers' payrolls, over their hours.
 -- PerContrato belongs to staff (area 080): a minimal copy with the contract dates the cost reads.
 CREATE TABLE TipGastosGenerales (idTipGastosGenerales INT NOT NULL PRIMARY KEY, desTipGastosGenerales NVARCHAR(100) NULL)
 GO
@@ -252,7 +253,7 @@ INSERT INTO GastosGenerales VALUES (1, 'Luz del taller', 1, 400, '10/12/2026', 3
 GO
 INSERT INTO GastosGenerales VALUES (2, 'Alquiler nave', 2, 850, '01/12/2026', 3000, 10200)
 GO
--- Fixed assets (056): the asset and its purchase, warranty, breakdowns, maintenance planned and done.
+-- Fixed assets (PREInmovilizado): the asset and its purchase, warranty, breakdowns, maintenance planned and done.
 CREATE TABLE TipFamiliaInmovilizado (idTipFamiliaInmovilizado INT NOT NULL PRIMARY KEY, desTipFamiliaInmovilizado NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipEstadoInmControlAveria (idTipEstadoInmControlAveria INT NOT NULL PRIMARY KEY, desTipEstadoInmControlAveria NVARCHAR(50) NULL)
@@ -402,7 +403,7 @@ GO
 CREATE PROCEDURE PBuscar_inmmantenimiento @opcional INT = 0, @caso NVARCHAR(50) = '' AS
 SELECT * FROM InmMantenimiento WHERE idInmovilizado = @opcional ORDER BY FechaPrevista
 GO
--- Loans of material (001 Prestamo_F_General): the header's text_N slots, the lines, the annex and the follow-up
+-- Loans of material (EvdeLia.Prestamo_F_General): the header's text_N slots, the lines, the annex and the follow-up
 -- (TipFirmAut, which the purchase order's annex names too, is in 040_Compras.sql).
 CREATE TABLE TipEstadoPrestamo (idTipEstadoPrestamo INT NOT NULL PRIMARY KEY, desTipEstadoPrestamo NVARCHAR(50) NULL)
 GO
@@ -516,7 +517,7 @@ FROM Prestamo LEFT OUTER JOIN TipEstadoPrestamo ON Prestamo.idTipEstadoPrestamo 
 GO
 INSERT INTO Consulta (idConsulta, idUsuario, NombreForm, NombreConsulta, Predefinida) VALUES (7002, 1, 'Prestamo_T_General', 'Todos', 1)
 GO
--- Daily work reports (103 PREPartesTrabajo2) with their tasks and task types (AddTarea, AddTipTarea).
+-- Daily work reports (PREPartesTrabajo2) with their tasks and task types (AddTarea, AddTipTarea).
 CREATE TABLE TipTarea (idTipTarea INT NOT NULL PRIMARY KEY, desTipTarea NVARCHAR(100) NULL)
 GO
 CREATE TABLE Tarea (idTarea INT NOT NULL PRIMARY KEY, desTarea NVARCHAR(200) NULL, idTipTarea INT NULL)
@@ -547,8 +548,9 @@ WHERE (@opcion = 'RB4')
     OR (@opcion = 'RB3' AND ParteTrabajo.Fecha = @fecha)
 ORDER BY ParteTrabajo.Fecha, ParteTrabajo.idParteTrabajo
 GO
--- Work orders (101 OrdenTrabajo_F_General) with their annex and lines, the quick work order (079) and the work
--- orders to delivery notes (058, NEGPrilaLin.OrdenTrabajoAlbaran). Columns in the order of the form's boxes.
+-- Work orders (PREOrdenTrabajo.OrdenTrabajo_F_General) with their annex and lines, the quick work order
+-- (PRECrearOrdenTrabajo) and the work orders to delivery notes (PREEAOrdenTrabajoAlbaran,
+-- NEGPrilaLin.OrdenTrabajoAlbaran). Columns in the order of the form's boxes.
 CREATE TABLE TipEstadoOrdenTrabajo (idTipEstadoOrdenTrabajo INT NOT NULL PRIMARY KEY, desTipEstadoOrdenTrabajo NVARCHAR(50) NULL)
 GO
 CREATE TABLE OrdenTrabajoAnexo (
@@ -625,8 +627,8 @@ CREATE PROCEDURE PBuscar_OrdenTrabajo_PedVenta @idCliente INT, @caso NVARCHAR(50
 SELECT idPedVenta, NumOficial, Fecha, Nombre, RazonSocial, idTipEstadoPedVenta, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, SubTotal, Total
 FROM PedVenta WHERE idCliente = @idCliente ORDER BY idPedVenta
 GO
--- Loan lines still out (021 EA_Devolucion_T_General): CantidadValida is what the action moves now (all that is out);
--- the warehouse as text, as the sales chain compares it with "".
+-- Loan lines still out (PREDevolucion.EA_Devolucion_T_General): CantidadValida is what the action moves now (all that
+-- is out); the warehouse as text, as the sales chain compares it with "".
 CREATE PROCEDURE PEA_EA_Devolucion_T_General AS
 SELECT CAST(0 AS BIT) AS Seleccion, Prestamo.idPrestamo, PrsLinea.idPrsLinea, Prestamo.NumOficial, Prestamo.idCliente, Prestamo.Nombre,
     Prestamo.RazonSocial, PrsLinea.idMaterial, PrsLinea.DesLinea, PrsLinea.Cantidad, PrsLinea.CantTrasDev AS CantServida,

@@ -1,5 +1,6 @@
--- Job positions (042) with their characteristics and courses, courses (001), process monitoring (046) with its
--- indicators, quality records (001): tables in the order the forms bind them (text_<n> / txt<table>_<n>).
+-- Job positions (PREPuesto) with their characteristics and courses, courses (EvdeLia), process monitoring
+-- (PRESegProceso) with its indicators, quality records (EvdeLia): tables in the order the forms bind them (text_<n> /
+-- txt<table>_<n>).
 -- TipFirmAprob: the approval signatures the position's and the process's combos list (the sales area uses it too).
 CREATE TABLE TipProcesoSeg (idTipProcesoSeg INT NOT NULL PRIMARY KEY, desTipProcesoSeg NVARCHAR(50) NULL)
 GO

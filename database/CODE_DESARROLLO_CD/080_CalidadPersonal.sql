@@ -1,5 +1,6 @@
--- The quality staff lists (057 CalidadPersonal lists the tables below that carry a column description and edits them
--- in its grid); improvement actions read the people responsible and involved from PersResponsable and PersImplicado.
+-- The quality staff lists (PreGestionCalidadPersonal.CalidadPersonal lists the tables below that carry a column
+-- description and edits them in its grid); improvement actions read the people responsible and involved from
+-- PersResponsable and PersImplicado.
 CREATE TABLE PersImplicado (idPersImplicado INT NOT NULL PRIMARY KEY, Nombre NVARCHAR(100) NULL, Cargo NVARCHAR(100) NULL, idPersonal INT NULL)
 GO
 EXEC sp_addextendedproperty 'MS_Description', 'Nombre', 'user', 'dbo', 'table', 'PersImplicado', 'column', 'Nombre'
@@ -48,7 +49,7 @@ INSERT INTO PrsInterno (idPrsInterno, Nombre, Cargo, idPersonal) VALUES (8000, '
 GO
 INSERT INTO PrsInterno (idPrsInterno, Nombre, Cargo, idPersonal) VALUES (8001, 'Andres Soto', 'Auditor interno', 8001)
 GO
--- Internal audits (001 AuditInt_T_General): date, area audited, description and the internal auditor (PrsInterno).
+-- Internal audits (EvdeLia.AuditInt_T_General): date, area audited, description and the internal auditor (PrsInterno).
 CREATE TABLE AuditInt (
     idAuditInt INT NOT NULL PRIMARY KEY,
     Fecha DATETIME NULL,
@@ -67,8 +68,8 @@ INSERT INTO AuditInt (idAuditInt, Fecha, Area, Descripcion, idPrsInterno) VALUES
 GO
 INSERT INTO AuditInt (idAuditInt, Fecha, Area, Descripcion, idPrsInterno) VALUES (8001, '15/09/2026', 'Taller', 'Control de equipos de medida', 8001)
 GO
--- Improvement actions (010 AccMejora_F_General): the action, its annex (signatures, person responsible and involved;
--- copies go to the other people involved) and its plan and follow-up.
+-- Improvement actions (PREAccMejora.AccMejora_F_General): the action, its annex (signatures, person responsible and
+-- involved; copies go to the other people involved) and its plan and follow-up.
 CREATE TABLE TipAccMejora (idTipAccMejora INT NOT NULL PRIMARY KEY, desTipAccMejora NVARCHAR(50) NULL)
 GO
 CREATE TABLE TipFirmAccRevisada (idTipFirmAccRevisada INT NOT NULL PRIMARY KEY, desTipFirmAccRevisada NVARCHAR(50) NULL)

@@ -1,5 +1,5 @@
--- Accounting exports (area 080): the sales invoices not yet posted (054 EA_Golden_T_General) with the columns the
--- Golden export writes (NEGExportarContabilidad.Golden): customer's tax id and accounts (CliAnexo), VAT rate, the
+-- Accounting exports (area 080): the sales invoices not yet posted (PREEAGolden.EA_Golden_T_General) with the columns
+-- the Golden export writes (NEGExportarContabilidad.Golden): customer's tax id and accounts (CliAnexo), VAT rate, the
 -- company's sales and VAT accounts (EmpContabilidad) and the withholding (FaVentaRetencion).
 CREATE PROCEDURE PEA_EA_Golden_T_General AS
 SELECT FaVenta.idFaVenta, FaVenta.NumOficial, FaVenta.Fecha, FaVenta.RazonSocial AS Cliente, CliAnexo.Identificacion AS CIF,

@@ -1,4 +1,4 @@
--- Staff (area 080): the staff member's related tables (record form 105, Personal_F_General), their lookups, the
+-- Staff (area 080): the staff member's related tables (record form PREPersonal.Personal_F_General), their lookups, the
 -- holidays (TipFestivos) and the job positions (Puesto) the profile and experience tabs search.
 -- Related tables: columns in the order the record form binds them (txt<table>_<n>: n = column index).
 CREATE TABLE TipEstadoPersonal (idTipEstadoPersonal INT NOT NULL PRIMARY KEY, desTipEstadoPersonal NVARCHAR(50) NULL)

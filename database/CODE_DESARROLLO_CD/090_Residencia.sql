@@ -1,6 +1,6 @@
 -- Residence, clinic, social services and sports: the tables, procedures and rows of their screens.
--- Residence configuration (034 frmConfiguracionResidencia): general data, floors, rooms, places, dining rooms,
--- tables, seats. The screen inserts by position, so the column order is the screen's.
+-- Residence configuration (PREConfiguracionResidencia.frmConfiguracionResidencia): general data, floors, rooms, places,
+-- dining rooms, tables, seats. The screen inserts by position, so the column order is the screen's.
 CREATE TABLE CfgResidencia (
     idCfgResidencia INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(100) NULL,
@@ -130,7 +130,7 @@ INSERT INTO CfgPlaHabitacionPlaza (idCfgPlaHabitacionPlaza, idCfgPlaHabitacion, 
 GO
 INSERT INTO CfgPlaHabitacionPlaza (idCfgPlaHabitacionPlaza, idCfgPlaHabitacion, Descripcion, idTipPlaza, idTipEstadoPlaza, idResidente) VALUES (2, 1, 'Planta baja, Habitacion 1, Plaza 2', 2, 0, 2)
 GO
--- Medical equipment (001 EquiMedic_T_General / EquiMedic_F_General): the equipment (column 6 keeps the fixed
+-- Medical equipment (EvdeLia's EquiMedic_T_General / EquiMedic_F_General): the equipment (column 6 keeps the fixed
 -- asset's name that text_6 shows) and its checks (tab equcomprobacion), the fixed assets and staff it searches.
 CREATE TABLE TipVerificacion (
     idTipVerificacion INT NOT NULL PRIMARY KEY,
@@ -187,8 +187,8 @@ INSERT INTO EquiMedic (idEquiMedic, idInmovilizado, Caracteristicas, idTipVerifi
 GO
 INSERT INTO EquComprobacion (idEquComprobacion, idEquiMedic, Fecha, Aceptado, ResultadoMedicion, idPersonal, Observaciones) VALUES (2, 2, '15/06/2026', 1, '+50 g', 1, '')
 GO
--- Residents, their contact persons (051 PREPersonasContacto: RlResFam links a resident with a family member,
--- FamContacto holds the member's phones) and the resident data of the clinical history (009 NEGHistoriaClinica).
+-- Residents, their contact persons (PREPersonasContacto: RlResFam links a resident with a family member,
+-- FamContacto holds the member's phones) and the resident data of the clinical history (NEGHistoriaClinica).
 CREATE TABLE Residente (
     idResidente INT NOT NULL PRIMARY KEY,
     Nombre NVARCHAR(100) NULL,
@@ -281,8 +281,8 @@ INSERT INTO RlResFam (idRlResFam, idResidente, idFamiliar, idTipParentesco, Resp
 GO
 INSERT INTO RlResFam (idRlResFam, idResidente, idFamiliar, idTipParentesco, Responsable, Tutor, Defensor) VALUES (2, 2, 2, 2, 0, 1, 0)
 GO
--- Sports: seasons, competitions with their configuration, teams and their members (020 player cards), matchdays,
--- matches, fields and referees (084 standings and NEGPartido).
+-- Sports: seasons, competitions with their configuration, teams and their members (PREEATarjetas, player cards),
+-- matchdays, matches, fields and referees (PREEAClasificacion, standings, and NEGPartido).
 CREATE TABLE Temporada (
     idTemporada INT NOT NULL PRIMARY KEY,
     Temporada NVARCHAR(50) NULL,
@@ -510,7 +510,7 @@ INSERT INTO ComPartido (idComPartido, idCompeticion, NumJornada, idEquipoLocal, 
 GO
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (9030, 9030, 'Clasificacion.rpt', 'Clasificación', '\RECURSOS\RPT\', NULL, 1, 1, 2)
 GO
--- Player cards (020 EA_Tarjetas_T_General): the team's members in the season with their card data; the cards
+-- Player cards (PREEATarjetas.EA_Tarjetas_T_General): the team's members in the season with their card data; the cards
 -- table TMPTarjetas is made by the screen, the photo goes in with UPLOADTMPTARJETASPER and PTarjetas_RPT reads one.
 CREATE PROCEDURE PEA_EA_Tarjetas_T_General @idEquipo INT, @Equipo NVARCHAR(100), @NumOficial NVARCHAR(20), @idCompeticion INT,
     @Competicion NVARCHAR(100), @idCategoria INT, @Categoria NVARCHAR(50), @idDivision INT, @Division NVARCHAR(50),
@@ -550,8 +550,9 @@ INSERT INTO EquComponente (idEquComponente, idEquipo, idPersonal, idTemporada, N
 GO
 INSERT INTO EquComponente (idEquComponente, idEquipo, idPersonal, idTemporada, NIF, Foto, Fecha, PagaMutua) VALUES (3, 1, 9002, 1, '', 'RECURSOS/IMAGENES/cabecera.png', '01/09/2026', 0)
 GO
--- Medical appointments (038 frmCita, frmNuevoReg, frmNuevoTratamiento, frmImprimirCitas): billing entities, their
--- patients and billable concepts, treatments, the appointments (the screen inserts by position) and the day's print.
+-- Medical appointments (PREAgendaMedico: frmCita, frmNuevoReg, frmNuevoTratamiento, frmImprimirCitas): billing
+-- entities, their patients and billable concepts, treatments, the appointments (the screen inserts by position) and the
+-- day's print.
 CREATE TABLE TipAgeCita (
     idTipAgeCita INT NOT NULL PRIMARY KEY,
     DesTipAgeCita NVARCHAR(50) NULL
@@ -673,7 +674,7 @@ INSERT INTO AgeCita VALUES (2, 2, '15/12/2026', '10:00', '10:20', 2, 2, 1, NULL,
 GO
 INSERT INTO CfgInforme (idCfgInforme, idCfgCampo, NombreInterno, NombreExterno, RutaInforme, SQLValido, NCopias, VistaPrevia, idCfgTipInforme) VALUES (9050, 9050, 'InformeCitasDiarias.rpt', 'Citas del día', '\RECURSOS\RPT\', NULL, 1, 1, 2)
 GO
--- Agenda and communications (074 Agenda_T_Comunicacion, 001 Agenda_F_Comunicacion, 064 NEGAgenda): the entries,
+-- Agenda and communications (PREAgenda.Agenda_T_Comunicacion, EvdeLia.Agenda_F_Comunicacion, NEGAgenda): the entries,
 -- their links to staff, residents, clients, suppliers and projects, the staff's computers for the network notice,
 -- and the days of warning per menu entry.
 CREATE TABLE AgeDiario (
@@ -760,8 +761,8 @@ INSERT INTO RLAgePer (idRlAgePer, idAgeDiario, idPersonal, Propietario, Leido, C
 GO
 INSERT INTO RLAgeRes (idRlAgeRes, idAgeDiario, idResidente) VALUES (1, 1, 1)
 GO
--- Social-services beneficiaries (114 Usuario_T_General / Usuario_F_General): the beneficiary (header boxes text_0..10)
--- and the tabs joined so far: reception (usuacogida), resources (usuaccion), courses (usucurso) and related
+-- Social-services beneficiaries (PREUsuario's Usuario_T_General / Usuario_F_General): the beneficiary (header boxes
+-- text_0..10) and the tabs joined so far: reception (usuacogida), resources (usuaccion), courses (usucurso) and related
 -- beneficiaries (usurelausuario, BtnUsuario).
 CREATE TABLE TipAñoFotocopiadoDNI (
     idTipAñoFotocopiadoDNI INT NOT NULL PRIMARY KEY,

@@ -1,5 +1,5 @@
--- Configuration and tools (area 100): users' agenda visibility and departments (043), counter types and the
--- counters' list and tables (001 CfgContador), with their saved queries, procedures and first rows.
+-- Configuration and tools (area 100): users' agenda visibility and departments (PREAccesosUsuarios), counter types and
+-- the counters' list and tables (EvdeLia's CfgContador), with their saved queries, procedures and first rows.
 CREATE TABLE PerAgeSeg (
     idPerAgeSeg INT NOT NULL PRIMARY KEY,
     idPersonal INT NULL,
@@ -33,13 +33,14 @@ SELECT CfgContador.idCfgContador, CfgContador.Descripcion, CfgContador.Prefijo, 
 FROM CfgContador LEFT OUTER JOIN TipContador ON CfgContador.idTipContador = TipContador.idTipContador
 WHERE CfgContador.Activo = 1 ORDER BY CfgContador.idCfgContador
 GO
--- The lookup tables (Tip*) that the lookup-table screen (094) lists: those with a description (sysproperties type 3).
+-- The lookup tables (Tip*) that the lookup-table screen (PREFormTablaTipo) lists: those with a description
+-- (sysproperties type 3).
 EXEC sp_addextendedproperty 'MS_Description', 'Tipos de contador', 'user', 'dbo', 'table', 'TipContador'
 GO
 EXEC sp_addextendedproperty 'MS_Description', 'Departamentos', 'user', 'dbo', 'table', 'TipDepartamento'
 GO
--- Report header and footer images (008): the image files' paths and sizes (the record form's fields 0-7), the
--- images themselves (UPLOADCABECERA / UPLOADPIE), and the reports (CfgInforme) that print them.
+-- Report header and footer images (PRECabeceraPieInforme): the image files' paths and sizes (the record form's fields
+-- 0-7), the images themselves (UPLOADCABECERA / UPLOADPIE), and the reports (CfgInforme) that print them.
 CREATE TABLE CabeceraPieInforme (
     idCabeceraPieInforme INT NOT NULL PRIMARY KEY,
     Descripcion NVARCHAR(100) NULL,
@@ -87,7 +88,8 @@ INSERT INTO CabeceraPieInforme (idCabeceraPieInforme, Descripcion, RutaCabecera,
 GO
 INSERT INTO CabeceraPieInformeInf (idCabeceraPieInformeInf, idCabeceraPieInforme, idCfgInforme) VALUES (10000, 10000, 10000)
 GO
--- Conditional grid styles of a saved query (097): the column, the condition and its values, the colours and font size.
+-- Conditional grid styles of a saved query (PREHerramientaEstilosGrid): the column, the condition and its values, the
+-- colours and font size.
 CREATE TABLE CfgTipCondicionEstilo (
     idCfgTipCondicionEstilo INT NOT NULL PRIMARY KEY,
     DesCfgTipCondicionEstilo NVARCHAR(100) NULL
@@ -112,8 +114,8 @@ INSERT INTO CfgTipCondicionEstilo VALUES (2, 'Mayor que')
 GO
 INSERT INTO CfgTipCondicionEstilo VALUES (3, 'Entre')
 GO
--- Program versions and field types (001 VersionProgramas_F_General): each version of a program (TipProyecto names its
--- data and security databases), the field it adds or changes in a table of them, and the field types seen.
+-- Program versions and field types (EvdeLia.VersionProgramas_F_General): each version of a program (TipProyecto names
+-- its data and security databases), the field it adds or changes in a table of them, and the field types seen.
 CREATE TABLE TipProyecto (
     idTipProyecto INT NOT NULL PRIMARY KEY,
     desTipProyecto NVARCHAR(50) NULL,

@@ -1,4 +1,4 @@
--- Point of sale (113 PRETPV, 071 NEGTPV): shifts, cash journal, till, vouchers, the TPV's configuration, the
+-- Point of sale (PRETPV, NEGTPV): shifts, cash journal, till, vouchers, the TPV's configuration, the
 -- lookups of its combos, the stock history its sales write, and the prints' data.
 CREATE TABLE TPVApeCie (
     idTPVApeCie INT NOT NULL PRIMARY KEY,

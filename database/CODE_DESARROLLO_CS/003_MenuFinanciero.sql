@@ -1,4 +1,4 @@
--- The menu entry of the financial record form (offers received, 040) with its lines tab, and the
+-- The menu entry of the financial record form (offers received, PREOftRecibida) with its lines tab, and the
 -- administrators' permissions on them.
 INSERT INTO CfgCampo VALUES (40, 'opOftRecibida_T_General', 'Ofertas recibidas', '/RECURSOS/IMAGENES/cabecera.png', 5, 1, 4, 2, 'PREOftRecibida', 2, 0)
 GO

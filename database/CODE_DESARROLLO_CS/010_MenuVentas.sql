@@ -1,6 +1,6 @@
--- The sales entries under the group Ventas (2): quotes (109) and sales orders (104), lists of their parts with
--- financial record forms and the related tables these show; the action forms orders to delivery notes (088) and
--- sales orders to purchase orders (041); and the administrators' permissions on them.
+-- The sales entries under the group Ventas (2): quotes (PREPresupuesto) and sales orders (PREPedVenta), lists of their
+-- parts with financial record forms and the related tables these show; the action forms orders to delivery notes
+-- (PREEAPedVenta) and sales orders to purchase orders (PREPedVentaCompra); and the administrators' permissions on them.
 INSERT INTO CfgCampo VALUES (1000, 'opPresupuesto_T_General', 'Presupuestos', '/RECURSOS/IMAGENES/cabecera.png', 5, 2, 1, 2, 'PREPresupuesto', 2, 1)
 GO
 INSERT INTO CfgCampo VALUES (1001, 'prelinea', 'Lineas', '/RECURSOS/IMAGENES/cabecera.png', 4, 1000, 1, 3, NULL, NULL, 0)

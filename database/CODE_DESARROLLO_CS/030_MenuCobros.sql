@@ -1,6 +1,7 @@
--- Area 030 (customers and collections) on the menu: customers (037) and catalogues (036) with their related tables,
--- collections (029) and the actions on them, statistics (085), the shops' sales (035, 115, 001), billable concepts (001).
--- The invoices-to-collections screen (059) reads the id of the invoices' list, opFaVenta_T_General (area 020).
+-- Area 030 (customers and collections) on the menu: customers (PRECliente) and catalogues (PRECatalogo) with their
+-- related tables, collections (PREGstCobro) and the actions on them, statistics (PREEAEstadisticasVentasCompras), the
+-- shops' sales (PREVentasAyer, PREVentasEntreTiendas, EvdeLia), billable concepts (EvdeLia).
+-- The invoices-to-collections screen (PREEAFaVenta) reads the id of the invoices' list, opFaVenta_T_General (area 020).
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (3000, 'opCliente_T_General', 'Clientes', '/RECURSOS/IMAGENES/cabecera.png', 5, 2, 1, 2, 'PRECliente', 1, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (3001, 'clianexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 3000, 1, 3, NULL, NULL, 0)

@@ -1,7 +1,8 @@
--- Area 060 (stock) on the menu: movement history (007), regularisation (111), stock in all shops (062), transfer
--- between the internal warehouses (033) and between shops (055): action forms of DLLEXTERNAS; central to shop and
--- the mass sale-price update (001); the price update of one material (081),
--- the price list management (089), the reception of shipments (045).
+-- Area 060 (stock) on the menu: movement history (PREEAHistoricoMovimientosMaterial), regularisation (PRERglStock),
+-- stock in all shops (PREConsultaStock), transfer between the internal warehouses (PREEATraspasoAlmacenesInternos) and
+-- between shops (PEATraspasoAlmacen2Direcciones): action forms of DLLEXTERNAS; central to shop and the mass sale-price
+-- update (EvdeLia); the price update of one material (PREEAActualizacionPVBTarPVEC), the price list management
+-- (PREEATarifas), the reception of shipments (PRERecepcionarEnvioInterno).
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6000, 'PREEAHistoricoMovimientosMaterial.EA_HistoricoMovimientosMaterial_T_General', 'Historico de movimientos', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 1, 2, 'PREEAHistoricoMovimientosMaterial', NULL, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (6001, 'PRERglStock.EA_RglStock_T_General', 'Regularizacion de stock', '/RECURSOS/IMAGENES/cabecera.png', 10, 5, 2, 2, 'PRERglStock', NULL, 0)

@@ -1,7 +1,7 @@
--- Area 070 (projects, service, loans, treasury, fixed assets) on the menu: projects (014) with the related tables its
--- record form shows; other expenses (018), the VAT forecasts (027, 005), the treasury
--- forecast (063), the internal hourly cost (001), fixed assets
--- (056) with their related tables, loans (001), work reports (103).
+-- Area 070 (projects, service, loans, treasury, fixed assets) on the menu: projects (PREPryGestion) with the related
+-- tables its record form shows; other expenses (PREOtrosGastos), the VAT forecasts (PREPrevIva, PrevIva), the treasury
+-- forecast (PREPrevTesoreria), the internal hourly cost (EvdeLia), fixed assets
+-- (PREInmovilizado) with their related tables, loans (EvdeLia), work reports (PREPartesTrabajo2).
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7000, 'opPryGestion_T_General', 'Proyectos', '/RECURSOS/IMAGENES/cabecera.png', 5, 6, 1, 2, 'PREPryGestion', 1, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (7001, 'rlprycli', 'Clientes', '/RECURSOS/IMAGENES/cabecera.png', 4, 7000, 1, 3, NULL, NULL, 0)

@@ -1,8 +1,9 @@
--- Area 080 (staff, quality and the accounting exports) on the menu: staff (105) with the related tables its record
--- form shows; job positions (042), courses (001), process monitoring (046), quality records (001): courses and
--- records are simple record forms of the program (idCfgTipoFicha 0) under the stock grid of PREFormTablaAdvGrid;
--- the quality staff grid (057) as a plain form of DLLEXTERNAS; internal audits, a list of the program (type 7);
--- improvement actions (010) with their annex and plan; the Golden export (054) under Contabilidad.
+-- Area 080 (staff, quality and the accounting exports) on the menu: staff (PREPersonal) with the related tables its
+-- record form shows; job positions (PREPuesto), courses (EvdeLia), process monitoring (PRESegProceso), quality records
+-- (EvdeLia): courses and records are simple record forms of the program (idCfgTipoFicha 0) under the stock grid of
+-- PREFormTablaAdvGrid; the quality staff grid (PreGestionCalidadPersonal) as a plain form of DLLEXTERNAS; internal
+-- audits, a list of the program (type 7); improvement actions (PREAccMejora) with their annex and plan; the Golden
+-- export (PREEAGolden) under Contabilidad.
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8000, 'opPersonal_T_General', 'Personal', '/RECURSOS/IMAGENES/cabecera.png', 5, 9, 1, 2, 'PREPersonal', 1, 0)
 GO
 INSERT INTO CfgCampo (idCfgCampo, NombreInterno, NombreExterno, Icono, idCfgTipoCampo, idCfgCampoPadre, Orden, Nivel, NombreEnsamblado, idCfgTipoFicha, CargaTabla) VALUES (8001, 'peranexo', 'Anexo', '/RECURSOS/IMAGENES/cabecera.png', 4, 8000, 1, 3, NULL, NULL, 0)

@@ -56,7 +56,7 @@ GO
 INSERT INTO CfgRGruCam (idCfgGrupo, idCfgCampo, Crear, Modificar, Eliminar, Ver, Imprimir, Exportar)
 SELECT 1, idCfgCampo, 1, 1, 1, 1, 1, 1 FROM CfgCampo WHERE idCfgCampo BETWEEN 9000 AND 9099
 GO
--- Who is told of a change made on a menu entry (064 NEGAgenda): per group and entry the message, and the users.
+-- Who is told of a change made on a menu entry (NEGAgenda): per group and entry the message, and the users.
 CREATE TABLE CfgAgenda (
     idCfgAgenda INT NOT NULL PRIMARY KEY,
     idCfgGrupo INT NULL,

@@ -1,5 +1,5 @@
 -- The point of sale on the menu, under TPV (14): the main window's own list entry (type 2), which it opens as the
--- POS (alventa_f_tpv, 113's PRETPV.AlVenta_F_TPV); under it, the row by whose NombreInterno the POS's load finds
+-- POS (alventa_f_tpv, PRETPV.AlVenta_F_TPV); under it, the row by whose NombreInterno the POS's load finds
 -- its counters; the administrators' permissions on them.
 INSERT INTO CfgCampo VALUES (11001, 'opAlVenta_F_TPV', 'Punto de venta', '/RECURSOS/IMAGENES/cabecera.png', 2, 14, 1, 2, NULL, NULL, 0)
 GO

@@ -1,5 +1,5 @@
 -- The second shop's data database (its CfgEmpSede row: database/CODE_DESARROLLO_CD/030_Cobros.sql): the sales that
--- the central's screens read from it (115 PREVentasEntreTiendas).
+-- the central's screens read from it (PREVentasEntreTiendas).
 CREATE TABLE AlVenta (
     idAlVenta INT NOT NULL PRIMARY KEY,
     NumOficial NVARCHAR(50) NULL,

@@ -7,8 +7,8 @@ CREATE TABLE TipColor (
 GO
 INSERT INTO TipColor (idTipColor, desTipColor) VALUES (1, 'Negro')
 GO
--- An article copied into this shop (078 frmCopiaMaterial): the article, its annex, warehouse, sizes and colours,
--- batches, languages, structure, specifications, alternatives, units and suppliers; the warehouses it offers.
+-- An article copied into this shop (PRECopiarMaterial.frmCopiaMaterial): the article, its annex, warehouse, sizes and
+-- colours, batches, languages, structure, specifications, alternatives, units and suppliers; the warehouses it offers.
 INSERT INTO Almacen (idAlmacen, NomAlmacen, Descripcion, Activo) VALUES (1, 'Tienda', 'Almacen de la tienda 2', 1)
 GO
 CREATE TABLE MatTalCol (

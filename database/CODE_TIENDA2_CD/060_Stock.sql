@@ -1,5 +1,6 @@
--- The second shop's articles, warehouses and stock, as the central's stock screens read and write them (062 stock in
--- all shops, 055 transfer between shops: the columns in the order of its INSERTs).
+-- The second shop's articles, warehouses and stock, as the central's stock screens read and write them
+-- (PREConsultaStock, stock in all shops, PEATraspasoAlmacen2Direcciones, transfer between shops: the columns in the
+-- order of its INSERTs).
 CREATE PROCEDURE PEA_EA_ConsultaStock_T_General @id INT, @tabla NVARCHAR(50) AS
 SELECT Material.idMaterial, Material.CodigoBarra, Material.Descripcion, Almacen.NomAlmacen, MatAlmacen.Stock, MatAlmacen.StockSeguridad
 FROM MatAlmacen INNER JOIN Material ON MatAlmacen.idMaterial = Material.idMaterial
@@ -15,7 +16,8 @@ INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, Sto
 GO
 INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen, StockSeguridad, Stock) VALUES (2, 3, 1, 1, 3)
 GO
--- The second shop's internal orders to the central, which receives them (032, 047) from this database.
+-- The second shop's internal orders to the central, which receives them (PRERecibirPedidoInterno,
+-- PRERecibirPedidosInternos) from this database.
 CREATE TABLE TipEstadoPedInterno (
     idTipEstadoPedInterno INT NOT NULL PRIMARY KEY,
     DesTipEstadoPedInterno NVARCHAR(100) NULL
