@@ -11,7 +11,7 @@ Imports PREGenerarPartida
 
 Partial Public Class Material_F_General
     Inherits PREFormFicha.FormFicha
-#If False Then ' older copies of members of Material_F_General.5.vb, which is built
+#If False Then ' older copies of members of Material_F_General.EventosBarraYRejilla.vb, which is built
     ''' <summary>
     ''' Despite its name, this handler runs on DoubleClick, the same event TDBGrid1_DoubleClick_1
     ''' handles.

@@ -162,7 +162,7 @@ Partial Public Class Material_F_General
         End If
     End Sub
 
-#If False Then ' older copies of members of Material_F_General.6.vb, which is built
+#If False Then ' older copies of members of Material_F_General.ImpresionEtiquetas.vb, which is built
     ''' <summary>
     ''' Runs PETIQUETAS_RPT for this material with the chosen start and end positions. The result is
     ''' shown in a Crystal Reports viewer opened under the same MDI parent as this form.
@@ -229,7 +229,7 @@ Partial Public Class Material_F_General
 
 #End If
 #End Region
-#If False Then ' older copies of comprobarIdioma and cmbmattalcol_4_SelectedIndexChanged of Material_F_General.6.vb, which is built
+#If False Then ' older copies of comprobarIdioma and cmbmattalcol_4_SelectedIndexChanged of Material_F_General.ImpresionEtiquetas.vb, which is built
 
 #Region "Identioma español"
     'Comprueba el idioma español antes de actualizar
