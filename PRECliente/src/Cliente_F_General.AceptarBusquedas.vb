@@ -48,13 +48,13 @@ Partial Public Class Cliente_F_General
                 Case "RLMATCLI"
                     If Me.RbtnGenerico.Checked = True Then
                         Me.txtrlmatcli_11.Text = Me.txtPrecioGenerico.Text
-                        Me.txtrlmatcli_11.Text = Me.tIncGenerico.Text
+                        Me.txtrlmatcli_12.Text = Me.tIncGenerico.Text
                     ElseIf Me.RbtnProveedor.Checked = True Then
                         Me.txtrlmatcli_11.Text = CDbl(Me.txtPrecioProveedor.Text)
-                        Me.txtrlmatcli_11.Text = Me.tIncProveedor.Text
+                        Me.txtrlmatcli_12.Text = Me.tIncProveedor.Text
                     ElseIf Me.RbtnVenta.Checked = True Then
                         Me.txtrlmatcli_11.Text = Me.txtPrecioVenta.Text
-                        Me.txtrlmatcli_11.Text = Me.tIncVenta.Text
+                        Me.txtrlmatcli_12.Text = Me.tIncVenta.Text
                     End If
                     ' The price-source choice is locked again until another material is picked,
                     ' which re-enables it.

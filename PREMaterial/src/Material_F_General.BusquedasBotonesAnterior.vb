@@ -493,19 +493,19 @@ Partial Public Class Material_F_General
 
             Case "RLMATCLI"
                 ' The checked radio button decides which price and increment boxes are copied into
-                ' txtrlmatcli_11.
+                ' txtrlmatcli_11 and txtrlmatcli_12.
                 If RbtnGenerico.Checked = True Then
                     txtrlmatcli_11.Text = txtPrecioGenerico.Text
-                    txtrlmatcli_11.Text = tIncGenerico.Text
+                    txtrlmatcli_12.Text = tIncGenerico.Text
 
                 ElseIf RbtnProveedor.Checked = True Then
                     ' CDbl is only used when txtPrecioProveedor holds a number.
                     If IsNumeric(txtPrecioProveedor.Text) Then txtrlmatcli_11.Text = CDbl(txtPrecioProveedor.Text).ToString()
-                    txtrlmatcli_11.Text = tIncProveedor.Text
+                    txtrlmatcli_12.Text = tIncProveedor.Text
 
                 ElseIf RbtnVenta.Checked = True Then
                     txtrlmatcli_11.Text = txtPrecioVenta.Text
-                    txtrlmatcli_11.Text = tIncVenta.Text
+                    txtrlmatcli_12.Text = tIncVenta.Text
                 End If
 
                 ' The increment boxes and radio buttons are locked again after accepting.

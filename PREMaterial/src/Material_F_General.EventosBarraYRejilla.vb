@@ -246,13 +246,13 @@ Partial Public Class Material_F_General
             Case "RLMATCLI"
                 If RbtnGenerico.Checked = True Then
                     txtrlmatcli_11.Text = txtPrecioGenerico.Text
-                    txtrlmatcli_11.Text = tIncGenerico.Text
+                    txtrlmatcli_12.Text = tIncGenerico.Text
                 ElseIf RbtnProveedor.Checked = True Then
                     If IsNumeric(txtPrecioProveedor.Text) Then txtrlmatcli_11.Text = CDbl(txtPrecioProveedor.Text).ToString
-                    txtrlmatcli_11.Text = tIncProveedor.Text
+                    txtrlmatcli_12.Text = tIncProveedor.Text
                 ElseIf RbtnVenta.Checked = True Then
                     txtrlmatcli_11.Text = txtPrecioVenta.Text
-                    txtrlmatcli_11.Text = tIncVenta.Text
+                    txtrlmatcli_12.Text = tIncVenta.Text
                 End If
                 ' Price increment boxes and options are locked again once the price is accepted,
                 ' then the grid is reloaded.
