@@ -140,7 +140,8 @@ Public Class PedVenta_T_General
 
     Private Function comprobarIdiomaDoc(generico As String) As Object
 
-        Dim idCliente As String = GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente")
+        Dim idCliente As String = Convert.ToString(GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente"))
+        If idCliente = "" Then Return generico
 
         Dim dt As DataTable = negocioFichas.EjecutarSelect("SELECT idIdiomaPed FROM cliIdioma WHERE idCliente =" & idCliente, 0)
         Dim tipoIdioma As Integer

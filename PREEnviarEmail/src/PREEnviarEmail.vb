@@ -45,6 +45,15 @@ Public Class PREEnviarEmail
         ' The order matters. datosGenerales sets TablaTMP, nomRPT and Procedimiento, which the
         ' next two calls read, and comprobarEmail sets Receptor, which the email body uses.
         datosGenerales()
+        ' A table left by an earlier send that stopped before its DROP is dropped first, so only this
+        ' send's address reaches To. Two users sending the same document type at once still share it.
+        Try
+            Dim con As New DATConSQLServer.ConexionSQLSERVER
+            con.AgregarParametro("nombre", TablaTMP)
+            con.EjecutarSQL("IF EXISTS (SELECT * FROM dbo.sysobjects WHERE name = @nombre) DROP TABLE " & TablaTMP, tipoAcceso.SQLServer)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "PREEnviarEmail", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
         comprobarEmail()
         ' This runs even when no email was found or the dialog was closed without an address. In
         ' that case enviarEmail finds no table or no rows and opens nothing.

@@ -227,7 +227,7 @@ Public Class PedVenta_T_General
         Dim idiomaInf As Integer
         Dim sufNombreInf As String
         Dim dtTipos As New DataTable
-        idCliente = GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente").ToString
+        idCliente = Convert.ToString(GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente"))
         If idCliente = "" Then Return generico
         dtInformes = fichasGeneral.EjecutarSelect("SELECT idIdiomaPed FROM cliIdioma WHERE idCliente =" & idCliente)
 

@@ -360,6 +360,21 @@ Public Class VentasTests
         End Try
     End Sub
 
+    ''' <summary>Imprimir / Pedido de venta with no order left in the list (the filter row matches none): no crash.</summary>
+    <Fact>
+    Public Sub ImprimirPedidoSinPedidoEnLaListaNoFalla()
+        EnHiloUI(Sub()
+                     Dim lista = AbrirLista(Of PREPedVenta.PedVenta_T_General)("PedVenta_T_General", 1001, 1010)
+                     Dim vista = CType(lista.GC.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                     vista.SetAutoFilterValue(vista.Columns("RazonSocial"), "Nadie")
+                     lista.CmBtnImprimir_ItemClicked(Nothing, New ToolStripItemClickedEventArgs(New ToolStripMenuItem("Pedido de venta") With {.Name = "PEDIDOVENTA.RPT", .Tag = "\RECURSOS\RPT\"}))
+                     For Each informe In Application.OpenForms.OfType(Of PREFormTablaAdvGrid.frmReport).ToList()
+                         informe.Close()
+                     Next
+                     lista.Close()
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub DuplicarPedidoCopiaCabeceraYLineas()
         Dim avisos As List(Of String) = ConAvisos(Sub()
@@ -391,6 +406,21 @@ Public Class VentasTests
         Assert.Equal(antes + 1, Directory.GetFiles(carpeta).Length)
         Assert.Contains("To: compras@lema.example", correo)
         Assert.Contains("PRE-0001-Construcciones Lema S.L..pdf", correo)
+    End Sub
+
+    ''' <summary>An address left in TMPEmailPre by an earlier send that stopped before its DROP does not reach the mail's To.</summary>
+    <Fact>
+    Public Sub ElEmailDelPresupuestoNoLlevaLaDireccionQueDejoOtroEnvio()
+        mBD.Ejecutar("CREATE TABLE TMPEmailPre (idTMPEmailPre INT NOT NULL, Email NVARCHAR(350) NULL)")
+        mBD.Ejecutar("INSERT INTO TMPEmailPre VALUES (1, 'ana.torres@example.com')")
+        Dim carpeta As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Outbox")
+        EnHiloUI(Sub()
+                     Using New SinMensajes
+                         Dim email As New PREEnviarEmail.PREEnviarEmail(1, "Presupuesto", 1)
+                     End Using
+                 End Sub)
+        Dim correo As String = File.ReadAllText(Directory.GetFiles(carpeta).OrderBy(Function(f) File.GetLastWriteTime(f)).Last())
+        Assert.Contains("To: compras@lema.example" & vbCrLf, correo)
     End Sub
 
     ''' <summary>NEGPrilaLin's PresupuestoPedido has no screen that calls it: called as its callers would, with the ticked quotes.</summary>
