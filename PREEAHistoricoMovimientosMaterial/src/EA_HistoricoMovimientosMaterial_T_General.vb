@@ -63,9 +63,9 @@ Public Class EA_HistoricoMovimientosMaterial_T_General
             Me.ControlAlmacen = False
 
             ' The procedure name is built from Me.Name, so renaming the form changes which
-            ' procedure runs. Dates become text in the current culture's format, which the server
-            ' must parse.
-            Me.NombreProc = "EXEC PEA_" & Me.Name & " '" & dtFechaDesde & "', '" & dtFechaHasta & "', '" & MaterialINRefrigerador & "', " & IdMaterialCarnets
+            ' procedure runs. The dates go alone as yyyyMMdd, which no culture or server date order
+            ' misreads.
+            Me.NombreProc = "EXEC PEA_" & Me.Name & " '" & dtFechaDesde.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & dtFechaHasta.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & MaterialINRefrigerador & "', " & IdMaterialCarnets
 
             Me.RefrescarGrid()
             GV.Columns("Seleccion").Visible = False

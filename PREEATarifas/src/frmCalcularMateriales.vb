@@ -116,8 +116,8 @@ Public Class frmCalcularMateriales
     End Sub
 
     ''' <summary>
-    ''' Any other Origen saves nothing. The form closes even when a calculation failed, because each
-    ''' calculation shows its own error and returns.
+    ''' Any other Origen saves nothing. The form closes with OK even when a calculation failed, because
+    ''' each calculation shows its own error and returns; Cancelar or closing the window gives Cancel.
     ''' </summary>
     Private Sub TbtnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbtnAceptar.Click
         Try
@@ -128,7 +128,7 @@ Public Class frmCalcularMateriales
                     CalculosNuevo()
             End Select
 
-            Me.Close()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         Catch ex As Exception
             MessageBox.Show(ex.Message, "frmCalcularMateriales - TbtnAceptar_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

@@ -89,13 +89,15 @@ Public Class frmMateriales
                     Next
 
                     Dim FormCalcularMateriales As New frmCalcularMateriales(idTarifa, SeleccionadosDT, "NUEVO")
-                    FormCalcularMateriales.ShowDialog()
+                    Dim resultado As DialogResult = FormCalcularMateriales.ShowDialog()
                     FormCalcularMateriales.Dispose()
 
-                    ' The count is the number of ticked rows. It is shown once the pricing form
-                    ' closes, whatever that form returned.
-                    MessageBox.Show("Se han añadido " & totMaterialesSeleccionados & " materiales a la tarifa.", "Materiales añadidos correctamente", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Me.Close()
+                    ' The count is the number of ticked rows. It is shown, and the selection closes,
+                    ' only when the pricing form was accepted; cancelled, the selection stays open.
+                    If resultado = Windows.Forms.DialogResult.OK Then
+                        MessageBox.Show("Se han añadido " & totMaterialesSeleccionados & " materiales a la tarifa.", "Materiales añadidos correctamente", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Me.Close()
+                    End If
 
                 Else
                     ' Answering No keeps the dialog open so the user can still tick materials.

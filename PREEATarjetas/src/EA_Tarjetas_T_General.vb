@@ -445,8 +445,9 @@ Public Class EA_Tarjetas_T_General
 
                 ' The idPersonal column receives the padded code. '000042' converts to 42 in the
                 ' int column, which matches the plain id that StretchPic passes on. CodBarras is
-                ' stored as '*000042*'. FotoImg is not in the column list, so it starts as NULL.
-                negficha.EjecutarSQL("INSERT INTO TMPTarjetas (idPersonal, Personal, NIF, Foto, Fecha, idTemporada, Temporada, PagaMutua, idEquipo, Equipo, NumOficial,CiudadEquipo, idCompeticion, Competicion, idCategoria, Categoria, idDivision, Division, idNivel, Nivel, CodBarras) VALUES ('" & CodBarras & "', '" & Replace(Personal, "'", "''") & "', '" & Replace(NIF, "'", "''") & "', '" & Replace(Foto, "'", "''") & "', '" & Fecha & "',  " & idTemporada & ", '" & Replace(Temporada, "'", "''") & "',  " & PagaMutua & ",  " & idEquipo & ", '" & Replace(Equipo, "'", "''") & "', '" & Replace(NumOficial, "'", "''") & "', '" & Replace(Ciudad, "'", "''") & "',  " & idCompeticion & ", '" & Replace(Competicion, "'", "''") & "',  " & idCategoria & ", '" & Replace(Categoria, "'", "''") & "',  " & idDivision & ", '" & Replace(Division, "'", "''") & "',  " & idNivel & ", '" & Replace(Nivel, "'", "''") & "', '*" & CodBarras & "*' )", General.tipoAcceso.completo)
+                ' stored as '*000042*'. FotoImg is not in the column list, so it starts as NULL. The date
+                ' goes as yyyyMMdd, which no culture or server date order misreads.
+                negficha.EjecutarSQL("INSERT INTO TMPTarjetas (idPersonal, Personal, NIF, Foto, Fecha, idTemporada, Temporada, PagaMutua, idEquipo, Equipo, NumOficial,CiudadEquipo, idCompeticion, Competicion, idCategoria, Categoria, idDivision, Division, idNivel, Nivel, CodBarras) VALUES ('" & CodBarras & "', '" & Replace(Personal, "'", "''") & "', '" & Replace(NIF, "'", "''") & "', '" & Replace(Foto, "'", "''") & "', '" & Fecha.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "',  " & idTemporada & ", '" & Replace(Temporada, "'", "''") & "',  " & PagaMutua & ",  " & idEquipo & ", '" & Replace(Equipo, "'", "''") & "', '" & Replace(NumOficial, "'", "''") & "', '" & Replace(Ciudad, "'", "''") & "',  " & idCompeticion & ", '" & Replace(Competicion, "'", "''") & "',  " & idCategoria & ", '" & Replace(Categoria, "'", "''") & "',  " & idDivision & ", '" & Replace(Division, "'", "''") & "',  " & idNivel & ", '" & Replace(Nivel, "'", "''") & "', '*" & CodBarras & "*' )", General.tipoAcceso.completo)
             Next
 
         Catch ex As Exception
@@ -654,7 +655,8 @@ Public Class EA_Tarjetas_T_General
 
     ''' <summary>
     ''' Fits the photo into PictureBox1 (75 wide, 95 high in the designer), keeping its aspect
-    ''' ratio, and leaves the result in pixels in AltoImg/AnchoImg. A 300 wide x 400 high photo
+    ''' ratio, and leaves the result in pixels in AltoImg/AnchoImg; a photo that fits keeps its own
+    ''' size, so 50 x 60 stays 50 x 60. A 300 wide x 400 high photo
     ''' gives 95/400 = 0.2375, so 71.25 x 95. A 600 x 300 photo first gives 190 x 95, then 75/600 =
     ''' 0.125, so 75 x 37.5.
     ''' </summary>
@@ -679,6 +681,8 @@ Public Class EA_Tarjetas_T_General
         '*************************************************************************
         Alto = PictureBox1.Image.Height
         Ancho = PictureBox1.Image.Width
+        Me.AltoImg = Alto
+        Me.AnchoImg = Ancho
 
 
         ' valor is the box height; xalto, set above, is the box width.
@@ -688,8 +692,8 @@ Public Class EA_Tarjetas_T_General
             Me.AnchoImg = Ancho * ratio
         End If
 
-        ' This test uses the width already scaled above but rescales from the original size, so
-        ' the second ratio replaces the first.
+        ' This test uses the width left above (scaled, or the photo's own) but rescales from the
+        ' original size, so the second ratio replaces the first.
         If Me.AnchoImg > xalto Then
             ratio = xalto / Ancho
             Me.AltoImg = Alto * ratio

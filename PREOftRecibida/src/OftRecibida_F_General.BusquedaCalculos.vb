@@ -42,11 +42,8 @@ Partial Public Class OftRecibida_F_General
                 'En el caso de conceptos facturables
             ElseIf RadioButConceptosFacturables.Checked = True Then
                 If txtoftlinea_4.Text <> "" Then
-                    ' The concept lookup still needs a supplier; without one dt stays empty and
-                    ' the price becomes "0".
-                    If text_3.Text <> "" Then
-                        dt = negFichaFinanciero.PrecioCntFacturable(CInt(txtoftlinea_4.Text))
-                    End If
+                    ' The concept's price needs no supplier.
+                    dt = negFichaFinanciero.PrecioCntFacturable(CInt(txtoftlinea_4.Text))
 
                     If dt.Rows.Count > 0 Then
                         precio = CDbl(dt.Rows(0).Item(0))

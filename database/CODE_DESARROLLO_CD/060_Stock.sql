@@ -1,7 +1,7 @@
 -- Area 060, stock: movement history (PREEAHistoricoMovimientosMaterial), regularisation (PRERglStock), stock in all
 -- shops (PREConsultaStock), transfer between the internal warehouses (PREEATraspasoAlmacenesInternos). Tables of the
 -- history: 061_Movimientos.sql.
--- The movements of one material (@modo 'UNO') or of all between two dates given as dd/mm/yyyy text.
+-- The movements of one material (@modo 'UNO') or of all between two dates given as yyyymmdd text.
 CREATE PROCEDURE PEA_EA_HistoricoMovimientosMaterial_T_General @desde NVARCHAR(30), @hasta NVARCHAR(30), @modo NVARCHAR(10), @idMaterial INT AS
 SELECT HisMovMat.idHisMovMat, HisMovMat.Fecha, HisMovMat.Hora, TipRegulacion.DesTipRegulacion AS Regularizacion, Material.Descripcion, Almacen.NomAlmacen,
     HisMovMatLinea.StockAnterior, HisMovMatLinea.StockActual, HisMovMatLinea.CantidadDesviacion, HisMovMat.NumOficial, HisMovMatLinea.Observaciones
@@ -9,7 +9,7 @@ FROM HisMovMatLinea INNER JOIN HisMovMat ON HisMovMatLinea.idHisMovMat = HisMovM
     LEFT OUTER JOIN TipRegulacion ON HisMovMat.idTipRegulacion = TipRegulacion.idTipRegulacion
     LEFT OUTER JOIN Material ON HisMovMatLinea.idMaterial = Material.idMaterial
     LEFT OUTER JOIN Almacen ON HisMovMatLinea.idAlmacen = Almacen.idAlmacen
-WHERE HisMovMat.Fecha >= CONVERT(DATETIME, LEFT(@desde, 10), 103) AND HisMovMat.Fecha < DATEADD(DAY, 1, CONVERT(DATETIME, LEFT(@hasta, 10), 103))
+WHERE HisMovMat.Fecha >= CONVERT(DATETIME, @desde, 112) AND HisMovMat.Fecha < DATEADD(DAY, 1, CONVERT(DATETIME, @hasta, 112))
     AND (@modo <> 'UNO' OR HisMovMatLinea.idMaterial = @idMaterial)
 ORDER BY HisMovMat.Fecha, HisMovMatLinea.idHisMovMatLinea
 GO

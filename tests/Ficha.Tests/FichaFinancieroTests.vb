@@ -66,4 +66,30 @@ Public Class FichaFinancieroTests
         Assert.StartsWith("Grabar datos", avisos(0))
     End Sub
 
+    <Fact>
+    Public Sub ElConceptoFacturableTomaSuPrecioSinProveedor()
+        mBD.Ejecutar("INSERT INTO CntFacturable (idCntFacturable, Descripcion, Precio, idTipIva) VALUES (1, 'Transporte', 30, 1)")
+        mBD.Ejecutar("CREATE PROCEDURE PBuscar_CntFacturable @opcional INT = 0, @caso NVARCHAR(50) = '' AS SELECT idCntFacturable, Precio, Descripcion FROM CntFacturable")
+        EnHiloUI(Sub()
+                     Dim ficha = Abrir(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
+                     ficha.NuevaRelacion()
+                     CType(Caja(ficha, "RadioButConceptosFacturables"), RadioButton).Checked = True
+                     ' The special search lists the concepts and Transporte is accepted; no supplier is chosen.
+                     Dim reloj As New Timer With {.Interval = 200}
+                     AddHandler reloj.Tick, Sub()
+                                                Dim dlg = Application.OpenForms.OfType(Of PREHerramientaBuscar.FRMBuscar)().FirstOrDefault()
+                                                If dlg Is Nothing Then Return
+                                                reloj.Stop()
+                                                dlg.Aceptar()
+                                            End Sub
+                     reloj.Start()
+                     CType(Caja(ficha, "BtnBusquedaEspecial"), ComponentFactory.Krypton.Toolkit.KryptonButton).PerformClick()
+                     reloj.Dispose()
+                     Assert.Equal("1", Caja(ficha, "txtoftlinea_4").Text)
+                     Assert.Equal(30.0, CDbl(Caja(ficha, "txtoftlinea_7").Text))
+                     ficha.CancelarRelacion()
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
 End Class

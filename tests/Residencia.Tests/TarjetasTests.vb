@@ -40,4 +40,36 @@ Public Class TarjetasTests
         Assert.True(CType(tarjetas.Rows(1)("FotoImg"), Byte()).Length > 100)
     End Sub
 
+    <Fact>
+    Public Sub UnaFotoMasPequenaQueElMarcoYLaFechaMesPrimeroSalenEnLaTarjeta()
+        ' A 50 x 60 photo keeps its size; a machine whose dates read month first (en-US) keeps Sergio's date, 1 September 2026.
+        Dim foto As String = Path.Combine(Path.GetTempPath(), "tarjeta50x60.png")
+        Using bmp As New Drawing.Bitmap(50, 60)
+            bmp.Save(foto, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        BaseDatosPruebas.Ejecutar(BaseDatosResidencia.BaseDatos, "UPDATE EquComponente SET Foto = @p0 WHERE idPersonal = 9000", foto)
+        Try
+            EnHiloUI(Sub()
+                         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                         Using f As New PREEATarjetas.EA_Tarjetas_T_General
+                             f.Show()
+                             For Each caja In {"TxtCompeticion_0:1", "TxtCompeticion_1:Liga Senior", "TxtEquipo_0:1", "TxtEquipo_1:Atlético Olmos", "TxtEquipo_2:Z-101"}
+                                 f.Controls.Find(caja.Split(":"c)(0), True)(0).Text = caja.Split(":"c)(1)
+                             Next
+                             f.GetType.GetMethod("BuscarPersonal", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                             Dim vista = CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                             vista.SetRowCellValue(Enumerable.Range(0, vista.RowCount).Single(Function(h) CInt(vista.GetRowCellValue(h, "idPersonal")) = 9000), "Seleccion", True)
+                             f.EjecutarProceso("ImprimirTarjetas")
+                         End Using
+                     End Sub)
+        Finally
+            BaseDatosPruebas.Ejecutar(BaseDatosResidencia.BaseDatos, "UPDATE EquComponente SET Foto = 'RECURSOS/IMAGENES/cabecera.png' WHERE idPersonal = 9000")
+        End Try
+        Dim tarjeta As DataRow = mBD.Consultar("SELECT FotoImg, Fecha FROM TMPTarjetas WHERE idPersonal = 9000").Rows(0)
+        Using imagen As Drawing.Image = Drawing.Image.FromStream(New MemoryStream(CType(tarjeta("FotoImg"), Byte())))
+            Assert.Equal(New Drawing.Size(50, 60), imagen.Size)
+        End Using
+        Assert.Equal(New Date(2026, 9, 1), CDate(tarjeta("Fecha")))
+    End Sub
+
 End Class

@@ -74,6 +74,10 @@ Public Class StockTests
                          Caja(Of RadioButton)(f, "RBTodos").Checked = True
                          Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnBuscar").PerformClick()
                          Assert.Equal(2, Vista(f).RowCount)
+                         ' A machine whose dates read month first (en-US) finds the same movements.
+                         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                         Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "BtnBuscar").PerformClick()
+                         Assert.Equal(2, Vista(f).RowCount)
                      End Using
                  End Sub)
     End Sub
@@ -298,6 +302,22 @@ Public Class StockTests
                  End Sub)
         Assert.Equal(0, Tabla("SELECT idTarClientes FROM TarClientes WHERE idTarifa = 6090").Rows.Count)
         Assert.Equal(1, Tabla("SELECT idTarClientes FROM TarClientes WHERE idTarClientes = 6091").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AnadirMaterialesConLosPreciosCanceladosNoAnadeNada()
+        BaseDatosStock.Ejecutar(BaseDatosStock.BaseDatos, "INSERT INTO Tarifa (idTarifa, Nombre, Activa) VALUES (6093, 'Nueva', 1)")
+        EnHiloUI(Sub()
+                     Using f As New PREEATarifas.frmMateriales(6093)
+                         f.Show()
+                         Vista(f).SetRowCellValue(0, "Seleccion", True)
+                         ' The pricing dialog is left with Cancelar: no message, the selection stays open.
+                         Responder(Of PREEATarifas.frmCalcularMateriales)(Sub() Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(f, "TbtnAceptar").PerformClick(),
+                             Sub(d) Caja(Of ComponentFactory.Krypton.Toolkit.KryptonButton)(d, "TBtnCancelar").PerformClick())
+                         Assert.True(f.Visible)
+                     End Using
+                 End Sub)
+        Assert.Equal(0, Tabla("SELECT idTarLineas FROM TarLineas WHERE idTarifa = 6093").Rows.Count)
     End Sub
 
     <Fact>
