@@ -108,11 +108,13 @@ Partial Public Class OftRecibida_F_General
 
 
     ' The line is reset and the search for the chosen catalogue (materials for purchase, or billable
-    ' concepts) fills it, as in the other purchase documents.
+    ' concepts) fills it, the description from the search's third column, as in the other purchase
+    ' documents.
     Private Sub BusquedaRadioButton(ByVal NombraTabla As String, ByVal sender As Object)
         txtoftlinea_6.Text = "1"
         txtoftlinea_4.Text = "-1"
         txtoftlinea_3.Text = "-1"
+        txtoftlinea_5.CbBuscarPosicion = 2
         If NombraTabla = "Material" Then NombraTabla &= "Compra"
         BtnBusquedaEspecial.Tag = NombraTabla
         txtoftlinea_5.CbBuscarEntidad = NombraTabla

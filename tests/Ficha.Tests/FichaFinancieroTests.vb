@@ -87,6 +87,7 @@ Public Class FichaFinancieroTests
                      reloj.Dispose()
                      Assert.Equal("1", Caja(ficha, "txtoftlinea_4").Text)
                      Assert.Equal(30.0, CDbl(Caja(ficha, "txtoftlinea_7").Text))
+                     Assert.Equal("Transporte", Caja(ficha, "txtoftlinea_5").Text)
                      ficha.CancelarRelacion()
                      ficha.Close()
                  End Sub)
