@@ -107,6 +107,14 @@ Public Class ConexionSQLSERVER
         _Parametros.Add(New SqlParameter("@" & nombre, valor))
     End Sub
 
+    ''' <summary>Cada par (nombre, valor) como AgregarParametro; Nothing no añade ninguno.</summary>
+    Public Sub AgregarParametros(ByVal parametros As IDictionary(Of String, Object))
+        If parametros Is Nothing Then Exit Sub
+        For Each p As KeyValuePair(Of String, Object) In parametros
+            AgregarParametro(p.Key, p.Value)
+        Next
+    End Sub
+
     Public Function CargarDataTable(ByVal cadenaSQL As String, Optional ByVal tipConsulta As tipoConsulta = tipoConsulta.Texto, Optional ByVal tipAcceso As tipoAcceso = tipoAcceso.Normal) As TablaDatos
         Dim dt As New TablaDatos
         Using cn As New SqlConnection(CadenaConexion(tipAcceso)), da As New SqlDataAdapter(CrearComando(cn, cadenaSQL, tipConsulta))

@@ -19,17 +19,21 @@ Public Class Remoto
     End Sub
 
 
-    Function EjecutarSQL(ByVal cadenaSQL As String, Optional ByVal tipAcceso As NEGGeneral.General.tipoAcceso = NEGGeneral.General.tipoAcceso.acsSegu) As Integer
+    ''' <summary>parametros (name, value) give the values of the statement's @name markers, for this statement only.</summary>
+    Function EjecutarSQL(ByVal cadenaSQL As String, Optional ByVal tipAcceso As NEGGeneral.General.tipoAcceso = NEGGeneral.General.tipoAcceso.acsSegu, Optional ByVal parametros As IDictionary(Of String, Object) = Nothing) As Integer
+        Conexion.AgregarParametros(parametros)
         Try
             Return Conexion.EjecutarSQL(cadenaSQL, tipAcceso)
         Catch ex As Exception
 
             Select Case MessageBox.Show(ex.Message, "EjecutarSQL", MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Error)
                 Case DialogResult.Retry
-                    Return EjecutarSQL(cadenaSQL, tipAcceso)
+                    Return EjecutarSQL(cadenaSQL, tipAcceso, parametros)
                 Case DialogResult.Abort
                     Throw
             End Select
+        Finally
+            Conexion.Parametros.Clear()
         End Try
 
 

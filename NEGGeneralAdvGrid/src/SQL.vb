@@ -17,8 +17,14 @@ Public Class SQL
         Return Conexion.CargarDataTable(cadenaSQL, DATConSQLServer.ConexionSQLSERVER.tipoConsulta.Texto, tipAcceso)
     End Function
 
-    Public Function EjecutarSQL(ByVal cadenaSQL As String, Optional ByVal tipAcceso As Grid.tipoAcceso = Grid.tipoAcceso.Normal) As Integer
-        Return Conexion.EjecutarSQL(cadenaSQL, tipAcceso)
+    ''' <summary>parametros (name, value) give the values of the statement's @name markers, for this statement only.</summary>
+    Public Function EjecutarSQL(ByVal cadenaSQL As String, Optional ByVal tipAcceso As Grid.tipoAcceso = Grid.tipoAcceso.Normal, Optional ByVal parametros As IDictionary(Of String, Object) = Nothing) As Integer
+        Conexion.AgregarParametros(parametros)
+        Try
+            Return Conexion.EjecutarSQL(cadenaSQL, tipAcceso)
+        Finally
+            Conexion.Parametros.Clear()
+        End Try
     End Function
 
 End Class

@@ -10,9 +10,9 @@ Partial Public Class frmCopiaMaterial
     ''' <summary>
     ''' Runs StrSql once on each site ticked in the Seleccion column of GCSedes. Sites with no
     ''' EmpSede row are skipped without notice. An error stops the loop, so sites already processed
-    ''' keep their changes and the later ones are not run.
+    ''' keep their changes and the later ones are not run. parametros give the values of StrSql's @name markers.
     ''' </summary>
-    Private Sub ejecutarConsulta(ByVal StrSql As String)
+    Private Sub ejecutarConsulta(ByVal StrSql As String, Optional ByVal parametros As Dictionary(Of String, Object) = Nothing)
         Try
             Dim tabla As DataTable
             Dim TablaSedesAdd As DataTable
@@ -48,10 +48,10 @@ Partial Public Class frmCopiaMaterial
                                     ' local database, or a Remoto built from the site's EmpSede
                                     ' row otherwise.
                                     If TablaSedesAdd.Rows(0).Item("BBDDLocal") Then
-                                        NGSQL.EjecutarSQL(StrSql)
+                                        NGSQL.EjecutarSQL(StrSql, , parametros)
                                     ElseIf Not TablaSedesAdd.Rows(0).Item("BBDDLocal") Then
                                         Dim conexionRemota As Remoto = DondeBBDD(idsede)
-                                        conexionRemota.EjecutarSQL(StrSql)
+                                        conexionRemota.EjecutarSQL(StrSql, , parametros)
                                     End If
 
 
@@ -60,10 +60,10 @@ Partial Public Class frmCopiaMaterial
                         Else
                             tabla2.Rows.Add(idsede)
                             If TablaSedesAdd.Rows(0).Item("BBDDLocal") Then
-                                NGSQL.EjecutarSQL(StrSql)
+                                NGSQL.EjecutarSQL(StrSql, , parametros)
                             ElseIf Not TablaSedesAdd.Rows(0).Item("BBDDLocal") Then
                                 Dim conexionRemota As Remoto = DondeBBDD(idsede)
-                                conexionRemota.EjecutarSQL(StrSql)
+                                conexionRemota.EjecutarSQL(StrSql, , parametros)
                             End If
                         End If
                     End If

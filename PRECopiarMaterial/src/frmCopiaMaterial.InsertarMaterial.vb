@@ -180,9 +180,9 @@ Partial Public Class frmCopiaMaterial
                         SBP = 0
                     End If
 
-                    sSql = "INSERT INTO MATERIAL VALUES (  " & pidMaterial & "," & "'" & NomMaterial.Text & "'," & "'" & CodBarras & "'," & "'" & Date.Now.ToShortDateString & "'," & " " & oDt.Rows(0).Item("idTipEstadoMaterial") & "," & " " & intVenta & "," & " " & intCompra & "," & " " & intKitVenta & "," & " " & STK & "," & " " & SBP & "," & "'" & txtReferencia.Text & "')"
+                    sSql = "INSERT INTO MATERIAL VALUES (  " & pidMaterial & "," & "@Descripcion," & "'" & CodBarras & "'," & "'" & Date.Now.ToShortDateString & "'," & " " & oDt.Rows(0).Item("idTipEstadoMaterial") & "," & " " & intVenta & "," & " " & intCompra & "," & " " & intKitVenta & "," & " " & STK & "," & " " & SBP & "," & "@Referencia)"
 
-                    ejecutarConsulta(sSql)
+                    ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"Descripcion", NomMaterial.Text}, {"Referencia", txtReferencia.Text}})
 
                 Case "MATTALCOL"
 
@@ -282,18 +282,18 @@ Partial Public Class frmCopiaMaterial
                     If Almacen_StockSeguridad.Text = "" Then
                         Almacen_Stock_Seguridad = "0"
                     Else
-                        Almacen_Stock_Seguridad = Replace(Almacen_StockSeguridad.Text, ",", ".")
+                        Almacen_Stock_Seguridad = Almacen_StockSeguridad.Text
                     End If
 
                     If Almacen_LoteMinimo.Text = "" Then
                         Almacen_Lote_Minimo = "0"
                     Else
-                        Almacen_Lote_Minimo = Replace(Almacen_LoteMinimo.Text, ",", ".")
+                        Almacen_Lote_Minimo = Almacen_LoteMinimo.Text
                     End If
                     If Almacen_Stock.Text = "" Then
                         Almacen_Stock_Real = "0"
                     Else
-                        Almacen_Stock_Real = Replace(Almacen_Stock.Text, ",", ".")
+                        Almacen_Stock_Real = Almacen_Stock.Text
                     End If
 
 
@@ -301,16 +301,16 @@ Partial Public Class frmCopiaMaterial
                     sSql = sSql & idMat & ", "
                     sSql = sSql & pidMaterial & ", "
                     sSql = sSql & Almacen_Id.Text & ", "
-                    sSql = sSql & Almacen_Stock_Seguridad & ", "
-                    sSql = sSql & Almacen_Lote_Minimo & ", "
+                    sSql = sSql & "@StockSeguridad, "
+                    sSql = sSql & "@LoteMinimo, "
                     sSql = sSql & Almacen_Predetermiando.CheckState & ", "
                     sSql = sSql & Almacen_Inventariado.CheckState & ", "
                     sSql = sSql & Almacen_GestionNSerie.CheckState & ", "
                     sSql = sSql & Almacen_StockNegativo.CheckState & ", "
                     sSql = sSql & Almacen_PtoPedido.CheckState & ", "
-                    sSql = sSql & Almacen_Stock_Real & ")"
+                    sSql = sSql & "@Stock)"
 
-                    ejecutarConsulta(sSql)
+                    ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"StockSeguridad", CDbl(Almacen_Stock_Seguridad)}, {"LoteMinimo", CDbl(Almacen_Lote_Minimo)}, {"Stock", CDbl(Almacen_Stock_Real)}})
 
                 Case "MATANEXO"
 
@@ -350,26 +350,26 @@ Partial Public Class frmCopiaMaterial
                         If VentaMasIva.Text = "" Then
                             Iva2 = "0"
                         Else
-                            Iva2 = Replace(VentaMasIva.Text, ",", ".")
+                            Iva2 = VentaMasIva.Text
                         End If
 
                         If PrecioCoste.Text = "" Then
                             Precio_Coste = "0"
                         Else
-                            Precio_Coste = Replace(PrecioCoste.Text, ",", ".")
+                            Precio_Coste = PrecioCoste.Text
                         End If
                         If Almacen_Stock.Text = "" Then
                             idMat_Stock = "0"
                         Else
-                            idMat_Stock = Replace(Almacen_Stock.Text, ",", ".")
+                            idMat_Stock = Almacen_Stock.Text
                         End If
                         If PrecioVenta.Text = "" Then
                             idMat_Precio_Venta = "0"
                         Else
-                            idMat_Precio_Venta = Replace(PrecioVenta.Text, ",", ".")
+                            idMat_Precio_Venta = PrecioVenta.Text
                         End If
-                        sSql = "INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES ( " & idMat & "," & " " & pidMaterial & "," & " " & mtrtipo_id.Text & "," & " " & mtrfamilia_id.Text & "," & " " & idMat_Stock & "," & " " & Replace(CStr(PesoBruto), ",", ".") & "," & " " & Replace(CStr(PesoNeto), ",", ".") & "," & " " & idMat_Precio_Venta & "," & " " & Iva.SelectedItem(0) & "," & "'" & sCtasVenta & "',0,-1,0,''," & "'" & sCtas & "'," & " " & subfamilia_id.Text & "," & "'" & oDt.Rows(0).Item("Observaciones").ToString & "'," & " " & Iva2 & "," & " " & Precio_Coste & "," & " 0, 0, " & EnAlmacen & ")"
-                        ejecutarConsulta(sSql)
+                        sSql = "INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES ( " & idMat & "," & " " & pidMaterial & "," & " " & mtrtipo_id.Text & "," & " " & mtrfamilia_id.Text & "," & " @Stock," & " " & Replace(CStr(PesoBruto), ",", ".") & "," & " " & Replace(CStr(PesoNeto), ",", ".") & "," & " @PrecioVenta," & " " & Iva.SelectedItem(0) & "," & "'" & sCtasVenta & "',0,-1,0,''," & "'" & sCtas & "'," & " " & subfamilia_id.Text & "," & "'" & oDt.Rows(0).Item("Observaciones").ToString & "'," & " @PrecioVentaIva," & " @PrecioCoste," & " 0, 0, " & EnAlmacen & ")"
+                        ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"Stock", CDbl(idMat_Stock)}, {"PrecioVenta", CDbl(idMat_Precio_Venta)}, {"PrecioVentaIva", CDbl(Iva2)}, {"PrecioCoste", CDbl(Precio_Coste)}})
 
                     End If
 

@@ -108,7 +108,9 @@ Partial Public Class frmCopiaMaterial
     Private Function conexionSedes(ByVal IP As String, ByVal BBDD As String, ByVal BS As String) As Boolean
         Try
             Dim ConnectionSedes As New SqlClient.SqlConnection
-            ConnectionSedes.ConnectionString = "Server = " & IP & "; initial catalog = " & BBDD & "; user id = sa; password = YOUR_PASSWORD"
+            ' The probe signs in with the program's own database account, as Remoto does.
+            Dim acceso As New DATConSQLServer.ConexionSQLSERVER(IP, BBDD, BS)
+            ConnectionSedes.ConnectionString = "Server = " & IP & "; initial catalog = " & BBDD & "; user id = " & acceso.UsuBBDD & "; password = " & acceso.PassBBDD
             ConnectionSedes.Open()
             ConnectionSedes.Close()
             Return True

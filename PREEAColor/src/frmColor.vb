@@ -118,7 +118,9 @@ Public Class frmColor
             Dim sqlconexion As New SqlClient.SqlConnection()
 
             'Especificamos el cadena de conexión.
-            sqlconexion.ConnectionString = "Server = " & IP & "; initial catalog = " & BBDD & "; user id = sa; password = <password>"
+            ' The probe signs in with the program's own database account, as Remoto does.
+            Dim acceso As New DATConSQLServer.ConexionSQLSERVER(IP, BBDD, BS)
+            sqlconexion.ConnectionString = "Server = " & IP & "; initial catalog = " & BBDD & "; user id = " & acceso.UsuBBDD & "; password = " & acceso.PassBBDD
 
             '================================================
             'PASO 2.

@@ -213,7 +213,7 @@ Partial Public Class frmGenerarKitVenta
                 If tabla.Rows.Count > 0 Then
                     Dim posicion As Integer = tabla.Rows(0)("idTipIva")
                     Dim iva As Double = tabla.Rows(0)("ValorReal")
-                    cmbiva.SelectedIndex = posicion
+                    cmbiva.SelectedValue = posicion
                     CalculoPrecioIva("TXTPRECIOVENTA")
                 End If
             End If

@@ -273,8 +273,10 @@ Partial Public Class frmGenerarMaterial
         Dim conex As SqlConnection
         Try
             conex = New SqlConnection
+            ' The probe signs in with the program's own database account, as Remoto does.
+            Dim acceso As New DATConSQLServer.ConexionSQLSERVER(IP, BBDD, BS)
             With conex
-                .ConnectionString = "Server = " & IP & "; initial catalog = " & BBDD & "; user id = sa; password = <password>"
+                .ConnectionString = "Server = " & IP & "; initial catalog = " & BBDD & "; user id = " & acceso.UsuBBDD & "; password = " & acceso.PassBBDD
             End With
             conex.Open()
             ' The connection is opened only to test that the server can be reached. Remoto below

@@ -207,6 +207,9 @@ Partial Public Class frmGenerarMaterial
 
                 dtsBBDD = New DataTable
 
+                ' The supplier is the one found in the local database, so the link goes to the local site
+                ' (the first EmpSede row with BBDDLocal).
+                idsedeprove = NegFichas.EjecutarSelect("SELECT idEmpSede FROM EmpSede WHERE BBDDLocal = 1 ORDER BY idEmpSede", tipoAcceso.Remoto).Rows(0).Item(0)
                 NGRemoto = DondeBBDD(idsedeprove)
                 dtsBBDD = NegFichas.EjecutarSelect("SELECT BBDDLocal FROM EmpSede WHERE idempsede=" & idsedeprove, tipoAcceso.Remoto)
 

@@ -122,10 +122,12 @@ Public Class HerramientasTests
             CType(caja("cmbTejido"), ComboBox).SelectedValue = 1
             CType(caja("cmbComposicion"), ComboBox).SelectedIndex = 0
             CType(caja("cmbgrupotalla"), ComboBox).SelectedIndex = 0
+            caja("TxtProveedor_0").Text = "1"
             Assert.Contains("Crear artículos", EtiquetasTests.Responder(DialogResult.Yes, Sub() CType(caja("TBtnGenerar"), Button).PerformClick()))
         End Using
         Assert.Equal(4, CInt(mBD.Valor("SELECT COUNT(*) FROM Material WHERE Descripcion LIKE 'Polo%' AND CodigoBarra IS NOT NULL")))
         Assert.Equal(4, CInt(mBD.Valor("SELECT COUNT(*) FROM MatTalCol INNER JOIN Material ON MatTalCol.idMaterial = Material.idMaterial WHERE Descripcion LIKE 'Polo%' AND idTipTejido = 1")))
+        Assert.Equal(4, CInt(mBD.Valor("SELECT COUNT(*) FROM RlMatPro INNER JOIN Material ON RlMatPro.idMaterial = Material.idMaterial WHERE Descripcion LIKE 'Polo%' AND idProveedor = 1")))
     End Sub
 
     <Fact>

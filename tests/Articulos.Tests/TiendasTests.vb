@@ -46,4 +46,30 @@ Public Class TiendasTests
         Assert.Equal("Llave inglesa grande", BaseDatosPruebas.Valor(BaseDatosArticulos.Tienda2, "SELECT Descripcion FROM Material WHERE idMaterial = " & id).ToString)
         Assert.Equal(1, CInt(BaseDatosPruebas.Valor(BaseDatosArticulos.Tienda2, "SELECT COUNT(*) FROM MatAlmacen WHERE idMaterial = " & id)))
     End Sub
+
+    ''' <summary>
+    ''' A name with an apostrophe, a stock written with the thousands point and a price of 1000, whose price with VAT
+    ''' the form shows grouped (1.210,00), reach both shops as the user reads them.
+    ''' </summary>
+    <Fact>
+    Public Sub LoEscritoEnLaCopiaLlegaTalCualAAmbasTiendas()
+        Using f As New PRECopiarMaterial.frmCopiaMaterial(3, 5000)
+            f.Show()
+            Dim caja = Function(nombre As String) f.Controls.Find(nombre, True).Single()
+            caja("NomMaterial").Text = "Llave d'ajuste"
+            caja("Almacen_Stock").Text = "1.000"
+            caja("PrecioVenta").Text = "1000"
+            f.GetType.GetMethod("CalculoPrecioIva", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+            Dim sedes = CType(CType(caja("GCSedes"), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+            For Each fila As DataRow In sedes.Select("idAlmacen = 1")
+                fila("Seleccion") = True
+            Next
+            Assert.Equal({"Verificar"}, EtiquetasTests.Responder(DialogResult.Yes, Sub() CType(caja("TBtnCopMaterial"), Button).PerformClick()))
+        End Using
+        For Each bd As String In {mBD.BDDatos, BaseDatosArticulos.Tienda2}
+            Dim id As Integer = CInt(BaseDatosPruebas.Valor(bd, "SELECT idMaterial FROM Material WHERE Descripcion = 'Llave d''ajuste'"))
+            Assert.Equal(1000.0, CDbl(BaseDatosPruebas.Valor(bd, "SELECT Stock FROM MatAlmacen WHERE idMaterial = " & id)))
+            Assert.Equal(1210.0, CDbl(BaseDatosPruebas.Valor(bd, "SELECT PrecioVentaIva FROM MatAnexo WHERE idMaterial = " & id)))
+        Next
+    End Sub
 End Class
