@@ -109,7 +109,7 @@ Public Class Compras
                 ' forces that grouping on every supplier.
                 If tipoAgrupacion <> -1 Then
                     vTipoAgrupacion = tipoAgrupacion
-                Else
+                ElseIf dtRegistrosPorAgrupacion.Rows(nFila)("id" + tablaTipAgrupacionCli).ToString <> "" Then
                     vTipoAgrupacion = dtRegistrosPorAgrupacion.Rows(nFila)("id" + tablaTipAgrupacionCli)
                 End If
 

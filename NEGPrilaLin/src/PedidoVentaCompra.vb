@@ -127,7 +127,7 @@ Public Class PedidoVentaCompra
         End If
         'RECALCULAR TOTAL
         If pnFila = pdtFilasSeleccionadas.Rows.Count - 1 Then
-            RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0, dtIvaProveedor.Rows(0).Item(0), dtCondicionPago.Rows(0).Item(1), dtIvaProveedor.Rows(0).Item(2), dtCondicionPago.Rows(0).Item(2), desCuentoPro)
+            RecalcularTotal(idCabeceraNuevo, pdtFilasSeleccionadas, 0, dtIvaProveedor.Rows(0).Item(0), If(dtCondicionPago.Rows.Count > 0, dtCondicionPago.Rows(0).Item(1), 0), dtIvaProveedor.Rows(0).Item(2), If(dtCondicionPago.Rows.Count > 0, dtCondicionPago.Rows(0).Item(2), 0), desCuentoPro)
         End If
 
         ActualizarEstadoPV(idCabOri)

@@ -109,7 +109,7 @@ Public Class Ventas
                 ' applies to every client.
                 If tipoAgrupacion <> -1 Then
                     tipoagrupa = tipoAgrupacion
-                Else
+                ElseIf dtRegistrosPorAgrupacion.Rows(i).Item("id" & tablaTipAgrupacionCli).ToString <> "" Then
                     tipoagrupa = dtRegistrosPorAgrupacion.Rows(i).Item("id" & tablaTipAgrupacionCli)
                 End If
                 ' InsertaPorPresupuesto opens a new destination whenever a row's header id differs

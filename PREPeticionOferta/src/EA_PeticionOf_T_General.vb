@@ -433,11 +433,10 @@ Public Class EA_PeticionOf_T_General
                         idPet = dt3.Rows(item).Item("idPeticionOf")
                         idPetOfeLin = dt3.Rows(item).Item("idPeticionOfLin")
 
-                        ' A header is created only when both the provider and the line differ from
-                        ' the previous row. Otherwise the line joins the order held in
-                        ' idPedCompra. The first row opens a header unless its provider id is -1
-                        ' or its line id is 0.
-                        If idProv <> ProvAnterior And idPetOfeLin <> PetOfeLinAnterior Then
+                        ' A header is created when the provider or the request differs from the
+                        ' previous row, so each request and provider gets its own order. Otherwise
+                        ' the line joins the order held in idPedCompra.
+                        If idProv <> ProvAnterior Or idPet <> PetOfeAnterior Then
                             crearCabeceraPedido(idProv, idPetOfeLin)
                         End If
                         crearLineaPedido(idProv, idPetOfeLin)

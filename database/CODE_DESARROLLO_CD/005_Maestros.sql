@@ -1037,8 +1037,7 @@ CREATE TABLE HisMovMat (
     idAlCompra INT NULL,
     idPersonal INT NULL,
     Observaciones NVARCHAR(4000) NULL,
-    NumOficial NVARCHAR(50) NULL,
-    Documento NVARCHAR(50) NULL
+    NumOficial NVARCHAR(50) NULL
 )
 GO
 CREATE TABLE HisMovMatLinea (

@@ -1,6 +1,6 @@
 ' The purchases through the program's own screens on the databases of BaseDatosCompras: the supplier's record form
 ' (PREProveedor), the quote request (PREPetOferta) and offer request (PREPeticionOF), the purchase order and goods receipt (EvdeLia), purchase invoice (PREFaCompra) and payment (PREGstPago) record forms, and the passes safety stock -> purchase order
-' (PREControlStockSeguridad), supplier offers -> purchase orders (PREPeticionOferta), orders -> goods receipts (PREEAPedCompra), a receipt line split across projects (PREDesgloseAlbaran) and goods receipts -> purchase
+' (PREControlStockSeguridad), supplier offers -> purchase orders (PREPeticionOferta), sales orders -> purchase orders (NEGPrilaLin.PedidoVentaCompra), orders -> goods receipts (PREEAPedCompra), a receipt line split across projects (PREDesgloseAlbaran) and goods receipts -> purchase
 ' invoices (PREEAAlCompraCab), the states a deleted receipt gives back to its order (NEGCircuitoComprasEstados) and the traceability of an order (PREFormFichaFinanciero); an order
 ' line's projects (PREAsignacionProyectos), a purchase invoice's, receipt's and order's transport and annex and its mail to the supplier (PREEnviarEmail), a supplier's discounts and evaluations;
 ' the serials of a goods receipt line (PREAlCompraCab's FrmNSeries) and of order lines passed to a receipt (PREEAPedCompra's FrmNSeries).
@@ -365,6 +365,27 @@ Public Class ComprasTests
         Assert.Equal(10.89, CDbl(mBD.Consultar("SELECT FaCompra.Total FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra WHERE FaCompraLin.idAlCompraLin = 8092").Rows(0)(0)), 2)
     End Sub
 
+    ' Each supplier's own grouping: a supplier with no ProAnexo row (4161) is skipped with its message, Ferreteria Sur's
+    ' receipt beside it is still invoiced.
+    <Fact>
+    Public Sub ProveedorSinAgrupacionSeSaltaYElOtroSeFactura()
+        mBD.Ejecutar("INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial) VALUES (4161, 'Sin anexo', 'Sin anexo S.L.')")
+        For Each a In {New Object() {8161, 4161}, New Object() {8162, 2}}
+            mBD.Ejecutar("INSERT INTO AlCompraCab VALUES (" & a(0) & ", 'AC0" & a(0) & "', '2026-12-22', " & a(1) & ", 'P', 'P', 1, 0, NULL, 1, 1, 10, 0, 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4001, 0, 0, '', '2026-12-22')")
+            mBD.Ejecutar("INSERT INTO AlCompraLin VALUES (" & a(0) & ", " & a(0) & ", 1, 1, -1, 'Tuerca M8', 50, 0.2, 10, 0, 0, 1, 2.1, 10, NULL, NULL, 0, '', '', 1, 1, 0, 50, NULL, NULL)")
+        Next
+        Using avisos As New Mensajes
+            Using f As New PREEAAlCompraCab.EA_AlCompraCab_T_General
+                f.Show()
+                Marcar(Vista(f), "idAlCompraLin", 8161, 8162)
+                f.EjecutarProceso("ActualizarDatos")
+            End Using
+            Assert.StartsWith("Comprobar Agrupación Pedidos: ", Assert.Single(avisos.Textos))
+        End Using
+        mBD.Ejecutar("DELETE FROM AlCompraLin WHERE idAlCompraLin = 8161")
+        Assert.Equal(1, mBD.Consultar("SELECT idFaCompraLin FROM FaCompraLin WHERE idAlCompraLin = 8162").Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub LineaDeAlbaranSeReparteEntreProyectosHastaSuCantidad()
         Using avisos As New Mensajes
@@ -447,6 +468,46 @@ Public Class ComprasTests
         Assert.Equal(0.19, CDbl(lineas.Rows(0)("PreUni")), 2)
         Assert.Equal(2, CInt(lineas.Rows(1)("idProveedor")))
         Assert.Equal(6.8, CDbl(lineas.Rows(1)("PreUni")), 2)
+    End Sub
+
+    ' Two requests won by the same supplier: one order for each request.
+    <Fact>
+    Public Sub DosPeticionesDelMismoProveedorPasanADosPedidos()
+        For Each id As Integer In {4251, 4252}
+            mBD.Ejecutar("INSERT INTO PeticionOf VALUES (" & id & ", '2026-12-01', '2026-12-20', 1, 2, NULL, NULL, 'PO-" & id & "', 'Suministros Norte S.L.', 'Ferreteria Sur S.A.', NULL, NULL, NULL, NULL)")
+            mBD.Ejecutar("INSERT INTO PeticionOfLin VALUES (" & id & ", " & id & ", 4, 2, 'Ferreteria Sur S.A.', 7.5, 6.8, 0, 0, 1, 'Llave inglesa', NULL, 3, -1, 0)")
+        Next
+        Using avisos As New Mensajes
+            Using f As New PREPeticionOferta.EA_PeticionOf_T_General
+                f.Show()
+                Marcar(Vista(f), "idPeticionOfLin", 4251, 4252)
+                f.EjecutarProceso("Generar Pedido de Compra")
+            End Using
+            Assert.StartsWith("Operaci", Assert.Single(avisos.Textos))
+        End Using
+        Dim pedidos As DataTable = mBD.Consultar("SELECT DISTINCT PedCompra.idPedCompra, PedCompra.idProveedor FROM PedCompraSeguimiento INNER JOIN PedCompra ON PedCompraSeguimiento.idPedCompra = PedCompra.idPedCompra WHERE PedCompraSeguimiento.idPetOferta IN (4251, 4252)")
+        Assert.Equal({2, 2}, pedidos.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idProveedor"))))
+    End Sub
+
+    ' A sales order line ordered from a supplier whose annex has VAT but no payment terms (NEGPrilaLin.PedidoVentaCompra, as
+    ' the sales orders to purchase orders action runs it): 4 Tuercas M8 at their purchase price 0,20 with 21 % VAT (0,17) and 5,2 %
+    ' surcharge (0,04), no D.P.P. nor R.F.: 1,01.
+    <Fact>
+    Public Sub PedidoDeVentaPasaAPedidoDeUnProveedorSinCondicionDePago()
+        mBD.Ejecutar("INSERT INTO Proveedor (idProveedor, Nombre, RazonSocial) VALUES (4171, 'Sin condiciones', 'Sin condiciones S.L.')")
+        mBD.Ejecutar("INSERT INTO ProAnexo (idProAnexo, idProveedor, idTipIva) VALUES (4171, 4171, 1)")
+        mBD.Ejecutar("INSERT INTO PedVenta (idPedVenta, NumOficial, idCliente, idTipEstadoPedVenta, SubTotal, BaseImponible, Total) VALUES (4171, 'PV-4171', 1, 0, 10, 10, 12.1)")
+        mBD.Ejecutar("INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total) VALUES (4171, 4171, 1, 1, -1, 'Tuerca M8', 4, 2.5, 10, 0, 0, 1, 2.1, 12.1)")
+        Dim filas As New DataTable
+        filas.Columns.Add("idPedVentaLinea", GetType(Integer))
+        filas.Columns.Add("Cantidad", GetType(Double))
+        filas.Columns.Add("PreUni", GetType(Double))
+        filas.Rows.Add(4171, 4, 2.5)
+        Using avisos As New Mensajes
+            Call New NEGPrilaLin.PedidoVentaCompra("PedVenta", "PedVentaLinea", "PedVentaAnexo", "PedCompra", "PedCompraLinea", "PedCompraAnexo", "TipAgruparPedPro", filas, 4010, 4171, "Sin condiciones", "Sin condiciones S.L.", 4000, Today, "", "", Today).EjecutarProceso()
+            Assert.Empty(avisos.Textos)
+        End Using
+        Assert.Equal(1.01, CDbl(mBD.Consultar("SELECT PedCompra.Total FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra WHERE PedCompraLinea.idPedVentaLinea = 4171").Rows(0)(0)), 2)
     End Sub
 
     <Fact>
