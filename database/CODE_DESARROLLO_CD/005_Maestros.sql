@@ -1028,6 +1028,8 @@ INSERT INTO TipUnidadMedida (idTipUnidadMedida, DesTipUnidadMedida) VALUES (2, '
 GO
 INSERT INTO TipUnidadMedida (idTipUnidadMedida, desTipUnidadMedida) VALUES (0, '')
 GO
+-- Stock movements (written by sales, stock regularisation, kits and purchases): the columns of the code's own
+-- CREATE TABLE (NEGPrilaLin.Ventas.crearHisMovMat), with the document number the later inserts add.
 CREATE TABLE HisMovMat (
     idHisMovMat INT NOT NULL PRIMARY KEY,
     Fecha DATETIME NULL,

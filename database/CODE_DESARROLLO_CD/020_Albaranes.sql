@@ -64,8 +64,6 @@ CREATE TABLE PerComisionFaVenta (
     ComisionEur FLOAT NULL
 )
 GO
--- Stock movements (also written by stock regularisation, kits and purchases): the columns of the code's own
--- CREATE TABLE (NEGPrilaLin.Ventas.crearHisMovMat), with the document number the later inserts add.
 -- The states and lookups the forms' combos and the document chain read.
 CREATE TABLE TipEstadoAlVentaLin (idTipEstadoAlVentaLin INT NOT NULL PRIMARY KEY, DesTipEstadoAlVentaLin NVARCHAR(50) NULL)
 GO

@@ -126,7 +126,6 @@ CREATE TABLE TipFormaPagoTPV (
     DesTipFormaPagoTPV NVARCHAR(100) NULL
 )
 GO
--- The stock history a sale writes (AddHisMovMat).
 -- The ticket: the sale's header and lines with how it was paid (Ticket_TPV.rpt, Ticket_R_TPV.rpt).
 CREATE PROCEDURE PTICKET_RPT @idAlVenta INT, @FormaPago NVARCHAR(200) = '', @FormaDevolucion NVARCHAR(200) = '' AS
 SELECT AlVenta.idAlVenta, AlVenta.NumOficial, AlVenta.Fecha, AlVenta.Hora, AlVenta.RazonSocial, AlVentaLin.DesLinea, AlVentaLin.Cantidad,
