@@ -13,16 +13,21 @@ Public Class TarjetasTests
         mBD = bd
     End Sub
 
+    ''' <summary>The form shown with the seeded competition and team chosen and the team's members listed.</summary>
+    Private Shared Sub MostrarEquipo(ByVal f As PREEATarjetas.EA_Tarjetas_T_General)
+        f.Show()
+        For Each caja In {"TxtCompeticion_0:1", "TxtCompeticion_1:Liga Senior", "TxtEquipo_0:1", "TxtEquipo_1:Atlético Olmos", "TxtEquipo_2:Z-101"}
+            f.Controls.Find(caja.Split(":"c)(0), True)(0).Text = caja.Split(":"c)(1)
+        Next
+        f.GetType.GetMethod("BuscarPersonal", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+    End Sub
+
     <Fact>
     Public Sub ImprimeLasTarjetasDelPersonalMarcado()
         Dim avisos As New List(Of String)
         EnHiloUI(Sub()
                      Using f As New PREEATarjetas.EA_Tarjetas_T_General
-                         f.Show()
-                         For Each caja In {"TxtCompeticion_0:1", "TxtCompeticion_1:Liga Senior", "TxtEquipo_0:1", "TxtEquipo_1:Atlético Olmos", "TxtEquipo_2:Z-101"}
-                             f.Controls.Find(caja.Split(":"c)(0), True)(0).Text = caja.Split(":"c)(1)
-                         Next
-                         f.GetType.GetMethod("BuscarPersonal", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                         MostrarEquipo(f)
                          f.EjecutarProceso("ImprimirTarjetas")
 
                          Dim vista = CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
@@ -52,11 +57,7 @@ Public Class TarjetasTests
             EnHiloUI(Sub()
                          Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
                          Using f As New PREEATarjetas.EA_Tarjetas_T_General
-                             f.Show()
-                             For Each caja In {"TxtCompeticion_0:1", "TxtCompeticion_1:Liga Senior", "TxtEquipo_0:1", "TxtEquipo_1:Atlético Olmos", "TxtEquipo_2:Z-101"}
-                                 f.Controls.Find(caja.Split(":"c)(0), True)(0).Text = caja.Split(":"c)(1)
-                             Next
-                             f.GetType.GetMethod("BuscarPersonal", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                             MostrarEquipo(f)
                              Dim vista = CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
                              vista.SetRowCellValue(Enumerable.Range(0, vista.RowCount).Single(Function(h) CInt(vista.GetRowCellValue(h, "idPersonal")) = 9000), "Seleccion", True)
                              f.EjecutarProceso("ImprimirTarjetas")
