@@ -572,6 +572,9 @@ Public Class GoldenCompra
                     NegocioFichas.EjecutarSQL("INSERT INTO TMPGolden (idTMPGolden, STCD, idTipIva, ValorReal, IVAEuros) VALUES (" + _
                                           CStr(ii) + ", " + NegocioFichas.FormatoSql(ImporteBase.ToString()) + ", " + CStr(CInt(DtTotFacturas.Rows(ii).Item("idTipIVA"))) + ", " + NegocioFichas.FormatoSql(DtTotFacturas.Rows(ii).Item("valorreal").ToString) + ", " + NegocioFichas.FormatoSql(DtTotFacturas.Rows(ii).Item("ivaeuros").ToString) + ")", tipoAcceso.usu)
                 Next
+            Else
+                ' An invoice without such lines starts from an empty table too.
+                NegocioFichas.EjecutarSQL("DELETE FROM TMPGolden ", tipoAcceso.usu)
             End If
 
 

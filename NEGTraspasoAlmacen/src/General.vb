@@ -244,6 +244,7 @@ Public Class General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ActualizarMaterialEnAlmacen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
 
     End Sub

@@ -138,6 +138,7 @@ Public Class UnaDireccion
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ActualizarMaterialesEnAlmacen", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 

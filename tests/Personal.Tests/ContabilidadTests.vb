@@ -132,10 +132,20 @@ Public Class ContabilidadTests
     Public Sub GoldenComprasEscribeLaFacturaDelProveedor()
         Dim ruta As String = Carpeta("goldencompra")
         BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "UPDATE EmpContabilidad SET DirRutaConta = @p0", ruta)
+        ' A second invoice whose only line is free of charge (SubTotal 0) follows in the same export.
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, RazonSocial, idTipIva, IVAEuros, BaseImponible, Total, DescPor) " &
+            "SELECT 8100, 'FC08100', Fecha, idProveedor, RazonSocial, idTipIva, 0, 0, 0, 0 FROM FaCompra WHERE idFaCompra = 1")
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, IvaEuros, Total) VALUES (8100, 8100, 'Muestra', 1, 0, 0, 1, 0, 0)")
+        Dim facturas As DataTable = Compras(1)
+        facturas.Merge(Compras(8100))
         Dim golden As New NEGExportarContabilidad.GoldenCompra
-        Assert.Empty(golden.ComprobarDtFilasSeleccionadas(Compras(1)).Rows)
-        EnHiloUI(Sub() golden.ExportarAGolden(Compras(1), "COMPRAS"))
-        Assert.Contains("FC00001", File.ReadAllText(Path.Combine(ruta, "ICOMPRAS.FAC")))
+        Assert.Empty(golden.ComprobarDtFilasSeleccionadas(facturas).Rows)
+        EnHiloUI(Sub() golden.ExportarAGolden(facturas, "COMPRAS"))
+        Dim lineas As String() = File.ReadAllLines(Path.Combine(ruta, "ICOMPRAS.FAC"))
+        Assert.Contains("FC00001", lineas(0))
+        ' The first invoice's base (11,06) is not carried into the second one's record.
+        Assert.Contains("11,06", lineas(0))
+        Assert.DoesNotContain("11,06", lineas(1))
         Assert.Contains("40000002", File.ReadAllText(Path.Combine(ruta, "ICOMPRAS.CUE")))
     End Sub
 
