@@ -41,17 +41,17 @@ namespace PREPresupuesto
                         }
                         NegFicha.EjecutarSQL("INSERT INTO PreTransporte VALUES(  " + intMaximo +
                             ", " + " " + pidPresuspuestoNuevo +
-                            ", " + "'" + Microsoft.VisualBasic.Strings.Replace(dt.Rows[i][2].ToString(), "", "NULL").Replace("'", "''") + "', " +
-                            "'" + Microsoft.VisualBasic.Strings.Replace(dt.Rows[i][3].ToString(), "", "NULL").Replace("'", "''") + "', " +
-                            "'" + Microsoft.VisualBasic.Strings.Replace(dt.Rows[i][4].ToString(), "", "NULL").Replace("'", "''") + "', " +
-                            "'" + Microsoft.VisualBasic.Strings.Replace(dt.Rows[i][5].ToString(), "", "NULL").Replace("'", "''") + "', " + " " +
+                            ", " + "'" + Microsoft.VisualBasic.Strings.Replace(dt.Rows[i][2].ToString(), "", "NULL")?.Replace("'", "''") + "', " +
+                            "'" + Microsoft.VisualBasic.Strings.Replace(dt.Rows[i][3].ToString(), "", "NULL")?.Replace("'", "''") + "', " +
+                            "'" + Microsoft.VisualBasic.Strings.Replace(dt.Rows[i][4].ToString(), "", "NULL")?.Replace("'", "''") + "', " +
+                            "'" + Microsoft.VisualBasic.Strings.Replace(dt.Rows[i][5].ToString(), "", "NULL")?.Replace("'", "''") + "', " + " " +
                              Convert.ToInt32(dt.Rows[i][6]) + ", " + " " +
                              Convert.ToInt32(dt.Rows[i][7]) + ", " + " " +
                              Convert.ToInt32(dt.Rows[i][8]) + ", " + " " +
                              Convert.ToInt32(dt.Rows[i][9]) + ", " + " " +
                             Convert.ToDecimal(dt.Rows[i][10]).ToString(CultureInfo.InvariantCulture) + "," + " " +
-                            Convert.ToInt32(dt.Rows[i][11]) + "," + "'" +
-                            Conversions.ToString(datExpedicion) + "') ", NEGGeneral.General.tipoAcceso.SQL);
+                            (dt.Rows[i][11] == DBNull.Value ? 0 : Convert.ToInt32(dt.Rows[i][11])) + "," +
+                            (dt.Rows[i][12] == DBNull.Value ? "NULL" : "'" + Conversions.ToString(datExpedicion) + "'") + ") ", NEGGeneral.General.tipoAcceso.SQL);
 
                     }
                 }

@@ -138,7 +138,7 @@ Partial Public Class Presupuesto_F_General
                              " Total = " & NegFicha.FormatoSql(MiFilaPre.Item(19).ToString) & ", " & _
                              " idCfgContador = " & Me.idCfgContador & ", " & _
                              " Fecha = '" & UltimaFecha & "', " & _
-                                " idCliDomicilio = " & CInt(MiFilaPre.Item(22)) & ", " & _
+                                " idCliDomicilio = " & Val(MiFilaPre.Item(22).ToString) & ", " & _
                                 " Direccion = '" & Replace(MiFilaPre.Item(23).ToString, "'", "''") & "', " & _
                                 " Poblacion = '" & Replace(MiFilaPre.Item(24).ToString, "'", "''") & "', " & _
                                 " Provincia = '" & Replace(MiFilaPre.Item(25).ToString, "'", "''") & "', " & _
@@ -229,7 +229,7 @@ Partial Public Class Presupuesto_F_General
                                 " idTipFormaPago = " & CInt(MiFilaPre.Item(6)) & ", " & _
                                 " idCnPago = " & CInt(idCnPago) & ", " & _
                                 " idTipIva = " & CInt(MiFilaPre.Item(13)) & ", " & _
-                                " idCliDomicilio = " & CInt(MiFilaPre.Item(22)) & ", " & _
+                                " idCliDomicilio = " & Val(MiFilaPre.Item(22).ToString) & ", " & _
                                 " Direccion = '" & Replace(MiFilaPre.Item(23).ToString, "'", "''") & "', " & _
                                 " Poblacion = '" & Replace(MiFilaPre.Item(24).ToString, "'", "''") & "', " & _
                                 " Provincia = '" & Replace(MiFilaPre.Item(25).ToString, "'", "''") & "', " & _

@@ -434,9 +434,9 @@ Public Class Presupuesto_T_General
                           " RecargFinanPor = " & negocioFichas.FormatoSql(pFilaPresupuestoACopiar(17).ToString) & ", " & _
                           " RecargFinanEur = " & negocioFichas.FormatoSql(pFilaPresupuestoACopiar(18).ToString) & ", " & _
                           " Total = " & negocioFichas.FormatoSql(pFilaPresupuestoACopiar(19).ToString) & ", " & _
-                          " idCfgContador = " & pidContador & ", " & _
+                          " idCfgContador = " & IIf(pidContador = "", "NULL", pidContador) & ", " & _
                           " Fecha = '" & ComillasSql(pFecha) & "', " & _
-                          " idCliDomicilio = " & CInt(pFilaPresupuestoACopiar(22)) & ", " & _
+                          " idCliDomicilio = " & pidcliDomicilio & ", " & _
                           " Direccion = '" & ComillasSql(pFilaPresupuestoACopiar(23).ToString) & "', " & _
                           " Poblacion = '" & ComillasSql(pFilaPresupuestoACopiar(24).ToString) & "', " & _
                           " Provincia = '" & ComillasSql(pFilaPresupuestoACopiar(25).ToString) & "', " & _
@@ -518,7 +518,7 @@ Public Class Presupuesto_T_General
                        "  idTipFormaPago = " & CInt(pFilaPresupuestoACopiar(6)) & ", " & _
                        " idCnPago = " & idCPago & ", " & _
                        " idTipIva = " & CInt(pFilaPresupuestoACopiar(13)) & ", " & _
-                       " idCliDomicilio = " & CInt(pFilaPresupuestoACopiar(22)) & ", " & _
+                       " idCliDomicilio = " & pidcliDomicilio & ", " & _
                        " Direccion = '" & ComillasSql(pFilaPresupuestoACopiar(23).ToString) & "', " & _
                        " Poblacion = '" & ComillasSql(pFilaPresupuestoACopiar(24).ToString) & "', " & _
                        " Provincia = '" & ComillasSql(pFilaPresupuestoACopiar(25).ToString) & "', " & _

@@ -3,16 +3,16 @@ Imports System.Reflection
 ''' <summary>The quote's copy for another client (PREPresupuesto's ReplicarPresupuesto, record form and list) and its lines' kind.</summary>
 Partial Public Class VentasTests
 
-    ''' <summary>+ Utilidades, Copiar Presupuesto, another client: the copy of a quote with no validity date takes that
+    ''' <summary>+ Utilidades, Copiar Presupuesto, another client: the copy of a quote with no validity date or address takes that
     ''' client's payment condition (3 % prompt payment, 1,5 % surcharge) from the record form and from the list; for a
-    ''' client with none, its totals are worked out with no condition.</summary>
+    ''' client with none, its totals are worked out with no condition. A quote with no counter is copied from the list too.</summary>
     <Fact>
     Public Sub LaCopiaParaOtroClienteTomaSuCondicionDePago()
         mBD.Ejecutar("INSERT INTO CnPago (idCnPago, Descripcion, DtoProntoPago, RecargoFinanciero) VALUES (3100, 'Pronto pago 3', 3, 1.5)")
         mBD.Ejecutar("INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, Activo) VALUES (3100, 'Talleres Ruiz', 'Talleres Ruiz S.L.', 1, 1)")
         mBD.Ejecutar("INSERT INTO CliAnexo (idCliAnexo, idCliente, idTipIva, idTipFormaPago, idCnPago) VALUES (3100, 3100, 1, 1, 3100)")
         mBD.Ejecutar("INSERT INTO Presupuesto (idPresupuesto, NumOficial, idCliente, Nombre, RazonSocial, idTipEstadoPresupuesto, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, Fecha, idCliDomicilio, DescProPagoPor, DescProPagoEur, Version) " &
-                     "SELECT 3100, 'PRE-3100', idCliente, Nombre, RazonSocial, 0, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, Fecha, idCliDomicilio, DescProPagoPor, DescProPagoEur, 1 FROM Presupuesto WHERE idPresupuesto = 2")
+                     "SELECT 3100, 'PRE-3100', idCliente, Nombre, RazonSocial, 0, idTipFormaPago, idCnPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, Fecha, NULL, DescProPagoPor, DescProPagoEur, 1 FROM Presupuesto WHERE idPresupuesto = 2")
         mBD.Ejecutar("INSERT INTO PreLinea (idPreLinea, idPresupuesto, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPreLinea, NombreTarifa, SeguimientoPrecio, CantPtePedir, CantPedida, CantidadInterna) " &
                      "SELECT 3100, 3100, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, Observaciones, idTipEstadoPreLinea, NombreTarifa, SeguimientoPrecio, CantPtePedir, CantPedida, CantidadInterna FROM PreLinea WHERE idPreLinea = 3")
         mBD.Ejecutar("INSERT INTO Cliente (idCliente, Nombre, RazonSocial, idTipCliente, Activo) VALUES (3101, 'Pinturas Vilar', 'Pinturas Vilar S.L.', 1, 1)")
@@ -40,6 +40,14 @@ Partial Public Class VentasTests
                 End If
             Next
         Next
+        mBD.Ejecutar("UPDATE Presupuesto SET idCfgContador = NULL WHERE idPresupuesto = 3100")
+        EnHiloUI(Sub()
+                     Dim lista = AbrirLista(Of PREPresupuesto.Presupuesto_T_General)("Presupuesto_T_General", 1000, 1000)
+                     Enfocar(lista, "idPresupuesto", 3100)
+                     Llamar(lista, "ReplicarPresupuesto", True, True, 3100)
+                     lista.Close()
+                 End Sub)
+        Assert.Equal(3100, CInt(mBD.Valor("SELECT idCliente FROM Presupuesto WHERE idPresupuesto = (SELECT MAX(idPresupuesto) FROM Presupuesto)")))
     End Sub
 
     ''' <summary>A material line read back (its concept box holds the -1 the search leaves) shows Materiales.</summary>
