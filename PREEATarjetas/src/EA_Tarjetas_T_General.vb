@@ -177,6 +177,13 @@ Public Class EA_Tarjetas_T_General
                         Else
                             Niv = "NO DEFINIDO"
                         End If
+                    Else
+                        idCat = -1
+                        Cat = "NO DEFINIDO"
+                        idDiv = -1
+                        Div = "NO DEFINIDO"
+                        idNiv = -1
+                        Niv = "NO DEFINIDO"
                     End If
 
                     ' Must run after the block above, since the personnel query passes the values

@@ -150,7 +150,7 @@ namespace PREFormFichaAdvGrid {
                 {
                     estadoRelacion = tipestadoRelacion.Editar;
                     //Valor PK
-                    idTablaRel = dt.Rows[TDBGrid1.Row][0];
+                    idTablaRel = TDBGrid1[TDBGrid1.Row, 0];
                     //Cargar Datos
                     negFichas.EditarRelacion((JTab), dt, TDBGrid1, tablaRel);
                     //--------------------------------------------------------
@@ -374,7 +374,7 @@ namespace PREFormFichaAdvGrid {
                 //si las filas que carga el Jtab para visualizar es mayor que 0 llama al sp que muestra una vista previa del Tabpage
                 if (TDBGrid1.RowCount > 0)
                 {
-                    idTablaRel = dt.Rows[TDBGrid1.Row][0];
+                    idTablaRel = TDBGrid1[TDBGrid1.Row, 0];
                     negFichas.TabVisible((JTab), dt, TDBGrid1, tablaRel, true, false);
                 }
             }

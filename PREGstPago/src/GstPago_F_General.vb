@@ -18,16 +18,18 @@ Public Class GstPago_F_General
             If Not text_6.Text = "" Then
 
 
-                dt = NegFicha.EjecutarSelect(" SELECT PROBANCO.IDTIPBANCO,TIPBANCO.DESTIPBANCO" &
+                dt = NegFicha.EjecutarSelect(" SELECT PROBANCO.IDPROBANCO,TIPBANCO.DESTIPBANCO" &
                 " FROM PROBANCO  LEFT OUTER JOIN TIPBANCO ON PROBANCO.IDTIPBANCO = TIPBANCO.IDTIPBANCO " &
                 " WHERE (PREDETERMINADO = 1) AND " &
                 "       (IDPROVEEDOR = " & CInt(text_6.Text) & ")", NEGGeneral.General.tipoAcceso.exclusivo)
                 ' Only the first row is used if a supplier has several default banks. With none,
-                ' text_9 and text_10 keep their previous values.
+                ' text_9 and text_10 are emptied, so no earlier supplier's bank stays.
                 If dt.Rows.Count > 0 Then
                     text_9.Text = CInt(dt.Rows(0).Item(0))
                     text_10.Text = dt.Rows(0).Item(1).ToString
                 Else
+                    text_9.Text = ""
+                    text_10.Text = ""
                     MessageBox.Show("El Proveedor " & text_8.Text & vbNewLine & " No tiene ningún Banco como predeterminado", "BancoPredeterminadoProveedor", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
 

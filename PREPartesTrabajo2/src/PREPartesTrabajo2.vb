@@ -250,6 +250,7 @@ Public Class PREPartesTrabajo2
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "GV_ValidateRow", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            e.Valid = False
         End Try
     End Sub
 

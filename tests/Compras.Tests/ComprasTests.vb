@@ -232,8 +232,13 @@ Public Class ComprasTests
                      Dim f = Ficha(Of PREGstPago.GstPago_F_General)(1)
                      Assert.Equal("FC00001", Caja(f, "text_15").Text)
                      Assert.Equal("Banco Norte", Caja(f, "text_17").Text)
+                     ' Suministros Norte's default bank (ProBanco 1, Caja Sur); Ferreteria Sur has none and keeps no other's.
+                     ElegirEnFicha(f, "BtnBuscarProveedor", 1)
+                     Assert.Equal({"1", "Caja Sur"}, {Caja(f, "text_9").Text, Caja(f, "text_10").Text})
+                     ElegirEnFicha(f, "BtnBuscarProveedor", 2)
+                     Assert.Equal({"", ""}, {Caja(f, "text_9").Text, Caja(f, "text_10").Text})
                      f.Close()
-                 End Sub)
+                 End Sub, "BancoPredeterminadoProveedor")
     End Sub
 
     <Fact>

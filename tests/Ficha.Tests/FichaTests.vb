@@ -124,4 +124,28 @@ Public Class FichaTests
                  End Sub)
     End Sub
 
+    ' The advanced ficha (PREFormFichaAdvGrid) with its related rows filtered to Berta's: preview and edit take her id.
+    <Fact>
+    Public Sub FichaAvanzadaFiltradaTomaElIdDeLaFilaQueSeVe()
+        EnHiloUI(Sub()
+                     Using f As New PREFormFichaAdvGrid.FormFichaAdvGrid With {.tablaRel = "rel"}
+                         Dim filas As New DataTable
+                         filas.Columns.Add("idRel", GetType(Integer))
+                         filas.Columns.Add("Nombre")
+                         filas.Rows.Add(1, "Ana")
+                         filas.Rows.Add(2, "Berta")
+                         GetType(PREFormFichaAdvGrid.FormFichaAdvGrid).GetField("dt", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, filas)
+                         f.JTab.TabPages.Add(New Janus.Windows.UI.Tab.UITabPage With {.Key = "rel"})
+                         f.TDBGrid1.DataSource = filas
+                         f.Show()
+                         f.TDBGrid1.Columns("Nombre").FilterText = "B"
+                         f.MostrarVistaPrevia()
+                         Assert.Equal(2, CInt(f.idTablaRel))
+                         f.idTablaRel = ""
+                         f.editarRelacion()
+                         Assert.Equal(2, CInt(f.idTablaRel))
+                     End Using
+                 End Sub)
+    End Sub
+
 End Class

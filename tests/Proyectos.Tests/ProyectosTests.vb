@@ -271,16 +271,24 @@ Public Class ProyectosTests
                  End Sub)
         Dim avisos As New List(Of String)
         Dim filas As Integer
+        Dim grabada As Boolean
         EnHiloUI(Sub()
                      ' The list of every report (EXEC ... RB4, the option as a bare word).
                      Dim f As New PREPartesTrabajo2.PREPartesTrabajo2
                      f.Show()
                      Application.DoEvents()
                      filas = CType(CType(Caja(f, "GC"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Rows.Count
+                     ' A new line with no employee is not saved: the grid keeps it open.
+                     Dim vista = CType(CType(Caja(f, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                     vista.AddNewRow()
+                     vista.SetRowCellValue(vista.FocusedRowHandle, "Horas", 2)
+                     grabada = vista.UpdateCurrentRow()
+                     vista.CancelUpdateCurrentRow()
                      f.Close()
                  End Sub, avisos)
         Assert.Equal(CInt(BaseDatosProyectos.Dato("SELECT COUNT(*) FROM ParteTrabajo")), filas)
-        Assert.Empty(avisos)
+        Assert.False(grabada)
+        Assert.StartsWith("GV_ValidateRow:", avisos.First())
         Assert.Equal("NO DEFINIDO", BaseDatosProyectos.Dato("SELECT Tarea.desTarea FROM Tarea INNER JOIN TipTarea ON Tarea.idTipTarea = TipTarea.idTipTarea WHERE TipTarea.desTipTarea = @p0", "Pintura"))
     End Sub
     ''' <summary>Ticks the action form's rows whose column has one of the values.</summary>

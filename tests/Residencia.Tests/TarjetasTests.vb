@@ -73,4 +73,19 @@ Public Class TarjetasTests
         Assert.Equal(New Date(2026, 9, 1), CDate(tarjeta("Fecha")))
     End Sub
 
+    ' Unión Moncayo has no category, division or level this season: chosen after Atlético Olmos, its member gets -1, not Olmos's.
+    <Fact>
+    Public Sub UnEquipoSinCategoriaNoTomaLaDelEquipoAnterior()
+        mBD.Ejecutar("INSERT INTO EquComponente (idEquComponente, idEquipo, idPersonal, idTemporada, NIF) VALUES (90, 3, 9001, 1, '22222222J')")
+        EnHiloUI(Sub()
+                     Using f As New PREEATarjetas.EA_Tarjetas_T_General
+                         MostrarEquipo(f)
+                         Elegir(f, "BtnBuscarEquipo", 1)
+                         Elegir(f, "BtnBuscarEquipo", 3)
+                         Dim vista = CType(CType(f.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                         Assert.Equal({"1", "-1", "-1", "-1"}, {vista.RowCount.ToString, vista.GetRowCellValue(0, "idCategoria").ToString, vista.GetRowCellValue(0, "idDivision").ToString, vista.GetRowCellValue(0, "idNivel").ToString})
+                     End Using
+                 End Sub)
+    End Sub
+
 End Class
