@@ -326,8 +326,8 @@ Public Class FormFicha
     Public Sub MostrarVistaPrevia()
         Try
             If TDBGrid1.DataSource Is dt AndAlso dt.Rows.Count > 0 AndAlso TDBGrid1.Row >= 0 AndAlso TDBGrid1.Row < dt.Rows.Count Then
-                idTablaRel = dt.Rows(TDBGrid1.Row)(0).ToString
-                Me.BindingContext(TDBGrid1.DataSource).Position = TDBGrid1.Row
+                idTablaRel = TDBGrid1(TDBGrid1.Row, 0).ToString
+                Me.BindingContext(TDBGrid1.DataSource).Position = dt.Rows.IndexOf(CType(TDBGrid1(TDBGrid1.Row), DataRowView).Row)
                 mNegFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, True, False)
             End If
         Catch ex As Exception
@@ -380,7 +380,7 @@ Public Class FormFicha
         Try
             If dt.Rows.Count > 0 AndAlso TDBGrid1.Row >= 0 AndAlso Not SplitContainer3.Panel2Collapsed Then
                 estadoRelacion = tipestadoRelacion.Editar
-                idTablaRel = dt.Rows(TDBGrid1.Row)(0).ToString
+                idTablaRel = TDBGrid1(TDBGrid1.Row, 0).ToString
                 mNegFichas.EditarRelacion(JTab, dt, TDBGrid1, tablaRel)
                 mNegFichas.TabVisible(JTab, dt, TDBGrid1, tablaRel, False, False)
                 mNegFichas.ManejoBotonesFicha(btnCancelar, btnAceptar, btnNuevaRela, NEGFichas.General.estadoBotones.Enabled)
@@ -542,7 +542,7 @@ Public Class FormFicha
     Private Sub TBtnEliminar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnEliminar.Click
         If dt.Rows.Count = 0 Then Exit Sub
         If MessageBox.Show("¿Desea eliminar el registro seleccionado?", "Eliminar", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-            idTablaRel = dt.Rows(TDBGrid1.Row)(0).ToString
+            idTablaRel = TDBGrid1(TDBGrid1.Row, 0).ToString
             eliminarRelacion(False)
         End If
     End Sub

@@ -74,6 +74,28 @@ Public Class FichaTests
                  End Sub)
     End Sub
 
+    ''' <summary>Two periods, the grid sorted by id descending by its header: the first row shown is the one shown and edited.</summary>
+    <Fact>
+    Public Sub ConLaRejillaOrdenadaSeEditaLaFilaQueSeVe()
+        EnHiloUI(Sub()
+                     Dim ficha = AbrirFicha(PREFormFicha.FormFicha.tipestadoPrincipal.Nuevo, 0)
+                     For Each porcentaje As String In {"40", "60"}
+                         ficha.NuevaRelacion()
+                         Caja(ficha, "txtcnpperiodo_4").Text = porcentaje
+                         ficha.GrabarRelacion()
+                     Next
+                     Dim rejilla As DataGridView = ficha.TDBGrid1.Controls.OfType(Of DataGridView)().First()
+                     rejilla.Sort(rejilla.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+                     ficha.TDBGrid1.Row = 0
+                     ficha.MostrarVistaPrevia()
+                     Assert.Equal("60", Caja(ficha, "txtcnpperiodo_4").Text)
+                     ficha.editarRelacion()
+                     Dim idPeriodo As Integer = CInt(ficha.idTablaRel)
+                     Assert.Equal(60.0, CDbl(mBD.Consultar("SELECT Porcentaje FROM CnPPeriodo WHERE idCnPPeriodo = @p0", idPeriodo).Rows(0)(0)))
+                     ficha.Close()
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub CancelarUnaFilaNuevaLaQuita()
         EnHiloUI(Sub()
