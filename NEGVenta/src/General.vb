@@ -234,9 +234,9 @@ Public Class General
 
             pSUM = pCantidad * pPrecio
             pDesc = pSUM * pDescPorc / 100
-            ' IVA is taken on the amount before discount. For example, 2 × 10.00 with 10% discount
-            ' and 21% IVA gives SUBTOTAL 20.00, DESEUR 2.00, IVAEUROS 4.20 and TOTAL 22.20.
-            pIvaEur = pSUM * pIvaPorc / 100
+            ' IVA is taken on the amount after discount. For example, 2 × 10.00 with 10% discount
+            ' and 21% IVA gives SUBTOTAL 20.00, DESEUR 2.00, IVAEUROS 3.78 and TOTAL 21.78.
+            pIvaEur = (pSUM - pDesc) * pIvaPorc / 100
             pTotal = pSUM - pDesc + pIvaEur
 
             DtDatos.Rows.Add(pSUM.ToString("#,##0.00"), _

@@ -26,8 +26,7 @@ Public Class FaVenta_T_General
     Private idCliente As String
     ''' <summary>
     ''' Customer of the copy, set by CopiarCabecera; -1 means the user cancelled the customer choice
-    ''' and nothing else may be copied. It is only assigned when the source invoice row exists,
-    ''' otherwise it keeps the value from the previous copy.
+    ''' or the header was not written, and nothing else may be copied.
     ''' </summary>
     Private idClienteCopia As Integer
     ''' <summary>
@@ -321,6 +320,7 @@ Public Class FaVenta_T_General
     End Sub
     Private Sub CopiarCabecera(ByVal idFaventa As Integer)
         Try
+            idClienteCopia = -1
             Dim dtModelo As New DataTable 'FaVenta(Cabecera) de la que se va a hacer la copia
             Dim Dt As New DataTable
             dtModelo = negocioFichas.EjecutarSelect("SELECT * FROM FaVenta WHERE idFaVenta=" & idFaventa, tipoAcceso.SELECT1)
@@ -333,6 +333,7 @@ Public Class FaVenta_T_General
                 Dim nuevoNumOficial As String = contadorNuevo(contador)
                 'copiar
                 Dt = comprobarCliente(dtModelo.Rows(0)("idCliente"), dtModelo.Rows(0)("Nombre"), dtModelo.Rows(0)("RazonSocial"))
+                If IsNothing(Dt) Then Exit Sub
 
                 idClienteCopia = Dt.Rows(0)("idCliente")
 
@@ -530,6 +531,7 @@ Public Class FaVenta_T_General
                 End If
             End If
         Catch ex As Exception
+            idClienteCopia = -1
             MessageBox.Show(ex.Message, "CopiarCabecera", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub

@@ -65,8 +65,9 @@ Partial Class frmTPVCobrar
             Me.idAV = pidAlVenta
 
         Catch ex As Exception
-            ' Nothing is rethrown, so the form is still built after an error.
+            ' The error goes on to the caller, so no payment is taken on a half-built form.
             MessageBox.Show(ex.Message, "CONSTRUCTOR 1", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 

@@ -14,8 +14,8 @@ Partial Public Class frmTPVCobrar
     ''' <summary>
     ''' Opens the dialog in voucher-issuing mode. It fills the voucher amount from the parent form's
     ''' total and shows the seller's full name. If no PERSONAL row matches idVendedor, Rows(0)
-    ''' throws, the catch shows the message, and the rest of the setup is skipped: voucher amount,
-    ''' hidden gift checkbox and idAV.
+    ''' throws, the catch shows the message and hands the error on to the caller, so no voucher is
+    ''' issued without its amount and idAV.
     ''' </summary>
     Public Sub New(ByVal pfrmAlventaTPV As AlVenta_F_TPV, ByVal idVendedor As Integer, ByVal pidAlVenta As Integer)
 
@@ -61,6 +61,7 @@ Partial Public Class frmTPVCobrar
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CONSTRUCTOR 2", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 

@@ -73,6 +73,33 @@ Public Class FacturasTests
         Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT DescPor + RecargEquivPor + IRPFEur FROM FaVenta WHERE idFaVenta = " & copia))
     End Sub
 
+    ''' <summary>
+    ''' A copy whose header is not written copies nothing else: another client asked for and the search closed with none
+    ''' chosen; the same client, when another invoice is saved meanwhile under the copy's id (its insert fails, Abort).
+    ''' </summary>
+    <Fact>
+    Public Sub CopiaSinCabeceraNoCopiaLasLineas()
+        Dim lineas = BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin")
+        For Each respuesta In {"No", "Yes"}
+            Dim titulos As New List(Of String)
+            Using reloj As New Timer With {.Interval = 100}
+                AddHandler reloj.Tick, Sub()
+                                           For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(v) v.GetType.Name.Contains("MessageBox") OrElse TypeOf v Is PREHerramientaBuscarAG.frmBuscar).ToList()
+                                               titulos.Add(f.Text)
+                                               Dim boton = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = respuesta OrElse b.Text = "Abort")
+                                               If boton Is Nothing Then f.Close() : Continue For
+                                               If boton.Text = "Yes" Then mBD.Ejecutar("INSERT INTO FaVenta (idFaVenta, NumOficial, idCliente, idTipEstadoFaVenta) SELECT MAX(idFaVenta) + 1, 'FV-OTRA', 2000, 0 FROM FaVenta")
+                                               boton.PerformClick()
+                                           Next
+                                       End Sub
+                reloj.Start()
+                Utilidad(1, "ICopiarFactura")
+            End Using
+            Assert.Equal(lineas, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin"))
+            Assert.Equal(If(respuesta = "No", 0, 1), titulos.FindAll(Function(t) t = "EjecutarSQL").Count)
+        Next
+    End Sub
+
     <Fact>
     Public Sub LaCopiaParaOtroClienteTomaSuDomicilioDeFacturacion()
         Using respuestas As New Respuestas, lista As New PREFaVenta.FaVenta_T_General

@@ -145,6 +145,29 @@ Public Class TPVTests
         Assert.Equal(valesDevueltos, mBD.Numero("SELECT COUNT(*) FROM AlVentaTPVValeDevolucion"))
     End Sub
 
+    ''' <summary>COBRAR and VALE with a seller whose staff row is gone (removed after being chosen): no payment window opens on the sale.</summary>
+    <Fact>
+    Public Sub CobrarConUnVendedorSinFichaNoAbreElCobro()
+        Dim abierto As Boolean = False
+        EnHiloUI(Sub()
+                     Dim tpv = TPVConLinea(11001, 1)
+                     Control(tpv, "idPersonal").Text = "11099"
+                     Using reloj As New Timer With {.Interval = 100}
+                         AddHandler reloj.Tick, Sub()
+                                                    For Each cobro In Application.OpenForms.OfType(Of PRETPV.frmTPVCobrar).ToList()
+                                                        abierto = True
+                                                        cobro.Close()
+                                                    Next
+                                                End Sub
+                         reloj.Start()
+                         CType(Control(tpv, "btnCobrar"), Button).PerformClick()
+                         CType(Control(tpv, "btnVale"), Button).PerformClick()
+                     End Using
+                     tpv.Close()
+                 End Sub, "crearBoton", "CONSTRUCTOR 1", "btnCobrar_Click", "CONSTRUCTOR 2", "btnVale_Click")
+        Assert.False(abierto)
+    End Sub
+
     ''' <summary>A sale of 7,32 paid 5,00 in cash and 2,32 by card: the till grows by the sale once, each payment in its own column.</summary>
     <Fact>
     Public Sub CobroEnEfectivoYTarjetaEntraUnaVezEnLaCaja()
