@@ -427,8 +427,8 @@ Public Class FaVenta_T_General
                         dtModelo.Rows(0)("Provincia").ToString.Replace("'", "''") & "', '" & _
                         dtModelo.Rows(0)("CP").ToString.Replace("'", "''") & "',  " & _
                         dtModelo.Rows(0)("idCfgContador").ToString & ", 0,  " & _
-                        dtModelo.Rows(0)("idTipFormaPago").ToString & ",  " & _
-                        dtModelo.Rows(0)("idCnPago").ToString & ", '" & _
+                        idTipPago & ",  " & _
+                        idCnPago & ", '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("SubTotal").ToString) & "', '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("DescPor").ToString) & "', '" & _
                         negocioFichas.FormatoSql(dtModelo.Rows(0)("DescEur").ToString) & "', '" & _

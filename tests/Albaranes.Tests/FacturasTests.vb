@@ -61,7 +61,8 @@ Public Class FacturasTests
         Assert.Equal(2.0, BaseDatosAlbaranes.Numero("SELECT COUNT(*) FROM FaVentaLin WHERE idFaVenta = " & copia))
     End Sub
 
-    ''' <summary>FV-0001 has no discount nor surcharges (NULL): the copy writes them as '', which SQL Server takes as 0.</summary>
+    ''' <summary>FV-0001 has no discount nor surcharges (NULL): the copy writes them as '', which SQL Server takes as 0.
+    ''' FV-0003 has no payment condition: its copy gets 0.</summary>
     <Fact>
     Public Sub CopiarFacturaSinDescuentoLosDejaACero()
         Using respuestas As New Respuestas
@@ -71,6 +72,11 @@ Public Class FacturasTests
         Dim copia = BaseDatosAlbaranes.Numero("SELECT MAX(idFaVenta) FROM FaVenta")
         Assert.Equal(1000.0, BaseDatosAlbaranes.Numero("SELECT BaseImponible FROM FaVenta WHERE idFaVenta = " & copia))
         Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT DescPor + RecargEquivPor + IRPFEur FROM FaVenta WHERE idFaVenta = " & copia))
+        Using respuestas As New Respuestas
+            Utilidad(3003, "ICopiarFactura")
+            Assert.Single(respuestas.Textos)
+        End Using
+        Assert.Equal(0.0, BaseDatosAlbaranes.Numero("SELECT idCnPago FROM FaVenta WHERE idFaVenta = " & copia + 1))
     End Sub
 
     ''' <summary>
