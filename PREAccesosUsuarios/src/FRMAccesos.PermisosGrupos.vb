@@ -124,10 +124,10 @@ Partial Public Class FRMAccesos
             Dim _idCampo As Integer = Dt.Rows(i).Item(0)
 
             Dim DtRCampo As New DataTable
-            DtRCampo = NegFichas.EjecutarSelect("SELECT     idCfgRGruCam" & _
-                                                " FROM         CfgRGruCam" & _
+            DtRCampo = NegFichas.EjecutarSelect("SELECT     id" & TablaGrupoUsuario & _
+                                                " FROM         " & TablaGrupoUsuario & _
                                                 " WHERE     (idCfgCampo = " & _idCampo & ")" & _
-                                                " AND (idCfgGrupo = " & IDGrupoActualAccesos & ") ", NEGGeneral.General.tipoAcceso.Configuracion)
+                                                " AND (id" & TablaPrin & " = " & IDGrupoActualAccesos & ") ", NEGGeneral.General.tipoAcceso.Configuracion)
 
             If DtRCampo.Rows.Count > 0 Then
 

@@ -443,8 +443,14 @@ Public Class Usuario_T_General
             'Creamos las lineas dentro de la hoja
             crear_lineas1A()
 
-            ' Totals run after the lines because they count the X marks those lines write.
-            crear_totales(pNameCMT)
+            ' Totals run after the lines because they count the X marks those lines write, on
+            ' each action type's sheet in turn.
+            For Each hoja As Excel.Worksheet In oExcel.Sheets
+                If hoja.Name <> "Plantilla" Then
+                    hoja.Select()
+                    crear_totales(pNameCMT)
+                End If
+            Next
 
 
             GBGeneral.Visible = False
@@ -644,9 +650,10 @@ Public Class Usuario_T_General
                 If unRegistro.Item("idSector") IsNot DBNull.Value Then TipoSectorUsuario = unRegistro.Item("idSector").ToString Else TipoSectorUsuario = 0
                 If unRegistro.Item("Poblacion Gitana") IsNot DBNull.Value Then PoblacionGitana = unRegistro.Item("Poblacion Gitana") Else PoblacionGitana = False
                 If unRegistro.Item("EsEuropero") IsNot DBNull.Value Then EsEuropero = unRegistro.Item("EsEuropero") Else EsEuropero = False
+                NumTipoEnsenyanza = unRegistro.Item("desTipAccion")
 
                 With oExcel
-                    .Sheets(NumTipoEnsenyanza + 1).select
+                    .Sheets(NumTipoEnsenyanza).select
                     'primero buscamos marcador x_Lineas
                     .Cells.Find("x_Lineas", .ActiveCell, Excel.XlFindLookIn.xlFormulas, Excel.XlLookAt.xlWhole, Excel.XlSearchOrder.xlByRows, Excel.XlSearchDirection.xlNext, False).Activate()
                     'Hacemos una copia de la linea insertando una nueva linea
@@ -1074,9 +1081,10 @@ Public Class Usuario_T_General
                 FechaFin = " - "
                 If IsDBNull(unRegistro.Item(8)) Then FechaFin = " - " Else FechaFin = unRegistro.Item(8)
                 BeneficiarioFSE = unRegistro.Item(9)
+                NumTipoEnsenyanza = unRegistro.Item("desTipAccion")
                 With oExcel
-                    ' Sheet selection here is by position, not by name.
-                    .Sheets(NumTipoEnsenyanza + 1).select
+                    ' The row goes on the sheet named after the user's action type.
+                    .Sheets(NumTipoEnsenyanza).select
                     'primero buscamos marcador x_Lineas
                     .Cells.Find("x_Lineas", .ActiveCell, Excel.XlFindLookIn.xlFormulas, Excel.XlLookAt.xlWhole, Excel.XlSearchOrder.xlByRows, Excel.XlSearchDirection.xlNext, False).Activate()
                     'Hacemos una copia de la linea insertando una nueva linea

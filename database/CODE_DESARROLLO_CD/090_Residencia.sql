@@ -1736,7 +1736,8 @@ CREATE PROCEDURE DOC_ObtenerDatosUsuario AS
 SELECT idUsuario, NumExpediente, Nombre, Apellidos FROM Usuario ORDER BY idUsuario
 GO
 -- The beneficiaries' Excel reports (Imprimir of the list: AISL, DOC.1A, DOC.1B; of the Anexo tab: Anexo8), read by
--- position or name: the annex data (sex, age band, employment, sector, minority and EU flags) of each user.
+-- position or name: the annex data (sex, age band, employment, sector, minority and EU flags) of each user; DOC.1A and
+-- DOC.1B name each row's action type (desTipAccion), whose sheet takes the row.
 CREATE PROCEDURE XLT_AREA_INTEGRACION_SOCIAL AS
 SELECT Usuario.idUsuario, Usuario.Apellidos + ', ' + Usuario.Nombre AS Usuario, Usuario.NumExpediente, UsuAnexo.NIE,
     ISNULL(UsuAnexo.idTipSexo, 0) AS Sexo, ISNULL(TipAccion.desTipAccion, 'NO DEFINIDO') AS desTipAccion,
@@ -1752,18 +1753,23 @@ GO
 CREATE PROCEDURE XLT_DOC1A @FechaIni DATETIME, @FechaFin DATETIME AS
 SELECT Usuario.NumExpediente, Usuario.Apellidos + ', ' + Usuario.Nombre AS Usuario, UsuAnexo.NIE, UsuAnexo.idTipSexo AS Sexo,
     UsuAnexo.idTipCatalogacionEdad AS idEdad, UsuAnexo.idTipSituacionLaboral AS iParo, CAST(0 AS BIT) AS Beneficiario,
-    UsuAnexo.idTipCaracteristicaSector AS idSector, UsuAnexo.PoblacionGitana AS [Poblacion Gitana], UsuAnexo.InmigranteEuropeo AS EsEuropero
+    UsuAnexo.idTipCaracteristicaSector AS idSector, UsuAnexo.PoblacionGitana AS [Poblacion Gitana], UsuAnexo.InmigranteEuropeo AS EsEuropero,
+    ISNULL(TipAccion.desTipAccion, 'NO DEFINIDO') AS desTipAccion
 FROM Usuario LEFT OUTER JOIN UsuAnexo ON Usuario.idUsuario = UsuAnexo.idUsuario
-WHERE Usuario.idUsuario IN (SELECT idUsuario FROM UsuAccion WHERE Fecha >= @FechaIni AND Fecha <= @FechaFin)
+    INNER JOIN (SELECT DISTINCT idUsuario, idTipAccion FROM UsuAccion WHERE Fecha >= @FechaIni AND Fecha <= @FechaFin) AS Accion ON Usuario.idUsuario = Accion.idUsuario
+    LEFT OUTER JOIN TipAccion ON Accion.idTipAccion = TipAccion.idTipAccion
 ORDER BY Usuario.idUsuario
 GO
 CREATE PROCEDURE XLT_DOC1B AS
 SELECT Usuario.idUsuario, Usuario.Apellidos + ', ' + Usuario.Nombre AS Usuario, Usuario.NumExpediente AS [Nº Expediente],
     UsuAnexo.NIE, TipCurso.desTipCurso, UsuCurso.Fecha, ISNULL(UsuCurso.Descripcion, ' - ') AS TituloAccion,
-    UsuAnexo.Edad, ISNULL(UsuCurso.Lugar, ' - ') AS Lugar, CAST(0 AS BIT) AS BeneficiarioFSE
+    UsuAnexo.Edad, ISNULL(UsuCurso.Lugar, ' - ') AS Lugar, CAST(0 AS BIT) AS BeneficiarioFSE,
+    ISNULL(TipAccion.desTipAccion, 'NO DEFINIDO') AS desTipAccion
 FROM UsuCurso INNER JOIN Usuario ON UsuCurso.idUsuario = Usuario.idUsuario
     LEFT OUTER JOIN TipCurso ON UsuCurso.idTipCurso = TipCurso.idTipCurso
     LEFT OUTER JOIN UsuAnexo ON Usuario.idUsuario = UsuAnexo.idUsuario
+    LEFT OUTER JOIN (SELECT DISTINCT idUsuario, idTipAccion FROM UsuAccion) AS Accion ON Usuario.idUsuario = Accion.idUsuario
+    LEFT OUTER JOIN TipAccion ON Accion.idTipAccion = TipAccion.idTipAccion
 WHERE UsuCurso.Fecha IS NOT NULL
 ORDER BY Usuario.idUsuario
 GO

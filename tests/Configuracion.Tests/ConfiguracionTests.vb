@@ -41,7 +41,10 @@ Public Class ConfiguracionTests
                  End Sub)
     End Sub
 
-    ''' <summary>In user mode the permission grid reads the chosen user's own rows (CfgRUsuCam), not his group's id.</summary>
+    ''' <summary>
+    ''' In user mode the permission grid reads the chosen user's own rows (CfgRUsuCam), not his group's id, and a cascade
+    ''' given twice leaves one row of the user per entry, with the last value.
+    ''' </summary>
     <Fact>
     Public Sub EnModoUsuarioLosPermisosSonLosDelUsuarioElegido()
         EnHiloUI(Sub()
@@ -51,6 +54,10 @@ Public Class ConfiguracionTests
                          CType(Campo(f, "rbUsuario"), RadioButton).Checked = True
                          Assert.Equal(2, CInt(Campo(f, "IDGrupoActualAccesos")))
                          Assert.Equal("CfgRUsuCam", Campo(f, "TablaGrupoUsuario"))
+                         f.GetType.GetMethod("Actualizar_Permisos_En_Cascada", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {0, 13, "Ver"})
+                         f.GetType.GetMethod("Actualizar_Permisos_En_Cascada", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {1, 13, "Ver"})
+                         Assert.Equal(1, CInt(BaseDatosPruebas.Valor(mBD.BDSeguridad, "SELECT COUNT(*) FROM CfgRUsuCam WHERE idCfgUsuario = 2 AND idCfgCampo = 10000")))
+                         Assert.Equal(1, CInt(BaseDatosPruebas.Valor(mBD.BDSeguridad, "SELECT Ver FROM CfgRUsuCam WHERE idCfgUsuario = 2 AND idCfgCampo = 10000")))
                          CType(Campo(f, "rbTodoElGrupo"), RadioButton).Checked = True
                          Assert.Equal("CfgRGruCam", Campo(f, "TablaGrupoUsuario"))
                          f.Close()

@@ -172,17 +172,15 @@ Public Class UsuarioInformesTests
     Public Sub InformeAISLUnaHojaPorTipoDeAccion()
         Dim texto As String = InformeExcel("Doc01_*", Sub(lista) lista.CmBtnImprimir_ItemClicked(Nothing, New ToolStripItemClickedEventArgs(New ToolStripMenuItem("AISL") With {.Name = "AISL"})))
         Assert.Contains("Empresa de desarrollo", texto)
-        Dim desde As Integer = texto.IndexOf("ss:Name=""Alimentos""")
-        Dim alimentos As String = texto.Substring(desde, texto.IndexOf("ss:Name=""Ropero""") - desde)
-        Assert.Contains("El Idrissi, Amina", alimentos)
-        Assert.DoesNotContain("Popescu", alimentos)
+        Assert.Contains("El Idrissi, Amina", Hoja(texto, "Alimentos", "Ropero"))
+        Assert.DoesNotContain("Popescu", Hoja(texto, "Alimentos", "Ropero"))
     End Sub
 
-    ''' <summary>DOC.1A: the users with an action between the dates, and the totals the template's markers ask for.</summary>
+    ''' <summary>DOC.1A: the users with an action between the dates, each on the sheet of the action's type, and on each sheet the totals the template's markers ask for.</summary>
     <Fact>
     Public Sub InformeDOC1AConLosUsuariosDelPeriodoYSusTotales()
         Dim texto As String = InformeExcel("Doc1A_*", Sub(lista)
-                                                          CType(lista.Controls.Find("txtFeIni", True)(0), DateTimePicker).Value = New Date(2026, 11, 25)
+                                                          CType(lista.Controls.Find("txtFeIni", True)(0), DateTimePicker).Value = New Date(2026, 11, 24)
                                                           CType(lista.Controls.Find("txtFeFin", True)(0), DateTimePicker).Value = New Date(2026, 12, 31)
                                                           lista.GetType.GetMethod("BtnAceptar_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, {lista.Controls.Find("BtnAceptar", True)(0), EventArgs.Empty})
                                                       End Sub)
@@ -190,7 +188,24 @@ Public Class UsuarioInformesTests
         Assert.Contains("El Idrissi, Amina", primera)
         Assert.DoesNotContain("Popescu", primera)
         Assert.DoesNotContain("x_TotalE", primera)
+        Assert.Contains("Popescu, Iulian", Hoja(texto, "Ropero", "NO DEFINIDO"))
+        Assert.DoesNotContain("x_TotalE", Hoja(texto, "Ropero", "NO DEFINIDO"))
     End Sub
+
+    ''' <summary>DOC.1B: each user's courses on the sheet of his action's type.</summary>
+    <Fact>
+    Public Sub InformeDOC1BCadaUsuarioEnLaHojaDeSuAccion()
+        Dim texto As String = InformeExcel("Doc1B_*", Sub(lista) lista.CmBtnImprimir_ItemClicked(Nothing, New ToolStripItemClickedEventArgs(New ToolStripMenuItem("DOC.1B") With {.Name = "DOC.1B"})))
+        Assert.Contains("El Idrissi, Amina", Hoja(texto, "Alimentos", "Ropero"))
+        Assert.DoesNotContain("Popescu", Hoja(texto, "Alimentos", "Ropero"))
+        Assert.Contains("Popescu, Iulian", Hoja(texto, "Ropero", "NO DEFINIDO"))
+    End Sub
+
+    ''' <summary>The text of a sheet of the report, up to the next one.</summary>
+    Private Shared Function Hoja(ByVal texto As String, ByVal nombre As String, ByVal siguiente As String) As String
+        Dim desde As Integer = texto.IndexOf("ss:Name=""" & nombre & """")
+        Return texto.Substring(desde, texto.IndexOf("ss:Name=""" & siguiente & """") - desde)
+    End Function
 
     ''' <summary>DOC.1A: a user with no annex, listed after one with every mark, gets none of those marks, only the non-EU one.</summary>
     <Fact>
