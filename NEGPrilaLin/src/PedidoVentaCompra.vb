@@ -407,6 +407,8 @@ Public Class PedidoVentaCompra
     End Function
     'ACTUALIZAR DATOS LINEA
     Private Sub ActualizarDatosLinea(ByVal pidLinOrigen As Integer, ByVal pdtCalculoLinea As DataTable)
+        ' Nothing when ReCalcularDatosLinea failed and showed why: the line keeps what InsertarLineas copied.
+        If pdtCalculoLinea Is Nothing Then Exit Sub
         Dim PrecioCoste As String = Replace(pdtCalculoLinea.Rows(0).Item("PrecioCoste").ToString, ".", "")
         Dim Subtotal As String = Replace(pdtCalculoLinea.Rows(0).Item("SUBTOTAL").ToString, ".", "")
         Dim DescEuros As String = Replace(pdtCalculoLinea.Rows(0).Item("DESCEUROS").ToString, ".", "")

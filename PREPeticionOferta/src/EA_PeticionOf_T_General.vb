@@ -165,8 +165,8 @@ Public Class EA_PeticionOf_T_General
                     generacionOferta()
                 End If
 
-                ' The generation methods catch and show their own errors, so this message also
-                ' appears after a partial failure.
+                ' A failed header ends the generation in the catch below. Lines and follow-ups
+                ' catch and show their own errors, so this message also appears after one fails.
                 MessageBox.Show("Pedidos generados con éxito.", "Operación realizada", _
                            MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -198,15 +198,16 @@ Public Class EA_PeticionOf_T_General
     ''' </summary>
     Private Sub ButtonEdit_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
         Try
+            Dim fila As Integer = MyBase.GV.FocusedRowHandle
             MyBase.GV.FocusedColumn = MyBase.GV.Columns(2)
 
             MyBase.GC.Focus()
             MyBase.GV.Focus()
 
-            MyBase.GV.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle
+            MyBase.GV.FocusedRowHandle = fila
             MyBase.GV.FocusedColumn = MyBase.GV.Columns(7)
 
-            MyBase.GV.SelectCell(DevExpress.XtraGrid.GridControl.NewItemRowHandle, MyBase.GV.Columns(7))
+            MyBase.GV.SelectCell(fila, MyBase.GV.Columns(7))
 
             Call BuscarProveedorGanador()
 
@@ -455,6 +456,7 @@ Public Class EA_PeticionOf_T_General
         Catch ex As Exception
             MessageBox.Show(ex.Message, "generacionOferta", _
                        MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 
@@ -559,6 +561,7 @@ Public Class EA_PeticionOf_T_General
         Catch ex As Exception
             MessageBox.Show(ex.Message, "crearCabeceraPedido", _
                        MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 
@@ -950,6 +953,7 @@ Public Class EA_PeticionOf_T_General
         Catch ex As Exception
             MessageBox.Show(ex.Message, "generacionOfertaCliente", _
                        MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 

@@ -494,6 +494,29 @@ Public Class ComprasTests
         Assert.Equal({2, 2}, pedidos.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idProveedor"))))
     End Sub
 
+    ' With no predefined purchase order counter the order's header cannot be made: the pass stops with its messages, not
+    ' the request line stays pending, on no order.
+    <Fact>
+    Public Sub SinContadorDePedidoLaPeticionQuedaPendiente()
+        mBD.Ejecutar("INSERT INTO PeticionOf VALUES (4261, '2026-12-01', '2026-12-20', 1, 2, NULL, NULL, 'PO-4261', 'Suministros Norte S.L.', 'Ferreteria Sur S.A.', NULL, NULL, NULL, NULL)")
+        mBD.Ejecutar("INSERT INTO PeticionOfLin VALUES (4261, 4261, 4, 2, 'Ferreteria Sur S.A.', 7.5, 6.8, 0, 0, 1, 'Llave inglesa', NULL, 3, -1, 0)")
+        mBD.Ejecutar("UPDATE CfgContCampo SET Predefinido = 0 WHERE idCfgContCampo = 4004")
+        Try
+            Using avisos As New Mensajes
+                Using f As New PREPeticionOferta.EA_PeticionOf_T_General
+                    f.Show()
+                    Marcar(Vista(f), "idPeticionOfLin", 4261)
+                    f.EjecutarProceso("Generar Pedido de Compra")
+                End Using
+                Assert.StartsWith("EjecutarProceso: ", avisos.Textos.Last())
+            End Using
+            Assert.Equal(0, CInt(mBD.Consultar("SELECT idTipEstadoPetOfertaLin FROM PeticionOfLin WHERE idPeticionOfLin = 4261").Rows(0)(0)))
+        Finally
+            mBD.Ejecutar("UPDATE CfgContCampo SET Predefinido = 1 WHERE idCfgContCampo = 4004")
+            mBD.Ejecutar("DELETE FROM PeticionOfLin WHERE idPeticionOfLin = 4261")
+        End Try
+    End Sub
+
     ' A sales order line ordered from a supplier whose annex has VAT but no payment terms (NEGPrilaLin.PedidoVentaCompra, as
     ' the sales orders to purchase orders action runs it): 4 Tuercas M8 at their purchase price 0,20 with 21 % VAT (0,17) and 5,2 %
     ' surcharge (0,04), no D.P.P. nor R.F.: 1,01.
@@ -513,6 +536,27 @@ Public Class ComprasTests
             Assert.Empty(avisos.Textos)
         End Using
         Assert.Equal(1.01, CDbl(mBD.Consultar("SELECT PedCompra.Total FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra WHERE PedCompraLinea.idPedVentaLinea = 4171").Rows(0)(0)), 2)
+    End Sub
+
+    ' The first sales order's line is of a material with no cost price (4181): its figures fail with their message, and
+    ' the second order's line still passes to the same purchase order at its price 0,20.
+    <Fact>
+    Public Sub LineaSinPrecioDeCosteNoDetieneLaSiguiente()
+        mBD.Ejecutar("INSERT INTO MatAnexo (idMatAnexo, idMaterial, PrecioCoste) VALUES (4181, 4181, NULL)")
+        Dim filas As New DataTable
+        filas.Columns.Add("idPedVentaLinea", GetType(Integer))
+        filas.Columns.Add("Cantidad", GetType(Double))
+        filas.Columns.Add("PreUni", GetType(Double))
+        For Each l In {New Object() {4181, 4181}, New Object() {4182, 1}}
+            mBD.Ejecutar("INSERT INTO PedVenta (idPedVenta, NumOficial, idCliente, idTipEstadoPedVenta, SubTotal, BaseImponible, Total) VALUES (" & l(0) & ", 'PV-" & l(0) & "', 1, 0, 10, 10, 12.1)")
+            mBD.Ejecutar("INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total) VALUES (" & l(0) & ", " & l(0) & ", 1, " & l(1) & ", -1, 'Tuerca', 4, 2.5, 10, 0, 0, 1, 2.1, 12.1)")
+            filas.Rows.Add(l(0), 4, 2.5)
+        Next
+        Using avisos As New Mensajes
+            Call New NEGPrilaLin.PedidoVentaCompra("PedVenta", "PedVentaLinea", "PedVentaAnexo", "PedCompra", "PedCompraLinea", "PedCompraAnexo", "TipAgruparPedPro", filas, 4010, 2, "Ferreteria Sur", "Ferreteria Sur S.A.", 4000, Today, "", "", Today).EjecutarProceso()
+            Assert.StartsWith("ReCalcularDatosLinea: ", Assert.Single(avisos.Textos))
+        End Using
+        Assert.Equal(0.2, CDbl(mBD.Consultar("SELECT PreUni FROM PedCompraLinea WHERE idPedVentaLinea = 4182").Rows(0)(0)), 2)
     End Sub
 
     <Fact>
