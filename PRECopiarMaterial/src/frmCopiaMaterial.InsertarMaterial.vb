@@ -207,8 +207,8 @@ Partial Public Class frmCopiaMaterial
                                 nIdColor = CInt(idColor.Text)
                             End If
 
-                            sSql = "INSERT INTO MatTalCol VALUES (  " & idMat & "," & " " & pidMaterial & "," & " " & nIdTalla & "," & " " & nIdColor & "," & " " & cmbComposicion.SelectedItem(0) & ", " & "'" & cmbtejido.SelectedItem(0) & "'," & "'" & oDt.Rows(nFila).Item("Modelo") & "'," & "'" & oDt.Rows(nFila).Item("Orden").ToString & "', " & " " & idGrupoTalla & ")"
-                            ejecutarConsulta(sSql)
+                            sSql = "INSERT INTO MatTalCol VALUES (  " & idMat & "," & " " & pidMaterial & "," & " " & nIdTalla & "," & " " & nIdColor & "," & " " & cmbComposicion.SelectedItem(0) & ", " & "'" & cmbtejido.SelectedItem(0) & "'," & "@Modelo," & "'" & oDt.Rows(nFila).Item("Orden").ToString & "', " & " " & idGrupoTalla & ")"
+                            ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"Modelo", oDt.Rows(nFila).Item("Modelo").ToString}})
                         Next
 
                     End If
@@ -223,8 +223,8 @@ Partial Public Class frmCopiaMaterial
                             Else
                                 Cantidad = Replace(oDt.Rows(nFila).Item("Cantidad"), ",", ".")
                             End If
-                            sSql = "INSERT INTO MatPartida  VALUES ( " & idMat & "," & " " & pidMaterial & "," & "'" & oDt.Rows(nFila).Item("NumPartida") & "'," & "'" & oDt.Rows(nFila).Item("Fecha") & "'," & " " & oDt.Rows(nFila).Item("idProveedor") & "," & "'" & cmbComposicion.SelectedItem(0) & "'," & "'" & oDt.Rows(nFila).Item("Modelo") & "'," & " " & Cantidad & "," & " " & mtrtipo_id.Text & ")"
-                            ejecutarConsulta(sSql)
+                            sSql = "INSERT INTO MatPartida  VALUES ( " & idMat & "," & " " & pidMaterial & "," & "@NumPartida," & "'" & oDt.Rows(nFila).Item("Fecha") & "'," & " " & oDt.Rows(nFila).Item("idProveedor") & "," & "'" & cmbComposicion.SelectedItem(0) & "'," & "@Modelo," & " " & Cantidad & "," & " " & mtrtipo_id.Text & ")"
+                            ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"NumPartida", oDt.Rows(nFila).Item("NumPartida").ToString}, {"Modelo", oDt.Rows(nFila).Item("Modelo").ToString}})
                         Next
                     End If
 
@@ -234,8 +234,8 @@ Partial Public Class frmCopiaMaterial
                         For nFila = 0 To oDt.Rows.Count - 1
                             'ACTUALIZAR EL IDMAX EN CADA BUCLE
                             idMat = NGFicha.CalcularIdMaximo(pcaso, NEGGeneral.General.tipoAcceso.Lectura)
-                            sSql = "INSERT INTO MatIdioma( idMatIdioma,idMaterial,idTipIdioma,NombreMaterial) VALUES ( " & idMat & "," & " " & pidMaterial & "," & " " & oDt.Rows(nFila).Item("idTipIdioma") & "," & "'" & oDt.Rows(nFila).Item("NombreMaterial").ToString & "')"
-                            ejecutarConsulta(sSql)
+                            sSql = "INSERT INTO MatIdioma( idMatIdioma,idMaterial,idTipIdioma,NombreMaterial) VALUES ( " & idMat & "," & " " & pidMaterial & "," & " " & oDt.Rows(nFila).Item("idTipIdioma") & "," & "@NombreMaterial)"
+                            ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"NombreMaterial", oDt.Rows(nFila).Item("NombreMaterial").ToString}})
                         Next
 
                     End If
@@ -248,8 +248,8 @@ Partial Public Class frmCopiaMaterial
                             'ACTUALIZAR EL IDMAX EN CADA BUCLE
 
                             idMat = NGFicha.CalcularIdMaximo(pcaso, NEGGeneral.General.tipoAcceso.Lectura)
-                            sSql = "INSERT INTO MatEstructura( idMatEstructura,idMaterial,idKitVenta,idTipUniMedInt,NombreKitVenta) VALUES (  " & idMat & "," & " " & pidMaterial & "," & " " & oDt.Rows(nFila).Item("idKitVenta") & "," & " " & oDt.Rows(nFila).Item("idTipUniMedInt").ToString & "," & "'" & oDt.Rows(nFila).Item("NombreKitVenta").ToString & "')"
-                            ejecutarConsulta(sSql)
+                            sSql = "INSERT INTO MatEstructura( idMatEstructura,idMaterial,idKitVenta,idTipUniMedInt,NombreKitVenta) VALUES (  " & idMat & "," & " " & pidMaterial & "," & " " & oDt.Rows(nFila).Item("idKitVenta") & "," & " " & oDt.Rows(nFila).Item("idTipUniMedInt").ToString & "," & "@NombreKitVenta)"
+                            ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"NombreKitVenta", oDt.Rows(nFila).Item("NombreKitVenta").ToString}})
                         Next
                     End If
 
@@ -259,8 +259,8 @@ Partial Public Class frmCopiaMaterial
                         For nFila = 0 To oDt.Rows.Count - 1
                             'ACTUALIZAR EL IDMAX EN CADA BUCLE
                             idMat = NGFicha.CalcularIdMaximo(pcaso, NEGGeneral.General.tipoAcceso.Lectura)
-                            sSql = "INSERT INTO MatEspecificacion VALUES (  " & idMat & ", " & pidMaterial & ", " & CInt(oDt.Rows(nFila).Item("Orden")) & ",'" & oDt.Rows(nFila).Item("Descripcion").ToString & "')"
-                            ejecutarConsulta(sSql)
+                            sSql = "INSERT INTO MatEspecificacion VALUES (  " & idMat & ", " & pidMaterial & ", " & CInt(oDt.Rows(nFila).Item("Orden")) & ",@Descripcion)"
+                            ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"Descripcion", oDt.Rows(nFila).Item("Descripcion").ToString}})
                         Next
                     End If
 
@@ -271,8 +271,8 @@ Partial Public Class frmCopiaMaterial
                         For nFila = 0 To oDt.Rows.Count - 1
                             'ACTUALIZAR EL IDMAX EN CADA BUCLE
                             idMat = NGFicha.CalcularIdMaximo(pcaso, NEGGeneral.General.tipoAcceso.Lectura)
-                            sSql = "INSERT INTO MatAlternativo VALUES (  " & idMat & ", " & pidMaterial & ", " & CInt(oDt.Rows(nFila).Item("idMaterialSimilar")) & ",'" & oDt.Rows(nFila).Item("MaterialAlternativo").ToString & "','" & oDt.Rows(nFila).Item("Observaciones").ToString & "')"
-                            ejecutarConsulta(sSql)
+                            sSql = "INSERT INTO MatAlternativo VALUES (  " & idMat & ", " & pidMaterial & ", " & CInt(oDt.Rows(nFila).Item("idMaterialSimilar")) & ",@MaterialAlternativo,@Observaciones)"
+                            ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"MaterialAlternativo", oDt.Rows(nFila).Item("MaterialAlternativo").ToString}, {"Observaciones", oDt.Rows(nFila).Item("Observaciones").ToString}})
                         Next
 
                     End If
@@ -368,8 +368,8 @@ Partial Public Class frmCopiaMaterial
                         Else
                             idMat_Precio_Venta = PrecioVenta.Text
                         End If
-                        sSql = "INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES ( " & idMat & "," & " " & pidMaterial & "," & " " & mtrtipo_id.Text & "," & " " & mtrfamilia_id.Text & "," & " @Stock," & " " & Replace(CStr(PesoBruto), ",", ".") & "," & " " & Replace(CStr(PesoNeto), ",", ".") & "," & " @PrecioVenta," & " " & Iva.SelectedItem(0) & "," & "'" & sCtasVenta & "',0,-1,0,''," & "'" & sCtas & "'," & " " & subfamilia_id.Text & "," & "'" & oDt.Rows(0).Item("Observaciones").ToString & "'," & " @PrecioVentaIva," & " @PrecioCoste," & " 0, 0, " & EnAlmacen & ")"
-                        ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"Stock", CDbl(idMat_Stock)}, {"PrecioVenta", CDbl(idMat_Precio_Venta)}, {"PrecioVentaIva", CDbl(Iva2)}, {"PrecioCoste", CDbl(Precio_Coste)}})
+                        sSql = "INSERT INTO MatAnexo (idMatAnexo, idMaterial, idMtrTipo, idMtrFamilia, StockActual, PesoBruto, PesoNeto, PrecioVenta, idTipIva, CuentaContableVenta, PrecMedComp, idProveedor, PrecUltComp, FechaUltComp, CuentaContableComp, idSubFamilia, Observaciones, PrecioVentaIva, PrecioCoste, GenerarCaracteristicas, Iva, EnAlmacen) VALUES ( " & idMat & "," & " " & pidMaterial & "," & " " & mtrtipo_id.Text & "," & " " & mtrfamilia_id.Text & "," & " @Stock," & " " & Replace(CStr(PesoBruto), ",", ".") & "," & " " & Replace(CStr(PesoNeto), ",", ".") & "," & " @PrecioVenta," & " " & Iva.SelectedItem(0) & "," & "'" & sCtasVenta & "',0,-1,0,''," & "'" & sCtas & "'," & " " & subfamilia_id.Text & "," & " @Observaciones," & " @PrecioVentaIva," & " @PrecioCoste," & " 0, 0, " & EnAlmacen & ")"
+                        ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"Stock", CDbl(idMat_Stock)}, {"PrecioVenta", CDbl(idMat_Precio_Venta)}, {"PrecioVentaIva", CDbl(Iva2)}, {"PrecioCoste", CDbl(Precio_Coste)}, {"Observaciones", oDt.Rows(0).Item("Observaciones").ToString}})
 
                     End If
 

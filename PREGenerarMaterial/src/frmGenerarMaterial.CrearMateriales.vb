@@ -369,7 +369,22 @@ Partial Public Class frmGenerarMaterial
             ' Takes the four digits just before the check digit from existing codes that start
             ' with 84, highest first. They are fixed-width text, so the text order matches the
             ' numeric order. The one excluded literal code never takes part in the maximum.
-            dtsultimocodcorr = NegFichas.EjecutarSelect("SELECT LEFT(RIGHT(CodigoBarra, 5), 4) FROM Material WHERE (CodigoBarra LIKE N'84%') AND CodigoBarra<>'84112213121' ORDER BY LEFT(RIGHT(CodigoBarra, 5), 4) DESC", tipoAcceso.Remoto)
+            strSQL = "SELECT LEFT(RIGHT(CodigoBarra, 5), 4) FROM Material WHERE (CodigoBarra LIKE N'84%') AND CodigoBarra<>'84112213121' ORDER BY LEFT(RIGHT(CodigoBarra, 5), 4) DESC"
+            dtsultimocodcorr = NegFichas.EjecutarSelect(strSQL, tipoAcceso.Remoto)
+            ' A selected branch on its own server keeps its codes there, so the highest of those
+            ' counts as well.
+            Dim dtsSedes As DataTable = GCSedes.DataSource
+            For inds As Integer = 0 To dtsSedes.Rows.Count - 1
+                If dtsSedes.Rows(inds).Item("Seleccion") Then
+                    idsede = dtsSedes.Rows(inds).Item("idSede")
+                    dtsBBDD = NegFichas.EjecutarSelect("SELECT BBDDLocal FROM EmpSede WHERE idempsede=" & idsede, tipoAcceso.Remoto)
+                    If dtsBBDD.Rows.Count > 0 AndAlso Not CBool(dtsBBDD.Rows(0).Item("BBDDLocal")) Then
+                        NGRemoto = DondeBBDD(idsede)
+                        Dim dtsSede As DataTable = NGRemoto.EjecutarSelect(strSQL, tipoAcceso.Remoto)
+                        If dtsSede.Rows.Count > 0 AndAlso (dtsultimocodcorr.Rows.Count < 1 OrElse CInt(dtsSede.Rows(0).Item(0)) > CInt(dtsultimocodcorr.Rows(0).Item(0))) Then dtsultimocodcorr = dtsSede
+                    End If
+                End If
+            Next
 
             Dim ultcorr As Integer
             Dim FstrE1, FstrZ1 As String

@@ -846,12 +846,12 @@ Public Class EA_PeticionOf_T_General
 
             Dim ActCabecera As String
 
-            ' The BaseImponible column receives SubTotalIter, while IVA, surcharges and Total were
-            ' computed from the base after the prompt-payment discount.
+            ' The BaseImponible column receives the base after the prompt-payment discount, from
+            ' which IVA, surcharges and Total were computed.
             ActCabecera = "UPDATE PedCompra SET " + _
             "   subTotal=" + NGFicha.FormatoSql(SubTotalIter.ToString) + _
             ",   descPor=0, descEur=0," + _
-            "   BaseImponible=" + NGFicha.FormatoSql(SubTotalIter.ToString) + _
+            "   BaseImponible=" + NGFicha.FormatoSql(BaseImponible.ToString) + _
             ",   idTipIva=" + idTipIva.ToString + _
             ",   IvaEuros=" + NGFicha.FormatoSql(DtoPPEuro.ToString) + _
             ",   RecargEquivPor=" + NGFicha.FormatoSql(RecarEquiv.ToString) + _

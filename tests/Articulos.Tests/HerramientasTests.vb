@@ -130,6 +130,23 @@ Public Class HerramientasTests
         Assert.Equal(4, CInt(mBD.Valor("SELECT COUNT(*) FROM RlMatPro INNER JOIN Material ON RlMatPro.idMaterial = Material.idMaterial WHERE Descripcion LIKE 'Polo%' AND idProveedor = 1")))
     End Sub
 
+    ' Two sizes generated for the second shop alone: each article there gets its own bar code.
+    <Fact>
+    Public Sub LasVariantesDeOtraTiendaLlevanCadaUnaSuCodigoDeBarras()
+        Using f As New PREGenerarMaterial.frmGenerarMaterial
+            f.Show()
+            Application.DoEvents()
+            Dim tabla = Function(nombre As String) CType(CType(f.Controls.Find(nombre, True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+            tabla("GCSedes").Select("idSede = 2")(0)("Seleccion") = True
+            For Each fila As DataRow In tabla("GCTalla").Rows.Cast(Of DataRow).Take(2)
+                fila("Seleccion") = True
+            Next
+            f.Controls.Find("text_2", True).Single().Text = "Sudadera"
+            Assert.Contains("Crear artículos", EtiquetasTests.Responder(DialogResult.Yes, Sub() CType(f.Controls.Find("TBtnGenerar", True).Single(), Button).PerformClick()))
+        End Using
+        Assert.Equal(2, CInt(BaseDatosPruebas.Valor(BaseDatosArticulos.Tienda2, "SELECT COUNT(DISTINCT CodigoBarra) FROM Material WHERE Descripcion LIKE 'Sudadera%'")))
+    End Sub
+
     <Fact>
     Public Sub LaLineaMarcadaSeBorraYLaRevisionSigue()
         mBD.Ejecutar("INSERT INTO PreLinea (idPreLinea, idMaterial, DesLinea) VALUES (5090, 2, 'Tornillo M8')")

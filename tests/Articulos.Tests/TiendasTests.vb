@@ -49,10 +49,13 @@ Public Class TiendasTests
 
     ''' <summary>
     ''' A name with an apostrophe, a stock written with the thousands point and a price of 1000, whose price with VAT
-    ''' the form shows grouped (1.210,00), reach both shops as the user reads them.
+    ''' the form shows grouped (1.210,00), reach both shops as the user reads them; so do a stored translated name and
+    ''' specification with an apostrophe.
     ''' </summary>
     <Fact>
     Public Sub LoEscritoEnLaCopiaLlegaTalCualAAmbasTiendas()
+        mBD.Ejecutar("INSERT INTO MatIdioma (idMatIdioma, idMaterial, idTipIdioma, NombreMaterial) VALUES (5002, 3, 1, 'Clau d''ajust')")
+        mBD.Ejecutar("INSERT INTO MatEspecificacion (idMatEspecificacion, idMaterial, Orden, Descripcion) VALUES (5000, 3, 1, 'Boca d''acer')")
         Using f As New PRECopiarMaterial.frmCopiaMaterial(3, 5000)
             f.Show()
             Dim caja = Function(nombre As String) f.Controls.Find(nombre, True).Single()
@@ -70,6 +73,8 @@ Public Class TiendasTests
             Dim id As Integer = CInt(BaseDatosPruebas.Valor(bd, "SELECT idMaterial FROM Material WHERE Descripcion = 'Llave d''ajuste'"))
             Assert.Equal(1000.0, CDbl(BaseDatosPruebas.Valor(bd, "SELECT Stock FROM MatAlmacen WHERE idMaterial = " & id)))
             Assert.Equal(1210.0, CDbl(BaseDatosPruebas.Valor(bd, "SELECT PrecioVentaIva FROM MatAnexo WHERE idMaterial = " & id)))
+            Assert.Equal("Clau d'ajust", BaseDatosPruebas.Valor(bd, "SELECT NombreMaterial FROM MatIdioma WHERE idMaterial = " & id).ToString)
+            Assert.Equal("Boca d'acer", BaseDatosPruebas.Valor(bd, "SELECT Descripcion FROM MatEspecificacion WHERE idMaterial = " & id).ToString)
         Next
     End Sub
 End Class

@@ -475,7 +475,8 @@ Public Class ComprasTests
         Assert.Equal(6.8, CDbl(lineas.Rows(1)("PreUni")), 2)
     End Sub
 
-    ' Two requests won by the same supplier: one order for each request.
+    ' Two requests won by the same supplier: one order for each request, whose tax base is after the supplier's 2 %
+    ' prompt-payment discount (4 x 6,80 = 27,20 less 0,54).
     <Fact>
     Public Sub DosPeticionesDelMismoProveedorPasanADosPedidos()
         For Each id As Integer In {4251, 4252}
@@ -490,8 +491,9 @@ Public Class ComprasTests
             End Using
             Assert.StartsWith("Operaci", Assert.Single(avisos.Textos))
         End Using
-        Dim pedidos As DataTable = mBD.Consultar("SELECT DISTINCT PedCompra.idPedCompra, PedCompra.idProveedor FROM PedCompraSeguimiento INNER JOIN PedCompra ON PedCompraSeguimiento.idPedCompra = PedCompra.idPedCompra WHERE PedCompraSeguimiento.idPetOferta IN (4251, 4252)")
+        Dim pedidos As DataTable = mBD.Consultar("SELECT DISTINCT PedCompra.idPedCompra, PedCompra.idProveedor, PedCompra.BaseImponible FROM PedCompraSeguimiento INNER JOIN PedCompra ON PedCompraSeguimiento.idPedCompra = PedCompra.idPedCompra WHERE PedCompraSeguimiento.idPetOferta IN (4251, 4252)")
         Assert.Equal({2, 2}, pedidos.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idProveedor"))))
+        Assert.Equal({26.66, 26.66}, pedidos.Rows.Cast(Of DataRow).Select(Function(r) Math.Round(CDbl(r("BaseImponible")), 2)))
     End Sub
 
     ' With no predefined purchase order counter the order's header cannot be made: the pass stops with its messages, not
