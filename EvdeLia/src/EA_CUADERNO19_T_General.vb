@@ -268,8 +268,8 @@ Public Class EA_CUADERNO19_T_General
                 .LIBRE3.Value = ""
                 .SUMIMP.Value = imptot
                 .LIBRE4.Value = ""
-                ' Both 56 lines of every invoice are counted here, so 3 invoices give 6.
-                .NDOMICILIACIONES.Value = (totFil * 2)
+                ' Only the 56/80 line of each invoice is a direct debit, so 3 invoices give 3.
+                .NDOMICILIACIONES.Value = totFil
                 .NREGISTROS.Value = totReg
                 .LIBRE5.Value = ""
                 .LIBRE6.Value = ""
@@ -301,7 +301,7 @@ Public Class EA_CUADERNO19_T_General
                 .LIBRE3.Value = ""
                 .SUMIMP.Value = imptot
                 .LIBRE4.Value = ""
-                .NDOMICILIACIONES.Value = (totFil * 2)
+                .NDOMICILIACIONES.Value = totFil
                 .NREGISTROS.Value = totReg
                 .LIBRE5.Value = ""
                 .LIBRE6.Value = ""
@@ -384,14 +384,11 @@ Public Class EA_CUADERNO19_T_General
         Return strRetorno
     End Function
     ''' <summary>
-    ''' Every call opens the file, appends one line and closes it again. Under On Error Resume Next,
-    ''' a failure at any step is skipped without notice. If the file cannot be opened, the line is
-    ''' simply lost.
+    ''' Every call opens the file, appends one line and closes it again. A failure, such as a file
+    ''' that cannot be opened, reaches the caller's Catch, which stops the run before the success
+    ''' message.
     ''' </summary>
     Private Sub EscribirEnFichero(ByVal strPath As String, ByVal strContenido As String)
-        ' comando para saltarse errores leves
-        On Error Resume Next
-
         'abrimos variable local
         Dim escribir = New StreamWriter(strPath, True)
         'enviamos al fichero el contenido a escribir

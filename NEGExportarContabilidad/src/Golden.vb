@@ -420,21 +420,21 @@ Public Class Golden
             ' This and the following blocks repeat the layout of the block above, using constant
             ' values instead of row data. Their widths must be kept so that IRPFEur and ValorReal
             ' stay in position.
-            Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 14, "I")
+            Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 13, "I")
             Linea = Linea + Replace(Format(("0"), "00.00"), ".", ",")
             Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 14, "I")
             Linea = Linea + Replace(Format(("0"), "00.00"), ".", ",")
             Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 14, "I")
             Linea = Linea + "S"
             Linea = Linea + "1"
-            Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 14, "I")
+            Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 13, "I")
             Linea = Linea + Replace(Format(("0"), "00.00"), ".", ",")
             Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 14, "I")
             Linea = Linea + Replace(Format(("0"), "00.00"), ".", ",")
             Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 14, "I")
             Linea = Linea + "S"
             Linea = Linea + "1"
-            Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 14, "I")
+            Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 13, "I")
             Linea = Linea + Replace(Format(("0"), "00.00"), ".", ",")
             Linea = Linea + PonerEspacios(Replace(Format( _
                     ("0"), "00.00"), ".", ","), 14, "I")
@@ -442,7 +442,7 @@ Public Class Golden
             Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 14, "I")
             Linea = Linea + "S"
             Linea = Linea + "1"
-            Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 14, "I")
+            Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 13, "I")
             Linea = Linea + Replace(Format(("0"), "00.00"), ".", ",")
             Linea = Linea + PonerEspacios(Replace(Format(("0"), "00.00"), ".", ","), 14, "I")
             Linea = Linea + Replace(Format(("0"), "00.00"), ".", ",")

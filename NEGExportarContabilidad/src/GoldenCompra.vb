@@ -654,7 +654,7 @@ Public Class GoldenCompra
                     Linea = Linea & "1"
                 Else
                     'Si no tiene tipo iva ponemos 0
-                    Linea = Linea & PonerEspacios(Replace(Format("0", "00.00"), ".", ","), 14, "I")
+                    Linea = Linea & PonerEspacios(Replace(Format("0", "00.00"), ".", ","), 13, "I")
                     Linea = Linea & Replace(Format("0", "00.00"), ".", ",")
                     Linea = Linea & PonerEspacios(Replace(Format("0", "00.00"), ".", ","), 14, "I")
                     Linea = Linea & Replace(Format("0", "00.00"), ".", ",")

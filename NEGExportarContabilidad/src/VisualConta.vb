@@ -235,7 +235,7 @@ Public Class VisualConta
         End If
 
         ' FECHA5 As String * 8 
-        Linea = Linea & CType(Fila("Fecha"), Date)
+        Linea = Linea & Format(CType(Fila("Fecha"), Date), "ddMMyyyy")
 
         ' COMENTA As String * 40 
         Linea = Linea & "|"
@@ -299,7 +299,7 @@ Public Class VisualConta
             '           REFORD As String * 1 
             '     NUMDOC2 As String * 1 
             '    FECHA As String * 8 
-            Linea = Linea & CType(Fila("Fecha"), Date)
+            Linea = Linea & Format(CType(Fila("Fecha"), Date), "ddMMyyyy")
             ' COMENTA As String * 40 
             '      NOMBRECLI As String * 14 
             Linea = Linea & "|"
@@ -361,7 +361,7 @@ Public Class VisualConta
         '   SUBCTA9 As String * 12 
         '    REFORD As String * 1 
         '   NUMDOC2 As String * 1 
-        Linea = Linea & CType(Fila("Fecha"), Date)
+        Linea = Linea & Format(CType(Fila("Fecha"), Date), "ddMMyyyy")
 
         ' FECHA As String * 8 
         '    COMENTA As String * 40 
@@ -385,7 +385,7 @@ Public Class VisualConta
         '  ANY2 As String * 2 
 
         ' NUMLINEA As Double 
-        Linea = Linea & CType(Fila("Fecha"), Date)
+        Linea = Linea & Format(CType(Fila("Fecha"), Date), "ddMMyyyy")
         ' N_HOLA As String * 3 
         Linea = Linea & "R"
 
@@ -411,7 +411,7 @@ Public Class VisualConta
         Linea = Linea & "1"
 
         ' FASIENORI As String * 8 
-        Linea = Linea & CType(Fila("Fecha"), Date)
+        Linea = Linea & Format(CType(Fila("Fecha"), Date), "ddMMyyyy")
 
         ' N_FRA As String * 13
         Linea = Linea & "NF"

@@ -129,13 +129,12 @@ End Class
 <Collection("BaseDatosCobros")>
 Public Class Cuaderno19Tests
 
-    <Fact>
-    Public Sub GenerarCuaderno19EscribeLosRegistrosYRemesaLosCobros()
+    ''' <summary>Two collections due 10/12/2026, both ticked and sent to C:\Cuaderno19.txt; the notices shown.</summary>
+    Private Shared Function Generar() As List(Of String)
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "DELETE FROM GstCobro")
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, idTipSituacionCobro, Importe, NumFactura) VALUES (1, 3001, '05/11/2026', '10/12/2026', 2, 1, 'Construcciones Lema S.L.', 1, 0, 605, 'FV-0001')")
         BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "INSERT INTO GstCobro (idGstCobro, idFaVenta, FechaFactura, FechaVencimiento, idTipFormaPago, idCliente, RazonSocial, idCliBanco, idTipSituacionCobro, Importe, NumFactura) VALUES (2, 3002, '20/11/2026', '10/12/2026', 2, 2, 'Ana Torres Gil', 2, 0, 242, 'FV-0002')")
         Directory.CreateDirectory("C:")
-        File.Delete("C:/Cuaderno19.txt")
         Using avisos As New Mensajes
             Using f As New EvdeLia.EA_CUADERNO19_T_General
                 f.Show()
@@ -147,11 +146,33 @@ Public Class Cuaderno19Tests
                 Next
                 f.EjecutarProceso("GenerarCuaderno19")
             End Using
-            Assert.Contains(avisos.Textos, Function(t) t.Contains("generado con éxito"))
+            Return avisos.Textos
         End Using
-        Dim registros = File.ReadAllLines("C:/Cuaderno19.txt").Select(Function(l) Left(l, 2)).Where(Function(r) r <> "").ToArray()
-        Assert.Equal({"51", "53", "56", "56", "56", "56", "58", "59"}, registros)
+    End Function
+
+    <Fact>
+    Public Sub GenerarCuaderno19EscribeLosRegistrosYRemesaLosCobros()
+        File.Delete("C:/Cuaderno19.txt")
+        Assert.Contains(Generar(), Function(t) t.Contains("generado con éxito"))
+        Dim lineas = File.ReadAllLines("C:/Cuaderno19.txt").Where(Function(l) l <> "").ToArray()
+        Assert.Equal({"51", "53", "56", "56", "56", "56", "58", "59"}, lineas.Select(Function(l) Left(l, 2)).ToArray())
+        ' The 58 and 59 totals count 2 direct debits (the 56/80 records), of 6 and 8 records.
+        Assert.Equal({"2", "6"}, {Mid(lineas(6), 105, 10).Trim(), Mid(lineas(6), 115, 10).Trim()})
+        Assert.Equal({"2", "8"}, {Mid(lineas(7), 105, 10).Trim(), Mid(lineas(7), 115, 10).Trim()})
         Assert.Equal(2, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro WHERE idTipSituacionCobro = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub GenerarCuaderno19SinPoderEscribirElFicheroNoRemesaLosCobros()
+        ' A folder in the file's place: the file cannot be opened.
+        File.Delete("C:/Cuaderno19.txt")
+        Directory.CreateDirectory("C:/Cuaderno19.txt")
+        Try
+            Assert.DoesNotContain(Generar(), Function(t) t.Contains("generado con éxito"))
+        Finally
+            Directory.Delete("C:/Cuaderno19.txt")
+        End Try
+        Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro WHERE idTipSituacionCobro = 1")))
     End Sub
 End Class
 

@@ -45,6 +45,9 @@ Public Class ContabilidadTests
         Dim ruta As String = mBD.Consultar("SELECT DirRutaConta FROM EmpContabilidad").Rows(0)(0).ToString
         Assert.StartsWith("E      FV-0001V080000511051126    43000001", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".FAC")))
         Assert.DoesNotContain("FV-0801", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".FAC")))
+        ' After the 100 characters of the header, five tax blocks of 53, each ending in S1 (the empty ones too).
+        Dim factura As String = File.ReadAllLines(Path.Combine(ruta, "I" & empresa & ".FAC"))(0)
+        Assert.All(Enumerable.Range(0, 5), Sub(k) Assert.Equal("S1", factura.Substring(151 + 53 * k, 2)))
         Assert.Contains("B15000001", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".CUE")))
         Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 8000")))
         Assert.NotEqual(Of Object)(True, BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 8001"))
@@ -146,6 +149,8 @@ Public Class ContabilidadTests
         ' The first invoice's base (11,06) is not carried into the second one's record.
         Assert.Contains("11,06", lineas(0))
         Assert.DoesNotContain("11,06", lineas(1))
+        ' After the 100 characters of the header, five tax blocks of 53, each ending in S1 (the empty ones too).
+        Assert.All(Enumerable.Range(0, 5), Sub(k) Assert.Equal("S1", lineas(0).Substring(151 + 53 * k, 2)))
         Assert.Contains("40000002", File.ReadAllText(Path.Combine(ruta, "ICOMPRAS.CUE")))
     End Sub
 
@@ -163,6 +168,9 @@ Public Class ContabilidadTests
         Dim factura As String = File.ReadAllLines(Path.Combine(ruta, "IVISUAL.FAC"))(0)
         Assert.Equal(1, Text.RegularExpressions.Regex.Matches(factura, "50\.00").Count)
         Assert.Contains("10.50", factura)
+        ' The dates are the invoice's day as ddMMyyyy (01/12/2026), not the date as the culture writes it.
+        Assert.EndsWith("01122026|", factura)
+        Assert.DoesNotContain("01/12/2026", File.ReadAllText(Path.Combine(ruta, "IVISUAL.FAC")) & File.ReadAllText(Path.Combine(ruta, "IVISUAL.VEN")))
         Assert.Contains("FV-0003", File.ReadAllText(Path.Combine(ruta, "IVISUAL73.FAC")))
         Assert.Contains("10,50", File.ReadAllLines(Path.Combine(ruta, "IVISUAL73.FAC"))(0))
     End Sub
