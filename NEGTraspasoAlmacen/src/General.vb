@@ -125,7 +125,7 @@ Public Class General
                 Return True
             End If
         Catch ex As Exception
-            Return False
+            Throw
         End Try
     End Function
 

@@ -57,8 +57,8 @@ Public Class UnaDireccion
     End Sub
 
     ''' <summary>
-    ''' True only when the remote warehouse already has a row for the item. A query error also
-    ''' returns False, so the caller will try to insert a new row.
+    ''' True only when the remote warehouse already has a row for the item. A query error is passed
+    ''' on to the caller, so no row is inserted for a warehouse that could not be read.
     ''' </summary>
     Function ComprobarAlmacenMaterial(ByVal pidAlmacen As Integer, ByVal pidMaterial As Integer) As Boolean
         Dim dtMatAlmacen As New DataTable
@@ -71,7 +71,7 @@ Public Class UnaDireccion
                 Return True
             End If
         Catch ex As Exception
-            Return False
+            Throw
         End Try
     End Function
 

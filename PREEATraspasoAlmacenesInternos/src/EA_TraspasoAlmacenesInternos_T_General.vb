@@ -214,6 +214,8 @@ Public Class EA_TraspasoAlmacenesInternos_T_General
                         dterror.Rows.Add("No ha determinado la cantidad a pasar del material " & dtFilasSeleccionadas.Rows(X).Item("Descripcion").ToString & ".")
                     ElseIf CDbl(dtFilasSeleccionadas.Rows(X).Item("Stock")) < 1 Then
                         dterror.Rows.Add("El material " & dtFilasSeleccionadas.Rows(X).Item("Descripcion").ToString & " no tiene stock.")
+                    ElseIf CDbl(dtFilasSeleccionadas.Rows(X).Item("CantidadValida")) <= 0 Then
+                        dterror.Rows.Add("La cantidad de " & dtFilasSeleccionadas.Rows(X).Item("Descripcion").ToString & " a traspasar ha de ser mayor que cero.")
                     ElseIf CDbl(dtFilasSeleccionadas.Rows(X).Item("CantidadValida")) > CDbl(dtFilasSeleccionadas.Rows(X).Item("Stock")) Then
                         dterror.Rows.Add("La cantidad de " & dtFilasSeleccionadas.Rows(X).Item("Descripcion").ToString & " a traspasar no puede ser superior al stock del almacén de origen.")
                     End If

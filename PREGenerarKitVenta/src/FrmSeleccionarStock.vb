@@ -57,9 +57,10 @@ Public Class FrmSeleccionarStock
             Dim validarAlm As Boolean = ValidarAlmacenes()
             If validarAlm = True Then
                 restarStockComponentes()
-                ' The dialog closes only after the deduction has run. A failed validation leaves
-                ' it open with the incidences shown.
-                Me.Close()
+                ' The dialog closes as done (OK) only after the deduction has run. A failed
+                ' validation leaves it open with the incidences shown, a failed deduction with its
+                ' error.
+                Me.DialogResult = DialogResult.OK
             Else
                 MessageBox.Show("Se encontraron las siguientes incidencias: " & vbCrLf & vbCrLf & msgErrAlm, "Operación Cancelada", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
@@ -192,7 +193,7 @@ Public Class FrmSeleccionarStock
     ''' <summary>
     ''' Each ticked row is handled in turn: deduct the warehouse stock, refresh the material total,
     ''' then write the history. If an exception stops the loop, the rows already done keep their
-    ''' updates.
+    ''' updates, and the error is shown and passed on to the caller.
     ''' </summary>
     Private Sub restarStockComponentes()
         Try
@@ -272,6 +273,7 @@ Public Class FrmSeleccionarStock
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "GV_ValidateRow", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
     End Sub
 #End Region

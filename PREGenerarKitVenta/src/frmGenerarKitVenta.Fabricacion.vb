@@ -38,8 +38,9 @@ Partial Public Class frmGenerarKitVenta
     ''' <summary>
     ''' Builds TxTCantidad_K kits: each component's stock is taken from the warehouses chosen in
     ''' FrmSeleccionarStock (kits x component quantity), then the kits enter the chosen warehouse.
-    ''' A component whose stock was not taken stops the build before the kits are added, and the
-    ''' stock already taken for the build's components is put back.
+    ''' A component whose dialog did not end as done (OK), or whose stock was not taken, stops the
+    ''' build before the kits are added, and the stock already taken for the build's components is
+    ''' put back.
     ''' </summary>
     Private Sub TBtnFabricar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBtnFabricar.Click
         Try
@@ -68,8 +69,8 @@ Partial Public Class frmGenerarKitVenta
                 almacenesAntes.Add(StockAlmacenes(idComponente))
                 Dim frm As New FrmSeleccionarStock(idMat, idComponente, linea(4).ToString, cantKits, cantComponente, TxtRefKit.Text)
                 frm.idUsuario = idUsuario
-                frm.ShowDialog(Me)
-                If Math.Abs(stockAntes - cantKits * cantComponente - StockMaterial(idComponente)) > 0.0001 Then
+                Dim hecho As Boolean = frm.ShowDialog(Me) = DialogResult.OK
+                If Not hecho OrElse Math.Abs(stockAntes - cantKits * cantComponente - StockMaterial(idComponente)) > 0.0001 Then
                     DevolverStock(almacenesAntes)
                     MessageBox.Show("No se ha asignado el stock del componente " & linea(4).ToString & ". Fabricación cancelada.", "Fabricar Kits", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub

@@ -266,9 +266,11 @@ Public Class EA_RecibirPedidosInternos_T_General
 
                             'Conseguir el numero del envio al que pertenece esta linea
                             DS5 = NGSQL.EjecutarSelect("SELECT * FROM ENVIOINTERNO ORDER BY IDENVIOINTERNO DESC")
-                            ' Every line is attached to the newest EnvioInterno, which is the last
-                            ' header inserted in this run, even when several orders were selected.
-                            numPedcli = CType(DS5.Rows(0).Item("IdEnvioInterno").ToString, Integer)
+                            ' Each line is attached to the newest EnvioInterno of its own order (the
+                            ' selected row of its idPedInternoLinea and material), which is the header
+                            ' inserted for that order in this run when several orders were selected.
+                            NumOficialp = dtFilasSeleccionadas.Select("idPedInternoLinea = " & DS4.Rows(fa2).Item("idPedInternoLinea").ToString & " AND idMaterial = " & DS4.Rows(fa2).Item("idMaterial").ToString)(0).Item("NumOficial").ToString
+                            numPedcli = CType(DS5.Rows.Cast(Of DataRow).First(Function(r) r.Item("NumPedidoInterno").ToString = NumOficialp).Item("IdEnvioInterno").ToString, Integer)
 
                             'Insertar la linea en la tabla EnvioInternoLinea
                             NGSQL.EjecutarSQL("INSERT INTO EnvioInternoLinea (IdEnvioInternoLinea, IdEnvioInterno, IdMaterial, desLinea, Cantidad, CantRecepcion, idAlmacen, Recepcionado, IdPedIntLinea) VALUES ( " & _
@@ -280,6 +282,7 @@ Public Class EA_RecibirPedidosInternos_T_General
                                               DS4.Rows(fa2).Item("CantRecibida").ToString.Replace(",", ".") & ",  " & _
                                               DS4.Rows(fa2).Item("idAlmacen").ToString & ",  1,  " & _
                                               DS4.Rows(fa2).Item("idPedInternoLinea").ToString & " )")
+                            NGSQL.EjecutarSQL("UPDATE enviointerno SET enviado=1 WHERE idenviointerno=" & numPedcli)
 
                             'obtener el VALOR STOCK de tabla matalmacen para el almacen y material recibido de la maquina remota
                             DS6 = NGSQL.EjecutarSelect("SELECT * FROM matAlmacen WHERE idalmacen=" & DS4.Rows(fa2).Item("idalmacen").ToString & " AND idMaterial=" & DS4.Rows(fa2).Item("idMaterial").ToString)
@@ -300,7 +303,8 @@ Public Class EA_RecibirPedidosInternos_T_General
                         'El update es para que el receptor sepa que la filja ya tuvo recepcion y no le vuelva a salir el proceso a hacer
                         DSEI = NGSQL.EjecutarSelect("SELECT * FROM ENVIOINTERNO ORDER BY IDENVIOINTERNO DESC")
                         numenviv = CType(DSEI.Rows(0).Item("IdEnvioInterno").ToString, Integer)
-                        ' Only the newest shipment is marked as sent.
+                        ' The newest shipment is marked as sent, as each shipment that got lines
+                        ' was above.
                         NGSQL.EjecutarSQL("UPDATE enviointerno SET enviado=1 WHERE idenviointerno=" & numenviv)
                         NGSQL.EjecutarSQL("DROP TABLE TmpEnvAlm")
                         NGSQL.EjecutarSQL("DROP TABLE TmpFilSel")

@@ -279,14 +279,17 @@ Public Class PRERecibirPedidosInternos
                         cont = TablaEnvioInterno.Rows(0).Item("IdEnvioInternoLinea") + 1
 
                         Tglobal = NGSQL.EjecutarSelect("SELECT * FROM ENVIOINTERNO ORDER BY IDENVIOINTERNO DESC")
-                        ' Lines are attached to the newest header, which is the one inserted above
-                        ' when a header was created.
-                        numid = Tglobal.Rows(0).Item("IdEnvioInterno")
+                        ' Each line is attached to the newest header of its own order (the selected
+                        ' row of its idPedInternoLinea and material), which is the one inserted above
+                        ' for that order when a header was created.
+                        NumOficial = dtFilasSeleccionadas.Select("idPedInternoLinea = " & TablaEnvInt.Rows(i).Item("idPedInternoLinea").ToString & " AND idMaterial = " & TablaEnvInt.Rows(i).Item("idMaterial").ToString)(0).Item("NumOficial").ToString
+                        numid = Tglobal.Rows.Cast(Of DataRow).First(Function(r) r.Item("NumPedidoInterno").ToString = NumOficial).Item("IdEnvioInterno")
 
                         NGSQL.EjecutarSQL("INSERT INTO EnvioInternoLinea (IdEnvioInternoLinea, IdEnvioInterno, IdMaterial, desLinea, Cantidad, CantRecepcion, idAlmacen, Recepcionado, IdPedIntLinea) " & _
                                           "VALUES ( " & cont & ", " & " " & numid & ", " & " " & TablaEnvInt.Rows(i).Item("idMaterial") & ", " & "'" & TextoSQL(TablaEnvInt.Rows(i).Item("DesLinea")) & "', " & _
                                           " " & TablaEnvInt.Rows(i).Item("Cantidad").ToString.Replace(",", ".") & ", " & " " & TablaEnvInt.Rows(i).Item("CantRecibida").ToString.Replace(",", ".") & ", " & " " & TablaEnvInt.Rows(i).Item("idAlmacen") & ", " & _
                                           " 1, " & " " & TablaEnvInt.Rows(i).Item("idPedInternoLinea") & " " & ")")
+                        NGSQL.EjecutarSQL("UPDATE enviointerno SET enviado=1 WHERE idenviointerno=" & numid)
 
                         ' A matAlmacen row must exist for that warehouse and material, otherwise
                         ' Rows(0) throws.
@@ -303,7 +306,8 @@ Public Class PRERecibirPedidosInternos
 
                     TablaEnvioInterno = NGSQL.EjecutarSelect("SELECT * FROM ENVIOINTERNO ORDER BY IDENVIOINTERNO DESC")
                     numid = TablaEnvioInterno.Rows(0).Item("IdEnvioInterno")
-                    ' Only the newest header is marked as sent.
+                    ' The newest header is marked as sent, as each header that got lines was
+                    ' above.
                     NGSQL.EjecutarSQL("UPDATE enviointerno SET enviado=1 WHERE idenviointerno=" & numid)
                     NGSQL.EjecutarSQL("DROP TABLE TmpEnvAlm")
                     NGSQL.EjecutarSQL("DROP TABLE TmpFilSel")

@@ -240,6 +240,28 @@ Public Class HerramientasTests
     End Sub
 
     ''' <summary>
+    ''' Tuerca M8's Taller row has no stock figure: taking 6 from the Central fails before its movement is written, so the dialog
+    ''' does not end as done and the build is cancelled with the stock put back.
+    ''' </summary>
+    <Fact>
+    Public Sub UnaAsignacionFallidaCancelaElKit()
+        mBD.Ejecutar("INSERT INTO Material (idMaterial, Descripcion, idTipEstadoMaterial, KitVenta) VALUES (5100, 'Kit tuercas', 1, 1)")
+        mBD.Ejecutar("INSERT INTO MatEstructura (idMatEstructura, idMaterial, idKitVenta, NombreKitVenta, Cantidad) VALUES (5100, 5100, 1, 'Tuerca M8', 6)")
+        mBD.Ejecutar("INSERT INTO MatAlmacen (idMatAlmacen, idMaterial, idAlmacen) VALUES (5100, 1, 2)")
+        Dim stockTuercas As Double = CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1"))
+        Try
+            Assert.Contains(FabricarKits(5100, "1", Sub(d)
+                                                        TomarSeisDeCentral()(d)
+                                                        If d.Visible Then d.Close()
+                                                    End Sub), Function(t) t.StartsWith("Fabricar Kits") AndAlso t.Contains("cancelada"))
+        Finally
+            mBD.Ejecutar("DELETE FROM MatAlmacen WHERE idMatAlmacen = 5100")
+        End Try
+        Assert.Equal(stockTuercas, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMatAlmacen = 1")))
+        Assert.Equal(0, CInt(mBD.Valor("SELECT COUNT(*) FROM MatAlmacen WHERE idMaterial = 5100")))
+    End Sub
+
+    ''' <summary>
     ''' A component held in one warehouse: its only row ticked, the quantity typed in its cell and Continuar clicked,
     ''' with no other row to move to. Leaving the grid validates the row, so the quantity is assigned.
     ''' </summary>

@@ -152,9 +152,12 @@ Public Class StockTests
                                  d.Aceptar()
                              End Sub)
                          Assert.Equal("Taller", Vista(f).GetRowCellValue(h, "NomAlmacen").ToString)
-                         Vista(f).SetRowCellValue(h, "CantidadValida", "10")
                          Vista(f).SetRowCellValue(h, "Seleccion", True)
-                         f.EjecutarProceso("ActualizarDatos")
+                         ' A negative quantity is refused and moves nothing; then 10 are moved.
+                         For Each cantidad As String In {"-10", "10"}
+                             Vista(f).SetRowCellValue(h, "CantidadValida", cantidad)
+                             f.EjecutarProceso("ActualizarDatos")
+                         Next
                      End Using
                  End Sub)
         Assert.Equal({antes(0) - 10, antes(1) + 10}, StockMaterial1())
@@ -194,6 +197,13 @@ Public Class StockTests
         Assert.Equal("TU-M8 5", tienda("Referencia").ToString & " " & CDbl(tienda("Stock")).ToString)
         Dim anexo As DataRow = TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT PrecioVenta, idTipUniMedVen, idMtrFamilia FROM MatAnexo WHERE idMaterial = 1").Rows(0)
         Assert.Equal({0.5, 1.0, 1.0}, {CDbl(anexo(0)), CDbl(anexo(1)), CDbl(anexo(2))})
+    End Sub
+
+    ''' <summary>The transfer library (NEGTraspasoAlmacen) does not take a destination shop whose stock it cannot read for one without the material.</summary>
+    <Fact>
+    Public Sub UnDestinoQueNoSePuedeLeerNoSeDaPorSinMaterial()
+        Assert.ThrowsAny(Of Exception)(Function() New NEGTraspasoAlmacen.UnaDireccion(BaseDatosPruebas.Servidor, "NOEXISTE_CD", "NOEXISTE_CS").ComprobarAlmacenMaterial(1, 1))
+        Assert.ThrowsAny(Of Exception)(Function() New NEGTraspasoAlmacen.General("", "", "", BaseDatosPruebas.Servidor, "NOEXISTE_CD", "NOEXISTE_CS").ComprobarAlmacenMaterial(NEGTraspasoAlmacen.General.Conexion.Destino, 1, 1))
     End Sub
 
     ''' <summary>The stock of material 1 in the second shop (0 before it has the material).</summary>
@@ -481,20 +491,29 @@ Public Class StockTests
         Assert.Equal("TIENDA2", Tabla("SELECT NombreDestino FROM EnvioInterno WHERE idEnvioInterno = 6001").Rows(0)(0).ToString)
     End Sub
 
-    ''' <summary>Ships the cantidad of idMaterial from the warehouse idAlmacen for the order numero through the CREAR ENVIO of the window f (PRERecibirPedidoInterno or PRERecibirPedidosInternos), shown filtered by RECEPCIONADO on its first run.</summary>
-    Private Shared Sub CrearEnvio(ByVal f As PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid, ByVal numero As String, ByVal idMaterial As Integer, ByVal idAlmacen As Integer, ByVal cantidad As Double)
+    ''' <summary>Keeps the cantidad of idMaterial that leaves the warehouse idAlmacen, as the Almacen button's dialog (almacenRela) does.</summary>
+    Private Shared Sub ElegirAlmacen(ByVal idMaterial As Integer, ByVal idAlmacen As Integer, ByVal cantidad As Double)
         Using a As New PRERecibirPedidoInterno.almacenRela(idMaterial, 10)
             a.Show()
             CType(a.Controls.OfType(Of DataGridView).Single().DataSource, DataTable).Select("idAlmacen = " & idAlmacen)(0)("Cantidad") = cantidad
             a.Controls.OfType(Of Button).Single(Function(b) b.Text = "Aceptar").PerformClick()
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Ships the cantidad of idMaterial from the warehouse idAlmacen for the order numero through the CREAR ENVIO of the window f (PRERecibirPedidoInterno or
+    ''' PRERecibirPedidosInternos), shown filtered by RECEPCIONADO on its first run. numero may name several orders (|), or one line as "order material".
+    ''' </summary>
+    Private Shared Sub CrearEnvio(ByVal f As PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid, ByVal numero As String, ByVal idMaterial As Integer, ByVal idAlmacen As Integer, ByVal cantidad As Double)
+        ElegirAlmacen(idMaterial, idAlmacen, cantidad)
         If Not f.Visible Then
             f.Show()
             Dim filtro As ComboBox = Caja(Of ComboBox)(f, "cmbFiltro")
             filtro.SelectedIndex = filtro.FindStringExact("RECEPCIONADO")
         End If
         For h As Integer = 0 To Vista(f).RowCount - 1
-            Vista(f).SetRowCellValue(h, "Seleccion", Vista(f).GetRowCellValue(h, "NumOficial").ToString = numero)
+            Dim linea As String = Vista(f).GetRowCellValue(h, "NumOficial").ToString & " " & Vista(f).GetRowCellValue(h, "idMaterial").ToString & " "
+            Vista(f).SetRowCellValue(h, "Seleccion", numero.Split("|"c).Any(Function(n) linea.StartsWith(n & " ")))
         Next
         GetType(PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid).GetMethod("CargarFilasSeleccionadas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
         f.EjecutarProceso("CrearEnvio")
@@ -560,6 +579,24 @@ Public Class StockTests
         Assert.Equal({"EDP-00002 PI-0002 CENTRAL", "EDP-00001 T2-PI-0001 TIENDA2"}, envios.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Skip(1))).ToArray())
         Dim lineas As DataTable = Tabla("SELECT idEnvioInterno, idMaterial, Cantidad FROM EnvioInternoLinea WHERE idEnvioInterno IN (@p0, @p1) ORDER BY idEnvioInternoLinea", envios.Rows(1)(0), envios.Rows(0)(0))
         Assert.Equal({envios.Rows(1)(0).ToString & " 1 2.75", envios.Rows(0)(0).ToString & " 3 1"}, lineas.Rows.Cast(Of DataRow).Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2}", r.ItemArray)).ToArray())
+    End Sub
+
+    ''' <summary>One shipment run for lines of two orders (TIENDA2's T2-PI-0001 Tuerca M8, CENTRAL's PI-0002 Llave inglesa) puts each line under its own order's header, both sent; in both windows.</summary>
+    <Fact>
+    Public Sub EnvioDeDosPedidosDejaCadaLineaConSuPedido()
+        For Each ventana In New Func(Of PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid)() {Function() New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General, Function() New PRERecibirPedidosInternos.PRERecibirPedidosInternos}
+            ConEnviosDeLaPrueba(Sub(desde)
+                                    EnHiloUI(Sub()
+                                                 Using f = ventana()
+                                                     ElegirAlmacen(3, 2, 1)
+                                                     CrearEnvio(f, "T2-PI-0001 1|PI-0002 3", 1, 1, 1)
+                                                 End Using
+                                             End Sub, New List(Of String))
+                                    Dim envios As DataTable = Tabla("SELECT EnvioInterno.NumPedidoInterno, EnvioInterno.Enviado, EnvioInternoLinea.idMaterial FROM EnvioInterno LEFT OUTER JOIN EnvioInternoLinea ON EnvioInterno.idEnvioInterno = EnvioInternoLinea.idEnvioInterno " &
+                                                                    "WHERE EnvioInterno.idEnvioInterno > @p0 ORDER BY EnvioInterno.NumPedidoInterno, EnvioInternoLinea.idMaterial", desde)
+                                    Assert.Equal({"PI-0002 True 3", "T2-PI-0001 True 1"}, envios.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & " " & CBool(r(1)).ToString & " " & r(2).ToString).ToArray())
+                                End Sub)
+        Next
     End Sub
 
     <Fact>
