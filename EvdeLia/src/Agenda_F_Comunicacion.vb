@@ -140,12 +140,14 @@ Public Class Agenda_F_Comunicacion
 #End Region
     ''' <summary>
     ''' A new entry is written immediately and Aceptar later only updates it. Only the description
-    ''' is cleared, so date, times and classification carry over from the previous entry.
+    ''' is cleared, so date, times and classification carry over from the previous entry; the page
+    ''' shown is reloaded for the new entry, and the other page reloads when it is opened.
     ''' </summary>
     Private Sub TBtnNuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBtnNuevo.Click
         Try
             NuevaCita()
             Call BorrarCajas()
+            Call KryptonNavigator1_SelectedPageChanged(sender, e)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "TBtnNuevo_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try

@@ -629,11 +629,10 @@ Public Class PREPartesTrabajo2
 
     Private Sub GV_ColumnChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GV.ColumnChanged
         Try
-            ' Horas is read as Integer here, so a fraction is rounded before the check. 10.5
-            ' rounds to even 10, which gives Horas 8 and exceso 2.
-            Dim horas As Integer = GV.GetRowCellValue(GV.FocusedRowHandle, "Horas")
+            ' As on saving, 10.5 gives Horas 8 and exceso 2.5.
+            Dim horas As Double = GV.GetRowCellValue(GV.FocusedRowHandle, "Horas")
             If horas > 8 Then
-                Dim exceso As Integer = horas - 8
+                Dim exceso As Double = horas - 8
                 GV.SetRowCellValue(GV.FocusedRowHandle, "Horas", 8)
                 GV.SetRowCellValue(GV.FocusedRowHandle, "TotalHorasExtra", exceso)
 

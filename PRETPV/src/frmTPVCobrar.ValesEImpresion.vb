@@ -234,6 +234,8 @@ Partial Public Class frmTPVCobrar
                             dni = tabla_limpia.Rows(0).Item("dni")
                         End If
                         cambio = CDbl(txtCambio.Text)
+                    Else
+                        cambio = pCantidad
                     End If
                 Else
                     cambio = pCantidad

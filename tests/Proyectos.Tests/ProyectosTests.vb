@@ -291,6 +291,24 @@ Public Class ProyectosTests
         Assert.StartsWith("GV_ValidateRow:", avisos.First())
         Assert.Equal("NO DEFINIDO", BaseDatosProyectos.Dato("SELECT Tarea.desTarea FROM Tarea INNER JOIN TipTarea ON Tarea.idTipTarea = TipTarea.idTipTarea WHERE TipTarea.desTipTarea = @p0", "Pintura"))
     End Sub
+    ''' <summary>10,5 hours on a new work report line, then its column widened: 8 hours and 2,5 of overtime.</summary>
+    <Fact>
+    Public Sub PartesDeTrabajoHorasConDecimalesPasanEnterasAExtra()
+        Dim horas As Double() = Nothing
+        EnHiloUI(Sub()
+                     Dim f As New PREPartesTrabajo2.PREPartesTrabajo2
+                     f.Show()
+                     Application.DoEvents()
+                     Dim vista = CType(CType(Caja(f, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                     vista.AddNewRow()
+                     vista.SetRowCellValue(vista.FocusedRowHandle, "Horas", "10,5")
+                     vista.Columns("Horas").Width += 20
+                     horas = {CDbl(vista.GetRowCellValue(vista.FocusedRowHandle, "Horas")), CDbl(vista.GetRowCellValue(vista.FocusedRowHandle, "TotalHorasExtra"))}
+                     vista.CancelUpdateCurrentRow()
+                     f.Close()
+                 End Sub)
+        Assert.Equal({8.0, 2.5}, horas)
+    End Sub
     ''' <summary>Ticks the action form's rows whose column has one of the values.</summary>
     Private Shared Sub Marcar(ByVal f As Form, ByVal columna As String, ByVal ParamArray ids() As Integer)
         Dim vista = CType(CType(Caja(f, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)

@@ -81,6 +81,21 @@ Public Class AgendaEntradaTests
         Assert.Equal({"PC-RECEPCION"}, mBD.Consultar("SELECT Equipo FROM AvisosEnviados").Rows.Cast(Of DataRow).Select(Function(r) r("Equipo").ToString).ToArray())
     End Sub
 
+    ''' <summary>Nuevo on an entry opened from the agenda, its people's page shown: the people listed are the new entry's.</summary>
+    <Fact>
+    Public Sub NuevoMuestraLasPersonasDeLaEntradaNueva()
+        EnHiloUI(Sub()
+                     Dim cita As DataView = mBD.Consultar("SELECT idAgeDiario, Descripcion, Fecha, HoraInicio, HoraFinal, idClasificacionAgeDiario, Asunto FROM AgeDiario WHERE idAgeDiario = 1").DefaultView
+                     Using entrada As New EvdeLia.Agenda_F_Comunicacion(cita, 1)
+                         entrada.Show()
+                         CType(entrada.Controls.Find("KrNavAgenda", True)(0), TabControl).SelectedIndex = 1
+                         Pulsar(entrada, "TBtnNuevo_Click")
+                         Dim personas = CType(CType(entrada.Controls.Find("TDBGInvolucradas", True)(0), C1.Win.C1TrueDBGrid.C1TrueDBGrid).DataSource, DataTable)
+                         Assert.Equal({CInt(entrada.Controls.Find("text_0", True)(0).Text)}, personas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idAgeDiario"))).Distinct().ToArray())
+                     End Using
+                 End Sub)
+    End Sub
+
 End Class
 
 ''' <summary>

@@ -239,6 +239,24 @@ Public Class TPVTests
         Assert.Equal(Today.AddDays(30), CDate(fila("FechaCaduca")))
     End Sub
 
+    ''' <summary>A voucher issued with the customer's name and DNI left empty is worth the sale's total all the same.</summary>
+    <Fact>
+    Public Sub ValeSinLosDatosDelClienteValeElTotal()
+        EnHiloUI(Sub()
+                     Dim tpv = TPVConLinea(11001, 2)
+                     Control(tpv, "txtTotal").Text = "14,64"
+                     Dim vale As New PRETPV.frmTPVCobrar(tpv, 11000, tpv.idAlventa)
+                     vale.Show()
+                     CType(Control(vale, "btnAceptar"), Button).PerformClick()
+                     CType(Control(vale, "BtnContinuar"), Button).PerformClick()
+                     vale.Close()
+                     tpv.Close()
+                 End Sub, "crearBoton", "ImprimirVale")
+        Dim fila As DataRow = mBD.Consultar("SELECT Importe, ImportePendiente, Cliente FROM AlVentaTPVVale ORDER BY idAlVentaTPVVale DESC").Rows(0)
+        Assert.Equal("", fila("Cliente").ToString)
+        Assert.Equal({14.64, 14.64}, {Math.Round(CDbl(fila("Importe")), 2), Math.Round(CDbl(fila("ImportePendiente")), 2)})
+    End Sub
+
     <Fact>
     Public Sub DevolucionDevuelveLasUnidadesYSacaElImporteDeLaCaja()
         Dim stock As Double = mBD.Numero("SELECT Stock FROM MatAlmacen WHERE idMaterial = 11001")
