@@ -241,14 +241,24 @@ Partial Public Class Presupuesto_F_General
             MsgBox("Para poder generar otra versión del presupuesto ha de asignarle un número de presupuesto y guardarlo primero.", MsgBoxStyle.Information, "Error Nueva Versión")
             Exit Sub
         Else
-            'Primero obtenemos el siguiente
-            entero = versionarCabecera()
-            copiarAnexo(entero)
-            copiarLineas(entero)
-            copiarTransporte(entero)
-            copiarPersonal(entero)
-            ' Only the state shown on screen changes. No SQL here writes the old quote's state.
-            Me.text_5.Text = "CERRADO"
+            Try
+                'Primero obtenemos el siguiente
+                entero = versionarCabecera()
+                copiarAnexo(entero)
+                copiarLineas(entero)
+                copiarTransporte(entero)
+                copiarPersonal(entero)
+                ' Only the state shown on screen changes. No SQL here writes the old quote's state.
+                Me.text_5.Text = "CERRADO"
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Btn_NuevaVersion_Click", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                ' A version whose header was written is removed, and what was copied under it goes with it.
+                If entero <> 0 Then
+                    Dim con As New DATConSQLServer.ConexionSQLSERVER
+                    con.AgregarParametro("id", entero)
+                    con.EjecutarSQL("DELETE FROM Presupuesto WHERE idPresupuesto = @id")
+                End If
+            End Try
         End If
     End Sub
 

@@ -766,13 +766,13 @@ Public Class FaVenta_T_General
     End Sub
 
     ''' <summary>
-    ''' The customer is read from "idCliente" and, when that gives Nothing, from "Cod. Cliente". A
-    ''' blank code sets -1, and then no menu action runs.
+    ''' The customer is read from "idCliente" and, when that is empty or missing, from "Cod. Cliente". A
+    ''' blank or missing code sets -1, and then no menu action runs.
     ''' </summary>
     Private Sub CMSMasUtilidades_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CMSMasUtilidades.ItemClicked
         Dim idClienteEnvio As Integer 'Id cliente para poder enviar un email
-        If GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente") Is Nothing Then
-            If GV.GetRowCellValue(GV.FocusedRowHandle, "Cod. Cliente").ToString = "" Then
+        If Convert.ToString(GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente")) = "" Then
+            If Convert.ToString(GV.GetRowCellValue(GV.FocusedRowHandle, "Cod. Cliente")) = "" Then
                 MessageBox.Show("Ha seleccionado una factura sin cliente. La factura ha de tener cliente poder utilizar estas herramientas.", "Comprobar Cliente", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 idClienteEnvio = -1
             Else

@@ -35,6 +35,7 @@ namespace PREPresupuesto
 			string Fecha = "NULL";
 			int Version = 0;
 			int idPresupuestoNuevo;
+			int idReservado = 0;
 			bool existe_DomFacturacion = false;
 			bool existe_CondicionPago = false;
 			try
@@ -66,6 +67,7 @@ namespace PREPresupuesto
 					NumOficial = drPresupuesto[1].ToString();
 				}
 				NegFicha.insertarId(this.tabla, idPresupuestoNuevo);
+				idReservado = idPresupuestoNuevo;
 				if (!pesCopia)
 				{
 					Version = Convert.ToInt32(Conversion.Str(Convert.ToInt32(text_29.Text) + 1).ToString());
@@ -275,12 +277,21 @@ namespace PREPresupuesto
                             "WHERE " +
                             "(idPresupuesto = " + idPresupuestoNuevo + ")");
 				}
+				idReservado = 0;
 				this.cargarRegistro(true, idPresupuestoNuevo);
 				this.cargarRegistro(true, idPresupuestoNuevo);
 			}
 			catch (Exception excp)
 			{
 				MessageBox.Show(excp.Message, "ReplicarPresupuesto", MessageBoxButtons.OK, MessageBoxIcon.Asterisk);
+				// A copy that fails before its totals are written is removed, and its annex, lines,
+				// transport and staff rows go with it.
+				if (idReservado != 0)
+				{
+					DATConSQLServer.ConexionSQLSERVER con = new DATConSQLServer.ConexionSQLSERVER();
+					con.AgregarParametro("id", idReservado);
+					con.EjecutarSQL("DELETE FROM Presupuesto WHERE idPresupuesto = @id");
+				}
 			}
 		}
 		private void copiarAnexo(int pidPresupuestoNuevo, int pidPresupuestoActual)

@@ -30,6 +30,7 @@ Partial Public Class Presupuesto_F_General
         Dim DescProPagoPor As Integer
         Dim DescProPagoEur As Integer
         Dim MiTesPre, MiIdPreProv As Integer
+        Dim idReservado As Integer
 
         ' These defaults are written to the new quotation when the other client has no default
         ' billing address or no payment condition. idCliDom stays -1 and the address fields stay
@@ -94,6 +95,7 @@ Partial Public Class Presupuesto_F_General
             ' The row must exist before the UPDATE below fills it, because that UPDATE only
             ' matches idPresupuesto = idPresupuestoNuevo.
             NegFicha.insertarId(tabla, idPresupuestoNuevo)
+            idReservado = idPresupuestoNuevo
 
             'Actualizamos el numero de version
             If pesCopia = False Then
@@ -304,6 +306,7 @@ Partial Public Class Presupuesto_F_General
                                                  "  WHERE (idPresupuesto = " & idPresupuestoNuevo.ToString & ")", Global.NEGGeneral.General.tipoAcceso.Financieros)
 
             End If
+            idReservado = 0
 
             ' CopMod marks the original quotation and all its lines as RECHAZADO. The new
             ' quotation was written with state 0 above.
@@ -359,9 +362,14 @@ Partial Public Class Presupuesto_F_General
             ' loaded the new one.
             NegFicha.EjecutarSQL("UPDATE Presupuesto SET idTipEstadoPresupuesto=" & MiTesPre & "WHERE idPresupuesto=" & MiIdPreProv, Global.NEGGeneral.General.tipoAcceso.Financieros)
         Catch EX As Exception
-            ' A failure is only shown. Statements that already ran, such as the inserted row, are
-            ' not undone here.
+            ' A failure is shown. A copy that fails before its totals are written is removed, and its
+            ' annex, lines, transport and staff rows go with it. Other statements are not undone.
             MessageBox.Show(EX.Message, "ReplicarPresupuesto", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If idReservado <> 0 Then
+                Dim con As New DATConSQLServer.ConexionSQLSERVER
+                con.AgregarParametro("id", idReservado)
+                con.EjecutarSQL("DELETE FROM Presupuesto WHERE idPresupuesto = @id")
+            End If
         End Try
     End Sub
     'Procedimiento para copiar las Observaciones o Anexos del presupuesto

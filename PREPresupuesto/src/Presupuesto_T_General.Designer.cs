@@ -104,7 +104,8 @@ namespace PREPresupuesto
         private string comprobarIdiomaDoc(string generico)
         {
             System.Data.DataTable dt;
-            string cliente = Convert.ToInt32(GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente")).ToString();
+            string cliente = Convert.ToString(GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente"));
+            if (cliente == "") return generico;
             dt = negFichas.EjecutarSelect("SELECT idIdiomaPres FROM cliIdioma WHERE idCliente =" + cliente, NEGGeneral.General.tipoAcceso.SQL);
             if (dt.Rows.Count < 1)
             {

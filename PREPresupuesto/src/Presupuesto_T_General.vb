@@ -129,7 +129,7 @@ Public Class Presupuesto_T_General
     ''' <summary>
     ''' Returns the generic report name unless the focused client has a language other than ESPAÑOL.
     ''' Then all three generic reports map to one file, "Presupuesto" + SufInformes + ".rpt", so
-    ''' suffix EN gives PresupuestoEN.rpt.
+    ''' suffix EN gives PresupuestoEN.rpt. A budget with no client keeps the generic name.
     ''' </summary>
     Private Function comprobarIdiomaDoc(ByVal generico As String) As String
 
@@ -137,6 +137,7 @@ Public Class Presupuesto_T_General
         Dim Idioma As Integer
 
         Dim idCliente As String = GV.GetRowCellValue(GV.FocusedRowHandle, "idCliente").ToString
+        If idCliente = "" Then Return generico
 
         dtIdioma = negocioFichas.EjecutarSelect("SELECT idIdiomaPres FROM cliIdioma WHERE idCliente =" & idCliente)
 
@@ -284,9 +285,10 @@ Public Class Presupuesto_T_General
     ''' False takes name, payment terms, IVA type and default address from pidCliente and
     ''' recalculates the totals; True keeps the source values. The steps run in order: reserve id,
     ''' fill header, adjust for the client, copy children, clear 1900 dates, recalculate, mark
-    ''' rejected, refresh.
+    ''' rejected, refresh. A failure before the recalculation ends removes the reserved budget.
     ''' </summary>
     Private Sub ReplicarPresupuesto(ByVal pesCopia As Boolean, ByVal pEsElMismoCliente As Boolean, ByVal pidCliente As Integer)
+        Dim idReservado As Integer
 
         Try
 
@@ -395,6 +397,7 @@ Public Class Presupuesto_T_General
             ' Every later UPDATE in this method filters on pidPresupuesto and changes nothing
             ' unless a row with that id exists, so this call has to come first.
             negocioFichas.insertarId("Presupuesto", pidPresupuesto)
+            idReservado = pidPresupuesto
 
             If pesCopia = False Then
 
@@ -610,6 +613,7 @@ Public Class Presupuesto_T_General
 
 
             End If
+            idReservado = 0
 
 
             If CopMod = True Then
@@ -692,6 +696,12 @@ Public Class Presupuesto_T_General
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "ReplicarPresupuesto", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ' A half-made copy is removed; its annex, lines, transport and staff rows go with it.
+            If idReservado <> 0 Then
+                Dim con As New DATConSQLServer.ConexionSQLSERVER
+                con.AgregarParametro("id", idReservado)
+                con.EjecutarSQL("DELETE FROM Presupuesto WHERE idPresupuesto = @id")
+            End If
         End Try
 
     End Sub

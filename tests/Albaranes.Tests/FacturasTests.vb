@@ -158,6 +158,13 @@ Public Class FacturasTests
         Dim correo As String = IO.File.ReadAllText(IO.Directory.GetFiles(carpeta).OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last())
         Assert.Contains("To: compras@talleresruiz.example", correo)
         Assert.Contains("FV00001-Talleres Ruiz S.L..pdf", correo)
+        ' An invoice with no customer: the tools say so and send nothing.
+        mBD.Ejecutar("INSERT INTO FaVenta (idFaVenta, NumOficial, idTipEstadoFaVenta) VALUES (2450, 'FV02450', 0)")
+        Using respuestas As New Respuestas
+            Utilidad(2450, "IEnviarEmail")
+            Assert.Equal({"Comprobar Cliente"}, respuestas.Textos)
+        End Using
+        Assert.Equal(antes + 1, IO.Directory.GetFiles(carpeta).Length)
     End Sub
 
     ''' <summary>The size box's own menu (Añadir Calibres / Tallas) opens frmCalibre on a size group, with its name.</summary>

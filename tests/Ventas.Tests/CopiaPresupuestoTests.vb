@@ -5,7 +5,8 @@ Partial Public Class VentasTests
 
     ''' <summary>+ Utilidades, Copiar Presupuesto, another client: the copy of a quote with no validity date or address takes that
     ''' client's payment condition (3 % prompt payment, 1,5 % surcharge) from the record form and from the list; for a
-    ''' client with none, its totals are worked out with no condition. A quote with no counter is copied from the list too.</summary>
+    ''' client with none, its totals are worked out with no condition. A quote with no counter is copied from the list too.
+    ''' A copy that fails once its row is reserved (the quote has no form of payment) leaves no half-made quote behind.</summary>
     <Fact>
     Public Sub LaCopiaParaOtroClienteTomaSuCondicionDePago()
         mBD.Ejecutar("INSERT INTO CnPago (idCnPago, Descripcion, DtoProntoPago, RecargoFinanciero) VALUES (3100, 'Pronto pago 3', 3, 1.5)")
@@ -48,6 +49,18 @@ Partial Public Class VentasTests
                      lista.Close()
                  End Sub)
         Assert.Equal(3100, CInt(mBD.Valor("SELECT idCliente FROM Presupuesto WHERE idPresupuesto = (SELECT MAX(idPresupuesto) FROM Presupuesto)")))
+        mBD.Ejecutar("UPDATE Presupuesto SET idCfgContador = 1000, idTipFormaPago = NULL WHERE idPresupuesto = 3100")
+        Dim ultima As Integer = CInt(mBD.Valor("SELECT MAX(idPresupuesto) FROM Presupuesto"))
+        EnHiloUI(Sub()
+                     Dim lista = AbrirLista(Of PREPresupuesto.Presupuesto_T_General)("Presupuesto_T_General", 1000, 1000)
+                     Enfocar(lista, "idPresupuesto", 3100)
+                     Llamar(lista, "ReplicarPresupuesto", True, True, 3100)
+                     lista.Close()
+                     Dim ficha = Abrir(Of PREPresupuesto.Presupuesto_F_General)(PREFormFicha.FormFicha.tipestadoPrincipal.modificar, 3100)
+                     Llamar(ficha, "ReplicarPresupuesto", True, True, 3100)
+                     ficha.Close()
+                 End Sub, "ReplicarPresupuesto")
+        Assert.Equal(ultima, CInt(mBD.Valor("SELECT MAX(idPresupuesto) FROM Presupuesto")))
     End Sub
 
     ''' <summary>A material line read back (its concept box holds the -1 the search leaves) shows Materiales.</summary>

@@ -375,6 +375,22 @@ Public Class VentasTests
                  End Sub)
     End Sub
 
+    ''' <summary>Imprimir / Presupuesto PDF from the list on a quote with no client: the generic report, with no error.</summary>
+    <Fact>
+    Public Sub ImprimirPresupuestoSinClienteNoFalla()
+        mBD.Ejecutar("INSERT INTO Presupuesto (idPresupuesto, NumOficial, idTipEstadoPresupuesto) VALUES (3200, 'PRE-3200', 0)")
+        EnHiloUI(Sub()
+                     Dim lista = AbrirLista(Of PREPresupuesto.Presupuesto_T_General)("Presupuesto_T_General", 1000, 1000)
+                     Enfocar(lista, "idPresupuesto", 3200)
+                     lista.CmBtnImprimir_ItemClicked(Nothing, New ToolStripItemClickedEventArgs(New ToolStripMenuItem("Presupuesto PDF") With {.Name = "PRESUPUESTOPDF.RPT", .Tag = "\RECURSOS\RPT\"}))
+                     Assert.Single(Application.OpenForms.OfType(Of PREFormTablaAdvGrid.frmReport))
+                     For Each informe In Application.OpenForms.OfType(Of PREFormTablaAdvGrid.frmReport).ToList()
+                         informe.Close()
+                     Next
+                     lista.Close()
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub DuplicarPedidoCopiaCabeceraYLineas()
         Dim avisos As List(Of String) = ConAvisos(Sub()
