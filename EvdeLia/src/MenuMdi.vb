@@ -531,7 +531,7 @@ Public Class MenuMdi
                         frmGestionConsultas = New PREGestionConsultasAdvGrid.PREConsultasAdvGrid(frmTabla.Name, False, idUsuario, TablaTemporal, frmTabla.GC, 0)
                         frmGestionConsultas.ShowDialog()
                         frmGestionConsultas.Dispose()
-                        frmTabla.idConsulta = CInt(frmTabla.idConsulta)
+                        frmTabla.idConsulta = CInt(frmGestionConsultas.idConsulta)
                     End If
                     frmTabla.NombreForm = NombreForm
                     ' The table is renamed to the temporary table name before the list receives
@@ -785,10 +785,10 @@ Public Class MenuMdi
                     FormTabla.idConsulta = TieneConsulta()
                     If FormTabla.idConsulta < 0 Then
                         Dim frmGestionConsultas As PREGestionConsultasAdvGrid.PREConsultasAdvGrid
-                        frmGestionConsultas = New PREGestionConsultasAdvGrid.PREConsultasAdvGrid(FormTabla.Name, False, idUsuario, TablaTemporal, FormTabla.GC, 0)
+                        frmGestionConsultas = New PREGestionConsultasAdvGrid.PREConsultasAdvGrid(NombreForm, False, idUsuario, TablaTemporal, FormTabla.GC, 0)
                         frmGestionConsultas.ShowDialog()
                         frmGestionConsultas.Dispose()
-                        FormTabla.idConsulta = FormTabla.idConsulta
+                        FormTabla.idConsulta = frmGestionConsultas.idConsulta
                     End If
                     FormTabla.NombreForm = NombreForm
                     dtSeguridadUsuario.TableName = TablaTemporal

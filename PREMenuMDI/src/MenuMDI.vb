@@ -737,7 +737,7 @@ Partial Public Class MenuMDI
 
                         Dim FORMCONSULTA As New PREGestionConsultasAdvGrid.PREConsultasAdvGrid(formACrear.Name, False, idUsuario, TablaTemporal, formACrear.GC, 0)
                         FORMCONSULTA.ShowDialog()
-                        formACrear.idConsulta = formACrear.idConsulta
+                        formACrear.idConsulta = FORMCONSULTA.idConsulta
                         FORMCONSULTA.Dispose()
                     End If
                     formACrear.NombreForm = NombreForm

@@ -65,6 +65,30 @@ Public Class ConfiguracionTests
                  End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Editing a group (Modificar, Aceptar): the department chosen is saved, and shown again, by its id (Calidad, 7, stands
+    ''' fourth in the list).
+    ''' </summary>
+    <Fact>
+    Public Sub ElGrupoGuardaYMuestraSuDepartamentoPorSuId()
+        EnHiloUI(Sub()
+                     Using f As New PREAccesosUsuarios.FRMAccesos
+                         f.Show()
+                         Dim pulsar = Sub(metodo As String) f.GetType.GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+                         Dim departamento = CType(Campo(f, "cmbDepartamento"), ComboBox)
+                         CType(Campo(f, "cmbGruposGestion"), ComboBox).SelectedValue = 2
+                         pulsar("krModificarGrupo_Click")
+                         departamento.SelectedIndex = departamento.FindStringExact("Calidad")
+                         pulsar("KrAceptarGrupo_Click")
+                         Assert.Equal(7, CInt(BaseDatosPruebas.Valor(mBD.BDSeguridad, "SELECT idTipDepartamento FROM CfgGrupo WHERE idCfgGrupo = 2")))
+                         CType(Campo(f, "cmbGruposGestion"), ComboBox).SelectedValue = 2
+                         pulsar("krModificarGrupo_Click")
+                         Assert.Equal("Calidad", departamento.Text)
+                         f.Close()
+                     End Using
+                 End Sub)
+    End Sub
+
     ''' <summary>A new document's number: the counter's prefix with the year (YYYY, YY), the next number padded to its length.</summary>
     <Fact>
     Public Sub ElContadorDaElSiguienteNumeroConElAnio()

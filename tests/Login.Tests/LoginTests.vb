@@ -85,6 +85,51 @@ Public Class LoginTests
     End Sub
 
     ''' <summary>
+    ''' A list opened while the user has no predefined query for it (Condiciones de pago, a stock list of PRECnPago), from the
+    ''' NavBar (PREMenuMDI's CrearEnsambladoTabla) or by EvdeLia's CrearEnsambladoCopia: the query manager offers the list's
+    ''' queries, and the one the user accepts is the query of the list that opens.
+    ''' </summary>
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub SinConsultaPredefinidaLaListaAbreLaQueSeEligeEnElGestor(ByVal porLaCopia As Boolean)
+        Dim conexion As New DATConSQLServer.ConexionSQLSERVER
+        conexion.EjecutarSQL("UPDATE Consulta SET Predefinida=0 WHERE idConsulta=1")
+        Try
+            Using avisos As New Mensajes
+                ConElMenu(Sub(login, menu)
+                              Dim ofrecidas As String() = Nothing
+                              Dim reloj As New Timer With {.Interval = 200}
+                              AddHandler reloj.Tick, Sub()
+                                                         Dim gestor = Application.OpenForms.OfType(Of PREGestionConsultasAdvGrid.PREConsultasAdvGrid)().FirstOrDefault()
+                                                         If gestor Is Nothing Then Exit Sub
+                                                         reloj.Stop()
+                                                         Dim consultas = CType(gestor.Controls.Find("lstConsultas", True).Single(), ListBox)
+                                                         ofrecidas = consultas.Items.Cast(Of String).ToArray()
+                                                         consultas.SelectedItem = "Todos"
+                                                         CType(gestor.Controls.Find(If(ofrecidas.Contains("Todos"), "btnAceptar", "btnCancelar"), True).Single(), Button).PerformClick()
+                                                     End Sub
+                              reloj.Start()
+                              If porLaCopia Then
+                                  GetType(EvdeLia.MenuMdi).GetMethod("CrearEnsambladoCopia", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, New Object() {"opCnPago_T_General", 10, "PRECnPago"})
+                              Else
+                                  menu.NavBar.PerformLinkClick(menu.NavBar.Groups.Cast(Of DevExpress.XtraNavBar.NavBarGroup).SelectMany(Function(g) g.ItemLinks.Cast(Of DevExpress.XtraNavBar.NavBarItemLink)).First(Function(l) l.ItemName = "opCnPago_T_General"))
+                              End If
+                              Application.DoEvents()
+                              reloj.Dispose()
+                              Assert.Equal({"Todos"}, ofrecidas)
+                              Dim lista = CType(menu.ActiveMdiChild, PREFormTablaAdvGrid.frmTabla)
+                              Assert.Equal(1, lista.idConsulta)
+                              Assert.True(CType(lista.GC.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount > 0)
+                          End Sub)
+                Assert.Empty(avisos.Textos)
+            End Using
+        Finally
+            conexion.EjecutarSQL("UPDATE Consulta SET Predefinida=1 WHERE idConsulta=1")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The main window's tray icon (EvdeLia): its menu offers the sticky note, which opens as a borderless yellow note kept
     ''' on top.
     ''' </summary>
