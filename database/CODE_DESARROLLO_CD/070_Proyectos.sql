@@ -54,7 +54,7 @@ CREATE TABLE PryAlbaranRecibido (idPryAlbaranRecibido INT NOT NULL PRIMARY KEY, 
 GO
 CREATE TABLE ParteTrabajo (
     idParteTrabajo INT NOT NULL PRIMARY KEY,
-    Horas NVARCHAR(8) NULL,
+    Horas FLOAT NULL,
     idPryGestion INT NULL,
     Fecha DATETIME NULL,
     idPersonal INT NULL,

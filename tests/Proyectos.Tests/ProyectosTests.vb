@@ -291,7 +291,8 @@ Public Class ProyectosTests
         Assert.StartsWith("GV_ValidateRow:", avisos.First())
         Assert.Equal("NO DEFINIDO", BaseDatosProyectos.Dato("SELECT Tarea.desTarea FROM Tarea INNER JOIN TipTarea ON Tarea.idTipTarea = TipTarea.idTipTarea WHERE TipTarea.desTipTarea = @p0", "Pintura"))
     End Sub
-    ''' <summary>10,5 hours on a new work report line, then its column widened: 8 hours and 2,5 of overtime.</summary>
+    ''' <summary>10,5 hours on a new work report line, then its column widened: 8 hours and 2,5 of overtime. A saved line
+    ''' of 7,5 hours whose date is changed keeps its 7,5 hours.</summary>
     <Fact>
     Public Sub PartesDeTrabajoHorasConDecimalesPasanEnterasAExtra()
         Dim horas As Double() = Nothing
@@ -308,6 +309,19 @@ Public Class ProyectosTests
                      f.Close()
                  End Sub)
         Assert.Equal({8.0, 2.5}, horas)
+        BaseDatosProyectos.Dato("INSERT INTO ParteTrabajo (idParteTrabajo, Horas, idPryGestion, Fecha, idPersonal, idTipTarea, idTarea, TotalHorasExtra) VALUES (7100, 7.5, 1, '2026-02-02', 1, 1, 1, 0)")
+        EnHiloUI(Sub()
+                     Dim f As New PREPartesTrabajo2.PREPartesTrabajo2
+                     f.Show()
+                     Application.DoEvents()
+                     Dim vista = CType(CType(Caja(f, "GC"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                     vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idParteTrabajo")) = 7100)
+                     vista.GetDataRow(vista.FocusedRowHandle).BeginEdit()
+                     vista.SetRowCellValue(vista.FocusedRowHandle, "Fecha", New Date(2026, 2, 3))
+                     vista.UpdateCurrentRow()
+                     f.Close()
+                 End Sub)
+        Assert.Equal({7.5, 0.0}, {CDbl(BaseDatosProyectos.Dato("SELECT Horas FROM ParteTrabajo WHERE idParteTrabajo = 7100")), CDbl(BaseDatosProyectos.Dato("SELECT TotalHorasExtra FROM ParteTrabajo WHERE idParteTrabajo = 7100"))})
     End Sub
     ''' <summary>Ticks the action form's rows whose column has one of the values.</summary>
     Private Shared Sub Marcar(ByVal f As Form, ByVal columna As String, ByVal ParamArray ids() As Integer)
