@@ -144,7 +144,7 @@ Public Class UnaDireccion
 
     ''' <summary>
     ''' Copies the item's MATERIAL and MATANEXO rows to the remote database when its id is not
-    ''' found in DevolverDatosTabla("MATERIAL"). An empty table leaves Existe False, so the copy
+    ''' found in the remote MATERIAL table. An empty table leaves Existe False, so the copy
     ''' runs.
     ''' </summary>
     Private Sub ConfirmarExistenciaMaterial(ByVal pidMaterialaTraspasar As Integer)
@@ -154,7 +154,7 @@ Public Class UnaDireccion
         Dim DTMaterialAExportar As New DataTable
         Try
             NGRemoto = New NEGFichas.Remoto(IPEquipoRemoto, BBDDRemoto, BBDSResmoto)
-            DTMaterial = DevolverDatosTabla("MATERIAL")
+            DTMaterial = NGRemoto.EjecutarSelect(" SELECT IDMATERIAL  FROM MATERIAL ", NEGGeneral.General.tipoAcceso.SQLServer)
 
             For index As Integer = 0 To DTMaterial.Rows.Count - 1
                 If DTMaterial.Rows.Count > 0 Then

@@ -206,6 +206,18 @@ Public Class StockTests
         Assert.ThrowsAny(Of Exception)(Function() New NEGTraspasoAlmacen.General("", "", "", BaseDatosPruebas.Servidor, "NOEXISTE_CD", "NOEXISTE_CS").ComprobarAlmacenMaterial(NEGTraspasoAlmacen.General.Conexion.Destino, 1, 1))
     End Sub
 
+    ''' <summary>The one-way transfer of the transfer library (UnaDireccion) gives the second shop the material it lacks, then its stock.</summary>
+    <Fact>
+    Public Sub TraspasoDeUnaDireccionDaALaTiendaElMaterialQueLeFalta()
+        Dim filas As New DataTable
+        For Each columna As String In {"idMaterial", "Stock Disponible", "Stock a Pasar", "idAlmacen", "idMatAlmacen"}
+            filas.Columns.Add(columna)
+        Next
+        filas.Rows.Add(11000, 10, 2, 1, 11000)
+        EnHiloUI(Sub() Call New NEGTraspasoAlmacen.UnaDireccion(BaseDatosPruebas.Servidor, BaseDatosStock.BaseDatosTienda, "").EfectuarTraspasoAlmacen(filas))
+        Assert.Equal(1, TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT idMaterial FROM Material WHERE Descripcion = 'Martillo'").Rows.Count)
+    End Sub
+
     ''' <summary>The stock of material 1 in the second shop (0 before it has the material).</summary>
     Private Shared Function StockTiendaMaterial1() As Double
         Dim dt As DataTable = TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT Stock FROM MatAlmacen WHERE idMaterial = 1")
