@@ -378,6 +378,7 @@ Public Class Golden
             Linea = Linea + PonerEspacios(Fila("Poblacion").ToString(), 40, "D")
             EscribirFichero(NombreFichCuenta, Linea)
         Catch ex As Exception
+            ErrorEscritura = True
             MessageBox.Show(ex.Message, "EscribirFicheroCUE", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -454,6 +455,7 @@ Public Class Golden
             EscribirFichero(NombreFichApunte, Linea)
             NumLinea = NumLinea + 1
         Catch ex As Exception
+            ErrorEscritura = True
             MessageBox.Show(ex.Message, "EscribirFicheroFAC", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -541,6 +543,7 @@ Public Class Golden
             End If
 
         Catch ex As Exception
+            ErrorEscritura = True
             MessageBox.Show(ex.Message, "escribirFicheroASI", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -567,9 +570,8 @@ Public Class Golden
 
 #Region "Cambio de estado de la factura"
     ''' <summary>
-    ''' Marks every invoice passed in as posted, after the files are written, unless writing to a
-    ''' file failed. Other errors are caught inside each writer and do not stop it. A
-    ''' failed update stops the loop and leaves later invoices unmarked.
+    ''' Marks every invoice passed in as posted, after the files are written, unless building or
+    ''' writing a record failed. A failed update stops the loop and leaves later invoices unmarked.
     ''' </summary>
     Private Sub cambioEstado(ByVal dtFilasSel As DataTable)
         Dim indx As Integer

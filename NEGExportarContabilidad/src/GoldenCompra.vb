@@ -358,8 +358,8 @@ Public Class GoldenCompra
             NumAsiento = NumAsiento + 1
         Next
 
-        ' Every row passed in is marked as posted unless writing to a file failed. The writers
-        ' report their errors in message boxes and do not stop this loop.
+        ' Every row passed in is marked as posted unless building or writing a record failed. The
+        ' writers report their errors in message boxes and do not stop this loop.
         If Not ErrorEscritura Then cambioEstado(DTFacturas)
     End Sub
 
@@ -501,6 +501,7 @@ Public Class GoldenCompra
 
             EscribirFichero(NombreFichCuenta, Linea)
         Catch ex As Exception
+            ErrorEscritura = True
             MessageBox.Show(ex.Message, "EscribirFicheroCUE", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
         End Try
     End Sub
@@ -663,12 +664,13 @@ Public Class GoldenCompra
                     Linea = Linea & "1"
                 End If
             Next
-            Linea = Linea & PonerEspacios(Replace(Format(Fila.Item("IRPFEur"), "00.00"), ".", ","), 14, "I")
+            Linea = Linea & PonerEspacios(Replace(Format(If(IsDBNull(Fila.Item("IRPFEur")), 0, Fila.Item("IRPFEur")), "00.00"), ".", ","), 14, "I")
             Linea = Linea & PonerEspacios(Replace(Format(Fila.Item("ValorReal"), "00.00"), ".", ","), 6, "I")
             EscribirFichero(NombreFichApunte, Linea)
 
             NumLinea = NumLinea + 1
         Catch ex As Exception
+            ErrorEscritura = True
             MessageBox.Show(ex.Message, "EscribirFicheroFAC", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
         End Try
     End Sub
@@ -728,7 +730,7 @@ Public Class GoldenCompra
             Linea = Linea & Space(12)
             EscribirFichero(NombreFichAsientos, Linea)
 
-            If CDbl(Fila.Item("IRPFEur")) <> 0 Then
+            If Fila.Item("IRPFEur").ToString <> "" AndAlso CDbl(Fila.Item("IRPFEur")) <> 0 Then
                 Linea = "H"
                 Linea = Linea & "C" & PonerEspacios(Format(Fila.Item("idFaCompra"), "00000"), 5, "D")
                 Linea = Linea & Format(CType(Fila.Item("Fecha"), DateTime), "ddMM")
@@ -800,6 +802,7 @@ Public Class GoldenCompra
             End If
 
         Catch ex As Exception
+            ErrorEscritura = True
             MessageBox.Show(ex.Message, "escribirFicheroASI", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
         End Try
     End Sub

@@ -51,6 +51,18 @@ Public Class ContabilidadTests
         Assert.Contains("B15000001", File.ReadAllText(Path.Combine(ruta, "I" & empresa & ".CUE")))
         Assert.True(CBool(BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 8000")))
         Assert.NotEqual(Of Object)(True, BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 8001"))
+        ' An invoice with no VAT type: its record fails, the error is shown and the invoice is not posted.
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO FaVenta (idFaVenta, NumOficial, Fecha, idCliente, Nombre, RazonSocial, idTipEstadoFaVenta, " &
+            "idTipFormaPago, SubTotal, BaseImponible, idTipIva, IvaEuros, Total) SELECT 8002, 'FV-0802', Fecha, idCliente, Nombre, RazonSocial, 0, idTipFormaPago, SubTotal, BaseImponible, NULL, IvaEuros, Total FROM FaVenta WHERE idFaVenta = 8000")
+        EnHiloUI(Sub()
+                     Using f As New PREEAGolden.frmNombreEmpresa(Facturas(8002))
+                         f.Show()
+                         Caja(f, "TxtNomEmpresa").Text = empresa & "B"
+                         Caja(f, "TBtnAceptar").PerformClick()
+                     End Using
+                 End Sub, avisos)
+        Assert.Contains(avisos, Function(a) a.StartsWith("EscribirFicheroFAC"))
+        Assert.NotEqual(Of Object)(True, BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaVenta WHERE idFaVenta = 8002"))
     End Sub
 
     <Fact>
@@ -141,9 +153,15 @@ Public Class ContabilidadTests
         BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, IvaEuros, Total) VALUES (8100, 8100, 'Muestra', 1, 0, 0, 1, 0, 0)")
         Dim facturas As DataTable = Compras(1)
         facturas.Merge(Compras(8100))
+        ' The first invoice carries no IRPF amount (IRPFEur empty, as FaCompra allows).
+        facturas.Rows(0)("IRPFEur") = DBNull.Value
         Dim golden As New NEGExportarContabilidad.GoldenCompra
         Assert.Empty(golden.ComprobarDtFilasSeleccionadas(facturas).Rows)
         EnHiloUI(Sub() golden.ExportarAGolden(facturas, "COMPRAS"))
+        ' Its journal still debits the base (14,00) to purchases and the IVA (2,94) to the IVA account.
+        Dim asientos As String() = File.ReadAllLines(Path.Combine(ruta, "ICOMPRAS.ASI"))
+        Assert.Contains(asientos, Function(l) l.StartsWith("DC00001") AndAlso l.Contains("60000002") AndAlso l.Contains("14,00"))
+        Assert.Contains(asientos, Function(l) l.StartsWith("DC00001") AndAlso l.Contains("47200000") AndAlso l.Contains("2,94"))
         Dim lineas As String() = File.ReadAllLines(Path.Combine(ruta, "ICOMPRAS.FAC"))
         Assert.Contains("FC00001", lineas(0))
         ' The first invoice's base (11,06) is not carried into the second one's record.
@@ -152,6 +170,12 @@ Public Class ContabilidadTests
         ' After the 100 characters of the header, five tax blocks of 53, each ending in S1 (the empty ones too).
         Assert.All(Enumerable.Range(0, 5), Sub(k) Assert.Equal("S1", lineas(0).Substring(151 + 53 * k, 2)))
         Assert.Contains("40000002", File.ReadAllText(Path.Combine(ruta, "ICOMPRAS.CUE")))
+        ' An invoice whose only line has no VAT type: its record fails, the error is shown and the invoice is not posted.
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO FaCompra (idFaCompra, NumOficial, Fecha, idProveedor, RazonSocial, idTipIva, IVAEuros, BaseImponible, Total, DescPor) " &
+            "SELECT 8101, 'FC08101', Fecha, idProveedor, RazonSocial, idTipIva, 0, 5, 5, 0 FROM FaCompra WHERE idFaCompra = 1")
+        BaseDatosPruebas.Ejecutar(BaseDatosPersonal.BaseDatos, "INSERT INTO FaCompraLin (idFaCompraLin, idFaCompra, DesLinea, Cantidad, PreUni, SubTotal, idTipIva, IvaEuros, Total) VALUES (8101, 8101, 'Portes', 1, 5, 5, NULL, 0, 5)")
+        EnHiloUI(Sub() golden.ExportarAGolden(Compras(8101), "COMPRAS2"), "EscribirFicheroFAC")
+        Assert.NotEqual(Of Object)(True, BaseDatosPersonal.Dato("SELECT Contabilizado FROM FaCompra WHERE idFaCompra = 8101"))
     End Sub
 
     <Fact>
