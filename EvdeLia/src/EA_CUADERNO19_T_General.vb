@@ -67,9 +67,11 @@ Public Class EA_CUADERNO19_T_General
                     CabeceraPresentador = CargarCabeceraPresentador(dtFilasSeleccionadas, cont)
                     'si se ha seleccionado al menos una factura, se captura la Cabecera para los Ordenantes del cuadernillo 19
                     CabeceraOrdenante = CargarCabeceraOrdenante(dtFilasSeleccionadas, cont)
-                    ' The files are opened in append mode. A second run adds a full new batch
-                    ' after the previous one in the same file. The write order fixes the record
-                    ' order: 51, 53, then 56/80 and 56/86 per invoice, then 58 and 59.
+                    ' Each run starts both files afresh, so they hold this batch alone. The write
+                    ' order fixes the record order: 51, 53, then 56/80 and 56/86 per invoice, then
+                    ' 58 and 59.
+                    File.WriteAllText("C:\Cuaderno19.txt", "")
+                    File.WriteAllText("C:\Cuaderno19Adjunto.txt", "")
                     EscribirEnFichero("C:\Cuaderno19.txt", CabeceraPresentador)
                     EscribirEnFichero("C:\Cuaderno19.txt", CabeceraOrdenante)
                     'introducimos los datos en el informe por el mismo motivo que en el cuaderno 19 escribimos (inserto) la cabecera y el pie del informe fuera del FOR
@@ -121,9 +123,11 @@ Public Class EA_CUADERNO19_T_General
         End Try
     End Sub
     ''' <summary>
-    ''' With no As clause, the function and strRetorno are Object. If an exception occurs, the
-    ''' message is shown and an empty string is returned. The caller still writes that empty string
-    ''' as a blank line.
+    ''' With no As clause, the function and strRetorno are Object. If an exception occurs, such as a
+    ''' null field the record needs, the message is shown and the error goes on to EjecutarProceso,
+    ''' which stops the run before the success message. CargarCabeceraOrdenante,
+    ''' CargarIndividualObligatorio, CargarOpcional, InformeCabecera and InformeLinea do the same.
+    ''' TotalOrdenante and TotalGeneral read only fields that the headers have read already.
     ''' </summary>
     Private Function CargarCabeceraPresentador(ByVal dt As DataTable, ByVal nFila As Integer)
         'declaramos el tipo que tomará, y su variable de retorno
@@ -156,6 +160,7 @@ Public Class EA_CUADERNO19_T_General
             End With
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CargarCabeceraPresentador", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
         'retornamos el valor de la cadena
         Return strRetorno
@@ -189,6 +194,7 @@ Public Class EA_CUADERNO19_T_General
             End With
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CargarCabeceraOrdenante", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
         Return strRetorno
     End Function
@@ -221,6 +227,7 @@ Public Class EA_CUADERNO19_T_General
             End With
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CargarIndividualObligatorio", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
         Return strRetorno
     End Function
@@ -237,14 +244,16 @@ Public Class EA_CUADERNO19_T_General
                 .SUFIJO.Value = dt.Rows(nFila).Item("SufijoRemesas")
                 .CODREF.Value = dt.Rows(nFila).Item("idCliente")
                 .RAZONSOCIAL_CLI.Value = dt.Rows(nFila).Item("RS_Cliente")
-                .DIRECCION.Value = dt.Rows(nFila).Item("Direccion")
-                .CIUDAD.Value = dt.Rows(nFila).Item("Poblacion")
-                .CP.Value = dt.Rows(nFila).Item("CP")
+                ' A customer with no default billing address gets a blank one.
+                .DIRECCION.Value = dt.Rows(nFila).Item("Direccion") & String.Empty
+                .CIUDAD.Value = dt.Rows(nFila).Item("Poblacion") & String.Empty
+                .CP.Value = dt.Rows(nFila).Item("CP") & String.Empty
                 .Libre.Value = ""
                 strRetorno = .CODREG.Value & .CODDATO.Value & .NIF.Value & .SUFIJO.Value & .CODREF.Value & .RAZONSOCIAL_CLI.Value & .DIRECCION.Value & .CIUDAD.Value & .CP.Value & .Libre.Value
             End With
         Catch ex As Exception
             MessageBox.Show(ex.Message, "CargarOpcional", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
         Return strRetorno
     End Function
@@ -343,6 +352,7 @@ Public Class EA_CUADERNO19_T_General
             End With
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InformeCabecera", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
         Return strRetorno
     End Function
@@ -365,6 +375,7 @@ Public Class EA_CUADERNO19_T_General
             End With
         Catch ex As Exception
             MessageBox.Show(ex.Message, "InformeLinea", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Throw
         End Try
         Return strRetorno
     End Function

@@ -160,6 +160,34 @@ Public Class Cuaderno19Tests
         Assert.Equal({"2", "6"}, {Mid(lineas(6), 105, 10).Trim(), Mid(lineas(6), 115, 10).Trim()})
         Assert.Equal({"2", "8"}, {Mid(lineas(7), 105, 10).Trim(), Mid(lineas(7), 115, 10).Trim()})
         Assert.Equal(2, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro WHERE idTipSituacionCobro = 1")))
+        ' A second run (the collections pending again) leaves one batch in each file, not two.
+        Generar()
+        Assert.Equal(1, File.ReadAllLines("C:/Cuaderno19.txt").Count(Function(l) l.StartsWith("51")))
+        Assert.Equal(1, File.ReadAllLines("C:/Cuaderno19Adjunto.txt").Count(Function(l) l.StartsWith("REMESA")))
+    End Sub
+
+    <Fact>
+    Public Sub GenerarCuaderno19ConUnCobroSinCuentaDelClienteNoDaPorGenerado()
+        ' Ana Torres's bank (collection 2, the second row) has no account number.
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "UPDATE CliBanco SET Cuenta = NULL WHERE idCliBanco = 2")
+        Try
+            Assert.DoesNotContain(Generar(), Function(t) t.Contains("generado con éxito"))
+        Finally
+            BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "UPDATE CliBanco SET Cuenta = '1234567890' WHERE idCliBanco = 2")
+        End Try
+        Assert.Equal(0, CInt(BaseDatosCobros.Valor("SELECT COUNT(*) FROM GstCobro WHERE idGstCobro = 2 AND idTipSituacionCobro = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub GenerarCuaderno19ConUnClienteSinDomicilioDeFacturacionEscribeSuRegistro56En86()
+        ' Ana Torres's billing address made a shipping one: her 56/86 record goes with a blank address.
+        BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "UPDATE CliDomicilio SET idTipDomicilioCliente = 5 WHERE idCliDomicilio = 2")
+        Try
+            Assert.Contains(Generar(), Function(t) t.Contains("generado con éxito"))
+        Finally
+            BaseDatosCobros.Ejecutar(BaseDatosCobros.BaseDatos, "UPDATE CliDomicilio SET idTipDomicilioCliente = 4 WHERE idCliDomicilio = 2")
+        End Try
+        Assert.Equal({"5180", "5380", "5680", "5686", "5680", "5686", "5880", "5980"}, File.ReadAllLines("C:/Cuaderno19.txt").Select(Function(l) Left(l, 4)).ToArray())
     End Sub
 
     <Fact>
