@@ -291,7 +291,7 @@ Public Class General
                     NGRemoto.EjecutarSQL("INSERT INTO MATERIAL VALUES (  " & dtMaterialaTraspasar.Rows(0).Item("idMaterial").ToString & "," & _
                                           "'" & Replace(dtMaterialaTraspasar.Rows(0).Item("Descripcion").ToString, "'", "''") & "'" & "," & _
                                           "'" & Replace(dtMaterialaTraspasar.Rows(0).Item("CodigoBarra").ToString, "'", "''") & "'" & "," & _
-                                          "'" & Date.Now.ToShortDateString & "', " & _
+                                          "'" & Date.Now.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & _
                                           "" & dtMaterialaTraspasar.Rows(0).Item("idTipEstadoMaterial").ToString & ", " & _
                                           "" & 0 & ", " & _
                                           "" & 0 & ", " & _
@@ -312,15 +312,15 @@ Public Class General
                                                                             "" & dtMaterialaTraspasar.Rows(0).Item("idTipUniMedCom").ToString & ", " & _
                                                                             "" & dtMaterialaTraspasar.Rows(0).Item("idTipUniMedVen").ToString & ", " & _
                                                                             "" & Replace(dtMaterialaTraspasar.Rows(0).Item("StockActual").ToString, ",", ".") & ", " & _
-                                                                            "" & dtMaterialaTraspasar.Rows(0).Item("PesoBruto").ToString & ", " & _
-                                                                            "" & dtMaterialaTraspasar.Rows(0).Item("PesoNeto").ToString & ", " & _
+                                                                            "" & Replace(dtMaterialaTraspasar.Rows(0).Item("PesoBruto").ToString, ",", ".") & ", " & _
+                                                                            "" & Replace(dtMaterialaTraspasar.Rows(0).Item("PesoNeto").ToString, ",", ".") & ", " & _
                                                                             "" & Replace(dtMaterialaTraspasar.Rows(0).Item("PrecioVenta").ToString, ",", ".") & ", " & _
                                                                             "" & dtMaterialaTraspasar.Rows(0).Item("idTipIva").ToString & "," & _
                                                                             "'" & Replace(dtMaterialaTraspasar.Rows(0).Item("CuentaContableVenta").ToString, "'", "''") & "', " & _
                                                                             "" & Replace(dtMaterialaTraspasar.Rows(0).Item("PrecMedComp").ToString, ",", ".") & ", " & _
                                                                             "" & dtMaterialaTraspasar.Rows(0).Item("idProveedor").ToString & ", " & _
                                                                             "" & Replace(dtMaterialaTraspasar.Rows(0).Item("PrecUltComp").ToString, ",", ".") & "," & _
-                                                                            "'" & Replace(dtMaterialaTraspasar.Rows(0).Item("FechaUltComp").ToString, "'", "''") & "'," & _
+                                                                            "'" & If(IsDBNull(dtMaterialaTraspasar.Rows(0).Item("FechaUltComp")), "", Format(dtMaterialaTraspasar.Rows(0).Item("FechaUltComp"), "yyyyMMdd")) & "'," & _
                                                                             "'" & Replace(dtMaterialaTraspasar.Rows(0).Item("CuentaContableComp").ToString, "'", "''") & "', " & _
                                                                             "" & dtMaterialaTraspasar.Rows(0).Item("idSubFamilia").ToString & "," & _
                                                                             "'" & Replace(dtMaterialaTraspasar.Rows(0).Item("Observaciones").ToString, "'", "''") & "', " & _

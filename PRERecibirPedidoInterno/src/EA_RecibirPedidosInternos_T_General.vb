@@ -212,7 +212,7 @@ Public Class EA_RecibirPedidosInternos_T_General
                                         NGSQL.EjecutarSQL("INSERT INTO EnvioInterno (idEnvioInterno, NumOficial, FechaEnvio, NombreOrigen, IpOrigen, NombreDestino, IpDestino, Enviado, IdCfgEmpSedeOrigen, IdCfgEmpSedeDestino, NumPedidoInterno) VALUES(" & _
                                                           identrenvioI & ", " & _
                                                           "'EDP-" & numenvinv4 & "', '" & _
-                                                          Today & "', '" & _
+                                                          Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & _
                                                           fila("NombreDestino").ToString.Replace("'", "''") & "', '" & _
                                                           fila("IPDestino").ToString.Replace("'", "''") & "', '" & _
                                                           fila("NombreOrigen").ToString.Replace("'", "''") & "', '" & _
@@ -259,10 +259,13 @@ Public Class EA_RecibirPedidosInternos_T_General
                         For fa2 = 0 To DS4.Rows.Count - 1
                             'NUmero de EnvioInternoLinea
                             DT3 = NGSQL.EjecutarSelect("SELECT * FROM EnvioInternoLinea ORDER BY IdEnvioInternoLinea desc")
-                            ' The next line id is the newest id plus one. An empty
-                            ' EnvioInternoLinea makes Rows(0) throw, and the Catch leaves whatever
-                            ' was already inserted in place.
-                            numenvinv3 = CType(DT3.Rows(0).Item("IdEnvioInternoLinea").ToString + 1, Integer)
+                            ' The next line id is the newest id plus one; with no EnvioInternoLinea
+                            ' on record, the ids start at 1.
+                            If DT3.Rows.Count < 1 Then
+                                numenvinv3 = 1
+                            Else
+                                numenvinv3 = CType(DT3.Rows(0).Item("IdEnvioInternoLinea").ToString + 1, Integer)
+                            End If
 
                             'Conseguir el numero del envio al que pertenece esta linea
                             DS5 = NGSQL.EjecutarSelect("SELECT * FROM ENVIOINTERNO ORDER BY IDENVIOINTERNO DESC")
@@ -321,6 +324,9 @@ Public Class EA_RecibirPedidosInternos_T_General
         Dim Caso As String
         Try
             Caso = cmbFiltro.Text
+            ' Only RECEPCIONADO offers CREAR ENVIO: it is taken out here for every filter and
+            ' RECEPCIONADO adds it back.
+            CmBtnEjecutarProceso.Items.RemoveByKey("CrearEnvio")
             Select Case Caso
                 Case "PENDIENTE"
                     CargarAdvancedGrid(0, "ESTADO")
@@ -332,8 +338,6 @@ Public Class EA_RecibirPedidosInternos_T_General
                     CmBtnEjecutarProceso.Items.Clear()
                     CmBtnEjecutarProceso.Items.Add("CAMBIAR ESTADO")
                     CmBtnEjecutarProceso.Items.Item(0).Name = "CambiarEstado"
-                    ' RECEPCIONADO is the only filter that offers CREAR ENVIO. The other filters
-                    ' leave the menu as it was.
                     CmBtnEjecutarProceso.Items.Add("CREAR ENVIO")
                     CmBtnEjecutarProceso.Items.Item(1).Name = "CrearEnvio"
                 Case "SERVIDO"

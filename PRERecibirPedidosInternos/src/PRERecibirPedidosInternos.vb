@@ -243,7 +243,7 @@ Public Class PRERecibirPedidosInternos
                                     ' site sends the goods back to the requesting site.
                                     NGSQL.EjecutarSQL("INSERT INTO EnvioInterno (idEnvioInterno, NumOficial, FechaEnvio, NombreOrigen, IpOrigen, NombreDestino, IpDestino, Enviado, IdCfgEmpSedeOrigen, IdCfgEmpSedeDestino, NumPedidoInterno) " & _
                                                       "VALUES(" & numid & ", '" & "EDP-" & _
-                                                      numOf & "', '" & Today() & "', " & "'" & TextoSQL(dr.Item("NombreDestino")) & "', '" & TextoSQL(dr.Item("IPDestino")) & "', '" & TextoSQL(dr.Item("NombreOrigen")) & "', " & "'" & TextoSQL(dr.Item("IPOrigen")) & "', 0, " & _
+                                                      numOf & "', '" & Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', " & "'" & TextoSQL(dr.Item("NombreDestino")) & "', '" & TextoSQL(dr.Item("IPDestino")) & "', '" & TextoSQL(dr.Item("NombreOrigen")) & "', " & "'" & TextoSQL(dr.Item("IPOrigen")) & "', 0, " & _
                                                       dr.Item("IdCfgEmpSedeDestino") & ", " & " " & dr.Item("IdCfgEmpSedeOrigen") & ", '" & TextoSQL(dr.Item("NumOficial")) & "'" & ")")
                                     Piant = dr.Item("NumOficial")
                                 End If
@@ -274,9 +274,13 @@ Public Class PRERecibirPedidosInternos
 
                     For i = 0 To TablaEnvInt.Rows.Count - 1
                         TablaEnvioInterno = NGSQL.EjecutarSelect("SELECT * FROM EnvioInternoLinea ORDER BY IdEnvioInternoLinea desc")
-                        ' Rows(0) requires at least one existing EnvioInternoLinea, otherwise this
-                        ' throws.
-                        cont = TablaEnvioInterno.Rows(0).Item("IdEnvioInternoLinea") + 1
+                        ' The next line id is the newest one plus one; with no EnvioInternoLinea on
+                        ' record, the ids start at 1.
+                        If TablaEnvioInterno.Rows.Count < 1 Then
+                            cont = 1
+                        Else
+                            cont = TablaEnvioInterno.Rows(0).Item("IdEnvioInternoLinea") + 1
+                        End If
 
                         Tglobal = NGSQL.EjecutarSelect("SELECT * FROM ENVIOINTERNO ORDER BY IDENVIOINTERNO DESC")
                         ' Each line is attached to the newest header of its own order (the selected
@@ -318,11 +322,12 @@ Public Class PRERecibirPedidosInternos
 
     Private Sub CasosEstados()
         Dim Campo As String = Me.cmbFiltro.Text
+        ' Only RECEPCIONADO offers CREAR ENVIO: it is taken out here for every state and
+        ' RECEPCIONADO adds it back.
+        Me.CmBtnEjecutarProceso.Items.RemoveByKey("CrearEnvio")
         Select Case Campo
             Case "PENDIENTE"
                 CargarAdvancedGrid(0, "ESTADO")
-                ' The menu is rebuilt per state, and only RECEPCIONADO offers CREAR ENVIO. For the
-                ' other states the menu stays as the previous filter left it.
                 Me.CmBtnEjecutarProceso.Items.Clear()
                 Me.CmBtnEjecutarProceso.Items.Add("CAMBIAR ESTADO")
                 Me.CmBtnEjecutarProceso.Items(0).Name = "CambiarEstado"

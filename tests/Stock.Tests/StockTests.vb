@@ -182,6 +182,8 @@ Public Class StockTests
         Dim antes As Double() = StockMaterial1()
         Dim avisos As New List(Of String)
         EnHiloUI(Sub()
+                     ' On a machine whose dates read month first (en-US), as the material's date of entry goes to the shop.
+                     Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
                      Using f As New PEATraspasoAlmacen2Direcciones.EA_TraspasoAlmacen2Direcciones_T_General
                          f.Show()
                          Caja(Of ComboBox)(f, "cmbOrigen").SelectedValue = 1
@@ -206,7 +208,7 @@ Public Class StockTests
         Assert.ThrowsAny(Of Exception)(Function() New NEGTraspasoAlmacen.General("", "", "", BaseDatosPruebas.Servidor, "NOEXISTE_CD", "NOEXISTE_CS").ComprobarAlmacenMaterial(NEGTraspasoAlmacen.General.Conexion.Destino, 1, 1))
     End Sub
 
-    ''' <summary>The one-way transfer of the transfer library (UnaDireccion) gives the second shop the material it lacks, then its stock.</summary>
+    ''' <summary>The one-way transfer of the transfer library (UnaDireccion) gives the second shop the material it lacks (its annex with its fractional weights), then its stock, on a month-first machine too.</summary>
     <Fact>
     Public Sub TraspasoDeUnaDireccionDaALaTiendaElMaterialQueLeFalta()
         Dim filas As New DataTable
@@ -214,8 +216,15 @@ Public Class StockTests
             filas.Columns.Add(columna)
         Next
         filas.Rows.Add(11000, 10, 2, 1, 11000)
-        EnHiloUI(Sub() Call New NEGTraspasoAlmacen.UnaDireccion(BaseDatosPruebas.Servidor, BaseDatosStock.BaseDatosTienda, "").EfectuarTraspasoAlmacen(filas))
+        BaseDatosStock.Ejecutar(BaseDatosStock.BaseDatos, "UPDATE MatAnexo SET PesoBruto = 1.5, PesoNeto = 1.25 WHERE idMaterial = 11000")
+        ' On a machine whose dates read month first (en-US), as the material's date of entry goes to the shop.
+        EnHiloUI(Sub()
+                     Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                     Call New NEGTraspasoAlmacen.UnaDireccion(BaseDatosPruebas.Servidor, BaseDatosStock.BaseDatosTienda, "").EfectuarTraspasoAlmacen(filas)
+                 End Sub)
         Assert.Equal(1, TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT idMaterial FROM Material WHERE Descripcion = 'Martillo'").Rows.Count)
+        Dim anexo As DataRow = TablaEn(BaseDatosStock.BaseDatosTienda, "SELECT PesoBruto, PesoNeto FROM MatAnexo WHERE idMaterial = 11000").Rows(0)
+        Assert.Equal({1.5, 1.25}, {CDbl(anexo(0)), CDbl(anexo(1))})
     End Sub
 
     ''' <summary>The stock of material 1 in the second shop (0 before it has the material).</summary>
@@ -593,22 +602,50 @@ Public Class StockTests
         Assert.Equal({envios.Rows(1)(0).ToString & " 1 2.75", envios.Rows(0)(0).ToString & " 3 1"}, lineas.Rows.Cast(Of DataRow).Select(Function(r) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} {1} {2}", r.ItemArray)).ToArray())
     End Sub
 
-    ''' <summary>One shipment run for lines of two orders (TIENDA2's T2-PI-0001 Tuerca M8, CENTRAL's PI-0002 Llave inglesa) puts each line under its own order's header, both sent; in both windows.</summary>
+    ''' <summary>
+    ''' One shipment run for lines of two orders (TIENDA2's T2-PI-0001 Tuerca M8, CENTRAL's PI-0002 Llave inglesa) puts each line under its own order's header, both
+    ''' sent and dated today; in both windows, as the first lines of an empty EnvioInternoLinea, on a machine whose dates read month first (en-US).
+    ''' </summary>
     <Fact>
     Public Sub EnvioDeDosPedidosDejaCadaLineaConSuPedido()
-        For Each ventana In New Func(Of PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid)() {Function() New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General, Function() New PRERecibirPedidosInternos.PRERecibirPedidosInternos}
-            ConEnviosDeLaPrueba(Sub(desde)
-                                    EnHiloUI(Sub()
-                                                 Using f = ventana()
-                                                     ElegirAlmacen(3, 2, 1)
-                                                     CrearEnvio(f, "T2-PI-0001 1|PI-0002 3", 1, 1, 1)
-                                                 End Using
-                                             End Sub, New List(Of String))
-                                    Dim envios As DataTable = Tabla("SELECT EnvioInterno.NumPedidoInterno, EnvioInterno.Enviado, EnvioInternoLinea.idMaterial FROM EnvioInterno LEFT OUTER JOIN EnvioInternoLinea ON EnvioInterno.idEnvioInterno = EnvioInternoLinea.idEnvioInterno " &
-                                                                    "WHERE EnvioInterno.idEnvioInterno > @p0 ORDER BY EnvioInterno.NumPedidoInterno, EnvioInternoLinea.idMaterial", desde)
-                                    Assert.Equal({"PI-0002 True 3", "T2-PI-0001 True 1"}, envios.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & " " & CBool(r(1)).ToString & " " & r(2).ToString).ToArray())
-                                End Sub)
-        Next
+        BaseDatosStock.Ejecutar(BaseDatosStock.BaseDatos, "SELECT * INTO EnvioInternoLineaGuardada FROM EnvioInternoLinea; DELETE FROM EnvioInternoLinea")
+        Try
+            For Each ventana In New Func(Of PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid)() {Function() New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General, Function() New PRERecibirPedidosInternos.PRERecibirPedidosInternos}
+                ConEnviosDeLaPrueba(Sub(desde)
+                                        EnHiloUI(Sub()
+                                                     Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                                                     Using f = ventana()
+                                                         ElegirAlmacen(3, 2, 1)
+                                                         CrearEnvio(f, "T2-PI-0001 1|PI-0002 3", 1, 1, 1)
+                                                     End Using
+                                                 End Sub, New List(Of String))
+                                        Dim envios As DataTable = Tabla("SELECT EnvioInterno.NumPedidoInterno, EnvioInterno.Enviado, EnvioInternoLinea.idMaterial, EnvioInterno.FechaEnvio FROM EnvioInterno LEFT OUTER JOIN EnvioInternoLinea ON EnvioInterno.idEnvioInterno = EnvioInternoLinea.idEnvioInterno " &
+                                                                        "WHERE EnvioInterno.idEnvioInterno > @p0 ORDER BY EnvioInterno.NumPedidoInterno, EnvioInternoLinea.idMaterial", desde)
+                                        Assert.Equal({"PI-0002 True 3 True", "T2-PI-0001 True 1 True"}, envios.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & " " & CBool(r(1)).ToString & " " & r(2).ToString & " " & r(3).Equals(Today).ToString).ToArray())
+                                    End Sub)
+            Next
+        Finally
+            BaseDatosStock.Ejecutar(BaseDatosStock.BaseDatos, "INSERT INTO EnvioInternoLinea SELECT * FROM EnvioInternoLineaGuardada; DROP TABLE EnvioInternoLineaGuardada")
+        End Try
+    End Sub
+
+    ''' <summary>A filter chosen after RECEPCIONADO (SERVIDO) leaves CREAR ENVIO out of the actions of both receive windows.</summary>
+    <Fact>
+    Public Sub RecibirPedidosServidosNoOfreceCrearEnvio()
+        Dim menus As New List(Of String)
+        EnHiloUI(Sub()
+                     For Each f As PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid In {New PRERecibirPedidoInterno.EA_RecibirPedidosInternos_T_General, New PRERecibirPedidosInternos.PRERecibirPedidosInternos}
+                         Using f
+                             f.Show()
+                             Dim filtro As ComboBox = Caja(Of ComboBox)(f, "cmbFiltro")
+                             filtro.SelectedIndex = filtro.FindStringExact("RECEPCIONADO")
+                             filtro.SelectedIndex = filtro.FindStringExact("SERVIDO")
+                             Dim menu = CType(GetType(PREEjecutarAccionAdvGrid.frmEjecutarAccionAdvGrid).GetProperty("CmBtnEjecutarProceso", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), ContextMenuStrip)
+                             menus.Add(String.Join(", ", menu.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text)))
+                         End Using
+                     Next
+                 End Sub, "crearBoton")
+        Assert.Equal({"CAMBIAR ESTADO", "CAMBIAR ESTADO"}, menus)
     End Sub
 
     <Fact>
