@@ -180,9 +180,9 @@ Partial Public Class frmCopiaMaterial
                         SBP = 0
                     End If
 
-                    sSql = "INSERT INTO MATERIAL VALUES (  " & pidMaterial & "," & "@Descripcion," & "'" & CodBarras & "'," & "'" & Date.Now.ToShortDateString & "'," & " " & oDt.Rows(0).Item("idTipEstadoMaterial") & "," & " " & intVenta & "," & " " & intCompra & "," & " " & intKitVenta & "," & " " & STK & "," & " " & SBP & "," & "@Referencia)"
+                    sSql = "INSERT INTO MATERIAL VALUES (  " & pidMaterial & "," & "@Descripcion," & "'" & CodBarras & "'," & "@FechaAlta," & " " & oDt.Rows(0).Item("idTipEstadoMaterial") & "," & " " & intVenta & "," & " " & intCompra & "," & " " & intKitVenta & "," & " " & STK & "," & " " & SBP & "," & "@Referencia)"
 
-                    ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"Descripcion", NomMaterial.Text}, {"Referencia", txtReferencia.Text}})
+                    ejecutarConsulta(sSql, New Dictionary(Of String, Object) From {{"Descripcion", NomMaterial.Text}, {"FechaAlta", Date.Today}, {"Referencia", txtReferencia.Text}})
 
                 Case "MATTALCOL"
 

@@ -160,13 +160,14 @@ Partial Public Class Proveedor_F_General
     End Function
 
     ''' <summary>
-    ''' Writes the match into the shared field id; when no description matches, id keeps its
-    ''' previous value, and the next insert or update uses that.
+    ''' Writes the match into the shared field id; when no description matches, id is 0 (no type),
+    ''' which the criteria grid's INNER JOIN leaves out.
     ''' </summary>
     Private Sub idTipCritEvaluacionProv(ByVal descripcion As String)
         Dim Sql As String
         Dim dt As New DataTable
         Try
+            id = 0
             Sql = " SELECT idTipCriterioRelacionado" & _
           "  FROM TipCriterioRelacionado" & _
           "  WHERE (DesTipCriterioRelacionado = '" & Replace(descripcion, "'", "''") & "')"

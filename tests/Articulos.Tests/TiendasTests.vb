@@ -31,17 +31,25 @@ Public Class TiendasTests
 
     <Fact>
     Public Sub ElArticuloSeCopiaAquiYEnLaOtraTienda()
-        Using f As New PRECopiarMaterial.frmCopiaMaterial(3, 5000)
-            f.Show()
-            f.Controls.Find("NomMaterial", True).Single().Text = "Llave inglesa grande"
-            Dim sedes = CType(CType(f.Controls.Find("GCSedes", True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
-            For Each fila As DataRow In sedes.Select("idAlmacen = 1")
-                fila("Seleccion") = True
-            Next
-            Assert.Equal({"Verificar"}, EtiquetasTests.Responder(DialogResult.Yes, Sub() CType(f.Controls.Find("TBtnCopMaterial", True).Single(), Button).PerformClick()))
-        End Using
+        ' On a machine whose dates read month first (en-US) the copy is dated today too.
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            Using f As New PRECopiarMaterial.frmCopiaMaterial(3, 5000)
+                f.Show()
+                f.Controls.Find("NomMaterial", True).Single().Text = "Llave inglesa grande"
+                Dim sedes = CType(CType(f.Controls.Find("GCSedes", True).Single(), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+                For Each fila As DataRow In sedes.Select("idAlmacen = 1")
+                    fila("Seleccion") = True
+                Next
+                Assert.Equal({"Verificar"}, EtiquetasTests.Responder(DialogResult.Yes, Sub() CType(f.Controls.Find("TBtnCopMaterial", True).Single(), Button).PerformClick()))
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
         Dim id As Integer = CInt(mBD.Valor("SELECT MAX(idMaterial) FROM Material"))
         Assert.Equal("Llave inglesa grande", mBD.Valor("SELECT Descripcion FROM Material WHERE idMaterial = " & id).ToString)
+        Assert.Equal(Date.Today, CDate(mBD.Valor("SELECT FechaAlta FROM Material WHERE idMaterial = " & id)))
         Assert.Equal(12.0, CDbl(mBD.Valor("SELECT PrecioVenta FROM MatAnexo WHERE idMaterial = " & id)))
         Assert.Equal("Llave inglesa grande", BaseDatosPruebas.Valor(BaseDatosArticulos.Tienda2, "SELECT Descripcion FROM Material WHERE idMaterial = " & id).ToString)
         Assert.Equal(1, CInt(BaseDatosPruebas.Valor(BaseDatosArticulos.Tienda2, "SELECT COUNT(*) FROM MatAlmacen WHERE idMaterial = " & id)))
