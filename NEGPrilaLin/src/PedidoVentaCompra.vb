@@ -112,12 +112,14 @@ Public Class PedidoVentaCompra
         If pnFila = 0 Then
             'INSERTAR CABECERA
             InsertarCabeceras(idCabOri, tablaPrincipalOri, tablaPrincipalDest)
+            If Not InsertarCabeceraOk Then Exit Sub
             InsertarLineas(idCabeceraNuevo, idLinOri, tablaLinOri, tablaPrincipalDest, tablaLinDest)
             'ACTUALIZAR DATOS LINEA
             ActualizarDatosLinea(idLinOri, ReCalcularDatosLinea(idLinOri, pdtFilasSeleccionadas.Select("idPedVentaLinea=" & idLinOri & "")(0)))
             'insertamos el campo idpedVenta
             InsertarSeguimientoVC(idLinOri, idCabeceraNuevo)
         Else
+            If Not InsertarCabeceraOk Then Exit Sub
             'INSERTAR NUEVAS LINEAS
             InsertarLineas(idCabeceraNuevo, idLinOri, tablaLinOri, tablaPrincipalDest, tablaLinDest)
             'ACTUALIZAR DATOS LINEA
@@ -155,12 +157,12 @@ Public Class PedidoVentaCompra
                  " idProveedor, Nombre, RazonSocial,  idTipEstado" & ptablaCabDest & ", " &
                  " SubTotal, DescPor, DescEur,  BaseImponible,   idTipIva, IvaEuros,  RecargEquivPor,RecargEquivEur, RecargFinanPor, " &
                  " RecargFinanEur, Total, idCfgContador, SuPedido, SuFechaPedido  )  " &
-                 "  SELECT  " & idCabeceraNuevo & ", '" & NumOficial & "', '" & fechaPedido.ToShortDateString() & "', " & idProveedor & ", '" & Replace(nombrePro, "'", "''") & "', '" & Replace(razonSocPro, "'", "''") & "', 0, " &
+                 "  SELECT  " & idCabeceraNuevo & ", '" & NumOficial & "', '" & fechaPedido.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "', " & idProveedor & ", '" & Replace(nombrePro, "'", "''") & "', '" & Replace(razonSocPro, "'", "''") & "', 0, " &
                      " SubTotal, " & NegFichas.FormatoSql(desCuentoPro.ToString("#,##0.00")) & ", 0, " &
                      " BaseImponible, " &
                      " " & dtIvaProveedor.Rows(0).Item(0).ToString() & ", " & NegFichas.FormatoSql(dtIvaProveedor.Rows(0).Item(1).ToString()) & ", " &
                      "  " & NegFichas.FormatoSql(dtIvaProveedor.Rows(0).Item(2).ToString()) & ", RecargEquivEur, RecargFinanPor, " &
-                     " RecargFinanEur, Total," & idCfgContadorPedCompra & ", '" & Replace(SuPedido, "'", "''") & "', '" & SuFechaPedido.ToShortDateString() & "'" &
+                     " RecargFinanEur, Total," & idCfgContadorPedCompra & ", '" & Replace(SuPedido, "'", "''") & "', '" & SuFechaPedido.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'" &
                      " FROM " & ptablaCabOri & "  " &
                      " WHERE id" & ptablaCabOri & "= " & pidCabOri & " "
 

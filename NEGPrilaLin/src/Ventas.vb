@@ -297,7 +297,7 @@ Public Class Ventas
                                       "DescPor, DescEur,  BaseImponible, idTipIva, IvaEuros,  RecargEquivPor,RecargEquivEur, " & _
                                       "RecargFinanPor,  RecargFinanEur, Total, idCfgContador,  DescProPagoPor, DescProPagoEur, " & _
                                       "idPryGestion, Hora,  Direccion, Poblacion, Provincia, CP  )    SELECT  " & idCabeceraNuevo & ", '" & NumOficial & _
-                                      "', '" & fecha.ToShortDateString & "', idCliente, Nombre, RazonSocial, idCnPago, idTipFormaPago,  0,  " & _
+                                      "', '" & fecha.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "', idCliente, Nombre, RazonSocial, idCnPago, idTipFormaPago,  0,  " & _
                                       "SubTotal, DescPor, DescEur,  BaseImponible, idTipIva, IvaEuros,   RecargEquivPor, RecargEquivEur, " & _
                                       "RecargFinanPor,  RecargFinanEur, Total," & idCfgContador & ",  DescProPagoPor, DescProPagoEur, " & _
                                       "idPryGestion, '" & Format(Now, "HH:mm:ss") & "',  Direccion, Poblacion, Provincia, CP " & _
@@ -308,7 +308,7 @@ Public Class Ventas
                                     "DescPor, DescEur,  BaseImponible, idTipIva, IvaEuros,  RecargEquivPor,RecargEquivEur, " & _
                                     "RecargFinanPor,  RecargFinanEur, Total, idCfgContador,  DescProPagoPor, DescProPagoEur, " & _
                                     "idPryGestion, Hora  )    SELECT  " & idCabeceraNuevo & ", '" & NumOficial & _
-                                    "', '" & fecha.ToShortDateString & "', idCliente, Nombre, RazonSocial, idCnPago, idTipFormaPago,  0,  " & _
+                                    "', '" & fecha.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "', idCliente, Nombre, RazonSocial, idCnPago, idTipFormaPago,  0,  " & _
                                     "SubTotal, DescPor, DescEur,  BaseImponible, idTipIva, IvaEuros,   RecargEquivPor, RecargEquivEur, " & _
                                     "RecargFinanPor,  RecargFinanEur, Total," & idCfgContador & ",  DescProPagoPor, DescProPagoEur, " & _
                                     "idPryGestion, '" & Format(Now, "HH:mm:ss") & "' " & _
@@ -361,8 +361,8 @@ Public Class Ventas
                         idHisMovMat = NegFichas.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.Empresa)
                         ' No column list is given, so the order of these values depends on the
                         ' column order of HisMovMat as it exists in the database.
-                        NegFichas.EjecutarSQL("INSERT INTO HisMovMat VALUES(" & idHisMovMat & ", '" & Date.Now.ToShortDateString & _
-                                              "', '" & String.Format("{0:T}", Date.Now) & "', -1, " & idCabeceraNuevo & ", -1, " & idPersonal & _
+                        NegFichas.EjecutarSQL("INSERT INTO HisMovMat VALUES(" & idHisMovMat & ", '" & Date.Now.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & _
+                                              "', '" & Format(Now, "HH:mm:ss") & "', -1, " & idCabeceraNuevo & ", -1, " & idPersonal & _
                                               ", 'VENTA', '" & NumOficial & "' )", NEGGeneral.General.tipoAcceso.Empresa)
                     End If
                 End If

@@ -106,6 +106,26 @@ Public Class ComprasTests
         Assert.Equal(8000, CInt(mBD.Consultar("SELECT idPersonal FROM ProEvaluacionProveedor WHERE EvaluaRealizada = 'Auditoria anual'").Rows(0)(0)))
     End Sub
 
+    ''' <summary>A criterion with no type, added to the evaluation after one with a type, is stored with no type (not the other's).</summary>
+    <Fact>
+    Public Sub CriterioSinTipoNoTomaElTipoDelAnterior()
+        mBD.Ejecutar("INSERT INTO ProCriterioRelacionado (idProCriterioRelacionado, idProveedor, Descripcion, ValorMaximo, ValorMinimo) VALUES (4097, 1, 'EMBALAJE', 3, 0)")
+        EnHiloUI(Sub()
+                     Dim f = Ficha(Of PREProveedor.Proveedor_F_General)(1)
+                     Pestana(f, 8)
+                     f.editarRelacion()
+                     For Each criterio As Integer In {2, 4097}
+                         CType(Caja(f, "BtnNewCrit"), Button).PerformClick()
+                         ElegirEnFicha(f, "BtnBuscarcritevalprov", criterio)
+                         Caja(f, "txtproevaluacionproveedor_5").Text = "4"
+                         CType(Caja(f, "ButCritProv"), Button).PerformClick()
+                     Next
+                     f.Close()
+                 End Sub)
+        Assert.Equal(2, CInt(mBD.Consultar("SELECT idTipCriterioRelacionado FROM CritProv WHERE Descripcion = 'ENTREGAS EN PLAZO'").Rows(0)(0)))
+        Assert.Equal(0, CInt(mBD.Consultar("SELECT idTipCriterioRelacionado FROM CritProv WHERE Descripcion = 'EMBALAJE'").Rows(0)(0)))
+    End Sub
+
     <Fact>
     Public Sub PedidoDeCompraGrabaSuPedidoYSeVuelveALeer()
         EnHiloUI(Sub()
@@ -559,6 +579,47 @@ Public Class ComprasTests
             Assert.StartsWith("ReCalcularDatosLinea: ", Assert.Single(avisos.Textos))
         End Using
         Assert.Equal(0.2, CDbl(mBD.Consultar("SELECT PreUni FROM PedCompraLinea WHERE idPedVentaLinea = 4182").Rows(0)(0)), 2)
+    End Sub
+
+    ' The chosen counter's prefix was changed after it numbered an order (PC00009, now P): no order number, no header, so
+    ' the sales order's two lines get no purchase order tracking and the sales order is not marked ordered.
+    <Fact>
+    Public Sub SinNumeroDePedidoLasLineasNoSeSiguenNiSeMarcaElPedido()
+        mBD.Ejecutar("INSERT INTO CfgContador (idCfgContador, Descripcion, Prefijo, Sufijo, Longitud, Inicio, Activo, idTipContador) VALUES (4191, 'Pedidos de fabrica', 'P', '', 5, 1, 1, 1)")
+        mBD.Ejecutar("INSERT INTO PedCompra (idPedCompra, NumOficial, idProveedor, idCfgContador) VALUES (4191, 'PC00009', 2, 4191)")
+        mBD.Ejecutar("INSERT INTO PedVenta (idPedVenta, NumOficial, idCliente, idTipEstadoPedVenta, SubTotal, BaseImponible, Total) VALUES (4191, 'PV-4191', 1, 0, 20, 20, 24.2)")
+        Dim filas As New DataTable
+        filas.Columns.Add("idPedVentaLinea", GetType(Integer))
+        filas.Columns.Add("Cantidad", GetType(Double))
+        filas.Columns.Add("PreUni", GetType(Double))
+        For Each l As Integer In {4191, 4192}
+            mBD.Ejecutar("INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total) VALUES (" & l & ", 4191, 1, 1, -1, 'Tuerca M8', 4, 2.5, 10, 0, 0, 1, 2.1, 12.1)")
+            filas.Rows.Add(l, 4, 2.5)
+        Next
+        Dim avisos As New Mensajes
+        Call New NEGPrilaLin.PedidoVentaCompra("PedVenta", "PedVentaLinea", "PedVentaAnexo", "PedCompra", "PedCompraLinea", "PedCompraAnexo", "TipAgruparPedPro", filas, 4010, 2, "Ferreteria Sur", "Ferreteria Sur S.A.", 4191, Today, "", "", Today).EjecutarProceso()
+        avisos.Dispose()
+        Assert.Equal(0, CInt(mBD.Consultar("SELECT COUNT(*) FROM PedCompraSeguimiento WHERE idPedVentaLinea IN (4191, 4192)").Rows(0)(0)))
+        Assert.Equal(0, CInt(mBD.Consultar("SELECT idTipEstadoPedVenta FROM PedVenta WHERE idPedVenta = 4191").Rows(0)(0)))
+        Assert.StartsWith("Generar contador: ", avisos.Textos.Last())
+    End Sub
+
+    ' On a month-first (en-US) machine the purchase order made from a sales order line takes its dates, today.
+    <Fact>
+    Public Sub PedidoDeVentaPasaAPedidoDeCompraConSusFechasEnUnEquipoConElMesDelante()
+        mBD.Ejecutar("INSERT INTO PedVenta (idPedVenta, NumOficial, idCliente, idTipEstadoPedVenta, SubTotal, BaseImponible, Total) VALUES (4193, 'PV-4193', 1, 0, 10, 10, 12.1)")
+        mBD.Ejecutar("INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total) VALUES (4193, 4193, 1, 1, -1, 'Tuerca M8', 4, 2.5, 10, 0, 0, 1, 2.1, 12.1)")
+        Dim filas As New DataTable
+        filas.Columns.Add("idPedVentaLinea", GetType(Integer))
+        filas.Columns.Add("Cantidad", GetType(Double))
+        filas.Columns.Add("PreUni", GetType(Double))
+        filas.Rows.Add(4193, 4, 2.5)
+        EnHiloUI(Sub()
+                     Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                     Call New NEGPrilaLin.PedidoVentaCompra("PedVenta", "PedVentaLinea", "PedVentaAnexo", "PedCompra", "PedCompraLinea", "PedCompraAnexo", "TipAgruparPedPro", filas, 4010, 2, "Ferreteria Sur", "Ferreteria Sur S.A.", 4000, Today, "", "", Today).EjecutarProceso()
+                 End Sub)
+        Dim pedido As DataRow = mBD.Consultar("SELECT PedCompra.FechaPedido, PedCompra.SuFechaPedido FROM PedCompraLinea INNER JOIN PedCompra ON PedCompraLinea.idPedCompra = PedCompra.idPedCompra WHERE PedCompraLinea.idPedVentaLinea = 4193").Rows(0)
+        Assert.Equal({Today, Today}, {CDate(pedido(0)), CDate(pedido(1))})
     End Sub
 
     <Fact>

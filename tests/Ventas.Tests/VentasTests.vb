@@ -488,6 +488,27 @@ Public Class VentasTests
         Assert.Equal(1.0, CDbl(mBD.Valor("SELECT Stock FROM MatAlmacen WHERE idMaterial = 3 AND idAlmacen = 1")))
     End Sub
 
+    ' On a month-first (en-US) machine the delivery note made from the order is dated today, as on a day-first one.
+    <Fact>
+    Public Sub ElAlbaranDelPedidoLlevaLaFechaDeHoyEnUnEquipoConElMesDelante()
+        mBD.Ejecutar("INSERT INTO PedVenta (idPedVenta, NumOficial, idCliente, idCfgContador, idTipIva, DescPor, DescProPagoPor, RecargEquivPor, RecargFinanPor, SubTotal, Total) VALUES (2230, 'PV02230', 2, 1001, 1, 0, 0, 0, 0, 1, 1.21)")
+        mBD.Ejecutar("INSERT INTO PedVentaLinea (idPedVentaLinea, idPedVenta, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idPreLinea, CantPteServir, CantServida, idTipColor, idMtrTalla, CantidadInterna) VALUES (2230, 2230, 1, 1, -1, 'Tuerca M8', 2, 0.5, 1, 0, 0, 1, 0.21, 1, -1, 2, 0, 0, 0, 2)")
+        Dim avisos As List(Of String) = ConAvisos(Sub()
+                                     Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                                     Dim accion As New PREEAPedVenta.EA_PedVenta_T_General
+                                     accion.idUsuario = 1
+                                     accion.Show()
+                                     Dim vista = CType(CType(accion.Controls.Find("GC", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                                     For h As Integer = 0 To vista.RowCount - 1
+                                         If CInt(vista.GetRowCellValue(h, "idPedVentaLinea")) = 2230 Then vista.SetRowCellValue(h, "Seleccion", True)
+                                     Next
+                                     accion.EjecutarProceso("ActualizarDatos")
+                                     accion.Close()
+                                     End Sub)
+        Assert.Empty(avisos)
+        Assert.Equal(Today, CDate(mBD.Valor("SELECT AlVenta.Fecha FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta WHERE AlVentaLin.idPedVentaLinea = 2230")))
+    End Sub
+
     <Fact>
     Public Sub LaLineaDelPedidoDeVentaSePideAlProveedor()
         Dim avisos As List(Of String) = ConAvisos(Sub()
