@@ -239,6 +239,7 @@ Public Class MenuMdi
             End Select
 
         Catch ex
+            MessageBox.Show(ex.Message, "Barra de Botones", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
 
     End Sub
@@ -713,18 +714,17 @@ Public Class MenuMdi
 
             Catch ex As System.MissingMethodException
                 newFormulario = DirectCast(Activator.CreateInstance(tipoEnsamblado), PREFormFicha.FormFicha)
-                If pOpcionPulsada = "PModificar" Then
-                    newFormulario.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
-                    newFormulario.idTabla = CType(My.Application.OpenForms(Me.ActiveMdiChild.Name), PREFormTablaAdvGrid.frmTabla).DevolveridTablaSeleccionada()
-                Else
-                    newFormulario.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.nuevo
-                End If
-
-                newFormulario.Dock = DockStyle.Fill
-                newFormulario.CargaFormulario(dtSeguridadUsuario, idUsuario)
-                NEGGeneral.AbrirVentana(newFormulario, Me, Global.NEGGeneral.General.tipoFormulario.ftablagestor)
-
             End Try
+            If pOpcionPulsada = "PModificar" Then
+                newFormulario.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.modificar
+                newFormulario.idTabla = CType(My.Application.OpenForms(Me.ActiveMdiChild.Name), PREFormTablaAdvGrid.frmTabla).DevolveridTablaSeleccionada()
+            Else
+                newFormulario.estadoPrincipal = PREFormFicha.FormFicha.tipestadoPrincipal.nuevo
+            End If
+
+            newFormulario.Dock = DockStyle.Fill
+            newFormulario.CargaFormulario(dtSeguridadUsuario, idUsuario)
+            NEGGeneral.AbrirVentana(newFormulario, Me, Global.NEGGeneral.General.tipoFormulario.ftablagestor)
 
 
         Catch exp As Exception

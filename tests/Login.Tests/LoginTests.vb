@@ -170,4 +170,32 @@ Public Class LoginTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The second bar's Eliminar, left on by a list (Condiciones de pago), pressed and confirmed on a window that is no list
+    ''' (Mis Documentos, opened from the same bar): nothing can be deleted there, and the bar says why instead of ending silently.
+    ''' </summary>
+    <Fact>
+    Public Sub EliminarQueFallaLoDice()
+        ConElMenu(Sub(login, menu)
+                      menu.NavBar.PerformLinkClick(menu.NavBar.Groups.Cast(Of DevExpress.XtraNavBar.NavBarGroup).SelectMany(Function(g) g.ItemLinks.Cast(Of DevExpress.XtraNavBar.NavBarItemLink)).First(Function(l) l.ItemName = "opCnPago_T_General"))
+                      Application.DoEvents()
+                      menu.krBotonesMDI.SelectedPage = menu.krBotonesMDI.Pages("PMisDoc")
+                      Application.DoEvents()
+                      Assert.Equal("FRMDocumento", menu.ActiveMdiChild.Name)
+                      Assert.True(menu.krBotonesMDI.Enabled AndAlso menu.krBotonesMDI.Pages("PEliminar").Enabled)
+                      Dim titulos As New List(Of String)
+                      Using reloj As New Timer With {.Interval = 100}
+                          AddHandler reloj.Tick, Sub()
+                                                     For Each caja As Form In Application.OpenForms.Cast(Of Form).Where(Function(c) c.GetType.Name.Contains("MessageBox") AndAlso c.DialogResult <> DialogResult.Yes).ToList()
+                                                         titulos.Add(caja.Text)
+                                                         caja.DialogResult = DialogResult.Yes
+                                                     Next
+                                                 End Sub
+                          reloj.Start()
+                          menu.krBotonesMDI.SelectedPage = menu.krBotonesMDI.Pages("PEliminar")
+                      End Using
+                      Assert.Equal({"Eliminar registro", "Barra de Botones"}, titulos)
+                  End Sub)
+    End Sub
+
 End Class
