@@ -388,8 +388,7 @@ Public Class Compras
                         Case "DIFERENTE"
                             ' DIFERENTE copies the origin header but writes DescPor and DescEur as
                             ' 0; NORMAL copies them. Both set state 0, the counter number and the
-                            ' process date. The date goes in as the current culture's short date
-                            ' text, so the server must read that format.
+                            ' process date, as yyyyMMdd text.
                             cadenaSQLBatch = "INSERT INTO " + ptablaCabDest + " (" & _
                                               "  id" + ptablaCabDest + ", NumOficial, Fecha, " & _
                                               "  idProveedor, Nombre, RazonSocial, " & _
@@ -399,7 +398,7 @@ Public Class Compras
                                               " RecargEquivPor,RecargEquivEur, RecargFinanPor, " & _
                                               " RecargFinanEur, Total, idCfgContador, " & _
                                               " DescProPagoPor, DescProPagoEur " & _
-                                              " )    SELECT  " + (idCabeceraNuevo).ToString + ", '" + (vNumOficial) + "', '" + (a.ToShortDateString) + _
+                                              " )    SELECT  " + (idCabeceraNuevo).ToString + ", '" + (vNumOficial) + "', '" + (a.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture)) + _
                                               "', idProveedor, Nombre, RazonSocial, idCnPago, idTipFormaPago, " + _
                                               " 0, " & _
                                               " SubTotal, " & _
@@ -421,7 +420,7 @@ Public Class Compras
                                                 " RecargEquivPor,RecargEquivEur, RecargFinanPor, " & _
                                                 " RecargFinanEur, Total, idCfgContador, " & _
                                                 " DescProPagoPor, DescProPagoEur " & _
-                                                " )    SELECT  " + (idCabeceraNuevo).ToString + ", '" + (vNumOficial) + "', '" + (a.ToShortDateString) + _
+                                                " )    SELECT  " + (idCabeceraNuevo).ToString + ", '" + (vNumOficial) + "', '" + (a.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture)) + _
                                                 "', idProveedor, Nombre, RazonSocial, idCnPago, idTipFormaPago, " + _
                                                 " 0, " & _
                                                 " SubTotal, " & _
@@ -474,9 +473,8 @@ Public Class Compras
                         vIdHisMovMat = NegFichas.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.Datos)
 
 
-                        ' A positional VALUES list, so it depends on HisMovMat's column order. The
-                        ' time uses the culture's long time pattern.
-                        NegFichas.EjecutarSQL("INSERT INTO HisMovMat VALUES(" & vIdHisMovMat & ", '" & System.DateTime.Now.ToShortDateString & "', '" & String.Format("{0:T}", System.DateTime.Now) & "', -1, -1, " & idCabeceraNuevo & ", " & vIdPersonal & ", 'COMPRA', '" & vNumOficial & "' )", NEGGeneral.General.tipoAcceso.Datos)
+                        ' A positional VALUES list, so it depends on HisMovMat's column order.
+                        NegFichas.EjecutarSQL("INSERT INTO HisMovMat VALUES(" & vIdHisMovMat & ", '" & System.DateTime.Now.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "', '" & Format(Now, "HH:mm:ss") & "', -1, -1, " & idCabeceraNuevo & ", " & vIdPersonal & ", 'COMPRA', '" & vNumOficial & "' )", NEGGeneral.General.tipoAcceso.Datos)
 
 
                     End If
@@ -527,7 +525,7 @@ Public Class Compras
                                               " RecargEquivPor,RecargEquivEur, RecargFinanPor, " & _
                                               " RecargFinanEur, Total, idCfgContador, " & _
                                               " DescProPagoPor, DescProPagoEur, SuFactura " & _
-                                              " )    SELECT  " + (idCabeceraNuevo).ToString + ", '" + (vNumOficial) + "', '" + (a.ToShortDateString) + _
+                                              " )    SELECT  " + (idCabeceraNuevo).ToString + ", '" + (vNumOficial) + "', '" + (a.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture)) + _
                                               "', idProveedor, Nombre, RazonSocial, idCnPago, idTipFormaPago, " + _
                                               " 0, " & _
                                               " SubTotal, " & _
@@ -550,7 +548,7 @@ Public Class Compras
                                               " RecargEquivPor,RecargEquivEur, RecargFinanPor, " & _
                                               " RecargFinanEur, Total, idCfgContador, " & _
                                               " DescProPagoPor, DescProPagoEur, SuFactura " & _
-                                              " )    SELECT  " + (idCabeceraNuevo).ToString + ", '" + (vNumOficial) + "', '" + (a.ToShortDateString) + _
+                                              " )    SELECT  " + (idCabeceraNuevo).ToString + ", '" + (vNumOficial) + "', '" + (a.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture)) + _
                                               "', idProveedor, Nombre, RazonSocial, idCnPago, idTipFormaPago, " + _
                                               " 0, " & _
                                               " SubTotal, " & _
@@ -595,7 +593,7 @@ Public Class Compras
                         vIdHisMovMat = NegFichas.CalcularIdMaximo("HisMovMat", NEGGeneral.General.tipoAcceso.Datos)
 
 
-                        NegFichas.EjecutarSQL("INSERT INTO HisMovMat VALUES(" & vIdHisMovMat & ", '" & System.DateTime.Now.ToShortDateString & "', '" & String.Format("{0:T}", System.DateTime.Now) & "', -1, -1, " & idCabeceraNuevo & ", " & vIdPersonal & ", 'COMPRA', '" & vNumOficial & "' )", NEGGeneral.General.tipoAcceso.Datos)
+                        NegFichas.EjecutarSQL("INSERT INTO HisMovMat VALUES(" & vIdHisMovMat & ", '" & System.DateTime.Now.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "', '" & Format(Now, "HH:mm:ss") & "', -1, -1, " & idCabeceraNuevo & ", " & vIdPersonal & ", 'COMPRA', '" & vNumOficial & "' )", NEGGeneral.General.tipoAcceso.Datos)
 
 
                     End If

@@ -242,7 +242,7 @@ Public Class OrdenTrabajoAlbaran
                                 "BaseImponible, idTipIva, IvaEuros,  RecargEquivPor,RecargEquivEur," & _
                                 " RecargFinanPor,  RecargFinanEur, Total, idCfgContador,  DescProPagoPor, DescProPagoEur  )" & _
                                 "    SELECT  " & idCabeceraNuevo & ", '" & numContador _
-                                & "', '" & Date.Now.ToShortDateString & "', idCliente, Nombre, RazonSocial, 0, 0, " _
+                                & "', '" & Date.Now.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "', idCliente, Nombre, RazonSocial, 0, 0, " _
                                 & " 0, " & " SubTotal, DescPor, DescEur,  BaseImponible, idTipIva, IvaEuros,   0, 0, " _
                                 & RecarFinanPor & ",  0, Total," & idCfgContador & ",  " & descProPagoPor & ", 0  FROM " & ptablaCabOri _
                                 & "  WHERE id" & ptablaCabOri & "= " & pidCabOri & " "
@@ -275,7 +275,7 @@ Public Class OrdenTrabajoAlbaran
                         ' The VALUES list is positional and depends on the column order of
                         ' HisMovMat. Regulation type and purchase id are written as -1, and the
                         ' row links to the new sale header.
-                        NegFichas.EjecutarSQL("INSERT INTO HisMovMat VALUES(" & hismovmat & ", '" & Date.Now.ToShortDateString & "', '" & String.Format("{0:T}", Date.Now) & "', -1, " & idCabeceraNuevo & ", -1, " & personal & ", 'VENTA', '" & numContador & "' )", NEGGeneral.General.tipoAcceso.Empresa)
+                        NegFichas.EjecutarSQL("INSERT INTO HisMovMat VALUES(" & hismovmat & ", '" & Date.Now.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "', '" & Format(Now, "HH:mm:ss") & "', -1, " & idCabeceraNuevo & ", -1, " & personal & ", 'VENTA', '" & numContador & "' )", NEGGeneral.General.tipoAcceso.Empresa)
                     End If
                 End If
             End If

@@ -240,8 +240,8 @@ Public Class Prestamos
                     ' lines, address and total all use that value.
                     idCabeceraNuevo = NegFichas.CalcularIdMaximo(ptablaCabDest)
                     ' The customer name comes from idCliente given to the constructor, not from
-                    ' the source header. The state is always 0, and the date is written as short
-                    ' date text. Quotes are doubled to keep the literals valid.
+                    ' the source header. The state is always 0, and the date is written as yyyyMMdd
+                    ' text. Quotes are doubled to keep the literals valid.
                     cadenaInsertar = "INSERT INTO " & ptablaCabDest & " ( " & _
                                 " id" & ptablaCabDest & ", NumOficial, Fecha,  " & _
                                 " idCliente, Nombre, " & _
@@ -254,7 +254,7 @@ Public Class Prestamos
                                 " DescProPagoPor, DescProPagoEur " & _
                                 " )   " & _
                                 " SELECT " & _
-                                " " & idCabeceraNuevo & ", '" & NumOficialAux & "', '" & Date.Now.ToShortDateString & "'," & _
+                                " " & idCabeceraNuevo & ", '" & NumOficialAux & "', '" & Date.Now.ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "'," & _
                                 " " & idCliente & " , '" & Replace(dtCliente.Rows(0)("Nombre").ToString, "'", "''") & "', '" & Replace(dtCliente.Rows(0)("RazonSocial").ToString, "'", "''") & "' ," & _
                                 " idCnPago, idTipFormaPago, " & _
                                 " 0, " & _

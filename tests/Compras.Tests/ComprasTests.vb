@@ -308,6 +308,23 @@ Public Class ComprasTests
         Assert.Equal(3.0, CDbl(mBD.Consultar("SELECT CantPteServir FROM PedCompraLinea WHERE idPedCompraLinea = 4").Rows(0)(0)))
     End Sub
 
+    ' On a month-first (en-US) machine the receipt made from an order, and its stock movement, are dated today.
+    <Fact>
+    Public Sub PedidoPasaAAlbaranConLaFechaDeHoyEnUnEquipoConElMesDelante()
+        mBD.Ejecutar("INSERT INTO PedCompra (idPedCompra, NumOficial, idProveedor, Nombre, RazonSocial, idTipProveedor, idTipEstadoPedCompra, idCnPago, idTipFormaPago, SubTotal, DescPor, DescEur, BaseImponible, idTipIva, IvaEuros, RecargEquivPor, RecargEquivEur, RecargFinanPor, RecargFinanEur, Total, idCfgContador, DescProPagoPor, DescProPagoEur) VALUES (4301, 'PC04301', 1, 'Suministros Norte', 'Suministros Norte S.L.', 1, 0, 1, 1, 1, 0, 0, 1, 1, 0.21, 0, 0, 0, 0, 1.21, 4000, 0, 0)")
+        mBD.Ejecutar("INSERT INTO PedCompraLinea (idPedCompraLinea, idPedCompra, Orden, idMaterial, idCntFacturable, DesLinea, Cantidad, PreUni, Subtotal, DescPor, DescEur, idTipIva, IvaEuros, Total, idTipEstadoPedCompraLinea, idPedVentaLinea, CantPteServir, CantServida, CantidadInterna) VALUES (4301, 4301, 1, 2, -1, 'Tornillo M8', 5, 0.2, 1, 0, 0, 1, 0.21, 1, 0, -1, 5, 0, 5)")
+        EnHiloUI(Sub()
+                     Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                     Using f As New PREEAPedCompra.EA_PedCompra_T_General
+                         f.Show()
+                         Marcar(Vista(f), "idPedCompraLinea", 4301)
+                         f.EjecutarProceso("ActualizarDatos")
+                     End Using
+                 End Sub)
+        Dim alb As DataRow = mBD.Consultar("SELECT AlCompraCab.Fecha, HisMovMat.Fecha FROM AlCompraLin INNER JOIN AlCompraCab ON AlCompraLin.idAlCompraCab = AlCompraCab.idAlCompraCab INNER JOIN HisMovMat ON HisMovMat.idAlCompra = AlCompraCab.idAlCompraCab WHERE AlCompraLin.idPedCompraLinea = 4301").Rows(0)
+        Assert.Equal({Today, Today}, {CDate(alb(0)), CDate(alb(1))})
+    End Sub
+
     <Fact>
     Public Sub SinLineasMarcadasNoSeGeneraNingunAlbaran()
         Dim antes As Integer = mBD.Consultar("SELECT idAlCompraCab FROM AlCompraCab").Rows.Count
@@ -388,6 +405,22 @@ Public Class ComprasTests
         End Using
         Assert.Equal(4, mBD.Consultar("SELECT idAlCompraCab FROM AlCompraCab WHERE idAlCompraCab BETWEEN 8091 AND 8094 AND idTipEstadoAlCompraCab = 2").Rows.Count)
         Assert.Equal(10.89, CDbl(mBD.Consultar("SELECT FaCompra.Total FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra WHERE FaCompraLin.idAlCompraLin = 8092").Rows(0)(0)), 2)
+    End Sub
+
+    ' On a month-first (en-US) machine the invoice made from a receipt takes the screen's date, today.
+    <Fact>
+    Public Sub AlbaranPasaAFacturaConLaFechaDeHoyEnUnEquipoConElMesDelante()
+        mBD.Ejecutar("INSERT INTO AlCompraCab VALUES (8301, 'AC08301', '2026-12-20', 1, 'P', 'P', 1, 0, NULL, 1, 1, 10, 0, 0, 10, 1, 2.1, 0, 0, 0, 0, 12.1, 4001, 0, 0, '', '2026-12-20')")
+        mBD.Ejecutar("INSERT INTO AlCompraLin VALUES (8301, 8301, 1, 1, -1, 'Tuerca M8', 50, 0.2, 10, 0, 0, 1, 2.1, 10, NULL, NULL, 0, '', '', 1, 1, 0, 50, NULL, NULL)")
+        EnHiloUI(Sub()
+                     Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                     Using f As New PREEAAlCompraCab.EA_AlCompraCab_T_General
+                         f.Show()
+                         Marcar(Vista(f), "idAlCompraLin", 8301)
+                         f.EjecutarProceso("ActualizarDatos")
+                     End Using
+                 End Sub)
+        Assert.Equal(Today, CDate(mBD.Consultar("SELECT FaCompra.Fecha FROM FaCompraLin INNER JOIN FaCompra ON FaCompraLin.idFaCompra = FaCompra.idFaCompra WHERE FaCompraLin.idAlCompraLin = 8301").Rows(0)(0)))
     End Sub
 
     ' Each supplier's own grouping: a supplier with no ProAnexo row (4161) is skipped with its message, Ferreteria Sur's

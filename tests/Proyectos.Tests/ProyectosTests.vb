@@ -427,6 +427,23 @@ Public Class ProyectosTests
         Assert.Equal(1, CInt(BaseDatosProyectos.Dato("SELECT idAlmacen FROM HisMovMatLinea WHERE idHisMovMatLinea = (SELECT MAX(idHisMovMatLinea) FROM HisMovMatLinea WHERE idMaterial = 1)")))
     End Sub
 
+    ' On a month-first (en-US) machine the delivery note made from a work order, and its stock movement, are dated today.
+    <Fact>
+    Public Sub OrdenPasaAAlbaranConLaFechaDeHoyEnUnEquipoConElMesDelante()
+        mBD.Ejecutar("INSERT INTO OrdenTrabajo VALUES (7201, 'OT07201', '03/12/2026', 2, 'Ana Torres', 'Ana Torres Gil', 0, '', '', '', NULL, '', 0, 0, 1, 0, 0, 1.5, 0, 0, 1.5, 1, 0.32, 1.82, 7000, 1, NULL, 0)")
+        mBD.Ejecutar("INSERT INTO OrdenTrabajoLin VALUES (7201, 7201, '03/12/2026', NULL, NULL, 1, NULL, 'Tuerca M8', 1, 1.5, 1.5, 0, 0, 1.5, 15, 1, 0, NULL, '', '', NULL, 1, 1)")
+        EnHiloUI(Sub()
+                     Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                     Using f As New PREEAOrdenTrabajoAlbaran.EA_OrdenTrabajoAlbaran_T_General
+                         f.Show()
+                         Marcar(f, "idOrdenTrabajo", 7201)
+                         f.EjecutarProceso("ActualizarDatos")
+                     End Using
+                 End Sub)
+        Dim alb As DataRow = mBD.Consultar("SELECT AlVenta.Fecha, HisMovMat.Fecha FROM AlVentaLin INNER JOIN AlVenta ON AlVentaLin.idAlVenta = AlVenta.idAlVenta INNER JOIN HisMovMat ON HisMovMat.idAlVenta = AlVenta.idAlVenta WHERE AlVentaLin.idOrdenTrabajoLin = 7201").Rows(0)
+        Assert.Equal({Today, Today}, {CDate(alb(0)), CDate(alb(1))})
+    End Sub
+
     Private Shared Sub Devolucion(ByVal opcion As String, ByVal idPrsLinea As Integer, Optional ByVal idCliente As Integer = 0)
         Using f As New PREDevolucion.EA_Devolucion_T_General
             f.Show()
@@ -451,6 +468,18 @@ Public Class ProyectosTests
         Dim antes As Integer = CInt(BaseDatosProyectos.Dato("SELECT MAX(idPrestamo) FROM Prestamo"))
         Devolucion("rbTraspaso", 7100, 1)
         Assert.StartsWith("PRS-", CStr(BaseDatosProyectos.Dato("SELECT NumOficial FROM Prestamo WHERE idPrestamo > @p0 AND idCliente = 1", antes)))
+    End Sub
+
+    ' On a month-first (en-US) machine the loan a transfer makes is dated today.
+    <Fact>
+    Public Sub TraspasoDePrestamoLlevaLaFechaDeHoyEnUnEquipoConElMesDelante()
+        mBD.Ejecutar("INSERT INTO PrsLinea (idPrsLinea, idPrestamo, Orden, idMaterial, idAlmacen, DesLinea, Cantidad, PreUni, SubTotal, Total, idTipEstadoPrsLinea, CantPteServir, CantTrasDev) VALUES (7200, 2, 3, 1, 1, 'Escalera', 1, 5, 5, 5, 1, 1, 0)")
+        Dim antes As Integer = CInt(BaseDatosProyectos.Dato("SELECT MAX(idPrestamo) FROM Prestamo"))
+        EnHiloUI(Sub()
+                     Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                     Devolucion("rbTraspaso", 7200, 1)
+                 End Sub)
+        Assert.Equal(Today, CDate(BaseDatosProyectos.Dato("SELECT Fecha FROM Prestamo WHERE idPrestamo > @p0 AND idCliente = 1", antes)))
     End Sub
 
     <Fact>
